@@ -1,0 +1,148 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmAssetPoList
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents DmsButton1 As DorleVo.DmsButton
+    Friend WithEvents DmsReport1 As DorleVo.DmsReport
+    Friend WithEvents DmsButton2 As DorleVo.DmsButton
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmAssetPoList))
+        Me.DmsButton1 = New DorleVo.DmsButton()
+        Me.DmsButton2 = New DorleVo.DmsButton()
+        Me.DmsReport1 = New DorleVo.DmsReport()
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.Location = New System.Drawing.Point(24, 417)
+        Me.StatusBar1.Size = New System.Drawing.Size(600, 24)
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'DmsButton1
+        '
+        Me.DmsButton1.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsButton1.Appearance.Options.UseFont = True
+        Me.DmsButton1.DefaultButton = False
+        Me.DmsButton1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DmsButton1.Location = New System.Drawing.Point(208, 376)
+        Me.DmsButton1.Name = "DmsButton1"
+        Me.DmsButton1.Size = New System.Drawing.Size(75, 23)
+        Me.DmsButton1.TabIndex = 2
+        Me.DmsButton1.Text = "Select"
+        Me.DmsButton1.UseVisualStyleBackColor = False
+        '
+        'DmsButton2
+        '
+        Me.DmsButton2.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsButton2.Appearance.Options.UseFont = True
+        Me.DmsButton2.DefaultButton = False
+        Me.DmsButton2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DmsButton2.Location = New System.Drawing.Point(312, 376)
+        Me.DmsButton2.Name = "DmsButton2"
+        Me.DmsButton2.Size = New System.Drawing.Size(75, 23)
+        Me.DmsButton2.TabIndex = 3
+        Me.DmsButton2.Text = "Cancel"
+        Me.DmsButton2.UseVisualStyleBackColor = False
+        '
+        'DmsReport1
+        '
+        Me.DmsReport1.AllowColumnMove = False
+        Me.DmsReport1.AllowSort = True
+        Me.DmsReport1.AllowUpdate = False
+        Me.DmsReport1.AllowUpdateOnBlur = False
+        Me.DmsReport1.AlternatingRows = False
+        Me.DmsReport1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.DmsReport1.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsReport1.Appearance.Options.UseFont = True
+        Me.DmsReport1.AutoFilter = True
+        Me.DmsReport1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DmsReport1.CaptionHeight = 0
+        Me.DmsReport1.CollapseColor = System.Drawing.Color.Empty
+        Me.DmsReport1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.DmsReport1.DataMember = ""
+        Me.DmsReport1.DataSource = Nothing
+        Me.DmsReport1.DataView = Nothing
+        Me.DmsReport1.DmsDataControl = Nothing
+        Me.DmsReport1.ExpandColor = System.Drawing.Color.Empty
+        Me.DmsReport1.FetchRowStyles = False
+        Me.DmsReport1.FilterBar = False
+        Me.DmsReport1.GroupBar = False
+        Me.DmsReport1.GroupByCaption = Nothing
+        Me.DmsReport1.GroupSummary = DorleVo.DmsReport.GroupFooterMode.DataMember
+        Me.DmsReport1.Heading = Nothing
+        Me.DmsReport1.Location = New System.Drawing.Point(0, 0)
+        Me.DmsReport1.MarqueeStyle = Nothing
+        Me.DmsReport1.MultiSelect = False
+        Me.DmsReport1.Name = "DmsReport1"
+        Me.DmsReport1.ReportFont = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.DmsReport1.ScrollTrack = False
+        Me.DmsReport1.ShowSelectedCell = True
+        Me.DmsReport1.Size = New System.Drawing.Size(600, 358)
+        Me.DmsReport1.SourceDataView = Nothing
+        Me.DmsReport1.TabIndex = 4
+        Me.DmsReport1.WrapCellPointer = False
+        '
+        'frmAssetPoList
+        '
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(600, 441)
+        Me.Controls.Add(Me.DmsReport1)
+        Me.Controls.Add(Me.DmsButton2)
+        Me.Controls.Add(Me.DmsButton1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Name = "frmAssetPoList"
+        Me.Text = "frmAssetPoList"
+        Me.Controls.SetChildIndex(Me.DmsButton1, 0)
+        Me.Controls.SetChildIndex(Me.DmsButton2, 0)
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.DmsReport1, 0)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,66 @@
+Partial Class frmDmsAssetsMaintainAsset
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents Label54 As DorleVo.DmsLabel
+    Friend WithEvents txtFinNoOfPayments As DorleVo.DmsTextBox
+    Friend WithEvents txtFinalPayment As DorleVo.DmsTextBox
+    Friend WithEvents txtFinMonthlyPayment As DorleVo.DmsTextBox
+    Friend WithEvents txtFinIniitlaPayment As DorleVo.DmsTextBox
+    Friend WithEvents txtPurchAssetValue As DorleVo.DmsTextBox
+    Friend WithEvents txtPurchStartDate As DorleVo.DmsTextBox
+    Friend WithEvents txtPurchResidual As DorleVo.DmsTextBox
+    Friend WithEvents txtPurchEndDate As DorleVo.DmsTextBox
+    Friend WithEvents DmsCheckBox1 As DorleVo.DmsCheckBox
+    Friend WithEvents btnCopyInvoice As DorleVo.DmsButton
+    Friend WithEvents btnTerminate As DorleVo.DmsButton
+    Friend WithEvents TabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label38 As DorleVo.DmsLabel
+    Friend WithEvents Label42 As DorleVo.DmsLabel
+    Friend WithEvents Label55 As DorleVo.DmsLabel
+    Friend WithEvents Label56 As DorleVo.DmsLabel
+    Friend WithEvents Label57 As DorleVo.DmsLabel
+    Friend WithEvents Label58 As DorleVo.DmsLabel
+    Friend WithEvents Label59 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox2 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox7 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox8 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox9 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox10 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox33 As DorleVo.DmsTextBox
+    Friend WithEvents Label60 As DorleVo.DmsLabel
+    Friend WithEvents tblRflHistory As DorleVo.DmsTable
+    Friend WithEvents Label64 As DorleVo.DmsLabel
+    Friend WithEvents DmsAccountList2 As DorleVo.DmsAccountList
+    Friend WithEvents Label67 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox34 As DorleVo.DmsTextBox
+    Friend WithEvents Label71 As DorleVo.DmsLabel
+    Friend WithEvents DmsLookup2 As DorleVo.DmsLookup
+    Friend WithEvents tabIncome As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label44 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox22 As DorleVo.DmsTextBox
+    Friend WithEvents Label46 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox24 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox37 As DorleVo.DmsTextBox
+    Friend WithEvents Label70 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox38 As DorleVo.DmsTextBox
+    Friend WithEvents Label72 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox39 As DorleVo.DmsTextBox
+    Friend WithEvents Label73 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox40 As DorleVo.DmsTextBox
+    Friend WithEvents Label74 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox41 As DorleVo.DmsTextBox
+    Friend WithEvents Label75 As DorleVo.DmsLabel
+    Friend WithEvents Label68 As DorleVo.DmsLabel
+    Friend WithEvents DmsLookup3 As DorleVo.DmsLookup
+    Friend WithEvents DmsTextBox35 As DorleVo.DmsTextBox
+    Friend WithEvents Label69 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox36 As DorleVo.DmsTextBox
+    Friend WithEvents Label76 As DorleVo.DmsLabel
+    Friend WithEvents Label77 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox42 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox43 As DorleVo.DmsTextBox
+    Friend WithEvents Label78 As DorleVo.DmsLabel
+    Friend WithEvents Label79 As DorleVo.DmsLabel
+
+End Class

@@ -1,0 +1,152 @@
+Imports DorleVo
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmDmsAssetsRflExpiries
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents btnPrint As DorleVo.DmsButton
+    Friend WithEvents DmsReport1 As DorleVo.DmsReport
+    Friend WithEvents btnExport As DorleVo.DmsButton
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDmsAssetsRflExpiries))
+        Me.btnPrint = New DorleVo.DmsButton
+        Me.btnExport = New DorleVo.DmsButton
+        Me.DmsReport1 = New DorleVo.DmsReport
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.Location = New System.Drawing.Point(24, 554)
+        Me.StatusBar1.Size = New System.Drawing.Size(776, 24)
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'btnPrint
+        '
+        Me.btnPrint.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnPrint.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPrint.Appearance.Options.UseFont = True
+        Me.btnPrint.DefaultButton = False
+        Me.btnPrint.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnPrint.Location = New System.Drawing.Point(696, 520)
+        Me.btnPrint.Name = "btnPrint"
+        Me.btnPrint.Size = New System.Drawing.Size(64, 23)
+        Me.btnPrint.TabIndex = 2
+        Me.btnPrint.Text = "Print"
+        Me.btnPrint.UseVisualStyleBackColor = False
+        '
+        'btnExport
+        '
+        Me.btnExport.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnExport.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnExport.Appearance.Options.UseFont = True
+        Me.btnExport.DefaultButton = False
+        Me.btnExport.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnExport.Location = New System.Drawing.Point(696, 480)
+        Me.btnExport.Name = "btnExport"
+        Me.btnExport.Size = New System.Drawing.Size(64, 23)
+        Me.btnExport.TabIndex = 3
+        Me.btnExport.Text = "Export"
+        Me.btnExport.UseVisualStyleBackColor = False
+        '
+        'DmsReport1
+        '
+        Me.DmsReport1.AllowColumnMove = False
+        Me.DmsReport1.AllowSort = True
+        Me.DmsReport1.AllowUpdate = False
+        Me.DmsReport1.AllowUpdateOnBlur = False
+        Me.DmsReport1.AlternatingRows = False
+        Me.DmsReport1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.DmsReport1.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsReport1.Appearance.Options.UseFont = True
+        Me.DmsReport1.AutoFilter = True
+        Me.DmsReport1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DmsReport1.CaptionHeight = 0
+        Me.DmsReport1.CollapseColor = System.Drawing.Color.Empty
+        Me.DmsReport1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.DmsReport1.DataMember = ""
+        Me.DmsReport1.DataSource = Nothing
+        Me.DmsReport1.DataView = Nothing
+        Me.DmsReport1.DmsDataControl = Nothing
+        Me.DmsReport1.ExpandColor = System.Drawing.Color.Empty
+        Me.DmsReport1.FetchRowStyles = False
+        Me.DmsReport1.FilterBar = False
+        Me.DmsReport1.GroupBar = False
+        Me.DmsReport1.GroupByCaption = Nothing
+        Me.DmsReport1.GroupSummary = DorleVo.DmsReport.GroupFooterMode.OnlyFullGroup
+        Me.DmsReport1.Heading = Nothing
+        Me.DmsReport1.Location = New System.Drawing.Point(1, 1)
+        Me.DmsReport1.MarqueeStyle = Nothing
+        Me.DmsReport1.MultiSelect = False
+        Me.DmsReport1.Name = "DmsReport1"
+        Me.DmsReport1.ReportFont = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.DmsReport1.ScrollTrack = False
+        Me.DmsReport1.ShowSelectedCell = True
+        Me.DmsReport1.Size = New System.Drawing.Size(773, 458)
+        Me.DmsReport1.SourceDataView = Nothing
+        Me.DmsReport1.TabIndex = 4
+        Me.DmsReport1.WrapCellPointer = False
+        '
+        'frmDmsAssetsRflExpiries
+        '
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(776, 578)
+        Me.Controls.Add(Me.DmsReport1)
+        Me.Controls.Add(Me.btnExport)
+        Me.Controls.Add(Me.btnPrint)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Name = "frmDmsAssetsRflExpiries"
+        Me.Text = "Next Month's RFL Expiries"
+        Me.Controls.SetChildIndex(Me.btnPrint, 0)
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.btnExport, 0)
+        Me.Controls.SetChildIndex(Me.DmsReport1, 0)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmNewHireAgreement
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents btnConfirmBooking As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnBookOutVehicle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCloseAgreement As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrintAgreement As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCancel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCancelAppointment As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents TabControl1 As DorleVo.NavTabControl
+    Friend WithEvents tabCustomer As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GroupBox4 As DorleVo.DmsGroupControl
+    Friend WithEvents DmsTextBox9 As DorleVo.DmsTextBox
+    Friend WithEvents Label56 As DorleVo.DmsLabel
+    Friend WithEvents btnAddAdditional As DorleVo.DmsButton
+    Friend WithEvents btnCalculate As DorleVo.DmsButton
+    Friend WithEvents tblCharges As DorleVo.DmsTable
+    Friend WithEvents GroupBox2 As DorleVo.DmsGroupControl
+    Friend WithEvents DmsTextBox11 As DorleVo.DmsTextBox
+    Friend WithEvents Label59 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox6 As DorleVo.DmsTextBox
+    Friend WithEvents Label58 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox33 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox32 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox31 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox30 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox29 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox28 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox27 As DorleVo.DmsTextBox
+    Friend WithEvents Label46 As DorleVo.DmsLabel
+    Friend WithEvents Label44 As DorleVo.DmsLabel
+    Friend WithEvents Label43 As DorleVo.DmsLabel
+    Friend WithEvents Label42 As DorleVo.DmsLabel
+    Friend WithEvents Label41 As DorleVo.DmsLabel
+    Friend WithEvents Label40 As DorleVo.DmsLabel
+    Friend WithEvents txtDeposit As DorleVo.DmsTextBox
+    Friend WithEvents Label32 As DorleVo.DmsLabel
+    Friend WithEvents Label45 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox21 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox20 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox19 As DorleVo.DmsTextBox
+    Friend WithEvents Label31 As DorleVo.DmsLabel
+    Friend WithEvents Label30 As DorleVo.DmsLabel
+    Friend WithEvents Label29 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox22 As DorleVo.DmsTextBox
+    Friend WithEvents Label52 As DorleVo.DmsLabel
+    Friend WithEvents DmsAddress2 As DorleVo.DmsAddress
+    Friend WithEvents DmsTextBox5 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox4 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox3 As DorleVo.DmsTextBox
+End Class

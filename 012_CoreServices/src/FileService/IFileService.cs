@@ -1,0 +1,7 @@
+namespace Core.Services.FileService
+{
+    public interface IFileService
+    {
+        long GetFileSize(string serverFilePath);
+    }
+}

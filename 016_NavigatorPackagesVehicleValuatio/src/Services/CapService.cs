@@ -1,0 +1,77 @@
+using System;
+using System.Collections.Generic;
+using System.ServiceModel;
+using Navigator.Packages.VehicleValuation.Cap.ConnectedServices.CapSoapService;
+using Navigator.Packages.VehicleValuation.Cap.Models;
+using Navigator.Packages.VehicleValuation.Core.Services;
+using Navigator.Packages.VehicleValuation.Cap;
+using Navigator.Packages.VehicleValuation.Core.Models;
+using System.Threading.Tasks;
+
+namespace Navigator.Packages.VehicleValuation.Cap.Services
+{
+    /// <summary>
+    /// Implements both the service-specific id lookup and the shared plate lookup, so either
+    /// interface can be used to reach the same SOAP client.
+    /// </summary>
+    public class CapService: ICapService, IValuationService
+    {
+        private readonly CapCredentials _capCredentials;
+
+        private readonly CAPVRMSoap _capSoapClient;
+
+        public CapService(CapCredentials capCredentials)
+        {
+            _capCredentials = capCredentials;
+
+            // One client is built per instance against a fixed HTTPS endpoint, and both lookups
+            // reuse it.
+            _capSoapClient = new CAPVRMSoapClient(new BasicHttpsBinding(), new EndpointAddress ("https://soap.cap.co.uk/vrm/capvrm.asmx"));
+        }
+
+        /// <summary>
+        /// Explicit interface member: callable only through an ICapService reference, not on a
+        /// CapService variable.
+        /// </summary>
+        async Task<CapValuationResult> ICapService.GetValuationByCapIdAsync(int capId, string dataBase, DateTime regDate, int mileage) 
+        {
+
+
+            // The success and fail-reason fields are not checked, so a failed lookup can yield
+            // zero prices or a null reference when Valuation or CAPIDLookup is absent.
+            var apiResult = await _capSoapClient.CAPIDValuationAsync(_capCredentials.SubscriberId, _capCredentials.Password, dataBase, capId, regDate, mileage, true);
+
+            // The service returns whole-number ints, so each decimal price has no fractional part,
+            // e.g. 12450 becomes 12450m.
+            var result = new CapValuationResult
+            {
+                Average = (decimal)apiResult.Valuation.Average,
+                Below = (decimal)apiResult.Valuation.Below,
+                Clean = (decimal)apiResult.Valuation.Clean,
+                Retail = (decimal)apiResult.Valuation.Retail,
+                CapId = apiResult.CAPIDLookup.CAPID
+            };
+
+            return result;
+        }
+
+        /// <summary>
+        /// additionalParams is accepted for the shared interface but never read.
+        /// </summary>
+        public async Task<UsedVehicleValuation> GetVehicleValuationAsync(string regNo, int mileage, Dictionary<string, object> additionalParams = null)
+        {
+            var apiResult = await _capSoapClient.VRMValuationAsync(_capCredentials.SubscriberId, _capCredentials.Password, regNo, mileage, true);
+
+            var result = new CapValuationResult
+            {
+                Average = (decimal)apiResult.Valuation.Average,
+                Below = (decimal)apiResult.Valuation.Below,
+                Clean = (decimal)apiResult.Valuation.Clean,
+                Retail = (decimal)apiResult.Valuation.Retail,
+                CapId = apiResult.VRMLookup.CAPID
+            };
+
+            return result;
+        }
+    }
+}

@@ -1,0 +1,4 @@
+Partial Class frmCreateAppointment
+    Inherits TalvoTia.frmDmsBase
+
+End Class

@@ -1,0 +1,43 @@
+Imports DorleVo
+Public Class frmLabourRatesChange
+    Public Sub New(name As String, cost As String)
+        MyBase.New
+        InitializeComponent()
+        ' Fields 1 and 2 are what nameTxt and pricetxt show, set by their Amc values.
+        dms.CreateRecordOnly("rate")
+        dms.data("rate", 1, 0, 0) = name
+        dms.datamr2("rate", 2, 0, 0) = cost
+    End Sub
+    Public Sub New()
+        MyBase.New
+        InitializeComponent()
+    End Sub
+
+    Private Sub cancelBtn_Click(sender As Object, e As EventArgs)
+        Me.Close()
+    End Sub
+
+
+    Private Sub saveBtn_Click(sender As Object, e As EventArgs) Handles saveBtn.Click
+        updateLabourRate("POST")
+        ' The dialog closes even when nothing was sent.
+        Me.Close()
+    End Sub
+
+    Private Sub updateLabourRate(request As String)
+        Try
+            ' Sends only when both name and cost are non-empty.
+            If dms.data("rate", 1, 0, 0) <> "" And dms.data("rate", 2, 0, 0) <> "" Then
+                dms.data("rate", 3, 0, 0) = dmsuser.BranchNo
+                dms.data("rate", 4, 0, 0) = dmsuser.StaffNo
+                dms.data("rate", 5, 0, 0) = request
+                Dim retstr = dms.CallProgAsync("WIN.WORKS.LABOUR.RATE.SET.CUSTOM", dms.record("rate"))
+            Else
+                clsDmsData.DmsMsgbox("Enter a name and cost")
+            End If
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmTechniciansClockOffJob
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents DmsCheckBox4 As DorleVo.DmsCheckBox
+    Friend WithEvents DmsCheckBox3 As DorleVo.DmsCheckBox
+    Friend WithEvents DmsTextBox8 As DorleVo.DmsTextBox
+    Friend WithEvents Label8 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox9 As DorleVo.DmsTextBox
+    Friend WithEvents Label9 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox7 As DorleVo.DmsTextBox
+    Friend WithEvents Label10 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox11 As DorleVo.DmsTextBox
+    Friend WithEvents Label11 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox12 As DorleVo.DmsTextBox
+    Friend WithEvents Label12 As DorleVo.DmsLabel
+    Friend WithEvents TabControl1 As DorleVo.NavTabControl
+    Friend WithEvents tabTyres As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabMileage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabStatus As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabNonProductive As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents lblSpare8 As DorleVo.DmsLabel
+    Friend WithEvents lblSPARE7 As DorleVo.DmsLabel
+    Friend WithEvents lblSPARE6 As DorleVo.DmsLabel
+    Friend WithEvents lblSPARE5 As DorleVo.DmsLabel
+    Friend WithEvents lblSPARE4 As DorleVo.DmsLabel
+    Friend WithEvents lblSPARE3 As DorleVo.DmsLabel
+    Friend WithEvents lblSPARE2 As DorleVo.DmsLabel
+    Friend WithEvents lblSPARE1 As DorleVo.DmsLabel
+    Friend WithEvents lblSPARE0 As DorleVo.DmsLabel
+    Friend WithEvents lblOSR8 As DorleVo.DmsLabel
+    Friend WithEvents lblOSR7 As DorleVo.DmsLabel
+    Friend WithEvents lblOSR6 As DorleVo.DmsLabel
+    Friend WithEvents lblOSR5 As DorleVo.DmsLabel
+    Friend WithEvents lblOSR4 As DorleVo.DmsLabel
+    Friend WithEvents lblOSR3 As DorleVo.DmsLabel
+    Friend WithEvents lblOSR2 As DorleVo.DmsLabel
+    Friend WithEvents lblOSR1 As DorleVo.DmsLabel
+    Friend WithEvents lblOSR0 As DorleVo.DmsLabel
+    Friend WithEvents lblNSR8 As DorleVo.DmsLabel
+    Friend WithEvents lblNSR7 As DorleVo.DmsLabel
+    Friend WithEvents lblNSR6 As DorleVo.DmsLabel
+    Friend WithEvents lblNSR5 As DorleVo.DmsLabel
+    Friend WithEvents lblNSR4 As DorleVo.DmsLabel
+    Friend WithEvents lblNSR3 As DorleVo.DmsLabel
+    Friend WithEvents lblNSR2 As DorleVo.DmsLabel
+    Friend WithEvents lblNSR1 As DorleVo.DmsLabel
+    Friend WithEvents lblNSR0 As DorleVo.DmsLabel
+    Friend WithEvents lblOSF8 As DorleVo.DmsLabel
+    Friend WithEvents lblOSF7 As DorleVo.DmsLabel
+    Friend WithEvents lblOSF6 As DorleVo.DmsLabel
+    Friend WithEvents lblOSF5 As DorleVo.DmsLabel
+End Class

@@ -1,0 +1,62 @@
+Partial Class frmWorkshopJobProcessing
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents sentTo As DevExpress.XtraGrid.Columns.LayoutViewColumn
+    Friend WithEvents layoutViewField_sentTo As DevExpress.XtraGrid.Views.Layout.LayoutViewField
+    Friend WithEvents layoutViewField_LayoutViewColumn1_1 As DevExpress.XtraGrid.Views.Layout.LayoutViewField
+    Friend WithEvents LayoutViewCard1 As DevExpress.XtraGrid.Views.Layout.LayoutViewCard
+    Friend WithEvents CardView2 As DevExpress.XtraGrid.Views.Card.CardView
+    Friend WithEvents html As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents TbpVhc As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnVhcAddParts As DorleVo.DmsButton
+    Friend WithEvents btnSendVhcEmail As DorleVo.DmsButton
+    Friend WithEvents btnSendVhcSms As DorleVo.DmsButton
+    Friend WithEvents BtnVhcAddLabour As DorleVo.DmsButton
+    Friend WithEvents RptVhc As DorleVo.DmsReport
+    Friend WithEvents tabNotes As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents rptNotes As DorleVo.DmsReport
+    Friend WithEvents DmsTextBox31 As DorleVo.DmsTextBox
+    Friend WithEvents btnAddNote As DorleVo.DmsButton
+    Friend WithEvents tabHistory As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents SplitContainerControl3 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents tblJobHistory As DorleVo.DmsTable
+    Friend WithEvents tblClockings As DorleVo.DmsTable
+    Friend WithEvents tabParts As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents SplitContainerControl2 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GroupBox8 As DorleVo.DmsGroupControl
+    Friend WithEvents TablePartsOnJob As DorleVo.DmsReport
+    Friend WithEvents BtnCreateSpOrder As DorleVo.DmsButton
+    Friend WithEvents txtTotRetail As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents btnCopyParts As DorleVo.DmsButton
+    Friend WithEvents GroupBox9 As DorleVo.DmsGroupControl
+    Friend WithEvents tablePartsOnOrder As DorleVo.DmsReport
+    Friend WithEvents tabServHist As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents VehicleHistoryReport As DorleVo.DmsReport
+    Friend WithEvents tabScheduling As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DmsColRetAddress7 As DmsColRetAddress
+    Friend WithEvents DmsColRetAddress8 As DmsColRetAddress
+    Friend WithEvents GroupBox10 As DorleVo.DmsGroupControl
+    Friend WithEvents btnChangeServiceDesk As DorleVo.DmsButton
+    Friend WithEvents DmsTextBox5 As DorleVo.DmsTextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7 As DorleVo.DmsGroupControl
+    Friend WithEvents btnAllocateTech As DorleVo.DmsButton
+    Friend WithEvents DmsTextBox24 As DorleVo.DmsTextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents btnSaveJob As DorleVo.DmsButton
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents tabLoading As DorleVo.DmsTable
+    Friend WithEvents GroupBox5 As DorleVo.DmsGroupControl
+    Friend WithEvents DmsCheckBox2 As DorleVo.DmsCheckBox
+    Friend WithEvents DmsTextBox14 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox15 As DorleVo.DmsTextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents DmsTextBox16 As DorleVo.DmsTextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents DmsCheckBox1 As DorleVo.DmsCheckBox
+
+End Class

@@ -1,0 +1,162 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmWorkshopTechContact
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmWorkshopTechContact))
+        Dim DmsDataControl2 As DorleVo.clsDmsData = New DorleVo.clsDmsData()
+        Me.DmsReport1 = New DorleVo.DmsReport()
+        Me.DmsTextBox1 = New DorleVo.DmsTextBox()
+        Me.DmsButton1 = New DorleVo.DmsButton()
+        Me.SuspendLayout()
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'DmsReport1
+        '
+        Me.DmsReport1.AllowColumnMove = True
+        Me.DmsReport1.AllowSort = True
+        Me.DmsReport1.AllowUpdate = False
+        Me.DmsReport1.AllowUpdateOnBlur = False
+        Me.DmsReport1.AlternatingRows = False
+        Me.DmsReport1.Appearance.BorderColor = System.Drawing.Color.Transparent
+        Me.DmsReport1.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsReport1.Appearance.Options.UseBorderColor = True
+        Me.DmsReport1.Appearance.Options.UseFont = True
+        Me.DmsReport1.AutoFilter = True
+        Me.DmsReport1.CaptionHeight = 0
+        Me.DmsReport1.CollapseColor = System.Drawing.Color.Empty
+        Me.DmsReport1.ComboBoxSource = Nothing
+        Me.DmsReport1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.DmsReport1.DataMember = ""
+        Me.DmsReport1.DataSource = Nothing
+        Me.DmsReport1.DataView = Nothing
+        DmsDataControl2.NoEvents = False
+        DmsDataControl2.OperatingSilent = False
+        DmsDataControl2.SessionId = ""
+        Me.DmsReport1.DmsDataControl = DmsDataControl2
+        Me.DmsReport1.ExpandColor = System.Drawing.Color.Empty
+        Me.DmsReport1.ExportInProgress = False
+        Me.DmsReport1.FetchRowStyles = False
+        Me.DmsReport1.FilterBar = False
+        Me.DmsReport1.GroupBar = False
+        Me.DmsReport1.GroupByCaption = Nothing
+        Me.DmsReport1.GroupSummary = DorleVo.DmsReport.GroupFooterMode.Auto
+        Me.DmsReport1.Heading = Nothing
+        Me.DmsReport1.Location = New System.Drawing.Point(12, 12)
+        Me.DmsReport1.LookupDataSource = Nothing
+        Me.DmsReport1.MainViewStyle = DorleVo.DmsReport.ViewStyles.NonEditable
+        Me.DmsReport1.MarqueeStyle = Nothing
+        Me.DmsReport1.MultiSelect = False
+        Me.DmsReport1.Name = "DmsReport1"
+        Me.DmsReport1.ReportFont = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.DmsReport1.ScrollTrack = False
+        Me.DmsReport1.ShowSelectedCell = True
+        Me.DmsReport1.Size = New System.Drawing.Size(530, 489)
+        Me.DmsReport1.SourceDataView = Nothing
+        Me.DmsReport1.TabIndex = 2
+        Me.DmsReport1.ToolTipController = Nothing
+        Me.DmsReport1.WrapCellPointer = False
+        '
+        'DmsTextBox1
+        '
+        Me.DmsTextBox1.AIPrompt = ""
+        Me.DmsTextBox1.Amc = 1
+        Me.DmsTextBox1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.DmsTextBox1.DmsDataControl = Nothing
+        Me.DmsTextBox1.IsModified = False
+        Me.DmsTextBox1.IsSage = False
+        Me.DmsTextBox1.Location = New System.Drawing.Point(12, 507)
+        Me.DmsTextBox1.MultiLine = False
+        Me.DmsTextBox1.MultiLineSeperator = "ü"
+        Me.DmsTextBox1.Name = "DmsTextBox1"
+        Me.DmsTextBox1.Password = False
+        Me.DmsTextBox1.RecordName = "contact"
+        Me.DmsTextBox1.SelectionStart = 0
+        Me.DmsTextBox1.Size = New System.Drawing.Size(449, 26)
+        Me.DmsTextBox1.Svmc = 0
+        Me.DmsTextBox1.TabIndex = 3
+        Me.DmsTextBox1.Type = DorleVo.DmsTextBox.DataType.Text
+        Me.DmsTextBox1.Vmc = 0
+        Me.DmsTextBox1.WordWrap = False
+        '
+        'DmsButton1
+        '
+        Me.DmsButton1.DefaultButton = False
+        Me.DmsButton1.DmsDataControl = Nothing
+        Me.DmsButton1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DmsButton1.Location = New System.Drawing.Point(467, 507)
+        Me.DmsButton1.Name = "DmsButton1"
+        Me.DmsButton1.Size = New System.Drawing.Size(75, 26)
+        Me.DmsButton1.TabIndex = 4
+        Me.DmsButton1.Text = "Send"
+        Me.DmsButton1.UseVisualStyleBackColor = False
+        '
+        'frmWorkshopTechContact
+        '
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(554, 545)
+        Me.Controls.Add(Me.DmsButton1)
+        Me.Controls.Add(Me.DmsTextBox1)
+        Me.Controls.Add(Me.DmsReport1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.IconOptions.Icon = CType(resources.GetObject("frmWorkshopTechContact.IconOptions.Icon"), System.Drawing.Icon)
+        Me.Name = "frmWorkshopTechContact"
+        Me.Text = "Technician Contact"
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.DmsReport1, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox1, 0)
+        Me.Controls.SetChildIndex(Me.DmsButton1, 0)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents DmsReport1 As DorleVo.DmsReport
+    Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents DmsButton1 As DorleVo.DmsButton
+End Class

@@ -1,0 +1,49 @@
+Partial Class FrmPartsSales
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents BtnAddPart2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents TxtUPT As DorleVo.DmsLabel
+    Friend WithEvents LblUpt As DorleVo.DmsLabel
+    Friend WithEvents LblATV As DorleVo.DmsLabel
+    Friend WithEvents TxtATV As DorleVo.DmsLabel
+    Friend WithEvents LblNoTransactions As DorleVo.DmsLabel
+    Friend WithEvents TxtNoTrans As DorleVo.DmsLabel
+    Friend WithEvents BtnCarriageCharge As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Timer1 As Timers.Timer
+    Friend WithEvents BtnMailOrder As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup12 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BtnMailOrderProcessing As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LblMessage As DorleVo.DmsLabel
+    Friend WithEvents BtnLastInvValue As DorleVo.DmsButton
+    Friend WithEvents DmsTextBox16 As DorleVo.DmsTextBox
+    Friend WithEvents Label24 As DorleVo.DmsLabel
+    Friend WithEvents LblNoOfLines As DorleVo.DmsLabel
+    Friend WithEvents BtnAlternates As DorleVo.DmsButton
+    Friend WithEvents BtnViewOrders As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BtnChangeBranch As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup13 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents DmsJobList2 As PrilaTec.DmsJobList
+    Friend WithEvents BtnPrintJobPartsList As DorleVo.DmsButton
+    Friend WithEvents BtnExportPartsJobList As DorleVo.DmsButton
+    Friend WithEvents DmsJobList3 As PrilaTec.DmsJobList
+    Friend WithEvents BtnInvoiceNote As DorleVo.DmsButton
+    Friend WithEvents RibbonPage3 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents BtnCreateQuotation As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup14 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup15 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BntQuoteCustomer As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BtnQuoteJob As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup16 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup17 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BtnQuotationRetrieve As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents DmsJobList4 As PrilaTec.DmsJobList
+    Friend WithEvents LblCountOfBasketItems As DorleVo.DmsLabel
+    Friend WithEvents TmrPickListItems As Timer
+    Friend WithEvents TabPickList As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents TblPickList As DorleVo.DmsTable
+    Friend WithEvents BtnGroupStock As DorleVo.DmsButton
+    Friend WithEvents GroupBox2 As DorleVo.DmsGroupControl
+    Friend WithEvents RetWSQ As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CompliteWS As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BtnPickListDelete As DorleVo.DmsButton
+End Class

@@ -1,0 +1,127 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmRetailSupplierLink
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents DmsReport1 As DorleVo.DmsReport
+    Friend WithEvents btnAdd As DorleVo.DmsButton
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmRetailSupplierLink))
+        Me.DmsReport1 = New DorleVo.DmsReport
+        Me.btnAdd = New DorleVo.DmsButton
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.Location = New System.Drawing.Point(24, 438)
+        Me.StatusBar1.Size = New System.Drawing.Size(680, 24)
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'DmsReport1
+        '
+        Me.DmsReport1.AllowColumnMove = True
+        Me.DmsReport1.AllowSort = True
+        Me.DmsReport1.AllowUpdate = False
+        Me.DmsReport1.AllowUpdateOnBlur = False
+        Me.DmsReport1.AlternatingRows = False
+        Me.DmsReport1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.DmsReport1.AutoFilter = True
+        Me.DmsReport1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DmsReport1.CaptionHeight = 17
+        Me.DmsReport1.CollapseColor = System.Drawing.Color.Black
+        Me.DmsReport1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.DmsReport1.DataMember = ""
+        Me.DmsReport1.DataSource = Nothing
+        Me.DmsReport1.DataView = Nothing
+        Me.DmsReport1.DmsDataControl = Nothing
+        Me.DmsReport1.ExpandColor = System.Drawing.Color.Black
+        Me.DmsReport1.FetchRowStyles = True
+        Me.DmsReport1.FilterBar = False
+        Me.DmsReport1.GroupBar = False
+        Me.DmsReport1.GroupByCaption = "Drag a column header here to group by that column"
+        Me.DmsReport1.GroupSummary = DorleVo.DmsReport.GroupFooterMode.Inline
+        Me.DmsReport1.Heading = "Report"
+        Me.DmsReport1.Location = New System.Drawing.Point(24, 16)
+        Me.DmsReport1.MarqueeStyle = Nothing
+        Me.DmsReport1.MultiSelect = False
+        Me.DmsReport1.Name = "DmsReport1"
+        Me.DmsReport1.ReportFont = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.DmsReport1.ScrollTrack = False
+        Me.DmsReport1.ShowSelectedCell = True
+        Me.DmsReport1.Size = New System.Drawing.Size(192, 408)
+        Me.DmsReport1.SourceDataView = Nothing
+        Me.DmsReport1.TabIndex = 1
+        Me.DmsReport1.WrapCellPointer = True
+        '
+        'btnAdd
+        '
+        Me.btnAdd.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnAdd.DefaultButton = False
+        Me.btnAdd.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnAdd.Location = New System.Drawing.Point(264, 24)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(75, 23)
+        Me.btnAdd.TabIndex = 2
+        Me.btnAdd.Text = "Add"
+        Me.btnAdd.UseVisualStyleBackColor = False
+        '
+        'frmRetailSupplierLink
+        '
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(680, 462)
+        Me.Controls.Add(Me.btnAdd)
+        Me.Controls.Add(Me.DmsReport1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Name = "frmRetailSupplierLink"
+        Me.Text = "Link Retail Suppliers to Purchase Ledger"
+        Me.Controls.SetChildIndex(Me.DmsReport1, 0)
+        Me.Controls.SetChildIndex(Me.btnAdd, 0)
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.ResumeLayout(False)
+
+    End Sub
+End Class

@@ -1,0 +1,176 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmUploadFile
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents Label2 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox2 As DorleVo.DmsTextBox
+    Friend WithEvents btnSelect As DorleVo.DmsButton
+    Friend WithEvents btnUpload As DorleVo.DmsButton
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmUploadFile))
+        Me.Label1 = New DorleVo.DmsLabel()
+        Me.DmsTextBox1 = New DorleVo.DmsTextBox()
+        Me.Label2 = New DorleVo.DmsLabel()
+        Me.DmsTextBox2 = New DorleVo.DmsTextBox()
+        Me.btnSelect = New DorleVo.DmsButton()
+        Me.btnUpload = New DorleVo.DmsButton()
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.Location = New System.Drawing.Point(24, 158)
+        Me.StatusBar1.Size = New System.Drawing.Size(464, 24)
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'Label1
+        '
+        Me.Label1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label1.ImageAlign = Nothing
+        Me.Label1.Location = New System.Drawing.Point(16, 24)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(53, 13)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "Description"
+        Me.Label1.TextAlign = Nothing
+        '
+        'DmsTextBox1
+        '
+        Me.DmsTextBox1.Amc = DorleVo.DmsTextBox.AllowableMoveChars.Characters
+        Me.DmsTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox1.IsSage = False
+        Me.DmsTextBox1.Location = New System.Drawing.Point(120, 24)
+        Me.DmsTextBox1.MultiLine = False
+        Me.DmsTextBox1.MultiLineSeperator = "ü"
+        Me.DmsTextBox1.Name = "DmsTextBox1"
+        Me.DmsTextBox1.Password = False
+        Me.DmsTextBox1.RecordName = "File"
+        Me.DmsTextBox1.SelectionStart = CType(0, Object)
+        Me.DmsTextBox1.Size = New System.Drawing.Size(312, 24)
+        Me.DmsTextBox1.Svmc = DorleVo.DmsTextBox.SearchValueMovingChars.NoChars
+        Me.DmsTextBox1.TabIndex = 2
+        Me.DmsTextBox1.Type = DorleVo.DmsTextBox.DataType.Characters
+        Me.DmsTextBox1.Vmc = DorleVo.DmsTextBox.ValueMovingChars.NoChars
+        '
+        'Label2
+        '
+        Me.Label2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label2.ImageAlign = Nothing
+        Me.Label2.Location = New System.Drawing.Point(16, 64)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(67, 13)
+        Me.Label2.TabIndex = 3
+        Me.Label2.Text = "File To Upload"
+        Me.Label2.TextAlign = Nothing
+        '
+        'DmsTextBox2
+        '
+        Me.DmsTextBox2.Amc = DorleVo.DmsTextBox.AllowableMoveChars.FileName
+        Me.DmsTextBox2.Enabled = False
+        Me.DmsTextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox2.IsSage = False
+        Me.DmsTextBox2.Location = New System.Drawing.Point(120, 64)
+        Me.DmsTextBox2.MultiLine = False
+        Me.DmsTextBox2.MultiLineSeperator = "ü"
+        Me.DmsTextBox2.Name = "DmsTextBox2"
+        Me.DmsTextBox2.Password = False
+        Me.DmsTextBox2.RecordName = "File"
+        Me.DmsTextBox2.SelectionStart = CType(0, Object)
+        Me.DmsTextBox2.Size = New System.Drawing.Size(200, 24)
+        Me.DmsTextBox2.Svmc = DorleVo.DmsTextBox.SearchValueMovingChars.NoChars
+        Me.DmsTextBox2.TabIndex = 4
+        Me.DmsTextBox2.Type = DorleVo.DmsTextBox.DataType.Characters
+        Me.DmsTextBox2.Vmc = DorleVo.DmsTextBox.ValueMovingChars.NoChars
+        '
+        'btnSelect
+        '
+        Me.btnSelect.DefaultButton = False
+        Me.btnSelect.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnSelect.Location = New System.Drawing.Point(360, 64)
+        Me.btnSelect.Name = "btnSelect"
+        Me.btnSelect.Size = New System.Drawing.Size(72, 24)
+        Me.btnSelect.TabIndex = 5
+        Me.btnSelect.Text = "Select"
+        Me.btnSelect.UseVisualStyleBackColor = False
+        '
+        'btnUpload
+        '
+        Me.btnUpload.DefaultButton = False
+        Me.btnUpload.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnUpload.Location = New System.Drawing.Point(120, 104)
+        Me.btnUpload.Name = "btnUpload"
+        Me.btnUpload.Size = New System.Drawing.Size(72, 24)
+        Me.btnUpload.TabIndex = 6
+        Me.btnUpload.Text = "Upload"
+        Me.btnUpload.UseVisualStyleBackColor = False
+        '
+        'frmUploadFile
+        '
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(464, 182)
+        Me.Controls.Add(Me.btnUpload)
+        Me.Controls.Add(Me.btnSelect)
+        Me.Controls.Add(Me.DmsTextBox2)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.DmsTextBox1)
+        Me.Controls.Add(Me.Label1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Name = "frmUploadFile"
+        Me.Text = "Upload File"
+        Me.Controls.SetChildIndex(Me.Label1, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox1, 0)
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.Label2, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox2, 0)
+        Me.Controls.SetChildIndex(Me.btnSelect, 0)
+        Me.Controls.SetChildIndex(Me.btnUpload, 0)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class

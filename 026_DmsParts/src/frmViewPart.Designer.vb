@@ -1,0 +1,64 @@
+Partial Class frmViewPart
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents rptAudit As DorleVo.DmsReport
+    Friend WithEvents tbHistory As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents BarHistory As DorleVo.DmsBarChart
+    Friend WithEvents txtFranchise As DorleVo.DmsLookup
+    Friend WithEvents txtDiscountCode As DorleVo.DmsLookup
+    Friend WithEvents DmsLookup2 As DorleVo.DmsLookup
+    Friend WithEvents DmsLookup3 As DorleVo.DmsLookup
+    Friend WithEvents DmsAccountList1 As DorleVo.DmsAccountList
+    Friend WithEvents DmsAccountList2 As DorleVo.DmsAccountList
+    Friend WithEvents DmsAccountList3 As DorleVo.DmsAccountList
+    Friend WithEvents txtDealerGroup As DorleVo.DmsLookup
+    Friend WithEvents txtRetail As DorleVo.DmsTextBox
+    Friend WithEvents DmsButton1 As DorleVo.DmsButton
+    Friend WithEvents DmsCheckBox5 As DorleVo.DmsCheckBox
+    Friend WithEvents DmsCheckBox6 As DorleVo.DmsCheckBox
+    Friend WithEvents tabLinks As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnAddExternalLink As DorleVo.DmsButton
+    Friend WithEvents btnUploadFile As DorleVo.DmsButton
+    Friend WithEvents rptLinks As DorleVo.DmsReport
+    Friend WithEvents Label31 As DorleVo.DmsLabel
+    Friend WithEvents DmsLookup4 As DorleVo.DmsLookup
+    Friend WithEvents grpAwning As DorleVo.DmsGroupControl
+    Friend WithEvents Label32 As DorleVo.DmsLabel
+    Friend WithEvents DmsLookup5 As DorleVo.DmsLookup
+    Friend WithEvents Label33 As DorleVo.DmsLabel
+    Friend WithEvents DmsLookup6 As DorleVo.DmsLookup
+    Friend WithEvents Label34 As DorleVo.DmsLabel
+    Friend WithEvents DmsLookup7 As DorleVo.DmsLookup
+    Friend WithEvents Label35 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLookup8 As DorleVo.DmsLookup
+    Friend WithEvents Label36 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox3 As DorleVo.DmsTextBox
+    Friend WithEvents Label37 As DorleVo.DmsLabel
+    Friend WithEvents DmsLookup9 As DorleVo.DmsLookup
+    Friend WithEvents Label38 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox4 As DorleVo.DmsTextBox
+    Friend WithEvents Label39 As DorleVo.DmsLabel
+    Friend WithEvents btnPrintBarCodes As DorleVo.DmsButton
+    Friend WithEvents DmsCheckBox7 As DorleVo.DmsCheckBox
+    Friend WithEvents btnDeleteLink As DorleVo.DmsButton
+    Friend WithEvents GroupBox5 As DorleVo.DmsGroupControl
+    Friend WithEvents rptKits As DorleVo.DmsReport
+    Friend WithEvents tbUserDefined As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label40 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox14 As DorleVo.DmsTextBox
+    Friend WithEvents Label41 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox16 As DorleVo.DmsTextBox
+    Friend WithEvents Label42 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox19 As DorleVo.DmsTextBox
+    Friend WithEvents GroupBox6 As DorleVo.DmsGroupControl
+    Friend WithEvents btnAddAlternate As DorleVo.DmsButton
+    Friend WithEvents tblAlternates As DorleVo.DmsTable
+    Friend WithEvents Label43 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox20 As DorleVo.DmsTextBox
+    Friend WithEvents DmsCheckBox8 As DorleVo.DmsCheckBox
+    Friend WithEvents tblOrders As DorleVo.DmsTable
+    Friend WithEvents Label44 As DorleVo.DmsLabel
+    Friend WithEvents btnSearch As DorleVo.DmsButton
+
+End Class

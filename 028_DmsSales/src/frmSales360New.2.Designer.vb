@@ -1,0 +1,57 @@
+Partial Class frmSales360New
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents btnMonthView As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ribbonCalendar As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup6 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ribbonTasks As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup7 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ribbonEnquiries As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup10 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup8 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup11 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents gridEnquiries As DevExpress.XtraGrid.GridControl
+    Friend WithEvents TileView1 As DevExpress.XtraGrid.Views.Tile.TileView
+    Friend WithEvents TileViewColumn1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn2 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn3 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn4 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn5 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents TileViewColumn6 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents btnEnquiriesViewTabular As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnGridEnquiryBoard As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TileViewColumn7 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents btnEnquiriesFilterDueOnly As DevExpress.XtraBars.BarToggleSwitchItem
+    Friend WithEvents RibbonPageGroup12 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents DmsLookup1 As DorleVo.DmsLookup
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gridViewTasks As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn12 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn13 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnViewOtherSalesExec As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barEditDate As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemDateEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents RibbonPageGroup13 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RepositoryItemTrackBar1 As DevExpress.XtraEditors.Repository.RepositoryItemTrackBar
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents allEnquiriesReport As DorleVo.DmsReport
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPxQuote As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents TileViewColumn8 As DevExpress.XtraGrid.Columns.TileViewColumn
+End Class

@@ -1,0 +1,35 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Controls
+Imports System.Drawing
+
+Public Class DerivedLookup
+	Inherits AbstractLookup
+
+	Private Sub DerivedLookup_FontChanged(sender As Object, e As EventArgs) Handles Me.FontChanged
+
+		Dim screenResolutionWidth As Integer = Screen.PrimaryScreen.Bounds.Width
+		' Only a primary screen wider than 1920 pixels is rescaled. Narrower screens keep the
+		' current font.
+		If screenResolutionWidth > 1920 Then
+
+			Dim myFont As System.Drawing.Font
+			Dim fontResize As Single
+			fontResize = Me.Font.Size * (screenResolutionWidth / 1366)
+			' For example, width 2560 and size 9 give 9 × 2560 / 1366 ≈ 16.87, and ×10 gives a
+			' size of about 168.7.
+			myFont = New System.Drawing.Font(Me.Font.FontFamily, fontResize * 10, FontStyle.Regular)
+			Me.Font = myFont
+			Me.Properties.Appearance.Font = myFont
+		End If
+	End Sub
+
+#Region "Derived class methods examples"
+
+	Public Function FindItem(text As String, partialSearch As Boolean, startIndex As Integer) As Integer
+
+	End Function
+
+#End Region
+
+
+End Class

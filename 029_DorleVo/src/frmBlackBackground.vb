@@ -1,0 +1,3 @@
+Public Class frmBlackBackground
+
+End Class

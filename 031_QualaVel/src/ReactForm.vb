@@ -1,0 +1,23 @@
+Imports DorleVo
+
+Public Class ReactForm
+
+    Public Sub New(ByRef dmss As clsDmsData, ByVal id As String)
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        Me.dms = dmss
+
+        dms.CreateRecordOnly("id")
+        dms.data("id", 1, 0, 0) = id
+
+    End Sub
+
+    Private Sub DmsReact1_ButtonPressed(ByVal sender As Object, ByVal e As DorleVo.JsonEventArgs) Handles DmsReact1.ButtonPressed
+        Dim request As String = e.Json("data")("newPrice")
+        ' The price is stored in hundredths, so "12499.5" becomes 1249950. Non-numeric text makes
+        ' CDbl throw.
+        dms.data("vehicle", 30, 0, 0) = CDbl(request) * 100
+    End Sub
+End Class

@@ -1,0 +1,5 @@
+''' <summary>
+''' The form holds no code of its own yet beyond its designer layout.
+''' </summary>
+Public Class frmFordAccessoryRegistration
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmViewReadOnlyAppraisal
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents pnlVal As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents lblGlassDatePrevious As DorleVo.DmsLabel
+    Friend WithEvents Label97 As DorleVo.DmsLabel
+    Friend WithEvents Label91 As DorleVo.DmsLabel
+    Friend WithEvents lblGlassPreviousTrade As DorleVo.DmsLabel
+    Friend WithEvents lblGlassPreviousAdj As DorleVo.DmsLabel
+    Friend WithEvents Label94 As DorleVo.DmsLabel
+    Friend WithEvents Label95 As DorleVo.DmsLabel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label90 As DorleVo.DmsLabel
+    Friend WithEvents lblGlassesTrade As DorleVo.DmsLabel
+    Friend WithEvents lblGlassesAdjusted As DorleVo.DmsLabel
+    Friend WithEvents Label40 As DorleVo.DmsLabel
+    Friend WithEvents Label41 As DorleVo.DmsLabel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lblCapDatePrevious As DorleVo.DmsLabel
+    Friend WithEvents Label88 As DorleVo.DmsLabel
+    Friend WithEvents Label76 As DorleVo.DmsLabel
+    Friend WithEvents lblCapPreviousBelowAve As DorleVo.DmsLabel
+    Friend WithEvents lblCapPreviousAve As DorleVo.DmsLabel
+    Friend WithEvents lblCapPreviousClean As DorleVo.DmsLabel
+    Friend WithEvents Label85 As DorleVo.DmsLabel
+    Friend WithEvents Label86 As DorleVo.DmsLabel
+    Friend WithEvents Label87 As DorleVo.DmsLabel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label75 As DorleVo.DmsLabel
+    Friend WithEvents lblCapBelowAvg As DorleVo.DmsLabel
+    Friend WithEvents lblCapAvg As DorleVo.DmsLabel
+    Friend WithEvents lblCapClean As DorleVo.DmsLabel
+    Friend WithEvents Label38 As DorleVo.DmsLabel
+    Friend WithEvents Label37 As DorleVo.DmsLabel
+    Friend WithEvents Label26 As DorleVo.DmsLabel
+    Friend WithEvents Label74 As DorleVo.DmsLabel
+    Friend WithEvents Label73 As DorleVo.DmsLabel
+    Friend WithEvents Label72 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox3 As DorleVo.DmsTextBox
+    Friend WithEvents Label28 As DorleVo.DmsLabel
+    Friend WithEvents dmsTxtOfferPr As DorleVo.DmsTextBox
+    Friend WithEvents Label10 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox5 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox6 As DorleVo.DmsTextBox
+    Friend WithEvents Label12 As DorleVo.DmsLabel
+    Friend WithEvents Label13 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox2 As DorleVo.DmsTextBox
+    Friend WithEvents dmsTxtPrepInt As DorleVo.DmsTextBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmViewVehicleStatusAdvertising
+    Inherits TalvoTia.frmDmsBase
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class FrmEnquiryRecommendationForm
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents DmsXtraTextEdit50 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl70 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit51 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl71 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit52 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents SplitContainerControl5 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GroupControl3 As DorleVo.DmsGroupControl
+    Friend WithEvents LabelControl74 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit55 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents GroupControl4 As DorleVo.DmsGroupControl
+    Friend WithEvents LabelControl82 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit63 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl83 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit64 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl84 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit65 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents DmsCheckBox6 As DorleVo.DmsCheckBox
+    Friend WithEvents LabelControl85 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit66 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl78 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit59 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl79 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit60 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl80 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit61 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents DmsCheckBox5 As DorleVo.DmsCheckBox
+    Friend WithEvents LabelControl81 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit62 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl77 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit58 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl76 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit57 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl75 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit56 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents DmsCheckBox4 As DorleVo.DmsCheckBox
+    Friend WithEvents SplitContainerControl7 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GroupControl14 As DorleVo.DmsGroupControl
+    Friend WithEvents DmsXtraMemoEdit1 As DorleVo.DmsXtraMemoEdit
+    Friend WithEvents GcActualTerms As DorleVo.DmsGroupControl
+    Friend WithEvents DmsXtraTextEdit90 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl109 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit88 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl107 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit89 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl108 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SplitContainerControl6 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GroupControl5 As DorleVo.DmsGroupControl
+    Friend WithEvents LabelControl98 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit79 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl86 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit67 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl88 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit69 As DorleVo.DmsXtraTextEdit
+End Class

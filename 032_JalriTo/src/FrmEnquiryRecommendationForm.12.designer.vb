@@ -1,0 +1,57 @@
+Partial Class FrmEnquiryRecommendationForm
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents DmsCheckBox7 As DorleVo.DmsCheckBox
+    Friend WithEvents LabelControl89 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit70 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl90 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit71 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl92 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit73 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents DmsCheckBox8 As DorleVo.DmsCheckBox
+    Friend WithEvents LabelControl93 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit74 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl94 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit75 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl96 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit77 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents DmsCheckBox9 As DorleVo.DmsCheckBox
+    Friend WithEvents LabelControl97 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit78 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents GroupControl13 As DorleVo.DmsGroupControl
+    Friend WithEvents DmsXtraTextEdit68 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents DmsXtraTextEdit72 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl87 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit76 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl91 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit81 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl95 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl100 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl99 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit80 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents GroupControl16 As DorleVo.DmsGroupControl
+    Friend WithEvents DmsXtraMemoEdit2 As DorleVo.DmsXtraMemoEdit
+    Friend WithEvents DmsLookup5 As DorleVo.DmsLookup
+    Friend WithEvents btnViewCIS As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents DmsLookup7 As DorleVo.DmsLookup
+    Friend WithEvents DmsLookup6 As DorleVo.DmsLookup
+    Friend WithEvents rdgActualSourceOfFunds As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents rdgActualFundingType As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents BtnAddAccessoryRecNonVat As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnAddAccessoryRec As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl102 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtAccessoryTot As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl101 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtAccessoriesNonVatTot As DorleVo.DmsXtraTextEdit
+    Friend WithEvents lbRecBrkCover As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit14 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents BtnAddAccessoryActNonVat As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnAddAccessoryAct As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl104 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtAccessoriesActTot As DorleVo.DmsXtraTextEdit
+    Friend WithEvents LabelControl103 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtAccessoriesActNonVatTot As DorleVo.DmsXtraTextEdit
+    Friend WithEvents lbActBrkCover As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DmsXtraTextEdit21 As DorleVo.DmsXtraTextEdit
+    Friend WithEvents BtnClearAccessoriesNonVat As DevExpress.XtraEditors.SimpleButton
+End Class

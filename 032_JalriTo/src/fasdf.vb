@@ -1,0 +1,6 @@
+''' <summary>
+''' Adds no members; its designer part sets only scaling and title.
+''' </summary>
+Public Class fasdf
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmEnquiryNew
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents dmsBtnMultiPxView As DorleVo.DmsButton
+    Friend WithEvents Label25 As DorleVo.DmsLabel
+    Friend WithEvents Label26 As DorleVo.DmsLabel
+    Friend WithEvents DmsModel2 As DorleVo.DmsModel
+    Friend WithEvents Label31 As DorleVo.DmsLabel
+    Friend WithEvents Label27 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox5 As DorleVo.DmsTextBox
+    Friend WithEvents btnHpiLookup As DorleVo.DmsButton
+    Friend WithEvents DmsCheckBox1 As DorleVo.DmsCheckBox
+    Friend WithEvents Label999 As DorleVo.DmsLabel
+    Friend WithEvents txtVatStatus2 As DorleVo.DmsLookup
+    Friend WithEvents Label5 As DorleVo.DmsLabel
+    Friend WithEvents tbHistory As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DmsButton1 As DorleVo.DmsButton
+    Friend WithEvents RibbonControl2 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents ribbonCustomer As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnRecordContact2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BtnQuote As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDemandsNeeds2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCustomer2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCloseLog2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCancel2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Label38 As DorleVo.DmsLabel
+    Friend WithEvents Label39 As DorleVo.DmsLabel
+    Friend WithEvents Label40 As DorleVo.DmsLabel
+    Friend WithEvents GroupBox3 As DorleVo.DmsGroupControl
+    Friend WithEvents DmsTextBox20 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox21 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox22 As DorleVo.DmsTextBox
+    Friend WithEvents lblTotRefurb As DorleVo.DmsLabel
+    Friend WithEvents cbMotability As DorleVo.DmsCheckBox
+    Friend WithEvents lblBoatName As DorleVo.DmsLabel
+    Friend WithEvents dmsTxtBoatName As DorleVo.DmsTextBox
+    Friend WithEvents Label43 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox24 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox25 As DorleVo.DmsTextBox
+    Friend WithEvents Label44 As DorleVo.DmsLabel
+    Friend WithEvents DmsButton3 As DorleVo.DmsButton
+    Friend WithEvents DmsTextBox26 As DorleVo.DmsTextBox
+    Friend WithEvents btnRecordTestDrive As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSendEmail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GroupControl3 As DorleVo.DmsGroupControl
+    Friend WithEvents DmsTextBox27 As DorleVo.DmsTextBox
+    Friend WithEvents tabCallHistory As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnViewVehicle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents tbpFinance As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DmsTextBox42 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox43 As DorleVo.DmsTextBox
+End Class

@@ -1,0 +1,162 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmNewMarketingBuildMakeCodeForm
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents Label2 As DorleVo.DmsLabel
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmNewMarketingBuildMakeCodeForm))
+		Me.Label1 = New DorleVo.DmsLabel()
+		Me.Label2 = New DorleVo.DmsLabel()
+		Me.DmsLookup1 = New DorleVo.DmsLookup()
+		Me.btnAdd = New DorleVo.DmsButton()
+		Me.DmsLookup2 = New DorleVo.DmsLookup()
+		Me.SuspendLayout()
+		'
+		'StatusBar1
+		'
+		Me.StatusBar1.Location = New System.Drawing.Point(0, 144)
+		Me.StatusBar1.Size = New System.Drawing.Size(656, 24)
+		'
+		'imgIcons
+		'
+		Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"),System.Windows.Forms.ImageListStreamer)
+		Me.imgIcons.Images.SetKeyName(0,"")
+		Me.imgIcons.Images.SetKeyName(1,"")
+		Me.imgIcons.Images.SetKeyName(2,"")
+		Me.imgIcons.Images.SetKeyName(3,"")
+		Me.imgIcons.Images.SetKeyName(4,"")
+		Me.imgIcons.Images.SetKeyName(5,"")
+		Me.imgIcons.Images.SetKeyName(6,"")
+		Me.imgIcons.Images.SetKeyName(7,"")
+		Me.imgIcons.Images.SetKeyName(8,"")
+		Me.imgIcons.Images.SetKeyName(9,"")
+		Me.imgIcons.Images.SetKeyName(10,"")
+		Me.imgIcons.Images.SetKeyName(11,"")
+		Me.imgIcons.Images.SetKeyName(12,"")
+		Me.imgIcons.Images.SetKeyName(13,"")
+		Me.imgIcons.Images.SetKeyName(14,"")
+		Me.imgIcons.Images.SetKeyName(15,"")
+		Me.imgIcons.Images.SetKeyName(16,"")
+		Me.imgIcons.Images.SetKeyName(17,"")
+		Me.imgIcons.Images.SetKeyName(18,"")
+		Me.imgIcons.Images.SetKeyName(19,"")
+		Me.imgIcons.Images.SetKeyName(20,"")
+		Me.imgIcons.Images.SetKeyName(21,"")
+		Me.imgIcons.Images.SetKeyName(22,"")
+		'
+		'Label1
+		'
+		Me.Label1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Label1.ImageAlign = Nothing
+		Me.Label1.Location = New System.Drawing.Point(16, 32)
+		Me.Label1.Name = "Label1"
+		Me.Label1.Size = New System.Drawing.Size(61, 13)
+		Me.Label1.TabIndex = 9
+		Me.Label1.Text = "Vehicle Make"
+		Me.Label1.TextAlign = Nothing
+		'
+		'Label2
+		'
+		Me.Label2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.Label2.ImageAlign = Nothing
+		Me.Label2.Location = New System.Drawing.Point(16, 64)
+		Me.Label2.Name = "Label2"
+		Me.Label2.Size = New System.Drawing.Size(70, 13)
+		Me.Label2.TabIndex = 10
+		Me.Label2.Text = "Selection Type"
+		Me.Label2.TextAlign = Nothing
+		'
+		'DmsLookup1
+		'
+		Me.DmsLookup1.AllowCreate = false
+		Me.DmsLookup1.Amc = 2
+		Me.DmsLookup1.DefaultValue = "="
+		Me.DmsLookup1.Description = New String() {"Equal", "Not Equal"}
+		Me.DmsLookup1.DmsRecordName = "tmp"
+		Me.DmsLookup1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.DmsLookup1.Location = New System.Drawing.Point(152, 72)
+		Me.DmsLookup1.LookupAmc = "0"
+		Me.DmsLookup1.LookupFileName = "PROFILE.TABLES"
+		Me.DmsLookup1.LookupItemName = nothing
+		Me.DmsLookup1.Name = "DmsLookup1"
+		Me.DmsLookup1.Size = New System.Drawing.Size(320, 24)
+		Me.DmsLookup1.Svmc = 0
+		Me.DmsLookup1.TabIndex = 11
+		Me.DmsLookup1.Value = New String() {"=", "#"}
+		Me.DmsLookup1.Vmc = 0
+		'
+		'btnAdd
+		'
+		Me.btnAdd.DefaultButton = false
+		Me.btnAdd.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+		Me.btnAdd.Location = New System.Drawing.Point(568, 104)
+		Me.btnAdd.Name = "btnAdd"
+		Me.btnAdd.Size = New System.Drawing.Size(75, 23)
+		Me.btnAdd.TabIndex = 12
+		Me.btnAdd.Text = "Add"
+		Me.btnAdd.UseVisualStyleBackColor = false
+		'
+		'DmsLookup2
+		'
+		Me.DmsLookup2.AllowCreate = false
+		Me.DmsLookup2.Amc = 1
+		Me.DmsLookup2.DefaultValue = nothing
+		Me.DmsLookup2.Description = nothing
+		Me.DmsLookup2.DmsRecordName = "tmp"
+		Me.DmsLookup2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
+		Me.DmsLookup2.Location = New System.Drawing.Point(152, 32)
+		Me.DmsLookup2.LookupAmc = "1"
+		Me.DmsLookup2.LookupFileName = "MODEL.DATA"
+		Me.DmsLookup2.LookupItemName = "MAKES"
+		Me.DmsLookup2.Name = "DmsLookup2"
+		Me.DmsLookup2.Size = New System.Drawing.Size(320, 24)
+		Me.DmsLookup2.Svmc = 0
+		Me.DmsLookup2.TabIndex = 13
+		Me.DmsLookup2.Value = nothing
+		Me.DmsLookup2.Vmc = 0
+		'
+		'frmNewMarketingBuildMakeCodeForm
+		'
+		Me.Appearance.Options.UseFont = true
+		Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+		Me.ClientSize = New System.Drawing.Size(656, 168)
+		Me.ControlBox = false
+		Me.Controls.Add(Me.DmsLookup2)
+		Me.Controls.Add(Me.btnAdd)
+		Me.Controls.Add(Me.DmsLookup1)
+		Me.Controls.Add(Me.Label2)
+		Me.Controls.Add(Me.Label1)
+		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+		Me.Name = "frmNewMarketingBuildMakeCodeForm"
+		Me.Text = ""
+		Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+		Me.Controls.SetChildIndex(Me.Label1, 0)
+		Me.Controls.SetChildIndex(Me.Label2, 0)
+		Me.Controls.SetChildIndex(Me.DmsLookup1, 0)
+		Me.Controls.SetChildIndex(Me.btnAdd, 0)
+		Me.Controls.SetChildIndex(Me.DmsLookup2, 0)
+		Me.ResumeLayout(false)
+		Me.PerformLayout
+
+End Sub
+	Friend WithEvents DmsLookup1 As DorleVo.DmsLookup
+	Friend WithEvents btnAdd As DorleVo.DmsButton
+    Friend WithEvents DmsLookup2 As DorleVo.DmsLookup
+End Class

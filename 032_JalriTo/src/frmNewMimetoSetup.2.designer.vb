@@ -1,0 +1,4 @@
+Partial Class frmNewMimetoSetup
+    Inherits TalvoTia.frmDmsBase
+
+End Class

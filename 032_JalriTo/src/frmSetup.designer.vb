@@ -1,0 +1,72 @@
+Imports DevExpress.XtraTab
+
+Partial Class frmSetup
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents DmsCheckBox3 As DorleVo.DmsCheckBox
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents gdprSettingsP As DorleVo.DmsGroupControl
+    Friend WithEvents GroupControl4 As DorleVo.DmsGroupControl
+    Friend WithEvents GroupControl3 As DorleVo.DmsGroupControl
+    Friend WithEvents DmsTextBox2 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel2 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox3 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel3 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel1 As DorleVo.DmsLabel
+    Friend WithEvents TamplateName As DorleVo.DmsTextBox
+    Friend WithEvents lblActiveTemplate As DorleVo.DmsLabel
+    Friend WithEvents GroupControl5 As DorleVo.DmsGroupControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents DmsTextBox9 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel9 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox8 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel8 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox5 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel5 As DorleVo.DmsLabel
+    Friend WithEvents DmsLabel11 As DorleVo.DmsLabel
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents DmsLabel10 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox7 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel7 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox6 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel6 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox4 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel4 As DorleVo.DmsLabel
+    Friend WithEvents XtraTabPage1 As XtraTabPage
+    Friend WithEvents FOLLOWUPtoolbar As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LMessage As DorleVo.DmsLabel
+    Friend WithEvents Fmessage As DorleVo.DmsTextBox
+    Friend WithEvents DmsButton1 As DorleVo.DmsButton
+    Friend WithEvents Save As DorleVo.DmsButton
+    Friend WithEvents Days As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel14 As DorleVo.DmsLabel
+    Friend WithEvents Description As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel13 As DorleVo.DmsLabel
+    Friend WithEvents DmsLabel12 As DorleVo.DmsLabel
+    Friend WithEvents TypeFU As DorleVo.DmsComboBox
+    Friend WithEvents DmsLabel17 As DorleVo.DmsLabel
+    Friend WithEvents ListFollowups As DorleVo.DmsReport
+    Friend WithEvents delete As DorleVo.DmsButton
+    Friend WithEvents add_New As DorleVo.DmsButton
+    Friend WithEvents DmsLabel15 As DorleVo.DmsLabel
+    Friend WithEvents rptGroups As DorleVo.DmsReport
+    Friend WithEvents Portal As XtraTabPage
+    Friend WithEvents DmsTextBox10 As DorleVo.DmsTextBox
+    Friend WithEvents DmsButton2 As DorleVo.DmsButton
+    Friend WithEvents PortalIMG As PictureBox
+    Friend WithEvents DmsButton5 As DorleVo.DmsButton
+    Friend WithEvents DmsButton4 As DorleVo.DmsButton
+    Friend WithEvents DmsButton3 As DorleVo.DmsButton
+    Friend WithEvents DmsLabel16 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox11 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel18 As DorleVo.DmsLabel
+    Friend WithEvents GroupControl1 As DorleVo.DmsGroupControl
+    Friend WithEvents DmsLabel21 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox13 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel20 As DorleVo.DmsLabel
+    Friend WithEvents InclVe As CheckBox
+    Friend WithEvents DmsTextBox14 As DorleVo.DmsTextBox
+    Friend WithEvents DmsLabel22 As DorleVo.DmsLabel
+    Friend WithEvents iNclCus As CheckBox
+End Class

@@ -1,0 +1,12 @@
+Imports System.Web.Services
+Imports System.Web.Services.Protocols
+Imports System.Xml.Serialization
+
+Namespace jangomail_api
+    
+    Partial Public Class JangoMail
+        Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+        
+    End Class
+    
+End Namespace

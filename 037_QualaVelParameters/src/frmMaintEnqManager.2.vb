@@ -1,0 +1,4 @@
+Partial Public Class frmMaintEnqManager
+    Inherits TalvoTia.frmDmsBase
+
+End Class

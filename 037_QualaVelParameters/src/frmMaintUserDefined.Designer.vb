@@ -1,0 +1,138 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMaintUserDefined
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents tableVehicleUserDefined As DorleVo.DmsTable
+    Friend WithEvents btnAdd As DorleVo.DmsButton
+    Friend WithEvents btnClose As DorleVo.DmsButton
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMaintUserDefined))
+        Me.Label1 = New DorleVo.DmsLabel()
+        Me.tableVehicleUserDefined = New DorleVo.DmsTable()
+        Me.btnAdd = New DorleVo.DmsButton()
+        Me.btnClose = New DorleVo.DmsButton()
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.Location = New System.Drawing.Point(2, 463)
+        Me.StatusBar1.Size = New System.Drawing.Size(695, 24)
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'Label1
+        '
+        Me.Label1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label1.ImageAlign = Nothing
+        Me.Label1.Location = New System.Drawing.Point(14, 22)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(92, 13)
+        Me.Label1.TabIndex = 11
+        Me.Label1.Text = "User Defined Fields"
+        Me.Label1.TextAlign = Nothing
+        '
+        'tableVehicleUserDefined
+        '
+        Me.tableVehicleUserDefined.AllowManualSort = False
+        Me.tableVehicleUserDefined.AllowMultiSelect = False
+        Me.tableVehicleUserDefined.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tableVehicleUserDefined.Appearance.Options.UseFont = True
+        Me.tableVehicleUserDefined.Backcolor = System.Drawing.Color.Empty
+        Me.tableVehicleUserDefined.Checked = False
+        Me.tableVehicleUserDefined.Cols = 0
+        Me.tableVehicleUserDefined.ColumnAutoSize = True
+        Me.tableVehicleUserDefined.DmsDataControl = Nothing
+        Me.tableVehicleUserDefined.Location = New System.Drawing.Point(142, 22)
+        Me.tableVehicleUserDefined.Name = "tableVehicleUserDefined"
+        Me.tableVehicleUserDefined.NoRefresh = False
+        Me.tableVehicleUserDefined.Size = New System.Drawing.Size(416, 416)
+        Me.tableVehicleUserDefined.TabIndex = 15
+        Me.tableVehicleUserDefined.TableStyle = DorleVo.DmsTable.Style.MWTable
+        '
+        'btnAdd
+        '
+        Me.btnAdd.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAdd.Appearance.Options.UseFont = True
+        Me.btnAdd.DefaultButton = False
+        Me.btnAdd.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnAdd.Location = New System.Drawing.Point(590, 30)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(75, 23)
+        Me.btnAdd.TabIndex = 1
+        Me.btnAdd.Text = "Add"
+        Me.btnAdd.UseVisualStyleBackColor = False
+        '
+        'btnClose
+        '
+        Me.btnClose.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.Appearance.Options.UseFont = True
+        Me.btnClose.DefaultButton = False
+        Me.btnClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnClose.Location = New System.Drawing.Point(590, 415)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 23)
+        Me.btnClose.TabIndex = 2
+        Me.btnClose.Text = "Close"
+        Me.btnClose.UseVisualStyleBackColor = False
+        '
+        'frmMaintUserDefined
+        '
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(700, 493)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.btnAdd)
+        Me.Controls.Add(Me.tableVehicleUserDefined)
+        Me.Controls.Add(Me.Label1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Name = "frmMaintUserDefined"
+        Me.Text = "User Defined Fields"
+        Me.Controls.SetChildIndex(Me.Label1, 0)
+        Me.Controls.SetChildIndex(Me.tableVehicleUserDefined, 0)
+        Me.Controls.SetChildIndex(Me.btnAdd, 0)
+        Me.Controls.SetChildIndex(Me.btnClose, 0)
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class frmDmsOnly
+    Inherits TalvoTia.frmDmsBase
+End Class

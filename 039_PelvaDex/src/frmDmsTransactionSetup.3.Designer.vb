@@ -1,0 +1,4 @@
+Partial Class frmDmsTransactionSetup
+    Inherits TalvoTia.frmDmsBase
+
+End Class

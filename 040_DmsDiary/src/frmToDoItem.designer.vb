@@ -1,0 +1,265 @@
+Partial Class frmToDoItem
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents Label2 As DorleVo.DmsLabel
+    Friend WithEvents Label3 As DorleVo.DmsLabel
+    Friend WithEvents Label4 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox2 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox3 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox4 As DorleVo.DmsTextBox
+    Friend WithEvents btnSave As DorleVo.DmsButton
+    Friend WithEvents btnCancel As DorleVo.DmsButton
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmToDoItem))
+        Me.Label1 = New DorleVo.DmsLabel()
+        Me.Label2 = New DorleVo.DmsLabel()
+        Me.Label3 = New DorleVo.DmsLabel()
+        Me.Label4 = New DorleVo.DmsLabel()
+        Me.DmsTextBox1 = New DorleVo.DmsTextBox()
+        Me.DmsTextBox2 = New DorleVo.DmsTextBox()
+        Me.DmsTextBox3 = New DorleVo.DmsTextBox()
+        Me.DmsTextBox4 = New DorleVo.DmsTextBox()
+        Me.btnSave = New DorleVo.DmsButton()
+        Me.btnCancel = New DorleVo.DmsButton()
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.StatusBar1.Location = New System.Drawing.Point(0, 289)
+        Me.StatusBar1.Size = New System.Drawing.Size(0, 0)
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'Label1
+        '
+        Me.Label1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label1.ImageAlign = Nothing
+        Me.Label1.Location = New System.Drawing.Point(13, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(36, 13)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "Subject"
+        Me.Label1.TextAlign = Nothing
+        '
+        'Label2
+        '
+        Me.Label2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label2.ImageAlign = Nothing
+        Me.Label2.Location = New System.Drawing.Point(14, 41)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(22, 13)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = "Task"
+        Me.Label2.TextAlign = Nothing
+        '
+        'Label3
+        '
+        Me.Label3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label3.ImageAlign = Nothing
+        Me.Label3.Location = New System.Drawing.Point(13, 249)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(65, 13)
+        Me.Label3.TabIndex = 3
+        Me.Label3.Text = "Date Created"
+        Me.Label3.TextAlign = Nothing
+        '
+        'Label4
+        '
+        Me.Label4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label4.ImageAlign = Nothing
+        Me.Label4.Location = New System.Drawing.Point(13, 224)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(45, 13)
+        Me.Label4.TabIndex = 4
+        Me.Label4.Text = "Date Due"
+        Me.Label4.TextAlign = Nothing
+        '
+        'DmsTextBox1
+        '
+        Me.DmsTextBox1.Amc = 9
+        Me.DmsTextBox1.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox1.Appearance.Options.UseFont = True
+        Me.DmsTextBox1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.DmsTextBox1.DmsDataControl = Nothing
+        Me.DmsTextBox1.IsSage = False
+        Me.DmsTextBox1.Location = New System.Drawing.Point(97, 12)
+        Me.DmsTextBox1.MultiLine = False
+        Me.DmsTextBox1.MultiLineSeperator = "ü"
+        Me.DmsTextBox1.Name = "DmsTextBox1"
+        Me.DmsTextBox1.Password = False
+        Me.DmsTextBox1.RecordName = "ToDo"
+        Me.DmsTextBox1.SelectionStart = 0
+        Me.DmsTextBox1.Size = New System.Drawing.Size(353, 24)
+        Me.DmsTextBox1.Svmc = 0
+        Me.DmsTextBox1.TabIndex = 5
+        Me.DmsTextBox1.Type = DorleVo.DmsTextBox.DataType.CharacterType
+        Me.DmsTextBox1.Vmc = 0
+        '
+        'DmsTextBox2
+        '
+        Me.DmsTextBox2.Amc = 10
+        Me.DmsTextBox2.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox2.Appearance.Options.UseFont = True
+        Me.DmsTextBox2.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.DmsTextBox2.DmsDataControl = Nothing
+        Me.DmsTextBox2.IsSage = False
+        Me.DmsTextBox2.Location = New System.Drawing.Point(97, 40)
+        Me.DmsTextBox2.MultiLine = True
+        Me.DmsTextBox2.MultiLineSeperator = "ü"
+        Me.DmsTextBox2.Name = "DmsTextBox2"
+        Me.DmsTextBox2.Password = False
+        Me.DmsTextBox2.RecordName = "ToDo"
+        Me.DmsTextBox2.SelectionStart = 0
+        Me.DmsTextBox2.Size = New System.Drawing.Size(353, 168)
+        Me.DmsTextBox2.Svmc = 0
+        Me.DmsTextBox2.TabIndex = 6
+        Me.DmsTextBox2.Type = DorleVo.DmsTextBox.DataType.CharacterType
+        Me.DmsTextBox2.Vmc = 0
+        '
+        'DmsTextBox3
+        '
+        Me.DmsTextBox3.Amc = 3
+        Me.DmsTextBox3.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox3.Appearance.Options.UseFont = True
+        Me.DmsTextBox3.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.DmsTextBox3.DmsDataControl = Nothing
+        Me.DmsTextBox3.IsSage = False
+        Me.DmsTextBox3.Location = New System.Drawing.Point(97, 217)
+        Me.DmsTextBox3.MultiLine = False
+        Me.DmsTextBox3.MultiLineSeperator = "ü"
+        Me.DmsTextBox3.Name = "DmsTextBox3"
+        Me.DmsTextBox3.Password = False
+        Me.DmsTextBox3.RecordName = "ToDo"
+        Me.DmsTextBox3.SelectionStart = 0
+        Me.DmsTextBox3.Size = New System.Drawing.Size(121, 24)
+        Me.DmsTextBox3.Svmc = 0
+        Me.DmsTextBox3.TabIndex = 7
+        Me.DmsTextBox3.Type = DorleVo.DmsTextBox.DataType.DateType
+        Me.DmsTextBox3.Vmc = 2
+        '
+        'DmsTextBox4
+        '
+        Me.DmsTextBox4.Amc = 3
+        Me.DmsTextBox4.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox4.Appearance.Options.UseFont = True
+        Me.DmsTextBox4.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.DmsTextBox4.DmsDataControl = Nothing
+        Me.DmsTextBox4.Enabled = False
+        Me.DmsTextBox4.IsSage = False
+        Me.DmsTextBox4.Location = New System.Drawing.Point(97, 244)
+        Me.DmsTextBox4.MultiLine = False
+        Me.DmsTextBox4.MultiLineSeperator = "ü"
+        Me.DmsTextBox4.Name = "DmsTextBox4"
+        Me.DmsTextBox4.Password = False
+        Me.DmsTextBox4.RecordName = "ToDo"
+        Me.DmsTextBox4.SelectionStart = 0
+        Me.DmsTextBox4.Size = New System.Drawing.Size(121, 24)
+        Me.DmsTextBox4.Svmc = 0
+        Me.DmsTextBox4.TabIndex = 8
+        Me.DmsTextBox4.Type = DorleVo.DmsTextBox.DataType.DateType
+        Me.DmsTextBox4.Vmc = 1
+        '
+        'btnSave
+        '
+        Me.btnSave.DefaultButton = True
+        Me.btnSave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnSave.Location = New System.Drawing.Point(296, 276)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(75, 23)
+        Me.btnSave.TabIndex = 9
+        Me.btnSave.Text = "&Save"
+        Me.btnSave.UseVisualStyleBackColor = False
+        '
+        'btnCancel
+        '
+        Me.btnCancel.DefaultButton = False
+        Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCancel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnCancel.Location = New System.Drawing.Point(376, 276)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(75, 23)
+        Me.btnCancel.TabIndex = 10
+        Me.btnCancel.Text = "C&ancel"
+        Me.btnCancel.UseVisualStyleBackColor = False
+        '
+        'frmToDoItem
+        '
+        Me.AcceptButton = Me.btnSave
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.CancelButton = Me.btnCancel
+        Me.ClientSize = New System.Drawing.Size(464, 309)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnSave)
+        Me.Controls.Add(Me.DmsTextBox4)
+        Me.Controls.Add(Me.DmsTextBox3)
+        Me.Controls.Add(Me.DmsTextBox2)
+        Me.Controls.Add(Me.DmsTextBox1)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Name = "frmToDoItem"
+        Me.Text = "Task Entry"
+        Me.Controls.SetChildIndex(Me.Label1, 0)
+        Me.Controls.SetChildIndex(Me.Label2, 0)
+        Me.Controls.SetChildIndex(Me.Label3, 0)
+        Me.Controls.SetChildIndex(Me.Label4, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox1, 0)
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox2, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox3, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox4, 0)
+        Me.Controls.SetChildIndex(Me.btnSave, 0)
+        Me.Controls.SetChildIndex(Me.btnCancel, 0)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class

@@ -1,0 +1,216 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmNissanExportCsi
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents Label2 As DorleVo.DmsLabel
+    Friend WithEvents Label3 As DorleVo.DmsLabel
+    Friend WithEvents btnExtract As DorleVo.DmsButton
+    Friend WithEvents btnCancel As DorleVo.DmsButton
+    Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox2 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox3 As DorleVo.DmsTextBox
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmNissanExportCsi))
+        Me.Label1 = New DorleVo.DmsLabel()
+        Me.Label2 = New DorleVo.DmsLabel()
+        Me.Label3 = New DorleVo.DmsLabel()
+        Me.btnExtract = New DorleVo.DmsButton()
+        Me.btnCancel = New DorleVo.DmsButton()
+        Me.DmsTextBox1 = New DorleVo.DmsTextBox()
+        Me.DmsTextBox2 = New DorleVo.DmsTextBox()
+        Me.DmsTextBox3 = New DorleVo.DmsTextBox()
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.Location = New System.Drawing.Point(24, 182)
+        Me.StatusBar1.Size = New System.Drawing.Size(336, 24)
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'Label1
+        '
+        Me.Label1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label1.ImageAlign = Nothing
+        Me.Label1.Location = New System.Drawing.Point(16, 32)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(59, 13)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "Dealer Code"
+        Me.Label1.TextAlign = Nothing
+        '
+        'Label2
+        '
+        Me.Label2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label2.ImageAlign = Nothing
+        Me.Label2.Location = New System.Drawing.Point(16, 64)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(50, 13)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = "Date From"
+        Me.Label2.TextAlign = Nothing
+        '
+        'Label3
+        '
+        Me.Label3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label3.ImageAlign = Nothing
+        Me.Label3.Location = New System.Drawing.Point(16, 96)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(36, 13)
+        Me.Label3.TabIndex = 3
+        Me.Label3.Text = "Date to"
+        Me.Label3.TextAlign = Nothing
+        '
+        'btnExtract
+        '
+        Me.btnExtract.DefaultButton = True
+        Me.btnExtract.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnExtract.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnExtract.Location = New System.Drawing.Point(232, 136)
+        Me.btnExtract.Name = "btnExtract"
+        Me.btnExtract.Size = New System.Drawing.Size(75, 23)
+        Me.btnExtract.TabIndex = 4
+        Me.btnExtract.Text = "Extract"
+        Me.btnExtract.UseVisualStyleBackColor = False
+        '
+        'btnCancel
+        '
+        Me.btnCancel.DefaultButton = False
+        Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCancel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnCancel.Location = New System.Drawing.Point(136, 136)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(75, 23)
+        Me.btnCancel.TabIndex = 5
+        Me.btnCancel.Text = "Cancel"
+        Me.btnCancel.UseVisualStyleBackColor = False
+        '
+        'DmsTextBox1
+        '
+        Me.DmsTextBox1.Amc = 1
+        Me.DmsTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox1.IsSage = False
+        Me.DmsTextBox1.Location = New System.Drawing.Point(136, 32)
+        Me.DmsTextBox1.MultiLine = False
+        Me.DmsTextBox1.MultiLineSeperator = "ü"
+        Me.DmsTextBox1.Name = "DmsTextBox1"
+        Me.DmsTextBox1.Password = False
+        Me.DmsTextBox1.RecordName = "Report"
+        Me.DmsTextBox1.SelectionStart = 0
+        Me.DmsTextBox1.Size = New System.Drawing.Size(112, 24)
+        Me.DmsTextBox1.Svmc = 0
+        Me.DmsTextBox1.TabIndex = 6
+        Me.DmsTextBox1.Type = DorleVo.DmsTextBox.DataType.Alpha
+        Me.DmsTextBox1.Vmc = 0
+        '
+        'DmsTextBox2
+        '
+        Me.DmsTextBox2.Amc = 3
+        Me.DmsTextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox2.IsSage = False
+        Me.DmsTextBox2.Location = New System.Drawing.Point(136, 64)
+        Me.DmsTextBox2.MultiLine = False
+        Me.DmsTextBox2.MultiLineSeperator = "ü"
+        Me.DmsTextBox2.Name = "DmsTextBox2"
+        Me.DmsTextBox2.Password = False
+        Me.DmsTextBox2.RecordName = "Report"
+        Me.DmsTextBox2.SelectionStart = 0
+        Me.DmsTextBox2.Size = New System.Drawing.Size(104, 24)
+        Me.DmsTextBox2.Svmc = 0
+        Me.DmsTextBox2.TabIndex = 7
+        Me.DmsTextBox2.Type = DorleVo.DmsTextBox.DataType.Date
+        Me.DmsTextBox2.Vmc = 0
+        '
+        'DmsTextBox3
+        '
+        Me.DmsTextBox3.Amc = 4
+        Me.DmsTextBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox3.IsSage = False
+        Me.DmsTextBox3.Location = New System.Drawing.Point(136, 96)
+        Me.DmsTextBox3.MultiLine = False
+        Me.DmsTextBox3.MultiLineSeperator = "ü"
+        Me.DmsTextBox3.Name = "DmsTextBox3"
+        Me.DmsTextBox3.Password = False
+        Me.DmsTextBox3.RecordName = "Report"
+        Me.DmsTextBox3.SelectionStart = 0
+        Me.DmsTextBox3.Size = New System.Drawing.Size(104, 24)
+        Me.DmsTextBox3.Svmc = 0
+        Me.DmsTextBox3.TabIndex = 8
+        Me.DmsTextBox3.Type = DorleVo.DmsTextBox.DataType.Date
+        Me.DmsTextBox3.Vmc = 0
+        '
+        'frmNissanExportCsi
+        '
+        Me.AcceptButton = Me.btnExtract
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.CancelButton = Me.btnCancel
+        Me.ClientSize = New System.Drawing.Size(336, 206)
+        Me.Controls.Add(Me.DmsTextBox3)
+        Me.Controls.Add(Me.DmsTextBox2)
+        Me.Controls.Add(Me.DmsTextBox1)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnExtract)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Name = "frmNissanExportCsi"
+        Me.Text = "Extract Nissan CSI Report"
+        Me.Controls.SetChildIndex(Me.Label1, 0)
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.Label2, 0)
+        Me.Controls.SetChildIndex(Me.Label3, 0)
+        Me.Controls.SetChildIndex(Me.btnExtract, 0)
+        Me.Controls.SetChildIndex(Me.btnCancel, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox1, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox2, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox3, 0)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class

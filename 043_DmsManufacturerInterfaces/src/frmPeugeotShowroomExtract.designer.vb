@@ -1,0 +1,179 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmPeugeotShowroomExtract
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents Label2 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents DmsTextBox2 As DorleVo.DmsTextBox
+    Friend WithEvents DmsButton1 As DorleVo.DmsButton
+    Friend WithEvents DmsButton2 As DorleVo.DmsButton
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPeugeotShowroomExtract))
+        Me.Label1 = New DorleVo.DmsLabel()
+        Me.Label2 = New DorleVo.DmsLabel()
+        Me.DmsTextBox1 = New DorleVo.DmsTextBox()
+        Me.DmsTextBox2 = New DorleVo.DmsTextBox()
+        Me.DmsButton1 = New DorleVo.DmsButton()
+        Me.DmsButton2 = New DorleVo.DmsButton()
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.Location = New System.Drawing.Point(24, 98)
+        Me.StatusBar1.Size = New System.Drawing.Size(364, 24)
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'Label1
+        '
+        Me.Label1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label1.ImageAlign = Nothing
+        Me.Label1.Location = New System.Drawing.Point(48, 21)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(50, 13)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "Date From"
+        Me.Label1.TextAlign = Nothing
+        '
+        'Label2
+        '
+        Me.Label2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label2.ImageAlign = Nothing
+        Me.Label2.Location = New System.Drawing.Point(48, 45)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(38, 13)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = "Date To"
+        Me.Label2.TextAlign = Nothing
+        '
+        'DmsTextBox1
+        '
+        Me.DmsTextBox1.Amc = CType(1, Short)
+        Me.DmsTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox1.IsSage = False
+        Me.DmsTextBox1.Location = New System.Drawing.Point(120, 21)
+        Me.DmsTextBox1.MultiLine = False
+        Me.DmsTextBox1.MultiLineSeperator = "ü"
+        Me.DmsTextBox1.Name = "DmsTextBox1"
+        Me.DmsTextBox1.Password = False
+        Me.DmsTextBox1.RecordName = "params"
+        Me.DmsTextBox1.SelectionStart = 0
+        Me.DmsTextBox1.Size = New System.Drawing.Size(104, 24)
+        Me.DmsTextBox1.Svmc = CType(0, Short)
+        Me.DmsTextBox1.TabIndex = 3
+        Me.DmsTextBox1.Type = DorleVo.DmsTextBox.DataType.DateType
+        Me.DmsTextBox1.Vmc = CType(0, Short)
+        '
+        'DmsTextBox2
+        '
+        Me.DmsTextBox2.Amc = CType(2, Short)
+        Me.DmsTextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox2.IsSage = False
+        Me.DmsTextBox2.Location = New System.Drawing.Point(120, 45)
+        Me.DmsTextBox2.MultiLine = False
+        Me.DmsTextBox2.MultiLineSeperator = "ü"
+        Me.DmsTextBox2.Name = "DmsTextBox2"
+        Me.DmsTextBox2.Password = False
+        Me.DmsTextBox2.RecordName = "params"
+        Me.DmsTextBox2.SelectionStart = 0
+        Me.DmsTextBox2.Size = New System.Drawing.Size(104, 24)
+        Me.DmsTextBox2.Svmc = CType(0, Short)
+        Me.DmsTextBox2.TabIndex = 4
+        Me.DmsTextBox2.Type = DorleVo.DmsTextBox.DataType.DateType
+        Me.DmsTextBox2.Vmc = CType(0, Short)
+        '
+        'DmsButton1
+        '
+        Me.DmsButton1.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsButton1.Appearance.Options.UseFont = True
+        Me.DmsButton1.DefaultButton = False
+        Me.DmsButton1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DmsButton1.Location = New System.Drawing.Point(240, 21)
+        Me.DmsButton1.Name = "DmsButton1"
+        Me.DmsButton1.Size = New System.Drawing.Size(72, 24)
+        Me.DmsButton1.TabIndex = 5
+        Me.DmsButton1.Text = "Create File"
+        Me.DmsButton1.UseVisualStyleBackColor = False
+        '
+        'DmsButton2
+        '
+        Me.DmsButton2.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsButton2.Appearance.Options.UseFont = True
+        Me.DmsButton2.DefaultButton = False
+        Me.DmsButton2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DmsButton2.Location = New System.Drawing.Point(240, 53)
+        Me.DmsButton2.Name = "DmsButton2"
+        Me.DmsButton2.Size = New System.Drawing.Size(72, 24)
+        Me.DmsButton2.TabIndex = 6
+        Me.DmsButton2.Text = "Close"
+        Me.DmsButton2.UseVisualStyleBackColor = False
+        '
+        'frmPeugeotShowroomExtract
+        '
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(364, 96)
+        Me.Controls.Add(Me.DmsButton2)
+        Me.Controls.Add(Me.DmsButton1)
+        Me.Controls.Add(Me.DmsTextBox2)
+        Me.Controls.Add(Me.DmsTextBox1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Name = "frmPeugeotShowroomExtract"
+        Me.Text = "Peugeot Showroom Extract File"
+        Me.Controls.SetChildIndex(Me.Label1, 0)
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.Label2, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox1, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox2, 0)
+        Me.Controls.SetChildIndex(Me.DmsButton1, 0)
+        Me.Controls.SetChildIndex(Me.DmsButton2, 0)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class

@@ -1,0 +1,8 @@
+Public Class dmstest
+    Public Sub TestReport()
+        Dim oTestReport As frmTestReport
+        oTestReport = New frmTestReport
+        ' ShowDialog blocks the caller until the test report window closes.
+        oTestReport.ShowDialog()
+    End Sub
+End Class

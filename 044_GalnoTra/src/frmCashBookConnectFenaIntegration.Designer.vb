@@ -1,0 +1,177 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmCashBookConnectFenaIntegration
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCashBookConnectFenaIntegration))
+        Dim DmsData1 As DorleVo.clsDmsData = New DorleVo.clsDmsData()
+        Me.DmsReport1 = New DorleVo.DmsReport()
+        Me.DmsButton1 = New DorleVo.DmsButton()
+        Me.DmsLabel1 = New DorleVo.DmsLabel()
+        Me.DmsTextBox1 = New DorleVo.DmsTextBox()
+        Me.SuspendLayout()
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'DmsReport1
+        '
+        Me.DmsReport1.AllowColumnMove = True
+        Me.DmsReport1.AllowSort = True
+        Me.DmsReport1.AllowUpdate = False
+        Me.DmsReport1.AllowUpdateOnBlur = False
+        Me.DmsReport1.AlternatingRows = False
+        Me.DmsReport1.Appearance.BorderColor = System.Drawing.Color.Transparent
+        Me.DmsReport1.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsReport1.Appearance.Options.UseBorderColor = True
+        Me.DmsReport1.Appearance.Options.UseFont = True
+        Me.DmsReport1.AutoFilter = True
+        Me.DmsReport1.CaptionHeight = 0
+        Me.DmsReport1.CollapseColor = System.Drawing.Color.Empty
+        Me.DmsReport1.ComboBoxSource = Nothing
+        Me.DmsReport1.Cursor = System.Windows.Forms.Cursors.Default
+        Me.DmsReport1.DataMember = ""
+        Me.DmsReport1.DataSource = Nothing
+        Me.DmsReport1.DataView = Nothing
+        DmsData1.NoEvents = False
+        DmsData1.OperatingSilent = False
+        DmsData1.SessionId = ""
+        Me.DmsReport1.DmsDataControl = DmsData1
+        Me.DmsReport1.ExpandColor = System.Drawing.Color.Empty
+        Me.DmsReport1.ExportInProgress = False
+        Me.DmsReport1.FetchRowStyles = False
+        Me.DmsReport1.FilterBar = False
+        Me.DmsReport1.GroupBar = False
+        Me.DmsReport1.GroupByCaption = Nothing
+        Me.DmsReport1.GroupSummary = DorleVo.DmsReport.GroupFooterMode.Group_Footer_After
+        Me.DmsReport1.Heading = Nothing
+        Me.DmsReport1.Location = New System.Drawing.Point(12, 12)
+        Me.DmsReport1.LookupDataSource = Nothing
+        Me.DmsReport1.MainViewStyle = DorleVo.DmsReport.ViewStyles.Column
+        Me.DmsReport1.MarqueeStyle = Nothing
+        Me.DmsReport1.MultiSelect = False
+        Me.DmsReport1.Name = "DmsReport1"
+        Me.DmsReport1.ReportFont = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.DmsReport1.ScrollTrack = False
+        Me.DmsReport1.ShowSelectedCell = True
+        Me.DmsReport1.Size = New System.Drawing.Size(576, 261)
+        Me.DmsReport1.SourceDataView = Nothing
+        Me.DmsReport1.TabIndex = 2
+        Me.DmsReport1.ToolTipController = Nothing
+        Me.DmsReport1.WrapCellPointer = False
+        '
+        'DmsButton1
+        '
+        Me.DmsButton1.DefaultButton = False
+        Me.DmsButton1.DmsDataControl = Nothing
+        Me.DmsButton1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DmsButton1.Location = New System.Drawing.Point(504, 289)
+        Me.DmsButton1.Name = "DmsButton1"
+        Me.DmsButton1.Size = New System.Drawing.Size(75, 23)
+        Me.DmsButton1.TabIndex = 3
+        Me.DmsButton1.Text = "Cancel"
+        Me.DmsButton1.UseVisualStyleBackColor = False
+        '
+        'DmsLabel1
+        '
+        Me.DmsLabel1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DmsLabel1.ImageAlign = Nothing
+        Me.DmsLabel1.Location = New System.Drawing.Point(13, 289)
+        Me.DmsLabel1.Name = "DmsLabel1"
+        Me.DmsLabel1.Size = New System.Drawing.Size(133, 13)
+        Me.DmsLabel1.TabIndex = 4
+        Me.DmsLabel1.Text = "URL for successful payment"
+        Me.DmsLabel1.TextAlign = Nothing
+        '
+        'DmsTextBox1
+        '
+        Me.DmsTextBox1.Amc = 1
+        Me.DmsTextBox1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.DmsTextBox1.DmsDataControl = Nothing
+        Me.DmsTextBox1.IsModified = False
+        Me.DmsTextBox1.IsSage = False
+        Me.DmsTextBox1.Location = New System.Drawing.Point(166, 289)
+        Me.DmsTextBox1.MultiLine = False
+        Me.DmsTextBox1.MultiLineSeperator = "ü"
+        Me.DmsTextBox1.Name = "DmsTextBox1"
+        Me.DmsTextBox1.Password = False
+        Me.DmsTextBox1.RecordName = "Url"
+        Me.DmsTextBox1.SelectionStart = 0
+        Me.DmsTextBox1.Size = New System.Drawing.Size(285, 26)
+        Me.DmsTextBox1.Svmc = 0
+        Me.DmsTextBox1.TabIndex = 5
+        Me.DmsTextBox1.Type = DorleVo.DmsTextBox.DataType.DMS_Text
+        Me.DmsTextBox1.Vmc = 0
+        '
+        'frmCashBookConnectFenaIntegration
+        '
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(591, 333)
+        Me.Controls.Add(Me.DmsTextBox1)
+        Me.Controls.Add(Me.DmsLabel1)
+        Me.Controls.Add(Me.DmsButton1)
+        Me.Controls.Add(Me.DmsReport1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.IconOptions.Icon = CType(resources.GetObject("frmCashBookConnectFenaIntegration.IconOptions.Icon"), System.Drawing.Icon)
+        Me.Name = "frmCashBookConnectFenaIntegration"
+        Me.Text = "Connect Integration"
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.DmsReport1, 0)
+        Me.Controls.SetChildIndex(Me.DmsButton1, 0)
+        Me.Controls.SetChildIndex(Me.DmsLabel1, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox1, 0)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents DmsReport1 As DorleVo.DmsReport
+    Friend WithEvents DmsButton1 As DorleVo.DmsButton
+    Friend WithEvents DmsLabel1 As DorleVo.DmsLabel
+    Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmNominalLedgerSetup
+    Inherits TalvoTia.frmDmsBase
+
+    Friend WithEvents btnTbAddDisplayedColumn As DorleVo.DmsButton
+    Friend WithEvents btnTBAddSortedColumn As DorleVo.DmsButton
+    Friend WithEvents tabTransactions As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label5 As DorleVo.DmsLabel
+    Friend WithEvents GroupBox2 As DorleVo.DmsGroupControl
+    Friend WithEvents Label6 As DorleVo.DmsLabel
+    Friend WithEvents Label7 As DorleVo.DmsLabel
+    Friend WithEvents txtTransactionReport As DorleVo.DmsLookup
+    Friend WithEvents btnTransactionReportAddSortedColumn As DorleVo.DmsButton
+    Friend WithEvents btnTransactionReportAddDisplayedColumn As DorleVo.DmsButton
+    Friend WithEvents tblTransactionReportSortedColumns As DorleVo.DmsTable
+    Friend WithEvents btnTransactionReportSave As DorleVo.DmsButton
+    Friend WithEvents tblTransactionReportDisplayedColumns As DorleVo.DmsTable
+    Friend WithEvents Label8 As DorleVo.DmsLabel
+    Friend WithEvents btnTransactionReportAddSubTotals As DorleVo.DmsButton
+    Friend WithEvents tblTransactionReportTotalledColumns As DorleVo.DmsTable
+    Friend WithEvents btnPrint As DorleVo.DmsButton
+    Friend WithEvents tabPurchaseOrderConfig As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label9 As DorleVo.DmsLabel
+    Friend WithEvents tblPurchaseOrderLevels As DorleVo.DmsTable
+    Friend WithEvents btnAddPurchaseOrderLevels As DorleVo.DmsButton
+    Friend WithEvents btnAddAuthoriser As DorleVo.DmsButton
+    Friend WithEvents Label10 As DorleVo.DmsLabel
+    Friend WithEvents tblPurchaseOrderAuthorisers As DorleVo.DmsTable
+    Friend WithEvents tabTrialBalanceSetup As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents DmsCheckBox1 As DorleVo.DmsCheckBox
+    Friend WithEvents Label11 As DorleVo.DmsLabel
+    Friend WithEvents tblTbSetupParts As DorleVo.DmsTable
+    Friend WithEvents tblTbSetupMakes As DorleVo.DmsTable
+    Friend WithEvents Label12 As DorleVo.DmsLabel
+    Friend WithEvents btnAddTbSetupFranchise As DorleVo.DmsButton
+    Friend WithEvents btnTbSetupMakesAdd As DorleVo.DmsButton
+    Friend WithEvents btnTBSetupSave As DorleVo.DmsButton
+    Friend WithEvents btnExport As DorleVo.DmsButton
+    Friend WithEvents DmsCheckBox2 As DorleVo.DmsCheckBox
+    Friend WithEvents btnExportNominalCodes As DorleVo.DmsButton
+    Friend WithEvents tabMakeModel As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents Label13 As DorleVo.DmsLabel
+    Friend WithEvents tableMakes As DorleVo.DmsTable
+    Friend WithEvents Label14 As DorleVo.DmsLabel
+    Friend WithEvents tableModels As DorleVo.DmsTable
+    Friend WithEvents btnExportModelList As DorleVo.DmsButton
+    Friend WithEvents DmsCheckBox3 As DorleVo.DmsCheckBox
+    Friend WithEvents Label15 As DorleVo.DmsLabel
+    Friend WithEvents tblNominalRemap As DorleVo.DmsTable
+    Friend WithEvents btnAddNominalReMap As DorleVo.DmsButton
+    Friend WithEvents btnAddSlCategory As DorleVo.DmsButton
+    Friend WithEvents tblSlCategories As DorleVo.DmsTable
+    Friend WithEvents Label16 As DorleVo.DmsLabel
+    Friend WithEvents btnPlCategoryAdd As DorleVo.DmsButton
+End Class

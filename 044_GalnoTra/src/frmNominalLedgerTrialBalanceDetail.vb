@@ -1,0 +1,163 @@
+Public Class frmNominalLedgerTrialBalanceDetail
+
+    Private _Code As String
+    Private _Period As String
+    Private _Year As String
+    Private _isSchedulePopulated As Boolean = False         ' needed so that we only populate it once
+
+    Public Sub New(ByVal Code As String, ByVal Period As String, ByVal year As String)
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+        _Period = Period
+        ' The company number is prefixed so every later use has the full composite form, e.g.
+        ' company 01 and code A.3100.B.1 give 01.A.3100.B.1; the caption keeps the code without
+        ' it.
+        _Code = TalvoTia.frmSolrifenBase.dmsuser.CompanyNo & "." & Code
+        _Year = year
+        Me.Text = "Trial Balance Detail - " & Code
+
+
+        solrifen.CreateRecordOnly("tmp")
+        solrifen.CreateRecordOnly("CompositeCode")
+
+        solrifen.data("tmp", 1) = _Code
+
+        ' This fills the record before Load calls RefreshControls, so the text box bound to
+        ' CompositeCode shows the looked-up value.
+        solrifen.record("CompositeCode") = solrifen.CallProg("WIN.NOMINAL.COMPOSITE.CODE.GET", solrifen.record("tmp"))
+
+    End Sub
+
+    Private Sub frmNominalLedgerTrialBalanceDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Try
+            ' Pushes the record values filled in the constructor into the bound controls.
+            solrifen.RefreshControls()
+
+        Catch ex As Exception
+            WriteDiagnostics("GalnoTra.frmNominalLedgerTrialBalanceDetail_Load() - Error: " & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Try
+            ' Writes back whatever the text box left in the record; the form closes even if this
+            ' call fails.
+            solrifen.CallProg("WIN.NOMINAL.COMPOSITE.CODE.SET", solrifen.record("CompositeCode"))
+
+        Catch ex As Exception
+            WriteDiagnostics("GalnoTra.frmNominalLedgerTrialBalanceDetail.btnClose_Click() - Error: " & ex.Message)
+        Finally
+            Me.Close()
+        End Try
+    End Sub
+
+    Private Sub rptTransRpt_RowSelected(ByVal RowNo As Integer) Handles rptTransRpt.RowSelected
+
+        Try
+            Dim view As New frmNominalTransactionView(rptTransRpt(RowNo, 0))
+            view.ShowDialog()
+            ' A form shown with ShowDialog is not disposed when it closes.
+            view.Dispose()
+
+        Catch ex As Exception
+            WriteDiagnostics("GalnoTra.frmNominalLedgerTrialBalanceDetail.rtpTransRpt_RowSelected() - Error: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnExportTransactions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportTransactions.Click
+
+        rptTransRpt.ExportCsv()
+
+    End Sub
+
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        rptTransRpt.Print("")
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedPageChanged
+        Try
+            If TabControl1.SelectedTabPage Is tabSchedule Then
+                PopulateSchedule()
+            End If
+        Catch ex As Exception
+            WriteDiagnostics("GalnoTra.frmNominalLedgerTrialBalanceDetail.TabControl1_SelectedIndexChanged() - Error: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub PopulateSchedule()
+        Try
+            ' Already populated - the user is clicking the schedule tab again!
+            If _isSchedulePopulated Then
+                Exit Sub
+            End If
+
+            solrifen.CreateRecordOnly("Report")
+
+            solrifen.data("Report", 1) = _Code
+
+            ' Note. composite code is Company Code . Cost centre . Code . Dept . Project
+            ' So for a revenue account, sub code is the third item in the above (hence 3.1.xxxx)
+            If _Code.Split(".")(2).StartsWith("3") Then ' - revenue
+                solrifen.data("Report", 2) = 1
+            End If
+            If _Code.Split(".")(4) = "1" Then ' - expense
+                solrifen.data("Report", 2) = 2
+            End If
+            If _Code.Split(".")(4) = "2" Then ' - fixed asset
+                solrifen.data("Report", 2) = 3
+            End If
+
+            '               BALANCE SHEET
+            If _Code.Split(".")(4) = "8" Then ' - asset
+                solrifen.data("Report", 2) = 3
+            End If
+
+            ' No rule matched, so field 2 is still unset.
+            If solrifen.data("Report", 2) = "" Then
+                DorleVo.clsSolrifenData.SolrifenMsgbox("Account cannot be scheduled", Microsoft.VisualBasic.MsgBoxStyle.Exclamation, "Schedule")
+                TabControl1.SelectedTabPage = tabComposite
+                Exit Sub
+            End If
+
+            solrifen.data("Report", 4) = _Period
+            solrifen.data("Report", 5) = _Year
+
+            rptSchedule.PopulateCallAsync("WIN.RETRO.NOMINAL.LIST", solrifen.record("Report"), False)
+
+        Catch ex As Exception
+            WriteDiagnostics("GalnoTra.frmNominalLedgerTrialBalanceDetail.PopulateSchedule() - Error: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub btnExportSchedule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportSchedule.Click
+
+        rptSchedule.ExportCsv()
+
+    End Sub
+
+    Private Async Sub btnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReport.Click
+
+        Try
+            solrifen.data("Report", 1) = _Code
+            solrifen.data("Report", 5) = _Period
+            solrifen.data("Report", 6) = _Year
+            solrifen.data("Report", 18) = 1
+
+            Await rptTransRpt.PopulateCallAsync("WIN.NOMINAL.TRANSACTION.REPORT", solrifen.record("Report"), False)
+
+            ' These stay disabled if the report call throws, so there is nothing to print or
+            ' export.
+            btnExportTransactions.Enabled = True
+            btnPrint.Enabled = True
+
+        Catch ex As Exception
+            WriteDiagnostics("GalnoTra.frmNominalLedgerTrialBalanceDetail.btnReport_Click() - Error: " & ex.Message)
+        End Try
+
+    End Sub
+End Class

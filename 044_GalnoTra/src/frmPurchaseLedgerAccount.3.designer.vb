@@ -1,0 +1,4 @@
+Partial Class frmPurchaseLedgerAccount
+    Inherits TalvoTia.frmDmsBase
+
+End Class

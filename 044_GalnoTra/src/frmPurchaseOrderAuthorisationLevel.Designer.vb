@@ -1,0 +1,183 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmPurchaseOrderAuthorisationLevel
+    Inherits TalvoTia.frmDmsBase
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents Label2 As DorleVo.DmsLabel
+    Friend WithEvents DmsLookup1 As DorleVo.DmsLookup
+    Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents btnOk As DorleVo.DmsButton
+    Friend WithEvents btnCancel As DorleVo.DmsButton
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPurchaseOrderAuthorisationLevel))
+        Me.Label1 = New DorleVo.DmsLabel()
+        Me.Label2 = New DorleVo.DmsLabel()
+        Me.DmsLookup1 = New DorleVo.DmsLookup()
+        Me.DmsTextBox1 = New DorleVo.DmsTextBox()
+        Me.btnOk = New DorleVo.DmsButton()
+        Me.btnCancel = New DorleVo.DmsButton()
+        Me.SuspendLayout()
+        '
+        'StatusBar1
+        '
+        Me.StatusBar1.Location = New System.Drawing.Point(24, 142)
+        Me.StatusBar1.Size = New System.Drawing.Size(520, 24)
+        '
+        'imgIcons
+        '
+        Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.imgIcons.Images.SetKeyName(0, "")
+        Me.imgIcons.Images.SetKeyName(1, "")
+        Me.imgIcons.Images.SetKeyName(2, "")
+        Me.imgIcons.Images.SetKeyName(3, "")
+        Me.imgIcons.Images.SetKeyName(4, "")
+        Me.imgIcons.Images.SetKeyName(5, "")
+        Me.imgIcons.Images.SetKeyName(6, "")
+        Me.imgIcons.Images.SetKeyName(7, "")
+        Me.imgIcons.Images.SetKeyName(8, "")
+        Me.imgIcons.Images.SetKeyName(9, "")
+        Me.imgIcons.Images.SetKeyName(10, "")
+        Me.imgIcons.Images.SetKeyName(11, "")
+        Me.imgIcons.Images.SetKeyName(12, "")
+        Me.imgIcons.Images.SetKeyName(13, "")
+        Me.imgIcons.Images.SetKeyName(14, "")
+        Me.imgIcons.Images.SetKeyName(15, "")
+        Me.imgIcons.Images.SetKeyName(16, "")
+        Me.imgIcons.Images.SetKeyName(17, "")
+        Me.imgIcons.Images.SetKeyName(18, "")
+        Me.imgIcons.Images.SetKeyName(19, "")
+        Me.imgIcons.Images.SetKeyName(20, "")
+        Me.imgIcons.Images.SetKeyName(21, "")
+        Me.imgIcons.Images.SetKeyName(22, "")
+        '
+        'Label1
+        '
+        Me.Label1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label1.ImageAlign = Nothing
+        Me.Label1.Location = New System.Drawing.Point(32, 24)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(50, 13)
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "Authoriser"
+        Me.Label1.TextAlign = Nothing
+        '
+        'Label2
+        '
+        Me.Label2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Label2.ImageAlign = Nothing
+        Me.Label2.Location = New System.Drawing.Point(32, 72)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(164, 13)
+        Me.Label2.TabIndex = 2
+        Me.Label2.Text = "Minimum Amount for Authorisation"
+        Me.Label2.TextAlign = Nothing
+        '
+        'DmsLookup1
+        '
+        Me.DmsLookup1.AllowCreate = True
+        Me.DmsLookup1.Amc = 1
+        Me.DmsLookup1.DefaultValue = "1"
+        Me.DmsLookup1.Description = Nothing
+        Me.DmsLookup1.DmsRecordName = "Authoriser"
+        Me.DmsLookup1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsLookup1.Location = New System.Drawing.Point(214, 24)
+        Me.DmsLookup1.LookupAmc = "1"
+        Me.DmsLookup1.LookupFileName = "PROFILE.TABLES"
+        Me.DmsLookup1.LookupItemName = "PURCHASE.ORDER.AUTHORISERS"
+        Me.DmsLookup1.Name = "DmsLookup1"
+        Me.DmsLookup1.Size = New System.Drawing.Size(280, 24)
+        Me.DmsLookup1.Svmc = 0
+        Me.DmsLookup1.TabIndex = 1
+        Me.DmsLookup1.Value = Nothing
+        Me.DmsLookup1.Vmc = 0
+        '
+        'DmsTextBox1
+        '
+        Me.DmsTextBox1.Amc = 2
+        Me.DmsTextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DmsTextBox1.IsSage = False
+        Me.DmsTextBox1.Location = New System.Drawing.Point(214, 72)
+        Me.DmsTextBox1.MultiLine = False
+        Me.DmsTextBox1.MultiLineSeperator = "ü"
+        Me.DmsTextBox1.Name = "DmsTextBox1"
+        Me.DmsTextBox1.Password = False
+        Me.DmsTextBox1.RecordName = "Authoriser"
+        Me.DmsTextBox1.SelectionStart = 0
+        Me.DmsTextBox1.Size = New System.Drawing.Size(72, 24)
+        Me.DmsTextBox1.Svmc = 0
+        Me.DmsTextBox1.TabIndex = 2
+        Me.DmsTextBox1.Type = DorleVo.DmsTextBox.DataType.Numeric
+        Me.DmsTextBox1.Vmc = 0
+        '
+        'btnOk
+        '
+        Me.btnOk.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnOk.Appearance.Options.UseFont = True
+        Me.btnOk.DefaultButton = True
+        Me.btnOk.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.btnOk.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnOk.Location = New System.Drawing.Point(440, 104)
+        Me.btnOk.Name = "btnOk"
+        Me.btnOk.Size = New System.Drawing.Size(75, 23)
+        Me.btnOk.TabIndex = 4
+        Me.btnOk.Text = "Ok"
+        Me.btnOk.UseVisualStyleBackColor = False
+        '
+        'btnCancel
+        '
+        Me.btnCancel.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCancel.Appearance.Options.UseFont = True
+        Me.btnCancel.DefaultButton = False
+        Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCancel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnCancel.Location = New System.Drawing.Point(344, 104)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(75, 23)
+        Me.btnCancel.TabIndex = 3
+        Me.btnCancel.Text = "Cancel"
+        Me.btnCancel.UseVisualStyleBackColor = False
+        '
+        'frmPurchaseOrderAuthorisationLevel
+        '
+        Me.AcceptButton = Me.btnOk
+        Me.Appearance.Options.UseFont = True
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(520, 166)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnOk)
+        Me.Controls.Add(Me.DmsTextBox1)
+        Me.Controls.Add(Me.DmsLookup1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Name = "frmPurchaseOrderAuthorisationLevel"
+        Me.Text = "Purchase Order Authorisation Level"
+        Me.Controls.SetChildIndex(Me.Label1, 0)
+        Me.Controls.SetChildIndex(Me.Label2, 0)
+        Me.Controls.SetChildIndex(Me.DmsLookup1, 0)
+        Me.Controls.SetChildIndex(Me.DmsTextBox1, 0)
+        Me.Controls.SetChildIndex(Me.btnOk, 0)
+        Me.Controls.SetChildIndex(Me.StatusBar1, 0)
+        Me.Controls.SetChildIndex(Me.btnCancel, 0)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class
