@@ -717,14 +717,14 @@ Public Class DynamicArray
 		ValNo -= 1
 
 		If Value.Contains(VM) Then
-			For Each val In Value.Split(CChar(VM))
+			For Each val As String In Value.Split(CChar(VM))
 				Insert(AttNo + 1, ValNo + 1, val)
 				ValNo += 1
 			Next
 		ElseIf Value.Contains(SVM) Then
 			Dim vals As String() = Value.Split(CChar(SVM))
 			Dim cnt As Integer = 1
-			For Each val In vals
+			For Each val As String In vals
 				Insert(AttNo + 1, ValNo + 1, cnt, val)
 				cnt += 1
 			Next
@@ -779,7 +779,7 @@ Public Class DynamicArray
 
 		If Value.Contains(SVM) Then
 			Dim vals As String() = Value.Split(CChar(SVM))
-			For Each val In vals
+			For Each val As String In vals
 				Insert(AttNo + 1, ValNo + 1, SubNo + 1, val)
 				SubNo += 1
 			Next
