@@ -12,7 +12,7 @@ namespace Navigator.Core.Common.Logging
         public static void CreateLoggerFactory()
         {
             var loggerFactory = new LoggerFactory();
-            loggerFactory.AddNLog();
+            loggerFactory.AddProvider(new NLogLoggerProvider());
             // Replaces any factory set earlier without disposing it.
             LoggerFactory = loggerFactory;
         }
