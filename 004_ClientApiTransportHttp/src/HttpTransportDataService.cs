@@ -304,6 +304,9 @@ namespace ClientApi.Transport.Http
 	{
 		// The host suffix and service path are fixed; only the server prefix changes.
 		var progUrl = string.Format(".webhost.example/SolrifenNavigator.NavigatorWebService.svc/{0}", method);
+		// A set BaseUrl (e.g. "http://127.0.0.1:8080/") replaces the fixed hosts below.
+		if (!string.IsNullOrEmpty(_connectionsSetting?.BaseUrl))
+			return new Uri(new Uri(_connectionsSetting.BaseUrl), progUrl.Substring(progUrl.IndexOf('/') + 1));
 
 		string serverName;
 		if (_connectionsSetting?.IsStaging == true)

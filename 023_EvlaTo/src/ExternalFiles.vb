@@ -1,10 +1,10 @@
 Imports System.IO
 Imports DorleVo
-Imports DorleVo.clsSolrifenData
+Imports DorleVo.clsDmsData
 
 Public Class ExternalFiles
     Public Shared Sub ViewServerFile(Filename As String)
-        Dim solrifen As New clsSolrifenData
+        Dim solrifen As New clsDmsData
         'get the file name part of the pathname
         Dim NewFileName As String = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory, Path.GetFileName(Filename))
 
@@ -32,14 +32,14 @@ Public Class ExternalFiles
                 objP.StartInfo = si
                 objP.Start()
             Else
-                clsSolrifenData.SolrifenMsgbox("Please contact Navigator's Helpdesk, as file upload is not enabled on your server", MsgBoxStyle.OkOnly, Nothing)
+                clsDmsData.DmsMsgbox("Please contact Navigator's Helpdesk, as file upload is not enabled on your server", MsgBoxStyle.OkOnly, Nothing)
             End If
         Catch ex As Exception
-            frmSolrifenBase.LogError("ExternalFiles_ViewServerFile - Error: " & ex.Message)
+            frmDmsBase.LogError("ExternalFiles_ViewServerFile - Error: " & ex.Message)
         End Try
     End Sub
     Public Shared Sub ViewServerFileInProg(Filename As String)
-        Dim solrifen As New clsSolrifenData
+        Dim solrifen As New clsDmsData
         'get the file name part of the pathname
         Dim NewFileName As String = "c:\program files\solrifen\solrifen Navigator\" & Path.GetFileName(Filename)
 
@@ -64,14 +64,14 @@ Public Class ExternalFiles
             objP.StartInfo = si
             objP.Start()
         Catch ex As Exception
-            frmSolrifenBase.LogError("ExternalFiles_ViewServerFileInProg - Error: " & ex.Message)
+            frmDmsBase.LogError("ExternalFiles_ViewServerFileInProg - Error: " & ex.Message)
         End Try
     End Sub
 
     Public Shared Sub UploadFileToServer(LocalFileName As String, RemoteFileName As String)
         Try
 
-            Dim solrifen As New clsSolrifenData
+            Dim solrifen As New clsDmsData
             Dim fs As FileStream
             Dim bi() As Byte
             fs = File.Open(LocalFileName, FileMode.Open)
@@ -82,7 +82,7 @@ Public Class ExternalFiles
             solrifen.WriteFile(RemoteFileName, bi)
             fs.Close()
         Catch ex As Exception
-            frmSolrifenBase.LogError("ExternalFiles_UploadFileToServer - Error: " & ex.Message)
+            frmDmsBase.LogError("ExternalFiles_UploadFileToServer - Error: " & ex.Message)
         End Try
     End Sub
 #Region "View File "
@@ -96,7 +96,7 @@ Public Class ExternalFiles
             objP.StartInfo = si
             objP.Start()
         Catch ex As Exception
-            frmSolrifenBase.LogError("ExternalFiles_ViewLinkedFile - Error: " & ex.Message)
+            frmDmsBase.LogError("ExternalFiles_ViewLinkedFile - Error: " & ex.Message)
         End Try
     End Sub
 

@@ -20,7 +20,7 @@ Friend Class TestCust
             CustomerAddr = String.Empty
             CustomerName = String.Empty
         Catch ex As Exception
-            frmSolrifenBase.LogError("frmSetupDocmail_Clear - Error: " & ex.Message)
+            frmDmsBase.LogError("frmSetupDocmail_Clear - Error: " & ex.Message)
         End Try
     End Sub
 
@@ -31,7 +31,7 @@ Friend Class TestCust
         Try
             CustomerID = ID
         Catch ex As Exception
-            frmSolrifenBase.LogError("frmSetupDocmail_New - Error: " & ex.Message)
+            frmDmsBase.LogError("frmSetupDocmail_New - Error: " & ex.Message)
         End Try
     End Sub
 

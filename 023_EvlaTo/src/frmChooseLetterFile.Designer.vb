@@ -1,5 +1,5 @@
 Partial Class frmChooseLetterFile
-    Inherits frmSolrifenBase
+    Inherits frmDmsBase
 
 #Region " Windows Form Designer generated code "
 
@@ -19,17 +19,17 @@ Partial Class frmChooseLetterFile
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
-    Friend WithEvents tableLetters As DorleVo.SolrifenTable
-    Friend WithEvents btnCreate As DorleVo.SolrifenButton
-    Friend WithEvents SolrifenButton1 As DorleVo.SolrifenButton
-    Friend WithEvents lblType As DorleVo.SolrifenLabel
+    Friend WithEvents tableLetters As DorleVo.DmsTable
+    Friend WithEvents btnCreate As DorleVo.DmsButton
+    Friend WithEvents SolrifenButton1 As DorleVo.DmsButton
+    Friend WithEvents lblType As DorleVo.DmsLabel
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.lblType = New DorleVo.SolrifenLabel()
-        Me.tableLetters = New DorleVo.SolrifenTable()
-        Me.btnCreate = New DorleVo.SolrifenButton()
-        Me.SolrifenButton1 = New DorleVo.SolrifenButton()
+        Me.lblType = New DorleVo.DmsLabel()
+        Me.tableLetters = New DorleVo.DmsTable()
+        Me.btnCreate = New DorleVo.DmsButton()
+        Me.SolrifenButton1 = New DorleVo.DmsButton()
         Me.SuspendLayout()
         '
         'StatusBar1
@@ -56,13 +56,13 @@ Partial Class frmChooseLetterFile
         Me.tableLetters.Checked = False
         Me.tableLetters.Cols = 0
         Me.tableLetters.ColumnAutoSize = True
-        Me.tableLetters.SolrifenDataControl = Nothing
+        Me.tableLetters.DmsDataControl = Nothing
         Me.tableLetters.Location = New System.Drawing.Point(55, 24)
         Me.tableLetters.Name = "tableLetters"
         Me.tableLetters.NoRefresh = False
         Me.tableLetters.Size = New System.Drawing.Size(311, 367)
         Me.tableLetters.TabIndex = 2
-        Me.tableLetters.TableStyle = DorleVo.SolrifenTable.Style.VB6Grid
+        Me.tableLetters.TableStyle = DorleVo.DmsTable.Style.VB6Grid
         '
         'btnCreate
         '

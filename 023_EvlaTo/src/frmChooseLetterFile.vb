@@ -241,7 +241,7 @@ Public Class frmChooseLetterFile
 
                 Catch ex As Exception
                     ' A failed upload is only reported; the editor below still opens the name.
-                    DorleVo.clsSolrifenData.SolrifenMsgbox("Error 3: Letter not created", MsgBoxStyle.OkOnly, Nothing)
+                    DorleVo.clsDmsData.DmsMsgbox("Error 3: Letter not created", MsgBoxStyle.OkOnly, Nothing)
                 End Try
                 Dim w As New WordMerge()
                 w.EditLetter(_LetterName, True)
@@ -258,7 +258,7 @@ Public Class frmChooseLetterFile
             ' delete letter wiht ....
 
             Dim filename As String = tableLetters.data(tableLetters.RowsSelected()(0), 1, 1)
-            If DorleVo.clsSolrifenData.SolrifenMsgbox("Do you want delete " & filename & "?", MsgBoxStyle.YesNo, "Delete Letter") = MsgBoxResult.Yes Then
+            If DorleVo.clsDmsData.DmsMsgbox("Do you want delete " & filename & "?", MsgBoxStyle.YesNo, "Delete Letter") = MsgBoxResult.Yes Then
                 ' ok we are going for it!
                 solrifen.CreateRecordOnly("del")
                 solrifen.set_data("del", 1, 0, 0, _fPath & filename)

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmHTMLEmail
-    Inherits frmSolrifenBase
+    Inherits frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -25,18 +25,18 @@ Partial Class frmHTMLEmail
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmHTMLEmail))
         Dim DictionaryFileInfo1 As SpiceLogic.HtmlEditorControl.Domain.DesignTime.DictionaryFileInfo = New SpiceLogic.HtmlEditorControl.Domain.DesignTime.DictionaryFileInfo()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.SolrifenLabel3 = New DorleVo.SolrifenLabel()
-        Me.CCTextBox = New DorleVo.SolrifenTextBox()
-        Me.SolrifenLabel2 = New DorleVo.SolrifenLabel()
+        Me.SolrifenLabel3 = New DorleVo.DmsLabel()
+        Me.CCTextBox = New DorleVo.DmsTextBox()
+        Me.SolrifenLabel2 = New DorleVo.DmsLabel()
         Me.SecondEM = New System.Windows.Forms.CheckBox()
-        Me.txtFrom = New DorleVo.SolrifenTextBox()
-        Me.Label1 = New DorleVo.SolrifenLabel()
-        Me.Label6 = New DorleVo.SolrifenLabel()
-        Me.Label3 = New DorleVo.SolrifenLabel()
-        Me.txtSubject = New DorleVo.SolrifenTextBox()
-        Me.txtTo = New DorleVo.SolrifenTextBox()
-        Me.btnSend = New DorleVo.SolrifenButton()
-        Me.solrifenBtnAttach = New DorleVo.SolrifenButton()
+        Me.txtFrom = New DorleVo.DmsTextBox()
+        Me.Label1 = New DorleVo.DmsLabel()
+        Me.Label6 = New DorleVo.DmsLabel()
+        Me.Label3 = New DorleVo.DmsLabel()
+        Me.txtSubject = New DorleVo.DmsTextBox()
+        Me.txtTo = New DorleVo.DmsTextBox()
+        Me.btnSend = New DorleVo.DmsButton()
+        Me.solrifenBtnAttach = New DorleVo.DmsButton()
         Me.EmailEditor = New SpiceLogic.WinHTMLEditor.WinForm.WinFormHtmlEditor()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
@@ -44,8 +44,8 @@ Partial Class frmHTMLEmail
         Me.addfield = New System.Windows.Forms.ToolStripButton()
         Me.insertimage = New System.Windows.Forms.ToolStripButton()
         Me.filelist = New System.Windows.Forms.ListBox()
-        Me.removeAttach = New DorleVo.SolrifenButton()
-        Me.SolrifenLabel1 = New DorleVo.SolrifenLabel()
+        Me.removeAttach = New DorleVo.DmsButton()
+        Me.SolrifenLabel1 = New DorleVo.DmsLabel()
         Me.Panel1.SuspendLayout()
         Me.EmailEditor.Toolbar1.SuspendLayout()
         Me.EmailEditor.Toolbar2.SuspendLayout()
@@ -102,7 +102,7 @@ Partial Class frmHTMLEmail
         Me.CCTextBox.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CCTextBox.Appearance.Options.UseFont = True
         Me.CCTextBox.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.CCTextBox.SolrifenDataControl = Nothing
+        Me.CCTextBox.DmsDataControl = Nothing
         Me.CCTextBox.IsModified = False
         Me.CCTextBox.IsSage = False
         Me.CCTextBox.Location = New System.Drawing.Point(80, 61)
@@ -116,7 +116,7 @@ Partial Class frmHTMLEmail
         Me.CCTextBox.Size = New System.Drawing.Size(278, 24)
         Me.CCTextBox.Svmc = 0
         Me.CCTextBox.TabIndex = 32
-        Me.CCTextBox.Type = DorleVo.SolrifenTextBox.DataType.AlphaNumeric
+        Me.CCTextBox.Type = DorleVo.DmsTextBox.DataType.AlphaNumeric
         Me.CCTextBox.Vmc = 0
         Me.CCTextBox.WordWrap = False
         '
@@ -151,7 +151,7 @@ Partial Class frmHTMLEmail
         Me.txtFrom.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtFrom.Appearance.Options.UseFont = True
         Me.txtFrom.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.txtFrom.SolrifenDataControl = Nothing
+        Me.txtFrom.DmsDataControl = Nothing
         Me.txtFrom.Enabled = False
         Me.txtFrom.IsModified = False
         Me.txtFrom.IsSage = False
@@ -166,7 +166,7 @@ Partial Class frmHTMLEmail
         Me.txtFrom.Size = New System.Drawing.Size(278, 24)
         Me.txtFrom.Svmc = 0
         Me.txtFrom.TabIndex = 29
-        Me.txtFrom.Type = DorleVo.SolrifenTextBox.DataType.AlphaNumeric
+        Me.txtFrom.Type = DorleVo.DmsTextBox.DataType.AlphaNumeric
         Me.txtFrom.Vmc = 0
         Me.txtFrom.WordWrap = False
         '
@@ -212,7 +212,7 @@ Partial Class frmHTMLEmail
         Me.txtSubject.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtSubject.Appearance.Options.UseFont = True
         Me.txtSubject.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.txtSubject.SolrifenDataControl = Nothing
+        Me.txtSubject.DmsDataControl = Nothing
         Me.txtSubject.IsModified = False
         Me.txtSubject.IsSage = False
         Me.txtSubject.Location = New System.Drawing.Point(80, 91)
@@ -226,7 +226,7 @@ Partial Class frmHTMLEmail
         Me.txtSubject.Size = New System.Drawing.Size(670, 24)
         Me.txtSubject.Svmc = 0
         Me.txtSubject.TabIndex = 27
-        Me.txtSubject.Type = DorleVo.SolrifenTextBox.DataType.AlphaNumeric
+        Me.txtSubject.Type = DorleVo.DmsTextBox.DataType.AlphaNumeric
         Me.txtSubject.Vmc = 0
         Me.txtSubject.WordWrap = False
         '
@@ -239,7 +239,7 @@ Partial Class frmHTMLEmail
         Me.txtTo.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtTo.Appearance.Options.UseFont = True
         Me.txtTo.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.txtTo.SolrifenDataControl = Nothing
+        Me.txtTo.DmsDataControl = Nothing
         Me.txtTo.Enabled = False
         Me.txtTo.IsModified = False
         Me.txtTo.IsSage = False
@@ -254,7 +254,7 @@ Partial Class frmHTMLEmail
         Me.txtTo.Size = New System.Drawing.Size(278, 24)
         Me.txtTo.Svmc = 0
         Me.txtTo.TabIndex = 25
-        Me.txtTo.Type = DorleVo.SolrifenTextBox.DataType.AlphaNumeric
+        Me.txtTo.Type = DorleVo.DmsTextBox.DataType.AlphaNumeric
         Me.txtTo.Vmc = 0
         Me.txtTo.WordWrap = False
         '
@@ -264,7 +264,7 @@ Partial Class frmHTMLEmail
         Me.btnSend.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSend.Appearance.Options.UseFont = True
         Me.btnSend.DefaultButton = False
-        Me.btnSend.SolrifenDataControl = Nothing
+        Me.btnSend.DmsDataControl = Nothing
         Me.btnSend.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSend.Location = New System.Drawing.Point(780, 563)
         Me.btnSend.Name = "btnSend"
@@ -279,7 +279,7 @@ Partial Class frmHTMLEmail
         Me.solrifenBtnAttach.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.solrifenBtnAttach.Appearance.Options.UseFont = True
         Me.solrifenBtnAttach.DefaultButton = True
-        Me.solrifenBtnAttach.SolrifenDataControl = Nothing
+        Me.solrifenBtnAttach.DmsDataControl = Nothing
         Me.solrifenBtnAttach.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.solrifenBtnAttach.Location = New System.Drawing.Point(780, 465)
         Me.solrifenBtnAttach.Name = "solrifenBtnAttach"
@@ -833,7 +833,7 @@ Partial Class frmHTMLEmail
         Me.removeAttach.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.removeAttach.Appearance.Options.UseFont = True
         Me.removeAttach.DefaultButton = True
-        Me.removeAttach.SolrifenDataControl = Nothing
+        Me.removeAttach.DmsDataControl = Nothing
         Me.removeAttach.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.removeAttach.Location = New System.Drawing.Point(934, 465)
         Me.removeAttach.Name = "removeAttach"
@@ -892,25 +892,25 @@ Partial Class frmHTMLEmail
     End Sub
 
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents txtFrom As DorleVo.SolrifenTextBox
-    Friend WithEvents Label1 As DorleVo.SolrifenLabel
-    Friend WithEvents Label6 As DorleVo.SolrifenLabel
-    Friend WithEvents Label3 As DorleVo.SolrifenLabel
-    Friend WithEvents txtSubject As DorleVo.SolrifenTextBox
-    Friend WithEvents txtTo As DorleVo.SolrifenTextBox
-    Friend WithEvents btnSend As DorleVo.SolrifenButton
-    Friend WithEvents solrifenBtnAttach As DorleVo.SolrifenButton
+    Friend WithEvents txtFrom As DorleVo.DmsTextBox
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents Label6 As DorleVo.DmsLabel
+    Friend WithEvents Label3 As DorleVo.DmsLabel
+    Friend WithEvents txtSubject As DorleVo.DmsTextBox
+    Friend WithEvents txtTo As DorleVo.DmsTextBox
+    Friend WithEvents btnSend As DorleVo.DmsButton
+    Friend WithEvents solrifenBtnAttach As DorleVo.DmsButton
     Friend WithEvents EmailEditor As SpiceLogic.WinHTMLEditor.WinForm.WinFormHtmlEditor
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Fields As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents addfield As System.Windows.Forms.ToolStripButton
     Friend WithEvents filelist As System.Windows.Forms.ListBox
-    Friend WithEvents removeAttach As DorleVo.SolrifenButton
-    Friend WithEvents SolrifenLabel1 As DorleVo.SolrifenLabel
+    Friend WithEvents removeAttach As DorleVo.DmsButton
+    Friend WithEvents SolrifenLabel1 As DorleVo.DmsLabel
     Friend WithEvents insertimage As System.Windows.Forms.ToolStripButton
     Friend WithEvents SecondEM As System.Windows.Forms.CheckBox
-    Friend WithEvents SolrifenLabel3 As DorleVo.SolrifenLabel
-    Friend WithEvents CCTextBox As DorleVo.SolrifenTextBox
-    Friend WithEvents SolrifenLabel2 As DorleVo.SolrifenLabel
+    Friend WithEvents SolrifenLabel3 As DorleVo.DmsLabel
+    Friend WithEvents CCTextBox As DorleVo.DmsTextBox
+    Friend WithEvents SolrifenLabel2 As DorleVo.DmsLabel
 End Class

@@ -1,4 +1,4 @@
-Imports DorleVo.clsSolrifenData
+Imports DorleVo.clsDmsData
 Imports Extensions.[Global]
 Imports Navigator.Core.Common.Helpers
 Imports System.IO
@@ -22,19 +22,19 @@ Public Class frmHTMLEmail
 
         ' If staff number is empty then it must be a service department email function
         If staffNu = "" Then
-            staffNu = SolrifenUser.StaffNo
+            staffNu = DmsUser.StaffNo
         End If
 
         If StaffName = "" Then
-            StaffName = SolrifenUser.StaffName
+            StaffName = DmsUser.StaffName
         End If
 
         If StaffEmail = "" Then
-            StaffEmail = SolrifenUser.Email
+            StaffEmail = DmsUser.Email
         End If
 
         If branchNum = "" Then
-            branchNum = SolrifenUser.BranchNo
+            branchNum = DmsUser.BranchNo
         End If
 
         EmailEditor.BtnInsertYouTubeVideo.Visible = False
@@ -137,7 +137,7 @@ Public Class frmHTMLEmail
             If Math.Round(FileLen(filelocations(x)) / 1024, 0) < 4800 Then
                 filelist.Items.Add(Path.GetFileName(filelocations(x)))
             Else
-                SolrifenMsgbox("File" & Path.GetFileName(filelocations(x)) & " too big! 4.5mb Limit!", MsgBoxStyle.OkOnly, Nothing)
+                DmsMsgbox("File" & Path.GetFileName(filelocations(x)) & " too big! 4.5mb Limit!", MsgBoxStyle.OkOnly, Nothing)
             End If
         Next
 
@@ -163,7 +163,7 @@ Public Class frmHTMLEmail
 
     Private Sub btnSend_Click(sender As System.Object, e As System.EventArgs) Handles btnSend.Click
         If txtSubject.Text = "" Then
-            SolrifenMsgbox("Email must have text in subject.", MsgBoxStyle.OkOnly, "Email Sending")
+            DmsMsgbox("Email must have text in subject.", MsgBoxStyle.OkOnly, "Email Sending")
         Else
             solrifen.CreateRecordOnly("send")
             solrifen.data("send", 1, 0, 0) = CusName
@@ -219,7 +219,7 @@ Public Class frmHTMLEmail
             solrifen.record("ret") = solrifen.CallProg("WIN.SEND.HTML.EMAIL", solrifen.record("send"))
 
             If solrifen.data("ret", 1, 0, 0) = "1" Then
-                SolrifenMsgbox("The email was sent successfully.", MsgBoxStyle.OkOnly, "Email Sending")
+                DmsMsgbox("The email was sent successfully.", MsgBoxStyle.OkOnly, "Email Sending")
                 ' The send record is readdressed to the staff member, and the subject notes who it
                 ' was sent to. The copy goes only after a successful customer send.
                 solrifen.data("send", 1, 0, 0) = StaffName
@@ -271,7 +271,7 @@ Public Class frmHTMLEmail
 
     Private Sub insertimage_Click(sender As System.Object, e As System.EventArgs) Handles insertimage.Click
         Dim branch As String
-        branch = solrifen.GetSolrifenServerName
+        branch = solrifen.GetDmsServerName
         branch = branch.Replace(".", "")
 
         Dim opd As New OpenFileDialog

@@ -1,5 +1,5 @@
 Partial Class frmTopUpDocMail
-    Inherits frmSolrifenBase
+    Inherits frmDmsBase
 
 #Region " Windows Form Designer generated code "
 

@@ -6,7 +6,7 @@ namespace Navigator.Plugins.Core
     {
         public static IPlugin GetPlugin(string pluginName)
         {
-            string PluginType = "";
+            string PluginType = pluginName;
 
             Type deepQType = Type.GetType(PluginType);
             // Needs a public parameterless constructor on the resolved type.

@@ -30,6 +30,10 @@ namespace Navigator.Plugins.Hmrc
             {
                 baseUrl = "https://test-api.service.hmrc.gov.uk";
             }
+            if (!string.IsNullOrEmpty(config.ApiBaseUrl))
+            {
+                baseUrl = config.ApiBaseUrl;
+            }
 
             client.BaseAddress = new Uri(baseUrl);
             SetHeaders(client);

@@ -7,5 +7,6 @@ namespace Navigator.Packages.VehicleValuation.Cap.Models
     {
         public int SubscriberId { get; set; }
         public string Password { get; set; }
+        public string ServiceAddress { get; set; } = "https://soap.cap.co.uk/vrm/capvrm.asmx";
     }
 }

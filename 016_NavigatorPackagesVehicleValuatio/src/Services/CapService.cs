@@ -26,7 +26,8 @@ namespace Navigator.Packages.VehicleValuation.Cap.Services
 
             // One client is built per instance against a fixed HTTPS endpoint, and both lookups
             // reuse it.
-            _capSoapClient = new CAPVRMSoapClient(new BasicHttpsBinding(), new EndpointAddress ("https://soap.cap.co.uk/vrm/capvrm.asmx"));
+            var address = new EndpointAddress(capCredentials.ServiceAddress);
+            _capSoapClient = new CAPVRMSoapClient(address.Uri.Scheme == "https" ? new BasicHttpsBinding() : (System.ServiceModel.Channels.Binding)new BasicHttpBinding(), address);
         }
 
         /// <summary>

@@ -43,6 +43,66 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://webservices.eurotaxglass.com/webservices/Identification.wsa")>  _
+        Public ReadOnly Property DmsEtGlass_com_eurotaxglass_webservices_vehicleident_IdentificationStub() As String
+            Get
+                Return CType(Me("DmsEtGlass_com_eurotaxglass_webservices_vehicleident_IdentificationStub"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://webservices.eurotaxglass.com/webservices/Valuation.wsa")>  _
+        Public ReadOnly Property DmsEtGlass_com_eurotaxglass_webservices_valuation_ValuationStub() As String
+            Get
+                Return CType(Me("DmsEtGlass_com_eurotaxglass_webservices_valuation_ValuationStub"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://webservices.eurotaxglass.com/webservices/Specification.wsa")>  _
+        Public ReadOnly Property DmsEtGlass_com_eurotaxglass_webservices_specification_SpecBindingDoc() As String
+            Get
+                Return CType(Me("DmsEtGlass_com_eurotaxglass_webservices_specification_SpecBindingDoc"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://webservices.eurotaxglass.com/webservices/Specification.wsa")>  _
+        Public ReadOnly Property DmsEtGlass_com_eurotaxglass_webservices_specification_SpecBindingRPC() As String
+            Get
+                Return CType(Me("DmsEtGlass_com_eurotaxglass_webservices_specification_SpecBindingRPC"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://webservices.eurotaxglass.com/webservices/Technics.wsa")>  _
+        Public ReadOnly Property DmsEtGlass_com_eurotaxglass_webservices_technical_TechBindingRPC() As String
+            Get
+                Return CType(Me("DmsEtGlass_com_eurotaxglass_webservices_technical_TechBindingRPC"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://webservices.eurotaxglass.com/webservices/Technics.wsa")>  _
+        Public ReadOnly Property DmsEtGlass_com_eurotaxglass_webservices_technical_TechBindingDoc() As String
+            Get
+                Return CType(Me("DmsEtGlass_com_eurotaxglass_webservices_technical_TechBindingDoc"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -24,6 +24,11 @@ namespace Navigator.Plugins.Hmrc.Configuration
         public bool IsSandbox { get; private set; }
 
         /// <summary>
+        /// Address of the VAT API; when empty, the live or sandbox host is used.
+        /// </summary>
+        public string ApiBaseUrl { get; set; }
+
+        /// <summary>
         /// Leaves Vrn null and IsSandbox false, so requests go to the live host.
         /// </summary>
         public HmrcConfig(IDictionary<string, string> fraudHeaders)

@@ -54,7 +54,7 @@ Namespace com.eurotaxglass.webservices.specification
         
         Public Sub New()
             MyBase.New
-            Me.Url = "http://webservices.eurotaxglass.com/webservices/Specification.wsa"
+            Me.Url = Global.DmsEtGlass.My.MySettings.Default.DmsEtGlass_com_eurotaxglass_webservices_specification_SpecBindingDoc
             ' Default credentials are turned on automatically only when the URL is localhost on
             ' port 1024 or above. The built-in URL is not, so normally the Else branch runs.
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then

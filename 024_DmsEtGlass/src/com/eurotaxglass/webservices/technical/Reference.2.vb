@@ -29,7 +29,7 @@ Namespace com.eurotaxglass.webservices.technical
             ' This assignment runs the shadowing Url setter below. For this host the local test is
             ' False (port 80 is below 1024 and the host is not localhost), so the Else branch
             ' runs.
-            Me.Url = "http://webservices.eurotaxglass.com/webservices/Technics.wsa"
+            Me.Url = Global.DmsEtGlass.My.MySettings.Default.DmsEtGlass_com_eurotaxglass_webservices_technical_TechBindingRPC
             ' Default credentials are switched on automatically only for a localhost endpoint on
             ' port 1024 or higher.
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
@@ -130,7 +130,7 @@ Namespace com.eurotaxglass.webservices.technical
 
         Public Sub New()
             MyBase.New
-            Me.Url = "http://webservices.eurotaxglass.com/webservices/Technics.wsa"
+            Me.Url = Global.DmsEtGlass.My.MySettings.Default.DmsEtGlass_com_eurotaxglass_webservices_technical_TechBindingDoc
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 Me.UseDefaultCredentials = true
                 Me.useDefaultCredentialsSetExplicitly = false

@@ -22,7 +22,7 @@ Namespace com.eurotaxglass.webservices.valuation
         
         Public Sub New()
             MyBase.New
-            Me.Url = "http://webservices.eurotaxglass.com/webservices/Valuation.wsa"
+            Me.Url = Global.DmsEtGlass.My.MySettings.Default.DmsEtGlass_com_eurotaxglass_webservices_valuation_ValuationStub
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 Me.UseDefaultCredentials = true
                 Me.useDefaultCredentialsSetExplicitly = false

@@ -74,7 +74,7 @@ Namespace com.eurotaxglass.webservices.vehicleident
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            Me.Url = "http://webservices.eurotaxglass.com/webservices/Identification.wsa"
+            Me.Url = Global.DmsEtGlass.My.MySettings.Default.DmsEtGlass_com_eurotaxglass_webservices_vehicleident_IdentificationStub
             ' With the address set above, the host is not localhost, so the Else branch runs and
             ' the flag starts as True.
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then

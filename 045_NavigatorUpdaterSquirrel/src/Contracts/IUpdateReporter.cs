@@ -1,0 +1,9 @@
+namespace Navigator.Updater.Contracts
+{
+    public interface IUpdateReporter
+    {
+        void OnUpdateDownloaded();
+
+        void OnUpdateInstalled();
+    }
+}

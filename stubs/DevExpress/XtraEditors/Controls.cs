@@ -1,0 +1,244 @@
+// Stand-in for DevExpress DevExpress.XtraEditors (not served by any registry): called members only, on Windows Forms.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+using DevExpress.Utils;
+using DevExpress.LookAndFeel;
+using DevExpress.XtraEditors.Controls;
+
+namespace DevExpress.XtraEditors
+{
+	public enum LabelAutoSizeMode { Default, None, Horizontal, Vertical }
+	public enum ImageAlignToText { None, LeftTop, LeftCenter, LeftBottom, RightTop, RightCenter, RightBottom, TopLeft, TopCenter, TopRight, BottomLeft, BottomCenter, BottomRight }
+	public enum ImageLocation { Default, TopLeft, TopCenter, TopRight, MiddleLeft, MiddleCenter, MiddleRight, BottomLeft, BottomCenter, BottomRight }
+	public enum SvgImageSizeMode { Clip, Stretch, Zoom, Squeeze }
+	public enum NavigatorButtonsTextLocation { None, Begin, End, Center }
+	public enum LineOrientation { Default, Horizontal, Vertical }
+	public enum SplitPanelVisibility { Both, Panel1, Panel2 }
+	public enum SplitFixedPanel { None, Panel1, Panel2 }
+
+	public class LabelControlAppearanceObject : AppearanceObject { }
+	public class LabelControlImageOptions : ImageOptions { public ContentAlignment Alignment { get; set; } }
+
+	/// <summary>Caption control, on a WinForms Label.</summary>
+	public class LabelControl : Label
+	{
+		LabelAutoSizeMode autoSizeMode = LabelAutoSizeMode.Default;
+		public LabelControl() { AutoSize = true; }
+		public LabelControlAppearanceObject Appearance { get; } = new LabelControlAppearanceObject();
+		public AppearanceObject AppearanceHovered { get; } = new AppearanceObject();
+		public AppearanceObject AppearanceDisabled { get; } = new AppearanceObject();
+		public AppearanceObject AppearancePressed { get; } = new AppearanceObject();
+		public LabelControlImageOptions ImageOptions { get; } = new LabelControlImageOptions();
+		public LabelAutoSizeMode AutoSizeMode { get => autoSizeMode; set { autoSizeMode = value; AutoSize = value != LabelAutoSizeMode.None && value != LabelAutoSizeMode.Vertical; } }
+		public ImageAlignToText ImageAlignToText { get; set; }
+		public bool AllowHtmlString { get; set; }
+		public bool ShowLineShadow { get; set; }
+		public LineOrientation LineOrientation { get; set; }
+		public bool LineVisible { get; set; }
+		public Color LineColor { get; set; }
+		public LabelLineStyle LineStyle { get; set; }
+		public Locations LineLocation { get; set; }
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public IStyleController StyleController { get; set; }
+		public ToolTipController ToolTipController { get; set; }
+		public SuperToolTip SuperTip { get; set; }
+		public string ToolTip { get; set; }
+		public new Image Image { get => base.Image; set => base.Image = value; }
+		public new int ImageIndex { get => base.ImageIndex; set => base.ImageIndex = value; }
+		public event HyperlinkClickEventHandler HyperlinkClick;
+		protected override void OnLayout(LayoutEventArgs e)
+		{
+			base.OnLayout(e);
+			ApplyAppearance(this, Appearance);
+		}
+		internal static void ApplyAppearance(Control c, AppearanceObject a)
+		{
+			if (a.Font != null && (a.Options.UseFont || true) && !Equals(c.Font, a.Font)) c.Font = a.Font;
+			if (a.Options.UseForeColor && !a.ForeColor.IsEmpty && c.ForeColor != a.ForeColor) c.ForeColor = a.ForeColor;
+			if (a.Options.UseBackColor && !a.BackColor.IsEmpty && c.BackColor != a.BackColor && (a.BackColor.A == 255 || c is Label || c is Panel)) c.BackColor = a.BackColor;
+		}
+	}
+	public enum LabelLineStyle { Default, Solid, Dash, Dot }
+	public class HyperlinkClickEventArgs : EventArgs
+	{
+		public string Link { get; set; }
+		public string Text { get; set; }
+		public MouseEventArgs MouseArgs { get; set; }
+	}
+	public delegate void HyperlinkClickEventHandler(object sender, HyperlinkClickEventArgs e);
+
+	public class SimpleButtonImageOptions : ImageOptions
+	{
+		public ImageLocation Location { get; set; }
+	}
+
+	/// <summary>Push button, on a WinForms Button.</summary>
+	public class SimpleButton : Button
+	{
+		public SimpleButton() { }
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public AppearanceObject AppearanceHovered { get; } = new AppearanceObject();
+		public AppearanceObject AppearancePressed { get; } = new AppearanceObject();
+		public AppearanceObject AppearanceDisabled { get; } = new AppearanceObject();
+		public SimpleButtonImageOptions ImageOptions { get; } = new SimpleButtonImageOptions();
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public BorderStyles ButtonStyle { get; set; }
+		public DefaultBoolean ShowFocusRectangle { get; set; }
+		public bool AllowFocus { get; set; } = true;
+		public bool AllowHtmlDraw { get; set; }
+		public DefaultBoolean AllowGlassSkin { get; set; }
+		public Utils.Drawing.PaintStyles PaintStyle { get; set; }
+		public IStyleController StyleController { get; set; }
+		public ToolTipController ToolTipController { get; set; }
+		public SuperToolTip SuperTip { get; set; }
+		public string ToolTip { get; set; }
+		public ToolTipIconType ToolTipIconType { get; set; }
+		public string ToolTipTitle { get; set; }
+		public bool AutoWidthInLayoutControl { get; set; }
+		public new Image Image { get => ImageOptions.Image; set { ImageOptions.Image = value; base.Image = value; } }
+		public ImageLocation ImageLocation { get => ImageOptions.Location; set => ImageOptions.Location = value; }
+		protected override void OnLayout(LayoutEventArgs e)
+		{
+			base.OnLayout(e);
+			LabelControl.ApplyAppearance(this, Appearance);
+			if (base.Image == null && ImageOptions.Image != null) base.Image = ImageOptions.Image;
+		}
+	}
+
+	/// <summary>Toggle button: a CheckBox that looks like a button.</summary>
+	public class CheckButton : CheckBox
+	{
+		public CheckButton() { base.Appearance = System.Windows.Forms.Appearance.Button; }
+		public new AppearanceObject Appearance { get; } = new AppearanceObject();
+		public AppearanceObject AppearancePressed { get; } = new AppearanceObject();
+		public AppearanceObject AppearanceHovered { get; } = new AppearanceObject();
+		public SimpleButtonImageOptions ImageOptions { get; } = new SimpleButtonImageOptions();
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public int GroupIndex { get; set; } = -1;
+		public bool AllowAllUnchecked { get; set; }
+		public BorderStyles ButtonStyle { get; set; }
+		public DefaultBoolean ShowFocusRectangle { get; set; }
+		public SuperToolTip SuperTip { get; set; }
+		public IStyleController StyleController { get; set; }
+		protected override void OnCheckedChanged(EventArgs e)
+		{
+			// Buttons of one group index work as radio buttons.
+			if (Checked && GroupIndex >= 0 && Parent != null)
+				foreach (Control c in Parent.Controls)
+					if (c != this && c is CheckButton b && b.GroupIndex == GroupIndex) b.Checked = false;
+			base.OnCheckedChanged(e);
+		}
+	}
+
+	/// <summary>Container panel, on a WinForms Panel.</summary>
+	public class PanelControl : Panel, ISupportInitialize
+	{
+		public PanelControl() { }
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		BorderStyles borderStyle;
+		public new BorderStyles BorderStyle { get => borderStyle; set { borderStyle = value; base.BorderStyle = value == BorderStyles.NoBorder ? System.Windows.Forms.BorderStyle.None : System.Windows.Forms.BorderStyle.FixedSingle; } }
+		public bool ContentImageAlignment { get; set; }
+		public Image ContentImage { get => BackgroundImage; set => BackgroundImage = value; }
+		public DefaultBoolean AllowTouchScroll { get; set; }
+		public bool ShowCaption { get; set; }
+		public void BeginInit() { }
+		public void EndInit() { }
+		protected override void OnLayout(LayoutEventArgs e) { base.OnLayout(e); LabelControl.ApplyAppearance(this, Appearance); }
+	}
+
+	/// <summary>Panel with a caption bar.</summary>
+	public class GroupControl : PanelControl
+	{
+		const int CaptionHeight = 20;
+		public GroupControl() { ShowCaption = true; Padding = new Padding(2, CaptionHeight, 2, 2); }
+		public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
+		public GroupElementLocation CaptionLocation { get; set; }
+		public DefaultBoolean GroupStyle { get; set; }
+		public Locations CaptionImageLocation { get; set; }
+		public GroupCaptionImageOptions CaptionImageOptions { get; } = new GroupCaptionImageOptions();
+		public ButtonPanel.BaseButtonCollection CustomHeaderButtons { get; } = new ButtonPanel.BaseButtonCollection();
+		public event ButtonPanel.BaseButtonEventHandler CustomButtonClick;
+		public new bool ShowCaption { get => base.ShowCaption; set { base.ShowCaption = value; Padding = value ? new Padding(2, CaptionHeight, 2, 2) : new Padding(0); } }
+		protected override void OnTextChanged(EventArgs e) { base.OnTextChanged(e); Invalidate(); }
+		protected override void OnPaint(PaintEventArgs e)
+		{
+			base.OnPaint(e);
+			if (!ShowCaption) return;
+			var font = AppearanceCaption.Font ?? Font;
+			var color = AppearanceCaption.Options.UseForeColor && !AppearanceCaption.ForeColor.IsEmpty ? AppearanceCaption.ForeColor : ForeColor;
+			TextRenderer.DrawText(e.Graphics, Text, font, new Rectangle(4, 0, Width - 8, CaptionHeight), color, TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis);
+		}
+	}
+	public class GroupCaptionImageOptions : ImageOptions { }
+
+	public class SidePanel : Panel
+	{
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public bool AllowResize { get; set; }
+		public new BorderStyles BorderStyle { get; set; }
+	}
+
+	/// <summary>A separating line.</summary>
+	public class SeparatorControl : Control
+	{
+		public SeparatorControl() { Height = 19; }
+		public LineOrientation LineOrientation { get; set; }
+		public Color LineColor { get; set; } = Color.Gray;
+		public int LineThickness { get; set; } = 1;
+		protected override void OnPaint(PaintEventArgs e)
+		{
+			base.OnPaint(e);
+			using (var pen = new Pen(LineColor, LineThickness))
+				if (LineOrientation == LineOrientation.Vertical) e.Graphics.DrawLine(pen, Width / 2, 0, Width / 2, Height);
+				else e.Graphics.DrawLine(pen, 0, Height / 2, Width, Height / 2);
+		}
+	}
+
+	/// <summary>Two panels with a splitter, on a WinForms SplitContainer.</summary>
+	public class SplitContainerControl : SplitContainer, ISupportInitialize
+	{
+		public SplitContainerControl() { SplitterMoved += (s, e) => SplitterPositionChanged?.Invoke(this, EventArgs.Empty); }
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public bool Horizontal { get => Orientation == Orientation.Vertical; set => Orientation = value ? Orientation.Vertical : Orientation.Horizontal; }
+		public int SplitterPosition { get => SplitterDistance; set { if (value > 0) try { SplitterDistance = value; } catch (InvalidOperationException) { } } }
+		public new SplitFixedPanel FixedPanel { get => (SplitFixedPanel)(int)base.FixedPanel; set => base.FixedPanel = (FixedPanel)(int)value; }
+		public SplitPanelVisibility PanelVisibility
+		{
+			get => Panel1Collapsed ? SplitPanelVisibility.Panel2 : Panel2Collapsed ? SplitPanelVisibility.Panel1 : SplitPanelVisibility.Both;
+			set { Panel1Collapsed = value == SplitPanelVisibility.Panel2; Panel2Collapsed = value == SplitPanelVisibility.Panel1; }
+		}
+		public bool ShowCaption { get; set; }
+		public bool AlwaysScrollActiveControlIntoView { get; set; }
+		public void BeginInit() { }
+		public void EndInit() { }
+		public event EventHandler SplitGroupPanelCollapsed;
+		public event EventHandler SplitterPositionChanged;
+	}
+
+	public class VScrollBar : System.Windows.Forms.VScrollBar
+	{
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public ScrollUIMode ScrollBarMode { get; set; }
+	}
+	public class HScrollBar : System.Windows.Forms.HScrollBar
+	{
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+	}
+	public enum ScrollUIMode { Default, Classic, Desktop, Touch, Fluent }
+
+	/// <summary>Shows an SVG image (blank placeholder picture here).</summary>
+	public class SvgImageBox : PictureBox, ISupportInitialize
+	{
+		Utils.Svg.SvgImage svg;
+		public Utils.Svg.SvgImage SvgImage { get => svg; set { svg = value; Image = value?.Render(Size); } }
+		public new SvgImageSizeMode SizeMode { get; set; }
+		public new BorderStyles BorderStyle { get; set; }
+		public void BeginInit() { }
+		public void EndInit() { }
+	}
+}

@@ -1,0 +1,211 @@
+// Stand-in for DevExpress DevExpress.XtraEditors (not served by any registry): called members only, on Windows Forms.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+using DevExpress.Utils;
+using DevExpress.LookAndFeel;
+
+namespace DevExpress.XtraEditors
+{
+	public enum FormBorderEffect { Default, None, Shadow, Glow }
+
+	public class FormIconOptions
+	{
+		public Image Image { get; set; }
+		public Icon Icon { get; set; }
+		public Utils.Svg.SvgImage SvgImage { get; set; }
+		public bool ShowIcon { get; set; } = true;
+	}
+
+	/// <summary>The suite's form: a plain Form with look-and-feel settings kept.</summary>
+	public class XtraForm : Form
+	{
+		public XtraForm() { }
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public FormIconOptions IconOptions { get; } = new FormIconOptions();
+		public FormBorderEffect FormBorderEffect { get; set; }
+		public string MdiChildCaptionFormatString { get; set; } = "{1} - {0}";
+		public DefaultBoolean AllowMdiBar { get; set; }
+		public bool ShowMdiChildCaptionInParentTitle { get; set; }
+		public DefaultBoolean ShowMdiBar { get; set; }
+		public Color ActiveGlowColor { get; set; }
+		public Color InactiveGlowColor { get; set; }
+		public bool AllowFormSkin { get; set; } = true;
+		public string HtmlText { get => Text; set => Text = value; }
+		protected virtual Skins.XtraForm.FormPainter CreateFormBorderPainter() => null;
+		public static bool ProgressPanelVisible { get; set; }
+	}
+
+	public class XtraUserControl : UserControl
+	{
+		public XtraUserControl() { }
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+	}
+
+	public class XtraScrollableControl : ScrollableControl
+	{
+		public XtraScrollableControl() { AutoScroll = true; }
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public bool FireScrollEventOnMouseWheel { get; set; }
+		public DefaultBoolean AlwaysScrollActiveControlIntoView { get; set; }
+		public new ScrollBarBase VerticalScroll => new ScrollBarBase(base.VerticalScroll);
+		public new ScrollBarBase HorizontalScroll => new ScrollBarBase(base.HorizontalScroll);
+		public event XtraScrollEventHandler Scroll;
+		protected override void OnScroll(ScrollEventArgs se) { base.OnScroll(se); Scroll?.Invoke(this, new XtraScrollEventArgs(se.Type, se.NewValue, se.ScrollOrientation)); }
+	}
+	/// <summary>Scroll bar properties of a scrollable control.</summary>
+	public class ScrollBarBase
+	{
+		readonly ScrollProperties p;
+		public ScrollBarBase(ScrollProperties p) { this.p = p; }
+		public int Value { get => p.Value; set => p.Value = value; }
+		public int Maximum { get => p.Maximum; set => p.Maximum = value; }
+		public int Minimum { get => p.Minimum; set => p.Minimum = value; }
+		public int LargeChange { get => p.LargeChange; set => p.LargeChange = value; }
+		public int SmallChange { get => p.SmallChange; set => p.SmallChange = value; }
+		public bool Visible { get => p.Visible; set => p.Visible = value; }
+	}
+	public class XtraScrollEventArgs : ScrollEventArgs
+	{
+		public XtraScrollEventArgs(ScrollEventType type, int newValue, ScrollOrientation orientation) : base(type, newValue, orientation) { }
+	}
+	public delegate void XtraScrollEventHandler(object sender, XtraScrollEventArgs e);
+
+	// ---- message box and dialog ----
+	public class XtraMessageShowingArgs : EventArgs
+	{
+		public XtraMessageShowingArgs(Form form, Dictionary<DialogResult, Control> buttons) { Form = form; Buttons = buttons; }
+		public Form Form { get; }
+		public Dictionary<DialogResult, Control> Buttons { get; }
+		public string Caption { get => Form.Text; set => Form.Text = value; }
+	}
+	public delegate void XtraMessageShowingEventHandler(object sender, XtraMessageShowingArgs e);
+
+	public class XtraBaseArgs
+	{
+		public IWin32Window Owner { get; set; }
+		public string Caption { get; set; } = "";
+		public DialogResult[] Buttons { get; set; }
+		public int DefaultButtonIndex { get; set; }
+		public Icon Icon { get; set; }
+		public UserLookAndFeel LookAndFeel { get; set; }
+		public event XtraMessageShowingEventHandler Showing;
+		internal void RaiseShowing(XtraMessageShowingArgs e) { Showing?.Invoke(this, e); }
+	}
+	public class XtraMessageBoxArgs : XtraBaseArgs
+	{
+		public XtraMessageBoxArgs() { }
+		public XtraMessageBoxArgs(IWin32Window owner, string text, string caption, DialogResult[] buttons, Icon icon, int defaultButtonIndex) { Owner = owner; Text = text; Caption = caption; Buttons = buttons; Icon = icon; DefaultButtonIndex = defaultButtonIndex; }
+		public string Text { get; set; } = "";
+		public int AutoCloseOptions { get; set; }
+		public bool AllowHtmlText { get; set; }
+	}
+	public class XtraDialogArgs : XtraBaseArgs
+	{
+		public XtraDialogArgs() { }
+		public XtraDialogArgs(IWin32Window owner, Control content, string caption, DialogResult[] buttons) : this(owner, content, caption, buttons, 0) { }
+		public XtraDialogArgs(IWin32Window owner, Control content, string caption, DialogResult[] buttons, int defaultButtonIndex) { Owner = owner; Content = content; Caption = caption; Buttons = buttons; DefaultButtonIndex = defaultButtonIndex; }
+		public Control Content { get; set; }
+	}
+
+	/// <summary>Shows a control in a modal window with the given buttons.</summary>
+	public static class XtraDialog
+	{
+		public static DialogResult Show(XtraDialogArgs args)
+		{
+			using (var form = new XtraForm { Text = args.Caption, StartPosition = FormStartPosition.CenterParent, MinimizeBox = false, MaximizeBox = false, ShowInTaskbar = false })
+			{
+				var buttons = new Dictionary<DialogResult, Control>();
+				var bar = new FlowLayoutPanel { Dock = DockStyle.Bottom, FlowDirection = FlowDirection.RightToLeft, AutoSize = true };
+				foreach (var r in args.Buttons ?? new[] { DialogResult.OK })
+				{
+					var b = new SimpleButton { Text = r.ToString(), DialogResult = r };
+					buttons[r] = b;
+					bar.Controls.Add(b);
+				}
+				if (args.Content != null)
+				{
+					var content = args.Content;
+					if (content is Form f) f.TopLevel = false;
+					form.ClientSize = new Size(Math.Max(content.Width, 200), content.Height + 40);
+					content.Dock = DockStyle.Fill;
+					form.Controls.Add(content);
+					content.Visible = true;
+				}
+				form.Controls.Add(bar);
+				args.RaiseShowing(new XtraMessageShowingArgs(form, buttons));
+				var result = args.Owner != null ? form.ShowDialog(args.Owner) : form.ShowDialog();
+				form.Controls.Remove(args.Content);
+				return result;
+			}
+		}
+		public static DialogResult Show(Control content, string caption) => Show(new XtraDialogArgs(null, content, caption, new[] { DialogResult.OK }));
+		public static DialogResult Show(Control content, string caption, MessageBoxButtons buttons) => Show(new XtraDialogArgs(null, content, caption, ButtonsOf(buttons)));
+		public static DialogResult Show(IWin32Window owner, Control content, string caption, MessageBoxButtons buttons) => Show(new XtraDialogArgs(owner, content, caption, ButtonsOf(buttons)));
+		internal static DialogResult[] ButtonsOf(MessageBoxButtons b)
+		{
+			switch (b)
+			{
+				case MessageBoxButtons.OKCancel: return new[] { DialogResult.OK, DialogResult.Cancel };
+				case MessageBoxButtons.YesNo: return new[] { DialogResult.Yes, DialogResult.No };
+				case MessageBoxButtons.YesNoCancel: return new[] { DialogResult.Yes, DialogResult.No, DialogResult.Cancel };
+				case MessageBoxButtons.RetryCancel: return new[] { DialogResult.Retry, DialogResult.Cancel };
+				case MessageBoxButtons.AbortRetryIgnore: return new[] { DialogResult.Abort, DialogResult.Retry, DialogResult.Ignore };
+				default: return new[] { DialogResult.OK };
+			}
+		}
+	}
+
+	/// <summary>Message box of the suite: shown through the WinForms MessageBox.</summary>
+	public static class XtraMessageBox
+	{
+		public static bool AllowCustomLookAndFeel { get; set; }
+		public static DefaultBoolean AllowHtmlText { get; set; }
+		public static DefaultBoolean SmartTextWrap { get; set; }
+		public static DialogResult Show(string text) => MessageBox.Show(text);
+		public static DialogResult Show(string text, string caption) => MessageBox.Show(text, caption);
+		public static DialogResult Show(string text, string caption, MessageBoxButtons buttons) => MessageBox.Show(text, caption, buttons);
+		public static DialogResult Show(string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon) => MessageBox.Show(text, caption, buttons, icon);
+		public static DialogResult Show(string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon, MessageBoxDefaultButton defaultButton) => MessageBox.Show(text, caption, buttons, icon, defaultButton);
+		public static DialogResult Show(IWin32Window owner, string text) => MessageBox.Show(owner, text);
+		public static DialogResult Show(IWin32Window owner, string text, string caption) => MessageBox.Show(owner, text, caption);
+		public static DialogResult Show(IWin32Window owner, string text, string caption, MessageBoxButtons buttons) => MessageBox.Show(owner, text, caption, buttons);
+		public static DialogResult Show(IWin32Window owner, string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon) => MessageBox.Show(owner, text, caption, buttons, icon);
+		public static DialogResult Show(IWin32Window owner, string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon, MessageBoxDefaultButton defaultButton) => MessageBox.Show(owner, text, caption, buttons, icon, defaultButton);
+		public static DialogResult Show(UserLookAndFeel lookAndFeel, string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon) => MessageBox.Show(text, caption, buttons, icon);
+		public static DialogResult Show(XtraMessageBoxArgs args)
+		{
+			var b = args.Buttons ?? new[] { DialogResult.OK };
+			var buttons = MessageBoxButtons.OK;
+			if (Array.IndexOf(b, DialogResult.Yes) >= 0) buttons = Array.IndexOf(b, DialogResult.Cancel) >= 0 ? MessageBoxButtons.YesNoCancel : MessageBoxButtons.YesNo;
+			else if (Array.IndexOf(b, DialogResult.Cancel) >= 0) buttons = Array.IndexOf(b, DialogResult.Retry) >= 0 ? MessageBoxButtons.RetryCancel : MessageBoxButtons.OKCancel;
+			return args.Owner != null ? MessageBox.Show(args.Owner, args.Text, args.Caption, buttons) : MessageBox.Show(args.Text, args.Caption, buttons);
+		}
+	}
+
+	/// <summary>Open-file dialog of the suite, on the WinForms OpenFileDialog.</summary>
+	public class XtraOpenFileDialog : Component
+	{
+		readonly OpenFileDialog dlg = new OpenFileDialog();
+		public XtraOpenFileDialog() { }
+		public XtraOpenFileDialog(IContainer container) { container?.Add(this); }
+		public string FileName { get => dlg.FileName; set => dlg.FileName = value; }
+		public string[] FileNames => dlg.FileNames;
+		public string Filter { get => dlg.Filter; set => dlg.Filter = value; }
+		public int FilterIndex { get => dlg.FilterIndex; set => dlg.FilterIndex = value; }
+		public string InitialDirectory { get => dlg.InitialDirectory; set => dlg.InitialDirectory = value; }
+		public string Title { get => dlg.Title; set => dlg.Title = value; }
+		public bool Multiselect { get => dlg.Multiselect; set => dlg.Multiselect = value; }
+		public bool CheckFileExists { get => dlg.CheckFileExists; set => dlg.CheckFileExists = value; }
+		public bool RestoreDirectory { get => dlg.RestoreDirectory; set => dlg.RestoreDirectory = value; }
+		public string DefaultExt { get => dlg.DefaultExt; set => dlg.DefaultExt = value; }
+		public DialogResult ShowDialog() => dlg.ShowDialog();
+		public DialogResult ShowDialog(IWin32Window owner) => dlg.ShowDialog(owner);
+		protected override void Dispose(bool disposing) { if (disposing) dlg.Dispose(); base.Dispose(disposing); }
+	}
+}

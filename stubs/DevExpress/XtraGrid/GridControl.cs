@@ -1,0 +1,157 @@
+// Stand-in for DevExpress DevExpress.XtraGrid (not served by any registry): called members only, on Windows Forms.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+using DevExpress.LookAndFeel;
+using DevExpress.Utils;
+using DevExpress.XtraEditors.Repository;
+using DevExpress.XtraGrid.Views.Base;
+
+namespace DevExpress.XtraGrid
+{
+	/// <summary>Shows its DataSource's rows and columns in a hosted DataGridView; its MainView answers row and cell calls.</summary>
+	public class GridControl : UserControl, ISupportInitialize
+	{
+		public const int InvalidRowHandle = -2147483648;
+		public const int NewItemRowHandle = -2147483647;
+		public const int AutoFilterRowHandle = -2147483646;
+
+		internal readonly DataGridView Grid;
+		internal readonly BindingSource Binding = new BindingSource();
+		object dataSource;
+		string dataMember = "";
+		BaseView mainView;
+		int initCount, updateCount;
+
+		public GridControl()
+		{
+			Grid = new DataGridView
+			{
+				Dock = DockStyle.Fill, AllowUserToAddRows = false, AllowUserToDeleteRows = false, RowHeadersVisible = false,
+				SelectionMode = DataGridViewSelectionMode.FullRowSelect, MultiSelect = false, BackgroundColor = SystemColors.Window,
+				AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+			};
+			Controls.Add(Grid);
+			ViewCollection = new ViewRepositoryCollection(this);
+			LevelTree = new GridLevelTree();
+		}
+
+		public object DataSource { get => dataSource; set { dataSource = value; Rebind(); } }
+		public string DataMember { get => dataMember; set { dataMember = value ?? ""; Rebind(); } }
+		public BaseView MainView
+		{
+			get => mainView;
+			set
+			{
+				if (mainView != null) mainView.Detach();
+				mainView = value;
+				if (value != null) { value.GridControl = this; if (!ViewCollection.Contains(value)) ViewCollection.Add(value); value.Attach(); }
+				Rebind();
+			}
+		}
+		public BaseView FocusedView { get => mainView; set { } }
+		public BaseView DefaultView => mainView;
+		public ViewRepositoryCollection ViewCollection { get; }
+		public Views.Base.BaseView[] Views => ViewCollection.ToArray();
+		public GridLevelTree LevelTree { get; }
+		public RepositoryItemCollection RepositoryItems { get; } = new RepositoryItemCollection();
+		public PersistentRepository ExternalRepository { get; set; }
+		public ControlNavigator EmbeddedNavigator { get; } = new ControlNavigator();
+		public bool UseEmbeddedNavigator { get; set; }
+		public Utils.Menu.IDXMenuManager MenuManager { get; set; }
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public ToolTipController ToolTipController { get; set; }
+		public bool ShowOnlyPredefinedDetails { get; set; }
+		public bool UseDisabledStatePainter { get; set; }
+		public DefaultBoolean AllowRestoreSelectionAndFocusedRow { get; set; }
+		public bool IsPrintingAvailable => true;
+		public GridFormatRuleCollection FormatRules { get; } = new GridFormatRuleCollection();
+
+		public void BeginInit() { initCount++; }
+		public void EndInit() { if (initCount > 0) initCount--; Rebind(); }
+		public void BeginUpdate() { updateCount++; }
+		public void EndUpdate() { if (updateCount > 0) updateCount--; Rebind(); }
+		internal bool Updating => initCount > 0 || updateCount > 0;
+
+		public void RefreshDataSource() { Binding.ResetBindings(false); ApplyView(); }
+		public void ForceInitialize() { Rebind(); }
+		public BaseView GetViewAt(Point pt) => mainView;
+		public void ShowPrintPreview() { }
+		public void ShowRibbonPrintPreview() { }
+		public void Print() { }
+		public void ExportToXlsx(string filePath) { ExportToCsv(filePath); }
+		public void ExportToXls(string filePath) { ExportToCsv(filePath); }
+		public void ExportToCsv(string filePath) { (mainView as ColumnView)?.ExportToCsv(filePath); }
+
+		internal void Rebind()
+		{
+			if (Updating) return;
+			try
+			{
+				Binding.DataMember = "";
+				Binding.DataSource = dataSource;
+				if (dataSource != null && dataMember != "") Binding.DataMember = dataMember;
+			}
+			catch (ArgumentException) { }
+			if (Grid.DataSource != Binding) Grid.DataSource = Binding;
+			ApplyView();
+		}
+		internal void ApplyView() { if (!Updating) (mainView as ColumnView)?.ApplyColumns(); }
+	}
+
+	public class ViewRepositoryCollection : List<BaseView>
+	{
+		readonly GridControl owner;
+		internal ViewRepositoryCollection(GridControl owner) { this.owner = owner; }
+		public new void Add(BaseView view) { view.GridControl = owner; base.Add(view); }
+		public void AddRange(BaseView[] views) { foreach (var v in views) Add(v); }
+	}
+
+	public class GridLevelNode
+	{
+		public string RelationName { get; set; }
+		public BaseView LevelTemplate { get; set; }
+		public GridLevelNodeCollection Nodes { get; } = new GridLevelNodeCollection();
+	}
+	public class GridLevelTree : GridLevelNode { }
+	public class GridLevelNodeCollection : List<GridLevelNode>
+	{
+		public void AddRange(GridLevelNode[] nodes) { base.AddRange(nodes); }
+	}
+
+	public class ControlNavigator
+	{
+		public NavigatorButtons Buttons { get; } = new NavigatorButtons();
+		public string TextStringFormat { get; set; }
+		public bool Visible { get; set; }
+	}
+	public class NavigatorButton { public bool Visible { get; set; } = true; public bool Enabled { get; set; } = true; public string Hint { get; set; } }
+	public class NavigatorButtons
+	{
+		public NavigatorButton Append { get; } = new NavigatorButton();
+		public NavigatorButton Remove { get; } = new NavigatorButton();
+		public NavigatorButton Edit { get; } = new NavigatorButton();
+		public NavigatorButton EndEdit { get; } = new NavigatorButton();
+		public NavigatorButton CancelEdit { get; } = new NavigatorButton();
+		public NavigatorButton First { get; } = new NavigatorButton();
+		public NavigatorButton Last { get; } = new NavigatorButton();
+		public NavigatorButton Next { get; } = new NavigatorButton();
+		public NavigatorButton Prev { get; } = new NavigatorButton();
+		public NavigatorButton NextPage { get; } = new NavigatorButton();
+		public NavigatorButton PrevPage { get; } = new NavigatorButton();
+	}
+
+	public enum ColumnSortMode { Default, Value, DisplayText, Custom }
+
+	public class GridFormatRule
+	{
+		public string Name { get; set; }
+		public Columns.GridColumn Column { get; set; }
+		public Columns.GridColumn ColumnApplyTo { get; set; }
+		public bool ApplyToRow { get; set; }
+		public object Rule { get; set; }
+	}
+	public class GridFormatRuleCollection : List<GridFormatRule> { }
+}

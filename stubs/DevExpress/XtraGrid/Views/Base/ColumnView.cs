@@ -1,0 +1,554 @@
+// Stand-in for DevExpress DevExpress.XtraGrid.Views.Base (not served by any registry): called members only, on Windows Forms.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Data;
+using System.Drawing;
+using System.IO;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.Utils;
+using DevExpress.XtraGrid.Columns;
+
+namespace DevExpress.XtraGrid.Views.Base
+{
+	/// <summary>A view of a GridControl: the rows of the control's binding, shown by its DataGridView.</summary>
+	public class BaseView : Component, ISupportInitialize
+	{
+		GridControl grid;
+		public GridControl GridControl { get => grid; set { grid = value; } }
+		public string Name { get; set; }
+		public string ViewCaption { get; set; }
+		public bool IsLoading => false;
+		public BaseView ParentView => null;
+		public virtual void BeginInit() { }
+		public virtual void EndInit() { grid?.ApplyView(); }
+		public virtual void BeginUpdate() { grid?.BeginUpdate(); }
+		public virtual void EndUpdate() { grid?.EndUpdate(); }
+		public void BeginDataUpdate() { BeginUpdate(); }
+		public void EndDataUpdate() { EndUpdate(); }
+		public virtual void RefreshData() { grid?.RefreshDataSource(); }
+		public void LayoutChanged() { grid?.ApplyView(); }
+		public void Invalidate() { grid?.Grid.Invalidate(); }
+		public bool IsFocusedView => grid != null && grid.MainView == this;
+		public void Focus() { grid?.Grid.Focus(); }
+		public bool PostEditor() { grid?.Grid.EndEdit(); return true; }
+		public virtual object DataSource => grid?.Binding.List;
+		public void SaveLayoutToXml(string xmlFile) { }
+		public void RestoreLayoutFromXml(string xmlFile) { }
+		public void ShowPrintPreview() { }
+		public void Print() { }
+		public void ExportToXlsx(string filePath) { (this as ColumnView)?.ExportToCsv(filePath); }
+		public void ExportToXls(string filePath) { (this as ColumnView)?.ExportToCsv(filePath); }
+
+		public event EventHandler Click;
+		public event EventHandler DoubleClick;
+		public event KeyEventHandler KeyDown;
+		public event KeyEventHandler KeyUp;
+		public event KeyPressEventHandler KeyPress;
+		public event MouseEventHandler MouseDown;
+		public event MouseEventHandler MouseUp;
+		public event MouseEventHandler MouseMove;
+		public event EventHandler DataSourceChanged;
+
+		DataGridView attached;
+		internal virtual void Attach()
+		{
+			attached = grid.Grid;
+			attached.Click += OnGridClick; attached.DoubleClick += OnGridDoubleClick;
+			attached.KeyDown += OnGridKeyDown; attached.KeyUp += OnGridKeyUp; attached.KeyPress += OnGridKeyPress;
+			attached.MouseDown += OnGridMouseDown; attached.MouseUp += OnGridMouseUp; attached.MouseMove += OnGridMouseMove;
+		}
+		internal virtual void Detach()
+		{
+			if (attached == null) return;
+			attached.Click -= OnGridClick; attached.DoubleClick -= OnGridDoubleClick;
+			attached.KeyDown -= OnGridKeyDown; attached.KeyUp -= OnGridKeyUp; attached.KeyPress -= OnGridKeyPress;
+			attached.MouseDown -= OnGridMouseDown; attached.MouseUp -= OnGridMouseUp; attached.MouseMove -= OnGridMouseMove;
+			attached = null;
+		}
+		void OnGridClick(object s, EventArgs e) { Click?.Invoke(this, e is MouseEventArgs m ? new DevExpress.Utils.DXMouseEventArgs(m.Button, m.Clicks, m.X, m.Y, m.Delta) : e); }
+		void OnGridDoubleClick(object s, EventArgs e) { DoubleClick?.Invoke(this, e is MouseEventArgs m ? new DevExpress.Utils.DXMouseEventArgs(m.Button, m.Clicks, m.X, m.Y, m.Delta) : e); }
+		void OnGridKeyDown(object s, KeyEventArgs e) { KeyDown?.Invoke(this, e); }
+		void OnGridKeyUp(object s, KeyEventArgs e) { KeyUp?.Invoke(this, e); }
+		void OnGridKeyPress(object s, KeyPressEventArgs e) { KeyPress?.Invoke(this, e); }
+		void OnGridMouseDown(object s, MouseEventArgs e) { MouseDown?.Invoke(this, e); }
+		void OnGridMouseUp(object s, MouseEventArgs e) { MouseUp?.Invoke(this, e); }
+		void OnGridMouseMove(object s, MouseEventArgs e) { MouseMove?.Invoke(this, e); }
+		internal void RaiseDataSourceChanged() { DataSourceChanged?.Invoke(this, EventArgs.Empty); }
+	}
+
+	/// <summary>A view with columns: row handles are positions in the control's binding list.</summary>
+	public class ColumnView : BaseView
+	{
+		public ColumnView() { Columns = new GridColumnCollection(this); }
+		public GridColumnCollection Columns { get; }
+		public GridColumnSortInfoCollection SortInfo { get; } = new GridColumnSortInfoCollection();
+		public GridColumnReadOnlyCollection SortedColumns => new GridColumnReadOnlyCollection(Columns.Where(c => c.SortOrder != DevExpress.Data.ColumnSortOrder.None));
+		public GridColumnReadOnlyCollection VisibleColumns => new GridColumnReadOnlyCollection(Columns.Where(c => c.Visible).OrderBy(c => c.VisibleIndex));
+		public GridColumnReadOnlyCollection GroupedColumns => new GridColumnReadOnlyCollection(Columns.Where(c => c.GroupIndex >= 0));
+		public ColumnViewOptionsBehavior OptionsBehavior { get; } = new ColumnViewOptionsBehavior();
+		public ColumnViewOptionsSelection OptionsSelection { get; } = new ColumnViewOptionsSelection();
+		public ColumnViewOptionsFilter OptionsFilter { get; } = new ColumnViewOptionsFilter();
+		public ColumnViewOptionsFind OptionsFind { get; } = new ColumnViewOptionsFind();
+		public ViewPrintOptionsBase OptionsPrint { get; } = new ViewPrintOptionsBase();
+		public GridFormatRuleCollection FormatRules { get; } = new GridFormatRuleCollection();
+		public string ActiveFilterString { get; set; } = "";
+		public bool ActiveFilterEnabled { get; set; } = true;
+		public object ActiveFilterCriteria { get; set; }
+		public DevExpress.Data.Filtering.CriteriaOperator ActiveFilter { get; set; }
+		public bool ShowButtonMode { get; set; }
+		public GridColumn FocusedColumn
+		{
+			get { var c = grid?.Grid.CurrentCell; return c == null ? null : grid.Grid.Columns[c.ColumnIndex].Tag as GridColumn; }
+			set { var g = grid?.Grid; if (g == null || value == null || g.CurrentRow == null) return; foreach (DataGridViewColumn dc in g.Columns) if (dc.Tag == value && dc.Visible) g.CurrentCell = g.CurrentRow.Cells[dc.Index]; }
+		}
+		public object FocusedValue => FocusedColumn == null ? null : GetFocusedRowCellValue(FocusedColumn);
+		public object EditingValue { get => grid?.Grid.CurrentCell?.EditedFormattedValue; set { if (grid?.Grid.CurrentCell != null) grid.Grid.CurrentCell.Value = value; } }
+		public bool IsEditing => grid != null && grid.Grid.IsCurrentCellInEditMode;
+		public BaseEdit ActiveEditor => null;
+		public BaseEdit ActiveEditorAsBase => null;
+
+		GridControl grid => GridControl;
+		BindingSource B => GridControl?.Binding;
+		internal bool AutoPopulated;
+
+		// ---- rows ----
+		public int RowCount => B?.Count ?? 0;
+		public int DataRowCount => B?.Count ?? 0;
+		public bool IsValidRowHandle(int rowHandle) => rowHandle >= 0 && rowHandle < RowCount;
+		public bool IsDataRow(int rowHandle) => IsValidRowHandle(rowHandle);
+		public bool IsGroupRow(int rowHandle) => false;
+		public bool IsNewItemRow(int rowHandle) => rowHandle == GridControl.NewItemRowHandle;
+		public bool IsFilterRow(int rowHandle) => rowHandle == GridControl.AutoFilterRowHandle;
+		public bool IsFirstRow => FocusedRowHandle == 0;
+		public bool IsLastRow => FocusedRowHandle == RowCount - 1;
+		public int FocusedRowHandle
+		{
+			get => RowCount == 0 ? GridControl.InvalidRowHandle : B.Position;
+			set { if (IsValidRowHandle(value)) B.Position = value; }
+		}
+		public int TopRowIndex
+		{
+			get => grid == null || RowCount == 0 ? 0 : Math.Max(0, grid.Grid.FirstDisplayedScrollingRowIndex);
+			set { if (grid != null && value >= 0 && value < grid.Grid.Rows.Count) grid.Grid.FirstDisplayedScrollingRowIndex = value; }
+		}
+		public int GetRowHandle(int dataSourceIndex) => dataSourceIndex;
+		public int GetDataSourceRowIndex(int rowHandle) => rowHandle;
+		public int GetVisibleIndex(int rowHandle) => rowHandle;
+		public int GetVisibleRowHandle(int visibleIndex) => visibleIndex;
+		public int GetNextVisibleRow(int visibleIndex) => visibleIndex + 1 < RowCount ? visibleIndex + 1 : -1;
+		public int GetParentRowHandle(int rowHandle) => GridControl.InvalidRowHandle;
+		public int GetChildRowCount(int rowHandle) => 0;
+		public int GetChildRowHandle(int rowHandle, int childIndex) => GridControl.InvalidRowHandle;
+		public int GetRowLevel(int rowHandle) => 0;
+		public object GetRow(int rowHandle) => IsValidRowHandle(rowHandle) ? B[rowHandle] : null;
+		public DataRow GetDataRow(int rowHandle) => (GetRow(rowHandle) as DataRowView)?.Row;
+		public object GetFocusedRow() => GetRow(FocusedRowHandle);
+		public DataRow GetFocusedDataRow() => GetDataRow(FocusedRowHandle);
+		public int GetFocusedDataSourceRowIndex() => FocusedRowHandle < 0 ? -1 : FocusedRowHandle;
+		public void MoveFirst() { FocusedRowHandle = 0; }
+		public void MoveLast() { FocusedRowHandle = RowCount - 1; }
+		public void MoveNext() { FocusedRowHandle = FocusedRowHandle + 1; }
+		public void MovePrev() { FocusedRowHandle = FocusedRowHandle - 1; }
+		public void MoveBy(int delta) { FocusedRowHandle = FocusedRowHandle + delta; }
+		public void MakeRowVisible(int rowHandle) { MakeRowVisible(rowHandle, false); }
+		public void MakeRowVisible(int rowHandle, bool invalidate) { if (grid != null && rowHandle >= 0 && rowHandle < grid.Grid.Rows.Count && !grid.Grid.Rows[rowHandle].Displayed && grid.Grid.IsHandleCreated) grid.Grid.FirstDisplayedScrollingRowIndex = rowHandle; }
+		public void RefreshRow(int rowHandle) { if (grid != null && rowHandle >= 0 && rowHandle < grid.Grid.Rows.Count) grid.Grid.InvalidateRow(rowHandle); }
+		public void DeleteRow(int rowHandle) { if (IsValidRowHandle(rowHandle)) B.RemoveAt(rowHandle); }
+		public void DeleteSelectedRows() { foreach (var h in GetSelectedRows().OrderByDescending(x => x)) DeleteRow(h); }
+		public void AddNewRow() { B.AddNew(); }
+		public void UpdateCurrentRow() { grid?.Grid.EndEdit(); B?.EndEdit(); }
+		public void CloseEditor() { grid?.Grid.EndEdit(); }
+		public void ShowEditor() { grid?.Grid.BeginEdit(true); }
+		public void HideEditor() { grid?.Grid.CancelEdit(); }
+		public void CancelUpdateCurrentRow() { B?.CancelEdit(); }
+		public int LocateByValue(string fieldName, object value) => LocateByValue(0, FindColumn(fieldName), value);
+		public int LocateByValue(int startRowHandle, GridColumn column, object value)
+		{
+			for (int i = Math.Max(0, startRowHandle); i < RowCount; i++) if (Equals(Normalize(GetRowCellValue(i, column)), Normalize(value))) return i;
+			return GridControl.InvalidRowHandle;
+		}
+		static object Normalize(object v) => v is IConvertible && !(v is string) && !(v is DateTime) && !(v is bool) && !(v is char) ? (object)Convert.ToDecimal(v) : v;
+
+		// ---- cells ----
+		GridColumn FindColumn(string fieldName) => Columns.ColumnByFieldName(fieldName) ?? new GridColumn { FieldName = fieldName };
+		PropertyDescriptor Property(string fieldName) => B == null || string.IsNullOrEmpty(fieldName) ? null : B.GetItemProperties(null)?.Find(fieldName, true);
+		readonly Dictionary<object, Dictionary<string, object>> unbound = new Dictionary<object, Dictionary<string, object>>();
+		public object GetRowCellValue(int rowHandle, string fieldName) => GetRowCellValue(rowHandle, FindColumn(fieldName));
+		public object GetRowCellValue(int rowHandle, GridColumn column)
+		{
+			var row = GetRow(rowHandle);
+			if (row == null || column == null) return null;
+			var pd = Property(column.FieldName);
+			if (pd != null) return pd.GetValue(row);
+			if (column.UnboundType != DevExpress.Data.UnboundColumnType.Bound || !string.IsNullOrEmpty(column.UnboundExpression)) return GetUnbound(row, rowHandle, column);
+			return null;
+		}
+		object GetUnbound(object row, int rowHandle, GridColumn column)
+		{
+			var e = new CustomColumnDataEventArgs(column, rowHandle, row, null, true);
+			CustomUnboundColumnData?.Invoke(this, e);
+			if (e.Value == null && unbound.TryGetValue(row, out var d) && d.TryGetValue(column.FieldName ?? "", out var v)) return v;
+			return e.Value;
+		}
+		public object GetListSourceRowCellValue(int listSourceRowIndex, string fieldName) => GetRowCellValue(listSourceRowIndex, fieldName);
+		public object GetListSourceRowCellValue(int listSourceRowIndex, GridColumn column) => GetRowCellValue(listSourceRowIndex, column);
+		public object GetFocusedRowCellValue(string fieldName) => GetRowCellValue(FocusedRowHandle, fieldName);
+		public object GetFocusedRowCellValue(GridColumn column) => GetRowCellValue(FocusedRowHandle, column);
+		public string GetRowCellDisplayText(int rowHandle, string fieldName) => GetRowCellDisplayText(rowHandle, FindColumn(fieldName));
+		public string GetRowCellDisplayText(int rowHandle, GridColumn column)
+		{
+			var v = GetRowCellValue(rowHandle, column);
+			var text = column.DisplayFormat.GetDisplayText(v);
+			if (CustomColumnDisplayText != null)
+			{
+				var e = new CustomColumnDisplayTextEventArgs(column, v, text, GetDataSourceRowIndex(rowHandle));
+				CustomColumnDisplayText(this, e); text = e.DisplayText;
+			}
+			return text;
+		}
+		public string GetFocusedRowCellDisplayText(string fieldName) => GetRowCellDisplayText(FocusedRowHandle, fieldName);
+		public string GetFocusedRowCellDisplayText(GridColumn column) => GetRowCellDisplayText(FocusedRowHandle, column);
+		public string GetFocusedDisplayText() => FocusedColumn == null ? "" : GetRowCellDisplayText(FocusedRowHandle, FocusedColumn);
+		public void SetRowCellValue(int rowHandle, string fieldName, object value) { SetRowCellValue(rowHandle, FindColumn(fieldName), value); }
+		public void SetRowCellValue(int rowHandle, GridColumn column, object value)
+		{
+			var row = GetRow(rowHandle);
+			if (row == null || column == null) return;
+			var pd = Property(column.FieldName);
+			if (pd != null) pd.SetValue(row, value ?? (pd.PropertyType.IsValueType && !(row is DataRowView) ? Activator.CreateInstance(pd.PropertyType) : value ?? DBNull.Value));
+			else
+			{
+				if (!unbound.TryGetValue(row, out var d)) unbound[row] = d = new Dictionary<string, object>();
+				d[column.FieldName ?? ""] = value;
+				CustomUnboundColumnData?.Invoke(this, new CustomColumnDataEventArgs(column, rowHandle, row, value, false));
+			}
+			RefreshRow(rowHandle);
+			CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(rowHandle, column, value));
+		}
+		public void SetFocusedRowCellValue(string fieldName, object value) { SetRowCellValue(FocusedRowHandle, fieldName, value); }
+		public void SetFocusedRowCellValue(GridColumn column, object value) { SetRowCellValue(FocusedRowHandle, column, value); }
+		public void SetFocusedValue(object value) { if (FocusedColumn != null) SetRowCellValue(FocusedRowHandle, FocusedColumn, value); }
+
+		// ---- selection ----
+		public int SelectedRowsCount => GetSelectedRows().Length;
+		public int[] GetSelectedRows()
+		{
+			var g = grid?.Grid;
+			if (g != null && g.SelectedRows.Count > 0) return g.SelectedRows.Cast<DataGridViewRow>().Select(r => r.Index).OrderBy(i => i).ToArray();
+			if (g != null && g.SelectedCells.Count > 0) return g.SelectedCells.Cast<DataGridViewCell>().Select(c => c.RowIndex).Distinct().OrderBy(i => i).ToArray();
+			return FocusedRowHandle >= 0 ? new[] { FocusedRowHandle } : new int[0];
+		}
+		public bool IsRowSelected(int rowHandle) => GetSelectedRows().Contains(rowHandle);
+		public void SelectRow(int rowHandle) { var g = grid?.Grid; if (g != null && rowHandle >= 0 && rowHandle < g.Rows.Count) g.Rows[rowHandle].Selected = true; }
+		public void UnselectRow(int rowHandle) { var g = grid?.Grid; if (g != null && rowHandle >= 0 && rowHandle < g.Rows.Count) g.Rows[rowHandle].Selected = false; }
+		public void SelectRange(int startRowHandle, int endRowHandle) { for (int i = Math.Min(startRowHandle, endRowHandle); i <= Math.Max(startRowHandle, endRowHandle); i++) SelectRow(i); }
+		public void SelectAll() { grid?.Grid.SelectAll(); }
+		public void ClearSelection() { grid?.Grid.ClearSelection(); }
+		public void ClearSorting() { B?.RemoveSort(); foreach (var c in Columns) c.SortOrder = DevExpress.Data.ColumnSortOrder.None; }
+		public void ClearColumnsFilter() { ActiveFilterString = ""; }
+		public void ApplyFindFilter(string filter) { }
+		public void PopulateColumns() { Columns.Clear(); AutoPopulate(); }
+		public void PopulateColumns(object dataSource) { PopulateColumns(); }
+		public GridColumn GetColumn(int index) => Columns[index];
+
+		// ---- events ----
+		public event FocusedRowChangedEventHandler FocusedRowChanged;
+		public event FocusedColumnChangedEventHandler FocusedColumnChanged;
+		public event CellValueChangedEventHandler CellValueChanged;
+		public event CellValueChangedEventHandler CellValueChanging;
+		public event EventHandler ColumnFilterChanged;
+		public event EventHandler StartSorting;
+		public event EventHandler EndSorting;
+		public event DevExpress.Data.SelectionChangedEventHandler SelectionChanged;
+		public event CustomColumnDisplayTextEventHandler CustomColumnDisplayText;
+		public event CustomColumnDataEventHandler CustomUnboundColumnData;
+		public event CancelEventHandler ShowingEditor;
+		public event EventHandler ShownEditor;
+		public event EventHandler HiddenEditor;
+		public event ValidateRowEventHandler ValidateRow;
+		public event DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventHandler ValidatingEditor;
+		public event DragObjectStartEventHandler DragObjectStart;
+		public event EventHandler Layout;
+		protected void OnCellValueChanged(CellValueChangedEventArgs e) { CellValueChanged?.Invoke(this, e); }
+		internal void RaiseColumnFilterChanged() { ColumnFilterChanged?.Invoke(this, EventArgs.Empty); }
+
+		// ---- showing in the DataGridView ----
+		int prevRow = GridControl.InvalidRowHandle;
+		internal override void Attach()
+		{
+			base.Attach();
+			var g = GridControl.Grid;
+			GridControl.Binding.PositionChanged += OnPositionChanged;
+			GridControl.Binding.ListChanged += OnListChanged;
+			g.CellValueChanged += OnCellValueChanged; g.SelectionChanged += OnSelectionChanged; g.CellFormatting += OnCellFormatting;
+			g.CellBeginEdit += OnCellBeginEdit; g.CellEndEdit += OnCellEndEdit; g.CurrentCellChanged += OnCurrentCellChanged;
+			g.CellMouseClick += OnCellMouseClick; g.CellMouseDoubleClick += OnCellMouseDoubleClick; g.RowValidating += OnRowValidating;
+			g.DataError += OnDataError; g.CurrentCellDirtyStateChanged += OnDirty; g.ColumnHeaderMouseClick += OnHeaderClick;
+		}
+		internal override void Detach()
+		{
+			base.Detach();
+			var g = GridControl?.Grid;
+			if (g == null) return;
+			GridControl.Binding.PositionChanged -= OnPositionChanged;
+			GridControl.Binding.ListChanged -= OnListChanged;
+			g.CellValueChanged -= OnCellValueChanged; g.SelectionChanged -= OnSelectionChanged; g.CellFormatting -= OnCellFormatting;
+			g.CellBeginEdit -= OnCellBeginEdit; g.CellEndEdit -= OnCellEndEdit; g.CurrentCellChanged -= OnCurrentCellChanged;
+			g.CellMouseClick -= OnCellMouseClick; g.CellMouseDoubleClick -= OnCellMouseDoubleClick; g.RowValidating -= OnRowValidating;
+			g.DataError -= OnDataError; g.CurrentCellDirtyStateChanged -= OnDirty; g.ColumnHeaderMouseClick -= OnHeaderClick;
+		}
+		void OnPositionChanged(object s, EventArgs e)
+		{
+			int now = FocusedRowHandle;
+			if (now == prevRow) return;
+			var a = new FocusedRowChangedEventArgs(prevRow, now);
+			prevRow = now;
+			FocusedRowChanged?.Invoke(this, a);
+		}
+		void OnListChanged(object s, ListChangedEventArgs e)
+		{
+			if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.PropertyDescriptorChanged) { prevRow = GridControl.InvalidRowHandle; RaiseDataSourceChanged(); OnPositionChanged(s, e); }
+		}
+		GridColumn ColumnAt(int index) => index >= 0 && index < GridControl.Grid.Columns.Count ? GridControl.Grid.Columns[index].Tag as GridColumn : null;
+		void OnCellValueChanged(object s, DataGridViewCellEventArgs e)
+		{
+			if (e.RowIndex < 0) return;
+			var c = ColumnAt(e.ColumnIndex);
+			if (c != null) CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(e.RowIndex, c, GridControl.Grid[e.ColumnIndex, e.RowIndex].Value));
+		}
+		void OnDirty(object s, EventArgs e) { var g = GridControl.Grid; if (g.IsCurrentCellDirty && g.CurrentCell is DataGridViewCheckBoxCell) g.CommitEdit(DataGridViewDataErrorContexts.Commit); }
+		void OnDataError(object s, DataGridViewDataErrorEventArgs e) { e.ThrowException = false; }
+		void OnSelectionChanged(object s, EventArgs e) { SelectionChanged?.Invoke(this, new DevExpress.Data.SelectionChangedEventArgs(CollectionChangeAction.Refresh, FocusedRowHandle)); }
+		GridColumn lastFocusedColumn;
+		void OnCurrentCellChanged(object s, EventArgs e)
+		{
+			var c = FocusedColumn;
+			if (c == lastFocusedColumn) return;
+			var a = new FocusedColumnChangedEventArgs(lastFocusedColumn, c);
+			lastFocusedColumn = c;
+			FocusedColumnChanged?.Invoke(this, a);
+		}
+		void OnCellBeginEdit(object s, DataGridViewCellCancelEventArgs e)
+		{
+			var a = new CancelEventArgs();
+			ShowingEditor?.Invoke(this, a);
+			e.Cancel = a.Cancel;
+			if (!a.Cancel) ShownEditor?.Invoke(this, EventArgs.Empty);
+		}
+		void OnCellEndEdit(object s, DataGridViewCellEventArgs e) { HiddenEditor?.Invoke(this, EventArgs.Empty); }
+		void OnRowValidating(object s, DataGridViewCellCancelEventArgs e)
+		{
+			if (ValidateRow == null || e.RowIndex < 0 || !GridControl.Grid.IsCurrentRowDirty) return;
+			var a = new ValidateRowEventArgs(e.RowIndex, GetRow(e.RowIndex));
+			ValidateRow(this, a);
+			e.Cancel = !a.Valid;
+			if (!a.Valid && !string.IsNullOrEmpty(a.ErrorText)) MessageBox.Show(a.ErrorText);
+		}
+		void OnHeaderClick(object s, DataGridViewCellMouseEventArgs e) { StartSorting?.Invoke(this, EventArgs.Empty); EndSorting?.Invoke(this, EventArgs.Empty); }
+		void OnCellMouseClick(object s, DataGridViewCellMouseEventArgs e) { if (e.RowIndex >= 0) OnRowClicked(e.RowIndex, ColumnAt(e.ColumnIndex), e, 1); }
+		void OnCellMouseDoubleClick(object s, DataGridViewCellMouseEventArgs e) { if (e.RowIndex >= 0) OnRowClicked(e.RowIndex, ColumnAt(e.ColumnIndex), e, 2); }
+		internal virtual void OnRowClicked(int rowHandle, GridColumn column, MouseEventArgs e, int clicks) { }
+		void OnCellFormatting(object s, DataGridViewCellFormattingEventArgs e)
+		{
+			if (e.RowIndex < 0) return;
+			var c = ColumnAt(e.ColumnIndex);
+			if (c == null) return;
+			if (c.UnboundType != DevExpress.Data.UnboundColumnType.Bound && string.IsNullOrEmpty(GridControl.Grid.Columns[e.ColumnIndex].DataPropertyName))
+				e.Value = GetRowCellValue(e.RowIndex, c);
+			if (CustomColumnDisplayText != null && !(e.Value is bool))
+			{
+				var v = GetRowCellValue(e.RowIndex, c);
+				var a = new CustomColumnDisplayTextEventArgs(c, v, c.DisplayFormat.GetDisplayText(v), e.RowIndex);
+				CustomColumnDisplayText(this, a);
+				e.Value = a.DisplayText; e.FormattingApplied = true;
+			}
+			var app = new AppearanceObject();
+			app.Assign(c.AppearanceCell);
+			OnCellStyle(e.RowIndex, c, app);
+			if (app.BackColor != Color.Empty) e.CellStyle.BackColor = app.BackColor;
+			if (app.ForeColor != Color.Empty) e.CellStyle.ForeColor = app.ForeColor;
+			if (app.Font != null) e.CellStyle.Font = app.Font;
+		}
+		internal virtual void OnCellStyle(int rowHandle, GridColumn column, AppearanceObject appearance) { }
+
+		internal void AutoPopulate()
+		{
+			var props = GridControl?.Binding.GetItemProperties(null);
+			if (props == null) return;
+			int i = 0;
+			foreach (PropertyDescriptor p in props)
+				if (p.PropertyType != typeof(IList) && !typeof(IBindingList).IsAssignableFrom(p.PropertyType))
+					Columns.Add(new GridColumn { FieldName = p.Name, Caption = p.DisplayName, Visible = true, VisibleIndex = i++ });
+			AutoPopulated = true;
+		}
+		internal virtual bool EditableView => OptionsBehavior.Editable;
+		internal virtual bool ShowHeaders => true;
+		internal virtual bool ShowIndicator => false;
+		internal virtual bool MultiSelect => OptionsSelection.MultiSelect;
+		internal void ColumnsChanged() { if (GridControl != null && GridControl.MainView == this) GridControl.ApplyView(); }
+		internal void ApplyColumns()
+		{
+			var g = GridControl.Grid;
+			if (Columns.Count == 0 || AutoPopulated && GridControl.Binding.GetItemProperties(null)?.Count > 0 && Columns.All(c => Property(c.FieldName) == null)) { Columns.Clear(); AutoPopulate(); }
+			g.AutoGenerateColumns = false;
+			g.Columns.Clear();
+			foreach (var c in Columns.Where(c => c.Visible).OrderBy(c => c.VisibleIndex < 0 ? int.MaxValue : c.VisibleIndex))
+			{
+				var pd = Property(c.FieldName);
+				DataGridViewColumn dc = pd != null && (pd.PropertyType == typeof(bool) || pd.PropertyType == typeof(bool?)) ? (DataGridViewColumn)new DataGridViewCheckBoxColumn() : new DataGridViewTextBoxColumn();
+				dc.DataPropertyName = pd != null ? c.FieldName : "";
+				dc.HeaderText = string.IsNullOrEmpty(c.Caption) ? c.FieldName : c.Caption;
+				dc.Name = string.IsNullOrEmpty(c.Name) ? c.FieldName : c.Name;
+				dc.Tag = c;
+				if (c.Width > 0) dc.FillWeight = c.Width;
+				dc.ReadOnly = !EditableView || !c.OptionsColumn.AllowEdit || pd == null || pd.IsReadOnly;
+				if (!string.IsNullOrEmpty(c.DisplayFormat.FormatString) && !c.DisplayFormat.FormatString.Contains("{")) dc.DefaultCellStyle.Format = c.DisplayFormat.FormatString;
+				if (c.Fixed == FixedStyle.Left) dc.Frozen = true;
+				g.Columns.Add(dc);
+			}
+			g.ReadOnly = !EditableView;
+			g.ColumnHeadersVisible = ShowHeaders;
+			g.RowHeadersVisible = ShowIndicator;
+			g.MultiSelect = MultiSelect;
+		}
+
+		internal void ExportToCsv(string filePath)
+		{
+			var cols = VisibleColumns.ToList();
+			using (var w = new StreamWriter(filePath))
+			{
+				w.WriteLine(string.Join(",", cols.Select(c => Quote(string.IsNullOrEmpty(c.Caption) ? c.FieldName : c.Caption))));
+				for (int i = 0; i < RowCount; i++) w.WriteLine(string.Join(",", cols.Select(c => Quote(GetRowCellDisplayText(i, c)))));
+			}
+		}
+		static string Quote(string s) => "\"" + (s ?? "").Replace("\"", "\"\"") + "\"";
+	}
+
+	// ---- options ----
+	public class ColumnViewOptionsBehavior
+	{
+		public bool Editable { get; set; } = true;
+		public bool AllowAddRows { get; set; }
+		public bool AllowDeleteRows { get; set; }
+		public bool AllowPixelScrolling { get; set; }
+		public bool AutoExpandAllGroups { get; set; }
+	}
+	public class ColumnViewOptionsSelection
+	{
+		public bool MultiSelect { get; set; }
+		public bool EnableAppearanceFocusedCell { get; set; } = true;
+		public bool EnableAppearanceFocusedRow { get; set; } = true;
+		public bool EnableAppearanceHotTrackedRow { get; set; }
+	}
+	public class ColumnViewOptionsFilter
+	{
+		public bool AllowFilterEditor { get; set; } = true;
+		public bool AllowColumnMRUFilterList { get; set; } = true;
+		public bool AllowMRUFilterList { get; set; } = true;
+		public bool AllowFilterIncrementalSearch { get; set; }
+		public DefaultBoolean AllowMultiSelectInCheckedFilterPopup { get; set; }
+		public bool FilterEditorUseMenuForOperandsAndOperators { get; set; }
+		public bool ShowAllTableValuesInCheckedFilterPopup { get; set; }
+	}
+	public class ColumnViewOptionsFind
+	{
+		public bool AlwaysVisible { get; set; }
+		public bool AllowFindPanel { get; set; } = true;
+	}
+	public class ViewPrintOptionsBase
+	{
+		public bool AutoWidth { get; set; } = true;
+	}
+
+	public enum ShowFilterPanelMode { Default, ShowAlways, Never }
+	public enum ScrollVisibility { Never, Always, Auto, Horizontal, Vertical, Both }
+
+	// ---- event args ----
+	public class FocusedRowChangedEventArgs : EventArgs
+	{
+		public FocusedRowChangedEventArgs(int prevFocusedRowHandle, int focusedRowHandle) { PrevFocusedRowHandle = prevFocusedRowHandle; FocusedRowHandle = focusedRowHandle; }
+		public int PrevFocusedRowHandle { get; }
+		public int FocusedRowHandle { get; }
+	}
+	public delegate void FocusedRowChangedEventHandler(object sender, FocusedRowChangedEventArgs e);
+	public class FocusedColumnChangedEventArgs : EventArgs
+	{
+		public FocusedColumnChangedEventArgs(GridColumn prevFocusedColumn, GridColumn focusedColumn) { PrevFocusedColumn = prevFocusedColumn; FocusedColumn = focusedColumn; }
+		public GridColumn PrevFocusedColumn { get; }
+		public GridColumn FocusedColumn { get; }
+	}
+	public delegate void FocusedColumnChangedEventHandler(object sender, FocusedColumnChangedEventArgs e);
+	public class CellValueChangedEventArgs : EventArgs
+	{
+		public CellValueChangedEventArgs(int rowHandle, GridColumn column, object value) { RowHandle = rowHandle; Column = column; Value = value; }
+		public int RowHandle { get; }
+		public GridColumn Column { get; }
+		public object Value { get; }
+	}
+	public delegate void CellValueChangedEventHandler(object sender, CellValueChangedEventArgs e);
+	public class CustomColumnDisplayTextEventArgs : EventArgs
+	{
+		public CustomColumnDisplayTextEventArgs(GridColumn column, object value, string displayText, int listSourceRowIndex) { Column = column; Value = value; DisplayText = displayText; ListSourceRowIndex = listSourceRowIndex; }
+		public GridColumn Column { get; }
+		public object Value { get; }
+		public string DisplayText { get; set; }
+		public int ListSourceRowIndex { get; }
+		public bool IsForGroupRow => false;
+		public int GroupRowHandle => 0;
+	}
+	public delegate void CustomColumnDisplayTextEventHandler(object sender, CustomColumnDisplayTextEventArgs e);
+	public class CustomColumnDataEventArgs : EventArgs
+	{
+		public CustomColumnDataEventArgs(GridColumn column, int listSourceRowIndex, object row, object value, bool isGetData) { Column = column; ListSourceRowIndex = listSourceRowIndex; Row = row; Value = value; IsGetData = isGetData; }
+		public GridColumn Column { get; }
+		public int ListSourceRowIndex { get; }
+		public object Row { get; }
+		public object Value { get; set; }
+		public bool IsGetData { get; }
+		public bool IsSetData => !IsGetData;
+	}
+	public delegate void CustomColumnDataEventHandler(object sender, CustomColumnDataEventArgs e);
+	public class ValidateRowEventArgs : EventArgs
+	{
+		public ValidateRowEventArgs(int rowHandle, object row) { RowHandle = rowHandle; Row = row; }
+		public int RowHandle { get; }
+		public object Row { get; }
+		public bool Valid { get; set; } = true;
+		public string ErrorText { get; set; }
+	}
+	public delegate void ValidateRowEventHandler(object sender, ValidateRowEventArgs e);
+	public class DragObjectStartEventArgs : EventArgs
+	{
+		public object DragObject { get; set; }
+		public bool Allow { get; set; } = true;
+	}
+	public delegate void DragObjectStartEventHandler(object sender, DragObjectStartEventArgs e);
+	public class RowObjectCustomDrawEventArgs : EventArgs
+	{
+		public int RowHandle { get; set; }
+		public Graphics Graphics { get; set; }
+		public Rectangle Bounds { get; set; }
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public bool Handled { get; set; }
+		public DevExpress.Utils.Drawing.GraphicsCache Cache { get; set; }
+		public object Info { get; set; }
+		public void DefaultDraw() { }
+	}
+	public delegate void RowObjectCustomDrawEventHandler(object sender, RowObjectCustomDrawEventArgs e);
+	public class RowCellCustomDrawEventArgs : EventArgs
+	{
+		public int RowHandle { get; set; }
+		public GridColumn Column { get; set; }
+		public object CellValue { get; set; }
+		public string DisplayText { get; set; }
+		public Graphics Graphics { get; set; }
+		public Rectangle Bounds { get; set; }
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public bool Handled { get; set; }
+		public DevExpress.Utils.Drawing.GraphicsCache Cache { get; set; }
+		public void DefaultDraw() { }
+	}
+	public delegate void RowCellCustomDrawEventHandler(object sender, RowCellCustomDrawEventArgs e);
+}

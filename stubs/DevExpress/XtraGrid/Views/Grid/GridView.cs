@@ -1,0 +1,279 @@
+// Stand-in for DevExpress DevExpress.XtraGrid.Views.Grid (not served by any registry): called members only, on Windows Forms.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using DevExpress.Utils;
+using DevExpress.XtraGrid.Columns;
+using DevExpress.XtraGrid.Views.Base;
+using DevExpress.XtraGrid.Views.Grid.ViewInfo;
+
+namespace DevExpress.XtraGrid.Views.Grid
+{
+	/// <summary>Plain row/column grid view.</summary>
+	public class GridView : ColumnView
+	{
+		public GridView() { }
+		public GridView(GridControl ownerGrid) { GridControl = ownerGrid; }
+		public GridOptionsView OptionsView { get; } = new GridOptionsView();
+		public GridOptionsCustomization OptionsCustomization { get; } = new GridOptionsCustomization();
+		public GridOptionsMenu OptionsMenu { get; } = new GridOptionsMenu();
+		public GridViewAppearances Appearance { get; } = new GridViewAppearances();
+		public GridViewAppearances AppearancePrint { get; } = new GridViewAppearances();
+		public GridGroupSummaryItemCollection GroupSummary { get; } = new GridGroupSummaryItemCollection();
+		public DrawFocusRectStyle FocusRectStyle { get; set; }
+		public ScrollVisibility VertScrollVisibility { get; set; }
+		public ScrollVisibility HorzScrollVisibility { get; set; }
+		public int GroupCount { get; set; }
+		public string GroupFormat { get; set; }
+		public int RowHeight { get; set; }
+		public int FooterPanelHeight { get; set; }
+		public int ColumnPanelRowHeight { get; set; }
+		public int GroupRowHeight { get; set; }
+		public int LevelIndent { get; set; }
+		public string PreviewFieldName { get; set; }
+		public int IndicatorWidth { get; set; }
+		public string NewItemRowText { get; set; }
+		public GridColumn PreviewColumn => null;
+		public bool IsDetailView => false;
+		public void BestFitColumns() { GridControl?.Grid.AutoResizeColumns(); }
+		public void BestFitColumns(bool applyAutoWidth) { BestFitColumns(); }
+		public void ExpandAllGroups() { }
+		public void CollapseAllGroups() { }
+		public void ExpandGroupRow(int rowHandle) { }
+		public void CollapseGroupRow(int rowHandle) { }
+		public void ExpandMasterRow(int rowHandle) { }
+		public void CollapseMasterRow(int rowHandle) { }
+		public void ShowCustomization() { }
+		public void HideCustomization() { }
+		public void ShowFilterEditor(GridColumn column) { }
+		public void ShowFindPanel() { }
+		public void HideFindPanel() { }
+		public void CopyToClipboard()
+		{
+			var g = GridControl?.Grid;
+			if (g != null && g.GetCellCount(DataGridViewElementStates.Selected) > 0) Clipboard.SetDataObject(g.GetClipboardContent());
+		}
+		public void ClearGrouping() { foreach (var c in Columns) c.GroupIndex = -1; }
+		public GridHitInfo CalcHitInfo(Point pt)
+		{
+			var hi = new GridHitInfo { HitPoint = pt };
+			var g = GridControl?.Grid;
+			if (g == null) return hi;
+			var t = g.HitTest(pt.X, pt.Y);
+			hi.Column = t.ColumnIndex >= 0 ? g.Columns[t.ColumnIndex].Tag as GridColumn : null;
+			if (t.Type == DataGridViewHitTestType.Cell) { hi.RowHandle = t.RowIndex; hi.HitTest = GridHitTest.RowCell; }
+			else if (t.Type == DataGridViewHitTestType.ColumnHeader) hi.HitTest = GridHitTest.Column;
+			else if (t.Type == DataGridViewHitTestType.RowHeader) { hi.RowHandle = t.RowIndex; hi.HitTest = GridHitTest.RowIndicator; }
+			else hi.HitTest = GridHitTest.EmptyRow;
+			return hi;
+		}
+		public GridHitInfo CalcHitInfo(int x, int y) => CalcHitInfo(new Point(x, y));
+		public GridViewInfo GetViewInfo() => new GridViewInfo(this);
+
+		public event RowClickEventHandler RowClick;
+		public event RowCellClickEventHandler RowCellClick;
+		public event RowStyleEventHandler RowStyle;
+		public event RowCellStyleEventHandler RowCellStyle;
+		public event RowCellCustomDrawEventHandler CustomDrawCell;
+		public event RowObjectCustomDrawEventHandler CustomDrawRowIndicator;
+		public event CustomRowCellEditEventHandler CustomRowCellEdit;
+		public event CustomRowCellEditEventHandler CustomRowCellEditForEditing;
+		public event CustomColumnSortEventHandler CustomColumnSort;
+		public event EventHandler MasterRowExpanded;
+		public event InitNewRowEventHandler InitNewRow;
+
+		internal override bool ShowHeaders => OptionsView.ShowColumnHeaders;
+		internal override bool ShowIndicator => OptionsView.ShowIndicator;
+		internal override void OnRowClicked(int rowHandle, GridColumn column, MouseEventArgs e, int clicks)
+		{
+			var h = new GridHitInfo { RowHandle = rowHandle, Column = column, HitTest = GridHitTest.RowCell, HitPoint = e.Location };
+			RowClick?.Invoke(this, new RowClickEventArgs(new DXMouseEventArgs(e.Button, clicks, e.X, e.Y, e.Delta), rowHandle) { HitInfo = h });
+			RowCellClick?.Invoke(this, new RowCellClickEventArgs(new DXMouseEventArgs(e.Button, clicks, e.X, e.Y, e.Delta), rowHandle, column));
+		}
+		internal override void OnCellStyle(int rowHandle, GridColumn column, AppearanceObject appearance)
+		{
+			if (RowStyle != null)
+			{
+				var r = new RowStyleEventArgs(rowHandle);
+				RowStyle(this, r);
+				if (r.Appearance.BackColor != Color.Empty) appearance.BackColor = r.Appearance.BackColor;
+				if (r.Appearance.ForeColor != Color.Empty) appearance.ForeColor = r.Appearance.ForeColor;
+				if (r.Appearance.Font != null) appearance.Font = r.Appearance.Font;
+			}
+			RowCellStyle?.Invoke(this, new RowCellStyleEventArgs(rowHandle, column, appearance, GetRowCellValue(rowHandle, column)));
+		}
+	}
+
+	public class GridViewAppearances
+	{
+		public AppearanceObject Row { get; } = new AppearanceObject();
+		public AppearanceObject EvenRow { get; } = new AppearanceObject();
+		public AppearanceObject OddRow { get; } = new AppearanceObject();
+		public AppearanceObject FocusedRow { get; } = new AppearanceObject();
+		public AppearanceObject FocusedCell { get; } = new AppearanceObject();
+		public AppearanceObject SelectedRow { get; } = new AppearanceObject();
+		public AppearanceObject HideSelectionRow { get; } = new AppearanceObject();
+		public AppearanceObject HeaderPanel { get; } = new AppearanceObject();
+		public AppearanceObject GroupPanel { get; } = new AppearanceObject();
+		public AppearanceObject GroupRow { get; } = new AppearanceObject();
+		public AppearanceObject GroupFooter { get; } = new AppearanceObject();
+		public AppearanceObject FooterPanel { get; } = new AppearanceObject();
+		public AppearanceObject FilterPanel { get; } = new AppearanceObject();
+		public AppearanceObject FilterCloseButton { get; } = new AppearanceObject();
+		public AppearanceObject ViewCaption { get; } = new AppearanceObject();
+		public AppearanceObject TopNewRow { get; } = new AppearanceObject();
+		public AppearanceObject Empty { get; } = new AppearanceObject();
+		public AppearanceObject Preview { get; } = new AppearanceObject();
+		public AppearanceObject HorzLine { get; } = new AppearanceObject();
+		public AppearanceObject VertLine { get; } = new AppearanceObject();
+		public AppearanceObject HotTrackedRow { get; } = new AppearanceObject();
+		public AppearanceObject DetailTip { get; } = new AppearanceObject();
+		public AppearanceObject FixedLine { get; } = new AppearanceObject();
+		public AppearanceObject Lines { get; } = new AppearanceObject();
+		public AppearanceObject GroupButton { get; } = new AppearanceObject();
+		public AppearanceObject ColumnFilterButton { get; } = new AppearanceObject();
+		public AppearanceObject ColumnFilterButtonActive { get; } = new AppearanceObject();
+		public AppearanceObject CustomizationFormHint { get; } = new AppearanceObject();
+		public AppearanceObject RowSeparator { get; } = new AppearanceObject();
+	}
+
+	public class GridOptionsView
+	{
+		public bool ShowGroupPanel { get; set; } = true;
+		public bool ShowColumnHeaders { get; set; } = true;
+		public bool ShowIndicator { get; set; } = true;
+		public bool ShowFooter { get; set; }
+		public bool ShowAutoFilterRow { get; set; }
+		public bool ShowGroupedColumns { get; set; }
+		public DefaultBoolean ShowHorizontalLines { get; set; }
+		public DefaultBoolean ShowVerticalLines { get; set; }
+		public bool ShowPreview { get; set; }
+		public bool ColumnAutoWidth { get; set; } = true;
+		public bool RowAutoHeight { get; set; }
+		public bool EnableAppearanceEvenRow { get; set; }
+		public bool EnableAppearanceOddRow { get; set; }
+		public bool AllowCellMerge { get; set; }
+		public int BestFitMaxRowCount { get; set; } = -1;
+		public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
+		public GroupFooterShowMode GroupFooterShowMode { get; set; }
+	}
+	public class GridOptionsCustomization
+	{
+		public bool AllowFilter { get; set; } = true;
+		public bool AllowSort { get; set; } = true;
+		public bool AllowColumnMoving { get; set; } = true;
+	}
+	public class GridOptionsMenu
+	{
+		public bool ShowConditionalFormattingItem { get; set; }
+	}
+
+	public enum DrawFocusRectStyle { None, CellFocus, RowFocus, RowFullFocus }
+	public enum GroupFooterShowMode { Hidden, VisibleIfExpanded, VisibleAlways }
+	public enum NewItemRowPosition { None, Top, Bottom }
+	public enum GridGroupDrawMode { Default, Standard, Office }
+	public enum DetailMode { Default, Classic, Embedded }
+	public enum GridMultiSelectMode { RowSelect, CellSelect, CheckBoxRowSelect }
+	public enum ColumnFilterPopupMode { Default, Classic, Excel }
+
+	public class GridGroupSummaryItem : GridSummaryItem
+	{
+		public GridGroupSummaryItem() { }
+		public GridGroupSummaryItem(DevExpress.Data.SummaryItemType summaryType, string fieldName, GridColumn showInGroupColumnFooter, string displayFormat) : base(summaryType, fieldName, displayFormat) { ShowInGroupColumnFooter = showInGroupColumnFooter; }
+		public GridColumn ShowInGroupColumnFooter { get; set; }
+	}
+	public class GridGroupSummaryItemCollection : System.Collections.Generic.List<GridGroupSummaryItem>
+	{
+		public void AddRange(GridGroupSummaryItem[] items) { base.AddRange(items); }
+	}
+
+	// ---- event args ----
+	public class RowClickEventArgs : DXMouseEventArgs
+	{
+		public RowClickEventArgs(DXMouseEventArgs e, int rowHandle) : base(e.Button, e.Clicks, e.X, e.Y, e.Delta) { RowHandle = rowHandle; }
+		public int RowHandle { get; }
+		public GridHitInfo HitInfo { get; internal set; }
+	}
+	public delegate void RowClickEventHandler(object sender, RowClickEventArgs e);
+	public class RowCellClickEventArgs : DXMouseEventArgs
+	{
+		public RowCellClickEventArgs(DXMouseEventArgs e, int rowHandle, GridColumn column) : base(e.Button, e.Clicks, e.X, e.Y, e.Delta) { RowHandle = rowHandle; Column = column; }
+		public int RowHandle { get; }
+		public GridColumn Column { get; }
+		public object CellValue { get; set; }
+	}
+	public delegate void RowCellClickEventHandler(object sender, RowCellClickEventArgs e);
+	public class RowStyleEventArgs : EventArgs
+	{
+		public RowStyleEventArgs(int rowHandle) { RowHandle = rowHandle; }
+		public int RowHandle { get; }
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public bool HighPriority { get; set; }
+		public GridRowCellState State { get; set; }
+	}
+	public delegate void RowStyleEventHandler(object sender, RowStyleEventArgs e);
+	public class RowCellStyleEventArgs : EventArgs
+	{
+		public RowCellStyleEventArgs(int rowHandle, GridColumn column, AppearanceObject appearance, object cellValue) { RowHandle = rowHandle; Column = column; Appearance = appearance; CellValue = cellValue; }
+		public int RowHandle { get; }
+		public GridColumn Column { get; }
+		public AppearanceObject Appearance { get; }
+		public object CellValue { get; }
+		public GridRowCellState State { get; set; }
+	}
+	public delegate void RowCellStyleEventHandler(object sender, RowCellStyleEventArgs e);
+	[Flags] public enum GridRowCellState { Default = 0, Dirty = 1, Focused = 2, Selected = 4, FocusedCell = 8, GridFocused = 16, FocusedAndGridFocused = 18, Hot = 32, Even = 64, Odd = 128 }
+	public class CustomRowCellEditEventArgs : EventArgs
+	{
+		public CustomRowCellEditEventArgs(int rowHandle, GridColumn column, DevExpress.XtraEditors.Repository.RepositoryItem repositoryItem) { RowHandle = rowHandle; Column = column; RepositoryItem = repositoryItem; }
+		public int RowHandle { get; }
+		public GridColumn Column { get; }
+		public DevExpress.XtraEditors.Repository.RepositoryItem RepositoryItem { get; set; }
+		public object CellValue { get; set; }
+	}
+	public delegate void CustomRowCellEditEventHandler(object sender, CustomRowCellEditEventArgs e);
+	public class CustomColumnSortEventArgs : EventArgs
+	{
+		public GridColumn Column { get; set; }
+		public object Value1 { get; set; }
+		public object Value2 { get; set; }
+		public int ListSourceRowIndex1 { get; set; }
+		public int ListSourceRowIndex2 { get; set; }
+		public int Result { get; set; }
+		public bool Handled { get; set; }
+		public DevExpress.Data.ColumnSortOrder SortOrder { get; set; }
+	}
+	public delegate void CustomColumnSortEventHandler(object sender, CustomColumnSortEventArgs e);
+	public class InitNewRowEventArgs : EventArgs
+	{
+		public InitNewRowEventArgs(int rowHandle) { RowHandle = rowHandle; }
+		public int RowHandle { get; }
+	}
+	public delegate void InitNewRowEventHandler(object sender, InitNewRowEventArgs e);
+}
+
+namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
+{
+	public enum GridHitTest { None, Column, ColumnEdge, ColumnButton, ColumnFilterButton, RowIndicator, RowCell, Row, RowEdge, RowPreview, GroupPanel, GroupPanelColumn, Footer, RowFooter, EmptyRow, VScrollBar, HScrollBar, FilterPanel, FixedLeftDiv, FixedRightDiv, MasterTabPageHeader, ViewCaption, CustomizationForm, RowGroupCheckSelector, RowDetail }
+	public class GridHitInfo
+	{
+		public int RowHandle { get; set; } = DevExpress.XtraGrid.GridControl.InvalidRowHandle;
+		public DevExpress.XtraGrid.Columns.GridColumn Column { get; set; }
+		public GridHitTest HitTest { get; set; }
+		public Point HitPoint { get; set; }
+		public bool InRow => HitTest == GridHitTest.RowCell || HitTest == GridHitTest.Row || HitTest == GridHitTest.RowIndicator;
+		public bool InRowCell => HitTest == GridHitTest.RowCell;
+		public bool InColumn => HitTest == GridHitTest.Column;
+		public bool InColumnPanel => HitTest == GridHitTest.Column;
+		public bool InGroupRow => false;
+		public bool InDataRow => InRow && RowHandle >= 0;
+		public bool IsValid => true;
+		public bool InFilterPanel => HitTest == GridHitTest.FilterPanel;
+	}
+	public class GridViewInfo
+	{
+		readonly GridView view;
+		public GridViewInfo(GridView view) { this.view = view; }
+		public Rectangle Bounds => view.GridControl?.Grid.ClientRectangle ?? Rectangle.Empty;
+	}
+}
