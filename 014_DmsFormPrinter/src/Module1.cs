@@ -197,11 +197,11 @@ namespace DmsFormPrinter
 			// Create a temp key
 			_key = Environment.MachineName + Conversions.ToString(Process.GetCurrentProcess().Id) + Conversions.ToString(clsDmsData.Date()) + Conversions.ToString(clsDmsData.Time());
 			// Get the document stream
-			Params.Replace(Conversions.ToInteger(DocType), Conversions.ToString(1));
-			Params.Replace(Conversions.ToInteger(_key), Conversions.ToString(2));
-			Params.Replace(Conversions.ToInteger(DocRef), Conversions.ToString(3));
-			Params.Replace(Conversions.ToInteger("1"), Conversions.ToString(4));
-			Params.Replace(Conversions.ToInteger(Branch), Conversions.ToString(5));
+			Params.Replace(1, DocType);
+			Params.Replace(2, _key);
+			Params.Replace(3, DocRef);
+			Params.Replace(4, "1");
+			Params.Replace(5, Branch);
 			Params = DMSM.CallProg("WIN.GETDOC", Params);
 			data = Params.StringVal;
 			// Check for page breaks at the end of the file NB. Tracker C3327
@@ -262,11 +262,11 @@ namespace DmsFormPrinter
 			// Create a temp key
 			_key = Environment.MachineName + Conversions.ToString(Process.GetCurrentProcess().Id) + Conversions.ToString(clsDmsData.Date()) + Conversions.ToString(clsDmsData.Time());
 			// Get the document stream
-			Params.Replace(Conversions.ToInteger(DocType), Conversions.ToString(1));
-			Params.Replace(Conversions.ToInteger(_key), Conversions.ToString(2));
-			Params.Replace(Conversions.ToInteger(DocRef), Conversions.ToString(3));
-			Params.Replace(Conversions.ToInteger("1"), Conversions.ToString(4));
-			Params.Replace(Conversions.ToInteger(Branch), Conversions.ToString(5));
+			Params.Replace(1, DocType);
+			Params.Replace(2, _key);
+			Params.Replace(3, DocRef);
+			Params.Replace(4, "1");
+			Params.Replace(5, Branch);
 			Params = DMSM.CallProg("WIN.GETDOC", Params, true);
 			data = Params.StringVal;
 			// Check for page breaks at the end of the file NB. Tracker C3327

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmSolrifenBase
+Partial Class frmDmsBase
     Inherits DevExpress.XtraEditors.XtraForm
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -18,11 +18,11 @@ Partial Class frmSolrifenBase
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSolrifenBase))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDmsBase))
         Me.imgIcons = New System.Windows.Forms.ImageList(Me.components)
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.BaseClassToolTip = New DevExpress.Utils.ToolTipController(Me.components)
-        Me.SolrifenUserInterfaceEnhancements1 = New DorleVo.SolrifenUserInterfaceEnhancements(Me.components)
+        Me.SolrifenUserInterfaceEnhancements1 = New DorleVo.DmsUserInterfaceEnhancements(Me.components)
         Me.StatusBar1 = New System.Windows.Forms.StatusStrip()
         Me.leftPanel = New DevExpress.XtraEditors.PanelControl()
         CType(Me.leftPanel, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -101,7 +101,7 @@ Partial Class frmSolrifenBase
 
     End Sub
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents SolrifenUserInterfaceEnhancements1 As DorleVo.SolrifenUserInterfaceEnhancements
+    Friend WithEvents SolrifenUserInterfaceEnhancements1 As DorleVo.DmsUserInterfaceEnhancements
     Protected WithEvents imgIcons As System.Windows.Forms.ImageList
     Public WithEvents BaseClassToolTip As DevExpress.Utils.ToolTipController
     Public WithEvents StatusBar1 As System.Windows.Forms.StatusStrip

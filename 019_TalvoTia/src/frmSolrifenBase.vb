@@ -5,20 +5,20 @@ Imports Navigator.Core.Common.Licensing
 Imports Navigator.Core.Common.Logging
 Imports Navigator.Core.Common.Session_Management
 
-Public Class frmSolrifenBase
+Public Class frmDmsBase
     Public Shared clientVer As System.Version
     Public isPopulateTabs As Boolean = True
-    Public solrifen As DorleVo.clsSolrifenData
+    Public dms As DorleVo.clsDmsData
     ''' <summary>
     ''' Shared across every form, so Logout and the login check act on one user.
     ''' </summary>
-    Protected Shared WithEvents dmsuser As SolrifenObjects.User
+    Protected Shared WithEvents dmsuser As DmsObjects.User
     Protected tab As DorleVo.NavTabControl
     Protected XtraTabPage As DevExpress.XtraTab.XtraTabPage
     Protected panel As System.Windows.Forms.Panel
     Protected toolbar As System.Windows.Forms.ToolBar
     Protected scrollbar As System.Windows.Forms.ScrollBar
-    Protected Shared AppLog As New DorleVo.SolrifenApplicationLogging
+    Protected Shared AppLog As New DorleVo.DmsApplicationLogging
     Public Shared OnTablet As Boolean
     Private LoggedIn As Boolean = False
     Public is64BitOS As Boolean = False
@@ -39,7 +39,7 @@ Public Class frmSolrifenBase
     Public Event MadeContained()
     Private ReadOnly _productVersion As String
     Private ReadOnly _logger As IApplicationLogger
-    Private frmMaster As frmSolrifenBaseMaster
+    Private frmMaster As frmDmsBaseMaster
     Dim _RestartForUpdate As Action
     Private frmbackground As frmBlackBackground
     Private frmOwner As System.Windows.Forms.Form
@@ -71,7 +71,7 @@ Public Class frmSolrifenBase
     Const WM_NCRBUTTONDOWN As Integer = &HA1
     Const WM_NCHITTEST As Integer = &H84
     Const WM_MOUSEHOVER As Integer = &H2A1
-    Private WithEvents frmSolrifenMenu As frmSolrifenBasePopUpMenu
+    Private WithEvents frmSolrifenMenu As frmDmsBasePopUpMenu
 
     Const WM_NCPAINT As Integer = &H85
     Const WM_NCACTIVATE As Integer = &H86
@@ -92,13 +92,13 @@ Public Class frmSolrifenBase
         ' Skipped while the designer hosts the form.
         If System.ComponentModel.LicenseManager.UsageMode = System.ComponentModel.LicenseUsageMode.Runtime Then
             Me.InitializeTooltip()
-            solrifen = New DorleVo.clsSolrifenData
+            dms = New DorleVo.clsDmsData
             ' Events stay off until SetSolrifenDataControl switches them on after load.
-            solrifen.NoEvents = True
+            dms.NoEvents = True
             ' This is Shared on Control, so it turns off cross-thread checks for every control in
             ' the process.
             CheckForIllegalCrossThreadCalls = False
-            solrifen.Log("[FORM = " & Me.Name & "]")
+            dms.Log("[FORM = " & Me.Name & "]")
         End If
 
         If Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedDialog Or Me.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle Then
@@ -106,7 +106,7 @@ Public Class frmSolrifenBase
             Me.Icon = Nothing
         End If
         ' dmsuser is Shared, so only the first form creates the user.
-        If IsNothing(dmsuser) Then dmsuser = New SolrifenObjects.User(False)
+        If IsNothing(dmsuser) Then dmsuser = New DmsObjects.User(False)
 
     End Sub
     Public Sub ScaleUI(obj As Object)
@@ -187,7 +187,7 @@ Public Class frmSolrifenBase
                     Dim newFontSize As Single = currentFont.Size * CSng(scaleFactor)
                     ' Apply the new font size  
                     ctrl.Font = New Font(currentFont.FontFamily, newFontSize, currentFont.Style)
-                    If TypeOf ctrl Is DorleVo.SolrifenTextBox Then
+                    If TypeOf ctrl Is DorleVo.DmsTextBox Then
                         ctrl.Refresh()
                     End If
                 End If
@@ -239,19 +239,19 @@ Public Class frmSolrifenBase
                     Dim fontBold As New Font(originalFont.FontFamily, originalFont.Size, FontStyle.Bold)     ' Bold font  
 
                     ' Set colors and fonts  
-                    .PageHeader.ForeColor = DorleVo.SolrifenStyleConfig.RIBBON_PAGEHEADER_FORECOLOR
+                    .PageHeader.ForeColor = DorleVo.DmsStyleConfig.RIBBON_PAGEHEADER_FORECOLOR
                     .PageHeader.Font = fontRegular
-                    .PageHeaderSelected.ForeColor = DorleVo.SolrifenStyleConfig.RIBBON_PAGEHEADER_SELECTED_FORECOLOR
+                    .PageHeaderSelected.ForeColor = DorleVo.DmsStyleConfig.RIBBON_PAGEHEADER_SELECTED_FORECOLOR
                     .PageHeaderSelected.Font = fontBold
-                    .PageHeaderHovered.ForeColor = DorleVo.SolrifenStyleConfig.RIBBON_PAGEHEADER_HOVERED_FORECOLOR
+                    .PageHeaderHovered.ForeColor = DorleVo.DmsStyleConfig.RIBBON_PAGEHEADER_HOVERED_FORECOLOR
                     .PageHeaderHovered.Font = fontRegular
 
                     ' Set colors for other tab properties  
-                    .Item.ForeColor = DorleVo.SolrifenStyleConfig.RIBBON_ITEM_FORECOLOR
-                    .ItemHovered.ForeColor = DorleVo.SolrifenStyleConfig.RIBBON_ITEM_HOVERED_FORECOLOR
-                    .ItemPressed.ForeColor = DorleVo.SolrifenStyleConfig.RIBBON_ITEM_PRESSED_FORECOLOR
-                    .ItemDisabled.ForeColor = DorleVo.SolrifenStyleConfig.RIBBON_ITEM_DISABLED_FORECOLOR
-                    .PageGroupCaption.ForeColor = DorleVo.SolrifenStyleConfig.RIBBON_GROUPCAPTION_FORECOLOR
+                    .Item.ForeColor = DorleVo.DmsStyleConfig.RIBBON_ITEM_FORECOLOR
+                    .ItemHovered.ForeColor = DorleVo.DmsStyleConfig.RIBBON_ITEM_HOVERED_FORECOLOR
+                    .ItemPressed.ForeColor = DorleVo.DmsStyleConfig.RIBBON_ITEM_PRESSED_FORECOLOR
+                    .ItemDisabled.ForeColor = DorleVo.DmsStyleConfig.RIBBON_ITEM_DISABLED_FORECOLOR
+                    .PageGroupCaption.ForeColor = DorleVo.DmsStyleConfig.RIBBON_GROUPCAPTION_FORECOLOR
                 End With
             End If
         Next
@@ -403,7 +403,7 @@ Public Class frmSolrifenBase
     Sub SetDxSkin()
         PopulateStatusBar()
     End Sub
-    Public Function MakeContained() As frmSolrifenBase
+    Public Function MakeContained() As frmDmsBase
         Try
             Me.TopLevel = False
             Me.Text = ""
@@ -441,7 +441,7 @@ Public Class frmSolrifenBase
         End Try
     End Sub
 
-    Sub LogException(ByVal navEx As DorleVo.SolrifenNavigatorException)
+    Sub LogException(ByVal navEx As DorleVo.DmsNavigatorException)
         Try
             If Not IsNothing(AppLog) Then
                 With AppLog
@@ -475,7 +475,7 @@ Public Class frmSolrifenBase
         End Try
     End Sub
 
-    Sub WriteDiagnostics(ByVal Text As String, Optional NavEx As DorleVo.SolrifenNavigatorException = Nothing)
+    Sub WriteDiagnostics(ByVal Text As String, Optional NavEx As DorleVo.DmsNavigatorException = Nothing)
         Try
             ' Does nothing until a logger is present, and swallows logger failures so diagnostics
             ' never throw into the caller.
@@ -501,7 +501,7 @@ Public Class frmSolrifenBase
             isPopulateTabs = True
             Me.Config(c)
             isPopulateTabs = current
-            solrifen.RefreshControls()
+            dms.RefreshControls()
         End If
     End Sub
 
@@ -510,7 +510,7 @@ Public Class frmSolrifenBase
     End Sub
 
     Public Sub SetActiveForm()
-        Dim Ownerform As Form = Extensions.Settings.LastForm
+        Dim Ownerform As Form = Extensions.Global.Settings.LastForm
         If Not Ownerform Is Nothing Then
             With Ownerform
                 .BringToFront()
@@ -533,12 +533,12 @@ Public Class frmSolrifenBase
     End Sub
     Private Sub StoreLastActiveForm()
         Try
-            If Not IsNothing(Extensions.Settings.LastForm) Then
+            If Not IsNothing(Extensions.Global.Settings.LastForm) Then
                 ' The previous last form is kept so Closed can hand focus back to it; this form is
                 ' recorded only afterwards.
-                _parentForm = Extensions.Settings.LastForm
+                _parentForm = Extensions.Global.Settings.LastForm
             End If
-            Extensions.Settings.LastForm = Me
+            Extensions.Global.Settings.LastForm = Me
         Catch
         End Try
     End Sub
@@ -569,13 +569,19 @@ Public Class frmSolrifenBase
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
-        solrifen.DisplayWebBrowser($"https://support.example/helpdesk?name={dmsuser.StaffName}&email={dmsuser.Email}")
+        dms.DisplayWebBrowser($"https://support.example/helpdesk?name={dmsuser.StaffName}&email={dmsuser.Email}")
     End Sub
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs)
-        SolrifenObjects.Functions.LoadMeByName("SOLRIFENDiary.dll", "SOLRIFENDiary.Message", Nothing).ViewMessages()
+        DmsObjects.Functions.LoadMeByName("DMSDiary.dll", "DMSDiary.Message", Nothing).ViewMessages()
+    End Sub
+    Public Sub ShowProgressPanel()
+        FormProgressPanel.ShowProgressPanel(Me)
+    End Sub
+    Public Sub CloseProgressPanel()
+        FormProgressPanel.CloseProgressPanel(Me)
     End Sub
     Public Sub NewPrintForm(Landscape As Boolean, PreviewOnly As Boolean)
-        solrifen.PleaseWait("Generating Print")
+        dms.PleaseWait("Generating Print")
         Try
 
             Dim frm As New PrintForm(Me)
@@ -590,7 +596,7 @@ Public Class frmSolrifenBase
             WriteDiagnostics("Error in TalvoTia.frmSolrifenBase.NewPrintForm(): " & ex.Message)
         Finally
             ' Cleared in Finally so the wait indicator goes away even when printing fails.
-            solrifen.PleaseWaitClear()
+            dms.PleaseWaitClear()
         End Try
     End Sub
     Public Sub PrintForm(Optional ByVal fullWindow As Boolean = False, Optional PreviewOnly As Boolean = False)
@@ -933,7 +939,7 @@ Public Class frmSolrifenBase
         Me.Controls.SetChildIndex(leftPanel, 0)
 
         ' Handle user initialization (only load dll once across all forms)
-        If SolrifenObjects.User.Initialised = False Or IsNothing(dmsuser) Then dmsuser = New SolrifenObjects.User(ServerForm)
+        If DmsObjects.User.Initialised = False Or IsNothing(dmsuser) Then dmsuser = New DmsObjects.User(ServerForm)
         ' Populate the status bar with user/branch information
         PopulateStatusBar()
 
@@ -947,8 +953,8 @@ Public Class frmSolrifenBase
 
             frmbackground = New frmBlackBackground
             If Me.Owner Is Nothing Then
-                If Not Extensions.Settings.LastForm Is Nothing Then
-                    frmOwner = Extensions.Settings.LastForm
+                If Not Extensions.Global.Settings.LastForm Is Nothing Then
+                    frmOwner = Extensions.Global.Settings.LastForm
                 End If
             Else
                 frmOwner = Me.Owner
@@ -963,7 +969,7 @@ Public Class frmSolrifenBase
         End If
         StoreLastActiveForm()
 
-        If Not IsNothing(solrifen) Then solrifen.RefreshControls()
+        If Not IsNothing(dms) Then dms.RefreshControls()
         ' Setting TopMost and clearing it raises the window above others without leaving it always
         ' on top.
         Me.TopMost = True
@@ -976,12 +982,12 @@ Public Class frmSolrifenBase
         ' GetAllChildren includes the form itself, so the form also gets the data control if it
         ' implements ISolrifenControl. Events stay suppressed from the constructor until this
         ' point.
-        For Each control In GetAllChildren(Me).OfType(Of DorleVo.ISolrifenControl)()
-            control.SolrifenDataControl = solrifen
+        For Each control In GetAllChildren(Me).OfType(Of DorleVo.IDmsControl)()
+            control.DmsDataControl = dms
         Next
-        If Not IsNothing(solrifen) Then
-            solrifen.NoEvents = False
-            solrifen.RefreshControls()
+        If Not IsNothing(dms) Then
+            dms.NoEvents = False
+            dms.RefreshControls()
         End If
     End Function
     Private Sub frmSolrifenBase_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
@@ -1012,7 +1018,7 @@ Public Class frmSolrifenBase
         ' releases the wait loop in PrintForm.
         If Not isActivated Then
             isActivated = True
-            solrifen.RefreshControls()
+            dms.RefreshControls()
 
             RaiseEvent FormLoaded()
 
@@ -1052,7 +1058,7 @@ Public Class frmSolrifenBase
 
         If Not Application.OpenForms Is Nothing AndAlso Application.OpenForms.Count > 0 Then
             For Each f As Form In Application.OpenForms
-                Dim frmSolrifen = TryCast(f, frmSolrifenBase)
+                Dim frmSolrifen = TryCast(f, frmDmsBase)
                 If Not frmSolrifen Is Nothing AndAlso Not frmSolrifen Is Me Then
                     frmSolrifen._RestartForUpdate = restart
                 End If
@@ -1145,7 +1151,7 @@ Public Class frmSolrifenBase
                 Exit Sub
             End If
             _menuDisplayed = True
-            frmSolrifenMenu = New frmSolrifenBasePopUpMenu
+            frmSolrifenMenu = New frmDmsBasePopUpMenu
             frmSolrifenMenu.Top = Me.Top + 20
             frmSolrifenMenu.Left = 0
             frmSolrifenMenu.Width = 250
@@ -1178,14 +1184,14 @@ Public Class frmSolrifenBase
         End If
         Return painter
     End Function
-    Private Property _MdiParent2 As frmSolrifenBase
+    Private Property _MdiParent2 As frmDmsBase
     Private MasterTab As DevExpress.XtraTab.XtraTabControl
 
-    Public Property MdiParent2 As frmSolrifenBase
+    Public Property MdiParent2 As frmDmsBase
         Get
             Return _MdiParent2
         End Get
-        Set(value As frmSolrifenBase)
+        Set(value As frmDmsBase)
             _MdiParent2 = value
             ' Each assignment adds another tab page; assigning Nothing throws.
             _MdiParent2.AddMdiForm(Me)
@@ -1272,7 +1278,7 @@ Public Class frmSolrifenBase
             If Not IsNothing(_parentForm) Then
                 ' Focus and LastForm return to the form recorded in StoreLastActiveForm.
                 _parentForm.BringToFront()
-                Extensions.Settings.LastForm = _parentForm
+                Extensions.Global.Settings.LastForm = _parentForm
             End If
             RaiseEvent SolrifenFormClosed()
         End If

@@ -223,7 +223,7 @@ Public Class DmsLookup
     End Property
 
     <Browsable(False)>
-    Public Property DmsDataControl() As clsDmsData
+    Public Property DmsDataControl() As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             Return DmsControl
         End Get
@@ -451,7 +451,7 @@ Public Class DmsLookup
     Private _manualText As String
     Private _populated As Boolean = False
 
-    Private _CacheResults As Boolean
+    ' _CacheResults: the backing field of the auto property CacheResults below.
 
     Private _lastSelectedIndex As String = ""
 

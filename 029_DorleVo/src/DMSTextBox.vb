@@ -221,7 +221,7 @@ Partial Public Class DmsTextBox
     ''' <summary>
     ''' Attaching a data control turns word wrap on.
     ''' </summary>
-    Public Property DmsDataControl() As clsDmsData
+    Public Property DmsDataControl() As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             Return _dmsControl
         End Get

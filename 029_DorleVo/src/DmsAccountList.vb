@@ -124,7 +124,7 @@ Public Property Type() As AccountType
     End Property
 
     <System.ComponentModel.Category("Dms"), System.ComponentModel.Browsable(False)> _
-    Property DmsDataControl() As clsDmsData
+    Property DmsDataControl() As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             Return m_DmsControl
         End Get
@@ -377,11 +377,11 @@ Public Property Type() As AccountType
         End If
     End Sub
 
-    Public Sub ButtonSearch() Implements IDmsControl.ButtonSearch
+    Public Sub ButtonSearch()
         btnSearch.PerformClick()
     End Sub
 
-    Public Sub AssignText(text As String) Implements IDmsControl.AssignText
+    Public Sub AssignText(text As String)
         TextBox1.Text = text
     End Sub
 

@@ -136,7 +136,7 @@ Partial Public Class DmsAccountListTablet
 
   <Category("Dms")>
   <Browsable(False)>
-  Public Property DmsDataControl() As clsDmsData
+  Public Property DmsDataControl() As clsDmsData Implements IDmsControl.DmsDataControl
     Get
       Return m_DmsControl
     End Get
@@ -216,7 +216,7 @@ Partial Public Class DmsAccountListTablet
     End Get
   End Property
 
-  Public Function Refresh() As Object Implements IDmsControl.Refresh
+  Public Function Refresh() As Object
     Me.TextBox1.Text = Me.Description
     MyBase.Refresh()
     Return Nothing

@@ -20,7 +20,7 @@ Public Class DmsAddress
     Private _DmsRecordName As String = String.Empty
 
     <Browsable(False)>
-    Public Property DmsDataControl As clsDmsData
+    Public Property DmsDataControl As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             Return _dmsDataControl
         End Get

@@ -14,7 +14,7 @@ Public Class DmsCheckButtonTablet
 
     Public Event checkchanged()
 
-    Property RecordName() As String Implements IDmsControl.RecordName
+    Property RecordName() As String
         Get
             Return (m_DmsRecordName)
         End Get
@@ -26,7 +26,7 @@ Public Class DmsCheckButtonTablet
         End Set
     End Property
 
-    Property Amc() As Integer Implements IDmsControl.Amc
+    Property Amc() As Integer
         Get
             Return (m_Amc)
         End Get
@@ -36,7 +36,7 @@ Public Class DmsCheckButtonTablet
         End Set
     End Property
 
-    Property Vmc() As Integer Implements IDmsControl.Vmc
+    Property Vmc() As Integer
         Get
             Return (m_Vmc)
         End Get
@@ -46,7 +46,7 @@ Public Class DmsCheckButtonTablet
         End Set
     End Property
 
-    Property Svmc() As Integer Implements IDmsControl.Svmc
+    Property Svmc() As Integer
         Get
             Return (m_Svmc)
         End Get

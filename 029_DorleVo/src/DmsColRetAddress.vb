@@ -25,7 +25,7 @@ Public Class DmsColRetAddress
         End Set
     End Property
 
-    Property RecordName() As String Implements IDmsControl.RecordName
+    Property RecordName() As String
         Get
             Return (JobCard)
         End Get

@@ -33,7 +33,7 @@ Public Class DmsComboBox
         Me.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
     End Sub
 
-    Property RecordName() As String Implements IDmsControl.RecordName
+    Property RecordName() As String
         Get
             Return (m_DmsRecordName)
         End Get
@@ -42,7 +42,7 @@ Public Class DmsComboBox
         End Set
     End Property
 
-    Property Amc() As Integer Implements IDmsControl.Amc
+    Property Amc() As Integer
         Get
             Return (m_Amc)
         End Get
@@ -51,7 +51,7 @@ Public Class DmsComboBox
         End Set
     End Property
 
-    Property Vmc() As Integer Implements IDmsControl.Vmc
+    Property Vmc() As Integer
         Get
             Return (m_Vmc)
         End Get
@@ -60,7 +60,7 @@ Public Class DmsComboBox
         End Set
     End Property
 
-    Property Svmc() As Integer Implements IDmsControl.Svmc
+    Property Svmc() As Integer
         Get
             Return (m_Svmc)
         End Get

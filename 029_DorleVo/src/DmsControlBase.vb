@@ -26,7 +26,7 @@ Public Class DmsControlBase
     End Property
 
 
-    Public Property DmsRecordName() As String Implements IDmsControl.DmsRecordName
+    Public Property DmsRecordName() As String
         Set(ByVal value As String)
             _DmsRecordName = value
         End Set

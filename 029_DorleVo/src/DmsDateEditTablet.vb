@@ -26,7 +26,7 @@ Public Class DmsDateEditTablet
     ''' <returns>QM Answer Id</returns>
     ''' <remarks>This property is the main way to identify the QM field to be read and written</remarks>
     <Browsable(True)>
-    Public Property RecordName As String Implements IDmsControl.RecordName
+    Public Property RecordName As String
     ''' <summary>
     ''' Identifies the QM Answer Element Id that is read and written to.
     ''' </summary>
@@ -48,7 +48,7 @@ Public Class DmsDateEditTablet
     ''' <remarks>QM Answer Element Property instance, epiv (aka. svmc)</remarks>
     <Browsable(True)> Public Property Svmc As Integer
 
-    <Browsable(False)> Public Property DmsDataControl As clsDmsData
+    <Browsable(False)> Public Property DmsDataControl As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             Return DmsControl
         End Get
@@ -65,7 +65,7 @@ Public Class DmsDateEditTablet
     ''' </summary>
     ''' <returns>a date formatted as dd/MM/yyyy</returns>
     ''' <remarks>When in run mode, date should be in text format (days from 31-Dec-1967)</remarks>
-    <Browsable(False)> Public Property QmData As String Implements IDmsControl.QmData
+    <Browsable(False)> Public Property QmData As String
         Get
             ' At design time the getter returns Nothing.
             If Not DesignMode Then

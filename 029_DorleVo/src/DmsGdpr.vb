@@ -11,7 +11,7 @@ Public Class DmsGdpr
     Implements IDmsControl
     Private WithEvents m_DmsControl As clsDmsData
     <System.ComponentModel.Browsable(False)>
-    Property DmsDataControl As clsDmsData
+    Property DmsDataControl As clsDmsData Implements IDmsControl.DmsDataControl
         Set(value As clsDmsData)
             ' A Nothing value is ignored, so once set, the data control cannot be cleared through
             ' this property.

@@ -270,7 +270,7 @@ Imports DevExpress.XtraPrinting.Native
             RefreshItem()
         End Set
     End Property
-    Public Property Amc() As Integer Implements IDmsControl.Amc
+    Public Property Amc() As Integer
         Get
             Return m_Amc
         End Get
@@ -279,7 +279,7 @@ Imports DevExpress.XtraPrinting.Native
             RefreshItem()
         End Set
     End Property
-    Public Property Vmc() As Integer Implements IDmsControl.Vmc
+    Public Property Vmc() As Integer
         Get
             Return m_Vmc
         End Get
@@ -288,7 +288,7 @@ Imports DevExpress.XtraPrinting.Native
             RefreshItem()
         End Set
     End Property
-    Public Property Svmc() As Integer Implements IDmsControl.Svmc
+    Public Property Svmc() As Integer
         Get
             Return m_Svmc
         End Get

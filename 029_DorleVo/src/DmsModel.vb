@@ -27,7 +27,7 @@ Public Class DmsModel
     Public Event Changed()
 
     <Browsable(False)>
-    Public Property DmsDataControl As clsDmsData
+    Public Property DmsDataControl As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             DmsDataControl = m_DmsControl
         End Get
@@ -119,7 +119,7 @@ Public Class DmsModel
             End If
         End Set
     End Property
-    Public Property PriceListOnly() As Boolean Implements IDmsControl.PriceListOnly
+    Public Property PriceListOnly() As Boolean
         Get
             PriceListOnly = m_PriceListOnly
         End Get
@@ -127,7 +127,7 @@ Public Class DmsModel
             m_PriceListOnly = Value
         End Set
     End Property
-    Public Property RecordName() As String Implements IDmsControl.recordname
+    Public Property RecordName() As String
         Get
             Return m_DmsRecordName
         End Get
@@ -135,7 +135,7 @@ Public Class DmsModel
             m_DmsRecordName = Value
         End Set
     End Property
-    Public Property Amc() As Integer Implements IDmsControl.Amc 'record amc for Name field
+    Public Property Amc() As Integer 'record amc for Name field
         Get
             Amc = m_Amc
         End Get
@@ -143,7 +143,7 @@ Public Class DmsModel
             m_Amc = Value
         End Set
     End Property
-    Public Property Vmc() As Integer Implements IDmsControl.Vmc 'record vmc for Name field
+    Public Property Vmc() As Integer 'record vmc for Name field
         Get
             Vmc = m_Vmc
         End Get
@@ -151,7 +151,7 @@ Public Class DmsModel
             m_Vmc = Value
         End Set
     End Property
-    Public Property Svmc() As Integer Implements IDmsControl.Svmc  'record svmc for Name field
+    Public Property Svmc() As Integer  'record svmc for Name field
         Get
             Svmc = m_Svmc
         End Get
@@ -159,7 +159,7 @@ Public Class DmsModel
             m_Svmc = Value
         End Set
     End Property
-    Public Overrides Property Text() As String Implements IDmsControl.Text
+    Public Overrides Property Text() As String
         Get
             Dim string1 As String
 

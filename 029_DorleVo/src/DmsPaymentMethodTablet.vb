@@ -24,7 +24,7 @@ Public Class DmsPaymentMethodTablet
     End Enum
     
     <Browsable(False)>
-    Public Property DmsDataControl As clsDmsData Implements IDmsControl.DmsData
+    Public Property DmsDataControl As clsDmsData Implements IDmsControl.DmsDataControl
         Set(ByVal value As clsDmsData)
             If IsNothing(value) = False Then
                 Dms = value
@@ -38,7 +38,7 @@ Public Class DmsPaymentMethodTablet
         End Get
     End Property
 
-    Public Property RecordName As String Implements IDmsControl.RecordName
+    Public Property RecordName As String
         Set(ByVal value As String)
             _recordName = value
             PopulateData()
@@ -47,7 +47,7 @@ Public Class DmsPaymentMethodTablet
             Return _recordName
         End Get
     End Property
-    Public Property Amc As Integer Implements IDmsControl.Amc
+    Public Property Amc As Integer
         Set(ByVal value As Integer)
             _amc = value
             PopulateData()
@@ -99,7 +99,7 @@ Public Class DmsPaymentMethodTablet
     End Property
 
     <Browsable(False)>
-    Public Property AllowDirectPosting As Object Implements IDmsControl.AllowDirectPosting
+    Public Property AllowDirectPosting As Object
         Set(value As Object)
             ' CBool throws if the value cannot convert to Boolean.
             _allowDirect = CBool(value)

@@ -30,7 +30,7 @@ Public Class DmsReact
     Public listenerThread As Thread
     Public listener As HttpListener
 
-    Property DmsDataControl() As clsDmsData
+    Property DmsDataControl() As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             If (IsNothing(_dms)) Then
                 _dms = New clsDmsData
@@ -63,7 +63,7 @@ Public Class DmsReact
         End Set
     End Property
     Private _mode As String = "PROD"
-    Public Property Mode As String Implements IDmsControl.Mode
+    Public Property Mode As String
         Get
             Return _mode
         End Get

@@ -429,7 +429,7 @@ Partial Public Class DmsReport
         Return
     End Sub
 
-    Private Sub DmsReport_FontChanged(sender As Object, e As EventArgs) Handles Me.FontChanged
+    Private Sub DmsReport_FontChangedScale(sender As Object, e As EventArgs) Handles Me.FontChanged
         Dim Swidth As Integer = Screen.PrimaryScreen.Bounds.Width
         ' The font scales only on screens wider than 1920 pixels, by width over 1366, so a 9 pt
         ' font on a 2560 px screen becomes about 16.9 pt. The style is always Regular.

@@ -511,7 +511,7 @@ Public Class DmsReportTablet
         End Get
     End Property
     <System.ComponentModel.Browsable(False)> _
-    Public Property DmsDataControl() As clsDmsData
+    Public Property DmsDataControl() As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             Try
                 Return dms

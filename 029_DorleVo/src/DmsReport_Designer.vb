@@ -44,7 +44,7 @@ Partial Public Class DmsReport
     ''' Setting this does not bind the grid. Binding happens only through DataSource or
     ''' SourceDataView.
     ''' </summary>
-    Public Property DataView() As DataView
+    ' Public Property DataView() As DataView  (stands in full in DmsReport.2.vb)
 
     Public Property TimeAwareColouring() As Boolean
         Get

@@ -190,7 +190,7 @@ Public Class DmsTable
     End Property
 
     <System.ComponentModel.Browsable(False)>
-    Public Property DmsDataControl As clsDmsData
+    Public Property DmsDataControl As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             Return m_DmsControl
         End Get

@@ -176,7 +176,7 @@ Public Class DmsTableTabletTablet
 
     Private WithEvents m_DmsControl As clsDmsData
     <ComponentModel.Browsable(False)> _
-    Public Property DmsDataControl As clsDmsData
+    Public Property DmsDataControl As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             Return m_DmsControl
         End Get

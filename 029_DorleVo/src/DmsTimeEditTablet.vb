@@ -77,7 +77,7 @@ Public Class DmsTimeEditTablet
     End Property
 
 
-    Public Property RecordName() As String Implements IDmsControl.RecordName
+    Public Property RecordName() As String
         Get
             Return m_DmsRecordName
         End Get
@@ -86,7 +86,7 @@ Public Class DmsTimeEditTablet
         End Set
     End Property
 
-    Public Property Amc() As Integer Implements IDmsControl.Amc
+    Public Property Amc() As Integer
         Get
             Return m_Amc
         End Get
@@ -95,7 +95,7 @@ Public Class DmsTimeEditTablet
         End Set
     End Property
 
-    Public Property Vmc() As Integer Implements IDmsControl.Vmc
+    Public Property Vmc() As Integer
         Get
             Return m_Vmc
         End Get
@@ -103,7 +103,7 @@ Public Class DmsTimeEditTablet
             m_Vmc = value
         End Set
     End Property
-    Public Property Svmc() As Integer Implements IDmsControl.Svmc
+    Public Property Svmc() As Integer
         Get
             Return m_Svmc
         End Get
@@ -125,7 +125,7 @@ Public Class DmsTimeEditTablet
 
     End Property
 
-    Public Overrides Property Text As String Implements IDmsControl.Text
+    Public Overrides Property Text As String
         Get
 
             If DesignMode Then

@@ -24,7 +24,7 @@ Public Class DmsTouchPad
         End Set
     End Property
 
-    Public Property RecordName As String Implements IDmsControl.RecordName
+    Public Property RecordName As String
         Get
             Try
                 Return _RecordName
@@ -44,7 +44,7 @@ Public Class DmsTouchPad
         End Set
     End Property
 
-    Public Property Amc As Integer Implements IDmsControl.Amc
+    Public Property Amc As Integer
         Get
             Try
                 Return _Amc
@@ -63,7 +63,7 @@ Public Class DmsTouchPad
             End Try
         End Set
     End Property
-    Public Property Vmc As Integer Implements IDmsControl.Vmc
+    Public Property Vmc As Integer
         Get
             Try
                 Return _vmc

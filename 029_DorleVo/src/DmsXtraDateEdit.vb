@@ -11,7 +11,7 @@ Public Class DmsXtraDateEdit
 
 
     Private WithEvents DmsControl As clsDmsData
-    Public Event DmsUpdated() Implements IDmsControl.DmsUpdated
+    Public Event DmsUpdated()
     Private _isMandatory As Boolean = False
 
     Public Sub New()

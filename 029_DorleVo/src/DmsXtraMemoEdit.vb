@@ -10,7 +10,7 @@ Imports System.ComponentModel
 Public Class DmsXtraMemoEdit
     Inherits DevExpress.XtraEditors.MemoEdit
     Implements IDmsControl
-    Public Event DmsUpdated() Implements IDmsControl.DmsUpdated
+    Public Event DmsUpdated()
     Private _multiLineSeperator As String = String.Empty
     Private WithEvents DmsControl As clsDmsData
    Private _isMandatory As Boolean = False

@@ -95,7 +95,7 @@ Partial Public Class DmsXtraTextEdit
 
 
     <System.ComponentModel.Category("Misc")> _
-    Public Property IsMandatory As Boolean Implements IDmsControl.IsMandatory
+    Public Property IsMandatory As Boolean
         Get
             Return _isMandatory
         End Get

@@ -10,11 +10,11 @@ Imports System.Net
 ''' its web address or an HTML tag for it.
 ''' </summary>
 Public Class EmailImages
-    Dim _solrifen As New clsSolrifenData
+    Dim _solrifen As New clsDmsData
     ''' <summary>
     ''' The server name with its dots removed becomes the prefix of every uploaded file name.
     ''' </summary>
-    Dim ser As String = _solrifen.GetSolrifenServerName.Replace(".", "")
+    Dim ser As String = _solrifen.GetDmsServerName.Replace(".", "")
     ''' <summary>
     ''' With link True this returns an img tag, wrapped in an anchor when a URL is entered. With
     ''' link False it returns the bare image URL. It returns "" when no file is chosen.

@@ -4,7 +4,7 @@ Public Class QualaVelType
     Public Event DmsChanged()
 
     <System.ComponentModel.Browsable(False)>
-    Public Property DmsDataControl As clsDmsData
+    Public Property DmsDataControl As clsDmsData Implements IDmsControl.DmsDataControl
         Get
 
             Return m_DmsControl

@@ -10,7 +10,7 @@ Imports System.Drawing.Design
 ''' The attribute names the shared method the designer calls to register this editor.
 ''' </summary>
 <UserRepositoryItem("RegisterSolrifenXtraDateEdit")>
-Public Class RepositoryItemSolrifenXtraDateEdit
+Public Class RepositoryItemDmsXtraDateEdit
     Inherits RepositoryItemDateEdit
     Friend Const SolrifenXtraDateEditName As String = "SolrifenXtraDateEdit"
     ''' <summary>
@@ -30,7 +30,7 @@ Public Class RepositoryItemSolrifenXtraDateEdit
 
     Public Shared Sub RegisterAlphaBlendDateEdit()
         EditorRegistrationInfo.Default.Editors.Add(New EditorClassInfo(SolrifenXtraDateEditName,
-            GetType(SolrifenXtraDateEdit), GetType(RepositoryItemSolrifenXtraDateEdit),
+            GetType(DmsXtraDateEdit), GetType(RepositoryItemDmsXtraDateEdit),
             GetType(DateEditViewInfo),
             New ButtonEditPainter(), True))
     End Sub
@@ -41,7 +41,7 @@ Public Class RepositoryItemSolrifenXtraDateEdit
         Try
             ' The cast throws InvalidCastException for any other repository type. EndUpdate runs
             ' in Finally so updates stay balanced.
-            Dim source As RepositoryItemSolrifenXtraDateEdit = CType(item, RepositoryItemSolrifenXtraDateEdit)
+            Dim source As RepositoryItemDmsXtraDateEdit = CType(item, RepositoryItemDmsXtraDateEdit)
 
         Finally
             EndUpdate()

@@ -10,7 +10,7 @@ Imports System.Drawing.Design
 ''' The attribute names the shared method the designer calls to register this editor.
 ''' </summary>
 <UserRepositoryItem("RegisterSolrifenXtraMemoEdit")>
-Public Class RepositoryItemSolrifenXtraMemoEdit
+Public Class RepositoryItemDmsXtraMemoEdit
     Inherits RepositoryItemMemoEdit
     Friend Const SolrifenXtraMemoEditName As String = "SolrifenXtraMemoEdit"
     ''' <summary>
@@ -30,7 +30,7 @@ Public Class RepositoryItemSolrifenXtraMemoEdit
 
     Public Shared Sub RegisterAlphaBlendMemoEdit()
         EditorRegistrationInfo.Default.Editors.Add(New EditorClassInfo(SolrifenXtraMemoEditName,
-            GetType(SolrifenXtraMemoEdit), GetType(RepositoryItemSolrifenXtraMemoEdit),
+            GetType(DmsXtraMemoEdit), GetType(RepositoryItemDmsXtraMemoEdit),
             GetType(MemoEditViewInfo),
             New MemoEditPainter(), True))
     End Sub
@@ -41,7 +41,7 @@ Public Class RepositoryItemSolrifenXtraMemoEdit
         Try
             ' The cast throws InvalidCastException for any other repository type. EndUpdate runs
             ' in Finally so updates stay balanced.
-            Dim source As RepositoryItemSolrifenXtraMemoEdit = CType(item, RepositoryItemSolrifenXtraMemoEdit)
+            Dim source As RepositoryItemDmsXtraMemoEdit = CType(item, RepositoryItemDmsXtraMemoEdit)
 
         Finally
             EndUpdate()

@@ -10,7 +10,7 @@ Imports System.Drawing.Design
 ''' The attribute names the shared method the designer calls to register this editor.
 ''' </summary>
 <UserRepositoryItem("RegisterSolrifenXtraTextEdit")>
-Public Class RepositoryItemSolrifenXtraTextEdit
+Public Class RepositoryItemDmsXtraTextEdit
     Inherits RepositoryItemTextEdit
     Friend Const SolrifenXtraTextEditName As String = "SolrifenXtraTextEdit"
     ''' <summary>
@@ -30,7 +30,7 @@ Public Class RepositoryItemSolrifenXtraTextEdit
 
     Public Shared Sub RegisterAlphaBlendTextEdit()
         EditorRegistrationInfo.Default.Editors.Add(New EditorClassInfo(SolrifenXtraTextEditName,
-            GetType(SolrifenXtraTextEdit), GetType(RepositoryItemSolrifenXtraTextEdit),
+            GetType(DmsXtraTextEdit), GetType(RepositoryItemDmsXtraTextEdit),
             GetType(TextEditViewInfo),
             New TextEditPainter(), True))
     End Sub
@@ -41,7 +41,7 @@ Public Class RepositoryItemSolrifenXtraTextEdit
         Try
             ' The cast throws InvalidCastException for any other repository type. EndUpdate runs
             ' in Finally so updates stay balanced.
-            Dim source As RepositoryItemSolrifenXtraTextEdit = CType(item, RepositoryItemSolrifenXtraTextEdit)
+            Dim source As RepositoryItemDmsXtraTextEdit = CType(item, RepositoryItemDmsXtraTextEdit)
 
         Finally
             EndUpdate()

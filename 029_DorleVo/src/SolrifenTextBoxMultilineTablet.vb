@@ -8,9 +8,9 @@ Imports EASendMail
 ''' Svmc positions. Type decides how that value is converted for display and converted back before
 ''' it is written.
 ''' </summary>
-Public Class SolrifenTextBoxMultilineTablet
+Public Class DmsTextBoxMultilineTablet
     Inherits UserControl
-    Implements ISolrifenControl
+    Implements IDmsControl
 
 
 #Region "Solrifen Control properties"
@@ -43,7 +43,7 @@ Public Class SolrifenTextBoxMultilineTablet
     Dim m_Vmc As Integer
     Dim m_Svmc As Integer
     Dim m_SolrifenDataType As DataType
-    Private WithEvents m_SolrifenControl As clsSolrifenData
+    Private WithEvents m_SolrifenControl As clsDmsData
     Dim _dmsuser As UserDetails
     Dim m_Multiline As Boolean = False
     Dim m_Enabled As Boolean = True
@@ -83,7 +83,7 @@ Public Class SolrifenTextBoxMultilineTablet
             ' An empty or unset separator falls back to SVM, since "" equals Nothing in VB
             ' comparisons.
             If _MultiLineSeperator = "" Then
-                Return clsSolrifenData.SVM
+                Return clsDmsData.SVM
             Else
                 Return _MultiLineSeperator
             End If
@@ -91,9 +91,9 @@ Public Class SolrifenTextBoxMultilineTablet
         Set(value As String)
             ' The names VM, SVM and AM are turned into the matching delimiter. Any other string is
             ' used as the separator as given.
-            If value = "VM" Then value = clsSolrifenData.VM
-            If value = "SVM" Then value = clsSolrifenData.SVM
-            If value = "AM" Then value = clsSolrifenData.AM
+            If value = "VM" Then value = clsDmsData.VM
+            If value = "SVM" Then value = clsDmsData.SVM
+            If value = "AM" Then value = clsDmsData.AM
             _MultiLineSeperator = value
         End Set
     End Property
@@ -122,7 +122,7 @@ Public Class SolrifenTextBoxMultilineTablet
     ''' Disabling only makes the memo read-only and drops it from the tab order. It can still be
     ''' clicked and scrolled.
     ''' </summary>
-    Public Overloads Property Enabled() As Boolean Implements ISolrifenControl.Enabled
+    Public Overloads Property Enabled() As Boolean
         Get
             Return m_Enabled
         End Get
@@ -141,7 +141,7 @@ Public Class SolrifenTextBoxMultilineTablet
         End Set
     End Property
 
-    Public Property Type() As DataType Implements ISolrifenControl.Type
+    Public Property Type() As DataType
         Get
             Return m_SolrifenDataType
         End Get
@@ -151,7 +151,7 @@ Public Class SolrifenTextBoxMultilineTablet
         End Set
     End Property
 
-    Public Property MultiLine() As Boolean Implements ISolrifenControl.MultiLine
+    Public Property MultiLine() As Boolean
         Get
             Return m_Multiline
         End Get
@@ -160,7 +160,7 @@ Public Class SolrifenTextBoxMultilineTablet
         End Set
     End Property
 
-    Public Property RecordName() As String Implements ISolrifenControl.RecordName
+    Public Property RecordName() As String
         Get
             Return m_SolrifenRecordName
         End Get
@@ -168,7 +168,7 @@ Public Class SolrifenTextBoxMultilineTablet
             m_SolrifenRecordName = value
         End Set
     End Property
-    Public Property Amc() As Integer Implements ISolrifenControl.Amc
+    Public Property Amc() As Integer
         Get
             Return m_Amc
         End Get
@@ -176,7 +176,7 @@ Public Class SolrifenTextBoxMultilineTablet
             m_Amc = Value
         End Set
     End Property
-    Public Property Vmc() As Integer Implements ISolrifenControl.Vmc
+    Public Property Vmc() As Integer
         Get
             Return m_Vmc
         End Get
@@ -184,7 +184,7 @@ Public Class SolrifenTextBoxMultilineTablet
             m_Vmc = Value
         End Set
     End Property
-    Public Property Svmc() As Integer Implements ISolrifenControl.Svmc
+    Public Property Svmc() As Integer
         Get
             Return m_Svmc
         End Get
@@ -197,11 +197,11 @@ Public Class SolrifenTextBoxMultilineTablet
     ''' <summary>
     ''' Nothing is ignored, so once set, the data object cannot be cleared through this property.
     ''' </summary>
-    <Browsable(False)> Public Property SolrifenDataControl() As clsSolrifenData
+    <Browsable(False)> Public Property DmsDataControl() As clsDmsData Implements IDmsControl.DmsDataControl
         Get
             Return m_SolrifenControl
         End Get
-        Set(value As clsSolrifenData)
+        Set(value As clsDmsData)
             If Not IsNothing(value) Then m_SolrifenControl = value
         End Set
     End Property
@@ -211,7 +211,7 @@ Public Class SolrifenTextBoxMultilineTablet
     ''' writes it. In the designer it shows the binding instead: RecordName CUSTOMER with Amc 3, Vmc
     ''' 1 and Svmc 0 shows as CUSTOMER(3,1,0).
     ''' </summary>
-    Public Overrides Property [Text]() As String Implements ISolrifenControl.Text
+    Public Overrides Property [Text]() As String
         Get
             If Me.DesignMode Then
                 Return m_SolrifenRecordName & "(" & m_Amc & "," & m_Vmc & "," & m_Svmc & ")"
@@ -273,7 +273,7 @@ Public Class SolrifenTextBoxMultilineTablet
                                     ' on one form do not share it. It is read only when absent;
                                     ' otherwise the existing one is reused.
                                     If Not m_SolrifenControl.RecordExists("int*tmpnomcode*" & Me.Name) Then
-                                        m_SolrifenControl.createrecord("int*tmpnomcode*" & Me.Name, "NOMINAL.CODE", lNomCodes(3), clsSolrifenData.ReadAction.ReadRecord)
+                                        m_SolrifenControl.createrecord("int*tmpnomcode*" & Me.Name, "NOMINAL.CODE", lNomCodes(3), clsDmsData.ReadAction.ReadRecord)
                                     End If
                                     lBuffer &= " (" & m_SolrifenControl.get_data("int*tmpnomcode*" & Me.Name, 1, 0, 0) & ")"
                                 Catch ex As Exception
@@ -318,7 +318,7 @@ Public Class SolrifenTextBoxMultilineTablet
                                         End Try
                                     End If
                                     If Not m_SolrifenControl.RecordExists("int*tmpnomcode*" & Me.Name) Then
-                                        m_SolrifenControl.createrecord("int*tmpnomcode*" & Me.Name, "NOMINAL.CODE", lNomCodes(3), clsSolrifenData.ReadAction.ReadRecord)
+                                        m_SolrifenControl.createrecord("int*tmpnomcode*" & Me.Name, "NOMINAL.CODE", lNomCodes(3), clsDmsData.ReadAction.ReadRecord)
                                     End If
                                     lBuffer &= " (" & m_SolrifenControl.get_data("int*tmpnomcode*" & Me.Name, 1, 0, 0) & ")"
                                 Catch ex As Exception
@@ -360,7 +360,7 @@ Public Class SolrifenTextBoxMultilineTablet
                                         End Try
                                     End If
                                     If Not m_SolrifenControl.RecordExists("int*tmpnomcode*" & Me.Name) Then
-                                        m_SolrifenControl.createrecord("int*tmpnomcode*" & Me.Name, "NOMINAL.CODE", lNomCodes(3), clsSolrifenData.ReadAction.ReadRecord)
+                                        m_SolrifenControl.createrecord("int*tmpnomcode*" & Me.Name, "NOMINAL.CODE", lNomCodes(3), clsDmsData.ReadAction.ReadRecord)
                                     End If
                                     lBuffer &= " (" & m_SolrifenControl.get_data("int*tmpnomcode*" & Me.Name, 1, 0, 0) & ")"
                                 Catch ex As Exception
@@ -582,7 +582,7 @@ Public Class SolrifenTextBoxMultilineTablet
             'This is all departments - Nothing to check 
         Else '** Check Department ***
             If Not m_SolrifenControl.RecordExists("int*tmpdepartment*" & Me.Name) Then
-                m_SolrifenControl.createrecord("int*tmpdepartment*" & Me.Name, "PROFILE.TABLES", "NOMINAL.DEPARTMENTS", clsSolrifenData.ReadAction.ReadRecord)
+                m_SolrifenControl.createrecord("int*tmpdepartment*" & Me.Name, "PROFILE.TABLES", "NOMINAL.DEPARTMENTS", clsDmsData.ReadAction.ReadRecord)
             End If
             If lNominalCodeParts(1).StartsWith("[") Then ' Break up array
                 Str = lNominalCodeParts(0).Remove(0, 1).Substring(0, Len(lNominalCodeParts(1)) - 2).Split(",")
@@ -606,7 +606,7 @@ Public Class SolrifenTextBoxMultilineTablet
             If lNominalCodeParts(2).StartsWith("[") Then ' Break up array
                 Str = lNominalCodeParts(0).Remove(0, 1).Substring(0, Len(lNominalCodeParts(2)) - 2).Split(",")
                 For Each Nomcode As String In Str
-                    m_SolrifenControl.createrecord("int*tmpnomcode*" & Me.Name, "NOMINAL.CODE", Nomcode, clsSolrifenData.ReadAction.ReadRecord)
+                    m_SolrifenControl.createrecord("int*tmpnomcode*" & Me.Name, "NOMINAL.CODE", Nomcode, clsDmsData.ReadAction.ReadRecord)
                     If m_SolrifenControl.locate("int*tmpnomcode*" & Me.Name, lNominalCodeParts(2), 2, 0) = 0 Then
                         MsgBox("Error: Invalid Nominal Type or code", MsgBoxStyle.Exclamation)
                         Return False
@@ -615,7 +615,7 @@ Public Class SolrifenTextBoxMultilineTablet
             Else
                 ' The NOMINAL.CODE record is keyed by the code part and re-read on every
                 ' validation. The type part must appear in its field 2.
-                m_SolrifenControl.createrecord("int*tmpnomcode*" & Me.Name, "NOMINAL.CODE", lNominalCodeParts(3), clsSolrifenData.ReadAction.ReadRecord)
+                m_SolrifenControl.createrecord("int*tmpnomcode*" & Me.Name, "NOMINAL.CODE", lNominalCodeParts(3), clsDmsData.ReadAction.ReadRecord)
                 If m_SolrifenControl.locate("int*tmpnomcode*" & Me.Name, lNominalCodeParts(2), 2, 0) = 0 Then
                     MsgBox("Error: Invalid Nominal Type or code", MsgBoxStyle.Exclamation)
                     Return False
@@ -631,9 +631,9 @@ Public Class SolrifenTextBoxMultilineTablet
             ' part makes CInt throw, and the check is skipped. View-only codes are never prompted.
             If m_SolrifenDataType <> DataType.NominalCodeViewOnly Then
                 If CInt(lNominalCodeParts(3)) < 100 Then
-                    m_SolrifenControl.createrecord("Allowed", "PARAMETERS", "NOMINAL.CONTROLS.ALLOWED", clsSolrifenData.ReadAction.ReadRecord)
+                    m_SolrifenControl.createrecord("Allowed", "PARAMETERS", "NOMINAL.CONTROLS.ALLOWED", clsDmsData.ReadAction.ReadRecord)
                     If m_SolrifenControl.locate("Allowed", lNominalCodeParts(3), 1, 0) = 0 Then
-                        m_SolrifenControl.createrecord("Keywords", "PARAMETERS", "AUTHORITY.NUMBERS", clsSolrifenData.ReadAction.ReadRecord)
+                        m_SolrifenControl.createrecord("Keywords", "PARAMETERS", "AUTHORITY.NUMBERS", clsDmsData.ReadAction.ReadRecord)
                         If Not m_SolrifenControl.get_data("Keywords", 14, 0, 0) = "" Then
                             If Not m_SolrifenControl.InputBox("Authority (14)", "Controlled Nominal Code", True, "", False) = m_SolrifenControl.get_data("Keywords", 14, 0, 0) Then
                                 MsgBox("Error: Invalid Authority Number!", MsgBoxStyle.Exclamation, "Nominal Code")
@@ -726,7 +726,7 @@ Public Class SolrifenTextBoxMultilineTablet
                 ' compared with the user's company, so branch 3 is read from field 4. A
                 ' non-numeric branch makes CInt throw and lands in the catch as an invalid branch.
                 If Not m_SolrifenControl.RecordExists("int*tmpbranch*" & Me.Name) Then
-                    m_SolrifenControl.createrecord("int*tmpbranch*" & Me.Name, "PARAMETERS", "BRANCHES.ALL", clsSolrifenData.ReadAction.ReadRecord)
+                    m_SolrifenControl.createrecord("int*tmpbranch*" & Me.Name, "PARAMETERS", "BRANCHES.ALL", clsDmsData.ReadAction.ReadRecord)
                 End If
 
                 '*** Check User has rights ***
@@ -748,7 +748,7 @@ Public Class SolrifenTextBoxMultilineTablet
                 '*** if cross company ***
                 If Not m_SolrifenControl.get_data("int*tmpbranch*" & Me.Name, CInt(BranchNo) + 1, 2, 0) = localSolrifenUser.CompanyNo Then
                     '*** Check user has cross company rights
-                    If Not m_SolrifenControl.RecordExists("Staff") Then m_SolrifenControl.createrecord("Staff", "STAFF", localSolrifenUser.StaffNo, clsSolrifenData.ReadAction.ReadRecord)
+                    If Not m_SolrifenControl.RecordExists("Staff") Then m_SolrifenControl.createrecord("Staff", "STAFF", localSolrifenUser.StaffNo, clsDmsData.ReadAction.ReadRecord)
                     ' The staff record is read once and reused. The branch must be found in field
                     ' 12, value 1 of it, or the posting is refused before the user is asked to
                     ' confirm.

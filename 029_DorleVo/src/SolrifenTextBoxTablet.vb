@@ -1,8 +1,8 @@
 Imports EASendMail
 
-Public Class SolrifenTextBoxTablet
+Public Class DmsTextBoxTablet
     Inherits UserControl
-    Implements ISolrifenControl
+    Implements IDmsControl
 
     Enum DataType As Integer
         Text = 0
@@ -22,7 +22,7 @@ Public Class SolrifenTextBoxTablet
     Private m_Vmc As Integer
     Private m_Svmc As Integer
     Private m_SolrifenDataType As DataType
-    Private WithEvents m_SolrifenControl As clsSolrifenData
+    Private WithEvents m_SolrifenControl As clsDmsData
 
 
     Private _dmsuser As UserDetails
@@ -97,7 +97,7 @@ Public Class SolrifenTextBoxTablet
         End Set
     End Property
 
-    Public Property RecordName As String Implements ISolrifenControl.RecordName
+    Public Property RecordName As String
         Get
             RecordName = m_SolrifenRecordName
         End Get
@@ -106,7 +106,7 @@ Public Class SolrifenTextBoxTablet
         End Set
     End Property
 
-    Public Property Amc As Integer Implements ISolrifenControl.Amc
+    Public Property Amc As Integer
         Get
             Amc = m_Amc
         End Get
@@ -115,7 +115,7 @@ Public Class SolrifenTextBoxTablet
         End Set
     End Property
 
-    Public Property Vmc As Integer Implements ISolrifenControl.Vmc
+    Public Property Vmc As Integer
         Get
             Vmc = m_Vmc
         End Get
@@ -124,7 +124,7 @@ Public Class SolrifenTextBoxTablet
         End Set
     End Property
 
-    Public Property Svmc As Integer Implements ISolrifenControl.Svmc
+    Public Property Svmc As Integer
         Get
             Svmc = m_Svmc
         End Get
@@ -134,11 +134,11 @@ Public Class SolrifenTextBoxTablet
     End Property
 
     <System.ComponentModel.Browsable(False)>
-    Public Property SolrifenDataControl As clsSolrifenData Implements ISolrifenControl.SolrifenDataControl
+    Public Property DmsDataControl As clsDmsData Implements IDmsControl.DmsDataControl
         Get
-            SolrifenDataControl = m_SolrifenControl
+            DmsDataControl = m_SolrifenControl
         End Get
-        Set(value As clsSolrifenData)
+        Set(value As clsDmsData)
             ' Nothing is ignored, so once a data source is set it cannot be cleared through this
             ' property.
             If Not IsNothing(value) Then
@@ -147,7 +147,7 @@ Public Class SolrifenTextBoxTablet
         End Set
     End Property
 
-    Public Overrides Property Text As String Implements ISolrifenControl.Text
+    Public Overrides Property Text As String
         Get
             If Me.DesignMode Then
                 ' In the designer, shows the binding, e.g. "CUST(1,2,0)", instead of record data.
@@ -258,7 +258,7 @@ Public Class SolrifenTextBoxTablet
                                         ' An invalid result only warns, and the number is still
                                         ' saved below.
                                         If nt.Result = uk.co.data8.webservices.mobilevalidation.MobileValidationStatus.Invalid Then
-                                            clsSolrifenData.SolrifenMsgbox("Mobile No " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Mobile No Invalid")
+                                            clsDmsData.DmsMsgbox("Mobile No " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Mobile No Invalid")
                                         End If
                                         MobileValidationProgress = False
                                         Cursor.Current = Cursors.Default
@@ -300,7 +300,7 @@ Public Class SolrifenTextBoxTablet
                                     Console.WriteLine("failed to test email address with the following error:")
                                     ' Any failure, including a connection error, is reported as a
                                     ' possibly invalid address. The address is still saved.
-                                    clsSolrifenData.SolrifenMsgbox("Email Address " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Email Address Invalid")
+                                    clsDmsData.DmsMsgbox("Email Address " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Email Address Invalid")
                                 End Try
                             End If
                             Cursor.Current = Cursors.Default

@@ -6,8 +6,8 @@ Imports System.Drawing
 
 Public Class UploadFile
 
-    Dim _SOLRIFEN As New clsSolrifenData
-    Dim ser As String = _SOLRIFEN.GetSolrifenServerName
+    Dim _SOLRIFEN As New clsDmsData
+    Dim ser As String = _SOLRIFEN.GetDmsServerName
     Sub New()
         ' Dots are stripped because the server name becomes the prefix of every uploaded file name
         ' built in df.

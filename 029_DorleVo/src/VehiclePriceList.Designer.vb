@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class VehiclePriceList
-    Inherits frmSolrifenBase
+    Inherits frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -14,26 +14,26 @@ Partial Class VehiclePriceList
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Button1 As SolrifenButton
+    Friend WithEvents Button1 As DmsButton
     Friend WithEvents Label4 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents QualaVelType21 As QualaVelType
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SolrifenLookup1 As SolrifenLookup
-    Friend WithEvents btnClearMake As SolrifenButton
-    Friend WithEvents rptModelList As SolrifenReport
+    Friend WithEvents SolrifenLookup1 As DmsLookup
+    Friend WithEvents btnClearMake As DmsButton
+    Friend WithEvents rptModelList As DmsReport
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim SolrifenData1 As New DorleVo.clsSolrifenData
+        Dim SolrifenData1 As New DorleVo.clsDmsData
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(VehiclePriceList))
-        Me.Button1 = New DorleVo.SolrifenButton
+        Me.Button1 = New DorleVo.DmsButton
         Me.Label4 = New DevExpress.XtraEditors.LabelControl
-        Me.rptModelList = New DorleVo.SolrifenReport
+        Me.rptModelList = New DorleVo.DmsReport
         Me.QualaVelType21 = New DorleVo.QualaVelType
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl
-        Me.SolrifenLookup1 = New DorleVo.SolrifenLookup
-        Me.btnClearMake = New DorleVo.SolrifenButton
-        Me.BtnBuildVehicleWithCapService = New DorleVo.SolrifenButton
+        Me.SolrifenLookup1 = New DorleVo.DmsLookup
+        Me.btnClearMake = New DorleVo.DmsButton
+        Me.BtnBuildVehicleWithCapService = New DorleVo.DmsButton
         Me.SuspendLayout()
         '
         'StatusBar1
@@ -86,18 +86,18 @@ Partial Class VehiclePriceList
         SolrifenData1.NoEvents = False
         SolrifenData1.OperatingSilent = False
         SolrifenData1.SessionId = ""
-        Me.rptModelList.SolrifenDataControl = SolrifenData1
+        Me.rptModelList.DmsDataControl = SolrifenData1
         Me.rptModelList.ExpandColor = System.Drawing.Color.Black
         Me.rptModelList.ExportInProgress = False
         Me.rptModelList.FetchRowStyles = True
         Me.rptModelList.FilterBar = False
         Me.rptModelList.GroupBar = False
         Me.rptModelList.GroupByCaption = "Right-Click a column header to group by that column"
-        Me.rptModelList.GroupSummary = DorleVo.SolrifenReport.GroupFooterMode.Always
+        Me.rptModelList.GroupSummary = DorleVo.DmsReport.GroupFooterMode.Always
         Me.rptModelList.Heading = "Report"
         Me.rptModelList.Location = New System.Drawing.Point(9, 61)
         Me.rptModelList.LookupDataSource = Nothing
-        Me.rptModelList.MainViewStyle = DorleVo.SolrifenReport.ViewStyles.Grid
+        Me.rptModelList.MainViewStyle = DorleVo.DmsReport.ViewStyles.Grid
         Me.rptModelList.MarqueeStyle = Nothing
         Me.rptModelList.MultiSelect = False
         Me.rptModelList.Name = "rptModelList"
@@ -116,8 +116,8 @@ Partial Class VehiclePriceList
         Me.QualaVelType21.Amc = 1
         Me.QualaVelType21.BackColor = System.Drawing.Color.Transparent
         Me.QualaVelType21.DefaultValue = "0"
-        Me.QualaVelType21.SolrifenDataControl = Nothing
-        Me.QualaVelType21.SolrifenRecordName = "Vehicle"
+        Me.QualaVelType21.DmsDataControl = Nothing
+        Me.QualaVelType21.DmsRecordName = "Vehicle"
         Me.QualaVelType21.Location = New System.Drawing.Point(61, 18)
         Me.QualaVelType21.Name = "QualaVelType21"
         Me.QualaVelType21.Size = New System.Drawing.Size(138, 26)
@@ -139,8 +139,8 @@ Partial Class VehiclePriceList
         Me.SolrifenLookup1.Amc = 1
         Me.SolrifenLookup1.DefaultValue = Nothing
         Me.SolrifenLookup1.Description = Nothing
-        Me.SolrifenLookup1.SolrifenDataControl = Nothing
-        Me.SolrifenLookup1.SolrifenRecordName = "Vehicle"
+        Me.SolrifenLookup1.DmsDataControl = Nothing
+        Me.SolrifenLookup1.DmsRecordName = "Vehicle"
         Me.SolrifenLookup1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenLookup1.IsCompany = False
         Me.SolrifenLookup1.Location = New System.Drawing.Point(283, 18)
@@ -213,5 +213,5 @@ Partial Class VehiclePriceList
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents BtnBuildVehicleWithCapService As SolrifenButton
+    Friend WithEvents BtnBuildVehicleWithCapService As DmsButton
 End Class

@@ -1,5 +1,5 @@
 Public Class VehiclePriceList
-    Inherits frmSolrifenBase
+    Inherits frmDmsBase
 
     Public Sub New()
         MyBase.New()
@@ -8,7 +8,7 @@ Public Class VehiclePriceList
         InitializeComponent()
         ' The type and make controls are bound to the "Vehicle" record, so it must exist before
         ' the form is used.
-        solrifen.createrecord("Vehicle", "PARAMETERS", "JUNK", clsSolrifenData.ReadAction.CreateRecordOnly)
+        dms.createrecord("Vehicle", "PARAMETERS", "JUNK", clsDmsData.ReadAction.CreateRecordOnly)
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub
@@ -48,7 +48,7 @@ Public Class VehiclePriceList
             ' Fields 1 to 8 are joined, each followed by a space, so the result always ends in a
             ' space.
             For a As Integer = 1 To 8
-                s = s & solrifen.get_data("Model", a, 0, 0) & " "
+                s = s & dms.get_data("Model", a, 0, 0) & " "
             Next
             Return s
         End Get
@@ -56,7 +56,7 @@ Public Class VehiclePriceList
 
     Private Sub InitializeLicencedProducts()
         ' This only enables the button. The designer still leaves it invisible.
-        If solrifen.hasLicence("CAP_HPI_NVD") Then
+        If dms.hasLicence("CAP_HPI_NVD") Then
             BtnBuildVehicleWithCapService.Enabled = True
         End If
     End Sub
@@ -68,20 +68,20 @@ Public Class VehiclePriceList
     Private Sub rptModelList_RowSelected(ByVal RowNo As Integer) Handles rptModelList.RowSelected
         Try
             _modelCode = rptModelList.Item(RowNo, 0)
-            solrifen.createrecord("Model", "VEHICLE.MODELS", _modelCode, clsSolrifenData.ReadAction.ReadRecord)
+            dms.createrecord("Model", "VEHICLE.MODELS", _modelCode, clsDmsData.ReadAction.ReadRecord)
             Me.DialogResult = DialogResult.OK
             Me.Close()
 
         Catch ex As Exception
-            frmSolrifenBase.LogError("VehiclePriceList_rptModelList_RowSelected - Error: " & ex.Message)
+            frmDmsBase.LogError("VehiclePriceList_rptModelList_RowSelected - Error: " & ex.Message)
         End Try
     End Sub
 
 
     Private Sub BtnClearMake_Click(sender As Object, e As EventArgs) Handles btnClearMake.Click
         ' Field 10 is the one the make lookup is bound to (Vmc 10).
-        solrifen.set_data("Vehicle", 1, 10, 0, "0")
-        solrifen.set_data("Vehicle", 1, 10, 0, "")
+        dms.set_data("Vehicle", 1, 10, 0, "0")
+        dms.set_data("Vehicle", 1, 10, 0, "")
     End Sub
 
 
@@ -95,8 +95,8 @@ Public Class VehiclePriceList
     Private Async Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Field 9 is the one the type selector is bound to (Vmc 9). The whole Vehicle record goes
         ' to the search as its criteria.
-        _vehicleType = solrifen.get_data("Vehicle", 1, 9, 0)
-        Await rptModelList.PopulateCallAsync("WIN.MODEL.LIST", solrifen.get_record("Vehicle"), False)
+        _vehicleType = dms.get_data("Vehicle", 1, 9, 0)
+        Await rptModelList.PopulateCallAsync("WIN.MODEL.LIST", dms.get_record("Vehicle"), False)
     End Sub
 
 End Class

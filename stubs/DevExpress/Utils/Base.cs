@@ -43,6 +43,21 @@ namespace DevExpress.Utils
 	{
 		public AppearanceObject() { }
 		public AppearanceObject(string name) { }
+		public AppearanceObject(AppearanceObject source) { if (source != null) Assign(source); }
+		public Brush GetForeBrush(Drawing.GraphicsCache cache) => cache.GetSolidBrush(ForeColor.IsEmpty ? SystemColors.ControlText : ForeColor);
+		public Brush GetBackBrush(Drawing.GraphicsCache cache) => cache.GetSolidBrush(BackColor);
+		/// <summary>String format of the text options (alignment, wrapping, trimming).</summary>
+		public StringFormat GetStringFormat()
+		{
+			var f = new StringFormat();
+			f.Alignment = TextOptions.HAlignment == HorzAlignment.Center ? StringAlignment.Center : TextOptions.HAlignment == HorzAlignment.Far ? StringAlignment.Far : StringAlignment.Near;
+			f.LineAlignment = TextOptions.VAlignment == VertAlignment.Top ? StringAlignment.Near : TextOptions.VAlignment == VertAlignment.Bottom ? StringAlignment.Far : StringAlignment.Center;
+			if (TextOptions.WordWrap != WordWrap.Wrap) f.FormatFlags |= StringFormatFlags.NoWrap;
+			if (TextOptions.Trimming == Trimming.EllipsisCharacter) f.Trimming = StringTrimming.EllipsisCharacter;
+			else if (TextOptions.Trimming == Trimming.Word) f.Trimming = StringTrimming.Word;
+			else if (TextOptions.Trimming == Trimming.None) f.Trimming = StringTrimming.None;
+			return f;
+		}
 		public Font Font { get; set; }
 		public Color BackColor { get; set; }
 		public Color BackColor2 { get; set; }
@@ -50,6 +65,8 @@ namespace DevExpress.Utils
 		public Color BorderColor { get; set; }
 		public Image Image { get; set; }
 		public System.Drawing.Drawing2D.LinearGradientMode GradientMode { get; set; }
+		public FontStyle FontStyleDelta { get; set; }
+		public float FontSizeDelta { get; set; }
 		public AppearanceOptions Options { get; } = new AppearanceOptions();
 		public TextOptions TextOptions { get; } = new TextOptions();
 		public Font GetFont() => Font ?? Control.DefaultFont;

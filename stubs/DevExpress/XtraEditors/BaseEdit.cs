@@ -60,7 +60,20 @@ namespace DevExpress.XtraEditors
 		public BaseEdit() { }
 		protected virtual RepositoryItem CreateRepositoryItem() => new RepositoryItem();
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
-		public RepositoryItem Properties { get { if (properties == null) { properties = CreateRepositoryItem(); properties.OwnerEdit = this; } return properties; } }
+		public RepositoryItem Properties
+		{
+			get
+			{
+				if (properties == null)
+				{
+					// A registered editor name gives the repository item type, as the editor's own registration says.
+					var info = Registrator.EditorRegistrationInfo.Default.Editors[EditorTypeName];
+					properties = info?.PropertiesType != null ? (RepositoryItem)Activator.CreateInstance(info.PropertiesType) : CreateRepositoryItem();
+					properties.OwnerEdit = this;
+				}
+				return properties;
+			}
+		}
 		public virtual string EditorTypeName => GetType().Name;
 		public override AppearanceObject Appearance => Properties.Appearance;
 		public override BorderStyles BorderStyle { get => Properties.BorderStyle; set => Properties.BorderStyle = value; }
@@ -139,7 +152,9 @@ namespace DevExpress.XtraEditors
 		protected readonly TextBoxMaskBox box;
 		public TextEdit()
 		{
-			box = new TextBoxMaskBox { Dock = DockStyle.Fill, BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle };
+			box = CreateMaskBoxInstance();
+			box.Dock = DockStyle.Fill;
+			box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
 			box.TextChanged += (s, e) => SetValueFromControl(box.Text);
 			box.KeyDown += (s, e) => OnKeyDown(e);
 			box.KeyPress += (s, e) => OnKeyPress(e);
@@ -158,6 +173,7 @@ namespace DevExpress.XtraEditors
 		protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemTextEdit();
 		public new RepositoryItemTextEdit Properties => (RepositoryItemTextEdit)base.Properties;
 		public TextBoxMaskBox MaskBox => box;
+		protected virtual TextBoxMaskBox CreateMaskBoxInstance() => new TextBoxMaskBox(this);
 		public override string Text { get => box.Text; set => box.Text = value ?? ""; }
 		protected override void UpdateControl() { box.Text = Properties.GetDisplayText(EditValue); }
 		protected internal override void OnPropertiesChanged()
@@ -189,7 +205,12 @@ namespace DevExpress.XtraEditors
 	}
 
 	/// <summary>The text box inside a TextEdit.</summary>
-	public class TextBoxMaskBox : TextBox { }
+	public class TextBoxMaskBox : TextBox
+	{
+		public TextBoxMaskBox() { }
+		public TextBoxMaskBox(TextEdit owner) { OwnerEdit = owner; }
+		public TextEdit OwnerEdit { get; }
+	}
 
 	public class ConvertEditValueEventArgs : EventArgs
 	{

@@ -59,7 +59,6 @@ namespace DevExpress.XtraGrid.Columns
 		public GridColumnSummaryItem SummaryItem => Summary.Count > 0 ? Summary[0] : AddSummary();
 		GridColumnSummaryItem AddSummary() { var s = new GridColumnSummaryItem(); Summary.Add(s); return s; }
 		public GridColumnImageOptions ImageOptions { get; } = new GridColumnImageOptions();
-		public DevExpress.XtraGrid.Views.Base.ViewColumnFilterInfo FilterInfo { get; set; }
 		public void BestFit() { }
 	}
 	public class GridColumnImageOptions : ImageOptions { }
@@ -104,6 +103,13 @@ namespace DevExpress.XtraGrid.Columns
 	public enum ColumnFilterMode { Value, DisplayText }
 	public enum FixedStyle { None, Left, Right }
 
+	public class ColumnFilterInfo
+	{
+		public ColumnFilterInfo(string filterString, string displayText) { FilterString = filterString; DisplayText = displayText; }
+		public string FilterString { get; }
+		public string DisplayText { get; }
+	}
+
 	public class GridColumnSortInfo
 	{
 		public GridColumnSortInfo() { }
@@ -111,6 +117,13 @@ namespace DevExpress.XtraGrid.Columns
 		public GridColumn Column { get; set; }
 		public DevExpress.Data.ColumnSortOrder SortOrder { get; set; }
 	}
+	public class ColumnFilterInfo
+	{
+		public ColumnFilterInfo(string filterString, string displayText) { FilterString = filterString; DisplayText = displayText; }
+		public string FilterString { get; }
+		public string DisplayText { get; }
+	}
+
 	public class GridColumnSortInfoCollection : List<GridColumnSortInfo>
 	{
 		public void ClearAndAddRange(GridColumnSortInfo[] sortInfos) { ClearAndAddRange(sortInfos, 0); }

@@ -55,7 +55,7 @@ namespace DevExpress.XtraGrid.Views.Layout
 	}
 	public class LayoutViewCard : DevExpress.XtraLayout.LayoutControlGroup
 	{
-		public DevExpress.XtraEditors.ButtonPanel.GroupElementLocation HeaderButtonsLocation { get; set; }
+		public DevExpress.Utils.GroupElementLocation HeaderButtonsLocation { get; set; }
 	}
 	public enum LayoutViewMode { SingleRecord, Row, Column, MultiRow, MultiColumn, Carousel }
 	public enum CardsAlignment { Near, Center, Far }

@@ -8,6 +8,7 @@ using System.IO;
 using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
+using DevExpress.XtraEditors;
 using DevExpress.XtraGrid.Columns;
 
 namespace DevExpress.XtraGrid.Views.Base
@@ -45,25 +46,23 @@ namespace DevExpress.XtraGrid.Views.Base
 		public event EventHandler DoubleClick;
 		public event KeyEventHandler KeyDown;
 		public event KeyEventHandler KeyUp;
-		public event KeyPressEventHandler KeyPress;
 		public event MouseEventHandler MouseDown;
 		public event MouseEventHandler MouseUp;
 		public event MouseEventHandler MouseMove;
-		public event EventHandler DataSourceChanged;
 
 		DataGridView attached;
 		internal virtual void Attach()
 		{
 			attached = grid.Grid;
 			attached.Click += OnGridClick; attached.DoubleClick += OnGridDoubleClick;
-			attached.KeyDown += OnGridKeyDown; attached.KeyUp += OnGridKeyUp; attached.KeyPress += OnGridKeyPress;
+			attached.KeyDown += OnGridKeyDown; attached.KeyUp += OnGridKeyUp;
 			attached.MouseDown += OnGridMouseDown; attached.MouseUp += OnGridMouseUp; attached.MouseMove += OnGridMouseMove;
 		}
 		internal virtual void Detach()
 		{
 			if (attached == null) return;
 			attached.Click -= OnGridClick; attached.DoubleClick -= OnGridDoubleClick;
-			attached.KeyDown -= OnGridKeyDown; attached.KeyUp -= OnGridKeyUp; attached.KeyPress -= OnGridKeyPress;
+			attached.KeyDown -= OnGridKeyDown; attached.KeyUp -= OnGridKeyUp;
 			attached.MouseDown -= OnGridMouseDown; attached.MouseUp -= OnGridMouseUp; attached.MouseMove -= OnGridMouseMove;
 			attached = null;
 		}
@@ -71,11 +70,9 @@ namespace DevExpress.XtraGrid.Views.Base
 		void OnGridDoubleClick(object s, EventArgs e) { DoubleClick?.Invoke(this, e is MouseEventArgs m ? new DevExpress.Utils.DXMouseEventArgs(m.Button, m.Clicks, m.X, m.Y, m.Delta) : e); }
 		void OnGridKeyDown(object s, KeyEventArgs e) { KeyDown?.Invoke(this, e); }
 		void OnGridKeyUp(object s, KeyEventArgs e) { KeyUp?.Invoke(this, e); }
-		void OnGridKeyPress(object s, KeyPressEventArgs e) { KeyPress?.Invoke(this, e); }
 		void OnGridMouseDown(object s, MouseEventArgs e) { MouseDown?.Invoke(this, e); }
 		void OnGridMouseUp(object s, MouseEventArgs e) { MouseUp?.Invoke(this, e); }
 		void OnGridMouseMove(object s, MouseEventArgs e) { MouseMove?.Invoke(this, e); }
-		internal void RaiseDataSourceChanged() { DataSourceChanged?.Invoke(this, EventArgs.Empty); }
 	}
 
 	/// <summary>A view with columns: row handles are positions in the control's binding list.</summary>
@@ -93,10 +90,15 @@ namespace DevExpress.XtraGrid.Views.Base
 		public ColumnViewOptionsFind OptionsFind { get; } = new ColumnViewOptionsFind();
 		public ViewPrintOptionsBase OptionsPrint { get; } = new ViewPrintOptionsBase();
 		public GridFormatRuleCollection FormatRules { get; } = new GridFormatRuleCollection();
-		public string ActiveFilterString { get; set; } = "";
+		string filter = "";
+		public string ActiveFilterString
+		{
+			get => filter;
+			set { filter = value ?? ""; ApplyFilter(); RaiseColumnFilterChanged(); }
+		}
+		internal void ApplyFilter() { if (B == null || GridControl.MainView != this) return; try { B.Filter = ActiveFilterEnabled && filter != "" ? filter : null; } catch (Exception) { B.Filter = null; } }
 		public bool ActiveFilterEnabled { get; set; } = true;
-		public object ActiveFilterCriteria { get; set; }
-		public DevExpress.Data.Filtering.CriteriaOperator ActiveFilter { get; set; }
+		public ViewFilter ActiveFilter => new ViewFilter(this);
 		public bool ShowButtonMode { get; set; }
 		public GridColumn FocusedColumn
 		{
@@ -106,8 +108,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		public object FocusedValue => FocusedColumn == null ? null : GetFocusedRowCellValue(FocusedColumn);
 		public object EditingValue { get => grid?.Grid.CurrentCell?.EditedFormattedValue; set { if (grid?.Grid.CurrentCell != null) grid.Grid.CurrentCell.Value = value; } }
 		public bool IsEditing => grid != null && grid.Grid.IsCurrentCellInEditMode;
-		public BaseEdit ActiveEditor => null;
-		public BaseEdit ActiveEditorAsBase => null;
 
 		GridControl grid => GridControl;
 		BindingSource B => GridControl?.Binding;
@@ -257,20 +257,13 @@ namespace DevExpress.XtraGrid.Views.Base
 		public event FocusedRowChangedEventHandler FocusedRowChanged;
 		public event FocusedColumnChangedEventHandler FocusedColumnChanged;
 		public event CellValueChangedEventHandler CellValueChanged;
-		public event CellValueChangedEventHandler CellValueChanging;
 		public event EventHandler ColumnFilterChanged;
 		public event EventHandler StartSorting;
 		public event EventHandler EndSorting;
 		public event DevExpress.Data.SelectionChangedEventHandler SelectionChanged;
 		public event CustomColumnDisplayTextEventHandler CustomColumnDisplayText;
 		public event CustomColumnDataEventHandler CustomUnboundColumnData;
-		public event CancelEventHandler ShowingEditor;
-		public event EventHandler ShownEditor;
-		public event EventHandler HiddenEditor;
-		public event ValidateRowEventHandler ValidateRow;
-		public event DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventHandler ValidatingEditor;
 		public event DragObjectStartEventHandler DragObjectStart;
-		public event EventHandler Layout;
 		protected void OnCellValueChanged(CellValueChangedEventArgs e) { CellValueChanged?.Invoke(this, e); }
 		internal void RaiseColumnFilterChanged() { ColumnFilterChanged?.Invoke(this, EventArgs.Empty); }
 
@@ -283,8 +276,8 @@ namespace DevExpress.XtraGrid.Views.Base
 			GridControl.Binding.PositionChanged += OnPositionChanged;
 			GridControl.Binding.ListChanged += OnListChanged;
 			g.CellValueChanged += OnCellValueChanged; g.SelectionChanged += OnSelectionChanged; g.CellFormatting += OnCellFormatting;
-			g.CellBeginEdit += OnCellBeginEdit; g.CellEndEdit += OnCellEndEdit; g.CurrentCellChanged += OnCurrentCellChanged;
-			g.CellMouseClick += OnCellMouseClick; g.CellMouseDoubleClick += OnCellMouseDoubleClick; g.RowValidating += OnRowValidating;
+			g.CurrentCellChanged += OnCurrentCellChanged;
+			g.CellMouseClick += OnCellMouseClick; g.CellMouseDoubleClick += OnCellMouseDoubleClick;
 			g.DataError += OnDataError; g.CurrentCellDirtyStateChanged += OnDirty; g.ColumnHeaderMouseClick += OnHeaderClick;
 		}
 		internal override void Detach()
@@ -295,8 +288,8 @@ namespace DevExpress.XtraGrid.Views.Base
 			GridControl.Binding.PositionChanged -= OnPositionChanged;
 			GridControl.Binding.ListChanged -= OnListChanged;
 			g.CellValueChanged -= OnCellValueChanged; g.SelectionChanged -= OnSelectionChanged; g.CellFormatting -= OnCellFormatting;
-			g.CellBeginEdit -= OnCellBeginEdit; g.CellEndEdit -= OnCellEndEdit; g.CurrentCellChanged -= OnCurrentCellChanged;
-			g.CellMouseClick -= OnCellMouseClick; g.CellMouseDoubleClick -= OnCellMouseDoubleClick; g.RowValidating -= OnRowValidating;
+			g.CurrentCellChanged -= OnCurrentCellChanged;
+			g.CellMouseClick -= OnCellMouseClick; g.CellMouseDoubleClick -= OnCellMouseDoubleClick;
 			g.DataError -= OnDataError; g.CurrentCellDirtyStateChanged -= OnDirty; g.ColumnHeaderMouseClick -= OnHeaderClick;
 		}
 		void OnPositionChanged(object s, EventArgs e)
@@ -309,7 +302,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		}
 		void OnListChanged(object s, ListChangedEventArgs e)
 		{
-			if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.PropertyDescriptorChanged) { prevRow = GridControl.InvalidRowHandle; RaiseDataSourceChanged(); OnPositionChanged(s, e); }
+			if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.PropertyDescriptorChanged) { prevRow = GridControl.InvalidRowHandle; OnPositionChanged(s, e); }
 		}
 		GridColumn ColumnAt(int index) => index >= 0 && index < GridControl.Grid.Columns.Count ? GridControl.Grid.Columns[index].Tag as GridColumn : null;
 		void OnCellValueChanged(object s, DataGridViewCellEventArgs e)
@@ -329,22 +322,6 @@ namespace DevExpress.XtraGrid.Views.Base
 			var a = new FocusedColumnChangedEventArgs(lastFocusedColumn, c);
 			lastFocusedColumn = c;
 			FocusedColumnChanged?.Invoke(this, a);
-		}
-		void OnCellBeginEdit(object s, DataGridViewCellCancelEventArgs e)
-		{
-			var a = new CancelEventArgs();
-			ShowingEditor?.Invoke(this, a);
-			e.Cancel = a.Cancel;
-			if (!a.Cancel) ShownEditor?.Invoke(this, EventArgs.Empty);
-		}
-		void OnCellEndEdit(object s, DataGridViewCellEventArgs e) { HiddenEditor?.Invoke(this, EventArgs.Empty); }
-		void OnRowValidating(object s, DataGridViewCellCancelEventArgs e)
-		{
-			if (ValidateRow == null || e.RowIndex < 0 || !GridControl.Grid.IsCurrentRowDirty) return;
-			var a = new ValidateRowEventArgs(e.RowIndex, GetRow(e.RowIndex));
-			ValidateRow(this, a);
-			e.Cancel = !a.Valid;
-			if (!a.Valid && !string.IsNullOrEmpty(a.ErrorText)) MessageBox.Show(a.ErrorText);
 		}
 		void OnHeaderClick(object s, DataGridViewCellMouseEventArgs e) { StartSorting?.Invoke(this, EventArgs.Empty); EndSorting?.Invoke(this, EventArgs.Empty); }
 		void OnCellMouseClick(object s, DataGridViewCellMouseEventArgs e) { if (e.RowIndex >= 0) OnRowClicked(e.RowIndex, ColumnAt(e.ColumnIndex), e, 1); }
@@ -412,6 +389,7 @@ namespace DevExpress.XtraGrid.Views.Base
 			g.ColumnHeadersVisible = ShowHeaders;
 			g.RowHeadersVisible = ShowIndicator;
 			g.MultiSelect = MultiSelect;
+			ApplyFilter();
 		}
 
 		internal void ExportToCsv(string filePath)
@@ -424,6 +402,26 @@ namespace DevExpress.XtraGrid.Views.Base
 			}
 		}
 		static string Quote(string s) => "\"" + (s ?? "").Replace("\"", "\"\"") + "\"";
+	}
+
+	public class ViewColumnFilterInfo
+	{
+		public ViewColumnFilterInfo(GridColumn column, ColumnFilterInfo filter) { Column = column; Filter = filter; }
+		public GridColumn Column { get; }
+		public ColumnFilterInfo Filter { get; }
+	}
+	/// <summary>The view's filter as a list of column filters, kept as its ActiveFilterString (ANDed).</summary>
+	public class ViewFilter
+	{
+		readonly ColumnView view;
+		internal ViewFilter(ColumnView view) { this.view = view; }
+		public void Add(ViewColumnFilterInfo filterInfo)
+		{
+			var f = filterInfo?.Filter?.FilterString;
+			if (string.IsNullOrEmpty(f)) return;
+			view.ActiveFilterString = view.ActiveFilterString == "" ? f : "(" + view.ActiveFilterString + ") AND (" + f + ")";
+		}
+		public void Clear() { view.ActiveFilterString = ""; }
 	}
 
 	// ---- options ----
@@ -510,15 +508,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		public bool IsSetData => !IsGetData;
 	}
 	public delegate void CustomColumnDataEventHandler(object sender, CustomColumnDataEventArgs e);
-	public class ValidateRowEventArgs : EventArgs
-	{
-		public ValidateRowEventArgs(int rowHandle, object row) { RowHandle = rowHandle; Row = row; }
-		public int RowHandle { get; }
-		public object Row { get; }
-		public bool Valid { get; set; } = true;
-		public string ErrorText { get; set; }
-	}
-	public delegate void ValidateRowEventHandler(object sender, ValidateRowEventArgs e);
 	public class DragObjectStartEventArgs : EventArgs
 	{
 		public object DragObject { get; set; }
