@@ -22,7 +22,7 @@ Partial Public Class frmDmsBaseMaster
     Public Shared clientVer As Version
     Protected Shared AppLog As New DorleVo.DmsApplicationLogging
     Public isPopulateTabs As Boolean = True
-    Public dms As clsDmsData         '=The NavigatorClass 
+    Public dms As DorleVo.clsDmsData         '=The NavigatorClass 
     ''' <summary>
     ''' Shared across every form instance, so one user object serves the whole application.
     ''' </summary>
@@ -384,7 +384,7 @@ Partial Public Class frmDmsBaseMaster
         ' The accordion element's Tag must hold a Form; any other value makes the cast throw.
         Dim f As Form = CType(CType(sender, DevExpress.XtraBars.Navigation.AccordionControlElement).Tag, Form)
 
-        If (f.WindowState = FormWindowState.Minimized) Then f.Restore()
+        If (f.WindowState = FormWindowState.Minimized) Then Global.Extensions.Extensions.Restore(f)
         f.BringToFront()
         f = Nothing
 

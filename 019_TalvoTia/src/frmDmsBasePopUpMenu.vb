@@ -17,7 +17,7 @@ Imports DmsObjects
 Public Class frmDmsBasePopUpMenu
     Public Shared clientVer As System.Version
     Public isPopulateTabs As Boolean = True
-    Public dms As clsDmsData
+    Public dms As DorleVo.clsDmsData
     Protected Shared WithEvents dmsuser As DmsObjects.User
     Protected tab As NavTabControl
     Protected XtraTabPage As DevExpress.XtraTab.XtraTabPage
@@ -66,7 +66,7 @@ Public Class frmDmsBasePopUpMenu
         If LicenseManager.UsageMode = LicenseUsageMode.Runtime Then
             InitializeTooltip()
             InitializeSessionTooltip()
-            dms = New clsDmsData()
+            dms = New DorleVo.clsDmsData()
             Control.CheckForIllegalCrossThreadCalls = False
         End If
         ' These calls run in the designer as well, and they run again each time a form is
@@ -296,7 +296,7 @@ Public Class frmDmsBasePopUpMenu
     Public Sub WriteDiagnostics(Text As String, Optional NavEx As DorleVo.DmsNavigatorException = Nothing)
         Try
             If IsNothing(_logger) Then Return
-            _logger.LogEntry(Text, ApplicationLogLevel.Detail)
+            _logger.LogEntry(Text, ApplicationLogLevel.Debug)
         Catch ex As Exception
             'throw away
         End Try
@@ -751,7 +751,7 @@ Public Class frmDmsBasePopUpMenu
     Private Sub tbBranchNo_DoubleClick(sender As Object, e As EventArgs) Handles tbBranchNo.DoubleClick
         Try
             'Changes current branch and closes all windows
-            If clsDmsData.DmsMsgbox("All windows will be close. Do you want to continue?", vbYesNo, "Change Branch") = vbYes Then
+            If DorleVo.clsDmsData.DmsMsgbox("All windows will be close. Do you want to continue?", vbYesNo, "Change Branch") = vbYes Then
                 ' The list built here includes this menu form itself, because it is not excluded
                 ' by name.
                 GetActiveForms()

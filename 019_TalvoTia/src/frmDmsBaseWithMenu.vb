@@ -31,12 +31,12 @@ Public Class frmDmsBaseWithMenu
 
     Public isPopulateTabs As Boolean = True
 
-    Public dms As clsDmsData
+    Public dms As DorleVo.clsDmsData
     ''' <summary>
     ''' Shared by every form built on this class. The user logged in by the first form is reused,
     ''' and Load only creates a new User when User.Initialised is false or none exists yet.
     ''' </summary>
-    Protected Shared WithEvents dmsuser As User
+    Protected Shared WithEvents dmsuser As DmsObjects.User
     Protected Shared AppLog As New DmsApplicationLogging
 
     Protected tab As DorleVo.NavTabControl
@@ -94,7 +94,7 @@ Public Class frmDmsBaseWithMenu
         If LicenseManager.UsageMode = LicenseUsageMode.Runtime Then
             InitializeTooltip()
             InitializeSessionTooltip()
-            dms = New clsDmsData()
+            dms = New DorleVo.clsDmsData()
             ' This turns off the check that throws when a control is touched from a thread other
             ' than the one that created it.
             CheckForIllegalCrossThreadCalls = False
@@ -481,7 +481,7 @@ Public Class frmDmsBaseWithMenu
 
         ' Need to un-minimize frame if it is minimized
         If frm.WindowState = FormWindowState.Minimized Then
-            frm.Restore()
+            Global.Extensions.Extensions.Restore(frm)
         End If
 
         frm.BringToFront()
@@ -660,8 +660,8 @@ Public Class frmDmsBaseWithMenu
         DmsUserInterfaceEnhancements1.Start(Me)
 
         'Login, build menu and initialise session if not already
-        If Not User.Initialised Or IsNothing(dmsuser) Then
-            dmsuser = New User(ServerForm)
+        If Not DmsObjects.User.Initialised Or IsNothing(dmsuser) Then
+            dmsuser = New DmsObjects.User(ServerForm)
         End If
 
         Me.Hide()
@@ -722,7 +722,7 @@ Public Class frmDmsBaseWithMenu
                 ' PrevForm wins over LastForm when both are set.
                 If Not prevForm Is Nothing Then   ' Just restore (unminimise) if minimised.
                     form = prevForm
-                    form.Restore()
+                    Global.Extensions.Extensions.Restore(form)
                     form.BringToFront()
                 Else
                     form = lastForm.ParentForm
@@ -732,7 +732,7 @@ Public Class frmDmsBaseWithMenu
                         If form.FormBorderStyle = FormBorderStyle.Sizable Then
                             form.WindowState = FormWindowState.Maximized
                         Else
-                            form.Restore()
+                            Global.Extensions.Extensions.Restore(form)
                         End If
 
                         form.BringToFront()
@@ -740,7 +740,7 @@ Public Class frmDmsBaseWithMenu
                         If lastForm.FormBorderStyle = FormBorderStyle.Sizable Then
                             lastForm.WindowState = FormWindowState.Maximized
                         Else
-                            lastForm.Restore()
+                            Global.Extensions.Extensions.Restore(lastForm)
                         End If
                         lastForm.BringToFront()
                     End If
@@ -905,9 +905,9 @@ Public Class frmDmsBaseWithMenu
 
             ' Any result other than OK, including closing the dialog, is reported as not saved.
             If form.DialogResult = DialogResult.OK Then
-                XtraMessageBox.Show("Form Helplinks Saved!", "Success", MessageBoxButtons.OK)
+                DevExpress.XtraEditors.XtraMessageBox.Show("Form Helplinks Saved!", "Success", MessageBoxButtons.OK)
             Else
-                XtraMessageBox.Show("Form Helplinks Not Saved!", "Error", MessageBoxButtons.OK)
+                DevExpress.XtraEditors.XtraMessageBox.Show("Form Helplinks Not Saved!", "Error", MessageBoxButtons.OK)
             End If
         End Using
     End Sub

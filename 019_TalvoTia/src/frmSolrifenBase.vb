@@ -482,7 +482,7 @@ Public Class frmDmsBase
             If IsNothing(_logger) Then
                 Exit Sub
             End If
-            _logger.LogEntry(Text, ApplicationLogLevel.Trace)
+            _logger.LogEntry(Text, ApplicationLogLevel.Debug)
         Catch
         End Try
     End Sub
@@ -526,7 +526,7 @@ Public Class frmDmsBase
         ' sender must be an AccordionControlElement whose Tag holds the form to show.
         Dim frm As Form = CType(CType(sender, DevExpress.XtraBars.Navigation.AccordionControlElement).Tag, Form)
         If frm.WindowState = FormWindowState.Minimized Then
-            frm.Restore()
+            Global.Extensions.Extensions.Restore(frm)
         End If
         frm.BringToFront()
         frm = Nothing

@@ -22,7 +22,7 @@ Imports Extensions
 Public Class UpdaterHelper
     Private Shared ReadOnly logger As Logger = LogManager.GetLogger("updaterFileLogger")
 
-    Public Shared Function CheckUpdatesAsync(mainForm As frmSolrifenBaseWithMenu, serverName As String) As Task
+    Public Shared Function CheckUpdatesAsync(mainForm As frmDmsBaseWithMenu, serverName As String) As Task
         Return CheckUpdates(mainForm, serverName)
     End Function
 
@@ -100,7 +100,7 @@ Public Class UpdaterHelper
         Implements INavigatorAppService
         Private Shared _sessionSettings As InnerSettings
         Private _restartCallBack As Action
-        Private _MainForm As frmSolrifenBaseWithMenu
+        Private _MainForm As frmDmsBaseWithMenu
         Private _ServerVersionAPIAddress As String
         Private _ServerName As String
 
@@ -113,7 +113,7 @@ Public Class UpdaterHelper
             Public ServerVersion As String
         End Class
 
-        Public Sub New(mainForm As frmSolrifenBaseWithMenu, serverName As String, serverVersionAPIAddress As String)
+        Public Sub New(mainForm As frmDmsBaseWithMenu, serverName As String, serverVersionAPIAddress As String)
             _MainForm = mainForm
             _ServerVersionAPIAddress = serverVersionAPIAddress
             _ServerName = serverName
@@ -176,7 +176,7 @@ Public Class UpdaterHelper
         End Sub
     End Class
 
-    Private Shared Async Function CheckUpdates(mainForm As frmSolrifenBaseWithMenu, serverName As String) As Task
+    Private Shared Async Function CheckUpdates(mainForm As frmDmsBaseWithMenu, serverName As String) As Task
         Try
             logger?.Info($"Checking for updates ...")
             UpdaterHelper.Initialize()

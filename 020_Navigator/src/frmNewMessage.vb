@@ -16,7 +16,7 @@ Public Class frmNewMessage
 
         Dim sMem As String
         sMem = DmsApplicationLogging.ProcessMemory()
-        Me.LogMemberEvents("TalvoTia.frmDmsBase", "_Load()", "Memory in use: " & sMem)
+        Me.LogMemberEvents("TalvoTia.frmDmsBase", "_Load()", {"Memory in use: " & sMem})
 
     End Sub
 

@@ -2,6 +2,7 @@ using System;
 using System.CodeDom.Compiler;
 using System.ServiceModel;
 using System.Threading.Tasks;
+using Navigator.Packages.VehicleValuation.Cap.ConnectedServices.CapSoapService;
 
 namespace CapHpiValuationServiceReference
 {

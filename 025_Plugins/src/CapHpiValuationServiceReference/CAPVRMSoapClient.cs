@@ -1,3 +1,5 @@
+using Navigator.Packages.VehicleValuation.Cap.ConnectedServices.CapSoapService;
+
 namespace CapHpiValuationServiceReference {
     
     

@@ -6,7 +6,6 @@ using System.Drawing;
 namespace DevExpress.LookAndFeel
 {
 	public enum LookAndFeelStyle { Flat, UltraFlat, Style3D, Office2003, WindowsXP, Skin }
-	public enum TouchUIMode { Default, True, False }
 
 	/// <summary>Skin/style settings of a control or the application (kept, not drawn).</summary>
 	public class UserLookAndFeel
@@ -21,7 +20,7 @@ namespace DevExpress.LookAndFeel
 		public string SkinName { get => skinName ?? (this == Default ? "DevExpress Style" : Default.SkinName); set { skinName = value; StyleChanged?.Invoke(this, EventArgs.Empty); } }
 		public Color SkinMaskColor { get; set; }
 		public Color SkinMaskColor2 { get; set; }
-		public TouchUIMode TouchUIMode { get; set; }
+		public Utils.DefaultBoolean TouchUIMode { get; set; } = Utils.DefaultBoolean.Default;
 		public float TouchScaleFactor { get; set; } = 1f;
 		public UserLookAndFeel ActiveLookAndFeel => UseDefaultLookAndFeel && this != Default ? Default : this;
 		public string ActiveSkinName => ActiveLookAndFeel.SkinName;

@@ -50,7 +50,6 @@ namespace DevExpress.Utils
 		public static Font DefaultFont { get; set; } = Control.DefaultFont;
 		public static Font DefaultMenuFont { get; set; }
 		public static DefaultBoolean AllowDpiScale { get; set; }
-		public static TouchUIMode TouchUIMode { get; set; }
 		public static float TouchScaleFactor { get; set; } = 1f;
 		public static void SetPerMonitorDpiAware() { }
 		public static void SetDPIAware() { }
@@ -58,7 +57,6 @@ namespace DevExpress.Utils
 		public static void ForceDirectXPaint() { }
 		public static void ForceGDIPlusPaint() { }
 	}
-	public enum TouchUIMode { Default, True, False }
 
 	/// <summary>Keeps and switches the layouts of a target control (transition kept, not animated).</summary>
 	public class WorkspaceManager : Component
@@ -260,5 +258,14 @@ namespace DevExpress.Utils.Layout
 		public TablePanelEntityStyle Style { get; set; }
 		public float Width { get; set; }
 		public bool Visible { get; set; } = true;
+	}
+}
+
+namespace DevExpress.Utils.TouchHelpers
+{
+	/// <summary>Whether the on-screen keyboard comes up for text input (kept; there is none here).</summary>
+	public static class TouchKeyboardSupport
+	{
+		public static bool EnableTouchKeyboard { get; set; }
 	}
 }

@@ -6,6 +6,7 @@ using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
+using R = DevExpress.XtraBars.Ribbon;
 
 namespace DevExpress.XtraBars
 {
@@ -97,7 +98,7 @@ namespace DevExpress.XtraBars
 		public Guid CategoryGuid { get; set; }
 		public BarManagerCategory Category { get; set; }
 		public BarItemPaintStyle PaintStyle { get; set; }
-		public Ribbon.RibbonItemStyles RibbonStyle { get; set; } = Ribbon.RibbonItemStyles.All;
+		public R.RibbonItemStyles RibbonStyle { get; set; } = R.RibbonItemStyles.All;
 		public BarItemLinkAlignment Alignment { get; set; }
 		public bool CausesValidation { get; set; }
 		public bool AllowRightClickInMenu { get; set; } = true;
@@ -111,7 +112,7 @@ namespace DevExpress.XtraBars
 		public AppearanceObject Appearance => ItemAppearance.Normal;
 		public Font Font { get => ItemAppearance.Normal.Font; set => ItemAppearance.SetFont(value); }
 		public BarManager Manager { get; set; }
-		public Ribbon.RibbonControl Ribbon { get; internal set; }
+		public R.RibbonControl Ribbon { get; internal set; }
 		public List<BarItemLink> Links { get; } = new List<BarItemLink>();
 		public bool IsVisible => visibility == BarItemVisibility.Always || visibility == BarItemVisibility.OnlyInRuntime;
 
@@ -365,6 +366,7 @@ namespace DevExpress.XtraBars
 		public XtraEditors.Repository.RepositoryItem Edit { get; set; }
 		public object EditValue { get => editValue; set { if (Equals(editValue, value)) return; editValue = value; UpdateViews(); EditValueChanged?.Invoke(this, EventArgs.Empty); } }
 		public int EditWidth { get; set; }
+		public HorzAlignment CaptionAlignment { get; set; }
 		public int EditHeight { get; set; }
 		public event EventHandler EditValueChanged;
 		public event EventHandler ShowingEditor;
@@ -386,11 +388,11 @@ namespace DevExpress.XtraBars
 	/// <summary>Gallery in a bar: shown as a drop-down of its items; picking one raises GalleryItemClick.</summary>
 	public class RibbonGalleryBarItem : BarItem
 	{
-		public Ribbon.RibbonGalleryItemGallery Gallery { get; } = new Ribbon.RibbonGalleryItemGallery();
-		public event Ribbon.GalleryItemClickEventHandler GalleryItemClick;
-		public event Ribbon.GalleryItemClickEventHandler GalleryItemCheckedChanged;
+		public R.RibbonGalleryItemGallery Gallery { get; } = new R.RibbonGalleryItemGallery();
+		public event R.GalleryItemClickEventHandler GalleryItemClick;
+		public event R.GalleryItemClickEventHandler GalleryItemCheckedChanged;
 		internal override bool ClickFromView(ToolStripItem v) => false;
-		protected virtual void OnGalleryItemClick(Ribbon.GalleryItem item) { }
+		protected virtual void OnGalleryItemClick(R.GalleryItem item) { }
 		protected override ToolStripItem CreateViewCore(BarItemLink link, bool inMenu)
 		{
 			ToolStripDropDownItem v = inMenu ? (ToolStripDropDownItem)new ToolStripMenuItem() : new ToolStripDropDownButton();
@@ -409,7 +411,7 @@ namespace DevExpress.XtraBars
 						{
 							Gallery.RaiseItemClick(item);
 							OnGalleryItemClick(item);
-							var args = new Ribbon.GalleryItemClickEventArgs(Gallery, item);
+							var args = new R.GalleryItemClickEventArgs(Gallery, item);
 							GalleryItemClick?.Invoke(this, args);
 							GalleryItemCheckedChanged?.Invoke(this, args);
 						};
@@ -426,15 +428,15 @@ namespace DevExpress.XtraBars
 		public SkinRibbonGalleryBarItem()
 		{
 			foreach (var group in new[] { "Standard Skins", "Bonus Skins", "Office Skins", "Theme Skins" })
-				Gallery.Groups.Add(new Ribbon.GalleryItemGroup(group));
+				Gallery.Groups.Add(new R.GalleryItemGroup(group));
 			foreach (var name in new[] { "DevExpress Style", "DevExpress Dark Style", "Basic", "Office 2019 White", "Office 2019 Colorful", "The Bezier", "WXI" })
 			{
 				var g = Gallery.Groups[name.StartsWith("Office") ? 2 : name == "The Bezier" || name == "Basic" || name == "WXI" ? 3 : 0];
-				g.Items.Add(new Ribbon.GalleryItem(null, name, "") { Tag = name, Value = name });
+				g.Items.Add(new R.GalleryItem(null, name, "") { Tag = name, Value = name });
 			}
-			Gallery.ItemCheckMode = Ribbon.Gallery.ItemCheckMode.SingleRadio;
+			Gallery.ItemCheckMode = R.Gallery.ItemCheckMode.SingleRadio;
 		}
-		protected override void OnGalleryItemClick(Ribbon.GalleryItem item) => LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(item.Caption);
+		protected override void OnGalleryItemClick(R.GalleryItem item) => LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(item.Caption);
 	}
 	public class SkinBarSubItem : BarSubItem { }
 	public class SkinDropDownButtonItem : BarButtonItem { }

@@ -6,6 +6,7 @@ using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
 using DevExpress.Utils;
+using R = DevExpress.XtraBars.Ribbon;
 
 namespace DevExpress.XtraBars
 {
@@ -228,7 +229,7 @@ namespace DevExpress.XtraBars
 	public class PopupControl : Component
 	{
 		public BarManager Manager { get; set; }
-		public Ribbon.RibbonControl Ribbon { get; set; }
+		public R.RibbonControl Ribbon { get; set; }
 		public bool Visible { get; protected set; }
 		public event EventHandler Popup;
 		public event EventHandler CloseUp;
@@ -279,7 +280,7 @@ namespace DevExpress.XtraBars
 		public PopupControlContainer() { Visible = false; }
 		public PopupControlContainer(IContainer container) : this() { container?.Add(this); }
 		public BarManager Manager { get; set; }
-		public Ribbon.RibbonControl Ribbon { get; set; }
+		public R.RibbonControl Ribbon { get; set; }
 		public new XtraEditors.Controls.BorderStyles BorderStyle { get; set; }
 		public bool ShowCloseButton { get; set; }
 		public bool ShowSizeGrip { get; set; }

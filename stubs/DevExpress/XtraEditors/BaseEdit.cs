@@ -155,7 +155,7 @@ namespace DevExpress.XtraEditors
 			box = CreateMaskBoxInstance();
 			box.Dock = DockStyle.Fill;
 			box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle;
-			box.TextChanged += (s, e) => SetValueFromControl(box.Text);
+			box.TextChanged += (s, e) => SetValueFromControl(ValueFromText(box.Text));
 			box.KeyDown += (s, e) => OnKeyDown(e);
 			box.KeyPress += (s, e) => OnKeyPress(e);
 			box.KeyUp += (s, e) => OnKeyUp(e);
@@ -176,6 +176,8 @@ namespace DevExpress.XtraEditors
 		protected virtual TextBoxMaskBox CreateMaskBoxInstance() => new TextBoxMaskBox(this);
 		public override string Text { get => box.Text; set => box.Text = value ?? ""; }
 		protected override void UpdateControl() { box.Text = Properties.GetDisplayText(EditValue); }
+		/// <summary>The value that typed text stands for.</summary>
+		protected virtual object ValueFromText(string text) => text;
 		protected internal override void OnPropertiesChanged()
 		{
 			var p = Properties;

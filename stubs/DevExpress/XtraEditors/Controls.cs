@@ -18,6 +18,7 @@ namespace DevExpress.XtraEditors
 	public enum LineOrientation { Default, Horizontal, Vertical }
 	public enum SplitPanelVisibility { Both, Panel1, Panel2 }
 	public enum SplitFixedPanel { None, Panel1, Panel2 }
+	public enum SplitCollapsePanel { None, Panel1, Panel2 }
 
 	public class LabelControlAppearanceObject : AppearanceObject { }
 	public class LabelControlImageOptions : ImageOptions { public ContentAlignment Alignment { get; set; } }
@@ -56,7 +57,7 @@ namespace DevExpress.XtraEditors
 		}
 		internal static void ApplyAppearance(Control c, AppearanceObject a)
 		{
-			if (a.Font != null && (a.Options.UseFont || true) && !Equals(c.Font, a.Font)) c.Font = a.Font;
+			if (a.Font != null && !Equals(c.Font, a.Font)) c.Font = a.Font;
 			if (a.Options.UseForeColor && !a.ForeColor.IsEmpty && c.ForeColor != a.ForeColor) c.ForeColor = a.ForeColor;
 			if (a.Options.UseBackColor && !a.BackColor.IsEmpty && c.BackColor != a.BackColor && (a.BackColor.A == 255 || c is Label || c is Panel)) c.BackColor = a.BackColor;
 		}
@@ -160,6 +161,8 @@ namespace DevExpress.XtraEditors
 		public DefaultBoolean GroupStyle { get; set; }
 		public Locations CaptionImageLocation { get; set; }
 		public GroupCaptionImageOptions CaptionImageOptions { get; } = new GroupCaptionImageOptions();
+		public bool AllowBorderColorBlending { get; set; }
+		public int ButtonInterval { get; set; }
 		public ButtonPanel.BaseButtonCollection CustomHeaderButtons { get; } = new ButtonPanel.BaseButtonCollection();
 		public event ButtonPanel.BaseButtonEventHandler CustomButtonClick;
 		public new bool ShowCaption { get => base.ShowCaption; set { base.ShowCaption = value; Padding = value ? new Padding(2, CaptionHeight, 2, 2) : new Padding(0); } }
@@ -214,6 +217,9 @@ namespace DevExpress.XtraEditors
 		}
 		public bool ShowCaption { get; set; }
 		public bool AlwaysScrollActiveControlIntoView { get; set; }
+		/// <summary>Collapses the panel named by CollapsePanel (Panel1 by default).</summary>
+		public bool Collapsed { get => CollapsePanel == SplitCollapsePanel.Panel2 ? Panel2Collapsed : Panel1Collapsed; set { if (CollapsePanel == SplitCollapsePanel.Panel2) Panel2Collapsed = value; else Panel1Collapsed = value; } }
+		public SplitCollapsePanel CollapsePanel { get; set; }
 		public void BeginInit() { }
 		public void EndInit() { }
 		public event EventHandler SplitGroupPanelCollapsed;
@@ -225,11 +231,16 @@ namespace DevExpress.XtraEditors
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		public ScrollUIMode ScrollBarMode { get; set; }
 	}
-	public class HScrollBar : System.Windows.Forms.HScrollBar
-	{
-		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-	}
 	public enum ScrollUIMode { Default, Classic, Desktop, Touch, Fluent }
+
+	public class SvgImageItemAppearanceObject : AppearanceObject { public float BorderThickness { get; set; } }
+	public class SvgImageItemAppearance
+	{
+		public SvgImageItemAppearanceObject Normal { get; } = new SvgImageItemAppearanceObject();
+		public SvgImageItemAppearanceObject Hovered { get; } = new SvgImageItemAppearanceObject();
+		public SvgImageItemAppearanceObject Pressed { get; } = new SvgImageItemAppearanceObject();
+		public SvgImageItemAppearanceObject Selected { get; } = new SvgImageItemAppearanceObject();
+	}
 
 	/// <summary>Shows an SVG image (blank placeholder picture here).</summary>
 	public class SvgImageBox : PictureBox, ISupportInitialize
@@ -237,8 +248,20 @@ namespace DevExpress.XtraEditors
 		Utils.Svg.SvgImage svg;
 		public Utils.Svg.SvgImage SvgImage { get => svg; set { svg = value; Image = value?.Render(Size); } }
 		public new SvgImageSizeMode SizeMode { get; set; }
+		public SvgImageItemAppearance ItemAppearance { get; } = new SvgImageItemAppearance();
 		public new BorderStyles BorderStyle { get; set; }
 		public void BeginInit() { }
 		public void EndInit() { }
+	}
+}
+
+namespace DevExpress.XtraEditors
+{
+	/// <summary>A format rule of a grid column: rows whose Expression holds take Appearance.</summary>
+	public class FormatConditionRuleExpression
+	{
+		public string Expression { get; set; } = "";
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public string PredefinedName { get; set; }
 	}
 }

@@ -69,13 +69,6 @@ namespace DevExpress.XtraEditors
 		protected override Size DefaultSize => new Size(100, 96);
 	}
 
-	public class ButtonPressedEventArgs : EventArgs
-	{
-		public ButtonPressedEventArgs(EditorButton button) { Button = button; }
-		public EditorButton Button { get; }
-	}
-	public delegate void ButtonPressedEventHandler(object sender, ButtonPressedEventArgs e);
-
 	/// <summary>Text editor with buttons at its right side (Properties.Buttons).</summary>
 	public class ButtonEdit : TextEdit
 	{
@@ -117,22 +110,6 @@ namespace DevExpress.XtraEditors
 			buttonBar.Enabled = !Properties.ReadOnly;
 		}
 	}
-
-	public class ClosedEventArgs : EventArgs
-	{
-		public ClosedEventArgs(PopupCloseMode mode) { CloseMode = mode; }
-		public PopupCloseMode CloseMode { get; }
-	}
-	public delegate void ClosedEventHandler(object sender, ClosedEventArgs e);
-	public enum PopupCloseMode { Normal, Cancel, Immediate, ButtonClick, CloseUpKey }
-	public class CloseUpEventArgs : EventArgs
-	{
-		public CloseUpEventArgs(object value) { Value = value; }
-		public object Value { get; set; }
-		public bool AcceptValue { get; set; } = true;
-		public PopupCloseMode CloseMode { get; set; }
-	}
-	public delegate void CloseUpEventHandler(object sender, CloseUpEventArgs e);
 
 	/// <summary>Button editor whose drop-down button opens a popup (a ToolStripDropDown hosting the popup control).</summary>
 	public abstract class PopupBaseEdit : ButtonEdit
@@ -225,6 +202,7 @@ namespace DevExpress.XtraEditors
 		public event EventHandler SelectedValueChanged;
 		public object GetSelectedDataRow() => Properties.GetDataSourceRowByKeyValue(EditValue);
 		public int ItemIndex { get => Properties.GetDataSourceRowIndex(Properties.ValueMember, EditValue); set => EditValue = value >= 0 ? Properties.GetDataSourceValue(Properties.ValueMember, value) : null; }
+		protected override object ValueFromText(string text) => text.Length == 0 ? null : Properties.GetKeyValueByDisplayText(text) ?? EditValue;
 		public object GetColumnValue(string fieldName) { var row = GetSelectedDataRow(); return row == null ? null : RepositoryItemLookUpEditBase.GetField(row, fieldName); }
 		protected override void UpdateControl() { box.Text = Properties.GetDisplayText(EditValue); }
 		protected override void OnEditValueChanged() { base.OnEditValueChanged(); SelectedValueChanged?.Invoke(this, EventArgs.Empty); }
@@ -252,6 +230,7 @@ namespace DevExpress.XtraEditors
 		public DateTime DateTime { get => EditValue is DateTime d ? d : DateTime.MinValue; set => EditValue = value; }
 		public event EventHandler DateTimeChanged;
 		protected override void OnEditValueChanged() { base.OnEditValueChanged(); DateTimeChanged?.Invoke(this, EventArgs.Empty); }
+		protected override object ValueFromText(string text) => text.Trim().Length == 0 ? null : DateTime.TryParse(text, out var d) ? d : EditValue;
 		protected override void UpdateControl() { box.Text = Properties.GetDisplayText(EditValue); }
 		protected override void OnValidating(CancelEventArgs e)
 		{
@@ -278,6 +257,7 @@ namespace DevExpress.XtraEditors
 		protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemTimeEdit();
 		public new RepositoryItemTimeEdit Properties => (RepositoryItemTimeEdit)base.Properties;
 		public DateTime Time { get => EditValue is DateTime d ? d : DateTime.MinValue; set => EditValue = value; }
+		protected override object ValueFromText(string text) => DateTime.TryParse(text, out var d) ? DateTime.MinValue.Date + d.TimeOfDay : EditValue;
 		protected override void UpdateControl() { box.Text = EditValue is DateTime d ? d.ToString(string.IsNullOrEmpty(Properties.Mask.EditMask) ? "HH:mm" : Properties.Mask.EditMask) : Convert.ToString(EditValue); }
 		protected override void OnValidating(CancelEventArgs e)
 		{
@@ -304,6 +284,7 @@ namespace DevExpress.XtraEditors
 			set { if (Properties.MaxValue != Properties.MinValue) value = Math.Max(Properties.MinValue, Math.Min(Properties.MaxValue, value)); EditValue = value; }
 		}
 		protected override void OnValidating(CancelEventArgs e) { if (decimal.TryParse(box.Text, out var v)) Value = v; base.OnValidating(e); }
+		protected override object ValueFromText(string text) => decimal.TryParse(text, out var v) ? v : EditValue;
 	}
 
 	public class CalcEdit : ButtonEdit
@@ -311,6 +292,7 @@ namespace DevExpress.XtraEditors
 		protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemCalcEdit();
 		public decimal Value { get { try { return Convert.ToDecimal(EditValue ?? 0m); } catch (FormatException) { return 0m; } } set => EditValue = value; }
 		protected override void OnValidating(CancelEventArgs e) { if (decimal.TryParse(box.Text, out var v)) EditValue = v; base.OnValidating(e); }
+		protected override object ValueFromText(string text) => decimal.TryParse(text, out var v) ? v : EditValue;
 	}
 
 	/// <summary>Color editor; the popup button opens a ColorDialog.</summary>
@@ -322,6 +304,7 @@ namespace DevExpress.XtraEditors
 		public Color Color { get => EditValue is Color c ? c : Color.Empty; set => EditValue = value; }
 		public event EventHandler ColorChanged;
 		protected override void OnEditValueChanged() { base.OnEditValueChanged(); ColorChanged?.Invoke(this, EventArgs.Empty); }
+		protected override object ValueFromText(string text) => EditValue;
 		protected override void UpdateControl() { box.Text = EditValue is Color c ? (c.IsNamedColor ? c.Name : $"{c.R}, {c.G}, {c.B}") : ""; }
 		public override void ShowPopup()
 		{
@@ -385,6 +368,7 @@ namespace DevExpress.XtraEditors
 		public new BorderStyles BorderStyle { get; set; }
 		public bool HotTrackItems { get; set; }
 		public bool HighlightedItemStyle { get; set; }
+		public void UnSelectAll() { ClearSelected(); }
 		public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel();
 		public new object SelectedValue { get => base.SelectedValue ?? SelectedItem; set { if (DataSource != null) base.SelectedValue = value; else SelectedItem = value; } }
 		public object GetItem(int index) => index >= 0 && index < Items.Count ? Items[index] : null;
@@ -403,24 +387,6 @@ namespace DevExpress.XtraEditors
 		public new CheckedListBoxItemCollection Items => itemsWrapper ?? (itemsWrapper = new CheckedListBoxItemCollection(this));
 		CheckedListBoxItemCollection itemsWrapper;
 		internal ObjectCollection BaseItems => base.Items;
-		public new event DevExpress.XtraEditors.Controls.ItemCheckEventHandler ItemCheck;
-		public event DevExpress.XtraEditors.Controls.ItemCheckingEventHandler ItemChecking;
-		protected override void OnItemCheck(System.Windows.Forms.ItemCheckEventArgs ice)
-		{
-			var ing = new ItemCheckingEventArgs(ice.Index, ice.NewValue, ice.CurrentValue);
-			ItemChecking?.Invoke(this, ing);
-			if (ing.Cancel) { ice.NewValue = ice.CurrentValue; return; }
-			base.OnItemCheck(ice);
-			if (ice.Index >= 0 && ice.Index < base.Items.Count && base.Items[ice.Index] is CheckedListBoxItem item) item.CheckState = ice.NewValue;
-			BeginInvokeIfCreated(() => ItemCheck?.Invoke(this, new DevExpress.XtraEditors.Controls.ItemCheckEventArgs(ice.Index, ice.NewValue)));
-		}
-		void BeginInvokeIfCreated(Action a) { if (IsHandleCreated) BeginInvoke(a); else a(); }
-		public new IList<object> CheckedItems { get { var l = new List<object>(); foreach (var i in base.CheckedItems) l.Add(i); return l; } }
-		public void CheckAll() { for (int i = 0; i < base.Items.Count; i++) SetItemChecked(i, true); }
-		public void UnCheckAll() { for (int i = 0; i < base.Items.Count; i++) SetItemChecked(i, false); }
-		public object GetItemValue(int index) => base.Items[index] is CheckedListBoxItem i ? i.Value : base.Items[index];
-		public new CheckState GetItemCheckState(int index) => base.GetItemCheckState(index);
-		public new bool GetItemChecked(int index) => base.GetItemChecked(index);
 	}
 
 	/// <summary>Picture editor, on a PictureBox; EditValue is an Image or its bytes.</summary>
@@ -442,6 +408,7 @@ namespace DevExpress.XtraEditors
 			var m = Properties.SizeMode;
 			picture.SizeMode = m == PictureSizeMode.Stretch ? PictureBoxSizeMode.StretchImage : m == PictureSizeMode.Clip ? PictureBoxSizeMode.Normal : PictureBoxSizeMode.Zoom;
 		}
+		public void ShowImageEditorDialog() { LoadImage(); }
 		public void LoadImage() { using (var d = new OpenFileDialog()) if (d.ShowDialog() == DialogResult.OK) EditValue = Image.FromFile(d.FileName); }
 	}
 

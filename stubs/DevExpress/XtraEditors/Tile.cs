@@ -126,7 +126,8 @@ namespace DevExpress.XtraEditors
 		public void AddRange(TileGroup[] groups) { foreach (var g in groups) Add(g); }
 	}
 
-	public interface ITileControl { }
+	/// <summary>What tile-showing controls share: their groups.</summary>
+	public interface ITileControl { System.Collections.IEnumerable Groups { get; } }
 	public class TileControlAppearances { public AppearanceObject ItemNormal { get; } = new AppearanceObject(); public AppearanceObject ItemHover { get; } = new AppearanceObject(); public AppearanceObject ItemPressed { get; } = new AppearanceObject(); public AppearanceObject GroupText { get; } = new AppearanceObject(); }
 
 	/// <summary>Tiles in groups, shown as buttons in a flowing panel.</summary>
@@ -135,6 +136,7 @@ namespace DevExpress.XtraEditors
 		int init;
 		public TileControl() { Groups = new TileGroupCollection(this); AutoScroll = true; }
 		public TileGroupCollection Groups { get; }
+		System.Collections.IEnumerable ITileControl.Groups => Groups;
 		public TileControlAppearances AppearanceItem { get; } = new TileControlAppearances();
 		public AppearanceObject AppearanceText { get; } = new AppearanceObject();
 		public AppearanceObject AppearanceGroupText { get; } = new AppearanceObject();
@@ -144,6 +146,8 @@ namespace DevExpress.XtraEditors
 		public int IndentBetweenItems { get; set; }
 		public int IndentBetweenGroups { get; set; }
 		public bool AllowDrag { get; set; }
+		public bool AllowDragTilesBetweenGroups { get; set; }
+		public Size DragSize { get; set; }
 		public bool AllowSelectedItem { get; set; }
 		public bool AllowItemHover { get; set; }
 		public bool ShowGroupText { get; set; }
@@ -159,6 +163,8 @@ namespace DevExpress.XtraEditors
 		public TileItem SelectedItem { get; set; }
 		public event TileItemClickEventHandler ItemClick;
 		public event TileItemClickEventHandler ItemPress;
+		public event TileItemClickEventHandler ItemDoubleClick;
+		internal void RaiseItemDoubleClick(TileItemEventArgs e) { ItemDoubleClick?.Invoke(this, e); }
 		internal void RaiseItemClick(TileItemEventArgs e) { SelectedItem = e.Item; ItemPress?.Invoke(this, e); ItemClick?.Invoke(this, e); }
 		internal void Rebuild()
 		{
@@ -175,6 +181,7 @@ namespace DevExpress.XtraEditors
 					var f = item.AppearanceItem.Normal.Font ?? (item.Elements.Count > 0 ? item.Elements[0].Appearance.Normal.Font : null);
 					if (f != null) b.Font = f;
 					b.Click += (s, e) => ((TileItem)((Control)s).Tag).PerformItemClick();
+					b.DoubleClick += (s, e) => RaiseItemDoubleClick(new TileItemEventArgs((TileItem)((Control)s).Tag));
 					Controls.Add(b);
 				}
 			}

@@ -123,11 +123,15 @@ namespace DevExpress.XtraGrid
 
 	public class ControlNavigator
 	{
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public Padding Margin { get; set; }
+		public NavigatorButtonsTextLocation TextLocation { get; set; }
 		public NavigatorButtons Buttons { get; } = new NavigatorButtons();
 		public string TextStringFormat { get; set; }
 		public bool Visible { get; set; }
 	}
-	public class NavigatorButton { public bool Visible { get; set; } = true; public bool Enabled { get; set; } = true; public string Hint { get; set; } }
+	public enum NavigatorButtonsTextLocation { None, Begin, Center, End }
+	public class NavigatorButton { public int ImageIndex { get; set; } = -1; public bool Visible { get; set; } = true; public bool Enabled { get; set; } = true; public string Hint { get; set; } }
 	public class NavigatorButtons
 	{
 		public NavigatorButton Append { get; } = new NavigatorButton();
@@ -144,6 +148,7 @@ namespace DevExpress.XtraGrid
 	}
 
 	public enum ColumnSortMode { Default, Value, DisplayText, Custom }
+	public enum ColumnFilterMode { Value, DisplayText }
 
 	public class GridFormatRule
 	{

@@ -116,6 +116,7 @@ namespace DevExpress.XtraLayout
 		public Control Control { get => control; set { control = value; Changed(); } }
 		public ContentAlignment ControlAlignment { get; set; }
 		public bool TrimClientAreaToControl { get; set; } = true;
+		public bool StartNewLine { get; set; }
 		public bool ContentVisible { get; set; } = true;
 		internal override void Place(Rectangle r, List<(Rectangle, BaseLayoutItem)> captions, bool show)
 		{
@@ -143,15 +144,17 @@ namespace DevExpress.XtraLayout
 		}
 	}
 
-	public class EmptySpaceItem : BaseLayoutItem
+	public class EmptySpaceItem : LayoutControlItem
 	{
 		public EmptySpaceItem() { TextVisible = false; }
 		public EmptySpaceItem(LayoutControlGroup parent) : this() { parent?.Items.Add(this); }
+		internal override void Place(Rectangle r, List<(Rectangle, BaseLayoutItem)> captions, bool show) { }
 	}
 
 	/// <summary>A caption on its own; the layout control paints its text.</summary>
-	public class SimpleLabelItem : BaseLayoutItem
+	public class SimpleLabelItem : EmptySpaceItem
 	{
+		public SimpleLabelItem() { TextVisible = true; }
 		internal override void Place(Rectangle r, List<(Rectangle, BaseLayoutItem)> captions, bool show) { if (show) captions.Add((r, this)); }
 	}
 	public class SimpleSeparator : BaseLayoutItem { public SimpleSeparator() { TextVisible = false; } }

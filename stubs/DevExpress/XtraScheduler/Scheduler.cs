@@ -410,7 +410,7 @@ namespace DevExpress.XtraScheduler
 			var menu = new SchedulerPopupMenu(item != null ? SchedulerMenuItemId.AppointmentMenu : SchedulerMenuItemId.CellContextMenu);
 			var args = new PopupMenuShowingEventArgs(menu);
 			PopupMenuShowing?.Invoke(this, args);
-			if (args.Menu != null && args.Menu.Items.Count > 0) args.Menu.Show(list, pt);
+			if (args.Menu != null && args.Menu.Items.Count > 0) args.Menu.ShowPopup(list, pt);
 		}
 	}
 

@@ -22,6 +22,12 @@ namespace DevExpress.XtraWaitForm
 		public bool ShowDescription { get => description.Visible; set => description.Visible = value; }
 		public int BarAnimationElementThickness { get; set; }
 		public int AnimationToTextDistance { get; set; }
+		public int CaptionToDescriptionDistance { get; set; }
+		public int BarAnimationElementLength { get; set; }
+		public HorzAlignment ContentAlignment { get; set; }
+		public int FrameCount { get; set; }
+		public int FrameInterval { get; set; }
+		public bool AutoWidth { get; set; }
 		public Utils.Animation.WaitingAnimatorType WaitAnimationType { get; set; }
 		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
 		public bool AutoHeight { get; set; }

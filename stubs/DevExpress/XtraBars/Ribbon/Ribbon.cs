@@ -112,6 +112,7 @@ namespace DevExpress.XtraBars.Ribbon
 		public Image ApplicationIcon { get; set; }
 		public RibbonApplicationButtonImageOptions ApplicationButtonImageOptions { get; } = new RibbonApplicationButtonImageOptions();
 		public RibbonControlStyle RibbonStyle { get; set; }
+		public PopupShowMode PopupShowMode { get; set; }
 		public BarAndDockingController Controller { get; set; }
 		public RibbonOptionsAnimation OptionsAnimation { get; } = new RibbonOptionsAnimation();
 		public RibbonOptionsPageCategories OptionsPageCategories { get; } = new RibbonOptionsPageCategories();

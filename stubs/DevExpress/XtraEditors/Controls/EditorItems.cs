@@ -168,22 +168,6 @@ namespace DevExpress.XtraEditors.Controls
 		public IEnumerator GetEnumerator() { for (int i = 0; i < Count; i++) yield return Wrap(i); }
 	}
 
-	public class ItemCheckEventArgs : EventArgs
-	{
-		public ItemCheckEventArgs(int index, CheckState state) { Index = index; State = state; }
-		public int Index { get; }
-		public CheckState State { get; }
-	}
-	public delegate void ItemCheckEventHandler(object sender, ItemCheckEventArgs e);
-	public class ItemCheckingEventArgs : CancelEventArgs
-	{
-		public ItemCheckingEventArgs(int index, CheckState newValue, CheckState oldValue) { Index = index; NewValue = newValue; OldValue = oldValue; }
-		public int Index { get; }
-		public CheckState NewValue { get; set; }
-		public CheckState OldValue { get; }
-	}
-	public delegate void ItemCheckingEventHandler(object sender, ItemCheckingEventArgs e);
-
 	public class LookUpColumnInfo
 	{
 		public LookUpColumnInfo() { }
@@ -223,7 +207,12 @@ namespace DevExpress.XtraEditors.Controls
 	}
 	public delegate void GetNotInListValueEventHandler(object sender, GetNotInListValueEventArgs e);
 
-	public class ImageChangedEventArgs : EventArgs { }
+	public class ImageChangedEventArgs : EventArgs
+	{
+		public ImageChangedEventArgs(Image image) { Image = image; }
+		public Image Image { get; }
+	}
+	public delegate void ImageChangedEventHandler(object sender, ImageChangedEventArgs e);
 
 	/// <summary>Month calendar control.</summary>
 	public class CalendarControl : MonthCalendar
@@ -248,7 +237,8 @@ namespace DevExpress.XtraEditors.Controls
 		int current = -1;
 		public ImageSlider() { SizeMode = PictureBoxSizeMode.Zoom; }
 		public List<Image> Images { get; } = new List<Image>();
-		public int CurrentImageIndex { get => current; set { if (value < 0 || value >= Images.Count) return; current = value; Image = Images[value]; CurrentImageIndexChanged?.Invoke(this, new ImageSliderCurrentImageIndexChangedEventArgs(value)); } }
+		public int CurrentImageIndex { get => current; set { if (value < 0 || value >= Images.Count) return; current = value; Image = Images[value]; CurrentImageIndexChanged?.Invoke(this, new ImageSliderCurrentImageIndexChangedEventArgs(value)); ImageChanged?.Invoke(this, new ImageChangedEventArgs(Image)); } }
+		public event ImageChangedEventHandler ImageChanged;
 		public Image CurrentImage => current >= 0 && current < Images.Count ? Images[current] : null;
 		public bool AllowLooping { get; set; }
 		public PictureSizeMode LayoutMode { get; set; }
@@ -260,4 +250,28 @@ namespace DevExpress.XtraEditors.Controls
 		public void EndInit() { if (current < 0) SlideFirst(); }
 		protected override void OnMouseClick(MouseEventArgs e) { base.OnMouseClick(e); if (e.X < Width / 3) SlidePrev(); else if (e.X > Width * 2 / 3) SlideNext(); }
 	}
+
+	public class ButtonPressedEventArgs : EventArgs
+	{
+		public ButtonPressedEventArgs(EditorButton button) { Button = button; }
+		public EditorButton Button { get; }
+	}
+	public delegate void ButtonPressedEventHandler(object sender, ButtonPressedEventArgs e);
+
+	public class ClosedEventArgs : EventArgs
+	{
+		public ClosedEventArgs(PopupCloseMode mode) { CloseMode = mode; }
+		public PopupCloseMode CloseMode { get; }
+	}
+	public delegate void ClosedEventHandler(object sender, ClosedEventArgs e);
+	public enum PopupCloseMode { Normal, Cancel, Immediate, ButtonClick, CloseUpKey }
+	public class CloseUpEventArgs : EventArgs
+	{
+		public CloseUpEventArgs(object value) { Value = value; }
+		public object Value { get; set; }
+		public bool AcceptValue { get; set; } = true;
+		public PopupCloseMode CloseMode { get; set; }
+	}
+	public delegate void CloseUpEventHandler(object sender, CloseUpEventArgs e);
+
 }

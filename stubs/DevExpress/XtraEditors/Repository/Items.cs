@@ -77,6 +77,11 @@ namespace DevExpress.XtraEditors.Repository
 	public class RepositoryItemComboBox : RepositoryItemPopupBase
 	{
 		public ComboBoxItemCollection Items { get; } = new ComboBoxItemCollection();
+		public override void Assign(RepositoryItem item)
+		{
+			base.Assign(item);
+			if (item is RepositoryItemComboBox c && c.Items != Items) { Items.Clear(); Items.AddRange(new List<object>(c.Items)); }
+		}
 		public int DropDownRows { get; set; } = 7;
 		public bool AutoComplete { get; set; } = true;
 		public bool CaseSensitiveSearch { get; set; }
@@ -112,7 +117,13 @@ namespace DevExpress.XtraEditors.Repository
 		public object DataSource { get => dataSource; set { dataSource = value; Changed(); } }
 		public string DisplayMember { get; set; } = "";
 		public string ValueMember { get; set; } = "";
+		public string KeyMember { get; set; } = "";
 		public int DropDownRows { get; set; } = 7;
+		public override void Assign(RepositoryItem item)
+		{
+			base.Assign(item);
+			if (item is RepositoryItemLookUpEditBase l) { DataSource = l.DataSource; DisplayMember = l.DisplayMember; ValueMember = l.ValueMember; KeyMember = l.KeyMember; NullText = l.NullText; }
+		}
 		public event ProcessNewValueEventHandler ProcessNewValue;
 		internal static object GetField(object row, string field)
 		{
@@ -268,10 +279,20 @@ namespace DevExpress.XtraEditors.Repository
 		public bool ShowScrollBars { get; set; }
 		public bool Stretch { get; set; }
 		public PictureStoreMode PictureStoreMode { get; set; }
+		public PictureEditCaption Caption { get; } = new PictureEditCaption();
+		public bool AllowDisposeImage { get; set; }
+		public bool AllowScrollOnMouseWheel { get; set; }
 		public int ZoomPercent { get; set; } = 100;
 		public override BaseEdit CreateEditor() => new PictureEdit();
 	}
 	public enum PictureStoreMode { Default, Image, ByteArray }
+	public class PictureEditCaption
+	{
+		public string Text { get; set; }
+		public bool Visible { get; set; } = true;
+		public ContentAlignment Alignment { get; set; }
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+	}
 
 	public class RepositoryItemProgressBar : RepositoryItem
 	{
@@ -296,6 +317,7 @@ namespace DevExpress.XtraEditors.Repository
 		public int LargeChange { get; set; } = 5;
 		public TickStyle TickStyle { get; set; }
 		public bool ShowValueToolTip { get; set; }
+		public AppearanceObject LabelAppearance { get; } = new AppearanceObject();
 		public override BaseEdit CreateEditor() => new TrackBarControl();
 	}
 

@@ -48,6 +48,15 @@ namespace DevExpress.XtraGrid.Columns
 		public int SortIndex { get; set; } = -1;
 		public ColumnSortMode SortMode { get; set; }
 		public int GroupIndex { get; set; } = -1;
+		public ColumnFilterMode FilterMode { get; set; }
+		public int ColumnHandle => AbsoluteIndex;
+		public int GetBestWidth()
+		{
+			var g = Owner?.GridControl?.Grid;
+			if (g != null) foreach (System.Windows.Forms.DataGridViewColumn dc in g.Columns) if (dc.Tag == this) return dc.GetPreferredWidth(System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells, true);
+			return Width;
+		}
+		public void Resize(int newWidth) { Width = newWidth; }
 		public FixedStyle Fixed { get; set; }
 		public DevExpress.Data.UnboundColumnType UnboundType { get; set; }
 		public string UnboundExpression { get; set; }
@@ -98,9 +107,6 @@ namespace DevExpress.XtraGrid.Columns
 		public DefaultBoolean AllowGroup { get; set; }
 		public DefaultBoolean AllowMerge { get; set; }
 	}
-	public enum AutoFilterCondition { Default, Like, Equals, Contains, BeginsWith, EndsWith }
-	public enum FilterPopupMode { Default, List, CheckedList, DateSmart, Date, DateAlt, Excel }
-	public enum ColumnFilterMode { Value, DisplayText }
 	public enum FixedStyle { None, Left, Right }
 
 	public class ColumnFilterInfo
@@ -117,13 +123,6 @@ namespace DevExpress.XtraGrid.Columns
 		public GridColumn Column { get; set; }
 		public DevExpress.Data.ColumnSortOrder SortOrder { get; set; }
 	}
-	public class ColumnFilterInfo
-	{
-		public ColumnFilterInfo(string filterString, string displayText) { FilterString = filterString; DisplayText = displayText; }
-		public string FilterString { get; }
-		public string DisplayText { get; }
-	}
-
 	public class GridColumnSortInfoCollection : List<GridColumnSortInfo>
 	{
 		public void ClearAndAddRange(GridColumnSortInfo[] sortInfos) { ClearAndAddRange(sortInfos, 0); }
@@ -143,6 +142,7 @@ namespace DevExpress.XtraGrid.Columns
 		public string DisplayFormat { get; set; }
 		public object Tag { get; set; }
 		public object SummaryValue { get; set; }
+		public void Assign(GridSummaryItem source) { SummaryType = source.SummaryType; FieldName = source.FieldName; DisplayFormat = source.DisplayFormat; Tag = source.Tag; }
 	}
 	public class GridColumnSummaryItem : GridSummaryItem
 	{

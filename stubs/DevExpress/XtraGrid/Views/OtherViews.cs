@@ -47,7 +47,7 @@ namespace DevExpress.XtraGrid.Views.Layout
 		public LayoutViewCard TemplateCard { get; set; }
 		public Size CardMinSize { get; set; }
 		public string CardCaptionFormat { get; set; }
-		public DevExpress.XtraLayout.HiddenItemsCollection HiddenItems { get; } = new DevExpress.XtraLayout.HiddenItemsCollection();
+		public System.Collections.Generic.List<DevExpress.XtraLayout.BaseLayoutItem> HiddenItems { get; } = new System.Collections.Generic.List<DevExpress.XtraLayout.BaseLayoutItem>();
 	}
 	public class LayoutViewField : DevExpress.XtraLayout.LayoutControlItem
 	{

@@ -1,7 +1,5 @@
 using System.Collections.Generic;
 using System.Threading.Tasks;
-using Navigator.Core.Common.Abstractions;
-using Navigator.Core.Common.Utilities;
 using System.Net.Http;
 using System.Net.Http.Headers;
 

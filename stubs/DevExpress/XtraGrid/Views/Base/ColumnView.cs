@@ -44,6 +44,7 @@ namespace DevExpress.XtraGrid.Views.Base
 
 		public event EventHandler Click;
 		public event EventHandler DoubleClick;
+		public Font Font { get => grid?.Grid.Font; set { if (grid != null) grid.Grid.Font = value; } }
 		public event KeyEventHandler KeyDown;
 		public event KeyEventHandler KeyUp;
 		public event MouseEventHandler MouseDown;
@@ -356,7 +357,7 @@ namespace DevExpress.XtraGrid.Views.Base
 			if (props == null) return;
 			int i = 0;
 			foreach (PropertyDescriptor p in props)
-				if (p.PropertyType != typeof(IList) && !typeof(IBindingList).IsAssignableFrom(p.PropertyType))
+				if (p.PropertyType != typeof(System.Collections.IList) && !typeof(IBindingList).IsAssignableFrom(p.PropertyType))
 					Columns.Add(new GridColumn { FieldName = p.Name, Caption = p.DisplayName, Visible = true, VisibleIndex = i++ });
 			AutoPopulated = true;
 		}
@@ -430,6 +431,9 @@ namespace DevExpress.XtraGrid.Views.Base
 		public bool Editable { get; set; } = true;
 		public bool AllowAddRows { get; set; }
 		public bool AllowDeleteRows { get; set; }
+		public bool AllowExpandCollapse { get; set; } = true;
+		public bool AutoUpdateTotalSummary { get; set; } = true;
+		public bool AllowMousePanning { get; set; }
 		public bool AllowPixelScrolling { get; set; }
 		public bool AutoExpandAllGroups { get; set; }
 	}
@@ -453,6 +457,7 @@ namespace DevExpress.XtraGrid.Views.Base
 	public class ColumnViewOptionsFind
 	{
 		public bool AlwaysVisible { get; set; }
+		public DevExpress.Data.Filtering.FilterCondition Condition { get; set; }
 		public bool AllowFindPanel { get; set; } = true;
 	}
 	public class ViewPrintOptionsBase
@@ -540,4 +545,16 @@ namespace DevExpress.XtraGrid.Views.Base
 		public void DefaultDraw() { }
 	}
 	public delegate void RowCellCustomDrawEventHandler(object sender, RowCellCustomDrawEventArgs e);
+	public class CustomColumnSortEventArgs : EventArgs
+	{
+		public GridColumn Column { get; set; }
+		public object Value1 { get; set; }
+		public object Value2 { get; set; }
+		public int ListSourceRowIndex1 { get; set; }
+		public int ListSourceRowIndex2 { get; set; }
+		public int Result { get; set; }
+		public bool Handled { get; set; }
+		public DevExpress.Data.ColumnSortOrder SortOrder { get; set; }
+	}
+	public delegate void CustomColumnSortEventHandler(object sender, CustomColumnSortEventArgs e);
 }

@@ -35,6 +35,14 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public string NewItemRowText { get; set; }
 		public GridColumn PreviewColumn => null;
 		public bool IsDetailView => false;
+		public string PaintStyleName { get; set; }
+		public int PreviewIndent { get; set; }
+		public string GroupPanelText { get; set; }
+		public void UpdateTotalSummary() { }
+		public void BeginSort() { BeginUpdate(); }
+		public void EndSort() { EndUpdate(); }
+		public void ExportToCsv(string filePath, DevExpress.XtraPrinting.CsvExportOptions options) { ExportCsv(filePath, options?.Separator ?? ","); }
+		public void ExportToCsv(string filePath) { ExportCsv(filePath, ","); }
 		public void BestFitColumns() { GridControl?.Grid.AutoResizeColumns(); }
 		public void BestFitColumns(bool applyAutoWidth) { BestFitColumns(); }
 		public void ExpandAllGroups() { }
@@ -104,8 +112,10 @@ namespace DevExpress.XtraGrid.Views.Grid
 		}
 	}
 
-	public class GridViewAppearances
+	public class GridViewAppearances : System.Collections.Generic.IEnumerable<AppearanceObject>
 	{
+		public System.Collections.Generic.IEnumerator<AppearanceObject> GetEnumerator() { foreach (var p in GetType().GetProperties()) if (p.GetValue(this) is AppearanceObject a) yield return a; }
+		System.Collections.IEnumerator System.Collections.IEnumerable.GetEnumerator() => GetEnumerator();
 		public AppearanceObject Row { get; } = new AppearanceObject();
 		public AppearanceObject EvenRow { get; } = new AppearanceObject();
 		public AppearanceObject OddRow { get; } = new AppearanceObject();
@@ -232,18 +242,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public object CellValue { get; set; }
 	}
 	public delegate void CustomRowCellEditEventHandler(object sender, CustomRowCellEditEventArgs e);
-	public class CustomColumnSortEventArgs : EventArgs
-	{
-		public GridColumn Column { get; set; }
-		public object Value1 { get; set; }
-		public object Value2 { get; set; }
-		public int ListSourceRowIndex1 { get; set; }
-		public int ListSourceRowIndex2 { get; set; }
-		public int Result { get; set; }
-		public bool Handled { get; set; }
-		public DevExpress.Data.ColumnSortOrder SortOrder { get; set; }
-	}
-	public delegate void CustomColumnSortEventHandler(object sender, CustomColumnSortEventArgs e);
 	public class InitNewRowEventArgs : EventArgs
 	{
 		public InitNewRowEventArgs(int rowHandle) { RowHandle = rowHandle; }

@@ -1,4 +1,3 @@
-using Navigator.Core.Common.Utils;
 using Plugins.Master.AutoTrader.API;
 using Polly;
 using Polly.Retry;

@@ -1,8 +1,6 @@
 using Navigator.Packages.Authentication.Jwt;
 using Newtonsoft.Json;
 using Newtonsoft.Json.Serialization;
-using Plugins.Master.AutoTrader.API.Responses.LeadManagement;
-using Plugins.Master.AutoTrader.API.Responses.LeadManagement.Message;
 using System;
 using System.Collections;
 using System.Collections.Generic;

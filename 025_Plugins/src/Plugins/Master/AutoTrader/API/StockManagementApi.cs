@@ -2,7 +2,6 @@ using Navigator.Core.Common;
 using Navigator.Packages.Authentication.Jwt;
 using Newtonsoft.Json;
 using Newtonsoft.Json.Serialization;
-using Plugins.Master.AutoTrader.API.ApiModels.Advert;
 using Polly;
 using System;
 using System.Linq;

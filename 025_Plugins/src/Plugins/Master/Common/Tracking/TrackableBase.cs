@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using System.Threading.Tasks;
-using Navigator.Core.Entities;
 
 namespace Plugins.Master.Common.Tracking
 {

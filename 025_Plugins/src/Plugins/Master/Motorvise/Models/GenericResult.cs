@@ -6,7 +6,7 @@ namespace Plugins.Master.Motorvise.Models
     /// Filled from either the "error" or the "response" member of a reply, or with only Message on
     /// failure.
     /// </summary>
-    public class GenericResult
+    public partial class GenericResult
     {
         [JsonProperty(PropertyName = "status")]
         public int Status { get; set; }

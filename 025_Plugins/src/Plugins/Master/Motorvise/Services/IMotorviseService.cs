@@ -1,4 +1,3 @@
-using Navigator.Core.Common.Abstractions;
 using Plugins.Master.Motorvise.Models;
 using System.Net.Http;
 using System.Net.Http.Headers;

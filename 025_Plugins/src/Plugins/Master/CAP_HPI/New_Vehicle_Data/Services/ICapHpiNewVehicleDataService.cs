@@ -1,4 +1,3 @@
-using Navigator.Core.Common.Abstractions;
 using Plugins.Master.CAP_HPI.New_Vehicle_Data.Models;
 using CapHpiNewVehicleDataServiceReference;
 using System.ServiceModel;

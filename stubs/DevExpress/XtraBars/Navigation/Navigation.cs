@@ -1,0 +1,414 @@
+// Stand-in for DevExpress DevExpress.XtraBars.Navigation (not served by any registry): called members only, on Windows Forms.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.Utils;
+
+namespace DevExpress.XtraBars.Navigation
+{
+	public enum ElementStyle { Group, Item }
+	public enum ImageLayoutMode { Default, OriginalSize, Stretch, ZoomInside, Squeeze }
+	public enum TileBarItemSize { Default, Medium, Wide }
+	public enum TransitionAnimation { None, SlideFade, Push, Shape, Fade, Clock, Dissolve, Cover, Comb, SegmentedFade }
+	public enum NavigationPaneState { Default, Collapsed, Expanded }
+
+	/// <summary>An entry of an accordion: a group (with child elements) or an item. Clicking it raises Click.</summary>
+	public class AccordionControlElement : Component
+	{
+		string text = ""; bool visible = true; bool enabled = true; bool expanded;
+		public AccordionControlElement() { Elements = new AccordionControlElementCollection(this); }
+		public AccordionControlElement(ElementStyle style) : this() { Style = style; }
+		public string Name { get; set; }
+		public string Text { get => text; set { text = value ?? ""; Changed(); } }
+		public ElementStyle Style { get; set; } = ElementStyle.Item;
+		public bool Expanded { get => expanded; set { expanded = value; Changed(); } }
+		public bool Visible { get => visible; set { visible = value; Changed(); } }
+		public bool Enabled { get => enabled; set { enabled = value; Changed(); } }
+		public object Tag { get; set; }
+		public string Hint { get; set; }
+		public SuperToolTip SuperTip { get; set; }
+		public ImageOptions ImageOptions { get; } = new ImageOptions();
+		public ImageLayoutMode ImageLayoutMode { get; set; }
+		public StateAppearances Appearance { get; } = new StateAppearances();
+		public AccordionControlElementCollection Elements { get; }
+		public AccordionControlElement OwnerElement { get; internal set; }
+		public AccordionControl AccordionControl => owner ?? OwnerElement?.AccordionControl;
+		internal AccordionControl owner;
+		public event EventHandler Click;
+		internal void RaiseClick() { Click?.Invoke(this, EventArgs.Empty); }
+		void Changed() => AccordionControl?.Refill();
+	}
+
+	public class AccordionControlElementCollection : List<AccordionControlElement>
+	{
+		readonly AccordionControlElement parent; readonly AccordionControl control;
+		internal AccordionControlElementCollection(AccordionControlElement parent) { this.parent = parent; }
+		internal AccordionControlElementCollection(AccordionControl control) { this.control = control; }
+		AccordionControl Control => control ?? parent?.AccordionControl;
+		void Own(AccordionControlElement e) { e.OwnerElement = parent; if (control != null) e.owner = control; }
+		public new void Add(AccordionControlElement e) { Own(e); base.Add(e); Control?.Refill(); }
+		public new void AddRange(IEnumerable<AccordionControlElement> items) { foreach (var e in items) { Own(e); base.Add(e); } Control?.Refill(); }
+		public new void Insert(int index, AccordionControlElement e) { Own(e); base.Insert(index, e); Control?.Refill(); }
+		public new bool Remove(AccordionControlElement e) { var r = base.Remove(e); Control?.Refill(); return r; }
+		public new void Clear() { base.Clear(); Control?.Refill(); }
+	}
+
+	public delegate void ElementClickEventHandler(object sender, ElementClickEventArgs e);
+	public class ElementClickEventArgs : EventArgs
+	{
+		public ElementClickEventArgs(AccordionControlElement element) { Element = element; }
+		public AccordionControlElement Element { get; }
+		public bool Handled { get; set; }
+	}
+
+	/// <summary>Accordion menu shown as a tree: groups are expandable nodes, a click on a node raises the element's Click and ElementClick.</summary>
+	public class AccordionControl : Control, ISupportInitialize
+	{
+		readonly TreeView tree = new TreeView { Dock = DockStyle.Fill, HideSelection = false, ShowLines = false, FullRowSelect = true, BorderStyle = System.Windows.Forms.BorderStyle.None };
+		int updateCount;
+		bool filling;
+		public AccordionControl()
+		{
+			Elements = new AccordionControlElementCollection(this);
+			Controls.Add(tree);
+			tree.NodeMouseClick += (s, e) =>
+			{
+				if (!(e.Node.Tag is AccordionControlElement el) || !el.Enabled) return;
+				var args = new ElementClickEventArgs(el);
+				ElementClick?.Invoke(this, args);
+				if (!args.Handled) el.RaiseClick();
+			};
+			tree.AfterExpand += (s, e) => { if (!filling && e.Node.Tag is AccordionControlElement el) el.Expanded = true; };
+			tree.AfterCollapse += (s, e) => { if (!filling && e.Node.Tag is AccordionControlElement el) el.Expanded = false; };
+		}
+		public AccordionControlElementCollection Elements { get; }
+		public AccordionControlElement SelectedElement { get => tree.SelectedNode?.Tag as AccordionControlElement; set => tree.SelectedNode = Find(tree.Nodes, value); }
+		public bool AllowItemSelection { get; set; }
+		public bool ShowFilterControl { get; set; }
+		public AccordionExpandElementMode ExpandElementMode { get; set; }
+		public StateAppearances Appearance { get; } = new StateAppearances();
+		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
+		public event ElementClickEventHandler ElementClick;
+		/// <summary>Every element, groups and their children at any depth.</summary>
+		public IEnumerable<AccordionControlElement> GetElements() => All(Elements);
+		static IEnumerable<AccordionControlElement> All(IEnumerable<AccordionControlElement> items)
+		{
+			foreach (var e in items.ToArray()) { yield return e; foreach (var c in All(e.Elements)) yield return c; }
+		}
+		public void BeginUpdate() { updateCount++; }
+		public void EndUpdate() { if (updateCount > 0) updateCount--; Refill(); }
+		public void BeginInit() { BeginUpdate(); }
+		public void EndInit() { EndUpdate(); }
+		public void ExpandAll() { foreach (var e in GetElements()) e.Expanded = true; }
+		public void CollapseAll() { foreach (var e in GetElements()) e.Expanded = false; }
+
+		internal void Refill()
+		{
+			if (updateCount > 0 || filling) return;
+			if (InvokeRequired) { BeginInvoke((Action)Refill); return; }
+			filling = true;
+			try
+			{
+				tree.BeginUpdate();
+				tree.Nodes.Clear();
+				Fill(tree.Nodes, Elements);
+				tree.EndUpdate();
+			}
+			finally { filling = false; }
+		}
+		void Fill(TreeNodeCollection nodes, IEnumerable<AccordionControlElement> items)
+		{
+			foreach (var e in items)
+			{
+				if (!e.Visible) continue;
+				var n = new TreeNode(e.Text) { Tag = e, ForeColor = e.Enabled ? tree.ForeColor : SystemColors.GrayText };
+				if (e.Style == ElementStyle.Group) n.NodeFont = new Font(Font, FontStyle.Bold);
+				nodes.Add(n);
+				Fill(n.Nodes, e.Elements);
+				if (e.Expanded) n.Expand();
+			}
+		}
+		static TreeNode Find(TreeNodeCollection nodes, AccordionControlElement el)
+		{
+			foreach (TreeNode n in nodes) { if (n.Tag == el) return n; var f = Find(n.Nodes, el); if (f != null) return f; }
+			return null;
+		}
+	}
+	public enum AccordionExpandElementMode { Single, Multiple }
+
+	// ---- tab pane / navigation pane ----
+	public class NavigationPageBase : TabPage
+	{
+		public NavigationPageBase() { UseVisualStyleBackColor = false; }
+		public string Caption { get => Text; set => Text = value; }
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public DefaultBoolean AllowTouchScroll { get; set; }
+		public ImageOptions ImageOptions { get; } = new ImageOptions();
+		public bool PageVisible { get; set; } = true;
+		public object Properties { get; } = new object();
+		protected override void OnPaintBackground(PaintEventArgs e)
+		{
+			if (Appearance.BackColor != Color.Empty && BackColor != Appearance.BackColor) BackColor = Appearance.BackColor;
+			base.OnPaintBackground(e);
+		}
+	}
+	public class TabNavigationPage : NavigationPageBase { }
+	public class NavigationPage : NavigationPageBase { }
+
+	public class NavigationPageCollection : IEnumerable<NavigationPageBase>
+	{
+		readonly NavigationPaneBase owner;
+		internal NavigationPageCollection(NavigationPaneBase owner) { this.owner = owner; }
+		IEnumerable<NavigationPageBase> Pages => owner.BaseTabPages.Cast<TabPage>().OfType<NavigationPageBase>();
+		public int Count => Pages.Count();
+		public NavigationPageBase this[int index] => Pages.ElementAt(index);
+		public void Add(NavigationPageBase page) { owner.BaseTabPages.Add(page); }
+		public void AddRange(NavigationPageBase[] pages) { foreach (var p in pages) if (!owner.BaseTabPages.Contains(p)) owner.BaseTabPages.Add(p); }
+		public void Remove(NavigationPageBase page) { owner.BaseTabPages.Remove(page); }
+		public int IndexOf(NavigationPageBase page) => owner.BaseTabPages.IndexOf(page);
+		public void Clear() { owner.BaseTabPages.Clear(); }
+		public bool Contains(NavigationPageBase page) => owner.BaseTabPages.Contains(page);
+		public IEnumerator<NavigationPageBase> GetEnumerator() => Pages.GetEnumerator();
+		System.Collections.IEnumerator System.Collections.IEnumerable.GetEnumerator() => GetEnumerator();
+	}
+
+	public delegate void SelectedPageChangedEventHandler(object sender, SelectedPageChangedEventArgs e);
+	public class SelectedPageChangedEventArgs : EventArgs
+	{
+		public SelectedPageChangedEventArgs(NavigationPageBase oldPage, NavigationPageBase page) { OldPage = oldPage; Page = page; }
+		public NavigationPageBase OldPage { get; }
+		public NavigationPageBase Page { get; }
+	}
+	public delegate void SelectedPageChangingEventHandler(object sender, SelectedPageChangingEventArgs e);
+	public class SelectedPageChangingEventArgs : CancelEventArgs
+	{
+		public SelectedPageChangingEventArgs(NavigationPageBase oldPage, NavigationPageBase page) { OldPage = oldPage; Page = page; }
+		public NavigationPageBase OldPage { get; }
+		public NavigationPageBase Page { get; }
+	}
+	public class PageProperties
+	{
+		public bool AllowBorderColorBlending { get; set; }
+		public bool ShowCollapseButton { get; set; } = true;
+		public bool ShowExpandButton { get; set; } = true;
+		public bool AllowHtmlDraw { get; set; }
+		public DefaultBoolean ShowMode { get; set; }
+	}
+
+	/// <summary>Pages on a WinForms TabControl; raises SelectedPageChanging / SelectedPageChanged.</summary>
+	public class NavigationPaneBase : TabControl, ISupportInitialize
+	{
+		NavigationPageBase last;
+		public NavigationPaneBase() { Pages = new NavigationPageCollection(this); }
+		internal TabPageCollection BaseTabPages => base.TabPages;
+		public NavigationPageCollection Pages { get; }
+		public NavigationPageBase SelectedPage { get => SelectedTab as NavigationPageBase; set { if (value != null) SelectedTab = value; } }
+		public int SelectedPageIndex { get => SelectedIndex; set => SelectedIndex = value; }
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public PageProperties PageProperties { get; } = new PageProperties();
+		public DefaultBoolean AllowHtmlDraw { get; set; }
+		public bool AllowGlyphSkinning { get; set; }
+		public DefaultBoolean AllowTransitionAnimation { get; set; }
+		public TransitionAnimation TransitionType { get; set; }
+		public Size RegularSize { get; set; }
+		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
+		public event SelectedPageChangedEventHandler SelectedPageChanged;
+		public event SelectedPageChangingEventHandler SelectedPageChanging;
+		public void BeginInit() { }
+		public void EndInit() { }
+		protected override void OnSelecting(TabControlCancelEventArgs e)
+		{
+			base.OnSelecting(e);
+			var args = new SelectedPageChangingEventArgs(last, e.TabPage as NavigationPageBase);
+			SelectedPageChanging?.Invoke(this, args);
+			e.Cancel = args.Cancel;
+		}
+		protected override void OnSelectedIndexChanged(EventArgs e)
+		{
+			base.OnSelectedIndexChanged(e);
+			var page = SelectedPage;
+			if (page == last) return;
+			var old = last; last = page;
+			SelectedPageChanged?.Invoke(this, new SelectedPageChangedEventArgs(old, page));
+		}
+	}
+	public class TabPane : NavigationPaneBase
+	{
+		public DefaultBoolean AllowCollapse { get; set; }
+		/// <summary>Adds a page with the caption and name given and returns it.</summary>
+		public TabNavigationPage AddPage(string caption, string name) { var p = new TabNavigationPage { Caption = caption, Name = name }; Pages.Add(p); return p; }
+		public TabNavigationPage AddPage(string caption) => AddPage(caption, caption);
+	}
+	public class NavigationPane : NavigationPaneBase
+	{
+		public NavigationPaneState State { get; set; }
+		public Orientation ItemOrientation { get; set; }
+	}
+	public class NavigationFrame : NavigationPaneBase { }
+
+	// ---- tile bar ----
+	public class TileBarDropDownOptions { public Color BeakColor { get; set; } public int Height { get; set; } }
+	public class TileBarAppearanceGroupHighlighting { public Color MaskColor { get; set; } public Color HoveredMaskColor { get; set; } }
+	public class TileBar : XtraEditors.TileControl
+	{
+		public TileBarDropDownOptions DropDownOptions { get; } = new TileBarDropDownOptions();
+		public TileBarAppearanceGroupHighlighting AppearanceGroupHighlighting { get; } = new TileBarAppearanceGroupHighlighting();
+		public Color SelectionColor { get; set; }
+		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
+		public bool ShowItemShadow { get; set; }
+		public int WideTileWidth { get; set; }
+	}
+	public class TileBarGroup : XtraEditors.TileGroup { }
+	public class TileBarItem : XtraEditors.TileItem
+	{
+		public TileBarDropDownOptions DropDownOptions { get; } = new TileBarDropDownOptions();
+		public new TileBarItemSize ItemSize { get => base.ItemSize == XtraEditors.TileItemSize.Wide ? TileBarItemSize.Wide : base.ItemSize == XtraEditors.TileItemSize.Medium ? TileBarItemSize.Medium : TileBarItemSize.Default; set => base.ItemSize = value == TileBarItemSize.Wide ? XtraEditors.TileItemSize.Wide : XtraEditors.TileItemSize.Medium; }
+		public Control DropDownControl { get; set; }
+		public bool ShowDropDownButton { get; set; }
+	}
+}
+
+namespace DevExpress.XtraBars.Docking
+{
+	public enum DockingStyle { Float, Top, Bottom, Left, Right, Fill }
+	public enum DockVisibility { Visible, Hidden, AutoHide }
+
+	/// <summary>A dockable panel, docked by DockingStyle on the form.</summary>
+	public class DockPanel : Panel
+	{
+		DockingStyle dock;
+		public DockPanel() { }
+		public new DockingStyle Dock
+		{
+			get => dock;
+			set { dock = value; base.Dock = value == DockingStyle.Top ? System.Windows.Forms.DockStyle.Top : value == DockingStyle.Bottom ? System.Windows.Forms.DockStyle.Bottom : value == DockingStyle.Left ? System.Windows.Forms.DockStyle.Left : value == DockingStyle.Right ? System.Windows.Forms.DockStyle.Right : value == DockingStyle.Fill ? System.Windows.Forms.DockStyle.Fill : System.Windows.Forms.DockStyle.None; }
+		}
+		public string ID { get; set; }
+		public Guid Guid { get; set; }
+		public DockVisibility Visibility { get => Visible ? DockVisibility.Visible : DockVisibility.Hidden; set => Visible = value != DockVisibility.Hidden; }
+		public Size OriginalSize { get; set; }
+		public Size FloatSize { get; set; }
+		public Point FloatLocation { get; set; }
+		public DockingStyle SavedDock { get; set; }
+		public int SavedIndex { get; set; }
+		public DockPanel SavedParent { get; set; }
+		public int ActiveChildIndex { get; set; }
+		public DockPanel ActiveChild { get; set; }
+		public bool Tabbed { get; set; }
+		public ControlContainer ControlContainer => Controls.OfType<ControlContainer>().FirstOrDefault();
+		public DockPanelOptions Options { get; } = new DockPanelOptions();
+		public ImageOptions ImageOptions { get; } = new ImageOptions();
+		public void AddPanel(DockPanel panel) { Controls.Add(panel); }
+		public void Close() { Visible = false; }
+		public void Show() { Visible = true; }
+		public DockManager DockManager { get; set; }
+	}
+	public class DockPanelOptions
+	{
+		public bool ShowCloseButton { get; set; } = true;
+		public bool ShowMaximizeButton { get; set; }
+		public bool ShowAutoHideButton { get; set; } = true;
+		public bool AllowFloating { get; set; } = true;
+	}
+	public class ControlContainer : Panel { }
+	public class DockPanelCollection : List<DockPanel> { }
+
+	public class DockManager : Component, ISupportInitialize
+	{
+		public DockManager() { }
+		public DockManager(IContainer container) { container?.Add(this); }
+		public ContainerControl Form { get; set; }
+		public DockPanelCollection RootPanels { get; } = new DockPanelCollection();
+		public DockPanelCollection Panels { get; } = new DockPanelCollection();
+		public string[] TopZIndexControls { get; set; } = new string[0];
+		public BarAndDockingController Controller { get; set; }
+		public BarManager MenuManager { get; set; }
+		public void BeginInit() { }
+		public void EndInit() { }
+		public DockPanel AddPanel(DockingStyle dock) { var p = new DockPanel { Dock = dock, DockManager = this }; Panels.Add(p); RootPanels.Add(p); Form?.Controls.Add(p); return p; }
+	}
+}
+
+namespace DevExpress.XtraBars.Docking2010
+{
+	public enum ButtonStyle { PushButton, CheckButton }
+	/// <summary>A button of a WindowsUI button panel; Click raises ButtonClick of its panel.</summary>
+	public class WindowsUIButton
+	{
+		public WindowsUIButton() { }
+		public WindowsUIButton(string caption, Image image) { Caption = caption; Image = image; }
+		public string Caption { get; set; }
+		public Image Image { get; set; }
+		public object Tag { get; set; }
+		public bool Visible { get; set; } = true;
+		public bool Enabled { get; set; } = true;
+		public bool Checked { get; set; }
+		public ButtonStyle Style { get; set; }
+		public string ToolTip { get; set; }
+		public ImageOptions ImageOptions { get; } = new ImageOptions();
+		public SuperToolTip SuperTip { get; set; }
+	}
+}
+
+namespace DevExpress.XtraBars.Alerter
+{
+	public enum AlertFormDisplaySpeed { Fast, Moderate, Slow }
+	public enum AlertFormLocation { TopLeft, TopRight, BottomLeft, BottomRight }
+	public enum AlertFormShowingEffect { FadeIn, SlideHorizontal, SlideVertical, MoveHorizontal, MoveVertical }
+
+	public class AlertInfo
+	{
+		public AlertInfo(string caption, string text) { Caption = caption; Text = text; }
+		public AlertInfo(string caption, string text, Image image) : this(caption, text) { Image = image; }
+		public string Caption { get; set; }
+		public string Text { get; set; }
+		public Image Image { get; set; }
+		public object Tag { get; set; }
+	}
+	public class AlertClickEventArgs : EventArgs
+	{
+		public AlertClickEventArgs(AlertInfo info, Form form) { Info = info; AlertForm = form; }
+		public AlertInfo Info { get; }
+		public Form AlertForm { get; }
+	}
+	public delegate void AlertClickEventHandler(object sender, AlertClickEventArgs e);
+
+	/// <summary>Shows a small window with a caption and text at the screen corner for AutoFormDelay ms; a click on it raises AlertClick.</summary>
+	public class AlertControl : Component
+	{
+		public AlertControl() { }
+		public AlertControl(IContainer container) { container?.Add(this); }
+		public AlertFormDisplaySpeed FormDisplaySpeed { get; set; } = AlertFormDisplaySpeed.Moderate;
+		public AlertFormLocation FormLocation { get; set; } = AlertFormLocation.BottomRight;
+		public AlertFormShowingEffect FormShowingEffect { get; set; }
+		public int AutoFormDelay { get; set; } = 7000;
+		public bool AutoHeight { get; set; }
+		public bool AllowHtmlText { get; set; }
+		public bool ShowPinButton { get; set; } = true;
+		public bool ShowCloseButton { get; set; } = true;
+		public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
+		public AppearanceObject AppearanceText { get; } = new AppearanceObject();
+		public event AlertClickEventHandler AlertClick;
+		public void Show(Form owner, string caption, string text) => Show(owner, new AlertInfo(caption, text));
+		public void Show(Form owner, string caption, string text, Image image) => Show(owner, new AlertInfo(caption, text, image));
+		public void Show(Form owner, AlertInfo info)
+		{
+			var f = new Form { FormBorderStyle = FormBorderStyle.FixedToolWindow, ShowInTaskbar = false, TopMost = true, StartPosition = FormStartPosition.Manual, Text = info.Caption, Size = new Size(320, 110) };
+			var label = new Label { Dock = DockStyle.Fill, Text = info.Text, Padding = new System.Windows.Forms.Padding(8) };
+			if (AppearanceText.Font != null) label.Font = AppearanceText.Font;
+			label.Click += (s, e) => AlertClick?.Invoke(this, new AlertClickEventArgs(info, f));
+			f.Controls.Add(label);
+			var area = Screen.PrimaryScreen.WorkingArea;
+			f.Location = new Point(FormLocation == AlertFormLocation.TopLeft || FormLocation == AlertFormLocation.BottomLeft ? area.Left : area.Right - f.Width,
+				FormLocation == AlertFormLocation.TopLeft || FormLocation == AlertFormLocation.TopRight ? area.Top : area.Bottom - f.Height);
+			var timer = new Timer { Interval = Math.Max(1, AutoFormDelay) };
+			timer.Tick += (s, e) => { timer.Dispose(); f.Close(); };
+			f.FormClosed += (s, e) => timer.Dispose();
+			f.Show(owner);
+			timer.Start();
+		}
+	}
+}
