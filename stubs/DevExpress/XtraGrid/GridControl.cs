@@ -83,7 +83,7 @@ namespace DevExpress.XtraGrid
 		public void Print() { }
 		public void ExportToXlsx(string filePath) { ExportToCsv(filePath); }
 		public void ExportToXls(string filePath) { ExportToCsv(filePath); }
-		public void ExportToCsv(string filePath) { (mainView as ColumnView)?.ExportToCsv(filePath); }
+		public void ExportToCsv(string filePath) { (mainView as ColumnView)?.ExportCsv(filePath, ","); }
 
 		internal void Rebind()
 		{

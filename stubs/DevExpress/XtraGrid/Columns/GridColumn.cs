@@ -72,7 +72,16 @@ namespace DevExpress.XtraGrid.Columns
 	}
 	public class GridColumnImageOptions : ImageOptions { }
 
-	public class TileViewColumn : GridColumn { }
+	public class TileViewColumn : GridColumn
+	{
+		public OptionsColumnEditForm OptionsEditForm { get; } = new OptionsColumnEditForm();
+	}
+	public class OptionsColumnEditForm
+	{
+		public string Caption { get; set; }
+		public int ColumnSpan { get; set; }
+		public DefaultBoolean UseEditorColRowSpan { get; set; }
+	}
 	public class LayoutViewColumn : GridColumn
 	{
 		public DevExpress.XtraGrid.Views.Layout.LayoutViewField LayoutViewField { get; set; }

@@ -52,10 +52,12 @@ namespace DevExpress.XtraGrid.Views.Layout
 	public class LayoutViewField : DevExpress.XtraLayout.LayoutControlItem
 	{
 		public int EditorPreferredWidth { get; set; }
+		public bool StartNewLine { get; set; }
 	}
 	public class LayoutViewCard : DevExpress.XtraLayout.LayoutControlGroup
 	{
 		public DevExpress.Utils.GroupElementLocation HeaderButtonsLocation { get; set; }
+		public LayoutViewOptionsItemText OptionsItemText { get; } = new LayoutViewOptionsItemText();
 	}
 	public enum LayoutViewMode { SingleRecord, Row, Column, MultiRow, MultiColumn, Carousel }
 	public enum CardsAlignment { Near, Center, Far }

@@ -39,8 +39,8 @@ namespace DevExpress.XtraGrid.Views.Base
 		public void RestoreLayoutFromXml(string xmlFile) { }
 		public void ShowPrintPreview() { }
 		public void Print() { }
-		public void ExportToXlsx(string filePath) { (this as ColumnView)?.ExportToCsv(filePath); }
-		public void ExportToXls(string filePath) { (this as ColumnView)?.ExportToCsv(filePath); }
+		public void ExportToXlsx(string filePath) { (this as ColumnView)?.ExportCsv(filePath, ","); }
+		public void ExportToXls(string filePath) { (this as ColumnView)?.ExportCsv(filePath, ","); }
 
 		public event EventHandler Click;
 		public event EventHandler DoubleClick;
@@ -393,13 +393,13 @@ namespace DevExpress.XtraGrid.Views.Base
 			ApplyFilter();
 		}
 
-		internal void ExportToCsv(string filePath)
+		internal void ExportCsv(string filePath, string separator)
 		{
 			var cols = VisibleColumns.ToList();
 			using (var w = new StreamWriter(filePath))
 			{
-				w.WriteLine(string.Join(",", cols.Select(c => Quote(string.IsNullOrEmpty(c.Caption) ? c.FieldName : c.Caption))));
-				for (int i = 0; i < RowCount; i++) w.WriteLine(string.Join(",", cols.Select(c => Quote(GetRowCellDisplayText(i, c)))));
+				w.WriteLine(string.Join(separator, cols.Select(c => Quote(string.IsNullOrEmpty(c.Caption) ? c.FieldName : c.Caption))));
+				for (int i = 0; i < RowCount; i++) w.WriteLine(string.Join(separator, cols.Select(c => Quote(GetRowCellDisplayText(i, c)))));
 			}
 		}
 		static string Quote(string s) => "\"" + (s ?? "").Replace("\"", "\"\"") + "\"";

@@ -20,6 +20,9 @@ namespace DevExpress.XtraGrid.Views.Tile
 		public TileViewOptionsTiles OptionsTiles { get; } = new TileViewOptionsTiles();
 		public TileViewOptionsKanban OptionsKanban { get; } = new TileViewOptionsKanban();
 		public TileViewOptionsImageLoad OptionsImageLoad { get; } = new TileViewOptionsImageLoad();
+		public TileViewOptionsDragDrop OptionsDragDrop { get; } = new TileViewOptionsDragDrop();
+		public OptionsLayoutGrid OptionsLayout { get; } = new OptionsLayoutGrid();
+		public DevExpress.XtraEditors.Controls.BorderStyles BorderStyle { get; set; }
 		public TileViewColumns ColumnSet { get; } = new TileViewColumns();
 		public TileViewAppearances Appearance { get; } = new TileViewAppearances();
 		public List<TileViewItemElement> TileTemplate { get; } = new List<TileViewItemElement>();
@@ -65,8 +68,10 @@ namespace DevExpress.XtraGrid.Views.Tile
 	/// <summary>One row as a tile: its elements are copies of the view's template filled with the row's values.</summary>
 	public class TileViewItem
 	{
+		readonly TileView view;
 		public TileViewItem(TileView view, int rowHandle)
 		{
+			this.view = view;
 			RowHandle = rowHandle;
 			foreach (var t in view.TileTemplate)
 			{
@@ -76,6 +81,7 @@ namespace DevExpress.XtraGrid.Views.Tile
 			}
 		}
 		public int RowHandle { get; }
+		public object this[string fieldName] => view.GetRowCellValue(RowHandle, fieldName);
 		public List<TileViewItemElement> Elements { get; } = new List<TileViewItemElement>();
 		public StateAppearances AppearanceItem { get; } = new StateAppearances();
 		public bool Checked { get; set; }
@@ -105,6 +111,9 @@ namespace DevExpress.XtraGrid.Views.Tile
 		public bool AsyncLoad { get; set; }
 		public bool RandomShow { get; set; }
 	}
+	public class TileViewOptionsDragDrop { public bool AllowDrag { get; set; } }
+	public class OptionsColumnLayout { public bool RemoveOldColumns { get; set; } = true; public bool StoreAllOptions { get; set; } }
+	public class OptionsLayoutGrid { public OptionsColumnLayout Columns { get; } = new OptionsColumnLayout(); }
 	public class TileViewColumns
 	{
 		public TileViewColumn GroupColumn { get; set; }
@@ -132,6 +141,7 @@ namespace DevExpress.XtraGrid.Views.Tile
 		public AppearanceObject ItemSelected { get; } = new AppearanceObject();
 		public AppearanceObject ItemHovered { get; } = new AppearanceObject();
 		public AppearanceObject Group { get; } = new AppearanceObject();
+		public AppearanceObject GroupText { get; } = new AppearanceObject();
 		public AppearanceObject EmptySpace { get; } = new AppearanceObject();
 		public AppearanceObject ViewCaption { get; } = new AppearanceObject();
 	}
@@ -157,6 +167,7 @@ namespace DevExpress.XtraGrid.Views.Tile.ViewInfo
 	{
 		public int RowHandle { get; set; } = GridControl.InvalidRowHandle;
 		public TileViewItem ItemInfo { get; set; }
+		public TileViewItem Item => ItemInfo;
 		public DevExpress.XtraGrid.Columns.GridColumn Column { get; set; }
 		public bool InItem => ItemInfo != null;
 	}
