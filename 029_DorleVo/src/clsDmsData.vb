@@ -1604,6 +1604,8 @@ Lockcheck:
         ReaduCreateRecord = 4
         CreateRecordOnly = 5
         ReadandCache = 6
+        readnew = ReadRecord           ' the same actions under the names DmsObjects uses
+        READ_AND_LOCK = ReadLockRecord
     End Enum
 
     Private Sub GetOSType()

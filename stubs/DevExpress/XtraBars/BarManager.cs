@@ -199,7 +199,7 @@ namespace DevExpress.XtraBars
 			}
 			return strip;
 		}
-		void Fill() => BarLinksView.Fill(strip.Items, ItemLinks, false, false);
+		void Fill() => BarLinksView.Fill(strip.Items, ItemLinks, strip is MenuStrip, false);
 	}
 
 	/// <summary>Side strip of the form that holds the bars docked there.</summary>

@@ -101,6 +101,8 @@ namespace DevExpress.XtraGauges.Win.Base
 	{
 		public string Name { get; set; }
 		public string Text { get; set; }
+		public int ZOrder { get; set; }
+		public DevExpress.XtraGauges.Core.Drawing.TextSpecAppearance AppearanceText { get; } = new DevExpress.XtraGauges.Core.Drawing.TextSpecAppearance();
 		public void BeginInit() { }
 		public void EndInit() { }
 	}

@@ -24,7 +24,7 @@ namespace DevExpress.XtraScheduler
 	public enum AllowDisplayAppointmentForm { Auto, Always, Never }
 	public enum AllowDisplayAppointmentDependencyForm { Auto, Always, Never }
 	public enum DragDropMode { Standard, Manual }
-	public enum SchedulerMenuItemId { Custom, DefaultMenu, AppointmentMenu, CellContextMenu, AppointmentDragMenu, RulerMenu, NewAppointment, NewAllDayEvent, OpenAppointment, DeleteAppointment, GotoToday, GotoDate }
+	public enum SchedulerMenuItemId { Custom, DefaultMenu, AppointmentMenu, AppointmentContextMenu, CellContextMenu, AppointmentDragMenu, RulerMenu, NewAppointment, NewAllDayEvent, OpenAppointment, DeleteAppointment, GotoToday, GotoDate }
 
 	public class TimeInterval
 	{
@@ -180,15 +180,23 @@ namespace DevExpress.XtraScheduler
 		public int AppointmentHeight { get; set; }
 		public AppointmentStatusDisplayType StatusDisplayType { get; set; }
 		public AppointmentContinueArrowDisplayType ContinueArrowDisplayType { get; set; }
+		public bool ShowReminder { get; set; } = true;
+		public bool ShowRecurrence { get; set; } = true;
+		public bool ShowLabel { get; set; } = true;
 	}
 	public class TimeScale { public bool Enabled { get; set; } = true; public bool Visible { get; set; } = true; public string DisplayFormat { get; set; } }
 	public class TimeScaleFixedInterval : TimeScale
 	{
+		public int Width { get; set; }
 		public TimeScaleFixedInterval() { }
 		public TimeScaleFixedInterval(TimeSpan interval) { Value = interval; }
 		public TimeSpan Value { get; set; }
 	}
-	public class TimeScaleCollection : List<TimeScale> { }
+	public class TimeScaleCollection : List<TimeScale>
+	{
+		public void BeginUpdate() { }
+		public void EndUpdate() { }
+	}
 	public class TimeIndicatorDisplayOptions { public bool ShowOverAppointment { get; set; } }
 	public class CellsAutoHeightOptions { public bool Enabled { get; set; } }
 
@@ -216,14 +224,49 @@ namespace DevExpress.XtraScheduler
 		public bool ShowWorkTimeOnly { get; set; }
 		public bool UseOptimizedScrolling { get; set; }
 		public TimeInterval GetVisibleIntervals() => Control.VisibleInterval;
+		public SchedulerViewInfoBase ViewInfo => new SchedulerViewInfoBase(Control);
 		public AppointmentBaseCollection GetAppointments() { var c = new AppointmentBaseCollection(); c.AddRange(Control.VisibleAppointments()); return c; }
 	}
-	public class DayView : SchedulerViewBase { internal DayView(SchedulerControl c) : base(c, SchedulerViewType.Day, 1) { } }
-	public class WorkWeekView : SchedulerViewBase { internal WorkWeekView(SchedulerControl c) : base(c, SchedulerViewType.WorkWeek, 5) { } }
-	public class FullWeekView : SchedulerViewBase { internal FullWeekView(SchedulerControl c) : base(c, SchedulerViewType.FullWeek, 7) { } }
+	public class TimeOfDayInterval
+	{
+		public TimeOfDayInterval() { }
+		public TimeOfDayInterval(TimeSpan start, TimeSpan end) { Start = start; End = end; }
+		public TimeSpan Start { get; set; }
+		public TimeSpan End { get; set; } = TimeSpan.FromDays(1);
+	}
+	public class SchedulerViewAppearance
+	{
+		public AppearanceObject AllDayArea { get; } = new AppearanceObject();
+		public AppearanceObject AllDayAreaSeparator { get; } = new AppearanceObject();
+		public AppearanceObject AlternateHeaderCaption { get; } = new AppearanceObject();
+		public AppearanceObject Appointment { get; } = new AppearanceObject();
+		public AppearanceObject HeaderCaption { get; } = new AppearanceObject();
+	}
+	public class DayView : SchedulerViewBase
+	{
+		internal DayView(SchedulerControl c) : base(c, SchedulerViewType.Day, 1) { }
+		internal DayView(SchedulerControl c, SchedulerViewType type, int days) : base(c, type, days) { }
+		public SchedulerViewAppearance Appearance { get; } = new SchedulerViewAppearance();
+		public TimeOfDayInterval VisibleTime { get; set; } = new TimeOfDayInterval();
+		public TimeSpan TimeScale { get; set; } = TimeSpan.FromMinutes(30);
+		public int StatusLineWidth { get; set; }
+		public bool ShowMoreButtons { get; set; } = true;
+		public bool VisibleTimeSnapMode { get; set; }
+	}
+	public class WorkWeekView : DayView
+	{
+		internal WorkWeekView(SchedulerControl c) : base(c, SchedulerViewType.WorkWeek, 5) { }
+		internal WorkWeekView(SchedulerControl c, SchedulerViewType type, int days) : base(c, type, days) { }
+	}
+	public class FullWeekView : WorkWeekView { internal FullWeekView(SchedulerControl c) : base(c, SchedulerViewType.FullWeek, 7) { } }
 	public class WeekView : SchedulerViewBase { internal WeekView(SchedulerControl c) : base(c, SchedulerViewType.Week, 7) { } }
 	public class MonthView : SchedulerViewBase { internal MonthView(SchedulerControl c) : base(c, SchedulerViewType.Month, 35) { } }
-	public class TimelineView : SchedulerViewBase { internal TimelineView(SchedulerControl c) : base(c, SchedulerViewType.Timeline, 7) { } }
+	public class TimelineView : SchedulerViewBase
+	{
+		internal TimelineView(SchedulerControl c) : base(c, SchedulerViewType.Timeline, 7) { }
+		public SchedulerViewAppearance Appearance { get; } = new SchedulerViewAppearance();
+		public int GroupSeparatorWidth { get; set; }
+	}
 	public class GanttView : SchedulerViewBase { internal GanttView(SchedulerControl c) : base(c, SchedulerViewType.Gantt, 7) { } }
 	public class AgendaView : SchedulerViewBase { internal AgendaView(SchedulerControl c) : base(c, SchedulerViewType.Agenda, 7) { } }
 	public class YearView : SchedulerViewBase { internal YearView(SchedulerControl c) : base(c, SchedulerViewType.Year, 365) { } }
@@ -274,6 +317,14 @@ namespace DevExpress.XtraScheduler
 	}
 	public class SchedulerNavigationButtonOptions { public NavigationButtonVisibility Visibility { get; set; } }
 	public class SchedulerOptionsBehavior { public DragDropMode DragDropMode { get; set; } }
+	public class SchedulerOptionsDragDrop { public DragDropMode DragDropMode { get; set; } }
+	public class SchedulerOptionsRangeControl
+	{
+		public bool AllowChangeActiveView { get; set; } = true;
+		public bool AutoAdjustMode { get; set; } = true;
+		public bool AutoFormatScaleCaptions { get; set; } = true;
+	}
+	public class DateNavigationBar { public bool Visible { get; set; } = true; }
 	public class SchedulerAppearance
 	{
 		public AppearanceObject Appointment { get; } = new AppearanceObject();
@@ -315,6 +366,14 @@ namespace DevExpress.XtraScheduler
 		public SchedulerOptionsCustomization OptionsCustomization { get; } = new SchedulerOptionsCustomization();
 		public SchedulerOptionsView OptionsView { get; } = new SchedulerOptionsView();
 		public SchedulerOptionsBehavior OptionsBehavior { get; } = new SchedulerOptionsBehavior();
+		public SchedulerOptionsDragDrop OptionsDragDrop { get; } = new SchedulerOptionsDragDrop();
+		public SchedulerOptionsRangeControl OptionsRangeControl { get; } = new SchedulerOptionsRangeControl();
+		public DateNavigationBar DateNavigationBar { get; } = new DateNavigationBar();
+		public DragDropMode DragDropMode { get => OptionsDragDrop.DragDropMode; set => OptionsDragDrop.DragDropMode = value; }
+		public TimelineView TimelineView => Views.TimelineView;
+		public DayView DayView => Views.DayView;
+		public Resource SelectedResource => storage?.Resources.Items.FirstOrDefault();
+		public void DeleteSelectedAppointments() { if (storage == null) return; foreach (var a in SelectedAppointments) storage.Appointments.Remove(a); }
 		public SchedulerAppearance Appearance { get; } = new SchedulerAppearance();
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		public Utils.Menu.IDXMenuManager MenuManager { get; set; }
@@ -449,6 +508,7 @@ namespace DevExpress.XtraScheduler
 		public Appointment EditedAppointment { get; }
 		public TimeInterval HitInterval { get; }
 		public bool Allow { get; set; } = true;
+		public bool AllowThisAppointment { get => Allow; set => Allow = value; }
 		public bool Handled { get; set; }
 	}
 	public delegate void AppointmentDragEventHandler(object sender, AppointmentDragEventArgs e);
@@ -502,10 +562,20 @@ namespace DevExpress.XtraScheduler
 	{
 		public AppointmentFlyoutShowingEventArgs(Appointment apt) { Appointment = apt; }
 		public Appointment Appointment { get; }
+		public AppointmentFlyoutData FlyoutData => new AppointmentFlyoutData(Appointment);
 		public Control Control { get; set; }
 		public bool Cancel { get; set; }
 	}
 	public delegate void AppointmentFlyoutShowingEventHandler(object sender, AppointmentFlyoutShowingEventArgs e);
+	public class AppointmentFlyoutData
+	{
+		public AppointmentFlyoutData(Appointment apt) { Subject = apt.Subject; Location = apt.Location; Start = apt.Start; End = apt.End; Description = apt.Description; }
+		public string Subject { get; }
+		public string Location { get; }
+		public string Description { get; }
+		public DateTime Start { get; }
+		public DateTime End { get; }
+	}
 	public class CustomDrawAppointmentFlyoutSubjectEventArgs : EventArgs
 	{
 		public Appointment Appointment { get; set; }
@@ -540,6 +610,7 @@ namespace DevExpress.XtraScheduler.Drawing
 		public TimeInterval Interval { get; set; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 		public Rectangle Bounds { get; set; }
+		public string ToolTipText { get; set; }
 	}
 	public class AppointmentViewInfo : SelectableIntervalViewInfo
 	{
@@ -548,7 +619,12 @@ namespace DevExpress.XtraScheduler.Drawing
 		public string DisplayText { get; set; }
 		public string Description { get; set; }
 	}
-	public class SchedulerViewInfoBase { }
+	public class SchedulerViewInfoBase
+	{
+		readonly SchedulerControl control;
+		internal SchedulerViewInfoBase(SchedulerControl control) { this.control = control; }
+		public SchedulerHitInfo CalcHitInfo(Point pt, bool layoutOnly) => control.CalcHitInfo(pt, layoutOnly);
+	}
 }
 
 namespace DevExpress.XtraScheduler.UI

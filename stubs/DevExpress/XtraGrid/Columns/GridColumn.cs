@@ -80,7 +80,7 @@ namespace DevExpress.XtraGrid.Columns
 	{
 		public string Caption { get; set; }
 		public int ColumnSpan { get; set; }
-		public DefaultBoolean UseEditorColRowSpan { get; set; }
+		public bool UseEditorColRowSpan { get; set; }
 	}
 	public class LayoutViewColumn : GridColumn
 	{
