@@ -49,7 +49,7 @@ Public Class DmsTextBoxMultilineTablet
     Dim m_Enabled As Boolean = True
     Dim m_Visible As Boolean = True
 
-    Public Event SolrifenUpdated()
+    Public Event DmsUpdated()
 
 #End Region
 
@@ -524,7 +524,7 @@ Public Class DmsTextBoxMultilineTablet
 
                 ' SolrifenUpdated is raised only after the value reaches the data object.
                 m_SolrifenControl.set_data(m_SolrifenRecordName, m_Amc, m_Vmc, m_Svmc, value)
-                RaiseEvent SolrifenUpdated()
+                RaiseEvent DmsUpdated()
             Catch ex As Exception
 
             End Try

@@ -323,7 +323,7 @@ Public Class DmsTextBoxTablet
                 ' This is the only write to the record. It and the event are skipped whenever any
                 ' step above throws, because the Catch below swallows everything.
                 m_SolrifenControl.data(m_SolrifenRecordName, m_Amc, m_Vmc, m_Svmc) = value
-                RaiseEvent SolrifenUpdated()
+                RaiseEvent DmsUpdated()
             Catch ex As Exception
 
             End Try
@@ -352,7 +352,7 @@ Public Class DmsTextBoxTablet
         End Try
     End Sub
 
-    Public Event SolrifenUpdated()
+    Public Event DmsUpdated()
 
     Private Sub updateData()
         ' Text returns the formatted value, so an entry such as "5" against "5.00" counts as a

@@ -58,7 +58,6 @@ namespace DevExpress.Utils.MVVM
 		public Type ViewModelType { get => viewModelType; set { if (value != viewModelType) viewModel = null; viewModelType = value; } }
 		public object GetViewModel() => viewModel ?? (viewModel = viewModelType == null ? null : MVVMContextCompositionRoot.Create(viewModelType));
 		public TViewModel GetViewModel<TViewModel>() => (TViewModel)GetViewModel();
-		public void SetViewModel(Type type, object vm) { viewModelType = type; viewModel = vm; }
 		public void BeginInit() { }
 		public void EndInit() { }
 	}

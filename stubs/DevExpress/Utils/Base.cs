@@ -46,6 +46,8 @@ namespace DevExpress.Utils
 		public AppearanceObject(AppearanceObject source) { if (source != null) Assign(source); }
 		public Brush GetForeBrush(Drawing.GraphicsCache cache) => cache.GetSolidBrush(ForeColor.IsEmpty ? SystemColors.ControlText : ForeColor);
 		public Brush GetBackBrush(Drawing.GraphicsCache cache) => cache.GetSolidBrush(BackColor);
+		public Color GetBackColor() => BackColor;
+		public Color GetForeColor() => ForeColor;
 		/// <summary>String format of the text options (alignment, wrapping, trimming).</summary>
 		public StringFormat GetStringFormat()
 		{

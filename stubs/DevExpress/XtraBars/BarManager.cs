@@ -75,6 +75,9 @@ namespace DevExpress.XtraBars
 		public bool ShowFullMenus { get; set; }
 		public bool ShowScreenTipsInToolbars { get; set; } = true;
 		public bool TransparentEditors { get; set; }
+		public DefaultBoolean TransparentEditorsMode { get; set; }
+		/// <summary>Designer-stored images; kept as the manager's Images.</summary>
+		public ImageCollectionStreamer ImageStream { get => null; set { if (value != null) { var ic = new ImageCollection(); ic.ImageStream = value; Images = ic; } } }
 		public bool AllowMoveBarOnToolbar { get; set; } = true;
 		public bool CloseButtonAffectAllTabs { get; set; }
 		public XtraEditors.Repository.RepositoryItemCollection RepositoryItems { get; } = new XtraEditors.Repository.RepositoryItemCollection();

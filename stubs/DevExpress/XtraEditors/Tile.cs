@@ -16,6 +16,7 @@ namespace DevExpress.XtraEditors
 	public enum TileItemCheckMode { None, Single, Multiple }
 	public enum TileControlScrollMode { Default, None, ScrollBar, ScrollButtons, TouchScrollBar }
 	public enum TileControlPainters { Default, Win8, Win10 }
+	public enum TileControlHitTest { None, Item, Group, GroupCaption, ScrollButton, BackArrow, Control }
 	public enum TileItemContentAnimationType { Default, None, Fade, ScrollTop, ScrollDown, ScrollLeft, ScrollRight, Push, SegmentedFade, RandomSegmentedFade }
 
 	public class TileItemAppearances
@@ -43,6 +44,9 @@ namespace DevExpress.XtraEditors
 		public Point TextLocation { get; set; }
 		public bool TextVisible { get; set; } = true;
 		public int MaxWidth { get; set; }
+		public AnchorAlignment AnchorAlignment { get; set; }
+		public TileItemElement AnchorElement { get; set; }
+		public int AnchorIndent { get; set; }
 		public int Width { get; set; }
 		public int Height { get; set; }
 		public bool StretchVertical { get; set; }

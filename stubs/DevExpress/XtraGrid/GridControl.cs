@@ -57,14 +57,10 @@ namespace DevExpress.XtraGrid
 		public Views.Base.BaseView[] Views => ViewCollection.ToArray();
 		public GridLevelTree LevelTree { get; }
 		public RepositoryItemCollection RepositoryItems { get; } = new RepositoryItemCollection();
-		public PersistentRepository ExternalRepository { get; set; }
 		public ControlNavigator EmbeddedNavigator { get; } = new ControlNavigator();
-		public bool UseEmbeddedNavigator { get; set; }
 		public Utils.Menu.IDXMenuManager MenuManager { get; set; }
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		public ToolTipController ToolTipController { get; set; }
-		public bool ShowOnlyPredefinedDetails { get; set; }
-		public bool UseDisabledStatePainter { get; set; }
 		public DefaultBoolean AllowRestoreSelectionAndFocusedRow { get; set; }
 		public bool IsPrintingAvailable => true;
 		public GridFormatRuleCollection FormatRules { get; } = new GridFormatRuleCollection();
@@ -79,7 +75,6 @@ namespace DevExpress.XtraGrid
 		public void ForceInitialize() { Rebind(); }
 		public BaseView GetViewAt(Point pt) => mainView;
 		public void ShowPrintPreview() { }
-		public void ShowRibbonPrintPreview() { }
 		public void Print() { }
 		public void ExportToXlsx(string filePath) { ExportToCsv(filePath); }
 		public void ExportToXls(string filePath) { ExportToCsv(filePath); }
@@ -119,6 +114,7 @@ namespace DevExpress.XtraGrid
 	public class GridLevelNodeCollection : List<GridLevelNode>
 	{
 		public void AddRange(GridLevelNode[] nodes) { base.AddRange(nodes); }
+		public GridLevelNode Add(string relationName, BaseView template) { var n = new GridLevelNode { RelationName = relationName, LevelTemplate = template }; Add(n); return n; }
 	}
 
 	public class ControlNavigator
@@ -127,7 +123,6 @@ namespace DevExpress.XtraGrid
 		public Padding Margin { get; set; }
 		public NavigatorButtonsTextLocation TextLocation { get; set; }
 		public NavigatorButtons Buttons { get; } = new NavigatorButtons();
-		public string TextStringFormat { get; set; }
 		public bool Visible { get; set; }
 	}
 	public enum NavigatorButtonsTextLocation { None, Begin, Center, End }
@@ -154,7 +149,6 @@ namespace DevExpress.XtraGrid
 	{
 		public string Name { get; set; }
 		public Columns.GridColumn Column { get; set; }
-		public Columns.GridColumn ColumnApplyTo { get; set; }
 		public bool ApplyToRow { get; set; }
 		public object Rule { get; set; }
 	}

@@ -70,7 +70,7 @@ namespace DevExpress.XtraLayout
 		LayoutVisibility visibility;
 		public BaseLayoutItem() { }
 		public string Name { get; set; }
-		public string Text { get => text ?? Name ?? ""; set { text = value; Changed(); } }
+		public string Text { get => text ?? ""; set { text = value; Changed(); } }
 		public string CustomizationFormText { get; set; }
 		public bool TextVisible { get => textVisible; set { textVisible = value; Changed(); } }
 		public Point Location { get; set; }

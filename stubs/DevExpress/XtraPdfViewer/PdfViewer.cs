@@ -47,7 +47,6 @@ namespace DevExpress.XtraPdfViewer
 		public bool ShowPrintStatusDialog { get; set; } = true;
 		public int PageCount { get; private set; }
 		public bool IsDocumentOpened => documentPath != null;
-		public string DocumentFilePath => documentPath;
 
 		public void LoadDocument(string path)
 		{

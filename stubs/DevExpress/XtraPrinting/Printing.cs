@@ -40,7 +40,6 @@ namespace DevExpress.XtraPrinting
 		public DevExpress.Drawing.Printing.DXPaperKind PaperKind { get; set; }
 		public VerticalContentSplitting VerticalContentSplitting { get; set; }
 		public Margins Margins { get; set; } = new Margins(100, 100, 100, 100);
-		public void CreateDocument() { }
 
 		Bitmap Snapshot()
 		{
@@ -77,7 +76,6 @@ namespace DevExpress.XtraPrinting
 		}
 		public void ShowPreview() { ShowPreviewDialog(); }
 		public void ShowRibbonPreview(DevExpress.LookAndFeel.UserLookAndFeel lookAndFeel) { ShowPreviewDialog(); }
-		public void ShowRibbonPreviewDialog(DevExpress.LookAndFeel.UserLookAndFeel lookAndFeel) { ShowPreviewDialog(); }
 		public void Print() { using (var doc = Document()) doc.Print(); }
 		public void ExportToImage(string filePath, ImageExportOptions options)
 		{

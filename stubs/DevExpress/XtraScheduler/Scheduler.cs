@@ -36,7 +36,6 @@ namespace DevExpress.XtraScheduler
 		public TimeSpan Duration { get => End - Start; set => End = Start + value; }
 		public bool AllDay { get; set; }
 		public bool Contains(DateTime date) => date >= Start && date < End;
-		public bool IntersectsWith(TimeInterval interval) => interval.Start < End && interval.End > Start;
 	}
 	public class WorkTimeInterval
 	{
@@ -65,16 +64,7 @@ namespace DevExpress.XtraScheduler
 		public bool AllDay { get; set; }
 		public object LabelKey { get; set; } = 0;
 		public object StatusKey { get; set; } = 0;
-		public int LabelId { get => LabelKey is int i ? i : 0; set => LabelKey = value; }
-		public int StatusId { get => StatusKey is int i ? i : 0; set => StatusKey = value; }
 		public object ResourceId { get; set; }
-		public CustomFieldCollection CustomFields { get; } = new CustomFieldCollection();
-		public bool IsRecurring => Type != AppointmentType.Normal;
-	}
-	public class CustomFieldCollection
-	{
-		readonly Dictionary<string, object> values = new Dictionary<string, object>();
-		public object this[string name] { get => values.TryGetValue(name, out var v) ? v : null; set => values[name] = value; }
 	}
 	public class AppointmentBaseCollection : List<Appointment> { }
 	public class AppointmentCollection : AppointmentBaseCollection { }
@@ -170,9 +160,6 @@ namespace DevExpress.XtraScheduler
 		public string Caption { get; set; }
 		public TimeZoneInfo TimeZone { get; set; }
 		public bool Visible { get; set; } = true;
-		public bool AlwaysShowTopRowTime { get; set; }
-		public bool UseClientTimeZone { get; set; } = true;
-		public bool ShowMinutes { get; set; }
 	}
 	public class TimeRulerCollection : List<TimeRuler> { }
 	public class AppointmentDisplayOptions
@@ -223,9 +210,7 @@ namespace DevExpress.XtraScheduler
 		public bool ShowAllDayArea { get; set; } = true;
 		public bool ShowWorkTimeOnly { get; set; }
 		public bool UseOptimizedScrolling { get; set; }
-		public TimeInterval GetVisibleIntervals() => Control.VisibleInterval;
 		public SchedulerViewInfoBase ViewInfo => new SchedulerViewInfoBase(Control);
-		public AppointmentBaseCollection GetAppointments() { var c = new AppointmentBaseCollection(); c.AddRange(Control.VisibleAppointments()); return c; }
 	}
 	public class TimeOfDayInterval
 	{
@@ -329,7 +314,6 @@ namespace DevExpress.XtraScheduler
 	{
 		public AppearanceObject Appointment { get; } = new AppearanceObject();
 		public AppearanceObject HeaderCaption { get; } = new AppearanceObject();
-		public AppearanceObject NavigationButton { get; } = new AppearanceObject();
 	}
 
 	/// <summary>Lists the appointments of its storage that fall in the visible days of the active view; raises the events the code handles.</summary>
@@ -420,18 +404,14 @@ namespace DevExpress.XtraScheduler
 		public event AppointmentDragEventHandler AppointmentDrop;
 		public event AppointmentDragEventHandler AppointmentDrag;
 		public event AppointmentResizeEventHandler AppointmentResized;
-		public event AppointmentResizeEventHandler AppointmentResizing;
 		public event EventHandler VisibleIntervalChanged;
-		public event EventHandler ActiveViewChanged;
 		public event PopupMenuShowingEventHandler PopupMenuShowing;
 		public event CustomizeAppointmentFlyoutEventHandler CustomizeAppointmentFlyout;
 		public event AppointmentFlyoutShowingEventHandler AppointmentFlyoutShowing;
-		public event CustomDrawAppointmentFlyoutSubjectEventHandler CustomDrawAppointmentFlyoutSubject;
 		public event CustomizeDateNavigationBarCaptionEventHandler CustomizeDateNavigationBarCaption;
 		public event EventHandler SelectionChanged;
 
 		void OnStorageChanged(object s, EventArgs e) { RefreshList(); }
-		SchedulerViewType shownType;
 		DateTime shownStart = DateTime.MinValue;
 		void RefreshList()
 		{
@@ -451,7 +431,6 @@ namespace DevExpress.XtraScheduler
 				list.Items.Add(item);
 			}
 			list.EndUpdate();
-			if (shownType != viewType) { shownType = viewType; ActiveViewChanged?.Invoke(this, EventArgs.Empty); }
 			if (shownStart != start) { shownStart = start; VisibleIntervalChanged?.Invoke(this, EventArgs.Empty); }
 		}
 		void OnListDoubleClick(MouseEventArgs e)
@@ -496,7 +475,6 @@ namespace DevExpress.XtraScheduler
 	{
 		public AppointmentFormEventArgs(Appointment apt) : base(apt) { }
 		public bool Handled { get; set; }
-		public bool OpenRecurrenceForm { get; set; }
 		public bool ReadOnly { get; set; }
 		public DialogResult DialogResult { get; set; }
 	}
@@ -550,11 +528,6 @@ namespace DevExpress.XtraScheduler
 		public string Location { get; set; }
 		public string Description { get; set; }
 		public bool ShowReminder { get; set; }
-		public bool ShowStatus { get; set; }
-		public bool ShowLocation { get; set; }
-		public bool ShowSubject { get; set; }
-		public bool ShowStartDate { get; set; }
-		public bool ShowEndDate { get; set; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 	}
 	public delegate void CustomizeAppointmentFlyoutEventHandler(object sender, CustomizeAppointmentFlyoutEventArgs e);

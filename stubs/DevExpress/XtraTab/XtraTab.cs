@@ -192,6 +192,8 @@ namespace DevExpress.XtraTab
 		public event TabPageChangingEventHandler SelectedPageChanging;
 		public event TabPageCancelEventHandler CloseButtonClick;
 		public event TabPageEventHandler TabPageAdded;
+		/// <summary>Raised after a page became the selected one.</summary>
+		public new event TabPageEventHandler Selected;
 		/// <summary>Handlers draw the headers themselves (the control becomes owner-drawn while one is attached).</summary>
 		public event TabHeaderCustomDrawEventHandler CustomDrawTabHeader
 		{
@@ -247,6 +249,11 @@ namespace DevExpress.XtraTab
 		{
 			base.OnSelectedIndexChanged(e);
 			RaiseChangedIfNeeded();
+		}
+		protected override void OnSelected(TabControlEventArgs e)
+		{
+			base.OnSelected(e);
+			if (!syncing && e.TabPage is XtraTabPage page) Selected?.Invoke(this, new TabPageEventArgs(page));
 		}
 		void RaiseChangedIfNeeded()
 		{

@@ -18,7 +18,7 @@ namespace DevExpress.XtraBars.Navigation
 	/// <summary>An entry of an accordion: a group (with child elements) or an item. Clicking it raises Click.</summary>
 	public class AccordionControlElement : Component
 	{
-		string text = ""; bool visible = true; bool enabled = true; bool expanded;
+		string text = ""; bool visible = true; bool enabled = true; internal bool expanded;
 		public AccordionControlElement() { Elements = new AccordionControlElementCollection(this); }
 		public AccordionControlElement(ElementStyle style) : this() { Style = style; }
 		public string Name { get; set; }
@@ -81,8 +81,8 @@ namespace DevExpress.XtraBars.Navigation
 				ElementClick?.Invoke(this, args);
 				if (!args.Handled) el.RaiseClick();
 			};
-			tree.AfterExpand += (s, e) => { if (!filling && e.Node.Tag is AccordionControlElement el) el.Expanded = true; };
-			tree.AfterCollapse += (s, e) => { if (!filling && e.Node.Tag is AccordionControlElement el) el.Expanded = false; };
+			tree.AfterExpand += (s, e) => { if (!filling && e.Node.Tag is AccordionControlElement el) el.expanded = true; };
+			tree.AfterCollapse += (s, e) => { if (!filling && e.Node.Tag is AccordionControlElement el) el.expanded = false; };
 		}
 		public AccordionControlElementCollection Elements { get; }
 		public AccordionControlElement SelectedElement { get => tree.SelectedNode?.Tag as AccordionControlElement; set => tree.SelectedNode = Find(tree.Nodes, value); }

@@ -154,6 +154,7 @@ namespace DevExpress.XtraBars.Ribbon
 			LargeImageList = images;
 			Gallery = new GalleryControlGallery { Owner = this };
 		}
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 		public GalleryControlGallery Gallery { get; }
 		public GalleryControlClient Client { get; set; }
 		public XtraEditors.Controls.BorderStyles BorderStyleEx { get; set; }

@@ -13,7 +13,7 @@ namespace DevExpress.XtraEditors.Controls
 	public enum ButtonPredefines { Glyph, Close, Right, Left, Up, Down, Ok, Plus, Minus, Redo, Undo, Delete, Ellipsis, Combo, DropDown, SpinUp, SpinDown, SpinLeft, SpinRight, Clear, Search, Separator }
 	public enum PictureSizeMode { Clip, Stretch, Zoom, Squeeze, StretchHorizontal, StretchVertical }
 	public enum PopupBorderStyles { Default, NoBorder, Simple, Flat, Style3D, Office2003 }
-	public enum CheckStyles { Standard, Radio, UserDefined, Style1, Style2, Style3, Style4, Style5, Style6, Style7, Style8, Style9, Style10, Style11, Style12, Style13, Style14, Style15, Style16 }
+	public enum CheckStyles { Default, Standard, Radio, UserDefined, Style1, Style2, Style3, Style4, Style5, Style6, Style7, Style8, Style9, Style10, Style11, Style12, Style13, Style14, Style15, Style16 }
 	public enum CheckBoxStyle { Default, Custom, SvgCheckBox1, SvgRadio1, SvgRadio2, SvgStar1, SvgStar2, SvgThumb1, SvgToggle1, SvgFlag1, SvgFlag2, SvgHeart1, SvgHeart2, SvgLock1 }
 	public enum CameraMenuItemVisibility { Auto, Always, Never }
 
@@ -27,7 +27,7 @@ namespace DevExpress.XtraEditors.Controls
 		protected override void RemoveItem(int index) { base.RemoveItem(index); Changed(); }
 		protected override void SetItem(int index, T item) { base.SetItem(index, item); Changed(); }
 		protected override void ClearItems() { base.ClearItems(); Changed(); }
-		public void AddRange(IEnumerable<T> items) { updates++; foreach (var i in items) Add(i); updates--; Changed(); }
+		protected void AddItems(IEnumerable items) { updates++; foreach (T i in items) Add(i); updates--; Changed(); }
 		public void BeginUpdate() { updates++; }
 		public void EndUpdate() { if (updates > 0) updates--; Changed(); }
 	}
@@ -67,7 +67,7 @@ namespace DevExpress.XtraEditors.Controls
 	}
 	public class EditorButtonCollection : NotifyList<EditorButton>
 	{
-		public void AddRange(EditorButton[] buttons) { base.AddRange(buttons); }
+		public void AddRange(EditorButton[] buttons) { AddItems(buttons); }
 	}
 
 	public class RadioGroupItem
@@ -85,7 +85,7 @@ namespace DevExpress.XtraEditors.Controls
 	}
 	public class RadioGroupItemCollection : NotifyList<RadioGroupItem>
 	{
-		public void AddRange(RadioGroupItem[] items) { base.AddRange(items); }
+		public void AddRange(RadioGroupItem[] items) { AddItems(items); }
 		public int GetItemIndexByValue(object value) { for (int i = 0; i < Count; i++) if (Equals(this[i].Value, value)) return i; return -1; }
 	}
 
@@ -99,8 +99,7 @@ namespace DevExpress.XtraEditors.Controls
 	public class ComboBoxItemCollection : NotifyList<object>
 	{
 		public ComboBoxItemCollection() { }
-		public void AddRange(object[] items) { base.AddRange(items); }
-		public void AddRange(ICollection items) { var l = new List<object>(); foreach (var i in items) l.Add(i); base.AddRange(l); }
+		public void AddRange(ICollection items) { AddItems(items); }
 	}
 
 	public class ImageComboBoxItem
@@ -118,7 +117,7 @@ namespace DevExpress.XtraEditors.Controls
 	public class ImageComboBoxItemCollection : ComboBoxItemCollection
 	{
 		public void Add(string description, object value, int imageIndex) { Add(new ImageComboBoxItem(description, value, imageIndex)); }
-		public void AddRange(ImageComboBoxItem[] items) { base.AddRange(items); }
+		public void AddRange(ImageComboBoxItem[] items) { AddItems(items); }
 	}
 
 	/// <summary>Item of a CheckedListBoxControl.</summary>
@@ -186,7 +185,7 @@ namespace DevExpress.XtraEditors.Controls
 	}
 	public class LookUpColumnInfoCollection : NotifyList<LookUpColumnInfo>
 	{
-		public void AddRange(LookUpColumnInfo[] items) { base.AddRange(items); }
+		public void AddRange(LookUpColumnInfo[] items) { AddItems(items); }
 		public LookUpColumnInfo this[string fieldName] { get { foreach (var c in this) if (c.FieldName == fieldName) return c; return null; } }
 		public int VisibleCount { get { int n = 0; foreach (var c in this) if (c.Visible) n++; return n; } }
 	}

@@ -83,6 +83,7 @@ namespace DevExpress.XtraEditors.Repository
 			if (item is RepositoryItemComboBox c && c.Items != Items) { Items.Clear(); Items.AddRange(new List<object>(c.Items)); }
 		}
 		public int DropDownRows { get; set; } = 7;
+		public AppearanceObject AppearanceDropDown { get; } = new AppearanceObject();
 		public bool AutoComplete { get; set; } = true;
 		public bool CaseSensitiveSearch { get; set; }
 		public bool Sorted { get; set; }
@@ -173,6 +174,8 @@ namespace DevExpress.XtraEditors.Repository
 	public class RepositoryItemLookUpEdit : RepositoryItemLookUpEditBase
 	{
 		public LookUpColumnInfoCollection Columns { get; } = new LookUpColumnInfoCollection();
+		public AppearanceObject AppearanceDropDown { get; } = new AppearanceObject();
+		public AppearanceObject AppearanceDropDownHeader { get; } = new AppearanceObject();
 		public bool ShowHeader { get; set; } = true;
 		public bool ShowFooter { get; set; } = true;
 		public bool ShowLines { get; set; } = true;

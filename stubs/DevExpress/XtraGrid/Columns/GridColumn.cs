@@ -20,7 +20,6 @@ namespace DevExpress.XtraGrid.Columns
 		public string Name { get; set; }
 		public string FieldName { get => fieldName; set { fieldName = value ?? ""; Changed(); } }
 		public string Caption { get => caption; set { caption = value; Changed(); } }
-		public string CustomizationCaption { get; set; }
 		public string GetCaption() => string.IsNullOrEmpty(caption) ? fieldName : caption;
 		public bool Visible
 		{
@@ -38,7 +37,6 @@ namespace DevExpress.XtraGrid.Columns
 		public int AbsoluteIndex => Owner == null ? -1 : Owner.Columns.IndexOf(this);
 		public ColumnView View => Owner;
 		public RepositoryItem ColumnEdit { get; set; }
-		public string ColumnEditName { get; set; }
 		public FormatInfo DisplayFormat { get; } = new FormatInfo();
 		public FormatInfo GroupFormat { get; } = new FormatInfo();
 		public AppearanceObject AppearanceCell { get; } = new AppearanceObject();
@@ -60,15 +58,12 @@ namespace DevExpress.XtraGrid.Columns
 		public FixedStyle Fixed { get; set; }
 		public DevExpress.Data.UnboundColumnType UnboundType { get; set; }
 		public string UnboundExpression { get; set; }
-		public Type UnboundDataType { get; set; }
 		public string ToolTip { get; set; }
 		public object Tag { get; set; }
-		public bool ShowUnboundExpressionMenu { get; set; }
 		public GridColumnSummaryItemCollection Summary { get; } = new GridColumnSummaryItemCollection();
 		public GridColumnSummaryItem SummaryItem => Summary.Count > 0 ? Summary[0] : AddSummary();
 		GridColumnSummaryItem AddSummary() { var s = new GridColumnSummaryItem(); Summary.Add(s); return s; }
 		public GridColumnImageOptions ImageOptions { get; } = new GridColumnImageOptions();
-		public void BestFit() { }
 	}
 	public class GridColumnImageOptions : ImageOptions { }
 
@@ -85,7 +80,6 @@ namespace DevExpress.XtraGrid.Columns
 	public class LayoutViewColumn : GridColumn
 	{
 		public DevExpress.XtraGrid.Views.Layout.LayoutViewField LayoutViewField { get; set; }
-		public DevExpress.XtraGrid.Views.Layout.LayoutViewField LayoutViewFieldFromLayoutView => LayoutViewField;
 	}
 
 	public class GridColumnCollection : List<GridColumn>
@@ -94,7 +88,6 @@ namespace DevExpress.XtraGrid.Columns
 		public GridColumnCollection(ColumnView view) { this.view = view; }
 		public GridColumn this[string fieldName] => ColumnByFieldName(fieldName) ?? this.FirstOrDefault(c => c.Name == fieldName);
 		public GridColumn ColumnByFieldName(string fieldName) => this.FirstOrDefault(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase));
-		public GridColumn ColumnByName(string columnName) => this.FirstOrDefault(c => c.Name == columnName);
 		public new void Add(GridColumn column) { column.Owner = view; view.AutoPopulated = false; base.Add(column); view.ColumnsChanged(); }
 		public GridColumn Add() { var c = new GridColumn(); Add(c); return c; }
 		public GridColumn AddField(string fieldName) { var c = new GridColumn { FieldName = fieldName }; Add(c); return c; }

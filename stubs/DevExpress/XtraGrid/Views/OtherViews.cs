@@ -15,19 +15,12 @@ namespace DevExpress.XtraGrid.Views.Card
 		public GridViewAppearances Appearance { get; } = new GridViewAppearances();
 		public CardOptionsView OptionsView { get; } = new CardOptionsView();
 		public string CardCaptionFormat { get; set; }
-		public int CardWidth { get; set; }
-		public int MaximumCardColumns { get; set; }
-		public int MaximumCardRows { get; set; }
 		public ScrollVisibility VertScrollVisibility { get; set; }
 	}
 	public class CardOptionsView
 	{
 		public bool ShowCardCaption { get; set; } = true;
 		public bool ShowCardExpandButton { get; set; } = true;
-		public bool ShowLines { get; set; } = true;
-		public bool ShowQuickCustomizeButton { get; set; } = true;
-		public bool ShowEmptyFields { get; set; } = true;
-		public bool ShowFieldCaptions { get; set; } = true;
 		public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
 	}
 }
@@ -102,5 +95,4 @@ namespace DevExpress.XtraGrid.Views.BandedGrid
 		public BandedGridView() { }
 		public BandedGridView(GridControl ownerGrid) : base(ownerGrid) { }
 	}
-	public class AdvBandedGridView : BandedGridView { }
 }

@@ -20,8 +20,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		public GridControl GridControl { get => grid; set { grid = value; } }
 		public string Name { get; set; }
 		public string ViewCaption { get; set; }
-		public bool IsLoading => false;
-		public BaseView ParentView => null;
 		public virtual void BeginInit() { }
 		public virtual void EndInit() { grid?.ApplyView(); }
 		public virtual void BeginUpdate() { grid?.BeginUpdate(); }
@@ -29,11 +27,8 @@ namespace DevExpress.XtraGrid.Views.Base
 		public void BeginDataUpdate() { BeginUpdate(); }
 		public void EndDataUpdate() { EndUpdate(); }
 		public virtual void RefreshData() { grid?.RefreshDataSource(); }
-		public void LayoutChanged() { grid?.ApplyView(); }
 		public void Invalidate() { grid?.Grid.Invalidate(); }
-		public bool IsFocusedView => grid != null && grid.MainView == this;
 		public void Focus() { grid?.Grid.Focus(); }
-		public bool PostEditor() { grid?.Grid.EndEdit(); return true; }
 		public virtual object DataSource => grid?.Binding.List;
 		public void SaveLayoutToXml(string xmlFile) { }
 		public void RestoreLayoutFromXml(string xmlFile) { }
@@ -82,9 +77,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		public ColumnView() { Columns = new GridColumnCollection(this); }
 		public GridColumnCollection Columns { get; }
 		public GridColumnSortInfoCollection SortInfo { get; } = new GridColumnSortInfoCollection();
-		public GridColumnReadOnlyCollection SortedColumns => new GridColumnReadOnlyCollection(Columns.Where(c => c.SortOrder != DevExpress.Data.ColumnSortOrder.None));
 		public GridColumnReadOnlyCollection VisibleColumns => new GridColumnReadOnlyCollection(Columns.Where(c => c.Visible).OrderBy(c => c.VisibleIndex));
-		public GridColumnReadOnlyCollection GroupedColumns => new GridColumnReadOnlyCollection(Columns.Where(c => c.GroupIndex >= 0));
 		public ColumnViewOptionsBehavior OptionsBehavior { get; } = new ColumnViewOptionsBehavior();
 		public ColumnViewOptionsSelection OptionsSelection { get; } = new ColumnViewOptionsSelection();
 		public ColumnViewOptionsFilter OptionsFilter { get; } = new ColumnViewOptionsFilter();
@@ -100,15 +93,11 @@ namespace DevExpress.XtraGrid.Views.Base
 		internal void ApplyFilter() { if (B == null || GridControl.MainView != this) return; try { B.Filter = ActiveFilterEnabled && filter != "" ? filter : null; } catch (Exception) { B.Filter = null; } }
 		public bool ActiveFilterEnabled { get; set; } = true;
 		public ViewFilter ActiveFilter => new ViewFilter(this);
-		public bool ShowButtonMode { get; set; }
 		public GridColumn FocusedColumn
 		{
 			get { var c = grid?.Grid.CurrentCell; return c == null ? null : grid.Grid.Columns[c.ColumnIndex].Tag as GridColumn; }
 			set { var g = grid?.Grid; if (g == null || value == null || g.CurrentRow == null) return; foreach (DataGridViewColumn dc in g.Columns) if (dc.Tag == value && dc.Visible) g.CurrentCell = g.CurrentRow.Cells[dc.Index]; }
 		}
-		public object FocusedValue => FocusedColumn == null ? null : GetFocusedRowCellValue(FocusedColumn);
-		public object EditingValue { get => grid?.Grid.CurrentCell?.EditedFormattedValue; set { if (grid?.Grid.CurrentCell != null) grid.Grid.CurrentCell.Value = value; } }
-		public bool IsEditing => grid != null && grid.Grid.IsCurrentCellInEditMode;
 
 		GridControl grid => GridControl;
 		BindingSource B => GridControl?.Binding;
@@ -118,12 +107,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		public int RowCount => B?.Count ?? 0;
 		public int DataRowCount => B?.Count ?? 0;
 		public bool IsValidRowHandle(int rowHandle) => rowHandle >= 0 && rowHandle < RowCount;
-		public bool IsDataRow(int rowHandle) => IsValidRowHandle(rowHandle);
-		public bool IsGroupRow(int rowHandle) => false;
-		public bool IsNewItemRow(int rowHandle) => rowHandle == GridControl.NewItemRowHandle;
-		public bool IsFilterRow(int rowHandle) => rowHandle == GridControl.AutoFilterRowHandle;
-		public bool IsFirstRow => FocusedRowHandle == 0;
-		public bool IsLastRow => FocusedRowHandle == RowCount - 1;
 		public int FocusedRowHandle
 		{
 			get => RowCount == 0 ? GridControl.InvalidRowHandle : B.Position;
@@ -138,32 +121,16 @@ namespace DevExpress.XtraGrid.Views.Base
 		public int GetDataSourceRowIndex(int rowHandle) => rowHandle;
 		public int GetVisibleIndex(int rowHandle) => rowHandle;
 		public int GetVisibleRowHandle(int visibleIndex) => visibleIndex;
-		public int GetNextVisibleRow(int visibleIndex) => visibleIndex + 1 < RowCount ? visibleIndex + 1 : -1;
-		public int GetParentRowHandle(int rowHandle) => GridControl.InvalidRowHandle;
-		public int GetChildRowCount(int rowHandle) => 0;
-		public int GetChildRowHandle(int rowHandle, int childIndex) => GridControl.InvalidRowHandle;
-		public int GetRowLevel(int rowHandle) => 0;
 		public object GetRow(int rowHandle) => IsValidRowHandle(rowHandle) ? B[rowHandle] : null;
 		public DataRow GetDataRow(int rowHandle) => (GetRow(rowHandle) as DataRowView)?.Row;
-		public object GetFocusedRow() => GetRow(FocusedRowHandle);
 		public DataRow GetFocusedDataRow() => GetDataRow(FocusedRowHandle);
 		public int GetFocusedDataSourceRowIndex() => FocusedRowHandle < 0 ? -1 : FocusedRowHandle;
 		public void MoveFirst() { FocusedRowHandle = 0; }
-		public void MoveLast() { FocusedRowHandle = RowCount - 1; }
 		public void MoveNext() { FocusedRowHandle = FocusedRowHandle + 1; }
-		public void MovePrev() { FocusedRowHandle = FocusedRowHandle - 1; }
-		public void MoveBy(int delta) { FocusedRowHandle = FocusedRowHandle + delta; }
 		public void MakeRowVisible(int rowHandle) { MakeRowVisible(rowHandle, false); }
 		public void MakeRowVisible(int rowHandle, bool invalidate) { if (grid != null && rowHandle >= 0 && rowHandle < grid.Grid.Rows.Count && !grid.Grid.Rows[rowHandle].Displayed && grid.Grid.IsHandleCreated) grid.Grid.FirstDisplayedScrollingRowIndex = rowHandle; }
 		public void RefreshRow(int rowHandle) { if (grid != null && rowHandle >= 0 && rowHandle < grid.Grid.Rows.Count) grid.Grid.InvalidateRow(rowHandle); }
 		public void DeleteRow(int rowHandle) { if (IsValidRowHandle(rowHandle)) B.RemoveAt(rowHandle); }
-		public void DeleteSelectedRows() { foreach (var h in GetSelectedRows().OrderByDescending(x => x)) DeleteRow(h); }
-		public void AddNewRow() { B.AddNew(); }
-		public void UpdateCurrentRow() { grid?.Grid.EndEdit(); B?.EndEdit(); }
-		public void CloseEditor() { grid?.Grid.EndEdit(); }
-		public void ShowEditor() { grid?.Grid.BeginEdit(true); }
-		public void HideEditor() { grid?.Grid.CancelEdit(); }
-		public void CancelUpdateCurrentRow() { B?.CancelEdit(); }
 		public int LocateByValue(string fieldName, object value) => LocateByValue(0, FindColumn(fieldName), value);
 		public int LocateByValue(int startRowHandle, GridColumn column, object value)
 		{
@@ -230,7 +197,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		}
 		public void SetFocusedRowCellValue(string fieldName, object value) { SetRowCellValue(FocusedRowHandle, fieldName, value); }
 		public void SetFocusedRowCellValue(GridColumn column, object value) { SetRowCellValue(FocusedRowHandle, column, value); }
-		public void SetFocusedValue(object value) { if (FocusedColumn != null) SetRowCellValue(FocusedRowHandle, FocusedColumn, value); }
 
 		// ---- selection ----
 		public int SelectedRowsCount => GetSelectedRows().Length;
@@ -241,24 +207,20 @@ namespace DevExpress.XtraGrid.Views.Base
 			if (g != null && g.SelectedCells.Count > 0) return g.SelectedCells.Cast<DataGridViewCell>().Select(c => c.RowIndex).Distinct().OrderBy(i => i).ToArray();
 			return FocusedRowHandle >= 0 ? new[] { FocusedRowHandle } : new int[0];
 		}
-		public bool IsRowSelected(int rowHandle) => GetSelectedRows().Contains(rowHandle);
 		public void SelectRow(int rowHandle) { var g = grid?.Grid; if (g != null && rowHandle >= 0 && rowHandle < g.Rows.Count) g.Rows[rowHandle].Selected = true; }
 		public void UnselectRow(int rowHandle) { var g = grid?.Grid; if (g != null && rowHandle >= 0 && rowHandle < g.Rows.Count) g.Rows[rowHandle].Selected = false; }
-		public void SelectRange(int startRowHandle, int endRowHandle) { for (int i = Math.Min(startRowHandle, endRowHandle); i <= Math.Max(startRowHandle, endRowHandle); i++) SelectRow(i); }
 		public void SelectAll() { grid?.Grid.SelectAll(); }
 		public void ClearSelection() { grid?.Grid.ClearSelection(); }
 		public void ClearSorting() { B?.RemoveSort(); foreach (var c in Columns) c.SortOrder = DevExpress.Data.ColumnSortOrder.None; }
-		public void ClearColumnsFilter() { ActiveFilterString = ""; }
-		public void ApplyFindFilter(string filter) { }
 		public void PopulateColumns() { Columns.Clear(); AutoPopulate(); }
 		public void PopulateColumns(object dataSource) { PopulateColumns(); }
-		public GridColumn GetColumn(int index) => Columns[index];
 
 		// ---- events ----
 		public event FocusedRowChangedEventHandler FocusedRowChanged;
 		public event FocusedColumnChangedEventHandler FocusedColumnChanged;
 		public event CellValueChangedEventHandler CellValueChanged;
 		public event EventHandler ColumnFilterChanged;
+		public event EventHandler RowCountChanged;
 		public event EventHandler StartSorting;
 		public event EventHandler EndSorting;
 		public event DevExpress.Data.SelectionChangedEventHandler SelectionChanged;
@@ -269,7 +231,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		internal void RaiseColumnFilterChanged() { ColumnFilterChanged?.Invoke(this, EventArgs.Empty); }
 
 		// ---- showing in the DataGridView ----
-		int prevRow = GridControl.InvalidRowHandle;
+		int prevRow = GridControl.InvalidRowHandle, lastCount;
 		internal override void Attach()
 		{
 			base.Attach();
@@ -303,6 +265,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		}
 		void OnListChanged(object s, ListChangedEventArgs e)
 		{
+			if (RowCount != lastCount) { lastCount = RowCount; RowCountChanged?.Invoke(this, EventArgs.Empty); }
 			if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.PropertyDescriptorChanged) { prevRow = GridControl.InvalidRowHandle; OnPositionChanged(s, e); }
 		}
 		GridColumn ColumnAt(int index) => index >= 0 && index < GridControl.Grid.Columns.Count ? GridControl.Grid.Columns[index].Tag as GridColumn : null;
@@ -498,8 +461,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		public object Value { get; }
 		public string DisplayText { get; set; }
 		public int ListSourceRowIndex { get; }
-		public bool IsForGroupRow => false;
-		public int GroupRowHandle => 0;
 	}
 	public delegate void CustomColumnDisplayTextEventHandler(object sender, CustomColumnDisplayTextEventArgs e);
 	public class CustomColumnDataEventArgs : EventArgs
@@ -510,12 +471,10 @@ namespace DevExpress.XtraGrid.Views.Base
 		public object Row { get; }
 		public object Value { get; set; }
 		public bool IsGetData { get; }
-		public bool IsSetData => !IsGetData;
 	}
 	public delegate void CustomColumnDataEventHandler(object sender, CustomColumnDataEventArgs e);
 	public class DragObjectStartEventArgs : EventArgs
 	{
-		public object DragObject { get; set; }
 		public bool Allow { get; set; } = true;
 	}
 	public delegate void DragObjectStartEventHandler(object sender, DragObjectStartEventArgs e);
@@ -550,8 +509,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		public GridColumn Column { get; set; }
 		public object Value1 { get; set; }
 		public object Value2 { get; set; }
-		public int ListSourceRowIndex1 { get; set; }
-		public int ListSourceRowIndex2 { get; set; }
 		public int Result { get; set; }
 		public bool Handled { get; set; }
 		public DevExpress.Data.ColumnSortOrder SortOrder { get; set; }

@@ -18,7 +18,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public GridOptionsCustomization OptionsCustomization { get; } = new GridOptionsCustomization();
 		public GridOptionsMenu OptionsMenu { get; } = new GridOptionsMenu();
 		public GridViewAppearances Appearance { get; } = new GridViewAppearances();
-		public GridViewAppearances AppearancePrint { get; } = new GridViewAppearances();
 		public GridGroupSummaryItemCollection GroupSummary { get; } = new GridGroupSummaryItemCollection();
 		public DrawFocusRectStyle FocusRectStyle { get; set; }
 		public ScrollVisibility VertScrollVisibility { get; set; }
@@ -27,14 +26,7 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public string GroupFormat { get; set; }
 		public int RowHeight { get; set; }
 		public int FooterPanelHeight { get; set; }
-		public int ColumnPanelRowHeight { get; set; }
-		public int GroupRowHeight { get; set; }
-		public int LevelIndent { get; set; }
-		public string PreviewFieldName { get; set; }
-		public int IndicatorWidth { get; set; }
-		public string NewItemRowText { get; set; }
 		public GridColumn PreviewColumn => null;
-		public bool IsDetailView => false;
 		public string PaintStyleName { get; set; }
 		public int PreviewIndent { get; set; }
 		public string GroupPanelText { get; set; }
@@ -45,23 +37,11 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public void ExportToCsv(string filePath) { ExportCsv(filePath, ","); }
 		public void BestFitColumns() { GridControl?.Grid.AutoResizeColumns(); }
 		public void BestFitColumns(bool applyAutoWidth) { BestFitColumns(); }
-		public void ExpandAllGroups() { }
-		public void CollapseAllGroups() { }
-		public void ExpandGroupRow(int rowHandle) { }
-		public void CollapseGroupRow(int rowHandle) { }
-		public void ExpandMasterRow(int rowHandle) { }
-		public void CollapseMasterRow(int rowHandle) { }
-		public void ShowCustomization() { }
-		public void HideCustomization() { }
-		public void ShowFilterEditor(GridColumn column) { }
-		public void ShowFindPanel() { }
-		public void HideFindPanel() { }
 		public void CopyToClipboard()
 		{
 			var g = GridControl?.Grid;
 			if (g != null && g.GetCellCount(DataGridViewElementStates.Selected) > 0) Clipboard.SetDataObject(g.GetClipboardContent());
 		}
-		public void ClearGrouping() { foreach (var c in Columns) c.GroupIndex = -1; }
 		public GridHitInfo CalcHitInfo(Point pt)
 		{
 			var hi = new GridHitInfo { HitPoint = pt };
@@ -79,16 +59,12 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public GridViewInfo GetViewInfo() => new GridViewInfo(this);
 
 		public event RowClickEventHandler RowClick;
-		public event RowCellClickEventHandler RowCellClick;
 		public event RowStyleEventHandler RowStyle;
 		public event RowCellStyleEventHandler RowCellStyle;
 		public event RowCellCustomDrawEventHandler CustomDrawCell;
-		public event RowObjectCustomDrawEventHandler CustomDrawRowIndicator;
+		public event RowObjectCustomDrawEventHandler CustomDrawRowPreview;
 		public event CustomRowCellEditEventHandler CustomRowCellEdit;
-		public event CustomRowCellEditEventHandler CustomRowCellEditForEditing;
 		public event CustomColumnSortEventHandler CustomColumnSort;
-		public event EventHandler MasterRowExpanded;
-		public event InitNewRowEventHandler InitNewRow;
 
 		internal override bool ShowHeaders => OptionsView.ShowColumnHeaders;
 		internal override bool ShowIndicator => OptionsView.ShowIndicator;
@@ -96,7 +72,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 		{
 			var h = new GridHitInfo { RowHandle = rowHandle, Column = column, HitTest = GridHitTest.RowCell, HitPoint = e.Location };
 			RowClick?.Invoke(this, new RowClickEventArgs(new DXMouseEventArgs(e.Button, clicks, e.X, e.Y, e.Delta), rowHandle) { HitInfo = h });
-			RowCellClick?.Invoke(this, new RowCellClickEventArgs(new DXMouseEventArgs(e.Button, clicks, e.X, e.Y, e.Delta), rowHandle, column));
 		}
 		internal override void OnCellStyle(int rowHandle, GridColumn column, AppearanceObject appearance)
 		{
@@ -135,16 +110,9 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public AppearanceObject Empty { get; } = new AppearanceObject();
 		public AppearanceObject Preview { get; } = new AppearanceObject();
 		public AppearanceObject HorzLine { get; } = new AppearanceObject();
-		public AppearanceObject VertLine { get; } = new AppearanceObject();
 		public AppearanceObject HotTrackedRow { get; } = new AppearanceObject();
-		public AppearanceObject DetailTip { get; } = new AppearanceObject();
-		public AppearanceObject FixedLine { get; } = new AppearanceObject();
 		public AppearanceObject Lines { get; } = new AppearanceObject();
-		public AppearanceObject GroupButton { get; } = new AppearanceObject();
 		public AppearanceObject ColumnFilterButton { get; } = new AppearanceObject();
-		public AppearanceObject ColumnFilterButtonActive { get; } = new AppearanceObject();
-		public AppearanceObject CustomizationFormHint { get; } = new AppearanceObject();
-		public AppearanceObject RowSeparator { get; } = new AppearanceObject();
 	}
 
 	public class GridOptionsView
@@ -180,11 +148,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 
 	public enum DrawFocusRectStyle { None, CellFocus, RowFocus, RowFullFocus }
 	public enum GroupFooterShowMode { Hidden, VisibleIfExpanded, VisibleAlways }
-	public enum NewItemRowPosition { None, Top, Bottom }
-	public enum GridGroupDrawMode { Default, Standard, Office }
-	public enum DetailMode { Default, Classic, Embedded }
-	public enum GridMultiSelectMode { RowSelect, CellSelect, CheckBoxRowSelect }
-	public enum ColumnFilterPopupMode { Default, Classic, Excel }
 
 	public class GridGroupSummaryItem : GridSummaryItem
 	{
@@ -205,20 +168,11 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public GridHitInfo HitInfo { get; internal set; }
 	}
 	public delegate void RowClickEventHandler(object sender, RowClickEventArgs e);
-	public class RowCellClickEventArgs : DXMouseEventArgs
-	{
-		public RowCellClickEventArgs(DXMouseEventArgs e, int rowHandle, GridColumn column) : base(e.Button, e.Clicks, e.X, e.Y, e.Delta) { RowHandle = rowHandle; Column = column; }
-		public int RowHandle { get; }
-		public GridColumn Column { get; }
-		public object CellValue { get; set; }
-	}
-	public delegate void RowCellClickEventHandler(object sender, RowCellClickEventArgs e);
 	public class RowStyleEventArgs : EventArgs
 	{
 		public RowStyleEventArgs(int rowHandle) { RowHandle = rowHandle; }
 		public int RowHandle { get; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
-		public bool HighPriority { get; set; }
 		public GridRowCellState State { get; set; }
 	}
 	public delegate void RowStyleEventHandler(object sender, RowStyleEventArgs e);
@@ -242,12 +196,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public object CellValue { get; set; }
 	}
 	public delegate void CustomRowCellEditEventHandler(object sender, CustomRowCellEditEventArgs e);
-	public class InitNewRowEventArgs : EventArgs
-	{
-		public InitNewRowEventArgs(int rowHandle) { RowHandle = rowHandle; }
-		public int RowHandle { get; }
-	}
-	public delegate void InitNewRowEventHandler(object sender, InitNewRowEventArgs e);
 }
 
 namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
@@ -261,12 +209,7 @@ namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
 		public Point HitPoint { get; set; }
 		public bool InRow => HitTest == GridHitTest.RowCell || HitTest == GridHitTest.Row || HitTest == GridHitTest.RowIndicator;
 		public bool InRowCell => HitTest == GridHitTest.RowCell;
-		public bool InColumn => HitTest == GridHitTest.Column;
-		public bool InColumnPanel => HitTest == GridHitTest.Column;
-		public bool InGroupRow => false;
-		public bool InDataRow => InRow && RowHandle >= 0;
 		public bool IsValid => true;
-		public bool InFilterPanel => HitTest == GridHitTest.FilterPanel;
 	}
 	public class GridViewInfo
 	{

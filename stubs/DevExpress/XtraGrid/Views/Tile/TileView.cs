@@ -137,12 +137,10 @@ namespace DevExpress.XtraGrid.Views.Tile
 	public class TileViewAppearances
 	{
 		public AppearanceObject ItemNormal { get; } = new AppearanceObject();
-		public AppearanceObject ItemFocused { get; } = new AppearanceObject();
 		public AppearanceObject ItemSelected { get; } = new AppearanceObject();
 		public AppearanceObject ItemHovered { get; } = new AppearanceObject();
 		public AppearanceObject Group { get; } = new AppearanceObject();
 		public AppearanceObject GroupText { get; } = new AppearanceObject();
-		public AppearanceObject EmptySpace { get; } = new AppearanceObject();
 		public AppearanceObject ViewCaption { get; } = new AppearanceObject();
 	}
 
@@ -169,7 +167,7 @@ namespace DevExpress.XtraGrid.Views.Tile.ViewInfo
 		public TileViewItem ItemInfo { get; set; }
 		public TileViewItem Item => ItemInfo;
 		public DevExpress.XtraGrid.Columns.GridColumn Column { get; set; }
-		public bool InItem => ItemInfo != null;
+		public DevExpress.XtraEditors.TileControlHitTest HitTest => ItemInfo != null ? DevExpress.XtraEditors.TileControlHitTest.Item : DevExpress.XtraEditors.TileControlHitTest.None;
 	}
 	public class TileViewInfo
 	{
