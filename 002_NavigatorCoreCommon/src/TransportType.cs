@@ -9,5 +9,6 @@ namespace Navigator.Core.Common
         Http,
         HttpBalanced,
         Rest,
+        SSL,
     }
 }

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 Imports TalvoTia.frmDmsBase
-Imports DorleVo.clsDorleVo
+Imports DorleVo.clsDmsData
 
 Imports DorleVo
 

@@ -1,5 +1,5 @@
 Imports TalvoTia
-Imports DorleVo.clsDorleVo
+Imports DorleVo.clsDmsData
 Imports DorleVo
 
 Imports DevExpress.XtraBars

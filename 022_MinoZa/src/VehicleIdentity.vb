@@ -27,7 +27,7 @@ Public Class VehicleIdentity
         Cap
     End Enum
 
-    Private Const _svcUrl As String = "http://vrm.lookup.example/QualaVelService.asmx"
+    Private ReadOnly _svcUrl As String = My.MySettings.Default.MinoZa_VehicleIdentity_QualaVelService
     Private _regNo As String = String.Empty
     Private _uName As String = String.Empty
     Private _cust As String = String.Empty

@@ -236,12 +236,12 @@ Partial Public Class WordMerge : Implements IDisposable
 
             smsList.Clear()
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(GetType(DmsProgressControl), True, True)
-            DevExpress.XtraSplashScreen.SplashScreenManager.Default.SendCommand(DmsProgressControl.SplashScreenCommand.SetMaxValue, count)
+            DevExpress.XtraSplashScreen.SplashScreenManager.Default.SendCommand(DmsProgressControl.SplashScreenCommand.SetMax, count)
             For row = 1 To count
                 ' The whole row is placed in attribute 1 of tmpLetterList. SendIndividualSms reads
                 ' its value 6 from there.
                 dms.data("tmpLetterList", 1) = dms.data("LetterList", row)
-                DevExpress.XtraSplashScreen.SplashScreenManager.Default.SendCommand(DmsProgressControl.SplashScreenCommand.IncrementProgress, row)
+                DevExpress.XtraSplashScreen.SplashScreenManager.Default.SendCommand(DmsProgressControl.SplashScreenCommand.SetProgress, row)
                 ' Rows with no mobile number (attribute 31) are skipped and left out of smsList.
                 If MobileNo <> "" Then
                     If SendIndividualSms(dms.record("tmpLetterList")) Then

@@ -62,7 +62,7 @@ Partial Class frmChooseLetterFile
         Me.tableLetters.NoRefresh = False
         Me.tableLetters.Size = New System.Drawing.Size(311, 367)
         Me.tableLetters.TabIndex = 2
-        Me.tableLetters.TableStyle = DorleVo.DmsTable.Style.VB6Grid
+        Me.tableLetters.TableStyle = DorleVo.DmsTable.Style.Banded
         '
         'btnCreate
         '

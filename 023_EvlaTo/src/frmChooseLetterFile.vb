@@ -28,6 +28,8 @@ Public Class frmChooseLetterFile
     ''' Callers set LetterType before the form loads, because Load picks the folder from it and
     ''' PopulateLetterList picks the filter from it.
     ''' </summary>
+    ' The base form's data object, under the name this form uses for it.
+    Private solrifen As clsDmsData = dms
     Private _LetterType As LetterTypes = LetterTypes.Letter
     Private _fPath As String
     Private _LetterName As String

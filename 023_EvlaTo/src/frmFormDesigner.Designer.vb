@@ -70,7 +70,7 @@ Partial Class frmFormDesigner
         Me.DmsReport2.FilterBar = False
         Me.DmsReport2.GroupBar = False
         Me.DmsReport2.GroupByCaption = "Drag a column header here to group by that column"
-        Me.DmsReport2.GroupSummary = DorleVo.DmsReport.GroupFooterMode.Xtra_Style
+        Me.DmsReport2.GroupSummary = DorleVo.DmsReport.GroupFooterMode.IfExpanded
         Me.DmsReport2.Heading = "Report"
         Me.DmsReport2.Location = New System.Drawing.Point(9, 102)
         Me.DmsReport2.MainViewStyle = DorleVo.DmsReport.ViewStyles.Grid

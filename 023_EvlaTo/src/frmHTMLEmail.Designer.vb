@@ -116,7 +116,7 @@ Partial Class frmHTMLEmail
         Me.CCTextBox.Size = New System.Drawing.Size(278, 24)
         Me.CCTextBox.Svmc = 0
         Me.CCTextBox.TabIndex = 32
-        Me.CCTextBox.Type = DorleVo.DmsTextBox.DataType.AlphaNumeric
+        Me.CCTextBox.Type = DorleVo.DmsTextBox.DataType.Text
         Me.CCTextBox.Vmc = 0
         Me.CCTextBox.WordWrap = False
         '
@@ -166,7 +166,7 @@ Partial Class frmHTMLEmail
         Me.txtFrom.Size = New System.Drawing.Size(278, 24)
         Me.txtFrom.Svmc = 0
         Me.txtFrom.TabIndex = 29
-        Me.txtFrom.Type = DorleVo.DmsTextBox.DataType.AlphaNumeric
+        Me.txtFrom.Type = DorleVo.DmsTextBox.DataType.Text
         Me.txtFrom.Vmc = 0
         Me.txtFrom.WordWrap = False
         '
@@ -226,7 +226,7 @@ Partial Class frmHTMLEmail
         Me.txtSubject.Size = New System.Drawing.Size(670, 24)
         Me.txtSubject.Svmc = 0
         Me.txtSubject.TabIndex = 27
-        Me.txtSubject.Type = DorleVo.DmsTextBox.DataType.AlphaNumeric
+        Me.txtSubject.Type = DorleVo.DmsTextBox.DataType.Text
         Me.txtSubject.Vmc = 0
         Me.txtSubject.WordWrap = False
         '
@@ -254,7 +254,7 @@ Partial Class frmHTMLEmail
         Me.txtTo.Size = New System.Drawing.Size(278, 24)
         Me.txtTo.Svmc = 0
         Me.txtTo.TabIndex = 25
-        Me.txtTo.Type = DorleVo.DmsTextBox.DataType.AlphaNumeric
+        Me.txtTo.Type = DorleVo.DmsTextBox.DataType.Text
         Me.txtTo.Vmc = 0
         Me.txtTo.WordWrap = False
         '

@@ -4,6 +4,8 @@ Imports Navigator.Core.Common.Helpers
 Imports System.IO
 
 Public Class frmHTMLEmail
+    ' The base form's data object, under the name this form uses for it.
+    Private solrifen As clsDmsData = dms
     Public typeofemail As String
     Public branchNum As String
     Public CusName As String

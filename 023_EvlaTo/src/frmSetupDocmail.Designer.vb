@@ -115,7 +115,7 @@ Partial Class frmSetupDocmail
         Me.dmsTableTemplates.NoRefresh = False
         Me.dmsTableTemplates.Size = New System.Drawing.Size(360, 96)
         Me.dmsTableTemplates.TabIndex = 0
-        Me.dmsTableTemplates.TableStyle = DorleVo.DmsTable.Style.Bitmap
+        Me.dmsTableTemplates.TableStyle = DorleVo.DmsTable.Style.Banded
         '
         'DmsBtnAddTemplate
         '

@@ -363,7 +363,7 @@ Public Class frmSetupDocmail
 				DmsDocmailOptions.Monochrome = Not .IsColour
 				DmsDocmailOptions.DocumentFormat = .docFormat
 
-				DmsDocmailOptions.FontCode = .Item(.AddressFont)
+				DmsDocmailOptions.FontCode = .FontCodeNo(.AddressFont)
 
 				DmsDocmailOptions.FontSize = .AddressFontSize
 

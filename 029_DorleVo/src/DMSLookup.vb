@@ -249,8 +249,8 @@ Public Class DmsLookup
             txtLookup.Enabled = _enabled
             Button1.Enabled = _enabled
             RefreshData()
-            txtLookup.BackColor = Drawing.Color.White
-            txtLookup.ForeColor = Drawing.Color.Blue
+            txtLookup.BackColor = System.Drawing.Color.White
+            txtLookup.ForeColor = System.Drawing.Color.Blue
         End Set
     End Property
 
@@ -529,7 +529,7 @@ Public Class DmsLookup
 
                 txtLookup.Size = New System.Drawing.Size(Me.Size.Width - 37, Me.Size.Height)
                 Panel1.Size = New System.Drawing.Size(txtLookup.Size.Width + 2, txtLookup.Size.Height + 2)
-                Button1.Location = New Drawing.Point(txtLookup.Size.Width + 7, 0)
+                Button1.Location = New System.Drawing.Point(txtLookup.Size.Width + 7, 0)
             End If
 
             txtLookup.Location = New System.Drawing.Point(1, 1)
@@ -610,7 +610,7 @@ Public Class DmsLookup
     End Sub
 
     Private Sub TxtLookup_GotFocus(sender As Object, e As EventArgs) Handles txtLookup.GotFocus
-        txtLookup.BackColor = Drawing.Color.LightSkyBlue
+        txtLookup.BackColor = System.Drawing.Color.LightSkyBlue
     End Sub
     ''' <summary>
     ''' Losing focus commits silently, because NoEvents is True during CommitChange. Afterwards
@@ -626,7 +626,7 @@ Public Class DmsLookup
 
             DmsControl.NoEvents = False
 
-            txtLookup.BackColor = Drawing.Color.White
+            txtLookup.BackColor = System.Drawing.Color.White
 
             ' clear selection
             txtLookup.SelectionLength = 0
@@ -637,7 +637,7 @@ Public Class DmsLookup
     Private Sub DmsLookup_Layout(sender As Object, e As LayoutEventArgs) Handles MyBase.Layout
         ' refresh the items incase the theme changes.
         RefreshData()
-        txtLookup.ForeColor = Drawing.Color.Blue
+        txtLookup.ForeColor = System.Drawing.Color.Blue
     End Sub
 
     Public Overridable Sub TxtLookup_EditValueChanged(sender As Object, e As EventArgs) Handles txtLookup.EditValueChanged

@@ -390,8 +390,8 @@ Partial Public Class DmsTextBox
             If IsNothing(_dmsControl) Then
                 Return String.Empty
             End If
+            Dim val As String
             Try
-                Dim val As String
                 val = _dmsControl.Data(RecordName, Amc, Vmc, Svmc)
                 ' The cache is keyed on the raw stored value. Changing Type or MultiLineSeperator
                 ' alone does not reformat until the stored value changes or ClearText runs. VB
@@ -1258,7 +1258,7 @@ Partial Public Class DmsTextBox
         frmAICorrector.ShowDialog()
 
         If frmAICorrector.DialogResult = DialogResult.OK Then
-            MemoEdit1.Text = frmAICorrector.CorrectedText()
+            MemoEdit1.Text = frmAICorrector.CorrectedText
             UpdateData()
         End If
     End Sub

@@ -232,7 +232,7 @@ Public Class DmsAddress
         _dmsDataControl.CreateRecordOnly("ADDR")
         _dmsDataControl.CreateRecordOnly("tmpaddr")
         _dmsDataControl.Data("tmpaddr", 1, 0, 0) = postcode
-        _dmsDataControl.SetRecord("ADDR", _dmsDataControl.CallProg("WIN.GET.ADDRESS", _dmsDataControl.Record("tmpaddr")))
+        _dmsDataControl.Record("ADDR") = _dmsDataControl.CallProg("WIN.GET.ADDRESS", _dmsDataControl.Record("tmpaddr"))
 
         dmsAddress = _dmsDataControl.Record("ADDR")
         Return (dmsAddress)

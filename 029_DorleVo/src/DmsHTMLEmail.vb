@@ -51,8 +51,8 @@ Public Class DmsHTMLEmail
             .ColWidth(1) = 100
             ' A zero width hides the Name column while RowClick can still read it.
             .ColWidth(2) = 0
-            .Item(1) = "Description"
-            .Item(2) = "Name"
+            .ColHeaderDesc(1) = "Description"
+            .ColHeaderDesc(2) = "Name"
         End With
 
         DmsFields.AddMultiRow(m_DmsControl.record("Fields"), False, False)

@@ -1,4 +1,5 @@
 Module DmsModule
+    Public currUser As String
 
     '******************************************************************
     ' Invoke Delegate

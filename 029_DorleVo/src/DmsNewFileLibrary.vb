@@ -76,7 +76,7 @@ Public Class DmsNewFileLibrary
        }
         cDms.CreateRecordOnly("List")
         ' Column 1 of each "List" row holds the stored path and column 2 holds the description.
-        cDms.Rdata("List").StringVal = Archive.GetList
+        cDms.Record("List").StringVal = Archive.GetList
 
         For i = 1 To cDms.Dcount("List")
             ' A first column of "none" marks the end of the real entries.

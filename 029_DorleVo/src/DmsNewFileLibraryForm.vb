@@ -56,7 +56,7 @@ Public Class DmsNewFileLibraryForm
         Dim bmp As New Bitmap(120, 100)
         Using g As Graphics = Graphics.FromImage(bmp)
             g.SmoothingMode = SmoothingMode.AntiAlias
-            g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
+            g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
 
             g.Clear(Color.FromArgb(240, 240, 245))
 

@@ -1138,7 +1138,7 @@ Public Class DmsReportTablet
             link.PaperKind = DevExpress.Drawing.Printing.DXPaperKind.A4
             ' Margins are in hundredths of an inch: 0.05 inch left and right, 0.1 inch top and
             ' bottom.
-            link.Margins = New Drawing.Printing.Margins(5, 5, 10, 10)
+            link.Margins = New System.Drawing.Printing.Margins(5, 5, 10, 10)
             link.Landscape = True
             link.VerticalContentSplitting = VerticalContentSplitting.Smart
             link.ShowPreviewDialog()
@@ -1153,7 +1153,7 @@ Public Class DmsReportTablet
     Public Sub SaveAsImage(ByVal fileName As String)
         Try
             Dim options As ImageExportOptions = New ImageExportOptions
-            options.Format = Drawing.Imaging.ImageFormat.Jpeg
+            options.Format = System.Drawing.Imaging.ImageFormat.Jpeg
             options.Resolution = 600 '600dpi
             Dim link As DevExpress.XtraPrinting.PrintableComponentLink = New DevExpress.XtraPrinting.PrintableComponentLink(New DevExpress.XtraPrinting.PrintingSystem)
             link.Component = GridControl1

@@ -371,7 +371,7 @@ Public Class DmsTable
                         If m_Style = Style.Banded Then
                             m_TextCol(j - 1).BackColor = rowcolor
                         Else
-                            If Banded Then m_TextCol(j - 1).ForeColor = Drawing.Color.DarkBlue
+                            If Banded Then m_TextCol(j - 1).ForeColor = System.Drawing.Color.DarkBlue
                         End If
                     End If
                     With m_TextCol(j - 1)
@@ -489,7 +489,7 @@ Public Class DmsTable
                             If m_Style = Style.Banded Then
                                 .BackColor = rowcolor
                             Else
-                                If Banded Then .ForeColor = Drawing.Color.DarkBlue
+                                If Banded Then .ForeColor = System.Drawing.Color.DarkBlue
                             End If
                         End With
                         For i = 1 To m_NoCols
@@ -882,8 +882,8 @@ Public Class DmsTable
     Public Sub BoldRow(ByVal rowno As Integer)
         Try
             Dim i As Integer
-            Dim aFont As Drawing.Font = DefaultFont
-            aFont = New Drawing.Font(aFont, System.Drawing.FontStyle.Bold)
+            Dim aFont As System.Drawing.Font = DefaultFont
+            aFont = New System.Drawing.Font(aFont, System.Drawing.FontStyle.Bold)
 
             For i = 0 To Cols - 1
                 ' rowno is used as a 1-based item position, not a row tag, so with multi-line rows
@@ -1015,7 +1015,7 @@ Public Class DmsTable
                         Else
                             ' Calculates if the row is to be shaded
                             If Banded Then
-                                .ForeColor = Drawing.Color.DarkBlue
+                                .ForeColor = System.Drawing.Color.DarkBlue
 
                                 .ForeColor = myDataGrid.ForeColor
                                 .Font = New System.Drawing.Font(.Font.FontFamily, .Font.Size, System.Drawing.FontStyle.Regular, .Font.Unit)
@@ -1079,7 +1079,7 @@ Public Class DmsTable
             lx = ev.MarginBounds.Left
             ly = ev.MarginBounds.Top + fontLarge.GetHeight(ev.Graphics)
             qx = ev.MarginBounds.Width
-            FormatLeft.FormatFlags = Drawing.StringFormatFlags.NoWrap
+            FormatLeft.FormatFlags = System.Drawing.StringFormatFlags.NoWrap
             FormatLeft.Alignment = StringAlignment.Center
             FormatLeft.LineAlignment = StringAlignment.Center
             FormatLeft.FormatFlags = StringFormatFlags.NoWrap

@@ -477,7 +477,7 @@ Public Class DmsTextBoxMultilineTablet
                                         ' Result blocks the UI thread until the service answers.
                                         ' Only an Invalid status warns, and the number is saved
                                         ' either way.
-                                        Dim returnedValue As Threading.Tasks.Task(Of uk.co.data8.webservices.mobilevalidation.MobileValidationStatus) = mobileValidate.IsValid("user@company.example", "YOUR_DATA8_PASSWORD", value, Nothing)
+                                        Dim returnedValue As uk.co.data8.webservices.mobilevalidation.MobileValidationOutput = mobileValidate.IsValid("user@company.example", "YOUR_DATA8_PASSWORD", value, Nothing)
                                         If returnedValue.Result = uk.co.data8.webservices.mobilevalidation.MobileValidationStatus.Invalid Then MsgBox("Mobile No " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Mobile No Invalid")
                                         MobileValidationProgress = False
                                         Cursor.Current = Cursors.Default

@@ -253,7 +253,7 @@ Public Class DmsTextBoxTablet
                                         MobileValidationProgress = True
 
                                         Dim service As New uk.co.data8.webservices.mobilevalidation.MobileValidation()
-                                        Dim nt As System.Threading.Tasks.Task(Of uk.co.data8.webservices.mobilevalidation.MobileValidationStatus) = service.IsValid("YOUR_DATA8_USERNAME", "YOUR_DATA8_PASSWORD", value, Nothing)
+                                        Dim nt As uk.co.data8.webservices.mobilevalidation.MobileValidationOutput = service.IsValid("YOUR_DATA8_USERNAME", "YOUR_DATA8_PASSWORD", value, Nothing)
                                         ' Result blocks the UI thread until the service answers.
                                         ' An invalid result only warns, and the number is still
                                         ' saved below.

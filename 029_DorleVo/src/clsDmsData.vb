@@ -193,6 +193,7 @@ Public Class clsDmsData
     ''' </summary>
     Public Event RefreshData(ByVal RecordName As String)
 
+    Private dbVer As String
     Public ReadOnly Property dbVersion() As String
         Get
             ' Fetched once from the server through WIN.VERSION and kept in dbVer. The scratch
@@ -256,10 +257,10 @@ Public Class clsDmsData
     End Sub
 
     <DebuggerStepThrough>
-    Public Sub CreateRecordOnly(ByVal recordName As String)
+    Public Sub CreateRecordOnly(ByVal recordName As String, Optional ByVal fileName As String = "PARAMETERS")
         ' Registers the record against item JUNK in PARAMETERS, so WriteRecord or DeleteRecord on
         ' it would target that item.
-        CreateRecordG(recordName, "PARAMETERS", "JUNK", ReadAction.CreateRecordOnly)
+        CreateRecordG(recordName, fileName, "JUNK", ReadAction.CreateRecordOnly)
     End Sub
 
     Public Sub CreateRecordNoRefresh(ByVal recordName As String)
@@ -753,7 +754,7 @@ Lockcheck:
     ''' <summary>
     ''' Amc 0 returns the item id. A missing record or position reads as "".
     ''' </summary>
-    Public Property data(ByVal RecordName As String, ByVal Amc As Integer, Optional ByVal Vmc As Integer = 0, Optional ByVal Svmc As Integer = 0) As String
+    Public Property data(ByVal RecordName As String, Optional ByVal Amc As Integer = 1, Optional ByVal Vmc As Integer = 0, Optional ByVal Svmc As Integer = 0) As String
         Get
             Try
                 If Amc = 0 Then
@@ -860,7 +861,7 @@ Lockcheck:
         End Get
     End Property
 
-    Public Property dataDate(ByVal RecordName As String, ByVal amc As Integer, Optional ByVal vmc As Integer = 0, Optional ByVal svmc As Integer = 0) As String
+    Public Property dataDate(ByVal RecordName As String, Optional ByVal amc As Integer = 1, Optional ByVal vmc As Integer = 0, Optional ByVal svmc As Integer = 0) As String
         Get
             Try
                 ' Converts a Pick day number to dd/MM/yy: 366 gives "31/12/68", 367 gives
@@ -963,7 +964,7 @@ Lockcheck:
         ConvIdate = DateDiff(DateInterval.Day, New Date(CInt("1967"), CInt("12"), CInt("31")), tmp)
     End Function
 
-    Public Property datanumeric(ByVal RecordName As String, ByVal amc As Integer, Optional ByVal vmc As Integer = 0, Optional ByVal svmc As Integer = 0) As Long
+    Public Property datanumeric(ByVal RecordName As String, Optional ByVal amc As Integer = 1, Optional ByVal vmc As Integer = 0, Optional ByVal svmc As Integer = 0) As Long
         Get
             Try
                 ' CInt rounds halves to even, so "2.5" gives 2. Text outside the Int32 range or
@@ -998,7 +999,7 @@ Lockcheck:
         End Set
     End Property
 
-    Public Property datamr2(ByVal RecordName As String, ByVal amc As Integer, Optional ByVal vmc As Integer = 0, Optional ByVal svmc As Integer = 0) As String
+    Public Property datamr2(ByVal RecordName As String, Optional ByVal amc As Integer = 1, Optional ByVal vmc As Integer = 0, Optional ByVal svmc As Integer = 0) As String
         Get
             Try
                 ' Amounts are stored as whole hundredths: "12345" reads as "123.45"; empty or

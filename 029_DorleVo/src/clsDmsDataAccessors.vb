@@ -8,7 +8,7 @@ Imports System.Runtime.CompilerServices
 Public Module clsDmsDataAccessors
 
     <Extension()>
-    Public Function get_data(dms As clsDmsData, RecordName As String, Amc As Integer, Optional Vmc As Integer = 0, Optional Svmc As Integer = 0) As String
+    Public Function get_data(dms As clsDmsData, RecordName As String, Optional Amc As Integer = 1, Optional Vmc As Integer = 0, Optional Svmc As Integer = 0) As String
         Return dms.data(RecordName, Amc, Vmc, Svmc)
     End Function
 
@@ -38,12 +38,12 @@ Public Module clsDmsDataAccessors
     End Sub
 
     <Extension()>
-    Public Function get_datanumeric(dms As clsDmsData, RecordName As String, amc As Integer, Optional vmc As Integer = 0, Optional svmc As Integer = 0) As Long
+    Public Function get_datanumeric(dms As clsDmsData, RecordName As String, Optional amc As Integer = 1, Optional vmc As Integer = 0, Optional svmc As Integer = 0) As Long
         Return dms.datanumeric(RecordName, amc, vmc, svmc)
     End Function
 
     <Extension()>
-    Public Function get_datamr2(dms As clsDmsData, RecordName As String, amc As Integer, Optional vmc As Integer = 0, Optional svmc As Integer = 0) As String
+    Public Function get_datamr2(dms As clsDmsData, RecordName As String, Optional amc As Integer = 1, Optional vmc As Integer = 0, Optional svmc As Integer = 0) As String
         Return dms.datamr2(RecordName, amc, vmc, svmc)
     End Function
 

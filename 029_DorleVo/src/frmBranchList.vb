@@ -89,9 +89,9 @@ Public Class frmBranchList
                 .ClearTable()
                 .Cols = 2
                 .Checked = True
-                .Item(1) = "#"
+                .ColHeaderDesc(1) = "#"
                 .ColWidth(1) = 25
-                .Item(2) = "Branch"
+                .ColHeaderDesc(2) = "Branch"
                 .ColWidth(2) = 195
                 For i As Integer = 1 To n
                     .AddRow(New String() {dms.data("Branches", 1, i), dms.data("Branches", 2, i)})
@@ -110,12 +110,12 @@ Public Class frmBranchList
                 .ClearTable()
                 .Cols = 2
                 .Checked = True
-                .Item(1) = "#"
+                .ColHeaderDesc(1) = "#"
                 ' Width 0 hides the group's comma-separated member codes.
                 .ColWidth(1) = 0
 
 
-                .Item(2) = "Group Name"
+                .ColHeaderDesc(2) = "Group Name"
                 .ColWidth(2) = 100
                 For i As Integer = 1 To n1
                     .AddRow(New String() {dms.data("Branches", 3, i), dms.data("Branches", 4, i)})

@@ -93,9 +93,9 @@ Public Class frmLookupEdit
                 .Cols = 2
                 ' Zero width hides the stored position column, which delete still reads.
                 .ColWidth(1) = 0
-                .Item(1) = "#"
+                .ColHeaderDesc(1) = "#"
                 .ColWidth(2) = 200
-                .Item(2) = "Description"
+                .ColHeaderDesc(2) = "Description"
                 .resizeTable()
 
 

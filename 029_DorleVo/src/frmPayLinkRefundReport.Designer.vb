@@ -22,7 +22,7 @@ Partial Class frmPayLinkRefundReport
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Dim DmsDataControl1 As Core.Services.clsDmsData = New Core.Services.clsDmsData()
+        Dim DmsDataControl1 As DorleVo.clsDmsData = New DorleVo.clsDmsData()
         Me.refundReport = New DorleVo.DmsReport()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()

@@ -73,11 +73,11 @@ Partial Class frmSelectBranch
         Me.DmsReport2.FilterBar = False
         Me.DmsReport2.GroupBar = False
         Me.DmsReport2.GroupByCaption = Nothing
-        Me.DmsReport2.GroupSummary = DorleVo.DmsReport.GroupFooterMode.Full
+        Me.DmsReport2.GroupSummary = DorleVo.DmsReport.GroupFooterMode.Always
         Me.DmsReport2.Heading = Nothing
         Me.DmsReport2.Location = New System.Drawing.Point(80, 17)
         Me.DmsReport2.LookupDataSource = Nothing
-        Me.DmsReport2.MainViewStyle = DorleVo.DmsReport.ViewStyles.[Default]
+        Me.DmsReport2.MainViewStyle = DorleVo.DmsReport.ViewStyles.Grid
         Me.DmsReport2.MarqueeStyle = Nothing
         Me.DmsReport2.MultiSelect = False
         Me.DmsReport2.Name = "DmsReport2"

@@ -7,7 +7,7 @@ Imports DmsObjects
 
 
 Public Class AutoTraderLeads : Implements IDisposable
-    Private _dms As New clsDmsData
+    Private _dms As New DorleVo.clsDmsData
     Private _aTLeadAPI As LeadManagementApi
 
     Public Sub New()

@@ -6,8 +6,8 @@ Imports Newtonsoft.Json
 
 Public Class FSA_Web
 
-    Private _dms As clsDmsData
-    Private _user As User
+    Private _dms As DorleVo.clsDmsData
+    Private _user As DmsObjects.User
     Private _lastError As String = String.Empty
     Private _testMode As Boolean = True
     Private _fgaValid As Boolean = False
@@ -217,7 +217,7 @@ Public Class FSA_Web
 
     End Function
 
-    Public Sub New(Dms As clsDmsData, User As User)
+    Public Sub New(Dms As DorleVo.clsDmsData, User As DmsObjects.User)
 
         Try
             _dms = Dms

@@ -11,7 +11,7 @@ Imports Navigator.Core.Common.Helpers
 ''' returned fields onto it and saves the raw reply.
 ''' </summary>
 Public Class Renault
-    Dim dms2 As clsDmsData
+    Dim dms2 As DorleVo.clsDmsData
     Dim dmsuser2 As User
 
     Private Sub WriteDiagnostics(ByVal ex As String)

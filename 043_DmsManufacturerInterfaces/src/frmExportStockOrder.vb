@@ -9,7 +9,7 @@ Imports Navigator.Core.Common.Helpers.FolderHelper
 ''' away through RowSelected, or by clicking it and pressing Export.
 ''' </summary>
 Friend Class frmExportStockOrder
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     ''' <summary>
     ''' Stays 0 until a row is clicked, and BtnExport_Click treats 0 as nothing chosen.

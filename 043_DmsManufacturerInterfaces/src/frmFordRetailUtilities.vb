@@ -1,6 +1,7 @@
 Imports System.IO
 Imports DorleVo
 Imports DmsObjects
+Imports clsDmsData = DorleVo.clsDmsData
 Public Class frmFordRetailUtilities
     Private Sub ActiveBonusReport_Load(sender As Object, e As EventArgs) Handles ActiveBonusReport.Load
         Try

@@ -3,7 +3,7 @@ Imports DorleVo
 Imports DmsObjects
 Imports PrideRel
 Public Class frmFordWarrantyInfo
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Private _RequestNo As Integer
     Public Sub New(ByVal JobCard As DynamicArray, ByVal RequestNo As Integer)
         MyBase.New()

@@ -4,7 +4,7 @@ Imports PrideRel
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class frmIvecoCsiExport
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>

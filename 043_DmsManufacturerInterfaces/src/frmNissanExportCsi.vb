@@ -3,7 +3,7 @@ Imports DorleVo
 Imports TalvoTia
 Imports Navigator.Core.Common.Helpers
 Public Class frmNissanExportCsi
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Private Sub frmNissanExportCsi_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             dms.createrecord("Report", "PARAMETERS", "NISSAN.CSI.EXPORT." & frmDmsBase.dmsuser.BranchNo, clsDmsData.ReadAction.Create)

@@ -1,7 +1,7 @@
 Imports DorleVo
 Imports TalvoTia
 Public Class frmPeugeotLostSaleMappings
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Public PLostSale As String
     Public NLostSale As String

@@ -3,7 +3,7 @@ Imports TalvoTia
 Imports DorleVo
 
 Public Class frmRenaultJobs
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Public Delegate Sub AddJobEventHandler(ByVal JobCode As String, ByVal JobTime As String, ByVal JobDescription As String)
     Private _TypeCode As String

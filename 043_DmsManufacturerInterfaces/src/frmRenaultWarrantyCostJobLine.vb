@@ -1,6 +1,7 @@
 Imports DorleVo
 Imports PrideRel
 Imports DmsObjects
+Imports clsDmsData = DorleVo.clsDmsData
 
 
 Public Class frmRenaultWarrantyCostJobLine

@@ -2,7 +2,7 @@ Imports TalvoTia
 Imports DorleVo
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmVWVehiclePriceList
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -4,7 +4,7 @@ Imports DorleVo
 
 
 Public Class frmVolkswagenConsignmentReport
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private Sub frmVolkswagenConsignmentReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

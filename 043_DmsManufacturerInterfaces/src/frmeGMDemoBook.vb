@@ -2,7 +2,7 @@ Imports DorleVo
 Imports TalvoTia
 
 Partial Public Class frmeGMDemoBook
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Public Sub New(ByVal Enquiry As PrideRel.DynamicArray)
         MyBase.New()

@@ -35,6 +35,9 @@ namespace SpiceLogic.WinHTMLEditor.WinForm
         public ToolStrip ToolbarFooter { get; private set; }
         public ContextMenuStrip ToolbarContextMenuStrip { get; set; } = new ContextMenuStrip();
         public ContextMenuStrip EditorContextMenuStrip { get; set; } = new ContextMenuStrip();
+        /// <summary>The designer sets these to Nothing; the stand-in keeps the value only.</summary>
+        public new object HorizontalScroll { get; set; }
+        public new object VerticalScroll { get; set; }
 
         public ToolStripButton BtnNew { get; } = new ToolStripButton();
         public ToolStripButton BtnOpen { get; } = new ToolStripButton();

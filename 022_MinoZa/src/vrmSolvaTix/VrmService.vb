@@ -16,7 +16,7 @@ Namespace vrmSolvaTix
         Private useDefaultCredentialsSetExplicitly As Boolean
 
         Public Sub New()
-            Me.Url = "http://www.vehicledata.example/vrm/vrmservice.asmx"
+            Me.Url = My.MySettings.Default.MinoZa_vrmSolvaTix_VrmService
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 Me.UseDefaultCredentials = true
                 Me.useDefaultCredentialsSetExplicitly = false

@@ -75,32 +75,48 @@ namespace CapHpiIdentificationServiceReference {
             return this.Channel.GetHostAddressAsync();
         }
         
+        public CAPDataSetResult GetCapMan(int subscriberId, string password, string database, bool justCurrentManufacturers, string bodyStyleFilter) {
+            return base.Channel.GetCapMan(subscriberId, password, database, justCurrentManufacturers, bodyStyleFilter);
+        }
+        
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapManAsync(int subscriberId, string password, string database, bool justCurrentManufacturers, string bodyStyleFilter) {
-            return this.Channel.GetCapManAsync(subscriberId, password, database, justCurrentManufacturers, bodyStyleFilter);
+            return System.Threading.Tasks.Task.Run(() => this.GetCapMan(subscriberId, password, database, justCurrentManufacturers, bodyStyleFilter));
         }
         
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapMan_IncludeOnRunoutAsync(int subscriberId, string password, string database, bool justCurrentManufacturers, string bodyStyleFilter) {
             return this.Channel.GetCapMan_IncludeOnRunoutAsync(subscriberId, password, database, justCurrentManufacturers, bodyStyleFilter);
         }
         
+        public CAPDataSetResult GetCapRange(int subscriberId, string password, string database, int manCode, bool justCurrentRanges, string bodyStyleFilter) {
+            return base.Channel.GetCapRange(subscriberId, password, database, manCode, justCurrentRanges, bodyStyleFilter);
+        }
+        
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapRangeAsync(int subscriberId, string password, string database, int manCode, bool justCurrentRanges, string bodyStyleFilter) {
-            return this.Channel.GetCapRangeAsync(subscriberId, password, database, manCode, justCurrentRanges, bodyStyleFilter);
+            return System.Threading.Tasks.Task.Run(() => this.GetCapRange(subscriberId, password, database, manCode, justCurrentRanges, bodyStyleFilter));
         }
         
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapRange_IncludeOnRunoutAsync(int subscriberId, string password, string database, int manCode, bool justCurrentRanges, string bodyStyleFilter) {
             return this.Channel.GetCapRange_IncludeOnRunoutAsync(subscriberId, password, database, manCode, justCurrentRanges, bodyStyleFilter);
         }
         
+        public CAPDataSetResult GetCapMod(int subscriberId, string password, string database, int manRanCode, bool manRanCodeIsMan, bool justCurrentModels, string bodyStyleFilter) {
+            return base.Channel.GetCapMod(subscriberId, password, database, manRanCode, manRanCodeIsMan, justCurrentModels, bodyStyleFilter);
+        }
+        
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapModAsync(int subscriberId, string password, string database, int manRanCode, bool manRanCodeIsMan, bool justCurrentModels, string bodyStyleFilter) {
-            return this.Channel.GetCapModAsync(subscriberId, password, database, manRanCode, manRanCodeIsMan, justCurrentModels, bodyStyleFilter);
+            return System.Threading.Tasks.Task.Run(() => this.GetCapMod(subscriberId, password, database, manRanCode, manRanCodeIsMan, justCurrentModels, bodyStyleFilter));
         }
         
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapMod_IncludeOnRunoutAsync(int subscriberId, string password, string database, int manRanCode, bool manRanCodeIsMan, bool justCurrentModels, string bodyStyleFilter) {
             return this.Channel.GetCapMod_IncludeOnRunoutAsync(subscriberId, password, database, manRanCode, manRanCodeIsMan, justCurrentModels, bodyStyleFilter);
         }
         
+        public CAPDataSetResult GetCapDer(int subscriberId, string password, string database, int modCode, bool justCurrentDerivatives) {
+            return base.Channel.GetCapDer(subscriberId, password, database, modCode, justCurrentDerivatives);
+        }
+        
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapDerAsync(int subscriberId, string password, string database, int modCode, bool justCurrentDerivatives) {
-            return this.Channel.GetCapDerAsync(subscriberId, password, database, modCode, justCurrentDerivatives);
+            return System.Threading.Tasks.Task.Run(() => this.GetCapDer(subscriberId, password, database, modCode, justCurrentDerivatives));
         }
         
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapDer_IncludeOnRunoutAsync(int subscriberId, string password, string database, int modCode, bool justCurrentDerivatives) {
@@ -123,12 +139,20 @@ namespace CapHpiIdentificationServiceReference {
             return this.Channel.GetCapDescriptionFromIdAsync(subscriberId, password, database, capid);
         }
         
+        public CAPDataSetResult GetCapcodeFromCapid(int subscriberId, string password, string database, int capid) {
+            return base.Channel.GetCapcodeFromCapid(subscriberId, password, database, capid);
+        }
+        
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapcodeFromCapidAsync(int subscriberId, string password, string database, int capid) {
-            return this.Channel.GetCapcodeFromCapidAsync(subscriberId, password, database, capid);
+            return System.Threading.Tasks.Task.Run(() => this.GetCapcodeFromCapid(subscriberId, password, database, capid));
+        }
+        
+        public CAPDataSetResult GetCapidFromCapcode(int subscriberId, string password, string database, string caPcode) {
+            return base.Channel.GetCapidFromCapcode(subscriberId, password, database, caPcode);
         }
         
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapidFromCapcodeAsync(int subscriberId, string password, string database, string caPcode) {
-            return this.Channel.GetCapidFromCapcodeAsync(subscriberId, password, database, caPcode);
+            return System.Threading.Tasks.Task.Run(() => this.GetCapidFromCapcode(subscriberId, password, database, caPcode));
         }
         
         public virtual System.Threading.Tasks.Task OpenAsync() {
@@ -143,7 +167,7 @@ namespace CapHpiIdentificationServiceReference {
         
         private static System.ServiceModel.Channels.Binding GetBindingForEndpoint(EndpointConfiguration endpointConfiguration) {
             if ((endpointConfiguration == EndpointConfiguration.CapVehiclesSoap)) {
-                System.ServiceModel.BasicHttpsBinding httpsBinding = new System.ServiceModel.BasicHttpsBinding();
+                System.ServiceModel.BasicHttpBinding httpsBinding = new System.ServiceModel.BasicHttpBinding(Plugins.Master.Common.PluginSettings.IsHttps(Plugins.Master.Common.PluginSettings.CapHpiIdentificationAddress) ? System.ServiceModel.BasicHttpSecurityMode.Transport : System.ServiceModel.BasicHttpSecurityMode.None);
                 httpsBinding.MaxBufferSize = int.MaxValue;
                 httpsBinding.ReaderQuotas = System.Xml.XmlDictionaryReaderQuotas.Max;
                 httpsBinding.MaxReceivedMessageSize = int.MaxValue;
@@ -155,7 +179,7 @@ namespace CapHpiIdentificationServiceReference {
                 System.ServiceModel.Channels.TextMessageEncodingBindingElement encodingElement = new System.ServiceModel.Channels.TextMessageEncodingBindingElement();
                 encodingElement.MessageVersion = System.ServiceModel.Channels.MessageVersion.CreateVersion(System.ServiceModel.EnvelopeVersion.Soap12, System.ServiceModel.Channels.AddressingVersion.None);
                 customBinding.Elements.Add(encodingElement);
-                System.ServiceModel.Channels.HttpsTransportBindingElement transportElement = new System.ServiceModel.Channels.HttpsTransportBindingElement();
+                System.ServiceModel.Channels.HttpTransportBindingElement transportElement = Plugins.Master.Common.PluginSettings.IsHttps(Plugins.Master.Common.PluginSettings.CapHpiIdentificationAddress) ? new System.ServiceModel.Channels.HttpsTransportBindingElement() : new System.ServiceModel.Channels.HttpTransportBindingElement();
                 transportElement.AllowCookies = true;
                 transportElement.MaxBufferSize = int.MaxValue;
                 transportElement.MaxReceivedMessageSize = int.MaxValue;
@@ -167,10 +191,10 @@ namespace CapHpiIdentificationServiceReference {
         
         private static System.ServiceModel.EndpointAddress GetEndpointAddress(EndpointConfiguration endpointConfiguration) {
             if ((endpointConfiguration == EndpointConfiguration.CapVehiclesSoap)) {
-                return new System.ServiceModel.EndpointAddress("https://soap.cap.co.uk/Vehicles/CapVehicles.asmx");
+                return new System.ServiceModel.EndpointAddress(Plugins.Master.Common.PluginSettings.CapHpiIdentificationAddress);
             }
             if ((endpointConfiguration == EndpointConfiguration.CapVehiclesSoap12)) {
-                return new System.ServiceModel.EndpointAddress("https://soap.cap.co.uk/Vehicles/CapVehicles.asmx");
+                return new System.ServiceModel.EndpointAddress(Plugins.Master.Common.PluginSettings.CapHpiIdentificationAddress);
             }
             throw new System.InvalidOperationException(string.Format("Could not find endpoint with name \'{0}\'.", endpointConfiguration));
         }

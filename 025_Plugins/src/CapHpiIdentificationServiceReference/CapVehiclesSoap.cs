@@ -14,6 +14,8 @@ namespace CapHpiIdentificationServiceReference
 
         [OperationContract(Action = "https://soap.cap.co.uk/vehicles/GetCapMan", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetCapMan(int subscriberId, string password, string database, bool justCurrentManufacturers, string bodyStyleFilter);
+
         Task<CAPDataSetResult> GetCapManAsync(int subscriberId, string password, string database, bool justCurrentManufacturers, string bodyStyleFilter);
 
         [OperationContract(Action = "https://soap.cap.co.uk/vehicles/GetCapMan_IncludeOnRunout", ReplyAction = "*")]
@@ -22,6 +24,8 @@ namespace CapHpiIdentificationServiceReference
 
         [OperationContract(Action = "https://soap.cap.co.uk/vehicles/GetCapRange", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetCapRange(int subscriberId, string password, string database, int manCode, bool justCurrentRanges, string bodyStyleFilter);
+
         Task<CAPDataSetResult> GetCapRangeAsync(int subscriberId, string password, string database, int manCode, bool justCurrentRanges, string bodyStyleFilter);
 
         [OperationContract(Action = "https://soap.cap.co.uk/vehicles/GetCapRange_IncludeOnRunout", ReplyAction = "*")]
@@ -30,6 +34,8 @@ namespace CapHpiIdentificationServiceReference
 
         [OperationContract(Action = "https://soap.cap.co.uk/vehicles/GetCapMod", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetCapMod(int subscriberId, string password, string database, int manRanCode, bool manRanCodeIsMan, bool justCurrentModels, string bodyStyleFilter);
+
         Task<CAPDataSetResult> GetCapModAsync(int subscriberId, string password, string database, int manRanCode, bool manRanCodeIsMan, bool justCurrentModels, string bodyStyleFilter);
 
         [OperationContract(Action = "https://soap.cap.co.uk/vehicles/GetCapMod_IncludeOnRunout", ReplyAction = "*")]
@@ -38,6 +44,8 @@ namespace CapHpiIdentificationServiceReference
 
         [OperationContract(Action = "https://soap.cap.co.uk/vehicles/GetCapDer", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetCapDer(int subscriberId, string password, string database, int modCode, bool justCurrentDerivatives);
+
         Task<CAPDataSetResult> GetCapDerAsync(int subscriberId, string password, string database, int modCode, bool justCurrentDerivatives);
 
         [OperationContract(Action = "https://soap.cap.co.uk/vehicles/GetCapDer_IncludeOnRunout", ReplyAction = "*")]
@@ -62,10 +70,14 @@ namespace CapHpiIdentificationServiceReference
 
         [OperationContract(Action = "https://soap.cap.co.uk/vehicles/GetCapcodeFromCapid", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetCapcodeFromCapid(int subscriberId, string password, string database, int capid);
+
         Task<CAPDataSetResult> GetCapcodeFromCapidAsync(int subscriberId, string password, string database, int capid);
 
         [OperationContract(Action = "https://soap.cap.co.uk/vehicles/GetCapidFromCapcode", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetCapidFromCapcode(int subscriberId, string password, string database, string caPcode);
+
         Task<CAPDataSetResult> GetCapidFromCapcodeAsync(int subscriberId, string password, string database, string caPcode);
     }
 }

@@ -79,8 +79,12 @@ namespace CapHpiNewVehicleDataServiceReference {
             return this.Channel.GetBulkTechnicalDataAsync(subscriberId, password, database, capidList, specDateList, techDataList, returnVehicleDescription, returnCaPcodeTechnicalItems, returnCostNew);
         }
         
+        public CAPDataSetResult GetP11DData(int subscriberId, string password, string database, int capid, int year1, int year2, int year3) {
+            return base.Channel.GetP11DData(subscriberId, password, database, capid, year1, year2, year3);
+        }
+        
         public System.Threading.Tasks.Task<CAPDataSetResult> GetP11DDataAsync(int subscriberId, string password, string database, int capid, int year1, int year2, int year3) {
-            return this.Channel.GetP11DDataAsync(subscriberId, password, database, capid, year1, year2, year3);
+            return System.Threading.Tasks.Task.Run(() => this.GetP11DData(subscriberId, password, database, capid, year1, year2, year3));
         }
         
         public System.Threading.Tasks.Task<CAPDataSetResult> GetNvdChangeDatesAsync(int subscriberId, string password, string database, int capid) {
@@ -95,24 +99,40 @@ namespace CapHpiNewVehicleDataServiceReference {
             return this.Channel.GetColourHoodLinksAsync(subscriberId, password, database, capid, chDate, justCurrent);
         }
         
+        public CAPDataSetResult GetColourTrimLinks(int subscriberId, string password, string database, int capid, System.DateTime ctDate, bool justCurrent) {
+            return base.Channel.GetColourTrimLinks(subscriberId, password, database, capid, ctDate, justCurrent);
+        }
+        
         public System.Threading.Tasks.Task<CAPDataSetResult> GetColourTrimLinksAsync(int subscriberId, string password, string database, int capid, System.DateTime ctDate, bool justCurrent) {
-            return this.Channel.GetColourTrimLinksAsync(subscriberId, password, database, capid, ctDate, justCurrent);
+            return System.Threading.Tasks.Task.Run(() => this.GetColourTrimLinks(subscriberId, password, database, capid, ctDate, justCurrent));
+        }
+        
+        public CAPDataSetResult GetTechnicalData(int subscriberId, string password, string database, int capid, System.DateTime techDate, bool justCurrent) {
+            return base.Channel.GetTechnicalData(subscriberId, password, database, capid, techDate, justCurrent);
         }
         
         public System.Threading.Tasks.Task<CAPDataSetResult> GetTechnicalDataAsync(int subscriberId, string password, string database, int capid, System.DateTime techDate, bool justCurrent) {
-            return this.Channel.GetTechnicalDataAsync(subscriberId, password, database, capid, techDate, justCurrent);
+            return System.Threading.Tasks.Task.Run(() => this.GetTechnicalData(subscriberId, password, database, capid, techDate, justCurrent));
+        }
+        
+        public CAPDataSetResult GetStandardEquipment(int subscriberId, string password, string database, int capid, System.DateTime seDate, bool justCurrent) {
+            return base.Channel.GetStandardEquipment(subscriberId, password, database, capid, seDate, justCurrent);
         }
         
         public System.Threading.Tasks.Task<CAPDataSetResult> GetStandardEquipmentAsync(int subscriberId, string password, string database, int capid, System.DateTime seDate, bool justCurrent) {
-            return this.Channel.GetStandardEquipmentAsync(subscriberId, password, database, capid, seDate, justCurrent);
+            return System.Threading.Tasks.Task.Run(() => this.GetStandardEquipment(subscriberId, password, database, capid, seDate, justCurrent));
         }
         
         public System.Threading.Tasks.Task<System.Xml.XmlNode> GetGenericOptionLinksAsync(int subscriberId, string password, string database) {
             return this.Channel.GetGenericOptionLinksAsync(subscriberId, password, database);
         }
         
+        public CAPDataSetResult GetCapOptionsBundle(int subscriberId, string password, string database, int capid, System.DateTime optionDate, bool justCurrent, bool descriptionRs, bool optionsRs, bool relationshipsRs, bool packRs, bool technicalRs) {
+            return base.Channel.GetCapOptionsBundle(subscriberId, password, database, capid, optionDate, justCurrent, descriptionRs, optionsRs, relationshipsRs, packRs, technicalRs);
+        }
+        
         public System.Threading.Tasks.Task<CAPDataSetResult> GetCapOptionsBundleAsync(int subscriberId, string password, string database, int capid, System.DateTime optionDate, bool justCurrent, bool descriptionRs, bool optionsRs, bool relationshipsRs, bool packRs, bool technicalRs) {
-            return this.Channel.GetCapOptionsBundleAsync(subscriberId, password, database, capid, optionDate, justCurrent, descriptionRs, optionsRs, relationshipsRs, packRs, technicalRs);
+            return System.Threading.Tasks.Task.Run(() => this.GetCapOptionsBundle(subscriberId, password, database, capid, optionDate, justCurrent, descriptionRs, optionsRs, relationshipsRs, packRs, technicalRs));
         }
         
         public virtual System.Threading.Tasks.Task OpenAsync() {
@@ -127,7 +147,7 @@ namespace CapHpiNewVehicleDataServiceReference {
         
         private static System.ServiceModel.Channels.Binding GetBindingForEndpoint(EndpointConfiguration endpointConfiguration) {
             if ((endpointConfiguration == EndpointConfiguration.CapNvdSoap)) {
-                System.ServiceModel.BasicHttpsBinding httpsBinding = new System.ServiceModel.BasicHttpsBinding();
+                System.ServiceModel.BasicHttpBinding httpsBinding = new System.ServiceModel.BasicHttpBinding(Plugins.Master.Common.PluginSettings.IsHttps(Plugins.Master.Common.PluginSettings.CapHpiNewVehicleDataAddress) ? System.ServiceModel.BasicHttpSecurityMode.Transport : System.ServiceModel.BasicHttpSecurityMode.None);
                 httpsBinding.MaxBufferSize = int.MaxValue;
                 httpsBinding.ReaderQuotas = System.Xml.XmlDictionaryReaderQuotas.Max;
                 httpsBinding.MaxReceivedMessageSize = int.MaxValue;
@@ -139,7 +159,7 @@ namespace CapHpiNewVehicleDataServiceReference {
                 System.ServiceModel.Channels.TextMessageEncodingBindingElement encodingElement = new System.ServiceModel.Channels.TextMessageEncodingBindingElement();
                 encodingElement.MessageVersion = System.ServiceModel.Channels.MessageVersion.CreateVersion(System.ServiceModel.EnvelopeVersion.Soap12, System.ServiceModel.Channels.AddressingVersion.None);
                 customBinding.Elements.Add(encodingElement);
-                System.ServiceModel.Channels.HttpsTransportBindingElement transportElement = new System.ServiceModel.Channels.HttpsTransportBindingElement();
+                System.ServiceModel.Channels.HttpTransportBindingElement transportElement = Plugins.Master.Common.PluginSettings.IsHttps(Plugins.Master.Common.PluginSettings.CapHpiNewVehicleDataAddress) ? new System.ServiceModel.Channels.HttpsTransportBindingElement() : new System.ServiceModel.Channels.HttpTransportBindingElement();
                 transportElement.AllowCookies = true;
                 transportElement.MaxBufferSize = int.MaxValue;
                 transportElement.MaxReceivedMessageSize = int.MaxValue;
@@ -151,10 +171,10 @@ namespace CapHpiNewVehicleDataServiceReference {
         
         private static System.ServiceModel.EndpointAddress GetEndpointAddress(EndpointConfiguration endpointConfiguration) {
             if ((endpointConfiguration == EndpointConfiguration.CapNvdSoap)) {
-                return new System.ServiceModel.EndpointAddress("https://soap.cap.co.uk/Nvd/CapNvd.asmx");
+                return new System.ServiceModel.EndpointAddress(Plugins.Master.Common.PluginSettings.CapHpiNewVehicleDataAddress);
             }
             if ((endpointConfiguration == EndpointConfiguration.CapNvdSoap12)) {
-                return new System.ServiceModel.EndpointAddress("https://soap.cap.co.uk/Nvd/CapNvd.asmx");
+                return new System.ServiceModel.EndpointAddress(Plugins.Master.Common.PluginSettings.CapHpiNewVehicleDataAddress);
             }
             throw new System.InvalidOperationException(string.Format("Could not find endpoint with name \'{0}\'.", endpointConfiguration));
         }

@@ -20,6 +20,8 @@ namespace CapHpiNewVehicleDataServiceReference
 
         [OperationContract(Action = "https://soap.cap.co.uk/nvd/GetP11DData", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetP11DData(int subscriberId, string password, string database, int capid, int year1, int year2, int year3);
+
         Task<CAPDataSetResult> GetP11DDataAsync(int subscriberId, string password, string database, int capid, int year1, int year2, int year3);
 
         [OperationContract(Action = "https://soap.cap.co.uk/nvd/GetNvdChangeDates", ReplyAction = "*")]
@@ -36,14 +38,20 @@ namespace CapHpiNewVehicleDataServiceReference
 
         [OperationContract(Action = "https://soap.cap.co.uk/nvd/GetColourTrimLinks", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetColourTrimLinks(int subscriberId, string password, string database, int capid, DateTime ctDate, bool justCurrent);
+
         Task<CAPDataSetResult> GetColourTrimLinksAsync(int subscriberId, string password, string database, int capid, DateTime ctDate, bool justCurrent);
 
         [OperationContract(Action = "https://soap.cap.co.uk/nvd/GetTechnicalData", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetTechnicalData(int subscriberId, string password, string database, int capid, DateTime techDate, bool justCurrent);
+
         Task<CAPDataSetResult> GetTechnicalDataAsync(int subscriberId, string password, string database, int capid, DateTime techDate, bool justCurrent);
 
         [OperationContract(Action = "https://soap.cap.co.uk/nvd/GetStandardEquipment", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetStandardEquipment(int subscriberId, string password, string database, int capid, DateTime seDate, bool justCurrent);
+
         Task<CAPDataSetResult> GetStandardEquipmentAsync(int subscriberId, string password, string database, int capid, DateTime seDate, bool justCurrent);
 
         [OperationContract(Action = "https://soap.cap.co.uk/nvd/GetGenericOptionLinks", ReplyAction = "*")]
@@ -52,6 +60,8 @@ namespace CapHpiNewVehicleDataServiceReference
 
         [OperationContract(Action = "https://soap.cap.co.uk/nvd/GetCapOptionsBundle", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPDataSetResult GetCapOptionsBundle(int subscriberId, string password, string database, int capid, DateTime optionDate, bool justCurrent, bool descriptionRs, bool optionsRs, bool relationshipsRs, bool packRs, bool technicalRs);
+
         Task<CAPDataSetResult> GetCapOptionsBundleAsync(int subscriberId, string password, string database, int capid, DateTime optionDate, bool justCurrent, bool descriptionRs, bool optionsRs, bool relationshipsRs, bool packRs, bool technicalRs);
     }
 }

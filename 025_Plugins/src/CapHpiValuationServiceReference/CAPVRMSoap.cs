@@ -12,6 +12,8 @@ namespace CapHpiValuationServiceReference
     {
         [OperationContract(Action = "https://soap.cap.co.uk/vrm/VRMValuation", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        VRMValuationResult VRMValuation(int SubscriberID, string Password, string VRM, int Mileage, bool StandardEquipmentRequired);
+
         Task<VRMValuationResult> VRMValuationAsync(int SubscriberID, string Password, string VRM, int Mileage, bool StandardEquipmentRequired);
 
         [OperationContract(Action = "https://soap.cap.co.uk/vrm/VRMInternetPricesValuation", ReplyAction = "*")]
@@ -20,6 +22,8 @@ namespace CapHpiValuationServiceReference
 
         [OperationContract(Action = "https://soap.cap.co.uk/vrm/CAPIDValuation", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
+        CAPIDValuationResult CAPIDValuation(int SubscriberID, string Password, string Database, int CAPID, DateTime RegisteredDate, int Mileage, bool StandardEquipmentRequired);
+
         Task<CAPIDValuationResult> CAPIDValuationAsync(int SubscriberID, string Password, string Database, int CAPID, DateTime RegisteredDate, int Mileage, bool StandardEquipmentRequired);
 
         [OperationContract(Action = "https://soap.cap.co.uk/vrm/View_VRMValuation_Audit", ReplyAction = "*")]

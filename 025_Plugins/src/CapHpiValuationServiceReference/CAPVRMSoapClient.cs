@@ -27,16 +27,24 @@ namespace CapHpiValuationServiceReference {
                 base(binding, remoteAddress) {
         }
         
+        public VRMValuationResult VRMValuation(int SubscriberID, string Password, string VRM, int Mileage, bool StandardEquipmentRequired) {
+            return base.Channel.VRMValuation(SubscriberID, Password, VRM, Mileage, StandardEquipmentRequired);
+        }
+        
         public System.Threading.Tasks.Task<VRMValuationResult> VRMValuationAsync(int SubscriberID, string Password, string VRM, int Mileage, bool StandardEquipmentRequired) {
-            return this.Channel.VRMValuationAsync(SubscriberID, Password, VRM, Mileage, StandardEquipmentRequired);
+            return System.Threading.Tasks.Task.Run(() => this.VRMValuation(SubscriberID, Password, VRM, Mileage, StandardEquipmentRequired));
         }
         
         public System.Threading.Tasks.Task<VRMInternetPricesValuationResult> VRMInternetPricesValuationAsync(int SubscriberID, string Password, string VRM, int Mileage, bool StandardEquipmentRequired) {
             return this.Channel.VRMInternetPricesValuationAsync(SubscriberID, Password, VRM, Mileage, StandardEquipmentRequired);
         }
         
+        public CAPIDValuationResult CAPIDValuation(int SubscriberID, string Password, string Database, int CAPID, System.DateTime RegisteredDate, int Mileage, bool StandardEquipmentRequired) {
+            return base.Channel.CAPIDValuation(SubscriberID, Password, Database, CAPID, RegisteredDate, Mileage, StandardEquipmentRequired);
+        }
+        
         public System.Threading.Tasks.Task<CAPIDValuationResult> CAPIDValuationAsync(int SubscriberID, string Password, string Database, int CAPID, System.DateTime RegisteredDate, int Mileage, bool StandardEquipmentRequired) {
-            return this.Channel.CAPIDValuationAsync(SubscriberID, Password, Database, CAPID, RegisteredDate, Mileage, StandardEquipmentRequired);
+            return System.Threading.Tasks.Task.Run(() => this.CAPIDValuation(SubscriberID, Password, Database, CAPID, RegisteredDate, Mileage, StandardEquipmentRequired));
         }
         
         public System.Threading.Tasks.Task<AuditResult> View_VRMValuation_AuditAsync(int SubscriberID, string Password, System.DateTime DateFrom, System.DateTime DateTo) {
@@ -64,7 +72,7 @@ namespace CapHpiValuationServiceReference {
                 basicBinding.ReaderQuotas = System.Xml.XmlDictionaryReaderQuotas.Max;
                 basicBinding.MaxReceivedMessageSize = int.MaxValue;
                 basicBinding.AllowCookies = true;
-                basicBinding.Security.Mode = System.ServiceModel.BasicHttpSecurityMode.Transport;
+                basicBinding.Security.Mode = Plugins.Master.Common.PluginSettings.IsHttps(Plugins.Master.Common.PluginSettings.CapHpiValuationAddress) ? System.ServiceModel.BasicHttpSecurityMode.Transport : System.ServiceModel.BasicHttpSecurityMode.None;
                 return basicBinding;
             }
             if ((endpointConfiguration == EndpointConfiguration.CAPVRMSoap12)) {
@@ -72,7 +80,7 @@ namespace CapHpiValuationServiceReference {
                 System.ServiceModel.Channels.TextMessageEncodingBindingElement encodingElement = new System.ServiceModel.Channels.TextMessageEncodingBindingElement();
                 encodingElement.MessageVersion = System.ServiceModel.Channels.MessageVersion.CreateVersion(System.ServiceModel.EnvelopeVersion.Soap12, System.ServiceModel.Channels.AddressingVersion.None);
                 customBinding.Elements.Add(encodingElement);
-                System.ServiceModel.Channels.HttpsTransportBindingElement transportElement = new System.ServiceModel.Channels.HttpsTransportBindingElement();
+                System.ServiceModel.Channels.HttpTransportBindingElement transportElement = Plugins.Master.Common.PluginSettings.IsHttps(Plugins.Master.Common.PluginSettings.CapHpiValuationAddress) ? new System.ServiceModel.Channels.HttpsTransportBindingElement() : new System.ServiceModel.Channels.HttpTransportBindingElement();
                 transportElement.AllowCookies = true;
                 transportElement.MaxBufferSize = int.MaxValue;
                 transportElement.MaxReceivedMessageSize = int.MaxValue;
@@ -84,10 +92,10 @@ namespace CapHpiValuationServiceReference {
         
         private static System.ServiceModel.EndpointAddress GetEndpointAddress(EndpointConfiguration endpointConfiguration) {
             if ((endpointConfiguration == EndpointConfiguration.CAPVRMSoap)) {
-                return new System.ServiceModel.EndpointAddress("https://soap.cap.co.uk/vrm/capvrm.asmx");
+                return new System.ServiceModel.EndpointAddress(Plugins.Master.Common.PluginSettings.CapHpiValuationAddress);
             }
             if ((endpointConfiguration == EndpointConfiguration.CAPVRMSoap12)) {
-                return new System.ServiceModel.EndpointAddress("https://soap.cap.co.uk/vrm/capvrm.asmx");
+                return new System.ServiceModel.EndpointAddress(Plugins.Master.Common.PluginSettings.CapHpiValuationAddress);
             }
             throw new System.InvalidOperationException(string.Format("Could not find endpoint with name \'{0}\'.", endpointConfiguration));
         }

@@ -36,16 +36,22 @@ namespace ExperianAutomotiveService
         [OperationContract(Action = "http://www.automotivemxin.com/GetVehicleData", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
         [ServiceKnownType(typeof(EnumStore))]
+        VehicleDataOutput GetVehicleData(VehicleDataInput VehicleRegInput);
+
         Task<VehicleDataOutput> GetVehicleDataAsync(VehicleDataInput VehicleRegInput);
 
         [OperationContract(Action = "http://www.automotivemxin.com/GetClientParameters", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
         [ServiceKnownType(typeof(EnumStore))]
+        GetClientParametersResponse GetClientParameters(GetClientParametersRequest request);
+
         Task<GetClientParametersResponse> GetClientParametersAsync(GetClientParametersRequest request);
 
         [OperationContract(Action = "http://www.automotivemxin.com/ApprovedProgramCheck", ReplyAction = "*")]
         [XmlSerializerFormat(SupportFaults = true)]
         [ServiceKnownType(typeof(EnumStore))]
+        ApprovedProgramCheckResponse ApprovedProgramCheck(ApprovedProgramCheckRequest request);
+
         Task<ApprovedProgramCheckResponse> ApprovedProgramCheckAsync(ApprovedProgramCheckRequest request);
     }
 

@@ -26,11 +26,16 @@ namespace ExperianVrmLookupServiceReference {
         }
         
         [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)]
-        System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.GetVehicleDataResponse> ExperianVrmLookupServiceReference.MXINLiteSoap.GetVehicleDataAsync(ExperianVrmLookupServiceReference.GetVehicleDataRequest request) {
-            return base.Channel.GetVehicleDataAsync(request);
+        ExperianVrmLookupServiceReference.GetVehicleDataResponse ExperianVrmLookupServiceReference.MXINLiteSoap.GetVehicleData(ExperianVrmLookupServiceReference.GetVehicleDataRequest request) {
+            return base.Channel.GetVehicleData(request);
         }
         
-        public System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.GetVehicleDataResponse> GetVehicleDataAsync(ExperianAutomotiveService.VehicleDataInput VehicleRegInput) {
+        [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)]
+        System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.GetVehicleDataResponse> ExperianVrmLookupServiceReference.MXINLiteSoap.GetVehicleDataAsync(ExperianVrmLookupServiceReference.GetVehicleDataRequest request) {
+            return System.Threading.Tasks.Task.Run(() => ((MXINLiteSoap)(this)).GetVehicleData(request));
+        }
+        
+        public System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.GetVehicleDataResponse> GetVehicleDataAsync(VehicleDataInput VehicleRegInput) {
             GetVehicleDataRequest inValue = new GetVehicleDataRequest();
             inValue.Body = new GetVehicleDataRequestBody();
             inValue.Body.VehicleRegInput = VehicleRegInput;
@@ -38,11 +43,16 @@ namespace ExperianVrmLookupServiceReference {
         }
         
         [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)]
-        System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.GetClientParametersResponse> ExperianVrmLookupServiceReference.MXINLiteSoap.GetClientParametersAsync(ExperianVrmLookupServiceReference.GetClientParametersRequest request) {
-            return base.Channel.GetClientParametersAsync(request);
+        ExperianVrmLookupServiceReference.GetClientParametersResponse ExperianVrmLookupServiceReference.MXINLiteSoap.GetClientParameters(ExperianVrmLookupServiceReference.GetClientParametersRequest request) {
+            return base.Channel.GetClientParameters(request);
         }
         
-        public System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.GetClientParametersResponse> GetClientParametersAsync(ExperianAutomotiveService.MXINAuthentication inputBlock) {
+        [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)]
+        System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.GetClientParametersResponse> ExperianVrmLookupServiceReference.MXINLiteSoap.GetClientParametersAsync(ExperianVrmLookupServiceReference.GetClientParametersRequest request) {
+            return System.Threading.Tasks.Task.Run(() => ((MXINLiteSoap)(this)).GetClientParameters(request));
+        }
+        
+        public System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.GetClientParametersResponse> GetClientParametersAsync(MXINAuthentication inputBlock) {
             GetClientParametersRequest inValue = new GetClientParametersRequest();
             inValue.Body = new GetClientParametersRequestBody();
             inValue.Body.inputBlock = inputBlock;
@@ -50,11 +60,16 @@ namespace ExperianVrmLookupServiceReference {
         }
         
         [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)]
-        System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.ApprovedProgramCheckResponse> ExperianVrmLookupServiceReference.MXINLiteSoap.ApprovedProgramCheckAsync(ExperianVrmLookupServiceReference.ApprovedProgramCheckRequest request) {
-            return base.Channel.ApprovedProgramCheckAsync(request);
+        ExperianVrmLookupServiceReference.ApprovedProgramCheckResponse ExperianVrmLookupServiceReference.MXINLiteSoap.ApprovedProgramCheck(ExperianVrmLookupServiceReference.ApprovedProgramCheckRequest request) {
+            return base.Channel.ApprovedProgramCheck(request);
         }
         
-        public System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.ApprovedProgramCheckResponse> ApprovedProgramCheckAsync(ExperianAutomotiveService.ApprovedProgramCheckInput inputBlock) {
+        [System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)]
+        System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.ApprovedProgramCheckResponse> ExperianVrmLookupServiceReference.MXINLiteSoap.ApprovedProgramCheckAsync(ExperianVrmLookupServiceReference.ApprovedProgramCheckRequest request) {
+            return System.Threading.Tasks.Task.Run(() => ((MXINLiteSoap)(this)).ApprovedProgramCheck(request));
+        }
+        
+        public System.Threading.Tasks.Task<ExperianVrmLookupServiceReference.ApprovedProgramCheckResponse> ApprovedProgramCheckAsync(ApprovedProgramCheckInput inputBlock) {
             ApprovedProgramCheckRequest inValue = new ApprovedProgramCheckRequest();
             inValue.Body = new ApprovedProgramCheckRequestBody();
             inValue.Body.inputBlock = inputBlock;
@@ -76,7 +91,7 @@ namespace ExperianVrmLookupServiceReference {
                 result.ReaderQuotas = System.Xml.XmlDictionaryReaderQuotas.Max;
                 result.MaxReceivedMessageSize = 2147483647;
                 result.AllowCookies = true;
-                result.Security.Mode = System.ServiceModel.BasicHttpSecurityMode.Transport;
+                result.Security.Mode = Plugins.Master.Common.PluginSettings.IsHttps(Plugins.Master.Common.PluginSettings.ExperianVrmLookupAddress) ? System.ServiceModel.BasicHttpSecurityMode.Transport : System.ServiceModel.BasicHttpSecurityMode.None;
                 return result;
             }
             if ((endpointConfiguration == EndpointConfiguration.MXINLiteSoap12)) {
@@ -84,7 +99,7 @@ namespace ExperianVrmLookupServiceReference {
                 System.ServiceModel.Channels.TextMessageEncodingBindingElement textBindingElement = new System.ServiceModel.Channels.TextMessageEncodingBindingElement();
                 textBindingElement.MessageVersion = System.ServiceModel.Channels.MessageVersion.CreateVersion(System.ServiceModel.EnvelopeVersion.Soap12, System.ServiceModel.Channels.AddressingVersion.None);
                 result.Elements.Add(textBindingElement);
-                System.ServiceModel.Channels.HttpsTransportBindingElement httpsBindingElement = new System.ServiceModel.Channels.HttpsTransportBindingElement();
+                System.ServiceModel.Channels.HttpTransportBindingElement httpsBindingElement = Plugins.Master.Common.PluginSettings.IsHttps(Plugins.Master.Common.PluginSettings.ExperianVrmLookupAddress) ? new System.ServiceModel.Channels.HttpsTransportBindingElement() : new System.ServiceModel.Channels.HttpTransportBindingElement();
                 httpsBindingElement.AllowCookies = true;
                 httpsBindingElement.MaxBufferSize = int.MaxValue;
                 httpsBindingElement.MaxReceivedMessageSize = 2147483647;
@@ -96,10 +111,10 @@ namespace ExperianVrmLookupServiceReference {
         
         private static System.ServiceModel.EndpointAddress GetEndpointAddress(EndpointConfiguration endpointConfiguration) {
             if ((endpointConfiguration == EndpointConfiguration.MXINLiteSoap)) {
-                return new System.ServiceModel.EndpointAddress("https://www.automotivemxin.com/soap/v1.0/service.asmx");
+                return new System.ServiceModel.EndpointAddress(Plugins.Master.Common.PluginSettings.ExperianVrmLookupAddress);
             }
             if ((endpointConfiguration == EndpointConfiguration.MXINLiteSoap12)) {
-                return new System.ServiceModel.EndpointAddress("https://www.automotivemxin.com/soap/v1.0/service.asmx");
+                return new System.ServiceModel.EndpointAddress(Plugins.Master.Common.PluginSettings.ExperianVrmLookupAddress);
             }
             throw new System.InvalidOperationException(string.Format("Could not find endpoint with name \'{0}\'.", endpointConfiguration));
         }

@@ -68,12 +68,18 @@ namespace ExperianVrmLookupServiceReference
     public interface MXINLiteSoap
     {
         [OperationContract(Action = "http://www.automotivemxin.com/GetVehicleData", ReplyAction = "*")]
+        GetVehicleDataResponse GetVehicleData(GetVehicleDataRequest request);
+
         Task<GetVehicleDataResponse> GetVehicleDataAsync(GetVehicleDataRequest request);
 
         [OperationContract(Action = "http://www.automotivemxin.com/GetClientParameters", ReplyAction = "*")]
+        GetClientParametersResponse GetClientParameters(GetClientParametersRequest request);
+
         Task<GetClientParametersResponse> GetClientParametersAsync(GetClientParametersRequest request);
 
         [OperationContract(Action = "http://www.automotivemxin.com/ApprovedProgramCheck", ReplyAction = "*")]
+        ApprovedProgramCheckResponse ApprovedProgramCheck(ApprovedProgramCheckRequest request);
+
         Task<ApprovedProgramCheckResponse> ApprovedProgramCheckAsync(ApprovedProgramCheckRequest request);
     }
 

@@ -30,8 +30,6 @@ namespace DevExpress.LookAndFeel
 		public void SetSkinStyle(string skinName) { Style = LookAndFeelStyle.Skin; SkinName = skinName; }
 		public void SetSkinStyle(string skinName, string paletteName) { SetSkinStyle(skinName); }
 		public void SetStyle(LookAndFeelStyle style, bool useWindowsXPTheme, bool useDefaultLookAndFeel) { Style = style; UseWindowsXPTheme = useWindowsXPTheme; UseDefaultLookAndFeel = useDefaultLookAndFeel; }
-		public void SetFlatStyle() { Style = LookAndFeelStyle.Flat; }
-		public void SetUltraFlatStyle() { Style = LookAndFeelStyle.UltraFlat; }
 		public void Assign(UserLookAndFeel source) { Style = source.Style; UseDefaultLookAndFeel = source.UseDefaultLookAndFeel; skinName = source.skinName; }
 	}
 

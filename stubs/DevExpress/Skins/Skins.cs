@@ -24,7 +24,6 @@ namespace DevExpress.Skins
 	}
 	public class SkinColors : Dictionary<string, Color>
 	{
-		public Color GetColor(string name) => TryGetValue(name, out var c) ? c : Color.Empty;
 	}
 	public class SkinContainer
 	{
@@ -41,8 +40,6 @@ namespace DevExpress.Skins
 		public static bool AllowMdiFormSkins { get; private set; }
 		public static void EnableFormSkins() { AllowFormSkins = true; }
 		public static void EnableMdiFormSkins() { AllowMdiFormSkins = true; }
-		public static void DisableFormSkins() { AllowFormSkins = false; }
-		public static void DisableMdiFormSkins() { AllowMdiFormSkins = false; }
 		public void RegisterSkin(string name) { if (!Skins.Exists(s => s.SkinName == name)) Skins.Add(new SkinContainer(name)); }
 		/// <summary>Registers the skins that an assembly declares (a public string[] property whose first element is the skin's name).</summary>
 		public bool RegisterAssembly(Assembly assembly)
@@ -60,7 +57,6 @@ namespace DevExpress.Skins
 			}
 			return any;
 		}
-		public SkinContainer GetValidSkin(string name) => Skins.Find(s => s.SkinName == name) ?? Skins[0];
 	}
 
 	public static class CommonSkins

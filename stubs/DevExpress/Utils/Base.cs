@@ -26,7 +26,6 @@ namespace DevExpress.Utils
 		public VertAlignment VAlignment { get; set; }
 		public WordWrap WordWrap { get; set; }
 		public Trimming Trimming { get; set; }
-		public HKeyPrefix HotkeyPrefix { get; set; }
 	}
 
 	public class AppearanceOptions
@@ -45,9 +44,7 @@ namespace DevExpress.Utils
 		public AppearanceObject(string name) { }
 		public AppearanceObject(AppearanceObject source) { if (source != null) Assign(source); }
 		public Brush GetForeBrush(Drawing.GraphicsCache cache) => cache.GetSolidBrush(ForeColor.IsEmpty ? SystemColors.ControlText : ForeColor);
-		public Brush GetBackBrush(Drawing.GraphicsCache cache) => cache.GetSolidBrush(BackColor);
 		public Color GetBackColor() => BackColor;
-		public Color GetForeColor() => ForeColor;
 		/// <summary>String format of the text options (alignment, wrapping, trimming).</summary>
 		public StringFormat GetStringFormat()
 		{
@@ -68,7 +65,6 @@ namespace DevExpress.Utils
 		public Image Image { get; set; }
 		public System.Drawing.Drawing2D.LinearGradientMode GradientMode { get; set; }
 		public FontStyle FontStyleDelta { get; set; }
-		public float FontSizeDelta { get; set; }
 		public AppearanceOptions Options { get; } = new AppearanceOptions();
 		public TextOptions TextOptions { get; } = new TextOptions();
 		public Font GetFont() => Font ?? Control.DefaultFont;
@@ -127,8 +123,6 @@ namespace DevExpress.Utils
 	public class ToolTipItemCollection : List<BaseToolTipItem>
 	{
 		public ToolTipItem Add(string text) { var i = new ToolTipItem { Text = text }; Add(i); return i; }
-		public ToolTipTitleItem AddTitle(string text) { var i = new ToolTipTitleItem { Text = text }; Add(i); return i; }
-		public ToolTipSeparatorItem AddSeparator() { var i = new ToolTipSeparatorItem(); Add(i); return i; }
 	}
 
 	public class SuperToolTip
@@ -136,7 +130,6 @@ namespace DevExpress.Utils
 		public ToolTipItemCollection Items { get; } = new ToolTipItemCollection();
 		public bool AllowHtmlText { get; set; }
 		public int MaxWidth { get; set; }
-		public bool FixedTooltipWidth { get; set; }
 		public void Setup(SuperToolTipSetupArgs args)
 		{
 			Items.Clear();
@@ -197,10 +190,13 @@ namespace DevExpress.Utils
 		public ToolTipIconType IconType { get; set; }
 	}
 
-	/// <summary>Shows tool tips of the controls that point at it, through a WinForms ToolTip.</summary>
+	/// <summary>Shows tool tips of the controls that point at it, through a WinForms ToolTip: on hover, after BeforeShow handlers had their say.</summary>
 	public class ToolTipController : Component
 	{
 		readonly ToolTip tip = new ToolTip();
+		readonly Dictionary<Control, ToolTipControllerShowEventArgs> tips = new Dictionary<Control, ToolTipControllerShowEventArgs>();
+		readonly List<Control> clients = new List<Control>();
+		object shownObject;
 		public ToolTipController() { }
 		public ToolTipController(IContainer container) { container?.Add(this); }
 		public static ToolTipController DefaultController { get; } = new ToolTipController();
@@ -209,9 +205,7 @@ namespace DevExpress.Utils
 		public int InitialDelay { get => tip.InitialDelay; set => tip.InitialDelay = value; }
 		public int AutoPopDelay { get => tip.AutoPopDelay; set => tip.AutoPopDelay = value; }
 		public int ReshowDelay { get => tip.ReshowDelay; set => tip.ReshowDelay = value; }
-		public bool KeepWhileHovered { get; set; }
 		public bool Rounded { get; set; }
-		public bool ShowBeak { get; set; }
 		public ToolTipType ToolTipType { get; set; }
 		public ToolTipLocation ToolTipLocation { get; set; }
 		public ToolTipIconType IconType { get; set; }
@@ -219,28 +213,57 @@ namespace DevExpress.Utils
 		public AppearanceObject AppearanceTitle { get; } = new AppearanceObject();
 		public event ToolTipControllerBeforeShowEventHandler BeforeShow;
 		public event ToolTipControllerGetActiveObjectInfoEventHandler GetActiveObjectInfo;
-		public void SetToolTip(Control control, string text) { tip.SetToolTip(control, text); }
-		public string GetToolTip(Control control) => tip.GetToolTip(control);
-		public void SetSuperTip(Control control, SuperToolTip superTip) { tip.SetToolTip(control, superTip?.ToString()); }
-		public void SetTitle(Control control, string title) { }
-		public void SetToolTipIconType(Control control, ToolTipIconType type) { }
+		ToolTipControllerShowEventArgs TipOf(Control control)
+		{
+			if (!tips.TryGetValue(control, out var t)) tips[control] = t = new ToolTipControllerShowEventArgs(control, null);
+			AddClientControl(control);
+			return t;
+		}
+		public void SetToolTip(Control control, string text) { TipOf(control).ToolTip = text; }
+		public string GetToolTip(Control control) => tips.TryGetValue(control, out var t) ? t.ToolTip : null;
+		public void SetSuperTip(Control control, SuperToolTip superTip) { TipOf(control).SuperTip = superTip; }
+		public void SetTitle(Control control, string title) { TipOf(control).Title = title; }
+		public void SetToolTipIconType(Control control, ToolTipIconType type) { TipOf(control).IconType = type; }
 		/// <summary>Shows a tip for the control, after the BeforeShow handlers had their say.</summary>
 		public void ShowHint(ToolTipControllerShowEventArgs args, Control control)
 		{
 			BeforeShow?.Invoke(this, args);
 			if (!args.Show || control == null) return;
 			string text = args.SuperTip != null ? args.SuperTip.ToString() : args.ToolTip;
+			if (string.IsNullOrEmpty(text)) return;
 			tip.ToolTipTitle = args.Title ?? "";
-			tip.Show(text ?? "", control, control.PointToClient(Cursor.Position) + new Size(16, 16), AutoPopDelay > 0 ? AutoPopDelay : 5000);
+			tip.Show(text, control, control.PointToClient(Cursor.Position) + new Size(16, 16), AutoPopDelay > 0 ? AutoPopDelay : 5000);
 		}
 		public void ShowHint(string text, Control control) => ShowHint(new ToolTipControllerShowEventArgs(control, null) { ToolTip = text }, control);
-		public void ShowHint(ToolTipControlInfo info) => ShowHint(new ToolTipControllerShowEventArgs(null, info.Object) { ToolTip = info.Text, Title = info.Title, SuperTip = info.SuperTip }, Form.ActiveForm);
-		public void HideHint() { foreach (Form f in Application.OpenForms) tip.Hide(f); }
-		public ToolTipControlInfo RaiseGetActiveObjectInfo(Control control, Point point)
+		ToolTipControlInfo RaiseGetActiveObjectInfo(Control control, Point point)
 		{
 			var e = new ToolTipControllerGetActiveObjectInfoEventArgs(control, point);
 			GetActiveObjectInfo?.Invoke(this, e);
 			return e.Info;
+		}
+		/// <summary>Watches the mouse over the control (and its inner controls): a hover shows its tip; moves ask GetActiveObjectInfo handlers for a tip of the point.</summary>
+		public void AddClientControl(Control control)
+		{
+			if (control == null || clients.Contains(control)) return;
+			clients.Add(control);
+			void Hook(Control c)
+			{
+				c.MouseHover += (s, e) => { if (tips.TryGetValue(control, out var t)) { var args = new ToolTipControllerShowEventArgs(control, null) { ToolTip = t.ToolTip, SuperTip = t.SuperTip, Title = t.Title, IconType = t.IconType }; ShowHint(args, c); } };
+				c.MouseMove += (s, e) =>
+				{
+					if (GetActiveObjectInfo == null) return;
+					var p = c == control ? e.Location : control.PointToClient(c.PointToScreen(e.Location));
+					var info = RaiseGetActiveObjectInfo(control, p);
+					if (info == null) { if (shownObject != null) { tip.Hide(c); shownObject = null; } return; }
+					if (Equals(info.Object, shownObject)) return;
+					shownObject = info.Object;
+					tip.ToolTipTitle = info.Title ?? "";
+					tip.Show(info.SuperTip != null ? info.SuperTip.ToString() : info.Text ?? "", c, e.Location + new Size(16, 16), AutoPopDelay > 0 ? AutoPopDelay : 5000);
+				};
+				c.MouseLeave += (s, e) => { tip.Hide(c); shownObject = null; };
+			}
+			Hook(control);
+			foreach (Control child in control.Controls) Hook(child);
 		}
 		protected override void Dispose(bool disposing) { if (disposing) tip.Dispose(); base.Dispose(disposing); }
 	}
@@ -256,9 +279,7 @@ namespace DevExpress.Utils
 		public Svg.SvgImageColorizationMode SvgImageColorizationMode { get; set; }
 		public string ImageUri { get; set; }
 		public bool AllowGlyphSkinning { get; set; }
-		public DefaultBoolean AllowGlyphSkinningEx { get; set; }
 		public object ImageToTextAlignment { get; set; }
-		public int ImageToTextIndent { get; set; }
 		public Image GetImage() => Image ?? SvgImage?.Render(SvgImageSize);
 	}
 
@@ -282,7 +303,6 @@ namespace DevExpress.Utils
 		public void AddImage(Image image) { images.Add(image); }
 		public void AddImage(Image image, string name) { images.Add(image); }
 		public void InsertImage(Image image, string name, Type resourceType, string resourceName, int index) { images.Insert(Math.Min(index, images.Count), image); }
-		public void InsertGalleryImage(string name, string uri, Image image, int index) { images.Insert(Math.Min(index, images.Count), image); }
 		public void Clear() { images.Clear(); }
 	}
 
@@ -304,7 +324,6 @@ namespace DevExpress.Utils.Svg
 		public double Height { get; set; } = 16;
 		public static SvgImage FromFile(string path) => new SvgImage();
 		public static SvgImage FromStream(System.IO.Stream stream) => new SvgImage(stream);
-		public static SvgImage FromResources(string name, System.Reflection.Assembly asm) => new SvgImage();
 		public Image Render(Size size)
 		{
 			if (size.IsEmpty) size = new Size((int)Width, (int)Height);

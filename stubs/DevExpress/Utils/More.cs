@@ -16,7 +16,6 @@ namespace DevExpress.Utils
 		public DXMouseEventArgs(MouseButtons button, int clicks, int x, int y, int delta) : base(button, clicks, x, y, delta) { }
 		public DXMouseEventArgs(MouseButtons button, int clicks, int x, int y, int delta, bool handled) : base(button, clicks, x, y, delta) { Handled = handled; }
 		public bool Handled { get; set; }
-		public bool IsHMouseWheel { get; set; }
 		public static DXMouseEventArgs GetMouseArgs(MouseEventArgs e) => e as DXMouseEventArgs ?? new DXMouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta);
 		public static DXMouseEventArgs GetMouseArgs(EventArgs e)
 		{
@@ -48,8 +47,6 @@ namespace DevExpress.Utils
 	public static class WindowsFormsSettings
 	{
 		public static Font DefaultFont { get; set; } = Control.DefaultFont;
-		public static Font DefaultMenuFont { get; set; }
-		public static DefaultBoolean AllowDpiScale { get; set; }
 		public static float TouchScaleFactor { get; set; } = 1f;
 		public static void SetPerMonitorDpiAware() { }
 		public static void SetDPIAware() { }
@@ -67,7 +64,6 @@ namespace DevExpress.Utils
 		public Animation.BaseTransition TransitionType { get; set; }
 		public bool AllowTransitionAnimation { get; set; }
 		public List<string> Workspaces { get; } = new List<string>();
-		public void CaptureWorkspace(string name) { if (!Workspaces.Contains(name)) Workspaces.Add(name); }
 		public void ApplyWorkspace(string name) { }
 	}
 }
@@ -202,7 +198,6 @@ namespace DevExpress.Utils.Behaviors
 			setup?.Invoke(b);
 			attached.Add(new KeyValuePair<object, Behavior>(target, b));
 		}
-		public T GetBehavior<T>(object target) where T : Behavior { foreach (var p in attached) if (p.Key == target && p.Value is T t) return t; return null; }
 		public void Detach<T>(object target) where T : Behavior { attached.RemoveAll(p => p.Key == target && p.Value is T); }
 		public void BeginInit() { }
 		public void EndInit() { }
@@ -217,7 +212,6 @@ namespace DevExpress.Utils.DragDrop
 		public bool AllowDrag { get; set; } = true;
 		public bool InsertIndicatorVisible { get; set; }
 		public bool PreviewVisible { get; set; }
-		public double PreviewOpacity { get; set; }
 	}
 	/// <summary>Drag and drop of rows; its events are raised by the control that does the drop.</summary>
 	public class DragDropBehavior : Behaviors.Behavior
@@ -227,7 +221,6 @@ namespace DevExpress.Utils.DragDrop
 		public event EventHandler DragOver;
 		public event EventHandler BeginDragDrop;
 		public event EventHandler EndDragDrop;
-		public void RaiseDragDrop(EventArgs e) { DragDrop?.Invoke(this, e); EndDragDrop?.Invoke(this, e); }
 	}
 	public class DragDropEvents : Component
 	{

@@ -39,9 +39,7 @@ namespace DevExpress.XtraBars
 	{
 		public BarShortcut() { }
 		public BarShortcut(Keys key) { Key = key; }
-		public BarShortcut(Keys key1, Keys key2) { Key = key1; SecondKey = key2; }
 		public Keys Key { get; set; }
-		public Keys SecondKey { get; set; }
 		public bool IsExist => Key != Keys.None;
 		public static BarShortcut Empty => new BarShortcut();
 		public override string ToString() => IsExist ? new KeysConverter().ConvertToString(Key) : "";
@@ -53,10 +51,8 @@ namespace DevExpress.XtraBars
 		public int LargeImageIndex { get; set; } = -1;
 		public int DisabledImageIndex { get; set; } = -1;
 		public int DisabledLargeImageIndex { get; set; } = -1;
-		public Image DisabledImage { get; set; }
 		public Image DisabledLargeImage { get; set; }
 		public new BarItemImageUri ImageUri { get; } = new BarItemImageUri();
-		public Size LargeImageSize { get; set; }
 	}
 	public class BarItemImageUri { public string Uri { get; set; } public override string ToString() => Uri; }
 
@@ -88,7 +84,6 @@ namespace DevExpress.XtraBars
 		public string Description { get; set; }
 		public SuperToolTip SuperTip { get; set; }
 		public BarShortcut ItemShortcut { get; set; } = new BarShortcut();
-		public string ShortcutKeyDisplayString { get; set; }
 		public BarItemImageOptions ImageOptions { get; }
 		public Image Glyph { get => ImageOptions.Image; set { ImageOptions.Image = value; UpdateViews(); } }
 		public Image LargeGlyph { get => ImageOptions.LargeImage; set { ImageOptions.LargeImage = value; UpdateViews(); } }
@@ -101,14 +96,9 @@ namespace DevExpress.XtraBars
 		public R.RibbonItemStyles RibbonStyle { get; set; } = R.RibbonItemStyles.All;
 		public BarItemLinkAlignment Alignment { get; set; }
 		public bool CausesValidation { get; set; }
-		public bool AllowRightClickInMenu { get; set; } = true;
 		public bool CloseRadialMenuOnItemClick { get; set; }
-		public bool CloseSubMenuOnClick { get; set; } = true;
 		public int Width { get; set; }
-		public int SmallWithTextWidth { get; set; }
-		public int SmallWithoutTextWidth { get; set; }
 		public BarItemAppearance ItemAppearance { get; } = new BarItemAppearance();
-		public BarItemAppearance ItemInMenuAppearance { get; } = new BarItemAppearance();
 		public AppearanceObject Appearance => ItemAppearance.Normal;
 		public Font Font { get => ItemAppearance.Normal.Font; set => ItemAppearance.SetFont(value); }
 		public BarManager Manager { get; set; }
@@ -134,7 +124,6 @@ namespace DevExpress.XtraBars
 		}
 		protected virtual void OnClick(BarItemLink link) { }
 		public void Refresh() => UpdateViews();
-		public void ResetSuperTip() { SuperTip = null; }
 		public void BeginUpdate() { }
 		public void EndUpdate() { UpdateViews(); }
 
@@ -196,7 +185,6 @@ namespace DevExpress.XtraBars
 		bool down;
 		public BarButtonStyle ButtonStyle { get; set; }
 		public int GroupIndex { get; set; }
-		public bool AllowAllUp { get; set; }
 		public bool AllowDrawArrow { get; set; }
 		public bool AllowDrawArrowInMenu { get; set; }
 		public bool ActAsDropDown { get; set; }
@@ -208,7 +196,7 @@ namespace DevExpress.XtraBars
 		protected override void OnClick(BarItemLink link)
 		{
 			if (ButtonStyle == BarButtonStyle.Check || ButtonStyle == BarButtonStyle.CheckDropDown)
-				Down = GroupIndex != 0 && !AllowAllUp ? true : !Down;
+				Down = GroupIndex != 0 ? true : !Down;
 		}
 		/// <summary>With a pop-up menu as DropDownControl the button opens it (ActAsDropDown) or gets a drop-down arrow for it.</summary>
 		protected override ToolStripItem CreateViewCore(BarItemLink link, bool inMenu)
@@ -245,7 +233,6 @@ namespace DevExpress.XtraBars
 		public BarCheckItem() { ButtonStyle = BarButtonStyle.Check; }
 		public BarCheckItem(BarManager manager, bool check) : this() { Manager = manager; Checked = check; }
 		public BarCheckStyles CheckStyle { get; set; }
-		public bool CheckBoxVisibility { get; set; }
 		public bool Checked
 		{
 			get => Down;
@@ -266,9 +253,7 @@ namespace DevExpress.XtraBars
 	{
 		public StringAlignment TextAlignment { get; set; }
 		public BarStaticItemSize AutoSize { get; set; }
-		public bool ShowImageInToolbar { get; set; }
 		public int LeftIndent { get; set; }
-		public int RightIndent { get; set; }
 		protected override ToolStripItem CreateViewCore(BarItemLink link, bool inMenu) => new ToolStripLabel();
 	}
 
@@ -280,10 +265,7 @@ namespace DevExpress.XtraBars
 		public BarCustomContainerItem() { ItemLinks = new BarItemLinkCollection(this); LinksPersistInfo = new LinksInfo(ItemLinks); }
 		public BarItemLinkCollection ItemLinks { get; }
 		public LinksInfo LinksPersistInfo { get; }
-		public bool ShowNavigationHeader { get; set; }
-		public MenuDrawMode MenuDrawMode { get; set; }
 		public BarItemLink AddItem(BarItem item) => ItemLinks.Add(item);
-		public void AddItems(BarItem[] items) { foreach (var i in items) ItemLinks.Add(i); }
 		public event EventHandler Popup;
 		public event EventHandler CloseUp;
 		protected override ToolStripItem CreateViewCore(BarItemLink link, bool inMenu)
@@ -313,7 +295,6 @@ namespace DevExpress.XtraBars
 		public System.Collections.Specialized.StringCollection Strings { get; } = new System.Collections.Specialized.StringCollection();
 		public int ItemIndex { get; set; } = -1;
 		public bool ShowChecks { get; set; }
-		public bool ShowNumbers { get; set; }
 		public event ListItemClickEventHandler ListItemClick;
 		protected override ToolStripItem CreateViewCore(BarItemLink link, bool inMenu)
 		{
@@ -337,7 +318,6 @@ namespace DevExpress.XtraBars
 	/// <summary>Lists the open MDI children of the manager's form; a click activates one.</summary>
 	public class BarMdiChildrenListItem : BarItem
 	{
-		public bool ShowCheckBoxes { get; set; }
 		protected override ToolStripItem CreateViewCore(BarItemLink link, bool inMenu)
 		{
 			ToolStripDropDownItem v = inMenu ? (ToolStripDropDownItem)new ToolStripMenuItem() : new ToolStripDropDownButton();
@@ -367,7 +347,6 @@ namespace DevExpress.XtraBars
 		public object EditValue { get => editValue; set { if (Equals(editValue, value)) return; editValue = value; UpdateViews(); EditValueChanged?.Invoke(this, EventArgs.Empty); } }
 		public int EditWidth { get; set; }
 		public HorzAlignment CaptionAlignment { get; set; }
-		public int EditHeight { get; set; }
 		public event EventHandler EditValueChanged;
 		public event EventHandler ShowingEditor;
 		public event EventHandler HiddenEditor;
@@ -549,6 +528,5 @@ namespace DevExpress.XtraBars
 		public new void Add(BarItem item) { if (Contains(item)) return; base.Add(item); onAdd?.Invoke(item); }
 		public new void AddRange(IEnumerable<BarItem> items) { foreach (var i in items) Add(i); }
 		public BarItem this[string name] => this.FirstOrDefault(i => i.Name == name);
-		public BarItem FindById(int id) => this.FirstOrDefault(i => i.Id == id);
 	}
 }

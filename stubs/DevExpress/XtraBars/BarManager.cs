@@ -34,14 +34,9 @@ namespace DevExpress.XtraBars
 		public BarAndDockingController(IContainer container) { container?.Add(this); }
 		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
 		public Ribbon.RibbonAppearances AppearancesRibbon { get; } = new Ribbon.RibbonAppearances();
-		public StateAppearances AppearancesBar { get; } = new StateAppearances();
-		public BarControllerProperties PropertiesBar { get; } = new BarControllerProperties();
 	}
 	public class BarControllerProperties
 	{
-		public bool AllowLinkLighting { get; set; } = true;
-		public DefaultBoolean ScaleIcons { get; set; }
-		public int LargeIconSize { get; set; }
 	}
 
 	/// <summary>
@@ -69,17 +64,10 @@ namespace DevExpress.XtraBars
 		public object Images { get; set; }
 		public object LargeImages { get; set; }
 		public BarAndDockingController Controller { get; set; }
-		public bool AllowCustomization { get; set; } = true;
 		public bool AllowQuickCustomization { get; set; } = true;
-		public bool AllowShowToolbarsPopup { get; set; } = true;
-		public bool ShowFullMenus { get; set; }
-		public bool ShowScreenTipsInToolbars { get; set; } = true;
-		public bool TransparentEditors { get; set; }
 		public DefaultBoolean TransparentEditorsMode { get; set; }
 		/// <summary>Designer-stored images; kept as the manager's Images.</summary>
 		public ImageCollectionStreamer ImageStream { get => null; set { if (value != null) { var ic = new ImageCollection(); ic.ImageStream = value; Images = ic; } } }
-		public bool AllowMoveBarOnToolbar { get; set; } = true;
-		public bool CloseButtonAffectAllTabs { get; set; }
 		public XtraEditors.Repository.RepositoryItemCollection RepositoryItems { get; } = new XtraEditors.Repository.RepositoryItemCollection();
 		public event ItemClickEventHandler ItemClick;
 		public event ItemClickEventHandler ItemPress;
@@ -121,7 +109,6 @@ namespace DevExpress.XtraBars
 			item.PerformClick();
 			e.Handled = true;
 		}
-		public PopupMenu GetPopupContextMenu(Control control) => null;
 		public void SetPopupContextMenu(Control control, PopupMenu menu)
 		{
 			if (control == null) return;
@@ -145,11 +132,6 @@ namespace DevExpress.XtraBars
 		public bool DisableCustomization { get; set; }
 		public bool MultiLine { get; set; }
 		public bool DrawDragBorder { get; set; } = true;
-		public bool DrawSizeGrip { get; set; }
-		public bool DisableClose { get; set; }
-		public bool AllowRename { get; set; }
-		public bool RotateWhenVertical { get; set; } = true;
-		public bool DrawBorder { get; set; } = true;
 	}
 	public class BarAppearances
 	{
@@ -174,8 +156,6 @@ namespace DevExpress.XtraBars
 		public BarCanDockStyle CanDockStyle { get; set; } = BarCanDockStyle.All;
 		public int DockCol { get; set; }
 		public int DockRow { get; set; }
-		public Point FloatLocation { get; set; }
-		public Size FloatSize { get; set; }
 		public Point Offset { get; set; }
 		public BarItemLinkCollection ItemLinks { get; }
 		public LinksInfo LinksPersistInfo { get; }
@@ -186,8 +166,6 @@ namespace DevExpress.XtraBars
 		public bool IsMainMenu => Manager != null && Manager.MainMenu == this;
 		public bool IsStatusBar => Manager != null && Manager.StatusBar == this;
 		public BarItemLink AddItem(BarItem item) => ItemLinks.Add(item);
-		public void AddItems(BarItem[] items) { foreach (var i in items) ItemLinks.Add(i); }
-		public void ApplyDockRowCol() { }
 		void IBarLinkOwner.LinksChanged() { if (strip != null) Fill(); }
 
 		internal ToolStrip GetStrip()
@@ -225,7 +203,6 @@ namespace DevExpress.XtraBars
 	}
 	public class StandaloneBarDockControl : BarDockControl
 	{
-		public bool AutoSizeInLayoutControl { get; set; }
 	}
 
 	/// <summary>Base of the drop-downs a bar item or control can open.</summary>
@@ -252,13 +229,8 @@ namespace DevExpress.XtraBars
 		public string Name { get; set; }
 		public BarItemLinkCollection ItemLinks { get; }
 		public LinksInfo LinksPersistInfo { get; }
-		public MenuDrawMode MenuDrawMode { get; set; }
 		public bool ShowCaption { get; set; }
-		public string MenuCaption { get; set; }
-		public bool ShowNavigationHeader { get; set; }
 		public BarItemLink AddItem(BarItem item) => ItemLinks.Add(item);
-		public void AddItems(BarItem[] items) { foreach (var i in items) ItemLinks.Add(i); }
-		public void ClearLinks() => ItemLinks.Clear();
 		public void BeginInit() { }
 		public void EndInit() { }
 		void IBarLinkOwner.LinksChanged() { }
@@ -285,8 +257,6 @@ namespace DevExpress.XtraBars
 		public BarManager Manager { get; set; }
 		public R.RibbonControl Ribbon { get; set; }
 		public new XtraEditors.Controls.BorderStyles BorderStyle { get; set; }
-		public bool ShowCloseButton { get; set; }
-		public bool ShowSizeGrip { get; set; }
 		public bool CloseOnOuterMouseClick { get; set; } = true;
 		public event EventHandler Popup;
 		public event EventHandler CloseUp;

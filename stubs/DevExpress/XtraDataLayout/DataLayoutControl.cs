@@ -6,7 +6,5 @@ namespace DevExpress.XtraDataLayout
 	{
 		public object DataSource { get; set; }
 		public string DataMember { get; set; }
-		public bool AutoRetrieveFields { get; set; }
-		public void RetrieveFields() { }
 	}
 }

@@ -35,8 +35,9 @@ namespace DevExpress.XtraEditors
 		void UpdateToolTip()
 		{
 			var c = toolTipController ?? ToolTipController.DefaultController;
-			if (superTip != null && superTip.Items.Count > 0) c.SetSuperTip(this, superTip);
-			else if (toolTip != null) c.SetToolTip(this, toolTip);
+			c.SetSuperTip(this, superTip);
+			c.SetToolTip(this, toolTip);
+			c.SetTitle(this, toolTipTitle);
 		}
 		public virtual void BeginInit() { }
 		public virtual void EndInit() { }
@@ -85,8 +86,6 @@ namespace DevExpress.XtraEditors
 		public event CustomDisplayTextEventHandler CustomDisplayText;
 		public bool IsModified { get; set; }
 		public string ErrorText { get; set; }
-		public Image ErrorImage { get; set; }
-		public DevExpress.XtraEditors.DXErrorProvider.ErrorType ErrorIconAlignmentType { get; set; }
 		public bool InplaceType => false;
 		public virtual bool ReadOnly { get => Properties.ReadOnly; set => Properties.ReadOnly = value; }
 		public object OldEditValue { get; private set; }
@@ -131,7 +130,6 @@ namespace DevExpress.XtraEditors
 		protected internal virtual void OnPropertiesChanged() { }
 		public override string Text { get => Properties.GetDisplayText(EditValue); set => EditValue = value; }
 		public virtual string GetDisplayText(object value) => Properties.GetDisplayText(value);
-		public virtual bool DoValidate() { var e = new CancelEventArgs(); OnValidating(e); if (!e.Cancel) OnValidated(EventArgs.Empty); return !e.Cancel; }
 		public virtual void Reset() { EditValue = null; }
 		public virtual void SendKey(Message message, KeyEventArgs e) { }
 		public virtual void SelectAll() { }
@@ -139,8 +137,6 @@ namespace DevExpress.XtraEditors
 		public virtual void ClosePopup() { }
 		public virtual void CancelPopup() { }
 		public bool IsEditorActive => Focused;
-		public Rectangle GetViewInfoBounds() => ClientRectangle;
-		public void RefreshEditValue() { SyncControl(); }
 		protected override Size DefaultSize => new Size(100, 20);
 		protected override void OnEnabledChanged(EventArgs e) { base.OnEnabledChanged(e); foreach (Control c in Controls) c.Enabled = Enabled; }
 		protected override void OnFontChanged(EventArgs e) { base.OnFontChanged(e); }
@@ -241,10 +237,7 @@ namespace DevExpress.XtraEditors.Mask
 		public string EditMask { get; set; } = "";
 		public bool UseMaskAsDisplayFormat { get; set; }
 		public bool IgnoreMaskBlank { get; set; } = true;
-		public bool SaveLiteral { get; set; } = true;
-		public bool ShowPlaceHolders { get; set; } = true;
 		public char PlaceHolder { get; set; } = '_';
-		public bool BeepOnError { get; set; }
 		public AutoCompleteType AutoComplete { get; set; }
 		public System.Globalization.CultureInfo Culture { get; set; }
 	}

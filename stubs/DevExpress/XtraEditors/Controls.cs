@@ -35,13 +35,10 @@ namespace DevExpress.XtraEditors
 		public LabelControlImageOptions ImageOptions { get; } = new LabelControlImageOptions();
 		public LabelAutoSizeMode AutoSizeMode { get => autoSizeMode; set { autoSizeMode = value; AutoSize = value != LabelAutoSizeMode.None && value != LabelAutoSizeMode.Vertical; } }
 		public ImageAlignToText ImageAlignToText { get; set; }
-		public bool AllowHtmlString { get; set; }
 		public bool ShowLineShadow { get; set; }
 		public LineOrientation LineOrientation { get; set; }
 		public bool LineVisible { get; set; }
 		public Color LineColor { get; set; }
-		public LabelLineStyle LineStyle { get; set; }
-		public Locations LineLocation { get; set; }
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		public IStyleController StyleController { get; set; }
 		public ToolTipController ToolTipController { get; set; }
@@ -67,7 +64,6 @@ namespace DevExpress.XtraEditors
 	{
 		public string Link { get; set; }
 		public string Text { get; set; }
-		public MouseEventArgs MouseArgs { get; set; }
 	}
 	public delegate void HyperlinkClickEventHandler(object sender, HyperlinkClickEventArgs e);
 
@@ -88,9 +84,7 @@ namespace DevExpress.XtraEditors
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		public BorderStyles ButtonStyle { get; set; }
 		public DefaultBoolean ShowFocusRectangle { get; set; }
-		public bool AllowFocus { get; set; } = true;
 		public bool AllowHtmlDraw { get; set; }
-		public DefaultBoolean AllowGlassSkin { get; set; }
 		public Utils.Drawing.PaintStyles PaintStyle { get; set; }
 		public IStyleController StyleController { get; set; }
 		public ToolTipController ToolTipController { get; set; }
@@ -98,7 +92,6 @@ namespace DevExpress.XtraEditors
 		public string ToolTip { get; set; }
 		public ToolTipIconType ToolTipIconType { get; set; }
 		public string ToolTipTitle { get; set; }
-		public bool AutoWidthInLayoutControl { get; set; }
 		public new Image Image { get => ImageOptions.Image; set { ImageOptions.Image = value; base.Image = value; } }
 		public ImageLocation ImageLocation { get => ImageOptions.Location; set => ImageOptions.Location = value; }
 		protected override void OnLayout(LayoutEventArgs e)
@@ -119,7 +112,6 @@ namespace DevExpress.XtraEditors
 		public SimpleButtonImageOptions ImageOptions { get; } = new SimpleButtonImageOptions();
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		public int GroupIndex { get; set; } = -1;
-		public bool AllowAllUnchecked { get; set; }
 		public BorderStyles ButtonStyle { get; set; }
 		public DefaultBoolean ShowFocusRectangle { get; set; }
 		public SuperToolTip SuperTip { get; set; }
@@ -142,7 +134,6 @@ namespace DevExpress.XtraEditors
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		BorderStyles borderStyle;
 		public new BorderStyles BorderStyle { get => borderStyle; set { borderStyle = value; base.BorderStyle = value == BorderStyles.NoBorder ? System.Windows.Forms.BorderStyle.None : System.Windows.Forms.BorderStyle.FixedSingle; } }
-		public bool ContentImageAlignment { get; set; }
 		public Image ContentImage { get => BackgroundImage; set => BackgroundImage = value; }
 		public DefaultBoolean AllowTouchScroll { get; set; }
 		public bool ShowCaption { get; set; }
@@ -158,13 +149,10 @@ namespace DevExpress.XtraEditors
 		public GroupControl() { ShowCaption = true; Padding = new Padding(2, CaptionHeight, 2, 2); }
 		public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
 		public GroupElementLocation CaptionLocation { get; set; }
-		public DefaultBoolean GroupStyle { get; set; }
-		public Locations CaptionImageLocation { get; set; }
 		public GroupCaptionImageOptions CaptionImageOptions { get; } = new GroupCaptionImageOptions();
 		public bool AllowBorderColorBlending { get; set; }
 		public int ButtonInterval { get; set; }
 		public ButtonPanel.BaseButtonCollection CustomHeaderButtons { get; } = new ButtonPanel.BaseButtonCollection();
-		public event ButtonPanel.BaseButtonEventHandler CustomButtonClick;
 		public new bool ShowCaption { get => base.ShowCaption; set { base.ShowCaption = value; Padding = value ? new Padding(2, CaptionHeight, 2, 2) : new Padding(0); } }
 		protected override void OnTextChanged(EventArgs e) { base.OnTextChanged(e); Invalidate(); }
 		protected override void OnPaint(PaintEventArgs e)
@@ -181,13 +169,14 @@ namespace DevExpress.XtraEditors
 	public class SidePanel : Panel
 	{
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
-		public bool AllowResize { get; set; }
 		public new BorderStyles BorderStyle { get; set; }
 	}
 
 	/// <summary>A separating line.</summary>
-	public class SeparatorControl : Control
+	public class SeparatorControl : Control, ISupportInitialize
 	{
+		public void BeginInit() { }
+		public void EndInit() { }
 		public SeparatorControl() { Height = 19; }
 		public LineOrientation LineOrientation { get; set; }
 		public Color LineColor { get; set; } = Color.Gray;
@@ -201,35 +190,49 @@ namespace DevExpress.XtraEditors
 		}
 	}
 
-	/// <summary>Two panels with a splitter, on a WinForms SplitContainer.</summary>
-	public class SplitContainerControl : SplitContainer, ISupportInitialize
+	/// <summary>One side of a SplitContainerControl.</summary>
+	public class SplitGroupPanel : Panel, ISupportInitialize
 	{
-		public SplitContainerControl() { SplitterMoved += (s, e) => SplitterPositionChanged?.Invoke(this, EventArgs.Empty); }
-		public AppearanceObject Appearance { get; } = new AppearanceObject();
-		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-		public bool Horizontal { get => Orientation == Orientation.Vertical; set => Orientation = value ? Orientation.Vertical : Orientation.Horizontal; }
-		public int SplitterPosition { get => SplitterDistance; set { if (value > 0) try { SplitterDistance = value; } catch (InvalidOperationException) { } } }
-		public new SplitFixedPanel FixedPanel { get => (SplitFixedPanel)(int)base.FixedPanel; set => base.FixedPanel = (FixedPanel)(int)value; }
-		public SplitPanelVisibility PanelVisibility
-		{
-			get => Panel1Collapsed ? SplitPanelVisibility.Panel2 : Panel2Collapsed ? SplitPanelVisibility.Panel1 : SplitPanelVisibility.Both;
-			set { Panel1Collapsed = value == SplitPanelVisibility.Panel2; Panel2Collapsed = value == SplitPanelVisibility.Panel1; }
-		}
-		public bool ShowCaption { get; set; }
-		public bool AlwaysScrollActiveControlIntoView { get; set; }
-		/// <summary>Collapses the panel named by CollapsePanel (Panel1 by default).</summary>
-		public bool Collapsed { get => CollapsePanel == SplitCollapsePanel.Panel2 ? Panel2Collapsed : Panel1Collapsed; set { if (CollapsePanel == SplitCollapsePanel.Panel2) Panel2Collapsed = value; else Panel1Collapsed = value; } }
-		public SplitCollapsePanel CollapsePanel { get; set; }
 		public void BeginInit() { }
 		public void EndInit() { }
-		public event EventHandler SplitGroupPanelCollapsed;
+	}
+
+	/// <summary>Two panels with a splitter: a WinForms SplitContainer whose sides each hold a SplitGroupPanel.</summary>
+	public class SplitContainerControl : Control, ISupportInitialize
+	{
+		readonly SplitContainer split = new SplitContainer { Dock = DockStyle.Fill };
+		public SplitContainerControl()
+		{
+			split.Panel1.Controls.Add(Panel1);
+			split.Panel2.Controls.Add(Panel2);
+			Controls.Add(split);
+			split.SplitterMoved += (s, e) => SplitterPositionChanged?.Invoke(this, EventArgs.Empty);
+		}
+		public SplitGroupPanel Panel1 { get; } = new SplitGroupPanel { Dock = DockStyle.Fill };
+		public SplitGroupPanel Panel2 { get; } = new SplitGroupPanel { Dock = DockStyle.Fill };
+		public AppearanceObject Appearance { get; } = new AppearanceObject();
+		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public bool Horizontal { get => split.Orientation == Orientation.Vertical; set => split.Orientation = value ? Orientation.Vertical : Orientation.Horizontal; }
+		public int SplitterPosition { get => split.SplitterDistance; set { if (value > 0) try { split.SplitterDistance = value; } catch (InvalidOperationException) { } } }
+		public SplitFixedPanel FixedPanel { get => (SplitFixedPanel)(int)split.FixedPanel; set => split.FixedPanel = (FixedPanel)(int)value; }
+		public SplitPanelVisibility PanelVisibility
+		{
+			get => split.Panel1Collapsed ? SplitPanelVisibility.Panel2 : split.Panel2Collapsed ? SplitPanelVisibility.Panel1 : SplitPanelVisibility.Both;
+			set { split.Panel1Collapsed = value == SplitPanelVisibility.Panel2; split.Panel2Collapsed = value == SplitPanelVisibility.Panel1; }
+		}
+		/// <summary>Collapses the panel named by CollapsePanel (Panel1 by default).</summary>
+		public bool Collapsed { get => CollapsePanel == SplitCollapsePanel.Panel2 ? split.Panel2Collapsed : split.Panel1Collapsed; set { if (CollapsePanel == SplitCollapsePanel.Panel2) split.Panel2Collapsed = value; else split.Panel1Collapsed = value; } }
+		public SplitCollapsePanel CollapsePanel { get; set; }
+		public bool IsSplitterFixed { get => split.IsSplitterFixed; set => split.IsSplitterFixed = value; }
+		public bool ShowCaption { get; set; }
 		public event EventHandler SplitterPositionChanged;
+		public void BeginInit() { }
+		public void EndInit() { }
 	}
 
 	public class VScrollBar : System.Windows.Forms.VScrollBar
 	{
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-		public ScrollUIMode ScrollBarMode { get; set; }
 	}
 	public enum ScrollUIMode { Default, Classic, Desktop, Touch, Fluent }
 
@@ -262,6 +265,5 @@ namespace DevExpress.XtraEditors
 	{
 		public string Expression { get; set; } = "";
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
-		public string PredefinedName { get; set; }
 	}
 }

@@ -203,7 +203,6 @@ namespace DevExpress.XtraEditors
 		public object GetSelectedDataRow() => Properties.GetDataSourceRowByKeyValue(EditValue);
 		public int ItemIndex { get => Properties.GetDataSourceRowIndex(Properties.ValueMember, EditValue); set => EditValue = value >= 0 ? Properties.GetDataSourceValue(Properties.ValueMember, value) : null; }
 		protected override object ValueFromText(string text) => text.Length == 0 ? null : Properties.GetKeyValueByDisplayText(text) ?? EditValue;
-		public object GetColumnValue(string fieldName) { var row = GetSelectedDataRow(); return row == null ? null : RepositoryItemLookUpEditBase.GetField(row, fieldName); }
 		protected override void UpdateControl() { box.Text = Properties.GetDisplayText(EditValue); }
 		protected override void OnEditValueChanged() { base.OnEditValueChanged(); SelectedValueChanged?.Invoke(this, EventArgs.Empty); }
 		protected override Control CreatePopupControl()
@@ -362,8 +361,10 @@ namespace DevExpress.XtraEditors
 	}
 
 	/// <summary>List box, on a WinForms ListBox.</summary>
-	public class ListBoxControl : ListBox
+	public class ListBoxControl : ListBox, ISupportInitialize
 	{
+		public void BeginInit() { }
+		public void EndInit() { }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 		public new BorderStyles BorderStyle { get; set; }
 		public bool HotTrackItems { get; set; }
@@ -373,12 +374,13 @@ namespace DevExpress.XtraEditors
 		public new object SelectedValue { get => base.SelectedValue ?? SelectedItem; set { if (DataSource != null) base.SelectedValue = value; else SelectedItem = value; } }
 		public object GetItem(int index) => index >= 0 && index < Items.Count ? Items[index] : null;
 		public string GetItemText(int index) => GetItemText(GetItem(index));
-		public object GetItemValue(int index) { var item = GetItem(index); return item == null || string.IsNullOrEmpty(ValueMember) ? item : FilterItemValue(item); }
 		object FilterItemValue(object item) { var p = TypeDescriptor.GetProperties(item)[ValueMember]; return p != null ? p.GetValue(item) : item; }
 	}
 	/// <summary>Checked list box, on a WinForms CheckedListBox; items are CheckedListBoxItem.</summary>
-	public class CheckedListBoxControl : CheckedListBox
+	public class CheckedListBoxControl : CheckedListBox, ISupportInitialize
 	{
+		public void BeginInit() { }
+		public void EndInit() { }
 		public CheckedListBoxControl() { CheckOnClick = true; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 		public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel();
@@ -421,7 +423,6 @@ namespace DevExpress.XtraEditors
 		public new RepositoryItemProgressBar Properties => (RepositoryItemProgressBar)base.Properties;
 		public int Position { get => Convert.ToInt32(EditValue ?? 0); set => EditValue = value; }
 		public void Increment(int value) { Position += value; }
-		public void PerformStep() { Position += Properties.Step; }
 		protected override void UpdateControl() { bar.Minimum = Properties.Minimum; bar.Maximum = Math.Max(Properties.Minimum, Properties.Maximum); bar.Value = Math.Max(bar.Minimum, Math.Min(bar.Maximum, Position)); }
 		protected internal override void OnPropertiesChanged() { UpdateControl(); }
 	}

@@ -45,8 +45,6 @@ namespace DevExpress.XtraEditors
 		public bool TextVisible { get; set; } = true;
 		public int MaxWidth { get; set; }
 		public AnchorAlignment AnchorAlignment { get; set; }
-		public TileItemElement AnchorElement { get; set; }
-		public int AnchorIndent { get; set; }
 		public int Width { get; set; }
 		public int Height { get; set; }
 		public bool StretchVertical { get; set; }
@@ -83,8 +81,6 @@ namespace DevExpress.XtraEditors
 		public TileItemElementCollection Elements { get; } = new TileItemElementCollection();
 		public TileItemElementImageOptions ImageOptions { get; } = new TileItemElementImageOptions();
 		public List<TileItemFrame> Frames { get; } = new List<TileItemFrame>();
-		public TileItemContentAnimationType ContentAnimation { get; set; }
-		public int CurrentFrameIndex { get; set; }
 		public bool AllowHtmlText { get; set; }
 		public int RowCount { get; set; }
 		public SuperToolTip SuperTip { get; set; }
@@ -131,7 +127,7 @@ namespace DevExpress.XtraEditors
 	}
 
 	/// <summary>What tile-showing controls share: their groups.</summary>
-	public interface ITileControl { System.Collections.IEnumerable Groups { get; } }
+	public interface ITileControl { System.Collections.IList Groups { get; } }
 	public class TileControlAppearances { public AppearanceObject ItemNormal { get; } = new AppearanceObject(); public AppearanceObject ItemHover { get; } = new AppearanceObject(); public AppearanceObject ItemPressed { get; } = new AppearanceObject(); public AppearanceObject GroupText { get; } = new AppearanceObject(); }
 
 	/// <summary>Tiles in groups, shown as buttons in a flowing panel.</summary>
@@ -140,7 +136,7 @@ namespace DevExpress.XtraEditors
 		int init;
 		public TileControl() { Groups = new TileGroupCollection(this); AutoScroll = true; }
 		public TileGroupCollection Groups { get; }
-		System.Collections.IEnumerable ITileControl.Groups => Groups;
+		System.Collections.IList ITileControl.Groups => Groups;
 		public TileControlAppearances AppearanceItem { get; } = new TileControlAppearances();
 		public AppearanceObject AppearanceText { get; } = new AppearanceObject();
 		public AppearanceObject AppearanceGroupText { get; } = new AppearanceObject();
@@ -153,11 +149,8 @@ namespace DevExpress.XtraEditors
 		public bool AllowDragTilesBetweenGroups { get; set; }
 		public Size DragSize { get; set; }
 		public bool AllowSelectedItem { get; set; }
-		public bool AllowItemHover { get; set; }
-		public bool ShowGroupText { get; set; }
 		public bool ShowText { get; set; }
 		public Padding ItemPadding { get; set; }
-		public TileItemContentAlignment ItemContentAlignment { get; set; }
 		public TileItemCheckMode ItemCheckMode { get; set; }
 		public TileControlScrollMode ScrollMode { get; set; }
 		public TileControlPainters Style { get; set; }

@@ -28,15 +28,8 @@ namespace DevExpress.XtraEditors
 		public FormIconOptions IconOptions { get; } = new FormIconOptions();
 		public FormBorderEffect FormBorderEffect { get; set; }
 		public string MdiChildCaptionFormatString { get; set; } = "{1} - {0}";
-		public DefaultBoolean AllowMdiBar { get; set; }
-		public bool ShowMdiChildCaptionInParentTitle { get; set; }
-		public DefaultBoolean ShowMdiBar { get; set; }
-		public Color ActiveGlowColor { get; set; }
-		public Color InactiveGlowColor { get; set; }
-		public bool AllowFormSkin { get; set; } = true;
 		public string HtmlText { get => Text; set => Text = value; }
 		protected virtual Skins.XtraForm.FormPainter CreateFormBorderPainter() => null;
-		public static bool ProgressPanelVisible { get; set; }
 	}
 
 	public class XtraUserControl : UserControl
@@ -51,8 +44,6 @@ namespace DevExpress.XtraEditors
 		public XtraScrollableControl() { AutoScroll = true; }
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
-		public bool FireScrollEventOnMouseWheel { get; set; }
-		public DefaultBoolean AlwaysScrollActiveControlIntoView { get; set; }
 		public new ScrollBarBase VerticalScroll => new ScrollBarBase(base.VerticalScroll);
 		public new ScrollBarBase HorizontalScroll => new ScrollBarBase(base.HorizontalScroll);
 		public event XtraScrollEventHandler Scroll;
@@ -79,8 +70,8 @@ namespace DevExpress.XtraEditors
 	// ---- message box and dialog ----
 	public class XtraMessageShowingArgs : EventArgs
 	{
-		public XtraMessageShowingArgs(Form form, Dictionary<DialogResult, Control> buttons) { Form = form; Buttons = buttons; }
-		public Form Form { get; }
+		public XtraMessageShowingArgs(XtraForm form, Dictionary<DialogResult, Control> buttons) { Form = form; Buttons = buttons; }
+		public XtraForm Form { get; }
 		public Dictionary<DialogResult, Control> Buttons { get; }
 		public string Caption { get => Form.Text; set => Form.Text = value; }
 	}
@@ -102,7 +93,6 @@ namespace DevExpress.XtraEditors
 		public XtraMessageBoxArgs() { }
 		public XtraMessageBoxArgs(IWin32Window owner, string text, string caption, DialogResult[] buttons, Icon icon, int defaultButtonIndex) { Owner = owner; Text = text; Caption = caption; Buttons = buttons; Icon = icon; DefaultButtonIndex = defaultButtonIndex; }
 		public string Text { get; set; } = "";
-		public int AutoCloseOptions { get; set; }
 		public bool AllowHtmlText { get; set; }
 	}
 	public class XtraDialogArgs : XtraBaseArgs
@@ -116,21 +106,24 @@ namespace DevExpress.XtraEditors
 	/// <summary>Shows a control in a modal window with the given buttons.</summary>
 	public static class XtraDialog
 	{
-		public static DialogResult Show(XtraDialogArgs args)
+		public static DialogResult Show(XtraDialogArgs args) => ShowModal(args, args.Content);
+
+		/// <summary>Shows content above a row of the args' buttons in a modal form; Showing handlers see the form and buttons first.</summary>
+		internal static DialogResult ShowModal(XtraBaseArgs args, Control content)
 		{
 			using (var form = new XtraForm { Text = args.Caption, StartPosition = FormStartPosition.CenterParent, MinimizeBox = false, MaximizeBox = false, ShowInTaskbar = false })
 			{
 				var buttons = new Dictionary<DialogResult, Control>();
 				var bar = new FlowLayoutPanel { Dock = DockStyle.Bottom, FlowDirection = FlowDirection.RightToLeft, AutoSize = true };
-				foreach (var r in args.Buttons ?? new[] { DialogResult.OK })
+				var results = args.Buttons ?? new[] { DialogResult.OK };
+				for (int i = results.Length - 1; i >= 0; i--)
 				{
-					var b = new SimpleButton { Text = r.ToString(), DialogResult = r };
-					buttons[r] = b;
+					var b = new SimpleButton { Text = results[i].ToString(), DialogResult = results[i] };
+					buttons[results[i]] = b;
 					bar.Controls.Add(b);
 				}
-				if (args.Content != null)
+				if (content != null)
 				{
-					var content = args.Content;
 					if (content is Form f) f.TopLevel = false;
 					form.ClientSize = new Size(Math.Max(content.Width, 200), content.Height + 40);
 					content.Dock = DockStyle.Fill;
@@ -138,9 +131,13 @@ namespace DevExpress.XtraEditors
 					content.Visible = true;
 				}
 				form.Controls.Add(bar);
+				if (args.DefaultButtonIndex >= 0 && args.DefaultButtonIndex < results.Length) form.AcceptButton = (IButtonControl)buttons[results[args.DefaultButtonIndex]];
 				args.RaiseShowing(new XtraMessageShowingArgs(form, buttons));
+				// A style change set on the form's appearance applies to its text.
+				var delta = form.Appearance.FontStyleDelta;
+				if (delta != FontStyle.Regular && content != null) content.Font = new Font(content.Font, content.Font.Style | delta);
 				var result = args.Owner != null ? form.ShowDialog(args.Owner) : form.ShowDialog();
-				form.Controls.Remove(args.Content);
+				form.Controls.Remove(content);
 				return result;
 			}
 		}
@@ -164,9 +161,7 @@ namespace DevExpress.XtraEditors
 	/// <summary>Message box of the suite: shown through the WinForms MessageBox.</summary>
 	public static class XtraMessageBox
 	{
-		public static bool AllowCustomLookAndFeel { get; set; }
 		public static DefaultBoolean AllowHtmlText { get; set; }
-		public static DefaultBoolean SmartTextWrap { get; set; }
 		public static DialogResult Show(string text) => MessageBox.Show(text);
 		public static DialogResult Show(string text, string caption) => MessageBox.Show(text, caption);
 		public static DialogResult Show(string text, string caption, MessageBoxButtons buttons) => MessageBox.Show(text, caption, buttons);
@@ -178,13 +173,11 @@ namespace DevExpress.XtraEditors
 		public static DialogResult Show(IWin32Window owner, string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon) => MessageBox.Show(owner, text, caption, buttons, icon);
 		public static DialogResult Show(IWin32Window owner, string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon, MessageBoxDefaultButton defaultButton) => MessageBox.Show(owner, text, caption, buttons, icon, defaultButton);
 		public static DialogResult Show(UserLookAndFeel lookAndFeel, string text, string caption, MessageBoxButtons buttons, MessageBoxIcon icon) => MessageBox.Show(text, caption, buttons, icon);
+		/// <summary>Shows the args' text and buttons in a modal form (so Showing handlers can change it).</summary>
 		public static DialogResult Show(XtraMessageBoxArgs args)
 		{
-			var b = args.Buttons ?? new[] { DialogResult.OK };
-			var buttons = MessageBoxButtons.OK;
-			if (Array.IndexOf(b, DialogResult.Yes) >= 0) buttons = Array.IndexOf(b, DialogResult.Cancel) >= 0 ? MessageBoxButtons.YesNoCancel : MessageBoxButtons.YesNo;
-			else if (Array.IndexOf(b, DialogResult.Cancel) >= 0) buttons = Array.IndexOf(b, DialogResult.Retry) >= 0 ? MessageBoxButtons.RetryCancel : MessageBoxButtons.OKCancel;
-			return args.Owner != null ? MessageBox.Show(args.Owner, args.Text, args.Caption, buttons) : MessageBox.Show(args.Text, args.Caption, buttons);
+			var label = new Label { Text = args.Text, AutoSize = false, Padding = new Padding(12), Size = new Size(420, 90) };
+			return XtraDialog.ShowModal(args, label);
 		}
 	}
 

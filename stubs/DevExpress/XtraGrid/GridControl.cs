@@ -12,7 +12,7 @@ using DevExpress.XtraGrid.Views.Base;
 namespace DevExpress.XtraGrid
 {
 	/// <summary>Shows its DataSource's rows and columns in a hosted DataGridView; its MainView answers row and cell calls.</summary>
-	public class GridControl : UserControl, ISupportInitialize
+	public class GridControl : UserControl, ISupportInitialize, DevExpress.XtraPrinting.IPrintable
 	{
 		public const int InvalidRowHandle = -2147483648;
 		public const int NewItemRowHandle = -2147483647;
@@ -34,6 +34,15 @@ namespace DevExpress.XtraGrid
 				AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
 			};
 			Controls.Add(Grid);
+			// The hosted grid covers the control: its mouse and drop events are the control's own.
+			Grid.MouseMove += (s, e) => OnMouseMove(Translate(e));
+			Grid.MouseDown += (s, e) => OnMouseDown(Translate(e));
+			Grid.MouseUp += (s, e) => OnMouseUp(Translate(e));
+			Grid.AllowDrop = true;
+			Grid.DragEnter += (s, e) => { if (AllowDrop) OnDragEnter(e); };
+			Grid.DragOver += (s, e) => { if (AllowDrop) OnDragOver(e); };
+			Grid.DragDrop += (s, e) => { if (AllowDrop) OnDragDrop(e); };
+			Grid.DragLeave += (s, e) => { if (AllowDrop) OnDragLeave(e); };
 			ViewCollection = new ViewRepositoryCollection(this);
 			LevelTree = new GridLevelTree();
 		}
@@ -60,10 +69,11 @@ namespace DevExpress.XtraGrid
 		public ControlNavigator EmbeddedNavigator { get; } = new ControlNavigator();
 		public Utils.Menu.IDXMenuManager MenuManager { get; set; }
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-		public ToolTipController ToolTipController { get; set; }
+		ToolTipController toolTipController;
+		public ToolTipController ToolTipController { get => toolTipController; set { toolTipController = value; value?.AddClientControl(this); } }
+		MouseEventArgs Translate(MouseEventArgs e) { var p = PointToClient(Grid.PointToScreen(e.Location)); return new MouseEventArgs(e.Button, e.Clicks, p.X, p.Y, e.Delta); }
 		public DefaultBoolean AllowRestoreSelectionAndFocusedRow { get; set; }
 		public bool IsPrintingAvailable => true;
-		public GridFormatRuleCollection FormatRules { get; } = new GridFormatRuleCollection();
 
 		public void BeginInit() { initCount++; }
 		public void EndInit() { if (initCount > 0) initCount--; Rebind(); }

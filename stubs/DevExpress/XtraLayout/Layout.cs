@@ -50,15 +50,9 @@ namespace DevExpress.XtraLayout
 	public class OptionsCustomizationForm
 	{
 		public Rectangle DesignTimeCustomizationFormPositionAndSize { get; set; }
-		public bool ShowPropertyGrid { get; set; }
-		public bool EnableUndoManager { get; set; } = true;
 	}
 	public class OptionsView
 	{
-		public bool UseDefaultDragAndDropRendering { get; set; } = true;
-		public bool ShareLookAndFeelWithChildren { get; set; } = true;
-		public bool DrawItemBorders { get; set; }
-		public bool AlwaysScrollActiveControlIntoView { get; set; } = true;
 		public bool AllowHotTrack { get; set; }
 	}
 
@@ -88,11 +82,9 @@ namespace DevExpress.XtraLayout
 		public LayoutVisibility Visibility { get => visibility; set { visibility = value; Changed(); } }
 		public bool Visible => visibility == LayoutVisibility.Always || visibility == LayoutVisibility.OnlyInRuntime;
 		public bool AllowHotTrack { get; set; }
-		public bool AllowHtmlStringInCaption { get; set; }
 		public Utils.Padding Padding { get; set; } = new Utils.Padding(2);
 		public Utils.Padding Spacing { get; set; }
 		public AppearanceObject AppearanceItemCaption { get; } = new AppearanceObject();
-		public AppearanceObject AppearanceItemCaptionDisabled { get; } = new AppearanceObject();
 		public OptionsTableLayoutItem OptionsTableLayoutItem { get; } = new OptionsTableLayoutItem();
 		public ImageOptions ImageOptions { get; } = new ImageOptions();
 		public object Tag { get; set; }
@@ -100,8 +92,6 @@ namespace DevExpress.XtraLayout
 		public virtual LayoutControl Owner => Parent?.Owner;
 		public void BeginInit() { }
 		public void EndInit() { }
-		public void HideToCustomization() { Visibility = LayoutVisibility.Never; }
-		public void RestoreFromCustomization() { Visibility = LayoutVisibility.Always; }
 		protected void Changed() => Owner?.PerformItemsLayout();
 		internal virtual void Place(Rectangle r, List<(Rectangle, BaseLayoutItem)> captions, bool show) { }
 		internal Font CaptionFont => AppearanceItemCaption.Font;
@@ -167,7 +157,6 @@ namespace DevExpress.XtraLayout
 		public new void Add(BaseLayoutItem item) { item.Parent = group; base.Add(item); group.Owner?.PerformItemsLayout(); }
 		public new void AddRange(IEnumerable<BaseLayoutItem> items) { foreach (var i in items) { i.Parent = group; base.Add(i); } group.Owner?.PerformItemsLayout(); }
 		public new bool Remove(BaseLayoutItem item) { var r = base.Remove(item); group.Owner?.PerformItemsLayout(); return r; }
-		public BaseLayoutItem FindByName(string name) => this.FirstOrDefault(i => i.Name == name);
 	}
 
 	/// <summary>A group of items; with borders it shows its caption above its items.</summary>
@@ -179,10 +168,8 @@ namespace DevExpress.XtraLayout
 		public override LayoutControl Owner => owner ?? Parent?.Owner;
 		public bool GroupBordersVisible { get; set; } = true;
 		public bool EnableIndentsWithoutBorders { get; set; }
-		public DefaultBoolean AllowDrawBackground { get; set; }
 		public bool Expanded { get; set; } = true;
 		public LayoutMode LayoutMode { get; set; }
-		public LayoutType DefaultLayoutType { get; set; }
 		public TextAlignModeGroup TextAlignModeGroup { get; set; }
 		public AppearanceObject AppearanceGroup { get; } = new AppearanceObject();
 		public OptionsTableLayoutGroup OptionsTableLayoutGroup { get; } = new OptionsTableLayoutGroup();
@@ -233,23 +220,18 @@ namespace DevExpress.XtraLayout
 		public OptionsCustomizationForm OptionsCustomizationForm { get; } = new OptionsCustomizationForm();
 		public OptionsView OptionsView { get; } = new OptionsView();
 		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
-		public bool AllowCustomization { get; set; } = true;
 		public IEnumerable<BaseLayoutItem> Items => Flatten(root);
 		static IEnumerable<BaseLayoutItem> Flatten(LayoutControlGroup g)
 		{
 			if (g == null) yield break;
 			foreach (var i in g.Items) { yield return i; if (i is LayoutControlGroup sub) foreach (var x in Flatten(sub)) yield return x; }
 		}
-		public LayoutControlItem GetItemByControl(Control control) => Items.OfType<LayoutControlItem>().FirstOrDefault(i => i.Control == control);
 		public LayoutControlGroup AddGroup(string text) => root.AddGroup(text);
 		public LayoutControlItem AddItem(string text, Control control) => root.AddItem(text, control);
 		public void BeginInit() { initCount++; }
 		public void EndInit() { if (initCount > 0) initCount--; PerformItemsLayout(); }
 		public void BeginUpdate() { initCount++; }
 		public void EndUpdate() { EndInit(); }
-		public void BestFit() { PerformItemsLayout(); }
-		public void ShowCustomizationForm() { }
-		public void HideCustomizationForm() { }
 
 		internal void PerformItemsLayout()
 		{

@@ -40,13 +40,15 @@ namespace DevExpress.XtraReports.UserDesigner
 	{
 		public Component DesignControl { get; set; }
 	}
-	public class XRDesignMdiController : Component
+	public class XRDesignMdiController : Component, ISupportInitialize
 	{
 		public XRDesignMdiController() { }
 		public XRDesignMdiController(IContainer container) { container?.Add(this); }
 		public List<XRDesignPanelListener> DesignPanelListeners { get; } = new List<XRDesignPanelListener>();
 		public Form Form { get; set; }
 		public Control ContainerControl { get; set; }
+		public void BeginInit() { }
+		public void EndInit() { }
 	}
 }
 

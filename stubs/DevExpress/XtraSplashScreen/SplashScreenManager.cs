@@ -13,7 +13,6 @@ namespace DevExpress.XtraSplashScreen
 	}
 
 	public enum SplashFormStartPosition { Default, Manual, CenterScreen }
-	public enum ParentFormState { Locked, Unlocked }
 
 	/// <summary>Shows one splash or wait form at a time (on the calling thread) and passes commands to it.</summary>
 	public class SplashScreenManager : Component
@@ -28,8 +27,7 @@ namespace DevExpress.XtraSplashScreen
 		public Type ActiveSplashFormTypeInfo { get; set; }
 		public bool IsSplashFormVisible => form != null && !form.IsDisposed && form.Visible;
 		public SplashFormStartPosition SplashFormStartPosition { get; set; }
-		public static void ShowForm(Type type) { ShowForm(null, type, false, false, false); }
-		public static void ShowForm(Form parentForm, Type type) { ShowForm(parentForm, type, false, false, false); }
+		public static void ShowForm(Type type, bool useFadeIn, bool useFadeOut) { ShowForm(null, type, useFadeIn, useFadeOut, false); }
 		public static void ShowForm(Form parentForm, Type type, bool useFadeIn, bool useFadeOut, bool throwExceptionIfAlreadyOpened)
 		{
 			if (current != null && current.IsSplashFormVisible)
@@ -40,8 +38,6 @@ namespace DevExpress.XtraSplashScreen
 			current = new SplashScreenManager(parentForm, type, useFadeIn, useFadeOut);
 			current.ShowFormCore();
 		}
-		public static void ShowForm(Form parentForm, Type type, bool useFadeIn, bool useFadeOut, bool throwExceptionIfAlreadyOpened, ParentFormState parentFormState) { ShowForm(parentForm, type, useFadeIn, useFadeOut, throwExceptionIfAlreadyOpened); }
-		public static void CloseForm() { CloseForm(false); }
 		public static void CloseForm(bool throwExceptionIfAlreadyClosed)
 		{
 			if (current == null || !current.IsSplashFormVisible)
@@ -51,7 +47,6 @@ namespace DevExpress.XtraSplashScreen
 			}
 			current.CloseFormCore();
 		}
-		public static void CloseForm(bool throwExceptionIfAlreadyClosed, int closingDelay, Form parentForm) { CloseForm(throwExceptionIfAlreadyClosed); }
 		void ShowFormCore()
 		{
 			form = (Form)Activator.CreateInstance(ActiveSplashFormTypeInfo);
@@ -60,15 +55,11 @@ namespace DevExpress.XtraSplashScreen
 			form.Refresh();
 		}
 		void CloseFormCore() { form.Close(); form.Dispose(); form = null; }
-		public void ShowWaitForm() { if (ActiveSplashFormTypeInfo == null) ActiveSplashFormTypeInfo = typeof(XtraWaitForm.DemoWaitForm); current = this; ShowFormCore(); }
-		public void CloseWaitForm() { if (IsSplashFormVisible) CloseFormCore(); }
 		public void SendCommand(Enum cmd, object arg)
 		{
 			if (form is SplashScreen s) s.ProcessCommand(cmd, arg);
 			else if (form is XtraWaitForm.WaitForm w) w.ProcessCommand(cmd, arg);
 			form?.Refresh();
 		}
-		public void SetWaitFormCaption(string caption) { (form as XtraWaitForm.WaitForm)?.SetCaption(caption); }
-		public void SetWaitFormDescription(string description) { (form as XtraWaitForm.WaitForm)?.SetDescription(description); }
 	}
 }

@@ -20,8 +20,6 @@ namespace DevExpress.XtraTab
 	{
 		public AppearanceObject Header { get; } = new AppearanceObject();
 		public AppearanceObject HeaderActive { get; } = new AppearanceObject();
-		public AppearanceObject HeaderHotTracked { get; } = new AppearanceObject();
-		public AppearanceObject HeaderDisabled { get; } = new AppearanceObject();
 		public AppearanceObject PageClient { get; } = new AppearanceObject();
 	}
 
@@ -78,11 +76,9 @@ namespace DevExpress.XtraTab
 		internal XtraTabControl owner;
 		public bool PageVisible { get => pageVisible; set { if (pageVisible == value) return; pageVisible = value; owner?.SyncPages(); } }
 		public bool PageEnabled { get => pageEnabled; set { pageEnabled = value; Enabled = value; } }
-		public bool ShowCloseButton { get; set; }
 		public DefaultBoolean AllowTouchScroll { get; set; }
 		public TooltipText Tooltip { get; set; }
 		public SuperToolTip SuperTip { get; set; }
-		public string TooltipTitle { get; set; }
 		public int TabPageWidth { get; set; }
 		public Image Image { get; set; }
 		public ImageOptions ImageOptions { get; } = new ImageOptions();
@@ -157,8 +153,6 @@ namespace DevExpress.XtraTab
 		public TabOrientation HeaderOrientation { get; set; }
 		public DefaultBoolean HeaderAutoFill { get; set; }
 		public TabButtonShowMode HeaderButtonsShowMode { get; set; }
-		public TabButtons HeaderButtons { get; set; }
-		public ClosePageButtonShowMode ClosePageButtonShowMode { get; set; }
 		public TabPageImagePosition PageImagePosition { get; set; }
 		public DefaultBoolean AllowHtmlDraw { get; set; }
 		public int TabPageWidth { get; set; }

@@ -39,7 +39,7 @@ Namespace vrm2.QualaVelWebService
         
         Public Sub New()
             MyBase.New
-            Me.Url = "http://vehicle-lookup.example/QualaVelService.asmx"
+            Me.Url = My.MySettings.Default.MinoZa_vrm2_QualaVelWebService_QualaVelService
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 Me.UseDefaultCredentials = true
                 Me.useDefaultCredentialsSetExplicitly = false

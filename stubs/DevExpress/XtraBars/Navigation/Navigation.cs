@@ -85,10 +85,6 @@ namespace DevExpress.XtraBars.Navigation
 			tree.AfterCollapse += (s, e) => { if (!filling && e.Node.Tag is AccordionControlElement el) el.expanded = false; };
 		}
 		public AccordionControlElementCollection Elements { get; }
-		public AccordionControlElement SelectedElement { get => tree.SelectedNode?.Tag as AccordionControlElement; set => tree.SelectedNode = Find(tree.Nodes, value); }
-		public bool AllowItemSelection { get; set; }
-		public bool ShowFilterControl { get; set; }
-		public AccordionExpandElementMode ExpandElementMode { get; set; }
 		public StateAppearances Appearance { get; } = new StateAppearances();
 		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
 		public event ElementClickEventHandler ElementClick;
@@ -102,8 +98,6 @@ namespace DevExpress.XtraBars.Navigation
 		public void EndUpdate() { if (updateCount > 0) updateCount--; Refill(); }
 		public void BeginInit() { BeginUpdate(); }
 		public void EndInit() { EndUpdate(); }
-		public void ExpandAll() { foreach (var e in GetElements()) e.Expanded = true; }
-		public void CollapseAll() { foreach (var e in GetElements()) e.Expanded = false; }
 
 		internal void Refill()
 		{
@@ -195,7 +189,6 @@ namespace DevExpress.XtraBars.Navigation
 		public bool ShowCollapseButton { get; set; } = true;
 		public bool ShowExpandButton { get; set; } = true;
 		public bool AllowHtmlDraw { get; set; }
-		public DefaultBoolean ShowMode { get; set; }
 	}
 
 	/// <summary>Pages on a WinForms TabControl; raises SelectedPageChanging / SelectedPageChanged.</summary>
@@ -258,8 +251,6 @@ namespace DevExpress.XtraBars.Navigation
 		public TileBarAppearanceGroupHighlighting AppearanceGroupHighlighting { get; } = new TileBarAppearanceGroupHighlighting();
 		public Color SelectionColor { get; set; }
 		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
-		public bool ShowItemShadow { get; set; }
-		public int WideTileWidth { get; set; }
 	}
 	public class TileBarGroup : XtraEditors.TileGroup { }
 	public class TileBarItem : XtraEditors.TileItem
@@ -267,7 +258,6 @@ namespace DevExpress.XtraBars.Navigation
 		public TileBarDropDownOptions DropDownOptions { get; } = new TileBarDropDownOptions();
 		public new TileBarItemSize ItemSize { get => base.ItemSize == XtraEditors.TileItemSize.Wide ? TileBarItemSize.Wide : base.ItemSize == XtraEditors.TileItemSize.Medium ? TileBarItemSize.Medium : TileBarItemSize.Default; set => base.ItemSize = value == TileBarItemSize.Wide ? XtraEditors.TileItemSize.Wide : XtraEditors.TileItemSize.Medium; }
 		public Control DropDownControl { get; set; }
-		public bool ShowDropDownButton { get; set; }
 	}
 }
 
@@ -290,14 +280,6 @@ namespace DevExpress.XtraBars.Docking
 		public Guid Guid { get; set; }
 		public DockVisibility Visibility { get => Visible ? DockVisibility.Visible : DockVisibility.Hidden; set => Visible = value != DockVisibility.Hidden; }
 		public Size OriginalSize { get; set; }
-		public Size FloatSize { get; set; }
-		public Point FloatLocation { get; set; }
-		public DockingStyle SavedDock { get; set; }
-		public int SavedIndex { get; set; }
-		public DockPanel SavedParent { get; set; }
-		public int ActiveChildIndex { get; set; }
-		public DockPanel ActiveChild { get; set; }
-		public bool Tabbed { get; set; }
 		public ControlContainer ControlContainer => Controls.OfType<ControlContainer>().FirstOrDefault();
 		public DockPanelOptions Options { get; } = new DockPanelOptions();
 		public ImageOptions ImageOptions { get; } = new ImageOptions();
@@ -308,10 +290,6 @@ namespace DevExpress.XtraBars.Docking
 	}
 	public class DockPanelOptions
 	{
-		public bool ShowCloseButton { get; set; } = true;
-		public bool ShowMaximizeButton { get; set; }
-		public bool ShowAutoHideButton { get; set; } = true;
-		public bool AllowFloating { get; set; } = true;
 	}
 	public class ControlContainer : Panel { }
 	public class DockPanelCollection : List<DockPanel> { }
@@ -321,14 +299,12 @@ namespace DevExpress.XtraBars.Docking
 		public DockManager() { }
 		public DockManager(IContainer container) { container?.Add(this); }
 		public ContainerControl Form { get; set; }
-		public DockPanelCollection RootPanels { get; } = new DockPanelCollection();
 		public DockPanelCollection Panels { get; } = new DockPanelCollection();
-		public string[] TopZIndexControls { get; set; } = new string[0];
 		public BarAndDockingController Controller { get; set; }
 		public BarManager MenuManager { get; set; }
 		public void BeginInit() { }
 		public void EndInit() { }
-		public DockPanel AddPanel(DockingStyle dock) { var p = new DockPanel { Dock = dock, DockManager = this }; Panels.Add(p); RootPanels.Add(p); Form?.Controls.Add(p); return p; }
+		public DockPanel AddPanel(DockingStyle dock) { var p = new DockPanel { Dock = dock, DockManager = this }; Panels.Add(p); Form?.Controls.Add(p); return p; }
 	}
 }
 
@@ -383,12 +359,9 @@ namespace DevExpress.XtraBars.Alerter
 		public AlertControl(IContainer container) { container?.Add(this); }
 		public AlertFormDisplaySpeed FormDisplaySpeed { get; set; } = AlertFormDisplaySpeed.Moderate;
 		public AlertFormLocation FormLocation { get; set; } = AlertFormLocation.BottomRight;
-		public AlertFormShowingEffect FormShowingEffect { get; set; }
 		public int AutoFormDelay { get; set; } = 7000;
 		public bool AutoHeight { get; set; }
 		public bool AllowHtmlText { get; set; }
-		public bool ShowPinButton { get; set; } = true;
-		public bool ShowCloseButton { get; set; } = true;
 		public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
 		public AppearanceObject AppearanceText { get; } = new AppearanceObject();
 		public event AlertClickEventHandler AlertClick;

@@ -23,10 +23,8 @@ namespace DevExpress.XtraBars.Ribbon
 		public GalleryItem(Image image, string caption, string description) { this.image = image; this.caption = caption ?? ""; this.description = description ?? ""; }
 		public GalleryItem(Image image, Image hoverImage, string caption, string description, int imageIndex, int hoverImageIndex, object tag, string hint) : this(image, caption, description) { Tag = tag; Hint = hint; }
 		internal BaseGallery Gallery => Group?.Gallery;
-		public GalleryItemGroup GalleryGroup => Group;
 		internal GalleryItemGroup Group { get; set; }
 		public Image Image { get => image; set { image = value; Changed(); } }
-		public Image HoverImage { get; set; }
 		public string Caption { get => caption; set { caption = value ?? ""; Changed(); } }
 		public string Description { get => description; set { description = value ?? ""; Changed(); } }
 		public string Hint { get; set; }
@@ -93,7 +91,6 @@ namespace DevExpress.XtraBars.Ribbon
 	{
 		public bool AsyncLoad { get; set; }
 		public bool RandomShow { get; set; } = true;
-		public int AnimationLength { get; set; }
 	}
 
 	/// <summary>Groups of picture items; raises ItemClick / ItemDoubleClick for the item the user picks.</summary>
@@ -117,7 +114,6 @@ namespace DevExpress.XtraBars.Ribbon
 		public event GalleryItemClickEventHandler ItemDoubleClick;
 		public event GalleryItemEventHandler ItemCheckedChanged;
 		public IEnumerable<GalleryItem> GetAllItems() => Groups.SelectMany(g => g.Items);
-		public List<GalleryItem> GetCheckedItems() => GetAllItems().Where(i => i.Checked).ToList();
 		public void SetItemCheck(GalleryItem item, bool check) { item.Checked = check; ItemCheckedChanged?.Invoke(this, new GalleryItemEventArgs(item)); }
 		public void BeginUpdate() { }
 		public void EndUpdate() { Changed(); }
@@ -157,7 +153,6 @@ namespace DevExpress.XtraBars.Ribbon
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
 		public GalleryControlGallery Gallery { get; }
 		public GalleryControlClient Client { get; set; }
-		public XtraEditors.Controls.BorderStyles BorderStyleEx { get; set; }
 		public void BeginInit() { }
 		public void EndInit() { RefreshItems(); }
 		internal GalleryItem ItemAt(Point pt) => GetItemAt(pt.X, pt.Y)?.Tag as GalleryItem;

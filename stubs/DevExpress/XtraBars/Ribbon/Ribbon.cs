@@ -25,13 +25,11 @@ namespace DevExpress.XtraBars.Ribbon
 		public AppearanceObject PageHeader { get; } = new AppearanceObject();
 		public AppearanceObject PageHeaderSelected { get; } = new AppearanceObject();
 		public AppearanceObject PageHeaderHovered { get; } = new AppearanceObject();
-		public AppearanceObject PageHeaderDisabled { get; } = new AppearanceObject();
 		public AppearanceObject Item { get; } = new AppearanceObject();
 		public AppearanceObject ItemHovered { get; } = new AppearanceObject();
 		public AppearanceObject ItemPressed { get; } = new AppearanceObject();
 		public AppearanceObject ItemDisabled { get; } = new AppearanceObject();
 		public AppearanceObject PageGroupCaption { get; } = new AppearanceObject();
-		public AppearanceObject FormCaption { get; } = new AppearanceObject();
 	}
 	public class RibbonQuickAccessToolbar
 	{
@@ -100,7 +98,6 @@ namespace DevExpress.XtraBars.Ribbon
 		public bool ShowQatLocationSelector { get; set; } = true;
 		public DefaultBoolean ShowMoreCommandsButton { get; set; }
 		public DefaultBoolean DrawGroupCaptions { get; set; }
-		public bool DrawGroupsBorder { get; set; } = true;
 		public bool ShowCategoryInCaption { get; set; } = true;
 		public DefaultBoolean AllowTrimPageText { get; set; }
 		public bool AllowKeyTips { get; set; } = true;
@@ -120,7 +117,6 @@ namespace DevExpress.XtraBars.Ribbon
 		public XtraEditors.Repository.RepositoryItemCollection RepositoryItems { get; } = new XtraEditors.Repository.RepositoryItemCollection();
 		public BarManager Manager => null;
 		public Control StatusBar { get; set; }
-		public PopupControl ApplicationButtonDropDownControl { get; set; }
 
 		public RibbonPage SelectedPage
 		{
@@ -148,9 +144,6 @@ namespace DevExpress.XtraBars.Ribbon
 		public void BeginUpdate() { initCount++; }
 		public void EndUpdate() { EndInit(); }
 		public void ForceInitialize() { Rebuild(); }
-		public void MergeRibbon(RibbonControl ribbon) { }
-		public void UnMergeRibbon() { }
-		public void Minimize() { Minimized = true; }
 
 		/// <summary>Called when pages, groups or links change: the strips are built again once the ribbon is set up.</summary>
 		internal void StructureChanged()
@@ -236,7 +229,6 @@ namespace DevExpress.XtraBars.Ribbon
 		public new bool Remove(RibbonPage page) { var r = base.Remove(page); ribbon.StructureChanged(); return r; }
 		public new void Clear() { base.Clear(); ribbon.StructureChanged(); }
 		public RibbonPage this[string text] => this.FirstOrDefault(p => p.Text == text || p.Name == text);
-		public RibbonPage GetPageByText(string text) => this[text];
 	}
 
 	public class RibbonPage : Component
@@ -255,7 +247,6 @@ namespace DevExpress.XtraBars.Ribbon
 		public ImageOptions ImageOptions { get; } = new ImageOptions();
 		public ReduceOperationCollection ReduceOperations { get; } = new ReduceOperationCollection();
 		public string KeyTip { get; set; }
-		public int PageIndex => Ribbon?.Pages.IndexOf(this) ?? -1;
 		/// <summary>Links of all groups of the page.</summary>
 		public IEnumerable<BarItemLink> ItemLinks => Groups.SelectMany(g => g.ItemLinks);
 		internal void Changed() => Ribbon?.StructureChanged();
@@ -271,7 +262,6 @@ namespace DevExpress.XtraBars.Ribbon
 		public new bool Remove(RibbonPageGroup group) { var r = base.Remove(group); page.Changed(); return r; }
 		public new void Clear() { base.Clear(); page.Changed(); }
 		public RibbonPageGroup this[string text] => this.FirstOrDefault(g => g.Text == text || g.Name == text);
-		public RibbonPageGroup GetGroupByName(string name) => this.FirstOrDefault(g => g.Name == name);
 	}
 
 	public class RibbonPageGroup : Component, IBarLinkOwner
@@ -313,7 +303,6 @@ namespace DevExpress.XtraBars.Ribbon
 	{
 		public RibbonControl Ribbon { get; set; }
 		public RibbonStatusBar StatusBar { get; set; }
-		public bool AllowFormGlass { get; set; }
 	}
 
 	/// <summary>Radial menu: shown as a context menu of its links.</summary>
@@ -324,14 +313,11 @@ namespace DevExpress.XtraBars.Ribbon
 		public RadialMenu(BarManager manager) : base(manager) { }
 		public Image Glyph { get; set; }
 		public int InnerRadius { get; set; }
-		public int OuterRadius { get; set; }
 		public RadialMenuItemAutoSize ItemAutoSize { get; set; }
 		public bool CollapseOnOuterMouseClick { get; set; } = true;
 		public bool CloseOnOuterMouseClick { get; set; } = true;
-		public bool AutoExpand { get; set; }
 		public Color BackColor { get; set; }
 		public Color BorderColor { get; set; }
-		public Color MenuColor { get; set; }
 		public bool PaintStyle { get; set; }
 		public void Expand() { }
 		public void Collapse(bool animate) { HidePopup(); }
@@ -346,6 +332,5 @@ namespace DevExpress.XtraBars.Ribbon.ViewInfo
 		public GalleryItem GalleryItem { get; set; }
 		public BarItemLink Item { get; set; }
 		public RibbonPage Page { get; set; }
-		public bool InItem => Item != null;
 	}
 }

@@ -53,7 +53,6 @@ namespace DevExpress.XtraEditors.Controls
 		public bool Enabled { get; set; } = true;
 		public bool Visible { get; set; } = true;
 		public bool IsLeft { get; set; }
-		public bool IsDefaultButton { get; set; }
 		public object Tag { get; set; }
 		public string ToolTip { get; set; }
 		public SuperToolTip SuperTip { get; set; }
@@ -86,7 +85,6 @@ namespace DevExpress.XtraEditors.Controls
 	public class RadioGroupItemCollection : NotifyList<RadioGroupItem>
 	{
 		public void AddRange(RadioGroupItem[] items) { AddItems(items); }
-		public int GetItemIndexByValue(object value) { for (int i = 0; i < Count; i++) if (Equals(this[i].Value, value)) return i; return -1; }
 	}
 
 	public class ComboBoxItem

@@ -47,8 +47,10 @@ namespace DevExpress.XtraEditors.DXErrorProvider
 	}
 
 	/// <summary>Checks controls against their rules and shows an error icon beside a control that fails.</summary>
-	public class DXValidationProvider : Component
+	public class DXValidationProvider : Component, ISupportInitialize
 	{
+		public void BeginInit() { }
+		public void EndInit() { }
 		readonly Dictionary<Control, ValidationRuleBase> rules = new Dictionary<Control, ValidationRuleBase>();
 		readonly ErrorProvider errors = new ErrorProvider { BlinkStyle = ErrorBlinkStyle.NeverBlink };
 		public DXValidationProvider() { }
@@ -63,7 +65,6 @@ namespace DevExpress.XtraEditors.DXErrorProvider
 			if (!rules.ContainsKey(control)) control.Validating += (s, e) => { if (ValidationMode == ValidationMode.Auto) Validate(control); };
 			rules[control] = rule;
 		}
-		public ValidationRuleBase GetValidationRule(Control control) => rules.TryGetValue(control, out var r) ? r : null;
 		static object ValueOf(Control c) => c is BaseEdit be ? be.EditValue : c.Text;
 		public bool Validate(Control control)
 		{
@@ -80,7 +81,6 @@ namespace DevExpress.XtraEditors.DXErrorProvider
 		}
 		public bool Validate() { bool ok = true; foreach (var c in new List<Control>(rules.Keys)) ok &= Validate(c); return ok; }
 		public void RemoveControlError(Control control) { errors.SetError(control, ""); }
-		public IList<Control> GetInvalidControls() { var l = new List<Control>(); foreach (var c in rules.Keys) if (errors.GetError(c).Length > 0) l.Add(c); return l; }
 		protected override void Dispose(bool disposing) { if (disposing) errors.Dispose(); base.Dispose(disposing); }
 	}
 	public class ValidationFailedEventArgs : EventArgs

@@ -26,12 +26,9 @@ namespace DevExpress.XtraEditors.Repository
 		public object ValueUnchecked { get; set; } = false;
 		public object ValueGrayed { get; set; }
 		public HorzAlignment GlyphAlignment { get; set; }
-		public HorzAlignment GlyphVAlignment { get; set; }
 		public CheckStyles CheckStyle { get; set; }
 		public CheckBoxOptions CheckBoxOptions { get; } = new CheckBoxOptions();
 		public CheckEditImageOptions ImageOptions { get; } = new CheckEditImageOptions();
-		public int RadioGroupIndex { get; set; } = -1;
-		public bool FullFocusRect { get; set; }
 		public override BaseEdit CreateEditor() => new CheckEdit();
 		public event EventHandler CheckedChanged;
 		public event EventHandler CheckStateChanged;
@@ -63,8 +60,6 @@ namespace DevExpress.XtraEditors.Repository
 	public class RepositoryItemPopupBase : RepositoryItemButtonEdit
 	{
 		public PopupBorderStyles PopupBorderStyle { get; set; }
-		public Size PopupFormSize { get; set; }
-		public Size PopupFormMinSize { get; set; }
 		public ShowDropDown ShowDropDown { get; set; } = ShowDropDown.SingleClick;
 		public bool CloseOnOuterMouseClick { get; set; } = true;
 		public event CancelEventHandler QueryPopUp;
@@ -85,12 +80,8 @@ namespace DevExpress.XtraEditors.Repository
 		public int DropDownRows { get; set; } = 7;
 		public AppearanceObject AppearanceDropDown { get; } = new AppearanceObject();
 		public bool AutoComplete { get; set; } = true;
-		public bool CaseSensitiveSearch { get; set; }
 		public bool Sorted { get; set; }
-		public bool UseCtrlScroll { get; set; }
-		public bool CycleOnDblClick { get; set; }
 		public HighlightStyle HighlightedItemStyle { get; set; }
-		public bool ImmediatePopup { get; set; }
 		public event EventHandler SelectedIndexChanged;
 		public event EventHandler SelectedValueChanged;
 		public override BaseEdit CreateEditor() => new ComboBoxEdit();
@@ -125,7 +116,6 @@ namespace DevExpress.XtraEditors.Repository
 			base.Assign(item);
 			if (item is RepositoryItemLookUpEditBase l) { DataSource = l.DataSource; DisplayMember = l.DisplayMember; ValueMember = l.ValueMember; KeyMember = l.KeyMember; NullText = l.NullText; }
 		}
-		public event ProcessNewValueEventHandler ProcessNewValue;
 		internal static object GetField(object row, string field)
 		{
 			if (string.IsNullOrEmpty(field)) return row;
@@ -183,6 +173,17 @@ namespace DevExpress.XtraEditors.Repository
 		public SearchMode SearchMode { get; set; }
 		public BestFitMode BestFitMode { get; set; }
 		public event GetNotInListValueEventHandler GetNotInListValue;
+		/// <summary>A value with no row in the data source shows what GetNotInListValue gives for it.</summary>
+		public override string GetDisplayText(FormatInfo format, object editValue)
+		{
+			if (GetNotInListValue != null && editValue != null && !(editValue is DBNull) && GetDataSourceRowByKeyValue(editValue) == null)
+			{
+				var e = new GetNotInListValueEventArgs(DisplayMember, -1);
+				GetNotInListValue(this, e);
+				if (e.Value != null) return Convert.ToString(e.Value);
+			}
+			return base.GetDisplayText(format, editValue);
+		}
 		public void PopulateColumns()
 		{
 			Columns.Clear();
@@ -205,13 +206,9 @@ namespace DevExpress.XtraEditors.Repository
 		public CalendarView CalendarView { get; set; }
 		public VistaCalendarViewStyle VistaCalendarViewStyle { get; set; }
 		public DefaultBoolean VistaDisplayMode { get; set; }
-		public DefaultBoolean VistaEditTime { get; set; }
-		public bool ShowClear { get; set; } = true;
 		public bool ShowToday { get; set; } = true;
-		public bool ShowWeekNumbers { get; set; }
 		public DefaultBoolean HighlightTodayCell { get; set; }
 		public DayOfWeek FirstDayOfWeek { get; set; }
-		public DateTime NullDate { get; set; }
 		public override BaseEdit CreateEditor() => new DateEdit();
 	}
 
@@ -227,33 +224,24 @@ namespace DevExpress.XtraEditors.Repository
 		public decimal MinValue { get; set; }
 		public decimal MaxValue { get; set; }
 		public decimal Increment { get; set; } = 1m;
-		public bool IsFloatValue { get; set; } = true;
-		public bool AllowMouseWheel { get; set; } = true;
 		public override BaseEdit CreateEditor() => new SpinEdit();
 	}
 
 	public class RepositoryItemCalcEdit : RepositoryItemPopupBase
 	{
 		public int Precision { get; set; } = 6;
-		public bool ShowCloseButton { get; set; }
 		public override BaseEdit CreateEditor() => new CalcEdit();
 	}
 
 	public class RepositoryItemColorEdit : RepositoryItemPopupBase
 	{
-		public bool StoreColorAsInteger { get; set; }
 		public Color AutomaticColor { get; set; }
-		public bool ShowSystemColors { get; set; } = true;
-		public bool ShowWebColors { get; set; } = true;
-		public bool ShowCustomColors { get; set; } = true;
 		public ColorText ColorText { get; set; }
 		public override BaseEdit CreateEditor() => new ColorEdit();
 	}
 	public enum ColorText { Native, Integer }
 	public class RepositoryItemColorPickEdit : RepositoryItemColorEdit
 	{
-		public bool ShowWebSafeColors { get; set; }
-		public bool ShowMoreColorsButton { get; set; } = true;
 		public override BaseEdit CreateEditor() => new ColorPickEdit();
 	}
 
@@ -261,7 +249,6 @@ namespace DevExpress.XtraEditors.Repository
 	{
 		public RadioGroupItemCollection Items { get; } = new RadioGroupItemCollection();
 		public int Columns { get; set; }
-		public bool EnableFocusRect { get; set; }
 		public HorzAlignment GlyphAlignment { get; set; }
 		public RadioGroupItemsLayout ItemsLayout { get; set; }
 		public event EventHandler SelectedIndexChanged;
@@ -273,7 +260,6 @@ namespace DevExpress.XtraEditors.Repository
 	{
 		PictureSizeMode sizeMode;
 		public PictureSizeMode SizeMode { get => sizeMode; set { sizeMode = value; Changed(); } }
-		public ContentAlignment PictureAlignment { get; set; }
 		public bool ShowMenu { get; set; } = true;
 		public CameraMenuItemVisibility ShowCameraMenuItem { get; set; }
 		public DefaultBoolean ShowEditMenuItem { get; set; }
@@ -285,7 +271,6 @@ namespace DevExpress.XtraEditors.Repository
 		public PictureEditCaption Caption { get; } = new PictureEditCaption();
 		public bool AllowDisposeImage { get; set; }
 		public bool AllowScrollOnMouseWheel { get; set; }
-		public int ZoomPercent { get; set; } = 100;
 		public override BaseEdit CreateEditor() => new PictureEdit();
 	}
 	public enum PictureStoreMode { Default, Image, ByteArray }
@@ -319,7 +304,6 @@ namespace DevExpress.XtraEditors.Repository
 		public int SmallChange { get; set; } = 1;
 		public int LargeChange { get; set; } = 5;
 		public TickStyle TickStyle { get; set; }
-		public bool ShowValueToolTip { get; set; }
 		public AppearanceObject LabelAppearance { get; } = new AppearanceObject();
 		public override BaseEdit CreateEditor() => new TrackBarControl();
 	}
@@ -334,10 +318,6 @@ namespace DevExpress.XtraEditors.Repository
 	public class RepositoryItemPopupContainerEdit : RepositoryItemPopupBase
 	{
 		public PopupContainerControl PopupControl { get; set; }
-		public bool ShowPopupCloseButton { get; set; } = true;
-		public bool CloseOnLostFocus { get; set; } = true;
-		public event QueryResultValueEventHandler QueryResultValue;
-		public event QueryDisplayTextEventHandler QueryDisplayText;
 	}
 	public class QueryResultValueEventArgs : EventArgs { public object Value { get; set; } }
 	public delegate void QueryResultValueEventHandler(object sender, QueryResultValueEventArgs e);

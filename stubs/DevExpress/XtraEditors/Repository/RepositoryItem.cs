@@ -32,7 +32,6 @@ namespace DevExpress.XtraEditors.Repository
 		public FormatInfo EditFormat { get; } = new FormatInfo();
 		public string NullText { get; set; } = "";
 		public DefaultBoolean AllowHtmlDraw { get; set; }
-		public HorzAlignment ExportMode { get; set; }
 		public event EventHandler EditValueChanged;
 		public event ChangingEventHandler EditValueChanging;
 		public event CustomDisplayTextEventHandler CustomDisplayText;
@@ -72,15 +71,10 @@ namespace DevExpress.XtraEditors.Repository
 		public Mask.MaskProperties Mask { get; } = new Mask.MaskProperties();
 		public string NullValuePrompt { get; set; }
 		public bool NullValuePromptShowForEmptyValue { get; set; }
-		public bool ShowNullValuePromptWhenFocused { get; set; }
-		public bool AllowNullInput { get; set; }
-		public DefaultBoolean AllowNullInputEx { get; set; }
 		public bool HideSelection { get; set; } = true;
 		public TextEditStyles TextEditStyle { get; set; }
-		public bool ValidateOnEnterKey { get; set; }
 		public AutoCompleteMode AutoCompleteMode { get; set; }
 		public AutoCompleteSource AutoCompleteSource { get; set; }
-		public AutoCompleteStringCollection AutoCompleteCustomSource { get; set; }
 		public override BaseEdit CreateEditor() => new TextEdit();
 	}
 

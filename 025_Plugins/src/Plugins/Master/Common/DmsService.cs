@@ -23,7 +23,7 @@ namespace Plugins.Master.Common
             // the key in the payload.
             using (HttpClient client = new HttpClient())
             {
-                client.BaseAddress = new Uri("https://navigator-services.example/DmsNavigator.NavigatorWebService.svc/");
+                client.BaseAddress = new Uri(PluginSettings.DmsServiceAddress);
 
                 StringBuilder builder = new StringBuilder();
                 // Payload format: api key, "~~", the routine name, then each parameter preceded by

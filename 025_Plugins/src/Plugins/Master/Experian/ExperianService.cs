@@ -26,7 +26,7 @@ namespace Plugins.Master.Experian
         public ExperianService(string userName, string password)
         {
             // All derived services call this fixed endpoint with the SOAP 1.1 binding.
-            _mxinService = new MXINLiteSoapClient(MXINLiteSoapClient.EndpointConfiguration.MXINLiteSoap, "https://www.automotivemxin.com/soap/service.asmx");
+            _mxinService = new MXINLiteSoapClient(MXINLiteSoapClient.EndpointConfiguration.MXINLiteSoap, Plugins.Master.Common.PluginSettings.ExperianAddress);
 
             // One input instance per service object, and derived methods mutate it, so a single
             // instance must not serve concurrent calls.

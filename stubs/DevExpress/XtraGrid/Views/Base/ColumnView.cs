@@ -90,7 +90,7 @@ namespace DevExpress.XtraGrid.Views.Base
 			get => filter;
 			set { filter = value ?? ""; ApplyFilter(); RaiseColumnFilterChanged(); }
 		}
-		internal void ApplyFilter() { if (B == null || GridControl.MainView != this) return; try { B.Filter = ActiveFilterEnabled && filter != "" ? filter : null; } catch (Exception) { B.Filter = null; } }
+		internal void ApplyFilter() { if (B == null || GridControl.MainView != this) return; try { B.Filter = ActiveFilterEnabled && filter != "" ? ToRowFilter(filter) : null; } catch (Exception) { B.Filter = null; } }
 		public bool ActiveFilterEnabled { get; set; } = true;
 		public ViewFilter ActiveFilter => new ViewFilter(this);
 		public GridColumn FocusedColumn
@@ -221,6 +221,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		public event CellValueChangedEventHandler CellValueChanged;
 		public event EventHandler ColumnFilterChanged;
 		public event EventHandler RowCountChanged;
+		public event CustomColumnSortEventHandler CustomColumnSort;
 		public event EventHandler StartSorting;
 		public event EventHandler EndSorting;
 		public event DevExpress.Data.SelectionChangedEventHandler SelectionChanged;
@@ -265,8 +266,9 @@ namespace DevExpress.XtraGrid.Views.Base
 		}
 		void OnListChanged(object s, ListChangedEventArgs e)
 		{
+			ruleRows.Clear();
 			if (RowCount != lastCount) { lastCount = RowCount; RowCountChanged?.Invoke(this, EventArgs.Empty); }
-			if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.PropertyDescriptorChanged) { prevRow = GridControl.InvalidRowHandle; OnPositionChanged(s, e); }
+			if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.PropertyDescriptorChanged) OnPositionChanged(s, e);
 		}
 		GridColumn ColumnAt(int index) => index >= 0 && index < GridControl.Grid.Columns.Count ? GridControl.Grid.Columns[index].Tag as GridColumn : null;
 		void OnCellValueChanged(object s, DataGridViewCellEventArgs e)
@@ -277,7 +279,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		}
 		void OnDirty(object s, EventArgs e) { var g = GridControl.Grid; if (g.IsCurrentCellDirty && g.CurrentCell is DataGridViewCheckBoxCell) g.CommitEdit(DataGridViewDataErrorContexts.Commit); }
 		void OnDataError(object s, DataGridViewDataErrorEventArgs e) { e.ThrowException = false; }
-		void OnSelectionChanged(object s, EventArgs e) { SelectionChanged?.Invoke(this, new DevExpress.Data.SelectionChangedEventArgs(CollectionChangeAction.Refresh, FocusedRowHandle)); }
+		void OnSelectionChanged(object s, EventArgs e) { if (OptionsSelection.MultiSelect) SelectionChanged?.Invoke(this, new DevExpress.Data.SelectionChangedEventArgs(CollectionChangeAction.Refresh, FocusedRowHandle)); }
 		GridColumn lastFocusedColumn;
 		void OnCurrentCellChanged(object s, EventArgs e)
 		{
@@ -307,12 +309,46 @@ namespace DevExpress.XtraGrid.Views.Base
 			}
 			var app = new AppearanceObject();
 			app.Assign(c.AppearanceCell);
+			ApplyFormatRules(e.RowIndex, c, app);
 			OnCellStyle(e.RowIndex, c, app);
 			if (app.BackColor != Color.Empty) e.CellStyle.BackColor = app.BackColor;
 			if (app.ForeColor != Color.Empty) e.CellStyle.ForeColor = app.ForeColor;
 			if (app.Font != null) e.CellStyle.Font = app.Font;
 		}
 		internal virtual void OnCellStyle(int rowHandle, GridColumn column, AppearanceObject appearance) { }
+
+		// ---- criteria (DevExpress filter syntax) on DataView rows ----
+		/// <summary>Turns the criteria the code writes (StartsWith([c], 'x'), != ?, ...) into DataView RowFilter syntax.</summary>
+		internal static string ToRowFilter(string criteria)
+		{
+			var s = criteria ?? "";
+			foreach (var f in new[] { ("StartsWith", "{1}*"), ("EndsWith", "*{1}"), ("Contains", "*{1}*") })
+				s = System.Text.RegularExpressions.Regex.Replace(s, f.Item1 + @"\(\s*(\[[^\]]+\])\s*,\s*'([^']*)'\s*\)", m => m.Groups[1].Value + " LIKE '" + string.Format(f.Item2, null, m.Groups[2].Value) + "'", System.Text.RegularExpressions.RegexOptions.IgnoreCase);
+			s = System.Text.RegularExpressions.Regex.Replace(s, @"IsNullOrEmpty\(\s*(\[[^\]]+\])\s*\)", "($1 IS NULL OR $1 = '')", System.Text.RegularExpressions.RegexOptions.IgnoreCase);
+			s = System.Text.RegularExpressions.Regex.Replace(s, @"(!=|<>)\s*\?", " IS NOT NULL");
+			s = System.Text.RegularExpressions.Regex.Replace(s, @"==?\s*\?", " IS NULL");
+			return s.Replace("!=", "<>").Replace("==", "=");
+		}
+		readonly Dictionary<string, HashSet<DataRow>> ruleRows = new Dictionary<string, HashSet<DataRow>>();
+		void ApplyFormatRules(int rowHandle, GridColumn column, AppearanceObject appearance)
+		{
+			var row = FormatRules.Count == 0 ? null : GetDataRow(rowHandle);
+			if (row == null) return;
+			foreach (var r in FormatRules)
+			{
+				if (!(r.Rule is DevExpress.XtraEditors.FormatConditionRuleExpression x) || (!r.ApplyToRow && r.Column != column)) continue;
+				if (!ruleRows.TryGetValue(x.Expression, out var rows))
+				{
+					rows = new HashSet<DataRow>();
+					try { foreach (DataRowView v in new DataView(row.Table, ToRowFilter(x.Expression), "", DataViewRowState.CurrentRows)) rows.Add(v.Row); }
+					catch (Exception) { }
+					ruleRows[x.Expression] = rows;
+				}
+				if (!rows.Contains(row)) continue;
+				if (x.Appearance.BackColor != Color.Empty) appearance.BackColor = x.Appearance.BackColor;
+				if (x.Appearance.ForeColor != Color.Empty) appearance.ForeColor = x.Appearance.ForeColor;
+			}
+		}
 
 		internal void AutoPopulate()
 		{
@@ -328,8 +364,15 @@ namespace DevExpress.XtraGrid.Views.Base
 		internal virtual bool ShowHeaders => true;
 		internal virtual bool ShowIndicator => false;
 		internal virtual bool MultiSelect => OptionsSelection.MultiSelect;
-		internal void ColumnsChanged() { if (GridControl != null && GridControl.MainView == this) GridControl.ApplyView(); }
+		bool applying;
+		internal void ColumnsChanged() { if (!applying && GridControl != null && GridControl.MainView == this) GridControl.ApplyView(); }
 		internal void ApplyColumns()
+		{
+			if (applying) return;
+			applying = true;
+			try { ApplyColumnsCore(); } finally { applying = false; }
+		}
+		void ApplyColumnsCore()
 		{
 			var g = GridControl.Grid;
 			if (Columns.Count == 0 || AutoPopulated && GridControl.Binding.GetItemProperties(null)?.Count > 0 && Columns.All(c => Property(c.FieldName) == null)) { Columns.Clear(); AutoPopulate(); }
@@ -339,7 +382,7 @@ namespace DevExpress.XtraGrid.Views.Base
 			{
 				var pd = Property(c.FieldName);
 				DataGridViewColumn dc = pd != null && (pd.PropertyType == typeof(bool) || pd.PropertyType == typeof(bool?)) ? (DataGridViewColumn)new DataGridViewCheckBoxColumn() : new DataGridViewTextBoxColumn();
-				dc.DataPropertyName = pd != null ? c.FieldName : "";
+				dc.DataPropertyName = pd != null ? pd.Name : "";
 				dc.HeaderText = string.IsNullOrEmpty(c.Caption) ? c.FieldName : c.Caption;
 				dc.Name = string.IsNullOrEmpty(c.Name) ? c.FieldName : c.Name;
 				dc.Tag = c;

@@ -64,7 +64,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public event RowCellCustomDrawEventHandler CustomDrawCell;
 		public event RowObjectCustomDrawEventHandler CustomDrawRowPreview;
 		public event CustomRowCellEditEventHandler CustomRowCellEdit;
-		public event CustomColumnSortEventHandler CustomColumnSort;
 
 		internal override bool ShowHeaders => OptionsView.ShowColumnHeaders;
 		internal override bool ShowIndicator => OptionsView.ShowIndicator;

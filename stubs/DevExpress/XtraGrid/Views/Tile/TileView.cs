@@ -96,6 +96,15 @@ namespace DevExpress.XtraGrid.Views.Tile
 		public List<TableSpan> Spans { get; } = new List<TableSpan>();
 	}
 
+	public class TileViewGroup
+	{
+		public string Text { get; set; }
+		public bool Visible { get; set; } = true;
+		public int Position { get; set; }
+		public object GroupInfo { get; set; }
+		public object ControlInfo { get; set; }
+	}
+
 	public class KanbanGroup
 	{
 		public object GroupValue { get; set; }
@@ -169,10 +178,12 @@ namespace DevExpress.XtraGrid.Views.Tile.ViewInfo
 		public DevExpress.XtraGrid.Columns.GridColumn Column { get; set; }
 		public DevExpress.XtraEditors.TileControlHitTest HitTest => ItemInfo != null ? DevExpress.XtraEditors.TileControlHitTest.Item : DevExpress.XtraEditors.TileControlHitTest.None;
 	}
-	public class TileViewInfo
+	/// <summary>The view's layout: the rows are shown as grid rows, so there are no tile groups.</summary>
+	public class TileViewInfo : DevExpress.XtraEditors.ITileControl
 	{
 		readonly TileView view;
 		public TileViewInfo(TileView view) { this.view = view; }
-		public object DefaultGroup => null;
+		public System.Collections.IList Groups { get; } = new List<TileViewGroup>();
+		public TileViewGroup DefaultGroup => null;
 	}
 }

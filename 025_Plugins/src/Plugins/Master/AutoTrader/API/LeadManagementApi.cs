@@ -28,7 +28,7 @@ namespace Plugins.Master.AutoTrader.API
 
         public LeadManagementApi(IJwtTokenRepository tokenRepository, string baseAddress)
         {
-            _authenticationService = new AuthenticationService(tokenRepository, new JwtService("https://staging-services.dealer-auth.example/api/authentication/"));
+            _authenticationService = new AuthenticationService(tokenRepository, new JwtService(Plugins.Master.Common.PluginSettings.AutoTraderLeadsAuthenticationAddress));
             _clientFactory = new AutoTraderClientFactory(tokenRepository, baseAddress);
             _serializerSettings = GetJsonSerializerSettings();
         }
