@@ -4,10 +4,11 @@ Imports DorleVo.clsDmsData
 Imports Newtonsoft.Json.Linq
 Imports Plugins.Master.AutoTrader.API
 Imports DmsObjects
+Imports clsDmsData = DorleVo.clsDmsData
 
 
 Public Class AutoTraderLeads : Implements IDisposable
-    Private _dms As New DorleVo.clsDmsData
+    Private _dms As New clsDmsData
     Private _aTLeadAPI As LeadManagementApi
 
     Public Sub New()

@@ -3,11 +3,13 @@ Imports DmsObjects
 Imports Navigator.Packages.Authentication.Jwt
 Imports Extensions
 Imports Newtonsoft.Json
+Imports clsDmsData = DorleVo.clsDmsData
+Imports User = DmsObjects.User
 
 Public Class FSA_Web
 
-    Private _dms As DorleVo.clsDmsData
-    Private _user As DmsObjects.User
+    Private _dms As clsDmsData
+    Private _user As User
     Private _lastError As String = String.Empty
     Private _testMode As Boolean = True
     Private _fgaValid As Boolean = False
@@ -217,7 +219,7 @@ Public Class FSA_Web
 
     End Function
 
-    Public Sub New(Dms As DorleVo.clsDmsData, User As DmsObjects.User)
+    Public Sub New(Dms As clsDmsData, User As User)
 
         Try
             _dms = Dms

@@ -5,13 +5,14 @@ Imports DorleVo
 Imports DmsObjects
 Imports PrideRel
 Imports Navigator.Core.Common.Helpers
+Imports clsDmsData = DorleVo.clsDmsData
 
 ''' <summary>
 ''' Looks up a vehicle's build record by the identification number on the job card, copies the
 ''' returned fields onto it and saves the raw reply.
 ''' </summary>
 Public Class Renault
-    Dim dms2 As DorleVo.clsDmsData
+    Dim dms2 As clsDmsData
     Dim dmsuser2 As User
 
     Private Sub WriteDiagnostics(ByVal ex As String)

@@ -9,6 +9,7 @@ Imports System.IO.StringWriter
 Imports System.Windows.Forms
 Imports DorleVo
 Imports DevExpress
+Imports frmDmsBase = TalvoTia.frmDmsBase
 #End Region
 
 Public Class frmIvecoNextSettings

@@ -2,8 +2,9 @@ Imports System.Text
 Imports DorleVo
 Imports TalvoTia
 Imports Navigator.Core.Common.Helpers
+Imports frmDmsBase = TalvoTia.frmDmsBase
 Public Class frmNissanExportCsi
-    Inherits TalvoTia.frmDmsBase
+    Inherits frmDmsBase
     Private Sub frmNissanExportCsi_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             dms.createrecord("Report", "PARAMETERS", "NISSAN.CSI.EXPORT." & frmDmsBase.dmsuser.BranchNo, clsDmsData.ReadAction.Create)

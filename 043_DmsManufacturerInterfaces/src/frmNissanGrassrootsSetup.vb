@@ -1,5 +1,6 @@
 Imports TalvoTia
 Imports DorleVo
+Imports frmDmsBase = TalvoTia.frmDmsBase
 
 Public Class frmNissanGrassrootsSetup
 

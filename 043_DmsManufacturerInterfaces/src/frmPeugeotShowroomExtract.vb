@@ -2,6 +2,7 @@ Imports System.IO
 Imports System.Xml
 Imports DorleVo
 Imports TalvoTia
+Imports frmDmsBase = TalvoTia.frmDmsBase
 Public Class frmPeugeotShowroomExtract
     Private _Maps() As String = {}
     Private _Typs() As String = {}

@@ -61,7 +61,7 @@ Public Class frmVWVehiclePriceImport
                 End If
 
 
-                sRecord &= sDataBuffer & AM
+                sRecord &= sDataBuffer & clsDmsData.AM
 
             Loop Until oError
 

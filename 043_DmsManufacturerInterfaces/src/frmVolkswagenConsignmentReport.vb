@@ -1,10 +1,11 @@
 Imports Navigator.Core.Common
 Imports TalvoTia
 Imports DorleVo
+Imports frmDmsBase = TalvoTia.frmDmsBase
 
 
 Public Class frmVolkswagenConsignmentReport
-    Inherits TalvoTia.frmDmsBase
+    Inherits frmDmsBase
 
     Private Sub frmVolkswagenConsignmentReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try

@@ -1,8 +1,9 @@
 Imports DorleVo
 Imports TalvoTia
+Imports frmDmsBase = TalvoTia.frmDmsBase
 
 Partial Public Class frmeGMDemoBook
-    Inherits TalvoTia.frmDmsBase
+    Inherits frmDmsBase
 
     Public Sub New(ByVal Enquiry As PrideRel.DynamicArray)
         MyBase.New()

@@ -30,8 +30,7 @@ namespace DevExpress.XtraGrid
 			Grid = new DataGridView
 			{
 				Dock = DockStyle.Fill, AllowUserToAddRows = false, AllowUserToDeleteRows = false, RowHeadersVisible = false,
-				SelectionMode = DataGridViewSelectionMode.FullRowSelect, MultiSelect = false, BackgroundColor = SystemColors.Window,
-				AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+				SelectionMode = DataGridViewSelectionMode.FullRowSelect, MultiSelect = false, BackgroundColor = SystemColors.Window
 			};
 			Controls.Add(Grid);
 			// The hosted grid covers the control: its mouse and drop events are the control's own.

@@ -362,6 +362,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		}
 		internal virtual bool EditableView => OptionsBehavior.Editable;
 		internal virtual bool ShowHeaders => true;
+		internal virtual bool AutoWidth => true;
 		internal virtual bool ShowIndicator => false;
 		internal virtual bool MultiSelect => OptionsSelection.MultiSelect;
 		bool applying;
@@ -386,12 +387,13 @@ namespace DevExpress.XtraGrid.Views.Base
 				dc.HeaderText = string.IsNullOrEmpty(c.Caption) ? c.FieldName : c.Caption;
 				dc.Name = string.IsNullOrEmpty(c.Name) ? c.FieldName : c.Name;
 				dc.Tag = c;
-				if (c.Width > 0) dc.FillWeight = c.Width;
+				if (c.Width > 0) { if (AutoWidth) dc.FillWeight = Math.Min(c.Width, 10000); else dc.Width = c.Width; }
 				dc.ReadOnly = !EditableView || !c.OptionsColumn.AllowEdit || pd == null || pd.IsReadOnly;
 				if (!string.IsNullOrEmpty(c.DisplayFormat.FormatString) && !c.DisplayFormat.FormatString.Contains("{")) dc.DefaultCellStyle.Format = c.DisplayFormat.FormatString;
 				if (c.Fixed == FixedStyle.Left) dc.Frozen = true;
 				g.Columns.Add(dc);
 			}
+			g.AutoSizeColumnsMode = AutoWidth ? DataGridViewAutoSizeColumnsMode.Fill : DataGridViewAutoSizeColumnsMode.None;
 			g.ReadOnly = !EditableView;
 			g.ColumnHeadersVisible = ShowHeaders;
 			g.RowHeadersVisible = ShowIndicator;

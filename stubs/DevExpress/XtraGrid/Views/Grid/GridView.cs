@@ -67,6 +67,7 @@ namespace DevExpress.XtraGrid.Views.Grid
 
 		internal override bool ShowHeaders => OptionsView.ShowColumnHeaders;
 		internal override bool ShowIndicator => OptionsView.ShowIndicator;
+		internal override bool AutoWidth => OptionsView.ColumnAutoWidth;
 		internal override void OnRowClicked(int rowHandle, GridColumn column, MouseEventArgs e, int clicks)
 		{
 			var h = new GridHitInfo { RowHandle = rowHandle, Column = column, HitTest = GridHitTest.RowCell, HitPoint = e.Location };
