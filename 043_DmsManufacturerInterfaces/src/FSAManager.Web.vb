@@ -67,8 +67,8 @@ Public Class FSA_Web
             _dms.CreateRecordOnly("vehicleid")
             _dms.CreateRecordOnly("vehicledets")
 
-            _dms.data("vehicleid", 1, , , ) = VehicleID
-            _dms.data("vehicleid", 2, , , ) = RegNumber
+            _dms.data("vehicleid", 1, , ) = VehicleID
+            _dms.data("vehicleid", 2, , ) = RegNumber
 
             _dms.record("vehicledets") = _dms.CallProg("WIN.FSA.GET.VEHICLE", _dms.record("vehicleid"))
 
@@ -100,7 +100,7 @@ Public Class FSA_Web
             _dms.CreateRecordOnly("stamp")
             _dms.CreateRecordOnly("result")
 
-            _dms.data("stamp", 1, , , ) = VehicleID
+            _dms.data("stamp", 1, , ) = VehicleID
 
             For Each _code As DictionaryEntry In Alerts
                 ' Field 1 holds the vehicle ID, so alerts fill fields 2 onward. Each field holds
@@ -108,14 +108,14 @@ Public Class FSA_Web
                 ' For example, two alerts fill fields 2 and 3. Hashtable order is not defined, so
                 ' the field order of alerts can vary.
                 _lCount += 1
-                _dms.data("stamp", _lCount, , , ) = _code.Key & clsDmsData.VM & _code.Value & clsDmsData.VM & IIf(Actioned, "1", "0")
+                _dms.data("stamp", _lCount, , ) = _code.Key & clsDmsData.VM & _code.Value & clsDmsData.VM & IIf(Actioned, "1", "0")
             Next
 
             _dms.record("result") = _dms.CallProg("WIN.FSA.STAMP.VEHICLE", _dms.record("stamp"))
 
             ' Succeeds only when the first field of the reply is exactly "1". Any other reply, or
             ' an exception, returns False.
-            _result = (_dms.data("result", 1, , , ) = "1")
+            _result = (_dms.data("result", 1, , ) = "1")
 
         Catch ex As Exception
             _lastError = ex.Message
@@ -152,8 +152,8 @@ Public Class FSA_Web
             _dms.CreateRecordOnly("vehicleid")
             _dms.CreateRecordOnly("vehicledets")
 
-            _dms.data("vehicleid", 1, , , ) = VehicleID
-            _dms.data("vehicleid", 2, , , ) = RegNumber
+            _dms.data("vehicleid", 1, , ) = VehicleID
+            _dms.data("vehicleid", 2, , ) = RegNumber
 
             _dms.record("vehicledets") = _dms.CallProg("WIN.FSA.GET.VEHICLE", _dms.record("vehicleid"))
 
@@ -172,7 +172,7 @@ Public Class FSA_Web
                     _dms.CreateRecordOnly("fsarequest")
                     _dms.CreateRecordOnly("fsaresponse")
 
-                    _dms.data("fsarequest", 1, , , ) = _vin
+                    _dms.data("fsarequest", 1, , ) = _vin
 
                     _dms.record("fsaresponse") = _dms.CallProg("WIN.FORD.FSA.CALL", _dms.record("fsarequest"))
 

@@ -139,7 +139,7 @@ Public Class NavigatorFga
         ByVal PriceCurr As String _
         ) As DmsAdf.Vehicle
         Try
-            Dim Veh As New Vehicle
+            Dim Veh As New DmsAdf.Vehicle
             Dim cc As New Colorcombination
             With Veh
                 .interest = Interest
@@ -179,8 +179,8 @@ Public Class NavigatorFga
             Dim AddressA() As String = AddressData.Split(VM)
             Dim AddressASize As Integer = AddressA.Length
             Dim Addr As New DmsAdf.Address
-            Dim St1 As New Street, _
-            St2 As New Street
+            Dim St1 As New DmsAdf.Street, _
+            St2 As New DmsAdf.Street
             St1.line = "1" : St1.Value = AddressA(0)
             St2.line = "2" : St2.Value = AddressA(1)
             Addr.street = {St1, St2}
@@ -305,7 +305,7 @@ Public Class NavigatorFga
     ''' TypeId is the enum's number as text, except UserMergedEnquiry, which is sent as "9" like
     ''' LeadMerged. A value outside the enum gets an empty TypeId.
     ''' </summary>
-    Public Function MakeFgaActivity(ByVal LeadId As String, ByVal Type As ActivityType, ByVal Details As String, ByVal Salesman As String, ByVal VendorDispCode As String, ByVal AssociatedLeadId As String) As Activity
+    Public Function MakeFgaActivity(ByVal LeadId As String, ByVal Type As ActivityType, ByVal Details As String, ByVal Salesman As String, ByVal VendorDispCode As String, ByVal AssociatedLeadId As String) As DmsAdf.Activity
         Dim ActivityTypeId As String = String.Empty
         Select Case Type
             Case ActivityType.AppointmentMade
@@ -363,7 +363,7 @@ Public Class NavigatorFga
             Case Else
                 ActivityTypeId = ""
         End Select
-        Dim ac As New Activity(LeadId)
+        Dim ac As New DmsAdf.Activity(LeadId)
         With ac
             ' If an assignment throws, the error is swallowed and the activity is returned with
             ' the fields set up to that point.
@@ -659,12 +659,12 @@ Public Class NavigatorFga
         End Try
     End Function
 
-    Public Function SendUpdate(ByVal UpdatesList() As Update) As DispositionResult
+    Public Function SendUpdate(ByVal UpdatesList() As DmsAdf.Update) As DispositionResult
         Dim msg As New DispositionMessage With {.LeadUpdates = UpdatesList, .CrmID = Me._crmId, .SecurityCode = Me._crmCode}
         Return Me.SendDisposition(msg)
     End Function
 
-    Public Function SendActivity(ByVal ActivityList() As Activity) As DispositionResult
+    Public Function SendActivity(ByVal ActivityList() As DmsAdf.Activity) As DispositionResult
         Dim msg As New DispositionMessage With {.Activities = ActivityList, .CrmID = Me._crmId, .SecurityCode = Me._crmCode}
         Return Me.SendDisposition(msg)
     End Function

@@ -30,14 +30,14 @@ Public Class frmFordLabourCodes
         Dim response As String
 
         Try
-            record("Response") = CallProg("WIN.FORD.LABOUR.GET", record("Request"))
+            dms.record("Response") = dms.CallProg("WIN.FORD.LABOUR.GET", dms.record("Request"))
 
-            response = data("Response", 1)
+            response = dms.data("Response", 1)
 
             ' A status of "0" means the lookup failed. Field 2 then holds the error text, and the
             ' add buttons are left as they were.
             If response = "0" Then
-                clsDmsData.DmsMsgbox("Error: " & data("Response", 2), MsgBoxStyle.Exclamation, "Ford Labour codes")
+                clsDmsData.DmsMsgbox("Error: " & dms.data("Response", 2), MsgBoxStyle.Exclamation, "Ford Labour codes")
                 Exit Sub
             End If
 
@@ -53,15 +53,15 @@ Public Class frmFordLabourCodes
 
     Private Sub btnAddJob_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddJob.Click
 
-        RaiseEvent AddJob(data("Response", 3), datamr2("Response", 4), data("Response", 2))
+        RaiseEvent AddJob(dms.data("Response", 3), dms.datamr2("Response", 4), dms.data("Response", 2))
 
     End Sub
 
     Private Sub frmFordLabourCodes_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Both records must exist before Submit reads Request and overwrites Response.
-            CreateRecordOnly("Request")
-            CreateRecordOnly("Response")
+            dms.CreateRecordOnly("Request")
+            dms.CreateRecordOnly("Response")
 
             btnAddJob.Enabled = False
             btnAddJob2.Enabled = False
@@ -74,6 +74,6 @@ Public Class frmFordLabourCodes
     Private Sub DmsButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddJob2.Click
         ' Unlike btnAddJob, this passes the code typed into the request rather than the returned
         ' one.
-        RaiseEvent AddJob(data("Request", 1), datamr2("Response", 4), data("Response", 2))
+        RaiseEvent AddJob(dms.data("Request", 1), dms.datamr2("Response", 4), dms.data("Response", 2))
     End Sub
 End Class

@@ -18,7 +18,7 @@ Public Class frmGarsatroAddUser
 
         Try
 
-            dms.createrecord("GarsatroLogin", "PARAMETERS", "GARSATRO.LOGIN." & frmDmsBase.dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.Update)
+            dms.createrecord("GarsatroLogin", "PARAMETERS", "GARSATRO.LOGIN." & TalvoTia.frmDmsBase.dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.Update)
 
             ' A blank field 3 in the branch login record means the link is not set up, so the
             ' dialog closes with Cancel.

@@ -1,5 +1,6 @@
 Imports DorleVo
 Imports System.Net.Sockets
+Imports frmDmsBase = TalvoTia.frmDmsBase
 
 ''' <summary>
 ''' Test form that sends the text in the left box to the host in the branch's manufacturer parameter

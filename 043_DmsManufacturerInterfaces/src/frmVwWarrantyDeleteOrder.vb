@@ -17,10 +17,10 @@ Public Class frmVwWarrantyDeleteOrder
             dms.CreateRecordOnly("Result")
             dms.record("Result") = dms.CallProg("VW.FISH.CLAIMPROCESSING.DELETEORDER", dms.record("Claim"))
             If dms.data("Result", 1, 0, 0) = "1" Then   ' 1=successful, any other return code = error
-                DmsMsgbox("Claim queued to be deleted.", MsgBoxStyle.Information, "Delete Saga-2 Claim")
+                clsDmsData.DmsMsgbox("Claim queued to be deleted.", MsgBoxStyle.Information, "Delete Saga-2 Claim")
             Else
                 ' Field 2 of Result holds the error text to show.
-                DmsMsgbox("Error: " & dms.data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Delete Saga-2 Claim")
+                clsDmsData.DmsMsgbox("Error: " & dms.data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Delete Saga-2 Claim")
             End If
         Catch ex As Exception
             ' Exceptions are only logged, and the user sees no message.

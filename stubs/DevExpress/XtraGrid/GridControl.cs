@@ -15,8 +15,6 @@ namespace DevExpress.XtraGrid
 	public class GridControl : UserControl, ISupportInitialize, DevExpress.XtraPrinting.IPrintable
 	{
 		public const int InvalidRowHandle = -2147483648;
-		public const int NewItemRowHandle = -2147483647;
-		public const int AutoFilterRowHandle = -2147483646;
 
 		internal readonly DataGridView Grid;
 		internal readonly BindingSource Binding = new BindingSource();
@@ -83,11 +81,7 @@ namespace DevExpress.XtraGrid
 		public void RefreshDataSource() { Binding.ResetBindings(false); ApplyView(); }
 		public void ForceInitialize() { Rebind(); }
 		public BaseView GetViewAt(Point pt) => mainView;
-		public void ShowPrintPreview() { }
 		public void Print() { }
-		public void ExportToXlsx(string filePath) { ExportToCsv(filePath); }
-		public void ExportToXls(string filePath) { ExportToCsv(filePath); }
-		public void ExportToCsv(string filePath) { (mainView as ColumnView)?.ExportCsv(filePath, ","); }
 
 		internal void Rebind()
 		{
@@ -138,13 +132,6 @@ namespace DevExpress.XtraGrid
 	public class NavigatorButton { public int ImageIndex { get; set; } = -1; public bool Visible { get; set; } = true; public bool Enabled { get; set; } = true; public string Hint { get; set; } }
 	public class NavigatorButtons
 	{
-		public NavigatorButton Append { get; } = new NavigatorButton();
-		public NavigatorButton Remove { get; } = new NavigatorButton();
-		public NavigatorButton Edit { get; } = new NavigatorButton();
-		public NavigatorButton EndEdit { get; } = new NavigatorButton();
-		public NavigatorButton CancelEdit { get; } = new NavigatorButton();
-		public NavigatorButton First { get; } = new NavigatorButton();
-		public NavigatorButton Last { get; } = new NavigatorButton();
 		public NavigatorButton Next { get; } = new NavigatorButton();
 		public NavigatorButton Prev { get; } = new NavigatorButton();
 		public NavigatorButton NextPage { get; } = new NavigatorButton();

@@ -20,7 +20,6 @@ namespace DevExpress.XtraPrinting
 	public class CsvExportOptions : ExportOptionsBase
 	{
 		public bool QuoteStringsWithSeparators { get; set; }
-		public string Separator { get; set; } = ",";
 	}
 	public class ImageExportOptions : ExportOptionsBase
 	{

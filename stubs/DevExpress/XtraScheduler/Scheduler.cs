@@ -34,7 +34,6 @@ namespace DevExpress.XtraScheduler
 		public DateTime Start { get; set; }
 		public DateTime End { get; set; }
 		public TimeSpan Duration { get => End - Start; set => End = Start + value; }
-		public bool AllDay { get; set; }
 		public bool Contains(DateTime date) => date >= Start && date < End;
 	}
 	public class WorkTimeInterval
@@ -61,7 +60,6 @@ namespace DevExpress.XtraScheduler
 		public string Subject { get; set; } = "";
 		public string Description { get; set; } = "";
 		public string Location { get; set; } = "";
-		public bool AllDay { get; set; }
 		public object LabelKey { get; set; } = 0;
 		public object StatusKey { get; set; } = 0;
 		public object ResourceId { get; set; }
@@ -301,7 +299,6 @@ namespace DevExpress.XtraScheduler
 		public SchedulerNavigationButtonOptions NavigationButtons { get; } = new SchedulerNavigationButtonOptions();
 	}
 	public class SchedulerNavigationButtonOptions { public NavigationButtonVisibility Visibility { get; set; } }
-	public class SchedulerOptionsBehavior { public DragDropMode DragDropMode { get; set; } }
 	public class SchedulerOptionsDragDrop { public DragDropMode DragDropMode { get; set; } }
 	public class SchedulerOptionsRangeControl
 	{
@@ -349,7 +346,6 @@ namespace DevExpress.XtraScheduler
 		public SchedulerGroupType GroupType { get; set; }
 		public SchedulerOptionsCustomization OptionsCustomization { get; } = new SchedulerOptionsCustomization();
 		public SchedulerOptionsView OptionsView { get; } = new SchedulerOptionsView();
-		public SchedulerOptionsBehavior OptionsBehavior { get; } = new SchedulerOptionsBehavior();
 		public SchedulerOptionsDragDrop OptionsDragDrop { get; } = new SchedulerOptionsDragDrop();
 		public SchedulerOptionsRangeControl OptionsRangeControl { get; } = new SchedulerOptionsRangeControl();
 		public DateNavigationBar DateNavigationBar { get; } = new DateNavigationBar();
@@ -381,7 +377,6 @@ namespace DevExpress.XtraScheduler
 		public void GoToDate(DateTime date, SchedulerViewType viewType) { this.viewType = viewType; Start = date; }
 		public void RefreshData() { RefreshList(); }
 		public void ShowPrintOptionsForm() { }
-		public void ShowPrintPreview() { }
 		public void ShowGotoDateForm()
 		{
 			using (var f = new Form { Text = "Go To Date", StartPosition = FormStartPosition.CenterParent, ClientSize = new Size(240, 80), FormBorderStyle = FormBorderStyle.FixedDialog })

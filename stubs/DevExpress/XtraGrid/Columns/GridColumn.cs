@@ -38,7 +38,6 @@ namespace DevExpress.XtraGrid.Columns
 		public ColumnView View => Owner;
 		public RepositoryItem ColumnEdit { get; set; }
 		public FormatInfo DisplayFormat { get; } = new FormatInfo();
-		public FormatInfo GroupFormat { get; } = new FormatInfo();
 		public AppearanceObject AppearanceCell { get; } = new AppearanceObject();
 		public AppearanceObject AppearanceHeader { get; } = new AppearanceObject();
 		public OptionsColumn OptionsColumn { get; } = new OptionsColumn();
@@ -57,7 +56,6 @@ namespace DevExpress.XtraGrid.Columns
 		public void Resize(int newWidth) { Width = newWidth; }
 		public FixedStyle Fixed { get; set; }
 		public DevExpress.Data.UnboundColumnType UnboundType { get; set; }
-		public string UnboundExpression { get; set; }
 		public string ToolTip { get; set; }
 		public object Tag { get; set; }
 		public GridColumnSummaryItemCollection Summary { get; } = new GridColumnSummaryItemCollection();

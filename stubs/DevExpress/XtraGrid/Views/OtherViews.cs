@@ -14,7 +14,6 @@ namespace DevExpress.XtraGrid.Views.Card
 		public CardView(GridControl ownerGrid) { GridControl = ownerGrid; }
 		public GridViewAppearances Appearance { get; } = new GridViewAppearances();
 		public CardOptionsView OptionsView { get; } = new CardOptionsView();
-		public string CardCaptionFormat { get; set; }
 		public ScrollVisibility VertScrollVisibility { get; set; }
 	}
 	public class CardOptionsView
@@ -39,7 +38,6 @@ namespace DevExpress.XtraGrid.Views.Layout
 		public LayoutViewOptionsItemText OptionsItemText { get; } = new LayoutViewOptionsItemText();
 		public LayoutViewCard TemplateCard { get; set; }
 		public Size CardMinSize { get; set; }
-		public string CardCaptionFormat { get; set; }
 		public System.Collections.Generic.List<DevExpress.XtraLayout.BaseLayoutItem> HiddenItems { get; } = new System.Collections.Generic.List<DevExpress.XtraLayout.BaseLayoutItem>();
 	}
 	public class LayoutViewField : DevExpress.XtraLayout.LayoutControlItem

@@ -30,12 +30,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		public void Invalidate() { grid?.Grid.Invalidate(); }
 		public void Focus() { grid?.Grid.Focus(); }
 		public virtual object DataSource => grid?.Binding.List;
-		public void SaveLayoutToXml(string xmlFile) { }
-		public void RestoreLayoutFromXml(string xmlFile) { }
-		public void ShowPrintPreview() { }
 		public void Print() { }
-		public void ExportToXlsx(string filePath) { (this as ColumnView)?.ExportCsv(filePath, ","); }
-		public void ExportToXls(string filePath) { (this as ColumnView)?.ExportCsv(filePath, ","); }
 
 		public event EventHandler Click;
 		public event EventHandler DoubleClick;
@@ -127,17 +122,8 @@ namespace DevExpress.XtraGrid.Views.Base
 		public int GetFocusedDataSourceRowIndex() => FocusedRowHandle < 0 ? -1 : FocusedRowHandle;
 		public void MoveFirst() { FocusedRowHandle = 0; }
 		public void MoveNext() { FocusedRowHandle = FocusedRowHandle + 1; }
-		public void MakeRowVisible(int rowHandle) { MakeRowVisible(rowHandle, false); }
-		public void MakeRowVisible(int rowHandle, bool invalidate) { if (grid != null && rowHandle >= 0 && rowHandle < grid.Grid.Rows.Count && !grid.Grid.Rows[rowHandle].Displayed && grid.Grid.IsHandleCreated) grid.Grid.FirstDisplayedScrollingRowIndex = rowHandle; }
 		public void RefreshRow(int rowHandle) { if (grid != null && rowHandle >= 0 && rowHandle < grid.Grid.Rows.Count) grid.Grid.InvalidateRow(rowHandle); }
 		public void DeleteRow(int rowHandle) { if (IsValidRowHandle(rowHandle)) B.RemoveAt(rowHandle); }
-		public int LocateByValue(string fieldName, object value) => LocateByValue(0, FindColumn(fieldName), value);
-		public int LocateByValue(int startRowHandle, GridColumn column, object value)
-		{
-			for (int i = Math.Max(0, startRowHandle); i < RowCount; i++) if (Equals(Normalize(GetRowCellValue(i, column)), Normalize(value))) return i;
-			return GridControl.InvalidRowHandle;
-		}
-		static object Normalize(object v) => v is IConvertible && !(v is string) && !(v is DateTime) && !(v is bool) && !(v is char) ? (object)Convert.ToDecimal(v) : v;
 
 		// ---- cells ----
 		GridColumn FindColumn(string fieldName) => Columns.ColumnByFieldName(fieldName) ?? new GridColumn { FieldName = fieldName };
@@ -150,7 +136,7 @@ namespace DevExpress.XtraGrid.Views.Base
 			if (row == null || column == null) return null;
 			var pd = Property(column.FieldName);
 			if (pd != null) return pd.GetValue(row);
-			if (column.UnboundType != DevExpress.Data.UnboundColumnType.Bound || !string.IsNullOrEmpty(column.UnboundExpression)) return GetUnbound(row, rowHandle, column);
+			if (column.UnboundType != DevExpress.Data.UnboundColumnType.Bound) return GetUnbound(row, rowHandle, column);
 			return null;
 		}
 		object GetUnbound(object row, int rowHandle, GridColumn column)
@@ -176,8 +162,6 @@ namespace DevExpress.XtraGrid.Views.Base
 			}
 			return text;
 		}
-		public string GetFocusedRowCellDisplayText(string fieldName) => GetRowCellDisplayText(FocusedRowHandle, fieldName);
-		public string GetFocusedRowCellDisplayText(GridColumn column) => GetRowCellDisplayText(FocusedRowHandle, column);
 		public string GetFocusedDisplayText() => FocusedColumn == null ? "" : GetRowCellDisplayText(FocusedRowHandle, FocusedColumn);
 		public void SetRowCellValue(int rowHandle, string fieldName, object value) { SetRowCellValue(rowHandle, FindColumn(fieldName), value); }
 		public void SetRowCellValue(int rowHandle, GridColumn column, object value)
@@ -195,8 +179,6 @@ namespace DevExpress.XtraGrid.Views.Base
 			RefreshRow(rowHandle);
 			CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(rowHandle, column, value));
 		}
-		public void SetFocusedRowCellValue(string fieldName, object value) { SetRowCellValue(FocusedRowHandle, fieldName, value); }
-		public void SetFocusedRowCellValue(GridColumn column, object value) { SetRowCellValue(FocusedRowHandle, column, value); }
 
 		// ---- selection ----
 		public int SelectedRowsCount => GetSelectedRows().Length;
@@ -399,6 +381,58 @@ namespace DevExpress.XtraGrid.Views.Base
 			g.RowHeadersVisible = ShowIndicator;
 			g.MultiSelect = MultiSelect;
 			ApplyFilter();
+		}
+
+		/// <summary>Keeps the columns' field, caption, width and place in a small XML file.</summary>
+		public void SaveLayoutToXml(string xmlFile)
+		{
+			using (var w = System.Xml.XmlWriter.Create(xmlFile, new System.Xml.XmlWriterSettings { Indent = true }))
+			{
+				w.WriteStartElement("Layout");
+				foreach (var c in Columns)
+				{
+					w.WriteStartElement("Column");
+					w.WriteAttributeString("FieldName", c.FieldName); w.WriteAttributeString("Caption", c.Caption ?? "");
+					w.WriteAttributeString("Width", c.Width.ToString()); w.WriteAttributeString("VisibleIndex", c.VisibleIndex.ToString());
+					w.WriteEndElement();
+				}
+				w.WriteEndElement();
+			}
+		}
+		public void RestoreLayoutFromXml(string xmlFile)
+		{
+			var doc = new System.Xml.XmlDocument();
+			doc.Load(xmlFile);
+			foreach (System.Xml.XmlElement e in doc.DocumentElement.ChildNodes)
+			{
+				var c = Columns.ColumnByFieldName(e.GetAttribute("FieldName")) ?? Columns.AddField(e.GetAttribute("FieldName"));
+				c.Caption = e.GetAttribute("Caption");
+				c.Width = int.Parse(e.GetAttribute("Width"));
+				c.VisibleIndex = int.Parse(e.GetAttribute("VisibleIndex"));
+			}
+		}
+		/// <summary>Writes the visible columns and rows as a one-sheet Office Open XML workbook (text cells).</summary>
+		public void ExportToXlsx(string filePath)
+		{
+			var cols = VisibleColumns.ToList();
+			var rows = new List<IEnumerable<string>> { cols.Select(c => c.GetCaption()) };
+			for (int i = 0; i < RowCount; i++) { int r = i; rows.Add(cols.Select(c => GetRowCellDisplayText(r, c))); }
+			string X(string s) => System.Security.SecurityElement.Escape(s ?? "");
+			var sheet = new System.Text.StringBuilder("<?xml version=\"1.0\" encoding=\"UTF-8\"?><worksheet xmlns=\"http://schemas.openxmlformats.org/spreadsheetml/2006/main\"><sheetData>");
+			foreach (var r in rows) sheet.Append("<row>").Append(string.Concat(r.Select(v => "<c t=\"inlineStr\"><is><t>" + X(v) + "</t></is></c>"))).Append("</row>");
+			sheet.Append("</sheetData></worksheet>");
+			var parts = new Dictionary<string, string>
+			{
+				["[Content_Types].xml"] = "<?xml version=\"1.0\" encoding=\"UTF-8\"?><Types xmlns=\"http://schemas.openxmlformats.org/package/2006/content-types\"><Default Extension=\"rels\" ContentType=\"application/vnd.openxmlformats-package.relationships+xml\"/><Default Extension=\"xml\" ContentType=\"application/xml\"/><Override PartName=\"/xl/workbook.xml\" ContentType=\"application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml\"/><Override PartName=\"/xl/worksheets/sheet1.xml\" ContentType=\"application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml\"/></Types>",
+				["_rels/.rels"] = "<?xml version=\"1.0\" encoding=\"UTF-8\"?><Relationships xmlns=\"http://schemas.openxmlformats.org/package/2006/relationships\"><Relationship Id=\"rId1\" Type=\"http://schemas.openxmlformats.org/officeDocument/2006/relationships/officeDocument\" Target=\"xl/workbook.xml\"/></Relationships>",
+				["xl/workbook.xml"] = "<?xml version=\"1.0\" encoding=\"UTF-8\"?><workbook xmlns=\"http://schemas.openxmlformats.org/spreadsheetml/2006/main\" xmlns:r=\"http://schemas.openxmlformats.org/officeDocument/2006/relationships\"><sheets><sheet name=\"Sheet1\" sheetId=\"1\" r:id=\"rId1\"/></sheets></workbook>",
+				["xl/_rels/workbook.xml.rels"] = "<?xml version=\"1.0\" encoding=\"UTF-8\"?><Relationships xmlns=\"http://schemas.openxmlformats.org/package/2006/relationships\"><Relationship Id=\"rId1\" Type=\"http://schemas.openxmlformats.org/officeDocument/2006/relationships/worksheet\" Target=\"worksheets/sheet1.xml\"/></Relationships>",
+				["xl/worksheets/sheet1.xml"] = sheet.ToString()
+			};
+			using (var fs = File.Create(filePath))
+			using (var zip = new System.IO.Compression.ZipArchive(fs, System.IO.Compression.ZipArchiveMode.Create))
+				foreach (var p in parts)
+					using (var w = new StreamWriter(zip.CreateEntry(p.Key).Open())) w.Write(p.Value);
 		}
 
 		internal void ExportCsv(string filePath, string separator)

@@ -23,7 +23,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public ScrollVisibility VertScrollVisibility { get; set; }
 		public ScrollVisibility HorzScrollVisibility { get; set; }
 		public int GroupCount { get; set; }
-		public string GroupFormat { get; set; }
 		public int RowHeight { get; set; }
 		public int FooterPanelHeight { get; set; }
 		public GridColumn PreviewColumn => null;
@@ -33,15 +32,10 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public void UpdateTotalSummary() { }
 		public void BeginSort() { BeginUpdate(); }
 		public void EndSort() { EndUpdate(); }
-		public void ExportToCsv(string filePath, DevExpress.XtraPrinting.CsvExportOptions options) { ExportCsv(filePath, options?.Separator ?? ","); }
+		public void ExportToCsv(string filePath, DevExpress.XtraPrinting.CsvExportOptions options) { ExportCsv(filePath, ","); }
 		public void ExportToCsv(string filePath) { ExportCsv(filePath, ","); }
 		public void BestFitColumns() { GridControl?.Grid.AutoResizeColumns(); }
 		public void BestFitColumns(bool applyAutoWidth) { BestFitColumns(); }
-		public void CopyToClipboard()
-		{
-			var g = GridControl?.Grid;
-			if (g != null && g.GetCellCount(DataGridViewElementStates.Selected) > 0) Clipboard.SetDataObject(g.GetClipboardContent());
-		}
 		public GridHitInfo CalcHitInfo(Point pt)
 		{
 			var hi = new GridHitInfo { HitPoint = pt };
@@ -65,7 +59,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public event RowObjectCustomDrawEventHandler CustomDrawRowPreview;
 		public event CustomRowCellEditEventHandler CustomRowCellEdit;
 
-		internal override bool ShowHeaders => OptionsView.ShowColumnHeaders;
 		internal override bool ShowIndicator => OptionsView.ShowIndicator;
 		internal override bool AutoWidth => OptionsView.ColumnAutoWidth;
 		internal override void OnRowClicked(int rowHandle, GridColumn column, MouseEventArgs e, int clicks)
@@ -112,13 +105,11 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public AppearanceObject HorzLine { get; } = new AppearanceObject();
 		public AppearanceObject HotTrackedRow { get; } = new AppearanceObject();
 		public AppearanceObject Lines { get; } = new AppearanceObject();
-		public AppearanceObject ColumnFilterButton { get; } = new AppearanceObject();
 	}
 
 	public class GridOptionsView
 	{
 		public bool ShowGroupPanel { get; set; } = true;
-		public bool ShowColumnHeaders { get; set; } = true;
 		public bool ShowIndicator { get; set; } = true;
 		public bool ShowFooter { get; set; }
 		public bool ShowAutoFilterRow { get; set; }
@@ -173,7 +164,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public RowStyleEventArgs(int rowHandle) { RowHandle = rowHandle; }
 		public int RowHandle { get; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
-		public GridRowCellState State { get; set; }
 	}
 	public delegate void RowStyleEventHandler(object sender, RowStyleEventArgs e);
 	public class RowCellStyleEventArgs : EventArgs
@@ -183,10 +173,8 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public GridColumn Column { get; }
 		public AppearanceObject Appearance { get; }
 		public object CellValue { get; }
-		public GridRowCellState State { get; set; }
 	}
 	public delegate void RowCellStyleEventHandler(object sender, RowCellStyleEventArgs e);
-	[Flags] public enum GridRowCellState { Default = 0, Dirty = 1, Focused = 2, Selected = 4, FocusedCell = 8, GridFocused = 16, FocusedAndGridFocused = 18, Hot = 32, Even = 64, Odd = 128 }
 	public class CustomRowCellEditEventArgs : EventArgs
 	{
 		public CustomRowCellEditEventArgs(int rowHandle, GridColumn column, DevExpress.XtraEditors.Repository.RepositoryItem repositoryItem) { RowHandle = rowHandle; Column = column; RepositoryItem = repositoryItem; }

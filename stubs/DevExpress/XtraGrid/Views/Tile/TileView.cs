@@ -121,7 +121,7 @@ namespace DevExpress.XtraGrid.Views.Tile
 		public bool RandomShow { get; set; }
 	}
 	public class TileViewOptionsDragDrop { public bool AllowDrag { get; set; } }
-	public class OptionsColumnLayout { public bool RemoveOldColumns { get; set; } = true; public bool StoreAllOptions { get; set; } }
+	public class OptionsColumnLayout { public bool RemoveOldColumns { get; set; } = true; }
 	public class OptionsLayoutGrid { public OptionsColumnLayout Columns { get; } = new OptionsColumnLayout(); }
 	public class TileViewColumns
 	{
