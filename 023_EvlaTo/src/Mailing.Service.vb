@@ -92,8 +92,9 @@ Partial Public Class Mailing
     ''' <summary>
     ''' Worker of ProcessMailAsync: sends the mailing for processing (ProcessMailing) with the
     ''' settings ProcessMailAsync stored, waits until DocMail reports it processed or submitted
-    ''' (GetStatus, once a second), saves the first page's proof image to the proof file when one
-    ''' was asked for, and raises ProcessMailAsync_Completed; on any failure Process_Error.
+    ''' (GetStatus, once a second; a reply without a status ends it as an error), saves the first
+    ''' page's proof image to the proof file when one was asked for, and raises
+    ''' ProcessMailAsync_Completed; on any failure Process_Error.
     ''' </summary>
     Private Sub ProcessMail()
         Const _errorInProcessing As String = "Error in processing"
@@ -112,8 +113,8 @@ Partial Public Class Mailing
             Do
                 Dim sStatus As String = CStr(ResultHashTable(oDocMail.GetStatus(_docMailUserName, _docMailPassword, _mailGUID, _RETURNMSGFORMAT))("Status"))
                 RaiseEvent Process_Message(sStatus, Now)
-                If sStatus = _errorInProcessing Then
-                    _lastError = sStatus
+                If String.IsNullOrEmpty(sStatus) OrElse sStatus = _errorInProcessing Then
+                    _lastError = If(String.IsNullOrEmpty(sStatus), "No status from DocMail", sStatus)
                     RaiseEvent Process_Error(_lastError)
                     Exit Sub
                 End If

@@ -438,6 +438,8 @@ Public Class DmsRemotes
         Dim serverUri As String = String.Empty
         Dim defaultAddress As String
         defaultAddress = String.Format(".remote-host.example/DmsNavigator.NavigatorWebService.svc/{0}", method)
+        ' An address in the client's settings (My.Settings.DmsServerAddress) takes the place of the host built below.
+        If My.Settings.DmsServerAddress <> "" Then Return New Uri(New Uri(My.Settings.DmsServerAddress), defaultAddress.Substring(defaultAddress.IndexOf("/"c) + 1))
 
         ' If Settings is Nothing, the null-conditional test yields Nothing, the If fails and the
         ' staging host is used.

@@ -26,6 +26,20 @@ Partial Public Class DmsXtraTextEdit
         EmailAddress
         Text_Title
         Percentage
+        ' Other names the designer files use for these values (aliases).
+        Currency_Type = Currency
+        Date_Type = Text
+        [Decimal] = Text
+        Int = Numeric
+        Normal = Text
+        Num = Numeric
+        Number = Numeric
+        Numeric_Type = Numeric
+        Signed_Integer = Numeric
+        TextString = Text
+        Txt = Text
+        Unsigned_Integer = Numeric
+        Year = Text
     End Enum
     Public Event DmsUpdated()
 

@@ -36,6 +36,11 @@ Public Class DmsTextBoxMultilineTablet
         MobileNumber
         EmailAddress
         Text_Title
+        ' Other names the designer files use for these values (aliases).
+        Alphanumeric = Text
+        Full = Text
+        Standard = Text
+        TextOrNumber = Numeric
     End Enum
 
     Dim m_SolrifenRecordName As String

@@ -15,6 +15,18 @@ Public Class DmsTextBoxTablet
         MobileNumber = 13
         EmailAddress = 14
         Text_Title = 15
+        ' Other names the designer files use for these values (aliases).
+        Alphanumeric = Text
+        DateString = Text
+        FreeFormat = Text
+        None = Text
+        Number = Numeric
+        Percentage = Text
+        Reg = Text
+        [String] = Text
+        StringType = Text
+        TimeType = Time
+        UnsignedReal = Text
     End Enum
 
     Private m_SolrifenRecordName As String

@@ -17,7 +17,7 @@ Public Class AutoTraderLeads : Implements IDisposable
 
 
         Dim client As New QmJwtTokenRepository
-        _aTLeadAPI = New LeadManagementApi(client, "https://api-sandbox.autotrader.co.uk/")
+        _aTLeadAPI = New LeadManagementApi(client, My.Settings.AutoTraderLeadsApiUrl)
 
     End Sub
 

@@ -14,8 +14,8 @@ Public Class FrmAutoTraderStockManagementSettings
     Private Sub ReadSettings()
         ' One settings record holds every branch, while the advert text record is keyed by branch
         ' number.
-        dms.CreateRecord("atSettings", "PARAMETERS", "AUTOTRADER.STOCK.MANAGEMENT.API.SETTINGS", DorleVo.clsDmsData.ReadAction.EraseRecord)
-        dms.CreateRecord("atmessage", "PARAMETERS", "AUTOTRADER.DESCRIPTION2." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.EraseRecord)
+        dms.CreateRecord("atSettings", "PARAMETERS", "AUTOTRADER.STOCK.MANAGEMENT.API.SETTINGS", clsDmsData.ReadAction.EraseRecord)
+        dms.CreateRecord("atmessage", "PARAMETERS", "AUTOTRADER.DESCRIPTION2." & dmsuser.BranchNo, clsDmsData.ReadAction.EraseRecord)
 
     End Sub
 

@@ -140,7 +140,7 @@ Public Class NavigatorFga
         ) As DmsAdf.Vehicle
         Try
             Dim Veh As New DmsAdf.Vehicle
-            Dim cc As New Colorcombination
+            Dim cc As New DmsAdf.Colorcombination
             With Veh
                 .interest = Interest
                 .status = Status

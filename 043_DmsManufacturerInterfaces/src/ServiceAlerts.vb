@@ -211,7 +211,7 @@ Public Class ServiceAlerts
                 Try
                     _dms.PleaseWait("Checking Hyundai Alerts")
 
-                    Dim request As WebRequest = WebRequest.Create("https://www.hyundaiace.co.uk/recall/recall-vehicle-api/?vin_reg=" + RegNumber)
+                    Dim request As WebRequest = WebRequest.Create(My.Settings.HyundaiRecallApiUrl + RegNumber)
 
                     ' Encode username and password
                     encoded = System.Convert.ToBase64String(System.Text.Encoding.GetEncoding("ISO-8859-1").GetBytes(username + ":" + password))

@@ -10,7 +10,7 @@ Public Class frmGarsatroAttachUser
         Try
 
             'Are we using e-GoodManners?
-            dms.createrecord("GarsatroLogin", "PARAMETERS", "GARSATRO.LOGIN." & frmDmsBase.dmsuser.BranchNo, ReadAction.None)
+            dms.createrecord("GarsatroLogin", "PARAMETERS", "GARSATRO.LOGIN." & TalvoTia.frmDmsBase.dmsuser.BranchNo, ReadAction.None)
 
             ' Field 3 of this branch's GARSATRO.LOGIN parameter record picks the service: "1" full, "2"
             ' hub; any other value, including blank, warns and cancels.

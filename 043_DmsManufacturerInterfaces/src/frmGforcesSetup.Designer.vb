@@ -182,7 +182,7 @@ Partial Class frmGforcesSetup
         'WebService1
         '
         Me.WebService1.Credentials = Nothing
-        Me.WebService1.Url = "http://www.simplylookupadmin.co.uk/WebService.asmx"
+        Me.WebService1.Url = Global.DmsManufacturerInterfaces.My.MySettings.Default.DmsManufacturerInterfaces_SimplyPostCode_WebService
         Me.WebService1.UseDefaultCredentials = False
         '
         'btnSave

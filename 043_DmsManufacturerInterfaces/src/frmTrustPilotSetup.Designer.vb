@@ -325,7 +325,7 @@ Partial Class frmTrustPilotSetup
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.IconOptions.Icon = CType(resources.GetObject("frmTrustPilotSetup.IconOptions.Icon"), System.Drawing.Icon)
         Me.Name = "frmTrustPilotSetup"
-        Me.Ribbon = Nothing
+        'Me.Ribbon = Nothing
         Me.Text = "Trust Pilot Setup"
         Me.Controls.SetChildIndex(Me.StatusBar1, 0)
         Me.Controls.SetChildIndex(Me.DmsLabel1, 0)

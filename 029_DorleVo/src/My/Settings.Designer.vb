@@ -94,6 +94,19 @@ Namespace My
                 Return CType(Me("DorleVo_SimplyPostCode_WebService"),String)
             End Get
         End Property
+        
+        '''<summary>Address of the DMS web service (e.g. http://127.0.0.1:8080/); empty = the address DmsRemotes builds from the session settings.</summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property DmsServerAddress() As String
+            Get
+                Return CType(Me("DmsServerAddress"),String)
+            End Get
+            Set
+                Me("DmsServerAddress") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -134,6 +134,34 @@ Namespace My
                 Return CType(Me("DmsManufacturerInterfaces_SMGB_cadatahub"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.simplylookupadmin.co.uk/WebService.asmx")>  _
+        Public ReadOnly Property DmsManufacturerInterfaces_SimplyPostCode_WebService() As String
+            Get
+                Return CType(Me("DmsManufacturerInterfaces_SimplyPostCode_WebService"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api-sandbox.autotrader.co.uk/")>  _
+        Public ReadOnly Property AutoTraderLeadsApiUrl() As String
+            Get
+                Return CType(Me("AutoTraderLeadsApiUrl"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.hyundaiace.co.uk/recall/recall-vehicle-api/?vin_reg=")>  _
+        Public ReadOnly Property HyundaiRecallApiUrl() As String
+            Get
+                Return CType(Me("HyundaiRecallApiUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

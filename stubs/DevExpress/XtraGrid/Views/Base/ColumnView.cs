@@ -57,8 +57,15 @@ namespace DevExpress.XtraGrid.Views.Base
 			attached.MouseDown -= OnGridMouseDown; attached.MouseUp -= OnGridMouseUp; attached.MouseMove -= OnGridMouseMove;
 			attached = null;
 		}
-		void OnGridClick(object s, EventArgs e) { Click?.Invoke(this, e is MouseEventArgs m ? new DevExpress.Utils.DXMouseEventArgs(m.Button, m.Clicks, m.X, m.Y, m.Delta) : e); }
-		void OnGridDoubleClick(object s, EventArgs e) { DoubleClick?.Invoke(this, e is MouseEventArgs m ? new DevExpress.Utils.DXMouseEventArgs(m.Button, m.Clicks, m.X, m.Y, m.Delta) : e); }
+		void OnGridClick(object s, EventArgs e) { Click?.Invoke(this, MouseArgs(e, 1)); }
+		void OnGridDoubleClick(object s, EventArgs e) { DoubleClick?.Invoke(this, MouseArgs(e, 2)); }
+		/// <summary>Click events carry the mouse: DX handlers read them as DXMouseEventArgs.</summary>
+		DevExpress.Utils.DXMouseEventArgs MouseArgs(EventArgs e, int clicks)
+		{
+			if (e is MouseEventArgs m) return new DevExpress.Utils.DXMouseEventArgs(m.Button, m.Clicks, m.X, m.Y, m.Delta);
+			var p = attached.PointToClient(Control.MousePosition);
+			return new DevExpress.Utils.DXMouseEventArgs(Control.MouseButtons == MouseButtons.None ? MouseButtons.Left : Control.MouseButtons, clicks, p.X, p.Y, 0);
+		}
 		void OnGridKeyDown(object s, KeyEventArgs e) { KeyDown?.Invoke(this, e); }
 		void OnGridKeyUp(object s, KeyEventArgs e) { KeyUp?.Invoke(this, e); }
 		void OnGridMouseDown(object s, MouseEventArgs e) { MouseDown?.Invoke(this, e); }

@@ -44,6 +44,8 @@ namespace DevExpress.XtraGrid.Views.Tile
 		public event TileViewItemClickEventHandler ItemClick;
 		public event TileViewItemClickEventHandler ItemDoubleClick;
 		public event TileViewItemCustomizeEventHandler ItemCustomize;
+		public event ItemDropEventHandler ItemDrop;
+		public event BeforeItemDropEventHandler BeforeItemDrop;
 		internal override bool ShowHeaders => false;
 		internal override void OnRowClicked(int rowHandle, GridColumn column, MouseEventArgs e, int clicks)
 		{
@@ -166,6 +168,19 @@ namespace DevExpress.XtraGrid.Views.Tile
 		public int RowHandle { get; }
 	}
 	public delegate void TileViewItemCustomizeEventHandler(object sender, TileViewItemCustomizeEventArgs e);
+	public class ItemDropEventArgs : EventArgs
+	{
+		public ItemDropEventArgs(int rowHandle) { RowHandle = rowHandle; }
+		public int RowHandle { get; }
+	}
+	public delegate void ItemDropEventHandler(object sender, ItemDropEventArgs e);
+	public class BeforeItemDropEventArgs : EventArgs
+	{
+		public BeforeItemDropEventArgs(int rowHandle, object newGroupColumnValue) { RowHandle = rowHandle; NewGroupColumnValue = newGroupColumnValue; }
+		public int RowHandle { get; }
+		public object NewGroupColumnValue { get; }
+	}
+	public delegate void BeforeItemDropEventHandler(object sender, BeforeItemDropEventArgs e);
 }
 
 namespace DevExpress.XtraGrid.Views.Tile.ViewInfo
