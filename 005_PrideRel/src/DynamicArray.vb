@@ -926,4 +926,18 @@ Public Class DynamicArray
 		Catch
 		End Try
 	End Sub
+
+	''' <summary>
+	''' Callers hand records and server replies to and from strings: the string is the StringVal.
+	''' </summary>
+	Public Shared Narrowing Operator CType(Value As DynamicArray) As String
+		If Value Is Nothing Then Return Nothing
+		Return Value.StringVal
+	End Operator
+
+	Public Shared Narrowing Operator CType(Value As String) As DynamicArray
+		Dim result As New DynamicArray
+		If Value IsNot Nothing Then result.StringVal = Value
+		Return result
+	End Operator
 End Class

@@ -153,7 +153,7 @@ Public Class Experian : Implements IDisposable
         Try
             Dim service As New com.automotivemxin.www.MXINLite
             Dim param As New com.automotivemxin.www.ApprovedProgramCheckInput
-            Dim res As com.automotivemxin.www.ApprovedProgramCheckOutput
+            Dim res As com.automotivemxin.www.VehicleDataOutput
 
             service.Proxy = System.Net.WebRequest.DefaultWebProxy
             service.Proxy.Credentials = System.Net.CredentialCache.DefaultCredentials

@@ -271,9 +271,9 @@ Public Class MinoZaV2
             Next
             count = 1
             CreateXmlDataRecord(count, "Xml")
-            Dim s7 As Section_07
+            Dim s7 As HPICheck_QuerySection_07
             s7 = Query.Section_07
-            Dim s1 As Basic
+            Dim s1 As HPICheck_QueryBasic
             s1 = Query.Basic
         Catch Ex As Exception
         End Try

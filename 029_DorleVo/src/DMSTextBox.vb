@@ -503,6 +503,7 @@ Partial Public Class DmsTextBox
         xText = Text
         YesNo = Text
         YesNoList = Text
+        MemoryVariable = Text
     End Enum
 
     Private _mobileValidationProgress As Boolean = False

@@ -36,6 +36,44 @@ Public Class DmsAccountList
         SalesLedger_Insurance = 3
         SalesLedger_Internal = 4
         SalesLedger_LeaseCompany = 5
+        ' Other names the designer files use for these values (aliases).
+        _PLAcc = PurchaseLedger
+        Accounts = SalesLedger
+        All = SalesLedger
+        Both = SalesLedger
+        bought = PurchaseLedger
+        CashAccount = SalesLedger
+        Chart = SalesLedger
+        Combo = SalesLedger
+        Creditors = PurchaseLedger
+        Customer = SalesLedger
+        CustomerXref = SalesLedger
+        Debtor = SalesLedger
+        DMS_ACCOUNT_SUPPLIER = PurchaseLedger
+        IMC = SalesLedger
+        IncRevAccount = SalesLedger
+        Input = SalesLedger
+        Insurance = SalesLedger_Insurance
+        JalriToType = SalesLedger
+        LeasingCompany = SalesLedger_LeaseCompany
+        mgt_co = SalesLedger
+        Orders = SalesLedger
+        pl = PurchaseLedger
+        PLAccountsOnly = PurchaseLedger
+        Plate = SalesLedger
+        Profit_Loss = SalesLedger
+        Purchase = PurchaseLedger
+        PurchaseAccount = PurchaseLedger
+        SaleLedger = SalesLedger
+        Sales = SalesLedger
+        Supplier = PurchaseLedger
+        supplier_handling_charges = PurchaseLedger
+        SupplierAccount = PurchaseLedger
+        Suppliers = PurchaseLedger
+        SuppliersCode = PurchaseLedger
+        tSupplier = PurchaseLedger
+        VehicleSuppliersAcCode = PurchaseLedger
+        Vendor = PurchaseLedger
     End Enum
 
     Private m_Enabled As Boolean = True

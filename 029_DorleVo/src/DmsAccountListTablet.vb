@@ -66,6 +66,9 @@ Partial Public Class DmsAccountListTablet
     SalesLedger_Insurance = 3
     SalesLedger_Internal = 4
     SalesLedger_LeaseCompany = 5
+    ' Other names the designer files use for these values (aliases).
+    Insurance = SalesLedger_Insurance
+    Supplier = PurchaseLedger
   End Enum
   Private m_AccountType As AccountType = AccountType.SalesLedger
   <Category("Dms")>

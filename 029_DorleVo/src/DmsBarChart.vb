@@ -47,6 +47,9 @@ Public Class DmsBarChart
         Months = 1
         NumericSingleStep = 2
         MonthsStarting12MonthsAgo = 3
+        ' Other names the designer files use for these values (aliases).
+        Label = Manual
+        Monthly = Months
     End Enum
 
     Private _XLabelType As XLabelSequence

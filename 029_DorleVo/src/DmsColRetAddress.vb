@@ -12,6 +12,8 @@ Public Class DmsColRetAddress
     Enum Type
         [Collection] = 1
         [Return] = 2
+        ' Other names the designer files use for these values (aliases).
+        csPostalAddress = [Collection]
     End Enum
     <System.ComponentModel.Browsable(False)>
     Public Property DmsDataControl() As clsDmsData Implements IDmsControl.DmsDataControl

@@ -13,6 +13,13 @@ Public Class DmsItemList
         None = 0
         Sales_Ledger_Lease_Company = 1
         Sales_Ledger_Internal = 2
+        ' Other names the designer files use for these values (aliases).
+        Code = None
+        Combo = None
+        LookupFile = None
+        Regular = None
+        [Single] = None
+        SingleSelection = None
     End Enum
 
     Dim refreshed As Boolean

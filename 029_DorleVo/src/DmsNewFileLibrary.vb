@@ -22,6 +22,14 @@ Public Class DmsNewFileLibrary
         PurchaseLedger
         JobCard
 
+        ' Other names the designer files use for these values (aliases).
+        Document = Customer
+        EntityAppraisals = Appraisal
+        ForStock = Vehicle
+        None = Customer
+        PL_INVOICES = PurchaseLedger
+        POInvoice = PurchaseLedger
+        PurchaseInvoice = PurchaseLedger
     End Enum
 
     Public Property FileContext As NavigatorFile

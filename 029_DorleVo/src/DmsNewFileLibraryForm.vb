@@ -24,6 +24,10 @@ Public Class DmsNewFileLibraryForm
         Appraisal
         PurchaseLedger
         JobCard
+        ' Other names the designer files use for these values (aliases).
+        Job_Card_Files = JobCard
+        nfDownloads = Customer
+        WorkShopAppointment = JobCard
     End Enum
 
     Private Function LoadImageAsync(imageFilename As String, caption As String,

@@ -13,6 +13,8 @@ Public Class DmsPaymentMethod
         Cash = 1
         Cheque = 2
         DirectPayment = 3
+        ' Other names the designer files use for these values (aliases).
+        Customer = CreditCard
     End Enum
 
 #Region "Variable Declarations"

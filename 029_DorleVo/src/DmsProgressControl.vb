@@ -45,6 +45,9 @@ Public Class DmsProgressControl
         Command3 = 2
         SetMax = 3
         SetCaption = 4
+        ' Other names the designer files use for these values (aliases).
+        UpdateMaxValue = SetMax
+        UpdatePosition = SetProgress
     End Enum
 
 End Class

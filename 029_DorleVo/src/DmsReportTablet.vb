@@ -961,6 +961,12 @@ Public Class DmsReportTablet
         Hidden
         Always
         IfExpanded
+        ' Other names the designer files use for these values (aliases).
+        Blank = Hidden
+        GroupSummaryOn = Always
+        Never = Hidden
+        None = Hidden
+        ShowFooterWithGroupFooterRow = Always
     End Enum
     ''' <summary>
     ''' IfExpanded is written as VisibleAlways, so reading the property back gives Always. The

@@ -177,6 +177,7 @@ Public Class DmsTable
         WindowsXPBitmap = Banded
         XL = Banded
         XPStyle = Banded
+        remote_server = Banded
     End Enum
 
     ''' <summary>

@@ -113,6 +113,10 @@ Public Class DmsTableTabletTablet
     Enum Style
         Banded = 1
         Bolded = 2
+        ' Other names the designer files use for these values (aliases).
+        Cascade = Banded
+        Flat_Style = Banded
+        Table = Banded
     End Enum
 
     Property TableStyle() As Style

@@ -41,6 +41,7 @@ Public Class DmsTextBoxMultilineTablet
         Full = Text
         Standard = Text
         TextOrNumber = Numeric
+        [String] = Text
     End Enum
 
     Dim m_SolrifenRecordName As String

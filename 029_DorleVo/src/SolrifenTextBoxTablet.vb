@@ -27,6 +27,7 @@ Public Class DmsTextBoxTablet
         StringType = Text
         TimeType = Time
         UnsignedReal = Text
+        [Integer] = Numeric
     End Enum
 
     Private m_SolrifenRecordName As String

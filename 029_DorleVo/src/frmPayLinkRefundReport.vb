@@ -9,6 +9,9 @@ Public Class frmPayLinkRefundReport
         All
         WorkShop
         VehicleSales
+        ' Other names the designer files use for these values (aliases).
+        PayLinkRefunds = All
+        Sales = VehicleSales
     End Enum
     Public Sub New(reportType As ReportType)
         dms.CreateRecordOnly("reprot")

@@ -85,7 +85,7 @@ Public Class ClickToMailV2
     ''' failed load affects all of them.
     ''' </summary>
     Private Class ClickToMailParameters
-        Inherits frmSolrifenBase
+        Inherits TalvoTia.frmDmsBase
         Private _allowedTemplateExtensionList As ArrayList
         Private _allowedMailfileExtensionList As ArrayList
         Private _remoteDirectory As String = String.Empty
@@ -293,7 +293,7 @@ Public Class ClickToMailV2
     ''' Pairs the order reference and mailing GUID returned by CreateMailing.
     ''' </summary>
     Public Class MailingOrderDetails
-        Inherits frmSolrifenBase
+        Inherits TalvoTia.frmDmsBase
         Private _orderRef As String = String.Empty
         Private _guid As Guid = Nothing
 

@@ -4,7 +4,7 @@ Imports DorleVo
 Imports DmsObjects
 
 Public Class FrmCallConnected
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region "Subs"
     Public Sub New(ByVal PhoneNumber As String)

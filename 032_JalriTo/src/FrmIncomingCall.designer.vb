@@ -158,7 +158,7 @@ Partial Class FrmIncomingCall
         'Dmws1
         '
         Me.Dmws1.Credentials = Nothing
-        Me.Dmws1.Url = "https://www.cfhdocmail.com/LiveAPI2/DMWS.asmx"
+        Me.Dmws1.Url = Global.JalriTo.My.MySettings.Default.JalriTo_com_cfhdocmail_DMWS
         Me.Dmws1.UseDefaultCredentials = False
         '
         'DmsButton3
@@ -421,7 +421,7 @@ Partial Class FrmIncomingCall
         'Dmws2
         '
         Me.Dmws2.Credentials = Nothing
-        Me.Dmws2.Url = "https://www.cfhdocmail.com/LiveAPI2/DMWS.asmx"
+        Me.Dmws2.Url = Global.JalriTo.My.MySettings.Default.JalriTo_com_cfhdocmail_DMWS
         Me.Dmws2.UseDefaultCredentials = False
         '
         'Timer1

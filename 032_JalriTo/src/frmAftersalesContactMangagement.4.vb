@@ -11,7 +11,6 @@ Partial Public Class frmAftersalesContactMangagement
 
 #Region "MIMETO Calls"
 
-    Private Const _LAST_FIELD As Integer = 15
 
     Private Sub ChangeAction()
         ' Selection events fired while the form is still loading must not rebuild the table or

@@ -14,8 +14,6 @@ Imports NodaTime
 Partial Public Class frmAftersalesContactMangagement
     Inherits TalvoTia.frmDmsBase
 
-    Private Property _mimetoClass As AftersalesContactManagement
-    Private Property _jmail As JangoMail
 
     ''' <summary>
     ''' Gathers every finding into one message shown at the end. Only missing email objects and

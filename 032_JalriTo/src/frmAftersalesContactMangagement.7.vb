@@ -6,7 +6,6 @@ Imports Navigator.Core.Common.Helpers
 
 Partial Public Class frmAftersalesContactMangagement : Inherits TalvoTia.frmDmsBase
 
-    Private Const _LAST_FIELD As Integer = 15
 
     Private Function RemoteFileExists(Path As String) As Boolean
         Try

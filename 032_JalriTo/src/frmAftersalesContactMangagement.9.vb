@@ -7,9 +7,6 @@ Imports Navigator.Core.Common.Helpers
 Partial Public Class frmAftersalesContactMangagement
     Inherits TalvoTia.frmDmsBase
 
-    Private Property _mimetoClass As AftersalesContactManagement ' Holder of the fields from the MimetoItem record.
-    Private Property _dmsDocMailClass As Mailing
-    Private Const _LAST_FIELD As Integer = 15
     Private Sub SendViaClickToMail(MailData As Collection, TypeOfLetter As String)
         Dim MailCount As Integer = MailData.Count
         Dim MailTemplate As String = String.Empty

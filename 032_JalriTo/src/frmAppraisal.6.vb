@@ -15,7 +15,7 @@ Imports Extensions
 Imports Stimulsoft.Report.Dictionary
 
 Partial Public Class frmAppraisal
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     ''' <summary>
     ''' Click also fires when the already selected page is clicked again, which SelectedPageChanged

@@ -4,7 +4,7 @@ Imports DmsObjects
 
 
 Public Class frmCustomerAppointment
-	Inherits frmDmsBase
+	Inherits TalvoTia.frmDmsBase
 	Private _type As String = ""
 	Private _idTask As String = ""
 	Private _idEnq As String = ""

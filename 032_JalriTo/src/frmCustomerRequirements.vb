@@ -3,7 +3,7 @@ Imports DorleVo
 
 
 Public Class frmCustomerRequirements
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Dim customerid As String
     Public Sub New(ByVal custid As String)
         MyBase.New()

@@ -15,7 +15,7 @@ Partial Public Class frmCustomerVehicle
     Private _hpi As New MinoZa.Hpi
 
     Dim _historyPopulated As Boolean = False
-    Dim _appraisalsPopulated As Boolean = False, _isNewCustomer As Boolean
+    Dim _appraisalsPopulated As Boolean = False
     Dim _hasCheckedReg As Boolean = False
     Dim _IsStandalone As Boolean = False
 

@@ -6,7 +6,7 @@ Imports DmsObjects
 Imports PrideRel
 
 Partial Public Class frmCustomerVehicle
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region "Events"
 #End Region

@@ -6,7 +6,7 @@ Imports PrideRel
 
 Partial Public Class frmDmsTelephoneCalls
 
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     ''' <summary>
     ''' In this record, field 12 holds the call status, 14 the reject reason and 16 the reschedule

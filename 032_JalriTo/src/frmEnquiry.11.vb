@@ -13,7 +13,7 @@ Imports Navigator.Core.Support.Credentials.Io
 Imports Plugins.Finance
 
 Partial Friend Class frmEnquiry
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private Async Sub BtnDemandsNeeds2_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDemandsNeeds2.ItemClick
         Try

@@ -4,7 +4,7 @@ Imports DorleVo
 Imports DevExpress.XtraBars
 
 Partial Friend Class frmEnquiry
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Public Delegate Sub EnquirySavedEventHandler()
 

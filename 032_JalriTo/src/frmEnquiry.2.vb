@@ -15,6 +15,7 @@ Imports NodaTime
 
 Partial Friend Class frmEnquiry
     Inherits TalvoTia.frmDmsBase
+    Implements iEnquiry
 
     Private _customerVehicles As New List(Of CustomerVehicle)
     Private _canRaiseSO As Boolean = True
@@ -34,7 +35,7 @@ Partial Friend Class frmEnquiry
         dms.CreateRecordOnly("EnqBkp")
     End Sub
 
-    Public Property EnquiryNo() As String
+    Public Property EnquiryNo() As String Implements iEnquiry.EnquiryNo
         Get
             Return _enquiryNo
         End Get
@@ -46,7 +47,7 @@ Partial Friend Class frmEnquiry
         End Set
     End Property
 
-    Public Property Customer() As String
+    Public Property Customer() As String Implements iEnquiry.Customer
         Get
             Return dms.data("Enquiry", 1)
         End Get
@@ -56,7 +57,7 @@ Partial Friend Class frmEnquiry
         End Set
     End Property
 
-    Public Property Manager As Boolean
+    Public Property Manager As Boolean Implements iEnquiry.Manager
         Set(value As Boolean)
             _manager = value
 
@@ -87,7 +88,7 @@ Partial Friend Class frmEnquiry
         End Get
     End Property
 
-    Public WriteOnly Property EnqReadOnly() As Boolean
+    Public WriteOnly Property EnqReadOnly() As Boolean Implements iEnquiry.EnqReadOnly
         Set(ByVal Value As Boolean)
             _readOnly = Value
         End Set
@@ -127,7 +128,7 @@ Partial Friend Class frmEnquiry
         End If
     End Sub
 
-    Public Sub CreateEnquiry()
+    Public Sub CreateEnquiry() Implements iEnquiry.CreateEnquiry
         ' The number must be set before Populate, because ReadEnquiryRecord reads by _enquiryNo.
         _enquiryNo = dms.GetNextNumber("ENQUIRY")
         Try
@@ -495,4 +496,17 @@ Partial Friend Class frmEnquiry
             End If
         End If
     End Sub
+#Region "iEnquiry"
+
+    Private Sub iEnquiry_Show() Implements iEnquiry.Show
+        Show()
+    End Sub
+    Private Sub iEnquiry_ShowDialog() Implements iEnquiry.ShowDialog
+        ShowDialog()
+    End Sub
+    Private Sub iEnquiry_Dispose() Implements iEnquiry.Dispose
+        Dispose()
+    End Sub
+
+#End Region
 End Class

@@ -5,7 +5,7 @@ Imports TalvoTia.DmsFunctions
 Imports DorleVo
 
 Partial Class frmEnquiry
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Friend WithEvents Label38 As DmsLabel
     Friend WithEvents Label39 As DmsLabel

@@ -125,7 +125,7 @@ Partial Friend Class frmEnquiry
             WriteDiagnostics("Error populating contact log: " & ex.Message, Nothing)
         End Try
     End Sub
-    Public Sub PopulatePxDetails(pxRegNo As String)
+    Public Sub PopulatePxDetails(pxRegNo As String) Implements iEnquiry.PopulatePxDetails
         dms.set_data("Enquiry", 63, 0, 0, pxRegNo)
         PXHpiLookUp()
     End Sub

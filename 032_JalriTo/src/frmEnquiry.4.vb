@@ -16,7 +16,7 @@ Imports PrideRel
 Imports DmsRestApi
 
 Partial Friend Class frmEnquiry
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region "Methods"
 

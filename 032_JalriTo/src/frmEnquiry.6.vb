@@ -20,7 +20,7 @@ Partial Friend Class frmEnquiry
     End Function
 
 #End Region
-    Public Async Function CreateEnquiryAsync(customerId As String, pxRegNo As String) As Task
+    Public Async Function CreateEnquiryAsync(customerId As String, pxRegNo As String) As Task Implements iEnquiry.CreateEnquiryAsync
         _enquiryNo = Await dms.GetNextNumberAsync("ENQUIRY")
         dms.Data("EnquiryRef") = _enquiryNo
         _customerId = customerId

@@ -24,7 +24,7 @@ Imports DevExpress.Utils
 
 
 Partial Friend Class frmEnquiry
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 
     Private Async Function PickUpEnquiry() As Task

@@ -72,6 +72,6 @@ Partial Class frmEnquiry
     ''' null check. Each subscriber runs in turn on the raising thread before RaiseEvent returns, so
     ''' a slow or throwing handler delays or interrupts the code that raised it.
     ''' </summary>
-    Public Event EnquirySaved As EnquirySavedEventHandler
+    Public Event EnquirySaved As iEnquiry.EnquirySavedEventHandler Implements iEnquiry.EnquirySaved
 
 End Class

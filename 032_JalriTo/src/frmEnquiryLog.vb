@@ -3,7 +3,7 @@ Imports DmsObjects
 Imports TalvoTia
 
 Public Class frmEnquiryLog
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region " Windows Form Designer generated code "
     Public Sub New()

@@ -15,7 +15,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 
 Partial Public Class frmEnquiryNew
-  Inherits frmDmsBase
+  Inherits TalvoTia.frmDmsBase
 
   ''' <summary>
   ''' OK from the dialog assigns a salesperson. Yes unassigns any salesperson and assigns the

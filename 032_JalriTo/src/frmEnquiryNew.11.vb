@@ -13,7 +13,7 @@ Imports DmsManufacturerInterfaces.NavigatorFga
 Imports TextBox = System.Windows.Forms.TextBox
 
 Partial Public Class frmEnquiryNew
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Implements iEnquiry
 
     Private Async Sub DmsTextBox18_DmsUpdated_1() Handles DmsTextBox18.DmsUpdated

@@ -9,7 +9,7 @@ Imports DorleVo
 Imports DmsObjects
 
 
-Partial Public Class frmEnquiryNew : Inherits frmDmsBase : Implements iEnquiry
+Partial Public Class frmEnquiryNew : Inherits TalvoTia.frmDmsBase : Implements iEnquiry
 
 
     Private Async Sub BtnQuote_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnQuote.ItemClick

@@ -16,7 +16,7 @@ Imports MinoZa
 Imports DmsObjects.Parameters.ReportTemplatesV21
 
 Partial Public Class frmEnquiryNew
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Implements iEnquiry
     Private Async Sub BtnCIS_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnCIS.ItemClick
         ' Pending edits are written first so the child forms work on the current enquiry, then

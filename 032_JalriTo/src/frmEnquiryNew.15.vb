@@ -3,7 +3,7 @@ Imports TalvoTia
 Imports DorleVo
 
 Partial Public Class frmEnquiryNew
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Implements iEnquiry
     Private Async Sub emailFinanceBtn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles emailFinanceBtn.ItemClick
         Await emailEnquiry()

@@ -15,7 +15,7 @@ Imports NodaTime
 Imports NodaTime.Extensions
 
 Partial Public Class frmEnquiryNew
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Implements iEnquiry
 
 #Region " Windows Form Designer generated code "

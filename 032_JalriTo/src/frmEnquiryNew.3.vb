@@ -13,7 +13,7 @@ Imports DmsObjects.Dms.ServiceCentre
 Imports DmsObjects.Dms.ServiceCentre.Requests
 
 Partial Public Class frmEnquiryNew
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Implements iEnquiry
 
 #Region "Variables"
@@ -49,7 +49,7 @@ Partial Public Class frmEnquiryNew
 
     End Sub
 
-    Public Property EnquiryNo() As String
+    Public Property EnquiryNo() As String Implements iEnquiry.EnquiryNo
         Get
             Return _enquiryNo
         End Get
@@ -61,7 +61,7 @@ Partial Public Class frmEnquiryNew
         End Set
     End Property
 
-    Public Property Customer() As String
+    Public Property Customer() As String Implements iEnquiry.Customer
         Get
             Dim customerNo As String = dms.get_data("Enquiry", 1)
             Return customerNo
@@ -74,7 +74,7 @@ Partial Public Class frmEnquiryNew
     End Property
 
 
-    Public Property Manager() As Boolean
+    Public Property Manager() As Boolean Implements iEnquiry.Manager
         Get
             Return _manager
         End Get
@@ -96,7 +96,7 @@ Partial Public Class frmEnquiryNew
             If BtnQuote.Enabled = False Then BtnQuote.Enabled = _canRaiseSO
         End Set
     End Property
-    Public WriteOnly Property EnqReadOnly() As Boolean
+    Public WriteOnly Property EnqReadOnly() As Boolean Implements iEnquiry.EnqReadOnly
         Set(ByVal value As Boolean)
             _readOnly = True
         End Set
@@ -123,7 +123,7 @@ Partial Public Class frmEnquiryNew
         dms.RefreshControls()
     End Sub
 
-    Public Sub CreateEnquiry()
+    Public Sub CreateEnquiry() Implements iEnquiry.CreateEnquiry
         'sets the enquiry id (number) 
         _enquiryNo = dms.GetNextNumber("ENQUIRY")
         Try

@@ -15,7 +15,7 @@ Imports NodaTime
 Imports NodaTime.Extensions
 
 Partial Public Class frmEnquiryNew
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Implements iEnquiry
 
 #Region "Save & View"
@@ -163,7 +163,7 @@ Partial Public Class frmEnquiryNew
         End Try
 
     End Sub
-    Public Sub PopulatePxDetails(pxRegNo As String)
+    Public Sub PopulatePxDetails(pxRegNo As String) Implements iEnquiry.PopulatePxDetails
 
         dms.set_data("Enquiry", 63, 0, 0, pxRegNo) ' px 1 vrm
 

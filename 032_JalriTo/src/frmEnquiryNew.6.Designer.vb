@@ -4,7 +4,7 @@ Imports DmsObjects
 Imports DmsManufacturerInterfaces
 
 Partial Class frmEnquiryNew
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Implements iEnquiry
 
     <System.Diagnostics.DebuggerStepThrough()>

@@ -13,7 +13,7 @@ Imports System.Drawing
 Imports Navigator.Packages.Authentication.Jwt.Helpers
 
 Partial Public Class frmEnquiryNew
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Implements iEnquiry
     Private Sub appraisal()
 

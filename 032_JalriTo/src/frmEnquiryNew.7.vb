@@ -15,7 +15,6 @@ Partial Public Class frmEnquiryNew
     Inherits TalvoTia.frmDmsBase
     Implements iEnquiry
 
-    Public Property EnquiryNo As String Implements iEnquiry.EnquiryNo
 
 
     Private Sub BarButtonItem1_ItemClick_1(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick

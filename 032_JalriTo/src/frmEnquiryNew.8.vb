@@ -1,4 +1,3 @@
-Imports JalriTo.iEnquiry
 Imports DorleVo
 Imports PrideRel
 Imports TalvoTia.frmDmsBase

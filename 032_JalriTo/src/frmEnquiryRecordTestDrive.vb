@@ -3,7 +3,7 @@ Imports DorleVo
 Imports DmsObjects
 
 Public Class frmEnquiryRecordTestDrive
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private _stockNo As String = ""
     Private _idEnq As String = ""

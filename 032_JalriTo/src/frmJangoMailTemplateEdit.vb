@@ -5,7 +5,7 @@ Imports TalvoTia
 ''' <remarks>
 ''' </remarks>
 Public Class frmJangoMailTemplateEdit
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Const _CLSID As String = "JalriTo.frmJangoMailTemplateEdit"
 #Region " Class Specific Declarations"
 

@@ -15,7 +15,7 @@ Public Class frmNewManageExperian
     ''' extract on file.
     ''' </summary>
     Private Class FileList
-        Inherits frmDmsBase
+        Inherits TalvoTia.frmDmsBase
 
         Private _flist As Collection
         Public ReadOnly Property listOf() As Collection
@@ -78,7 +78,7 @@ Public Class frmNewManageExperian
     ''' One extract entry. The dates are kept as the server's text; only the record count is parsed.
     ''' </summary>
     Private Class FileItem
-        Inherits frmDmsBase
+        Inherits TalvoTia.frmDmsBase
 
         Private _ftype As String
         Private _fname As String

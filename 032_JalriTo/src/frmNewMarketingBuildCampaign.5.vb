@@ -19,7 +19,6 @@ Imports Navigator.Core.Common
 Imports Navigator.Core.Common.Extensions
 Imports Navigator.Plugins.Finance
 Imports NodaTime
-Imports System.Collections.IEnumerable
 Imports System.Net.NetworkInformation
 Imports System.Windows.Markup
 Imports System.Xml.Serialization

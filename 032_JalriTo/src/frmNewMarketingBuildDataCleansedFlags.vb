@@ -1,7 +1,7 @@
 Imports TalvoTia
 Imports DorleVo
 Public Class frmNewMarketingBuildDataCleansedFlags
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 
     Public Event Add(ByVal frm As frmNewMarketingBuildDataCleansedFlags)

@@ -1,7 +1,7 @@
 Imports TalvoTia
 
 Public Class frmNewMarketingBuildTextForm
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 
     Public Event Add(ByVal form As frmNewMarketingBuildTextForm)

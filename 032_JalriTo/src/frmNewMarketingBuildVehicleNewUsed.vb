@@ -1,7 +1,7 @@
 Imports TalvoTia
 
 Public Class frmNewMarketingBuildVehicleNewUsed
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Public Event add(ByVal frm As frmNewMarketingBuildVehicleNewUsed)
 

@@ -5,7 +5,7 @@ Imports DmsObjects
 
 Public Class frmOpenEnquiries
 
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region "Local Variables"
 

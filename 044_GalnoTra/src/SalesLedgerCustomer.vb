@@ -1,6 +1,7 @@
 Imports DorleVo
 Imports DorleVo.clsDmsData
 Imports DmsObjects
+Imports clsDmsData = DorleVo.clsDmsData
 Imports DmsObjects.User
 
 Public Class SalesLedgerCustomer
@@ -21,18 +22,18 @@ Public Class SalesLedgerCustomer
 
     End Sub
 
-    Public Sub New(ByVal DmsControl As clsDmsData)
+    Public Sub New(ByVal DmsControl As DorleVo.clsDmsData)
         MyBase.New()
 
         dms = DmsControl
 
     End Sub
 
-    Friend Property DmsObject() As clsDmsData
+    Friend Property DmsObject() As DorleVo.clsDmsData
         Get
             Return Me.dms
         End Get
-        Set(ByVal Value As clsDmsData)
+        Set(ByVal Value As DorleVo.clsDmsData)
             Me.dms = Value
         End Set
     End Property

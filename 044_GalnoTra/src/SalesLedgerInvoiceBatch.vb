@@ -2,11 +2,11 @@ Imports System.ComponentModel
 Public Class SalesLedgerInvoiceBatch
 
 
-    Dim solrifen As New DorleVo.clsSolrifenData
+    Dim solrifen As New DorleVo.clsDmsData
     Dim BatchNo As String
     Dim BatchDate As Integer, BatchRef As String
     Dim _PrintBatch As Boolean
-    Dim dmsuser As New SolrifenObjects.User(False)
+    Dim dmsuser As New DmsObjects.User(False)
     Dim Invoices() As invoice
     Dim CashPostings() As Cash
     Public BatchType As typeofbatch
@@ -74,7 +74,7 @@ Public Class SalesLedgerInvoiceBatch
         BatchRef = nominaldateform.BatchRef
         nominaldateform.Dispose()
         ' The Batch record must exist before postInvoice or postCash writes into it.
-        solrifen.createrecord("Batch", "PARAMETERS", "JUNK", DorleVo.clsSolrifenData.ReadAction.Create)
+        solrifen.createrecord("Batch", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.Create)
     End Sub
     Public Sub ShowInvoicePosting()
         ' A zero date means getbatch was cancelled or never run, so no form is shown.
@@ -166,9 +166,9 @@ Public Class SalesLedgerInvoiceBatch
         Else
             solrifen.data("Batch", 18, 0, 0) = "0"
         End If
-        solrifen.createrecord("InvoicePrintList", "PARAMETERS", "JUNK", DorleVo.clsSolrifenData.ReadAction.Create)
+        solrifen.createrecord("InvoicePrintList", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.Create)
         solrifen.record("InvoicePrintList") = solrifen.CallProg("WIN.SL.INV.BATCH", solrifen.record("Batch"))
-        Dim Pfn As New SolrifenObjects.Functions
+        Dim Pfn As New DmsObjects.Functions
         ' The first value of the reply is the batch report. It is taken before being deleted so
         ' that only invoice ids remain for the loop.
         Dim BatchReport As String = solrifen.data("InvoicePrintList", 1)
@@ -224,13 +224,13 @@ Public Class SalesLedgerInvoiceBatch
         ' Cash still refers to the last posting from the loop, so that posting's bank account is
         ' used for the whole batch.
         solrifen.data("Batch", 12, 0, 0) = Cash.BankAccountNo
-        solrifen.createrecord("BatchDetails", "PARAMETERS", "JUNK", DorleVo.clsSolrifenData.ReadAction.Create)
+        solrifen.createrecord("BatchDetails", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.Create)
         solrifen.record("BatchDetails") = solrifen.CallProg("WIN.SL.POST.CASH", solrifen.record("Batch"))
         ' Attribute 1 of the reply is the batch report and attribute 2 is the bank reference kept
         ' for callers.
         BankId = solrifen.data("BatchDetails", 2)
         If _PrintBatch Then
-            Dim Pfn As New SolrifenObjects.Functions
+            Dim Pfn As New DmsObjects.Functions
             Pfn.GetDocument("BATCH", solrifen.data("BatchDetails", 1), False, dmsuser.BranchNo, True, 5, 1, True)
         End If
 
@@ -410,8 +410,8 @@ Public Class SalesLedgerInvoiceBatch
         ''' m_tbl_Populated.
         ''' </summary>
         Private m_CashAmount, m_DiscountAmount, m_UnallocatedAmount, m_AllocatedAmount As Integer
-        Private WithEvents m_tbl As DorleVo.SolrifenTable
-        Dim dmsuser As New SolrifenObjects.User(False)
+        Private WithEvents m_tbl As DorleVo.DmsTable
+        Dim dmsuser As New DmsObjects.User(False)
         Public Event UnallocatedUpdated()
         Public Property BankAccountNo As String
             Get
@@ -509,7 +509,7 @@ Public Class SalesLedgerInvoiceBatch
         Private m_Allocation() As CashAllocation
         <Description("Gets table populated for cash allocation, " _
             + "and sets unallocated amount")>
-        Public Sub GetAccount(ByRef tbl As DorleVo.SolrifenTable)
+        Public Sub GetAccount(ByRef tbl As DorleVo.DmsTable)
             ' The table is kept with its events hooked, so the Populated handler can read the
             ' total once the call returns rows.
             m_tbl = tbl

@@ -29,19 +29,19 @@ Public Class frmAlisonExport
         Try
             'check entries on screen
             If dms.get_data("Alison", 1) = "" Then
-                DmsMsgbox("Nominal Ledger Period must be filled in")
+                clsDmsData.DmsMsgbox("Nominal Ledger Period must be filled in")
             Else
                 If dms.get_data("Alison", 3) = "" Then
-                    DmsMsgbox("Calender Period must be filled in")
+                    clsDmsData.DmsMsgbox("Calender Period must be filled in")
                 Else
                     If dms.get_data("Alison", 4) = "" Then
-                        DmsMsgbox("BM Code must be filled in")
+                        clsDmsData.DmsMsgbox("BM Code must be filled in")
                     Else
                         ' Field numbers match each control's Amc: 1 nominal period, 3 calendar
                         ' period, 4 BM code. Field 5, the accounting year lookup, is not checked
                         ' and defaults to "0". The whole record goes to the back end.
                         dms.CallProg("WIN.CREATE.ALISON.EXPORT", dms.get_record("Alison"))
-                        DmsMsgbox("ProQuest Alison Export Files created")
+                        clsDmsData.DmsMsgbox("ProQuest Alison Export Files created")
                         Me.Close()
                     End If
                 End If

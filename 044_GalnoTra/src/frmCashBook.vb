@@ -120,7 +120,7 @@ Public Class frmCashBook
         Try
             ' The vehicle module is loaded by name at run time. Load or call failures are shown to
             ' the user rather than raised.
-            LoadMeByName("QualaVel.dll", "QualaVel.VehicleReports", Nothing).DisplayDebtorsList()
+            DmsObjects.Functions.LoadMeByName("QualaVel.dll", "QualaVel.VehicleReports", Nothing).DisplayDebtorsList()
         Catch ex As Exception
             DmsMsgbox("There was an error obtaining the Vehicle Receipt: " & ex.Message, MsgBoxStyle.Exclamation, "Vehicle Receipt")
         End Try

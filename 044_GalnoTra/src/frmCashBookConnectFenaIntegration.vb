@@ -1,6 +1,7 @@
 Imports DorleVo
 Imports TalvoTia
 Imports DmsObjects
+Imports clsDmsData = DorleVo.clsDmsData
 Imports JalriTo
 Imports EvlaTo
 

@@ -2,6 +2,7 @@ Imports TalvoTia
 Imports DorleVo
 Imports Navigator
 Imports DmsObjects
+Imports clsDmsData = DorleVo.clsDmsData
 
 Public Class frmCashBookReconciliation
 

@@ -5,7 +5,7 @@ Imports Extensions
 Imports Navigator.Core.Common
 
 Public Class frmChooseCashBook
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region " Windows Form Designer generated code "
 
@@ -27,7 +27,7 @@ Public Class frmChooseCashBook
             dms.CreateRecordOnly("Bank")
             ' Replaces the designer's "MULTIPLE.BANKS.01" with the current company number, e.g.
             ' CompanyNo "03" gives "MULTIPLE.BANKS.03".
-            DmsLookup1.LookupItemName = "MULTIPLE.BANKS." + frmDmsBase.dmsuser.CompanyNo
+            DmsLookup1.LookupItemName = "MULTIPLE.BANKS." + TalvoTia.frmDmsBase.dmsuser.CompanyNo
 
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmChooseCashBook_Load() - Error: " & ex.Message, Nothing)

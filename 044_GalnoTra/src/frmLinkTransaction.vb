@@ -5,7 +5,7 @@ Imports Extensions
 Imports Navigator.Core.Common
 
 Public Class frmLinkTransaction
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Dim _dv As DataView
 

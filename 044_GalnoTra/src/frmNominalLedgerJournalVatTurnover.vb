@@ -1,4 +1,5 @@
 Imports DmsObjects
+Imports clsDmsData = DorleVo.clsDmsData
 Imports DorleVo
 
 Public Class frmNominalLedgerJournalVatTurnover

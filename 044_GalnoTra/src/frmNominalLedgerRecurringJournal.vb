@@ -7,7 +7,7 @@ Public Class frmNominalLedgerRecurringJournal
         InitializeComponent()
 
         dms.CreateRecordOnly("Batch")
-        dms.data("Batch", 1) = Date()
+        dms.data("Batch", 1) = clsDmsData.Date()
         ' Add any initialization after the InitializeComponent() call.
 
     End Sub

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmNominalLedgerTrialBalanceDetail
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -16,38 +16,38 @@ Partial Class frmNominalLedgerTrialBalanceDetail
 
     Friend WithEvents TabControl1 As DorleVo.NavTabControl
     Friend WithEvents tabComposite As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents Label1 As DorleVo.SolrifenLabel
-    Friend WithEvents btnClose As DorleVo.SolrifenButton
-    Friend WithEvents SolrifenTextBox1 As DorleVo.SolrifenTextBox
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents btnClose As DorleVo.DmsButton
+    Friend WithEvents SolrifenTextBox1 As DorleVo.DmsTextBox
     Friend WithEvents tabMonthsTransactions As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents Label2 As DorleVo.SolrifenLabel
-    Friend WithEvents SolrifenLookup1 As DorleVo.SolrifenLookup
-    Friend WithEvents btnReport As DorleVo.SolrifenButton
-    Friend WithEvents rptTransRpt As DorleVo.SolrifenReport
-    Friend WithEvents btnExportTransactions As DorleVo.SolrifenButton
-    Friend WithEvents btnPrint As DorleVo.SolrifenButton
+    Friend WithEvents Label2 As DorleVo.DmsLabel
+    Friend WithEvents SolrifenLookup1 As DorleVo.DmsLookup
+    Friend WithEvents btnReport As DorleVo.DmsButton
+    Friend WithEvents rptTransRpt As DorleVo.DmsReport
+    Friend WithEvents btnExportTransactions As DorleVo.DmsButton
+    Friend WithEvents btnPrint As DorleVo.DmsButton
     Friend WithEvents tabSchedule As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents rptSchedule As DorleVo.SolrifenReport
-    Friend WithEvents btnExportSchedule As DorleVo.SolrifenButton
+    Friend WithEvents rptSchedule As DorleVo.DmsReport
+    Friend WithEvents btnExportSchedule As DorleVo.DmsButton
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmNominalLedgerTrialBalanceDetail))
         Me.TabControl1 = New DorleVo.NavTabControl
         Me.tabComposite = New DevExpress.XtraTab.XtraTabPage
-        Me.SolrifenTextBox1 = New DorleVo.SolrifenTextBox
-        Me.Label1 = New DorleVo.SolrifenLabel
+        Me.SolrifenTextBox1 = New DorleVo.DmsTextBox
+        Me.Label1 = New DorleVo.DmsLabel
         Me.tabMonthsTransactions = New DevExpress.XtraTab.XtraTabPage
-        Me.btnPrint = New DorleVo.SolrifenButton
-        Me.btnExportTransactions = New DorleVo.SolrifenButton
-        Me.rptTransRpt = New DorleVo.SolrifenReport
-        Me.btnReport = New DorleVo.SolrifenButton
-        Me.SolrifenLookup1 = New DorleVo.SolrifenLookup
-        Me.Label2 = New DorleVo.SolrifenLabel
+        Me.btnPrint = New DorleVo.DmsButton
+        Me.btnExportTransactions = New DorleVo.DmsButton
+        Me.rptTransRpt = New DorleVo.DmsReport
+        Me.btnReport = New DorleVo.DmsButton
+        Me.SolrifenLookup1 = New DorleVo.DmsLookup
+        Me.Label2 = New DorleVo.DmsLabel
         Me.tabSchedule = New DevExpress.XtraTab.XtraTabPage
-        Me.btnExportSchedule = New DorleVo.SolrifenButton
-        Me.rptSchedule = New DorleVo.SolrifenReport
-        Me.btnClose = New DorleVo.SolrifenButton
+        Me.btnExportSchedule = New DorleVo.DmsButton
+        Me.rptSchedule = New DorleVo.DmsReport
+        Me.btnClose = New DorleVo.DmsButton
         CType(Me.TabControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabControl1.SuspendLayout()
         Me.tabComposite.SuspendLayout()
@@ -123,7 +123,7 @@ Partial Class frmNominalLedgerTrialBalanceDetail
         Me.SolrifenTextBox1.Size = New System.Drawing.Size(152, 24)
         Me.SolrifenTextBox1.Svmc = 0
         Me.SolrifenTextBox1.TabIndex = 1
-        Me.SolrifenTextBox1.Type = DorleVo.SolrifenTextBox.DataType.AlphaNumeric
+        Me.SolrifenTextBox1.Type = DorleVo.DmsTextBox.DataType.AlphaNumeric
         Me.SolrifenTextBox1.Vmc = 0
         '
         'Label1
@@ -200,16 +200,16 @@ Partial Class frmNominalLedgerTrialBalanceDetail
         Me.rptTransRpt.DataMember = ""
         Me.rptTransRpt.DataSource = Nothing
         Me.rptTransRpt.DataView = Nothing
-        Me.rptTransRpt.SolrifenDataControl = Nothing
+        Me.rptTransRpt.DmsDataControl = Nothing
         Me.rptTransRpt.ExpandColor = System.Drawing.Color.Black
         Me.rptTransRpt.FetchRowStyles = True
         Me.rptTransRpt.FilterBar = False
         Me.rptTransRpt.GroupBar = False
         Me.rptTransRpt.GroupByCaption = "Drag a column header here to group by that column"
-        Me.rptTransRpt.GroupSummary = DorleVo.SolrifenReport.GroupFooterMode.GroupSummaryWithData
+        Me.rptTransRpt.GroupSummary = DorleVo.DmsReport.GroupFooterMode.GroupSummaryWithData
         Me.rptTransRpt.Heading = "Report"
         Me.rptTransRpt.Location = New System.Drawing.Point(8, 48)
-        Me.rptTransRpt.MainViewStyle = DorleVo.SolrifenReport.ViewStyles.Grid
+        Me.rptTransRpt.MainViewStyle = DorleVo.DmsReport.ViewStyles.Grid
         Me.rptTransRpt.MarqueeStyle = Nothing
         Me.rptTransRpt.MultiSelect = False
         Me.rptTransRpt.Name = "rptTransRpt"
@@ -242,7 +242,7 @@ Partial Class frmNominalLedgerTrialBalanceDetail
         Me.SolrifenLookup1.Amc = 4
         Me.SolrifenLookup1.DefaultValue = "1"
         Me.SolrifenLookup1.Description = Nothing
-        Me.SolrifenLookup1.SolrifenRecordName = "Report"
+        Me.SolrifenLookup1.DmsRecordName = "Report"
         Me.SolrifenLookup1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenLookup1.IsCompany = False
         Me.SolrifenLookup1.Location = New System.Drawing.Point(112, 13)
@@ -309,16 +309,16 @@ Partial Class frmNominalLedgerTrialBalanceDetail
         Me.rptSchedule.DataMember = ""
         Me.rptSchedule.DataSource = Nothing
         Me.rptSchedule.DataView = Nothing
-        Me.rptSchedule.SolrifenDataControl = Nothing
+        Me.rptSchedule.DmsDataControl = Nothing
         Me.rptSchedule.ExpandColor = System.Drawing.Color.Black
         Me.rptSchedule.FetchRowStyles = True
         Me.rptSchedule.FilterBar = False
         Me.rptSchedule.GroupBar = False
         Me.rptSchedule.GroupByCaption = "Drag a column header here to group by that column"
-        Me.rptSchedule.GroupSummary = DorleVo.SolrifenReport.GroupFooterMode.GroupSummaryWithData
+        Me.rptSchedule.GroupSummary = DorleVo.DmsReport.GroupFooterMode.GroupSummaryWithData
         Me.rptSchedule.Heading = "Report"
         Me.rptSchedule.Location = New System.Drawing.Point(8, 8)
-        Me.rptSchedule.MainViewStyle = DorleVo.SolrifenReport.ViewStyles.Grid
+        Me.rptSchedule.MainViewStyle = DorleVo.DmsReport.ViewStyles.Grid
         Me.rptSchedule.MarqueeStyle = Nothing
         Me.rptSchedule.MultiSelect = False
         Me.rptSchedule.Name = "rptSchedule"

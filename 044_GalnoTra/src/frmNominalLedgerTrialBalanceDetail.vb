@@ -15,19 +15,19 @@ Public Class frmNominalLedgerTrialBalanceDetail
         ' The company number is prefixed so every later use has the full composite form, e.g.
         ' company 01 and code A.3100.B.1 give 01.A.3100.B.1; the caption keeps the code without
         ' it.
-        _Code = TalvoTia.frmSolrifenBase.dmsuser.CompanyNo & "." & Code
+        _Code = TalvoTia.frmDmsBase.dmsuser.CompanyNo & "." & Code
         _Year = year
         Me.Text = "Trial Balance Detail - " & Code
 
 
-        solrifen.CreateRecordOnly("tmp")
-        solrifen.CreateRecordOnly("CompositeCode")
+        dms.CreateRecordOnly("tmp")
+        dms.CreateRecordOnly("CompositeCode")
 
-        solrifen.data("tmp", 1) = _Code
+        dms.data("tmp", 1) = _Code
 
         ' This fills the record before Load calls RefreshControls, so the text box bound to
         ' CompositeCode shows the looked-up value.
-        solrifen.record("CompositeCode") = solrifen.CallProg("WIN.NOMINAL.COMPOSITE.CODE.GET", solrifen.record("tmp"))
+        dms.record("CompositeCode") = dms.CallProg("WIN.NOMINAL.COMPOSITE.CODE.GET", dms.record("tmp"))
 
     End Sub
 
@@ -35,7 +35,7 @@ Public Class frmNominalLedgerTrialBalanceDetail
 
         Try
             ' Pushes the record values filled in the constructor into the bound controls.
-            solrifen.RefreshControls()
+            dms.RefreshControls()
 
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalLedgerTrialBalanceDetail_Load() - Error: " & ex.Message)
@@ -47,7 +47,7 @@ Public Class frmNominalLedgerTrialBalanceDetail
         Try
             ' Writes back whatever the text box left in the record; the form closes even if this
             ' call fails.
-            solrifen.CallProg("WIN.NOMINAL.COMPOSITE.CODE.SET", solrifen.record("CompositeCode"))
+            dms.CallProg("WIN.NOMINAL.COMPOSITE.CODE.SET", dms.record("CompositeCode"))
 
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalLedgerTrialBalanceDetail.btnClose_Click() - Error: " & ex.Message)
@@ -96,38 +96,38 @@ Public Class frmNominalLedgerTrialBalanceDetail
                 Exit Sub
             End If
 
-            solrifen.CreateRecordOnly("Report")
+            dms.CreateRecordOnly("Report")
 
-            solrifen.data("Report", 1) = _Code
+            dms.data("Report", 1) = _Code
 
             ' Note. composite code is Company Code . Cost centre . Code . Dept . Project
             ' So for a revenue account, sub code is the third item in the above (hence 3.1.xxxx)
             If _Code.Split(".")(2).StartsWith("3") Then ' - revenue
-                solrifen.data("Report", 2) = 1
+                dms.data("Report", 2) = 1
             End If
             If _Code.Split(".")(4) = "1" Then ' - expense
-                solrifen.data("Report", 2) = 2
+                dms.data("Report", 2) = 2
             End If
             If _Code.Split(".")(4) = "2" Then ' - fixed asset
-                solrifen.data("Report", 2) = 3
+                dms.data("Report", 2) = 3
             End If
 
             '               BALANCE SHEET
             If _Code.Split(".")(4) = "8" Then ' - asset
-                solrifen.data("Report", 2) = 3
+                dms.data("Report", 2) = 3
             End If
 
             ' No rule matched, so field 2 is still unset.
-            If solrifen.data("Report", 2) = "" Then
-                DorleVo.clsSolrifenData.SolrifenMsgbox("Account cannot be scheduled", Microsoft.VisualBasic.MsgBoxStyle.Exclamation, "Schedule")
+            If dms.data("Report", 2) = "" Then
+                DorleVo.clsDmsData.DmsMsgbox("Account cannot be scheduled", Microsoft.VisualBasic.MsgBoxStyle.Exclamation, "Schedule")
                 TabControl1.SelectedTabPage = tabComposite
                 Exit Sub
             End If
 
-            solrifen.data("Report", 4) = _Period
-            solrifen.data("Report", 5) = _Year
+            dms.data("Report", 4) = _Period
+            dms.data("Report", 5) = _Year
 
-            rptSchedule.PopulateCallAsync("WIN.RETRO.NOMINAL.LIST", solrifen.record("Report"), False)
+            rptSchedule.PopulateCallAsync("WIN.RETRO.NOMINAL.LIST", dms.record("Report"), False)
 
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalLedgerTrialBalanceDetail.PopulateSchedule() - Error: " & ex.Message)
@@ -143,12 +143,12 @@ Public Class frmNominalLedgerTrialBalanceDetail
     Private Async Sub btnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReport.Click
 
         Try
-            solrifen.data("Report", 1) = _Code
-            solrifen.data("Report", 5) = _Period
-            solrifen.data("Report", 6) = _Year
-            solrifen.data("Report", 18) = 1
+            dms.data("Report", 1) = _Code
+            dms.data("Report", 5) = _Period
+            dms.data("Report", 6) = _Year
+            dms.data("Report", 18) = 1
 
-            Await rptTransRpt.PopulateCallAsync("WIN.NOMINAL.TRANSACTION.REPORT", solrifen.record("Report"), False)
+            Await rptTransRpt.PopulateCallAsync("WIN.NOMINAL.TRANSACTION.REPORT", dms.record("Report"), False)
 
             ' These stay disabled if the report call throws, so there is nothing to print or
             ' export.

@@ -71,8 +71,8 @@ Public Class frmNominalLedgerUnlinkedMatching
                 dms.set_Data("Link", 1, i, 0, tblLinked(i - 1, "#"))
             Next
 
-            dms.set_Data("Link", 10, 0, 0, frmDmsBase.dmsuser.StaffNo)
-            dms.set_Data("Link", 11, 0, 0, frmDmsBase.dmsuser.BranchNo)
+            dms.set_Data("Link", 10, 0, 0, TalvoTia.frmDmsBase.dmsuser.StaffNo)
+            dms.set_Data("Link", 11, 0, 0, TalvoTia.frmDmsBase.dmsuser.BranchNo)
             dms.CreateRecordOnly("Result")
             dms.set_Record("Result", dms.callProg("WIN.NOMINAL.LINK.TRANSACTIONS", dms.get_Record("Link")))
 

@@ -1,9 +1,9 @@
 Imports DevExpress.DataProcessing.InMemoryDataProcessor
 Imports DorleVo
-Imports SolrifenObjects
+Imports DmsObjects
 
 Partial Friend Class frmPurchaseLedgerAccount
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region "Deferred Loading Methods (Called from Tab Selection)"
 
@@ -12,18 +12,18 @@ Partial Friend Class frmPurchaseLedgerAccount
     ''' </summary>
     Private Async Sub PopulateTransactions()
         Try
-            solrifen.CreateRecordOnly("tmpAcc")
-            solrifen.data("tmpAcc", 1) = PurchaseLedgerSupplier.AccountNo
+            dms.CreateRecordOnly("tmpAcc")
+            dms.data("tmpAcc", 1) = PurchaseLedgerSupplier.AccountNo
 
             Try
                 ' A blank terms value defaults to "-28". Negative terms go to PaymentTerms field 2
                 ' as a positive number, so "-28" becomes 28. Zero or positive terms go to field 1
                 ' unchanged.
-                If solrifen.data("PlAccount", 9, 3) = "" Then solrifen.data("PlAccount", 9, 3) = "-28"
-                If solrifen.datanumeric("PlAccount", 9, 3) < 0 Then
-                    solrifen.data("PaymentTerms", 2) = solrifen.datanumeric("PlAccount", 9, 3) * -1
+                If dms.data("PlAccount", 9, 3) = "" Then dms.data("PlAccount", 9, 3) = "-28"
+                If dms.datanumeric("PlAccount", 9, 3) < 0 Then
+                    dms.data("PaymentTerms", 2) = dms.datanumeric("PlAccount", 9, 3) * -1
                 Else
-                    solrifen.datanumeric("PaymentTerms", 1) = solrifen.datanumeric("PlAccount", 9, 3)
+                    dms.datanumeric("PaymentTerms", 1) = dms.datanumeric("PlAccount", 9, 3)
                 End If
             Catch
             End Try
@@ -31,10 +31,10 @@ Partial Friend Class frmPurchaseLedgerAccount
             ' With an aging date, the creditors list is aged to that date. Without one, the plain
             ' list is used and columns 10 to 14 are hidden.
             If AgingDate <> "" Then
-                solrifen.data("tmpAcc", 2) = AgingDate
-                Await tblTransactions.PopulateCallAsync("WIN.PL.CREDITORS.TRANSACTION.LIST", solrifen.record("tmpAcc"))
+                dms.data("tmpAcc", 2) = AgingDate
+                Await tblTransactions.PopulateCallAsync("WIN.PL.CREDITORS.TRANSACTION.LIST", dms.record("tmpAcc"))
             Else
-                Await tblTransactions.PopulateCallAsync("WIN.PL.TRANSACTION.LIST", solrifen.record("tmpAcc"))
+                Await tblTransactions.PopulateCallAsync("WIN.PL.TRANSACTION.LIST", dms.record("tmpAcc"))
                 tblTransactions.Splits(0).DisplayColumns(10).Visible = False   'this is fcll flag
                 tblTransactions.Splits(0).DisplayColumns(11).Visible = False
                 tblTransactions.Splits(0).DisplayColumns(12).Visible = False
@@ -50,11 +50,11 @@ Partial Friend Class frmPurchaseLedgerAccount
     ''' Loads Cyronia (Goods and Not Invoiced) tab data on-demand when tab is first selected.
     ''' </summary>
     Private Async Sub PopulateCyronia()
-        solrifen.CreateRecordOnly("tmp")
-        solrifen.data("tmp", 1) = PurchaseLedgerSupplier.AccountNo
+        dms.CreateRecordOnly("tmp")
+        dms.data("tmp", 1) = PurchaseLedgerSupplier.AccountNo
 
         rptCyronia.TotalCols = {9, 10, 11, 12, 13, 14}
-        Await rptCyronia.PopulateCallAsync("WIN.PL.CYRONIA.GET", solrifen.record("tmp"))
+        Await rptCyronia.PopulateCallAsync("WIN.PL.CYRONIA.GET", dms.record("tmp"))
 
         ' This is set only after the report has loaded.
         _CyroniaPopulated = True
@@ -67,17 +67,17 @@ Partial Friend Class frmPurchaseLedgerAccount
     Private Async Sub BtnViewCleared_Click(sender As Object, e As EventArgs) Handles btnViewCleared.Click
         Try
             ' Both dates are required before querying.
-            If solrifen.data("Clr", 4) = "" Or solrifen.data("Clr", 5) = "" Then
-                SolrifenMsgbox("Both Date from and to must be entered!", MsgBoxStyle.Exclamation, "Cleared Transactions")
+            If dms.data("Clr", 4) = "" Or dms.data("Clr", 5) = "" Then
+                DorleVo.clsDmsData.DmsMsgbox("Both Date from and to must be entered!", MsgBoxStyle.Exclamation, "Cleared Transactions")
             Else
-                solrifen.data("Clr", 1) = PurchaseLedgerSupplier.AccountNo
-                solrifen.data("Clr", 3) = "1"  ' Show Cleared Tx Only.
+                dms.data("Clr", 1) = PurchaseLedgerSupplier.AccountNo
+                dms.data("Clr", 3) = "1"  ' Show Cleared Tx Only.
 
                 ' The button stays disabled while loading to block repeat clicks. The Catch block
                 ' enables it again.
                 btnViewCleared.Enabled = False
 
-                Await rptClearedTransactions.PopulateCallAsync("WIN.PL.TRANSACTION.LIST", solrifen.record("Clr"))
+                Await rptClearedTransactions.PopulateCallAsync("WIN.PL.TRANSACTION.LIST", dms.record("Clr"))
 
                 btnViewCleared.Enabled = True
             End If
@@ -89,12 +89,12 @@ Partial Friend Class frmPurchaseLedgerAccount
 
     Private Async Sub BtnClearedCyronia_Click(sender As Object, e As EventArgs) Handles btnClearedCyronia.Click
         Try
-            solrifen.data("ClrCyronia", 1) = PurchaseLedgerSupplier.AccountNo
-            solrifen.data("ClrCyronia", 2) = "1"  ' Show Cyronia Tx Only.
+            dms.data("ClrCyronia", 1) = PurchaseLedgerSupplier.AccountNo
+            dms.data("ClrCyronia", 2) = "1"  ' Show Cyronia Tx Only.
 
             btnClearedCyronia.Enabled = False
 
-            Await rptClearedCyronia.PopulateCallAsync("WIN.PL.CYRONIA.GET", solrifen.record("ClrCyronia"))
+            Await rptClearedCyronia.PopulateCallAsync("WIN.PL.CYRONIA.GET", dms.record("ClrCyronia"))
 
             btnClearedCyronia.Enabled = True
         Catch ex As Exception
@@ -109,12 +109,12 @@ Partial Friend Class frmPurchaseLedgerAccount
             PurchesLedgerAccount.ShowDialog()
         End Using
         'Sort of Cheat but refresh of cleared Tx's.
-        solrifen.data("Clr", 1) = PurchaseLedgerSupplier.AccountNo
-        solrifen.data("Clr", 3) = "1"  ' Show Cleared Tx Only.
+        dms.data("Clr", 1) = PurchaseLedgerSupplier.AccountNo
+        dms.data("Clr", 3) = "1"  ' Show Cleared Tx Only.
 
         btnViewCleared.Enabled = False
 
-        Await rptClearedTransactions.PopulateCallAsync("WIN.PL.TRANSACTION.LIST", solrifen.record("Clr"))
+        Await rptClearedTransactions.PopulateCallAsync("WIN.PL.TRANSACTION.LIST", dms.record("Clr"))
 
         btnViewCleared.Enabled = True
     End Sub

@@ -217,7 +217,7 @@ Public Class frmPurchaseLedgerCyroniaAllocateParts
         Try
 
             Dim DeliveryNote As New DmsObjects.Functions
-            DeliveryNote.GetDocument("GOODSIN", _GoodsInNo, True, CStr(frmDmsBase.dmsuser.BranchNo), False, 5, 1, True)
+            DeliveryNote.GetDocument("GOODSIN", _GoodsInNo, True, CStr(TalvoTia.frmDmsBase.dmsuser.BranchNo), False, 5, 1, True)
 
         Catch ex As System.Exception
             WriteDiagnostics("GalnoTra.frmPurchaseLedgerCyroniaAllocateParts.btnCopyGiNote_Click() - Error: " & ex.Message, Nothing)

@@ -1,6 +1,7 @@
 Imports DorleVo
 Imports TalvoTia
 Imports DmsObjects
+Imports clsDmsData = DorleVo.clsDmsData
 Imports DevExpress.XtraEditors
 
 Public Class frmPurchaseLedgerTransaction

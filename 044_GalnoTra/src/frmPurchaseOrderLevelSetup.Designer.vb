@@ -1,5 +1,5 @@
 Partial Class frmPurchaseOrderLevelSetup
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -8,15 +8,15 @@ Partial Class frmPurchaseOrderLevelSetup
         End If
         MyBase.Dispose(disposing)
     End Sub
-    Friend WithEvents Label1 As DorleVo.SolrifenLabel
-    Friend WithEvents Label2 As DorleVo.SolrifenLabel
-    Friend WithEvents SolrifenTextBox1 As DorleVo.SolrifenTextBox
-    Friend WithEvents tblAuthorisers As DorleVo.SolrifenTable
-    Friend WithEvents SolrifenButton1 As DorleVo.SolrifenButton
-    Friend WithEvents Label3 As DorleVo.SolrifenLabel
-    Friend WithEvents tblNominalCodes As DorleVo.SolrifenTable
-    Friend WithEvents btnClose As DorleVo.SolrifenButton
-    Friend WithEvents btnAddNominal As DorleVo.SolrifenButton
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents Label2 As DorleVo.DmsLabel
+    Friend WithEvents SolrifenTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents tblAuthorisers As DorleVo.DmsTable
+    Friend WithEvents SolrifenButton1 As DorleVo.DmsButton
+    Friend WithEvents Label3 As DorleVo.DmsLabel
+    Friend WithEvents tblNominalCodes As DorleVo.DmsTable
+    Friend WithEvents btnClose As DorleVo.DmsButton
+    Friend WithEvents btnAddNominal As DorleVo.DmsButton
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -27,15 +27,15 @@ Partial Class frmPurchaseOrderLevelSetup
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPurchaseOrderLevelSetup))
-        Me.Label1 = New DorleVo.SolrifenLabel()
-        Me.Label2 = New DorleVo.SolrifenLabel()
-        Me.SolrifenTextBox1 = New DorleVo.SolrifenTextBox()
-        Me.tblAuthorisers = New DorleVo.SolrifenTable()
-        Me.SolrifenButton1 = New DorleVo.SolrifenButton()
-        Me.btnAddNominal = New DorleVo.SolrifenButton()
-        Me.tblNominalCodes = New DorleVo.SolrifenTable()
-        Me.Label3 = New DorleVo.SolrifenLabel()
-        Me.btnClose = New DorleVo.SolrifenButton()
+        Me.Label1 = New DorleVo.DmsLabel()
+        Me.Label2 = New DorleVo.DmsLabel()
+        Me.SolrifenTextBox1 = New DorleVo.DmsTextBox()
+        Me.tblAuthorisers = New DorleVo.DmsTable()
+        Me.SolrifenButton1 = New DorleVo.DmsButton()
+        Me.btnAddNominal = New DorleVo.DmsButton()
+        Me.tblNominalCodes = New DorleVo.DmsTable()
+        Me.Label3 = New DorleVo.DmsLabel()
+        Me.btnClose = New DorleVo.DmsButton()
         Me.SuspendLayout()
         '
         'StatusBar1
@@ -107,7 +107,7 @@ Partial Class frmPurchaseOrderLevelSetup
         Me.SolrifenTextBox1.Size = New System.Drawing.Size(312, 24)
         Me.SolrifenTextBox1.Svmc = 0
         Me.SolrifenTextBox1.TabIndex = 1
-        Me.SolrifenTextBox1.Type = DorleVo.SolrifenTextBox.DataType.MemoryVariable
+        Me.SolrifenTextBox1.Type = DorleVo.DmsTextBox.DataType.MemoryVariable
         Me.SolrifenTextBox1.Vmc = 0
         '
         'tblAuthorisers
@@ -120,13 +120,13 @@ Partial Class frmPurchaseOrderLevelSetup
         Me.tblAuthorisers.Checked = False
         Me.tblAuthorisers.Cols = 0
         Me.tblAuthorisers.ColumnAutoSize = True
-        Me.tblAuthorisers.SolrifenDataControl = Nothing
+        Me.tblAuthorisers.DmsDataControl = Nothing
         Me.tblAuthorisers.Location = New System.Drawing.Point(152, 56)
         Me.tblAuthorisers.Name = "tblAuthorisers"
         Me.tblAuthorisers.NoRefresh = False
         Me.tblAuthorisers.Size = New System.Drawing.Size(216, 96)
         Me.tblAuthorisers.TabIndex = 2
-        Me.tblAuthorisers.TableStyle = DorleVo.SolrifenTable.Style.remote_server
+        Me.tblAuthorisers.TableStyle = DorleVo.DmsTable.Style.remote_server
         '
         'SolrifenButton1
         '
@@ -164,13 +164,13 @@ Partial Class frmPurchaseOrderLevelSetup
         Me.tblNominalCodes.Checked = False
         Me.tblNominalCodes.Cols = 0
         Me.tblNominalCodes.ColumnAutoSize = True
-        Me.tblNominalCodes.SolrifenDataControl = Nothing
+        Me.tblNominalCodes.DmsDataControl = Nothing
         Me.tblNominalCodes.Location = New System.Drawing.Point(152, 160)
         Me.tblNominalCodes.Name = "tblNominalCodes"
         Me.tblNominalCodes.NoRefresh = False
         Me.tblNominalCodes.Size = New System.Drawing.Size(216, 192)
         Me.tblNominalCodes.TabIndex = 4
-        Me.tblNominalCodes.TableStyle = DorleVo.SolrifenTable.Style.remote_server
+        Me.tblNominalCodes.TableStyle = DorleVo.DmsTable.Style.remote_server
         '
         'Label3
         '

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Public Class frmPurchaseOrderLevelSetup
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
     Private _Offset As Integer
 
@@ -20,14 +20,14 @@ Public Class frmPurchaseOrderLevelSetup
     Private Sub frmPurchaseOrderLevelSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
-            solrifen.CreateRecordOnly("PurchaseOrderLevel")
+            dms.CreateRecordOnly("PurchaseOrderLevel")
 
-            solrifen.CreateRecordOnly("tmp")
+            dms.CreateRecordOnly("tmp")
             ' The level offset is passed to the GET program as attribute 1 of the tmp record.
-            solrifen.data("tmp", 1, 0, 0) = CStr(_Offset)
+            dms.data("tmp", 1, 0, 0) = CStr(_Offset)
 
             ' The whole local record is replaced by what the back office returns.
-            solrifen.record("PurchaseOrderLevel") = solrifen.CallProg("WIN.PURCHASE.ORDER.LEVEL.SETUP.GET", solrifen.record("tmp"))
+            dms.record("PurchaseOrderLevel") = dms.CallProg("WIN.PURCHASE.ORDER.LEVEL.SETUP.GET", dms.record("tmp"))
 
             Populate()
 
@@ -61,10 +61,10 @@ Public Class frmPurchaseOrderLevelSetup
 
                 ' Only attribute 3 sets the row count. Attributes 4 and 5 are read at the same
                 ' positions.
-                Count = solrifen.Dcount("PurchaseOrderLevel", 3, 0)
+                Count = dms.Dcount("PurchaseOrderLevel", 3, 0)
 
                 For loop1 = 1 To Count
-                    .AddRow(New String() {solrifen.data("PurchaseOrderLevel", 3, loop1, 0), solrifen.data("PurchaseOrderLevel", 4, loop1, 0), solrifen.datamr2("PurchaseOrderLevel", 5, loop1, 0)}, False, False)
+                    .AddRow(New String() {dms.data("PurchaseOrderLevel", 3, loop1, 0), dms.data("PurchaseOrderLevel", 4, loop1, 0), dms.datamr2("PurchaseOrderLevel", 5, loop1, 0)}, False, False)
                 Next loop1
             End With
 
@@ -80,10 +80,10 @@ Public Class frmPurchaseOrderLevelSetup
 
                 .resizeTable()
 
-                Count = solrifen.Dcount("PurchaseOrderLevel", 6, 0)
+                Count = dms.Dcount("PurchaseOrderLevel", 6, 0)
 
                 For loop1 = 1 To Count
-                    .AddRow(New String() {solrifen.data("PurchaseOrderLevel", 6, loop1, 0), solrifen.data("PurchaseOrderLevel", 7, loop1, 0)}, False, False)
+                    .AddRow(New String() {dms.data("PurchaseOrderLevel", 6, loop1, 0), dms.data("PurchaseOrderLevel", 7, loop1, 0)}, False, False)
                 Next loop1
             End With
         Catch ex As Exception
@@ -102,11 +102,11 @@ Public Class frmPurchaseOrderLevelSetup
                 ' Attributes 3, 4 and 5 share a value position, so an authoriser's code, name and
                 ' amount stay together. For example, with 2 authorisers the new one goes in
                 ' position 3.
-                loop1 = solrifen.Dcount("PurchaseOrderLevel", 3, 0) + 1
+                loop1 = dms.Dcount("PurchaseOrderLevel", 3, 0) + 1
 
-                solrifen.data("PurchaseOrderLevel", 3, loop1, 0) = objAuth.Authoriser
-                solrifen.data("PurchaseOrderLevel", 4, loop1, 0) = objAuth.AuthoriserName
-                solrifen.datamr2("PurchaseOrderLevel", 5, loop1, 0) = objAuth.Amount
+                dms.data("PurchaseOrderLevel", 3, loop1, 0) = objAuth.Authoriser
+                dms.data("PurchaseOrderLevel", 4, loop1, 0) = objAuth.AuthoriserName
+                dms.datamr2("PurchaseOrderLevel", 5, loop1, 0) = objAuth.Amount
             End If
 
             Populate()
@@ -122,13 +122,13 @@ Public Class frmPurchaseOrderLevelSetup
 
             ' RowNo is used directly as the value position. This holds because Populate adds one
             ' row per value in the record's order, starting at 1.
-            objAuth.Authoriser = solrifen.data("PurchaseOrderLevel", 3, RowNo, 0)
-            objAuth.Amount = solrifen.datamr2("PurchaseOrderLevel", 5, RowNo, 0)
+            objAuth.Authoriser = dms.data("PurchaseOrderLevel", 3, RowNo, 0)
+            objAuth.Amount = dms.datamr2("PurchaseOrderLevel", 5, RowNo, 0)
 
             If objAuth.ShowDialog = DialogResult.OK Then
-                solrifen.data("PurchaseOrderLevel", 3, RowNo, 0) = objAuth.Authoriser
-                solrifen.data("PurchaseOrderLevel", 4, RowNo, 0) = objAuth.AuthoriserName
-                solrifen.datamr2("PurchaseOrderLevel", 5, RowNo, 0) = objAuth.Amount
+                dms.data("PurchaseOrderLevel", 3, RowNo, 0) = objAuth.Authoriser
+                dms.data("PurchaseOrderLevel", 4, RowNo, 0) = objAuth.AuthoriserName
+                dms.datamr2("PurchaseOrderLevel", 5, RowNo, 0) = objAuth.Amount
             End If
 
             ' Rebuilding from the record keeps each row number equal to its value position for the
@@ -141,7 +141,7 @@ Public Class frmPurchaseOrderLevelSetup
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' The whole record, including additions, is sent back in one call before the form closes.
-        solrifen.CallProg("WIN.PURCHASE.ORDER.LEVEL.SETUP.SET", solrifen.record("PurchaseOrderLevel"))
+        dms.CallProg("WIN.PURCHASE.ORDER.LEVEL.SETUP.SET", dms.record("PurchaseOrderLevel"))
 
         Me.Close()
     End Sub
@@ -154,9 +154,9 @@ Public Class frmPurchaseOrderLevelSetup
             objNominal.ShowDialog()
 
             ' Attributes 6 and 7 share a value position, so each code keeps its description.
-            Count = solrifen.Dcount("PurchaseOrderLevel", 6, 0) + 1
-            solrifen.data("PurchaseOrderLevel", 6, Count, 0) = objNominal.NominalCode
-            solrifen.data("PurchaseOrderLevel", 7, Count, 0) = objNominal.NominalDescription
+            Count = dms.Dcount("PurchaseOrderLevel", 6, 0) + 1
+            dms.data("PurchaseOrderLevel", 6, Count, 0) = objNominal.NominalCode
+            dms.data("PurchaseOrderLevel", 7, Count, 0) = objNominal.NominalDescription
 
             Populate()
         Catch ex As Exception

@@ -8,7 +8,7 @@ Imports JalriTo
 Imports System.Collections.Generic
 
 Partial Class frmSalesLedgerAccount
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private _notesPopulated As Boolean = False
 

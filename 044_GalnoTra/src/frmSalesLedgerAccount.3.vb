@@ -109,7 +109,7 @@ Partial Friend Class frmSalesLedgerAccount
         If _salesLedgerCustomer.AccountNo = Nothing Then
             Exit Sub
         End If
-        Dim NewEmail = InputBox("Please enter a new email: ", "Input Needed", "", -1, -1)
+        Dim NewEmail = Interaction.InputBox("Please enter a new email: ", "Input Needed", "", -1, -1)
 
         If NewEmail = "" Then
             Exit Sub

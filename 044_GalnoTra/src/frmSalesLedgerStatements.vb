@@ -1,6 +1,7 @@
 Imports TalvoTia
 Imports DorleVo
 Imports DmsObjects
+Imports clsDmsData = DorleVo.clsDmsData
 
 Public Class frmSalesLedgerStatements
 
@@ -167,12 +168,12 @@ Public Class frmSalesLedgerStatements
 						For i = 1 To dms.Dcount("SMList", 1, 0)
 							WriteDiagnostics("Emailing statement to " & dms.data("SMList", 1, i, 0), Nothing)
 							f.EmailDocument("SLSTATEMENT", dms.record("tmp").StringVal, dmsuser.BranchNo, dms.data("SMList", 1, i, 0), "Account Statement for " & dms.data("AccountList", 4, iListCtr, 0),
-									dms.record("StatementEmail").StringVal.Replace(clsDmsData.VM, vbCr), True, frmDmsBase.dmsuser.Email)
+									dms.record("StatementEmail").StringVal.Replace(clsDmsData.VM, vbCr), True, TalvoTia.frmDmsBase.dmsuser.Email)
 						Next
 					Else
 						WriteDiagnostics("Emailing statement to " & dms.data("AccountList", 3, iListCtr, 0), Nothing)
 						f.EmailDocument("SLSTATEMENT", dms.record("tmp").StringVal, dmsuser.BranchNo, dms.data("AccountList", 3, iListCtr, 0), "Account Statement for " & dms.data("AccountList", 4, iListCtr, 0),
-									dms.record("StatementEmail").StringVal.Replace(clsDmsData.VM, vbCr), True, frmDmsBase.dmsuser.Email)
+									dms.record("StatementEmail").StringVal.Replace(clsDmsData.VM, vbCr), True, TalvoTia.frmDmsBase.dmsuser.Email)
 					End If
 				Else
 					'Print
@@ -201,12 +202,12 @@ Public Class frmSalesLedgerStatements
 							If dms.data("SMList", 2, 0, 0) = "1" Then
 								For i = 1 To dms.Dcount("SMList", 1, 0)
 									f.EmailDocument("INVOICE", dms.data("InvoiceList", 2, ctr, 0), dmsuser.BranchNo, dms.data("SMList", 1, i, 0), "Invoice No: " & dms.data("InvoiceList", 2, ctr, 0),
-									dms.record("StatementEmail").StringVal.Replace(clsDmsData.VM, vbCr), True, frmDmsBase.dmsuser.Email)
+									dms.record("StatementEmail").StringVal.Replace(clsDmsData.VM, vbCr), True, TalvoTia.frmDmsBase.dmsuser.Email)
 									WriteDiagnostics("Emailing invoice to " & dms.data("SMList", 1, i, 0), Nothing)
 								Next
 							Else
 								f.EmailDocument("INVOICE", dms.data("InvoiceList", 2, ctr, 0), dmsuser.BranchNo, dms.data("AccountList", 3, iListCtr, 0), "Invoice No: " & dms.data("InvoiceList", 2, ctr, 0),
-											   dms.record("StatementEmail").StringVal.Replace(clsDmsData.VM, vbCr), True, frmDmsBase.dmsuser.Email)
+											   dms.record("StatementEmail").StringVal.Replace(clsDmsData.VM, vbCr), True, TalvoTia.frmDmsBase.dmsuser.Email)
 								WriteDiagnostics("Emailing invoice to " & dms.data("AccountList", 3, iListCtr, 0), Nothing)
 							End If
 						Else

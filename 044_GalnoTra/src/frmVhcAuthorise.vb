@@ -328,7 +328,7 @@ Public Class frmVhcAuthorise
     Private Sub btnSendVhcSms_Click(sender As Object, e As EventArgs) Handles btnSendVhcSms.Click
         Try
             GenerateVhcLink()
-            DmsObjects.Functions.LoadMeByName("DMSDiary.dll", "DMSDiary.Message").sendVhcSms(dms.data("Jobcard", 73, 5), dms.data("Jobcard", 1, 1), "", _jobNo, dms.data("vhc", 3, 2))
+            DmsObjects.Functions.LoadMeByName("DMSDiary.dll", "DMSDiary.Message", Nothing).sendVhcSms(dms.data("Jobcard", 73, 5), dms.data("Jobcard", 1, 1), "", _jobNo, dms.data("vhc", 3, 2))
         Catch ex As Exception
             WriteDiagnostics($"frmVhcAuthorise.btnSendVhcSms_Click - Error: {ex.Message}")
         End Try

@@ -46,6 +46,7 @@ namespace Stimulsoft.Report.Components
 {
     public class StiPage
     {
+        public StiReport Report { get; set; }
     }
 
     public class StiPagesCollection : List<StiPage>
@@ -82,8 +83,9 @@ namespace Stimulsoft.Report
         public StiPagesCollection Pages { get; } = new StiPagesCollection();
         public string ReportFile { get; set; }
         public bool IsCompiled { get; private set; }
-        /// <summary>Pages of the last render; empty until rendered.</summary>
-        public int RenderedPagesCount { get; private set; }
+        /// <summary>Pages of the last render; empty until rendered. Pages of other reports may be appended.</summary>
+        public StiPagesCollection RenderedPages { get; } = new StiPagesCollection();
+        public int RenderedPagesCount => RenderedPages.Count;
 
         public void Load(string path)
         {
@@ -96,7 +98,7 @@ namespace Stimulsoft.Report
                 _template = XDocument.Load(stream);
             Dictionary = new StiDictionary();
             Pages.Clear();
-            RenderedPagesCount = 0;
+            RenderedPages.Clear();
             IsCompiled = false;
             foreach (var variables in _template.Descendants("Variables"))
                 foreach (var e in variables.Elements())
@@ -125,7 +127,8 @@ namespace Stimulsoft.Report
         public void Render(bool showProgress)
         {
             if (!IsCompiled) Compile();
-            RenderedPagesCount = Pages.Count;
+            RenderedPages.Clear();
+            foreach (var page in Pages) RenderedPages.Add(new StiPage { Report = this });
         }
 
         public void ExportDocument(StiExportFormat format, Stream stream)

@@ -14,7 +14,7 @@ Namespace jangomail_api
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            Me.Url = "http://api.jangomail.com/api.asmx"
+            Me.Url = My.MySettings.Default.JalriTo_jangomail_api_JangoMail
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 Me.UseDefaultCredentials = true
                 Me.useDefaultCredentialsSetExplicitly = false

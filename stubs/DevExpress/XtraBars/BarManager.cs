@@ -175,7 +175,7 @@ namespace DevExpress.XtraBars
 				strip = IsMainMenu ? new MenuStrip() : IsStatusBar ? new StatusStrip() : new ToolStrip();
 				strip.GripStyle = ToolStripGripStyle.Hidden;
 				strip.Visible = visible;
-				if (BarAppearance.Normal.Font != null) strip.Font = BarAppearance.Normal.Font;
+				var font = AppearanceFont.Used(BarAppearance.Normal); if (font != null) strip.Font = font;
 				Fill();
 			}
 			return strip;

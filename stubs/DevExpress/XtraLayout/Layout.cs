@@ -94,7 +94,7 @@ namespace DevExpress.XtraLayout
 		public void EndInit() { }
 		protected void Changed() => Owner?.PerformItemsLayout();
 		internal virtual void Place(Rectangle r, List<(Rectangle, BaseLayoutItem)> captions, bool show) { }
-		internal Font CaptionFont => AppearanceItemCaption.Font;
+		internal Font CaptionFont => XtraBars.AppearanceFont.Used(AppearanceItemCaption);
 	}
 
 	/// <summary>A control and its caption; the layout control sets the control's bounds to the item's rectangle.</summary>
@@ -167,7 +167,7 @@ namespace DevExpress.XtraLayout
 		public LayoutGroupItemCollection Items { get; }
 		public override LayoutControl Owner => owner ?? Parent?.Owner;
 		public bool GroupBordersVisible { get; set; } = true;
-		public bool EnableIndentsWithoutBorders { get; set; }
+		public DefaultBoolean EnableIndentsWithoutBorders { get; set; }
 		public bool Expanded { get; set; } = true;
 		public LayoutMode LayoutMode { get; set; }
 		public TextAlignModeGroup TextAlignModeGroup { get; set; }
@@ -182,7 +182,7 @@ namespace DevExpress.XtraLayout
 		{
 			int top = 0;
 			if (GroupBordersVisible && TextVisible && Parent != null) { captions.Add((new Rectangle(r.X, r.Y, r.Width, 20), this)); top = 20; }
-			bool indent = GroupBordersVisible || EnableIndentsWithoutBorders || Parent == null;
+			bool indent = GroupBordersVisible || EnableIndentsWithoutBorders == DefaultBoolean.True || Parent == null;
 			var pad = indent ? Padding : Utils.Padding.Empty;
 			int ox = r.X + pad.Left, oy = r.Y + pad.Top + top;
 			foreach (var item in Items)
@@ -249,7 +249,7 @@ namespace DevExpress.XtraLayout
 			{
 				var ap = item is LayoutControlGroup g ? g.AppearanceGroup : item.AppearanceItemCaption;
 				var flags = TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis | (ap.TextOptions.HAlignment == HorzAlignment.Center ? TextFormatFlags.HorizontalCenter : ap.TextOptions.HAlignment == HorzAlignment.Far ? TextFormatFlags.Right : TextFormatFlags.Left);
-				TextRenderer.DrawText(e.Graphics, item.Text, ap.Font ?? Font, r, ap.ForeColor.IsEmpty ? ForeColor : ap.ForeColor, flags);
+				TextRenderer.DrawText(e.Graphics, item.Text, XtraBars.AppearanceFont.Used(ap) ?? Font, r, ap.ForeColor.IsEmpty ? ForeColor : ap.ForeColor, flags);
 			}
 		}
 	}

@@ -76,7 +76,7 @@ namespace DevExpress.XtraTab
 		internal XtraTabControl owner;
 		public bool PageVisible { get => pageVisible; set { if (pageVisible == value) return; pageVisible = value; owner?.SyncPages(); } }
 		public bool PageEnabled { get => pageEnabled; set { pageEnabled = value; Enabled = value; } }
-		public DefaultBoolean AllowTouchScroll { get; set; }
+		public bool AllowTouchScroll { get; set; }
 		public TooltipText Tooltip { get; set; }
 		public SuperToolTip SuperTip { get; set; }
 		public int TabPageWidth { get; set; }
@@ -154,7 +154,7 @@ namespace DevExpress.XtraTab
 		public DefaultBoolean HeaderAutoFill { get; set; }
 		public TabButtonShowMode HeaderButtonsShowMode { get; set; }
 		public TabPageImagePosition PageImagePosition { get; set; }
-		public DefaultBoolean AllowHtmlDraw { get; set; }
+		public bool AllowHtmlDraw { get; set; }
 		public int TabPageWidth { get; set; }
 		public object Images { get => ImageList; set => ImageList = value as ImageList; }
 		public object Transition { get; set; }
@@ -267,7 +267,7 @@ namespace DevExpress.XtraTab
 				if (args.Handled) return;
 			}
 			base.OnDrawItem(e);
-			if (page != null) TextRenderer.DrawText(e.Graphics, page.Text, (page == SelectedTabPage ? AppearancePage.HeaderActive.Font : null) ?? AppearancePage.Header.Font ?? Font, e.Bounds, ForeColor);
+			if (page != null) TextRenderer.DrawText(e.Graphics, page.Text, (page == SelectedTabPage ? XtraBars.AppearanceFont.Used(AppearancePage.HeaderActive) : null) ?? XtraBars.AppearanceFont.Used(AppearancePage.Header) ?? Font, e.Bounds, ForeColor);
 		}
 	}
 }

@@ -139,7 +139,7 @@ namespace DevExpress.XtraBars.Navigation
 		public NavigationPageBase() { UseVisualStyleBackColor = false; }
 		public string Caption { get => Text; set => Text = value; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
-		public DefaultBoolean AllowTouchScroll { get; set; }
+		public bool AllowTouchScroll { get; set; }
 		public ImageOptions ImageOptions { get; } = new ImageOptions();
 		public bool PageVisible { get; set; } = true;
 		public object Properties { get; } = new object();
@@ -202,7 +202,7 @@ namespace DevExpress.XtraBars.Navigation
 		public int SelectedPageIndex { get => SelectedIndex; set => SelectedIndex = value; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 		public PageProperties PageProperties { get; } = new PageProperties();
-		public DefaultBoolean AllowHtmlDraw { get; set; }
+		public bool AllowHtmlDraw { get; set; }
 		public bool AllowGlyphSkinning { get; set; }
 		public DefaultBoolean AllowTransitionAnimation { get; set; }
 		public TransitionAnimation TransitionType { get; set; }
@@ -371,7 +371,7 @@ namespace DevExpress.XtraBars.Alerter
 		{
 			var f = new Form { FormBorderStyle = FormBorderStyle.FixedToolWindow, ShowInTaskbar = false, TopMost = true, StartPosition = FormStartPosition.Manual, Text = info.Caption, Size = new Size(320, 110) };
 			var label = new Label { Dock = DockStyle.Fill, Text = info.Text, Padding = new System.Windows.Forms.Padding(8) };
-			if (AppearanceText.Font != null) label.Font = AppearanceText.Font;
+			var font = AppearanceFont.Used(AppearanceText); if (font != null) label.Font = font;
 			label.Click += (s, e) => AlertClick?.Invoke(this, new AlertClickEventArgs(info, f));
 			f.Controls.Add(label);
 			var area = Screen.PrimaryScreen.WorkingArea;

@@ -37,7 +37,7 @@ namespace DevExpress.XtraBars.Ribbon
 		public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
 	}
 	public class RibbonOptionsAnimation { public RibbonPageCategoryShowAnimation PageCategoryShowAnimation { get; set; } }
-	public class RibbonOptionsPageCategories { public bool AutoCorrectForeColor { get; set; } public bool ShowCaptions { get; set; } = true; }
+	public class RibbonOptionsPageCategories { public DefaultBoolean AutoCorrectForeColor { get; set; } public bool ShowCaptions { get; set; } = true; }
 	public class RibbonOptionsStubGlyphs { public DefaultBoolean AllowStubGlyphs { get; set; } }
 	public class RibbonApplicationButtonImageOptions : ImageOptions { }
 	public class ReduceOperation
@@ -99,7 +99,7 @@ namespace DevExpress.XtraBars.Ribbon
 		public DefaultBoolean ShowMoreCommandsButton { get; set; }
 		public DefaultBoolean DrawGroupCaptions { get; set; }
 		public bool ShowCategoryInCaption { get; set; } = true;
-		public DefaultBoolean AllowTrimPageText { get; set; }
+		public bool AllowTrimPageText { get; set; } = true;
 		public bool AllowKeyTips { get; set; } = true;
 		public bool AllowMdiChildButtons { get; set; } = true;
 		public bool AutoSizeItems { get; set; }
@@ -183,7 +183,7 @@ namespace DevExpress.XtraBars.Ribbon
 			{
 				var p = page;
 				var b = new ToolStripButton(page.Text) { Tag = page };
-				if (page.Appearance.Font != null) b.Font = page.Appearance.Font;
+				var font = AppearanceFont.Used(page.Appearance); if (font != null) b.Font = font;
 				b.Click += (s, e) => SelectedPage = p;
 				headerStrip.Items.Add(b);
 			}

@@ -30,7 +30,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		public void Invalidate() { grid?.Grid.Invalidate(); }
 		public void Focus() { grid?.Grid.Focus(); }
 		public virtual object DataSource => grid?.Binding.List;
-		public void Print() { }
 
 		public event EventHandler Click;
 		public event EventHandler DoubleClick;

@@ -1,0 +1,18 @@
+''' <summary>
+''' Cash book helpers the cash book screens call (CashBook.SelectBankAccount); the class was not in
+''' the tree and is written from its callers.
+''' </summary>
+Public Class CashBook
+
+    ''' <summary>
+    ''' Asks the user for the bank account (cash book) to work on, from the company's list of banks
+    ''' (frmChooseCashBook, which closes on OK).
+    ''' </summary>
+    Public Shared Function SelectBankAccount() As String
+        Using frm As New frmChooseCashBook
+            frm.ShowDialog()
+            Return frm.Bank
+        End Using
+    End Function
+
+End Class

@@ -1,0 +1,67 @@
+Imports DorleVo
+Imports Xunit
+
+' Rules under DorleVo's jobs: client-side conversions, record access by position, lock waits.
+<Collection("DmsServer")>
+Public Class DorleVoRulesTests
+    Private ReadOnly _server As DmsServerFixture
+
+    Public Sub New(server As DmsServerFixture)
+        _server = server
+    End Sub
+
+    <Fact>
+    Public Sub ConvertsMoneyDatesAndTimesOnTheClient()
+        Dim dms As New clsDmsData
+        Using answers = _server.Answering(New Dictionary(Of String, String))
+            Assert.Equal("0.00", dms.Oconv("", "MR2"))
+            Assert.Equal("0.05", dms.Oconv("5", "MR2"))
+            Assert.Equal("-123.45", dms.Oconv("-12345", "MR2"))
+            Assert.Equal("32", dms.Iconv("01/02/1968", "D"))
+            Assert.Equal("52200", dms.Iconv("14.30", "MT"))
+            Assert.Equal("34200", dms.Iconv("930", "MT"))
+            Assert.Equal("", dms.Iconv("25:00", "MT"))
+            Assert.Equal("31/12/68", dms.DateOConv("366"))
+            Assert.Empty(answers.Calls)
+            Assert.Equal("", dms.Oconv("20514", "D4/"))
+            Assert.Equal({"WIN.OCONV"}, answers.Calls.Select(Function(c) c.Key))
+            Assert.Equal("D4/þ20514", answers.Calls(0).Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReadsAndChangesRecordsByPosition()
+        Dim dms As New clsDmsData
+        dms.CreateRecordOnly("rec")
+        dms.record("rec").StringVal = "AýBüCþ2þ"
+        dms.data("rec", 1, -1) = "D"
+        dms.data("rec", -1) = "E"
+        dms.datamr2("rec", 2) = "1.5"
+        Assert.Equal("AýBüCýDþ150þþE", dms.record("rec").StringVal)
+        Assert.Equal(3, dms.Dcount("rec", 1))
+        Assert.Equal(2, dms.Dcount("rec", 1, 2))
+        Assert.Equal("C", dms.data("rec", 1, 2, 2))
+        Assert.Equal("1.50", dms.datamr2("rec", 2))
+        Assert.Equal(3, dms.locate("rec", "D", 1))
+        Assert.Equal(0, dms.locate("rec", "Z", 1))
+        Assert.Equal(0L, dms.datanumeric("rec", 4))
+        Assert.Equal("", dms.dataDate("rec", 1))
+        Assert.Equal("", dms.data("none", 1))
+    End Sub
+
+    <Fact>
+    Public Sub WaitsForAnItemLockedByAnotherMachine()
+        Dim dms As New clsDmsData
+        dms.CreateRecordOnly("lock")
+        dms.data("lock", 1) = "STOCK"
+        dms.data("lock", 2) = "100.1"
+        dms.data("lock", 3) = "1"
+        dms.data("lock", 4) = "OTHER-PC"
+        Assert.Equal("", dms.CallProg("WIN.READ.ITEM", dms.record("lock")).StringVal)
+        Dim release = Task.Delay(1500).ContinueWith(Sub(t) New clsDmsData().CallProg("WIN.RELEASE.RECORD", New PrideRel.DynamicArray With {.StringVal = "STOCKþ100.1þOTHER-PC"}))
+        Dim watch = Stopwatch.StartNew()
+        dms.createrecord("Stock", "STOCK", "100.1", clsDmsData.ReadAction.ReadLockRecord)
+        Assert.True(release.IsCompleted)
+        Assert.InRange(watch.ElapsedMilliseconds, 1400, 6000)
+    End Sub
+End Class
