@@ -1170,7 +1170,7 @@ Public Class DmsForm
                 ' is read at 0, 100000 and 200000.
                 For cntr = 0 To FileLen Step 100000
                     FileData = dms.ReadFile(ServerFilename, cntr, 100000)
-                    fs.Write(FileData, 0, 100000)
+                    fs.Write(FileData, 0, FileData.Length)
                 Next
                 fs.Close()
             End If
@@ -1239,7 +1239,7 @@ Public Class DmsForm
                         Dim fs As FileStream = File.OpenWrite(LocalFileName)
                         For cntr = 0 To FileLen Step 100000
                             FileData = dms.ReadFile(ServerFilename, cntr, 100000)
-                            fs.Write(FileData, 0, 100000)
+                            fs.Write(FileData, 0, FileData.Length)
                         Next
                         fs.Close()
                     End If

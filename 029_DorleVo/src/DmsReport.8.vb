@@ -226,6 +226,7 @@ Partial Public Class DmsReport
         VisibleGroup = Always
         VisibleIfExpanded = IfExpanded
         Yes = Always
+        ByRow = Always
     End Enum
 
     Public Enum ViewStyles As Integer

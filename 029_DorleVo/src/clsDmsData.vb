@@ -431,7 +431,7 @@ Lockcheck:
     Public Function createrecord(ByVal recordName As String,
                                  ByVal fileName As String,
                                  ByVal itemid As String,
-                                 ByVal action As ReadAction) As Boolean
+                                 Optional ByVal action As ReadAction = ReadAction.ReadRecord) As Boolean
         Dim Index As Integer
 
         Dim itemData As New PrideRel.DynamicArray
@@ -650,7 +650,7 @@ Lockcheck:
     ''' rather than the stored text; day 1 gives "1968-01-01". Use data for the raw value. Empty or
     ''' non-numeric text returns Nothing.
     ''' </summary>
-    Default Public ReadOnly Property DataDateInternational(ByVal recordName As String, ByVal amc As Integer, Optional ByVal vmc As Integer = 0, Optional ByVal svmc As Integer = 0) As Object
+    Default Public Property DataDateInternational(ByVal recordName As String, ByVal amc As Integer, Optional ByVal vmc As Integer = 0, Optional ByVal svmc As Integer = 0) As Object
         Get
             Try
                 If Not StringExtensions.IsNullOrEmpty(jrcsrecord(recordName).Extract(amc, vmc, svmc)) Then
@@ -665,6 +665,10 @@ Lockcheck:
                 Return Nothing
             End Try
         End Get
+        ' A write stores the text as given, as data does.
+        Set(ByVal value As Object)
+            data(recordName, amc, vmc, svmc) = value
+        End Set
     End Property
 
     ''' <summary>
@@ -1785,6 +1789,29 @@ Lockcheck:
         WithLock = ReadLockRecord
         Write = ReadLockRecord
         WriteLock = ReadLockRecord
+        acReadAction = ReadRecord
+        AUDIT = ReadRecord
+        BlankRecord = CreateRecordOnly
+        clear = CreateRecordOnly
+        CreateBlank = CreateRecordOnly
+        CreateIfNone = ReadCreateRecord
+        Delete = ReadRecord
+        DontMove = ReadRecord
+        DontRead = CreateRecordOnly
+        EieioKeepLock = ReadLockRecord
+        FIRST_UPDATE = ReadLockRecord
+        FirstTime = ReadRecord
+        GreaterEqual = ReadRecord
+        InsertbyParameter = ReadCreateRecord
+        Locked = ReadLockRecord
+        mxAccept = ReadRecord
+        NoRetryLockedRecord = ReadLockRecord
+        OpenAndLeaveOpen = ReadLockRecord
+        OpenForEdit = ReadLockRecord
+        ReadForEdit = ReadLockRecord
+        ReadForRecordLock = ReadLockRecord
+        ReadInNewMode = ReadRecord
+        WholeRecord = ReadRecord
     End Enum
 
     Private Sub GetOSType()
@@ -2415,7 +2442,7 @@ Lockcheck:
         Return PopupTableSelector(description, tableName, allowCreate, currentData, "PROFILE.TABLES")
     End Function
 
-    Public Function PopupTableSelector(ByVal description As String, ByVal tableName As String, ByVal allowCreate As Boolean, ByVal currentData As String, ByVal fileName As String) As String
+    Public Function PopupTableSelector(ByVal description As String, ByVal tableName As String, Optional ByVal allowCreate As Boolean = False, Optional ByVal currentData As String = "", Optional ByVal fileName As String = "PROFILE.TABLES") As String
         Dim tableSelector As New frmProfileTableSelection(description, tableName, allowCreate, currentData,
                                                           fileName)
 
@@ -2433,7 +2460,7 @@ Lockcheck:
     End Function
 
     Public Function PopupTableSelectorReturningDescription(ByVal description As String, ByVal tableName As String,
-                                                           ByVal allowCreate As Boolean, ByVal currentData As String, ByVal fileName As String) As String
+                                                           Optional ByVal allowCreate As Boolean = False, Optional ByVal currentData As String = "", Optional ByVal fileName As String = "PROFILE.TABLES") As String
 
         Dim tableSelector As New frmProfileTableSelection(description, tableName, allowCreate, currentData, fileName)
         tableSelector.ShowDialog()

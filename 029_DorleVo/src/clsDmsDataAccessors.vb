@@ -13,7 +13,7 @@ Public Module clsDmsDataAccessors
     End Function
 
     <Extension()>
-    Public Sub set_data(dms As clsDmsData, RecordName As String, Amc As Integer, Vmc As Integer, Svmc As Integer, value As String)
+    Public Sub set_data(dms As clsDmsData, RecordName As String, Amc As Integer, Optional Vmc As Integer = 0, Optional Svmc As Integer = 0, Optional value As String = "")
         dms.data(RecordName, Amc, Vmc, Svmc) = value
     End Sub
 
@@ -33,7 +33,7 @@ Public Module clsDmsDataAccessors
     End Function
 
     <Extension()>
-    Public Sub set_dataDate(dms As clsDmsData, RecordName As String, amc As Integer, vmc As Integer, svmc As Integer, value As String)
+    Public Sub set_dataDate(dms As clsDmsData, RecordName As String, amc As Integer, Optional vmc As Integer = 0, Optional svmc As Integer = 0, Optional value As String = "")
         dms.dataDate(RecordName, amc, vmc, svmc) = value
     End Sub
 
@@ -45,6 +45,79 @@ Public Module clsDmsDataAccessors
     <Extension()>
     Public Function get_datamr2(dms As clsDmsData, RecordName As String, Optional amc As Integer = 1, Optional vmc As Integer = 0, Optional svmc As Integer = 0) As String
         Return dms.datamr2(RecordName, amc, vmc, svmc)
+    End Function
+
+    <Extension()>
+    Public Function get_dataDate(dms As clsDmsData, RecordName As String, Optional amc As Integer = 1, Optional vmc As Integer = 0, Optional svmc As Integer = 0) As String
+        Return dms.dataDate(RecordName, amc, vmc, svmc)
+    End Function
+
+    <Extension()>
+    Public Sub set_datanumeric(dms As clsDmsData, RecordName As String, amc As Integer, Optional vmc As Integer = 0, Optional svmc As Integer = 0, Optional value As Long = 0)
+        dms.datanumeric(RecordName, amc, vmc, svmc) = value
+    End Sub
+
+    <Extension()>
+    Public Sub set_datamr2(dms As clsDmsData, RecordName As String, amc As Integer, Optional vmc As Integer = 0, Optional svmc As Integer = 0, Optional value As String = "")
+        dms.datamr2(RecordName, amc, vmc, svmc) = value
+    End Sub
+
+    <Extension()>
+    Public Function get_dataTime(dms As clsDmsData, RecordName As String, amc As Integer, Optional vmc As Integer = 0, Optional svmc As Integer = 0) As String
+        Return dms.dataTime(RecordName, amc, vmc, svmc)
+    End Function
+
+    <Extension()>
+    Public Sub set_dataTime(dms As clsDmsData, RecordName As String, amc As Integer, Optional vmc As Integer = 0, Optional svmc As Integer = 0, Optional value As String = "")
+        dms.dataTime(RecordName, amc, vmc, svmc) = value
+    End Sub
+
+    <Extension()>
+    Public Function get_sumdata(dms As clsDmsData, RecordName As String, Amc As Integer, Optional Vmc As Integer = 0, Optional Svmc As Integer = 0) As Integer
+        Return dms.sumdata(RecordName, Amc, Vmc, Svmc)
+    End Function
+
+    <Extension()>
+    Public Function get_DataObject(dms As clsDmsData, recordName As String, amc As Integer, Optional vmc As Integer = 0, Optional svmc As Integer = 0) As String
+        Return dms.DataObject(recordName, amc, vmc, svmc)
+    End Function
+
+    <Extension()>
+    Public Sub set_InsertData(dms As clsDmsData, RecordName As String, amc As Integer, Optional vmc As Integer = 0, Optional svmc As Integer = 0, Optional value As String = "")
+        dms.InsertData(RecordName, amc, vmc, svmc) = value
+    End Sub
+
+    <Extension()>
+    Public Function get_Id(dms As clsDmsData, RecordName As String) As String
+        Return dms.Id(RecordName)
+    End Function
+
+    <Extension()>
+    Public Function get_GetNextNumber(dms As clsDmsData, NumberId As String) As String
+        Return dms.GetNextNumber(NumberId)
+    End Function
+
+    <Extension()>
+    Public Function get_VatRate(dms As clsDmsData, RateCode As Integer) As Decimal
+        Return dms.VatRate(RateCode)
+    End Function
+
+    ' read: the name callers use for the record property's getter.
+    <Extension()>
+    Public Function read(dms As clsDmsData, RecordName As String) As PrideRel.DynamicArray
+        Return dms.record(RecordName)
+    End Function
+
+    ' set_data and createrecord as some callers write them with named arguments (Control:=/Input:=,
+    ' ID:=/modeCode:=).
+    <Extension()>
+    Public Sub set_data(dms As clsDmsData, RecordName As String, Control As Integer, Vmc As Integer, Svmc As Integer, Input As Object)
+        dms.data(RecordName, Control, Vmc, Svmc) = Input
+    End Sub
+
+    <Extension()>
+    Public Function createrecord(dms As clsDmsData, RecordName As String, FileName As String, ID As String, Optional modeCode As clsDmsData.ReadAction = clsDmsData.ReadAction.ReadRecord) As Boolean
+        Return dms.createrecord(RecordName, FileName, ID, modeCode)
     End Function
 
 End Module

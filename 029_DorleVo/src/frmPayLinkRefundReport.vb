@@ -14,7 +14,7 @@ Public Class frmPayLinkRefundReport
         Sales = VehicleSales
     End Enum
     Public Sub New(reportType As ReportType)
-        dms.CreateRecordOnly("reprot")
+        dms.CreateRecordOnly("report")
         dms.Data("report", 1, 0, 0) = reportType
 
         ' This call is required by the Windows Form Designer.

@@ -10,7 +10,7 @@ Public Class ClickToMailV2
     Dim _uname As String = String.Empty
     Dim _pword As String = String.Empty
     Dim _branch As String = String.Empty
-    Dim _solrifen As clsSolrifenData
+    Dim _solrifen As clsDmsData
     Dim _params As ClickToMailParameters
     Dim _svc As com.cfhdocmail.DMWS
     Dim _testSvc As com.cfhdocmail.test.DMWS
@@ -67,7 +67,7 @@ Public Class ClickToMailV2
 
     Public Sub New(BranchNumber As String)
         Try
-            _solrifen = New clsSolrifenData
+            _solrifen = New clsDmsData
             _svc = New com.cfhdocmail.DMWS
             _testSvc = New com.cfhdocmail.test.DMWS
 
@@ -141,7 +141,7 @@ Public Class ClickToMailV2
 
         Private _ctmUsername As String = String.Empty
         Private _ctmPassword As String = String.Empty
-        Private _solrifen As clsSolrifenData
+        Private _solrifen As clsDmsData
         Public ReadOnly Property DocMailUsername() As String
             Get
                 Return _ctmUsername
@@ -194,7 +194,7 @@ Public Class ClickToMailV2
             End Get
         End Property
 
-        Public Sub New(Solrifen As clsSolrifenData, BranchNumber As String)
+        Public Sub New(Solrifen As clsDmsData, BranchNumber As String)
             ' Any exception stops the load part-way. Fields after the failing one keep their
             ' defaults, and campaignFields and the template arrays stay Nothing.
             Try
@@ -234,7 +234,7 @@ Public Class ClickToMailV2
                     ' Only the exact value "1" enables test mode. Any other value, including
                     ' blank, uses the live service.
                     _testMode = .get_data("pars", 6) = "1"
-                    Dim vinExt As String() = .get_data("pars", 14).Split(clsSolrifenData.VM)
+                    Dim vinExt As String() = .get_data("pars", 14).Split(clsDmsData.VM)
 
                     _emlError = .get_data("pars", 7)
                     _emlSucccess = .get_data("pars", 8)
@@ -255,7 +255,7 @@ Public Class ClickToMailV2
 
                     End Try
 
-                    _templates = .get_data("pars", 10).Split(clsSolrifenData.VM)
+                    _templates = .get_data("pars", 10).Split(clsDmsData.VM)
 
                     _dmUser = .get_data("pars", 11)
                     _dmPwd = .get_data("pars", 12)
@@ -266,8 +266,8 @@ Public Class ClickToMailV2
 
                     _templateDir = .get_data("pars", 13)
 
-                    campaignFields = Solrifen.get_data("pars", 15).Split(clsSolrifenData.VM)
-                    _existingTemplates = .get_data("pars", 10).Split(clsSolrifenData.VM)
+                    campaignFields = Solrifen.get_data("pars", 15).Split(clsDmsData.VM)
+                    _existingTemplates = .get_data("pars", 10).Split(clsDmsData.VM)
 
                 End With
 
@@ -1110,7 +1110,7 @@ Public Class ClickToMailV2
         Try
             If Not _disposed Then
                 If disposing Then
-                    ' _params was given this same clsSolrifenData instance in New, and its
+                    ' _params was given this same clsDmsData instance in New, and its
                     ' Terminate also calls Dispose on it.
                     If Not IsNothing(_solrifen) Then _solrifen.Dispose() : _solrifen = Nothing
                     If Not IsNothing(_svc) Then _svc.Dispose() : _svc = Nothing

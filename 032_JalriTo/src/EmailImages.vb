@@ -7,7 +7,7 @@ Imports DmsInterfaces
 ''' address.
 ''' </summary>
 Public Class EmailImages
-    Private _dms As New clsDmsData
+    Private _dms As New DorleVo.clsDmsData
     Private ser As String
 
     Public Sub New()

@@ -176,8 +176,8 @@ Public Class FrmContactMethods
         Try
             If clsDmsData.DmsMsgbox("Delete selected records?", MsgBoxStyle.YesNo, "Delete Records") = MsgBoxResult.Yes Then
                 dms.CreateRecordOnly("tmp")
-                dms.data("tmp", 1, 1) = frmDmsBase.dmsuser.BranchNo
-                dms.data("tmp", 1, 2) = frmDmsBase.dmsuser.StaffNo
+                dms.data("tmp", 1, 1) = TalvoTia.frmDmsBase.dmsuser.BranchNo
+                dms.data("tmp", 1, 2) = TalvoTia.frmDmsBase.dmsuser.StaffNo
                 ' Delete and Advance share WIN.ADVANCE.MIMETO.V2. Field 3 carries the action: "D" to
                 ' delete, "A" to advance to the next stage.
                 dms.data("tmp", 1, 3) = "D"
@@ -215,8 +215,8 @@ Public Class FrmContactMethods
         Try
             If clsDmsData.DmsMsgbox("Advance to nextstage selected records?", MsgBoxStyle.YesNo, "Advance Records") = MsgBoxResult.Yes Then
                 dms.CreateRecordOnly("tmp")
-                dms.data("tmp", 1, 1) = frmDmsBase.dmsuser.BranchNo
-                dms.data("tmp", 1, 2) = frmDmsBase.dmsuser.StaffNo
+                dms.data("tmp", 1, 1) = TalvoTia.frmDmsBase.dmsuser.BranchNo
+                dms.data("tmp", 1, 2) = TalvoTia.frmDmsBase.dmsuser.StaffNo
                 dms.data("tmp", 1, 3) = "A"
                 Dim report As String = TabC.TabPages(TabC.SelectedTabPageIndex).Text
                 Dim selectedRecs As DataView = Whatreport()
@@ -289,9 +289,9 @@ Public Class FrmContactMethods
         Dim selCnt As Integer = 0
         dms.CreateRecordOnly("printpars")
         dms.CreateRecordOnly("printres")
-        dms.data("printpars", 1, 0) = frmDmsBase.dmsuser.BranchNo
+        dms.data("printpars", 1, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
         dms.data("printpars", 2, 0) = "0"
-        dms.data("printpars", 3, 0) = frmDmsBase.dmsuser.StaffNo
+        dms.data("printpars", 3, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
         dms.data("printpars", 4, 0) = ""
         For Each row As DataRow In LetterReport.DataSource.Table.Rows
             If row(1) = "1" Then
@@ -305,8 +305,8 @@ Public Class FrmContactMethods
         Dim temCount As Integer
         dms.CreateRecordOnly("CollectedIDs")
         dms.CreateRecordOnly("letterMIMETO")
-        dms.data("CollectedIDs", 1, 0) = frmDmsBase.dmsuser.BranchNo
-        dms.data("CollectedIDs", 3, 0) = frmDmsBase.dmsuser.StaffNo
+        dms.data("CollectedIDs", 1, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
+        dms.data("CollectedIDs", 3, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
         temCount = 0
         Dim listids As New List(Of String)
         For Each row As DataRow In LetterReport.DataSource.Table.Rows
@@ -404,7 +404,7 @@ Public Class FrmContactMethods
                     dms.data("letterMIMETO", 1, i + 1) = listids(i)
                     dms.data("letterMIMETO", 2, i + 1) = "P"
                 Next
-                dms.data("letterMIMETO", 3, 0) = frmDmsBase.dmsuser.StaffNo
+                dms.data("letterMIMETO", 3, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
                 ' Records the printed letters, with the staff number in field 3.
                 dms.record("tmp") = dms.CallProg("WIN.MIMETO.SEND.LETTER.LIST", dms.record("letterMIMETO"))
             End If
@@ -414,7 +414,7 @@ Public Class FrmContactMethods
         Showreport()
     End Sub
     Private Sub SendToDocMail(letType As String, ctmList As ArrayList)
-        Dim docMailConfig As New DocMailMimetoSettings(frmDmsBase.dmsuser.BranchNo)
+        Dim docMailConfig As New DocMailMimetoSettings(TalvoTia.frmDmsBase.dmsuser.BranchNo)
         LabelSending.Visible = True
         LabelSending.Text = "Sending Letters For " & letType
         ' Returns the template reference for this type. An empty value means there is no template,
@@ -428,7 +428,7 @@ Public Class FrmContactMethods
                 ' These are positions 0, 1, 2… within this batch, not item ids.
                 listMimetoIdsIndex.Add(i.ToString())
             Next
-            Dim result As String = (New DocMail(frmDmsBase.dmsuser.BranchNo, frmDmsBase.dmsuser.StaffNo, "").SendLetter(isStandardValid, ctmCsv, letType, listMimetoIdsIndex))
+            Dim result As String = (New DocMail(TalvoTia.frmDmsBase.dmsuser.BranchNo, TalvoTia.frmDmsBase.dmsuser.StaffNo, "").SendLetter(isStandardValid, ctmCsv, letType, listMimetoIdsIndex))
 
             Select Case result
                 ' On Cancel nothing is recorded for this batch.
@@ -446,7 +446,7 @@ Public Class FrmContactMethods
                         dms.data("letterMIMETO", 1, hownum) = elem(53)
                         dms.data("letterMIMETO", 2, hownum) = "L"
                     Next
-                    dms.data("letterMIMETO", 3, 0) = frmDmsBase.dmsuser.StaffNo
+                    dms.data("letterMIMETO", 3, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
 
                     dms.CreateRecordOnly("tmp")
                     dms.record("tmp") = dms.CallProg("WIN.MIMETO.SEND.LETTER.LIST", dms.record("letterMIMETO"))
@@ -484,7 +484,7 @@ Public Class FrmContactMethods
         Return Environment.NewLine & lineList(0) & "," & lineList(50) & "," & lineList(51) & "," & lineList(52) & "," &
             lineList(1) & "," & lineList(2) & "," & lineList(3) & "," & lineList(4) & "," & lineList(5) & "," & lineList(9) &
             "," & lineList(7) & "," & lineList(8) & "," & lineList(10) & "," & lineList(11) & "," & lineList(33) & "," &
-            lineList(35) & "," & lineList(36) & "," & frmDmsBase.dmsuser.StaffName
+            lineList(35) & "," & lineList(36) & "," & TalvoTia.frmDmsBase.dmsuser.StaffName
     End Function
     Private Sub SendSMS()
         Try
@@ -532,11 +532,11 @@ Public Class FrmContactMethods
                 CloseProgressPanel()
                 Exit Sub
             End If
-            dms.data("tmp", 2, 0) = frmDmsBase.dmsuser.StaffNo
+            dms.data("tmp", 2, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             ' Branch rows sit one after the branch number, so branch 3 reads row 4. Its field 1
             ' goes to the server with the request.
-            dms.data("tmp", 3, 0) = dms.data("Branches", frmDmsBase.dmsuser.BranchNo + 1, 1)
-            dms.data("tmp", 4, 0) = frmDmsBase.dmsuser.BranchNo
+            dms.data("tmp", 3, 0) = dms.data("Branches", TalvoTia.frmDmsBase.dmsuser.BranchNo + 1, 1)
+            dms.data("tmp", 4, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
             ' This call returns the messages to send. The second call to the same program, with
             ' "H" in field 1, records the messages that actually went out.
             dms.record("sms") = dms.CallProg("WIN.SEND.MIMETO.SMS.LIST", dms.record("tmp"))
@@ -549,7 +549,7 @@ Public Class FrmContactMethods
                     dms.data("history", 3, j + 1) = smsMerge.smsList(j)
                 Next
                 dms.data("history", 1, 0) = "H"
-                dms.data("history", 2, 0) = frmDmsBase.dmsuser.StaffNo
+                dms.data("history", 2, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
                 dms.CallProg("WIN.SEND.MIMETO.SMS.LIST", dms.record("history"))
             End If
             CloseProgressPanel()
@@ -585,11 +585,11 @@ Public Class FrmContactMethods
                     dms.data("tmp", 1, -1) = row(0)
                 End If
             Next
-            dms.data("tmp", 2, 0) = frmDmsBase.dmsuser.StaffNo
-            dms.data("tmp", 3, 0) = dms.data("Branches", frmDmsBase.dmsuser.BranchNo + 1, 1)
-            dms.data("tmp", 4, 0) = frmDmsBase.dmsuser.Email
+            dms.data("tmp", 2, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
+            dms.data("tmp", 3, 0) = dms.data("Branches", TalvoTia.frmDmsBase.dmsuser.BranchNo + 1, 1)
+            dms.data("tmp", 4, 0) = TalvoTia.frmDmsBase.dmsuser.Email
             dms.data("tmp", 5, 0) = serverName
-            dms.data("tmp", 6, 0) = frmDmsBase.dmsuser.BranchNo
+            dms.data("tmp", 6, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
             dms.CreateRecordOnly("result")
             ' Only a reply of "1" shows the background notice; any other reply shows nothing.
             dms.record("result") = dms.CallProg("WIN.MIMETO.SEND.EMAIL.LIST.PHANTOM", dms.record("tmp"))
@@ -726,7 +726,7 @@ Public Class FrmContactMethods
             ' Sendletter already takes the local print path without the licence, so the box makes
             ' no difference there.
             If Not dms.hasLicence("DocMail") Then clickCh.Checked = False
-            _branch = CStr(frmDmsBase.dmsuser.BranchNo)
+            _branch = CStr(TalvoTia.frmDmsBase.dmsuser.BranchNo)
             dms.createrecord("tabs", "PARAMETERS", "MIMETO.METHOD.CODES." & _branch)
             ' The designer's tab pages are removed here, and only the enabled ones are added back.
             TabC.TabPages.Clear()

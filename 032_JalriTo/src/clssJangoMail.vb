@@ -110,7 +110,7 @@ Public Class JangoMail
     ''' Parameters appends ".GET" or ".SET" to this name.
     ''' </summary>
     Private Const _paramsRpcName As String = "WIN.JANGOMAIL.PARAMS"
-    Private _dms As New clsDmsData
+    Private _dms As New DorleVo.clsDmsData
     Private _brNo As String = String.Empty
     Private _uName As String = String.Empty
     Private _uid As String = String.Empty

@@ -47,7 +47,7 @@ Public Class frmCloseEnquiry
             dms.CreateRecordOnly("Result")
             ' The staff number goes into field 5 of the Enquiry record so it is sent with the
             ' close request.
-            dms.data("Enquiry", 5, 0, 0) = frmDmsBase.dmsuser.StaffNo
+            dms.data("Enquiry", 5, 0, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             ' Replaces the Result record. Field 1 "0" means failure with the message in field 2,
             ' field 3 holds the activity count, and fields 4 to 10 hold one value per activity.
             dms.record("Result") = dms.CallProg("WIN.CUSTOMER.ENQUIRY.CLOSE", dms.record("Enquiry"))

@@ -25,7 +25,7 @@ Public Class frmCustomerLoyaltyCard
         ' Runs on every close, changed or not; a failure is only logged and never cancels the
         ' close.
         Try
-            dms.set_data("LoyaltyCard", 4, 0, 0, CStr(frmDmsBase.dmsuser.BranchNo))
+            dms.set_data("LoyaltyCard", 4, 0, 0, CStr(TalvoTia.frmDmsBase.dmsuser.BranchNo))
 
             dms.CallProg("WIN.CUSTOMER.LOYALTYCARD.SET", dms.get_record("LoyaltyCard"))
         Catch ex As Exception

@@ -150,7 +150,7 @@ Public Class frmCustomerTeleMessage
             dms.set_data("Message", 5, 1, 0, dms.get_data("Customer", 4, 1, 0))                 'target staff
             dms.set_data("Message", 7, 0, 0, "Telephone Message")                               'subject
             dms.set_data("Message", 8, 1, 0, "5")
-            dms.set_data("Message", 10, 0, 0, frmDmsBase.dmsuser.StaffNo)
+            dms.set_data("Message", 10, 0, 0, TalvoTia.frmDmsBase.dmsuser.StaffNo)
             dms.set_data("Message", 11, 0, 0, customer.CustomerMainId)
             dms.set_data("Message", 12, 0, 0, 0)
             ' Default no diaries
@@ -168,7 +168,7 @@ Public Class frmCustomerTeleMessage
 
             If iCount > 0 Then
                 WriteDiagnostics("FGAUK Active, sending " & iCount & " activity message(s)", Nothing)
-                Dim Fga As DmsManufacturerInterfaces.NavigatorFga = New DmsManufacturerInterfaces.NavigatorFga(frmDmsBase.dmsuser.BranchNo, "", "")
+                Dim Fga As DmsManufacturerInterfaces.NavigatorFga = New DmsManufacturerInterfaces.NavigatorFga(TalvoTia.frmDmsBase.dmsuser.BranchNo, "", "")
 
                 ' Fields 4 to 10 of the result are parallel multi-value lists with positions 1 to
                 ' iCount, so each i reads one activity's values across all seven fields.
@@ -281,7 +281,7 @@ Public Class frmCustomerTeleMessage
     Private Async Sub frmCustomerTeleMessage_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             dms.CreateRecordOnly("tmp")
-            dms.set_data("tmp", 1, 0, 0, frmDmsBase.dmsuser.BranchNo)
+            dms.set_data("tmp", 1, 0, 0, TalvoTia.frmDmsBase.dmsuser.BranchNo)
             ' This is awaited because the sort below needs the DataSource that the population
             ' assigns.
             Await rptStaffList.PopulateCallAsync("WIN.STAFF.LIST", dms.get_record("tmp"), False)

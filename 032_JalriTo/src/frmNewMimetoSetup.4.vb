@@ -161,16 +161,16 @@ Partial Public Class frmNewMimetoSetup
                         Case 3
                             MyNewField = MimetoItem.FollowUpType
                         Case 4
-                            If CDbl(frmDmsBase.dmsuser.StaffNo) = 1 Then
-                                MyNewField = frmDmsBase.dmsuser.StaffName
+                            If CDbl(TalvoTia.frmDmsBase.dmsuser.StaffNo) = 1 Then
+                                MyNewField = TalvoTia.frmDmsBase.dmsuser.StaffName
                             Else
-                                MyNewField = frmDmsBase.dmsuser.StaffName
+                                MyNewField = TalvoTia.frmDmsBase.dmsuser.StaffName
                             End If
                         Case 5
-                            If CDbl(frmDmsBase.dmsuser.StaffNo) = 1 Then
-                                MyNewField = frmDmsBase.dmsuser.Email
+                            If CDbl(TalvoTia.frmDmsBase.dmsuser.StaffNo) = 1 Then
+                                MyNewField = TalvoTia.frmDmsBase.dmsuser.Email
                             Else
-                                MyNewField = frmDmsBase.dmsuser.Email
+                                MyNewField = TalvoTia.frmDmsBase.dmsuser.Email
                             End If
                         Case 6
                             Dim dlrid As String = String.Empty

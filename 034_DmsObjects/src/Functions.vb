@@ -37,6 +37,8 @@ Public Class Functions
         JobCardPrinter
         PortraitReportPrinter
         LandscapeReportPrinter
+        Preview
+        PL_Analysis
     End Enum
 
     ''' <summary>
@@ -601,7 +603,7 @@ Public Class Functions
     ''' under Program Files, and creates vstrClassName with vArgs as constructor arguments. Never
     ''' throws: every failure is logged with the step reached, and the function returns Nothing.
     ''' </summary>
-    Public Shared Function LoadMeByName(ByVal vstrAssemblyName As String, ByVal vstrClassName As String, ByVal vArgs() As Object) As Object
+    Public Shared Function LoadMeByName(ByVal vstrAssemblyName As String, ByVal vstrClassName As String, Optional ByVal vArgs() As Object = Nothing) As Object
         Dim logString As String = String.Concat(DateTime.Now.ToShortDateString, " - ", DateTime.Now.ToShortTimeString, " [DmsObjects.vb Functions.LoadMeByName()] : ")
         Dim setupstr As String = "<START FUNCTION:TESTING Application DIRECTORY And DLL EXISTS>"
         Dim oObject As Object

@@ -4,6 +4,14 @@
 Public Class clsDmsData
     Inherits DorleVo.clsDmsData
 
+    ' Field numbers of a PARAMETERS sub-record (043 frmShopifySetup: a payment type's name and type;
+    ' the Shopify setup's field 3 is the sales-ledger account its payments post to).
+    Public Enum SubType
+        Name = 1
+        Type = 2
+        AccessLevel = 3
+    End Enum
+
     Public Sub New()
         MyBase.New()
     End Sub

@@ -68,7 +68,12 @@ Public Class DmsServerFixture
     ''' stand-in. Calls lists each program called there with its data.
     ''' </summary>
     Public Function Answering(replies As IDictionary(Of String, String)) As ProgramAnswers
-        Return New ProgramAnswers(Address, replies)
+        Return New ProgramAnswers(Address, Function(prog, data) If(replies.ContainsKey(prog), replies(prog), Nothing))
+    End Function
+
+    ''' <summary>As above, answer(program, data) giving the reply, or Nothing to hand the call on.</summary>
+    Public Function Answering(answer As Func(Of String, String, String)) As ProgramAnswers
+        Return New ProgramAnswers(Address, answer)
     End Function
 
     Public Class ProgramAnswers
@@ -77,7 +82,7 @@ Public Class DmsServerFixture
         Private ReadOnly _listener As New HttpListener
         Private ReadOnly _previous As String = ServerAddress
 
-        Public Sub New(standIn As String, replies As IDictionary(Of String, String))
+        Public Sub New(standIn As String, answer As Func(Of String, String, String))
             Dim url = $"http://127.0.0.1:{FreePort()}/"
             _listener.Prefixes.Add(url)
             _listener.Start()
@@ -94,10 +99,12 @@ Public Class DmsServerFixture
                              If ctx.Request.Url.AbsolutePath.EndsWith("/CallProg") Then
                                  Dim fields = Encoding.UTF8.GetString(body).Split({"~"c}, 4)
                                  Dim prog = fields(2).Split(":"c)(0)
+                                 Dim data = fields(3).Replace(vbCr, "þ").Replace(vbLf, "ý").Replace(vbTab, "ü")
                                  SyncLock Calls
-                                     Calls.Add(New KeyValuePair(Of String, String)(prog, fields(3).Replace(vbCr, "þ").Replace(vbLf, "ý").Replace(vbTab, "ü")))
+                                     Calls.Add(New KeyValuePair(Of String, String)(prog, data))
                                  End SyncLock
-                                 If replies.ContainsKey(prog) Then reply = Encoding.UTF8.GetBytes(replies(prog).Replace("þ", vbCr).Replace("ý", vbLf).Replace("ü", vbTab))
+                                 Dim text = answer(prog, data)
+                                 If text IsNot Nothing Then reply = Encoding.UTF8.GetBytes(text.Replace("þ", vbCr).Replace("ý", vbLf).Replace("ü", vbTab))
                              End If
                              If reply Is Nothing Then
                                  Using client As New WebClient

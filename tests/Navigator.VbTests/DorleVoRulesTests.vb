@@ -58,7 +58,7 @@ Public Class DorleVoRulesTests
         dms.data("lock", 3) = "1"
         dms.data("lock", 4) = "OTHER-PC"
         Assert.Equal("", dms.CallProg("WIN.READ.ITEM", dms.record("lock")).StringVal)
-        Dim release = Task.Delay(1500).ContinueWith(Sub(t) New clsDmsData().CallProg("WIN.RELEASE.RECORD", New PrideRel.DynamicArray With {.StringVal = "STOCKþ100.1þOTHER-PC"}))
+        Dim release = Task.Delay(1500).ContinueWith(Sub(t) Call New clsDmsData().CallProg("WIN.RELEASE.RECORD", New PrideRel.DynamicArray With {.StringVal = "STOCKþ100.1þOTHER-PC"}))
         Dim watch = Stopwatch.StartNew()
         dms.createrecord("Stock", "STOCK", "100.1", clsDmsData.ReadAction.ReadLockRecord)
         Assert.True(release.IsCompleted)

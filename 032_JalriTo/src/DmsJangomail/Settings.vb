@@ -15,7 +15,7 @@ Namespace DmsJangomail
             Mimeto = 1
             Csi = 2
         End Enum
-        Private _dms As New clsDmsData
+        Private _dms As New DorleVo.clsDmsData
         Private _branchNumber As String = String.Empty
         Private _parTyp As ParameterType
         Public Username As String = String.Empty

@@ -1,4 +1,4 @@
-// Stand-in for DevExpress DevExpress.XtraBars.Ribbon galleries (not served by any registry): called members only, on Windows Forms.
+// Stand-in for DevExpress DevExpress.XtraBars.Ribbon (not served by any registry): called members only, on Windows Forms.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;

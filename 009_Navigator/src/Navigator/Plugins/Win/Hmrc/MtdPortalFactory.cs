@@ -24,7 +24,7 @@ public class MtdPortalFactory
 {
     private IServiceProvider _services;
     public IServiceContainer ServiceContainer { get; private set; }
-    private readonly clsDmsData _dms = new();
+    private readonly DorleVo.clsDmsData _dms = new();
     private readonly User _dmsUser;
     private readonly ITokenRepository _tokenRepository;
     private readonly DynamicArray _currentVatreturn;

@@ -169,6 +169,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             await PopulateEcSalesReport("ec_sales_visibility_report");
         }
 
+#if false // repeat: OldViewFullVatReportsView.2.cs builds these five
         private async Task PopulateFullReportAsync(string reportId)
         {
             // PARAM1 must be read only after this commit, so that it comes from the record
@@ -242,6 +243,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             _dms.SetRecordFilter("Report", $"REPORT_ID = '{reportId}'");
             await _dms.CommitRecord("Report");
         }
+#endif
 
         /// <summary>
         /// This is async void because it is an event handler. An exception thrown after the await

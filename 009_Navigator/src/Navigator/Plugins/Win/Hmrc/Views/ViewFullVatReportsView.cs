@@ -11,7 +11,7 @@ using System.ComponentModel;
 using System.Linq;
 using System.Threading.Tasks;
 using System.Windows.Forms;
-using Navigator.Plugins.Hmrc.Models;
+using Navigator.Plugins.Hmrc.Vat.Models;
 using Navigator.Core.Common;
 
 namespace Navigator.Plugins.Win.Hmrc.Views
@@ -153,6 +153,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             _viewModel = mvvmContext1.GetViewModel<ViewFullVatReportsViewModel>();
         }
 
+#if false // repeat: ViewFullVatReportsView.2.cs builds the report population (DispatchViewAsync)
         /// <summary>
         /// Loads the selected return, fills the header from it, then fills each tab. If ReportId is
         /// empty or whitespace, no tab is loaded.
@@ -228,6 +229,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             rptEcSales.SetReportParameter("ControlReport_ReportId", reportId);
             await Task.Run(() => rptEcSales.RefreshData());
         }
+#endif
 
 
         /// <summary>
@@ -259,7 +261,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
                 // The binding must happen before the reports are populated, so each refresh reads
                 // from _dms.
                 SetDmsDataControl();
-                await PopulateReportsAsync();
+                await DispatchViewAsync();
             }
         }
         private void xtraTabControl1_Click(object sender, EventArgs e)

@@ -1,0 +1,45 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports DorleVo
+Imports Xunit
+
+' Job 5 of DorleVo: a document dropped on a record's file library is registered with
+' WIN.NEW.FILE.LIBRARY (answered here), stored on the server and listed.
+<Collection("DmsServer")>
+Public Class DorleVoFileLibraryTests
+    Private ReadOnly _server As DmsServerFixture
+
+    Public Sub New(server As DmsServerFixture)
+        _server = server
+    End Sub
+
+    <Fact>
+    Public Sub AttachesADocumentToAVehicleAndListsIt()
+        Const stored As String = "D:\dms\webs\docs\VEH-100.1-1.pdf"
+        Dim local = Path.Combine(Path.GetTempPath(), "v5c-" & Guid.NewGuid().ToString("N") & ".pdf")
+        File.WriteAllBytes(local, {37, 80, 68, 70, 0, 255})
+        Dim attached As String = Nothing
+        Try
+            Using form As New Form, library As New DmsNewFileLibrary With {.FileContext = DmsNewFileLibrary.NavigatorFile.Vehicle, .DefaultDescription = "V5C"}
+                form.Controls.Add(library)
+                form.Show()
+                Using answers = _server.Answering(Function(prog, data)
+                                                      If prog <> "WIN.NEW.FILE.LIBRARY" Then Return Nothing
+                                                      If data.StartsWith("A") Then attached = data : Return "1þ" & stored
+                                                      Return If(attached Is Nothing, "none", stored & "ýV5Cþnone")
+                                                  End Function)
+                    library.SetId("100.1")
+                    Assert.Equal(0, library.NoOfDocuments)
+                    Dim list = library.Controls.Find("FileListC", True)(0)
+                    Dim drop As New DataObject(DataFormats.FileDrop, {local})
+                    list.GetType().GetMethod("OnDragDrop", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {New DragEventArgs(drop, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+                End Using
+                Assert.Equal($"Aþ100.1ý1ý{local}ýV5C", attached)
+                Assert.Equal(1, library.NoOfDocuments)
+                Assert.Equal(File.ReadAllBytes(local), New clsDmsData().ReadFile(stored))
+            End Using
+        Finally
+            File.Delete(local)
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,43 @@
+Imports System.Windows.Forms
+Imports DorleVo
+Imports Xunit
+
+' Job 3 of DorleVo: picking from a lookup and typing into a text box, both bound to a record
+' through the form's clsDmsData; the lookup's entries come from WIN.GET.LOOKUP (answered here).
+<Collection("DmsServer")>
+Public Class DorleVoLookupTests
+    Private ReadOnly _server As DmsServerFixture
+
+    Public Sub New(server As DmsServerFixture)
+        _server = server
+    End Sub
+
+    <Fact>
+    Public Sub PicksALookupEntryAndTypesIntoARecord()
+        Dim dms As New clsDmsData
+        dms.CreateRecordOnly("Enquiry")
+        dms.data("Enquiry", 1) = "Mr Smith"
+        dms.data("Enquiry", 2) = "4"
+        Using form As New Form,
+              source As New DMSLookup With {.Name = "lkpSource", .DmsRecordName = "Enquiry", .Amc = 2, .LookupItemName = "ENQUIRY.SOURCE", .LookupAmc = "1"},
+              customer As New DmsTextBox With {.Name = "txtCustomer", .RecordName = "Enquiry", .Amc = 1, .Top = 40}
+            form.Controls.AddRange({source, customer})
+            form.Show()
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.GET.LOOKUP", "Walk inýPhoneý*OldýWebsite"}})
+                source.DmsDataControl = dms
+                customer.DmsDataControl = dms
+                Assert.Equal("PROFILE.TABLESþENQUIRY.SOURCEþ1", answers.Calls.First(Function(c) c.Key = "WIN.GET.LOOKUP").Value.TrimEnd("þ"c))
+            End Using
+            Assert.Equal("Website", source.SelectedItem)
+            Assert.Equal("Mr Smith", customer.Text)
+
+            Dim edit = CType(source.Controls.Find("txtLookup", True)(0), DevExpress.XtraEditors.LookUpEdit)
+            edit.ItemIndex = 1
+            Assert.Equal("2", dms.data("Enquiry", 2))
+            customer.Text = "Mrs Jones"
+            customer.Focus()
+            source.Focus()
+            Assert.Equal("Mrs Jones", dms.data("Enquiry", 1))
+        End Using
+    End Sub
+End Class
