@@ -32,8 +32,8 @@ Public Class EmailManager
     End Sub
 
     Public Sub setPort()
-        ' Fixed at 25, replacing any port set earlier.
-        Me.Port = 25
+        ' 25 unless the settings name another port; replaces any port set earlier.
+        Me.Port = My.Settings.SmtpPort
     End Sub
     Public Sub SetCidentials(Username As String, Password As String)
         _err = String.Empty

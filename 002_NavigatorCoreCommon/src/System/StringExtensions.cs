@@ -1,6 +1,6 @@
 namespace System
 {
-    public static class StringExtensions
+    public static partial class StringExtensions
     {
         /// <summary>
         /// Extension form of string.IsNullOrEmpty, so it can be called on a null reference without

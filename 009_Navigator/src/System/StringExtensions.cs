@@ -2,7 +2,7 @@ using System;
 
 namespace System
 {
-    public static class StringExtensions
+    public static partial class StringExtensions
     {
         /// <summary>
         /// Returns an empty string when the input cannot be parsed, instead of throwing.

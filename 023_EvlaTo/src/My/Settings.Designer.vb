@@ -73,6 +73,16 @@ Namespace My
                 Return CType(Me("EvlaTo_test_com_cfhdocmail_www_DMWS"),String)
             End Get
         End Property
+        
+        '''<summary>Port of the SMTP server named in the branch's SMTP.SERVER parameters (EmailManager.setPort).</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("25")>  _
+        Public ReadOnly Property SmtpPort() As Integer
+            Get
+                Return CType(Me("SmtpPort"),Integer)
+            End Get
+        End Property
     End Class
 End Namespace
 
