@@ -1602,6 +1602,14 @@ Lockcheck:
     ''' lock the item, waiting while another session holds it. CreateRecordOnly makes an empty local
     ''' record, and ReadandCache also uses the disk cache in createrecord.
     ''' </summary>
+    ' Field numbers of a PARAMETERS sub-record (043 frmShopifySetup: a payment type's name and type;
+    ' the Shopify setup's field 3 is the sales-ledger account its payments post to).
+    Public Enum SubType
+        Name = 1
+        Type = 2
+        AccessLevel = 3
+    End Enum
+
     Public Enum ReadAction
         ReadRecord = 1
         ReadLockRecord = 2

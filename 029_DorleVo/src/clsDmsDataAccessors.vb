@@ -120,4 +120,20 @@ Public Module clsDmsDataAccessors
         Return dms.createrecord(RecordName, FileName, ID, modeCode)
     End Function
 
+    ' DataMC, Numeric and calc: other names callers use for data, datanumeric and CallProg.
+    <Extension()>
+    Public Function DataMC(dms As clsDmsData, RecordName As String, Optional Amc As Integer = 1, Optional Vmc As Integer = 0, Optional Svmc As Integer = 0) As String
+        Return dms.data(RecordName, Amc, Vmc, Svmc)
+    End Function
+
+    <Extension()>
+    Public Function Numeric(dms As clsDmsData, RecordName As String, Optional amc As Integer = 1, Optional vmc As Integer = 0, Optional svmc As Integer = 0) As Long
+        Return dms.datanumeric(RecordName, amc, vmc, svmc)
+    End Function
+
+    <Extension()>
+    Public Function calc(dms As clsDmsData, progName As String, parameters As PrideRel.DynamicArray) As PrideRel.DynamicArray
+        Return dms.CallProg(progName, parameters)
+    End Function
+
 End Module

@@ -57,7 +57,7 @@ Partial Public Class DmsReport
         End Try
     End Sub
 
-    Private Sub ShowProgressPanel()
+    Public Sub ShowProgressPanel()
         ' This marshals to the UI thread when called from another thread. Layout is resumed only
         ' to show the picture box and is left suspended afterwards.
         If pleasewait.InvokeRequired Then

@@ -4,7 +4,6 @@ Imports DorleVo.clsDmsData
 Imports Newtonsoft.Json.Linq
 Imports Plugins.Master.AutoTrader.API
 Imports DmsObjects
-Imports clsDmsData = DorleVo.clsDmsData
 
 
 Public Class AutoTraderLeads : Implements IDisposable

@@ -3,7 +3,6 @@ Imports DmsObjects
 Imports Navigator.Packages.Authentication.Jwt
 Imports Extensions
 Imports Newtonsoft.Json
-Imports clsDmsData = DorleVo.clsDmsData
 Imports User = DmsObjects.User
 
 Public Class FSA_Web

@@ -7,9 +7,9 @@ Public Class frmShopifySetup
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        dms.set_data("Payment", DmsObjects.clsDmsData.SubType.Name, 0, 0, "DEFAULT")
+        dms.set_data("Payment", DorleVo.clsDmsData.SubType.Name, 0, 0, "DEFAULT")
         ' Payment's Type copies whatever the Shopify record's AccessLevel holds at save time.
-        dms.set_data("Payment", DmsObjects.clsDmsData.SubType.Type, 0, 0, dms.get_data("Shopify", DmsObjects.clsDmsData.SubType.AccessLevel, 0, 0))
+        dms.set_data("Payment", DorleVo.clsDmsData.SubType.Type, 0, 0, dms.get_data("Shopify", DorleVo.clsDmsData.SubType.AccessLevel, 0, 0))
         dms.WriteRecord("Shopify")
         dms.WriteRecord("Payment")
         Me.Close()

@@ -5,7 +5,6 @@ Imports System
 Imports System.IO
 Imports System.Xml
 Imports System.Xml.Linq
-Imports clsDmsData = DorleVo.clsDmsData
 
 Public Class NavigatorNrca
     Dim BranchNo As String

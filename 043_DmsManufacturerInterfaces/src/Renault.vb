@@ -5,7 +5,6 @@ Imports DorleVo
 Imports DmsObjects
 Imports PrideRel
 Imports Navigator.Core.Common.Helpers
-Imports clsDmsData = DorleVo.clsDmsData
 
 ''' <summary>
 ''' Looks up a vehicle's build record by the identification number on the job card, copies the

@@ -1,7 +1,6 @@
 Imports System.IO
 Imports DorleVo
 Imports DmsObjects
-Imports clsDmsData = DorleVo.clsDmsData
 Public Class frmFordRetailUtilities
     Private Sub ActiveBonusReport_Load(sender As Object, e As EventArgs) Handles ActiveBonusReport.Load
         Try

@@ -2,7 +2,6 @@ Imports PrideRel
 Imports DmsObjects
 Imports DorleVo
 Imports System.Text
-Imports clsDmsData = DorleVo.clsDmsData
 Public Class frmRenaultReception
     Inherits TalvoTia.frmDmsBase
 

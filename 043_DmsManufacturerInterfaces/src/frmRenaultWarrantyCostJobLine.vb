@@ -1,7 +1,6 @@
 Imports DorleVo
 Imports PrideRel
 Imports DmsObjects
-Imports clsDmsData = DorleVo.clsDmsData
 
 
 Public Class frmRenaultWarrantyCostJobLine

@@ -1,7 +1,6 @@
 Imports DorleVo
 Imports DorleVo.clsDmsData
 Imports DmsObjects
-Imports clsDmsData = DorleVo.clsDmsData
 Imports DmsObjects.User
 
 Public Class SalesLedgerCustomer

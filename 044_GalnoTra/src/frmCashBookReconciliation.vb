@@ -2,7 +2,6 @@ Imports TalvoTia
 Imports DorleVo
 Imports Navigator
 Imports DmsObjects
-Imports clsDmsData = DorleVo.clsDmsData
 
 Public Class frmCashBookReconciliation
 

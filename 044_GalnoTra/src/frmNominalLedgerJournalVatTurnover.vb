@@ -1,5 +1,4 @@
 Imports DmsObjects
-Imports clsDmsData = DorleVo.clsDmsData
 Imports DorleVo
 
 Public Class frmNominalLedgerJournalVatTurnover

@@ -1,7 +1,6 @@
 Imports DorleVo
 Imports TalvoTia
 Imports DmsObjects
-Imports clsDmsData = DorleVo.clsDmsData
 Imports DevExpress.XtraEditors
 
 Public Class frmPurchaseLedgerTransaction

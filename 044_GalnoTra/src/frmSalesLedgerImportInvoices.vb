@@ -3,7 +3,6 @@ Imports System.Net
 Imports TalvoTia.frmDmsBase
 Imports DorleVo
 Imports DmsObjects
-Imports clsDmsData = DorleVo.clsDmsData
 Imports Navigator.Core.Common.Helpers
 
 Public Class frmSalesLedgerImportInvoices

@@ -1,7 +1,6 @@
 Imports TalvoTia
 Imports DorleVo
 Imports DmsObjects
-Imports clsDmsData = DorleVo.clsDmsData
 
 Public Class frmSalesLedgerStatements
 

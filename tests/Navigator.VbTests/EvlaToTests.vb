@@ -19,7 +19,7 @@ Public Class EvlaToTests
     End Sub
 
     ' Job 1: a DMS document (WIN.GETDOC) laid on its form, the form read from the server, e-mailed
-    ' in the background: the PDF goes to the server's webs folder and WIN.SEND.HTML.EMAIL sends it.
+    ' in the background: the PDF goes to the server and WIN.SEND.HTML.EMAIL sends it.
     <Fact>
     Public Sub EmailsADmsDocumentOnItsServerForm()
         LocalFolders.PutServerForm("INVOICE1", "<Report><Variables><ViewOnly Value=""0""/><Customer/></Variables><Pages><Page1/></Pages></Report>")
@@ -29,15 +29,116 @@ Public Class EvlaToTests
                 form.EmailMultiForm(New List(Of EmailDocumentParameters) From {New EmailDocumentParameters With {.Type = "INVOICE1", .Id = "1234", .BranchNumber = "1"}},
                                     "cust@example.com", "Your invoice", "Please find it attached", "", True).Wait()
             End Using
-            Dim progs = answers.Calls.Select(Function(c) c.Key).ToList()
-            Assert.Equal("INVOICE1þ", answers.Calls.First(Function(c) c.Key = "WIN.GETDOC").Value.Substring(0, 9))
-            Assert.Contains("1234", answers.Calls.First(Function(c) c.Key = "WIN.GETDOC").Value)
+            Dim request = answers.Calls.First(Function(c) c.Key = "WIN.GETDOC").Value.Split("þ"c)
+            Assert.Equal({"INVOICE1", "1234", "1", "1"}, {request(0), request(2), request(3), request(4)})
             Dim send = answers.Calls.Single(Function(c) c.Key = "WIN.SEND.HTML.EMAIL").Value.Split("þ"c)
-            Assert.Equal("cust@example.com", send(0))
-            Assert.Equal("Your invoice", send(4))
+            Assert.Equal({"cust@example.com", "Your invoice", "Please find it attached"}, {send(0), send(4), send(9)})
             Dim attachment = New clsDmsData().ReadFile(send(5))
             Assert.Equal("%PDF", Encoding.ASCII.GetString(attachment, 0, 4))
         End Using
+    End Sub
+
+    ' Job 2: a plain e-mail to a customer through the branch's SMTP server (host from the branch's
+    ' SMTP.SERVER parameters, port from the settings), from the staff member, noted in the
+    ' customer's contact history.
+    <Fact>
+    Public Sub EmailsACustomerThroughTheBranchSmtpServer()
+        Using smtp As New SmtpListener
+            TestSettings.Of("EvlaTo")("SmtpPort") = smtp.Port
+            TestItems.Put("PARAMETERS", "SMTP.SERVER.1", "127.0.0.1")
+            TestItems.Put("STAFF", "7", "Sam StaffþþþýýSam@dealer.example")
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}})
+                Dim form As New frmEmail With {.CustomerId = "C100"}
+                form.AddTo("Mr Smith", "smith@example.com")
+                form.AddSubject("Service due")
+                form.AddBody("Dear Mr SmithýYour car is due.")
+                Assert.True(form.SendEmail())
+                Dim message = smtp.Received.Result
+                Assert.Contains("Subject: Service due", message)
+                Assert.Contains("smith@example.com", message)
+                Assert.Contains("Sam@dealer.example", message)
+                Assert.Contains("Your car is due.", message)
+                Dim contact = answers.Calls.Single(Function(c) c.Key = "WIN.CUSTOMER.CONTACT").Value.Split("þ"c)
+                Assert.Equal("C100", contact(10))
+                Assert.Contains("Subject: Service due", contact(0))
+            End Using
+        End Using
+    End Sub
+
+    ' Job 3: the form designer lists the layouts of the user's branch, opens one from the server
+    ' in the designer and writes it back for that branch only.
+    <Fact>
+    Public Sub DesignsAFormLayoutOfTheUsersBranch()
+        Dim layout = "<Report><Variables><Footer Value=""Old""/></Variables><Pages><Page1/></Pages></Report>"
+        LocalFolders.PutServerForm("INVOICE1", layout)
+        LocalFolders.PutServerForm("INVOICE2", layout)
+        Extensions.Global.DmsUser.BranchNo = "2"
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.REPORT.POPULATE", "FORMSþ1þFormýDescriptionýServerþ10ý10ý10þINVOICEýInvoiceý1"}})
+                Using form As New frmFormDesigner, dialogs = ModalDialogs.Handle(Sub(d)
+                                                                                   CType(d.Controls(0), DataGridView).Rows(0).Cells(1).Value = "New"
+                                                                                   d.Close()
+                                                                               End Sub)
+                    form.Show()
+                    ModalDialogs.WaitFor(Function() answers.Calls.Any(Function(c) c.Key = "WIN.REPORT.POPULATE"))
+                    Application.DoEvents()
+                    Assert.Equal("WIN.FORMSLISTþ2", answers.Calls.First(Function(c) c.Key = "WIN.REPORT.POPULATE").Value)
+                    GetType(frmFormDesigner).GetMethod("OpenDesigner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {0})
+                    Assert.Single(dialogs.Seen)
+                End Using
+            End Using
+            Dim dms As New clsDmsData
+            Assert.Contains("Value=""New""", Encoding.UTF8.GetString(dms.ReadFile(FolderHelper.CombinedPath(FolderHelper.ServerFormsDirectory, "INVOICE2.mrt"))))
+            Assert.Contains("Value=""Old""", Encoding.UTF8.GetString(dms.ReadFile(FolderHelper.CombinedPath(FolderHelper.ServerFormsDirectory, "INVOICE1.mrt"))))
+        Finally
+            Extensions.Global.DmsUser.BranchNo = "1"
+        End Try
+    End Sub
+
+    ' Job 4: a letter from the server's letters folder merged with each customer of the list and
+    ' printed (the Word stand-in prints to <letter>.prn).
+    <Fact>
+    Public Sub PrintsALetterForEachCustomer()
+        Call New clsDmsData().WriteFile("d:\dms\letters\service.doc", Encoding.UTF8.GetBytes("Dear {DOCVARIABLE Field0}, your {DOCVARIABLE Field9} is due."))
+        Dim printed = FolderHelper.CombinedPath(FolderHelper.TempFormsDirectory, "service.doc.prn")
+        File.Delete(printed)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"GET.LETTERS.PATH", "d:\dms\letters"}})
+            Dim letters As New WordMerge
+            letters.PrintLetters(New PrideRel.DynamicArray With {.StringVal = "Mr SmithýýýýýýýýýAB12 CDEýýýýýservice.doc"})
+        End Using
+        Assert.Equal("Dear Mr Smith , your AB12 CDE  is due." & vbFormFeed, File.ReadAllText(printed))
+    End Sub
+
+    ' Job 4: a DocMail postal mailing: created, submitted and followed until DocMail reports it
+    ' submitted, at the DocMail address the settings name (here the test's own listener).
+    <Fact>
+    Public Sub SubmitsADocMailMailing()
+        Dim mailingGuid = Guid.NewGuid()
+        Using docMail As New SoapListener(Function(operation) If(operation = "CreateMailing", $"MailingGUID: {mailingGuid}" & vbLf & "OrderRef: 42",
+                                                                If(operation = "GetStatus", "Status: Mailing submitted", "Success: True")))
+            TestSettings.Of("EvlaTo")("EvlaTo_test_com_cfhdocmail_www_DMWS") = docMail.Url
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.DOCMAIL.PARAMS", "dealerþsecretþerr@dealer.exampleþok@dealer.exampleþþPDFþþ1þ100"}})
+                Dim mailing As New Mailing()
+                Dim done As New Threading.ManualResetEventSlim
+                AddHandler mailing.ProcessMailAsync_Completed, Sub() done.Set()
+                Assert.True(mailing.CreateNew(New MailingOptions, "Service reminders", "March"))
+                mailing.ProcessMailAsync(SubmitForProcessing:=True)
+                Assert.True(done.Wait(15000))
+            End Using
+            Assert.Equal({"CreateMailing", "ProcessMailing", "GetStatus"}, docMail.Requests.Select(Function(r) r.Key).ToArray())
+            Assert.Contains("<Username>dealer</Username>", docMail.Requests(0).Value)
+            Assert.Contains($"<MailingGUID>{mailingGuid}</MailingGUID>", docMail.Requests(1).Value)
+        End Using
+    End Sub
+
+    ' The rules a mailing's options must meet before DocMail is asked.
+    <Fact>
+    Public Sub RefusesMailingOptionsThatBreakTheRules()
+        Dim mailing As New Mailing("dealer", "secret", "", "")
+        Assert.False(mailing.CreateNew(New MailingOptions With {.DeliveryType = DocMailParameters.DeliveryTypes.Courier}, "x", "y"))
+        Assert.False(mailing.CreateNew(New MailingOptions With {.DeliverToMe = True}, "x", "y"))
+        Assert.False(mailing.CreateNew(New MailingOptions With {.AddressNamePrefix = New String("a"c, 31)}, "x", "y"))
     End Sub
 End Class
 
@@ -56,3 +157,141 @@ Friend Module LocalFolders
         Call New clsDmsData().WriteFile(FolderHelper.CombinedPath(FolderHelper.ServerFormsDirectory, name & ".mrt"), Encoding.UTF8.GetBytes(layout))
     End Sub
 End Module
+
+''' <summary>Items in the stand-in, written as the program writes them.</summary>
+Friend Module TestItems
+    Sub Put(file As String, id As String, item As String)
+        Dim dms As New clsDmsData
+        dms.createrecord("item", file, id, clsDmsData.ReadAction.ReadRecord)
+        dms.record("item").StringVal = item
+        dms.WriteRecord("item")
+    End Sub
+End Module
+
+''' <summary>A part's settings (its My.Settings), to point an outside service at the test.</summary>
+Friend Module TestSettings
+    Function [Of](assembly As String) As System.Configuration.ApplicationSettingsBase
+        Return CType(Type.GetType($"{assembly}.My.MySettings, {assembly}").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+    End Function
+End Module
+
+''' <summary>
+''' Handles each modal window the program opens on this thread (a timer on this thread acts on it
+''' inside its message loop) and lists their titles; Dispose stops it.
+''' </summary>
+Friend Class ModalDialogs
+    Implements IDisposable
+    Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly _timer As New Timer With {.Interval = 100}
+
+    Public Shared Function Handle(act As Action(Of Form)) As ModalDialogs
+        Return New ModalDialogs(act)
+    End Function
+
+    Private Sub New(act As Action(Of Form))
+        AddHandler _timer.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                        Seen.Add(f.Text)
+                                        act(f)
+                                    Next
+                                End Sub
+        _timer.Start()
+    End Sub
+
+    ''' <summary>Runs the message loop until the condition holds (at most 10 seconds).</summary>
+    Public Shared Sub WaitFor(condition As Func(Of Boolean))
+        Dim until = Now.AddSeconds(10)
+        While Not condition() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Dispose()
+    End Sub
+End Class
+
+''' <summary>A one-message SMTP server on 127.0.0.1; Received is the message's data.</summary>
+Friend Class SmtpListener
+    Implements IDisposable
+    Public ReadOnly Port As Integer
+    Public ReadOnly Received As Task(Of String)
+    Private ReadOnly _listener As New TcpListener(IPAddress.Loopback, 0)
+
+    Public Sub New()
+        _listener.Start()
+        Port = CType(_listener.LocalEndpoint, IPEndPoint).Port
+        Received = Task.Run(Function() Receive())
+    End Sub
+
+    Private Function Receive() As String
+        Dim data As New StringBuilder
+        Using client = _listener.AcceptTcpClient(), stream = client.GetStream(), reader As New StreamReader(stream), writer As New StreamWriter(stream) With {.AutoFlush = True, .NewLine = vbCrLf}
+            writer.WriteLine("220 localhost")
+            Do
+                Dim line = reader.ReadLine()
+                If line Is Nothing Then Exit Do
+                Select Case line.Split(" "c)(0).ToUpperInvariant()
+                    Case "DATA"
+                        writer.WriteLine("354 go on")
+                        line = reader.ReadLine()
+                        While line IsNot Nothing AndAlso line <> "."
+                            data.AppendLine(line)
+                            line = reader.ReadLine()
+                        End While
+                        writer.WriteLine("250 queued")
+                    Case "QUIT"
+                        writer.WriteLine("221 bye")
+                        Exit Do
+                    Case Else
+                        writer.WriteLine("250 ok")
+                End Select
+            Loop
+        End Using
+        Return data.ToString()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _listener.Stop()
+    End Sub
+End Class
+
+''' <summary>
+''' A SOAP web service on 127.0.0.1: each operation (the SOAPAction's last segment) answers the
+''' text reply gives it as its Result; Requests lists each operation with its envelope.
+''' </summary>
+Friend Class SoapListener
+    Implements IDisposable
+    Public ReadOnly Url As String = $"http://127.0.0.1:{DmsServerFixture.FreePort()}/DMWS.asmx"
+    Public ReadOnly Requests As New List(Of KeyValuePair(Of String, String))
+    Private ReadOnly _listener As New HttpListener
+
+    Public Sub New(reply As Func(Of String, String))
+        _listener.Prefixes.Add(Url.Substring(0, Url.LastIndexOf("/"c) + 1))
+        _listener.Start()
+        Task.Run(Sub()
+                     While _listener.IsListening
+                         Dim ctx As HttpListenerContext
+                         Try
+                             ctx = _listener.GetContext()
+                         Catch
+                             Return
+                         End Try
+                         Dim envelope = New StreamReader(ctx.Request.InputStream).ReadToEnd()
+                         Dim operation = ctx.Request.Headers("SOAPAction").Trim(""""c).Split("/"c).Last()
+                         SyncLock Requests
+                             Requests.Add(New KeyValuePair(Of String, String)(operation, envelope))
+                         End SyncLock
+                         Dim answer = Encoding.UTF8.GetBytes($"<?xml version=""1.0"" encoding=""utf-8""?><soap:Envelope xmlns:soap=""http://schemas.xmlsoap.org/soap/envelope/""><soap:Body><{operation}Response xmlns=""https://www.cfhdocmail.com/LiveAutoAPI/""><{operation}Result>{Global.System.Security.SecurityElement.Escape(reply(operation))}</{operation}Result></{operation}Response></soap:Body></soap:Envelope>")
+                         ctx.Response.ContentType = "text/xml; charset=utf-8"
+                         ctx.Response.OutputStream.Write(answer, 0, answer.Length)
+                         ctx.Response.Close()
+                     End While
+                 End Sub)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _listener.Close()
+    End Sub
+End Class

@@ -89,7 +89,7 @@ namespace Navigator.Plugins.Win.Hmrc
             var btnView = new SimpleButton { Left = 170, Top = 5, Width = 70, Text = "View" };
             btnView.Click += async (s, e) => await RetrievePreviousReturnAsync(tbPeriodKey.Text.Trim());
             previousTop.Controls.Add(btnView);
-            lblReceipt = new LabelControl { Left = 8, Top = 36, AutoSize = true };
+            lblReceipt = new LabelControl { Name = "lblReceipt", Left = 8, Top = 36, AutoSize = true };
             previousTop.Controls.Add(lblReceipt);
             gridPreviousReturn = new GridControl { Name = "gridPreviousReturn", Dock = DockStyle.Fill };
             tabPreviousReturn.Controls.Add(gridPreviousReturn);

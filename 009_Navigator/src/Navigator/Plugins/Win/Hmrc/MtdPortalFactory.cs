@@ -100,6 +100,7 @@ public class MtdPortalFactory
             }.ToString(),
             ClientID = _dms.get_data("config", 3, index),
             ClientSecret = _dms.get_data("config", 4, index),
+            ApiBaseUrl = baseUrl,
         };
         return config;
     }

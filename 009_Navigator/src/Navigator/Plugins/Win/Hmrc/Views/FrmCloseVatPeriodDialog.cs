@@ -46,9 +46,9 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             tbPaymentReference = new TextEdit { Left = 150, Top = 92, Width = 250, Text = receipt.ChargeRefNumber ?? "" };
             Controls.Add(tbPaymentReference);
             Controls.Add(new LabelControl { Left = 12, Top = 130, Text = "Next Period End" });
-            tbNextPeriodEnd = new TextEdit { Left = 150, Top = 127, Width = 120 };
+            tbNextPeriodEnd = new TextEdit { Name = "tbNextPeriodEnd", Left = 150, Top = 127, Width = 120 };
             Controls.Add(tbNextPeriodEnd);
-            btnClose = new SimpleButton { Left = 220, Top = 185, Width = 90, Text = "Close Period" };
+            btnClose = new SimpleButton { Name = "btnClose", Left = 220, Top = 185, Width = 90, Text = "Close Period" };
             btnClose.Click += BtnClose_Click;
             Controls.Add(btnClose);
             btnCancel = new SimpleButton { Left = 320, Top = 185, Width = 80, Text = "Cancel", DialogResult = DialogResult.Cancel };
