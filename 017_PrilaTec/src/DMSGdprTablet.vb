@@ -22,7 +22,7 @@ Public Class DmsGdprTablet
 
 
 
-    Public Property DmsRecordName() As String Implements IDmsControl.DmsRecordName
+    Public Property DmsRecordName() As String
         Get
             Return _dmsRecordName
         End Get

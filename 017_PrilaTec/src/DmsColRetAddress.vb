@@ -15,7 +15,7 @@ Public Class DmsColRetAddress
         End Set
     End Property
 
-    Public Property RecordName As String Implements IDmsControl.RecordName
+    Public Property RecordName As String
         Get
             Return JobCard
         End Get

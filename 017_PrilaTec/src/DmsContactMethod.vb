@@ -27,7 +27,7 @@ Public Class DmsContactMethod
     ''' <summary>
     ''' The value assigned is ignored; the name stays "Jobcard" and the grid is only rebuilt.
     ''' </summary>
-    Public Property RecordName() As String Implements DorleVo.IDmsControl.RecordName
+    Public Property RecordName() As String
         Get
             Return JobCard
         End Get

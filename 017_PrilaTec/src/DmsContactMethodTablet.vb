@@ -29,7 +29,7 @@ Public Class DmsContactMethodTablet
         End Set
     End Property
 
-    Public Property RecordName As String Implements DorleVo.IDmsControl.RecordName
+    Public Property RecordName As String
         Get
             Return _jobCard
         End Get

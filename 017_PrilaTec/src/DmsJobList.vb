@@ -86,7 +86,7 @@ Public Class DmsJobList
     End Property
 
 
-    Public Property RecordName() As String Implements IDmsControl.RecordName
+    Public Property RecordName() As String
         Get
             Return JobCard
         End Get

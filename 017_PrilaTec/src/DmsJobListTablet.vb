@@ -704,7 +704,7 @@ Public Class DmsJobListTablet
     ''' <summary>
     ''' Most reads and writes follow this name. Calls that pass the literal record name do not.
     ''' </summary>
-    Public Property RecordName() As String Implements IDmsControl.RecordName
+    Public Property RecordName() As String
         Get
             Return JobCard
         End Get
@@ -716,7 +716,7 @@ Public Class DmsJobListTablet
     ''' <summary>
     ''' Replaces the record but does not repaint.
     ''' </summary>
-    Public WriteOnly Property RecordInit() As PrideRel.DynamicArray Implements IDmsControl.RecordInit
+    Public WriteOnly Property RecordInit() As PrideRel.DynamicArray
         Set(ByVal value As PrideRel.DynamicArray)
             Dms.record(Me.JobCard) = value
         End Set
@@ -726,7 +726,7 @@ Public Class DmsJobListTablet
     ''' Blocks costing changes and the body shop form, stops click repaints, and is passed on to the
     ''' operation form.
     ''' </summary>
-    Public Property TechniciansOnly() As Boolean Implements IDmsControl.TechniciansOnly
+    Public Property TechniciansOnly() As Boolean
         Get
             Return Me._TechnicianOnly
         End Get
@@ -823,7 +823,7 @@ Public Class DmsJobListTablet
         If Dms.data(JobCard, 141) = "1" Then
             Dim frm As New frmRebookJobLines(Dms.record(JobCard), SelectedRequest, SelectedJobLine)
             If frm.ShowDialog = DialogResult.OK Then
-                Dim us As New User(False)
+                Dim us As New DmsObjects.User(False)
                 ' The rebooked line is struck through and records the target job number, which the
                 ' list shows as "Rebooked on Job No".
                 Dms.data(JobCard, 55, SelectedRequest, SelectedJobLine) = CStr(3)
@@ -838,7 +838,7 @@ Public Class DmsJobListTablet
         Else
             Dim frm As New frmCreateAppointment(Dms.record(JobCard), SelectedRequest, SelectedJobLine)
             If frm.ShowDialog = DialogResult.OK Then
-                Dim us As New User(False)
+                Dim us As New DmsObjects.User(False)
                 Dms.data(JobCard, 55, SelectedRequest, SelectedJobLine) = CStr(3)
                 Dms.data(JobCard, 139, SelectedRequest, SelectedJobLine) = frm.JobNo
                 Dms.data(JobCard, 141) = "1"

@@ -27,13 +27,13 @@ Public Class FrmLoanCarReassignment
 #Region "Methods"
 
     Private Sub PopulateReport()
-        ShowProgressPanel(Me)
+        TalvoTia.FormProgressPanel.ShowProgressPanel(Me)
         Dim loanCarAllocated As DataView = dms.BuildDataSet("report").Tables(0).DefaultView
         RptLoanCarAllocated.DataSource = loanCarAllocated
 
         RptLoanCarAllocated.AutoWidthColumn()
 
-        CloseProgressPanel(Me)
+        TalvoTia.FormProgressPanel.CloseProgressPanel(Me)
     End Sub
 
     Private Sub DisplayJob(ByVal jobNo As String)

@@ -3,7 +3,7 @@ Imports DorleVo
 Imports PrideRel
 
 Public Class FrmVhcViewLabours
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private ReadOnly _requestNumber As Integer
     Private ReadOnly _jobNumber As String

@@ -1,6 +1,6 @@
 Option Compare Text
 
-Partial Public Module PrilaTec
+Partial Public Module modBranches
     ''' <summary>
     ''' Gets the branch address from a given branch code
     ''' </summary>

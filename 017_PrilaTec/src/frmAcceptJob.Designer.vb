@@ -16,14 +16,14 @@ Partial Class frmAcceptJob
 
     Friend WithEvents DmsPaymentMethod1 As DorleVo.DmsPaymentMethod
     Friend WithEvents btnAccept As DorleVo.DmsButton
-    Friend WithEvents DmsColRetAddress1 As JalriTo.DmsColRetAddress
+    Friend WithEvents DmsColRetAddress1 As DorleVo.DmsColRetAddress
     Friend WithEvents Label1 As DorleVo.DmsLabel
     Friend WithEvents Label2 As DorleVo.DmsLabel
     Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
     Friend WithEvents DmsTextBox2 As DorleVo.DmsTextBox
     Friend WithEvents DmsCheckBox1 As DorleVo.DmsCheckBox
     Friend WithEvents btnCancel As DorleVo.DmsButton
-    Friend WithEvents DmsContactMethod1 As JalriTo.DmsContactMethod
+    Friend WithEvents DmsContactMethod1 As DmsContactMethod
     Friend WithEvents Label3 As DorleVo.DmsLabel
     Friend WithEvents Label4 As DorleVo.DmsLabel
     Friend WithEvents DmsTextBox3 As DorleVo.DmsTextBox
@@ -32,7 +32,7 @@ Partial Class frmAcceptJob
     Friend WithEvents GroupBox3 As DorleVo.DmsGroupControl
     Friend WithEvents Label5 As DorleVo.DmsLabel
     Friend WithEvents DmsTextBox5 As DorleVo.DmsTextBox
-    Friend WithEvents DmsContactMethod2 As JalriTo.DmsContactMethod
+    Friend WithEvents DmsContactMethod2 As DmsContactMethod
     Friend WithEvents GroupBox5 As DorleVo.DmsGroupControl
     Friend WithEvents Label6 As DorleVo.DmsLabel
     Friend WithEvents txtDesk As DorleVo.DmsLookup
@@ -166,7 +166,7 @@ Partial Class frmAcceptJob
         Me.DmsPaymentMethod1.MaximumSize = New System.Drawing.Size(430, 190)
         Me.DmsPaymentMethod1.MinimumSize = New System.Drawing.Size(430, 190)
         Me.DmsPaymentMethod1.Name = "DmsPaymentMethod1"
-        Me.DmsPaymentMethod1.PaymentType = DorleVo.DmsPaymentMethod.PAYMENTTYPE.Account
+        Me.DmsPaymentMethod1.PaymentType = DorleVo.DmsPaymentMethod.PaymentTypes.Account
         Me.DmsPaymentMethod1.RecordName = "Jobcard"
         Me.DmsPaymentMethod1.Size = New System.Drawing.Size(430, 190)
         Me.DmsPaymentMethod1.TabIndex = 14

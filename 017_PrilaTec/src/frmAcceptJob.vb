@@ -35,7 +35,7 @@ Public Class frmAcceptJob
             tbContact.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right Or AnchorStyles.Bottom
 
             ' The desk list is per branch, so this replaces the designer default of branch 1.
-            txtDesk.LookupItemName = "WORKSHOP.DESKS." & frmDmsBase.dmsuser.BranchNo
+            txtDesk.LookupItemName = "WORKSHOP.DESKS." & TalvoTia.frmDmsBase.dmsuser.BranchNo
 
             Dim jcard As String = dms.get_record("JobCard").StringVal
 
@@ -56,7 +56,7 @@ Public Class frmAcceptJob
     Private Sub populateMyautocompanion()
 
         ' The group is hidden in the designer and is only shown when the user holds this licence.
-        If frmDmsBase.dmsuser.HasLicence("MYAUTOCOMPANION.CHECKIN") Then
+        If TalvoTia.frmDmsBase.dmsuser.HasLicence("MYAUTOCOMPANION.CHECKIN") Then
             Me.GroupControl1.Visible = True
         End If
 
@@ -148,7 +148,7 @@ Public Class frmAcceptJob
             ' The loan car form is only printed when a unit number is set in field 14, value 1.
             If chkPrintLoanCarForm.Checked And dms.get_data("Jobcard", 14, 1, 0) <> "" Then
                 Dim loanCarFn As New DmsObjects.Functions With {.Printer = DmsObjects.Functions.PrintType.LaserPrinter}
-                loanCarFn.GetDocument("LOANCARFORM", dms.get_data("Jobcard", 47, 0, 0), False, frmDmsBase.dmsuser.BranchNo, False, 5, 1, True)
+                loanCarFn.GetDocument("LOANCARFORM", dms.get_data("Jobcard", 47, 0, 0), False, TalvoTia.frmDmsBase.dmsuser.BranchNo, False, 5, 1, True)
             End If
 
             dms.PleaseWaitClear()

@@ -623,7 +623,7 @@ Public Class frmAddOperation
             If dms.get_data("Authority", 24, 0, 0) <> "" Then
                 ' InputBox returns an empty string on Cancel, so cancelling clears the allowed
                 ' time whenever a keyword is set.
-                If InputBox("Enter Keyword (24) to authorise update", "Authority required") <> dms.get_data("Authority", 24, 0, 0) Then
+                If Microsoft.VisualBasic.InputBox("Enter Keyword (24) to authorise update", "Authority required") <> dms.get_data("Authority", 24, 0, 0) Then
                     dms.set_data("JobCard", 188, _RequestNo, JobLine, "")
                 End If
             End If

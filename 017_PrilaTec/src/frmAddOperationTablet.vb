@@ -637,7 +637,7 @@ Public Class frmAddOperationTablet
             ' When keyword 24 is configured, a wrong or cancelled entry clears the allowed time.
             ' With no keyword set, no check is made.
             If dms.data("Authority", 24, 0, 0) <> "" Then
-                If InputBox("Enter Keyword (24) to authorise update", "Authority required") <> dms.data("Authority", 24, 0, 0) Then dms.data("JobCard", 188, _RequestNo, JobLine) = ""
+                If Microsoft.VisualBasic.InputBox("Enter Keyword (24) to authorise update", "Authority required") <> dms.data("Authority", 24, 0, 0) Then dms.data("JobCard", 188, _RequestNo, JobLine) = ""
             End If
 
 

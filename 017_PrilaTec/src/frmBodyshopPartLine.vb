@@ -3,7 +3,7 @@ Imports DorleVo
 Imports TalvoTia
 
 Public Class frmBodyshopPartLine
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Sub New(ByVal jobNo As String, Optional ByVal wholeLine As String = "")
 

@@ -41,7 +41,7 @@ Public Class frmChooseTechnician
 
     Public ReadOnly Property Technician() As String
         Get
-            Return Me.dms.data
+            Return Me.dms.data("Data", 1, 0, 0)
         End Get
     End Property
 

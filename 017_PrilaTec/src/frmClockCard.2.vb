@@ -8,7 +8,7 @@ Imports DevExpress.XtraEditors
 Imports Navigator.Core.Common
 
 Partial Public Class frmClockCard
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     <DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()

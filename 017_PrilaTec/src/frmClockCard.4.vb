@@ -1,5 +1,4 @@
 Imports DorleVo.clsDmsData
-Imports JalriTo.frmCustomer
 Partial Public Class frmClockCard
   Inherits TalvoTia.frmDmsBase
 

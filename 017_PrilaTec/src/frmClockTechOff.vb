@@ -3,7 +3,7 @@ Imports TalvoTia
 Imports DmsManufacturerInterfaces
 Imports PrideRel
 Public Class frmClockTechOff
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     ''' <summary>
     ''' Being ReadOnly, this can only be set in the constructors. It is set when the job is invalid

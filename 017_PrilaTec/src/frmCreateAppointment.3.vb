@@ -239,11 +239,11 @@ Partial Public Class frmCreateAppointment
             ''--End of creating appointment--''
 
             ''--Send Digital Video Checklist to a Ford Job--''
-            If frmDmsBase.dmsuser.HasLicence("Ford") Then 'ford cat and dash
+            If TalvoTia.frmDmsBase.dmsuser.HasLicence("Ford") Then 'ford cat and dash
                 dms.CreateRecordOnly("ecat")
                 dms.CreateRecordOnly("sessionid")
-                dms.data("ecat", 1) = frmDmsBase.dmsuser.BranchNo
-                dms.data("ecat", 2) = frmDmsBase.dmsuser.StaffNo
+                dms.data("ecat", 1) = TalvoTia.frmDmsBase.dmsuser.BranchNo
+                dms.data("ecat", 2) = TalvoTia.frmDmsBase.dmsuser.StaffNo
                 dms.data("ecat", 3) = dms.data("Result", 3, 1)
                 dms.data("ecat", 4) = dms.data("JobCard", 1, 1)
                 ' The server name is sent hex-encoded (see EncodeServerName).
@@ -313,8 +313,8 @@ Partial Public Class frmCreateAppointment
 
                 dms.data("authVHC", 1, 0) = line.JobNo            ' Job number
                 dms.data("authVHC", 3, 0) = "0"                   ' ConsellationPrice (always 0)
-                dms.data("authVHC", 4, 0) = frmDmsBase.dmsuser.StaffNo    ' Staff
-                dms.data("authVHC", 5, 0) = frmDmsBase.dmsuser.BranchNo   ' Works Branch
+                dms.data("authVHC", 4, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo    ' Staff
+                dms.data("authVHC", 5, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo   ' Works Branch
                 dms.data("authVHC", 6, 0) = line.LineIndex        ' VHC Index Selected
 
                 dms.record("authVHC") = dms.CallProg("WIN.WORKS.AUTHO.VHC", dms.record("authVHC"))
@@ -395,7 +395,7 @@ Partial Public Class frmCreateAppointment
             dms.CreateRecordOnly("DelTemp")
             ' The temp library is per staff member, and type 4 matches the library type used in
             ' MoveTempFilesToJob.
-            dms.data("DelTemp", 1) = "4.Temp_" & frmDmsBase.dmsuser.StaffNo
+            dms.data("DelTemp", 1) = "4.Temp_" & TalvoTia.frmDmsBase.dmsuser.StaffNo
             dms.CallProg("DELETE.APPOINTMENT.TEMP.LIB", dms.record("DelTemp"))
         Catch ex As Exception
         End Try
@@ -483,13 +483,13 @@ Partial Public Class frmCreateAppointment
                 strMessage = TextReplace(strMessage, "{JobDate}", dms.dataDate("JobCard", 16, 1))
                 strMessage = TextReplace(strMessage, "{JobTime}", dms.dataTime("JobCard", 17, 1))
                 strMessage = TextReplace(strMessage, "{Name}", dms.data("CustomerDetails", 14))
-                strMessage = TextReplace(strMessage, "{From}", frmDmsBase.dmsuser.StaffName)
+                strMessage = TextReplace(strMessage, "{From}", TalvoTia.frmDmsBase.dmsuser.StaffName)
 
                 dms.CreateRecordOnly("send")
                 dms.data("send", 1) = dms.data("CustomerDetails", 14)
                 dms.data("send", 2) = dms.data("JobCard", 29, 2)
-                dms.data("send", 3) = frmDmsBase.dmsuser.StaffName
-                dms.data("send", 4) = frmDmsBase.dmsuser.Email
+                dms.data("send", 3) = TalvoTia.frmDmsBase.dmsuser.StaffName
+                dms.data("send", 4) = TalvoTia.frmDmsBase.dmsuser.Email
                 dms.data("send", 5) = dms.data("EmailText", 2)
                 dms.data("send", 7, 1) = "1"
                 dms.data("send", 8, 2) = _JobNo

@@ -1,7 +1,6 @@
 Partial Public Class frmEmailSetup
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
-    Friend WithEvents SolrifenLookup1 As DorleVo.SolrifenLookup
 
     Private Sub frmEmailSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -20,47 +19,47 @@ Partial Public Class frmEmailSetup
             ' These parameter keys are suffixed with the branch number, so each branch keeps its
             ' own wording. StandardNotes and SMSTime use fixed keys and are shared by all
             ' branches.
-            solrifen.createrecord("Email", "PARAMETERS", "WORKS.APPOINTMENT.EMAIL." & dmsuser.BranchNo, DorleVo.clsSolrifenData.ReadAction.Read)
+            dms.createrecord("Email", "PARAMETERS", "WORKS.APPOINTMENT.EMAIL." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.Read)
             ' ý and ü are removed from the stored text before it reaches the editor.
-            Dim str As String = solrifen.get_data("Email", 1, 0, 0).Replace("ý", "").Replace("ü", "")
+            Dim str As String = dms.get_data("Email", 1, 0, 0).Replace("ý", "").Replace("ü", "")
             EmailEditor.Content.SetDocumentHtml(str)
 
-            solrifen.createrecord("Sms", "PARAMETERS", "WORKS.APPOINTMENT.SMS." & dmsuser.BranchNo, DorleVo.clsSolrifenData.ReadAction.Read)
+            dms.createrecord("Sms", "PARAMETERS", "WORKS.APPOINTMENT.SMS." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.Read)
 
-            solrifen.createrecord("SMSThankYou", "PARAMETERS", "WORKS.APPOINTMENT.THANK.YOU.SMS." & dmsuser.BranchNo, DorleVo.clsSolrifenData.ReadAction.Read)
+            dms.createrecord("SMSThankYou", "PARAMETERS", "WORKS.APPOINTMENT.THANK.YOU.SMS." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.Read)
 
-            solrifen.createrecord("SmsReminder", "PARAMETERS", "WORKS.APPOINTMENT.SMS.REMINDER." & dmsuser.BranchNo, DorleVo.clsSolrifenData.ReadAction.Read)
+            dms.createrecord("SmsReminder", "PARAMETERS", "WORKS.APPOINTMENT.SMS.REMINDER." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.Read)
 
-            solrifen.createrecord("StandardNotes", "PROFILE.TABLES", "WORKSHOP.STANDARD.NOTES", DorleVo.clsSolrifenData.ReadAction.Read)
+            dms.createrecord("StandardNotes", "PROFILE.TABLES", "WORKSHOP.STANDARD.NOTES", DorleVo.clsDmsData.ReadAction.Read)
 
-            solrifen.createrecord("EmailInvoice", "PARAMETERS", "SERVICE.INV.TEXT." & dmsuser.BranchNo, DorleVo.clsSolrifenData.ReadAction.Read)
+            dms.createrecord("EmailInvoice", "PARAMETERS", "SERVICE.INV.TEXT." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.Read)
 
-            solrifen.createrecord("EmailThankYou", "PARAMETERS", "WORKS.APPOINTMENT.THANK.YOU.EMAIL." & dmsuser.BranchNo, DorleVo.clsSolrifenData.ReadAction.Read)
-
-
-            solrifen.createrecord("SMSTime", "PARAMETERS", "CUSTOM.SMS.TIME", DorleVo.clsSolrifenData.ReadAction.Read)
+            dms.createrecord("EmailThankYou", "PARAMETERS", "WORKS.APPOINTMENT.THANK.YOU.EMAIL." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.Read)
 
 
+            dms.createrecord("SMSTime", "PARAMETERS", "CUSTOM.SMS.TIME", DorleVo.clsDmsData.ReadAction.Read)
 
-            solrifen.createrecord("EmailReminder", "PARAMETERS", "WORKS.APPOINTMENT.EMAIL.REMINDER." & dmsuser.BranchNo, DorleVo.clsSolrifenData.ReadAction.Read)
 
-            If solrifen.get_data("SMSTime", 1, 1, 0) = "1" Then
+
+            dms.createrecord("EmailReminder", "PARAMETERS", "WORKS.APPOINTMENT.EMAIL.REMINDER." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.Read)
+
+            If dms.get_data("SMSTime", 1, 1, 0) = "1" Then
                 SMSTimeCheck.Checked = True
                 ' Adding 0 forces the stored hour into a number before it is assigned to the
                 ' NumericUpDown.
-                SMSHours.Value = solrifen.get_data("SMSTime", 2, 1, 0) + 0
+                SMSHours.Value = dms.get_data("SMSTime", 2, 1, 0) + 0
             Else
                 SMSTimeCheck.Checked = False
             End If
 
 
-            Dim strTY As String = solrifen.get_data("EmailThankYou", 1, 0, 0).Replace("ý", "").Replace("ü", "")
+            Dim strTY As String = dms.get_data("EmailThankYou", 1, 0, 0).Replace("ý", "").Replace("ü", "")
             EmailThankYouHTMLEditor.Content.SetDocumentHtml(strTY)
 
-            Dim strEmailInvoice As String = solrifen.get_data("EmailInvoice", 1, 0, 0).Replace("ý", "").Replace("ü", "")
+            Dim strEmailInvoice As String = dms.get_data("EmailInvoice", 1, 0, 0).Replace("ý", "").Replace("ü", "")
             EmailEditor2.Content.SetDocumentHtml(strEmailInvoice)
 
-            Dim strEmailReminder As String = solrifen.get_data("EmailReminder", 4, 0, 0).Replace("ý", "").Replace("ü", "")
+            Dim strEmailReminder As String = dms.get_data("EmailReminder", 4, 0, 0).Replace("ý", "").Replace("ü", "")
             WinFormHtmlEditor1.Content.SetDocumentHtml(strEmailReminder)
 
             populateDays()
@@ -86,7 +85,7 @@ Partial Public Class frmEmailSetup
                 .AddRow(New String() {"{ObPayment}", "Link for Open Banking Payment"}, False, False)
 
             End With
-            solrifen.RefreshControls()
+            dms.RefreshControls()
         Catch ex As Exception
             ' Errors are only logged. A failure part way through leaves the later editors and the
             ' substitution table unfilled.
@@ -95,9 +94,9 @@ Partial Public Class frmEmailSetup
         End Try
     End Sub
     Private Sub populateDays()
-        solrifen.CreateRecordOnly("param")
-        solrifen.set_data("param", 1, 0, 0, dmsuser.BranchNo)
-        daytimereport.PopulateCallAsync("WIN.WORKS.POPULATE.TIMEDAYREPORT", solrifen.get_record("param"), False)
+        dms.CreateRecordOnly("param")
+        dms.set_data("param", 1, 0, 0, dmsuser.BranchNo)
+        daytimereport.PopulateCallAsync("WIN.WORKS.POPULATE.TIMEDAYREPORT", dms.get_record("param"), False)
     End Sub
 
     Private Sub tblSubstitution_RowSelected(RowNo As Integer) Handles tblSubstitution.RowSelected
@@ -139,42 +138,42 @@ Partial Public Class frmEmailSetup
             ' CR and LF are removed before storing, and loading does not put them back.
             Dim str As String = EmailEditor.Content.GetDocumentHtml.Replace(vbCr, "").Replace(vbLf, "")
 
-            solrifen.set_data("Email", 1, 0, 0, str)
-            solrifen.WriteRecord("Email")
+            dms.set_data("Email", 1, 0, 0, str)
+            dms.WriteRecord("Email")
 
-            solrifen.WriteRecord("Sms")
+            dms.WriteRecord("Sms")
 
-            solrifen.WriteRecord("SmsReminder")
+            dms.WriteRecord("SmsReminder")
 
-            solrifen.WriteRecord("StandardNotes")
+            dms.WriteRecord("StandardNotes")
 
-            solrifen.WriteRecord("SMSThankYou")
+            dms.WriteRecord("SMSThankYou")
 
             Dim strInvoice As String = EmailEditor2.Content.GetDocumentHtml.Replace(vbCr, "").Replace(vbLf, "")
-            solrifen.set_data("EmailInvoice", 1, 0, 0, strInvoice)
-            solrifen.WriteRecord("EmailInvoice")
+            dms.set_data("EmailInvoice", 1, 0, 0, strInvoice)
+            dms.WriteRecord("EmailInvoice")
 
             Dim strThankYou As String = EmailThankYouHTMLEditor.Content.GetDocumentHtml.Replace(vbCr, "").Replace(vbLf, "")
-            solrifen.set_data("EmailThankYou", 1, 0, 0, strThankYou)
-            solrifen.WriteRecord("EmailThankYou")
+            dms.set_data("EmailThankYou", 1, 0, 0, strThankYou)
+            dms.WriteRecord("EmailThankYou")
 
             ' The SMS time is not written through the SMSTime record. It goes through a server
             ' routine, and the routine's reply replaces smsTmp.
-            solrifen.CreateRecordOnly("smsTmp")
-            solrifen.set_data("smsTmp", 1, 1, 0, SMSTimeCheck.Checked)
-            solrifen.set_data("smsTmp", 2, 1, 0, SMSHours.Value)
-            solrifen.set_record("smsTmp", solrifen.CallProg("WIN.WORKS.SAVE.SMS.TIME", solrifen.get_record("smsTmp")))
+            dms.CreateRecordOnly("smsTmp")
+            dms.set_data("smsTmp", 1, 1, 0, SMSTimeCheck.Checked)
+            dms.set_data("smsTmp", 2, 1, 0, SMSHours.Value)
+            dms.set_record("smsTmp", dms.CallProg("WIN.WORKS.SAVE.SMS.TIME", dms.get_record("smsTmp")))
 
             ' The reminder HTML lives in field 4, field 1 holds the send time in seconds and field
             ' 2 holds the days prior. The time and branch go to WIN.WORKS.SAVE.EMAIL.TIME before
             ' the record itself is written.
             Dim strEmailReminder As String = WinFormHtmlEditor1.Content.GetDocumentHtml.Replace(vbCr, "").Replace(vbLf, "")
-            solrifen.set_data("EmailReminder", 4, 0, 0, strEmailReminder)
-            solrifen.CreateRecordOnly("temp")
-            solrifen.set_data("temp", 1, 0, 0, dmsuser.BranchNo)
-            solrifen.set_data("temp", 2, 0, 0, solrifen.get_data("EmailReminder", 1, 0, 0))
-            solrifen.CallProg("WIN.WORKS.SAVE.EMAIL.TIME", solrifen.get_record("temp"))
-            solrifen.WriteRecord("EmailReminder")
+            dms.set_data("EmailReminder", 4, 0, 0, strEmailReminder)
+            dms.CreateRecordOnly("temp")
+            dms.set_data("temp", 1, 0, 0, dmsuser.BranchNo)
+            dms.set_data("temp", 2, 0, 0, dms.get_data("EmailReminder", 1, 0, 0))
+            dms.CallProg("WIN.WORKS.SAVE.EMAIL.TIME", dms.get_record("temp"))
+            dms.WriteRecord("EmailReminder")
 
         Catch ex As Exception
             ' Records are written one after another, so a failure here leaves the earlier ones
@@ -212,12 +211,12 @@ Partial Public Class frmEmailSetup
         _ActiveBox = 6
     End Sub
 
-    Private Sub SolrifenLookup1_SolrifenChanged() Handles SolrifenLookup1.SolrifenChanged
+    Private Sub SolrifenLookup1_SolrifenChanged() Handles DmsLookup1.DmsChanged
         Try
             ' The chosen note number picks which value of field 1 in StandardNotes the text box
             ' edits and which value receives the selected item.
-            txtStandardNotes.Vmc = solrifen.get_datanumeric("StandardNoteNo", 1, 0, 0)
-            solrifen.set_data("StandardNotes", 1, solrifen.get_datanumeric("StandardNoteNo", 1, 0, 0), 0, SolrifenLookup1.SelectedItem)
+            txtStandardNotes.Vmc = dms.get_datanumeric("StandardNoteNo", 1, 0, 0)
+            dms.set_data("StandardNotes", 1, dms.get_datanumeric("StandardNoteNo", 1, 0, 0), 0, DmsLookup1.SelectedItem)
         Catch ex As Exception
             WriteDiagnostics("frmEmailSetup.vb_SolrifenLookup1_SolrifenChanged - Error: " & ex.Message, Nothing)
 
@@ -242,7 +241,7 @@ Partial Public Class frmEmailSetup
                 ' The SMS template editor is loaded and embedded only once and then reused. Its
                 ' calls are late-bound on Object and resolve at run time.
                 If frmSalesSmsTemplateEditor Is Nothing Then
-                    frmSalesSmsTemplateEditor = SolrifenObjects.Functions.LoadMeByName("SolrifenSales.dll", "SolrifenSales.frmSalesSmsTemplateEditor", Nothing)
+                    frmSalesSmsTemplateEditor = DmsObjects.Functions.LoadMeByName("DmsSales.dll", "DmsSales.frmSalesSmsTemplateEditor", Nothing)
                     frmSalesSmsTemplateEditor.fromJob()
                     frmSalesSmsTemplateEditor.makeContained(smsTemplates)
                 End If
@@ -264,9 +263,9 @@ Partial Public Class frmEmailSetup
     End Sub
 
     Private Sub populateEmailTemplates()
-        solrifen.CreateRecordOnly("tmp")
-        solrifen.set_data("tmp", 1, 0, 0, dmsuser.BranchNo)
-        rptEmailTemplates.PopulateCallAsync("WIN.WORKS.EMAIL.TEMPLATE", solrifen.get_record("tmp"), False)
+        dms.CreateRecordOnly("tmp")
+        dms.set_data("tmp", 1, 0, 0, dmsuser.BranchNo)
+        rptEmailTemplates.PopulateCallAsync("WIN.WORKS.EMAIL.TEMPLATE", dms.get_record("tmp"), False)
     End Sub
     Private Sub insertimage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles insertimage.Click, ToolStripButton2.Click
         Dim filePath As String
@@ -278,7 +277,7 @@ Partial Public Class frmEmailSetup
         Dim imageTime As String
         Dim fileName As String
         Dim solrifenServerName As String
-        solrifenServerName = solrifen.GetSolrifenServerName.Replace(".", "")
+        solrifenServerName = dms.GetDmsServerName.Replace(".", "")
         Dim FileDialog As New OpenFileDialog
 
         With FileDialog
@@ -367,17 +366,17 @@ Partial Public Class frmEmailSetup
         Dim bytes(0 To filestr.Length - 1) As Byte
         filestr.Read(bytes, 0, filestr.Length)
         filestr.Close()
-        solrifen.WriteFile(path, bytes)
-        data = solrifen.ReadFile(path)
+        dms.WriteFile(path, bytes)
+        data = dms.ReadFile(path)
 
         mstrm.Write(data, 0, data.GetLongLength(0))
 
         mstrm.Dispose()
 
-        solrifen.CreateRecordOnly("savefile")
-        solrifen.set_data("savefile", 1, 0, 0, Navigator.Core.Common.Helpers.FolderHelper.ServerIncomingDirectory)
-        solrifen.set_data("savefile", 2, 0, 0, TargetName)
-        solrifen.set_record("respond", solrifen.CallProg("WIN.UPLOAD.EMAIL.IMAGE", solrifen.get_record("savefile")))
+        dms.CreateRecordOnly("savefile")
+        dms.set_data("savefile", 1, 0, 0, Navigator.Core.Common.Helpers.FolderHelper.ServerIncomingDirectory)
+        dms.set_data("savefile", 2, 0, 0, TargetName)
+        dms.set_record("respond", dms.CallProg("WIN.UPLOAD.EMAIL.IMAGE", dms.get_record("savefile")))
 
 
     End Sub
@@ -388,7 +387,7 @@ Partial Public Class frmEmailSetup
 
 
     Private Sub btnAddEmailTemplate_Click(sender As Object, e As EventArgs) Handles btnAddEmailTemplate.Click
-        Dim templateName As String = solrifen.InputBox("Name", "Email Template Name", "")
+        Dim templateName As String = dms.InputBox("Name", "Email Template Name", "")
         Dim selectedTemplate As frmEmailEditor = New frmEmailEditor(templateName)
         ' The editor is modal, so the list reloads only after it closes and then shows any change.
         selectedTemplate.ShowDialog()
@@ -411,8 +410,8 @@ Partial Public Class frmEmailSetup
         Try
             ' Appends the day held in "daytmp" after the last existing value of field 2. It is
             ' written at once, not on Save.
-            solrifen.set_data("SmsReminder", 2, solrifen.get_Dcount("SmsReminder", 2, 0) + 1, 0, solrifen.get_data("daytmp", 1, 0, 0))
-            solrifen.WriteRecord("SmsReminder")
+            dms.set_data("SmsReminder", 2, dms.get_Dcount("SmsReminder", 2, 0) + 1, 0, dms.get_data("daytmp", 1, 0, 0))
+            dms.WriteRecord("SmsReminder")
             populateDays()
         Catch ex As Exception
         End Try
@@ -427,14 +426,14 @@ Partial Public Class frmEmailSetup
             ' rowNum is zero-based from the report, while the record values start at 1. rowNum
             ' starts at 0, so with no row picked the first entry is removed. The change is written
             ' at once.
-            solrifen.Delete("SmsReminder", 2, rowNum + 1, 0)
-            solrifen.WriteRecord("SmsReminder")
+            dms.Delete("SmsReminder", 2, rowNum + 1, 0)
+            dms.WriteRecord("SmsReminder")
             populateDays()
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub SolrifenButton1_Click(sender As Object, e As EventArgs) Handles SolrifenButton1.Click
+    Private Sub SolrifenButton1_Click(sender As Object, e As EventArgs) Handles DmsButton1.Click
         deleteRow()
     End Sub
 
@@ -447,30 +446,30 @@ Partial Public Class frmEmailSetup
     ''' </summary>
     Private Sub SMSTimeCheck_CheckedChanged(sender As Object, e As EventArgs) Handles SMSTimeCheck.CheckedChanged
         If SMSTimeCheck.Checked = True Then
-            If solrifen.get_data("CUSTOM.SMS.TIME", 2, 1, 0) = "" Then solrifen.set_data("CUSTOM.SMS.TIME", 2, 1, 0, 17)
-            SMSHours.Value = solrifen.get_data("CUSTOM.SMS.TIME", 2, 1, 0)
+            If dms.get_data("CUSTOM.SMS.TIME", 2, 1, 0) = "" Then dms.set_data("CUSTOM.SMS.TIME", 2, 1, 0, 17)
+            SMSHours.Value = dms.get_data("CUSTOM.SMS.TIME", 2, 1, 0)
 
         Else
             SMSHours.Value = 17
         End If
     End Sub
 
-    Private Sub tbxDaysPrior_SolrifenUpdated() Handles tbxDaysPrior.SolrifenUpdated
+    Private Sub tbxDaysPrior_SolrifenUpdated() Handles tbxDaysPrior.DmsUpdated
         ' Days prior must be 1 to 7. Any value outside that range is reset to 1 after the warning.
-        If (solrifen.get_data("EmailReminder", 2, 0, 0) > 7) Or (solrifen.get_data("EmailReminder", 2, 0, 0) < 1) Then
-            DorleVo.clsSolrifenData.SolrifenMsgbox("The reminder must be scheduled between 1-7 days prior to the booking.", vbCritical, "Invalid schedule!")
-            solrifen.set_data("EmailReminder", 2, 0, 0, "1")
+        If (dms.get_data("EmailReminder", 2, 0, 0) > 7) Or (dms.get_data("EmailReminder", 2, 0, 0) < 1) Then
+            DorleVo.clsDmsData.DmsMsgbox("The reminder must be scheduled between 1-7 days prior to the booking.", vbCritical, "Invalid schedule!")
+            dms.set_data("EmailReminder", 2, 0, 0, "1")
         End If
 
 
     End Sub
 
-    Private Sub tbxTime_SolrifenUpdated() Handles tbxTime.SolrifenUpdated
+    Private Sub tbxTime_SolrifenUpdated() Handles tbxTime.DmsUpdated
         Dim hours As Integer
         ' The stored time is in seconds and is snapped to a whole hour. Assigning the Double to an
         ' Integer rounds half to even: 34200 (09:30) gives 9.5, which becomes 10 and is saved as
         ' 36000, while 30600 (08:30) gives 8.5, which becomes 8 and is saved as 28800.
-        hours = solrifen.get_data("EmailReminder", 1, 0, 0) / 3600
-        solrifen.set_data("EmailReminder", 1, 0, 0, hours * 3600)
+        hours = dms.get_data("EmailReminder", 1, 0, 0) / 3600
+        dms.set_data("EmailReminder", 1, 0, 0, hours * 3600)
     End Sub
 End Class

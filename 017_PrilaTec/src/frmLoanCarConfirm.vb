@@ -1,7 +1,7 @@
 Imports DorleVo
 Imports TalvoTia
 
-Public Class frmLoanCarConfirm : Inherits frmDmsBase
+Public Class frmLoanCarConfirm : Inherits TalvoTia.frmDmsBase
     Public VehicleSelected() As String
     Private ReadOnly _maxDate As String = String.Empty
     Private ReadOnly _vehicle, _vrm As String

@@ -162,7 +162,7 @@ Public Class frmLoanCarsAllocMultiple
         ' Field order is branch, book date, return date, book time, return time; dates are
         ' re-written in the current culture's short date format.
         dms.CreateRecordOnly("datesRecord")
-        dms.data("datesRecord", 1, 0, 0) = CStr(frmDmsBase.dmsuser.BranchNo)
+        dms.data("datesRecord", 1, 0, 0) = CStr(TalvoTia.frmDmsBase.dmsuser.BranchNo)
         dms.data("datesRecord", 2, 0, 0) = bUDate.ToShortDateString
         dms.data("datesRecord", 3, 0, 0) = charDueDate.ToShortDateString
         dms.data("datesRecord", 4, 0, 0) = dms.data("DateTime", 2, 0, 0)

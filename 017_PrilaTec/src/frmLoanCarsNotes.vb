@@ -55,9 +55,9 @@ Public Class frmLoanCarsNotes
 
         Try
             dms.data("args") = CarId
-            dms.RcvRec("res") = dms.CallProg("WIN.LOANCARS.GETNOTES", dms.record("args"))
+            dms.record("res") = dms.CallProg("WIN.LOANCARS.GETNOTES", dms.record("args"))
 
-            Dim records As String() = dms.RcvRec("res").StringVal.Split(DorleVo.clsDmsData.AM)
+            Dim records As String() = dms.record("res").StringVal.Split(DorleVo.clsDmsData.AM)
 
             For Each method As String In records
                 Dim fields As String() = method.Split(DorleVo.clsDmsData.VM)

@@ -684,10 +684,10 @@ Public Class frmManagersToolkit
     ''' </summary>
     Private Sub CsiReport()
         Try
-            Static frmCsiReport As frmCsiReport
+            Static frmCsiReport As JalriTo.frmCsiReport
             Try
                 If IsNothing(frmCsiReport) OrElse frmCsiReport.IsDisposed Then
-                    frmCsiReport = New frmCsiReport
+                    frmCsiReport = New JalriTo.frmCsiReport
                 End If
                 With frmCsiReport
                     .MdiParent = Me

@@ -80,7 +80,7 @@ RefreshData:
     End Sub
 
     Private Sub BtnAdd_Click(sender As Object, e As EventArgs) Handles BtnAdd.Click
-        Dim NewSkill As String = InputBox("Please enter the new skill: ", "Input Needed", "", -1, -1)
+        Dim NewSkill As String = Microsoft.VisualBasic.InputBox("Please enter the new skill: ", "Input Needed", "", -1, -1)
         ' Cancel or blank input changes nothing.
         If NewSkill <> "" Then
             For i = 1 To dms.Dcount("JobTypes", 1, 0)

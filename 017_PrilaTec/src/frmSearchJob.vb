@@ -4,7 +4,7 @@ Imports DorleVo
 Imports TalvoTia
 
 Public Class frmSearchJob
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Dim _All As Boolean = False
     Dim _JobNo As String
 

@@ -117,7 +117,7 @@ Partial Public Class frmTechniciansClockOffJob
 
             ' Tag "6" completes the job, which needs a mileage in field 11. The exception is when
             ' this branch's WORKS.EXCLUDE.MILEAGE entry, read at the user's branch number, is "1".
-            If sender.tag = "6" AndAlso dms.get_data("ClockOff", 11, 0, 0) = "" And dms.get_data("BranchSettings", frmDmsBase.dmsuser.BranchNo, 0, 0) <> "1" Then
+            If sender.tag = "6" AndAlso dms.get_data("ClockOff", 11, 0, 0) = "" And dms.get_data("BranchSettings", TalvoTia.frmDmsBase.dmsuser.BranchNo, 0, 0) <> "1" Then
                 clsDmsData.DmsMsgbox("Must Enter Mileage when marking job as Complete!", MsgBoxStyle.Exclamation, "No Mileage Entered")
                 TabControl1.SelectedTabPage = tabMileage
                 ' Leaves field 4 and the highlight unchanged, so the earlier status still applies.

@@ -134,7 +134,7 @@ Public Class frmTempCarsAlloc
 
                 Call dms.PleaseWait("Obtaining vehicle data...")
 
-                Dim _result As Boolean = hpi.DescriptiveCheck(
+                hpi.DescriptiveCheck(
                     dms.get_data("tempcar", 1, 0, 0),
                     False,
                     True

@@ -2,7 +2,7 @@ Imports TalvoTia
 Imports DorleVo
 
 Public Class frmVhcComment
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     ' Properties to hold the data
     Public Property _comment As String

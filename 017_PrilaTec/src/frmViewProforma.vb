@@ -7,7 +7,7 @@ Imports PrideRel
 Imports DmsObjects
 Imports System.Windows.Forms
 
-Public Class frmViewProforma : Inherits frmDmsBase
+Public Class frmViewProforma : Inherits TalvoTia.frmDmsBase
 
     ''' <summary>
     ''' Set to True only by the Invoice button just before closing. Every other way of closing
@@ -152,7 +152,7 @@ Public Class frmViewProforma : Inherits frmDmsBase
             Dim FormObj As New EvlaTo.DmsForm
             FormObj.SelectInvoicePrinter()
             ' The layout uses the logged-in user's branch.
-            FormObj.PrintForm(FormObj.ConvertTxtToInvoiceForm(InvoiceText, frmDmsBase.dmsuser.BranchNo))
+            FormObj.PrintForm(FormObj.ConvertTxtToInvoiceForm(InvoiceText, TalvoTia.frmDmsBase.dmsuser.BranchNo))
         Catch ex As Exception
             WriteDiagnostics("frmViewProforma.vb_mnuPrint_Click - Error: " & ex.Message, Nothing)
         End Try
@@ -165,7 +165,7 @@ Public Class frmViewProforma : Inherits frmDmsBase
             Dim FormObj As New EvlaTo.DmsForm
             FormObj.SelectInvoicePrinter()
             ' The recipient comes from job card field 29, value 2.
-            FormObj.EmailForm(FormObj.ConvertTxtToInvoiceForm(InvoiceText, frmDmsBase.dmsuser.BranchNo), dms.Data("JobCard", 29, 2), "Proforma Invoice", "", False)
+            FormObj.EmailForm(FormObj.ConvertTxtToInvoiceForm(InvoiceText, TalvoTia.frmDmsBase.dmsuser.BranchNo), dms.Data("JobCard", 29, 2), "Proforma Invoice", "", False)
         Catch ex As Exception
             WriteDiagnostics("frmViewProforma.vb_munEmail_Click - Error: " & ex.Message, Nothing)
         End Try

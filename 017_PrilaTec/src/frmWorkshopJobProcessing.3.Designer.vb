@@ -112,7 +112,7 @@ Partial Class frmWorkshopJobProcessing
         Me.RibbonPage3 = New DevExpress.XtraBars.Ribbon.RibbonPage()
         Me.RibbonPageGroup7 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.JangoMail1 = New JalriTo.jangomail_api.JangoMail()
-        Me.JangoMail2 = New PrilaTec.com.jangomail.api.JangoMail()
+        Me.JangoMail2 = New DorleVo.com.jangomail.api.JangoMail()
         Me.tabCommunication = New DevExpress.XtraTab.XtraTabPage()
         Me.myAutoCompaniongc = New DorleVo.DmsGroupControl()
         Me.DmsButton1 = New DorleVo.DmsButton()

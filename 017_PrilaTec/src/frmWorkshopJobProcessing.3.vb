@@ -279,7 +279,7 @@ Partial Public Class frmWorkshopJobProcessing
         Try
             ' Any error is ignored, leaving the grid's previous data in place.
             gridworkShopComHistory.DataSource =
-                WorkShopcomHistoryDataSource.GeWorksHistoryList(_jobNo, "job") 'we pass a parameter to specify the history type - registration, vin or kid
+                JalriTo.EnquiryHistoryDataSource.GetEnquiryHistoryList(_jobNo, "job") 'we pass a parameter to specify the history type - registration, vin or kid
         Catch ex As Exception
 
         End Try

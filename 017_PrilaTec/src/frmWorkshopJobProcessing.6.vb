@@ -169,7 +169,7 @@ Partial Public Class frmWorkshopJobProcessing
 
     Private Sub btnAllocateTech_Click(sender As Object, e As EventArgs) Handles btnAllocateTech.Click
         'fix for jobs management
-        If frmDmsBase.dmsuser.HasLicence("CONTROLLER_TEMP") = True Then
+        If TalvoTia.frmDmsBase.dmsuser.HasLicence("CONTROLLER_TEMP") = True Then
             Using _dispatch As New frmWorkshopControllerByJob
                 _dispatch.ShowDialog()
             End Using
@@ -238,7 +238,7 @@ Partial Public Class frmWorkshopJobProcessing
 
                 dms.CreateRecordOnly("tmp99")
                 dms.data("tmp99", 1, 0, 0) = _jobNo
-                dms.data("tmp99", 2, 0, 0) = frmDmsBase.dmsuser.StaffNo
+                dms.data("tmp99", 2, 0, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
                 dms.CallProg("WIN.WORKS.CREATE.OTHER.JOB", dms.record("tmp99"))
                 ' The reload is what fills value 159. If the server made no job it stays empty and
                 ' nothing opens.
@@ -355,7 +355,7 @@ Partial Public Class frmWorkshopJobProcessing
         Try
             UpdateJob()
             Dim docFunctions As New Functions()
-            docFunctions.GetDocument("JOB_CSI", _jobNo, True, frmDmsBase.dmsuser.BranchNo, False, 5, 1, True)
+            docFunctions.GetDocument("JOB_CSI", _jobNo, True, TalvoTia.frmDmsBase.dmsuser.BranchNo, False, 5, 1, True)
         Catch ex As Exception
             WriteDiagnostics("frmWorkshopJobProcessing.vb_btnCustomerSatisfactionNote_ItemClick - Error: " & ex.Message)
         End Try
@@ -400,7 +400,7 @@ Partial Public Class frmWorkshopJobProcessing
                 dms.data("loancarReturn", 6, 0, 0) = frm.TimeReturned
                 dms.data("loancarReturn", 7, 0, 0) = frm.Mileage
                 dms.data("loancarReturn", 8, 0, 0) = frm.Notes
-                dms.data("loancarReturn", 9, 0, 0) = frmDmsBase.dmsuser.StaffName
+                dms.data("loancarReturn", 9, 0, 0) = TalvoTia.frmDmsBase.dmsuser.StaffName
 
                 dms.record("loancarRetRes") = dms.CallProg("WIN.LOANCARS.RETURN", dms.record("loancarReturn"))
 
@@ -533,7 +533,7 @@ Partial Public Class frmWorkshopJobProcessing
         If clsDmsData.DmsMsgbox("Is the pre check completed on this job?", MsgBoxStyle.YesNo, "Confirm Pre Check Done") = vbYes Then
             dms.CreateRecordOnly("tmp")
             dms.data("tmp", 1, 0, 0) = _jobNo
-            dms.data("tmp", 2, 0, 0) = frmDmsBase.dmsuser.StaffNo
+            dms.data("tmp", 2, 0, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             dms.CallProg("WIN.WORKS.RECORD.PRECHECK", dms.record("tmp"))
             ' The box is ticked locally as well as recorded on the server before the reload.
             DmsCheckBox9.Checked = True

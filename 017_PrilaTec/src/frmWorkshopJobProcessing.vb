@@ -91,7 +91,7 @@ Partial Class frmWorkshopJobProcessing
     ''' Resolves to PrilaTec.com.jangomail.api.JangoMail, the same namespace as the Imports line.
     ''' It is not the same type as JangoMail1.
     ''' </summary>
-    Friend WithEvents JangoMail2 As com.jangomail.api.JangoMail
+    Friend WithEvents JangoMail2 As DorleVo.com.jangomail.api.JangoMail
 
     ''' <summary>
     ''' Typed As Object, so member calls on it are late-bound. They compile only with Option Strict

@@ -161,7 +161,7 @@ Partial Public Class frmWorkshopReception
         Else
             ' A job matches if any one of these four fields contains the text. Each field must be
             ' non-null, because ToLower is called on every one.
-            VhcKanbanReport1.ReportData = (From i In _allVhcJobs Where i.Reg.ToLower().Contains(q) OrElse i.Customer.ToLower().Contains(q) OrElse i.Model.ToLower().Contains(q) OrElse i.JobNumber.ToLower().Contains(q)).ToList()
+            VhcKanbanReport1.ReportData = (From i In _allVhcJobs Where i.RegNo.ToLower().Contains(q) OrElse i.CustomerName.ToLower().Contains(q) OrElse i.Model.ToLower().Contains(q) OrElse i.JobNumber.ToLower().Contains(q)).ToList()
         End If
     End Sub
 

@@ -121,7 +121,7 @@ Partial Public Class frmWorkshopReception
     ''' Nothing until a sort state is captured. Each entry pairs a column name with its sort order
     ''' and an Integer in Visible.
     ''' </summary>
-    Private savedSortState As List(Of (ColumnName As String, SortOrder As DevExpress.Data.ColumnSortOrder, Visible As Integer))
+    Private savedSortState As List(Of (ColumnName As String, SortOrder As DevExpress.Data.ColumnSortOrder, SortIndex As Integer))
 
     ''' <summary>
     ''' This and the estimates field below are separate references, so each can hold its own

@@ -43,6 +43,21 @@ Public Module DmsGridAccessors
     End Sub
 
     <Extension()>
+    Public Sub set_ColHeaderDesc(tbl As DmsTableTabletTablet, ColNo As Integer, value As String)
+        tbl.ColHeaderDesc(ColNo) = value
+    End Sub
+
+    <Extension()>
+    Public Sub set_ColWidth(tbl As DmsTableTabletTablet, ColNo As Integer, value As Integer)
+        tbl.ColWidth(ColNo) = value
+    End Sub
+
+    <Extension()>
+    Public Sub set_ColJustification(tbl As DmsTableTabletTablet, ColNo As Integer, value As HorizontalAlignment)
+        tbl.ColJustification(ColNo) = value
+    End Sub
+
+    <Extension()>
     Public Function get_Item(rpt As DmsReport, RowNo As Integer, ColNo As Integer) As String
         Return rpt.Item(RowNo, ColNo)
     End Function

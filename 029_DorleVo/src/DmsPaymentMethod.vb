@@ -15,6 +15,7 @@ Public Class DmsPaymentMethod
         DirectPayment = 3
         ' Other names the designer files use for these values (aliases).
         Customer = CreditCard
+        Account = CreditCard
     End Enum
 
 #Region "Variable Declarations"

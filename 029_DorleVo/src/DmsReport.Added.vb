@@ -15,4 +15,17 @@ Partial Public Class DmsReport
         End If
     End Sub
 
+    ''' <summary>
+    ''' The default property given a column number: callers write report(RowNo, 2) for the third
+    ''' column, with RowNo as RowClicked gives it (a data source index), which is what Item reads.
+    ''' </summary>
+    Default Public Property ItemSorted(ByVal RowNo As Integer, ByVal ColNo As Integer) As String
+        Get
+            Return Item(RowNo, ColNo)
+        End Get
+        Set(ByVal value As String)
+            Item(RowNo, ColNo) = value
+        End Set
+    End Property
+
 End Class

@@ -577,7 +577,7 @@ Public Class DmsReportTablet
     ''' RowNo is a data source index, so the same value reaches the same record whatever the sort or
     ''' filter. The setter maps it to a row handle first.
     ''' </summary>
-    Public Property Item(ByVal RowNo As Integer, ByVal ColName As String) As String
+    Default Public Property Item(ByVal RowNo As Integer, ByVal ColName As String) As String
         Get
             Try
                 Dim Col As DevExpress.XtraGrid.Columns.GridColumn = GridView1.Columns(ColName)
@@ -634,7 +634,7 @@ Public Class DmsReportTablet
 
         End Get
     End Property
-    Public ReadOnly Property Item(ByVal RowNo As Integer) As Object
+    Default Public ReadOnly Property Item(ByVal RowNo As Integer) As Object
         Get
             Try
                 Dim hndl As Integer = GridView1.GetDataSourceRowIndex(RowNo)
@@ -651,7 +651,7 @@ Public Class DmsReportTablet
     ''' The getter treats RowNo as a data source index, while the setter passes RowNo straight
     ''' through as a row handle.
     ''' </summary>
-    Public Property Item(ByVal RowNo As Integer, ByVal ColNo As Integer) As String
+    Default Public Property Item(ByVal RowNo As Integer, ByVal ColNo As Integer) As String
         Get
             Try
                 Dim Col As DevExpress.XtraGrid.Columns.GridColumn = GridView1.Columns(ColNo)

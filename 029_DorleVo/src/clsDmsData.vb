@@ -814,7 +814,7 @@ Lockcheck:
         End Set
     End Property
 
-    Public ReadOnly Property Dcount(ByVal RecordName As String, Optional ByVal amc As Integer = 0, Optional ByVal vmc As Integer = 0) As Integer
+    Public ReadOnly Property Dcount(ByVal RecordName As String, Optional ByVal amc As Integer = 0, Optional ByVal vmc As Integer = 0, Optional ByVal svmc As Integer = 0) As Integer
         Get
             Try
                 ' amc 0 or less counts attributes, vmc 0 or less counts values in amc, otherwise
@@ -2379,6 +2379,11 @@ Lockcheck:
     Public Function InputBox(ByVal Label As String, ByVal Title As String, Optional ByVal Text As String = "") As String
         Dim result = String.Empty
         Return InputBox(Label, Title, False, Text, False)
+    End Function
+
+    ' A number as the starting text (callers pass a quantity), shown as its text.
+    Public Function InputBox(ByVal Label As String, ByVal Title As String, ByVal Text As Integer) As String
+        Return InputBox(Label, Title, CStr(Text))
     End Function
 
 

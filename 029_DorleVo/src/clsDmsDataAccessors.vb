@@ -12,9 +12,10 @@ Public Module clsDmsDataAccessors
         Return dms.data(RecordName, Amc, Vmc, Svmc)
     End Function
 
+    ' Control and Input are the names some callers give Amc and the value (Control:=, Input:=).
     <Extension()>
-    Public Sub set_data(dms As clsDmsData, RecordName As String, Amc As Integer, Optional Vmc As Integer = 0, Optional Svmc As Integer = 0, Optional value As String = "")
-        dms.data(RecordName, Amc, Vmc, Svmc) = value
+    Public Sub set_data(dms As clsDmsData, RecordName As String, Control As Integer, Optional Vmc As Integer = 0, Optional Svmc As Integer = 0, Optional Input As String = "")
+        dms.data(RecordName, Control, Vmc, Svmc) = Input
     End Sub
 
     <Extension()>
@@ -108,13 +109,7 @@ Public Module clsDmsDataAccessors
         Return dms.record(RecordName)
     End Function
 
-    ' set_data and createrecord as some callers write them with named arguments (Control:=/Input:=,
-    ' ID:=/modeCode:=).
-    <Extension()>
-    Public Sub set_data(dms As clsDmsData, RecordName As String, Control As Integer, Vmc As Integer, Svmc As Integer, Input As Object)
-        dms.data(RecordName, Control, Vmc, Svmc) = Input
-    End Sub
-
+    ' createrecord as some callers write it with named arguments (ID:=, modeCode:=).
     <Extension()>
     Public Function createrecord(dms As clsDmsData, RecordName As String, FileName As String, ID As String, Optional modeCode As clsDmsData.ReadAction = clsDmsData.ReadAction.ReadRecord) As Boolean
         Return dms.createrecord(RecordName, FileName, ID, modeCode)

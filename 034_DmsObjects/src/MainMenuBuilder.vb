@@ -21,7 +21,8 @@ Public Class MainMenuBuilder
     ''' privilege code and licence code checked by the opened code ("" = none).
     ''' </summary>
     Private Shared ReadOnly Rows As (Group As String, Caption As String, DllFile As String, ClassName As String, Method As String, Privilege As String, Licence As String)() = {
-        ("Utilities", "Messages", "DMSDiary.dll", "DMSDiary.Message", "ViewMessages", "", "")
+        ("Utilities", "Messages", "DMSDiary.dll", "DMSDiary.Message", "ViewMessages", "", ""),
+        ("Utilities", "V2 Test", "Navigator.exe", "Navigator.frmV2Test", "", "", "")
     }
 
     Private ReadOnly _user As User

@@ -115,8 +115,9 @@ namespace Navigator.Tests
 			var portal = OpenPortal();
 			var view = portal.CurrentVatReturnView;
 			var submit = view.Controls.Find("BtnSubmitVatReturn", true).Single();
-			Pump(() => submit.Visible && submit.Enabled);
-			Assert.Equal(Vrn, view.Controls.Find("lblVrnValue", true).Single().Text);
+			var due = view.Controls.Find("tbHmrcDueDate", true).Single();
+			try { Pump(() => due.Text != ""); } finally { File.AppendAllText("/tmp/h009/dbg.txt", "HMRC " + string.Join(" | ", _hmrc.Requests.Select(r => r.Method + " " + r.Path)) + "\nDMS " + string.Join(" | ", _dms.Requests.Select(r => r.Body.Replace("\r","þ").Replace("\n","ý"))) + "\nBOX " + view.Controls.Find("tbBox1", true).Single().Text + " " + view.Controls.Find("tbNavPeriodEnd", true).Single().Text+" "+view.Created+" "+view.Visible + "\n"); }
+			Assert.Equal(("31/03/24", "07/05/24", true), (view.Controls.Find("tbNavPeriodEnd", true).Single().Text, due.Text, submit.Visible && submit.Enabled));
 
 			// The declaration is answered Yes; the close-period dialog gets the next period end.
 			using (var dialogs = new System.Windows.Forms.Timer { Interval = 50 })
@@ -126,6 +127,7 @@ namespace Navigator.Tests
 					foreach (var form in Application.OpenForms.Cast<Form>().ToList())
 					{
 						if (form.Text == "Declaration") form.DialogResult = DialogResult.Yes;
+						File.AppendAllText("/tmp/h009/dbg.txt", ("FORM " + form.GetType() + " " + form.Text + " " + string.Join("|", form.Controls.Cast<Control>().Select(c => c.Text))) + "\n");
 						if (form is FrmCloseVatPeriodDialog)
 						{
 							form.Controls.Find("tbNextPeriodEnd", true).Single().Text = "30/06/24";
@@ -156,10 +158,10 @@ namespace Navigator.Tests
 		public void ShowsObligationsLiabilitiesPaymentsAndAPastReturnWithItsReceipt()
 		{
 			var portal = OpenPortal();
-			Run(portal.RetrieveObligationsAsync()));
-			Run(portal.RetrieveLiabilitiesAsync()));
-			Run(portal.RetrievePaymentsAsync()));
-			Run(portal.RetrievePreviousReturnAsync("23A4")));
+			Run(portal.RetrieveObligationsAsync());
+			Run(portal.RetrieveLiabilitiesAsync());
+			Run(portal.RetrievePaymentsAsync());
+			Run(portal.RetrievePreviousReturnAsync("23A4"));
 
 			var grid = new Func<string, object>(name => ((DevExpress.XtraGrid.GridControl)portal.Controls.Find(name, true).Single()).DataSource);
 			var obligation = ((List<ObligationDisplayModel>)grid("gridObligations")).Single();

@@ -96,7 +96,7 @@ Namespace My
         End Property
         
         '''<summary>Address of the DMS web service (e.g. http://127.0.0.1:8080/); empty = the address DmsRemotes builds from the session settings.</summary>
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
         Public Property DmsServerAddress() As String

@@ -191,8 +191,7 @@ namespace DevExpress.XtraBars
 		public PopupControl DropDownControl { get; set; }
 		public bool DropDownEnabled { get; set; } = true;
 		/// <summary>Pressed state of a check button.</summary>
-		public bool Down { get => down; set { if (down == value) return; down = value; UpdateViews(); DownChanged?.Invoke(this, new ItemClickEventArgs(this, null)); } }
-		public event ItemClickEventHandler DownChanged;
+		public bool Down { get => down; set { if (down == value) return; down = value; UpdateViews(); } }
 		protected override void OnClick(BarItemLink link)
 		{
 			if (ButtonStyle == BarButtonStyle.Check || ButtonStyle == BarButtonStyle.CheckDropDown)
@@ -266,14 +265,11 @@ namespace DevExpress.XtraBars
 		public BarItemLinkCollection ItemLinks { get; }
 		public LinksInfo LinksPersistInfo { get; }
 		public BarItemLink AddItem(BarItem item) => ItemLinks.Add(item);
-		public event EventHandler Popup;
-		public event EventHandler CloseUp;
 		protected override ToolStripItem CreateViewCore(BarItemLink link, bool inMenu)
 		{
 			ToolStripDropDownItem v = inMenu ? (ToolStripDropDownItem)new ToolStripMenuItem() : new ToolStripDropDownButton();
 			v.DropDownItems.Add(new ToolStripSeparator());
-			v.DropDownOpening += (s, e) => { Popup?.Invoke(this, EventArgs.Empty); BarLinksView.Fill(v.DropDownItems, ItemLinks, true, false); };
-			v.DropDownClosed += (s, e) => CloseUp?.Invoke(this, EventArgs.Empty);
+			v.DropDownOpening += (s, e) => BarLinksView.Fill(v.DropDownItems, ItemLinks, true, false);
 			return v;
 		}
 	}
@@ -348,8 +344,6 @@ namespace DevExpress.XtraBars
 		public int EditWidth { get; set; }
 		public HorzAlignment CaptionAlignment { get; set; }
 		public event EventHandler EditValueChanged;
-		public event EventHandler ShowingEditor;
-		public event EventHandler HiddenEditor;
 		protected override ToolStripItem CreateViewCore(BarItemLink link, bool inMenu)
 		{
 			var box = new ToolStripTextBox();

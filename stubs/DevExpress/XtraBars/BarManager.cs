@@ -210,13 +210,7 @@ namespace DevExpress.XtraBars
 	{
 		public BarManager Manager { get; set; }
 		public R.RibbonControl Ribbon { get; set; }
-		public bool Visible { get; protected set; }
-		public event EventHandler Popup;
-		public event EventHandler CloseUp;
-		public event CancelEventHandler BeforePopup;
-		protected bool RaiseBeforePopup() { var e = new CancelEventArgs(); BeforePopup?.Invoke(this, e); return !e.Cancel; }
-		protected void RaisePopup() { Visible = true; Popup?.Invoke(this, EventArgs.Empty); }
-		protected void RaiseCloseUp() { Visible = false; CloseUp?.Invoke(this, EventArgs.Empty); }
+		public bool Visible { get; internal set; }
 	}
 
 	/// <summary>Context menu of bar items, shown as a ContextMenuStrip.</summary>
@@ -234,14 +228,13 @@ namespace DevExpress.XtraBars
 		public void BeginInit() { }
 		public void EndInit() { }
 		void IBarLinkOwner.LinksChanged() { }
-		internal void FillMenu(ToolStripItemCollection items) { if (RaiseBeforePopup()) { BarLinksView.Fill(items, ItemLinks, true, false); RaisePopup(); } }
+		internal void FillMenu(ToolStripItemCollection items) => BarLinksView.Fill(items, ItemLinks, true, false);
 		public void ShowPopup(Point screenPoint) => ShowPopup(Manager, screenPoint);
 		public void ShowPopup(BarManager manager, Point screenPoint)
 		{
-			if (!RaiseBeforePopup()) return;
-			if (menu == null) { menu = new ContextMenuStrip(); menu.Closed += (s, e) => RaiseCloseUp(); }
+			if (menu == null) { menu = new ContextMenuStrip(); menu.Closed += (s, e) => Visible = false; }
 			BarLinksView.Fill(menu.Items, ItemLinks, true, false);
-			RaisePopup();
+			Visible = true;
 			menu.Show(screenPoint);
 		}
 		public void HidePopup() { menu?.Close(); }
@@ -258,8 +251,6 @@ namespace DevExpress.XtraBars
 		public R.RibbonControl Ribbon { get; set; }
 		public new XtraEditors.Controls.BorderStyles BorderStyle { get; set; }
 		public bool CloseOnOuterMouseClick { get; set; } = true;
-		public event EventHandler Popup;
-		public event EventHandler CloseUp;
 		public void BeginInit() { }
 		public void EndInit() { }
 		public void ShowPopup(Point screenPoint) => ShowPopup(Manager, screenPoint);
@@ -271,9 +262,7 @@ namespace DevExpress.XtraBars
 				Visible = true;
 				drop = new ToolStripDropDown { AutoClose = CloseOnOuterMouseClick };
 				drop.Items.Add(new ToolStripControlHost(this) { AutoSize = false, Size = Size });
-				drop.Closed += (s, e) => CloseUp?.Invoke(this, EventArgs.Empty);
 			}
-			Popup?.Invoke(this, EventArgs.Empty);
 			drop.Show(screenPoint);
 		}
 		public void HidePopup() { drop?.Close(); }

@@ -1,5 +1,5 @@
 // Stand-in for DevExpress DevExpress.XtraPdfViewer and DevExpress.Pdf (not served by any registry): called members only, on Windows Forms.
-// No PDF renderer is to be had here: the viewer keeps the document, counts its pages, names it on screen, and hands printing to the system's print verb.
+// No PDF renderer is to be had here: the viewer keeps the document, counts its pages, names it on screen, and hands printing to the system (the print verb on Windows, lp elsewhere).
 using System;
 using System.ComponentModel;
 using System.Diagnostics;
@@ -78,8 +78,14 @@ namespace DevExpress.XtraPdfViewer
 		public void Print(DevExpress.Pdf.PdfPrinterSettings settings)
 		{
 			if (documentPath == null) return;
-			var psi = new ProcessStartInfo(documentPath) { Verb = "print", UseShellExecute = true, CreateNoWindow = true, WindowStyle = ProcessWindowStyle.Hidden };
-			if (!string.IsNullOrEmpty(settings?.Settings?.PrinterName)) { psi.Verb = "printto"; psi.Arguments = "\"" + settings.Settings.PrinterName + "\""; }
+			var printer = settings?.Settings?.PrinterName;
+			ProcessStartInfo psi;
+			if (Environment.OSVersion.Platform == PlatformID.Win32NT)
+			{
+				psi = new ProcessStartInfo(documentPath) { Verb = "print", UseShellExecute = true, CreateNoWindow = true, WindowStyle = ProcessWindowStyle.Hidden };
+				if (!string.IsNullOrEmpty(printer)) { psi.Verb = "printto"; psi.Arguments = "\"" + printer + "\""; }
+			}
+			else psi = new ProcessStartInfo("lp", (string.IsNullOrEmpty(printer) ? "" : "-d \"" + printer + "\" ") + "\"" + documentPath + "\"") { UseShellExecute = false };
 			try { Process.Start(psi)?.WaitForExit(60000); }
 			catch (Win32Exception) { }
 		}

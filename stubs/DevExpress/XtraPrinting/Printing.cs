@@ -53,7 +53,7 @@ namespace DevExpress.XtraPrinting
 			var doc = new PrintDocument();
 			doc.DefaultPageSettings.Landscape = Landscape;
 			doc.DefaultPageSettings.Margins = Margins;
-			if (PaperKind == DevExpress.Drawing.Printing.DXPaperKind.A4)
+			if (PaperKind == DevExpress.Drawing.Printing.DXPaperKind.A4 && doc.PrinterSettings.IsValid)
 				foreach (PaperSize s in doc.PrinterSettings.PaperSizes) if (s.Kind == System.Drawing.Printing.PaperKind.A4) { doc.DefaultPageSettings.PaperSize = s; break; }
 			doc.PrintPage += (s, e) =>
 			{
@@ -70,8 +70,20 @@ namespace DevExpress.XtraPrinting
 		public void ShowPreviewDialog()
 		{
 			using (var doc = Document())
-			using (var dlg = new PrintPreviewDialog { Document = doc, Width = 900, Height = 700 })
-				dlg.ShowDialog();
+			{
+				if (doc.PrinterSettings.IsValid)
+				{
+					using (var dlg = new PrintPreviewDialog { Document = doc, Width = 900, Height = 700 }) dlg.ShowDialog();
+					return;
+				}
+			}
+			// No printer to lay pages out for: the preview is the component's picture.
+			using (var bmp = Snapshot())
+			using (var f = new Form { Text = "Preview", Width = 900, Height = 700, StartPosition = FormStartPosition.CenterScreen })
+			{
+				f.Controls.Add(new PictureBox { Dock = DockStyle.Fill, Image = bmp, SizeMode = PictureBoxSizeMode.Zoom, BackColor = Color.White });
+				f.ShowDialog();
+			}
 		}
 		public void ShowPreview() { ShowPreviewDialog(); }
 		public void ShowRibbonPreview(DevExpress.LookAndFeel.UserLookAndFeel lookAndFeel) { ShowPreviewDialog(); }

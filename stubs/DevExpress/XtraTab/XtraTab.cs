@@ -30,18 +30,6 @@ namespace DevExpress.XtraTab
 		public XtraTabPage PrevPage { get; }
 		public XtraTabPage Page { get; }
 	}
-	public delegate void TabPageChangingEventHandler(object sender, TabPageChangingEventArgs e);
-	public class TabPageChangingEventArgs : TabPageChangedEventArgs
-	{
-		public TabPageChangingEventArgs(XtraTabPage prevPage, XtraTabPage page) : base(prevPage, page) { }
-		public bool Cancel { get; set; }
-	}
-	public delegate void TabPageCancelEventHandler(object sender, TabPageCancelEventArgs e);
-	public class TabPageCancelEventArgs : CancelEventArgs
-	{
-		public TabPageCancelEventArgs(XtraTabPage page) { Page = page; }
-		public XtraTabPage Page { get; }
-	}
 	public delegate void TabPageEventHandler(object sender, TabPageEventArgs e);
 	public class TabPageEventArgs : EventArgs
 	{
@@ -129,7 +117,7 @@ namespace DevExpress.XtraTab
 
 	/// <summary>
 	/// Tab control on a WinForms TabControl. TabPages keeps every page; the base control shows those with PageVisible.
-	/// Raises SelectedPageChanging / SelectedPageChanged with the previous and new page, and CustomDrawTabHeader when headers are drawn.
+	/// Raises SelectedPageChanged with the previous and new page, and CustomDrawTabHeader when headers are drawn.
 	/// </summary>
 	public class XtraTabControl : TabControl, ISupportInitialize
 	{
@@ -183,9 +171,6 @@ namespace DevExpress.XtraTab
 		}
 
 		public event TabPageChangedEventHandler SelectedPageChanged;
-		public event TabPageChangingEventHandler SelectedPageChanging;
-		public event TabPageCancelEventHandler CloseButtonClick;
-		public event TabPageEventHandler TabPageAdded;
 		/// <summary>Raised after a page became the selected one.</summary>
 		public new event TabPageEventHandler Selected;
 		/// <summary>Handlers draw the headers themselves (the control becomes owner-drawn while one is attached).</summary>
@@ -201,7 +186,7 @@ namespace DevExpress.XtraTab
 		public void EndUpdate() { ResumeLayout(); }
 		public XtraTabPage CalcHitInfo(Point pt) { for (int i = 0; i < base.TabPages.Count; i++) if (GetTabRect(i).Contains(pt)) return base.TabPages[i] as XtraTabPage; return null; }
 
-		protected virtual void OnTabPageAdded(XtraTabPage page) { TabPageAdded?.Invoke(this, new TabPageEventArgs(page)); }
+		protected virtual void OnTabPageAdded(XtraTabPage page) { }
 		internal void PageAdded(XtraTabPage page) => OnTabPageAdded(page);
 
 		/// <summary>Makes the base TabControl hold exactly the visible pages, in TabPages order.</summary>
@@ -234,10 +219,7 @@ namespace DevExpress.XtraTab
 			base.OnSelecting(e);
 			if (syncing || e.Cancel) return;
 			var page = e.TabPage as XtraTabPage;
-			if (page != null && !page.PageEnabled) { e.Cancel = true; return; }
-			var args = new TabPageChangingEventArgs(prevPage, page);
-			SelectedPageChanging?.Invoke(this, args);
-			e.Cancel = args.Cancel;
+			if (page != null && !page.PageEnabled) e.Cancel = true;
 		}
 		protected override void OnSelectedIndexChanged(EventArgs e)
 		{

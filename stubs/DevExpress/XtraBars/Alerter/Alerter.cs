@@ -22,15 +22,8 @@ namespace DevExpress.XtraBars.Alerter
 		public Image Image { get; set; }
 		public object Tag { get; set; }
 	}
-	public class AlertClickEventArgs : EventArgs
-	{
-		public AlertClickEventArgs(AlertInfo info, Form form) { Info = info; AlertForm = form; }
-		public AlertInfo Info { get; }
-		public Form AlertForm { get; }
-	}
-	public delegate void AlertClickEventHandler(object sender, AlertClickEventArgs e);
 
-	/// <summary>Shows a small window with a caption and text at the screen corner for AutoFormDelay ms; a click on it raises AlertClick.</summary>
+	/// <summary>Shows a small window with a caption and text at the screen corner for AutoFormDelay ms. </summary>
 	public class AlertControl : Component
 	{
 		public AlertControl() { }
@@ -42,7 +35,6 @@ namespace DevExpress.XtraBars.Alerter
 		public bool AllowHtmlText { get; set; }
 		public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
 		public AppearanceObject AppearanceText { get; } = new AppearanceObject();
-		public event AlertClickEventHandler AlertClick;
 		public void Show(Form owner, string caption, string text) => Show(owner, new AlertInfo(caption, text));
 		public void Show(Form owner, string caption, string text, Image image) => Show(owner, new AlertInfo(caption, text, image));
 		public void Show(Form owner, AlertInfo info)
@@ -50,7 +42,6 @@ namespace DevExpress.XtraBars.Alerter
 			var f = new Form { FormBorderStyle = FormBorderStyle.FixedToolWindow, ShowInTaskbar = false, TopMost = true, StartPosition = FormStartPosition.Manual, Text = info.Caption, Size = new Size(320, 110) };
 			var label = new Label { Dock = DockStyle.Fill, Text = info.Text, Padding = new System.Windows.Forms.Padding(8) };
 			var font = AppearanceFont.Used(AppearanceText); if (font != null) label.Font = font;
-			label.Click += (s, e) => AlertClick?.Invoke(this, new AlertClickEventArgs(info, f));
 			f.Controls.Add(label);
 			var area = Screen.PrimaryScreen.WorkingArea;
 			f.Location = new Point(FormLocation == AlertFormLocation.TopLeft || FormLocation == AlertFormLocation.BottomLeft ? area.Left : area.Right - f.Width,

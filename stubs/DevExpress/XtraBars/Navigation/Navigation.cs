@@ -56,15 +56,8 @@ namespace DevExpress.XtraBars.Navigation
 		public new void Clear() { base.Clear(); Control?.Refill(); }
 	}
 
-	public delegate void ElementClickEventHandler(object sender, ElementClickEventArgs e);
-	public class ElementClickEventArgs : EventArgs
-	{
-		public ElementClickEventArgs(AccordionControlElement element) { Element = element; }
-		public AccordionControlElement Element { get; }
-		public bool Handled { get; set; }
-	}
 
-	/// <summary>Accordion menu shown as a tree: groups are expandable nodes, a click on a node raises the element's Click and ElementClick.</summary>
+	/// <summary>Accordion menu shown as a tree: groups are expandable nodes, a click on a node raises the element's Click.</summary>
 	public class AccordionControl : Control, ISupportInitialize
 	{
 		readonly TreeView tree = new TreeView { Dock = DockStyle.Fill, HideSelection = false, ShowLines = false, FullRowSelect = true, BorderStyle = System.Windows.Forms.BorderStyle.None };
@@ -77,9 +70,7 @@ namespace DevExpress.XtraBars.Navigation
 			tree.NodeMouseClick += (s, e) =>
 			{
 				if (!(e.Node.Tag is AccordionControlElement el) || !el.Enabled) return;
-				var args = new ElementClickEventArgs(el);
-				ElementClick?.Invoke(this, args);
-				if (!args.Handled) el.RaiseClick();
+				el.RaiseClick();
 			};
 			tree.AfterExpand += (s, e) => { if (!filling && e.Node.Tag is AccordionControlElement el) el.expanded = true; };
 			tree.AfterCollapse += (s, e) => { if (!filling && e.Node.Tag is AccordionControlElement el) el.expanded = false; };
@@ -87,7 +78,6 @@ namespace DevExpress.XtraBars.Navigation
 		public AccordionControlElementCollection Elements { get; }
 		public StateAppearances Appearance { get; } = new StateAppearances();
 		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
-		public event ElementClickEventHandler ElementClick;
 		/// <summary>Every element, groups and their children at any depth.</summary>
 		public IEnumerable<AccordionControlElement> GetElements() => All(Elements);
 		static IEnumerable<AccordionControlElement> All(IEnumerable<AccordionControlElement> items)
@@ -176,13 +166,6 @@ namespace DevExpress.XtraBars.Navigation
 		public NavigationPageBase OldPage { get; }
 		public NavigationPageBase Page { get; }
 	}
-	public delegate void SelectedPageChangingEventHandler(object sender, SelectedPageChangingEventArgs e);
-	public class SelectedPageChangingEventArgs : CancelEventArgs
-	{
-		public SelectedPageChangingEventArgs(NavigationPageBase oldPage, NavigationPageBase page) { OldPage = oldPage; Page = page; }
-		public NavigationPageBase OldPage { get; }
-		public NavigationPageBase Page { get; }
-	}
 	public class PageProperties
 	{
 		public bool AllowBorderColorBlending { get; set; }
@@ -191,7 +174,7 @@ namespace DevExpress.XtraBars.Navigation
 		public bool AllowHtmlDraw { get; set; }
 	}
 
-	/// <summary>Pages on a WinForms TabControl; raises SelectedPageChanging / SelectedPageChanged.</summary>
+	/// <summary>Pages on a WinForms TabControl; raises SelectedPageChanged.</summary>
 	public class NavigationPaneBase : TabControl, ISupportInitialize
 	{
 		NavigationPageBase last;
@@ -209,16 +192,8 @@ namespace DevExpress.XtraBars.Navigation
 		public Size RegularSize { get; set; }
 		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
 		public event SelectedPageChangedEventHandler SelectedPageChanged;
-		public event SelectedPageChangingEventHandler SelectedPageChanging;
 		public void BeginInit() { }
 		public void EndInit() { }
-		protected override void OnSelecting(TabControlCancelEventArgs e)
-		{
-			base.OnSelecting(e);
-			var args = new SelectedPageChangingEventArgs(last, e.TabPage as NavigationPageBase);
-			SelectedPageChanging?.Invoke(this, args);
-			e.Cancel = args.Cancel;
-		}
 		protected override void OnSelectedIndexChanged(EventArgs e)
 		{
 			base.OnSelectedIndexChanged(e);

@@ -80,12 +80,6 @@ namespace DevExpress.XtraBars.Ribbon
 		public BaseGallery Gallery { get; }
 		public GalleryItem Item { get; }
 	}
-	public delegate void GalleryItemEventHandler(object sender, GalleryItemEventArgs e);
-	public class GalleryItemEventArgs : EventArgs
-	{
-		public GalleryItemEventArgs(GalleryItem item) { Item = item; }
-		public GalleryItem Item { get; }
-	}
 
 	public class GalleryOptionsImageLoad
 	{
@@ -112,16 +106,14 @@ namespace DevExpress.XtraBars.Ribbon
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 		public event GalleryItemClickEventHandler ItemClick;
 		public event GalleryItemClickEventHandler ItemDoubleClick;
-		public event GalleryItemEventHandler ItemCheckedChanged;
 		public IEnumerable<GalleryItem> GetAllItems() => Groups.SelectMany(g => g.Items);
-		public void SetItemCheck(GalleryItem item, bool check) { item.Checked = check; ItemCheckedChanged?.Invoke(this, new GalleryItemEventArgs(item)); }
 		public void BeginUpdate() { }
 		public void EndUpdate() { Changed(); }
 		internal virtual void Changed() { }
 		internal void RaiseItemClick(GalleryItem item)
 		{
 			FocusedItem = item;
-			if (ItemCheckMode == ItemCheckMode.Multiple) SetItemCheck(item, !item.Checked);
+			if (ItemCheckMode == ItemCheckMode.Multiple) item.Checked = !item.Checked;
 			else if (ItemCheckMode != ItemCheckMode.None) { foreach (var i in GetAllItems()) i.Checked = i == item; }
 			ItemClick?.Invoke(this, new GalleryItemClickEventArgs(this, item));
 		}

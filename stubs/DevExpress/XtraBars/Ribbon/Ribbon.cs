@@ -124,10 +124,6 @@ namespace DevExpress.XtraBars.Ribbon
 			set
 			{
 				if (value == selectedPage) return;
-				var prev = selectedPage;
-				var e = new RibbonPageChangingEventArgs(value);
-				SelectedPageChanging?.Invoke(this, e);
-				if (e.Cancel) return;
 				selectedPage = value;
 				ShowPage();
 				SelectedPageChanged?.Invoke(this, EventArgs.Empty);
@@ -136,7 +132,6 @@ namespace DevExpress.XtraBars.Ribbon
 		public event ItemClickEventHandler ItemClick;
 		public event ItemClickEventHandler ItemPress;
 		public event EventHandler SelectedPageChanged;
-		public event RibbonPageChangingEventHandler SelectedPageChanging;
 		internal void RaiseItemClick(ItemClickEventArgs e) { ItemPress?.Invoke(this, e); ItemClick?.Invoke(this, e); }
 
 		public void BeginInit() { initCount++; }
@@ -211,12 +206,6 @@ namespace DevExpress.XtraBars.Ribbon
 		}
 	}
 
-	public delegate void RibbonPageChangingEventHandler(object sender, RibbonPageChangingEventArgs e);
-	public class RibbonPageChangingEventArgs : CancelEventArgs
-	{
-		public RibbonPageChangingEventArgs(RibbonPage page) { Page = page; }
-		public RibbonPage Page { get; }
-	}
 
 	public class RibbonPageCollection : List<RibbonPage>
 	{
@@ -284,7 +273,6 @@ namespace DevExpress.XtraBars.Ribbon
 		public ImageOptions ImageOptions { get; } = new ImageOptions();
 		public string KeyTip { get; set; }
 		public SuperToolTip SuperTip { get; set; }
-		public event EventHandler CaptionButtonClick;
 		void IBarLinkOwner.LinksChanged() => Page?.Changed();
 	}
 

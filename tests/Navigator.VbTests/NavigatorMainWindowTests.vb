@@ -1,0 +1,51 @@
+Imports System.Windows.Forms
+Imports DorleVo
+Imports Xunit
+
+' Job 1 of Navigator (020) and issue 8: behind the licence check (the session and user as a granted
+' login leaves them), the main window opens with the menu of the user and fills its status bar.
+<Collection("DmsServer")>
+Public Class NavigatorMainWindowTests
+    Private ReadOnly _server As DmsServerFixture
+
+    Public Sub New(server As DmsServerFixture)
+        _server = server
+    End Sub
+
+    ''' <summary>What User.Login leaves for staff 7: the STAFF item on the server and the user's session fields.</summary>
+    Public Shared Sub LogInStaff7()
+        Dim dms As New clsDmsData
+        dms.createrecord("Staff", "STAFF", "7", clsDmsData.ReadAction.ReadRecord)
+        dms.data("Staff", 1) = "ANNA SMITH"
+        dms.data("Staff", 20) = "MGR"
+        dms.WriteRecord("Staff")
+        With Extensions.Global.DmsUser
+            .StaffName = "ANNA SMITH"
+            .StaffRecord = dms.record("Staff").StringVal
+            .PrivilegeRecord = "Managerþ"
+            .Licence = "All"
+        End With
+        Extensions.Global.Settings = New Extensions.InnerSettings
+    End Sub
+
+    Public Shared Function MenuOf(form As Form) As NavigatorMainMenuControl
+        Return TalvoTia.frmDmsBaseWithMenu.GetAllChildren(form).OfType(Of NavigatorMainMenuControl).Single()
+    End Function
+
+    <Fact>
+    Public Sub OpensTheMainWindowWithTheUsersMenu()
+        LogInStaff7()
+        Using main As New Global.Navigator.frmSolrifen
+            main.Show()
+            Assert.True(main.Visible)
+            Assert.Equal("frmDms", main.Name)
+            Dim menu = MenuOf(main)
+            Assert.Equal({"Utilities", "Open Forms"}, menu.Elements.Where(Function(g) g.Visible).Select(Function(g) g.Text))
+            Assert.Equal(11, menu.Elements.Count)
+            Assert.Equal({"Messages", "V2 Test"}, menu.Elements.First(Function(g) g.Text = "Utilities").Elements.Select(Function(i) i.Text))
+            Dim field = Function(name As String) TalvoTia.frmDmsBaseWithMenu.GetAllChildren(main).First(Function(c) c.Name = name).Text
+            Assert.Equal("Anna Smith", field("tbUserName"))
+            Assert.Equal("Branch 1", field("tbBranchNo"))
+        End Using
+    End Sub
+End Class
