@@ -28,6 +28,7 @@ namespace Navigator.Tests
 		private readonly LoopbackHttpServer _hmrc = new LoopbackHttpServer(Hmrc);
 		private readonly LoopbackHttpServer _dms;
 		private readonly SynchronizationContext _context = SynchronizationContext.Current;
+		private readonly string _cachedSetup = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DmsNavigator", "cache", "DMS.TEXT-MTD.SETUP.record");
 
 		public HmrcPortalTests()
 		{
@@ -54,6 +55,8 @@ namespace Navigator.Tests
 				var key = prog == "WIN.READ.ITEM" ? string.Join("/", f[3].Split('\r').Take(2)) : prog;
 				return (200, replies.TryGetValue(key, out var reply) ? reply : "");
 			});
+			// The client keeps DMS.TEXT items in its disk cache: this test's MTD setup is read from the server.
+			File.Delete(_cachedSetup);
 			Directory.CreateDirectory(_tokens);
 			new JsonTokenRepository(_tokens).CreateTokenAsync(Vrn, new AccessToken { Token = "granted", RefreshToken = "r1", Scope = "read:vat write:vat" }).Wait();
 
@@ -71,6 +74,7 @@ namespace Navigator.Tests
 			_hmrc.Dispose();
 			_dms.Dispose();
 			Directory.Delete(_tokens, true);
+			File.Delete(_cachedSetup);
 		}
 
 		private static (int, string) Hmrc(string method, string path, string body)
@@ -116,7 +120,7 @@ namespace Navigator.Tests
 			var view = portal.CurrentVatReturnView;
 			var submit = view.Controls.Find("BtnSubmitVatReturn", true).Single();
 			var due = view.Controls.Find("tbHmrcDueDate", true).Single();
-			try { Pump(() => due.Text != ""); } finally { File.AppendAllText("/tmp/h009/dbg.txt", "HMRC " + string.Join(" | ", _hmrc.Requests.Select(r => r.Method + " " + r.Path)) + "\nDMS " + string.Join(" | ", _dms.Requests.Select(r => r.Body.Replace("\r","þ").Replace("\n","ý"))) + "\nBOX " + view.Controls.Find("tbBox1", true).Single().Text + " " + view.Controls.Find("tbNavPeriodEnd", true).Single().Text+" "+view.Created+" "+view.Visible + "\n"); }
+			Pump(() => due.Text != "");
 			Assert.Equal(("31/03/24", "07/05/24", true), (view.Controls.Find("tbNavPeriodEnd", true).Single().Text, due.Text, submit.Visible && submit.Enabled));
 
 			// The declaration is answered Yes; the close-period dialog gets the next period end.
@@ -127,7 +131,6 @@ namespace Navigator.Tests
 					foreach (var form in Application.OpenForms.Cast<Form>().ToList())
 					{
 						if (form.Text == "Declaration") form.DialogResult = DialogResult.Yes;
-						File.AppendAllText("/tmp/h009/dbg.txt", ("FORM " + form.GetType() + " " + form.Text + " " + string.Join("|", form.Controls.Cast<Control>().Select(c => c.Text))) + "\n");
 						if (form is FrmCloseVatPeriodDialog)
 						{
 							form.Controls.Find("tbNextPeriodEnd", true).Single().Text = "30/06/24";
@@ -144,7 +147,7 @@ namespace Navigator.Tests
 			Assert.Contains("\"periodKey\":\"24A1\"", sent);
 			Assert.Contains("\"vatDueSales\":1000.00", sent);
 			Assert.Contains("\"netVatDue\":620.00", sent);
-			Assert.Contains("\"totalValueSalesExVat\":5000", sent);
+			Assert.Contains("\"totalValueSalesExVAT\":5000", sent);
 			Assert.Contains("\"finalised\":true", sent);
 			Assert.StartsWith(Vrn + ".24A1\rJane Clerk\rXM002610011594\r256660290587\rBANK\r", DmsCall("WIN.SAVE.HMRC.VATRETURN.SUBMISSION.RECEIPT"));
 			var close = DmsCall("WIN.VAT.CLOSE.PERIOD").Split('\r');

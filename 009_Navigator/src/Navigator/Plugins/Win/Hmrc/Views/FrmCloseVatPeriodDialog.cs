@@ -39,7 +39,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
                 Left = 12, Top = 12, AutoSize = true,
                 Text = "Receipt " + receipt.ReceiptId + Environment.NewLine +
                        "Form bundle " + receipt.FormBundleIndicator + "   Processed " + receipt.ProcessingDate.ToString("dd/MM/yy HH:mm") + Environment.NewLine +
-                       "Period " + _dms.get_dataDate("Report", 19, 1) + " - " + _dms.get_dataDate("Report", 19, 2) + "   Payment " + _dms.get_data("Report", 18, 5, 0)
+                       "Period " + _dms.get_dataDate("Report", 19, 1) + " - " + _dms.get_dataDate("Report", 19, 2) + "   Payment " + _dms.get_datamr2("Report", 18, 5)
             };
             Controls.Add(lblReceipt);
             Controls.Add(new LabelControl { Left = 12, Top = 95, Text = "Payment Reference" });
