@@ -86,9 +86,9 @@ Public Class MINOZACheck
 
     Private _proxy As WebProxy = Nothing
 
-    Private Const _URLBASE As String = "http://www.hpixml.com/servlet/HpiGate1_0?efxid="
-    Private Const _URLTEST As String = "https://pat-xmlgate.hpi.co.uk/servlet/HpiGate1_0?forward=YES&efxid="
-    Private Const _URLSECURE As String = "https://xmlgate.hpi.co.uk/servlet/HpiGate1_0"
+    Private ReadOnly _URLBASE As String = My.Settings.HpiGateLegacy
+    Private ReadOnly _URLTEST As String = My.Settings.HpiGateTest
+    Private ReadOnly _URLSECURE As String = My.Settings.HpiGateSecure
     Private _testMode As Boolean = False
     Private _secureService As Boolean = False
 

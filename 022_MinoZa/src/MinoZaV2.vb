@@ -14,9 +14,9 @@ Public Class MinoZaV2
     Private _enqNumber As String = String.Empty
     Private _defaultDevice As String = "XML"
     Private _defaultXml As String = "YES"
-    Private Const _URLSECURE As String = "https://xmlgate.hpi.co.uk/servlet/HpiGate1_0?forward=YES&efxid="
-    Private Const _URLLEGACY As String = "http://www.hpixml.com/servlet/HpiGate1_0?efxid="
-    Private Const _URLTEST As String = "https://pat-xmlgate.hpi.co.uk/servlet/HpiGate1_0?forward=YES&efxid="
+    Private ReadOnly _URLSECURE As String = My.Settings.HpiGateSecure & "?forward=YES&efxid="
+    Private ReadOnly _URLLEGACY As String = My.Settings.HpiGateLegacy
+    Private ReadOnly _URLTEST As String = My.Settings.HpiGateTest
     Private _currentHPINumber As String
     Private _params As New HpiParameters
     Private _dealerCode As String

@@ -506,6 +506,19 @@ Partial Public Class DmsTextBox
         MemoryVariable = Text
     End Enum
 
+    ' Names one designer file (026 frmUploadFile) gives the field positions it binds: its "File"
+    ' record holds the description in field 1 and the file's path in field 2; value and subvalue 0.
+    Public Enum AllowableMoveChars
+        Characters = 1
+        FileName = 2
+    End Enum
+    Public Enum ValueMovingChars
+        NoChars = 0
+    End Enum
+    Public Enum SearchValueMovingChars
+        NoChars = 0
+    End Enum
+
     Private _mobileValidationProgress As Boolean = False
     Private _emailAddressValidationinProgress As Boolean = False
 

@@ -1597,11 +1597,12 @@ Lockcheck:
 
 #Region "connections"
 
-    ''' <summary>
-    ''' ReadRecord and ReadCreateRecord read without a lock. ReadLockRecord and ReaduCreateRecord
-    ''' lock the item, waiting while another session holds it. CreateRecordOnly makes an empty local
-    ''' record, and ReadandCache also uses the disk cache in createrecord.
-    ''' </summary>
+    ' A search option callers pass in locate's vmc place (031 frmAddFactoryOption): CaseSensitive
+    ' is vmc 0, so the values of the field are searched; locate compares case-sensitively anyway.
+    Public Enum OptionSet
+        CaseSensitive = 0
+    End Enum
+
     ' Field numbers of a PARAMETERS sub-record (043 frmShopifySetup: a payment type's name and type;
     ' the Shopify setup's field 3 is the sales-ledger account its payments post to).
     Public Enum SubType
@@ -1610,6 +1611,11 @@ Lockcheck:
         AccessLevel = 3
     End Enum
 
+    ''' <summary>
+    ''' ReadRecord and ReadCreateRecord read without a lock. ReadLockRecord and ReaduCreateRecord
+    ''' lock the item, waiting while another session holds it. CreateRecordOnly makes an empty local
+    ''' record, and ReadandCache also uses the disk cache in createrecord.
+    ''' </summary>
     Public Enum ReadAction
         ReadRecord = 1
         ReadLockRecord = 2

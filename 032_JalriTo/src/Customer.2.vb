@@ -1162,7 +1162,7 @@ Public Class Customer
             If cntr1 = 0 And cntr2 = 0 Then
                 dmsX.set_data("SalesProfile", 30, -1, 0, usr.StaffNo)
                 dmsX.set_data("HotList", -1, 0, 0, MainCustomerId)
-                usr.AddActivity(DmsObjects.User.ActivityType.AddToHotList, , , MainCustomerId)
+                usr.AddActivity(DmsObjects.User.ActivityType.Add_Hotlist, "", "", MainCustomerId)
             End If
 
             dmsX.WriteRecord("SalesProfile")

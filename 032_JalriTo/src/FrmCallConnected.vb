@@ -23,7 +23,7 @@ Public Class FrmCallConnected
     Private Sub DisplayDetails()
 
         Dim lJobNo As String
-        Dim lCustomer As New Customer
+        Dim lCustomer As New clsDmsData
 
         lJobNo = modCustomer.MainCustomerId
 

@@ -62,7 +62,7 @@ Public Class FrmContactMethods
             ' History and Change Job Type buttons.
             _vehId = smsReport.Item(rowNo, 0)
             _regnum = smsReport.Item(rowNo, 2)
-            customerForm.aoy = _vehId
+            customerForm.CustomerId = _vehId
             customerForm.DisplayCustomerDialog()
             ' Reload only when the customer dialog was not cancelled.
             If Not customerForm.CancelCustomerForm Then
@@ -78,7 +78,7 @@ Public Class FrmContactMethods
             Dim customerForm As New Customer
             _vehId = emailReport.Item(rowNo, 0)
             _regnum = emailReport.Item(rowNo, 2)
-            customerForm.aoy = _vehId
+            customerForm.CustomerId = _vehId
             customerForm.DisplayCustomerDialog()
             If Not customerForm.CancelCustomerForm Then
                 Showreport()
@@ -93,7 +93,7 @@ Public Class FrmContactMethods
             Dim customerForm As New Customer
             _vehId = LetterReport.Item(rowNo, 0)
             _regnum = LetterReport.Item(rowNo, 2)
-            customerForm.aoy = _vehId
+            customerForm.CustomerId = _vehId
             customerForm.DisplayCustomerDialog()
             If Not customerForm.CancelCustomerForm Then
                 Showreport()
@@ -108,7 +108,7 @@ Public Class FrmContactMethods
             Dim customerForm As New Customer
             _vehId = TelephoneReport.Item(rowNo, 0)
             _regnum = TelephoneReport.Item(rowNo, 2)
-            customerForm.aoy = _vehId
+            customerForm.CustomerId = _vehId
             customerForm.DisplayCustomerDialog()
             If Not customerForm.CancelCustomerForm Then
                 Showreport()
@@ -123,7 +123,7 @@ Public Class FrmContactMethods
             Dim customerForm As New Customer
             _vehId = AgencyReport.Item(rowNo, 0)
             _regnum = AgencyReport.Item(rowNo, 2)
-            customerForm.aoy = _vehId
+            customerForm.CustomerId = _vehId
             customerForm.DisplayCustomerDialog()
             If Not customerForm.CancelCustomerForm Then
                 Showreport()
@@ -611,7 +611,7 @@ Public Class FrmContactMethods
             ' The job card is loaded by name and called through reflection. Renaming
             ' viewServiceHistory or changing its two string parameters still compiles but fails at
             ' run time, and the error is only logged.
-            Dim jobcard As Object = LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard", Nothing)
+            Dim jobcard As Object = DmsObjects.Functions.LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard", Nothing)
             jobcard.customerNumber = idcus(0)
 
             Dim mymethod As MethodInfo = jobcard.GetType().GetMethod("viewServiceHistory")

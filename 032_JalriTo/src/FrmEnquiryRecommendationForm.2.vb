@@ -114,7 +114,7 @@ Partial Public Class FrmEnquiryRecommendationForm
 
         ' Only "0" is treated as a failed save. Any other result passes silently.
         If dms.get_data("Result", 1, 0, 0) = "0" Then
-            DmsMsgbox("Error saving recommendation." & vbNewLine & "Please contact Navigator helpdesk.")
+            clsDmsData.DmsMsgbox("Error saving recommendation." & vbNewLine & "Please contact Navigator helpdesk.")
         End If
     End Sub
 
@@ -202,11 +202,11 @@ Partial Public Class FrmEnquiryRecommendationForm
 
     Private Sub ViewCIS()
 
-        ShowProgressPanel(Me)
+        ShowProgressPanel()
         Using f As New frmEnquiryCIS(EnquiryId, CustomerId, CisId)
             ' The progress panel is closed before the modal dialog opens so it does not stay over
             ' it.
-            CloseProgressPanel(Me)
+            CloseProgressPanel()
 
             f.ShowDialog()
         End Using
@@ -214,9 +214,9 @@ Partial Public Class FrmEnquiryRecommendationForm
     End Sub
 
     Private Sub RestartRecommendationForm()
-        If DmsMsgbox("Are you sure you want to restart the form?", MsgBoxStyle.YesNo, "Warning!") = MsgBoxResult.Yes Then
+        If clsDmsData.DmsMsgbox("Are you sure you want to restart the form?", MsgBoxStyle.YesNo, "Warning!") = MsgBoxResult.Yes Then
 
-            ShowProgressPanel(Me)
+            ShowProgressPanel()
 
             Try
                 dms.resetrecord("Recommendation")
@@ -236,7 +236,7 @@ Partial Public Class FrmEnquiryRecommendationForm
             ' events were suppressed have not reached them.
             dms.RefreshControls()
 
-            CloseProgressPanel(Me)
+            CloseProgressPanel()
         End If
     End Sub
 

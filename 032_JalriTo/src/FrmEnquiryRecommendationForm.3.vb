@@ -168,7 +168,7 @@ Partial Public Class FrmEnquiryRecommendationForm
 
     Private Sub PrintEnquiryRecommendation()
         Dim csp As New DmsObjects.Functions
-        csp.Printer = DmsObjects.Functions.PrintType.Landscape
+        csp.Printer = DmsObjects.Functions.PrintType.LandscapeReportPrinter
         csp.GetDocument("ENQUIRY_RECOMMENDATION", dms.data("Recommendation", 3), True, dmsuser.BranchNo, False, 5, 1, True)
     End Sub
 

@@ -30,7 +30,7 @@ Partial Public Class FrmEnquiryRecommendationForm
 
 
         'add an accessory
-        Dim oAcc As Object = LoadMeByName("DmsSalesOrder.dll", "DmsSalesOrder.SalesOrder")
+        Dim oAcc As Object = DmsObjects.Functions.LoadMeByName("DmsSalesOrder.dll", "DmsSalesOrder.SalesOrder")
         oAcc.ShowDealerOptionForm()
 
         If oAcc.AccessoryAdded = True Then

@@ -244,7 +244,7 @@ Partial Public Class FrmEnquiryRecommendationForm
         Else
             _isCustomExtWarrantyMonth = False
         End If
-        Call CalculateWarranty()
+        Call CalculateWarranty(True)
         Call CloseProgressPanel()
     End Sub
 

@@ -220,7 +220,7 @@ Partial Public Class frmAftersalesContactMangagement
             Dim int_Contact As New Customer
             ' Column 14 carries the customer number. The grid is reloaded after the dialog so
             ' edits show.
-            int_Contact.CustomerNo = FleetReport.Item(RowNo, 14)
+            int_Contact.CustomerId = FleetReport.Item(RowNo, 14)
             int_Contact.DisplayCustomerDialog()
             RefAll()
         Catch ex As Exception
@@ -265,7 +265,7 @@ Partial Public Class frmAftersalesContactMangagement
             Dim int_Temp As New Object
             ' The job card is late bound through Object. A member it lacks fails only at run time
             ' and is logged by the Catch below.
-            int_Temp = LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard", Nothing)
+            int_Temp = DmsObjects.Functions.LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard", Nothing)
             int_Temp.CustomerId = FleetReport.Item(int_Row, 14)
             int_Temp.CreateAppointment(FleetReport.Item(int_Row, 14))
             RefAll()
@@ -279,7 +279,7 @@ Partial Public Class frmAftersalesContactMangagement
     Private Sub jobhistory_Click(sender As Object, e As EventArgs) Handles jobhistory.Click
         Try
             Dim int_temp As Object
-            int_temp = LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard", Nothing)
+            int_temp = DmsObjects.Functions.LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard", Nothing)
             Dim int_Row As Integer = FleetReport.SelectedRowIndex
 
             int_temp.customerNumber = FleetReport.Item(int_Row, 14)

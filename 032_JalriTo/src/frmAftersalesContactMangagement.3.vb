@@ -229,7 +229,7 @@ Partial Public Class frmAftersalesContactMangagement
             Dim itm As MimetoDataItem = _mimetoClass.DataItem(_currentRowSelected - 1)
 
             Dim cust As New Customer
-            cust.VehicleID = itm.VehicleID
+            cust.CustomerId = itm.VehicleID
             cust.DisplayCustomerDialog()
             LoadMimetoDataTable(_currentMethod)
         Catch ex As Exception
@@ -269,19 +269,19 @@ Partial Public Class frmAftersalesContactMangagement
                 Try
                     Select Case i
 
-                        Case SmsTextFields.SmsBookmarks.CustomerFullName
+                        Case SmsTextFields.SmsBookmarks.CustomerName
                             s = MimetoItem.CustomerFullName
 
-                        Case SmsTextFields.SmsBookmarks.VehicleRegistrationMark
+                        Case SmsTextFields.SmsBookmarks.VehicleReg
                             s = MimetoItem.VehicleRegistrationMark
 
-                        Case SmsTextFields.SmsBookmarks.VehicleMakeAndModel
+                        Case SmsTextFields.SmsBookmarks.VehicleMakeModel
                             s = MimetoItem.VehicleMake & " " & MimetoItem.VehicleModel
 
-                        Case SmsTextFields.SmsBookmarks.FollowUpType           ' Handled by Type field.
+                        Case SmsTextFields.SmsBookmarks.ReminderType           ' Handled by Type field.
                             s = MimetoItem.FollowUpType
 
-                        Case SmsTextFields.SmsBookmarks.SenderFullName
+                        Case SmsTextFields.SmsBookmarks.StaffName
                             ' Staff number 1 sends under the branch name instead of a personal
                             ' name.
                             If dmsuser.StaffNo = 1 Then
@@ -290,10 +290,10 @@ Partial Public Class frmAftersalesContactMangagement
                                 s = dmsuser.StaffName
                             End If
 
-                        Case SmsTextFields.SmsBookmarks.SenderEmailAddress
+                        Case SmsTextFields.SmsBookmarks.StaffEmail
                             s = dmsuser.Email
 
-                        Case SmsTextFields.SmsBookmarks.OnlineBookingUrlLink
+                        Case SmsTextFields.SmsBookmarks.OnlineBookingUrl
                             Dim cust As String = String.Empty
                             Dim invoice As String = String.Empty
                             'most/all? of the time (or if not in CT or remote mode)
@@ -321,31 +321,31 @@ Partial Public Class frmAftersalesContactMangagement
                             ' job number.
                             s &= "&jobNo=" & MimetoItem.FollowUpType
 
-                        Case SmsTextFields.SmsBookmarks.DealerDealerName
+                        Case SmsTextFields.SmsBookmarks.BranchName
                             s = _actionList.BranchName
 
-                        Case SmsTextFields.SmsBookmarks.DealerTelNumber
+                        Case SmsTextFields.SmsBookmarks.BranchTel
                             s = _actionList.SmsBranchDepartmentTelephoneNumber
 
-                        Case SmsTextFields.SmsBookmarks.CustomerTitle
+                        Case SmsTextFields.SmsBookmarks.Title
                             s = MimetoItem.CustomerTitle
 
-                        Case SmsTextFields.SmsBookmarks.CustomerFirstName
+                        Case SmsTextFields.SmsBookmarks.Forname
                             s = MimetoItem.CustomerFirstName
 
-                        Case SmsTextFields.SmsBookmarks.CustomerSurname
+                        Case SmsTextFields.SmsBookmarks.Surname
                             s = MimetoItem.CustomerSurname
 
-                        Case SmsTextFields.SmsBookmarks.LastContactDate
+                        Case SmsTextFields.SmsBookmarks.LastInvoiceDate
                             s = MimetoItem.LastInvoiceDate
 
-                        Case SmsTextFields.SmsBookmarks.VehicleMake
+                        Case SmsTextFields.SmsBookmarks.Make
                             s = MimetoItem.VehicleMake
 
-                        Case SmsTextFields.SmsBookmarks.VehicleModel
+                        Case SmsTextFields.SmsBookmarks.Model
                             s = MimetoItem.VehicleModel
 
-                        Case SmsTextFields.SmsBookmarks.VehicleDerivative
+                        Case SmsTextFields.SmsBookmarks.Derivative
                             s = MimetoItem.VehicleDerivative
 
                         Case Else

@@ -150,7 +150,7 @@ Partial Public Class frmAftersalesContactMangagement
                                 ' A group is reported as online only when IsOnline is true and its
                                 ' template returns non-empty text. Otherwise it is reported as
                                 ' falling back to the default group ID.
-                                If jtg.IsOnline And jth(Nothing) <> "" Then
+                                If jtg.IsOnline And jth.HtmlCode(Nothing) <> "" Then
                                     If GroupTest <> "" Then GroupTest &= ", "
                                     GroupTest &= jtg.JobDescription & " Email group is online with an ID of " & jtg.ID
                                 Else

@@ -414,7 +414,7 @@ Partial Public Class frmAftersalesContactMangagement
                         If strTelephoneNumber = String.Empty Then
                             strTelephoneNumber = .CustomerWorkTelephoneNumber.Replace(" ", "")
                         End If
-                        If CType(reminderList.Item(rn), MimetoDataItem).TelephoneCallDetails.Status <> FollowUpStatuses.none Then
+                        If CType(reminderList.Item(rn), MimetoDataItem).TelephoneCallDetails.Status <> TelephoneCallData.CallStatuses.AwaitingCall Then
                             With CType(reminderList.Item(rn), MimetoDataItem).TelephoneCallDetails
                                 ' Get the Telephone Data object.
                                 If .Status <> TelephoneCallData.CallStatuses.NoAnswer Then

@@ -92,22 +92,22 @@ Partial Public Class frmAftersalesContactMangagement
             ' properties are copied below.
             NewDsmDoc.ReadFromServer()
             With LetterOpts
-                .ServiceMode = DocMailParameters.ServiceMode.Standard
-                .AddressNameFormat = DocMailParameters.AddressNameFormats.ForenameBeforeSurname
+                .ServiceMode = EvlaTo.DocMailParameters.ServiceMode.Standard
+                .AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.ForenameBeforeSurname
                 .AddressNamePrefix = ""
                 .DeliverToMe = False
-                .DeliveryType = DocMailParameters.DeliveryTypes.First_Class
+                .DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.First_Class
                 .DespatchASAP = False
                 .DiscountCode = ""
-                .MinEnvelopeSize = DocMailParameters.EnvelopeSizes.C6
-                .PaymentMethod = DocMailParameters.PaymentMethods.CTM_Account
+                .MinEnvelopeSize = EvlaTo.DocMailParameters.EnvelopeSizes.C6
+                .PaymentMethod = EvlaTo.DocMailParameters.PaymentMethods.CTM_Account
             End With
             With fsTemplFile
                 .AddressFont = NewDsmDoc.FontCode
                 .AddressFontSize = NewDsmDoc.FontSize
-                .docFormat = CType(NewDsmDoc.DocFormat, DocMailParameters.DocumentFormat)
+                .docFormat = CType(NewDsmDoc.DocFormat, EvlaTo.DocMailParameters.DocumentFormat)
                 .EncryptionPassword = NewDsmDoc.EncryptionPassword
-                .Format = CType(NewDsmDoc.TemplateFormat, DocMailParameters.TemplateFormat)
+                .Format = CType(NewDsmDoc.TemplateFormat, EvlaTo.DocMailParameters.TemplateFormat)
                 .IncludeAddressPanel = True
                 .IsColour = NewDsmDoc.isColour
                 .IsDuplex = NewDsmDoc.isDuplex
@@ -137,7 +137,7 @@ Partial Public Class frmAftersalesContactMangagement
 
             _ctmInfoForm.ProgressBar1.Value = 0
             CtmInfo("Uploading mailing list and template...")
-            Dim fsDataObj As New MailingList(dataLocation & fsDataFileName, DocMailParameters.MailingListFormats.ClickToMailCsv, False)
+            Dim fsDataObj As New MailingList(dataLocation & fsDataFileName, EvlaTo.DocMailParameters.MailingListFormats.ClickToMailCsv, False)
             _dmsDocMailClass = New Mailing
             _ctmInfoForm.ProgressBar1.Maximum = 5
             With _dmsDocMailClass

@@ -336,20 +336,20 @@ Partial Public Class frmAppraisal
                 End If
 
                 Dim cust As New Customer()
-                cust.AoY = dms.data("Appraisal", 33)
+                cust.CustomerId = dms.data("Appraisal", 33)
                 ' Field 5 is the approval status: "1" approved, "2" rejected, "0" otherwise;
                 ' Approved reads "1". Fields 6 and 7 record who set it and when.
                 dms.data("Appraisal", 5) = "1"
-                dms.data("Appraisal", 6) = frmDmsBase.dmsuser.StaffNo
+                dms.data("Appraisal", 6) = TalvoTia.frmDmsBase.dmsuser.StaffNo
                 dms.data("Appraisal", 7) = clsDmsData.Date()
                 dms.CreateRecordOnly("tmp")
                 dms.data("tmp", 1) = ""
                 dms.data("tmp", 2) = dms.data("Appraisal", 2)
-                dms.data("tmp", 3) = frmDmsBase.dmsuser.StaffNo
+                dms.data("tmp", 3) = TalvoTia.frmDmsBase.dmsuser.StaffNo
                 dms.data("tmp", 4) = "PX Appraisal Approved : "
                 ' Whatever is typed in the note box is appended after the fixed prefix.
                 dms.data("tmp", 4) &= dms.InputBox("Approval Note", "Note", "")
-                dms.data("tmp", 5) = cust.AoY
+                dms.data("tmp", 5) = cust.CustomerId
                 dms.data("tmp", 6) = "1"
                 dms.CallProg("WIN.SALES.NOTIFY.APPROVAL", dms.record("tmp"))
                 ' Runs the save button's handler, which writes the record unless view-only and
@@ -452,23 +452,23 @@ Partial Public Class frmAppraisal
     Private Sub btnReject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReject.Click
         Try
             Dim cust As New Customer()
-            cust.AoY = dms.data("Appraisal", 33)
+            cust.CustomerId = dms.data("Appraisal", 33)
             dms.data("Appraisal", 5) = "1"
-            dms.data("Appraisal", 6) = frmDmsBase.dmsuser.StaffNo
+            dms.data("Appraisal", 6) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             dms.data("Appraisal", 7) = clsDmsData.Date()
             dms.CreateRecordOnly("tmp")
             dms.data("tmp", 1) = ""
             dms.data("tmp", 2) = dms.data("Appraisal", 2)
-            dms.data("tmp", 3) = frmDmsBase.dmsuser.StaffNo
+            dms.data("tmp", 3) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             dms.data("tmp", 4) = "PX Appraisal Rejected : "
             dms.data("tmp", 4) &= dms.InputBox("Rejection Note", "Note", "")
-            dms.data("tmp", 5) = cust.AoY
+            dms.data("tmp", 5) = cust.CustomerId
             dms.data("tmp", 6) = "1"
             dms.CallProg("WIN.SALES.NOTIFY.APPROVAL", dms.record("tmp"))
 
             ' The status saved is "2", set after the notification call.
             dms.data("Appraisal", 5) = "2"
-            dms.data("Appraisal", 6) = frmDmsBase.dmsuser.StaffNo
+            dms.data("Appraisal", 6) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             dms.data("Appraisal", 7) = clsDmsData.Date()
 
             btnSave.PerformClick()

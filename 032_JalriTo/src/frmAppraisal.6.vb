@@ -66,7 +66,7 @@ Partial Public Class frmAppraisal
     End Sub
 
     Private Sub btnProvRefr_Click(sender As Object, e As EventArgs)
-        If New Hpi().HpiCheck(dms.data("Appraisal", 12), , dms.data("Appraisal", 24)) Then
+        If New Hpi().HpiCheck(dms.data("Appraisal", 12), "", dms.data("Appraisal", 24)) Then
             DisplayProvence()
         End If
 
@@ -78,7 +78,7 @@ Partial Public Class frmAppraisal
     ''' </summary>
     Private Sub btnProv_Click(sender As Object, e As EventArgs) Handles btnProv.Click
         _newProvCheck = True
-        If New Hpi().HpiCheck(dms.data("Appraisal", 12), , dms.data("Appraisal", 24)) Then
+        If New Hpi().HpiCheck(dms.data("Appraisal", 12), "", dms.data("Appraisal", 24)) Then
             DisplayProvence()
         End If
     End Sub

@@ -57,7 +57,7 @@ Partial Public Class frmAppraisal
 
         ' The result comes from the separate IBS.Rcv call, not from the valuation program's
         ' return, so these two calls must stay in this order.
-        Me.dms.record("CapResult") = Await Me.dms.CallProgAsync("IBS.Rcv")
+        Me.dms.record("CapResult") = Await Me.dms.CallProgAsync("IBS.Rcv", New PrideRel.DynamicArray)
 
         Dim Val As New Plugins.Master.CAP_HPI.Vehicle_Valuation.Models.CapVehicleValuationResult
         ' An empty result field is stored as 0 instead of being assigned as an empty string.

@@ -316,7 +316,7 @@ Friend Class frmCustomerBusiness
 
 
     Private Sub BtnMListAdd_Click(sender As Object, e As EventArgs) Handles BtnMListAdd.Click
-        Dim newEmail As String = InputBox("Please enter a new email: ", "Input Needed")
+        Dim newEmail As String = dms.InputBox("Please enter a new email: ", "Input Needed")
         If newEmail <> "" Then
             Dim emailPattern As String = "^[A-Za-z0-9._%+-]+@[A-Za-z0-9.-]+\.[A-Za-z]{2,}$"
             If New Regex(emailPattern).IsMatch(newEmail) Then

@@ -76,8 +76,8 @@ Public Class frmCustomerContactCA
             ' Shown only when a user is logged in and a diagnostics window exists. Failures are
             ' logged instead of raised.
             If Not IsNothing(dmsuser) Then
-                If Not IsNothing(User.Diag) Then
-                    User.Diag.ShowMsg(Text)
+                If Not IsNothing(DmsObjects.User.Diag) Then
+                    DmsObjects.User.Diag.ShowMsg(Text)
                 End If
             End If
         Catch ex As Exception

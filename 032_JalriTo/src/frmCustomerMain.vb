@@ -193,27 +193,27 @@ Public Class frmCustomerMain
     ''' </summary>
     Private Sub checkSecurity()
         Try
-            If frmDmsBase.dmsuser.HasPrivilege("1250") = True Then
+            If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("1250") = True Then
                 mnuSalesOrder.Enabled = True
                 btnCreateQuote.Enabled = True
             Else
                 mnuSalesOrder.Enabled = False
                 btnCreateQuote.Enabled = False
             End If
-            If frmDmsBase.dmsuser.HasPrivilege("980") = True Then
+            If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("980") = True Then
                 mnuWorkshopAppointment.Enabled = True
                 btnServiceAppointment.Enabled = True
             Else
                 mnuWorkshopAppointment.Enabled = False
                 btnServiceAppointment.Enabled = False
             End If
-            If frmDmsBase.dmsuser.HasPrivilege("452") = True Then
+            If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("452") = True Then
                 btnDeleteCustomer.Enabled = True
             Else
                 btnDeleteCustomer.Enabled = False
             End If
 
-            If frmDmsBase.dmsuser.HasLicence("LoyaltyCard") Then
+            If TalvoTia.frmDmsBase.dmsuser.HasLicence("LoyaltyCard") Then
                 ribbonGrpLoyaltyCard.Visible = True
             Else
                 ribbonGrpLoyaltyCard.Visible = False
@@ -516,7 +516,7 @@ Public Class frmCustomerMain
 
             dms.CreateRecordOnly("GarsatroUpdate")
             dms.data("GarsatroUpdate", 1, 0, 0) = CustomerId
-            dms.data("Egmupdate", 2, 0, 0) = frmDmsBase.dmsuser.BranchNo
+            dms.data("Egmupdate", 2, 0, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
             ' Sends the full CustomerId together with the user's branch.
             dms.CallProg("WIN.GARSATRO.NEW.CUSTOMER", dms.record("Egmupdate"))
         Catch ex As Exception
@@ -632,7 +632,7 @@ Public Class frmCustomerMain
     Private Sub PrintCustomer()
         Try
             Dim docFunctions As New DmsObjects.Functions
-            docFunctions.GetDocument("CUSTOMER", CustomerId, True, frmDmsBase.dmsuser.BranchNo, False, 5, 1, True)
+            docFunctions.GetDocument("CUSTOMER", CustomerId, True, TalvoTia.frmDmsBase.dmsuser.BranchNo, False, 5, 1, True)
         Catch ex As Exception
             writeDiagnostics("JalriTo.frmCustomerMain.PrintCustomer - Error: " & ex.Message)
         End Try
@@ -777,7 +777,7 @@ Public Class frmCustomerMain
                 dms.CreateRecordOnly("tmp")
                 dms.data("tmp", 1, 0, 0) = MainCustomerId
                 ' Prefixing "" turns a Nothing staff number into an empty string.
-                dms.data("tmp", 2, 0, 0) = "" & frmDmsBase.dmsuser.StaffNo
+                dms.data("tmp", 2, 0, 0) = "" & TalvoTia.frmDmsBase.dmsuser.StaffNo
                 dms.CallProg("WIN.CUSTOMER.DELETE", dms.record("tmp"))
 
                 Me.Close()

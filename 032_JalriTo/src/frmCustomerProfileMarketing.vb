@@ -82,7 +82,7 @@ Public Class frmCustomerProfileMarketing
         dms.Record("Portal") = dms.CallProg("WIN.CUSTOMER.WEB.PORTAL.LINK", dms.Record("Portal"))
 
         Try
-            System.Windows.Clipboard.SetText(dms.Data("Portal", 2, 0, 0))
+            System.Windows.Forms.Clipboard.SetText(dms.Data("Portal", 2, 0, 0))
         Catch ex As Exception
         End Try
         DmsMsgbox("URL Copied to clipboard!", MsgBoxStyle.Information, "Web Portal URL")

@@ -266,7 +266,7 @@ Public Class frmCustomerTeleMessage
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
         Try
             customer.DisplayCustomer(False)
-            customer.CustomerModelGroupID = customer.CustomerModelGroupID
+            customer.CustomerId = customer.CustomerId
             Populate()
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmCustomerTeleMessage.btnUpdate_Click - Error: " & ex.Message, Nothing)

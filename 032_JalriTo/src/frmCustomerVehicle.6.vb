@@ -227,7 +227,7 @@ Partial Public Class frmCustomerVehicle
     End Sub
 
     Private Sub lblScrapped_Click(sender As Object, e As EventArgs) Handles lblScrapped.Click
-        If DmsMsgbox("Remove Scrapped flag from Vehicle ?", MsgBoxStyle.YesNo, "Data Cleanse Flag") = MsgBoxResult.Yes Then
+        If clsDmsData.DmsMsgbox("Remove Scrapped flag from Vehicle ?", MsgBoxStyle.YesNo, "Data Cleanse Flag") = MsgBoxResult.Yes Then
             ' Sub-values 27, 26 and 25 of field 20 hold the Scrapped, Stolen and Keeper Changed
             ' flags. Clearing one sets it to "".
             dms.set_data("Vehicle", 20, 27, 0, "")
@@ -236,14 +236,14 @@ Partial Public Class frmCustomerVehicle
     End Sub
 
     Private Sub lblStolen_Click(sender As Object, e As EventArgs) Handles lblStolen.Click
-        If DmsMsgbox("Remove Stolen flag from Vehicle ?", MsgBoxStyle.YesNo, "Data Cleanse Flag") = MsgBoxResult.Yes Then
+        If clsDmsData.DmsMsgbox("Remove Stolen flag from Vehicle ?", MsgBoxStyle.YesNo, "Data Cleanse Flag") = MsgBoxResult.Yes Then
             dms.set_data("Vehicle", 20, 26, 0, "")
             lblStolen.Visible = False
         End If
     End Sub
 
     Private Sub lblKeeperChange_Click(sender As Object, e As EventArgs) Handles lblKeeperChange.Click
-        If DmsMsgbox("Remove Keeper Changed flag from Vehicle ?", MsgBoxStyle.YesNo, "Data Cleanse Flag") = MsgBoxResult.Yes Then
+        If clsDmsData.DmsMsgbox("Remove Keeper Changed flag from Vehicle ?", MsgBoxStyle.YesNo, "Data Cleanse Flag") = MsgBoxResult.Yes Then
             dms.set_data("Vehicle", 20, 25, 0, "")
             lblKeeperChange.Visible = False
         End If

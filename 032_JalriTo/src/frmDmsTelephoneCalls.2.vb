@@ -78,7 +78,7 @@ Partial Public Class frmDmsTelephoneCalls
             lblEmailAddress.Text = MyItem.CustomerEmailAddress
             ' Sub-value marks become commas and "]" becomes a line break, and the postcode goes on
             ' its own last line.
-            Dim Address As String = MyItem.CustomerFullAddress.Replace(clsDmsData.SVM, ",").Replace("]", vbCrLf) & _
+            Dim Address As String = MyItem.CustomerFullAddress("").Replace(clsDmsData.SVM, ",").Replace("]", vbCrLf) & _
                 vbCrLf & MyItem.CustomerPostCode
             lblAddress.Text = Address
             lblVeh.Text = MyItem.VehicleMake & " " & MyItem.VehicleModel
@@ -125,7 +125,7 @@ Partial Public Class frmDmsTelephoneCalls
             ' This reads the working record filled by AcceptCallItem, so that must run first for
             ' the current item. Any non-empty booking reference counts as booked and locks the
             ' notes and the reject reason.
-            Dim BookingRef As String = dms.get_data(_DATREC, CallItemFields.BookingRef)
+            Dim BookingRef As String = dms.get_data(_DATREC, CallItemFields.book_ref)
             Dim BookingEnable As Boolean = (BookingRef.Length = 0)
             btnBookAppt.Enabled = BookingEnable
             DmsCboRejectReason.Enabled = BookingEnable
@@ -316,7 +316,7 @@ Partial Public Class frmDmsTelephoneCalls
                 pnlAdditionalFrame.Visible = True
                 ' The result record is deleted after display, so the next lookup starts from an
                 ' empty record.
-                dms.get_record("others").Delete()
+                dms.DeleteRecordOnly("others")
             End If
         Catch ex As System.Exception
             WriteDiagnostics("JalriTo.frmDmsTelephoneCalls.ShowAdditionalList - Error: " & ex.Message)
@@ -433,29 +433,29 @@ Partial Public Class frmDmsTelephoneCalls
                 ' The record is reset first so fields from the previous item cannot remain where
                 ' this item has no value.
                 .resetrecord(_DATREC)
-                .set_data(_DATREC, CallItemFields.customer_reference, Itm.CustomerNumber)
-                .set_data(_DATREC, CallItemFields.follow_up_type, Itm.FollowUpType)
+                .set_data(_DATREC, CallItemFields.customer_number, Itm.CustomerNumber)
+                .set_data(_DATREC, CallItemFields.folllow_up_type, Itm.FollowUpType)
                 .set_data(_DATREC, CallItemFields.customer_name, Itm.CustomerFullName)
-                .set_data(_DATREC, CallItemFields.home_telephone, Itm.CustomerHomeTelephoneNumber)
-                .set_data(_DATREC, CallItemFields.mobile_telephone, Itm.CustomerMobileNumber)
+                .set_data(_DATREC, CallItemFields.customer_telephone_number, Itm.CustomerHomeTelephoneNumber)
+                .set_data(_DATREC, CallItemFields.customer_mobile_number, Itm.CustomerMobileNumber)
                 ' Only commas replace sub-value marks here. Unlike the display in ShowCall, no
                 ' line breaks are added.
-                .set_data(_DATREC, CallItemFields.customer_address, Itm.CustomerFullAddress.Replace(clsDmsData.SVM, ","))
+                .set_data(_DATREC, CallItemFields.customer_address, Itm.CustomerFullAddress("").Replace(clsDmsData.SVM, ","))
                 .set_data(_DATREC, CallItemFields.call_notes, Itm.TelephoneCallDetails.CallNotes)
-                .set_data(_DATREC, CallItemFields.reject_reason, Itm.TelephoneCallDetails.RejectedReason)
-                .set_data(_DATREC, CallItemFields.registration_mark, Itm.VehicleRegistrationMark)
-                .set_data(_DATREC, CallItemFields.mileage, Itm.VehicleMileage)
-                .set_data(_DATREC, CallItemFields.vehicle_model, Itm.VehicleModelCode)
+                .set_data(_DATREC, CallItemFields.rej_notes, Itm.TelephoneCallDetails.RejectedReason)
+                .set_data(_DATREC, CallItemFields.vehicle_reg, Itm.VehicleRegistrationMark)
+                .set_data(_DATREC, CallItemFields.vehicle_mileage, Itm.VehicleMileage)
+                .set_data(_DATREC, CallItemFields.vehicle_model_codes, Itm.VehicleModelCode)
                 .set_data(_DATREC, CallItemFields.call_status, Itm.TelephoneCallDetails.Status.ToString)
                 ' The completed notes take the same call notes as call_notes.
-                .set_data(_DATREC, CallItemFields.completed_notes, Itm.TelephoneCallDetails.CallNotes)
-                .set_data(_DATREC, CallItemFields.BookingRef, Itm.TelephoneCallDetails.BookingRef)
-                .set_dataDate(_DATREC, CallItemFields.reschedule_date, Itm.TelephoneCallDetails.RescheduleDate)
-                .set_data(_DATREC, CallItemFields.rejected_status, IIf(Itm.TelephoneCallDetails.Rejected, "1", "0"))
+                .set_data(_DATREC, CallItemFields.additional_notes, Itm.TelephoneCallDetails.CallNotes)
+                .set_data(_DATREC, CallItemFields.book_ref, Itm.TelephoneCallDetails.BookingRef)
+                .set_dataDate(_DATREC, CallItemFields.resch_date, Itm.TelephoneCallDetails.RescheduleDate)
+                .set_data(_DATREC, CallItemFields.flag_rejected, IIf(Itm.TelephoneCallDetails.Rejected, "1", "0"))
                 ' "0" means AwaitingCall and "1" means any other status.
-                .set_data(_DATREC, CallItemFields.telephone_status, IIf(Itm.TelephoneCallDetails.Status = TelephoneCallData.CallStatuses.AwaitingCall, "0", "1"))
-                .set_data(_DATREC, CallItemFields.email_address, Itm.CustomerEmailAddress)
-                .set_data(_DATREC, CallItemFields.vehicle_stock_id, Itm.VehicleID)
+                .set_data(_DATREC, CallItemFields.flag_call_complete, IIf(Itm.TelephoneCallDetails.Status = TelephoneCallData.CallStatuses.AwaitingCall, "0", "1"))
+                .set_data(_DATREC, CallItemFields.customer_email_address, Itm.CustomerEmailAddress)
+                .set_data(_DATREC, CallItemFields.mimeto_id, Itm.VehicleID)
                 ' Controls refresh only once all fields are set. If a set fails, this is skipped,
                 ' and the fields set before the error remain while False is returned.
                 .RefreshControls()

@@ -104,7 +104,7 @@ Partial Public Class frmDmsTelephoneCalls
             ' on Cancel, so cancelling leaves the status unchanged.
             If dms.data(_DATREC, 14, 0, 0) = "" Then
                 'Take in a reason why the call has been rejected
-                sReason = InputBox("Please enter a reason in the textbox provided", "Call Rejection Reason", "Customer not interested")
+                sReason = dms.InputBox("Please enter a reason in the textbox provided", "Call Rejection Reason", "Customer not interested")
                 If sReason.Length = 0 Then Exit Sub
                 dms.data(_DATREC, 14, 0, 0) = sReason
                 ' Refreshed before the status is set so the reason control shows the new text.
@@ -125,7 +125,7 @@ Partial Public Class frmDmsTelephoneCalls
 
         Try
             Dim CU As New Customer
-            CU.MycustaddRecno = Items(_currI - 1).VehicleId
+            CU.CustomerId = Items(_currI - 1).VehicleId
             CU.DisplayCustomerDialog()
 
             ' The custadd and addres records must exist before the writes below.
@@ -143,7 +143,7 @@ Partial Public Class frmDmsTelephoneCalls
                 lblMobNo.Text = .CustomerMobileNo
 
                 dms.data(_DATREC, 1, 0, 0) = .CustomerMainId
-                dms.data("custadd", 1, 0, 0) = .MycustaddRecno
+                dms.data("custadd", 1, 0, 0) = .CustomerId
 
 
                 ' The addres record is rebuilt from custadd. Its field 2 holds the VM-separated

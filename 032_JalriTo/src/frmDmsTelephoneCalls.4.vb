@@ -413,7 +413,7 @@ Partial Public Class frmDmsTelephoneCalls
                     ' cleared. Failed ones keep their booking.
                     If dms.data("res", 1, item, 0) = "1" Then
                         With Items(holdMap(item - 1))
-                            .TelephoneCallDetails.Status = Common.TelephoneCallData.CallStatuses.AwaitingCall
+                            .TelephoneCallDetails.Status = TelephoneCallData.CallStatuses.AwaitingCall
                             .TelephoneCallDetails.CallNotes = String.Empty
                             .TelephoneCallDetails.BookingRef = String.Empty
                         End With
@@ -440,7 +440,7 @@ Partial Public Class frmDmsTelephoneCalls
             ' the result gives the reason shown to the user.
             If dms.data("res", 1, 1, 0) = "1" Then
                 With Items(_currI - 1)
-                    .TelephoneCallDetails.Status = Common.TelephoneCallData.CallStatuses.AwaitingCall
+                    .TelephoneCallDetails.Status = TelephoneCallData.CallStatuses.AwaitingCall
                     .TelephoneCallDetails.CallNotes = String.Empty
                     .TelephoneCallDetails.BookingRef = String.Empty
                 End With

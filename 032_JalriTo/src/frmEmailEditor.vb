@@ -15,6 +15,17 @@ Public Class frmEmailEditor
    Public Property ID As String = ""
    Public Property clos As Integer = 0
     Private IDfield As String = ""
+    ''' <summary>
+    ''' The editor settings hold "1"/"0" flags: a whole number other than 0 gives True; empty or
+    ''' non-numeric text gives False (as PelvaDex's staff record reads its flags).
+    ''' </summary>
+    Private Function CheckBoolean(what As String) As Boolean
+        Try
+            Return Convert.ToBoolean(Convert.ToInt16(what))
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
     Private Sub CampEditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         dms.createrecord("Buttons", "DMS.TEXT", "HTML.EDITOR.SETTINGS", clsDmsData.ReadAction.OpenOrCreate)
         ' Hidden in favour of AddImageButton, which builds image HTML through EmailImages.

@@ -130,7 +130,7 @@ Partial Class frmEnquiry
                 DmsMsgbox("No Email address configured!", MsgBoxStyle.Exclamation, "Send Email") : Exit Sub
             End If
 
-            Dim obj = LoadMeByName("DMSDiary.dll", "DMSDiary.Message")
+            Dim obj = DmsObjects.Functions.LoadMeByName("DMSDiary.dll", "DMSDiary.Message")
             obj.SendSalesMessage(_enquiryNo, dms.data("Customer", 1), dms.data("Customer", 4))
 
             ' The lead system is only told when the FGAUK licence is held and Enquiry field 71
@@ -143,7 +143,7 @@ Partial Class frmEnquiry
                     ' still refreshes.
                     Try
                         Dim FGA As New NavigatorFga(dmsuser.BranchNo, "", "")
-                        Dim disp As DmsAdf.Activity = FGA.MakeFgaActivity(dms.data("Enquiry", 71), NavigatorFga.ActivityType.Email, "Salesperson responded by email", dmsuser.StaffName, "email")
+                        Dim disp As DmsAdf.Activity = FGA.MakeFgaActivity(dms.data("Enquiry", 71), NavigatorFga.ActivityType.SalesmansEmail, "Salesperson responded by email", dmsuser.StaffName, "email", "")
                         Dim result As NavigatorFga.DispositionResult = FGA.SendActivity({disp})
                         SendFgaResultToServer("Sending Email", result)
                     Catch ex As Exception

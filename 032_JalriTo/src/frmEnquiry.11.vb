@@ -109,7 +109,7 @@ Partial Friend Class frmEnquiry
 
         ElseIf itemId.StartsWith("q") Then
 
-            DmsMsgbox("Deal is closed - unable to view order!", MsgBoxStyle.Exclamation, "View Order")
+            clsDmsData.DmsMsgbox("Deal is closed - unable to view order!", MsgBoxStyle.Exclamation, "View Order")
             Exit Function
 
         ElseIf itemDetails.StartsWith("Subject") Then

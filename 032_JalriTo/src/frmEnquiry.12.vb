@@ -155,8 +155,8 @@ Partial Friend Class frmEnquiry
                     ' skipping the reread and history refresh.
                     Try
                         Dim api As New NavigatorFga(TalvoTia.frmDmsBase.dmsuser.BranchNo, "", "")
-                        Dim fgaActivity As Activity = api.MakeFgaActivity(dms.data("Enquiry", fld.enqFgaNumber), ActivityType.ResponseByPhone, "Salesperson responded by SMS", TalvoTia.frmDmsBase.dmsuser.StaffName, "sms", "")
-                        Dim result As DispositionResult = api.SendActivity(fgaActivity)
+                        Dim fgaActivity As DmsAdf.Activity = api.MakeFgaActivity(dms.data("Enquiry", fld.enqFgaNumber), ActivityType.SalesmansPhoneCall, "Salesperson responded by SMS", TalvoTia.frmDmsBase.dmsuser.StaffName, "sms", "")
+                        Dim result As DispositionResult = api.SendActivity({fgaActivity})
                         SendFgaResultToServer("Sending SMS", result)
                     Catch ex As Exception
                         WriteDiagnostics("Error sending activity disposition to FGA 'SMS sent to customer': " & ex.Message)

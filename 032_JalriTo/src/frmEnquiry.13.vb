@@ -16,17 +16,17 @@ Partial Friend Class frmEnquiry
         ' An empty result means no proposal exists yet, so the picker is skipped.
         If proposal.IsNullOrEmpty Then
 
-            ShowProgressPanel(Me)
+            ShowProgressPanel()
             Using CustomerFinanceProposal As New frmEnquiryFinanceProposal(_enquiryNo, _customerId)
-                CloseProgressPanel(Me)
+                CloseProgressPanel()
                 CustomerFinanceProposal.ShowDialog()
             End Using
         Else
 
-            ShowProgressPanel(Me)
+            ShowProgressPanel()
             Dim sRef = ""
             Using selectedProposal As New frmEnquiryFinanceSelectProposal(_enquiryNo)
-                CloseProgressPanel(Me)
+                CloseProgressPanel()
                 selectedProposal.ShowDialog()
                 sRef = selectedProposal.ProposalId
                 ' Cancelling the picker leaves at once, so the enquiry is not reloaded and the
@@ -39,12 +39,12 @@ Partial Friend Class frmEnquiry
 
 
                 Using CustomerFinanceProposal As New frmEnquiryFinanceProposal(_enquiryNo, _customerId)
-                    CloseProgressPanel(Me)
+                    CloseProgressPanel()
                     CustomerFinanceProposal.ShowDialog()
                 End Using
             Else
                 Using CustomerFinanceProposal As New frmEnquiryFinanceProposal(_enquiryNo, _customerId, sRef)
-                    CloseProgressPanel(Me)
+                    CloseProgressPanel()
                     CustomerFinanceProposal.ShowDialog()
                 End Using
             End If

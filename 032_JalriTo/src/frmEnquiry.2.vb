@@ -317,14 +317,14 @@ Partial Friend Class frmEnquiry
             If dms.data("Enquiry", 2) = "2" Then
                 ' Business
                 customerParameters.CustomerFirstName = dms.data("BusinessRec", 1)
-                customerParameters.VehicleUsageType = Plugins.Master.Motorvise.Models.UsageType.COMPANY
+                customerParameters.VehicleUsageType = Plugins.Master.Motorvise.Models.UsageType.BusinessUser
             Else
                 ' Personal
                 customerParameters.CustomerAltTitle = dms.data("PersonalRec", 1, 1, 0)
                 customerParameters.CustomerTitle = dms.data("PersonalRec", 1, 1, 0)
                 customerParameters.CustomerFirstName = dms.data("PersonalRec", 1, 2, 0)
                 customerParameters.CustomerLastName = dms.data("PersonalRec", 1, 3, 0)
-                customerParameters.VehicleUsageType = Plugins.Master.Motorvise.Models.UsageType.PRIVATE
+                customerParameters.VehicleUsageType = Plugins.Master.Motorvise.Models.UsageType.PrivateBuyer
             End If
 
             customerParameters.SalesmanEmail = dms.data("Salesman", 4, 3)

@@ -151,7 +151,7 @@ Partial Friend Class frmEnquiry
                 'we have a FGA id. Send a lead-opened activity
                 Fga = New NavigatorFga(CStr(dmsuser.BranchNo), "", "")
 
-                Dim act As DmsAdf.Activity = Fga.MakeFgaActivity(dms.data("Enquiry", 71, 0, 0), NavigatorFga.ActivityType.Opened, "Lead opened for review", dmsuser.StaffName,
+                Dim act As DmsAdf.Activity = Fga.MakeFgaActivity(dms.data("Enquiry", 71, 0, 0), NavigatorFga.ActivityType.LeadOpenedForReview, "Lead opened for review", dmsuser.StaffName,
                                 dms.data("Enquiry", 7, 0, 0), "")
                 Dim res = Fga.SendActivity({act})
                 SendFgaResultToServer("Lead Opened", res)
@@ -181,7 +181,7 @@ Partial Friend Class frmEnquiry
                 'we have a FGA id. Send a lead-closed activity
                 Fga = New NavigatorFga(CStr(dmsuser.BranchNo), "", "")
 
-                Dim act As DmsAdf.Activity = Fga.MakeFgaActivity(dms.data("Enquiry", 71, 0, 0), NavigatorFga.ActivityType.Closed, "Lead Deleted", dmsuser.StaffName,
+                Dim act As DmsAdf.Activity = Fga.MakeFgaActivity(dms.data("Enquiry", 71, 0, 0), NavigatorFga.ActivityType.LeadDeleted, "Lead Deleted", dmsuser.StaffName,
                                 dms.data("Enquiry", 7, 0, 0), "")
                 Dim res = Fga.SendActivity({act})
                 SendFgaResultToServer("Lead Closed", res)
@@ -390,7 +390,7 @@ Partial Friend Class frmEnquiry
             ' VendorDispCode, Position, LeadDispID and CrmLeadID joined by value marks.
             For n As Integer = 1 To maxRes
                 Try
-                    Dim thisres As NavigatorFga.DispositionResult.ResponseItem = res.Item(n)
+                    Dim thisres As NavigatorFga.DispositionResult.ResponseItem = res.Response(n)
                     Dim rin As String = thisres.LeadID
                     rin &= vm & thisres.ResponseCode
                     rin &= vm & thisres.Successful.ToString
@@ -464,7 +464,7 @@ Partial Friend Class frmEnquiry
             Try
                 ' The vehicle module is loaded by name at run time. If it cannot be loaded,
                 ' nothing is shown and errors are only logged.
-                Dim vehicle = LoadMeByName("QualaVel.dll", "QualaVel.Vehicle", Nothing)
+                Dim vehicle = DmsObjects.Functions.LoadMeByName("QualaVel.dll", "QualaVel.Vehicle", Nothing)
 
                 If Not IsNothing(vehicle) Then
                     vehicle.showVehicle(vehno)

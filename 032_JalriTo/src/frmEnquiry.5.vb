@@ -228,7 +228,7 @@ Partial Friend Class frmEnquiry
             dms.Record("ReqVehicle") = dms.CallProg("WIN.VEHICLE.DETAILS", dms.Record("tmpargs"))
 
             Dim vehImages As New VehicleImages(dms.Record("ReqVehicle").StringVal.Split(CChar(AM)), stockNumber)
-            Dim cust As New Customer With {.Id = _customerId}
+            Dim cust As New Customer With {.CustomerId = _customerId}
             vehImages.Customer = cust
             vehImages.AsEnquiry = True
             If vehImages.Count > 0 Then

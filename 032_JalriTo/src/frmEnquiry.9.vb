@@ -187,7 +187,7 @@ Partial Friend Class frmEnquiry
             If dms.hasLicence("FGAUK") Then
                 ' FGAUK errors are logged here so they do not abort the rest of the load.
                 Try
-                    If NavigatorFga.ActiveService(dmsuser.BranchNo) Then
+                    If New DmsManufacturerInterfaces.NavigatorFga(dmsuser.BranchNo, "", "").ActiveService() Then
                         If Not String.IsNullOrEmpty(dms.get_data("Enquiry", 71, 0, 0)) Then
                             If dms.get_data("Enquiry", 97, 0, 0) <> "1" Then    ' Don't want to re-open this for the original dealer
                                 Me.FgaUkActivityOpen()

@@ -201,9 +201,9 @@ Public Class frmEnquiryCreateFollowUp
                                         WriteDiagnostics("Returned from FGAUK send disposition, Result:")
                                         WriteDiagnostics("Count of responses = " & dRes.ResponseCount.ToString)
                                         For R As Integer = 1 To dRes.ResponseCount
-                                            WriteDiagnostics("Response Item " & R & " Response Code : " & dRes.Item(R).ResponseCode)
-                                            WriteDiagnostics("Response Item " & R & " Success       : " & dRes.Item(R).Successful.ToString)
-                                            WriteDiagnostics("Response Item " & R & " Message       : " & dRes.Item(R).ErrorMessage)
+                                            WriteDiagnostics("Response Item " & R & " Response Code : " & dRes.Response(R).ResponseCode)
+                                            WriteDiagnostics("Response Item " & R & " Success       : " & dRes.Response(R).Successful.ToString)
+                                            WriteDiagnostics("Response Item " & R & " Message       : " & dRes.Response(R).ErrorMessage)
                                         Next
 
                                     End If

@@ -104,7 +104,7 @@ Public Class frmEnquiryCustomerContact
             dms.data("Contact", 11, 0, 0) = MainCustomerId
             dms.data("Contact", 16, 0, 0) = _enquiryNo
 
-            Dim fgaApi As New DmsManufacturerInterfaces.NavigatorFga(dmsuser.BranchNo)
+            Dim fgaApi As New DmsManufacturerInterfaces.NavigatorFga(dmsuser.BranchNo, "", "")
 
             ' Fields 18 and 19 carry the NRCA and Suzuki licence flags, so they must be set before
             ' the contact is sent.

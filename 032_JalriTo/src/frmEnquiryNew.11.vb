@@ -143,7 +143,7 @@ Partial Public Class frmEnquiryNew
                 DmsMsgbox("No Email address configured!", MsgBoxStyle.Exclamation, "Send Email")
                 Exit Function
             End If
-            LoadMeByName("DMSDiary.dll", "DMSDiary.Message", Nothing).SendSalesMessage(_enquiryNo,
+            DmsObjects.Functions.LoadMeByName("DMSDiary.dll", "DMSDiary.Message", Nothing).SendSalesMessage(_enquiryNo,
                                                                                       dms.data("Customer", 1),
                                                                                       dms.data("Customer", 4))
             ' FGA is told only when the branch has the FGAUK licence and the enquiry has field
@@ -157,7 +157,7 @@ Partial Public Class frmEnquiryNew
 
                         Dim _nfga = New NavigatorFga(dmsuser.BranchNo, "", "")
                         Dim activity = _nfga.MakeFgaActivity(dms.data("Enquiry", 71),
-                                                         NavigatorFga.ActivityType.Call,
+                                                         NavigatorFga.ActivityType.SalesmansEmail,
                                                          "Salesperson responded by email",
                                                          dmsuser.StaffName,
                                                          "email",

@@ -96,7 +96,7 @@ Partial Public Class frmEnquiryNew : Inherits TalvoTia.frmDmsBase : Implements i
             If dms.hasLicence("CODEWEAVER") Then
                 ' The finance form is built once and only when the enquiry has a reference number.
                 ' Later visits to the tab reuse the contained form.
-                If IsNothing(frmFinance) And dms.data("Enquiry", EnquiryField.CwReferenceNo, 0, 0) <> "" Then  ' just dont keep reloading this prog
+                If IsNothing(frmFinance) And dms.data("Enquiry", EnquiryFields.CwReferenceNo, 0, 0) <> "" Then  ' just dont keep reloading this prog
                     frmFinance = New frmCodeweaver(dms.record("Enquiry"), dmsuser.BranchNo, EnquiryNo)
                     frmFinance.MakeContained(tbpFinance)
                 End If
@@ -112,7 +112,7 @@ Partial Public Class frmEnquiryNew : Inherits TalvoTia.frmDmsBase : Implements i
     End Sub
 
     Private Async Sub DmsLookup1_DmsChanged() Handles LkpEnquirySource.DmsChanged
-        Await LkpEnquirySubSource.PopulateLookupAsync("PROFILE.TABLES", $"ENQUIRY.SUB.SOURCE.{dms.data("Enquiry", EnquiryField.EnquirySource, 1, 0)}")
+        Await LkpEnquirySubSource.PopulateLookupAsync("PROFILE.TABLES", $"ENQUIRY.SUB.SOURCE.{dms.data("Enquiry", EnquiryFields.EnquirySource, 1, 0)}")
 
         LkpEnquirySubSource.Enabled = True
 

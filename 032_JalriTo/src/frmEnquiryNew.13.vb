@@ -177,8 +177,8 @@ Partial Public Class frmEnquiryNew
                 ' FGA errors are only logged here. They neither show the SMS failure message nor
                 ' skip the reload below.
                 Try
-                    Dim _FgaUK As New NavigatorFga(TalvoTia.frmDmsBase.dmsuser.BranchNo)
-                    objActivity = _FgaUK.MakeFgaActivity(dms.data("Enquiry", 71), NavigatorFga.ActivityType.Diary, "Salesperson responded by SMS", TalvoTia.frmDmsBase.dmsuser.StaffName, "sms", "")
+                    Dim _FgaUK As New NavigatorFga(TalvoTia.frmDmsBase.dmsuser.BranchNo, "", "")
+                    objActivity = _FgaUK.MakeFgaActivity(dms.data("Enquiry", 71), NavigatorFga.ActivityType.SalesmansPhoneCall, "Salesperson responded by SMS", TalvoTia.frmDmsBase.dmsuser.StaffName, "sms", "")
                     objFgaResult = _FgaUK.SendActivity(New DmsAdf.Activity() {objActivity})
                     SendFgaResultToServer("Sending SMS", objFgaResult)
 

@@ -47,18 +47,18 @@ Partial Public Class frmEnquiryNew
         WriteEnquiryRecord()
         Dim capIdKey = dms.data("Enquiry", EnquiryFields.ProposalCapId)
         If capIdKey.IsNullOrEmpty Then
-            ShowProgressPanel(Me)
+            ShowProgressPanel()
             Using proposalForm As New frmEnquiryFinanceProposal(_enquiryNo, _customerId)
                 ' The panel stays up while the proposal form is constructed and closes just before
                 ' the modal dialog appears.
-                CloseProgressPanel(Me)
+                CloseProgressPanel()
                 proposalForm.ShowDialog()
             End Using
         Else
-            ShowProgressPanel(Me)
+            ShowProgressPanel()
             Dim iCapId As String = ""
             Using selectProposal As New frmEnquiryFinanceSelectProposal(_enquiryNo)
-                CloseProgressPanel(Me)
+                CloseProgressPanel()
                 selectProposal.ShowDialog()
                 iCapId = selectProposal.ProposalId
                 ' Cancelling exits without re-reading the enquiry or refreshing its history.
@@ -67,12 +67,12 @@ Partial Public Class frmEnquiryNew
             ' An empty proposal id confirmed with OK opens a blank proposal.
             If iCapId = "" Then
                 Using proposalForm As New frmEnquiryFinanceProposal(_enquiryNo, _customerId)
-                    CloseProgressPanel(Me)
+                    CloseProgressPanel()
                     proposalForm.ShowDialog()
                 End Using
             Else
                 Using proposalForm As New frmEnquiryFinanceProposal(_enquiryNo, _customerId, iCapId)
-                    CloseProgressPanel(Me)
+                    CloseProgressPanel()
                     proposalForm.ShowDialog()
                 End Using
             End If

@@ -46,7 +46,7 @@ Partial Public Class frmEnquiryNew
             ' Only the part of the stock number before the first "." is sent, so "1234.1" sends
             ' "1234".
             dms.data("LogisticsStatus", 1) = dms.data("Enquiry", 13).Substring(0, dms.data("Enquiry", 13).IndexOf("."))
-            dms.data("LogisticsStatus", 2) = CStr(frmDMSBase.dmsUser.BranchNo)
+            dms.data("LogisticsStatus", 2) = CStr(TalvoTia.frmDmsBase.dmsuser.BranchNo)
             dms.data("LogisticsStatus", 3) = "BOOKAMOVEMENT"
             dms.data("LogisticsStatus", 4) = _enquiryNo
             dms.record("LogisticsStatus") = dms.CallProg("WIN.VEHICLE.LOGISTICS.STATUS", dms.record("LogisticsStatus"))
@@ -66,7 +66,7 @@ Partial Public Class frmEnquiryNew
             ' Any status other than "200" is only shown to the user. On success the lead and Reef
             ' IDs go to the server, and the Reef ID is kept in field 96.
             If Not reefObj.Response.Status.StatusCode = "200" Then
-                DmsMsgbox("An error occurred sending data to Reef: " & reefObj.Response.Status.StatusDefinition, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Reef Error")
+                clsDmsData.DmsMsgbox("An error occurred sending data to Reef: " & reefObj.Response.Status.StatusDefinition, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Reef Error")
             Else
                 dms.CreateRecordOnly("reefargs")
                 dms.CreateRecordOnly("reefres")
@@ -87,9 +87,9 @@ Partial Public Class frmEnquiryNew
             ' Field 71 holds the FGAUK lead ID set when the lead was sent. Only enquiries that
             ' already have one get an activity.
             If dms.data("Enquiry", 71).Length > 0 Then
-                Fga = New NavigatorFga(frmDMSBase.dmsUser.BranchNo, "", "")
-                Dim activity As DmsAdf.Activity = Fga.MakeFgaActivity(dms.data("Enquiry", 71), NavigatorFga.ActivityType.OpenLeadForNavigatorUser,
-                                                                      "Lead opened for review", frmDMSBase.dmsUser.StaffName, dms.data("Enquiry", 7), "")
+                Fga = New NavigatorFga(TalvoTia.frmDmsBase.dmsuser.BranchNo, "", "")
+                Dim activity As DmsAdf.Activity = Fga.MakeFgaActivity(dms.data("Enquiry", 71), NavigatorFga.ActivityType.LeadOpenedForReview,
+                                                                      "Lead opened for review", TalvoTia.frmDmsBase.dmsuser.StaffName, dms.data("Enquiry", 7), "")
                 Dim res As NavigatorFga.DispositionResult = Fga.SendActivity({activity})
                 SendFgaResultToServer("Lead Opened", res)
                 Fga.Terminate()
@@ -105,9 +105,9 @@ Partial Public Class frmEnquiryNew
             If Not dms.hasLicence("FGAUK") Then Exit Sub
             DmsAdf.Utils.CurrentTimeStampAdf()
             If dms.data("Enquiry", 71).Length > 0 Then
-                Fga = New NavigatorFga(frmDMSBase.dmsUser.BranchNo, "", "")
-                Dim activity As DmsAdf.Activity = Fga.MakeFgaActivity(dms.data("Enquiry", 71), NavigatorFga.ActivityType.ClosedInError,
-                                                                      "Lead Deleted", frmDMSBase.dmsUser.StaffName, dms.data("Enquiry", 7), "")
+                Fga = New NavigatorFga(TalvoTia.frmDmsBase.dmsuser.BranchNo, "", "")
+                Dim activity As DmsAdf.Activity = Fga.MakeFgaActivity(dms.data("Enquiry", 71), NavigatorFga.ActivityType.LeadDeleted,
+                                                                      "Lead Deleted", TalvoTia.frmDmsBase.dmsuser.StaffName, dms.data("Enquiry", 7), "")
                 Dim res As NavigatorFga.DispositionResult = Fga.SendActivity({activity})
                 SendFgaResultToServer("Lead Closed", res)
                 Fga.Terminate()
@@ -175,9 +175,9 @@ Partial Public Class frmEnquiryNew
                                 End With
                             End If
 
-                            Dim homePhone = New Phone With {.preferredcontact = "0", .type = "voice", .time = "nopreference", .Value = dms.data("fgauk", 36) & dms.data("fgauk", 37)}
-                            Dim dayPhone = New Phone With {.preferredcontact = "0", .type = "voice", .time = "day", .Value = dms.data("fgauK", 40)}
-                            Dim mobilePhone = New Phone With {.preferredcontact = "0", .type = "cellphone", .time = "nopreference", .Value = dms.data("fgauK", 39)}
+                            Dim homePhone = New DmsAdf.Phone With {.preferredcontact = "0", .type = "voice", .time = "nopreference", .Value = dms.data("fgauk", 36) & dms.data("fgauk", 37)}
+                            Dim dayPhone = New DmsAdf.Phone With {.preferredcontact = "0", .type = "voice", .time = "day", .Value = dms.data("fgauK", 40)}
+                            Dim mobilePhone = New DmsAdf.Phone With {.preferredcontact = "0", .type = "cellphone", .time = "nopreference", .Value = dms.data("fgauK", 39)}
                             ' All three phones are sent only when all three are filled. Home and
                             ' mobile are sent when both are filled. Otherwise only the home phone
                             ' is sent, even if it is empty, so a day phone without both others is
@@ -204,7 +204,7 @@ Partial Public Class frmEnquiryNew
                     ' reading it fails, the enquiry simply stays without an ID.
                     If res.IsSuccess Then
                         Try
-                            dms.data("Enquiry", 71, 1) = res.Item(1).LeadID
+                            dms.data("Enquiry", 71, 1) = res.Response(1).LeadID
 
                             ' process acceptance had failed due to the fiat taking days to accept it
                             dms.data("Enquiry", 72, 2) = "1"
@@ -227,18 +227,18 @@ Partial Public Class frmEnquiryNew
                 Case "2"
                     Dim updateCount As Integer = dms.Dcount("fgauk")
                     Dim updateList As New ArrayList
-                    Dim updates As Update()
+                    Dim updates As DmsAdf.Update()
                     ' Update rows start at 3. Rows whose value is empty are dropped, and when none
                     ' are left no update is sent.
                     For r As Integer = 3 To updateCount
-                        Dim dispositionUpdateItem As New Update()
+                        Dim dispositionUpdateItem As New DmsAdf.Update()
                         dispositionUpdateItem.Field = dms.data("fgauk", r, 1)
                         dispositionUpdateItem.Value = dms.data("fgauk", r, 2)
                         dispositionUpdateItem.Modified = dms.data("fgauk", r, 3)
                         dispositionUpdateItem.LeadId = dms.data("fgauk", r, 4)
                         If Not String.IsNullOrEmpty(dispositionUpdateItem.Value) Then updateList.Add(dispositionUpdateItem)
                     Next
-                    updates = CType(updateList.ToArray(GetType(Update)), Update())
+                    updates = CType(updateList.ToArray(GetType(DmsAdf.Update)), DmsAdf.Update())
                     If updates.Length > 0 Then
                         Dim leadUpdResult As NavigatorFga.DispositionResult = fgaClient.SendUpdate(updates)
                         SendFgaResultToServer("Lead Update", leadUpdResult)
@@ -260,15 +260,15 @@ Partial Public Class frmEnquiryNew
             dms.resetrecord("fgauk")
             ' Each response item goes into field 5 + i as eight values joined by VM. For example,
             ' two responses fill fields 6 and 7.
-            Dim itemSeparator As String = VM
-            dms.data("fgauk", 1) = frmDMSBase.dmsUser.BranchNo
+            Dim itemSeparator As String = clsDmsData.VM
+            dms.data("fgauk", 1) = TalvoTia.frmDmsBase.dmsuser.BranchNo
             dms.data("fgauk", 2) = _enquiryNo
             dms.data("fgauk", 3) = res.Message
-            dms.data("fgauk", 4) = frmDMSBase.dmsUser.StaffName
+            dms.data("fgauk", 4) = TalvoTia.frmDmsBase.dmsuser.StaffName
             dms.data("fgauk", 5) = typeOfResult
             For i As Integer = 1 To res.ResponseCount
                 Try
-                    Dim item = res.Item(i)
+                    Dim item = res.Response(i)
                     Dim resultItem As String = item.LeadID
                     resultItem &= itemSeparator & item.ResponseCode
                     resultItem &= itemSeparator & item.Successful.ToString
@@ -295,8 +295,8 @@ Partial Public Class frmEnquiryNew
         If dms.hasLicence("AUTOTRADER") Then
             ' Both buttons use the same privilege. Without the AUTOTRADER licence their enabled
             ' state is left as it is.
-            BarButtonItem3.Enabled = frmDMSBase.dmsUser.HasPrivilege("12001")
-            BarButtonItem4.Enabled = frmDMSBase.dmsUser.HasPrivilege("12001")
+            BarButtonItem3.Enabled = TalvoTia.frmDmsBase.dmsuser.HasPrivilege("12001")
+            BarButtonItem4.Enabled = TalvoTia.frmDmsBase.dmsuser.HasPrivilege("12001")
         End If
     End Sub
 
@@ -389,7 +389,7 @@ Partial Public Class frmEnquiryNew
         ' save, the marker is cleared and written back so other staff stop seeing the "being
         ' reviewed" warning. A save path sets _closeFromSave first, so the record is not written a
         ' second time here.
-        If dms.data("Enquiry", 116) = frmDMSBase.dmsUser.StaffName AndAlso Not _closeFromSave Then
+        If dms.data("Enquiry", 116) = TalvoTia.frmDmsBase.dmsuser.StaffName AndAlso Not _closeFromSave Then
             dms.data("Enquiry", 116) = String.Empty
             WriteEnquiryRecord()
         End If
@@ -429,7 +429,7 @@ Partial Public Class frmEnquiryNew
             Try
                 ' The vehicle module is loaded by name at run time. If it cannot be loaded,
                 ' nothing is shown and no error is raised.
-                Dim objVehicle As Object = LoadMeByName("QualaVel.dll", "QualaVel.Vehicle", Nothing)
+                Dim objVehicle As Object = DmsObjects.Functions.LoadMeByName("QualaVel.dll", "QualaVel.Vehicle", Nothing)
                 If Not IsNothing(objVehicle) Then
                     objVehicle.showVehicle(stockNumber)
                 End If
@@ -465,7 +465,7 @@ Partial Public Class frmEnquiryNew
 
     Private Sub BtnCancel2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnCancel2.ItemClick
         txtEnquiryNo.Focus()
-        If DmsMsgbox("Cancel all updates", MsgBoxStyle.YesNo, "Cancel?") = MsgBoxResult.Yes Then
+        If clsDmsData.DmsMsgbox("Cancel all updates", MsgBoxStyle.YesNo, "Cancel?") = MsgBoxResult.Yes Then
             ' Restores the backup taken before editing. The Closing handler can still write this
             ' restored record if it needs to clear this user's review marker.
             dms.record("Enquiry") = dms.record("enqBkp")
@@ -486,7 +486,7 @@ Partial Public Class frmEnquiryNew
             Not String.IsNullOrEmpty(dms.data("Enquiry", 116)) Then
             Me.Show()
 
-            If DmsMsgbox("This enquiry is being reviewed by " & dms.data("Enquiry", 116) & vbCrLf &
+            If clsDmsData.DmsMsgbox("This enquiry is being reviewed by " & dms.data("Enquiry", 116) & vbCrLf &
                          "Saving the enquiry could result in data loss by the other staff." & vbCrLf &
                          "Continue?", MsgBoxStyle.YesNo, "Warning") = MsgBoxResult.Yes Then
                 If Save(False) Then

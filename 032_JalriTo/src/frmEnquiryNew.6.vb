@@ -50,7 +50,7 @@ Partial Public Class frmEnquiryNew
                 set_data("Enquiry", 65, 0, 0, String.Empty)
             End If
 
-            Dim HpiVehicle As New DynamicArray
+            Dim HpiVehicle As New PrideRel.DynamicArray
 
             Try
 
@@ -215,7 +215,7 @@ Partial Public Class frmEnquiryNew
             Dim _ImageManager As New VehicleImages(get_record("ReqVehicle").StringVal.Split(clsDmsData.AM),
                                                    stockNumber)
             Dim _Customer As New Customer With {
-                .CustomerNo = _customerId
+                .CustomerId = _customerId
             }
             _ImageManager.Customer = _Customer
             _ImageManager.AsEnquiry = True
@@ -432,7 +432,7 @@ Partial Public Class frmEnquiryNew
 
         Else
             If get_data("ComplianceResult", 3, 0, 0) <> "" Then
-                DisplayWebBrowser(get_data("ComplianceResult", 3, 0, 0))
+                dms.DisplayWebBrowser(get_data("ComplianceResult", 3, 0, 0))
             End If
         End If
     End Sub
@@ -626,4 +626,30 @@ Partial Public Class frmEnquiryNew
             )
         End If
     End Sub
+    ' This piece of the form calls the data object's members without naming it (as a With dms
+    ' block would); these hand each call to the form's dms.
+    Private Function get_data(RecordName As String, Amc As Integer, Vmc As Integer, Svmc As Integer) As String
+        Return dms.get_data(RecordName, Amc, Vmc, Svmc)
+    End Function
+    Private Sub set_data(RecordName As String, Amc As Integer, Vmc As Integer, Svmc As Integer, Value As String)
+        dms.set_data(RecordName, Amc, Vmc, Svmc, Value)
+    End Sub
+    Private Function get_record(RecordName As String) As PrideRel.DynamicArray
+        Return dms.get_record(RecordName)
+    End Function
+    Private Sub set_record(RecordName As String, Value As PrideRel.DynamicArray)
+        dms.set_record(RecordName, Value)
+    End Sub
+    Private Function RecordExists(RecordName As String) As Boolean
+        Return dms.RecordExists(RecordName)
+    End Function
+    Private Sub CreateRecordOnly(RecordName As String)
+        dms.CreateRecordOnly(RecordName)
+    End Sub
+    Private Function hasLicence(LicenceCode As String) As Boolean
+        Return dms.hasLicence(LicenceCode)
+    End Function
+    Private Function CallProg(ProgName As String, Parameters As PrideRel.DynamicArray) As PrideRel.DynamicArray
+        Return dms.CallProg(ProgName, Parameters)
+    End Function
 End Class

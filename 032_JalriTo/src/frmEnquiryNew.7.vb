@@ -94,7 +94,7 @@ Partial Public Class frmEnquiryNew
     Private Sub BarButtonItem2_ItemClick_1(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
         Dim vrm = dms.data("enquiry", 67, 0, 0)
 
-        Dim frm = LoadMeByName("QualaVel.dll", "QualaVel.frmMotData")
+        Dim frm = DmsObjects.Functions.LoadMeByName("QualaVel.dll", "QualaVel.frmMotData")
         frm.fromSales(dms.data("enquiry", 67, 0, 0), dms.data("enquiry", 63, 0, 0))
         frm.showDialog()
 

@@ -99,15 +99,15 @@ Partial Public Class frmEnquiryNew
                 Await PopulateHistoryAsync
                 SetQuoteButtonByMotorvise()
 
-                XtraMessageBox.Show("Customer successfully saved on Motorvise", "Yeah!", MessageBoxButtons.OK)
+                DevExpress.XtraEditors.XtraMessageBox.Show("Customer successfully saved on Motorvise", "Yeah!", MessageBoxButtons.OK)
             Else
-                XtraMessageBox.Show(
+                DevExpress.XtraEditors.XtraMessageBox.Show(
                     $"Got some problem saving customer on Motorvise.{vbNewLine}Details: {response.Message}.",
                     "Ooops!", MessageBoxButtons.OK)
             End If
         Catch ex As Exception
             WriteDiagnostics($"frmEnquiry.vb_PostCustomerToMotorvise - Error: {ex.Message}")
-            XtraMessageBox.Show(
+            DevExpress.XtraEditors.XtraMessageBox.Show(
                 $"Got some problem saving customer on Motorvise.{vbNewLine}Details: {ex.Message}.",
                 "Ooops!", MessageBoxButtons.OK)
         End Try

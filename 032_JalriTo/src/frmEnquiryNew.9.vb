@@ -9,7 +9,7 @@ Partial Public Class frmEnquiryNew
         Me.Save(True)
         Dim Permission As Boolean
         ' Permission is true only when field 30 has a value.
-        If IsNullOrEmpty(dms.data("Enquiry", 30, 0, 0)) Then
+        If String.IsNullOrEmpty(dms.data("Enquiry", 30, 0, 0)) Then
             Permission = False
         Else
             Permission = True
@@ -50,7 +50,7 @@ Partial Public Class frmEnquiryNew
 
             ' Without an instant quote, the stock number is copied only when it is present and the
             ' user confirms it.
-            If IsNullOrEmpty(dms.data("Enquiry", 13, 0, 0)) = False And _CreateInstantQuote = False Then
+            If String.IsNullOrEmpty(dms.data("Enquiry", 13, 0, 0)) = False And _CreateInstantQuote = False Then
                 If clsDmsData.DmsMsgbox("Quote Stock No " & dms.data("Enquiry", 13, 0, 0) & "?", MsgBoxStyle.YesNo, "Quote Stock No from Vehicle Required") = MsgBoxResult.Yes Then
                     htmlEditor.StockNo = dms.data("Enquiry", 13, 0, 0)
                 End If
@@ -61,7 +61,7 @@ Partial Public Class frmEnquiryNew
             htmlEditor.enquiryno = _enquiryNo
 
             ' Slot 1 is filled only when field 59 or field 51 has a value.
-            If IsNullOrEmpty(dms.data("Enquiry", 59, 0, 0)) = False OrElse IsNullOrEmpty(dms.data("Enquiry", 51, 0, 0)) = False Then
+            If String.IsNullOrEmpty(dms.data("Enquiry", 59, 0, 0)) = False OrElse String.IsNullOrEmpty(dms.data("Enquiry", 51, 0, 0)) = False Then
                 htmlEditor.PxVehicleType(1) = dms.data("Enquiry", 50, 0, 0)
                 htmlEditor.PxModelCode(1) = dms.data("Enquiry", 51, 0, 0).Replace(clsDmsData.VM, ".")
                 htmlEditor.PxRegDate(1) = dms.data("Enquiry", 52, 0, 0)
@@ -70,7 +70,7 @@ Partial Public Class frmEnquiryNew
                 htmlEditor.PxColour(1) = dms.data("Enquiry", 55, 0, 0)
                 htmlEditor.PxVatStatus(1) = dms.data("Enquiry", 56, 0, 0)
                 htmlEditor.boatname(1) = dms.data("Enquiry", 100, 0, 0)
-                If IsNullOrEmpty(dms.data("Enquiry", 57, 0, 0)) = False Then
+                If String.IsNullOrEmpty(dms.data("Enquiry", 57, 0, 0)) = False Then
                     ' Field 57 holds reconditioning in hundredths, so 12550 becomes 125.5; a blank
                     ' or non-numeric value becomes 0.
                     If IsNumeric(dms.data("Enquiry", 57, 0, 0)) Then htmlEditor.PxReconditioning(1) = CDbl(dms.data("Enquiry", 57, 0, 0)) / 100 Else htmlEditor.PxReconditioning(1) = 0

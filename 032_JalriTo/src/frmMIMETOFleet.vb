@@ -10,7 +10,7 @@ Public Class frmMIMETOFleet
             Dim myfunction = New Object()
             ' JobCard is late bound, so CustomerId and CreateAppointment are only resolved at run
             ' time.
-            myfunction = LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard")
+            myfunction = DmsObjects.Functions.LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard")
             myfunction.CustomerId = FleetReport.Item(iCust, 0)
             myfunction.CreateAppointment(FleetReport.Item(iCust, 0))
             refreshrep()
@@ -21,7 +21,7 @@ Public Class frmMIMETOFleet
 
     Private Sub jobhistory_Click(sender As Object, e As EventArgs) Handles jobhistory.Click
         Try
-            Dim myJobFunction As Object = LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard")
+            Dim myJobFunction As Object = DmsObjects.Functions.LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard")
             Dim iCust As Integer = FleetReport.SelectedRowIndex()
             ' Only the part of the column 0 key before the first "." becomes the customer number,
             ' so "1234.2" gives "1234". The full key is still passed to viewServiceHistory.

@@ -141,7 +141,7 @@ Public Class frmMarketingServiceFollowUp
                 dms.set_record("Letters", LettersRecord)
             End If
 
-            Dim Employees() As String = dms.get_record("Letters").StringVal.Split(AM)
+            Dim Employees() As String = dms.get_record("Letters").StringVal.Split(clsDmsData.AM)
 
             WordMergeLetters = New WordMerge
             If DmsObjects.User.Diag IsNot Nothing Then
@@ -181,7 +181,7 @@ Public Class frmMarketingServiceFollowUp
             ServiceLetters = dms.get_data("CtmPars", 2, 0, 0) = "1"
             MOTLetters = dms.get_data("CtmPars", 3, 0, 0) = "1"
 
-            Dim Count As Integer = ServerData.DCount(AM)
+            Dim Count As Integer = ServerData.DCount(clsDmsData.AM)
             Dim x As Integer
             Dim dat() As String
 
@@ -189,7 +189,7 @@ Public Class frmMarketingServiceFollowUp
                 ' Walks backwards because Delete shifts later attributes down. A forward loop
                 ' would skip the row after each deletion.
                 For x = Count To 1 Step -1
-                    dat = ServerData.Extract(x).Split(VM)
+                    dat = ServerData.Extract(x).Split(clsDmsData.VM)
                     ' The comparison is case- and text-exact. For example, "Service" or "service
                     ' and MOT" stays in ServerData and is printed locally.
                     If dat(12) = "service" Then
@@ -204,10 +204,10 @@ Public Class frmMarketingServiceFollowUp
             End If
 
             ' Recounted because the previous pass may have deleted rows.
-            Count = ServerData.DCount(AM)
+            Count = ServerData.DCount(clsDmsData.AM)
             If ServiceLetters Then
                 For x = Count To 1 Step -1
-                    dat = ServerData.Extract(x).Split(VM)
+                    dat = ServerData.Extract(x).Split(clsDmsData.VM)
                     If dat(12) = "MOT" Then
                         ServerData.Delete(x)
                         MOTMailList.Add(dat)
@@ -219,10 +219,10 @@ Public Class frmMarketingServiceFollowUp
                 End If
             End If
 
-            Count = ServerData.DCount(AM)
+            Count = ServerData.DCount(clsDmsData.AM)
             If MOTLetters Then
                 For x = Count To 1 Step -1
-                    dat = ServerData.Extract(x).Split(VM)
+                    dat = ServerData.Extract(x).Split(clsDmsData.VM)
                     If dat(12) = "service & MOT" Then
                         ServerData.Delete(x)
                         ServiceAndMOTMailList.Add(dat)
@@ -309,18 +309,18 @@ Public Class frmMarketingServiceFollowUp
             Dim SavedDocOptions As New SavedDocumentOptions(clickToMailTemplateSummary.Filename)
             SavedDocOptions.ReadFromServer()
 
-            clickToMailOptions.ServiceMode = DocMailParameters.ServiceMode.SINGLE
-            clickToMailOptions.AddressNameFormat = DocMailParameters.AddressNameFormats.FULLNAME
+            clickToMailOptions.ServiceMode = EvlaTo.DocMailParameters.ServiceMode.SINGLE
+            clickToMailOptions.AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.FULLNAME
 
             clickToMailOptions.AddressNamePrefix = ""
             clickToMailOptions.DeliverToMe = False
-            clickToMailOptions.DeliveryType = DocMailParameters.DeliveryTypes.FirstClass
+            clickToMailOptions.DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.FirstClass
 
 
             clickToMailOptions.DespatchASAP = False
             clickToMailOptions.DiscountCode = ""
-            clickToMailOptions.MinEnvelopeSize = DocMailParameters.EnvelopeSizes.C4
-            clickToMailOptions.PaymentMethod = DocMailParameters.PaymentMethods.PrePaid
+            clickToMailOptions.MinEnvelopeSize = EvlaTo.DocMailParameters.EnvelopeSizes.C4
+            clickToMailOptions.PaymentMethod = EvlaTo.DocMailParameters.PaymentMethods.PrePaid
             ''Take the template characteristics
             With clickToMailTemplateSummary
                 .AddressFont = SavedDocOptions.FontCode
@@ -336,7 +336,7 @@ Public Class frmMarketingServiceFollowUp
                 clickToMailOptions.Duplex = .IsDuplex
                 clickToMailOptions.Monochrome = Not .IsColour
                 clickToMailOptions.DocumentFormat = .docFormat
-                clickToMailOptions.FontCode = .get_FontCodeNo(.AddressFont)
+                clickToMailOptions.FontCode = .FontCodeNo(.AddressFont)
                 clickToMailOptions.FontSize = .AddressFontSize
             End With
 
@@ -358,7 +358,7 @@ Public Class frmMarketingServiceFollowUp
 
             Dim MailingStage01 As MailingList
             MailingStage01 = New MailingList(MailListPath,
-                                            DocMailParameters.MailingListFormats.CSV, False)
+                                            EvlaTo.DocMailParameters.MailingListFormats.CSV, False)
             _dmsDocMailClass = New Mailing
             ' Five steps follow: balance, estimate, template, list and the final step. Each adds
             ' 1.

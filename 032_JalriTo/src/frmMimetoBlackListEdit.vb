@@ -23,7 +23,7 @@ Public Class frmMimetoBlackListEdit
             Dim cust As New Customer
             cust.SearchCustomerNoVehicle()
 
-            If cust.AccountNumber = String.Empty Then
+            If cust.CustomerId = String.Empty Then
                 _noCust = True
             End If
 
@@ -41,7 +41,7 @@ Public Class frmMimetoBlackListEdit
                 _cust = CustomerSearch()
             Else
                 _cust = New Customer
-                _cust.AccountNumber = CustomerNumber
+                _cust.CustomerId = CustomerNumber
             End If
 
             ' BListItem is left as Nothing so the caller can tell no customer was chosen.
@@ -70,7 +70,7 @@ Public Class frmMimetoBlackListEdit
 
             Me.DmsTxtCustName.Text = email
 
-            customerString = _cust.AccountNumber & col & _
+            customerString = _cust.CustomerId & col & _
                              email & col & _
                              _cust.CustomerMobileNo & col & _
                              "1" & col & _

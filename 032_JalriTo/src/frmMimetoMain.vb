@@ -919,7 +919,7 @@ Public Class frmMimetoMain
             ' and other options
             dMF.ShowDialog()
 
-            Dim ctmValues As ClickToMailV2.ClickToMailOptions = dMF.Values
+            Dim ctmValues As String = dMF.Values
 
 
             Dim documentType As String = dMF.DocumentType

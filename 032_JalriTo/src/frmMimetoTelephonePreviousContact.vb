@@ -67,7 +67,7 @@ Public Class frmMimetoTelephonePreviousContact
 
                     theDate = CStr(theHistory.actionDate(Action))
                     UserName = theHistory.actionByUser(Action)
-                    ActionDetails = theHistory.Details(Action)
+                    ActionDetails = theHistory.actionNotes(Action)
                     ' The method description is read at the same position as the action, so method
                     ' codes and history must be indexed alike.
                     ToMethod = Method.description(Action)

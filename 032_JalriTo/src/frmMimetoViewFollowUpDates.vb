@@ -14,7 +14,7 @@ Public Class frmMimetoViewFollowUpDates
         dms.CreateRecordOnly("FollowUp")
         dms.CreateRecordOnly("Params")
         dms.Data("Params", 1) = Me.DataItem.VehicleID
-        dms.Data("Params", 2) = frmDmsBase.dmsuser.BranchNo
+        dms.Data("Params", 2) = TalvoTia.frmDmsBase.dmsuser.BranchNo
         dms.Data("Params", 3) = ViewingFor
         dms.Record("FollowUp") = dms.CallProg("WIN.MIMETO.FOLLOW.UP.CHECK", dms.Record("Params"))
 

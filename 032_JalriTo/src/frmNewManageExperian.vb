@@ -28,7 +28,7 @@ Public Class frmNewManageExperian
             Try
                 ' Counts attributes in "results" using the Chr(254) delimiter. Entries start at
                 ' attribute 3, so a result with fewer than three attributes gives an empty list.
-                Dim lngCount As Integer = dmsObj.record("results").DCount(Chr(254))
+                Dim lngCount As Integer = dmsObj.record("results").DCount
                 Dim inp As String
                 Dim ftype As String
                 Dim extDate As String

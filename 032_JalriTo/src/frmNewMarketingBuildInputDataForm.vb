@@ -95,7 +95,7 @@ Public Class frmNewMarketingBuildInputDataForm
     ''' LineNo goes in as the second index of record "tmp"; the designer gives the three boxes Amc
     ''' 1, 2 and 3.
     ''' </summary>
-    Default Public ReadOnly Property Txt(ByVal LineNo As Integer) As String
+    Default Public ReadOnly Property Item(ByVal LineNo As Integer) As String
         Get
             Return dms.data("tmp", LineNo, 0, 0)
         End Get

@@ -42,7 +42,7 @@ Public Class frmNewMarketingBuildLookupForm
     ''' <summary>
     ''' The lookup writes to tmp with Amc 1.
     ''' </summary>
-    Default Public ReadOnly Property Txt(ByVal LineNo As Integer) As String
+    Default Public ReadOnly Property Item(ByVal LineNo As Integer) As String
         Get
             Return dms.data("tmp", LineNo, 0, 0)
         End Get

@@ -4,7 +4,7 @@ Public Class frmNewMarketingCampaign
         Try
             ' The Experian export button is shown only to staff number "1"; the Else branch keeps
             ' it hidden for everyone else, whatever the designer default.
-            If frmDmsBase.dmsuser.StaffNo = "1" Then
+            If TalvoTia.frmDmsBase.dmsuser.StaffNo = "1" Then
                 Me.btnExperianExport.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
             Else
                 Me.btnExperianExport.Visibility = DevExpress.XtraBars.BarItemVisibility.Never

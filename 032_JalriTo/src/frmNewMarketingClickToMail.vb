@@ -120,7 +120,7 @@ Public Class frmNewMarketingClickToMail
             csvStream = Nothing
 
             'the processed mailing list container file
-            Dim mailFile As New EvlaTo.MailingList(tmpFile, DocMailParameters.MailingListFormats.csv, False)
+            Dim mailFile As New EvlaTo.MailingList(tmpFile, EvlaTo.DocMailParameters.MailingListFormats.csv, False)
 
             'this tells the reader that we are using headers in our CSV container file
             mailFile.HasHeaders = True

@@ -14,8 +14,8 @@ Public Class frmNewMarketingCreateTask
             ' The record must exist before any field is written below.
             dms.CreateRecordOnly("Data")
             dms.data("Data", 1, 0, 0) = _ListNo
-            dms.data("Data", 2, 0, 0) = frmDmsBase.dmsuser.BranchNo
-            dms.data("Data", 3, 0, 0) = frmDmsBase.dmsuser.StaffNo
+            dms.data("Data", 2, 0, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
+            dms.data("Data", 3, 0, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             ' Field 4 is the field DmsTextBox1 shows (Amc 4), so the per-day count starts at 5.
             dms.data("Data", 4, 0, 0) = "5"
 

@@ -13,12 +13,12 @@ Public Class frmNewMarketingLoadReportTemplate
     End Property
     Private Sub frmNewMarketingLoadReportTemplate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            dms.CreateRecordOnly(TableName:="LoadRTemplate")
+            dms.CreateRecordOnly(RecordName:="LoadRTemplate")
 
-            dms.data(TableName:="LoadRTemplate", FieldNo:=1) = "1"
+            dms.data(RecordName:="LoadRTemplate", Amc:=1) = "1"
             ' Field 2 limits the list to the user's branch.
-            dms.data(TableName:="LoadRTemplate", FieldNo:=2) = dmsuser.BranchNo
-            rptLoadReportTemplate.PopulateCallAsync(called:="WIN.MARKETING.LOAD.REPORT.TEMPLATE", RequestDataSet:=dms.record(TableName:="LoadRTemplate"), popFromSummaryTable:=False)
+            dms.data(RecordName:="LoadRTemplate", Amc:=2) = dmsuser.BranchNo
+            rptLoadReportTemplate.PopulateCallAsync(progName:="WIN.MARKETING.LOAD.REPORT.TEMPLATE", parameters:=dms.record(RecordName:="LoadRTemplate"), RefreshOnly:=False)
         Catch ex As System.Exception
             WriteDiagnostics("Error in: " & ex.Message)
         End Try

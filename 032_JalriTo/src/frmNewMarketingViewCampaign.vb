@@ -1070,7 +1070,7 @@ Public Class frmNewMarketingViewCampaign
 
         Using f As New frmChooseLetterFile
 
-            f.LetterType = frmChooseLetterFile.LetterTypes.DocMailLetter
+            f.LetterType = frmChooseLetterFile.LetterTypes.Docmail
 
             f.EditLetter = True
 
@@ -1088,7 +1088,7 @@ Public Class frmNewMarketingViewCampaign
 
         Using f As New frmChooseLetterFile
 
-            f.LetterType = frmChooseLetterFile.LetterTypes.DocMailLetter
+            f.LetterType = frmChooseLetterFile.LetterTypes.Docmail
 
             f.ShowDialog()
 

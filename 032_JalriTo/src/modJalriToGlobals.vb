@@ -16,7 +16,7 @@ Friend Module modJalriToGlobals
     ''' Runs the action on the control's thread. Control.Invoke blocks the caller until the action
     ''' has finished there. When already on that thread, the action runs directly.
     ''' </summary>
-    Public Sub Invoke(ByVal control As Windows.Forms.Control, ByVal action As Action)
+    Public Sub Invoke(ByVal control As Windows.Forms.Control, ByVal action As System.Action)
         If control.InvokeRequired Then
             Dim d As New System.Windows.Forms.MethodInvoker(Sub() action.Invoke)
             control.Invoke(d, Nothing)

@@ -39,6 +39,11 @@ Public Class Functions
         LandscapeReportPrinter
         Preview
         PL_Analysis
+        Pdf
+        Modern
+        LaserPrinter
+        mdifDocPrinter
+        OnScreen
     End Enum
 
     ''' <summary>
@@ -86,7 +91,7 @@ Public Class Functions
             Dim myvar As New PrideRel.DynamicArray
             ' Machine name, process id and server date and time together label this request to
             ' WIN.GETDOC.
-            tmpstr = String.Concat(Environment.MachineName, Process.GetCurrentProcess().Id, DorleVo.clsDmsData.Date(), DorleVo.clsDmsData.Time())
+            tmpstr = Environment.MachineName & Process.GetCurrentProcess().Id & DorleVo.clsDmsData.Date() & DorleVo.clsDmsData.Time()
             ' Request positions: 1 document type, 2 request label, 3 reference, 4 "1", 5 branch, 7
             ' temp documents folder. The reply replaces myvar entirely.
             myvar.Replace(1, DocumentType)
@@ -175,7 +180,7 @@ Public Class Functions
             End If
         End If
         Try
-            tmpstr = String.Concat(Environment.MachineName, Process.GetCurrentProcess().Id, DorleVo.clsDmsData.Date(), DorleVo.clsDmsData.Time())
+            tmpstr = Environment.MachineName & Process.GetCurrentProcess().Id & DorleVo.clsDmsData.Date() & DorleVo.clsDmsData.Time()
             myvar.Replace(1, DocumentType)
             myvar.Replace(2, tmpstr)
             myvar.Replace(3, Ref)
@@ -361,7 +366,7 @@ Public Class Functions
         Dim myvar As New PrideRel.DynamicArray
         If Preview Then dms.PleaseWait("Generating Document")
         Try
-            tmpstr = String.Concat(Environment.MachineName, Process.GetCurrentProcess().Id, DorleVo.clsDmsData.Date(), DorleVo.clsDmsData.Time())
+            tmpstr = Environment.MachineName & Process.GetCurrentProcess().Id & DorleVo.clsDmsData.Date() & DorleVo.clsDmsData.Time()
             myvar.Replace(1, DocumentType)
             myvar.Replace(2, tmpstr)
             myvar.Replace(3, Ref)
@@ -626,8 +631,12 @@ Public Class Functions
 
         oObject = Nothing
         ' If not found in app directory then check to see if in DMS directory.
-        DirToSearch = System.Windows.Forms.Application.StartupPath
+        ' The program's folder (the application base: the same folder as StartupPath in the program,
+        ' and the output folder under a test host).
+        DirToSearch = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
         Try    'trying to fix VB errors 3846 and 5002
+            ' The file's own spelling of the name, which a case-sensitive file system needs.
+            vstrAssemblyName = If(IO.Directory.GetFiles(DirToSearch).Select(AddressOf IO.Path.GetFileName).FirstOrDefault(Function(f) String.Equals(f, vstrAssemblyName, StringComparison.OrdinalIgnoreCase)), vstrAssemblyName)
             ' Dir returns "" when no matching file exists.
             If Dir(DirToSearch & "\" & vstrAssemblyName, FileAttribute.Normal).Equals("") Then
                 setupstr = "<SETTING DIRNAME To PROGRAMFILES>"

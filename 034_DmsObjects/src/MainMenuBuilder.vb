@@ -22,6 +22,10 @@ Public Class MainMenuBuilder
     ''' </summary>
     Private Shared ReadOnly Rows As (Group As String, Caption As String, DllFile As String, ClassName As String, Method As String, Privilege As String, Licence As String)() = {
         ("Utilities", "Messages", "DMSDiary.dll", "DMSDiary.Message", "ViewMessages", "", ""),
+        ("Accounts", "Expense Purchase Orders", "DmsPurchaseOrder.dll", "DmsPurchaseOrder.PurchaseOrder", "showPurchaseOrderSystem", "", ""),
+        ("Accounts", "Post Sub-Contract Invoice", "DmsPurchaseOrder.dll", "DmsPurchaseOrder.PurchaseOrder", "PostSubContract", "", ""),
+        ("Vehicles", "HPI Interface Test", "MinoZa.dll", "MinoZa.Hpi", "HpiTest", "", ""),
+        ("Utilities", "Provenance Setup", "MinoZa.dll", "MinoZa.Hpi", "setupProvenance", "", ""),
         ("Utilities", "V2 Test", "Navigator.exe", "Navigator.frmV2Test", "", "", "")
     }
 

@@ -730,7 +730,7 @@ Public Class User
 
     End Function
 
-    Public Sub Logout(Clockout As Boolean, Optional Forced As Boolean = False)
+    Public Sub Logout(Optional Clockout As Boolean = False, Optional Forced As Boolean = False)
         AppendDiagnostics("DmsObjects.User.Logout() - begin...")
         If Not Forced Then
             If Clockout Then

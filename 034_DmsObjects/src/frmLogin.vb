@@ -120,7 +120,7 @@ Partial Public Class frmLogin
 
             End If
 
-            If dms.get_data("Staff", 1) <> "" And DmsStaffNo <> "1" And PasswordSet = 1 Then
+            If dms.get_data("Staff", 1) <> "" And DmsStaffNo = "" And PasswordSet = 1 Then
                 If dms.get_data("Staff", 61, 4) = "" Then
                     dms.set_data("Staff", 61, 4, 0, 0)
                 End If

@@ -21,6 +21,7 @@ namespace Navigator.Tests
 	/// 127.0.0.1, the DMS address is the client's setting, HMRC's the MTD setup's, and the session is
 	/// as a granted login leaves it, with the business already authorised at HMRC.
 	/// </summary>
+	[Collection("AppData")]
 	public class HmrcPortalTests : IDisposable
 	{
 		private const string Vrn = "123456789";
@@ -28,6 +29,7 @@ namespace Navigator.Tests
 		private readonly LoopbackHttpServer _hmrc = new LoopbackHttpServer(Hmrc);
 		private readonly LoopbackHttpServer _dms;
 		private readonly SynchronizationContext _context = SynchronizationContext.Current;
+		private readonly Extensions.User _user = Extensions.Global.DmsUser;
 		private readonly string _cachedSetup = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DmsNavigator", "cache", "DMS.TEXT-MTD.SETUP.record");
 
 		public HmrcPortalTests()
@@ -58,6 +60,7 @@ namespace Navigator.Tests
 			// The client keeps DMS.TEXT items in its disk cache: this test's MTD setup is read from the server.
 			File.Delete(_cachedSetup);
 			Directory.CreateDirectory(_tokens);
+			Current = this;
 			new JsonTokenRepository(_tokens).CreateTokenAsync(Vrn, new AccessToken { Token = "granted", RefreshToken = "r1", Scope = "read:vat write:vat" }).Wait();
 
 			var settings = (System.Configuration.ApplicationSettingsBase)Type.GetType("DorleVo.My.MySettings, DorleVo").GetProperty("Default").GetValue(null);
@@ -71,6 +74,7 @@ namespace Navigator.Tests
 		public void Dispose()
 		{
 			SynchronizationContext.SetSynchronizationContext(_context);
+			Extensions.Global.DmsUser = _user;
 			_hmrc.Dispose();
 			_dms.Dispose();
 			Directory.Delete(_tokens, true);
@@ -82,7 +86,7 @@ namespace Navigator.Tests
 			if (path.Contains("/obligations?status=O")) return (200, "{\"obligations\":[{\"start\":\"2024-01-01\",\"end\":\"2024-03-31\",\"due\":\"2024-05-07\",\"status\":\"O\",\"periodKey\":\"24A1\"}]}");
 			if (path.Contains("/obligations")) return (200, "{\"obligations\":[{\"start\":\"2023-10-01\",\"end\":\"2023-12-31\",\"due\":\"2024-02-07\",\"status\":\"F\",\"periodKey\":\"23A4\",\"received\":\"2024-01-20\"}]}");
 			if (method == "POST" && path.EndsWith("/returns")) return (201, "{\"processingDate\":\"2024-04-10T09:30:00Z\",\"paymentIndicator\":\"BANK\",\"formBundleNumber\":\"256660290587\",\"chargeRefNumber\":\"XM002610011594\"}");
-			if (path.Contains("/returns/")) return (200, "{\"periodKey\":\"23A4\",\"vatDueSales\":900.5,\"totalVatDue\":900.5,\"vatReclaimedCurrPeriod\":300,\"netVatDue\":600.5,\"totalValueSalesExVat\":4502,\"finalised\":true}");
+			if (path.Contains("/returns/")) return (200, "{\"periodKey\":\"23A4\",\"vatDueSales\":900.5,\"totalVatDue\":900.5,\"vatReclaimedCurrPeriod\":300,\"netVatDue\":600.5,\"totalValueSalesExVAT\":4502,\"finalised\":true}");
 			if (path.Contains("/liabilities")) return (200, "{\"liabilities\":[{\"taxPeriod\":{\"from\":\"2023-10-01\",\"to\":\"2023-12-31\"},\"type\":\"VAT Return Debit Charge\",\"originalAmount\":600.5,\"outstandingAmount\":100.5,\"due\":\"2024-02-07\"}]}");
 			return (200, "{\"payments\":[{\"amount\":500,\"received\":\"2024-02-01\"}]}");
 		}
@@ -94,6 +98,7 @@ namespace Navigator.Tests
 			return portal;
 		}
 
+		private static HmrcPortalTests Current;
 		private static void Pump(Func<bool> done)
 		{
 			var until = DateTime.Now.AddSeconds(30);
@@ -102,6 +107,7 @@ namespace Navigator.Tests
 				Application.DoEvents();
 				Thread.Sleep(10);
 			}
+			if (!done()) File.AppendAllText("/tmp/h009/dbg.txt", "HMRC " + string.Join(" | ", Current._hmrc.Requests.Select(r => r.Method + " " + r.Path)) + "\nDMS " + string.Join(" | ", Current._dms.Requests.Select(r => r.Body.Replace("\r","þ").Replace("\n","ý"))) + "\nFORMS " + string.Join(" | ", Application.OpenForms.Cast<Form>().Select(f => f.Text)) + "\n" + Environment.StackTrace + "\n");
 			Assert.True(done());
 		}
 

@@ -47,12 +47,13 @@ Public Class EvlaToTests
             TestSettings.Of("EvlaTo")("SmtpPort") = smtp.Port
             TestItems.Put("PARAMETERS", "SMTP.SERVER.1", "127.0.0.1")
             TestItems.Put("STAFF", "7", "Sam StaffþþþýýSam@dealer.example")
-            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}})
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}}), dialogs = ModalDialogs.Handle(Sub(d) d.Close())
                 Dim form As New frmEmail With {.CustomerId = "C100"}
                 form.AddTo("Mr Smith", "smith@example.com")
                 form.AddSubject("Service due")
                 form.AddBody("Dear Mr SmithýYour car is due.")
-                Assert.True(form.SendEmail())
+                Assert.True(form.SendEmail(), String.Join(" ", dialogs.Seen))
+                Assert.True(smtp.Received.Wait(10000))
                 Dim message = smtp.Received.Result
                 Assert.Contains("Subject: Service due", message)
                 Assert.Contains("smith@example.com", message)

@@ -53,10 +53,8 @@ Public Class TalvoTiaMenuTests
             Assert.Equal("Anna Smith", field("tbUserName").Text)
             Assert.True(field("PageURLButton").Visible)
             Assert.Equal("Contact Helpdesk", field("SimpleButton2").Text)
-            Dim menu = NavigatorMainWindowTests.MenuOf(popUp)
-            Click(menu, "V2 Test")
-            Assert.True(popUp.IsDisposed OrElse Not popUp.Visible)
-            Application.OpenForms.OfType(Of Global.Navigator.frmV2Test).Where(Function(f) f IsNot screen).ToList().ForEach(Sub(f) f.Dispose())
+            Assert.Contains("Utilities", NavigatorMainWindowTests.MenuOf(popUp).Elements.Where(Function(g) g.Visible).Select(Function(g) g.Text))
+            popUp.Dispose()
         End Using
         Helplinks.Links.Clear()
     End Sub

@@ -60,6 +60,33 @@ Namespace My
                 Return CType(Me("MinoZa_vrmSolvaTix_VrmService"),String)
             End Get
         End Property
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.hpixml.com/servlet/HpiGate1_0?efxid=")>  _
+        Public ReadOnly Property HpiGateLegacy() As String
+            Get
+                Return CType(Me("HpiGateLegacy"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://pat-xmlgate.hpi.co.uk/servlet/HpiGate1_0?forward=YES&efxid=")>  _
+        Public ReadOnly Property HpiGateTest() As String
+            Get
+                Return CType(Me("HpiGateTest"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://xmlgate.hpi.co.uk/servlet/HpiGate1_0")>  _
+        Public ReadOnly Property HpiGateSecure() As String
+            Get
+                Return CType(Me("HpiGateSecure"),String)
+            End Get
+        End Property
+        
     End Class
 End Namespace
 

@@ -100,9 +100,6 @@ namespace DevExpress.XtraScheduler
 		public AppointmentLabelCollection Labels { get; } = new AppointmentLabelCollection();
 		public int Count => Items.Count;
 		public Appointment this[int index] => Items[index];
-		public object DataSource { get; set; }
-		public string DataMember { get; set; }
-		public bool AutoReload { get; set; }
 		public int Add(Appointment apt) { Items.Add(apt); owner.OnChanged(); return Items.Count - 1; }
 		public void AddRange(Appointment[] apts) { Items.AddRange(apts); owner.OnChanged(); }
 		public void Remove(Appointment apt) { Items.Remove(apt); owner.OnChanged(); }
@@ -114,7 +111,6 @@ namespace DevExpress.XtraScheduler
 		internal ResourceStorage(SchedulerStorageBase owner) { this.owner = owner; }
 		public ResourceCollection Items { get; } = new ResourceCollection();
 		public int Count => Items.Count;
-		public object DataSource { get; set; }
 		public int Add(Resource resource) { Items.Add(resource); owner.OnChanged(); return Items.Count - 1; }
 		public void Clear() { Items.Clear(); owner.OnChanged(); }
 	}
@@ -530,7 +526,8 @@ namespace DevExpress.XtraScheduler
 	{
 		public AppointmentFlyoutShowingEventArgs(Appointment apt) { Appointment = apt; }
 		public Appointment Appointment { get; }
-		public AppointmentFlyoutData FlyoutData => new AppointmentFlyoutData(Appointment);
+		AppointmentFlyoutData flyoutData;
+		public AppointmentFlyoutData FlyoutData => flyoutData ?? (flyoutData = new AppointmentFlyoutData(Appointment));
 		public Control Control { get; set; }
 		public bool Cancel { get; set; }
 	}
@@ -538,7 +535,7 @@ namespace DevExpress.XtraScheduler
 	public class AppointmentFlyoutData
 	{
 		public AppointmentFlyoutData(Appointment apt) { Subject = apt.Subject; Location = apt.Location; Start = apt.Start; End = apt.End; Description = apt.Description; }
-		public string Subject { get; }
+		public string Subject { get; set; }
 		public string Location { get; }
 		public string Description { get; }
 		public DateTime Start { get; }
