@@ -44,6 +44,7 @@ Public Structure DocMailParameters
         AsRequired
         C5
         C4
+        C6
     End Enum
     Public Enum AddressNameFormats
         FullName
@@ -294,6 +295,8 @@ Public Class MailingOptions
                     Return "C4"
                 Case DocMailParameters.EnvelopeSizes.C5
                     Return "C5"
+                Case DocMailParameters.EnvelopeSizes.C6
+                    Return "C6"
                 Case Else
                     Return ""
             End Select

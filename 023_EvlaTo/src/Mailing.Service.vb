@@ -90,6 +90,17 @@ Partial Public Class Mailing
     End Sub
 
     ''' <summary>
+    ''' The current mailing's details as DocMail gives them (GetMailingDetails), keyed by
+    ''' DocMail's own field names ("Created", "Order ref", "Price inc VAT", ...); a name DocMail
+    ''' does not send gives Nothing.
+    ''' </summary>
+    Public Function GetMailDetails() As Hashtable
+        Dim oResultHash As Hashtable = ResultHashTable(DocMailService().GetMailingDetails(_docMailUserName, _docMailPassword, _mailGUID, _RETURNMSGFORMAT))
+        CheckError(oResultHash)
+        Return oResultHash
+    End Function
+
+    ''' <summary>
     ''' Worker of ProcessMailAsync: sends the mailing for processing (ProcessMailing) with the
     ''' settings ProcessMailAsync stored, waits until DocMail reports it processed or submitted
     ''' (GetStatus, once a second; a reply without a status ends it as an error), saves the first

@@ -51,4 +51,27 @@ Partial Public Class WordMerge
         Return If(edited, "")
     End Function
 
+    ''' <summary>
+    ''' Lets the user pick a letter from the server letters folder (frmChooseLetterFile) and
+    ''' returns its file name. defaultFileName is the answer when nothing is picked and the name
+    ''' offered for a new letter. The Click-To-Mail template names given are listed after the
+    ''' letters as "$CTM$|&lt;template file name&gt;", which is returned as it stands when picked.
+    ''' </summary>
+    Public Function ChooseLetterFileOnServer(Optional ByVal defaultFileName As String = "", Optional ByVal docMailTemplates As Collection = Nothing) As String
+        Using f As New frmChooseLetterFile
+            f.LetterType = frmChooseLetterFile.LetterTypes.Letter
+            f.LetterName = defaultFileName
+            If docMailTemplates IsNot Nothing Then
+                ' Runs after the form's own Load has listed the letters.
+                AddHandler f.Load, Sub()
+                                       For Each t As String In docMailTemplates
+                                           f.tableLetters.AddRow(New String() {"$CTM$|" & Path.GetFileName(t)}, False, False)
+                                       Next
+                                   End Sub
+            End If
+            f.ShowDialog()
+            Return f.LetterName
+        End Using
+    End Function
+
 End Class

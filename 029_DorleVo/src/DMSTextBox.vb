@@ -167,6 +167,7 @@ Partial Public Class DmsTextBox
         DdMmYy = Date_
         Ddmmyyyy = Date_
         [Decimal] = Text
+        dbDecimal = Text
         DecimalDat = Text
         DecimalData = Text
         DecimalDataType = Text

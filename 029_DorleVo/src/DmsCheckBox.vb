@@ -88,7 +88,8 @@ Public Class DmsCheckBox
 
     ' Layout settings the designer files carry from the plain check box this control once was.
     Public Property CheckAlign As ContentAlignment = ContentAlignment.MiddleLeft
-    Public Property FlatStyle As FlatStyle = FlatStyle.Standard
+    ' Object: most designer files write FlatStyle as the text "Flat".
+    Public Property FlatStyle As Object = System.Windows.Forms.FlatStyle.Standard
     Public Property TextAlign As ContentAlignment = ContentAlignment.MiddleLeft
     Public Property TextImageRelation As TextImageRelation = TextImageRelation.Overlay
     Public Property UseVisualStyleBackColor As Boolean

@@ -126,6 +126,12 @@ Public Class frmDmsBase
         End Try
     End Function
 
+    Public Sub MakeContained(ByRef myControl As Control)
+        Me.MakeContained()
+        myControl.Controls.Add(Me)
+        Me.Show()
+    End Sub
+
     Private Sub frmDmsBase_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Me.TopMost = True
         Me.BringToFront()

@@ -44,6 +44,8 @@ Public Class Functions
         LaserPrinter
         mdifDocPrinter
         OnScreen
+        StimulSoft
+        MultiForm
     End Enum
 
     ''' <summary>
@@ -137,7 +139,9 @@ Public Class Functions
         Return Nothing
     End Function
 #Region "Generate document using Postscript"
-    Public Function GetDocument(ByVal DocumentType As String, ByVal Ref As String, ByVal Preview As Boolean, ByVal BranchNo As String, Optional ByVal HeadedPaper As Boolean = False, Optional ByVal WaitTime As Integer = 5, Optional ByVal NoCopies As Integer = 1, Optional ByVal isPrint As Boolean = True) As String
+    Public Function GetDocument(ByVal DocumentType As String, ByVal Ref As String, Optional ByVal Preview As Boolean = False, Optional ByVal BranchNo As String = "", Optional ByVal HeadedPaper As Boolean = False, Optional ByVal WaitTime As Integer = 5, Optional ByVal NoCopies As Integer = 1, Optional ByVal isPrint As Boolean = True, Optional ByVal Printer As PrintType = 0) As String
+        ' A Printer given here is set as the Printer property is (0, the default, leaves it as it is).
+        If Printer <> 0 Then _PrintType = Printer
         Dim tmpdata As String = String.Empty
         Dim tmpstr As String = String.Empty
         Dim docfound As Boolean = False

@@ -1,4 +1,5 @@
 using System;
+using System.Collections.Concurrent;
 using System.Collections.Generic;
 using System.IO;
 using System.Linq;
@@ -28,9 +29,10 @@ namespace Navigator.Tests
 		private readonly string _tokens = Path.Combine(Path.GetTempPath(), "mtd-" + Guid.NewGuid().ToString("N")) + Path.DirectorySeparatorChar;
 		private readonly LoopbackHttpServer _hmrc = new LoopbackHttpServer(Hmrc);
 		private readonly LoopbackHttpServer _dms;
-		private readonly SynchronizationContext _context = SynchronizationContext.Current;
+		private SynchronizationContext _context;
+		private static readonly ConcurrentQueue<Action> Posted = new ConcurrentQueue<Action>();
 		private readonly Extensions.User _user = Extensions.Global.DmsUser;
-		private readonly string _cachedSetup = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DmsNavigator", "cache", "DMS.TEXT-MTD.SETUP.record");
+		private readonly AppDataFolder _appData = new AppDataFolder();
 
 		public HmrcPortalTests()
 		{
@@ -57,10 +59,7 @@ namespace Navigator.Tests
 				var key = prog == "WIN.READ.ITEM" ? string.Join("/", f[3].Split('\r').Take(2)) : prog;
 				return (200, replies.TryGetValue(key, out var reply) ? reply : "");
 			});
-			// The client keeps DMS.TEXT items in its disk cache: this test's MTD setup is read from the server.
-			File.Delete(_cachedSetup);
 			Directory.CreateDirectory(_tokens);
-			Current = this;
 			new JsonTokenRepository(_tokens).CreateTokenAsync(Vrn, new AccessToken { Token = "granted", RefreshToken = "r1", Scope = "read:vat write:vat" }).Wait();
 
 			var settings = (System.Configuration.ApplicationSettingsBase)Type.GetType("DorleVo.My.MySettings, DorleVo").GetProperty("Default").GetValue(null);
@@ -68,17 +67,17 @@ namespace Navigator.Tests
 			NavigatorSessionManager.LegacyHandShake(new ConnectionSettings { DmsServerName = "127.0.0.1", IsSecure = true, WebserverQty = 3, SelectedWebServer = 1 });
 			NavigatorSessionManager.Login(NavigatorSessionManager.GetCurrentSession().Settings);
 			Extensions.Global.DmsUser = new Extensions.User { StaffNo = "7", StaffName = "Jane Clerk", BranchNo = "1", CompanyNo = "01", GlobalSessionId = "session-7", LoggedIn = true };
-			SynchronizationContext.SetSynchronizationContext(new WindowsFormsSynchronizationContext());
 		}
 
 		public void Dispose()
 		{
 			SynchronizationContext.SetSynchronizationContext(_context);
+			WindowsFormsSynchronizationContext.AutoInstall = true;
 			Extensions.Global.DmsUser = _user;
 			_hmrc.Dispose();
 			_dms.Dispose();
 			Directory.Delete(_tokens, true);
-			File.Delete(_cachedSetup);
+			_appData.Dispose();
 		}
 
 		private static (int, string) Hmrc(string method, string path, string body)
@@ -91,23 +90,31 @@ namespace Navigator.Tests
 			return (200, "{\"payments\":[{\"amount\":500,\"received\":\"2024-02-01\"}]}");
 		}
 
+		/// <summary>The UI thread's context: what the portal posts back runs on this thread when the test pumps.</summary>
+		private sealed class PumpedContext : SynchronizationContext
+		{
+			public override void Post(SendOrPostCallback d, object state) => Posted.Enqueue(() => d(state));
+		}
+
 		private FrmMakingTaxDigital OpenPortal()
 		{
+			_context = SynchronizationContext.Current;
+			WindowsFormsSynchronizationContext.AutoInstall = false;
+			SynchronizationContext.SetSynchronizationContext(new PumpedContext());
 			var portal = (FrmMakingTaxDigital)new MtdPortalFactory(new DmsObjects.User(), new JsonTokenRepository(_tokens)).CreatePortal();
 			portal.Show();
 			return portal;
 		}
 
-		private static HmrcPortalTests Current;
 		private static void Pump(Func<bool> done)
 		{
 			var until = DateTime.Now.AddSeconds(30);
 			while (!done() && DateTime.Now < until)
 			{
+				while (Posted.TryDequeue(out var posted)) posted();
 				Application.DoEvents();
 				Thread.Sleep(10);
 			}
-			if (!done()) File.AppendAllText("/tmp/h009/dbg.txt", "HMRC " + string.Join(" | ", Current._hmrc.Requests.Select(r => r.Method + " " + r.Path)) + "\nDMS " + string.Join(" | ", Current._dms.Requests.Select(r => r.Body.Replace("\r","þ").Replace("\n","ý"))) + "\nFORMS " + string.Join(" | ", Application.OpenForms.Cast<Form>().Select(f => f.Text)) + "\n" + Environment.StackTrace + "\n");
 			Assert.True(done());
 		}
 

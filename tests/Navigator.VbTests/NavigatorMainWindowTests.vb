@@ -23,7 +23,6 @@ Public Class NavigatorMainWindowTests
             .StaffName = "ANNA SMITH"
             .StaffRecord = dms.record("Staff").StringVal
             .PrivilegeRecord = "Managerþ"
-            .Licence = "All"
         End With
         Extensions.Global.Settings = New Extensions.InnerSettings
     End Sub

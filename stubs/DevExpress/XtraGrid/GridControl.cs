@@ -58,9 +58,7 @@ namespace DevExpress.XtraGrid
 			}
 		}
 		public BaseView FocusedView { get => mainView; set { } }
-		public BaseView DefaultView => mainView;
 		public ViewRepositoryCollection ViewCollection { get; }
-		public Views.Base.BaseView[] Views => ViewCollection.ToArray();
 		public GridLevelTree LevelTree { get; }
 		public RepositoryItemCollection RepositoryItems { get; } = new RepositoryItemCollection();
 		public ControlNavigator EmbeddedNavigator { get; } = new ControlNavigator();
@@ -81,7 +79,6 @@ namespace DevExpress.XtraGrid
 		public void RefreshDataSource() { Binding.ResetBindings(false); ApplyView(); }
 		public void ForceInitialize() { Rebind(); }
 		public BaseView GetViewAt(Point pt) => mainView;
-		public void Print() { }
 
 		internal void Rebind()
 		{
@@ -126,10 +123,9 @@ namespace DevExpress.XtraGrid
 		public Padding Margin { get; set; }
 		public NavigatorButtonsTextLocation TextLocation { get; set; }
 		public NavigatorButtons Buttons { get; } = new NavigatorButtons();
-		public bool Visible { get; set; }
 	}
 	public enum NavigatorButtonsTextLocation { None, Begin, Center, End }
-	public class NavigatorButton { public int ImageIndex { get; set; } = -1; public bool Visible { get; set; } = true; public bool Enabled { get; set; } = true; public string Hint { get; set; } }
+	public class NavigatorButton { public int ImageIndex { get; set; } = -1; }
 	public class NavigatorButtons
 	{
 		public NavigatorButton Next { get; } = new NavigatorButton();
@@ -143,7 +139,6 @@ namespace DevExpress.XtraGrid
 
 	public class GridFormatRule
 	{
-		public string Name { get; set; }
 		public Columns.GridColumn Column { get; set; }
 		public bool ApplyToRow { get; set; }
 		public object Rule { get; set; }

@@ -100,7 +100,6 @@ namespace DevExpress.XtraPdfViewer.Bars
 		public PdfBarController() { }
 		public PdfBarController(IContainer container) { container?.Add(this); }
 		public System.Collections.Generic.List<DevExpress.XtraBars.BarItem> BarItems { get; } = new System.Collections.Generic.List<DevExpress.XtraBars.BarItem>();
-		public PdfViewer Control { get; set; }
 		public void BeginInit() { }
 		public void EndInit() { }
 	}

@@ -16,12 +16,11 @@ namespace DevExpress.XtraPrinting
 	public class PrintingSystemBase : Component { }
 	public class PrintingSystem : PrintingSystemBase { }
 
-	public class ExportOptionsBase { }
-	public class CsvExportOptions : ExportOptionsBase
+	public class CsvExportOptions
 	{
 		public bool QuoteStringsWithSeparators { get; set; }
 	}
-	public class ImageExportOptions : ExportOptionsBase
+	public class ImageExportOptions
 	{
 		public ImageFormat Format { get; set; } = ImageFormat.Png;
 		public int Resolution { get; set; } = 96;
@@ -33,7 +32,6 @@ namespace DevExpress.XtraPrinting
 		public PrintableComponentLink() { }
 		public PrintableComponentLink(PrintingSystemBase ps) { PrintingSystemBase = ps; }
 		public PrintingSystemBase PrintingSystemBase { get; set; }
-		public PrintingSystemBase PrintingSystem { get => PrintingSystemBase; set => PrintingSystemBase = value; }
 		public IPrintable Component { get; set; }
 		public bool Landscape { get; set; }
 		public DevExpress.Drawing.Printing.DXPaperKind PaperKind { get; set; }
@@ -85,9 +83,7 @@ namespace DevExpress.XtraPrinting
 				f.ShowDialog();
 			}
 		}
-		public void ShowPreview() { ShowPreviewDialog(); }
 		public void ShowRibbonPreview(DevExpress.LookAndFeel.UserLookAndFeel lookAndFeel) { ShowPreviewDialog(); }
-		public void Print() { using (var doc = Document()) doc.Print(); }
 		public void ExportToImage(string filePath, ImageExportOptions options)
 		{
 			using (var bmp = Snapshot())

@@ -34,7 +34,6 @@ namespace DevExpress.XtraScheduler
 		public DateTime Start { get; set; }
 		public DateTime End { get; set; }
 		public TimeSpan Duration { get => End - Start; set => End = Start + value; }
-		public bool Contains(DateTime date) => date >= Start && date < End;
 	}
 	public class WorkTimeInterval
 	{
@@ -53,10 +52,8 @@ namespace DevExpress.XtraScheduler
 		public Appointment(DateTime start, DateTime end) { Start = start; End = end; }
 		public Appointment(DateTime start, DateTime end, string subject) : this(start, end) { Subject = subject; }
 		public AppointmentType Type { get; set; }
-		public object Id { get; set; }
 		public DateTime Start { get; set; }
 		public DateTime End { get; set; }
-		public TimeSpan Duration { get => End - Start; set => End = Start + value; }
 		public string Subject { get; set; } = "";
 		public string Description { get; set; } = "";
 		public string Location { get; set; } = "";
@@ -73,21 +70,19 @@ namespace DevExpress.XtraScheduler
 		public Resource(object id, string caption) { Id = id; Caption = caption; }
 		public object Id { get; set; }
 		public string Caption { get; set; }
-		public Color Color { get; set; }
 	}
 	public class ResourceCollection : List<Resource> { }
 
 	public class AppointmentLabel
 	{
-		public AppointmentLabel(object id, string displayName, string menuCaption, Color color) { Id = id; DisplayName = displayName; MenuCaption = menuCaption; Color = color; }
+		public AppointmentLabel(object id, string displayName, Color color) { Id = id; DisplayName = displayName; Color = color; }
 		public object Id { get; }
 		public string DisplayName { get; set; }
-		public string MenuCaption { get; set; }
 		public Color Color { get; set; }
 	}
 	public class AppointmentLabelCollection : List<AppointmentLabel>
 	{
-		public AppointmentLabel CreateNewLabel(object id, string displayName, string menuCaption, Color color) { var l = new AppointmentLabel(id, displayName, menuCaption, color); Add(l); return l; }
+		public AppointmentLabel CreateNewLabel(object id, string displayName, string menuCaption, Color color) { var l = new AppointmentLabel(id, displayName, color); Add(l); return l; }
 		public AppointmentLabel GetById(object id) => this.FirstOrDefault(l => Equals(l.Id, id));
 	}
 
@@ -98,10 +93,8 @@ namespace DevExpress.XtraScheduler
 		internal AppointmentStorage(SchedulerStorageBase owner) { this.owner = owner; }
 		public AppointmentCollection Items { get; } = new AppointmentCollection();
 		public AppointmentLabelCollection Labels { get; } = new AppointmentLabelCollection();
-		public int Count => Items.Count;
 		public Appointment this[int index] => Items[index];
 		public int Add(Appointment apt) { Items.Add(apt); owner.OnChanged(); return Items.Count - 1; }
-		public void AddRange(Appointment[] apts) { Items.AddRange(apts); owner.OnChanged(); }
 		public void Remove(Appointment apt) { Items.Remove(apt); owner.OnChanged(); }
 		public void Clear() { Items.Clear(); owner.OnChanged(); }
 	}
@@ -110,7 +103,6 @@ namespace DevExpress.XtraScheduler
 		readonly SchedulerStorageBase owner;
 		internal ResourceStorage(SchedulerStorageBase owner) { this.owner = owner; }
 		public ResourceCollection Items { get; } = new ResourceCollection();
-		public int Count => Items.Count;
 		public int Add(Resource resource) { Items.Add(resource); owner.OnChanged(); return Items.Count - 1; }
 		public void Clear() { Items.Clear(); owner.OnChanged(); }
 	}
@@ -128,9 +120,6 @@ namespace DevExpress.XtraScheduler
 		public Appointment CreateAppointment(AppointmentType type, DateTime start, DateTime end) => new Appointment(type) { Start = start, End = end };
 		public Resource CreateResource(object resourceId) => new Resource(resourceId, Convert.ToString(resourceId));
 		public Resource CreateResource(object resourceId, string resourceCaption) => new Resource(resourceId, resourceCaption);
-		public void RefreshData() { OnChanged(); }
-		public void BeginUpdate() { updating++; }
-		public void EndUpdate() { if (--updating <= 0) { updating = 0; OnChanged(); } }
 		public void BeginInit() { updating++; }
 		public void EndInit() { if (--updating <= 0) { updating = 0; OnChanged(); } }
 		int updating;
@@ -149,12 +138,7 @@ namespace DevExpress.XtraScheduler
 	}
 
 	// ---- views ----
-	public class TimeRuler
-	{
-		public string Caption { get; set; }
-		public TimeZoneInfo TimeZone { get; set; }
-		public bool Visible { get; set; } = true;
-	}
+	public class TimeRuler { }
 	public class TimeRulerCollection : List<TimeRuler> { }
 	public class AppointmentDisplayOptions
 	{
@@ -165,13 +149,12 @@ namespace DevExpress.XtraScheduler
 		public bool ShowRecurrence { get; set; } = true;
 		public bool ShowLabel { get; set; } = true;
 	}
-	public class TimeScale { public bool Enabled { get; set; } = true; public bool Visible { get; set; } = true; public string DisplayFormat { get; set; } }
+	public class TimeScale { }
 	public class TimeScaleFixedInterval : TimeScale
 	{
 		public int Width { get; set; }
 		public TimeScaleFixedInterval() { }
-		public TimeScaleFixedInterval(TimeSpan interval) { Value = interval; }
-		public TimeSpan Value { get; set; }
+		public TimeScaleFixedInterval(TimeSpan interval) { }
 	}
 	public class TimeScaleCollection : List<TimeScale>
 	{
@@ -189,8 +172,6 @@ namespace DevExpress.XtraScheduler
 		internal readonly int Days;
 		public SchedulerViewType Type { get; }
 		public bool Enabled { get; set; } = true;
-		public string DisplayName { get; set; }
-		public string MenuCaption { get; set; }
 		public SchedulerGroupType GroupType { get; set; }
 		public int ResourcesPerPage { get; set; }
 		public NavigationButtonVisibility NavigationButtonVisibility { get; set; }
@@ -306,7 +287,6 @@ namespace DevExpress.XtraScheduler
 	public class SchedulerAppearance
 	{
 		public AppearanceObject Appointment { get; } = new AppearanceObject();
-		public AppearanceObject HeaderCaption { get; } = new AppearanceObject();
 	}
 
 	/// <summary>Lists the appointments of its storage that fall in the visible days of the active view; raises the events the code handles.</summary>
@@ -339,7 +319,6 @@ namespace DevExpress.XtraScheduler
 		public DateTime Start { get => start; set { start = value.Date; RefreshList(); } }
 		public TimeInterval SelectedInterval { get; private set; }
 		public TimeInterval LimitInterval { get; set; } = new TimeInterval(DateTime.MinValue, DateTime.MaxValue);
-		public SchedulerGroupType GroupType { get; set; }
 		public SchedulerOptionsCustomization OptionsCustomization { get; } = new SchedulerOptionsCustomization();
 		public SchedulerOptionsView OptionsView { get; } = new SchedulerOptionsView();
 		public SchedulerOptionsDragDrop OptionsDragDrop { get; } = new SchedulerOptionsDragDrop();
@@ -347,7 +326,6 @@ namespace DevExpress.XtraScheduler
 		public DateNavigationBar DateNavigationBar { get; } = new DateNavigationBar();
 		public DragDropMode DragDropMode { get => OptionsDragDrop.DragDropMode; set => OptionsDragDrop.DragDropMode = value; }
 		public TimelineView TimelineView => Views.TimelineView;
-		public DayView DayView => Views.DayView;
 		public Resource SelectedResource => storage?.Resources.Items.FirstOrDefault();
 		public void DeleteSelectedAppointments() { if (storage == null) return; foreach (var a in SelectedAppointments) storage.Appointments.Remove(a); }
 		public SchedulerAppearance Appearance { get; } = new SchedulerAppearance();
@@ -366,12 +344,9 @@ namespace DevExpress.XtraScheduler
 		}
 		public void BeginInit() { }
 		public void EndInit() { RefreshList(); }
-		public void BeginUpdate() { }
-		public void EndUpdate() { RefreshList(); }
 		public void GoToToday() { Start = DateTime.Today; }
 		public void GoToDate(DateTime date) { Start = date; }
 		public void GoToDate(DateTime date, SchedulerViewType viewType) { this.viewType = viewType; Start = date; }
-		public void RefreshData() { RefreshList(); }
 		public void ShowPrintOptionsForm() { }
 		public void ShowGotoDateForm()
 		{
@@ -386,7 +361,7 @@ namespace DevExpress.XtraScheduler
 		public SchedulerHitInfo CalcHitInfo(Point pt, bool layoutOnly)
 		{
 			var item = list.GetItemAt(pt.X, pt.Y);
-			return new SchedulerHitInfo { HitTest = item != null ? SchedulerHitTest.AppointmentContent : SchedulerHitTest.Cell, Appointment = item?.Tag as Appointment, ViewInfo = item == null ? null : new AppointmentViewInfo((Appointment)item.Tag) };
+			return new SchedulerHitInfo { HitTest = item != null ? SchedulerHitTest.AppointmentContent : SchedulerHitTest.Cell, ViewInfo = item == null ? null : new AppointmentViewInfo((Appointment)item.Tag) };
 		}
 
 		public event AppointmentViewInfoCustomizingEventHandler AppointmentViewInfoCustomizing;
@@ -410,7 +385,7 @@ namespace DevExpress.XtraScheduler
 			list.Items.Clear();
 			foreach (var a in VisibleAppointments())
 			{
-				var t = new AppointmentDisplayTextEventArgs(a) { Text = a.Subject, Description = a.Description };
+				var t = new AppointmentDisplayTextEventArgs(a) { Text = a.Subject };
 				InitAppointmentDisplayText?.Invoke(this, t);
 				var item = new ListViewItem(new[] { a.Start.ToString("g"), a.End.ToString("g"), t.Text, a.Location }) { Tag = a };
 				var vi = new AppointmentViewInfo(a);
@@ -453,7 +428,6 @@ namespace DevExpress.XtraScheduler
 	{
 		public SchedulerMenuItem() { }
 		public SchedulerMenuItem(string caption, EventHandler click) : base(caption, click) { }
-		public SchedulerMenuItemId Id { get; set; }
 	}
 
 	// ---- event args ----
@@ -466,8 +440,6 @@ namespace DevExpress.XtraScheduler
 	{
 		public AppointmentFormEventArgs(Appointment apt) : base(apt) { }
 		public bool Handled { get; set; }
-		public bool ReadOnly { get; set; }
-		public DialogResult DialogResult { get; set; }
 	}
 	public delegate void AppointmentFormEventHandler(object sender, AppointmentFormEventArgs e);
 	public class AppointmentDragEventArgs : EventArgs
@@ -478,7 +450,6 @@ namespace DevExpress.XtraScheduler
 		public TimeInterval HitInterval { get; }
 		public bool Allow { get; set; } = true;
 		public bool AllowThisAppointment { get => Allow; set => Allow = value; }
-		public bool Handled { get; set; }
 	}
 	public delegate void AppointmentDragEventHandler(object sender, AppointmentDragEventArgs e);
 	public class AppointmentResizeEventArgs : EventArgs
@@ -488,7 +459,6 @@ namespace DevExpress.XtraScheduler
 		public Appointment EditedAppointment { get; }
 		public TimeInterval HitInterval { get; }
 		public bool Allow { get; set; } = true;
-		public bool Handled { get; set; }
 	}
 	public delegate void AppointmentResizeEventHandler(object sender, AppointmentResizeEventArgs e);
 	public class AppointmentViewInfoCustomizingEventArgs : EventArgs
@@ -502,7 +472,6 @@ namespace DevExpress.XtraScheduler
 		public AppointmentDisplayTextEventArgs(Appointment apt) { Appointment = apt; }
 		public Appointment Appointment { get; }
 		public string Text { get; set; }
-		public string Description { get; set; }
 	}
 	public delegate void AppointmentDisplayTextEventHandler(object sender, AppointmentDisplayTextEventArgs e);
 	public class PopupMenuShowingEventArgs : EventArgs
@@ -511,16 +480,7 @@ namespace DevExpress.XtraScheduler
 		public SchedulerPopupMenu Menu { get; set; }
 	}
 	public delegate void PopupMenuShowingEventHandler(object sender, PopupMenuShowingEventArgs e);
-	public class CustomizeAppointmentFlyoutEventArgs : EventArgs
-	{
-		public CustomizeAppointmentFlyoutEventArgs(Appointment apt) { Appointment = apt; }
-		public Appointment Appointment { get; }
-		public string Subject { get; set; }
-		public string Location { get; set; }
-		public string Description { get; set; }
-		public bool ShowReminder { get; set; }
-		public AppearanceObject Appearance { get; } = new AppearanceObject();
-	}
+	public class CustomizeAppointmentFlyoutEventArgs : EventArgs { public bool ShowReminder { get; set; } }
 	public delegate void CustomizeAppointmentFlyoutEventHandler(object sender, CustomizeAppointmentFlyoutEventArgs e);
 	public class AppointmentFlyoutShowingEventArgs : EventArgs
 	{
@@ -529,23 +489,17 @@ namespace DevExpress.XtraScheduler
 		AppointmentFlyoutData flyoutData;
 		public AppointmentFlyoutData FlyoutData => flyoutData ?? (flyoutData = new AppointmentFlyoutData(Appointment));
 		public Control Control { get; set; }
-		public bool Cancel { get; set; }
 	}
 	public delegate void AppointmentFlyoutShowingEventHandler(object sender, AppointmentFlyoutShowingEventArgs e);
 	public class AppointmentFlyoutData
 	{
-		public AppointmentFlyoutData(Appointment apt) { Subject = apt.Subject; Location = apt.Location; Start = apt.Start; End = apt.End; Description = apt.Description; }
+		public AppointmentFlyoutData(Appointment apt) { Subject = apt.Subject; Start = apt.Start; End = apt.End; }
 		public string Subject { get; set; }
-		public string Location { get; }
-		public string Description { get; }
 		public DateTime Start { get; }
 		public DateTime End { get; }
 	}
 	public class CustomDrawAppointmentFlyoutSubjectEventArgs : EventArgs
 	{
-		public Appointment Appointment { get; set; }
-		public Graphics Graphics { get; set; }
-		public Rectangle Bounds { get; set; }
 		public bool Handled { get; set; }
 	}
 	public delegate void CustomDrawAppointmentFlyoutSubjectEventHandler(object sender, CustomDrawAppointmentFlyoutSubjectEventArgs e);
@@ -561,7 +515,6 @@ namespace DevExpress.XtraScheduler
 	public class SchedulerHitInfo
 	{
 		public SchedulerHitTest HitTest { get; set; }
-		public Appointment Appointment { get; set; }
 		public AppointmentViewInfo ViewInfo { get; set; }
 	}
 
@@ -574,14 +527,12 @@ namespace DevExpress.XtraScheduler.Drawing
 	{
 		public TimeInterval Interval { get; set; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
-		public Rectangle Bounds { get; set; }
 		public string ToolTipText { get; set; }
 	}
 	public class AppointmentViewInfo : SelectableIntervalViewInfo
 	{
 		public AppointmentViewInfo(Appointment apt) { Appointment = apt; Interval = new TimeInterval(apt.Start, apt.End); }
 		public Appointment Appointment { get; }
-		public string DisplayText { get; set; }
 		public string Description { get; set; }
 	}
 	public class SchedulerViewInfoBase
@@ -594,9 +545,5 @@ namespace DevExpress.XtraScheduler.Drawing
 
 namespace DevExpress.XtraScheduler.UI
 {
-	public class AppointmentLabelEdit : DevExpress.XtraEditors.ComboBoxEdit
-	{
-		public SchedulerStorageBase Storage { get; set; }
-		public object Label { get => EditValue; set => EditValue = value; }
-	}
+	public class AppointmentLabelEdit : DevExpress.XtraEditors.ComboBoxEdit { }
 }

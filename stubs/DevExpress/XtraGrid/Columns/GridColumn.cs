@@ -32,19 +32,17 @@ namespace DevExpress.XtraGrid.Columns
 			set { visibleIndex = value; visible = value >= 0; Changed(); }
 		}
 		public int Width { get => width; set { width = value; Changed(); } }
-		public int MinWidth { get; set; }
-		public int MaxWidth { get; set; }
 		public int AbsoluteIndex => Owner == null ? -1 : Owner.Columns.IndexOf(this);
-		public ColumnView View => Owner;
 		public RepositoryItem ColumnEdit { get; set; }
 		public FormatInfo DisplayFormat { get; } = new FormatInfo();
 		public AppearanceObject AppearanceCell { get; } = new AppearanceObject();
 		public AppearanceObject AppearanceHeader { get; } = new AppearanceObject();
 		public OptionsColumn OptionsColumn { get; } = new OptionsColumn();
-		public DevExpress.Data.ColumnSortOrder SortOrder { get; set; }
+		DevExpress.Data.ColumnSortOrder sortOrder;
+		public DevExpress.Data.ColumnSortOrder SortOrder { get => sortOrder; set { sortOrder = value; Owner?.ColumnSortChanged(this); } }
+		internal void ResetSortOrder() { sortOrder = DevExpress.Data.ColumnSortOrder.None; }
 		public int SortIndex { get; set; } = -1;
 		public ColumnSortMode SortMode { get; set; }
-		public int GroupIndex { get; set; } = -1;
 		public ColumnFilterMode FilterMode { get; set; }
 		public int ColumnHandle => AbsoluteIndex;
 		public int GetBestWidth()
@@ -56,14 +54,10 @@ namespace DevExpress.XtraGrid.Columns
 		public void Resize(int newWidth) { Width = newWidth; }
 		public FixedStyle Fixed { get; set; }
 		public DevExpress.Data.UnboundColumnType UnboundType { get; set; }
-		public string ToolTip { get; set; }
-		public object Tag { get; set; }
 		public GridColumnSummaryItemCollection Summary { get; } = new GridColumnSummaryItemCollection();
 		public GridColumnSummaryItem SummaryItem => Summary.Count > 0 ? Summary[0] : AddSummary();
 		GridColumnSummaryItem AddSummary() { var s = new GridColumnSummaryItem(); Summary.Add(s); return s; }
-		public GridColumnImageOptions ImageOptions { get; } = new GridColumnImageOptions();
 	}
-	public class GridColumnImageOptions : ImageOptions { }
 
 	public class TileViewColumn : GridColumn
 	{
@@ -86,13 +80,13 @@ namespace DevExpress.XtraGrid.Columns
 		public GridColumnCollection(ColumnView view) { this.view = view; }
 		public GridColumn this[string fieldName] => ColumnByFieldName(fieldName) ?? this.FirstOrDefault(c => c.Name == fieldName);
 		public GridColumn ColumnByFieldName(string fieldName) => this.FirstOrDefault(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase));
-		public new void Add(GridColumn column) { column.Owner = view; view.AutoPopulated = false; base.Add(column); view.ColumnsChanged(); }
+		public new void Add(GridColumn column) { column.Owner = view; view.AutoPopulated = false; base.Add(column); Sorted(column); view.ColumnsChanged(); }
+		void Sorted(GridColumn column) { if (column.SortOrder != DevExpress.Data.ColumnSortOrder.None) view.ColumnSortChanged(column); }
 		public GridColumn Add() { var c = new GridColumn(); Add(c); return c; }
 		public GridColumn AddField(string fieldName) { var c = new GridColumn { FieldName = fieldName }; Add(c); return c; }
 		public GridColumn AddVisible(string fieldName) => AddVisible(fieldName, fieldName);
 		public GridColumn AddVisible(string fieldName, string caption) { var c = new GridColumn { FieldName = fieldName, Caption = caption }; Add(c); c.Visible = true; return c; }
-		public void AddRange(GridColumn[] columns) { foreach (var c in columns) { c.Owner = view; base.Add(c); } view.AutoPopulated = false; view.ColumnsChanged(); }
-		public new void Remove(GridColumn column) { base.Remove(column); view.ColumnsChanged(); }
+		public void AddRange(GridColumn[] columns) { foreach (var c in columns) { c.Owner = view; base.Add(c); Sorted(c); } view.AutoPopulated = false; view.ColumnsChanged(); }
 		public new void Clear() { base.Clear(); view.ColumnsChanged(); }
 	}
 	public class GridColumnReadOnlyCollection : List<GridColumn>
@@ -111,9 +105,8 @@ namespace DevExpress.XtraGrid.Columns
 
 	public class ColumnFilterInfo
 	{
-		public ColumnFilterInfo(string filterString, string displayText) { FilterString = filterString; DisplayText = displayText; }
-		public string FilterString { get; }
-		public string DisplayText { get; }
+		public ColumnFilterInfo(string filterString, string displayText) { FilterString = filterString; }
+		internal string FilterString { get; }
 	}
 
 	public class GridColumnSortInfo
@@ -123,14 +116,13 @@ namespace DevExpress.XtraGrid.Columns
 		public GridColumn Column { get; set; }
 		public DevExpress.Data.ColumnSortOrder SortOrder { get; set; }
 	}
+	/// <summary>The view's sort: changing it sorts the view's rows.</summary>
 	public class GridColumnSortInfoCollection : List<GridColumnSortInfo>
 	{
-		public void ClearAndAddRange(GridColumnSortInfo[] sortInfos) { ClearAndAddRange(sortInfos, 0); }
-		public void ClearAndAddRange(GridColumnSortInfo[] sortInfos, int groupCount)
-		{
-			Clear(); AddRange(sortInfos);
-			foreach (var s in sortInfos) if (s.Column != null) s.Column.SortOrder = s.SortOrder;
-		}
+		readonly ColumnView view;
+		internal GridColumnSortInfoCollection(ColumnView view) { this.view = view; }
+		public new void AddRange(IEnumerable<GridColumnSortInfo> sortInfos) { base.AddRange(sortInfos); view.ApplySort(); }
+		public new void Clear() { base.Clear(); view.ApplySort(); }
 	}
 
 	public class GridSummaryItem
@@ -140,17 +132,13 @@ namespace DevExpress.XtraGrid.Columns
 		public DevExpress.Data.SummaryItemType SummaryType { get; set; }
 		public string FieldName { get; set; }
 		public string DisplayFormat { get; set; }
-		public object Tag { get; set; }
 		public object SummaryValue { get; set; }
-		public void Assign(GridSummaryItem source) { SummaryType = source.SummaryType; FieldName = source.FieldName; DisplayFormat = source.DisplayFormat; Tag = source.Tag; }
+		public void Assign(GridSummaryItem source) { SummaryType = source.SummaryType; FieldName = source.FieldName; DisplayFormat = source.DisplayFormat; }
 	}
 	public class GridColumnSummaryItem : GridSummaryItem
 	{
 		public GridColumnSummaryItem() { }
 		public GridColumnSummaryItem(DevExpress.Data.SummaryItemType summaryType, string fieldName, string displayFormat) : base(summaryType, fieldName, displayFormat) { }
 	}
-	public class GridColumnSummaryItemCollection : List<GridColumnSummaryItem>
-	{
-		public void AddRange(GridColumnSummaryItem[] items) { base.AddRange(items); }
-	}
+	public class GridColumnSummaryItemCollection : List<GridColumnSummaryItem> { }
 }

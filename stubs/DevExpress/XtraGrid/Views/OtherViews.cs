@@ -13,14 +13,7 @@ namespace DevExpress.XtraGrid.Views.Card
 		public CardView() { }
 		public CardView(GridControl ownerGrid) { GridControl = ownerGrid; }
 		public GridViewAppearances Appearance { get; } = new GridViewAppearances();
-		public CardOptionsView OptionsView { get; } = new CardOptionsView();
 		public ScrollVisibility VertScrollVisibility { get; set; }
-	}
-	public class CardOptionsView
-	{
-		public bool ShowCardCaption { get; set; } = true;
-		public bool ShowCardExpandButton { get; set; } = true;
-		public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
 	}
 }
 
@@ -67,7 +60,6 @@ namespace DevExpress.XtraGrid.Views.Layout
 	public class LayoutViewOptionsCustomization
 	{
 		public bool AllowFilter { get; set; } = true;
-		public bool AllowSort { get; set; } = true;
 		public bool ShowGroupFields { get; set; } = true;
 		public bool ShowGroupHiddenItems { get; set; } = true;
 	}

@@ -27,8 +27,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		public void BeginDataUpdate() { BeginUpdate(); }
 		public void EndDataUpdate() { EndUpdate(); }
 		public virtual void RefreshData() { grid?.RefreshDataSource(); }
-		public void Invalidate() { grid?.Grid.Invalidate(); }
-		public void Focus() { grid?.Grid.Focus(); }
 		public virtual object DataSource => grid?.Binding.List;
 
 		public event EventHandler Click;
@@ -36,9 +34,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		public Font Font { get => grid?.Grid.Font; set { if (grid != null) grid.Grid.Font = value; } }
 		public event KeyEventHandler KeyDown;
 		public event KeyEventHandler KeyUp;
-		public event MouseEventHandler MouseDown;
 		public event MouseEventHandler MouseUp;
-		public event MouseEventHandler MouseMove;
 
 		DataGridView attached;
 		internal virtual void Attach()
@@ -46,14 +42,14 @@ namespace DevExpress.XtraGrid.Views.Base
 			attached = grid.Grid;
 			attached.Click += OnGridClick; attached.DoubleClick += OnGridDoubleClick;
 			attached.KeyDown += OnGridKeyDown; attached.KeyUp += OnGridKeyUp;
-			attached.MouseDown += OnGridMouseDown; attached.MouseUp += OnGridMouseUp; attached.MouseMove += OnGridMouseMove;
+			attached.MouseUp += OnGridMouseUp;
 		}
 		internal virtual void Detach()
 		{
 			if (attached == null) return;
 			attached.Click -= OnGridClick; attached.DoubleClick -= OnGridDoubleClick;
 			attached.KeyDown -= OnGridKeyDown; attached.KeyUp -= OnGridKeyUp;
-			attached.MouseDown -= OnGridMouseDown; attached.MouseUp -= OnGridMouseUp; attached.MouseMove -= OnGridMouseMove;
+			attached.MouseUp -= OnGridMouseUp;
 			attached = null;
 		}
 		void OnGridClick(object s, EventArgs e) { Click?.Invoke(this, MouseArgs(e, 1)); }
@@ -67,17 +63,15 @@ namespace DevExpress.XtraGrid.Views.Base
 		}
 		void OnGridKeyDown(object s, KeyEventArgs e) { KeyDown?.Invoke(this, e); }
 		void OnGridKeyUp(object s, KeyEventArgs e) { KeyUp?.Invoke(this, e); }
-		void OnGridMouseDown(object s, MouseEventArgs e) { MouseDown?.Invoke(this, e); }
 		void OnGridMouseUp(object s, MouseEventArgs e) { MouseUp?.Invoke(this, e); }
-		void OnGridMouseMove(object s, MouseEventArgs e) { MouseMove?.Invoke(this, e); }
 	}
 
 	/// <summary>A view with columns: row handles are positions in the control's binding list.</summary>
 	public class ColumnView : BaseView
 	{
-		public ColumnView() { Columns = new GridColumnCollection(this); }
+		public ColumnView() { Columns = new GridColumnCollection(this); SortInfo = new GridColumnSortInfoCollection(this); }
 		public GridColumnCollection Columns { get; }
-		public GridColumnSortInfoCollection SortInfo { get; } = new GridColumnSortInfoCollection();
+		public GridColumnSortInfoCollection SortInfo { get; }
 		public GridColumnReadOnlyCollection VisibleColumns => new GridColumnReadOnlyCollection(Columns.Where(c => c.Visible).OrderBy(c => c.VisibleIndex));
 		public ColumnViewOptionsBehavior OptionsBehavior { get; } = new ColumnViewOptionsBehavior();
 		public ColumnViewOptionsSelection OptionsSelection { get; } = new ColumnViewOptionsSelection();
@@ -92,6 +86,15 @@ namespace DevExpress.XtraGrid.Views.Base
 			set { filter = value ?? ""; ApplyFilter(); RaiseColumnFilterChanged(); }
 		}
 		internal void ApplyFilter() { if (B == null || GridControl.MainView != this) return; try { B.Filter = ActiveFilterEnabled && filter != "" ? ToRowFilter(filter) : null; } catch (Exception) { B.Filter = null; } }
+		internal void ApplySort()
+		{
+			if (B == null || GridControl.MainView != this) return;
+			var dv = B.List as DataView;
+			var keys = SortInfo.Select(i => (i, p: i.Column == null ? null : Property(i.Column.FieldName))).Where(x => x.p != null)
+				.Select(x => (dv != null ? "[" + x.p.Name + "]" : x.p.Name) + (x.i.SortOrder == DevExpress.Data.ColumnSortOrder.Descending ? " DESC" : " ASC"));
+			var sort = string.Join(", ", keys);
+			try { if (dv != null) dv.Sort = sort; else B.Sort = sort == "" ? null : sort; } catch (Exception) { }
+		}
 		public bool ActiveFilterEnabled { get; set; } = true;
 		public ViewFilter ActiveFilter => new ViewFilter(this);
 		public GridColumn FocusedColumn
@@ -126,8 +129,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		public DataRow GetDataRow(int rowHandle) => (GetRow(rowHandle) as DataRowView)?.Row;
 		public DataRow GetFocusedDataRow() => GetDataRow(FocusedRowHandle);
 		public int GetFocusedDataSourceRowIndex() => FocusedRowHandle < 0 ? -1 : FocusedRowHandle;
-		public void MoveFirst() { FocusedRowHandle = 0; }
-		public void MoveNext() { FocusedRowHandle = FocusedRowHandle + 1; }
 		public void RefreshRow(int rowHandle) { if (grid != null && rowHandle >= 0 && rowHandle < grid.Grid.Rows.Count) grid.Grid.InvalidateRow(rowHandle); }
 		public void DeleteRow(int rowHandle) { if (IsValidRowHandle(rowHandle)) B.RemoveAt(rowHandle); }
 
@@ -197,9 +198,14 @@ namespace DevExpress.XtraGrid.Views.Base
 		}
 		public void SelectRow(int rowHandle) { var g = grid?.Grid; if (g != null && rowHandle >= 0 && rowHandle < g.Rows.Count) g.Rows[rowHandle].Selected = true; }
 		public void UnselectRow(int rowHandle) { var g = grid?.Grid; if (g != null && rowHandle >= 0 && rowHandle < g.Rows.Count) g.Rows[rowHandle].Selected = false; }
-		public void SelectAll() { grid?.Grid.SelectAll(); }
 		public void ClearSelection() { grid?.Grid.ClearSelection(); }
-		public void ClearSorting() { B?.RemoveSort(); foreach (var c in Columns) c.SortOrder = DevExpress.Data.ColumnSortOrder.None; }
+		public void ClearSorting() { foreach (var c in Columns) c.ResetSortOrder(); SortInfo.Clear(); }
+		internal void ColumnSortChanged(GridColumn column)
+		{
+			SortInfo.RemoveAll(i => i.Column == column);
+			if (column.SortOrder != DevExpress.Data.ColumnSortOrder.None) SortInfo.Add(new GridColumnSortInfo(column, column.SortOrder));
+			ApplySort();
+		}
 		public void PopulateColumns() { Columns.Clear(); AutoPopulate(); }
 		public void PopulateColumns(object dataSource) { PopulateColumns(); }
 
@@ -387,6 +393,7 @@ namespace DevExpress.XtraGrid.Views.Base
 			g.RowHeadersVisible = ShowIndicator;
 			g.MultiSelect = MultiSelect;
 			ApplyFilter();
+			ApplySort();
 		}
 
 		/// <summary>Keeps the columns' field, caption, width and place in a small XML file.</summary>
@@ -558,34 +565,25 @@ namespace DevExpress.XtraGrid.Views.Base
 		public bool IsGetData { get; }
 	}
 	public delegate void CustomColumnDataEventHandler(object sender, CustomColumnDataEventArgs e);
-	public class DragObjectStartEventArgs : EventArgs
-	{
-		public bool Allow { get; set; } = true;
-	}
+	public class DragObjectStartEventArgs : EventArgs { }
 	public delegate void DragObjectStartEventHandler(object sender, DragObjectStartEventArgs e);
 	public class RowObjectCustomDrawEventArgs : EventArgs
 	{
 		public int RowHandle { get; set; }
-		public Graphics Graphics { get; set; }
 		public Rectangle Bounds { get; set; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 		public bool Handled { get; set; }
 		public DevExpress.Utils.Drawing.GraphicsCache Cache { get; set; }
-		public object Info { get; set; }
-		public void DefaultDraw() { }
 	}
 	public delegate void RowObjectCustomDrawEventHandler(object sender, RowObjectCustomDrawEventArgs e);
 	public class RowCellCustomDrawEventArgs : EventArgs
 	{
-		public int RowHandle { get; set; }
 		public GridColumn Column { get; set; }
 		public object CellValue { get; set; }
-		public string DisplayText { get; set; }
 		public Graphics Graphics { get; set; }
 		public Rectangle Bounds { get; set; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 		public bool Handled { get; set; }
-		public DevExpress.Utils.Drawing.GraphicsCache Cache { get; set; }
 		public void DefaultDraw() { }
 	}
 	public delegate void RowCellCustomDrawEventHandler(object sender, RowCellCustomDrawEventArgs e);
@@ -596,7 +594,6 @@ namespace DevExpress.XtraGrid.Views.Base
 		public object Value2 { get; set; }
 		public int Result { get; set; }
 		public bool Handled { get; set; }
-		public DevExpress.Data.ColumnSortOrder SortOrder { get; set; }
 	}
 	public delegate void CustomColumnSortEventHandler(object sender, CustomColumnSortEventArgs e);
 }

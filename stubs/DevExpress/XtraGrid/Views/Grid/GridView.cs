@@ -25,7 +25,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public int GroupCount { get; set; }
 		public int RowHeight { get; set; }
 		public int FooterPanelHeight { get; set; }
-		public GridColumn PreviewColumn => null;
 		public string PaintStyleName { get; set; }
 		public int PreviewIndent { get; set; }
 		public string GroupPanelText { get; set; }
@@ -38,7 +37,7 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public void BestFitColumns(bool applyAutoWidth) { BestFitColumns(); }
 		public GridHitInfo CalcHitInfo(Point pt)
 		{
-			var hi = new GridHitInfo { HitPoint = pt };
+			var hi = new GridHitInfo();
 			var g = GridControl?.Grid;
 			if (g == null) return hi;
 			var t = g.HitTest(pt.X, pt.Y);
@@ -50,7 +49,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 			return hi;
 		}
 		public GridHitInfo CalcHitInfo(int x, int y) => CalcHitInfo(new Point(x, y));
-		public GridViewInfo GetViewInfo() => new GridViewInfo(this);
 
 		public event RowClickEventHandler RowClick;
 		public event RowStyleEventHandler RowStyle;
@@ -63,8 +61,7 @@ namespace DevExpress.XtraGrid.Views.Grid
 		internal override bool AutoWidth => OptionsView.ColumnAutoWidth;
 		internal override void OnRowClicked(int rowHandle, GridColumn column, MouseEventArgs e, int clicks)
 		{
-			var h = new GridHitInfo { RowHandle = rowHandle, Column = column, HitTest = GridHitTest.RowCell, HitPoint = e.Location };
-			RowClick?.Invoke(this, new RowClickEventArgs(new DXMouseEventArgs(e.Button, clicks, e.X, e.Y, e.Delta), rowHandle) { HitInfo = h });
+			RowClick?.Invoke(this, new RowClickEventArgs(new DXMouseEventArgs(e.Button, clicks, e.X, e.Y, e.Delta), rowHandle));
 		}
 		internal override void OnCellStyle(int rowHandle, GridColumn column, AppearanceObject appearance)
 		{
@@ -104,7 +101,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public AppearanceObject Preview { get; } = new AppearanceObject();
 		public AppearanceObject HorzLine { get; } = new AppearanceObject();
 		public AppearanceObject HotTrackedRow { get; } = new AppearanceObject();
-		public AppearanceObject Lines { get; } = new AppearanceObject();
 	}
 
 	public class GridOptionsView
@@ -128,7 +124,6 @@ namespace DevExpress.XtraGrid.Views.Grid
 	}
 	public class GridOptionsCustomization
 	{
-		public bool AllowFilter { get; set; } = true;
 		public bool AllowSort { get; set; } = true;
 		public bool AllowColumnMoving { get; set; } = true;
 	}
@@ -146,17 +141,13 @@ namespace DevExpress.XtraGrid.Views.Grid
 		public GridGroupSummaryItem(DevExpress.Data.SummaryItemType summaryType, string fieldName, GridColumn showInGroupColumnFooter, string displayFormat) : base(summaryType, fieldName, displayFormat) { ShowInGroupColumnFooter = showInGroupColumnFooter; }
 		public GridColumn ShowInGroupColumnFooter { get; set; }
 	}
-	public class GridGroupSummaryItemCollection : System.Collections.Generic.List<GridGroupSummaryItem>
-	{
-		public void AddRange(GridGroupSummaryItem[] items) { base.AddRange(items); }
-	}
+	public class GridGroupSummaryItemCollection : System.Collections.Generic.List<GridGroupSummaryItem> { }
 
 	// ---- event args ----
 	public class RowClickEventArgs : DXMouseEventArgs
 	{
 		public RowClickEventArgs(DXMouseEventArgs e, int rowHandle) : base(e.Button, e.Clicks, e.X, e.Y, e.Delta) { RowHandle = rowHandle; }
 		public int RowHandle { get; }
-		public GridHitInfo HitInfo { get; internal set; }
 	}
 	public delegate void RowClickEventHandler(object sender, RowClickEventArgs e);
 	public class RowStyleEventArgs : EventArgs
@@ -177,11 +168,9 @@ namespace DevExpress.XtraGrid.Views.Grid
 	public delegate void RowCellStyleEventHandler(object sender, RowCellStyleEventArgs e);
 	public class CustomRowCellEditEventArgs : EventArgs
 	{
-		public CustomRowCellEditEventArgs(int rowHandle, GridColumn column, DevExpress.XtraEditors.Repository.RepositoryItem repositoryItem) { RowHandle = rowHandle; Column = column; RepositoryItem = repositoryItem; }
-		public int RowHandle { get; }
+		public CustomRowCellEditEventArgs(GridColumn column, DevExpress.XtraEditors.Repository.RepositoryItem repositoryItem) { Column = column; RepositoryItem = repositoryItem; }
 		public GridColumn Column { get; }
 		public DevExpress.XtraEditors.Repository.RepositoryItem RepositoryItem { get; set; }
-		public object CellValue { get; set; }
 	}
 	public delegate void CustomRowCellEditEventHandler(object sender, CustomRowCellEditEventArgs e);
 }
@@ -194,15 +183,7 @@ namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
 		public int RowHandle { get; set; } = DevExpress.XtraGrid.GridControl.InvalidRowHandle;
 		public DevExpress.XtraGrid.Columns.GridColumn Column { get; set; }
 		public GridHitTest HitTest { get; set; }
-		public Point HitPoint { get; set; }
 		public bool InRow => HitTest == GridHitTest.RowCell || HitTest == GridHitTest.Row || HitTest == GridHitTest.RowIndicator;
 		public bool InRowCell => HitTest == GridHitTest.RowCell;
-		public bool IsValid => true;
-	}
-	public class GridViewInfo
-	{
-		readonly GridView view;
-		public GridViewInfo(GridView view) { this.view = view; }
-		public Rectangle Bounds => view.GridControl?.Grid.ClientRectangle ?? Rectangle.Empty;
 	}
 }

@@ -19,7 +19,6 @@ namespace DevExpress.XtraGrid.Views.Tile
 		public TileView(GridControl ownerGrid) { GridControl = ownerGrid; }
 		public TileViewOptionsTiles OptionsTiles { get; } = new TileViewOptionsTiles();
 		public TileViewOptionsKanban OptionsKanban { get; } = new TileViewOptionsKanban();
-		public TileViewOptionsImageLoad OptionsImageLoad { get; } = new TileViewOptionsImageLoad();
 		public TileViewOptionsDragDrop OptionsDragDrop { get; } = new TileViewOptionsDragDrop();
 		public OptionsLayoutGrid OptionsLayout { get; } = new OptionsLayoutGrid();
 		public DevExpress.XtraEditors.Controls.BorderStyles BorderStyle { get; set; }
@@ -36,7 +35,7 @@ namespace DevExpress.XtraGrid.Views.Tile
 			var g = GridControl?.Grid;
 			if (g == null) return hi;
 			var t = g.HitTest(pt.X, pt.Y);
-			if (t.Type == DataGridViewHitTestType.Cell) { hi.RowHandle = t.RowIndex; hi.ItemInfo = new TileViewItem(this, t.RowIndex); hi.Column = t.ColumnIndex >= 0 ? g.Columns[t.ColumnIndex].Tag as GridColumn : null; }
+			if (t.Type == DataGridViewHitTestType.Cell) { hi.RowHandle = t.RowIndex; hi.ItemInfo = new TileViewItem(this, t.RowIndex); }
 			return hi;
 		}
 		public TileViewInfo GetViewInfo() => new TileViewInfo(this);
@@ -86,7 +85,6 @@ namespace DevExpress.XtraGrid.Views.Tile
 		public object this[string fieldName] => view.GetRowCellValue(RowHandle, fieldName);
 		public List<TileViewItemElement> Elements { get; } = new List<TileViewItemElement>();
 		public StateAppearances AppearanceItem { get; } = new StateAppearances();
-		public bool Checked { get; set; }
 	}
 
 	public class ItemTemplate
@@ -116,11 +114,6 @@ namespace DevExpress.XtraGrid.Views.Tile
 	{
 		public List<KanbanGroup> Groups { get; } = new List<KanbanGroup>();
 		public DefaultBoolean ShowGroupBackground { get; set; }
-	}
-	public class TileViewOptionsImageLoad
-	{
-		public bool AsyncLoad { get; set; }
-		public bool RandomShow { get; set; }
 	}
 	public class TileViewOptionsDragDrop { public bool AllowDrag { get; set; } }
 	public class OptionsColumnLayout { public bool RemoveOldColumns { get; set; } = true; }
@@ -152,7 +145,6 @@ namespace DevExpress.XtraGrid.Views.Tile
 		public AppearanceObject ItemHovered { get; } = new AppearanceObject();
 		public AppearanceObject Group { get; } = new AppearanceObject();
 		public AppearanceObject GroupText { get; } = new AppearanceObject();
-		public AppearanceObject ViewCaption { get; } = new AppearanceObject();
 	}
 
 	public class TileViewItemClickEventArgs : EventArgs
@@ -190,7 +182,6 @@ namespace DevExpress.XtraGrid.Views.Tile.ViewInfo
 		public int RowHandle { get; set; } = GridControl.InvalidRowHandle;
 		public TileViewItem ItemInfo { get; set; }
 		public TileViewItem Item => ItemInfo;
-		public DevExpress.XtraGrid.Columns.GridColumn Column { get; set; }
 		public DevExpress.XtraEditors.TileControlHitTest HitTest => ItemInfo != null ? DevExpress.XtraEditors.TileControlHitTest.Item : DevExpress.XtraEditors.TileControlHitTest.None;
 	}
 	/// <summary>The view's layout: the rows are shown as grid rows, so there are no tile groups.</summary>

@@ -160,7 +160,7 @@ namespace Navigator.Plugins.Win.Hmrc
 
             var functions = new DMS.Functions
             {
-                Printer = (DMS.Functions.PrintType)7 //TEMPPATCH
+                Printer = DMS.Functions.PrintType.MultiForm
             };
 
             var filename = functions.GetDocument("VATRETURN", referenceData, true, _user.BranchNo.ToString(), false);

@@ -310,7 +310,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox14.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox14.Svmc = 0;
             this.dmsTextBox14.TabIndex = 13;
-            this.dmsTextBox14.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox14.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox14.Vmc = 2;
             // 
             // dmsTextBox13
@@ -334,7 +334,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox13.Size = new System.Drawing.Size(150, 22);
             this.dmsTextBox13.Svmc = 0;
             this.dmsTextBox13.TabIndex = 14;
-            this.dmsTextBox13.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox13.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox13.Vmc = 0;
             // 
             // dmsTextBox18
@@ -358,7 +358,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox18.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox18.Svmc = 0;
             this.dmsTextBox18.TabIndex = 16;
-            this.dmsTextBox18.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox18.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox18.Vmc = 0;
             // 
             // dmsTextBox16
@@ -382,7 +382,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox16.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox16.Svmc = 0;
             this.dmsTextBox16.TabIndex = 18;
-            this.dmsTextBox16.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox16.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox16.Vmc = 3;
             // 
             // dmsTextBox20
@@ -406,7 +406,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox20.Size = new System.Drawing.Size(150, 22);
             this.dmsTextBox20.Svmc = 0;
             this.dmsTextBox20.TabIndex = 19;
-            this.dmsTextBox20.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox20.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox20.Vmc = 4;
             // 
             // dmsTextBox10
@@ -430,7 +430,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox10.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox10.Svmc = 0;
             this.dmsTextBox10.TabIndex = 13;
-            this.dmsTextBox10.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox10.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox10.Vmc = 1;
             // 
             // dmsTextBox22
@@ -454,7 +454,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox22.Size = new System.Drawing.Size(150, 22);
             this.dmsTextBox22.Svmc = 0;
             this.dmsTextBox22.TabIndex = 14;
-            this.dmsTextBox22.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox22.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox22.Vmc = 0;
             // 
             // dmsTextBox19
@@ -478,7 +478,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox19.Size = new System.Drawing.Size(150, 22);
             this.dmsTextBox19.Svmc = 0;
             this.dmsTextBox19.TabIndex = 15;
-            this.dmsTextBox19.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox19.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox19.Vmc = 2;
             // 
             // dmsTextBox21
@@ -502,7 +502,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox21.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox21.Svmc = 0;
             this.dmsTextBox21.TabIndex = 16;
-            this.dmsTextBox21.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox21.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox21.Vmc = 0;
             // 
             // dmsTextBox17
@@ -526,7 +526,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox17.Size = new System.Drawing.Size(150, 22);
             this.dmsTextBox17.Svmc = 0;
             this.dmsTextBox17.TabIndex = 17;
-            this.dmsTextBox17.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox17.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox17.Vmc = 2;
             // 
             // dmsTextBox15
@@ -550,7 +550,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox15.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox15.Svmc = 0;
             this.dmsTextBox15.TabIndex = 18;
-            this.dmsTextBox15.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox15.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox15.Vmc = 1;
             // 
             // rptBackdatedEntries
@@ -1179,7 +1179,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox9.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox9.Svmc = 0;
             this.dmsTextBox9.TabIndex = 13;
-            this.dmsTextBox9.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox9.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox9.Vmc = 3;
             // 
             // dmsTextBox7
@@ -1203,7 +1203,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox7.Size = new System.Drawing.Size(150, 22);
             this.dmsTextBox7.Svmc = 0;
             this.dmsTextBox7.TabIndex = 14;
-            this.dmsTextBox7.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox7.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox7.Vmc = 0;
             // 
             // dmsTextBox1
@@ -1227,7 +1227,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox1.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox1.Svmc = 0;
             this.dmsTextBox1.TabIndex = 16;
-            this.dmsTextBox1.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox1.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox1.Vmc = 0;
             // 
             // dmsTextBox4
@@ -1251,7 +1251,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox4.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox4.Svmc = 0;
             this.dmsTextBox4.TabIndex = 18;
-            this.dmsTextBox4.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox4.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox4.Vmc = 3;
             // 
             // dmsTextBox12
@@ -1275,7 +1275,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox12.Size = new System.Drawing.Size(150, 22);
             this.dmsTextBox12.Svmc = 0;
             this.dmsTextBox12.TabIndex = 19;
-            this.dmsTextBox12.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox12.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox12.Vmc = 4;
             // 
             // dmsTextBox8
@@ -1299,7 +1299,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox8.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox8.Svmc = 0;
             this.dmsTextBox8.TabIndex = 13;
-            this.dmsTextBox8.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox8.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox8.Vmc = 3;
             // 
             // dmsTextBox3
@@ -1323,7 +1323,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox3.Size = new System.Drawing.Size(150, 22);
             this.dmsTextBox3.Svmc = 0;
             this.dmsTextBox3.TabIndex = 14;
-            this.dmsTextBox3.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox3.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox3.Vmc = 0;
             // 
             // dmsTextBox6
@@ -1347,7 +1347,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox6.Size = new System.Drawing.Size(150, 22);
             this.dmsTextBox6.Svmc = 0;
             this.dmsTextBox6.TabIndex = 15;
-            this.dmsTextBox6.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox6.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox6.Vmc = 3;
             // 
             // dmsTextBox2
@@ -1371,7 +1371,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox2.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox2.Svmc = 0;
             this.dmsTextBox2.TabIndex = 16;
-            this.dmsTextBox2.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox2.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox2.Vmc = 0;
             // 
             // dmsTextBox11
@@ -1395,7 +1395,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox11.Size = new System.Drawing.Size(150, 22);
             this.dmsTextBox11.Svmc = 0;
             this.dmsTextBox11.TabIndex = 17;
-            this.dmsTextBox11.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox11.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox11.Vmc = 2;
             // 
             // dmsTextBox5
@@ -1419,7 +1419,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             this.dmsTextBox5.Size = new System.Drawing.Size(152, 22);
             this.dmsTextBox5.Svmc = 0;
             this.dmsTextBox5.TabIndex = 18;
-            this.dmsTextBox5.Type = DorleVo.DmsTextBox.DataType.Decimal;
+            this.dmsTextBox5.Type = DorleVo.DmsTextBox.DataType.dbDecimal;
             this.dmsTextBox5.Vmc = 1;
             // 
             // rptPostVat
