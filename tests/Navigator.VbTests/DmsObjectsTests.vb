@@ -21,7 +21,7 @@ Public Class DmsObjectsTests
     Private Shared Sub PutStaff(ParamArray fields As String())
         Dim dms As New clsDmsData
         dms.CreateRecordOnly("s")
-        dms.record("s").StringVal = "AnnþþþþþþþþsecretþþþþþþþþþþþþþþþþþþþSALES"
+        dms.record("s").StringVal = "AnnþþþþþþþþsecretþþþþþþþþþþþSALES"
         dms.data("s", 12, 1, 1) = "1"
         dms.data("s", 12, 1, 2) = "2"
         For i = 0 To fields.Length - 1 Step 2

@@ -1,0 +1,250 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DmsManufacturerInterfaces
+Imports DorleVo
+Imports Navigator.Core.Common.Helpers
+Imports Xunit
+
+' Jobs 1-8 of DmsManufacturerInterfaces (043): each screen opened as its main-menu row opens it
+' (the row's class and method, with the user holding the row's licence), or, for the workshop
+' screens, through Interfaces as the job card (017) does.
+<Collection("DmsServer")>
+Public Class DmsManufacturerInterfacesTests
+    Private ReadOnly _server As DmsServerFixture
+
+    Public Sub New(server As DmsServerFixture)
+        _server = server
+        LocalFolders.Prepare()
+    End Sub
+
+    ''' <summary>The user as a login with these licences leaves it; the base forms' shared user made again.</summary>
+    Private Shared Sub Licensed(ParamArray codes As String())
+        NavigatorMainWindowTests.LogInStaff7()
+        Extensions.Global.DmsUser.Licence = String.Join("þ", codes)
+        GetType(TalvoTia.frmDmsBase).GetProperty("dmsuser", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>The main-menu row of this caption, run as a click on it runs it; False when the item is disabled.</summary>
+    Private Shared Function OpenFromMenu(caption As String) As Boolean
+        Using menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()
+            Dim item = menu.Elements.SelectMany(Function(g) g.Elements).First(Function(i) i.Text = caption)
+            If Not item.Enabled Then Return False
+            Dim row = CType(item.Tag, (Group As String, Caption As String, DllFile As String, ClassName As String, Method As String, Privilege As String, Licence As String))
+            Assert.Equal("DmsManufacturerInterfaces.dll", row.DllFile)
+            CallByName(Activator.CreateInstance(GetType(Interfaces).Assembly.GetType(row.ClassName, True)), row.Method, CallType.Method)
+        End Using
+        Return True
+    End Function
+
+    Private Shared Function Drive(stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As ModalDialogs
+        Return DmsPurchaseOrderTests.Drive(stepOf, messages)
+    End Function
+
+    Private Shared Sub Click(f As Control, name As String)
+        DmsPurchaseOrderTests.Child(Of Button)(f, name).PerformClick()
+    End Sub
+
+    Private Shared Function Stored(file As String, id As String) As String
+        Dim dms As New clsDmsData
+        dms.createrecord("r", file, id, clsDmsData.ReadAction.ReadRecord)
+        Return dms.record("r").StringVal
+    End Function
+
+    <Fact>
+    Public Sub Job1_SavesTheBumperSettingsOfTheBranch()
+        Licensed()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"BUMPER.SETTINGS", "1þGETþACC1ýINT1ý10ýKEYýSECRET"}}),
+              driver = Drive(Function(f, n)
+                                 If TypeOf f Is frmBumperSettings Then Click(f, "SimpleButton3")
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("Bumper Settings"))
+            Assert.Equal({"1þGET", "1þSETþACC1ýINT1ý10ýKEYýSECRET"}, answers.Calls.Where(Function(c) c.Key = "BUMPER.SETTINGS").Select(Function(c) c.Value))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job1_RefusesAPercentageThatIsNotAWholeNumber()
+        Licensed()
+        Dim seen As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"BUMPER.SETTINGS", "1þGETþACC1ýINT1ý12.5ýKEYýSECRET"}}),
+              driver = Drive(Function(f, n)
+                                 If TypeOf f Is frmBumperSettings Then
+                                     If n = 0 Then Click(f, "SimpleButton3") Else f.Close()
+                                 Else
+                                     seen.Add(f.Text)
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function, seen)
+            OpenFromMenu("Bumper Settings")
+            Assert.Single(answers.Calls.Where(Function(c) c.Key = "BUMPER.SETTINGS"))
+        End Using
+        Assert.Equal({"Error!"}, seen)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_ChecksFordFieldServiceAlertsForAVin()
+        Licensed("Ford", "FORDFSA")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.FORD.FSA.CALL", "R1ýBonnet lockþERRORýService busy"}}),
+              driver = Drive(Function(f, n)
+                                 If n = 0 Then
+                                     CType(f, TalvoTia.frmDmsBase).dms.data("fsaHistory", 1) = "WF0AXXGCDA1234567"
+                                     Click(f, "CheckAlertsButton")
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("Ford FSA Utilities"))
+            Assert.Equal("WF0AXXGCDA1234567", answers.Calls.Single(Function(c) c.Key = "WIN.FORD.FSA.CALL").Value)
+        End Using
+        Assert.Equal({"Code: R1 Bonnet lock" & vbNewLine & "Response: Service busy" & vbNewLine}, messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_AskNoAlertsWithoutTheFordFsaLicence()
+        Licensed("Ford")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 If n = 0 Then
+                                     CType(f, TalvoTia.frmDmsBase).dms.data("fsaHistory", 1) = "WF0AXXGCDA1234567"
+                                     Click(f, "CheckAlertsButton")
+                                 End If
+                                 f.Close()
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("Ford FSA Utilities"))
+            Assert.DoesNotContain(answers.Calls, Function(c) c.Key = "WIN.FORD.FSA.CALL")
+        End Using
+        Assert.Empty(messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job3_SendsTheVolkswagenItmasFile()
+        Licensed("Volkswagen")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.VW.NEW.ITMAS.PHANTOM", "ITMAS file sent"}}),
+              driver = Drive(Function(f, n)
+                                 Click(f, "btnItmas")
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("Volkswagen ITMAS"))
+            Assert.Equal("1þ7", answers.Calls.Single(Function(c) c.Key = "WIN.VW.NEW.ITMAS.PHANTOM").Value)
+        End Using
+        Assert.Equal({"ITMAS file sent"}, messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job4_ExportsTheFiatDealerPartsFile()
+        Licensed("Fiat")
+        Dim file = FolderHelper.CombinedPath(FolderHelper.TempDocsDirectory, "DealerParts.txt")
+        IO.File.Delete(file)
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.EXPORT.FIAT.PART.LIST", "P1,10þP2,4"}}),
+              driver = Drive(Function(f, n)
+                                 If TypeOf f Is frmFiatPartsExport Then
+                                     If n > 0 Then Return True
+                                     CType(f, TalvoTia.frmDmsBase).dms.data("Data", 1) = "F123"
+                                     Click(f, "btnRun")
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("Fiat Parts Export"))
+            Assert.Equal("F123þþþþ1", answers.Calls.Single(Function(c) c.Key = "WIN.EXPORT.FIAT.PART.LIST").Value)
+        End Using
+        Assert.Equal("P1,10" & vbCrLf & "P2,4" & vbCrLf, IO.File.ReadAllText(file))
+        Assert.StartsWith("F123", Stored("PARAMETERS", "FIAT.PARTS.EXPORT.1"))
+    End Sub
+
+    <Fact>
+    Public Sub Job5_AddsAFordLabourCodeToTheJobCard()
+        Licensed("Ford")
+        Dim added As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.FORD.LABOUR.GET", "1þFRONT BRAKE PADSþ12A34þ80"}})
+            Dim man As New Interfaces
+            AddHandler man.AddJob, Sub(code, time, description) added.AddRange({code, time, description})
+            Dim tabs = man.ServiceJobPageTabs(New PrideRel.DynamicArray With {.StringVal = "C100"})
+            Assert.Equal({"Ford Fixed Content Job", "Ford Labour Codes", "Ford Vin Level Menu"}, tabs.Select(Function(t) t.Text))
+            Dim labour = tabs(1).Controls.OfType(Of frmFordLabourCodes).Single()
+            labour.dms.data("Request", 1) = "LON14"
+            Click(labour, "SubmitLabourCodeButton")
+            Click(labour, "btnAddJob")
+            Assert.Equal("LON14", answers.Calls.Single(Function(c) c.Key = "WIN.FORD.LABOUR.GET").Value)
+        End Using
+        Assert.Equal({"12A34", "0.80", "FRONT BRAKE PADS"}, added)
+        Licensed()
+        Assert.Null(New Interfaces().ServiceJobPageTabs(New PrideRel.DynamicArray With {.StringVal = "C100"}))
+    End Sub
+
+    <Fact>
+    Public Sub Job6_ExportsAKiaStockOrderOfTheLicensedFranchise()
+        Licensed("Kia")
+        Dim rows As New List(Of String), messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.PARTS.STOCK.ORDER.EXPORT.KIA", "P1,2"}}),
+              driver = Drive(Function(f, n)
+                                 If f.GetType().Name = "frmExportStockOrder" Then
+                                     If n > 0 Then Return True
+                                     Dim table = DmsPurchaseOrderTests.Child(Of DmsTable)(f, "exportStockOrderTable")
+                                     For r = 1 To table.RowCount : rows.Add(table.Data(r, 1, 1)) : Next
+                                     f.GetType().GetMethod("ExportStockOrderTable_RowSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {1})
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function, messages)
+            Call New Interfaces().exportStockOrder("SO12")
+            Assert.Equal("SO12þ1", answers.Calls.Single(Function(c) c.Key = "WIN.PARTS.STOCK.ORDER.EXPORT.KIA").Value)
+        End Using
+        Assert.Equal({"Kia/Hyundai Standard", "Kia/Hyundai Warranty"}, rows)
+    End Sub
+
+    <Fact>
+    Public Sub Job7_WritesTheKiaCsiFileAndProposesTheNextWeek()
+        Licensed("Kia")
+        TestItems.Put("PARAMETERS", "KIA.CSI.EXPORT.1", "D123þþ100þ106")
+        Dim file = FolderHelper.CombinedPath(FolderHelper.TempDocsDirectory, String.Format("CSIAFTERSALES_D123{0:yyyyMMdd}.csv", Now))
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.KIA.EXTRACT.CSI", "A,1þB,2"}}),
+              driver = Drive(Function(f, n)
+                                 Click(f, "btnRun")
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("Kia CSI Export"))
+            Assert.Equal("D123þþ107þ113þ1", answers.Calls.Single(Function(c) c.Key = "WIN.KIA.EXTRACT.CSI").Value)
+        End Using
+        Assert.Equal("A,1" & vbCrLf & "B,2" & vbCrLf, IO.File.ReadAllText(file))
+        Assert.Equal("D123þþ107þ113", Stored("PARAMETERS", "KIA.CSI.EXPORT.1"))
+    End Sub
+
+    <Fact>
+    Public Sub Job8_SavesThePolkExportOfTheBranch()
+        Licensed()
+        Dim messages As New List(Of String)
+        Using driver = Drive(Function(f, n)
+                                 CType(f, TalvoTia.frmDmsBase).dms.data("Polk", 2, 2) = "DEALER9"
+                                 Click(f, "btnSave")
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("Polk Setup"))
+        End Using
+        Assert.Equal("TUPEXPORTþ" & Path.Combine(FolderHelper.ServerRootFolder(), "polk") & "ýDEALER9", Stored("PARAMETERS", "EXPORT.POLK.1"))
+    End Sub
+
+    <Fact>
+    Public Sub MenuEnablesTheManufacturerItemsOfTheLicensedMakesOnly()
+        Licensed("Ford")
+        Using menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()
+            Dim enabled = Function(caption As String) menu.Elements.SelectMany(Function(g) g.Elements).First(Function(i) i.Text = caption).Enabled
+            Assert.True(enabled("Ford Reports"))
+            Assert.False(enabled("Kia CSI Export"))
+            Assert.True(enabled("Polk Setup"))
+        End Using
+    End Sub
+End Class
