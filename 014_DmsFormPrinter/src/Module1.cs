@@ -41,6 +41,11 @@ namespace DmsFormPrinter
 			int ArgCtr = 0;
 			// Read once here so both the print and email paths use the same server.
 			serverName = GetServerName();
+			// The session the client's programs start with (as Navigator's Sub Main does): the server
+			// from the ini file; no one logged in.
+			using (var connectionFactory = new Navigator.Core.Common.Connection_Management.Connection.ConnectionFactory("https://staging-services.example/api/customerservers"))
+				Navigator.Core.Common.Session_Management.NavigatorSessionManager.LegacyHandShake(connectionFactory.DoHandShakeUsingFallBack());
+			Extensions.Global.DmsUser = new Extensions.User();
 			int _upperBorder = commandLineArgs.Length - 1;
 			for (int _index = 1; _index <= _upperBorder; _index++)
 			{

@@ -31,7 +31,6 @@ Partial Class frmDmsBase
         'imgIcons
         '
         Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        Me.imgIcons.Images.AddStrip(New System.Drawing.Bitmap(23 * 16, 16)) ' Blank placeholder for the 23 missing icons (the art is not in the tree).
         Me.imgIcons.TransparentColor = System.Drawing.Color.Transparent
         Me.imgIcons.Images.SetKeyName(0, "")
         Me.imgIcons.Images.SetKeyName(1, "")

@@ -92,15 +92,15 @@ Partial Public Class frmAftersalesContactMangagement
             ' properties are copied below.
             NewDsmDoc.ReadFromServer()
             With LetterOpts
-                .ServiceMode = EvlaTo.DocMailParameters.ServiceMode.Standard
-                .AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.ForenameBeforeSurname
+                .ServiceMode = EvlaTo.DocMailParameters.ServiceMode.Live
+                .AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.FirstnameSurname
                 .AddressNamePrefix = ""
                 .DeliverToMe = False
-                .DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.First_Class
+                .DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.First
                 .DespatchASAP = False
                 .DiscountCode = ""
                 .MinEnvelopeSize = EvlaTo.DocMailParameters.EnvelopeSizes.C6
-                .PaymentMethod = EvlaTo.DocMailParameters.PaymentMethods.CTM_Account
+                .PaymentMethod = EvlaTo.DocMailParameters.PaymentMethods.TopUp
             End With
             With fsTemplFile
                 .AddressFont = NewDsmDoc.FontCode
@@ -137,7 +137,7 @@ Partial Public Class frmAftersalesContactMangagement
 
             _ctmInfoForm.ProgressBar1.Value = 0
             CtmInfo("Uploading mailing list and template...")
-            Dim fsDataObj As New MailingList(dataLocation & fsDataFileName, EvlaTo.DocMailParameters.MailingListFormats.ClickToMailCsv, False)
+            Dim fsDataObj As New MailingList(dataLocation & fsDataFileName, EvlaTo.DocMailParameters.MailingListFormats.CSV, False)
             _dmsDocMailClass = New Mailing
             _ctmInfoForm.ProgressBar1.Maximum = 5
             With _dmsDocMailClass
@@ -477,6 +477,24 @@ Partial Public Class frmAftersalesContactMangagement
     End Sub
     Private Sub dmsTblData_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dmsTblData.KeyUp
 
+    End Sub
+
+    ''' <summary>
+    ''' KeyPreview is on, so the item menu's shortcuts (Ctrl+V customer, Ctrl+S service history,
+    ''' Ctrl+A item details) work wherever the focus is. On the table its context menu serves them
+    ''' already, and a text or combo box keeps its own Ctrl keys.
+    ''' </summary>
+    Private Sub frmAftersalesContactMangagement_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+        If Not e.Control OrElse dmsTblData.ContainsFocus OrElse TypeOf ActiveControl Is DorleVo.DmsTextBox OrElse
+            TypeOf ActiveControl Is TextBoxBase OrElse TypeOf ActiveControl Is ComboBox Then Exit Sub
+        Select Case e.KeyCode
+            Case Keys.V
+                MenuItem3.PerformClick()
+            Case Keys.S
+                MenuItem1.PerformClick()
+            Case Keys.A
+                MenuItem2.PerformClick()
+        End Select
     End Sub
 
     Private Sub btnBlackList_Click(sender As Object, e As EventArgs) Handles btnBlackList.Click

@@ -309,18 +309,18 @@ Public Class frmMarketingServiceFollowUp
             Dim SavedDocOptions As New SavedDocumentOptions(clickToMailTemplateSummary.Filename)
             SavedDocOptions.ReadFromServer()
 
-            clickToMailOptions.ServiceMode = EvlaTo.DocMailParameters.ServiceMode.SINGLE
+            clickToMailOptions.ServiceMode = EvlaTo.DocMailParameters.ServiceMode.Live
             clickToMailOptions.AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.FULLNAME
 
             clickToMailOptions.AddressNamePrefix = ""
             clickToMailOptions.DeliverToMe = False
-            clickToMailOptions.DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.FirstClass
+            clickToMailOptions.DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.First
 
 
             clickToMailOptions.DespatchASAP = False
             clickToMailOptions.DiscountCode = ""
             clickToMailOptions.MinEnvelopeSize = EvlaTo.DocMailParameters.EnvelopeSizes.C4
-            clickToMailOptions.PaymentMethod = EvlaTo.DocMailParameters.PaymentMethods.PrePaid
+            clickToMailOptions.PaymentMethod = EvlaTo.DocMailParameters.PaymentMethods.TopUp
             ''Take the template characteristics
             With clickToMailTemplateSummary
                 .AddressFont = SavedDocOptions.FontCode

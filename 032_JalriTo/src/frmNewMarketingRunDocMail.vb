@@ -501,14 +501,14 @@ Public Class frmNewMarketingRunDocMail
     Private Function SetupNewMailing() As Boolean
         Try
             Dim pars As New EvlaTo.MailingOptions
-            pars.ServiceMode = EvlaTo.DocMailParameters.ServiceMode.Standard
-            pars.AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.NameAndAddress
+            pars.ServiceMode = EvlaTo.DocMailParameters.ServiceMode.Live
+            pars.AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.FullName
             pars.AddressNamePrefix = ""
             pars.DeliverToMe = False
             pars.DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.Standard
             pars.DespatchASAP = False
             pars.DiscountCode = ""
-            pars.MinEnvelopeSize = EvlaTo.DocMailParameters.EnvelopeSizes.NotSpecified
+            pars.MinEnvelopeSize = EvlaTo.DocMailParameters.EnvelopeSizes.AsRequired
             pars.PaymentMethod = EvlaTo.DocMailParameters.PaymentMethods.Invoice
             ' The reference is ListId followed directly by "Navigator.DocuMail", so ListId 123
             ' gives "123Navigator.DocuMail".
@@ -539,7 +539,7 @@ Public Class frmNewMarketingRunDocMail
             pnlInfoBg.Visible = True
 
             'Get the delivery type
-            If Me.chkStd.Checked = False Then DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.FirstClass
+            If Me.chkStd.Checked = False Then DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.First
 
             With _docOptions
                 .ReadFromServer()
@@ -549,14 +549,14 @@ Public Class frmNewMarketingRunDocMail
             ' the proof will not match what is ordered.
             With _dmailPars
                 'Hard code for this release - parameters will need to be passed in
-                .ServiceMode = EvlaTo.DocMailParameters.ServiceMode.Standard
-                .AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.NameAndAddress
+                .ServiceMode = EvlaTo.DocMailParameters.ServiceMode.Live
+                .AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.FullName
                 .AddressNamePrefix = ""
                 .DeliverToMe = False
                 .DeliveryType = DeliveryType
                 .DespatchASAP = False
                 .DiscountCode = ""
-                .MinEnvelopeSize = EvlaTo.DocMailParameters.EnvelopeSizes.NotSpecified
+                .MinEnvelopeSize = EvlaTo.DocMailParameters.EnvelopeSizes.AsRequired
                 .PaymentMethod = EvlaTo.DocMailParameters.PaymentMethods.Invoice
             End With
 
@@ -748,7 +748,7 @@ Public Class frmNewMarketingRunDocMail
             Dim user As New DmsObjects.User(False)
 
             'Get the delivery type
-            If Me.chkStd.Checked = False Then DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.FirstClass
+            If Me.chkStd.Checked = False Then DeliveryType = EvlaTo.DocMailParameters.DeliveryTypes.First
 
             With _docOptions
                 .ReadFromServer()
@@ -756,14 +756,14 @@ Public Class frmNewMarketingRunDocMail
 
             With _dmailPars
                 'Hard code for this release - parameters will need to be passed in
-                .ServiceMode = EvlaTo.DocMailParameters.ServiceMode.Standard
-                .AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.NameAndAddress
+                .ServiceMode = EvlaTo.DocMailParameters.ServiceMode.Live
+                .AddressNameFormat = EvlaTo.DocMailParameters.AddressNameFormats.FullName
                 .AddressNamePrefix = ""
                 .DeliverToMe = False
                 .DeliveryType = DeliveryType
                 .DespatchASAP = False
                 .DiscountCode = ""
-                .MinEnvelopeSize = EvlaTo.DocMailParameters.EnvelopeSizes.NotSpecified
+                .MinEnvelopeSize = EvlaTo.DocMailParameters.EnvelopeSizes.AsRequired
                 .PaymentMethod = EvlaTo.DocMailParameters.PaymentMethods.Invoice
             End With
 

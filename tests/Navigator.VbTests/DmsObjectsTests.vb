@@ -70,7 +70,12 @@ Public Class DmsObjectsTests
         PutStaff()
         Using answers = _server.Answering(New Dictionary(Of String, String) From {
             {"REACT.GET.TOKEN", "token-21"}, {"WIN.GET.FORM.HELPLINK.URLS", "{""Helplinks"":[]}"},
-            {"WIN.REPORT.POPULATE", "BRANCHESþ1þBranchýNameýCompanyþ10ý10ý10þ1ýMainý01þ2ýNorthý02"}})
+            {"WIN.REPORT.POPULATE", "BRANCHESþ1þBranchýNameýCompanyþ10ý10ý10þ1ýMainý01þ2ýNorthý02"}}),
+              dialogs = ModalDialogs.Handle(Sub(d)
+                                                If TypeOf d IsNot frmSelectBranch Then d.Close() : Return
+                                                If CType(d.GetType().GetProperty("DmsReport2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d), DmsReport).DataSource Is Nothing Then Return
+                                                d.GetType().GetMethod("DmsReport1_RowSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, {1})
+                                            End Sub)
             Dim login = PressLogin("secret", 1)
             Assert.Equal({"21", "2", "02", "token-21", ""}, {login.DmsStaffNo, login.BranchNo, login.CompanyNo, login.Token, Control(Of Control)(login, "lblError").Text})
             Assert.False(login.Cancelled)
@@ -79,13 +84,8 @@ Public Class DmsObjectsTests
             ' What a granted login leaves besides the user: the session's settings.
             Extensions.Global.Settings = New Extensions.InnerSettings
             GetType(User).GetField("sessionSettings", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Extensions.Global.Settings)
-            Dim user As New User
-            Using dialogs = ModalDialogs.Handle(Sub(d)
-                                                    If CType(d.GetType().GetProperty("DmsReport2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d), DmsReport).DataSource Is Nothing Then Return
-                                                    d.GetType().GetMethod("DmsReport1_RowSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, {1})
-                                                End Sub)
-                user.ChangeBranch()
-            End Using
+            Call New User().ChangeBranch()
+            Assert.Equal({"Select Branch"}, dialogs.Seen.Distinct())
         End Using
         Try
             Assert.Equal({"2", "02"}, {Extensions.Global.DmsUser.BranchNo, Extensions.Global.DmsUser.CompanyNo})
@@ -124,7 +124,7 @@ Public Class DmsObjectsTests
             TestItems.Put("PARAMETERS", "PASSWORD.RULES", "þþþþ2")
             Try
                 PressLogin("guess")
-                Assert.Equal({"", "1"}, {Staff(61, 3), Staff(61, 4)})
+                Assert.Equal({"0", "1"}, {Staff(61, 3), Staff(61, 4)})
                 PressLogin("guess")
                 Assert.Equal("1", Staff(61, 3))
             Finally
@@ -160,5 +160,36 @@ Public Class DmsObjectsTests
             Assert.Equal({"cust@example.com", "Your job card"}, {send(0), send(4)})
             Assert.Equal("%PDF", Encoding.ASCII.GetString(New clsDmsData().ReadFile(send(5)), 0, 4))
         End Using
+    End Sub
+    ' Job 7, through DmsFormPrinter.exe (started as Functions starts it, here with the e-mail
+    ' arguments): the program prints the server document and then e-mails it; its DMS server
+    ' address comes from its settings file.
+    <Fact>
+    Public Sub DmsFormPrinterPrintsAndEmailsAServerDocument()
+        LocalFolders.PutServerForm("JOBCARD1", "<Report><Variables><Reg/></Variables><Pages><Page1/></Pages></Report>")
+        If Not File.Exists(FolderHelper.IniFileLocation) Then File.WriteAllText(FolderHelper.IniFileLocation, "127.0.0.1" & vbLf & "1")
+        Dim folder = Path.Combine(Path.GetTempPath(), "dmsformprinter-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.GETDOC", "JOBCARD1þRegþAB12 CDE"}, {"WIN.SEND.HTML.EMAIL", "1"}})
+                Dim program = Path.Combine(folder, "DmsFormPrinter.exe")
+                File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DmsFormPrinter.exe"), program)
+                Dim section = "System.Configuration.{0}, System, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089"
+                File.WriteAllText(program & ".config", $"<configuration><configSections><sectionGroup name=""userSettings"" type=""{String.Format(section, "UserSettingsGroup")}""><section name=""DorleVo.My.MySettings"" type=""{String.Format(section, "ClientSettingsSection")}"" allowExeDefinition=""MachineToLocalUser"" /></sectionGroup></configSections>" &
+                                  $"<userSettings><DorleVo.My.MySettings><setting name=""DmsServerAddress"" serializeAs=""String""><value>{DmsServerFixture.ServerAddress}</value></setting></DorleVo.My.MySettings></userSettings></configuration>")
+                Dim start As New ProcessStartInfo("mono", $"""{program}"" JOBCARD 77 1 0 5 1 2 cust@example.com ""Your job card"" Attached 1") With {.UseShellExecute = False}
+                start.EnvironmentVariables("MONO_PATH") = AppDomain.CurrentDomain.BaseDirectory
+                start.EnvironmentVariables("MONO_IOMAP") = "all"
+                Using printer = Process.Start(start)
+                    Assert.True(printer.WaitForExit(60000))
+                End Using
+                Assert.Equal({"WIN.GETDOC", "WIN.GETDOC"}, answers.Calls.Where(Function(c) c.Key = "WIN.GETDOC").Select(Function(c) c.Key))
+                Dim send = answers.Calls.Single(Function(c) c.Key = "WIN.SEND.HTML.EMAIL").Value.Split("þ"c)
+                Assert.Equal({"cust@example.com", "Your job card", "Attached"}, {send(0), send(4), send(9)})
+            End Using
+        Finally
+            Directory.Delete(folder, True)
+        End Try
     End Sub
 End Class

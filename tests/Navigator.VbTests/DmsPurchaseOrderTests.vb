@@ -25,7 +25,9 @@ Public Class DmsPurchaseOrderTests
     End Function
 
     Friend Shared Function Member(f As Object, name As String) As Object
-        Return f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(f)
+        Const all = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
+        Dim p = f.GetType().GetProperty(name, all)
+        Return If(p IsNot Nothing, p.GetValue(f), f.GetType().GetField(name, all Or BindingFlags.FlattenHierarchy).GetValue(f))
     End Function
 
     Friend Shared Sub DoubleClickRow(report As DmsReport, row As Integer)
@@ -39,8 +41,9 @@ Public Class DmsPurchaseOrderTests
     ''' has taken; step returns False while the form is not ready. Messages lists the message boxes.
     ''' </summary>
     Friend Shared Function Drive(stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As ModalDialogs
-        Dim taken As New Dictionary(Of Form, Integer)
+        Dim taken As New Dictionary(Of Form, Integer), giveUp = Now.AddSeconds(30)
         Return ModalDialogs.Handle(Sub(f)
+                                       If Now > giveUp Then f.Close() : Exit Sub
                                        If f IsNot Application.OpenForms.Cast(Of Form).Last(Function(x) x.Modal AndAlso x.Visible) Then Exit Sub
                                        If TypeOf f Is frmDmsMessageBox Then
                                            messages.Add(Child(Of Control)(f, "lblText").Text)

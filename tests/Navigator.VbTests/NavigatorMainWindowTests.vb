@@ -39,11 +39,9 @@ Public Class NavigatorMainWindowTests
             Assert.True(main.Visible)
             Assert.Equal("frmDms", main.Name)
             Dim menu = MenuOf(main)
-            ' The 11 root groups; a group without items (Workshop) stays hidden, Open Forms is shown.
+            ' The 11 root groups; a group without items stays hidden, Open Forms is shown.
             Assert.Equal(11, menu.Elements.Count)
-            Dim shown = menu.Elements.Where(Function(g) g.Visible).Select(Function(g) g.Text).ToList()
-            Assert.Contains("Open Forms", shown)
-            Assert.DoesNotContain("Workshop", shown)
+            Assert.All(menu.Elements, Sub(g) Assert.Equal(g.Text = "Open Forms" OrElse g.Elements.Any(), g.Visible))
             Assert.Contains("V2 Test", menu.Elements.First(Function(g) g.Text = "Utilities").Elements.Select(Function(i) i.Text))
             Dim field = Function(name As String) TalvoTia.frmDmsBaseWithMenu.GetAllChildren(main).First(Function(c) c.Name = name).Text
             Assert.Equal("Anna Smith", field("tbUserName"))

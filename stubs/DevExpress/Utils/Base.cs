@@ -57,20 +57,34 @@ namespace DevExpress.Utils
 			else if (TextOptions.Trimming == Trimming.None) f.Trimming = StringTrimming.None;
 			return f;
 		}
-		public Font Font { get; set; }
-		public Color BackColor { get; set; }
+		Font font;
+		Color backColor, foreColor;
+		/// <summary>The font set, else the default font; setting it turns Options.UseFont on (as setting the colours turns their options on).</summary>
+		public Font Font { get => font ?? Control.DefaultFont; set { font = value; Options.UseFont = value != null; } }
+		public Color BackColor { get => backColor; set { backColor = value; Options.UseBackColor = !value.IsEmpty; } }
 		public Color BackColor2 { get; set; }
-		public Color ForeColor { get; set; }
+		public Color ForeColor { get => foreColor; set { foreColor = value; Options.UseForeColor = !value.IsEmpty; } }
+		/// <summary>The font this appearance asks for (Options.UseFont and a font set), or null to keep the control's own.</summary>
+		internal Font UsedFont => Options.UseFont ? font : null;
 		public Color BorderColor { get; set; }
 		public Image Image { get; set; }
 		public System.Drawing.Drawing2D.LinearGradientMode GradientMode { get; set; }
 		public FontStyle FontStyleDelta { get; set; }
 		public AppearanceOptions Options { get; } = new AppearanceOptions();
 		public TextOptions TextOptions { get; } = new TextOptions();
-		public Font GetFont() => Font ?? Control.DefaultFont;
+		public Font GetFont() => Font;
 		public void Assign(AppearanceObject source)
 		{
-			Font = source.Font; BackColor = source.BackColor; BackColor2 = source.BackColor2; ForeColor = source.ForeColor; BorderColor = source.BorderColor; Image = source.Image;
+			font = source.font; backColor = source.backColor; BackColor2 = source.BackColor2; foreColor = source.foreColor; BorderColor = source.BorderColor; Image = source.Image;
+			Options.UseFont = source.Options.UseFont; Options.UseBackColor = source.Options.UseBackColor; Options.UseForeColor = source.Options.UseForeColor;
+			Options.UseBorderColor = source.Options.UseBorderColor; Options.UseTextOptions = source.Options.UseTextOptions; Options.UseImage = source.Options.UseImage;
+		}
+		/// <summary>Takes over what another appearance sets (its used font and colours), keeping the rest.</summary>
+		internal void Overlay(AppearanceObject top)
+		{
+			if (top.UsedFont != null) Font = top.UsedFont;
+			if (top.Options.UseBackColor) BackColor = top.BackColor;
+			if (top.Options.UseForeColor) ForeColor = top.ForeColor;
 		}
 		public void Reset() { Font = null; BackColor = BackColor2 = ForeColor = BorderColor = Color.Empty; Image = null; }
 	}
@@ -190,13 +204,15 @@ namespace DevExpress.Utils
 		public ToolTipIconType IconType { get; set; }
 	}
 
+	/// <summary>A control that tells its tool tip controller which of its objects (and tip) lies under a point.</summary>
+	internal interface IToolTipObjectSource { ToolTipControlInfo GetObjectInfo(Point point); }
+
 	/// <summary>Shows tool tips of the controls that point at it, through a WinForms ToolTip: on hover, after BeforeShow handlers had their say.</summary>
 	public class ToolTipController : Component
 	{
 		readonly ToolTip tip = new ToolTip();
 		readonly Dictionary<Control, ToolTipControllerShowEventArgs> tips = new Dictionary<Control, ToolTipControllerShowEventArgs>();
 		readonly List<Control> clients = new List<Control>();
-		object shownObject;
 		public ToolTipController() { }
 		public ToolTipController(IContainer container) { container?.Add(this); }
 		public static ToolTipController DefaultController { get; } = new ToolTipController();
@@ -211,6 +227,8 @@ namespace DevExpress.Utils
 		public ToolTipIconType IconType { get; set; }
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 		public AppearanceObject AppearanceTitle { get; } = new AppearanceObject();
+		/// <summary>The object whose tip shows (or is about to show), as the hovered control reported it.</summary>
+		public object ActiveObject { get; private set; }
 		public event ToolTipControllerBeforeShowEventHandler BeforeShow;
 		public event ToolTipControllerGetActiveObjectInfoEventHandler GetActiveObjectInfo;
 		ToolTipControllerShowEventArgs TipOf(Control control)
@@ -227,6 +245,7 @@ namespace DevExpress.Utils
 		/// <summary>Shows a tip for the control, after the BeforeShow handlers had their say.</summary>
 		public void ShowHint(ToolTipControllerShowEventArgs args, Control control)
 		{
+			ActiveObject = args.SelectedObject;
 			BeforeShow?.Invoke(this, args);
 			if (!args.Show || control == null) return;
 			string text = args.SuperTip != null ? args.SuperTip.ToString() : args.ToolTip;
@@ -241,7 +260,7 @@ namespace DevExpress.Utils
 			GetActiveObjectInfo?.Invoke(this, e);
 			return e.Info;
 		}
-		/// <summary>Watches the mouse over the control (and its inner controls): a hover shows its tip; moves ask GetActiveObjectInfo handlers for a tip of the point.</summary>
+		/// <summary>Watches the mouse over the control (and its inner controls): a hover shows its tip; moves ask GetActiveObjectInfo handlers (else the control itself) for the object and tip of the point, shown through ShowHint.</summary>
 		public void AddClientControl(Control control)
 		{
 			if (control == null || clients.Contains(control)) return;
@@ -251,16 +270,15 @@ namespace DevExpress.Utils
 				c.MouseHover += (s, e) => { if (tips.TryGetValue(control, out var t)) { var args = new ToolTipControllerShowEventArgs(control, null) { ToolTip = t.ToolTip, SuperTip = t.SuperTip, Title = t.Title, IconType = t.IconType }; ShowHint(args, c); } };
 				c.MouseMove += (s, e) =>
 				{
-					if (GetActiveObjectInfo == null) return;
+					var source = control as IToolTipObjectSource;
+					if (GetActiveObjectInfo == null && source == null) return;
 					var p = c == control ? e.Location : control.PointToClient(c.PointToScreen(e.Location));
-					var info = RaiseGetActiveObjectInfo(control, p);
-					if (info == null) { if (shownObject != null) { tip.Hide(c); shownObject = null; } return; }
-					if (Equals(info.Object, shownObject)) return;
-					shownObject = info.Object;
-					tip.ToolTipTitle = info.Title ?? "";
-					tip.Show(info.SuperTip != null ? info.SuperTip.ToString() : info.Text ?? "", c, e.Location + new Size(16, 16), AutoPopDelay > 0 ? AutoPopDelay : 5000);
+					var info = GetActiveObjectInfo != null ? RaiseGetActiveObjectInfo(control, p) : source.GetObjectInfo(p);
+					if (info == null) { if (ActiveObject != null) { tip.Hide(c); ActiveObject = null; } return; }
+					if (Equals(info.Object, ActiveObject)) return;
+					ShowHint(new ToolTipControllerShowEventArgs(control, info.Object) { ToolTip = info.Text, Title = info.Title, SuperTip = info.SuperTip, ToolTipType = info.ToolTipType, IconType = info.IconType }, c);
 				};
-				c.MouseLeave += (s, e) => { tip.Hide(c); shownObject = null; };
+				c.MouseLeave += (s, e) => { tip.Hide(c); ActiveObject = null; };
 			}
 			Hook(control);
 			foreach (Control child in control.Controls) Hook(child);

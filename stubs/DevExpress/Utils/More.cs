@@ -75,6 +75,7 @@ namespace DevExpress.Utils.Animation
 	public abstract class BaseTransition { public int FrameCount { get; set; } public int FrameInterval { get; set; } }
 	public class FadeTransition : BaseTransition { }
 	public class DissolveTransition : BaseTransition { }
+	public class PushTransition : BaseTransition { }
 }
 
 namespace DevExpress.Utils.Drawing

@@ -170,7 +170,7 @@ namespace DevExpress.XtraBars
 			var img = FindImage(large, large ? (Ribbon?.LargeImages ?? Manager?.LargeImages) : (Ribbon?.Images ?? Manager?.Images));
 			if (img != null) v.Image = img;
 			v.ToolTipText = SuperTip?.ToString() ?? Hint ?? "";
-			var font = AppearanceFont.Used(ItemAppearance.Normal); if (font != null) v.Font = font;
+			var font = ItemAppearance.Normal.UsedFont; if (font != null) v.Font = font;
 			if (v is ToolStripMenuItem mi && ItemShortcut != null && ItemShortcut.IsExist) mi.ShortcutKeyDisplayString = ItemShortcut.ToString();
 		}
 		protected override void Dispose(bool disposing)
@@ -495,12 +495,6 @@ namespace DevExpress.XtraBars
 		public bool BeginGroup { get; set; }
 		public BarItemPaintStyle PaintStyle { get; set; }
 		public string UserCaption { get; set; }
-	}
-
-	/// <summary>The font an appearance asks for (Options.UseFont), or null to keep the control's own.</summary>
-	internal static class AppearanceFont
-	{
-		public static Font Used(AppearanceObject a) => a != null && a.Options.UseFont ? a.Font : null;
 	}
 
 	/// <summary>Builds the ToolStripItems of a link list (shared by bars, sub menus, pop-up menus and ribbon groups).</summary>

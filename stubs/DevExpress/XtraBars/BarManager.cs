@@ -175,7 +175,7 @@ namespace DevExpress.XtraBars
 				strip = IsMainMenu ? new MenuStrip() : IsStatusBar ? new StatusStrip() : new ToolStrip();
 				strip.GripStyle = ToolStripGripStyle.Hidden;
 				strip.Visible = visible;
-				var font = AppearanceFont.Used(BarAppearance.Normal); if (font != null) strip.Font = font;
+				var font = BarAppearance.Normal.UsedFont; if (font != null) strip.Font = font;
 				Fill();
 			}
 			return strip;

@@ -54,7 +54,7 @@ namespace DevExpress.XtraEditors
 		}
 		internal static void ApplyAppearance(Control c, AppearanceObject a)
 		{
-			if (a.Font != null && !Equals(c.Font, a.Font)) c.Font = a.Font;
+			if (a.UsedFont != null && !Equals(c.Font, a.UsedFont)) c.Font = a.UsedFont;
 			if (a.Options.UseForeColor && !a.ForeColor.IsEmpty && c.ForeColor != a.ForeColor) c.ForeColor = a.ForeColor;
 			if (a.Options.UseBackColor && !a.BackColor.IsEmpty && c.BackColor != a.BackColor && (a.BackColor.A == 255 || c is Label || c is Panel)) c.BackColor = a.BackColor;
 		}
@@ -139,6 +139,8 @@ namespace DevExpress.XtraEditors
 		public bool ShowCaption { get; set; }
 		public void BeginInit() { }
 		public void EndInit() { }
+		/// <summary>Under a skin the panel shows the skin's panel colour: a back colour set (property or appearance) counts only without a skin.</summary>
+		public override Color BackColor { get => LookAndFeel.ActiveStyle == LookAndFeelStyle.Skin ? SystemColors.Control : base.BackColor; set => base.BackColor = value; }
 		protected override void OnLayout(LayoutEventArgs e) { base.OnLayout(e); LabelControl.ApplyAppearance(this, Appearance); }
 	}
 
@@ -159,7 +161,7 @@ namespace DevExpress.XtraEditors
 		{
 			base.OnPaint(e);
 			if (!ShowCaption) return;
-			var font = AppearanceCaption.Font ?? Font;
+			var font = AppearanceCaption.UsedFont ?? Font;
 			var color = AppearanceCaption.Options.UseForeColor && !AppearanceCaption.ForeColor.IsEmpty ? AppearanceCaption.ForeColor : ForeColor;
 			TextRenderer.DrawText(e.Graphics, Text, font, new Rectangle(4, 0, Width - 8, CaptionHeight), color, TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis);
 		}
@@ -233,6 +235,7 @@ namespace DevExpress.XtraEditors
 	public class VScrollBar : System.Windows.Forms.VScrollBar
 	{
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+		public float Opacity { get; set; } = 1f;
 	}
 	public enum ScrollUIMode { Default, Classic, Desktop, Touch, Fluent }
 

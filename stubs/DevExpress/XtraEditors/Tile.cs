@@ -55,7 +55,12 @@ namespace DevExpress.XtraEditors
 		public TileItemElementImageOptions ImageOptions { get; } = new TileItemElementImageOptions();
 		public Image Image { get => ImageOptions.Image; set => ImageOptions.Image = value; }
 	}
-	public class TileItemElementCollection : Collection<TileItemElement> { }
+	/// <summary>The elements of a tile; a plain (untyped) collection, so For Each gives Object.</summary>
+	public class TileItemElementCollection : System.Collections.CollectionBase
+	{
+		public TileItemElement this[int index] => (TileItemElement)List[index];
+		public int Add(TileItemElement element) => List.Add(element);
+	}
 
 	public class TileItemEventArgs : EventArgs
 	{
@@ -175,7 +180,7 @@ namespace DevExpress.XtraEditors
 				{
 					if (!item.Visible) continue;
 					var b = new Button { Text = item.Text, Image = item.ImageOptions.Image ?? (item.Elements.Count > 0 ? item.Elements[0].Image : null), TextImageRelation = TextImageRelation.ImageAboveText, Size = new Size(item.ItemSize == TileItemSize.Wide || item.ItemSize == TileItemSize.Large ? ItemSize * 2 : ItemSize, ItemSize), Enabled = item.Enabled, Tag = item };
-					var f = item.AppearanceItem.Normal.Font ?? (item.Elements.Count > 0 ? item.Elements[0].Appearance.Normal.Font : null);
+					var f = item.AppearanceItem.Normal.UsedFont ?? (item.Elements.Count > 0 ? item.Elements[0].Appearance.Normal.UsedFont : null);
 					if (f != null) b.Font = f;
 					b.Click += (s, e) => ((TileItem)((Control)s).Tag).PerformItemClick();
 					b.DoubleClick += (s, e) => RaiseItemDoubleClick(new TileItemEventArgs((TileItem)((Control)s).Tag));

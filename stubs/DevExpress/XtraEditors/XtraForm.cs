@@ -14,6 +14,7 @@ namespace DevExpress.XtraEditors
 	public class FormIconOptions
 	{
 		public Image Image { get; set; }
+		public Image LargeImage { get; set; }
 		public Icon Icon { get; set; }
 		public Utils.Svg.SvgImage SvgImage { get; set; }
 		public bool ShowIcon { get; set; } = true;

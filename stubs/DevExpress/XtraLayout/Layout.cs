@@ -94,7 +94,7 @@ namespace DevExpress.XtraLayout
 		public void EndInit() { }
 		protected void Changed() => Owner?.PerformItemsLayout();
 		internal virtual void Place(Rectangle r, List<(Rectangle, BaseLayoutItem)> captions, bool show) { }
-		internal Font CaptionFont => XtraBars.AppearanceFont.Used(AppearanceItemCaption);
+		internal Font CaptionFont => AppearanceItemCaption.UsedFont;
 	}
 
 	/// <summary>A control and its caption; the layout control sets the control's bounds to the item's rectangle.</summary>
@@ -249,7 +249,7 @@ namespace DevExpress.XtraLayout
 			{
 				var ap = item is LayoutControlGroup g ? g.AppearanceGroup : item.AppearanceItemCaption;
 				var flags = TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis | (ap.TextOptions.HAlignment == HorzAlignment.Center ? TextFormatFlags.HorizontalCenter : ap.TextOptions.HAlignment == HorzAlignment.Far ? TextFormatFlags.Right : TextFormatFlags.Left);
-				TextRenderer.DrawText(e.Graphics, item.Text, XtraBars.AppearanceFont.Used(ap) ?? Font, r, ap.ForeColor.IsEmpty ? ForeColor : ap.ForeColor, flags);
+				TextRenderer.DrawText(e.Graphics, item.Text, ap.UsedFont ?? Font, r, ap.ForeColor.IsEmpty ? ForeColor : ap.ForeColor, flags);
 			}
 		}
 	}

@@ -290,7 +290,7 @@ namespace DevExpress.XtraScheduler
 	}
 
 	/// <summary>Lists the appointments of its storage that fall in the visible days of the active view; raises the events the code handles.</summary>
-	public class SchedulerControl : UserControl, ISupportInitialize
+	public class SchedulerControl : UserControl, ISupportInitialize, DevExpress.Utils.IToolTipObjectSource
 	{
 		readonly ListView list;
 		SchedulerStorageBase storage;
@@ -331,7 +331,16 @@ namespace DevExpress.XtraScheduler
 		public SchedulerAppearance Appearance { get; } = new SchedulerAppearance();
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		public Utils.Menu.IDXMenuManager MenuManager { get; set; }
-		public ToolTipController ToolTipController { get; set; }
+		ToolTipController toolTipController;
+		public ToolTipController ToolTipController { get => toolTipController; set { toolTipController = value; value?.AddClientControl(this); } }
+		/// <summary>The appointment under the point, for the tool tip controller: its view info (subject as text).</summary>
+		ToolTipControlInfo DevExpress.Utils.IToolTipObjectSource.GetObjectInfo(Point point)
+		{
+			var item = list.GetItemAt(point.X, point.Y);
+			if (item == null || OptionsView.ToolTipVisibility == ToolTipVisibility.Never) return null;
+			var a = (Appointment)item.Tag;
+			return new ToolTipControlInfo(viewInfos.TryGetValue(a, out var vi) ? vi : new AppointmentViewInfo(a), a.Subject);
+		}
 		public AppointmentBaseCollection SelectedAppointments
 		{
 			get { var c = new AppointmentBaseCollection(); foreach (ListViewItem i in list.SelectedItems) c.Add((Appointment)i.Tag); return c; }
@@ -379,16 +388,18 @@ namespace DevExpress.XtraScheduler
 
 		void OnStorageChanged(object s, EventArgs e) { RefreshList(); }
 		DateTime shownStart = DateTime.MinValue;
+		readonly Dictionary<Appointment, AppointmentViewInfo> viewInfos = new Dictionary<Appointment, AppointmentViewInfo>();
 		void RefreshList()
 		{
 			list.BeginUpdate();
 			list.Items.Clear();
+			viewInfos.Clear();
 			foreach (var a in VisibleAppointments())
 			{
 				var t = new AppointmentDisplayTextEventArgs(a) { Text = a.Subject };
 				InitAppointmentDisplayText?.Invoke(this, t);
 				var item = new ListViewItem(new[] { a.Start.ToString("g"), a.End.ToString("g"), t.Text, a.Location }) { Tag = a };
-				var vi = new AppointmentViewInfo(a);
+				var vi = viewInfos[a] = new AppointmentViewInfo(a);
 				var label = storage?.Appointments.Labels.GetById(a.LabelKey);
 				if (label != null && label.Color != Color.Empty) vi.Appearance.BackColor = label.Color;
 				AppointmentViewInfoCustomizing?.Invoke(this, new AppointmentViewInfoCustomizingEventArgs(vi));
@@ -531,7 +542,7 @@ namespace DevExpress.XtraScheduler.Drawing
 	}
 	public class AppointmentViewInfo : SelectableIntervalViewInfo
 	{
-		public AppointmentViewInfo(Appointment apt) { Appointment = apt; Interval = new TimeInterval(apt.Start, apt.End); }
+		public AppointmentViewInfo(Appointment apt) { Appointment = apt; Interval = new TimeInterval(apt.Start, apt.End); Description = apt.Description; }
 		public Appointment Appointment { get; }
 		public string Description { get; set; }
 	}

@@ -249,7 +249,7 @@ namespace DevExpress.XtraTab
 				if (args.Handled) return;
 			}
 			base.OnDrawItem(e);
-			if (page != null) TextRenderer.DrawText(e.Graphics, page.Text, (page == SelectedTabPage ? XtraBars.AppearanceFont.Used(AppearancePage.HeaderActive) : null) ?? XtraBars.AppearanceFont.Used(AppearancePage.Header) ?? Font, e.Bounds, ForeColor);
+			if (page != null) TextRenderer.DrawText(e.Graphics, page.Text, (page == SelectedTabPage ? AppearancePage.HeaderActive.UsedFont : null) ?? AppearancePage.Header.UsedFont ?? Font, e.Bounds, ForeColor);
 		}
 	}
 }

@@ -41,7 +41,7 @@ namespace DevExpress.XtraBars.Alerter
 		{
 			var f = new Form { FormBorderStyle = FormBorderStyle.FixedToolWindow, ShowInTaskbar = false, TopMost = true, StartPosition = FormStartPosition.Manual, Text = info.Caption, Size = new Size(320, 110) };
 			var label = new Label { Dock = DockStyle.Fill, Text = info.Text, Padding = new System.Windows.Forms.Padding(8) };
-			var font = AppearanceFont.Used(AppearanceText); if (font != null) label.Font = font;
+			var font = AppearanceText.UsedFont; if (font != null) label.Font = font;
 			f.Controls.Add(label);
 			var area = Screen.PrimaryScreen.WorkingArea;
 			f.Location = new Point(FormLocation == AlertFormLocation.TopLeft || FormLocation == AlertFormLocation.BottomLeft ? area.Left : area.Right - f.Width,

@@ -12,7 +12,6 @@ namespace DevExpress.XtraBars.Navigation
 	public enum ElementStyle { Group, Item }
 	public enum ImageLayoutMode { Default, OriginalSize, Stretch, ZoomInside, Squeeze }
 	public enum TileBarItemSize { Default, Medium, Wide }
-	public enum TransitionAnimation { None, SlideFade, Push, Shape, Fade, Clock, Dissolve, Cover, Comb, SegmentedFade }
 	public enum NavigationPaneState { Default, Collapsed, Expanded }
 
 	/// <summary>An entry of an accordion: a group (with child elements) or an item. Clicking it raises Click.</summary>
@@ -188,7 +187,7 @@ namespace DevExpress.XtraBars.Navigation
 		public bool AllowHtmlDraw { get; set; }
 		public bool AllowGlyphSkinning { get; set; }
 		public DefaultBoolean AllowTransitionAnimation { get; set; }
-		public TransitionAnimation TransitionType { get; set; }
+		public DevExpress.Utils.Animation.Transitions TransitionType { get; set; }
 		public Size RegularSize { get; set; }
 		public LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new LookAndFeel.UserLookAndFeel();
 		public event SelectedPageChangedEventHandler SelectedPageChanged;

@@ -178,7 +178,7 @@ namespace DevExpress.XtraBars.Ribbon
 			{
 				var p = page;
 				var b = new ToolStripButton(page.Text) { Tag = page };
-				var font = AppearanceFont.Used(page.Appearance); if (font != null) b.Font = font;
+				var font = page.Appearance.UsedFont; if (font != null) b.Font = font;
 				b.Click += (s, e) => SelectedPage = p;
 				headerStrip.Items.Add(b);
 			}

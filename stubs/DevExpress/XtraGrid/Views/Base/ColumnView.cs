@@ -305,9 +305,9 @@ namespace DevExpress.XtraGrid.Views.Base
 			app.Assign(c.AppearanceCell);
 			ApplyFormatRules(e.RowIndex, c, app);
 			OnCellStyle(e.RowIndex, c, app);
-			if (app.BackColor != Color.Empty) e.CellStyle.BackColor = app.BackColor;
-			if (app.ForeColor != Color.Empty) e.CellStyle.ForeColor = app.ForeColor;
-			if (app.Font != null) e.CellStyle.Font = app.Font;
+			if (app.Options.UseBackColor) e.CellStyle.BackColor = app.BackColor;
+			if (app.Options.UseForeColor) e.CellStyle.ForeColor = app.ForeColor;
+			if (app.UsedFont != null) e.CellStyle.Font = app.UsedFont;
 		}
 		internal virtual void OnCellStyle(int rowHandle, GridColumn column, AppearanceObject appearance) { }
 
@@ -339,8 +339,7 @@ namespace DevExpress.XtraGrid.Views.Base
 					ruleRows[x.Expression] = rows;
 				}
 				if (!rows.Contains(row)) continue;
-				if (x.Appearance.BackColor != Color.Empty) appearance.BackColor = x.Appearance.BackColor;
-				if (x.Appearance.ForeColor != Color.Empty) appearance.ForeColor = x.Appearance.ForeColor;
+				appearance.Overlay(x.Appearance);
 			}
 		}
 

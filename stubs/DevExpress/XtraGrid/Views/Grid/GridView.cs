@@ -69,9 +69,7 @@ namespace DevExpress.XtraGrid.Views.Grid
 			{
 				var r = new RowStyleEventArgs(rowHandle);
 				RowStyle(this, r);
-				if (r.Appearance.BackColor != Color.Empty) appearance.BackColor = r.Appearance.BackColor;
-				if (r.Appearance.ForeColor != Color.Empty) appearance.ForeColor = r.Appearance.ForeColor;
-				if (r.Appearance.Font != null) appearance.Font = r.Appearance.Font;
+				appearance.Overlay(r.Appearance);
 			}
 			RowCellStyle?.Invoke(this, new RowCellStyleEventArgs(rowHandle, column, appearance, GetRowCellValue(rowHandle, column)));
 		}

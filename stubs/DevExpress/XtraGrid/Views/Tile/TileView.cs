@@ -56,8 +56,7 @@ namespace DevExpress.XtraGrid.Views.Tile
 			if (ItemCustomize == null) return;
 			var item = new TileViewItem(this, rowHandle);
 			ItemCustomize(this, new TileViewItemCustomizeEventArgs(item, rowHandle));
-			if (item.AppearanceItem.Normal.BackColor != Color.Empty) appearance.BackColor = item.AppearanceItem.Normal.BackColor;
-			if (item.AppearanceItem.Normal.ForeColor != Color.Empty) appearance.ForeColor = item.AppearanceItem.Normal.ForeColor;
+			appearance.Overlay(item.AppearanceItem.Normal);
 		}
 	}
 
