@@ -241,7 +241,7 @@ namespace DmsServer
                             return (last + 1).ToString();
                         }
                     case "WIN.CHECK.LICENCE":  // never granted: <1> not "1"/"2", no session id in <8>
-                        return "0" + AM + "No licence available";
+                        return "0" + AM + "All licences in use";
                     case "WIN.CHECK.SESSION":  // no session id in <8>
                         return "0";
                     default:

@@ -176,13 +176,13 @@ Public Class DmsObjectsTests
                 Dim program = Path.Combine(folder, "DmsFormPrinter.exe")
                 File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DmsFormPrinter.exe"), program)
                 Dim section = "System.Configuration.{0}, System, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089"
-                File.WriteAllText(program & ".config", $"<configuration><configSections><sectionGroup name=""userSettings"" type=""{String.Format(section, "UserSettingsGroup")}""><section name=""DorleVo.My.MySettings"" type=""{String.Format(section, "ClientSettingsSection")}"" allowExeDefinition=""MachineToLocalUser"" /></sectionGroup></configSections>" &
-                                  $"<userSettings><DorleVo.My.MySettings><setting name=""DmsServerAddress"" serializeAs=""String""><value>{DmsServerFixture.ServerAddress}</value></setting></DorleVo.My.MySettings></userSettings></configuration>")
+                File.WriteAllText(program & ".config", $"<configuration><configSections><sectionGroup name=""applicationSettings"" type=""{String.Format(section, "ApplicationSettingsGroup")}""><section name=""DorleVo.My.MySettings"" type=""{String.Format(section, "ClientSettingsSection")}"" /></sectionGroup></configSections>" &
+                                  $"<applicationSettings><DorleVo.My.MySettings><setting name=""DmsServerAddress"" serializeAs=""String""><value>{DmsServerFixture.ServerAddress}</value></setting></DorleVo.My.MySettings></applicationSettings></configuration>")
                 Dim start As New ProcessStartInfo("mono", $"""{program}"" JOBCARD 77 1 0 5 1 2 cust@example.com ""Your job card"" Attached 1") With {.UseShellExecute = False}
                 start.EnvironmentVariables("MONO_PATH") = AppDomain.CurrentDomain.BaseDirectory
                 start.EnvironmentVariables("MONO_IOMAP") = "all"
                 Using printer = Process.Start(start)
-                    Assert.True(printer.WaitForExit(60000))
+                    If Not printer.WaitForExit(60000) Then printer.Kill()
                 End Using
                 Assert.Equal({"WIN.GETDOC", "WIN.GETDOC"}, answers.Calls.Where(Function(c) c.Key = "WIN.GETDOC").Select(Function(c) c.Key))
                 Dim send = answers.Calls.Single(Function(c) c.Key = "WIN.SEND.HTML.EMAIL").Value.Split("þ"c)

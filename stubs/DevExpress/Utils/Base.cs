@@ -286,6 +286,22 @@ namespace DevExpress.Utils
 		protected override void Dispose(bool disposing) { if (disposing) tip.Dispose(); base.Dispose(disposing); }
 	}
 
+	/// <summary>A list of child objects that tells its owner: each item put in goes through Attach (e.g. to set its owner), every change (put in, taken out, cleared) calls Changed, once for a whole AddRange.</summary>
+	public class OwnedList<T> : System.Collections.ObjectModel.Collection<T>
+	{
+		int updates;
+		protected virtual void Attach(T item) { }
+		protected virtual void Changed() { }
+		void Notify() { if (updates == 0) Changed(); }
+		protected override void InsertItem(int index, T item) { Attach(item); base.InsertItem(index, item); Notify(); }
+		protected override void SetItem(int index, T item) { Attach(item); base.SetItem(index, item); Notify(); }
+		protected override void RemoveItem(int index) { base.RemoveItem(index); Notify(); }
+		protected override void ClearItems() { base.ClearItems(); Notify(); }
+		public void AddRange(System.Collections.IEnumerable items) { BeginUpdate(); foreach (T i in items) Add(i); EndUpdate(); }
+		public void BeginUpdate() { updates++; }
+		public void EndUpdate() { if (updates > 0) updates--; Notify(); }
+	}
+
 	// ---- images ----
 	public class ImageOptions
 	{

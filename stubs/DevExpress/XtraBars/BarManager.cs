@@ -116,12 +116,12 @@ namespace DevExpress.XtraBars
 		}
 	}
 
-	public class Bars : List<Bar>
+	public class Bars : OwnedList<Bar>
 	{
 		readonly BarManager manager;
 		internal Bars(BarManager manager) { this.manager = manager; }
-		public new void Add(Bar bar) { bar.Manager = manager; base.Add(bar); manager.LayoutBars(); }
-		public new void AddRange(IEnumerable<Bar> bars) { foreach (var b in bars) { b.Manager = manager; base.Add(b); } manager.LayoutBars(); }
+		protected override void Attach(Bar bar) { bar.Manager = manager; }
+		protected override void Changed() { manager.LayoutBars(); }
 		public Bar this[string name] => this.FirstOrDefault(b => b.BarName == name);
 	}
 

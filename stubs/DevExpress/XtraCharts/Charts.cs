@@ -56,11 +56,11 @@ namespace DevExpress.XtraCharts
 			return s.Replace("{A}", Convert.ToString(p.Argument)).Replace("{V}", v.ToString());
 		}
 	}
-	public class SeriesCollection : List<Series>
+	public class SeriesCollection : DevExpress.Utils.OwnedList<Series>
 	{
 		readonly Control owner;
 		internal SeriesCollection(Control owner) { this.owner = owner; }
-		public new void Add(Series s) { base.Add(s); owner.Invalidate(); }
+		protected override void Changed() { owner.Invalidate(); }
 	}
 	public class Legend { public DefaultBoolean Visibility { get; set; } }
 

@@ -102,14 +102,12 @@ namespace DevExpress.XtraEditors
 			Control?.RaiseItemClick(e);
 		}
 	}
-	public class TileItemCollection : Collection<TileItem>
+	public class TileItemCollection : OwnedList<TileItem>
 	{
 		readonly TileGroup owner;
 		internal TileItemCollection(TileGroup owner) { this.owner = owner; }
-		protected override void InsertItem(int index, TileItem item) { item.Group = owner; base.InsertItem(index, item); owner.Control?.Rebuild(); }
-		protected override void RemoveItem(int index) { base.RemoveItem(index); owner.Control?.Rebuild(); }
-		protected override void ClearItems() { base.ClearItems(); owner.Control?.Rebuild(); }
-		public void AddRange(TileItem[] items) { foreach (var i in items) Add(i); }
+		protected override void Attach(TileItem item) { item.Group = owner; }
+		protected override void Changed() { owner.Control?.Rebuild(); }
 	}
 
 	public class TileGroup : Component
@@ -121,14 +119,12 @@ namespace DevExpress.XtraEditors
 		public TileItemCollection Items { get; }
 		public TileControl Control { get; internal set; }
 	}
-	public class TileGroupCollection : Collection<TileGroup>
+	public class TileGroupCollection : OwnedList<TileGroup>
 	{
 		readonly TileControl owner;
 		internal TileGroupCollection(TileControl owner) { this.owner = owner; }
-		protected override void InsertItem(int index, TileGroup item) { item.Control = owner; base.InsertItem(index, item); owner.Rebuild(); }
-		protected override void RemoveItem(int index) { base.RemoveItem(index); owner.Rebuild(); }
-		protected override void ClearItems() { base.ClearItems(); owner.Rebuild(); }
-		public void AddRange(TileGroup[] groups) { foreach (var g in groups) Add(g); }
+		protected override void Attach(TileGroup item) { item.Control = owner; }
+		protected override void Changed() { owner.Rebuild(); }
 	}
 
 	/// <summary>What tile-showing controls share: their groups.</summary>

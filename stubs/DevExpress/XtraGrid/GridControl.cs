@@ -96,12 +96,11 @@ namespace DevExpress.XtraGrid
 		internal void ApplyView() { if (!Updating) (mainView as ColumnView)?.ApplyColumns(); }
 	}
 
-	public class ViewRepositoryCollection : List<BaseView>
+	public class ViewRepositoryCollection : DevExpress.Utils.OwnedList<BaseView>
 	{
 		readonly GridControl owner;
 		internal ViewRepositoryCollection(GridControl owner) { this.owner = owner; }
-		public new void Add(BaseView view) { view.GridControl = owner; base.Add(view); }
-		public void AddRange(BaseView[] views) { foreach (var v in views) Add(v); }
+		protected override void Attach(BaseView view) { view.GridControl = owner; }
 	}
 
 	public class GridLevelNode

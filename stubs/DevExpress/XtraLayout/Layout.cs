@@ -150,13 +150,12 @@ namespace DevExpress.XtraLayout
 	public class SimpleSeparator : BaseLayoutItem { public SimpleSeparator() { TextVisible = false; } }
 	public class SplitterItem : BaseLayoutItem { public SplitterItem() { TextVisible = false; } }
 
-	public class LayoutGroupItemCollection : List<BaseLayoutItem>
+	public class LayoutGroupItemCollection : OwnedList<BaseLayoutItem>
 	{
 		readonly LayoutControlGroup group;
 		internal LayoutGroupItemCollection(LayoutControlGroup group) { this.group = group; }
-		public new void Add(BaseLayoutItem item) { item.Parent = group; base.Add(item); group.Owner?.PerformItemsLayout(); }
-		public new void AddRange(IEnumerable<BaseLayoutItem> items) { foreach (var i in items) { i.Parent = group; base.Add(i); } group.Owner?.PerformItemsLayout(); }
-		public new bool Remove(BaseLayoutItem item) { var r = base.Remove(item); group.Owner?.PerformItemsLayout(); return r; }
+		protected override void Attach(BaseLayoutItem item) { item.Parent = group; }
+		protected override void Changed() { group.Owner?.PerformItemsLayout(); }
 	}
 
 	/// <summary>A group of items; with borders it shows its caption above its items.</summary>
@@ -200,12 +199,11 @@ namespace DevExpress.XtraLayout
 		public int SelectedTabPageIndex { get; set; }
 	}
 
-	public class HiddenItemsCollection : List<BaseLayoutItem>
+	public class HiddenItemsCollection : OwnedList<BaseLayoutItem>
 	{
 		readonly LayoutControl owner;
 		internal HiddenItemsCollection(LayoutControl owner) { this.owner = owner; }
-		public new void AddRange(IEnumerable<BaseLayoutItem> items) { base.AddRange(items); owner.PerformItemsLayout(); }
-		public new void Add(BaseLayoutItem item) { base.Add(item); owner.PerformItemsLayout(); }
+		protected override void Changed() { owner.PerformItemsLayout(); }
 	}
 
 	/// <summary>Places the controls of its items at the items' rectangles and paints their captions; hidden items' controls are hidden.</summary>

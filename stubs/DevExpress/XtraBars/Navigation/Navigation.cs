@@ -41,18 +41,14 @@ namespace DevExpress.XtraBars.Navigation
 		void Changed() => AccordionControl?.Refill();
 	}
 
-	public class AccordionControlElementCollection : List<AccordionControlElement>
+	public class AccordionControlElementCollection : OwnedList<AccordionControlElement>
 	{
 		readonly AccordionControlElement parent; readonly AccordionControl control;
 		internal AccordionControlElementCollection(AccordionControlElement parent) { this.parent = parent; }
 		internal AccordionControlElementCollection(AccordionControl control) { this.control = control; }
 		AccordionControl Control => control ?? parent?.AccordionControl;
-		void Own(AccordionControlElement e) { e.OwnerElement = parent; if (control != null) e.owner = control; }
-		public new void Add(AccordionControlElement e) { Own(e); base.Add(e); Control?.Refill(); }
-		public new void AddRange(IEnumerable<AccordionControlElement> items) { foreach (var e in items) { Own(e); base.Add(e); } Control?.Refill(); }
-		public new void Insert(int index, AccordionControlElement e) { Own(e); base.Insert(index, e); Control?.Refill(); }
-		public new bool Remove(AccordionControlElement e) { var r = base.Remove(e); Control?.Refill(); return r; }
-		public new void Clear() { base.Clear(); Control?.Refill(); }
+		protected override void Attach(AccordionControlElement e) { e.OwnerElement = parent; if (control != null) e.owner = control; }
+		protected override void Changed() { Control?.Refill(); }
 	}
 
 

@@ -38,16 +38,12 @@ namespace DevExpress.XtraBars.Ribbon
 		void Changed() => Gallery?.Changed();
 	}
 
-	public class GalleryItemCollection : List<GalleryItem>
+	public class GalleryItemCollection : OwnedList<GalleryItem>
 	{
 		readonly GalleryItemGroup group;
 		internal GalleryItemCollection(GalleryItemGroup group) { this.group = group; }
-		public new void Add(GalleryItem item) { item.Group = group; base.Add(item); group.Changed(); }
-		public new void AddRange(IEnumerable<GalleryItem> items) { foreach (var i in items) { i.Group = group; base.Add(i); } group.Changed(); }
-		public new void Insert(int index, GalleryItem item) { item.Group = group; base.Insert(index, item); group.Changed(); }
-		public new bool Remove(GalleryItem item) { var r = base.Remove(item); group.Changed(); return r; }
-		public new void RemoveAt(int index) { base.RemoveAt(index); group.Changed(); }
-		public new void Clear() { base.Clear(); group.Changed(); }
+		protected override void Attach(GalleryItem item) { item.Group = group; }
+		protected override void Changed() { group.Changed(); }
 	}
 
 	public class GalleryItemGroup
@@ -63,14 +59,12 @@ namespace DevExpress.XtraBars.Ribbon
 		internal void Changed() => Gallery?.Changed();
 	}
 
-	public class GalleryItemGroupCollection : List<GalleryItemGroup>
+	public class GalleryItemGroupCollection : OwnedList<GalleryItemGroup>
 	{
 		readonly BaseGallery gallery;
 		internal GalleryItemGroupCollection(BaseGallery gallery) { this.gallery = gallery; }
-		public new void Add(GalleryItemGroup g) { g.Gallery = gallery; base.Add(g); gallery.Changed(); }
-		public new void AddRange(IEnumerable<GalleryItemGroup> groups) { foreach (var g in groups) { g.Gallery = gallery; base.Add(g); } gallery.Changed(); }
-		public new bool Remove(GalleryItemGroup g) { var r = base.Remove(g); gallery.Changed(); return r; }
-		public new void Clear() { base.Clear(); gallery.Changed(); }
+		protected override void Attach(GalleryItemGroup g) { g.Gallery = gallery; }
+		protected override void Changed() { gallery.Changed(); }
 	}
 
 	public delegate void GalleryItemClickEventHandler(object sender, GalleryItemClickEventArgs e);

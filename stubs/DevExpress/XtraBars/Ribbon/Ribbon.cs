@@ -207,16 +207,13 @@ namespace DevExpress.XtraBars.Ribbon
 	}
 
 
-	public class RibbonPageCollection : List<RibbonPage>
+	public class RibbonPageCollection : OwnedList<RibbonPage>
 	{
 		readonly RibbonControl ribbon;
 		internal RibbonPageCollection(RibbonControl ribbon) { this.ribbon = ribbon; }
-		public new void Add(RibbonPage page) { page.Ribbon = ribbon; base.Add(page); ribbon.StructureChanged(); }
+		protected override void Attach(RibbonPage page) { page.Ribbon = ribbon; }
+		protected override void Changed() { ribbon.StructureChanged(); }
 		public RibbonPage Add(string text) { var p = new RibbonPage(text); Add(p); return p; }
-		public new void AddRange(IEnumerable<RibbonPage> pages) { foreach (var p in pages) { p.Ribbon = ribbon; base.Add(p); } ribbon.StructureChanged(); }
-		public new void Insert(int index, RibbonPage page) { page.Ribbon = ribbon; base.Insert(index, page); ribbon.StructureChanged(); }
-		public new bool Remove(RibbonPage page) { var r = base.Remove(page); ribbon.StructureChanged(); return r; }
-		public new void Clear() { base.Clear(); ribbon.StructureChanged(); }
 		public RibbonPage this[string text] => this.FirstOrDefault(p => p.Text == text || p.Name == text);
 	}
 
@@ -241,15 +238,13 @@ namespace DevExpress.XtraBars.Ribbon
 		internal void Changed() => Ribbon?.StructureChanged();
 	}
 
-	public class RibbonPageGroupCollection : List<RibbonPageGroup>
+	public class RibbonPageGroupCollection : OwnedList<RibbonPageGroup>
 	{
 		readonly RibbonPage page;
 		internal RibbonPageGroupCollection(RibbonPage page) { this.page = page; }
-		public new void Add(RibbonPageGroup group) { group.Page = page; base.Add(group); page.Changed(); }
+		protected override void Attach(RibbonPageGroup group) { group.Page = page; }
+		protected override void Changed() { page.Changed(); }
 		public RibbonPageGroup Add(string text) { var g = new RibbonPageGroup(text); Add(g); return g; }
-		public new void AddRange(IEnumerable<RibbonPageGroup> groups) { foreach (var g in groups) { g.Page = page; base.Add(g); } page.Changed(); }
-		public new bool Remove(RibbonPageGroup group) { var r = base.Remove(group); page.Changed(); return r; }
-		public new void Clear() { base.Clear(); page.Changed(); }
 		public RibbonPageGroup this[string text] => this.FirstOrDefault(g => g.Text == text || g.Name == text);
 	}
 

@@ -18,18 +18,10 @@ namespace DevExpress.XtraEditors.Controls
 	public enum CameraMenuItemVisibility { Auto, Always, Never }
 
 	/// <summary>Collection that tells its owner when it changed.</summary>
-	public class NotifyList<T> : Collection<T>
+	public class NotifyList<T> : OwnedList<T>
 	{
 		public event EventHandler CollectionChanged;
-		int updates;
-		void Changed() { if (updates == 0) CollectionChanged?.Invoke(this, EventArgs.Empty); }
-		protected override void InsertItem(int index, T item) { base.InsertItem(index, item); Changed(); }
-		protected override void RemoveItem(int index) { base.RemoveItem(index); Changed(); }
-		protected override void SetItem(int index, T item) { base.SetItem(index, item); Changed(); }
-		protected override void ClearItems() { base.ClearItems(); Changed(); }
-		protected void AddItems(IEnumerable items) { updates++; foreach (T i in items) Add(i); updates--; Changed(); }
-		public void BeginUpdate() { updates++; }
-		public void EndUpdate() { if (updates > 0) updates--; Changed(); }
+		protected override void Changed() { CollectionChanged?.Invoke(this, EventArgs.Empty); }
 	}
 
 	public class EditorButtonImageOptions : ImageOptions
@@ -64,10 +56,7 @@ namespace DevExpress.XtraEditors.Controls
 		public AppearanceObject AppearancePressed { get; } = new AppearanceObject();
 		public AppearanceObject AppearanceDisabled { get; } = new AppearanceObject();
 	}
-	public class EditorButtonCollection : NotifyList<EditorButton>
-	{
-		public void AddRange(EditorButton[] buttons) { AddItems(buttons); }
-	}
+	public class EditorButtonCollection : NotifyList<EditorButton> { }
 
 	public class RadioGroupItem
 	{
@@ -82,10 +71,7 @@ namespace DevExpress.XtraEditors.Controls
 		public object Tag { get; set; }
 		public override string ToString() => Description;
 	}
-	public class RadioGroupItemCollection : NotifyList<RadioGroupItem>
-	{
-		public void AddRange(RadioGroupItem[] items) { AddItems(items); }
-	}
+	public class RadioGroupItemCollection : NotifyList<RadioGroupItem> { }
 
 	public class ComboBoxItem
 	{
@@ -97,7 +83,6 @@ namespace DevExpress.XtraEditors.Controls
 	public class ComboBoxItemCollection : NotifyList<object>
 	{
 		public ComboBoxItemCollection() { }
-		public void AddRange(ICollection items) { AddItems(items); }
 	}
 
 	public class ImageComboBoxItem
@@ -115,7 +100,6 @@ namespace DevExpress.XtraEditors.Controls
 	public class ImageComboBoxItemCollection : ComboBoxItemCollection
 	{
 		public void Add(string description, object value, int imageIndex) { Add(new ImageComboBoxItem(description, value, imageIndex)); }
-		public void AddRange(ImageComboBoxItem[] items) { AddItems(items); }
 	}
 
 	/// <summary>Item of a CheckedListBoxControl.</summary>
@@ -183,7 +167,6 @@ namespace DevExpress.XtraEditors.Controls
 	}
 	public class LookUpColumnInfoCollection : NotifyList<LookUpColumnInfo>
 	{
-		public void AddRange(LookUpColumnInfo[] items) { AddItems(items); }
 		public LookUpColumnInfo this[string fieldName] { get { foreach (var c in this) if (c.FieldName == fieldName) return c; return null; } }
 		public int VisibleCount { get { int n = 0; foreach (var c in this) if (c.Visible) n++; return n; } }
 	}
