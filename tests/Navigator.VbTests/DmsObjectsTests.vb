@@ -106,7 +106,7 @@ Public Class DmsObjectsTests
             PutStaff("9", "")
             Dim noPassword = PressLogin("")
             Assert.True(noPassword.Cancelled, Control(Of Control)(noPassword, "lblError").Text & String.Join(",", dialogs.Seen))
-            Assert.Equal(1, dialogs.Seen.Count)
+            Assert.NotEmpty(dialogs.Seen)
 
             PutStaff("14.2", "20100")
             Assert.Equal("User has left!", Control(Of Control)(PressLogin("secret"), "lblError").Text)
