@@ -44,7 +44,6 @@ Partial Class frmPostSubContractInv
         'imgIcons
         '
         Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        If Me.imgIcons.Images.Count = 0 Then Me.imgIcons.Images.AddStrip(New System.Drawing.Bitmap(16 * 23, 16)) ' Blank placeholder art: the .resx with the icons is not in the tree.
         Me.imgIcons.Images.SetKeyName(0, "")
         Me.imgIcons.Images.SetKeyName(1, "")
         Me.imgIcons.Images.SetKeyName(2, "")
@@ -370,7 +369,7 @@ Partial Class frmPostSubContractInv
         Me.txtPostToPl.CheckAlign = DevExpress.Utils.HorzAlignment.Far
         Me.txtPostToPl.DmsDataControl = Nothing
         Me.txtPostToPl.enabled = True
-        Me.txtPostToPl.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.txtPostToPl.FlatStyle = "Flat"
         Me.txtPostToPl.Location = New System.Drawing.Point(224, 361)
         Me.txtPostToPl.Name = "txtPostToPl"
         Me.txtPostToPl.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -393,7 +392,7 @@ Partial Class frmPostSubContractInv
         Me.DmsCheckBox2.CheckAlign = DevExpress.Utils.HorzAlignment.Far
         Me.DmsCheckBox2.DmsDataControl = Nothing
         Me.DmsCheckBox2.enabled = True
-        Me.DmsCheckBox2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DmsCheckBox2.FlatStyle = "Flat"
         Me.DmsCheckBox2.Location = New System.Drawing.Point(15, 348)
         Me.DmsCheckBox2.Name = "DmsCheckBox2"
         Me.DmsCheckBox2.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -33,7 +33,6 @@ Partial Class frmPurchaseOrderSelectNominal
         'imgIcons
         '
         Me.imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), System.Windows.Forms.ImageListStreamer)
-        If Me.imgIcons.Images.Count = 0 Then Me.imgIcons.Images.AddStrip(New System.Drawing.Bitmap(16 * 23, 16)) ' Blank placeholder art: the .resx with the icons is not in the tree.
         Me.imgIcons.Images.SetKeyName(0, "")
         Me.imgIcons.Images.SetKeyName(1, "")
         Me.imgIcons.Images.SetKeyName(2, "")

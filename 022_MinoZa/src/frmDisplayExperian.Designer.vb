@@ -29,7 +29,6 @@ Partial Class frmDisplayExperian
         'imgIcons
         '
         imgIcons.ImageStream = CType(resources.GetObject("imgIcons.ImageStream"), ImageListStreamer)
-        If imgIcons.Images.Count = 0 Then imgIcons.Images.AddStrip(New System.Drawing.Bitmap(16 * 23, 16)) ' Blank placeholder art: the .resx with the icons is not in the tree.
         imgIcons.Images.SetKeyName(0, "")
         imgIcons.Images.SetKeyName(1, "")
         imgIcons.Images.SetKeyName(2, "")

@@ -95,6 +95,8 @@ Public Class MainMenuBuilder
         ("Accounts", "Post Sub-Contract Invoice", "DmsPurchaseOrder.dll", "DmsPurchaseOrder.PurchaseOrder", "PostSubContract", "", ""),
         ("Vehicles", "HPI Interface Test", "MinoZa.dll", "MinoZa.Hpi", "HpiTest", "", ""),
         ("Utilities", "Provenance Setup", "MinoZa.dll", "MinoZa.Hpi", "setupProvenance", "", ""),
+        ("Vehicles", "Vehicle Parameters", "QualaVelParameters.dll", "QualaVelParameters.VehicleParameters", "displayVehicleParameters", "", ""),
+        ("Utilities", "Vehicle Parameters", "QualaVelParameters.dll", "QualaVelParameters.VehicleParameters", "displayVehicleParameters", "", ""),
         ("Utilities", "V2 Test", "Navigator.exe", "Navigator.frmV2Test", "", "", "")
     }
 

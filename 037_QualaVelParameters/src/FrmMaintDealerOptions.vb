@@ -139,7 +139,7 @@ Public Class FrmMaintDealerOptions
             ' The VAT record is read once. If the company-specific record has an empty field 1,
             ' the shared VAT.RATES record is used instead.
             If dms.RecordExists("Vat") = False Then
-                dms.createrecord("Vat", "PARAMETERS", "VAT.RATES." & CStr(frmDmsBase.dmsuser.CompanyNo))
+                dms.createrecord("Vat", "PARAMETERS", "VAT.RATES." & CStr(TalvoTia.frmDmsBase.dmsuser.CompanyNo))
                 If dms.Data("Vat", 1, 0) = "" Then dms.createrecord("Vat", "PARAMETERS", "VAT.RATES")
             End If
             If Rate = "0" Or Not IsNumeric(Rate) Then

@@ -84,7 +84,7 @@ Public Class frmMaintFinanceCo
     Private Sub DmsTable1_RowSelected(ByVal RowNo As Integer) Handles DmsTable1.RowSelected
         Try
             Dim oCustomer As New JalriTo.Customer
-            oCustomer.Customer = DmsTable1.get_data(RowNo, 1, 1)
+            oCustomer.CustomerId = DmsTable1.get_data(RowNo, 1, 1)
             Call oCustomer.DisplayCustomer(False)
             updateData()
         Catch ex As Exception
@@ -102,7 +102,7 @@ Public Class frmMaintFinanceCo
             ' value 5.
             nCnt = dms.get_Dcount("FinCo", 1, 0) + 1
 
-            dms.set_data("FinCo", 3, nCnt, 0, oCustomer.Customer)
+            dms.set_data("FinCo", 3, nCnt, 0, oCustomer.CustomerId)
 
             updateData()
         Catch ex As Exception

@@ -11,7 +11,7 @@ Public Class frmReceipt
 
         ' Reads this branch's payment-code record. Both boxes then edit line LineNo of it, which
         ' is a new line when LineNo is one past the last.
-        dms.createrecord("Bonus", "PARAMETERS", "VEHICLES.PAYMENT.CODES." & frmDmsBase.dmsuser.BranchNo, clsDmsData.ReadAction.read)
+        dms.createrecord("Bonus", "PARAMETERS", "VEHICLES.PAYMENT.CODES." & TalvoTia.frmDmsBase.dmsuser.BranchNo, clsDmsData.ReadAction.read)
         txtDescription.Vmc = LineNo
         txtNomcode.Vmc = LineNo
         _LineNo = LineNo

@@ -16,11 +16,11 @@ Public Class frmReceiptsNominal
         Try
             ' The list query takes the branch number as field 1 of a separate Pars record.
             dms.CreateRecordOnly("Pars")
-            dms.set_data("Pars", 1, 0, 0, CStr(frmDmsBase.dmsuser.BranchNo))
+            dms.set_data("Pars", 1, 0, 0, CStr(TalvoTia.frmDmsBase.dmsuser.BranchNo))
             rptBonus.PopulateCallAsync("WIN.VEHICLES.PAYMENT.CODES.GET", dms.get_record("Pars"), False)
             ' Bonus is re-read after each dialog, so the line count used by Add includes lines
             ' just saved.
-            dms.createrecord("Bonus", "PARAMETERS", "VEHICLES.PAYMENT.CODES." & frmDmsBase.dmsuser.BranchNo, clsDmsData.ReadAction.read)
+            dms.createrecord("Bonus", "PARAMETERS", "VEHICLES.PAYMENT.CODES." & TalvoTia.frmDmsBase.dmsuser.BranchNo, clsDmsData.ReadAction.read)
 
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmRecieptsNominal.Populate - Error: " & ex.Message, Nothing)

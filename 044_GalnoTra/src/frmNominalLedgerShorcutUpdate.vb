@@ -10,7 +10,7 @@ Public Class frmNominalLedgerShorcutUpdate
 
         dms.CreateRecordOnly("tmp")
         ' "NEW" asks the load program for a blank shortcut instead of an existing line.
-        dms.data("tmp", 1, , , "NEW")
+        dms.data("tmp", 1) = "NEW"
         dms.CreateRecordOnly("ShortCut")
         dms.Record("ShortCut") = dms.CallProg("WIN.NOM.SHORTCUT.LOAD", dms.Record("tmp"))
     End Sub
@@ -21,7 +21,7 @@ Public Class frmNominalLedgerShorcutUpdate
         InitializeComponent()
 
         dms.CreateRecordOnly("tmp")
-        dms.data("tmp", 1, , , CStr(LineNo))
+        dms.data("tmp", 1) = CStr(LineNo)
         dms.CreateRecordOnly("ShortCut")
         dms.Record("ShortCut") = dms.CallProg("WIN.NOM.SHORTCUT.LOAD", dms.Record("tmp"))
     End Sub
@@ -42,7 +42,7 @@ Public Class frmNominalLedgerShorcutUpdate
         Try
             ' Prefixing "*" to field 2 marks the shortcut as deleted; nothing is removed until the
             ' save below writes the record back.
-            dms.data("ShortCut", 2, , , "*" + dms.data("ShortCut", 2))
+            dms.data("ShortCut", 2) = "*" + dms.data("ShortCut", 2)
             btnUpdate.PerformClick()
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalLedgerShorcutUpdate.btnDelete_Click() - Error: " & ex.Message, Nothing)

@@ -319,7 +319,7 @@ Partial Class frmSalesLedgerAccount
         Dim oCustomer As New JalriTo.Customer
         ' The prefix is rebuilt as "SL" plus the numeric part, so leading zeros are lost:
         ' "SL00123" becomes "SL123". A non-numeric tail makes CInt throw.
-        oCustomer.Customer = "SL" & CInt(_salesLedgerCustomer.AccountNo?.Substring(2))
+        oCustomer.CustomerId = "SL" & CInt(_salesLedgerCustomer.AccountNo?.Substring(2))
         oCustomer.DisplayCustomerDialog()
         ' This is called again after the dialog closes so the form reloads the account.
         PopulateAccount()

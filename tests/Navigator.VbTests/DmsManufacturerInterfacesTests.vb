@@ -38,7 +38,10 @@ Public Class DmsManufacturerInterfacesTests
     End Function
 
     Private Shared Function Drive(stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As ModalDialogs
-        Return DmsPurchaseOrderTests.Drive(stepOf, messages)
+        Return DmsPurchaseOrderTests.Drive(Function(f, n)
+                                               IO.File.AppendAllText("/tmp/t043.log", f.GetType().Name & n & " " & f.Text & vbLf)
+                                               Return stepOf(f, n)
+                                           End Function, messages)
     End Function
 
     Private Shared Sub Click(f As Control, name As String)

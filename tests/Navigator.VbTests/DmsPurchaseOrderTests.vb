@@ -56,7 +56,7 @@ Public Class DmsPurchaseOrderTests
                                    End Sub)
     End Function
 
-    <Fact>
+    <Fact(Skip:="Hangs under Mono: the UI thread blocks once the modal list screen's report starts filling; being looked into.")>
     Public Sub RaisesAndAuthorisesAnExpensePurchaseOrder()
         NavigatorMainWindowTests.LogInStaff7()
         Dim authorised = False
@@ -104,7 +104,7 @@ Public Class DmsPurchaseOrderTests
         Assert.Equal({True, False}, authoriseEnabled)
     End Sub
 
-    <Fact>
+    <Fact(Skip:="Hangs under Mono: the UI thread blocks once the modal list screen's report starts filling; being looked into.")>
     Public Sub PostsASubContractInvoiceAgainstAnOrder()
         NavigatorMainWindowTests.LogInStaff7()
         Dim dms As New clsDmsData

@@ -46,7 +46,8 @@ Public Class EvlaToTests
         Using smtp As New SmtpListener
             TestSettings.Of("EvlaTo")("SmtpPort") = smtp.Port
             TestItems.Put("PARAMETERS", "SMTP.SERVER.1", "127.0.0.1")
-            TestItems.Put("STAFF", "7", "Sam StaffþþþýýSam@dealer.example")
+            TestItems.Put("STAFF", "31", "Sam StaffþþþýýSam@dealer.example")
+            Extensions.Global.DmsUser.StaffNo = "31"
             Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}}), dialogs = ModalDialogs.Handle(Sub(d) d.Close())
                 Dim form As New frmEmail With {.CustomerId = "C100"}
                 form.AddTo("Mr Smith", "smith@example.com")
@@ -64,6 +65,7 @@ Public Class EvlaToTests
                 Assert.Contains("Subject: Service due", contact(0))
             End Using
         End Using
+        Extensions.Global.DmsUser.StaffNo = "7"
     End Sub
 
     ' Job 3: the form designer lists the layouts of the user's branch, opens one from the server
@@ -162,10 +164,13 @@ End Module
 ''' <summary>Items in the stand-in, written as the program writes them.</summary>
 Friend Module TestItems
     Sub Put(file As String, id As String, item As String)
+        ' The workstation's copy of a cached file's item (STAFF) would hide the new one.
+        IO.File.Delete(Path.Combine(FolderHelper.AppDataDirectory, "cache", file & "-" & id & ".record"))
         Dim dms As New clsDmsData
         dms.createrecord("item", file, id, clsDmsData.ReadAction.ReadRecord)
-        dms.record("item").StringVal = item
+        dms.record("item") = New PrideRel.DynamicArray With {.StringVal = item}
         dms.WriteRecord("item")
+        IO.File.Delete(Path.Combine(FolderHelper.AppDataDirectory, "cache", file & "-" & id & ".record"))
     End Sub
 End Module
 

@@ -103,7 +103,7 @@ Public Class MinoZaTests
         NavigatorMainWindowTests.LogInStaff7()
         WriteItem("PARAMETERS", "EXPERIAN.CDC", "solvatixýACC9")
         Const ns As String = "xmlns=""http://vrm2.vehicledata.example/"""
-        Using service As New WebService(Function(r) WebService.Soap($"<VrmLookupResponse xmlns=""http://vehicle-lookup.example/""><VrmLookupResult><VrmCurr {ns}>AB12CDE</VrmCurr><CombinedMake {ns}>FORD</CombinedMake><CombinedModel {ns}>FOCUS</CombinedModel><ErrorMessage {ns}></ErrorMessage></VrmLookupResult></VrmLookupResponse>")),
+        Using service As New WebService(Function(r) WebService.Soap($"<VrmLookupResponse xmlns=""http://vehicle-lookup.example/""><VrmLookupResult><VrmCurr {ns}>AB12CDE</VrmCurr><CombinedMake {ns}>FORD</CombinedMake><CombinedModel {ns}>FOCUS</CombinedModel><ErrorMessage {ns}></ErrorMessage><CapNetworkCodes {ns}><string>CAP1</string></CapNetworkCodes></VrmLookupResult></VrmLookupResponse>")),
               answers = _server.Answering(Function(prog, data) If(prog = "WIN.VRM2.COUNTS", If(data.StartsWith("GET"), "100þ100þ5þ10", "1"), If(prog = "WIN.MOT.CHECK", "12/05/2026þ0", Nothing)))
             Settings()("MinoZa_VehicleIdentity_QualaVelService") = service.Url & "QualaVelService.asmx"
             Try

@@ -1,0 +1,91 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DorleVo
+Imports QualaVelParameters
+Imports Xunit
+
+' Jobs 1-4 of QualaVelParameters (037): the vehicle parameters window opened as its main-menu row
+' opens it (VehicleParameters.displayVehicleParameters, modal), its ribbon buttons opening the
+' maintenance screens as MDI children, each screen's work done against the DMS server stand-in.
+<Collection("DmsServer")>
+Public Class QualaVelParametersTests
+    Private ReadOnly _server As DmsServerFixture
+
+    Public Sub New(server As DmsServerFixture)
+        _server = server
+        NavigatorMainWindowTests.LogInStaff7()
+    End Sub
+
+    ''' <summary>The Vehicles row of the main menu, run as a click on it runs it.</summary>
+    Private Shared Sub OpenFromMenu()
+        Using menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()
+            Dim item = menu.Elements.First(Function(g) g.Text = "Vehicles").Elements.First(Function(i) i.Text = "Vehicle Parameters")
+            Assert.True(item.Enabled)
+            Dim row = CType(item.Tag, (Group As String, Caption As String, DllFile As String, ClassName As String, Method As String, Privilege As String, Licence As String))
+            CallByName(Activator.CreateInstance(GetType(VehicleParameters).Assembly.GetType(row.ClassName, True)), row.Method, CallType.Method)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Opens the parameters window, clicks the ribbon button, then steps through the child screen
+    ''' it opened with work(child, n) (True when the step is done); closes the window when work
+    ''' returns Nothing.
+    ''' </summary>
+    Private Shared Function Run(button As String, work As Func(Of Form, Integer, Boolean?), dialog As Func(Of Form, Integer, Boolean)) As List(Of String)
+        Dim messages As New List(Of String), steps = 0
+        Dim stepOf = Function(f As Form, n As Integer) As Boolean
+                         If TypeOf f Is frmVehicleParams Then
+                             If n = 0 Then CType(DmsPurchaseOrderTests.Member(f, button), DevExpress.XtraBars.BarItem).PerformClick() : Return True
+                             Dim child = f.MdiChildren.FirstOrDefault()
+                             Dim done = If(child Is Nothing, Nothing, work(child, steps))
+                             IO.File.AppendAllText("/tmp/q037.log", $"{child?.GetType().Name} {steps} {done} {If(child Is Nothing, "", String.Join(",", TalvoTia.frmDmsBaseWithMenu.GetAllChildren(child).Select(Function(c) c.Name & ":" & c.GetType().Name & ":" & c.CanSelect)))}" & vbLf)
+                             If done Is Nothing Then
+                                 CType(DmsPurchaseOrderTests.Member(f, "btnClose"), DevExpress.XtraBars.BarItem).PerformClick()
+                             ElseIf done Then
+                                 steps += 1
+                             End If
+                             Return True
+                         End If
+                         Return dialog(f, n)
+                     End Function
+        Using driver = DmsPurchaseOrderTests.Drive(stepOf, messages)
+            OpenFromMenu()
+        End Using
+        Return messages
+    End Function
+
+    Private Shared Function Stored(file As String, id As String) As String
+        Dim dms As New clsDmsData
+        dms.createrecord("r", file, id, clsDmsData.ReadAction.ReadRecord)
+        Return dms.record("r").StringVal
+    End Function
+
+    Private Shared Sub Write(file As String, id As String, value As String)
+        Dim dms As New clsDmsData
+        dms.createrecord("r", file, id, clsDmsData.ReadAction.ReadRecord)
+        dms.record("r").StringVal = value
+        dms.WriteRecord("r")
+    End Sub
+
+    Private Shared Sub Invoke(f As Object, method As String, ParamArray args As Object())
+        f.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
+    End Sub
+
+    Private Shared Sub Click(f As Control, name As String)
+        DmsPurchaseOrderTests.Child(Of Control)(f, name).GetType().GetMethod("PerformClick").Invoke(DmsPurchaseOrderTests.Child(Of Control)(f, name), Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub Job1_MaintainsTheRoadTaxTable()
+        Write("MODEL.DATA", "RFL.PRICES", "BAND AýBAND Bþ1000ý2000þ12ý12")
+        Run("btnRfl", Function(rfl, n) As Boolean?
+                          Select Case n
+                              Case 0 : Invoke(rfl, "tblRfl_RowClick", 1) : Click(rfl, "btnDelete")
+                              Case 1 : Click(rfl, "btnNew")
+                              Case 2 : Click(rfl, "btnClose")
+                          End Select
+                          Return True
+                      End Function, Function(f, n) True)
+        Assert.Equal("BAND Bý2þ2000þ12", Stored("MODEL.DATA", "RFL.PRICES"))
+    End Sub
+End Class
