@@ -96,13 +96,13 @@ Public Class frmConfirmAppointment
                 ' JobNo is set only here, and both senders read it for the {JobNo} token.
                 JobNo = dms.data("JobCard", 47, 0, 0)
                 customer = New JalriTo.Customer
-                customer.Customer = dms.data("JobCard", 1, 0, 0)
+                customer.CustomerId = dms.data("JobCard", 1, 0, 0)
 
                 ' Both senders read make, model and name from this record's fields 6 and 14.
                 dms.createrecord("CustomerDetails", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.RecreateRecord)
 
                 dms.createrecord("Temp2", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.RecreateRecord)
-                dms.data("Temp2", 1, 0, 0) = customer.Customer
+                dms.data("Temp2", 1, 0, 0) = customer.CustomerId
                 dms.data("Temp2", 2, 0, 0) = dms.data("Jobcard", 2, 0, 0)
                 dms.data("Temp2", 3, 0, 0) = CStr(dmsuser.BranchNo)
                 dms.data("Temp2", 4, 0, 0) = dmsuser.StaffNo

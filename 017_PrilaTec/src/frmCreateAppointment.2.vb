@@ -36,7 +36,7 @@ Partial Public Class frmCreateAppointment
         End Get
         Set(ByVal value As String)
             Dim cust As New JalriTo.Customer()
-            cust.Customer = value
+            cust.CustomerId = value
             SetCustomerId(cust)
             dms.RefreshControls()
         End Set
@@ -140,14 +140,14 @@ Partial Public Class frmCreateAppointment
 
         Try
 
-            If Customer.Customer = "" Then  ' Since a Timer fires to call back this event, make sure this handler does not CRASH when you quit the screen!
+            If Customer.CustomerId = "" Then  ' Since a Timer fires to call back this event, make sure this handler does not CRASH when you quit the screen!
                 Me.Close()
                 Return
             End If
 
             ' Only the part before the first "." is used for the consent check and the
             ' customer record. The vehicle lookup in PopulateCustomer uses the full value.
-            Dim arr As String() = Customer.Customer.Split(".")
+            Dim arr As String() = Customer.CustomerId.Split(".")
             Dim gdpr As JalriTo.frmGdpr = New JalriTo.frmGdpr(arr(0), False)
             ' The consent dialog is skipped for a "VL" or empty prefix, and otherwise shown
             ' only when ShouldIShow is true.
@@ -172,7 +172,7 @@ Partial Public Class frmCreateAppointment
             ' The customer is set and the reg cleared before PopulateCustomer. It sends this
             ' blank reg to the appointment checks and only fills the reg from their result
             ' when the field is empty.
-            dms.data("Jobcard", 1) = Customer.Customer
+            dms.data("Jobcard", 1) = Customer.CustomerId
             dms.data("Jobcard", 2) = ""   'empty vehicle reg 
             PopulateCustomer(Customer)
             populateServHist()
@@ -244,9 +244,9 @@ Partial Public Class frmCreateAppointment
 
             ' The vehicle is read with the full customer value, but the special customer data
             ' only with the part before the ".".
-            dms.createrecord("Vehicle", "CUSTOMERS.VEHICLES", customer.Customer)
+            dms.createrecord("Vehicle", "CUSTOMERS.VEHICLES", customer.CustomerId)
 
-            dms.createrecord("CustomerDataSpecial", "CUSTOMERS", customer.Customer.Split(".")(0))
+            dms.createrecord("CustomerDataSpecial", "CUSTOMERS", customer.CustomerId.Split(".")(0))
 
             ' Loading carries on after this warning with an empty Vehicle record, so the later
             ' vehicle fields come out blank.
@@ -262,7 +262,7 @@ Partial Public Class frmCreateAppointment
 
             'Replace Jobcards with the current selected phone Customer to ensure we always have the current phone number in case the Vehicle details are blank
             dms.createrecord("Temp2", "PARAMETERS", "JUNK", clsDmsData.ReadAction.CreateNoInit)
-            dms.data("Temp2", 1, 0, 0) = customer.Customer
+            dms.data("Temp2", 1, 0, 0) = customer.CustomerId
             dms.data("Temp2", 2, 0, 0) = dms.data("Jobcard", 2) ' This Regno is the one on the Web Appointment Application for the customer to bring in
             dms.data("Temp2", 3, 0, 0) = _BranchNo
             dms.data("Temp2", 4, 0, 0) = dmsuser.StaffNo

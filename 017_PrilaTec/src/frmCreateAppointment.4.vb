@@ -188,7 +188,7 @@ Partial Public Class frmCreateAppointment
                 ' Later SMS template lookups use this branch.
                 _BranchNo = s.BranchNo
                 Dim C As New JalriTo.Customer
-                C.Customer = dms.data("JobCard", 1, 0, 0)
+                C.CustomerId = dms.data("JobCard", 1, 0, 0)
                 PopulateCustomer(C)
             End If
             s.Dispose()
@@ -219,7 +219,7 @@ Partial Public Class frmCreateAppointment
             End If
             Dim cust As New JalriTo.Customer
             ' Customer ids for sales vehicles take the "VL." prefix.
-            cust.Customer = "VL." & vrm
+            cust.CustomerId = "VL." & vrm
 
             Me.SetCustomerId(cust)
             ' vrm must contain a "." because the part after the first dot is used. For "A.B" this

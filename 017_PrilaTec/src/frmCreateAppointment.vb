@@ -52,7 +52,7 @@ Partial Public Class frmCreateAppointment
         dms.CreateRecordOnly("Jobcard")
         dms.set_record("Jobcard", jobcardRecord)
         ' Create a new instance of Customer and assign the value
-        Dim customerInfo As New Customer() With {.Customer = vehicleId}
+        Dim customerInfo As New Customer() With {.CustomerId = vehicleId}
 
         ' The customer lookup is keyed on the vehicleId argument.
         SetCustomerId(customerInfo)
@@ -79,7 +79,7 @@ Partial Public Class frmCreateAppointment
         dms.set_data("Jobcard", 3, 0, 0, dms.get_data("ExistingJobCard", 3, 0, 0))
         ' Call and set the customer
         Dim customerRecord As New Customer()
-        customerRecord.Customer = dms.get_data("Jobcard", 1, 0, 0)
+        customerRecord.CustomerId = dms.get_data("Jobcard", 1, 0, 0)
 
         ' Request fields are copied only when both indexes are nonzero, and always into position
         ' 0,0.

@@ -298,7 +298,7 @@ Partial Public Class frmWorkshopJobProcessing
 
             Dim customerObject As New JalriTo.Customer()
 
-            customerObject.Customer = dms.data("Jobcard", 1, 1, 0)
+            customerObject.CustomerId = dms.data("Jobcard", 1, 1, 0)
             customerObject.DisplayCustomer(True)
 
             ' The job is reloaded after the customer screen closes so it shows what the back

@@ -464,7 +464,7 @@ Partial Public Class frmWorkshopJobProcessing
 
     Private Sub changeCustomer(ByVal newCustomer As Customer)
         Try
-            Dim transferTo As String = newCustomer.Customer
+            Dim transferTo As String = newCustomer.CustomerId
             Dim vehicleReg As String = dms.data("CustomerVehicle", 1)
             dms.CreateRecordOnly("temptransfer")
             dms.data("temptransfer", 1, 0, 0) = dms.data("Jobcard", 1)

@@ -17,7 +17,7 @@ Partial Public Class frmWorkshopJobProcessing
         If dms.data("Jobcard", 73, 3, 1) = String.Empty Or
             dms.data("Jobcard", 45, 0, 0) = String.Empty Then
             Using _Customer As New JalriTo.Customer
-                _Customer.Customer = dms.data("Jobcard", 1, 1, 0)
+                _Customer.CustomerId = dms.data("Jobcard", 1, 1, 0)
 
                 ' Email is checked before name, so a customer missing both sees only the email
                 ' message.

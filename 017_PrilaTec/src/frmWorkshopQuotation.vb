@@ -60,7 +60,7 @@ Public Class frmWorkshopQuotation
       Else
         ' A new quote needs a vehicle id in Customer.Customer. Without one, the form closes before
         ' any record is built.
-        If Me.Customer.Customer = "" Then
+        If Me.Customer.CustomerId = "" Then
           Me.Close()
           Exit Sub
         End If
@@ -95,7 +95,7 @@ Public Class frmWorkshopQuotation
     dms.set_data("Jobcard", 37, 0, 0, dmsuser.StaffNo)
     dms.set_data("Jobcard", 1, 4, 0, Customer.CustomerName)
     _customerId = Customer.CustomerMainId
-    _vehicleId = Customer.Customer
+    _vehicleId = Customer.CustomerId
     SetCustomer()
   End Sub
 
@@ -407,7 +407,7 @@ Public Class frmWorkshopQuotation
   Private Sub ViewCustomer()
     Try
       Dim Customer = New JalriTo.Customer With {
-        .Customer = _vehicleId
+        .CustomerId = _vehicleId
           }
       Customer.DisplayCustomer(True)
     Catch ex As Exception

@@ -7,6 +7,29 @@ Imports DmsObjects.clsGenericNotes
 
 Public Class tCardJob
 
+    ' DorleVo.clsDmsData has no JobListFields; this class holds the value positions of a job line
+    ' (attribute 3 on) of the WIN.WORKS.RECEPTION.SCREEN reply that this card reads as
+    ' clsDmsData.JobListFields. Seen in the tree: job number in 2 (frmSearchJob, 032 FrmIncomingCall,
+    ' 038 DmsServiceJobService), board status in 17 (frmReceptionTCard; 1/2 = appointment). Also
+    ' taken: 3 receptionist, 8 internal date, 10 status text, 13 a status, 25 desk.
+    Private NotInheritable Class clsDmsData
+        Public Enum JobListFields
+            JobNo = 2
+            JobCardStatus = 17
+            ' Guessed: no reader of these positions is in the tree (free slots, in reading order).
+            TagNo = 4
+            Registration1 = 5
+            Customer = 6
+            Acknowledged = 7
+            WorkStarted = 9
+            WorkCompleted = 11
+            VehicleDescription = 12
+            DueDate = 14
+            Components = 15
+            WorksAllocated = 16
+            WarrantyJob = 18
+        End Enum
+    End Class
 
     Private Sub WriteDiagnostics(ByVal ex As String)
 

@@ -241,6 +241,26 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
+    Public Sub ZzScratch()
+        Licensed("Volkswagen")
+        Dim messages As New List(Of String)
+        Using driver = Drive(Function(f, n)
+                                 If n > 0 Then Return True
+                                 IO.File.AppendAllText("/tmp/t043.log", "before" & vbLf)
+                                 Dim m As New frmDmsMessageBox("hello", MsgBoxStyle.OkOnly, Nothing)
+                                 IO.File.AppendAllText("/tmp/t043.log", "made" & vbLf)
+                                 m.ShowDialog()
+                                 IO.File.AppendAllText("/tmp/t043.log", "after" & vbLf)
+                                 f.Close()
+                                 Return True
+                             End Function, messages)
+            Dim v As New Volkswagen
+            v.ExportItmas()
+        End Using
+        Assert.Equal({"hello"}, messages)
+    End Sub
+
+    <Fact>
     Public Sub MenuEnablesTheManufacturerItemsOfTheLicensedMakesOnly()
         Licensed("Ford")
         Using menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()

@@ -48,6 +48,9 @@ Public Class EvlaToTests
             TestItems.Put("PARAMETERS", "SMTP.SERVER.1", "127.0.0.1")
             TestItems.Put("STAFF", "31", "Sam StaffþþþýýSam@dealer.example")
             Extensions.Global.DmsUser.StaffNo = "31"
+            Dim check As New clsDmsData
+            check.createrecord("s", "STAFF", "31", clsDmsData.ReadAction.ReadRecord)
+            Assert.Equal("Sam@dealer.example", check.data("s", 4, 3))
             Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}}), dialogs = ModalDialogs.Handle(Sub(d) d.Close())
                 Dim form As New frmEmail With {.CustomerId = "C100"}
                 form.AddTo("Mr Smith", "smith@example.com")
