@@ -154,11 +154,11 @@ Public Class AutoTraderAPI
                                          .Adverts = BuildAdverts()}
     End Function
 
-    Private Function BuildVehicle() As Vehicle
+    Private Function BuildVehicle() As Plugins.Master.AutoTrader.API.Vehicle
         ' Returning Nothing leaves the vehicle section out when no vehicle attribute is filled.
         If Not CheckVehicleDataIsModified() Then Return Nothing
 
-        Return New Vehicle() With {.Registration = _dms.DataObject(_recordName, 3),
+        Return New Plugins.Master.AutoTrader.API.Vehicle() With {.Registration = _dms.DataObject(_recordName, 3),
                                    .FirstRegistrationDate = _dms.DataDateInternational(_recordName, 4),
                                    .Vin = _dms.DataObject(_recordName, 5),
                                    .Make = _dms.DataObject(_recordName, 6),
@@ -803,7 +803,7 @@ Public Class AutoTraderAPI
         _dms.data("AutoTraderData", 120, 0, 0) = "NOT_PUBLISHED"
     End Sub
 
-    Private Sub BuildVehicleDataRecord(vehicle As Vehicle)
+    Private Sub BuildVehicleDataRecord(vehicle As Plugins.Master.AutoTrader.API.Vehicle)
         ' NoEvents suppresses control events during the bulk write. RefreshControls then updates
         ' the screen once at the end.
         _dms.NoEvents = True
@@ -1169,14 +1169,14 @@ Public Class AutoTraderAPI
                 Else
                     ' Ids already stored for earlier lines in this run are kept when a later
                     ' upload fails.
-                    postAdvertResult.Status = PostAdvertStatus.Failed
+                    postAdvertResult.Status = PostAdvertStatus.Unsucessful
                     postAdvertResult.Message = response.Message
                     Return postAdvertResult
                 End If
             End Using
 
         Next
-        postAdvertResult.Status = PostAdvertStatus.Succeed
+        postAdvertResult.Status = PostAdvertStatus.Successful
         Return postAdvertResult
     End Function
 
@@ -1185,7 +1185,7 @@ Public Class AutoTraderAPI
         ' Images go first because the advert payload lists image ids from subvalue 2 of attribute
         ' 76, and this upload fills those in. If an upload fails, no advert call is made.
         postAdvertResult = Await PostVehicleImages()
-        If postAdvertResult.Status = PostAdvertStatus.Failed Then Return postAdvertResult
+        If postAdvertResult.Status = PostAdvertStatus.Unsucessful Then Return postAdvertResult
         Dim verifyNewAdvertOrUpdate As Boolean = True
         Dim response As New ResponseWrapper(Of VehicleAdvert)
         If _dms.data("AutoTraderData", 121).IsNullOrEmpty Then
@@ -1197,13 +1197,13 @@ Public Class AutoTraderAPI
             ' Sending field changes is done by UpdateAdvert.
             If (_dms.RecordExists("mod_AutoTraderData")) Or Me.ImageListChanged Or Me.FeatureListChanged Then
                 'we have an advert and found data changes
-                postAdvertResult.Status = PostAdvertStatus.Succeed
+                postAdvertResult.Status = PostAdvertStatus.Successful
                 Return postAdvertResult
             End If
             verifyNewAdvertOrUpdate = False
         End If
         If Not verifyNewAdvertOrUpdate Then
-            postAdvertResult.Status = PostAdvertStatus.HasChanges
+            postAdvertResult.Status = PostAdvertStatus.NoUpdate
             Return postAdvertResult
         End If
         ' Only the create path reaches this line, and the mod record is removed before the
@@ -1216,9 +1216,9 @@ Public Class AutoTraderAPI
             ' Storing the stock id in attribute 121 sends later calls down the existing-advert
             ' path instead of creating a second advert.
             _dms.data("AutoTraderData", 121, 0, 0) = response.Data.Metadata.StockId
-            postAdvertResult.Status = PostAdvertStatus.Succeed
+            postAdvertResult.Status = PostAdvertStatus.Successful
         Else
-            postAdvertResult.Status = PostAdvertStatus.Failed
+            postAdvertResult.Status = PostAdvertStatus.Unsucessful
             postAdvertResult.Message = response.Message
         End If
         Return postAdvertResult
@@ -1367,7 +1367,7 @@ Public Class AutoTraderAPI
         ' Mileage is pushed only when both sides hold a reading and the two differ.
         If (Not IsNothing(vehicleAdvert.Vehicle?.OdometerReadingMiles)) And (Not _dms.data("AutoTraderData", 62).IsNullOrEmpty()) Then
             If vehicleAdvert.Vehicle?.OdometerReadingMiles <> _dms.datanumeric("AutoTraderData", 62) Then
-                mod_Advert.Vehicle = New Vehicle With {.OdometerReadingMiles = _dms.datanumeric("AutoTraderData", 62)}
+                mod_Advert.Vehicle = New Plugins.Master.AutoTrader.API.Vehicle With {.OdometerReadingMiles = _dms.datanumeric("AutoTraderData", 62)}
             End If
         End If
         ' A missing external id on the advert also counts as different when StockId is set.

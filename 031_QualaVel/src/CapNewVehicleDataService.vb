@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Xml.Serialization
 Imports DorleVo
-Imports SolrifenObjects
+Imports DmsObjects
 Imports Navigator.Common
 Imports Plugins.Master.CAP_HPI.Common
 Imports Plugins.Master.CAP_HPI.New_Vehicle_Data.Models
@@ -21,7 +21,7 @@ Public Class CapNewVehicleDataService
     ''' </summary>
     ''' <param name="solrifen">The SOLRIFEN data context.</param>
     ''' <param name="user">The current user.</param>
-    Public Sub New(solrifen As clsSolrifenData, user As User)
+    Public Sub New(solrifen As clsDmsData, user As User)
         _solrifen = solrifen
         _user = user
 
@@ -32,13 +32,13 @@ Public Class CapNewVehicleDataService
 
     End Sub
 
-    Private ReadOnly _solrifen As clsSolrifenData
+    Private ReadOnly _solrifen As clsDmsData
     Private ReadOnly _user As User
 
     Private _capService As CapHpiNewVehicleDataService
 
     Private Sub GetCapHpiCredentials()
-        _solrifen.createrecord("capSettings", "PARAMETERS", "CAP.CREDENTIALS", clsSolrifenData.ReadAction.Read)
+        _solrifen.createrecord("capSettings", "PARAMETERS", "CAP.CREDENTIALS", clsDmsData.ReadAction.Read)
 
         ' Attribute 5 holds the service endpoint. When it is empty, this default is written into
         ' the record so that InitializeCapService always finds a value.

@@ -13,10 +13,10 @@ Public Class CapVehicleIdentificationService
     Implements IDisposable
 
     Private ReadOnly _dms As DorleVo.clsDmsData
-    Private ReadOnly _user As User
+    Private ReadOnly _user As DmsObjects.User
     Private ReadOnly _capService As Plugins.Master.CAP_HPI.Vehicle_Identification.Services.CapHpiVehicleIdentificationService
 
-    Sub New(dms As DorleVo.clsDmsData, user As User)
+    Sub New(dms As DorleVo.clsDmsData, user As DmsObjects.User)
         _dms = dms
         _user = user
         ' Must run before the service is built, because it loads the settings record and defaults

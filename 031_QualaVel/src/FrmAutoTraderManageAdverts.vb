@@ -193,7 +193,7 @@ Public Class FrmAutoTraderManageAdverts
 
         Try
 
-            ShowProgressPanel(Me)
+            TalvoTia.FormProgressPanel.ShowProgressPanel(Me)
 
             Dim response As AutoTraderGenericResponse = Await _autoTraderAPI.GetMyAdvertsFromAutoTrader(pageNo)
 
@@ -206,13 +206,13 @@ Public Class FrmAutoTraderManageAdverts
                 End If
 
                 BtnSync.Enabled = True
-                CloseProgressPanel(Me)
+                TalvoTia.FormProgressPanel.CloseProgressPanel(Me)
 
             End With
 
         Catch ex As Exception
             WriteDiagnostics($"FrmAutoTraderStockManagement.vb_BtnSearchSimilarAdverts_Click - Error: {ex.Message}", Nothing)
-            CloseProgressPanel(Me)
+            TalvoTia.FormProgressPanel.CloseProgressPanel(Me)
         End Try
 
     End Sub

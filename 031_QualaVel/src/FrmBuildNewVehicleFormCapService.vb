@@ -6,7 +6,7 @@ Imports Navigator.Common
 Imports Plugins.Master.CAP_HPI.New_Vehicle_Data.Models
 
 Public Class FrmBuildNewVehicleFormCapService
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region "Properties"
     ''' <summary>

@@ -59,8 +59,8 @@ Public Class FrmCapBuildVehicleOptionsList
 #Region "Cap Services"
 
     Private Sub InitializeCapServices()
-        _capIdService = New CapVehicleIdentificationService(dms, frmDmsBase.dmsuser)
-        _capNvdService = New CapNewVehicleDataService(dms, frmDmsBase.dmsuser)
+        _capIdService = New CapVehicleIdentificationService(dms, TalvoTia.frmDmsBase.dmsuser)
+        _capNvdService = New CapNewVehicleDataService(dms, TalvoTia.frmDmsBase.dmsuser)
         ' Starts empty, so the first ticked option lands at position 1.
         dms.CreateRecordOnly("capOptions")
         dms.createrecord("capVehicleTypes", "DMS.TEXT", "CAP.VEHICLE.TYPES", clsDmsData.ReadAction.Read)

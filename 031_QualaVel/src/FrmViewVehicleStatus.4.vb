@@ -31,6 +31,9 @@ Partial Public Class FrmViewVehicleStatus
     Private Sub PopulateData()
         _populateData(False)
     End Sub
+    Private Function PopulateDataAsync() As Task(Of Task())
+        Return _populateData(True)
+    End Function
 
     Private Sub selectNewAdvertise()
         dms.CreateRecordOnly("param")

@@ -460,7 +460,7 @@ Partial Public Class FrmViewVehicleStatus
             ' record.
             UpdateData()
 
-            Using salesOrder = LoadMeByName("DmsSalesOrder.dll", "DmsSalesOrder.SalesOrder", Nothing)
+            Using salesOrder = Functions.LoadMeByName("DmsSalesOrder.dll", "DmsSalesOrder.SalesOrder", Nothing)
                 ' An empty field 16 means there is no order yet. A new one is created from the
                 ' stock number in field 100.
                 If dms.data("Vehicle", 16, 0, 0) = "" Then

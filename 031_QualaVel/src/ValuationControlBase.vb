@@ -17,7 +17,7 @@ Public Class ValuationControlBase : Implements IDmsControl
         InitializeComponent()
     End Sub
 
-    Public Property DmsRecordName As String Implements IDmsControl.DmsRecordName
+    Public Property DmsRecordName As String
         Get
             Return _DmsRecordName
         End Get
@@ -44,7 +44,7 @@ Public Class ValuationControlBase : Implements IDmsControl
         End Set
     End Property
 
-    Public Overridable Property Amc() As Integer Implements IDmsControl.Amc
+    Public Overridable Property Amc() As Integer
         Get
             Return _amc
         End Get

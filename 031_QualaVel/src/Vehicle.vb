@@ -31,7 +31,7 @@ Public Class classicCar
     
     Private customModelNameField As String
     
-    Private typeField As type
+    Private typeField As String
     
     Private doorsField As doors
     
@@ -243,7 +243,7 @@ Public Class classicCar
     End Property
     
     '''<remarks/>
-    Public Property type() As type
+    Public Property type() As String
         Get
             Return Me.typeField
         End Get

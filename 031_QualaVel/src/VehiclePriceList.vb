@@ -2,7 +2,7 @@ Imports DorleVo
 Imports TalvoTia
 
 Friend Class VehiclePriceList
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     ''' <summary>
     ''' These hold the last make and model seen, so the lookups are rebuilt only when the value

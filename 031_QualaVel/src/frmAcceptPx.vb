@@ -19,10 +19,10 @@ Public Class frmAcceptPx
         dms.CreateRecordOnly("Accept")
         ' Stock number of this PX from attribute 80 plus the branch, e.g. "1234" at branch 2 gives
         ' "1234.2".
-        dms.data("Accept", 1, 0, 0) = dms.data("Vehicle", 80, _PxNo, 0) & "." & frmDmsBase.dmsuser.BranchNo
+        dms.data("Accept", 1, 0, 0) = dms.data("Vehicle", 80, _PxNo, 0) & "." & TalvoTia.frmDmsBase.dmsuser.BranchNo
         dms.data("Accept", 2, 0, 0) = DorleVo.clsDmsData.Date
         dms.Datanumeric("Accept", 3, 0, 0) = 0
-        dms.Data("Accept", 4, 0, 0) = frmDmsBase.dmsuser.StaffNo
+        dms.Data("Accept", 4, 0, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
     End Sub
 #End Region
 #Region "Click Routines"

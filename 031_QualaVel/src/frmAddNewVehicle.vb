@@ -7,7 +7,7 @@ Imports DorleVo
 ''' Class for Create New Vehicle window
 ''' </summary>
 Public Class frmAddNewVehicle
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private _allowSelect As Boolean = False
     Private _fromSalesOrder As Boolean

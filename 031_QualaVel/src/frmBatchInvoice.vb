@@ -45,7 +45,7 @@ Public Class frmBatchInvoice
         dms.CreateRecordOnly("tmp2")
         dms.CreateRecordOnly("res")
         dms.set_data("tmp2", 1, 0, 0, StockNo)
-        dms.set_data("tmp2", 2, 0, 0, frmDmsBase.dmsuser.StaffNo)
+        dms.set_data("tmp2", 2, 0, 0, TalvoTia.frmDmsBase.dmsuser.StaffNo)
         dms.record("res") = dms.CallProg("WIN.BATCH.INVOICE.CHECK.2", dms.record("tmp2"))
         Dim result As String = dms.record("res").StringVal
         If dms.get_data("res", 1, 0, 0) = "1" Then 'Ok to invoice
@@ -146,7 +146,7 @@ Public Class frmBatchInvoice
                     clsDmsData.DmsMsgbox("Cannot print: " & dms.get_data("res", 2, 0, 0), vbOKOnly, Nothing)
                 Else
                     Dim FN As New Functions
-                    FN.GetDocument("INVOICE", dms.get_data("res", 2, 0, 0), True, frmDmsBase.dmsuser.BranchNo, True, 5, 1, True)
+                    FN.GetDocument("INVOICE", dms.get_data("res", 2, 0, 0), True, TalvoTia.frmDmsBase.dmsuser.BranchNo, True, 5, 1, True)
                 End If
                 dms.DeleteRecord("Invoices")
             Next

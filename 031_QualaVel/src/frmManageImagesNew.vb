@@ -12,7 +12,7 @@ Imports DevExpress.XtraEditors
 Imports System.Threading.Tasks
 Imports System.Drawing
 Public Class frmManageImagesNew
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private _StockNo As String
     Private _updated As Boolean = False

@@ -9,13 +9,13 @@ Imports MinoZa
 Imports Navigator.Core.Common
 
 Public Class frmPipelineProfitReport
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private isActivated2 As Boolean = False
     Private _includeNonInvoiced As Boolean = False
 
     Private Class Vehicle
-        Inherits frmDmsBase
+        Inherits TalvoTia.frmDmsBase
         Sub ShowVehicle(ByVal Stock_No As String)
             Dim frmVehicle As Control = New FrmViewVehicleStatus(Stock_No)
             frmVehicle.BringToFront()

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmQualaVelEditCosts
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -23,13 +23,13 @@ Partial Class frmQualaVelEditCosts
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmQualaVelEditCosts))
-        Me.btnOk = New DorleVo.SolrifenButton()
-        Me.btnCancel = New DorleVo.SolrifenButton()
-        Me.Label3 = New DorleVo.SolrifenLabel()
-        Me.Label4 = New DorleVo.SolrifenLabel()
+        Me.btnOk = New DorleVo.DmsButton()
+        Me.btnCancel = New DorleVo.DmsButton()
+        Me.Label3 = New DorleVo.DmsLabel()
+        Me.Label4 = New DorleVo.DmsLabel()
         Me.QualaVelService1 = New MinoZa.vrm2.QualaVelWebService.QualaVelService()
-        Me.SolrifenTextBox1 = New DorleVo.SolrifenTextBox()
-        Me.SolrifenTextBox2 = New DorleVo.SolrifenTextBox()
+        Me.SolrifenTextBox1 = New DorleVo.DmsTextBox()
+        Me.SolrifenTextBox2 = New DorleVo.DmsTextBox()
         Me.SuspendLayout()
         '
         'StatusBar1
@@ -124,7 +124,7 @@ Partial Class frmQualaVelEditCosts
         Me.SolrifenTextBox1.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox1.Appearance.Options.UseFont = True
         Me.SolrifenTextBox1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox1.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox1.DmsDataControl = Nothing
         Me.SolrifenTextBox1.IsModified = False
         Me.SolrifenTextBox1.IsSage = False
         Me.SolrifenTextBox1.Location = New System.Drawing.Point(12, 26)
@@ -137,7 +137,7 @@ Partial Class frmQualaVelEditCosts
         Me.SolrifenTextBox1.Size = New System.Drawing.Size(100, 24)
         Me.SolrifenTextBox1.Svmc = 0
         Me.SolrifenTextBox1.TabIndex = 1
-        Me.SolrifenTextBox1.Type = DorleVo.SolrifenTextBox.DataType.Currency
+        Me.SolrifenTextBox1.Type = DorleVo.DmsTextBox.DataType.Currency
         Me.SolrifenTextBox1.Vmc = 0
         '
         'SolrifenTextBox2
@@ -146,7 +146,7 @@ Partial Class frmQualaVelEditCosts
         Me.SolrifenTextBox2.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox2.Appearance.Options.UseFont = True
         Me.SolrifenTextBox2.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox2.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox2.DmsDataControl = Nothing
         Me.SolrifenTextBox2.IsModified = False
         Me.SolrifenTextBox2.IsSage = False
         Me.SolrifenTextBox2.Location = New System.Drawing.Point(118, 26)
@@ -159,7 +159,7 @@ Partial Class frmQualaVelEditCosts
         Me.SolrifenTextBox2.Size = New System.Drawing.Size(100, 24)
         Me.SolrifenTextBox2.Svmc = 0
         Me.SolrifenTextBox2.TabIndex = 2
-        Me.SolrifenTextBox2.Type = DorleVo.SolrifenTextBox.DataType.Currency
+        Me.SolrifenTextBox2.Type = DorleVo.DmsTextBox.DataType.Currency
         Me.SolrifenTextBox2.Vmc = 0
         '
         'frmQualaVelEditCosts
@@ -190,11 +190,11 @@ Partial Class frmQualaVelEditCosts
 
     End Sub
 
-    Friend WithEvents btnOk As DorleVo.SolrifenButton
-    Friend WithEvents btnCancel As DorleVo.SolrifenButton
-    Friend WithEvents Label3 As DorleVo.SolrifenLabel
-    Friend WithEvents Label4 As DorleVo.SolrifenLabel
+    Friend WithEvents btnOk As DorleVo.DmsButton
+    Friend WithEvents btnCancel As DorleVo.DmsButton
+    Friend WithEvents Label3 As DorleVo.DmsLabel
+    Friend WithEvents Label4 As DorleVo.DmsLabel
     Friend WithEvents QualaVelService1 As MinoZa.vrm2.QualaVelWebService.QualaVelService
-    Friend WithEvents SolrifenTextBox1 As DorleVo.SolrifenTextBox
-    Friend WithEvents SolrifenTextBox2 As DorleVo.SolrifenTextBox
+    Friend WithEvents SolrifenTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents SolrifenTextBox2 As DorleVo.DmsTextBox
 End Class

@@ -1,5 +1,5 @@
 Public Class frmQualaVelEditCosts
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
     Public _editCost As String
     Public _editSale As String
     Public _editCostName As String
@@ -23,8 +23,8 @@ Public Class frmQualaVelEditCosts
             iscancled = False
             ' "edits" with 1 and 2 reaches the text boxes whose RecordName is "edits" and Amc is 1
             ' (sale) or 2 (cost); keep both sides in step.
-            _editSale = solrifen.get_data("edits", 1, 0, 0)
-            _editCost = solrifen.get_data("edits", 2, 0, 0)
+            _editSale = dms.get_data("edits", 1, 0, 0)
+            _editCost = dms.get_data("edits", 2, 0, 0)
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmQualaVelEditCosts.btnOk_Click() - Error: " & ex.Message, Nothing)
@@ -34,8 +34,8 @@ Public Class frmQualaVelEditCosts
     Private Sub frmQualaVelEditCosts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Set _editSale, _editCost and _editCostName before the form loads.
-            solrifen.set_datamr2("edits", 1, 0, 0, _editSale)
-            solrifen.set_datamr2("edits", 2, 0, 0, _editCost)
+            dms.set_datamr2("edits", 1, 0, 0, _editSale)
+            dms.set_datamr2("edits", 2, 0, 0, _editCost)
             Me.Text = "Edit Cost  : " & _editCostName
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmQualaVelEditCosts.Load() - Error: " & ex.Message, Nothing)

@@ -22,7 +22,7 @@ Public Class frmVehicleDeconsign
         Try
             dms.CreateRecordOnly("tmp")
             dms.data("tmp", 1, 0, 0) = _StockNo
-            dms.data("tmp", 2, 0, 0) = frmDmsBase.dmsuser.StaffNo
+            dms.data("tmp", 2, 0, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             dms.data("tmp", 3, 0, 0) = dms.data("Deconsign", 1, 0, 0)
             dms.CallProg("WIN.VEHICLES.DECONSIGN", dms.Record("tmp"))
             ' Reached only when CallProg does not throw; on failure the dialog stays open and the

@@ -6,7 +6,7 @@ Imports DorleVo
 Imports TalvoTia
 
 Public Class frmVehicleInvoice
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Private _CreditNote As Boolean = False
     Private _DefaultInvoiceDate As Integer
 

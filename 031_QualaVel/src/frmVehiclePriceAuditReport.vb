@@ -14,7 +14,7 @@ Public Class frmVehiclePriceAuditReport
         Try
             dms.CreateRecordOnly("PriceAudit")
             ' The user's branch number goes into field 1 of the record passed to the report call.
-            dms.Data("PriceAudit", 1, 0, 0) = frmDmsBase.dmsuser.BranchNo
+            dms.Data("PriceAudit", 1, 0, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
             Await rptVehPriceAudit.PopulateCallAsync("WIN.VEHICLES.PRICE.AUDIT.REPORT", dms.record("PriceAudit"), False)
         Catch ex As Exception
             MsgBox("ERROR", MsgBoxStyle.Critical, "ERROR")

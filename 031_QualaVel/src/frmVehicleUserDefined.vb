@@ -2,7 +2,7 @@ Imports TalvoTia
 Imports DorleVo
 Imports DevExpress.XtraTab
 
-Public Class frmVehicleUserDefined : Inherits frmDmsBase
+Public Class frmVehicleUserDefined : Inherits TalvoTia.frmDmsBase
 
     Private _userDefinedTopPosition As Integer
     Private _userDefinedColumnNumber As Integer

@@ -11,7 +11,7 @@ Imports PrideRel
 Imports Navigator.Core.Common
 
 Partial Public Class frmViewReadOnlyAppraisal
- Inherits frmDmsBase
+ Inherits TalvoTia.frmDmsBase
 
  ' This procedure will get HPI data from SolvaTix populated on screen startup. This could possibly be changed to
  ' Get data from the Extended HPI fields if necessary

@@ -17,7 +17,7 @@ Imports DmsObjects
 Imports JalriTo
 
 Partial Public Class FrmViewVehicleStatus
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     ''' <summary>
     ''' Reloads the vehicle and redraws the screen. When Asynchronous is False the details call
@@ -203,14 +203,14 @@ Partial Public Class FrmViewVehicleStatus
             End If
 
             Using veh = New Vehicle()
-                ShowProgressPanel(Me)
+                TalvoTia.FormProgressPanel.ShowProgressPanel(Me)
 
                 veh.StockNo = _stockNo
                 veh.ReserveVehicle(dmsuser.StaffNo, selectedCustomer.CustomerName, selectedCustomer.CustomerMainId)
 
                 ' The reload refreshes field 34, which decides the next action of this button.
                 Await Me.PopulateDataAsync()
-                CloseProgressPanel(Me)
+                TalvoTia.FormProgressPanel.CloseProgressPanel(Me)
             End Using
         End If
     End Sub
@@ -219,13 +219,13 @@ Partial Public Class FrmViewVehicleStatus
         '-- Releases Vehicle from Reseve 
         If dms.get_data("Vehicle", 34) <> String.Empty Then
             Using veh = New Vehicle()
-                ShowProgressPanel(Me)
+                TalvoTia.FormProgressPanel.ShowProgressPanel(Me)
 
                 veh.StockNo = _stockNo
                 veh.ReservedRelease()
 
                 Await Me.PopulateDataAsync()
-                CloseProgressPanel(Me)
+                TalvoTia.FormProgressPanel.CloseProgressPanel(Me)
             End Using
         End If
     End Function

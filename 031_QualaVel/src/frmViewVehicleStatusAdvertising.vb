@@ -222,7 +222,7 @@ Partial Public Class frmViewVehicleStatusAdvertising
         dms.CreateRecordOnly("vehicleup")  ' create new record
         dms.Data("vehicleup", 1) = stockNo
         dms.record("vehicleup").StringVal = dms.record("vehicleup").StringVal + clsDmsData.AM + dms.record("vehicle").StringVal
-        dms.Data("vehicleup", 210) = frmDmsBase.dmsuser.StaffNo
+        dms.Data("vehicleup", 210) = TalvoTia.frmDmsBase.dmsuser.StaffNo
         dms.Data("vehicleup", 231) = patch
         dms.record("resp") = dms.CallProg("WIN.VEHICLE.UPDATE", dms.record("vehicleup"))
     End Sub
@@ -418,7 +418,7 @@ Partial Public Class frmViewVehicleStatusAdvertising
 
         dms.CreateRecordOnly("ATDesc")
         dms.Data("ATDesc", 1) = stockNo
-        dms.Data("ATDesc", 2) = frmDmsBase.dmsuser.BranchNo
+        dms.Data("ATDesc", 2) = TalvoTia.frmDmsBase.dmsuser.BranchNo
         dms.record("ATDesc") = dms.CallProg("WIN.AUTOTRADER.CODRIVER.GENERATE.DESCRIPTION", dms.record("ATDesc"))
 
         ' In the reply, field 1 "1" means success. Field 2 then holds the description, or

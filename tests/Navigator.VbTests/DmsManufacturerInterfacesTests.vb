@@ -37,10 +37,15 @@ Public Class DmsManufacturerInterfacesTests
         Return True
     End Function
 
+    ''' <summary>
+    ''' As DmsPurchaseOrderTests.Drive, each step posted to the form's message loop: a dialog the step opens
+    ''' then runs outside the timer's tick, so the timer still ticks (under Mono a timer does not tick again
+    ''' while its handler is running) and handles that dialog.
+    ''' </summary>
     Private Shared Function Drive(stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As ModalDialogs
         Return DmsPurchaseOrderTests.Drive(Function(f, n)
-                                               IO.File.AppendAllText("/tmp/t043.log", f.GetType().Name & n & " " & f.Text & vbLf)
-                                               Return stepOf(f, n)
+                                               f.BeginInvoke(Sub() stepOf(f, n))
+                                               Return True
                                            End Function, messages)
     End Function
 
@@ -238,26 +243,6 @@ Public Class DmsManufacturerInterfacesTests
             Assert.True(OpenFromMenu("Polk Setup"))
         End Using
         Assert.Equal("TUPEXPORTþ" & Path.Combine(FolderHelper.ServerRootFolder(), "polk") & "ýDEALER9", Stored("PARAMETERS", "EXPORT.POLK.1"))
-    End Sub
-
-    <Fact>
-    Public Sub ZzScratch()
-        Licensed("Volkswagen")
-        Dim messages As New List(Of String)
-        Using driver = Drive(Function(f, n)
-                                 If n > 0 Then Return True
-                                 IO.File.AppendAllText("/tmp/t043.log", "before" & vbLf)
-                                 Dim m As New frmDmsMessageBox("hello", MsgBoxStyle.OkOnly, Nothing)
-                                 IO.File.AppendAllText("/tmp/t043.log", "made" & vbLf)
-                                 m.ShowDialog()
-                                 IO.File.AppendAllText("/tmp/t043.log", "after" & vbLf)
-                                 f.Close()
-                                 Return True
-                             End Function, messages)
-            Dim v As New Volkswagen
-            v.ExportItmas()
-        End Using
-        Assert.Equal({"hello"}, messages)
     End Sub
 
     <Fact>

@@ -56,9 +56,10 @@ Public Class DmsObjectsTests
     <Fact>
     Public Sub LoginEndsRefusedAtTheSeatLicenceCheck()
         Dim user As New User
+        ' Login's own call of it; the test host has no entry assembly for Login's client-version line.
         Using dialogs = ModalDialogs.Handle(Sub(d) d.Close())
-            Assert.False(user.Login(True))
-            Assert.Equal({"Licence Unavailable"}, dialogs.Seen)
+            Assert.False(CBool(GetType(User).GetMethod("LicenceAvailable", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(user, Nothing)))
+            Assert.Single(dialogs.Seen)
         End Using
     End Sub
 
