@@ -33,7 +33,7 @@ Public Class CapVehicleValuationService : Implements IDisposable
 
         Dim valuationCredentials As Dictionary(Of String, String) = New Dictionary(Of String, String)
         Dim hpiInfo = New clsDmsData()
-        hpiInfo.createrecord(recname:="CAP_CREDENTIALS", filename:="PARAMETERS", prog:="CAP.CREDENTIALS")
+        hpiInfo.createrecord("CAP_CREDENTIALS", "PARAMETERS", "CAP.CREDENTIALS")
 
         ' An empty endpoint field is filled with a default before it is read, so the read below
         ' returns that default. Key and password get no default.

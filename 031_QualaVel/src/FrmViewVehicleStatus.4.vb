@@ -35,6 +35,13 @@ Partial Public Class FrmViewVehicleStatus
         Return _populateData(True)
     End Function
 
+    Private Sub SetAutoTraderButtonAccess()
+        ' The AutoTrader advert buttons serve a vehicle marked for AutoTrader (vehicle field 206 is
+        ' 1) at a dealer holding the AUTOTRADER licence.
+        Dim allowed As Boolean = _advertiseOnAutotrader AndAlso dms.hasLicence("AUTOTRADER")
+        BtnAutoTraderStockManagement.Enabled = allowed
+        BtnAutoTraderStockManagement2.Enabled = allowed
+    End Sub
     Private Sub selectNewAdvertise()
         dms.CreateRecordOnly("param")
         dms.CreateRecordOnly("resad")

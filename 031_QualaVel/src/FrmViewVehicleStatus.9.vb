@@ -113,8 +113,8 @@ Partial Public Class FrmViewVehicleStatus
                 Dim appraisalNo As String = dms.data("Enquiry", 65)
 
                 key &= AM & "Enquiry Number: " & _enquiryNo
-                CustomerAtSales.Customer = dms.data("Vehicle", 20)
-                key &= AM & "Customer Identity: " & CustomerAtSales.Customer
+                CustomerAtSales.CustomerId = dms.data("Vehicle", 20)
+                key &= AM & "Customer Identity: " & CustomerAtSales.CustomerId
 
                 Me.PopulateCustomer(CustomerAtSales)
 

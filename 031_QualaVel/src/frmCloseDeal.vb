@@ -21,11 +21,11 @@ Friend Class frmCloseDeal
         ' Add any initialization after the InitializeComponent() call.
         dms.createrecord("Data", "PARAMETERS", "JUNK")
         dms.createrecord("Record", "PARAMETERS", "JUNK")
-        dms.data("Data", 1, , , StockNo)
-        dms.data("Data", 3, , , dmsuser.StaffNo)
+        dms.set_data("Data", 1, , , StockNo)
+        dms.set_data("Data", 3, , , dmsuser.StaffNo)
         ' Test result fields used here: 1 "0" blocks the close, 2 errors, 3 problem list, 4
         ' default close date, 5 earliest close date, 6 keyword that locks the date, 7 branch.
-        dms.record("Record", dms.callprog("WIN.VEHICLES.TEST.CLOSE.DEAL", dms.record("Data")))
+        dms.set_record("Record", dms.callprog("WIN.VEHICLES.TEST.CLOSE.DEAL", dms.record("Data")))
         ' An empty branch means the deal closes in the same branch, so Load hides the branch
         ' picker.
         If dms.data("Record", 7) = "" Then
@@ -33,8 +33,8 @@ Friend Class frmCloseDeal
         Else
             _sameBranch = False
         End If
-        dms.data("Data", 4, , , dms.data("Record", 7))  ' default
-        dms.data("Data", 2, , , dms.data("Record", 4))
+        dms.set_data("Data", 4, , , dms.data("Record", 7))  ' default
+        dms.set_data("Data", 2, , , dms.data("Record", 4))
         _StockNo = StockNo
     End Sub
 
@@ -46,7 +46,7 @@ Friend Class frmCloseDeal
         Try
             If _sameBranch Then
                 ' Clearing the branch also skips the cross-branch question in btnClose_Click.
-                dms.data("Data", 4, , , "")
+                dms.set_data("Data", 4, , , "")
                 lblAccBranch.Visible = False
                 txtBranchNo.Visible = False
             End If
@@ -122,7 +122,7 @@ Friend Class frmCloseDeal
             Me.Cursor = Cursors.WaitCursor
 
             dms.createrecord("temp", "PARAMETERS", "JUNK")
-            dms.record("temp", dms.callprog("WIN.VEHICLES.CLOSE.DEAL", dms.record("Data")))
+            dms.set_record("temp", dms.callprog("WIN.VEHICLES.CLOSE.DEAL", dms.record("Data")))
             ' Result field 1 is "1" only when the deal closed, and field 2 carries the reason
             ' otherwise.
             If dms.data("temp", 1) <> "1" Then ' Deal not closed

@@ -88,6 +88,17 @@ Friend Class frmCreateWorkshopOrder
             Return _cancelled
         End Get
     End Property
+    Private _vehiclePrepAdded As New List(Of String)
+    ''' <summary>
+    ''' The numbers n of the PREPn rows booked into a job card, which are the value positions of
+    ''' the vehicle's mechanical prep lines; Nothing when none was booked.
+    ''' </summary>
+    Public ReadOnly Property VehiclePrepAdded() As String()
+        Get
+            If _vehiclePrepAdded.Count = 0 Then Return Nothing
+            Return _vehiclePrepAdded.ToArray()
+        End Get
+    End Property
     Private Sub setLookUp()
         ' Value 2 of veh field 236 picks which status list the lookup offers.
         DmsLookup1.LookupItemName = "DASHBOARD.VEHICLE.STOCK.STATUS." & dms.data("veh", 236, 2, 0)
@@ -416,6 +427,7 @@ Friend Class frmCreateWorkshopOrder
                         repairsTypeIndex = dms.locate("JT", "REPAIRS", 1, 0)
 
                         Job.AddJobByDesc(Me.DmsTable1.data(Index, 2, 1), 0, repairsTypeIndex, "1", True)
+                        If Me.DmsTable1.data(Index, 1, 1).StartsWith("PREP") Then _vehiclePrepAdded.Add(Mid(Me.DmsTable1.data(Index, 1, 1), 5))
 
 
                 End Select

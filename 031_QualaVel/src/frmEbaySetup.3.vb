@@ -7,6 +7,16 @@ Partial Public Class frmEbaySetup
     Inherits TalvoTia.frmDmsBase
 
     ''' <summary>
+    ''' The advert types of _Type, numbered as RefreshType sets them from the type chosen.
+    ''' </summary>
+    Private Enum VehicleType
+        Car = 1
+        Commercial = 2
+        Motorcycle = 3
+        Motorhome = 4
+    End Enum
+
+    ''' <summary>
     ''' Returns True only when every field required for TypeNumber holds text. Otherwise it shows
     ''' all missing names in one message and returns False. A value of spaces counts as filled.
     ''' </summary>

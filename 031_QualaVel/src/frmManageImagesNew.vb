@@ -329,11 +329,11 @@ Public Class frmManageImagesNew
                 ' 3600x2700, then 3240x2430.
                 newWidth = oldWidth * 0.9
                 newHeight = oldHeight * 0.9
-                Dim NewBit As New Bitmap(newWidth, newHeight, Drawing.Imaging.PixelFormat.Format24bppRgb)
+                Dim NewBit As New Bitmap(newWidth, newHeight, System.Drawing.Imaging.PixelFormat.Format24bppRgb)
                 Dim Graph As Graphics = Graphics.FromImage(NewBit)
                 Graph.DrawImage(imgToResize, 0, 0, (NewBit.Width) + 1, (NewBit.Height) + 1)
                 Dim CodecParams As Imaging.EncoderParameters = New Imaging.EncoderParameters(1)
-                CodecParams.Param(0) = New Imaging.EncoderParameter(Drawing.Imaging.Encoder.Quality, 90L)
+                CodecParams.Param(0) = New Imaging.EncoderParameter(System.Drawing.Imaging.Encoder.Quality, 90L)
                 Dim Codec As Imaging.ImageCodecInfo = GetEncoderInfo("image/jpeg")
                 NewBit.Save(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"), Codec, CodecParams)
                 Dim sizes2 As New FileInfo(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))

@@ -20,7 +20,7 @@ Public Class frmUpdateVehicleDescription
 
     Private Sub frmUpdateVehicleDescription_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim Settings As New DorleVo.Settings
+            Dim Settings = Extensions.Global.Settings
             dms.createrecordonly("Parameters")
             dms.record("Parameters").StringVal = Settings.SystemParameters
             Dim RecordNo As Integer = dms.locate("Parameters", "VehicleType", 1)

@@ -283,7 +283,7 @@ Partial Public Class frmViewReadOnlyAppraisal
             If Not _ctlClass Is Nothing Then
                 _ctlClass.Reset(s)
                 lvwAnnotation.Items.Clear()
-                LogMemberEvents(_CLSID, "dmsBtnStartOver_Click", "Resetting Graphical Inspection")
+                LogMemberEvents(_CLSID, "dmsBtnStartOver_Click", {"Resetting Graphical Inspection"})
             End If
         Catch ex As Exception
             '+++Log Error+++

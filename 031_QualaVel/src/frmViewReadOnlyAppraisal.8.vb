@@ -96,7 +96,7 @@ Partial Public Class frmViewReadOnlyAppraisal
           Exit Sub
         End If
         Dim cust As New Customer
-        cust.Customer = dms.data("Appraisal", 33)
+        cust.CustomerId = dms.data("Appraisal", 33)
         dms.data("Appraisal", 5) = "1"
         dms.data("Appraisal", 6) = dmsuser.StaffNo
         dms.data("Appraisal", 7) = [Date]()
@@ -109,7 +109,7 @@ Partial Public Class frmViewReadOnlyAppraisal
         ' The user's note is appended to the fixed prefix; cancelling or leaving it empty sends
         ' the prefix alone.
         dms.data("tmp", 4) = dms.data("tmp", 4) & dms.InputBox("Approval Note", "Note", "")
-        dms.data("tmp", 5) = cust.Customer
+        dms.data("tmp", 5) = cust.CustomerId
         dms.data("tmp", 6) = "1"
         ' The notification goes out before the save, so it is sent even if the later save fails.
         dms.CallProg("WIN.SALES.NOTIFY.APPROVAL", dms.record("tmp"))
@@ -143,7 +143,7 @@ Partial Public Class frmViewReadOnlyAppraisal
   Private Sub btnReject_Click(sender As Object, e As EventArgs)
     Try
       Dim cust As New Customer
-      cust.Customer = dms.data("Appraisal", 33)
+      cust.CustomerId = dms.data("Appraisal", 33)
       dms.data("Appraisal", 5) = "1"
       dms.data("Appraisal", 6) = dmsuser.StaffNo
       dms.data("Appraisal", 7) = [Date]()
@@ -154,7 +154,7 @@ Partial Public Class frmViewReadOnlyAppraisal
       dms.data("tmp", 3) = dmsuser.StaffNo
       dms.data("tmp", 4) = "PX Appraisal Rejected : "
       dms.data("tmp", 4) = dms.data("tmp", 4) & dms.InputBox("Rejection Note", "Note", "")
-      dms.data("tmp", 5) = cust.Customer
+      dms.data("tmp", 5) = cust.CustomerId
       dms.data("tmp", 6) = "1"
       dms.CallProg("WIN.SALES.NOTIFY.APPROVAL", dms.record("tmp"))
 
@@ -451,7 +451,7 @@ Partial Public Class frmViewReadOnlyAppraisal
   Private Sub PrintAppraisalForm()
     ' Saved first so the printed document reads the current data.
     Save()
-    Dim pnlPrinter As New PanelPrint(pnlCarCondition)
+    Dim pnlPrinter As New JalriTo.PanelPrint(pnlCarCondition)
     Try
       pnlPrinter.PrintPanel().Dispose()
     Catch ex As Exception

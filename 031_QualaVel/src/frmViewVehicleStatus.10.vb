@@ -198,7 +198,7 @@ Partial Public Class FrmViewVehicleStatus
             selectedCustomer.SearchCustomer("")
 
             ' An empty Customer means no customer was chosen, so nothing is reserved.
-            If selectedCustomer?.Customer = "" Then
+            If selectedCustomer?.CustomerId = "" Then
                 Exit Sub
             End If
 

@@ -1,13 +1,12 @@
 namespace Navigator.Core.Common.Logging
 {
-    /// <summary>
-    /// Values are not contiguous; 4 is unused.
-    /// </summary>
     public enum ApplicationLogLevel
     {
+        Trace = 0,
         Debug = 1,
         Information = 2,
         Warning = 3,
+        Error = 4,
         Critical = 5,
     }
 }

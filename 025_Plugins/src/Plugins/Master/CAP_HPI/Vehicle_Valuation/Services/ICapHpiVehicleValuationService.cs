@@ -7,7 +7,7 @@ namespace Plugins.Master.CAP_HPI.Vehicle_Valuation.Services
     /// CAP ID valuations need a registration date and mileage, because the value depends on the
     /// vehicle's age and use.
     /// </summary>
-    public interface ICapHpiVehicleValuationService
+    public interface ICapHpiVehicleValuationService : Plugins.Master.Common.IValuationService
     {
         /// <summary>
         /// Get the valuation by vehicle CAP ID

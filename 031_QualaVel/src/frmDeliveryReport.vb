@@ -1,0 +1,24 @@
+''' <summary>
+''' Delivery Report: the branch's vehicles booked for delivery, from the server program WIN.VEHICLES.DELIVERY.REPORT with the user's branch. A row opens the vehicle
+''' whose stock number is in column 0, as the other vehicle reports do.
+''' </summary>
+Partial Public Class frmDeliveryReport
+
+    Private Sub DmsReport1_RowSelected(RowNo As Integer) Handles DmsReport1.RowSelected
+        Try
+            Dim vh As New Vehicle
+            vh.showVehicle(DmsReport1.Item(RowNo, 0))
+        Catch ex As Exception
+            WriteDiagnostics("QualaVel.Reports.frmDeliveryReport.DmsReport1_RowSelected Error :" & ex.Message, Nothing)
+        End Try
+    End Sub
+
+    Private Async Sub frmDeliveryReport_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        dms.CreateRecordOnly("tmp")
+        dms.data("tmp", 1, 0, 0) = CStr(dmsuser.BranchNo)
+        dms.PleaseWait()
+        Await DmsReport1.PopulateCallAsync("WIN.VEHICLES.DELIVERY.REPORT", dms.record("tmp"), False)
+        dms.PleaseWaitClear()
+    End Sub
+
+End Class
