@@ -1597,6 +1597,12 @@ Lockcheck:
 
 #Region "connections"
 
+    ' Document types callers hand to DmsObjects.Functions.GetDocument (031 frmVehicleCopyInvoice):
+    ' a vehicle's sales invoice is the document "INVOICE", as the other vehicle invoice callers pass it.
+    Public NotInheritable Class DocumentStyles
+        Public Const InvoiceDocument As String = "INVOICE"
+    End Class
+
     ' A search option callers pass in locate's vmc place (031 frmAddFactoryOption): CaseSensitive
     ' is vmc 0, so the values of the field are searched; locate compares case-sensitively anyway.
     Public Enum OptionSet

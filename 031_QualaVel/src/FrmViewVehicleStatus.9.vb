@@ -181,7 +181,7 @@ Partial Public Class FrmViewVehicleStatus
         End If
     End Sub
 
-    Private Sub dmsBtnEmailImages_Click(sender As Object, e As EventArgs)
+    Private Sub dmsBtnEmailImages_Click(sender As Object, e As EventArgs) Handles btnEmailImages.ItemClick
     End Sub
 
     Private Sub btnCreateSubContract_Click(sender As Object, e As EventArgs) Handles btnCreatePurchaseOrder2.ItemClick

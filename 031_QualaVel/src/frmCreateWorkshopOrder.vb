@@ -433,7 +433,7 @@ Friend Class frmCreateWorkshopOrder
                 End Select
             End If
         Next
-        Job.ChangeStatus(PrilaTec.JobCard.JobCardStatus.OpenJobOrder)
+        Job.ChangeStatus(PrilaTec.JobCard.JobCardStatus.SalesJob)
         Job.DateRequired = Me.currentVehicle.DeliveryDate
         ' The required time is always 17:00 on the vehicle's delivery date.
         Job.TimeRequired = "17:00"

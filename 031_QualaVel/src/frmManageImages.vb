@@ -558,6 +558,47 @@ Public Class frmManageImages
         End If
     End Sub
 
+    ''' <summary>
+    ''' UP and DOWN swap the selected image with its neighbour in "tabs" (and on the advert). The
+    ''' thumbnails and labels swap in place, the moved image stays selected, and SaveChanges
+    ''' uploads in the new order. Nothing happens with no selection or at either end of the list.
+    ''' </summary>
+    Private Sub UP_Click(sender As Object, e As EventArgs)
+        MoveSelectedImage(-1)
+    End Sub
+
+    Private Sub DOWN_Click(sender As Object, e As EventArgs)
+        MoveSelectedImage(1)
+    End Sub
+
+    Private Sub MoveSelectedImage(offset As Integer)
+        If (_selNum = "") Then Exit Sub
+        Try
+            Dim oldPosition As Integer = CInt(_selNum)
+            Dim newPosition As Integer = oldPosition + offset
+            If newPosition < 1 OrElse newPosition > dms.get_Dcount("tabs", 0, 0) Then Exit Sub
+
+            Dim movedPath As String = dms.get_data("tabs", oldPosition, 2, 0)
+            dms.set_data("tabs", oldPosition, 2, 0, dms.get_data("tabs", newPosition, 2, 0))
+            dms.set_data("tabs", newPosition, 2, 0, movedPath)
+            MoveImageFromAutoTraderAdvert(newPosition, oldPosition)
+
+            Dim oldPic As Control = TabPane1.Pages(_tabsel).Controls(dms.get_data("tabs", oldPosition, 1, 0))
+            Dim newPic As Control = TabPane1.Pages(_tabsel).Controls(dms.get_data("tabs", newPosition, 1, 0))
+            Dim movedImage As Image = oldPic.BackgroundImage
+            oldPic.BackgroundImage = newPic.BackgroundImage
+            newPic.BackgroundImage = movedImage
+            _lab(oldPosition - 1).Text = Path.GetFileName(dms.get_data("tabs", oldPosition, 2, 0))
+            _lab(newPosition - 1).Text = Path.GetFileName(movedPath)
+            pic_Click(newPic, EventArgs.Empty)
+
+            DateOfchanges = True
+            ImageListUpdated = True
+        Catch ex As Exception
+            WriteDiagnostics("QualaVel.frmManageImage.MoveSelectedImage - Error: " & ex.Message, Nothing)
+        End Try
+    End Sub
+
     Private Sub RemoveImageFromAutoTraderAdvert(imageId As String)
         If IsAdvertisedOnAutoTrader Then
             _autoTraderApi.RemovePicture(imageId)

@@ -35,7 +35,7 @@ Public Class frmVehicleCopyInvoice : Inherits TalvoTia.frmDmsBase
             Dim objDmsFunctions As New DmsObjects.Functions()
             ' This shows a viewed copy of the selected row's invoice by its docket number, under
             ' the current user's branch.
-            objDmsFunctions.GetDocument(clsdmsdata.DocumentStyles.InvoiceDocument, rptInvoices(RowNo, DorleVo.EventType.Invoice_Docket_No), True, CStr(dmsuser.BranchNo), True, DmsObjects.Functions.OutputForm.PrintForm, DmsObjects.Functions.OutputDestination.View, True)
+            objDmsFunctions.GetDocument("INVOICE", rptInvoices(RowNo, DorleVo.EventType.Invoice_Docket_No), True, CStr(dmsuser.BranchNo), True, 5, 1, True)
 
 
         Catch ex As Exception

@@ -62,7 +62,7 @@ Public Class frmVehiclePurchaseOrder
                         Dim objFunction As New DmsObjects.Functions
                         'Email The Document Out
 
-                        objFunction.EmailDocument("PURCHASEORDER", dms.data("Result", 2), dmsuser.BranchNo, dms.data("Result", 3), "Purchase Order " & dms.data("Result", 2))
+                        objFunction.EmailDocument("PURCHASEORDER", dms.data("Result", 2), dmsuser.BranchNo, dms.data("Result", 3), "Purchase Order " & dms.data("Result", 2), "")
                     Else
                         'Ask them if them want to print it
                         If DorleVo.clsDmsData.DmsMsgbox("Print Purchase Order: " & dms.data("Result", 2) & "?", MsgBoxStyle.YesNo, "Purchase Order") = MsgBoxResult.Yes Then

@@ -84,7 +84,7 @@ Public Class Functions
         End Try
 
     End Sub
-    Public Function EmailDocument(ByVal DocumentType As String, ByVal Ref As String, ByVal branchno As String, ByVal emailaddress As String, ByVal subject As String, ByVal body As String, Optional ByVal Background As Boolean = False, Optional ByVal bcc As String = "")
+    Public Function EmailDocument(ByVal DocumentType As String, ByVal Ref As String, ByVal branchno As String, ByVal emailaddress As String, ByVal subject As String, Optional ByVal body As String = "", Optional ByVal Background As Boolean = False, Optional ByVal bcc As String = "")
 
         Try
             Dim tmpstr As String = String.Empty

@@ -8,7 +8,7 @@ namespace DevExpress.LookAndFeel
 	public enum LookAndFeelStyle { Flat, UltraFlat, Style3D, Office2003, WindowsXP, Skin }
 
 	/// <summary>Skin/style settings of a control or the application (kept, not drawn).</summary>
-	public class UserLookAndFeel
+	public class UserLookAndFeel : Skins.ISkinProvider
 	{
 		public UserLookAndFeel() { }
 		public UserLookAndFeel(object owner) { }

@@ -246,6 +246,12 @@ namespace DevExpress.XtraEditors.Mask
 namespace DevExpress.XtraEditors.Controls
 {
 	public enum BorderStyles { Default, NoBorder, Simple, Flat, HotFlat, UltraFlat, Style3D, Office2003 }
+	internal static class BorderStylesExtensions
+	{
+		/// <summary>The WinForms border a control shows for a border style: none for NoBorder (and for Default where the control has none by default), a single line otherwise.</summary>
+		internal static System.Windows.Forms.BorderStyle ToWinForms(this BorderStyles style, bool borderByDefault) =>
+			style == BorderStyles.NoBorder || (style == BorderStyles.Default && !borderByDefault) ? System.Windows.Forms.BorderStyle.None : System.Windows.Forms.BorderStyle.FixedSingle;
+	}
 	public enum TextEditStyles { Standard, DisableTextEditor, HideTextEditor }
 	public enum EditorButtonShowMode { Default, Always, NotActive }
 	public enum ShowDropDown { Never, SingleClick, DoubleClick }

@@ -33,6 +33,8 @@ namespace DevExpress.XtraEditors
 		public AppearanceObject AppearanceDisabled { get; } = new AppearanceObject();
 		public AppearanceObject AppearancePressed { get; } = new AppearanceObject();
 		public LabelControlImageOptions ImageOptions { get; } = new LabelControlImageOptions();
+		BorderStyles borderStyle;
+		public new BorderStyles BorderStyle { get => borderStyle; set { borderStyle = value; base.BorderStyle = value.ToWinForms(false); } }
 		public LabelAutoSizeMode AutoSizeMode { get => autoSizeMode; set { autoSizeMode = value; AutoSize = value != LabelAutoSizeMode.None && value != LabelAutoSizeMode.Vertical; } }
 		public ImageAlignToText ImageAlignToText { get; set; }
 		public bool ShowLineShadow { get; set; }
@@ -133,7 +135,7 @@ namespace DevExpress.XtraEditors
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		BorderStyles borderStyle;
-		public new BorderStyles BorderStyle { get => borderStyle; set { borderStyle = value; base.BorderStyle = value == BorderStyles.NoBorder ? System.Windows.Forms.BorderStyle.None : System.Windows.Forms.BorderStyle.FixedSingle; } }
+		public new BorderStyles BorderStyle { get => borderStyle; set { borderStyle = value; base.BorderStyle = value.ToWinForms(true); } }
 		public Image ContentImage { get => BackgroundImage; set => BackgroundImage = value; }
 		public DefaultBoolean AllowTouchScroll { get; set; }
 		public bool ShowCaption { get; set; }
@@ -150,7 +152,7 @@ namespace DevExpress.XtraEditors
 		const int CaptionHeight = 20;
 		public GroupControl() { ShowCaption = true; Padding = new Padding(2, CaptionHeight, 2, 2); }
 		public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
-		public GroupElementLocation CaptionLocation { get; set; }
+		public Locations CaptionLocation { get; set; }
 		public GroupCaptionImageOptions CaptionImageOptions { get; } = new GroupCaptionImageOptions();
 		public bool AllowBorderColorBlending { get; set; }
 		public int ButtonInterval { get; set; }

@@ -120,10 +120,9 @@ namespace DevExpress.XtraGrid
 	{
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 		public Padding Margin { get; set; }
-		public NavigatorButtonsTextLocation TextLocation { get; set; }
+		public DevExpress.XtraEditors.NavigatorButtonsTextLocation TextLocation { get; set; }
 		public NavigatorButtons Buttons { get; } = new NavigatorButtons();
 	}
-	public enum NavigatorButtonsTextLocation { None, Begin, Center, End }
 	public class NavigatorButton { public int ImageIndex { get; set; } = -1; }
 	public class NavigatorButtons
 	{

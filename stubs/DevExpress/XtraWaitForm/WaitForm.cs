@@ -24,7 +24,7 @@ namespace DevExpress.XtraWaitForm
 		public int AnimationToTextDistance { get; set; }
 		public int CaptionToDescriptionDistance { get; set; }
 		public int BarAnimationElementLength { get; set; }
-		public HorzAlignment ContentAlignment { get; set; }
+		public System.Drawing.ContentAlignment ContentAlignment { get; set; } = System.Drawing.ContentAlignment.MiddleCenter;
 		public int FrameCount { get; set; }
 		public int FrameInterval { get; set; }
 		public bool AutoWidth { get; set; }

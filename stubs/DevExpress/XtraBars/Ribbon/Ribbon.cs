@@ -18,7 +18,6 @@ namespace DevExpress.XtraBars.Ribbon
 	public enum ReduceOperationBehavior { Default, Single, UntilCanReduce }
 	public enum RibbonPageGroupState { Auto, Expanded, Collapsed }
 	public enum RadialMenuItemAutoSize { Default, None, Both, Width, Height }
-	public enum RibbonPageCategoryShowAnimation { Default, True, False }
 
 	public class RibbonAppearances
 	{
@@ -36,7 +35,7 @@ namespace DevExpress.XtraBars.Ribbon
 		public bool ShowCustomizeItem { get; set; } = true;
 		public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
 	}
-	public class RibbonOptionsAnimation { public RibbonPageCategoryShowAnimation PageCategoryShowAnimation { get; set; } }
+	public class RibbonOptionsAnimation { public DefaultBoolean PageCategoryShowAnimation { get; set; } }
 	public class RibbonOptionsPageCategories { public DefaultBoolean AutoCorrectForeColor { get; set; } public bool ShowCaptions { get; set; } = true; }
 	public class RibbonOptionsStubGlyphs { public DefaultBoolean AllowStubGlyphs { get; set; } }
 	public class RibbonApplicationButtonImageOptions : ImageOptions { }

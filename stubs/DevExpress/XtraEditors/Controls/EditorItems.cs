@@ -221,7 +221,7 @@ namespace DevExpress.XtraEditors.Controls
 		public event ImageChangedEventHandler ImageChanged;
 		public Image CurrentImage => current >= 0 && current < Images.Count ? Images[current] : null;
 		public bool AllowLooping { get; set; }
-		public PictureSizeMode LayoutMode { get; set; }
+		public DevExpress.Utils.Drawing.ImageLayoutMode LayoutMode { get; set; }
 		public event ImageSliderCurrentImageIndexChangedEventHandler CurrentImageIndexChanged;
 		public void SlideNext() { if (current + 1 < Images.Count) CurrentImageIndex = current + 1; else if (AllowLooping && Images.Count > 0) CurrentImageIndex = 0; }
 		public void SlidePrev() { if (current > 0) CurrentImageIndex = current - 1; else if (AllowLooping && Images.Count > 0) CurrentImageIndex = Images.Count - 1; }

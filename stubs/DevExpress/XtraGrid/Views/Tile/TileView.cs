@@ -62,7 +62,7 @@ namespace DevExpress.XtraGrid.Views.Tile
 
 	public class TileViewItemElement : TileItemElement
 	{
-		public TileViewColumn Column { get; set; }
+		public GridColumn Column { get; set; }
 	}
 
 	/// <summary>One row as a tile: its elements are copies of the view's template filled with the row's values.</summary>
