@@ -21,9 +21,10 @@ Partial Public Class SalesOrder
 
 #Region "Public Variables"
 
-    Public Property StockNo As String
+    ' Repeats of StockNo (SalesOrder.5.vb) and VatFree (SalesOrder.6.vb), left as notes:
+    'Public Property StockNo As String
 
-    Public ReadOnly Property VatFree As Boolean
+    'Public ReadOnly Property VatFree As Boolean
 #End Region
 
 #End Region
@@ -69,7 +70,7 @@ Partial Public Class SalesOrder
                 _dms.createrecord("Model", "VEHICLE.MODELS", _vehicle.ModelCode)
                 Try
                     _dms.CreateRecordOnly("FactoryOptions")
-                    If _vehicle.VehicleType = Vehicle.NewUsed.[New] Then
+                    If _vehicle.VehicleType = Vehicle.NewUsed.NewVehicle Then
                         _dms.CreateRecordOnly("tmpFactOpts")
                         _dms.set_data("tmpFactOpts", 1, 0, 0, _vehicle.ModelCode)
                         ' When the model has no value in field 23, the vehicle's field 2 is used
@@ -97,7 +98,7 @@ Partial Public Class SalesOrder
                             _dms.set_data("SalesOrder", 14, intCount + 1, 0, _dms.get_data("FactoryOptions", 7, lngLocate))
                             _dms.set_data("SalesOrder", 5, intCount, 0, _vehicle.DmsObject.get_data("Vehicle", 2, intCount))
                             ' Used vehicles carry their options at a price of 0.
-                            If _vehicle.VehicleType = Vehicle.NewUsed.[New] Then
+                            If _vehicle.VehicleType = Vehicle.NewUsed.NewVehicle Then
                                 _dms.set_data("SalesOrder", 6, intCount, 0, _dms.get_data("FactoryOptions", 3, lngLocate))
                                 _dms.set_data("SalesOrder", 36, intCount, 0, _dms.get_data("FactoryOptions", 3, lngLocate))
                                 _dms.set_data("SalesOrder", 14, intCount + 1, 0, _dms.get_data("FactoryOptions", 7, lngLocate))
@@ -122,7 +123,7 @@ Partial Public Class SalesOrder
                         _dms.set_data("SalesOrder", 14, 1, 0, _vehicle.DmsObject.get_data("VehicleCosts", 4))
                     End If
 
-                    If _vehicle.VehicleType = Vehicle.NewUsed.[New] Then _dms.set_data("SalesOrder", 31, 0, 0, _vehicle.DmsObject.get_data("VehicleCosts", 8))
+                    If _vehicle.VehicleType = Vehicle.NewUsed.NewVehicle Then _dms.set_data("SalesOrder", 31, 0, 0, _vehicle.DmsObject.get_data("VehicleCosts", 8))
                     _dms.set_data("SalesOrder", 34, 0, 0, _vehicle.DmsObject.get_data("VehicleCosts", 9))
                     _dms.set_data("SalesOrder", 39, 0, 0, _vehicle.DmsObject.get_data("VehicleCosts", 4))
                     _dms.set_data("SalesOrder", 30, 0, 0, _vehicle.DmsObject.get_data("VehicleCosts", 7))
@@ -250,21 +251,21 @@ Partial Public Class SalesOrder
                             ' same price can show a VAT figure 0.01 apart depending on selection.
                             ' For example, price 1000.00 and a rate value of 2000 give 1000 * 2000
                             ' / 100 = 20000, then / 100 = 200.00.
-                            intRows.Replace(4, Format((Math.Round(_dms.get_datamr2("SalesOrder", 6, lngLocate) * CDbl(Me.get_VatRate(1)) / 100) / 100), "0.00"))
-                            intRows.Replace(5, Format((Math.Round(_dms.get_datamr2("SalesOrder", 6, lngLocate) * CDbl(Me.get_VatRate(1)) / 100) / 100) + CDec(_dms.get_datamr2("SalesOrder", 6, lngLocate)), "0.00"))
+                            intRows.Replace(4, Format((Math.Round(_dms.get_datamr2("SalesOrder", 6, lngLocate) * CDbl(Me.VatRate(1)) / 100) / 100), "0.00"))
+                            intRows.Replace(5, Format((Math.Round(_dms.get_datamr2("SalesOrder", 6, lngLocate) * CDbl(Me.VatRate(1)) / 100) / 100) + CDec(_dms.get_datamr2("SalesOrder", 6, lngLocate)), "0.00"))
                         End If
                         intRows.Replace(6, _dms.get_data("FactoryOptions", 1, intCount))
                     Else
                         intRows.Replace(3, _dms.get_datamr2("FactoryOptions", 3, intCount))
                         ' Used vehicles and options flagged in field 6 show 0.00 for both VAT and
                         ' total, not the price as the total.
-                        If _vehicle.VehicleType <> Vehicle.NewUsed.[New] Or _dms.get_datanumeric("FactoryOptions", 6, intCount) = 1 Then
+                        If _vehicle.VehicleType <> Vehicle.NewUsed.NewVehicle Or _dms.get_datanumeric("FactoryOptions", 6, intCount) = 1 Then
                             intRows.Replace(4, "0.00")
                             intRows.Replace(5, "0.00")
                             dblVat = 0
                         Else
-                            intRows.Replace(4, Format(Int(_dms.get_datamr2("FactoryOptions", 3, intCount) * CDbl(Me.get_VatRate(1)) / 100) / 100, "0.00"))
-                            intRows.Replace(5, Format(CDec(intRows.get_Extract(3)) + CDec(intRows.get_Extract(4)), "0.00"))
+                            intRows.Replace(4, Format(Int(_dms.get_datamr2("FactoryOptions", 3, intCount) * CDbl(Me.VatRate(1)) / 100) / 100, "0.00"))
+                            intRows.Replace(5, Format(CDec(intRows.Extract(3)) + CDec(intRows.Extract(4)), "0.00"))
                         End If
                         intRows.Replace(6, _dms.get_data("FactoryOptions", 1, intCount))
                     End If
@@ -351,19 +352,19 @@ Partial Public Class SalesOrder
                         intRows.Replace(4, "0.00")
                         intRows.Replace(5, _dms.get_datamr2("SalesOrder", 6, lngLocate2))
                     Else
-                        intRows.Replace(4, Format((Math.Round(_dms.get_datamr2("SalesOrder", 6, lngLocate2) * CDbl(Me.get_VatRate(1)) / 100) / 100), "0.00"))
-                        intRows.Replace(5, Format((Math.Round(_dms.get_datamr2("SalesOrder", 6, lngLocate2) * CDbl(Me.get_VatRate(1)) / 100) / 100) + CDec(_dms.get_datamr2("SalesOrder", 6, lngLocate2)), "0.00"))
+                        intRows.Replace(4, Format((Math.Round(_dms.get_datamr2("SalesOrder", 6, lngLocate2) * CDbl(Me.VatRate(1)) / 100) / 100), "0.00"))
+                        intRows.Replace(5, Format((Math.Round(_dms.get_datamr2("SalesOrder", 6, lngLocate2) * CDbl(Me.VatRate(1)) / 100) / 100) + CDec(_dms.get_datamr2("SalesOrder", 6, lngLocate2)), "0.00"))
                     End If
                     intRows.Replace(6, _dms.get_data("FactoryOptions", 1, intCount))
                 Else
                     intRows.Replace(3, _dms.get_datamr2("FactoryOptions", 3, intCount))
-                    If _vehicle.VehicleType <> Vehicle.NewUsed.[New] Or _dms.get_datanumeric("FactoryOptions", 6, intCount) = 1 Then
+                    If _vehicle.VehicleType <> Vehicle.NewUsed.NewVehicle Or _dms.get_datanumeric("FactoryOptions", 6, intCount) = 1 Then
                         intRows.Replace(4, "0.00")
                         intRows.Replace(5, "0.00")
                         dblVat = 0
                     Else
-                        intRows.Replace(4, Format(Int(_dms.get_datamr2("FactoryOptions", 3, intCount) * CDbl(Me.get_VatRate(1)) / 100) / 100, "0.00"))
-                        intRows.Replace(5, Format(CDec(intRows.get_Extract(3)) + CDec(intRows.get_Extract(4)), "0.00"))
+                        intRows.Replace(4, Format(Int(_dms.get_datamr2("FactoryOptions", 3, intCount) * CDbl(Me.VatRate(1)) / 100) / 100, "0.00"))
+                        intRows.Replace(5, Format(CDec(intRows.Extract(3)) + CDec(intRows.Extract(4)), "0.00"))
                     End If
                     intRows.Replace(6, _dms.get_data("FactoryOptions", 1, intCount))
                 End If
@@ -371,10 +372,10 @@ Partial Public Class SalesOrder
 
                 If lngLocate2 > 0 Then
 
-                    tblFact.Rows.Add(intRows.get_Extract(2), intRows.get_Extract(3), intRows.get_Extract(4), intRows.get_Extract(5), intRows.get_Extract(6), True)
+                    tblFact.Rows.Add(intRows.Extract(2), intRows.Extract(3), intRows.Extract(4), intRows.Extract(5), intRows.Extract(6), True)
                 Else
 
-                    tblFact.Rows.Add(intRows.get_Extract(2), intRows.get_Extract(3), intRows.get_Extract(4), intRows.get_Extract(5), intRows.get_Extract(6), False)
+                    tblFact.Rows.Add(intRows.Extract(2), intRows.Extract(3), intRows.Extract(4), intRows.Extract(5), intRows.Extract(6), False)
                 End If
 
             Catch
@@ -596,10 +597,10 @@ Partial Public Class SalesOrder
                     Dim sng_VatAmount As Integer = 0
                     ' The discount uses the VAT rate chosen by Model field 20, not rate 1 as in
                     ' the table and report.
-                    If Me.get_VatRate(_dms.get_data("Model", 20)) > 0 Then
-                        sng_VatAmount = (_dms.get_datamr2("SalesOrder", 6, lngRecord) * CDbl(Me.get_VatRate(_dms.get_data("Model", 20))) / 10000)
+                    If Me.VatRate(_dms.get_data("Model", 20)) > 0 Then
+                        sng_VatAmount = (_dms.get_datamr2("SalesOrder", 6, lngRecord) * CDbl(Me.VatRate(_dms.get_data("Model", 20))) / 10000)
                     End If
-                    frmDiscount = New frmDiscount(_dms.get_data("FactoryOptions", 2, lngFactOptRecord), _dms.get_datamr2("SalesOrder", 36, lngRecord), _dms.get_datamr2("SalesOrder", 6, lngRecord), Me.get_VatRate(_dms.get_data("Model", 20)), sng_VatAmount, (_dms.get_datanumeric("SalesOrder", 6, lngRecord) + sng_VatAmount) / 100, False)
+                    frmDiscount = New frmDiscount(_dms.get_data("FactoryOptions", 2, lngFactOptRecord), _dms.get_datamr2("SalesOrder", 36, lngRecord), _dms.get_datamr2("SalesOrder", 6, lngRecord), Me.VatRate(_dms.get_data("Model", 20)), sng_VatAmount, (_dms.get_datanumeric("SalesOrder", 6, lngRecord) + sng_VatAmount) / 100, False)
                     frmDiscount.AllowRetailChange = True
                     frmDiscount.ShowDialog()
                     ' Whatever the dialog holds when it closes is written back, since the dialog

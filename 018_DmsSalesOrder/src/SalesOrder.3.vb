@@ -1,7 +1,8 @@
 Imports DorleVo
 Imports System.ComponentModel
 Imports QualaVel
-Imports DorleVo.clsDmsData.ReadAction
+' ReadAction is named where used: imported here, Enum.Format hid Visual Basic's Format.
+'Imports DorleVo.clsDmsData.ReadAction
 Imports System.Runtime.InteropServices.ComTypes
 Imports System.Drawing
 Imports HpiDeal
@@ -227,7 +228,7 @@ Partial Public Class SalesOrder
             'Add a custom factory option record to the model
 
             _dms.CreateRecordOnly("Result")
-            _dms.createrecord("Params", "PARAMETERS", "JUNK", IAdd)
+            _dms.createrecord("Params", "PARAMETERS", "JUNK", clsDmsData.ReadAction.IAdd)
             _dms.data("Params", 1) = _vehicle.ModelCode
             _dms.data("Params", 2) = frmNewFactOption.Description
             _dms.data("Params", 3) = frmNewFactOption.Price
@@ -287,7 +288,7 @@ Partial Public Class SalesOrder
         Dim pNo As String
         Dim rNo As Integer
 
-        If _vehicle.VehicleType = Vehicle.NewUsed.NewFordVehicle Then
+        If _vehicle.VehicleType = Vehicle.NewUsed.NewVehicle Then
             ' Default options are kept per branch, with separate lists for new and used vehicles.
             pNo = "DEFAULT.DEALER.OPTIONS.NEW." & _dmsUser.BranchNo
         Else
@@ -301,7 +302,7 @@ Partial Public Class SalesOrder
             AddDealerOption(_dms.data("Options", 1, i), _dms.datanumeric("Options", 2, i, 1), (_dms.datanumeric("Options", 2, i, 1) * VatRate(_dms.data("Options", 4, i))) / 10000, _dms.datamr2("Options", 3, i), _dms.data("Options", 4, i), "", _dms.datanumeric("Options", 2, i))
         Next
 
-        If _vehicle.VehicleType = Vehicle.NewUsed.NewFordVehicle Then
+        If _vehicle.VehicleType = Vehicle.NewUsed.NewVehicle Then
             If _dms.data("Model", 57) <> "" Then 'Add Road Fund License as dealer option
                 _dms.createrecord("RflPrices", "MODEL.DATA", "RFL.PRICES")
                 ' RFL price attributes are copied in reverse order: attribute 3 to value 1 and

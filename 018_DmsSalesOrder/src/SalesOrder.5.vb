@@ -498,7 +498,7 @@ Partial Public Class SalesOrder
             ' Nothing is changed until the order has an Id.
             If Id <> "" Then
                 _customer = New JalriTo.Customer
-                _customer.Customer = value
+                _customer.CustomerId = value
                 _dms.set_data("SalesOrder", 1, 0, 0, _customer.CustomerMainId)
             End If
         End Set

@@ -222,13 +222,13 @@ Partial Public Class SalesOrder
                         ' rate is scaled so that 10000 is 100%, so 2000 means 20%. Adding 0.5
                         ' before Int rounds to the nearest unit: a gross of 1001 at rate 2000
                         ' gives Int(834.17 + 0.5) = 834.
-                        _dms.set_datanumeric("accessory", 2, _accessoryPosition, 1, CType(Int(CType(_dms.get_datanumeric("accessory", 17, _accessoryPosition) * 10000 / (10000 + get_VatRate(_dms.get_data("accessory", 4, _accessoryPosition))) + 0.5, Double)), Long))
+                        _dms.set_datanumeric("accessory", 2, _accessoryPosition, 1, CType(Int(CType(_dms.get_datanumeric("accessory", 17, _accessoryPosition) * 10000 / (10000 + VatRate(_dms.get_data("accessory", 4, _accessoryPosition))) + 0.5, Double)), Long))
                         _dms.set_datanumeric("SalesOrder", 135, _currentSOLine, , CLng(_dms.get_data("accessory", 17, _accessoryPosition)))
                     End If
                     _dms.set_data("SalesOrder", 8, _currentSOLine, , _dms.get_data("accessory", 2, _accessoryPosition, 1))
                     ' VAT is the net price times the scaled rate over 10000. A net of 1000 at rate
                     ' 2000 gives 200.
-                    _dms.set_data("SalesOrder", 9, _currentSOLine, , CStr((CDec(_dms.get_datanumeric("accessory", 2, _accessoryPosition, 1)) * Me.get_VatRate(_dms.get_data("accessory", 4, _accessoryPosition)) / 10000)))
+                    _dms.set_data("SalesOrder", 9, _currentSOLine, , CStr((CDec(_dms.get_datanumeric("accessory", 2, _accessoryPosition, 1)) * Me.VatRate(_dms.get_data("accessory", 4, _accessoryPosition)) / 10000)))
                     If _dms.get_data("accessory", 17, _accessoryPosition) <> "" Then
                         ' This sets VAT to gross minus net, so that net plus VAT always equals the
                         ' gross in attribute 135 and the rounding difference lands in VAT. For
@@ -391,7 +391,7 @@ Partial Public Class SalesOrder
                     Format((CDec(VehicleAndDeliverySalePriceincVat) - CDec(_vehicle.UsedVehicleActualPurchasePrice) * 100) * CDec(_vehicle.DmsObject.get_data("Vehicle", 9)) * 10000 / (10000 + CDec(_vehicle.DmsObject.get_data("Vehicle", 9)) * 100000) / 100, "N")
                 Else
                     ExpectedMarginVat = _
-                    Format((CDec(VehicleAndDeliverySalePriceincVat) - CDec(_vehicle.UsedVehicleActualPurchasePrice) * 100) * get_VatRate(1) / (10000 + get_VatRate(1)) / 100, "N")
+                    Format((CDec(VehicleAndDeliverySalePriceincVat) - CDec(_vehicle.UsedVehicleActualPurchasePrice) * 100) * VatRate(1) / (10000 + VatRate(1)) / 100, "N")
                 End If
                 ' A negative result is returned as 0, which becomes the string "0", not "0.00".
                 If CDbl(ExpectedMarginVat) < 0 Then
@@ -512,7 +512,7 @@ Partial Public Class SalesOrder
             _dms.set_data("tmp", 4, , , "Deal Rejected : ")
         End If
         _dms.set_data("tmp", 4, , , _dms.get_data("tmp", 4) & ApprovalComment)
-        _dms.set_data("tmp", 5, , , _customer.Customer)
+        _dms.set_data("tmp", 5, , , _customer.CustomerId)
         ' Customer type "66" is sent as "2" and every other type as "1".
         If CustomerType = "66" Then
             _dms.set_data("tmp", 6, , , "2")

@@ -10,7 +10,8 @@ Imports Signable.Api.Models
 Partial Public Class SalesOrder
     Implements IDisposable
 
-    Public Delegate Sub RefreshFiguresEventHandler()
+    ' The event RefreshFigures (SalesOrder.vb) declares this delegate itself:
+    'Public Delegate Sub RefreshFiguresEventHandler()
 
     ''' <summary>
     ''' Sends the order PDF to Signable for signature. An empty redirectUrl sends the contract with
@@ -202,7 +203,7 @@ Partial Public Class SalesOrder
     ''' are not shown to the user.
     ''' </summary>
     Private Class bakPrintQuote
-        Inherits frmDmsBase
+        Inherits TalvoTia.frmDmsBase
         Public QuoteNo As String
         Public BranchNo As String
         Public Preview As Boolean

@@ -119,7 +119,7 @@ Partial Public Class SalesOrder
             If StockNo = "" Then
                 Return True
             Else
-                If _vehicle.VehicleType = Vehicle.NewUsed.[New] Then
+                If _vehicle.VehicleType = Vehicle.NewUsed.NewVehicle Then
                     Return True
                 Else
                     Return False
@@ -193,7 +193,7 @@ Partial Public Class SalesOrder
             If _dms.data("SalesOrder", 18) = "" Then _dms.createrecord("SalesOrder", "VEHICLES.QUOTES,CLEARED", value, clsDmsData.ReadAction.NoLock)
             _customer = New JalriTo.Customer
             _vehicle = New QualaVel.Vehicle
-            _customer.Customer = _dms.data("SalesOrder", 1)
+            _customer.CustomerId = _dms.data("SalesOrder", 1)
             ' A stock number in field 2 wins; the model code in field 3 is used only when no stock
             ' number is stored.
             If _dms.data("SalesOrder", 2) <> "" Then
@@ -380,8 +380,8 @@ Partial Public Class SalesOrder
         _customer.SearchCustomer("")
 
         ' An empty search leaves _customer as a new empty Customer and returns Nothing.
-        If _customer.Customer <> "" Then
-            _dms.data("SalesOrder", 1) = _customer.Customer
+        If _customer.CustomerId <> "" Then
+            _dms.data("SalesOrder", 1) = _customer.CustomerId
             ' A customer with a business name is a Trade deal, otherwise a Retail deal.
             If _customer.BusinessName <> String.Empty Then
                 _dms.data("SalesOrder", 18, 12) = DmsObjects.Functions.DealType.Trade
@@ -500,9 +500,9 @@ Partial Public Class SalesOrder
         Try
             _vehicle = New QualaVel.Vehicle
             If _approval Then
-                _vehicle.User = QualaVel.Vehicle.lstType.ApprovalsList
+                _vehicle.User = QualaVel.Vehicle.lstType.Sales_Manager
             Else
-                _vehicle.User = QualaVel.Vehicle.lstType.SalesList
+                _vehicle.User = QualaVel.Vehicle.lstType.Sales_Man
             End If
 
             _vehicle.ChooseVehicle(True)

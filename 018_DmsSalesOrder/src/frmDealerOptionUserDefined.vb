@@ -3,7 +3,7 @@ Imports TalvoTia
 Imports DorleVo.clsDmsData
 
 Friend Class frmDealerOptionUserDefined
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Private dct As Integer
     Public Sub New()
         MyBase.New()

@@ -3,7 +3,7 @@ Imports TalvoTia
 Imports DevExpress.XtraEditors
 
 Friend Class frmDiscount
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Private _retailPrice As Decimal
     Private _vatRate As Decimal
     Private _salePrice As Decimal

@@ -6,7 +6,7 @@ Imports Plugins.Master
 Imports Plugins.Vehicle
 
 Partial Public Class frmVatFree
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private _SalesOrder As SalesOrder
 

@@ -3,7 +3,6 @@ Partial Public Class FrmPartsSales
 
 #Region "Properties - FrmPartsSales"
 
-    Public Property IsQuotation As Boolean
 
 #End Region
 

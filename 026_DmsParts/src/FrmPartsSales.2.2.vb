@@ -190,10 +190,10 @@ Partial Public Class FrmPartsSales
         Private Sub PickNotePrint()
             Dim [of] As New DmsObjects.Functions
             [of].Printer = DmsObjects.Functions.PrintType.picknote
-            [of].GetDocument("PICKNOTE", _invoiceNo, 0, frmDmsBase.dmsuser.BranchNo, 0, 5, 1, True)
+            [of].GetDocument("PICKNOTE", _invoiceNo, 0, TalvoTia.frmDmsBase.dmsuser.BranchNo, 0, 5, 1, True)
             If _orderNo <> "" Then
                 ' The order number and staff number are sent as one key, joined by Chr(253).
-                [of].GetDocument("LOCALORDER", _orderNo & Chr(253) & frmDmsBase.dmsuser.StaffNo, 0, frmDmsBase.dmsuser.BranchNo, 0, 5, 1, True)
+                [of].GetDocument("LOCALORDER", _orderNo & Chr(253) & TalvoTia.frmDmsBase.dmsuser.StaffNo, 0, TalvoTia.frmDmsBase.dmsuser.BranchNo, 0, 5, 1, True)
             End If
         End Sub
 
@@ -202,9 +202,9 @@ Partial Public Class FrmPartsSales
 
             ' The local order prints only when printOut is set. Email is independent of printOut,
             ' so an invoice can be emailed without being printed.
-            If _printOut Then [of].GetDocument("INVOICE", _invoiceNo, 0, frmDmsBase.dmsuser.BranchNo, 0, 5, 1, True)
-            If _orderNo <> "" AndAlso _printOut Then [of].GetDocument("LOCALORDER", _orderNo & Chr(253) & frmDmsBase.dmsuser.StaffNo, 0, frmDmsBase.dmsuser.BranchNo, 0, 5, 1, True)
-            If _emailAddress <> "" Then [of].EmailDocument("INVOICE", _invoiceNo, frmDmsBase.dmsuser.BranchNo, _emailAddress, "Invoice No: " & _invoiceNo, "Please find invoice attached", True, "")
+            If _printOut Then [of].GetDocument("INVOICE", _invoiceNo, 0, TalvoTia.frmDmsBase.dmsuser.BranchNo, 0, 5, 1, True)
+            If _orderNo <> "" AndAlso _printOut Then [of].GetDocument("LOCALORDER", _orderNo & Chr(253) & TalvoTia.frmDmsBase.dmsuser.StaffNo, 0, TalvoTia.frmDmsBase.dmsuser.BranchNo, 0, 5, 1, True)
+            If _emailAddress <> "" Then [of].EmailDocument("INVOICE", _invoiceNo, TalvoTia.frmDmsBase.dmsuser.BranchNo, _emailAddress, "Invoice No: " & _invoiceNo, "Please find invoice attached", True, "")
         End Sub
 
         Public Sub New()

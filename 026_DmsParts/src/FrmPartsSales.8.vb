@@ -12,7 +12,7 @@ Imports QualaVel
 Imports Navigator.Core.Common
 
 Partial Public Class FrmPartsSales
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 
     ''' <summary>
@@ -366,7 +366,7 @@ Partial Public Class FrmPartsSales
         If dms.data("PartsInvoice", 25, 1, 0) <> "" Then
             ' With UpdateUI set, the customer is assigned without showing the customer display.
             If UpdateUI Then
-                screen.Customer = dms.data("PartsInvoice", 25, 1, 0)
+                screen.CustomerId = dms.data("PartsInvoice", 25, 1, 0)
             Else
                 screen.DisplayCustomer(dms.data("PartsInvoice", 25, 1, 0), True, "")
             End If

@@ -185,7 +185,7 @@ Partial Public Class FrmPartsSales
         ' The number returned by the save or update selects the quotation document to produce.
         QuoteNo = dms.Data("QuoteNo", 1)
         Dim objfunc As New DmsObjects.Functions
-        objfunc.GetDocument("PARTSQUOTATION", QuoteNo, True, CType(frmDmsBase.dmsuser.BranchNo, String))
+        objfunc.GetDocument("PARTSQUOTATION", QuoteNo, True, CType(TalvoTia.frmDmsBase.dmsuser.BranchNo, String))
         ResetScreen()
     End Sub
     Private Sub QuoteJob()
@@ -218,7 +218,7 @@ Partial Public Class FrmPartsSales
         dms.CreateRecordOnly("Quote")
 
         dms.Data("Quote", 1) = QuoteNo
-        dms.Data("Quote", 2) = CType(frmDmsBase.dmsuser.BranchNo, String)
+        dms.Data("Quote", 2) = CType(TalvoTia.frmDmsBase.dmsuser.BranchNo, String)
         dms.Data("PartsInvoice", 66) = "1"
         dms.set_record("Quote", dms.CallProg("WIN.PARTS.RECALL.QUOTE", dms.get_record("Quote")))
         ' The recall reply overwrites the Quote record. Field 1 is "1" on success; otherwise
@@ -491,7 +491,7 @@ Partial Public Class FrmPartsSales
             Dim listCount As Integer
             dms.CreateRecordOnly("args")
             dms.CreateRecordOnly("picklist")
-            dms.Data("args", 1) = CType(frmDmsBase.dmsuser.BranchNo, String)
+            dms.Data("args", 1) = CType(TalvoTia.frmDmsBase.dmsuser.BranchNo, String)
             dms.set_record("picklist", dms.CallProg("WIN.POS.GET.PICKLIST",
                                                     dms.get_record("args")))
             listCount = 0

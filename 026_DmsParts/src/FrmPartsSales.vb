@@ -4,7 +4,7 @@ Imports PrilaTec
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class FrmPartsSales
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     'Required by the Windows Form Designer
 

@@ -46,7 +46,7 @@ Public Class frmConfirmJob
             End If
 
             ' An empty company on the job skips the warning.
-            If dms.data("Jobcard", 51, 5) <> frmDmsBase.dmsuser.CompanyNo AndAlso dms.data("JobCard", 51, 5) <> "" Then
+            If dms.data("Jobcard", 51, 5) <> TalvoTia.frmDmsBase.dmsuser.CompanyNo AndAlso dms.data("JobCard", 51, 5) <> "" Then
                 If clsDmsData.DmsMsgbox("Job is in another company. Continue?", MsgBoxStyle.YesNo, "Job is different company") = vbNo Then
                     dms.data("PartsInvoice", 26) = ""
                     MyClass.DialogResult = DialogResult.Cancel

@@ -3,7 +3,7 @@ Imports PrideRel
 Imports DorleVo
 
 Public Class frmCreatePartShort
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Sub New()
         'This call is required by the Windows Form Designer.

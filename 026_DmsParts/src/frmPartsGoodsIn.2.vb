@@ -7,7 +7,7 @@ Imports System.Windows.Forms
 Imports DevExpress.XtraBars
 
 Partial Public Class frmPartsGoodsIn
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 
     ''' <summary>

@@ -558,7 +558,7 @@ Public Class frmPartsManagersToolkit
 
     Private Sub HistoryReport()
         'Purpose : Display Parts History Report
-        Static historyReportForm As DmsParts.frmPartHistoryReport
+        Static historyReportForm As DormeRo.frmPartHistoryReport
         Try
             If (IsNothing(historyReportForm) OrElse historyReportForm.IsDisposed) Then
                 ' The form is created with the deferred Show below, like the no stock report.

@@ -28,7 +28,7 @@ Imports DevExpress.XtraEditors.Controls
 
 
 Partial Public Class FrmPartsSales
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region "Form Variables"
 

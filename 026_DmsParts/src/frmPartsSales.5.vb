@@ -407,7 +407,7 @@ Partial Public Class FrmPartsSales
             If frm.CustomerId <> VBNullString Then
                 dms.data("PartsInvoice", PartsInvoiceFields.CustomerMainId, 1) = frm.CustomerId
                 ' A customer chosen in the payment dialog is recorded as a private customer.
-                dms.data("PartsInvoice", PartsInvoiceFields.CustomerType, 2) = CustomerType.Private
+                dms.data("PartsInvoice", PartsInvoiceFields.CustomerType, 2) = JalriTo.CustomerType.Private
             End If
 
             ' A zero from the dialog leaves any points value already on the invoice unchanged.

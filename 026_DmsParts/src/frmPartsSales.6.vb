@@ -17,7 +17,7 @@ Imports Navigator.Core.Common.Helpers
 #End Region
 
 Partial Public Class FrmPartsSales
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region " DECLARATIONS "
 

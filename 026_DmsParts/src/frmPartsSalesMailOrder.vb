@@ -3,7 +3,7 @@ Imports DorleVo.clsDmsData
 Imports PrideRel
 Imports DorleVo
 
-Partial Public Class frmPartsSalesMailOrder : Inherits frmDmsBase
+Partial Public Class frmPartsSalesMailOrder : Inherits TalvoTia.frmDmsBase
     Public Sub New(Invoice As DynamicArray)
         InitializeComponent()
         dms.CreateRecordOnly("Invoice")
@@ -65,7 +65,7 @@ Partial Public Class frmPartsSalesMailOrder : Inherits frmDmsBase
                 setPaymentType()
             End If
 
-            dms.createrecord("Customer", "CUSTOMERS", oCustomer.Customer, ReadAction.Read)
+            dms.createrecord("Customer", "CUSTOMERS", oCustomer.CustomerId, ReadAction.Read)
 
             dms.data("MailOrder", 5, 1, 0) = dms.data("Customer", 1, 1, 0)
             dms.data("MailOrder", 5, 2, 0) = dms.data("Customer", 1, 2, 0)

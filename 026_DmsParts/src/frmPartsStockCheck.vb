@@ -65,7 +65,7 @@ Public Class frmPartsStockCheck
             If dms.data("Part", 1) = "" Then Exit Sub
             dms.CreateRecordOnly("PartDetails")
             ' The branch goes in field 2 so details are read for the user's branch.
-            dms.data("Part", 2) = frmDmsBase.dmsuser.BranchNo
+            dms.data("Part", 2) = TalvoTia.frmDmsBase.dmsuser.BranchNo
             dms.Record("PartDetails") = dms.CallProg("WIN.PARTS.GET.DETAIL", dms.Record("Part"))
             ' A "0" in field 1 or any text in field 90 is treated as an unknown part, and both
             ' records are cleared.
@@ -124,8 +124,8 @@ Public Class frmPartsStockCheck
             ds.Tables(0).Rows.Add(row)
 
             dms.CreateRecordOnly("StockCheck")
-            dms.data("StockCheck", 1) = frmDmsBase.dmsuser.BranchNo
-            dms.data("StockCheck", 2) = frmDmsBase.dmsuser.StaffNo
+            dms.data("StockCheck", 1) = TalvoTia.frmDmsBase.dmsuser.BranchNo
+            dms.data("StockCheck", 2) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             dms.data("StockCheck", 3) = dms.data("Part", 1)
             dms.data("StockCheck", 4) = dms.data("Part", 3)
             dms.data("StockCheck", 5) = _BatchNo
@@ -166,7 +166,7 @@ Public Class frmPartsStockCheck
             If _StockCheckRef <> "" Then
                 Dim f As Functions = New Functions
                 f.Printer = Functions.PrintType.printPreview
-                f.GetDocument("STOCKADJ", _StockCheckRef, False, CStr(frmDmsBase.dmsuser.BranchNo), False, 5, 1, True)
+                f.GetDocument("STOCKADJ", _StockCheckRef, False, CStr(TalvoTia.frmDmsBase.dmsuser.BranchNo), False, 5, 1, True)
             End If
             ' Clearing the reference and rebuilding the grid starts a new reference and restarts
             ' line numbers at 1.
@@ -188,8 +188,8 @@ Public Class frmPartsStockCheck
             dms.CreateRecordOnly("PartsList")
             ' The daily list holds one attribute per branch, with that branch's part numbers as
             ' values.
-            For cnt As Integer = 1 To dms.Dcount("List", frmDmsBase.dmsuser.BranchNo)
-                dms.data("PartsList", 1, cnt, 0) = dms.data("List", frmDmsBase.dmsuser.BranchNo, cnt)
+            For cnt As Integer = 1 To dms.Dcount("List", TalvoTia.frmDmsBase.dmsuser.BranchNo)
+                dms.data("PartsList", 1, cnt, 0) = dms.data("List", TalvoTia.frmDmsBase.dmsuser.BranchNo, cnt)
             Next
             dms.data("StockCheck", 5) = "DAILY"
             getNextPart()
@@ -203,7 +203,7 @@ Public Class frmPartsStockCheck
             Dim StockCheckSheet As String = dms.InputBox("Sheet No", "Stock Check Sheet No", "")
             ' The sheet number is the record key in the branch's stock check file, and each
             ' attribute holds a part number in value 1.
-            dms.createrecord("List", "PARTS.STOCK.CHECK,BR" & frmDmsBase.dmsuser.BranchNo, StockCheckSheet)
+            dms.createrecord("List", "PARTS.STOCK.CHECK,BR" & TalvoTia.frmDmsBase.dmsuser.BranchNo, StockCheckSheet)
             ' An empty or unknown sheet number reads no attributes and stops here.
             If dms.Dcount("List") = 0 Then
                 clsDmsData.DmsMsgbox("Sheet does not exist", MsgBoxStyle.Exclamation, "Stock Check")
@@ -371,12 +371,12 @@ Public Class frmPartsStockCheck
             ' A landscape printer is chosen before the sheet text is fetched and converted.
             f.SelectLandscapeReportPrinter()
 
-            dms.data("tmp", 1) = frmDmsBase.dmsuser.BranchNo
+            dms.data("tmp", 1) = TalvoTia.frmDmsBase.dmsuser.BranchNo
             dms.data("tmp", 2) = "0"
             dms.CreateRecordOnly("Report")
             dms.Record("Report") = dms.CallProg("WIN.PARTS.STOCK.TAKE.LIST.PAGE", dms.Record("tmp"))
 
-            f.PrintForm(f.ConvertTxtToInvoiceForm(dms.Record("Report").StringVal, frmDmsBase.dmsuser.BranchNo))
+            f.PrintForm(f.ConvertTxtToInvoiceForm(dms.Record("Report").StringVal, TalvoTia.frmDmsBase.dmsuser.BranchNo))
 
             dms.PleaseWaitClear()
         Catch ex As Exception

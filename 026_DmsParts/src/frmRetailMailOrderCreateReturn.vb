@@ -2,7 +2,7 @@ Imports DorleVo
 Imports TalvoTia
 
 Public Class frmRetailMailOrderCreateReturn
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Private _MailOrder As String
 
     Public Sub New(ByVal MailOrderRef As String)

@@ -54,7 +54,7 @@ Public Class frmRetailSupercedeProduct
             ' The lookup takes the new code and the user's branch as fields 1 and 2.
             dms.CreateRecordOnly("tmp")
             dms.data("tmp", 1) = dms.data("Supercede", 3)
-            dms.data("tmp", 2) = frmDmsBase.dmsuser.BranchNo
+            dms.data("tmp", 2) = TalvoTia.frmDmsBase.dmsuser.BranchNo
 
             dms.CreateRecordOnly("PartDetails")
             dms.set_record("PartDetails", dms.CallProg("WIN.PARTS.GET.DETAIL", dms.get_record("tmp")))
@@ -101,8 +101,8 @@ Public Class frmRetailSupercedeProduct
 
         Try
 
-            dms.data("Supercede", 5) = frmDmsBase.dmsuser.StaffNo
-            dms.data("Supercede", 6) = frmDmsBase.dmsuser.BranchNo
+            dms.data("Supercede", 5) = TalvoTia.frmDmsBase.dmsuser.StaffNo
+            dms.data("Supercede", 6) = TalvoTia.frmDmsBase.dmsuser.BranchNo
 
             ' If this call throws, DialogResult stays unset and the dialog stays open.
             dms.CallProg("WIN.RETAIL.SUPERCEDE", dms.get_record("Supercede"))

@@ -2,7 +2,7 @@ Imports TalvoTia
 Imports DorleVo
 
 Public Class frmShowChangeGiven
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Public Sub New(ByVal InvoiceValue As String, ByVal AmountTendered As String)
         MyBase.New()

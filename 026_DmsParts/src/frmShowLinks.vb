@@ -3,7 +3,7 @@ Imports DorleVo
 Imports EvlaTo
 
 Public Class frmShowLinks
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Public Sub New(ByVal Part As PrideRel.DynamicArray)
         MyBase.New()

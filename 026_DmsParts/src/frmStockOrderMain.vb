@@ -6,7 +6,7 @@ Imports DevExpress.XtraBars
 Imports TalvoTia.frmDmsBase
 
 Partial Public Class frmStockOrderMain
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Sub New()
         ' This call is required by the Windows Form Designer.

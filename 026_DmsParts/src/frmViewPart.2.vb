@@ -15,10 +15,6 @@ Partial Public Class frmViewPart
 
     Private _isAuditPopulated As Boolean = False
     Private _isKitPopulated As Boolean = False
-    ''' <summary>
-    ''' This is Nothing unless the part-number constructor was used or a caller sets it afterwards.
-    ''' </summary>
-    Property PartNo As String
 
     ''' <summary>
     ''' This instance is built as a field initializer, so it is created with every frmViewPart,

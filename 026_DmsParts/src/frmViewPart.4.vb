@@ -197,7 +197,6 @@ Partial Public Class frmViewPart
     End Sub
 
 
-    Public Property PartNo As String
 
 
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
@@ -208,7 +207,7 @@ Partial Public Class frmViewPart
             Dim textEditor = txtPartNo.Controls.OfType(Of DevExpress.XtraEditors.BaseEdit).FirstOrDefault()
             If textEditor IsNot Nothing Then
 
-                dms("PartNo") = textEditor.Text
+                dms.data("PartNo") = textEditor.Text
 
             End If
             Call btnUpdateclick()

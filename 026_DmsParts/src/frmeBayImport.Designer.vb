@@ -25,7 +25,7 @@ Partial Class frmeBayImport
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmeBayImport))
         Me.btnOpen = New DorleVo.DmsButton()
         Me.labelFileName = New DorleVo.DmsLabel()
-        Me.Dmws1 = New EvlaTo.test.com.cfhdocmail.www.DMWS()
+        Me.Dmws1 = New DorleVo.test.com.cfhdocmail.www.DMWS()
         Me.btnImport = New DorleVo.DmsButton()
         Me.DmsTextBox1 = New DorleVo.DmsTextBox()
         Me.DmsLabel1 = New DorleVo.DmsLabel()
@@ -188,7 +188,7 @@ Partial Class frmeBayImport
 
     Friend WithEvents btnOpen As DorleVo.DmsButton
     Friend WithEvents labelFileName As DorleVo.DmsLabel
-    Friend WithEvents Dmws1 As EvlaTo.test.com.cfhdocmail.www.DMWS
+    Friend WithEvents Dmws1 As DorleVo.test.com.cfhdocmail.www.DMWS
     Friend WithEvents btnImport As DorleVo.DmsButton
     Friend WithEvents DmsTextBox1 As DorleVo.DmsTextBox
     Friend WithEvents DmsLabel1 As DorleVo.DmsLabel

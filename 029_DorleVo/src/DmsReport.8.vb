@@ -151,6 +151,7 @@ Partial Public Class DmsReport
         [On] = Always
         OnBottom = Always
         one = Hidden
+        OnExpand = IfExpanded
         OnExpanded = IfExpanded
         OnIDChange = Hidden
         OnlyFullGroup = Hidden

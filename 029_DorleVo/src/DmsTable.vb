@@ -118,6 +118,7 @@ Public Class DmsTable
         GridLines = Banded
         GridStyle = Banded
         List = Banded
+        Lists = Banded
         ListBox = Banded
         ListStyle = Banded
         ListviewTill = Banded
@@ -1587,7 +1588,7 @@ Public Class DmsTable
     ''' Each call replaces the whole menu. MenuClick reports the 0-based position of the option in
     ''' MenuOptions together with the current row.
     ''' </summary>
-    Public Sub CreateMenu(ByVal MenuOptions As String())
+    Public Sub CreateMenu(ByVal ParamArray MenuOptions As String())
         Try
 
             Menu.MenuItems.Clear()

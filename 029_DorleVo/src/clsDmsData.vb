@@ -1609,6 +1609,13 @@ Lockcheck:
         CaseSensitive = 0
     End Enum
 
+    ' Field numbers by name (026 FrmStockCheckSheets: Fields.Fld01 is field 1, and so on).
+    Public Enum Fields
+        Fld01 = 1
+        Fld02 = 2
+        Fld03 = 3
+    End Enum
+
     ' Field numbers of a PARAMETERS sub-record (043 frmShopifySetup: a payment type's name and type;
     ' the Shopify setup's field 3 is the sales-ledger account its payments post to).
     Public Enum SubType
@@ -1634,6 +1641,7 @@ Lockcheck:
         ' Other names the designer files use for these values (aliases).
         _optional = ReadRecord
         Add = ReadCreateRecord
+        IAdd = ReadCreateRecord
         all = ReadRecord
         AllCos = ReadRecord
         AllReturnedFieldsInOneCell = ReadRecord

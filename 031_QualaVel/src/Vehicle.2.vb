@@ -35,6 +35,7 @@ Public Class Vehicle
         Commercial = 2
         Used = 3
         Qualifying = 4
+        ForcedNew = 5
     End Enum
 
     Public Enum lstType As Integer

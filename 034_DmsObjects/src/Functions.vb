@@ -30,6 +30,15 @@ Public Class Functions
         SalesFollowUp = 5
         Note = 9
         Task = 11
+        ' Other names 018 uses for these values.
+        Opportunity = SalesFollowUp
+        VehicleSellInProgress = SalesOrder
+    End Enum
+
+    ' A customer with a business name is a Trade deal, otherwise Retail (as CustomerType: 1 private, 2 business).
+    Public Enum DealType
+        Retail = 1
+        Trade = 2
     End Enum
 
     Public Enum PrintType
@@ -46,6 +55,11 @@ Public Class Functions
         OnScreen
         StimulSoft
         MultiForm
+        ' Other names the parts screens (026) use for these values (aliases).
+        picknote = InvoicePrinter
+        printPreview = Preview
+        Report = PortraitReportPrinter
+        STIMULSOFT_REPORT = StimulSoft
     End Enum
 
     ''' <summary>

@@ -9,7 +9,7 @@ Partial Public Class DiaryDay
     Private dms As New clsDmsData
     Private m_Salesman As String
     Private _Started As Boolean = False
-    Private baseClass As frmDmsBase
+    Private baseClass As TalvoTia.frmDmsBase
 
     Public Overloads Sub Start()
         Try

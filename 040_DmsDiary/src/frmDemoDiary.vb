@@ -30,7 +30,7 @@ Friend Class frmDemoDiary
         dms.createrecord("DiaryEntry", "MESSAGES", DiaryEntryNo, clsDmsData.ReadAction.Insert)
         DemoDiary.DiaryDate = dms.data("DiaryEntry", 3, 2, 0)
         Dim CustObj As New JalriTo.Customer
-        CustObj.Customer = dms.data("DiaryEntry", 31, 0, 0)
+        CustObj.CustomerId = dms.data("DiaryEntry", 31, 0, 0)
         txtCustomer.Text = CustObj.CustomerName
     End Sub
 
@@ -63,7 +63,7 @@ Friend Class frmDemoDiary
     Private Sub frmDemoDiary_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             dms.data("DiaryEntry", 3, 2, 0) = clsDmsData.Date() ''(!) Default Date
-            DemoDiary.Salesman = "Demo." & frmDmsBase.dmsuser.BranchNo
+            DemoDiary.Salesman = "Demo." & TalvoTia.frmDmsBase.dmsuser.BranchNo
             DemoDiary.DiaryDate = clsDmsData.Date()
             DemoDiary.Start()
         Catch ex As Exception
@@ -96,14 +96,14 @@ Friend Class frmDemoDiary
             dms.data("DiaryEntry", 1, 0, 0) = 3 ''(!) Default Code
             dms.data("DiaryEntry", 3, 1, 0) = clsDmsData.Date
             dms.data("DiaryEntry", 4, 1, 0) = clsDmsData.Time
-            dms.data("DiaryEntry", 6, 1, 0) = frmDmsBase.dmsuser.StaffNo
-            dms.data("DiaryEntry", 5, 1, 0) = frmDmsBase.dmsuser.StaffName
+            dms.data("DiaryEntry", 6, 1, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
+            dms.data("DiaryEntry", 5, 1, 0) = TalvoTia.frmDmsBase.dmsuser.StaffName
 
-            dms.data("DiaryEntry", 6, 2, 0) = frmDmsBase.dmsuser.StaffNo
+            dms.data("DiaryEntry", 6, 2, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             ' This key matches the diary's Salesman set on Load. The loop below files the entry
             ' under every value in field 6 value 2, so the branch demo diary gets it too.
-            dms.data("DiaryEntry", 6, 2, 2) = "Demo." & frmDmsBase.dmsuser.BranchNo
-            dms.data("DiaryEntry", 5, 2, 0) = frmDmsBase.dmsuser.StaffName
+            dms.data("DiaryEntry", 6, 2, 2) = "Demo." & TalvoTia.frmDmsBase.dmsuser.BranchNo
+            dms.data("DiaryEntry", 5, 2, 0) = TalvoTia.frmDmsBase.dmsuser.StaffName
             dms.WriteRecord("DiaryEntry")
             If dms.data("DiaryEntry", 31, 0, 0) <> "" Then  ''(!) Check Customer
                 dms.createrecord("History", "CUSTOMERS.INVOICES", dms.data("DiaryEntry", 31, 0, 0), clsDmsData.ReadAction.EditDelete)
@@ -131,7 +131,7 @@ Friend Class frmDemoDiary
                 dms.data("History", 4, i, 0) = clsDmsData.Time()
                 dms.data("History", 6, i, 1) = dms.data("DiaryEntry", 9, 0, 0)
                 dms.data("History", 6, i, 2) = "Booked for : " & dms.dataDate("DiaryEntry", 3, 2, 0) & " " & dms.dataTime("DiaryEntry", 4, 2, 0)
-                dms.data("History", 5, i, 0) = frmDmsBase.dmsuser.StaffNo
+                dms.data("History", 5, i, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
                 dms.WriteRecord("History")
             End If
             Dim EntryCount As Integer = dms.Dcount("DiaryEntry", 6, 2)

@@ -36,7 +36,7 @@ Friend Class frmDiaryEntry
             DiaryEntryNo = Value
             dms.createrecord("DiaryEntry", "MESSAGES", Value, clsDmsData.ReadAction.NEW_RECORD)
             If dms.data("DiaryEntry", 31, 0, 0) <> "" Then
-                Customer.Customer = dms.data("DiaryEntry", 31, 0, 0)
+                Customer.CustomerId = dms.data("DiaryEntry", 31, 0, 0)
                 TextBox1.Text = Customer.CustomerName
                 btnCustomer.Text = "View Customer"
             End If
@@ -188,7 +188,7 @@ Friend Class frmDiaryEntry
 
             dms.WriteRecord("MessageIndex")
 
-            TalvoTia.frmDmsBase.dmsuser.AddActivity(DmsObjects.User.ActivityType.ADD_APPOINTMENT, "", DiaryEntryNo, dms.data("DiaryEntry", 31, 0, 0))
+            TalvoTia.frmDmsBase.dmsuser.AddActivity(DmsObjects.User.ActivityType.Diary_Entry, "", DiaryEntryNo, dms.data("DiaryEntry", 31, 0, 0))
             System.Windows.Forms.Cursor.Current = Cursors.Default
             Me.Close()
         Catch exc As Exception
@@ -271,7 +271,7 @@ Friend Class frmDiaryEntry
             ' reserved.
             dms.WriteRecord("MessageNo")
             dms.createrecord("Message", "MESSAGES", dms.data("MessageNo", 1, 0, 0), clsDmsData.ReadAction.EDIT_RECORD)
-            Customer.Customer = dms.data("DiaryEntry", 31, 1, 0)
+            Customer.CustomerId = dms.data("DiaryEntry", 31, 1, 0)
             With dms
                 .data("Message", 1, 0, 0) = "4"
                 .data("Message", 10, 0, 0) = dms.data("DiaryEntry", 10, 0, 0)
@@ -281,7 +281,7 @@ Friend Class frmDiaryEntry
                 .set_data("Message", 4, 2, 0, clsDmsData.Time())
                 .set_data("Message", 5, 1, 0, TalvoTia.frmDmsBase.dmsuser.StaffName)
                 .set_data("Message", 6, 2, 0, TalvoTia.frmDmsBase.dmsuser.StaffNo)
-                .set_data("Message", 7, 1, 0, Customer.Customer)
+                .set_data("Message", 7, 1, 0, Customer.CustomerId)
                 .set_data("Message", 7, 2, 0, Customer.CustomerName)
                 .set_data("Message", 8, 0, 0, "62")
                 .set_data("Message", 9, 0, 0, "Review Appointment with " & Customer.CustomerName)

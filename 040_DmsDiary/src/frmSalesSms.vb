@@ -132,7 +132,7 @@ Public Class frmSalesSms
             dms.set_data("tmp", 1, 0, 0, _enqID)
             dms.set_data("tmp", 2, 0, 0, _templateId)
             dms.set_data("tmp", 3, 0, 0, jobNo)
-            dms.set_data("tmp", 4, 0, 0, frmDmsBase.dmsuser.StaffNo)
+            dms.set_data("tmp", 4, 0, 0, TalvoTia.frmDmsBase.dmsuser.StaffNo)
             dms.set_record("tmp", dms.CallProg("WIN.SALES.RETRIVE.EMAIL.TEMPLATE", dms.get_record("tmp")))
 
             ' It seems that actual message heading is starting from 7th "element"
@@ -199,9 +199,9 @@ Public Class frmSalesSms
             dms.CreateRecordOnly("tmp")
             dms.set_data("tmp", 1, 0, 0, dms.get_data("tel", 1, 0, 0)) ' Destination hand number
             dms.set_data("tmp", 2, 0, 0, Msg) 'msg
-            dms.set_data("tmp", 3, 0, 0, frmDmsBase.dmsuser.BranchNo)
+            dms.set_data("tmp", 3, 0, 0, TalvoTia.frmDmsBase.dmsuser.BranchNo)
             dms.set_data("tmp", 4, 0, 0, _custID)
-            dms.set_data("tmp", 5, 0, 0, frmDmsBase.dmsuser.StaffNo)
+            dms.set_data("tmp", 5, 0, 0, TalvoTia.frmDmsBase.dmsuser.StaffNo)
             dms.set_data("tmp", 6, 0, 0, "1") ' Sent by  0 - Email / 1 - From DMS
             ' This call gets the URL-encoded text. The WIN.SEND.SMS call below gets the raw text
             ' from the SendSms record, plus the enquiry and job numbers.
@@ -210,9 +210,9 @@ Public Class frmSalesSms
             dms.CreateRecordOnly("tmp")
             dms.set_data("tmp", 1, 0, 0, (dms.get_data("tel", 1, 0, 0)))
             dms.set_data("tmp", 2, 0, 0, dms.get_data("SendSms", 1, 0, 0))
-            dms.set_data("tmp", 3, 0, 0, frmDmsBase.dmsuser.BranchNo)
+            dms.set_data("tmp", 3, 0, 0, TalvoTia.frmDmsBase.dmsuser.BranchNo)
             dms.set_data("tmp", 4, 0, 0, _custID)
-            dms.set_data("tmp", 5, 0, 0, frmDmsBase.dmsuser.StaffNo)
+            dms.set_data("tmp", 5, 0, 0, TalvoTia.frmDmsBase.dmsuser.StaffNo)
             dms.set_data("tmp", 6, 0, 0, _enqID)
             dms.set_data("tmp", 7, 0, 0, jobNo)
             dms.CallProg("WIN.SEND.SMS", dms.get_record("tmp"))

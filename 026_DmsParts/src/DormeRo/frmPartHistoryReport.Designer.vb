@@ -2,7 +2,7 @@ Imports DmsParts
 Namespace Global.DormeRo
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmPartHistoryReport
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -25,8 +25,8 @@ Partial Class frmPartHistoryReport
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPartHistoryReport))
-        Dim SolrifenData1 As DorleVo.clsSolrifenData = New DorleVo.clsSolrifenData()
-        Me.SolrifenReport1 = New DorleVo.SolrifenReport()
+        Dim SolrifenData1 As DorleVo.clsDmsData = New DorleVo.clsDmsData()
+        Me.SolrifenReport1 = New DorleVo.DmsReport()
         Me.BackgroundWorker2 = New System.ComponentModel.BackgroundWorker()
         Me.SuspendLayout()
         '
@@ -79,16 +79,16 @@ Partial Class frmPartHistoryReport
         SolrifenData1.NoEvents = False
         SolrifenData1.OperatingSilent = False
         SolrifenData1.SessionId = ""
-        Me.SolrifenReport1.SolrifenDataControl = SolrifenData1
+        Me.SolrifenReport1.DmsDataControl = SolrifenData1
         Me.SolrifenReport1.ExpandColor = System.Drawing.Color.Empty
         Me.SolrifenReport1.FetchRowStyles = False
         Me.SolrifenReport1.FilterBar = False
         Me.SolrifenReport1.GroupBar = False
         Me.SolrifenReport1.GroupByCaption = Nothing
-        Me.SolrifenReport1.GroupSummary = DorleVo.SolrifenReport.GroupFooterMode.OnExpand
+        Me.SolrifenReport1.GroupSummary = DorleVo.DmsReport.GroupFooterMode.OnExpand
         Me.SolrifenReport1.Heading = Nothing
         Me.SolrifenReport1.Location = New System.Drawing.Point(9, 9)
-        Me.SolrifenReport1.MainViewStyle = DorleVo.SolrifenReport.ViewStyles.Normal
+        Me.SolrifenReport1.MainViewStyle = DorleVo.DmsReport.ViewStyles.Normal
         Me.SolrifenReport1.MarqueeStyle = Nothing
         Me.SolrifenReport1.MultiSelect = False
         Me.SolrifenReport1.Name = "SolrifenReport1"
@@ -117,7 +117,7 @@ Partial Class frmPartHistoryReport
 
     End Sub
 
-    Friend WithEvents SolrifenReport1 As DorleVo.SolrifenReport
+    Friend WithEvents SolrifenReport1 As DorleVo.DmsReport
     Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
 End Class
 End Namespace

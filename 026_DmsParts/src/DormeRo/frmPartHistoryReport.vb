@@ -1,7 +1,7 @@
 Imports DmsParts
 Namespace Global.DormeRo
 Public Class frmPartHistoryReport
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
 
     ''' <summary>
@@ -20,11 +20,11 @@ Public Class frmPartHistoryReport
     Private Sub PopulateData()
         Try
 
-            solrifen.CreateRecordOnly("tmp")
+            dms.CreateRecordOnly("tmp")
             ' The user's branch number is the only argument, so the report covers that branch.
-            solrifen.data("tmp", 1, 0, 0) = TalvoTia.frmSolrifenBase.dmsuser.BranchNo
-            solrifen.PleaseWait("Populating Report")
-            SolrifenReport1.PopulateCallAsync("WIN.PARTS.HISTORY.REPORT", solrifen.record("tmp"))
+            dms.data("tmp", 1, 0, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
+            dms.PleaseWait("Populating Report")
+            SolrifenReport1.PopulateCallAsync("WIN.PARTS.HISTORY.REPORT", dms.record("tmp"))
             SolrifenReport1.Heading = "Parts History Report"
 
         Catch myEx As Exception

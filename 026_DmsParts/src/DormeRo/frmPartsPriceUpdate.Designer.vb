@@ -1,7 +1,7 @@
 Imports DmsParts
 Namespace Global.DormeRo
 Partial Class frmPartsPriceUpdate
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -15,7 +15,7 @@ Partial Class frmPartsPriceUpdate
     Friend WithEvents TabPage1 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents TabPage2 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents TabPage3 As DevExpress.XtraTab.XtraTabPage
-    Friend WithEvents SolrifenTable1 As DorleVo.SolrifenTable
+    Friend WithEvents SolrifenTable1 As DorleVo.DmsTable
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -28,7 +28,7 @@ Partial Class frmPartsPriceUpdate
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPartsPriceUpdate))
         Me.TabControl1 = New DorleVo.NavTabControl()
         Me.TabPage1 = New DevExpress.XtraTab.XtraTabPage()
-        Me.SolrifenTable1 = New DorleVo.SolrifenTable()
+        Me.SolrifenTable1 = New DorleVo.DmsTable()
         Me.TabPage2 = New DevExpress.XtraTab.XtraTabPage()
         Me.TabPage3 = New DevExpress.XtraTab.XtraTabPage()
         CType(Me.TabControl1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -92,13 +92,13 @@ Partial Class frmPartsPriceUpdate
         Me.SolrifenTable1.Checked = False
         Me.SolrifenTable1.Cols = 0
         Me.SolrifenTable1.ColumnAutoSize = True
-        Me.SolrifenTable1.SolrifenDataControl = Nothing
+        Me.SolrifenTable1.DmsDataControl = Nothing
         Me.SolrifenTable1.Location = New System.Drawing.Point(8, 8)
         Me.SolrifenTable1.Name = "SolrifenTable1"
         Me.SolrifenTable1.NoRefresh = False
         Me.SolrifenTable1.Size = New System.Drawing.Size(608, 528)
         Me.SolrifenTable1.TabIndex = 0
-        Me.SolrifenTable1.TableStyle = DorleVo.SolrifenTable.Style.Lists
+        Me.SolrifenTable1.TableStyle = DorleVo.DmsTable.Style.Lists
         '
         'TabPage2
         '

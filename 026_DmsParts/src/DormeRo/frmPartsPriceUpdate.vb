@@ -3,7 +3,7 @@ Imports DorleVo
 Imports TalvoTia
 Namespace Global.DormeRo
 Public Class frmPartsPriceUpdate
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
     Public Sub New()
         MyBase.New()
@@ -65,14 +65,14 @@ Public Class frmPartsPriceUpdate
             ' This form only picks the name; WIN.FTP.PARTS.FILE on the back office fetches the
             ' file.
             Dim FName As String = SolrifenTable1.data(RowNo, 1)
-            solrifen.CreateRecordOnly("tmp")
-            solrifen.data("tmp", 1, 0, 0) = FName
+            dms.CreateRecordOnly("tmp")
+            dms.data("tmp", 1, 0, 0) = FName
 
 
-            solrifen.CreateRecordOnly("Result")
-            solrifen.PleaseWait("Retrieving File")
-            solrifen.record("Result") = solrifen.CallProg("WIN.FTP.PARTS.FILE", solrifen.record("tmp"))
-            solrifen.PleaseWaitClear()
+            dms.CreateRecordOnly("Result")
+            dms.PleaseWait("Retrieving File")
+            dms.record("Result") = dms.CallProg("WIN.FTP.PARTS.FILE", dms.record("tmp"))
+            dms.PleaseWaitClear()
 
         Catch myEx As Exception
             WriteDiagnostics("frmPartsPriceUpdate_SolrifenTable1_RowSelected - Error: " & myEx.Message)

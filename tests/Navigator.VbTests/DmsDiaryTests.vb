@@ -1,0 +1,119 @@
+Imports System.Windows.Forms
+Imports DorleVo
+Imports Xunit
+
+' Jobs 1-4 of DmsDiary (040): each opened as the main menu or the calling parts open it, through
+' DmsDiary.Message loaded by name from DMSDiary.dll or the form the menu row names.
+<Collection("DmsServer")>
+Public Class DmsDiaryTests
+    Private ReadOnly _server As DmsServerFixture
+
+    Public Sub New(server As DmsServerFixture)
+        _server = server
+    End Sub
+
+    Private Shared Function Diary() As Object
+        NavigatorMainWindowTests.LogInStaff7()
+        Return DmsObjects.Functions.LoadMeByName("DMSDiary.dll", "DMSDiary.Message", Nothing)
+    End Function
+
+    ''' <summary>Each step posted to the form's message loop (see DmsManufacturerInterfacesTests.Drive).</summary>
+    Private Shared Function Drive(stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As ModalDialogs
+        Return DmsPurchaseOrderTests.Drive(Function(f, n)
+                                               f.BeginInvoke(Sub() stepOf(f, n))
+                                               Return True
+                                           End Function, messages)
+    End Function
+
+    Private Shared Sub Click(f As Control, name As String)
+        DmsPurchaseOrderTests.Child(Of Button)(f, name).PerformClick()
+    End Sub
+
+    Private Shared Function Stored(file As String, id As String) As String
+        Dim dms As New clsDmsData
+        dms.createrecord("r", file, id, clsDmsData.ReadAction.ReadRecord)
+        Return dms.record("r").StringVal
+    End Function
+
+    <Fact>
+    Public Sub Job1_ListsTheInboxAndSendsAnSmsWithTheUkPrefix()
+        Dim msg = Diary()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.MESSAGE.LIST.V2", "M1ýANNA SMITHýBOBý12:00ýHelloý1"}}),
+              driver = Drive(Function(f, n)
+                                 If f.Name = "frmMessage" Then Click(f, "btnSend") Else f.Close()
+                                 Return True
+                             End Function, messages)
+            msg.ViewMessages()
+            msg.sendsms("07700 900123".Replace(" ", ""), "C9", "Your car is ready")
+            Assert.StartsWith("7þ1", answers.Calls.First(Function(c) c.Key = "WIN.MESSAGE.LIST.V2").Value)
+            Assert.StartsWith("447700900123þYour car is readyþ", answers.Calls.Single(Function(c) c.Key = "WIN.SEND.SMS").Value)
+        End Using
+        Assert.Empty(messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_SavesAToDoItemThatTheActivityListShows()
+        Dim msg = Diary()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 CType(f, TalvoTia.frmDmsBase).dms.data("ToDo", 9) = "Ring Mr Jones"
+                                 Click(f, "btnSave")
+                                 Return True
+                             End Function, messages)
+            msg.CreateTask()
+        End Using
+        Assert.Empty(messages)
+        Using list As New DmsDiary.ActivityList With {.Date = clsDmsData.Date(), .staffno = Extensions.Global.DmsUser.StaffNo}
+            list.Start()
+            Dim ref = list.data(1, 1)
+            Assert.Equal("11", list.data(1, 2))
+            Assert.Contains("Ring Mr Jones", Stored("MESSAGES", ref))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job3_SearchesTheTelephoneBookAndAddsAPersonalEntry()
+        Dim msg = Diary()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 Select Case f.Name
+                                     Case "frmTelephoneBook"
+                                         If n = 0 Then
+                                             DmsPurchaseOrderTests.Child(Of Control)(f, "Search").Text = "Jones"
+                                             Click(f, "btnSearch")
+                                             Click(f, "Button1")
+                                         Else
+                                             f.Close()
+                                         End If
+                                     Case "frmCreateTeleBookEntry"
+                                         CType(f, TalvoTia.frmDmsBase).dms.data("TelephoneEntry", 1) = "Jones Garage"
+                                         Click(f, "Button1")
+                                 End Select
+                                 Return True
+                             End Function, messages)
+            msg.ViewTelephoneBook()
+            Assert.StartsWith("0þ" & Extensions.Global.DmsUser.StaffNo & "þJones", answers.Calls.Single(Function(c) c.Key = "WIN.TELEPHONE.BOOK").Value)
+        End Using
+        Assert.Empty(messages)
+        Assert.StartsWith("Jones Garage", Stored("TELEPHONE.BOOK,PERSONAL" & Extensions.Global.DmsUser.StaffNo, "1"))
+    End Sub
+
+    <Fact>
+    Public Sub Job4_ShowsTheSalesmanAndDepartmentStatistics()
+        NavigatorMainWindowTests.LogInStaff7()
+        Using answers = _server.Answering(New Dictionary(Of String, String))
+            Dim f = CType(DmsObjects.Functions.LoadMeByName("DMSDiary.dll", "DMSDiary.frmCrmStats", Nothing), Form)
+            Try
+                f.Show()
+                ModalDialogs.WaitFor(Function() answers.Calls.Any(Function(c) c.Key = "WIN.SALES.DEPT.STATS"))
+                Assert.Equal("", String.Join("/", answers.Calls.Select(Function(c) c.Key & "=" & c.Value)))
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
+
+End Class
