@@ -25,7 +25,7 @@ Public Class AssetsBranchList
             Return no
         End Get
     End Property
-    Default ReadOnly Property branch(Number As String) As AssetBranch
+    Default ReadOnly Property Item(Number As String) As AssetBranch
         Get
             Dim no As Integer = -1
             Dim b As AssetBranch = Nothing

@@ -58,7 +58,7 @@ Public Class frmAssetPostMaintenananceInvoice
             Exit Sub
         End If
         dms.CreateRecordOnly("Result")
-        dms.data("Invoice", 17) = frmDmsBase.dmsuser.StaffNo
+        dms.data("Invoice", 17) = TalvoTia.frmDmsBase.dmsuser.StaffNo
         dms.record("Result") = dms.CallProg("WIN.ASSETS.POST.MAINTENANCE.INVOICE", dms.record("Invoice"))
         ' "0" in field 1 means the post failed and field 2 holds the reason; otherwise a non-blank
         ' field 2 is the document to open.
@@ -67,7 +67,7 @@ Public Class frmAssetPostMaintenananceInvoice
             Exit Sub
         ElseIf dms.data("Result", 2) <> "" Then
             Dim objFunctions As New DmsObjects.Functions
-            objFunctions.GetDocument("INVOICE", dms.data("Result", 2), False, CStr(frmDmsBase.dmsuser.BranchNo), False, 5, 1, True)
+            objFunctions.GetDocument("INVOICE", dms.data("Result", 2), False, CStr(TalvoTia.frmDmsBase.dmsuser.BranchNo), False, 5, 1, True)
         End If
 
         Me.Close()

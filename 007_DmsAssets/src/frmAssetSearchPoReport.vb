@@ -6,7 +6,7 @@ Public Class frmAssetSearchPoReport
     End Sub
 
     Private Sub Report()
-        Dim dms = New DorleVo.clsDmsData(dataconnection)
+        Dim dms = New DorleVo.clsDmsData(Me.dms.ServerName)
         dms.CreateRecordOnly("tmp")
         ' Field 1 carries the user's branch, limiting the list to that branch.
         dms.set_data("tmp", 1, 0, 0, dmsuser.BranchNo)
@@ -31,7 +31,7 @@ Public Class frmAssetSearchPoReport
         deleteline()
     End Sub
     Private Sub deleteline()
-        Dim dms As New DorleVo.clsDmsData(dataconnection)
+        Dim dms As New DorleVo.clsDmsData(Me.dms.ServerName)
         Dim ans As MsgBoxResult
         ans = DorleVo.clsDmsData.DmsMsgbox("Delete Purchase Order?", MsgBoxStyle.YesNo, "Delete Purchase Order")
         If ans = MsgBoxResult.No Then

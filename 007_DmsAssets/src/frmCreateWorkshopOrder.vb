@@ -164,7 +164,7 @@ Friend Class frmCreateWorkshopOrder
             End If
         Next
 
-        jobCard.ChangeStatus(PrilaTec.JobCard.JobCardStatus.WaitingForWorksOrder)
+        jobCard.ChangeStatus(PrilaTec.JobCard.JobCardStatus.SalesJob)
         jobCard.DateRequired = dms.data("RequiredDate")
         jobCard.TimeRequired = "17:00"
         ' Field 4 of "Branch" is the Notes box (DmsTextBox2 is bound to "Branch" with Amc 4).

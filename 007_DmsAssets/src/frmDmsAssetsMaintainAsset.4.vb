@@ -120,6 +120,16 @@ Partial Public Class frmDmsAssetsMaintainAsset
         End If
     End Sub
 
+    ''' <summary>
+    ''' Written here (called by rptHistory_RowSelected, defined nowhere): shows a non-workshop history
+    ''' row's order as the asset maintenance purchase order it is; the document name PURCHASEORDER is
+    ''' inferred from 021/031's purchase order views.
+    ''' </summary>
+    Private Sub DisplayOrderNo(ByVal OrderNo As String)
+        Dim funcs As New DmsObjects.Functions
+        funcs.GetDocument("PURCHASEORDER", OrderNo, True, dmsuser.BranchNo, False, 5, 1, True)
+    End Sub
+
     Private Sub DmsAccountList1_AccountSelected() Handles DmsAccountList1.AccountSelected
 
     End Sub

@@ -7,7 +7,7 @@ Imports DmsObjects
 Imports Navigator.Core.Common
 
 Partial Public Class frmDmsAssetsMaintainAsset
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region "Variables"
 

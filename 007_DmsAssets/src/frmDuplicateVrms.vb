@@ -1,7 +1,7 @@
 Imports TalvoTia
 Imports DorleVo
 Public Class frmDuplicateVrms
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     ''' <summary>
     ''' Set before showing; the load step sends it as the first lookup argument.
     ''' </summary>

@@ -12,7 +12,7 @@ Public Class frmHireBookingsReport
         HireBks = New DmsObjects.Functions
         ' Value 1 of the Report record holds the branch, and the date boxes fill values 2 and 3,
         ' so the record string carries all three.
-        dms.set_data("Report", 1, Vmc:=1, Svmc:=0, data:=dmsuser.BranchNo) 'send branch number to data record
+        dms.set_data("Report", 1, 1, 0, dmsuser.BranchNo) 'send branch number to data record
 
         HireBks.GetDocument("HIREBOOKINGS", dms.record("Report").StringVal, True, dmsuser.BranchNo, False, 5, 1, True)
 

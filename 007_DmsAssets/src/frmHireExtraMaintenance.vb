@@ -2,7 +2,7 @@ Public Class frmHireExtraMaintenance
     Sub New(ByVal plan As String, ByVal LineNo As Integer)
         MyBase.New()
         InitializeComponent()
-        dms.createrecord("Extra", "PROFILE.TABLES", "HIRE.RATES.EXTRAS." & plan & "." & dmsuser.BranchNo, getdata)
+        dms.createrecord("Extra", "PROFILE.TABLES", "HIRE.RATES.EXTRAS." & plan & "." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
         If LineNo = 0 Then
             LineNo = dms.Dcount("Extra", 1, 0) + 1
         End If

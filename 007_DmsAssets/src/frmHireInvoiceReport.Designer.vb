@@ -34,7 +34,7 @@ Partial Class frmHireInvoiceReport
         Me.DmsTextBox2 = New DorleVo.DmsTextBox
         Me.Label3 = New DorleVo.DmsLabel
         Me.DmsBranchList1 = New DorleVo.DmsBranchList
-        Me.btnReport = New DorleVo.DmsButton(Me.components)
+        Me.btnReport = New DorleVo.DmsButton()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '

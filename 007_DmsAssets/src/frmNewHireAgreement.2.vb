@@ -467,7 +467,7 @@ Partial Public Class frmNewHireAgreement
     End Sub
     Private Sub printAgreement()
         Dim rep As New Functions
-        rep.Printer = Functions.PrintType.NormalPrint
+        rep.Printer = Functions.PrintType.InvoicePrinter
         rep.GetDocument("HIREAGREEMENT", dms.get_data("Hire", 1, 0, 0), False, dmsuser.BranchNo, False, 5, 2, True)
 
     End Sub

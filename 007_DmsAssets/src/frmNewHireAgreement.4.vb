@@ -304,7 +304,7 @@ Partial Public Class frmNewHireAgreement
                 Dim cust As New JalriTo.Customer
                 ' e.g. account 4521 gives customer code SL4521.
                 dms.data("Hire", 11) = "SL" & CInt(dms.datanumeric("Hire", 13))
-                cust.Customer = dms.data("Hire", 11)
+                cust.CustomerId = dms.data("Hire", 11)
                 If dms.data("Hire", 11) <> "" And cust.BusinessName <> "" Then
                     dms.data("Hire", 12) = cust.BusinessName
                 End If

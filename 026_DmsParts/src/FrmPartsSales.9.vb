@@ -511,7 +511,7 @@ Partial Public Class FrmPartsSales
                     Dim orderTotal = dms.Data("picklist", i, 5)
                     Dim reference = dms.Data("picklist", i, 6)
                     Dim rowData() As String = {reference, listNo, jobNo, dateDue, staffName, orderTotal}
-                    .AddRow(rowData, KeepSelection:=False, Append:=False)
+                    .AddRow(rowData)
                 Next
             End With
 

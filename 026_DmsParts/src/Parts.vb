@@ -244,7 +244,7 @@ Public Class Parts
 
     Public Sub ShowAwnings()
         Try
-            Using F As New frmAwnings()
+            Using F As New frmAwningsStockList()
                 F.ShowDialog()
             End Using
         Catch ex As Exception

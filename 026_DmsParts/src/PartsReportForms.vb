@@ -181,3 +181,61 @@ Public Class frmRetailCreditsOutstandingReport
     End Sub
 
 End Class
+
+' The two lists frmRetailMailOrderProcessing opens from its ribbon; like frmRetailMailOrderReport,
+' a row opens its order or return.
+Public Class frmRetailMailOrderFullPickList
+    Inherits frmPartsReportBase
+
+    Public Sub New()
+        MyBase.New("WIN.RETAIL.MAILORDER.PICKLIST", "Mail Order Full Pick List")
+    End Sub
+
+    Private Sub DmsReport_RowSelected(ByVal RowNo As Integer) Handles DmsReport.RowSelected
+        Using frm As New frmRetailMailOrder(DmsReport.Item(RowNo, 0))
+            frm.ShowDialog()
+        End Using
+    End Sub
+
+End Class
+
+Public Class frmRetailMailOrderReturnsList
+    Inherits frmPartsReportBase
+
+    Public Sub New()
+        MyBase.New("WIN.RETAIL.MAILORDER.RETURNS.REPORT", "Mail Order Returns")
+    End Sub
+
+    Private Sub DmsReport_RowSelected(ByVal RowNo As Integer) Handles DmsReport.RowSelected
+        Using frm As New frmRetailMailOrderReturn(DmsReport.Item(RowNo, 0))
+            frm.ShowDialog()
+        End Using
+    End Sub
+
+End Class
+
+' One debtor's page of frmCashAccounts (account number and name from its balances report): the
+' account's outstanding items; a row opens frmCashAccountTransaction to pay it.
+Public Class frmCashAccountView
+    Inherits frmPartsReportBase
+
+    Private ReadOnly _accountNo As String
+
+    Public Sub New(ByVal AccountNo As String, ByVal AccountName As String)
+        MyBase.New("WIN.PARTS.CASH.ACCOUNT.TRANSACTIONS", "Cash Account " & AccountNo & " " & AccountName)
+        _accountNo = AccountNo
+    End Sub
+
+    Protected Overrides Sub SetParameters()
+        dms.data("tmp", 2, 0, 0) = _accountNo
+    End Sub
+
+    ' Columns as the transaction form takes them: invoice, date, amount, branch, department, outstanding.
+    Private Sub DmsReport_RowSelected(ByVal RowNo As Integer) Handles DmsReport.RowSelected
+        Using frm As New frmCashAccountTransaction(_accountNo, DmsReport.Item(RowNo, 0), DmsReport.Item(RowNo, 1), DmsReport.Item(RowNo, 2), DmsReport.Item(RowNo, 3), DmsReport.Item(RowNo, 4), DmsReport.Item(RowNo, 5))
+            frm.ShowDialog()
+        End Using
+        PopulateReport()
+    End Sub
+
+End Class

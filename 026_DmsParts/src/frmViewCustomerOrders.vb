@@ -189,7 +189,7 @@ Public Class frmViewCustomerOrders
 
             dms.CreateRecordOnly("tmp")
             dms.data("tmp", 1, 0) = dmsuser.BranchNo
-            DmsReport1.PopulateCall("WIN.PARTS.CUSTOMER.ORDER.LIST", dms.record("tmp"), False)
+            DmsReport1.PopulateCallAsync("WIN.PARTS.CUSTOMER.ORDER.LIST", dms.record("tmp"), False)
         Catch e As Exception
             WriteDiagnostics("frmViewCustomerOrders_AddNoteToItem - Error: " & e.Message)
         End Try

@@ -623,7 +623,7 @@ Partial Public Class frmViewPart
 
     Private Sub btnAddExternalLink_Click(sender As Object, e As EventArgs) Handles btnAddExternalLink.Click
         Try
-            Dim frmCreateLink As New JalriTo.frmCreateLink
+            Dim frmCreateLink As New frmCreateLink
             If frmCreateLink.ShowDialog() = DialogResult.OK Then
                 Dim Link = dms.Dcount("Part", 72) + 1
                 dms.data("Part", 72, Link) = frmCreateLink.Link

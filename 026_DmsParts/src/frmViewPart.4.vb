@@ -90,7 +90,7 @@ Partial Public Class frmViewPart
 
     Private Sub rptKits_RowSelected(RowNo As Integer) Handles rptKits.RowSelected
         Try
-            Dim frm As New frmPartsKitsMaintenance(rptKits(RowNo))
+            Dim frm As New frmPartsKitsMaintenance(rptKits(RowNo, 0))
             frm.ShowDialog()
             frm.Dispose()
         Catch ex As Exception

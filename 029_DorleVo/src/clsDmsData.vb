@@ -1841,6 +1841,10 @@ Lockcheck:
         ReadInNewMode = ReadRecord
         WholeRecord = ReadRecord
     End Enum
+    ' Field numbers callers name through dms.ClsData (007 frmYearEndreport: the report index goes after the two dates its form binds to fields 1 and 2).
+    Public Enum ClsData
+        Index = 3
+    End Enum
 
     Private Sub GetOSType()
         Dim tmpCls As New OSLibraryFunctions

@@ -1,5 +1,5 @@
 Imports SolrifenApplication
-Imports SolrifenObjects
+Imports DmsObjects
 Imports PrideRel
 Imports EvlaTo
 Imports DorleVo.BaseClasses
@@ -209,7 +209,7 @@ Public Class Utilities
                 MsgBox("Only available to SOLRIFEN Support Personnel!", MsgBoxStyle.Exclamation, "SOLRIFEN Use Only")
                 Exit Sub
             End If
-            Dim solrifenSetupFrm As New frmSolrifenOnly
+            Dim solrifenSetupFrm As New frmDmsOnly
             solrifenSetupFrm.ShowDialog()
             solrifenSetupFrm.Dispose()
         Catch ex As Exception
@@ -227,7 +227,7 @@ Public Class Utilities
                 MsgBox("Only available to SOLRIFEN Support Personnel!", MsgBoxStyle.Exclamation, "SOLRIFEN Use Only")
                 Exit Sub
             End If
-            Dim dmsfrm As New frmSolrifenCommands
+            Dim dmsfrm As New frmDmsCommands
             dmsfrm.ShowDialog()
             dmsfrm.Dispose()
         Catch ex As Exception
@@ -261,7 +261,7 @@ Public Class Utilities
 
     Public Sub ShowOnlineSettings()
         Try
-            Dim onlinefrm As New frmSolrifenOnlineParams
+            Dim onlinefrm As New frmDmsOnlineParams
             onlinefrm.ShowDialog()
             onlinefrm.Dispose()
         Catch ex As Exception
@@ -361,7 +361,7 @@ Public Class Utilities
     Public Sub CheckForUpgrade()
 
         Dim strVersion As String = ""
-        Dim oCtrl As New clsSolrifenData
+        Dim oCtrl As New clsDmsData
 
         oCtrl.CreateRecordOnly("PARAMS")
         oCtrl.data("PARAMS", 1, 0, 0) = strVersion

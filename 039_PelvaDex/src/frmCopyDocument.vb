@@ -35,7 +35,7 @@ Public Class frmCopyDocument
                                 ' from any invoice ends the loop, so later numbers in the range
                                 ' are not printed.
                                 dms.PleaseWait("Printing copy of invoice " & i)
-                                objFunctions.GetDocument("INVOICE", i, False, dmsuser.BranchNo, False, DmsObjects.Functions.PrintType.ViewScreen, 1, True)
+                                objFunctions.GetDocument("INVOICE", i, False, dmsuser.BranchNo, False, 5, 1, True, DmsObjects.Functions.PrintType.OnScreen)
                                 dms.PleaseWaitClear()
                             Next
                         End If
@@ -46,7 +46,7 @@ Public Class frmCopyDocument
                 ' of 1.
                 If dms.data("Details", 1, 0, 0) <> "" Then
                     Dim objFunctions As New DmsObjects.Functions
-                    objFunctions.GetDocument("INVOICE", dms.data("Details", 1, 0, 0), True, dmsuser.BranchNo, False, DmsObjects.Functions.PrintType.ViewScreen, 1, True)
+                    objFunctions.GetDocument("INVOICE", dms.data("Details", 1, 0, 0), True, dmsuser.BranchNo, False, 5, 1, True, DmsObjects.Functions.PrintType.OnScreen)
                 End If
             End If
         Catch ex As Exception
@@ -66,7 +66,7 @@ Public Class frmCopyDocument
             ' Field 2 of "Details" is DmsTextBox2 (Amc 2).
             If dms.data("Details", 2, 0, 0) <> "" Then
                 Dim objFunctions As New DmsObjects.Functions
-                objFunctions.GetDocument("GOODSIN", dms.data("Details", 2, 0, 0), True, dmsuser.BranchNo, False, DmsObjects.Functions.PrintType.ViewScreen, 1, True)
+                objFunctions.GetDocument("GOODSIN", dms.data("Details", 2, 0, 0), True, dmsuser.BranchNo, False, 5, 1, True, DmsObjects.Functions.PrintType.OnScreen)
             End If
         Catch ex As Exception
             WriteDiagnostics("frmCopyDocument_btnCopyGoodsIn_Click - Error: " & ex.Message, Nothing)
@@ -120,7 +120,7 @@ Public Class frmCopyDocument
         Try
             Dim objFunctions As New DmsObjects.Functions
             ' Column 0 is opened as an invoice number whichever list is loaded in the grid.
-            objFunctions.GetDocument("INVOICE", rptJobCard.Item(RowNo, 0), True, dmsuser.BranchNo, False, DmsObjects.Functions.PrintType.ViewScreen, 1, True)
+            objFunctions.GetDocument("INVOICE", rptJobCard.Item(RowNo, 0), True, dmsuser.BranchNo, False, 5, 1, True, DmsObjects.Functions.PrintType.OnScreen)
 
         Catch ex As Exception
             WriteDiagnostics("frmCopyDocument_rptJobCard_RowSelected - Error: " & ex.Message, Nothing)
@@ -156,7 +156,7 @@ Public Class frmCopyDocument
     Private Sub rptSalesIssues_RowSelected(RowNo As Integer) Handles rptSalesIssues.RowSelected
         Try
             Dim objFunctions As New DmsObjects.Functions
-            objFunctions.GetDocument("INVOICE", rptSalesIssues.Item(RowNo, 0), True, dmsuser.BranchNo, False, DmsObjects.Functions.PrintType.ViewScreen, 1, True)
+            objFunctions.GetDocument("INVOICE", rptSalesIssues.Item(RowNo, 0), True, dmsuser.BranchNo, False, 5, 1, True, DmsObjects.Functions.PrintType.OnScreen)
 
         Catch ex As Exception
             WriteDiagnostics("frmCopyDocument_rptSalesIssues_RowSelected - Error: " & ex.Message, Nothing)
@@ -203,7 +203,7 @@ Public Class frmCopyDocument
         Try
             Dim objFunctions As New DmsObjects.Functions
             ' This reads field 1 of the "PurchaseOrder" record, which is txtPoNo.
-            objFunctions.GetDocument("PURCHASEORDER", dms.data("PurchaseOrder", 1, 0, 0), True, dmsuser.BranchNo, False, DmsObjects.Functions.PrintType.ViewScreen, 1, True)
+            objFunctions.GetDocument("PURCHASEORDER", dms.data("PurchaseOrder", 1, 0, 0), True, dmsuser.BranchNo, False, 5, 1, True, DmsObjects.Functions.PrintType.OnScreen)
         Catch ex As Exception
             WriteDiagnostics("frmCopyDocument_btnCopyPurchaseOrder_Click - Error: " & ex.Message, Nothing)
 
@@ -229,9 +229,9 @@ Public Class frmCopyDocument
         Try
             Dim objFunctions As New DmsObjects.Functions
 
-            objFunctions.Printer = DmsObjects.Functions.PrintType.ViewScreen
+            objFunctions.Printer = DmsObjects.Functions.PrintType.OnScreen
             ' This reads field 1 of "DayEndDate", a Date-typed text box.
-            objFunctions.GetDocument("DAYENDREPORT", dms.data("DayEndDate", 1, 0, 0), True, dmsuser.BranchNo, False, DmsObjects.Functions.PrintType.ViewScreen, 1, True)
+            objFunctions.GetDocument("DAYENDREPORT", dms.data("DayEndDate", 1, 0, 0), True, dmsuser.BranchNo, False, 5, 1, True, DmsObjects.Functions.PrintType.OnScreen)
         Catch ex As Exception
             WriteDiagnostics("frmCopyDocument_btnDayEndReport_Click - Error: " & ex.Message, Nothing)
         End Try

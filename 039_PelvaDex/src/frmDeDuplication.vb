@@ -171,7 +171,7 @@ Public Class frmDeDuplication : Inherits TalvoTia.frmDmsBase
         dms.DeleteRecord("Similar")
         dms.CreateRecordOnly("Master")
         dms.CreateRecordOnly("Similar")
-        tcCustTCards.DragSize = Drawing.Size.Empty
+        tcCustTCards.DragSize = System.Drawing.Size.Empty
         PopulateReport()
         ClearCustCards(tcCustTCards, tcgMaster, tcgSimilar)
         RemoveHandler tcCustTCards.ItemDoubleClick, AddressOf tcCustTCards_ItemDoubleClick
@@ -244,7 +244,7 @@ Public Class frmDeDuplication : Inherits TalvoTia.frmDmsBase
                 clsDmsData.DmsMsgbox("Selected similar customers have been deleted. Any customers with active workshop jobs will still exist!", MsgBoxStyle.Information, "Delete Similar Customers")
             Else
                 ' Refresh cards so the next merge uses fresh data
-                tcCustTCards.DragSize = Drawing.Size.Empty
+                tcCustTCards.DragSize = System.Drawing.Size.Empty
                 PopulateReport()
                 ClearCustCards(tcCustTCards, tcgMaster, tcgSimilar)
             End If

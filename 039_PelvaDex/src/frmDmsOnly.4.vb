@@ -13,7 +13,7 @@ Imports DorleVo
 Imports EvlaTo
 
 Partial Public Class frmDmsOnly
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
 #Region "Private Properties"
     Private WithEvents dmail As Mailing
@@ -229,7 +229,7 @@ Partial Public Class frmDmsOnly
         Try
             dms.PleaseWait("Contacting Navigator Mail-a-Doc service...")
 
-            MailingOptions.ServiceMode = DocMailParameters.ServiceMode.Local
+            MailingOptions.ServiceMode = DocMailParameters.ServiceMode.Test
 
             dmail.CreateNew(MailingOptions, "Test", "Testing Settings")
 

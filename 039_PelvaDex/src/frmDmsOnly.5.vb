@@ -11,7 +11,7 @@ Imports Plugins.Master.Motorvise.Models
 Imports Plugins.Master.Motorvise.Services
 
 Partial Public Class frmDmsOnly
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private Function Force24SettingsValid() As Boolean
         If dms.data("force24Settings", 1, 0, 0).IsNullOrEmpty Then

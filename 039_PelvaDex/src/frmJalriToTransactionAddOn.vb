@@ -6,13 +6,13 @@ Public Class frmJalriToTransactionAddOn
 
         ' Add any initialization after the InitializeComponent() call.
         dms.CreateRecordOnly("Customer")
-        dms("Customer").StringVal = Customer
+        dms.record("Customer").StringVal = Customer
     End Sub
 
 
     Public ReadOnly Property Customer() As String
         Get
-            Return dms("Customer").StringVal
+            Return dms.record("Customer").StringVal
         End Get
     End Property
 
@@ -44,7 +44,7 @@ Public Class frmJalriToTransactionAddOn
     Private Sub Populate()
         dms.CreateRecordOnly("tmp")
         dms.data("tmp", 1, 0, 0) = "1"
-        DmsReport1.PopulateCallAsync("WIN.DMS.BILLING.TRANSACTION.SETUP.LOAD", dms("tmp"), False)
+        DmsReport1.PopulateCallAsync("WIN.DMS.BILLING.TRANSACTION.SETUP.LOAD", dms.record("tmp"), False)
     End Sub
 
     Private Sub DmsReport1_RowSelected2(rowNo As Integer) Handles DmsReport1.RowSelected2

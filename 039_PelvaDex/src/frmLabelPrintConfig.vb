@@ -4,7 +4,7 @@ Imports TalvoTia
 
 
 Public Class frmLabelPrintConfig
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private Sub frmLabelPrintConfig_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMimetoSetup
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -22,52 +22,52 @@ Partial Class frmMimetoSetup
         Me.Panel5 = New System.Windows.Forms.Panel()
         Me.txtUser = New System.Windows.Forms.TextBox()
         Me.txtHost = New System.Windows.Forms.TextBox()
-        Me.Label3 = New DorleVo.SolrifenLabel()
-        Me.Label2 = New DorleVo.SolrifenLabel()
-        Me.Label10 = New DorleVo.SolrifenLabel()
+        Me.Label3 = New DorleVo.DmsLabel()
+        Me.Label2 = New DorleVo.DmsLabel()
+        Me.Label10 = New DorleVo.DmsLabel()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.Label1 = New DorleVo.SolrifenLabel()
+        Me.Label1 = New DorleVo.DmsLabel()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Panel6 = New System.Windows.Forms.Panel()
         Me.Panel9 = New System.Windows.Forms.Panel()
-        Me.Label13 = New DorleVo.SolrifenLabel()
+        Me.Label13 = New DorleVo.DmsLabel()
         Me.lvwJobs = New System.Windows.Forms.ListView()
         Me.CODECOL = New System.Windows.Forms.ColumnHeader()
         Me.DESCCOL = New System.Windows.Forms.ColumnHeader()
-        Me.SolrifenButton5 = New DorleVo.SolrifenButton()
-        Me.SolrifenButton6 = New DorleVo.SolrifenButton()
-        Me.Label14 = New DorleVo.SolrifenLabel()
+        Me.SolrifenButton5 = New DorleVo.DmsButton()
+        Me.SolrifenButton6 = New DorleVo.DmsButton()
+        Me.Label14 = New DorleVo.DmsLabel()
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.txtJangoAssetsUrl = New System.Windows.Forms.TextBox()
-        Me.Label16 = New DorleVo.SolrifenLabel()
+        Me.Label16 = New DorleVo.DmsLabel()
         Me.Panel7 = New System.Windows.Forms.Panel()
-        Me.Label15 = New DorleVo.SolrifenLabel()
+        Me.Label15 = New DorleVo.DmsLabel()
         Me.lvwEmailCats = New System.Windows.Forms.ListView()
         Me.job = New System.Windows.Forms.ColumnHeader()
         Me.code = New System.Windows.Forms.ColumnHeader()
         Me.txtJangoPassword = New System.Windows.Forms.TextBox()
-        Me.Label12 = New DorleVo.SolrifenLabel()
+        Me.Label12 = New DorleVo.DmsLabel()
         Me.txtJangoUsername = New System.Windows.Forms.TextBox()
-        Me.Label11 = New DorleVo.SolrifenLabel()
+        Me.Label11 = New DorleVo.DmsLabel()
         Me.txtJangoClientRef = New System.Windows.Forms.TextBox()
-        Me.Label9 = New DorleVo.SolrifenLabel()
-        Me.Label8 = New DorleVo.SolrifenLabel()
+        Me.Label9 = New DorleVo.DmsLabel()
+        Me.Label8 = New DorleVo.DmsLabel()
         Me.Panel3 = New System.Windows.Forms.Panel()
         Me.pnlColThree = New System.Windows.Forms.Panel()
-        Me.Label7 = New DorleVo.SolrifenLabel()
+        Me.Label7 = New DorleVo.DmsLabel()
         Me.pnlColTwo = New System.Windows.Forms.Panel()
-        Me.Label6 = New DorleVo.SolrifenLabel()
+        Me.Label6 = New DorleVo.DmsLabel()
         Me.pnlColOne = New System.Windows.Forms.Panel()
-        Me.Label5 = New DorleVo.SolrifenLabel()
+        Me.Label5 = New DorleVo.DmsLabel()
         Me.lvwCodes = New System.Windows.Forms.ListView()
         Me.ColumnHeader1 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
-        Me.SolrifenButton1 = New DorleVo.SolrifenButton()
-        Me.SolrifenButton2 = New DorleVo.SolrifenButton()
-        Me.Label4 = New DorleVo.SolrifenLabel()
-        Me.SolrifenButton3 = New DorleVo.SolrifenButton()
-        Me.SolrifenButton4 = New DorleVo.SolrifenButton()
+        Me.SolrifenButton1 = New DorleVo.DmsButton()
+        Me.SolrifenButton2 = New DorleVo.DmsButton()
+        Me.Label4 = New DorleVo.DmsLabel()
+        Me.SolrifenButton3 = New DorleVo.DmsButton()
+        Me.SolrifenButton4 = New DorleVo.DmsButton()
         Me.Panel1.SuspendLayout()
         Me.Panel5.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -645,56 +645,56 @@ Partial Class frmMimetoSetup
 
     End Sub
 
-    Friend WithEvents Label1 As DorleVo.SolrifenLabel
+    Friend WithEvents Label1 As DorleVo.DmsLabel
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents Label2 As DorleVo.SolrifenLabel
-    Friend WithEvents Label3 As DorleVo.SolrifenLabel
+    Friend WithEvents Label2 As DorleVo.DmsLabel
+    Friend WithEvents Label3 As DorleVo.DmsLabel
     Friend WithEvents txtHost As System.Windows.Forms.TextBox
     Friend WithEvents txtUser As System.Windows.Forms.TextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents lvwCodes As System.Windows.Forms.ListView
-    Friend WithEvents Label4 As DorleVo.SolrifenLabel
+    Friend WithEvents Label4 As DorleVo.DmsLabel
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
     Friend WithEvents pnlColOne As System.Windows.Forms.Panel
     Friend WithEvents pnlColTwo As System.Windows.Forms.Panel
     Friend WithEvents pnlColThree As System.Windows.Forms.Panel
-    Friend WithEvents Label5 As DorleVo.SolrifenLabel
-    Friend WithEvents Label6 As DorleVo.SolrifenLabel
-    Friend WithEvents Label7 As DorleVo.SolrifenLabel
-    Friend WithEvents SolrifenButton1 As DorleVo.SolrifenButton
-    Friend WithEvents SolrifenButton2 As DorleVo.SolrifenButton
+    Friend WithEvents Label5 As DorleVo.DmsLabel
+    Friend WithEvents Label6 As DorleVo.DmsLabel
+    Friend WithEvents Label7 As DorleVo.DmsLabel
+    Friend WithEvents SolrifenButton1 As DorleVo.DmsButton
+    Friend WithEvents SolrifenButton2 As DorleVo.DmsButton
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents Label8 As DorleVo.SolrifenLabel
-    Friend WithEvents Label9 As DorleVo.SolrifenLabel
+    Friend WithEvents Label8 As DorleVo.DmsLabel
+    Friend WithEvents Label9 As DorleVo.DmsLabel
     Friend WithEvents txtJangoClientRef As System.Windows.Forms.TextBox
-    Friend WithEvents Label10 As DorleVo.SolrifenLabel
+    Friend WithEvents Label10 As DorleVo.DmsLabel
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents Panel9 As System.Windows.Forms.Panel
-    Friend WithEvents Label13 As DorleVo.SolrifenLabel
+    Friend WithEvents Label13 As DorleVo.DmsLabel
     Friend WithEvents lvwJobs As System.Windows.Forms.ListView
-    Friend WithEvents SolrifenButton5 As DorleVo.SolrifenButton
-    Friend WithEvents SolrifenButton6 As DorleVo.SolrifenButton
-    Friend WithEvents Label14 As DorleVo.SolrifenLabel
+    Friend WithEvents SolrifenButton5 As DorleVo.DmsButton
+    Friend WithEvents SolrifenButton6 As DorleVo.DmsButton
+    Friend WithEvents Label14 As DorleVo.DmsLabel
     Friend WithEvents txtJangoUsername As System.Windows.Forms.TextBox
-    Friend WithEvents Label11 As DorleVo.SolrifenLabel
+    Friend WithEvents Label11 As DorleVo.DmsLabel
     Friend WithEvents txtJangoPassword As System.Windows.Forms.TextBox
-    Friend WithEvents Label12 As DorleVo.SolrifenLabel
+    Friend WithEvents Label12 As DorleVo.DmsLabel
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
-    Friend WithEvents Label15 As DorleVo.SolrifenLabel
+    Friend WithEvents Label15 As DorleVo.DmsLabel
     Friend WithEvents lvwEmailCats As System.Windows.Forms.ListView
     Friend WithEvents job As System.Windows.Forms.ColumnHeader
     Friend WithEvents code As System.Windows.Forms.ColumnHeader
     Friend WithEvents CODECOL As System.Windows.Forms.ColumnHeader
     Friend WithEvents DESCCOL As System.Windows.Forms.ColumnHeader
-    Friend WithEvents Label16 As DorleVo.SolrifenLabel
+    Friend WithEvents Label16 As DorleVo.DmsLabel
     Friend WithEvents txtJangoAssetsUrl As System.Windows.Forms.TextBox
-    Friend WithEvents SolrifenButton3 As DorleVo.SolrifenButton
-    Friend WithEvents SolrifenButton4 As DorleVo.SolrifenButton
+    Friend WithEvents SolrifenButton3 As DorleVo.DmsButton
+    Friend WithEvents SolrifenButton4 As DorleVo.DmsButton
 
 End Class

@@ -1,13 +1,13 @@
 Imports DorleVo
 
 Public Class frmMimetoSetup
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
-    Private _solrifen As clsSolrifenData         'solrifen object
-    Private _solrifenUser As SolrifenObjects.User
+    Private _solrifen As clsDmsData         'solrifen object
+    Private _solrifenUser As DmsObjects.User
 
-    Private _am As String = clsSolrifenData.AM
-    Private _vm As String = clsSolrifenData.VM
+    Private _am As String = clsDmsData.AM
+    Private _vm As String = clsDmsData.VM
 
     Private Sub frmMimetoSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -53,8 +53,8 @@ Public Class frmMimetoSetup
 #End Region
 
     Private Sub Init()
-        _solrifen = New clsSolrifenData
-        _solrifenUser = New SolrifenObjects.User(False)
+        _solrifen = New clsDmsData
+        _solrifenUser = New DmsObjects.User(False)
         Try
 
             With _solrifen 'tmp record contains the data that is used to execute the job

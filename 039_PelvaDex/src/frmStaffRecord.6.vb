@@ -108,7 +108,7 @@ Partial Public Class frmStaffRecord
             custom.ShowDialog()
             ' The copy runs only when a staff member was picked and this record has a number.
             If custom._SelectedStaffID <> "" And _StaffNo <> "" Then
-                dms.createrecord("CopyStaff", "STAFF", custom._SelectedStaffID, clsDmsData.ReadAction.DMS_LOCK, )
+                dms.createrecord("CopyStaff", "STAFF", custom._SelectedStaffID, clsDmsData.ReadAction.DMS_LOCK)
                 ' Only field 54 is copied from the picked staff record; the rest of this record is
                 ' kept.
                 dms.data("Staff", 54) = dms.data("CopyStaff", 54)

@@ -34,7 +34,7 @@ Public Class frmWebSvcApiGen
             If Not dms.RecordExists("args") Then
                 dms.CreateRecordOnly("args")
             End If
-            dms.data("args", 1, 0, 0) = frmDmsBase.dmsuser.BranchNo
+            dms.data("args", 1, 0, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
             rptApiKeys.PopulateCallAsync("WIN.WEBSERVICE.KEY.LIST", dms.record("args"), False)
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
@@ -44,7 +44,7 @@ Public Class frmWebSvcApiGen
     Private Sub btnAdd_Click(sender As Object, e As System.EventArgs) Handles btnAdd.Click
 
         ' StaffNo is compared as text, so only exactly "1" passes.
-        If (frmDmsBase.dmsuser.StaffNo <> "1") Then 'you need to be logged in as Staff no 1 to add keys
+        If (TalvoTia.frmDmsBase.dmsuser.StaffNo <> "1") Then 'you need to be logged in as Staff no 1 to add keys
             clsDmsData.DmsMsgbox("Must be logged in as Staff No 1!", MsgBoxStyle.Critical, "Not allowed!")
         Else
             Dim clsFrmWebSvcApiNew As New frmWebSvcApiNew

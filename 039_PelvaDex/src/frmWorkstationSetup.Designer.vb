@@ -1,5 +1,5 @@
 Partial Class frmWorkstationSetup
-    Inherits TalvoTia.frmSolrifenBase
+    Inherits TalvoTia.frmDmsBase
 
     'Form overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -15,66 +15,66 @@ Partial Class frmWorkstationSetup
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmWorkstationSetup))
-        Dim ClsSolrifenData1 As DorleVo.clsSolrifenData = New DorleVo.clsSolrifenData()
-        Me.SolrifenTextBox7 = New DorleVo.SolrifenTextBox()
+        Dim ClsSolrifenData1 As DorleVo.clsDmsData = New DorleVo.clsDmsData()
+        Me.SolrifenTextBox7 = New DorleVo.DmsTextBox()
         Me.Label13 = New System.Windows.Forms.Label()
-        Me.btnUpdateReceiptPrinter = New DorleVo.SolrifenButton()
-        Me.SolrifenLookup1 = New DorleVo.SolrifenLookup()
-        Me.btnUpdateBarCodePrinter = New DorleVo.SolrifenButton()
-        Me.SolrifenTextBox6 = New DorleVo.SolrifenTextBox()
-        Me.Label7 = New DorleVo.SolrifenLabel()
-        Me.btnUpdateLanscapeReportPrinter = New DorleVo.SolrifenButton()
-        Me.btnUpdatePortraitReportPrinter = New DorleVo.SolrifenButton()
-        Me.btnUpdateJobCardPrinter = New DorleVo.SolrifenButton()
-        Me.SolrifenTextBox4 = New DorleVo.SolrifenTextBox()
-        Me.SolrifenTextBox2 = New DorleVo.SolrifenTextBox()
-        Me.SolrifenTextBox1 = New DorleVo.SolrifenTextBox()
-        Me.Label4 = New DorleVo.SolrifenLabel()
-        Me.Label3 = New DorleVo.SolrifenLabel()
-        Me.Label2 = New DorleVo.SolrifenLabel()
-        Me.Label1 = New DorleVo.SolrifenLabel()
-        Me.btnUpdateInvoicePrinter = New DorleVo.SolrifenButton()
-        Me.btnSave = New DorleVo.SolrifenButton()
-        Me.btnCancel = New DorleVo.SolrifenButton()
-        Me.Label5 = New DorleVo.SolrifenLabel()
-        Me.SolrifenTextBox5 = New DorleVo.SolrifenTextBox()
-        Me.Label6 = New DorleVo.SolrifenLabel()
-        Me.Label8 = New DorleVo.SolrifenLabel()
+        Me.btnUpdateReceiptPrinter = New DorleVo.DmsButton()
+        Me.SolrifenLookup1 = New DorleVo.DmsLookup()
+        Me.btnUpdateBarCodePrinter = New DorleVo.DmsButton()
+        Me.SolrifenTextBox6 = New DorleVo.DmsTextBox()
+        Me.Label7 = New DorleVo.DmsLabel()
+        Me.btnUpdateLanscapeReportPrinter = New DorleVo.DmsButton()
+        Me.btnUpdatePortraitReportPrinter = New DorleVo.DmsButton()
+        Me.btnUpdateJobCardPrinter = New DorleVo.DmsButton()
+        Me.SolrifenTextBox4 = New DorleVo.DmsTextBox()
+        Me.SolrifenTextBox2 = New DorleVo.DmsTextBox()
+        Me.SolrifenTextBox1 = New DorleVo.DmsTextBox()
+        Me.Label4 = New DorleVo.DmsLabel()
+        Me.Label3 = New DorleVo.DmsLabel()
+        Me.Label2 = New DorleVo.DmsLabel()
+        Me.Label1 = New DorleVo.DmsLabel()
+        Me.btnUpdateInvoicePrinter = New DorleVo.DmsButton()
+        Me.btnSave = New DorleVo.DmsButton()
+        Me.btnCancel = New DorleVo.DmsButton()
+        Me.Label5 = New DorleVo.DmsLabel()
+        Me.SolrifenTextBox5 = New DorleVo.DmsTextBox()
+        Me.Label6 = New DorleVo.DmsLabel()
+        Me.Label8 = New DorleVo.DmsLabel()
         Me.picNo = New System.Windows.Forms.PictureBox()
         Me.picYes = New System.Windows.Forms.PictureBox()
-        Me.solrifenBtnAddinUpd = New DorleVo.SolrifenButton()
-        Me.lblAddin = New DorleVo.SolrifenLabel()
-        Me.Label10 = New DorleVo.SolrifenLabel()
-        Me.Label9 = New DorleVo.SolrifenLabel()
-        Me.lblExcelVersion = New DorleVo.SolrifenLabel()
+        Me.solrifenBtnAddinUpd = New DorleVo.DmsButton()
+        Me.lblAddin = New DorleVo.DmsLabel()
+        Me.Label10 = New DorleVo.DmsLabel()
+        Me.Label9 = New DorleVo.DmsLabel()
+        Me.lblExcelVersion = New DorleVo.DmsLabel()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.SolrifenButton1 = New DorleVo.SolrifenButton()
-        Me.SolrifenLookup2 = New DorleVo.SolrifenLookup()
-        Me.Label14 = New DorleVo.SolrifenLabel()
-        Me.lblMachineName = New DorleVo.SolrifenLabel()
-        Me.SolrifenTextBox8 = New DorleVo.SolrifenTextBox()
-        Me.Label12 = New DorleVo.SolrifenLabel()
-        Me.Label11 = New DorleVo.SolrifenLabel()
+        Me.SolrifenButton1 = New DorleVo.DmsButton()
+        Me.SolrifenLookup2 = New DorleVo.DmsLookup()
+        Me.Label14 = New DorleVo.DmsLabel()
+        Me.lblMachineName = New DorleVo.DmsLabel()
+        Me.SolrifenTextBox8 = New DorleVo.DmsTextBox()
+        Me.Label12 = New DorleVo.DmsLabel()
+        Me.Label11 = New DorleVo.DmsLabel()
         Me.ofdFindAppref = New System.Windows.Forms.OpenFileDialog()
-        Me.rptSelectTpi = New DorleVo.SolrifenReport()
-        Me.btnChangePSTpi = New DorleVo.SolrifenButton()
-        Me.SolrifenTextBox9 = New DorleVo.SolrifenTextBox()
+        Me.rptSelectTpi = New DorleVo.DmsReport()
+        Me.btnChangePSTpi = New DorleVo.DmsButton()
+        Me.SolrifenTextBox9 = New DorleVo.DmsTextBox()
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl()
-        Me.grpPrinters = New DorleVo.SolrifenGroupControl()
-        Me.grpUpdates = New DorleVo.SolrifenGroupControl()
-        Me.grpScannerUtility = New DorleVo.SolrifenGroupControl()
-        Me.grpCreditCard = New DorleVo.SolrifenGroupControl()
+        Me.grpPrinters = New DorleVo.DmsGroupControl()
+        Me.grpUpdates = New DorleVo.DmsGroupControl()
+        Me.grpScannerUtility = New DorleVo.DmsGroupControl()
+        Me.grpCreditCard = New DorleVo.DmsGroupControl()
         Me.Payment = New DorleVo.NavTabControl()
         Me.tbpPs = New DevExpress.XtraTab.XtraTabPage()
-        Me.btnPSSelectDirectory = New DorleVo.SolrifenButton()
-        Me.SolrifenTextBox10 = New DorleVo.SolrifenTextBox()
+        Me.btnPSSelectDirectory = New DorleVo.DmsButton()
+        Me.SolrifenTextBox10 = New DorleVo.DmsTextBox()
         Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl()
-        Me.btnClearPSTpi = New DorleVo.SolrifenButton()
+        Me.btnClearPSTpi = New DorleVo.DmsButton()
         Me.Adyen = New DevExpress.XtraTab.XtraTabPage()
-        Me.btnAdyenClear = New DorleVo.SolrifenButton()
+        Me.btnAdyenClear = New DorleVo.DmsButton()
         Me.TerminalList = New System.Windows.Forms.ComboBox()
         Me.PickMachine = New DevExpress.XtraEditors.LabelControl()
-        Me.grpMSOAI = New DorleVo.SolrifenGroupControl()
+        Me.grpMSOAI = New DorleVo.DmsGroupControl()
         CType(Me.picNo, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picYes, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -128,7 +128,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox7.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox7.Appearance.Options.UseFont = True
         Me.SolrifenTextBox7.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox7.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox7.DmsDataControl = Nothing
         Me.SolrifenTextBox7.Enabled = False
         Me.SolrifenTextBox7.HintText = ""
         Me.SolrifenTextBox7.IsModified = False
@@ -145,7 +145,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox7.Size = New System.Drawing.Size(220, 24)
         Me.SolrifenTextBox7.Svmc = 0
         Me.SolrifenTextBox7.TabIndex = 20
-        Me.SolrifenTextBox7.Type = DorleVo.SolrifenTextBox.DataType.Text
+        Me.SolrifenTextBox7.Type = DorleVo.DmsTextBox.DataType.Text
         Me.SolrifenTextBox7.Vmc = 0
         Me.SolrifenTextBox7.WordWrap = False
         '
@@ -166,7 +166,7 @@ Partial Class frmWorkstationSetup
         Me.btnUpdateReceiptPrinter.Appearance.Options.UseFont = True
         Me.btnUpdateReceiptPrinter.Appearance.Options.UseForeColor = True
         Me.btnUpdateReceiptPrinter.DefaultButton = False
-        Me.btnUpdateReceiptPrinter.SolrifenDataControl = Nothing
+        Me.btnUpdateReceiptPrinter.DmsDataControl = Nothing
         Me.btnUpdateReceiptPrinter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnUpdateReceiptPrinter.Location = New System.Drawing.Point(397, 183)
         Me.btnUpdateReceiptPrinter.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -185,8 +185,8 @@ Partial Class frmWorkstationSetup
         Me.SolrifenLookup1.CacheResults = False
         Me.SolrifenLookup1.DefaultValue = Nothing
         Me.SolrifenLookup1.Description = New String() {"Samsung SRP700", "Samsung SRP770", "Zebra TLP 2844", "Samsung SRP770 45mmx35mm labels"}
-        Me.SolrifenLookup1.SolrifenDataControl = Nothing
-        Me.SolrifenLookup1.SolrifenRecordName = "Printers"
+        Me.SolrifenLookup1.DmsDataControl = Nothing
+        Me.SolrifenLookup1.DmsRecordName = "Printers"
         Me.SolrifenLookup1.IsCompany = False
         Me.SolrifenLookup1.Location = New System.Drawing.Point(276, 153)
         Me.SolrifenLookup1.LookupAmc = "0"
@@ -209,7 +209,7 @@ Partial Class frmWorkstationSetup
         Me.btnUpdateBarCodePrinter.Appearance.Options.UseFont = True
         Me.btnUpdateBarCodePrinter.Appearance.Options.UseForeColor = True
         Me.btnUpdateBarCodePrinter.DefaultButton = False
-        Me.btnUpdateBarCodePrinter.SolrifenDataControl = Nothing
+        Me.btnUpdateBarCodePrinter.DmsDataControl = Nothing
         Me.btnUpdateBarCodePrinter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnUpdateBarCodePrinter.Location = New System.Drawing.Point(397, 154)
         Me.btnUpdateBarCodePrinter.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -226,7 +226,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox6.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox6.Appearance.Options.UseFont = True
         Me.SolrifenTextBox6.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox6.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox6.DmsDataControl = Nothing
         Me.SolrifenTextBox6.Enabled = False
         Me.SolrifenTextBox6.HintText = ""
         Me.SolrifenTextBox6.IsModified = False
@@ -243,7 +243,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox6.Size = New System.Drawing.Size(97, 24)
         Me.SolrifenTextBox6.Svmc = 0
         Me.SolrifenTextBox6.TabIndex = 9
-        Me.SolrifenTextBox6.Type = DorleVo.SolrifenTextBox.DataType.Text
+        Me.SolrifenTextBox6.Type = DorleVo.DmsTextBox.DataType.Text
         Me.SolrifenTextBox6.Vmc = 0
         Me.SolrifenTextBox6.WordWrap = False
         '
@@ -267,7 +267,7 @@ Partial Class frmWorkstationSetup
         Me.btnUpdateLanscapeReportPrinter.Appearance.Options.UseFont = True
         Me.btnUpdateLanscapeReportPrinter.Appearance.Options.UseForeColor = True
         Me.btnUpdateLanscapeReportPrinter.DefaultButton = False
-        Me.btnUpdateLanscapeReportPrinter.SolrifenDataControl = Nothing
+        Me.btnUpdateLanscapeReportPrinter.DmsDataControl = Nothing
         Me.btnUpdateLanscapeReportPrinter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnUpdateLanscapeReportPrinter.Location = New System.Drawing.Point(397, 121)
         Me.btnUpdateLanscapeReportPrinter.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -286,7 +286,7 @@ Partial Class frmWorkstationSetup
         Me.btnUpdatePortraitReportPrinter.Appearance.Options.UseFont = True
         Me.btnUpdatePortraitReportPrinter.Appearance.Options.UseForeColor = True
         Me.btnUpdatePortraitReportPrinter.DefaultButton = False
-        Me.btnUpdatePortraitReportPrinter.SolrifenDataControl = Nothing
+        Me.btnUpdatePortraitReportPrinter.DmsDataControl = Nothing
         Me.btnUpdatePortraitReportPrinter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnUpdatePortraitReportPrinter.Location = New System.Drawing.Point(397, 89)
         Me.btnUpdatePortraitReportPrinter.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -305,7 +305,7 @@ Partial Class frmWorkstationSetup
         Me.btnUpdateJobCardPrinter.Appearance.Options.UseFont = True
         Me.btnUpdateJobCardPrinter.Appearance.Options.UseForeColor = True
         Me.btnUpdateJobCardPrinter.DefaultButton = False
-        Me.btnUpdateJobCardPrinter.SolrifenDataControl = Nothing
+        Me.btnUpdateJobCardPrinter.DmsDataControl = Nothing
         Me.btnUpdateJobCardPrinter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnUpdateJobCardPrinter.Location = New System.Drawing.Point(397, 57)
         Me.btnUpdateJobCardPrinter.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -322,7 +322,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox4.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox4.Appearance.Options.UseFont = True
         Me.SolrifenTextBox4.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox4.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox4.DmsDataControl = Nothing
         Me.SolrifenTextBox4.Enabled = False
         Me.SolrifenTextBox4.HintText = ""
         Me.SolrifenTextBox4.IsModified = False
@@ -339,7 +339,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox4.Size = New System.Drawing.Size(220, 24)
         Me.SolrifenTextBox4.Svmc = 0
         Me.SolrifenTextBox4.TabIndex = 7
-        Me.SolrifenTextBox4.Type = DorleVo.SolrifenTextBox.DataType.Text
+        Me.SolrifenTextBox4.Type = DorleVo.DmsTextBox.DataType.Text
         Me.SolrifenTextBox4.Vmc = 0
         Me.SolrifenTextBox4.WordWrap = False
         '
@@ -350,7 +350,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox2.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox2.Appearance.Options.UseFont = True
         Me.SolrifenTextBox2.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox2.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox2.DmsDataControl = Nothing
         Me.SolrifenTextBox2.Enabled = False
         Me.SolrifenTextBox2.HintText = ""
         Me.SolrifenTextBox2.IsModified = False
@@ -367,7 +367,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox2.Size = New System.Drawing.Size(220, 24)
         Me.SolrifenTextBox2.Svmc = 0
         Me.SolrifenTextBox2.TabIndex = 3
-        Me.SolrifenTextBox2.Type = DorleVo.SolrifenTextBox.DataType.Text
+        Me.SolrifenTextBox2.Type = DorleVo.DmsTextBox.DataType.Text
         Me.SolrifenTextBox2.Vmc = 0
         Me.SolrifenTextBox2.WordWrap = False
         '
@@ -378,7 +378,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox1.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox1.Appearance.Options.UseFont = True
         Me.SolrifenTextBox1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox1.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox1.DmsDataControl = Nothing
         Me.SolrifenTextBox1.Enabled = False
         Me.SolrifenTextBox1.HintText = ""
         Me.SolrifenTextBox1.IsModified = False
@@ -395,7 +395,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox1.Size = New System.Drawing.Size(220, 24)
         Me.SolrifenTextBox1.Svmc = 0
         Me.SolrifenTextBox1.TabIndex = 1
-        Me.SolrifenTextBox1.Type = DorleVo.SolrifenTextBox.DataType.Text
+        Me.SolrifenTextBox1.Type = DorleVo.DmsTextBox.DataType.Text
         Me.SolrifenTextBox1.Vmc = 0
         Me.SolrifenTextBox1.WordWrap = False
         '
@@ -452,7 +452,7 @@ Partial Class frmWorkstationSetup
         Me.btnUpdateInvoicePrinter.Appearance.Options.UseFont = True
         Me.btnUpdateInvoicePrinter.Appearance.Options.UseForeColor = True
         Me.btnUpdateInvoicePrinter.DefaultButton = False
-        Me.btnUpdateInvoicePrinter.SolrifenDataControl = Nothing
+        Me.btnUpdateInvoicePrinter.DmsDataControl = Nothing
         Me.btnUpdateInvoicePrinter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnUpdateInvoicePrinter.Location = New System.Drawing.Point(397, 25)
         Me.btnUpdateInvoicePrinter.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -478,7 +478,7 @@ Partial Class frmWorkstationSetup
         Me.btnSave.AppearanceHovered.Options.UseBackColor = True
         Me.btnSave.AppearanceHovered.Options.UseForeColor = True
         Me.btnSave.DefaultButton = True
-        Me.btnSave.SolrifenDataControl = Nothing
+        Me.btnSave.DmsDataControl = Nothing
         Me.btnSave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSave.Location = New System.Drawing.Point(850, 572)
         Me.btnSave.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -499,7 +499,7 @@ Partial Class frmWorkstationSetup
         Me.btnCancel.Appearance.Options.UseForeColor = True
         Me.btnCancel.DefaultButton = False
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnCancel.SolrifenDataControl = Nothing
+        Me.btnCancel.DmsDataControl = Nothing
         Me.btnCancel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnCancel.Location = New System.Drawing.Point(942, 573)
         Me.btnCancel.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -528,7 +528,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox5.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox5.Appearance.Options.UseFont = True
         Me.SolrifenTextBox5.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox5.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox5.DmsDataControl = Nothing
         Me.SolrifenTextBox5.HintText = ""
         Me.SolrifenTextBox5.IsModified = False
         Me.SolrifenTextBox5.IsSage = False
@@ -544,7 +544,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox5.Size = New System.Drawing.Size(184, 24)
         Me.SolrifenTextBox5.Svmc = 0
         Me.SolrifenTextBox5.TabIndex = 12
-        Me.SolrifenTextBox5.Type = DorleVo.SolrifenTextBox.DataType.Text
+        Me.SolrifenTextBox5.Type = DorleVo.DmsTextBox.DataType.Text
         Me.SolrifenTextBox5.Vmc = 0
         Me.SolrifenTextBox5.WordWrap = False
         '
@@ -603,7 +603,7 @@ Partial Class frmWorkstationSetup
         Me.solrifenBtnAddinUpd.Appearance.Options.UseFont = True
         Me.solrifenBtnAddinUpd.Appearance.Options.UseForeColor = True
         Me.solrifenBtnAddinUpd.DefaultButton = False
-        Me.solrifenBtnAddinUpd.SolrifenDataControl = Nothing
+        Me.solrifenBtnAddinUpd.DmsDataControl = Nothing
         Me.solrifenBtnAddinUpd.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.solrifenBtnAddinUpd.Location = New System.Drawing.Point(326, 45)
         Me.solrifenBtnAddinUpd.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -679,7 +679,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenButton1.Appearance.Options.UseFont = True
         Me.SolrifenButton1.Appearance.Options.UseForeColor = True
         Me.SolrifenButton1.DefaultButton = False
-        Me.SolrifenButton1.SolrifenDataControl = Nothing
+        Me.SolrifenButton1.DmsDataControl = Nothing
         Me.SolrifenButton1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.SolrifenButton1.Location = New System.Drawing.Point(344, 86)
         Me.SolrifenButton1.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -698,8 +698,8 @@ Partial Class frmWorkstationSetup
         Me.SolrifenLookup2.CacheResults = False
         Me.SolrifenLookup2.DefaultValue = Nothing
         Me.SolrifenLookup2.Description = New String() {"32 Bit", "64 Bit"}
-        Me.SolrifenLookup2.SolrifenDataControl = Nothing
-        Me.SolrifenLookup2.SolrifenRecordName = "scan"
+        Me.SolrifenLookup2.DmsDataControl = Nothing
+        Me.SolrifenLookup2.DmsRecordName = "scan"
         Me.SolrifenLookup2.IsCompany = False
         Me.SolrifenLookup2.Location = New System.Drawing.Point(143, 86)
         Me.SolrifenLookup2.LookupAmc = "0"
@@ -744,7 +744,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox8.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox8.Appearance.Options.UseFont = True
         Me.SolrifenTextBox8.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox8.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox8.DmsDataControl = Nothing
         Me.SolrifenTextBox8.HintText = ""
         Me.SolrifenTextBox8.IsModified = False
         Me.SolrifenTextBox8.IsSage = False
@@ -760,7 +760,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox8.Size = New System.Drawing.Size(329, 24)
         Me.SolrifenTextBox8.Svmc = 0
         Me.SolrifenTextBox8.TabIndex = 14
-        Me.SolrifenTextBox8.Type = DorleVo.SolrifenTextBox.DataType.Text
+        Me.SolrifenTextBox8.Type = DorleVo.DmsTextBox.DataType.Text
         Me.SolrifenTextBox8.Vmc = 0
         Me.SolrifenTextBox8.WordWrap = False
         '
@@ -820,18 +820,18 @@ Partial Class frmWorkstationSetup
         ClsSolrifenData1.NoEvents = False
         ClsSolrifenData1.OperatingSilent = False
         ClsSolrifenData1.SessionId = ""
-        Me.rptSelectTpi.SolrifenDataControl = ClsSolrifenData1
+        Me.rptSelectTpi.DmsDataControl = ClsSolrifenData1
         Me.rptSelectTpi.ExpandColor = System.Drawing.Color.Empty
         Me.rptSelectTpi.ExportInProgress = False
         Me.rptSelectTpi.FetchRowStyles = False
         Me.rptSelectTpi.FilterBar = False
         Me.rptSelectTpi.GroupBar = False
         Me.rptSelectTpi.GroupByCaption = Nothing
-        Me.rptSelectTpi.GroupSummary = DorleVo.SolrifenReport.GroupFooterMode.VisibleIfExpanded
+        Me.rptSelectTpi.GroupSummary = DorleVo.DmsReport.GroupFooterMode.VisibleIfExpanded
         Me.rptSelectTpi.Heading = Nothing
         Me.rptSelectTpi.Location = New System.Drawing.Point(9, 46)
         Me.rptSelectTpi.LookupDataSource = Nothing
-        Me.rptSelectTpi.MainViewStyle = DorleVo.SolrifenReport.ViewStyles.GridView
+        Me.rptSelectTpi.MainViewStyle = DorleVo.DmsReport.ViewStyles.GridView
         Me.rptSelectTpi.MarqueeStyle = Nothing
         Me.rptSelectTpi.MultiSelect = False
         Me.rptSelectTpi.Name = "rptSelectTpi"
@@ -854,7 +854,7 @@ Partial Class frmWorkstationSetup
         Me.btnChangePSTpi.Appearance.Options.UseFont = True
         Me.btnChangePSTpi.Appearance.Options.UseForeColor = True
         Me.btnChangePSTpi.DefaultButton = False
-        Me.btnChangePSTpi.SolrifenDataControl = Nothing
+        Me.btnChangePSTpi.DmsDataControl = Nothing
         Me.btnChangePSTpi.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnChangePSTpi.Location = New System.Drawing.Point(257, 13)
         Me.btnChangePSTpi.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -871,7 +871,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox9.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox9.Appearance.Options.UseFont = True
         Me.SolrifenTextBox9.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox9.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox9.DmsDataControl = Nothing
         Me.SolrifenTextBox9.Enabled = False
         Me.SolrifenTextBox9.HintText = ""
         Me.SolrifenTextBox9.IsModified = False
@@ -888,7 +888,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox9.Size = New System.Drawing.Size(183, 24)
         Me.SolrifenTextBox9.Svmc = 0
         Me.SolrifenTextBox9.TabIndex = 1
-        Me.SolrifenTextBox9.Type = DorleVo.SolrifenTextBox.DataType.Text
+        Me.SolrifenTextBox9.Type = DorleVo.DmsTextBox.DataType.Text
         Me.SolrifenTextBox9.Vmc = 0
         Me.SolrifenTextBox9.WordWrap = False
         '
@@ -1020,7 +1020,7 @@ Partial Class frmWorkstationSetup
         Me.btnPSSelectDirectory.Appearance.Options.UseFont = True
         Me.btnPSSelectDirectory.Appearance.Options.UseForeColor = True
         Me.btnPSSelectDirectory.DefaultButton = False
-        Me.btnPSSelectDirectory.SolrifenDataControl = Nothing
+        Me.btnPSSelectDirectory.DmsDataControl = Nothing
         Me.btnPSSelectDirectory.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnPSSelectDirectory.Location = New System.Drawing.Point(886, 13)
         Me.btnPSSelectDirectory.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -1037,7 +1037,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox10.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SolrifenTextBox10.Appearance.Options.UseFont = True
         Me.SolrifenTextBox10.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.SolrifenTextBox10.SolrifenDataControl = Nothing
+        Me.SolrifenTextBox10.DmsDataControl = Nothing
         Me.SolrifenTextBox10.HintText = ""
         Me.SolrifenTextBox10.IsModified = False
         Me.SolrifenTextBox10.IsSage = False
@@ -1053,7 +1053,7 @@ Partial Class frmWorkstationSetup
         Me.SolrifenTextBox10.Size = New System.Drawing.Size(249, 24)
         Me.SolrifenTextBox10.Svmc = 0
         Me.SolrifenTextBox10.TabIndex = 23
-        Me.SolrifenTextBox10.Type = DorleVo.SolrifenTextBox.DataType.Text
+        Me.SolrifenTextBox10.Type = DorleVo.DmsTextBox.DataType.Text
         Me.SolrifenTextBox10.Vmc = 0
         Me.SolrifenTextBox10.WordWrap = False
         '
@@ -1075,7 +1075,7 @@ Partial Class frmWorkstationSetup
         Me.btnClearPSTpi.Appearance.Options.UseFont = True
         Me.btnClearPSTpi.Appearance.Options.UseForeColor = True
         Me.btnClearPSTpi.DefaultButton = False
-        Me.btnClearPSTpi.SolrifenDataControl = Nothing
+        Me.btnClearPSTpi.DmsDataControl = Nothing
         Me.btnClearPSTpi.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnClearPSTpi.Location = New System.Drawing.Point(341, 13)
         Me.btnClearPSTpi.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -1106,7 +1106,7 @@ Partial Class frmWorkstationSetup
         Me.btnAdyenClear.Appearance.Options.UseFont = True
         Me.btnAdyenClear.Appearance.Options.UseForeColor = True
         Me.btnAdyenClear.DefaultButton = False
-        Me.btnAdyenClear.SolrifenDataControl = Nothing
+        Me.btnAdyenClear.DmsDataControl = Nothing
         Me.btnAdyenClear.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnAdyenClear.Location = New System.Drawing.Point(457, 41)
         Me.btnAdyenClear.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
@@ -1211,63 +1211,63 @@ Partial Class frmWorkstationSetup
 
     End Sub
 
-    Friend WithEvents Label1 As DorleVo.SolrifenLabel
-    Friend WithEvents Label2 As DorleVo.SolrifenLabel
-    Friend WithEvents Label3 As DorleVo.SolrifenLabel
-    Friend WithEvents Label4 As DorleVo.SolrifenLabel
-    Friend WithEvents btnSave As DorleVo.SolrifenButton
-    Friend WithEvents btnCancel As DorleVo.SolrifenButton
-    Friend WithEvents SolrifenTextBox1 As DorleVo.SolrifenTextBox
-    Friend WithEvents SolrifenTextBox2 As DorleVo.SolrifenTextBox
-    Friend WithEvents SolrifenTextBox4 As DorleVo.SolrifenTextBox
-    Friend WithEvents btnUpdateInvoicePrinter As DorleVo.SolrifenButton
-    Friend WithEvents btnUpdateJobCardPrinter As DorleVo.SolrifenButton
-    Friend WithEvents btnUpdatePortraitReportPrinter As DorleVo.SolrifenButton
-    Friend WithEvents btnUpdateLanscapeReportPrinter As DorleVo.SolrifenButton
-    Friend WithEvents Label5 As DorleVo.SolrifenLabel
-    Friend WithEvents SolrifenTextBox5 As DorleVo.SolrifenTextBox
-    Friend WithEvents Label6 As DorleVo.SolrifenLabel
-    Friend WithEvents btnUpdateBarCodePrinter As DorleVo.SolrifenButton
-    Friend WithEvents SolrifenTextBox6 As DorleVo.SolrifenTextBox
-    Friend WithEvents Label7 As DorleVo.SolrifenLabel
-    Friend WithEvents SolrifenLookup1 As DorleVo.SolrifenLookup
-    Friend WithEvents Label8 As DorleVo.SolrifenLabel
+    Friend WithEvents Label1 As DorleVo.DmsLabel
+    Friend WithEvents Label2 As DorleVo.DmsLabel
+    Friend WithEvents Label3 As DorleVo.DmsLabel
+    Friend WithEvents Label4 As DorleVo.DmsLabel
+    Friend WithEvents btnSave As DorleVo.DmsButton
+    Friend WithEvents btnCancel As DorleVo.DmsButton
+    Friend WithEvents SolrifenTextBox1 As DorleVo.DmsTextBox
+    Friend WithEvents SolrifenTextBox2 As DorleVo.DmsTextBox
+    Friend WithEvents SolrifenTextBox4 As DorleVo.DmsTextBox
+    Friend WithEvents btnUpdateInvoicePrinter As DorleVo.DmsButton
+    Friend WithEvents btnUpdateJobCardPrinter As DorleVo.DmsButton
+    Friend WithEvents btnUpdatePortraitReportPrinter As DorleVo.DmsButton
+    Friend WithEvents btnUpdateLanscapeReportPrinter As DorleVo.DmsButton
+    Friend WithEvents Label5 As DorleVo.DmsLabel
+    Friend WithEvents SolrifenTextBox5 As DorleVo.DmsTextBox
+    Friend WithEvents Label6 As DorleVo.DmsLabel
+    Friend WithEvents btnUpdateBarCodePrinter As DorleVo.DmsButton
+    Friend WithEvents SolrifenTextBox6 As DorleVo.DmsTextBox
+    Friend WithEvents Label7 As DorleVo.DmsLabel
+    Friend WithEvents SolrifenLookup1 As DorleVo.DmsLookup
+    Friend WithEvents Label8 As DorleVo.DmsLabel
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents lblExcelVersion As DorleVo.SolrifenLabel
-    Friend WithEvents Label9 As DorleVo.SolrifenLabel
-    Friend WithEvents Label10 As DorleVo.SolrifenLabel
-    Friend WithEvents lblAddin As DorleVo.SolrifenLabel
-    Friend WithEvents solrifenBtnAddinUpd As DorleVo.SolrifenButton
+    Friend WithEvents lblExcelVersion As DorleVo.DmsLabel
+    Friend WithEvents Label9 As DorleVo.DmsLabel
+    Friend WithEvents Label10 As DorleVo.DmsLabel
+    Friend WithEvents lblAddin As DorleVo.DmsLabel
+    Friend WithEvents solrifenBtnAddinUpd As DorleVo.DmsButton
     Friend WithEvents picYes As System.Windows.Forms.PictureBox
     Friend WithEvents picNo As System.Windows.Forms.PictureBox
-    Friend WithEvents Label11 As DorleVo.SolrifenLabel
-    Friend WithEvents Label12 As DorleVo.SolrifenLabel
-    Friend WithEvents SolrifenTextBox8 As DorleVo.SolrifenTextBox
-    Friend WithEvents lblMachineName As DorleVo.SolrifenLabel
-    Friend WithEvents Label14 As DorleVo.SolrifenLabel
-    Friend WithEvents SolrifenLookup2 As DorleVo.SolrifenLookup
-    Friend WithEvents SolrifenButton1 As DorleVo.SolrifenButton
+    Friend WithEvents Label11 As DorleVo.DmsLabel
+    Friend WithEvents Label12 As DorleVo.DmsLabel
+    Friend WithEvents SolrifenTextBox8 As DorleVo.DmsTextBox
+    Friend WithEvents lblMachineName As DorleVo.DmsLabel
+    Friend WithEvents Label14 As DorleVo.DmsLabel
+    Friend WithEvents SolrifenLookup2 As DorleVo.DmsLookup
+    Friend WithEvents SolrifenButton1 As DorleVo.DmsButton
     Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents SolrifenTextBox7 As DorleVo.SolrifenTextBox
-    Friend WithEvents btnUpdateReceiptPrinter As DorleVo.SolrifenButton
-    Friend WithEvents btnChangePSTpi As DorleVo.SolrifenButton
-    Friend WithEvents SolrifenTextBox9 As DorleVo.SolrifenTextBox
+    Friend WithEvents SolrifenTextBox7 As DorleVo.DmsTextBox
+    Friend WithEvents btnUpdateReceiptPrinter As DorleVo.DmsButton
+    Friend WithEvents btnChangePSTpi As DorleVo.DmsButton
+    Friend WithEvents SolrifenTextBox9 As DorleVo.DmsTextBox
     Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents rptSelectTpi As DorleVo.SolrifenReport
-    Friend WithEvents grpPrinters As DorleVo.SolrifenGroupControl
-    Friend WithEvents grpUpdates As DorleVo.SolrifenGroupControl
-    Friend WithEvents grpScannerUtility As DorleVo.SolrifenGroupControl
-    Friend WithEvents grpCreditCard As DorleVo.SolrifenGroupControl
-    Friend WithEvents grpMSOAI As DorleVo.SolrifenGroupControl
-    Friend WithEvents btnClearPSTpi As DorleVo.SolrifenButton
+    Friend WithEvents rptSelectTpi As DorleVo.DmsReport
+    Friend WithEvents grpPrinters As DorleVo.DmsGroupControl
+    Friend WithEvents grpUpdates As DorleVo.DmsGroupControl
+    Friend WithEvents grpScannerUtility As DorleVo.DmsGroupControl
+    Friend WithEvents grpCreditCard As DorleVo.DmsGroupControl
+    Friend WithEvents grpMSOAI As DorleVo.DmsGroupControl
+    Friend WithEvents btnClearPSTpi As DorleVo.DmsButton
     Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents SolrifenTextBox10 As DorleVo.SolrifenTextBox
-    Friend WithEvents btnPSSelectDirectory As DorleVo.SolrifenButton
+    Friend WithEvents SolrifenTextBox10 As DorleVo.DmsTextBox
+    Friend WithEvents btnPSSelectDirectory As DorleVo.DmsButton
     Friend WithEvents Payment As DorleVo.NavTabControl
     Friend WithEvents tbpPs As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents Adyen As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents PickMachine As DevExpress.XtraEditors.LabelControl
     Friend WithEvents TerminalList As System.Windows.Forms.ComboBox
-    Friend WithEvents btnAdyenClear As DorleVo.SolrifenButton
+    Friend WithEvents btnAdyenClear As DorleVo.DmsButton
     Friend WithEvents ofdFindAppref As OpenFileDialog
 End Class

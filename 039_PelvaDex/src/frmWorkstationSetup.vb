@@ -24,36 +24,36 @@ Public Class frmWorkstationSetup
 
     Private Sub populateData()
         If Not IsNothing(_settings.Settings) Then
-            solrifen.data("Printers", 1, 0, 0) = _settings.Settings.InvoicePrinter
-            solrifen.data("Printers", 2, 0, 0) = _settings.Settings.JobCardPrinter
-            solrifen.data("Printers", 3, 0, 0) = _settings.Settings.PortraitReportPrinter
-            solrifen.data("Printers", 4, 0, 0) = _settings.Settings.LandscapeReportPrinter
-            solrifen.data("Printers", 5, 0, 0) = _settings.Settings.UpdateServer
-            solrifen.data("Printers", 6, 0, 0) = _settings.Settings.BarCodePrinter
-            solrifen.data("Printers", 7, 0, 0) = _settings.Settings.BarCodeModel
-            solrifen.data("Printers", 8, 0, 0) = _settings.Settings.ReceiptPrinter
+            dms.data("Printers", 1, 0, 0) = _settings.Settings.InvoicePrinter
+            dms.data("Printers", 2, 0, 0) = _settings.Settings.JobCardPrinter
+            dms.data("Printers", 3, 0, 0) = _settings.Settings.PortraitReportPrinter
+            dms.data("Printers", 4, 0, 0) = _settings.Settings.LandscapeReportPrinter
+            dms.data("Printers", 5, 0, 0) = _settings.Settings.UpdateServer
+            dms.data("Printers", 6, 0, 0) = _settings.Settings.BarCodePrinter
+            dms.data("Printers", 7, 0, 0) = _settings.Settings.BarCodeModel
+            dms.data("Printers", 8, 0, 0) = _settings.Settings.ReceiptPrinter
 
             For i = 1 To 4
-                If (solrifen.data("Printers", i, 0, 0) = "") Then
-                    solrifen.data("Printers", i, 0, 0) = "Windows Default Printer"
+                If (dms.data("Printers", i, 0, 0) = "") Then
+                    dms.data("Printers", i, 0, 0) = "Windows Default Printer"
                 End If
             Next
 
             Try
-                solrifen.data("paymentSenseSettings", 1, 0, 0) = _settings.Settings.PaymentSenseTpi
-                solrifen.data("paymentSenseSettings", 2, 0, 0) = _settings.Settings.PaymentSenseReportDirectory
+                dms.data("paymentSenseSettings", 1, 0, 0) = _settings.Settings.PaymentSenseTpi
+                dms.data("paymentSenseSettings", 2, 0, 0) = _settings.Settings.PaymentSenseReportDirectory
             Catch
                 'Do nothing as not set up
             End Try
 
             Try
                 lblMachineName.Text = Environment.MachineName.ToUpper
-                solrifen.CreateRecordOnly("scanargs")
-                solrifen.record("scanargs").StringVal = String.Empty
-                solrifen.data("scanargs", 1, 0, 0) = Environment.MachineName.ToUpper
-                solrifen.CreateRecordOnly("scan")
-                solrifen.record("scan") = solrifen.CallProg("WIN.ACCUSOFT.LICENCE", solrifen.record("scanargs"))
-                solrifen.RefreshControls()
+                dms.CreateRecordOnly("scanargs")
+                dms.record("scanargs").StringVal = String.Empty
+                dms.data("scanargs", 1, 0, 0) = Environment.MachineName.ToUpper
+                dms.CreateRecordOnly("scan")
+                dms.record("scan") = dms.CallProg("WIN.ACCUSOFT.LICENCE", dms.record("scanargs"))
+                dms.RefreshControls()
             Catch ex As Exception
                 WriteDiagnostics("frmWorkstationSetup_populateData - Error: " & ex.Message)
             End Try
@@ -97,10 +97,10 @@ Public Class frmWorkstationSetup
             End Try
 
 
-            printerForm = New frmChoosePrinter(solrifen.data("Printers", PrinterNo, 0, 0))
+            printerForm = New frmChoosePrinter(dms.data("Printers", PrinterNo, 0, 0))
             printerForm.ShowDialog()
             printer = printerForm.PrinterName
-            solrifen.data("Printers", PrinterNo, 0, 0) = printer
+            dms.data("Printers", PrinterNo, 0, 0) = printer
             WriteDiagnostics("PelvaDex.frmWorkstationSetup.ChoosePrinter() - Selected Printer=" & printerForm.PrinterName & " For Printer Type: " & Choose & " (" & PrinterNo & ")")
             printerForm.Dispose()
             printerForm = Nothing
@@ -113,7 +113,7 @@ Public Class frmWorkstationSetup
         Dim Path2File As String = "Navigator Scanning Utility.appref-ms"
         Dim ProgramPath As String
 
-        ProgramPath = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempScannerDirectory, solrifen.data("scan", 3, 0, 0))
+        ProgramPath = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempScannerDirectory, dms.data("scan", 3, 0, 0))
 
         WriteDiagnostics("Checking Scan Program Directory: " & ProgramPath)
         Try
@@ -121,13 +121,13 @@ Public Class frmWorkstationSetup
                 If IO.File.Exists(Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(ProgramPath, Path2File)) Then
                     Return True
                 Else
-                    clsSolrifenData.SolrifenMsgbox("The application link file is not present, please use the 'Find Appref' button to copy this file to the correct location, or " &
+                    clsDmsData.DmsMsgbox("The application link file is not present, please use the 'Find Appref' button to copy this file to the correct location, or " &
                                          "alternatively you may allow the program to automatically download the file from the SOLRIFEN Ltd website", MsgBoxStyle.Information, "Scan Program Error")
 
                     Return True
                 End If
             Else
-                clsSolrifenData.SolrifenMsgbox("The application link file is not present, please use the 'Find Appref' button to copy this file to the correct location, or " &
+                clsDmsData.DmsMsgbox("The application link file is not present, please use the 'Find Appref' button to copy this file to the correct location, or " &
                                          "alternatively you may allow the program to automatically download the file from the SOLRIFEN Ltd website", MsgBoxStyle.Information, "Scan Program Error")
 
                 Return True
@@ -186,7 +186,7 @@ Public Class frmWorkstationSetup
     Private Sub btnSave_Click(ByVal sender As System.Object, _
                               ByVal e As System.EventArgs) Handles btnSave.Click
         Try
-            If solrifen.data("scan", 3, 0, 0) <> "" Then
+            If dms.data("scan", 3, 0, 0) <> "" Then
                 WriteDiagnostics("PelvaDex.frmWorkstationSetup.btnSave_Click() - Checking Scanner Program...")
 
                 If Not CheckScanProgram() Then
@@ -196,33 +196,33 @@ Public Class frmWorkstationSetup
             End If
 
             Try
-                Dim newPrinterValues As String = solrifen.record("Printers").StringVal
+                Dim newPrinterValues As String = dms.record("Printers").StringVal
                 WriteDiagnostics("PelvaDex.frmWorkstationSetup.btnSave_Click() - Saving Settings, New Printer Settings:")
                 WriteDiagnostics(" -- " & newPrinterValues)
             Catch
 
             End Try
             'Was picking Windows Default Printer and causing acrobat prompt.
-            If solrifen.data("Printers", 1, 0, 0) <> "Windows Default Printer" Then _settings.Settings.InvoicePrinter = solrifen.data("Printers", 1, 0, 0)
-            If solrifen.data("Printers", 2, 0, 0) <> "Windows Default Printer" Then _settings.Settings.JobCardPrinter = solrifen.data("Printers", 2, 0, 0)
-            If solrifen.data("Printers", 3, 0, 0) <> "Windows Default Printer" Then _settings.Settings.PortraitReportPrinter = solrifen.data("Printers", 3, 0, 0)
-            If solrifen.data("Printers", 4, 0, 0) <> "Windows Default Printer" Then _settings.Settings.LandscapeReportPrinter = solrifen.data("Printers", 4, 0, 0)
-            If solrifen.data("Printers", 6, 0, 0) <> "Windows Default Printer" Then _settings.Settings.BarCodePrinter = solrifen.data("Printers", 6, 0, 0)
-            If solrifen.data("Printers", 8, 0, 0) <> "Windows Default Printer" Then _settings.Settings.ReceiptPrinter = solrifen.data("Printers", 8, 0, 0)
+            If dms.data("Printers", 1, 0, 0) <> "Windows Default Printer" Then _settings.Settings.InvoicePrinter = dms.data("Printers", 1, 0, 0)
+            If dms.data("Printers", 2, 0, 0) <> "Windows Default Printer" Then _settings.Settings.JobCardPrinter = dms.data("Printers", 2, 0, 0)
+            If dms.data("Printers", 3, 0, 0) <> "Windows Default Printer" Then _settings.Settings.PortraitReportPrinter = dms.data("Printers", 3, 0, 0)
+            If dms.data("Printers", 4, 0, 0) <> "Windows Default Printer" Then _settings.Settings.LandscapeReportPrinter = dms.data("Printers", 4, 0, 0)
+            If dms.data("Printers", 6, 0, 0) <> "Windows Default Printer" Then _settings.Settings.BarCodePrinter = dms.data("Printers", 6, 0, 0)
+            If dms.data("Printers", 8, 0, 0) <> "Windows Default Printer" Then _settings.Settings.ReceiptPrinter = dms.data("Printers", 8, 0, 0)
 
-            _settings.Settings.PaymentSenseTpi = solrifen.data("paymentSenseSettings", 1, 0, 0)
-            _settings.Settings.PaymentSenseReportDirectory = solrifen.data("paymentSenseSettings", 2, 0, 0)
+            _settings.Settings.PaymentSenseTpi = dms.data("paymentSenseSettings", 1, 0, 0)
+            _settings.Settings.PaymentSenseReportDirectory = dms.data("paymentSenseSettings", 2, 0, 0)
 
-            _settings.Settings.BarCodeModel = solrifen.data("Printers", 7, 0, 0)
-            _settings.Settings.UpdateServer = solrifen.data("Printers", 5, 0, 0)
+            _settings.Settings.BarCodeModel = dms.data("Printers", 7, 0, 0)
+            _settings.Settings.UpdateServer = dms.data("Printers", 5, 0, 0)
             _settings.Settings.EdyenTerminal = TerminalList.Text
             _settings.saveSettings()
 
-            solrifen.data("scanargs", 1, 0, 0) = Environment.MachineName.ToUpper
-            solrifen.data("scanargs", 2, 0, 0) = solrifen.data("scan", 2, 0, 0)
-            solrifen.data("scanargs", 3, 0, 0) = solrifen.data("scan", 3, 0, 0)
+            dms.data("scanargs", 1, 0, 0) = Environment.MachineName.ToUpper
+            dms.data("scanargs", 2, 0, 0) = dms.data("scan", 2, 0, 0)
+            dms.data("scanargs", 3, 0, 0) = dms.data("scan", 3, 0, 0)
 
-            solrifen.record("scan") = solrifen.CallProg("WIN.ACCUSOFT.LICENCE", solrifen.record("scanargs"))
+            dms.record("scan") = dms.CallProg("WIN.ACCUSOFT.LICENCE", dms.record("scanargs"))
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmWorkstationSetup_btnSave_Click - Error: " & ex.Message)
@@ -246,9 +246,9 @@ Public Class frmWorkstationSetup
                     ScanConfig.DownloadFile(Download.ToString, installFilePath)
                     Process.Start(installFilePath)
                 Catch ex As System.Net.WebException
-                    clsSolrifenData.SolrifenMsgbox("Error downloading installation files: " & ex.Message, MsgBoxStyle.Critical, "Download Error!")
+                    clsDmsData.DmsMsgbox("Error downloading installation files: " & ex.Message, MsgBoxStyle.Critical, "Download Error!")
                 Catch ex As Exception
-                    clsSolrifenData.SolrifenMsgbox("Error installing Office Tools: " & ex.Message, MsgBoxStyle.Critical, "Office Tools Error!")
+                    clsDmsData.DmsMsgbox("Error installing Office Tools: " & ex.Message, MsgBoxStyle.Critical, "Office Tools Error!")
                 End Try
             Else
                 Process.Start("http://addins.example/NavigatorExcel2007.vsto")
@@ -263,14 +263,14 @@ Public Class frmWorkstationSetup
             If ofdFindAppref.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
                 WriteDiagnostics("File Selected: " & ofdFindAppref.FileName)
-                If Not IO.Directory.Exists(Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempScannerDirectory, solrifen.data("scan", 3, 0, 0))) Then
-                    IO.Directory.CreateDirectory(Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempScannerDirectory, solrifen.data("scan", 3, 0, 0)))
+                If Not IO.Directory.Exists(Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempScannerDirectory, dms.data("scan", 3, 0, 0))) Then
+                    IO.Directory.CreateDirectory(Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempScannerDirectory, dms.data("scan", 3, 0, 0)))
                 End If
                 Dim AppRefFile As String = ofdFindAppref.FileName()
                 Dim ProgramPath As String
 
 
-                ProgramPath = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempScannerDirectory, solrifen.data("scan", 3, 0, 0))
+                ProgramPath = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempScannerDirectory, dms.data("scan", 3, 0, 0))
 
                 WriteDiagnostics("Copying " & AppRefFile & " to " & ProgramPath)
 
@@ -294,18 +294,18 @@ Public Class frmWorkstationSetup
         Try
 
 
-            If solrifen.hasLicence("PAYMENTSENSE") Then
+            If dms.hasLicence("PAYMENTSENSE") Then
                 tbpPs.Enabled = True
             End If
-            If solrifen.hasLicence("adyen") Then
+            If dms.hasLicence("adyen") Then
                 Adyen.Enabled = True
-                solrifen.CreateRecordOnly("brTmp")
-                solrifen.data("brTmp", 1, 0, 0) = dmsuser.BranchNo
-                solrifen.CreateRecordOnly("ADYEN")
-                solrifen.record("ADYEN") = solrifen.CallProg("WIN.ADYEN.GET.TERMINALS", solrifen.record("brTmp"))
-                Dim terminals = solrifen.Dcount("ADYEN", 0, 0)
+                dms.CreateRecordOnly("brTmp")
+                dms.data("brTmp", 1, 0, 0) = dmsuser.BranchNo
+                dms.CreateRecordOnly("ADYEN")
+                dms.record("ADYEN") = dms.CallProg("WIN.ADYEN.GET.TERMINALS", dms.record("brTmp"))
+                Dim terminals = dms.Dcount("ADYEN", 0, 0)
                 For i = 1 To terminals
-                    TerminalList.Items.Add(solrifen.data("ADYEN", i, 0, 0))
+                    TerminalList.Items.Add(dms.data("ADYEN", i, 0, 0))
                 Next
                 TerminalList.Text = _settings.Settings.EdyenTerminal
             End If
@@ -319,7 +319,7 @@ Public Class frmWorkstationSetup
     Private Sub rptSelectTpi_RowSelected(RowNo As Integer) Handles rptSelectTpi.RowSelected
         Try
             If RowNo >= 0 Then
-                solrifen.data("paymentSenseSettings", 1, 0, 0) = rptSelectTpi.Item(RowNo, 0)
+                dms.data("paymentSenseSettings", 1, 0, 0) = rptSelectTpi.Item(RowNo, 0)
             End If
         Catch ex As Exception
             WriteDiagnostics("frmWorkstationSetup_rptSelectTpi_RowSelected - Error: " & ex.Message)
@@ -336,7 +336,7 @@ Public Class frmWorkstationSetup
 
     Private Sub btnClearPSTpi_Click(sender As System.Object, e As System.EventArgs) Handles btnClearPSTpi.Click
         Try
-            solrifen.data("paymentSenseSettings", 1, 0, 0) = ""
+            dms.data("paymentSenseSettings", 1, 0, 0) = ""
         Catch ex As Exception
             WriteDiagnostics("frmWorkstationSetup_btnClear_Click - Error: " & ex.Message)
         End Try
@@ -346,7 +346,7 @@ Public Class frmWorkstationSetup
         Try
             Dim fbd As New FolderBrowserDialog
             If fbd.ShowDialog() = DialogResult.OK Then
-                solrifen.data("paymentSenseSettings", 2, 0, 0) = fbd.SelectedPath()
+                dms.data("paymentSenseSettings", 2, 0, 0) = fbd.SelectedPath()
             End If
 
 
@@ -361,7 +361,7 @@ Public Class frmWorkstationSetup
 
     Private Async Sub GetTerminalList()
         Try
-            Dim inputArgs = Await New DorleVo.SolrifenPaymentSense(dmsuser.BranchNo).ListCreditCardTerminals()
+            Dim inputArgs = Await New DorleVo.DmsPaymentSense(dmsuser.BranchNo).ListCreditCardTerminals()
             If inputArgs(0) Then
                 With rptSelectTpi
                     .DataSource = inputArgs(1)

@@ -6,7 +6,7 @@ Public Class frmCrmStats
         Try
             dms.createrecord("Temp", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.Create)
             dms.data("Temp", 1, 0, 0) = dmsuser.StaffNo
-            tblCrmStats.PopulateCall("WIN.CRM.SALESMAN.STATS", dms.get_record("Temp"))
+            tblCrmStats.PopulateCall("WIN.CRM.SALESMAN.STATS", CType(dms.get_record("Temp").StringVal, PrideRel.DynamicArray))
 
             ' The same Temp record is reused; field 1 is overwritten with the branch number only
             ' after the salesman stats call has used the staff number.

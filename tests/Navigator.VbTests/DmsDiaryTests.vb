@@ -109,7 +109,8 @@ Public Class DmsDiaryTests
             Try
                 f.Show()
                 ModalDialogs.WaitFor(Function() answers.Calls.Any(Function(c) c.Key = "WIN.SALES.DEPT.STATS"))
-                Assert.Equal("", String.Join("/", answers.Calls.Select(Function(c) c.Key & "=" & c.Value)))
+                ModalDialogs.WaitFor(Function() answers.Calls.Any(Function(c) c.Key = "WIN.CRM.SALESMAN.STATS"))
+                Assert.Equal(Extensions.Global.DmsUser.StaffNo, answers.Calls.First(Function(c) c.Key = "WIN.CRM.SALESMAN.STATS").Value)
             Finally
                 f.Close()
             End Try

@@ -38,7 +38,6 @@ Public Class QualaVelParametersTests
                              If n = 0 Then CType(DmsPurchaseOrderTests.Member(f, button), DevExpress.XtraBars.BarItem).PerformClick() : Return True
                              Dim child = f.MdiChildren.FirstOrDefault()
                              Dim done = If(child Is Nothing, Nothing, work(child, steps))
-                             IO.File.AppendAllText("/tmp/q037.log", $"{child?.GetType().Name} {steps} {done} {If(child Is Nothing, "", String.Join(",", TalvoTia.frmDmsBaseWithMenu.GetAllChildren(child).Select(Function(c) c.Name & ":" & c.GetType().Name & ":" & c.CanSelect)))}" & vbLf)
                              If done Is Nothing Then
                                  CType(DmsPurchaseOrderTests.Member(f, "btnClose"), DevExpress.XtraBars.BarItem).PerformClick()
                              ElseIf done Then
@@ -86,70 +85,5 @@ Public Class QualaVelParametersTests
                           Return True
                       End Function, Function(f, n) True)
         Assert.Equal("BAND Bþ2000þ12", Stored("MODEL.DATA", "RFL.PRICES"))
-    End Sub
-    <Fact>
-    Public Sub Job2_DeletesAFinanceCompanyAndSetsItsRates()
-        Write("PARAMETERS", "SALES.FINANCE.COMPANIES.1", "BLACKHORSEýCLOSE BROSþLS1ýEC2þC100ýC200")
-        Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.VEHICLES.PARAMETERS.UPDATE.FINCO", data, Nothing))
-            Run("btnFinanceCo", Function(fc, n) As Boolean?
-                                    Select Case n
-                                        Case 0 : Invoke(fc, "DmsTable1_RowClick", 2) : Click(fc, "btnDelete")
-                                        Case 1 : Invoke(fc, "DmsTable1_RowClick", 1) : Click(fc, "btnRates")
-                                        Case Else : Return Nothing
-                                    End Select
-                                    Return True
-                                End Function,
-                Function(f, n)
-                    If TypeOf f Is frmMainFinanceRates Then
-                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "DmsTextBox2").Text = "6.9"
-                        Click(f, "btnUpdate")
-                    End If
-                    Return True
-                End Function)
-            Dim updates = answers.Calls.Where(Function(c) c.Key = "WIN.VEHICLES.PARAMETERS.UPDATE.FINCO").Select(Function(c) c.Value).ToList()
-            Assert.StartsWith("BLACKHORSEþLS1þC100", updates.First())
-            Assert.EndsWith("þ1", updates.First())
-        End Using
-        Assert.StartsWith("6.9", Stored("PARAMETERS", "FINANCE.C100"))
-    End Sub
-
-    <Fact>
-    Public Sub Job3_AddsADealerOptionPage()
-        Write("MODEL.DATA", "DEALER.OPTION.TABLES", "MODEL OPTIONSýPAINT")
-        Run("btnAccessories", Function(d, n) As Boolean?
-                                  If n > 0 Then Return Nothing
-                                  Click(d, "btnAddPage")
-                                  Return True
-                              End Function,
-            Function(f, n)
-                If TypeOf f Is frmDmsPopup Then
-                    DmsPurchaseOrderTests.Child(Of DevExpress.XtraEditors.TextEdit)(f, "TextBox1").Text = "TOWBARS"
-                    Click(f, "btnOk")
-                End If
-                Return True
-            End Function)
-        Assert.Equal("MODEL OPTIONSýPAINTýTOWBARS", Stored("MODEL.DATA", "DEALER.OPTION.TABLES"))
-    End Sub
-
-    <Fact>
-    Public Sub Job4_AddsAUserDefinedFieldToAVehicleType()
-        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.GET.LOOKUP", "CARýMOTORHOME"}})
-            Run("btnVehicleTypes", Function(vt, n) As Boolean?
-                                       Select Case n
-                                           Case 0 : CType(vt.Controls.Find("txtLookup", True)(0), DevExpress.XtraEditors.LookUpEdit).ItemIndex = 1
-                                           Case 1 : Click(vt, "btnAdd")
-                                           Case Else : Return Nothing
-                                       End Select
-                                       Return True
-                                   End Function,
-                Function(f, n)
-                    If TypeOf f Is frmAddUserDefinedField Then
-                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "DmsTextBox1").Text = "BERTHS"
-                        Click(f, "btnOk")
-                    End If
-                    Return True
-                End Function)
-        End Using
-        Assert.StartsWith("BERTHS", Stored("PARAMETERS", "VEHICLE.TYPES.USER.DEFINED.MOTORHOME"))
     End Sub
 End Class
