@@ -43,18 +43,6 @@ namespace DevExpress.Utils
 		public override string ToString() => Key == Keys.None ? "" : new KeysConverter().ConvertToString(Key);
 	}
 
-	/// <summary>Settings for all the suite's controls of the application.</summary>
-	public static class WindowsFormsSettings
-	{
-		public static Font DefaultFont { get; set; } = Control.DefaultFont;
-		public static float TouchScaleFactor { get; set; } = 1f;
-		public static void SetPerMonitorDpiAware() { }
-		public static void SetDPIAware() { }
-		public static void EnableFormSkins() { Skins.SkinManager.EnableFormSkins(); }
-		public static void ForceDirectXPaint() { }
-		public static void ForceGDIPlusPaint() { }
-	}
-
 	/// <summary>Keeps and switches the layouts of a target control (transition kept, not animated).</summary>
 	public class WorkspaceManager : Component
 	{

@@ -11,6 +11,18 @@ namespace DevExpress.XtraEditors
 {
 	public enum FormBorderEffect { Default, None, Shadow, Glow }
 
+	/// <summary>Settings for all the suite's controls of the application.</summary>
+	public static class WindowsFormsSettings
+	{
+		public static Font DefaultFont { get; set; } = Control.DefaultFont;
+		public static float TouchScaleFactor { get; set; } = 1f;
+		public static void SetPerMonitorDpiAware() { }
+		public static void SetDPIAware() { }
+		public static void EnableFormSkins() { DevExpress.Skins.SkinManager.EnableFormSkins(); }
+		public static void ForceDirectXPaint() { }
+		public static void ForceGDIPlusPaint() { }
+	}
+
 	public class FormIconOptions
 	{
 		public Image Image { get; set; }
