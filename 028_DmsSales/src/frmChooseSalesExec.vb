@@ -2,7 +2,7 @@ Imports DorleVo
 Imports TalvoTia
 
 Public Class frmChooseSalesExec
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private _StaffNo As String
 

@@ -81,10 +81,10 @@ Partial Public Class frmSales360
 
         ' Enquiry rows are coloured by the first letter of Type. A Type starting with any other
         ' letter keeps the default colours.
-        rptOutstandingEnquiries.SetConditionalFormatting("Type", "StartsWith([Type], 'E')", Drawing.Color.White, Drawing.Color.SteelBlue, True)
-        rptOutstandingEnquiries.SetConditionalFormatting("Type", "StartsWith([Type], 'T')", Drawing.Color.Black, Drawing.Color.LightSteelBlue, True)
-        rptOutstandingEnquiries.SetConditionalFormatting("Type", "StartsWith([Type], 'Z')", Drawing.Color.Black, Drawing.Color.LightGray, True)
-        rptOutstandingEnquiries.SetConditionalFormatting("Type", "StartsWith([Type], 'F')", Drawing.Color.Black, Drawing.Color.LightGreen, True)
+        rptOutstandingEnquiries.SetConditionalFormatting("Type", "StartsWith([Type], 'E')", System.Drawing.Color.White, System.Drawing.Color.SteelBlue, True)
+        rptOutstandingEnquiries.SetConditionalFormatting("Type", "StartsWith([Type], 'T')", System.Drawing.Color.Black, System.Drawing.Color.LightSteelBlue, True)
+        rptOutstandingEnquiries.SetConditionalFormatting("Type", "StartsWith([Type], 'Z')", System.Drawing.Color.Black, System.Drawing.Color.LightGray, True)
+        rptOutstandingEnquiries.SetConditionalFormatting("Type", "StartsWith([Type], 'F')", System.Drawing.Color.Black, System.Drawing.Color.LightGreen, True)
         ' Next Contact is only highlighted on the all-enquiries screen. Dates before today show
         ' red and today shows green.
         If _allEnqScreen Then
@@ -189,13 +189,13 @@ Partial Public Class frmSales360
     Private Sub TodayCalendar_AppointmentViewInfoCustomizing(sender As Object, e As AppointmentViewInfoCustomizingEventArgs) Handles todayCalendar.AppointmentViewInfoCustomizing
         Select Case e.ViewInfo.Appointment.LabelKey
             Case "1"
-                e.ViewInfo.Appearance.BackColor = Drawing.Color.LightBlue
+                e.ViewInfo.Appearance.BackColor = System.Drawing.Color.LightBlue
             Case "2"
-                e.ViewInfo.Appearance.BackColor = Drawing.Color.LightSalmon
+                e.ViewInfo.Appearance.BackColor = System.Drawing.Color.LightSalmon
             Case "3"
-                e.ViewInfo.Appearance.BackColor = Drawing.Color.LightGoldenrodYellow
+                e.ViewInfo.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
             Case "4"
-                e.ViewInfo.Appearance.BackColor = Drawing.Color.LightGray
+                e.ViewInfo.Appearance.BackColor = System.Drawing.Color.LightGray
         End Select
     End Sub
 

@@ -18,7 +18,7 @@ Imports GalnoTra
 Imports DevExpress.Utils
 Imports Navigator.Core.Common
 Partial Public Class frmSales360
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
     Implements ifrmSales360
 
     ''' <summary>

@@ -7,7 +7,7 @@ Imports Navigator.Core.Common
 ''' current page.
 ''' </summary>
 Public Class frmSalesManagerAppraisalConfigure
-    Inherits frmDmsBase
+    Inherits TalvoTia.frmDmsBase
 
     Private PageNo As Integer
     Private PageCount As Integer

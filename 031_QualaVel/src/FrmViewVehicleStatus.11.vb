@@ -18,6 +18,7 @@ Partial Public Class FrmViewVehicleStatus
         Dim tabs As NavTabControl = CType(sender, NavTabControl)
 
         If tabs.SelectedTabPage Is tabAdvertising Then
+            If tabAdvertising.Controls.Count = 0 Then Call New frmViewVehicleStatusAdvertising(_stockNo, dms).MakeContained(tabAdvertising)
         ElseIf tabs.SelectedTabPage Is TabUserDefined Then
         End If
 
