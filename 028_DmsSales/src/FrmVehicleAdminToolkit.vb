@@ -64,7 +64,7 @@ Public Class FrmVehicleAdminToolkit
 
     End Sub
     Private Sub showStockList()
-        _frmStockList = New QualaVel.StockList With {.ListType = QualaVel.StockList.LstListType.Current}
+        _frmStockList = New QualaVel.StockList With {.ListType = QualaVel.StockList.LstListType.Vehicle_Administrator}
         _frmStockList.MdiParent = Me
         _frmStockList.BringToFront()
         _frmStockList.Show()

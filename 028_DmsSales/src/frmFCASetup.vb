@@ -17,7 +17,7 @@ Public Class frmFCASetup
     Private Sub selectTab()
         ' Lookup value 1 selects the first tab, so the order of Compliance_List must match the tab
         ' order.
-        XtraTabControl1.SelectedTabPage = XtraTabControl1.TabPages(dms.get_datanumeric("Compliance", 1, 0, 0) - 1)
+        XtraTabControl1.SelectedTabPage = XtraTabControl1.TabPages(CInt(dms.get_datanumeric("Compliance", 1, 0, 0) - 1))
     End Sub
 
     Private Sub DmsLookup1_DmsChanged() Handles DmsLookup1.DmsChanged

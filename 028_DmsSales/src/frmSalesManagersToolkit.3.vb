@@ -126,7 +126,7 @@ Partial Public Class frmSalesManagersToolkit
                                 If IsNothing(clscust) Then
                                     clscust = New JalriTo.Customer
                                 End If
-                                clscust.Customer = strValuationPx
+                                clscust.CustomerId = strValuationPx
                                 ' The activity is removed only when a contact is created, so a
                                 ' failed or cancelled contact leaves the reminder on the list.
                                 If clscust.CreateContact(strValuationPx) Then

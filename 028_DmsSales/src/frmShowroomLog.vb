@@ -44,7 +44,7 @@ Public Class frmShowroomLog
     Private Sub tblReport_RowSelected(ByVal RowNo As Integer) Handles tblReport.RowSelected
         Try
             Dim customer As New JalriTo.Customer
-            customer.Customer = tblReport(RowNo, 0)
+            customer.CustomerId = tblReport(RowNo, 0)
             ' The customer dialog runs on its own thread so this log stays usable while it is
             ' open.
             Dim custUI As Thread = New Thread(New ThreadStart(AddressOf customer.DisplayCustomerDialog))

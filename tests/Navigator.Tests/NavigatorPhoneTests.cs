@@ -26,6 +26,7 @@ namespace Navigator.Tests
 	public class NavigatorPhoneTests : IDisposable
 	{
 		private readonly Extensions.User _user = Extensions.Global.DmsUser;
+		private readonly SynchronizationContext _context = SynchronizationContext.Current;
 		private readonly LoopbackHttpServer _dms;
 		private readonly Dictionary<string, string> _replies = new Dictionary<string, string>
 		{
@@ -58,6 +59,7 @@ namespace Navigator.Tests
 			foreach (var form in Application.OpenForms.Cast<Form>().ToList())
 				form.Dispose();
 			Extensions.Global.DmsUser = _user;
+			SynchronizationContext.SetSynchronizationContext(_context);
 			_dms.Dispose();
 		}
 
