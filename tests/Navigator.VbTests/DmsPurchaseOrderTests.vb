@@ -39,24 +39,35 @@ Public Class DmsPurchaseOrderTests
     ''' <summary>
     ''' Acts on the topmost modal window only, through step(form, n) where n counts the steps that form
     ''' has taken; step returns False while the form is not ready. Messages lists the message boxes.
+    ''' Each step is posted to the form's message loop (f.BeginInvoke): a dialog the step opens then runs
+    ''' outside the timer's tick, so the timer still ticks (under Mono a timer does not tick again while
+    ''' its handler runs). After 30 seconds every modal window is closed, so nothing can hang.
     ''' </summary>
     Friend Shared Function Drive(stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As ModalDialogs
-        Dim taken As New Dictionary(Of Form, Integer), giveUp = Now.AddSeconds(30)
+        Dim taken As New Dictionary(Of Form, Integer), busy As New HashSet(Of Form), giveUp = Now.AddSeconds(30)
         Return ModalDialogs.Handle(Sub(f)
                                        If Now > giveUp Then f.Close() : Exit Sub
-                                       If f IsNot Application.OpenForms.Cast(Of Form).Last(Function(x) x.Modal AndAlso x.Visible) Then Exit Sub
-                                       If TypeOf f Is frmDmsMessageBox Then
-                                           messages.Add(Child(Of Control)(f, "lblText").Text)
-                                           Child(Of DmsButton)(f, "DmsButton1").PerformClick()
-                                           Exit Sub
-                                       End If
-                                       Dim n = If(taken.ContainsKey(f), taken(f), 0)
-                                       taken(f) = n + 1
-                                       If Not stepOf(f, n) Then taken(f) = n
+                                       If busy.Contains(f) OrElse f IsNot Application.OpenForms.Cast(Of Form).Last(Function(x) x.Modal AndAlso x.Visible) Then Exit Sub
+                                       busy.Add(f)
+                                       f.BeginInvoke(Sub()
+                                                         Try
+                                                             If f.IsDisposed OrElse Not f.Visible Then Exit Sub
+                                                             If TypeOf f Is frmDmsMessageBox Then
+                                                                 messages.Add(Child(Of Control)(f, "lblText").Text)
+                                                                 Child(Of DmsButton)(f, "DmsButton1").PerformClick()
+                                                                 Exit Sub
+                                                             End If
+                                                             Dim n = If(taken.ContainsKey(f), taken(f), 0)
+                                                             taken(f) = n + 1
+                                                             If Not stepOf(f, n) Then taken(f) = n
+                                                         Finally
+                                                             busy.Remove(f)
+                                                         End Try
+                                                     End Sub)
                                    End Sub)
     End Function
 
-    <Fact(Skip:="Hangs under Mono: the UI thread blocks once the modal list screen's report starts filling; being looked into.")>
+    <Fact>
     Public Sub RaisesAndAuthorisesAnExpensePurchaseOrder()
         NavigatorMainWindowTests.LogInStaff7()
         Dim authorised = False
@@ -104,7 +115,7 @@ Public Class DmsPurchaseOrderTests
         Assert.Equal({True, False}, authoriseEnabled)
     End Sub
 
-    <Fact(Skip:="Hangs under Mono: the UI thread blocks once the modal list screen's report starts filling; being looked into.")>
+    <Fact>
     Public Sub PostsASubContractInvoiceAgainstAnOrder()
         NavigatorMainWindowTests.LogInStaff7()
         Dim dms As New clsDmsData
