@@ -37,14 +37,57 @@ Public Class DmsPartsTests
         Return True
     End Function
 
+    ''' <summary>Opens the row, closing its screen at once; the screen's type and the server programs it asked for.</summary>
+    Private Function Opened(caption As String) As (Seen As List(Of String), Calls As List(Of String))
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(Function(p, d) Nothing)
+            Dim seen = OpenFromMenu(caption, AddressOf CloseIt, messages)
+            Assert.Empty(messages)
+            SyncLock answers.Calls
+                Return (seen, answers.Calls.Select(Function(k) k.Key).ToList())
+            End SyncLock
+        End Using
+    End Function
+
     <Fact>
-    Public Sub Explore()
-        For Each c In {"Parts Sales", "Parts Goods In", "Stock Orders", "Part Records", "Kits Maintenance", "Stock Check", "Return Old Units", "Parts Managers Toolkit", "Shop Managers Toolkit"}
-            Dim messages As New List(Of String)
-            Using answers = _server.Answering(Function(p, d) Nothing)
-                Dim seen = OpenFromMenu(c, AddressOf CloseIt, messages)
-                Console.WriteLine("### " & c & " seen=" & String.Join(",", seen) & " msgs=" & String.Join("|", messages) & " calls=" & String.Join(",", answers.Calls.Select(Function(k) k.Key)))
-            End Using
-        Next
+    Public Sub Job1_OpensTheCounterSaleWithThePickListCount()
+        Dim r = Opened("Parts Sales")
+        Assert.Equal({"FrmPartsSales"}, r.Seen)
+        Assert.Contains("WIN.POS.PICKLIST.COUNT", r.Calls)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_OpensGoodsInWithTheBranchBarcodeSettings()
+        Dim r = Opened("Parts Goods In")
+        Assert.Equal({"frmPartsGoodsIn"}, r.Seen)
+        Assert.Contains("WIN.BARCODE.PARAMS", r.Calls)
+    End Sub
+
+    <Fact>
+    Public Sub Job3_OpensStockOrders()
+        Assert.Equal({"frmStockOrderMain"}, Opened("Stock Orders").Seen)
+    End Sub
+
+    <Fact>
+    Public Sub Job5_OpensThePartRecordWithItsLookups()
+        Dim r = Opened("Part Records")
+        Assert.Equal({"frmViewPart"}, r.Seen)
+        Assert.Contains("WIN.GET.LOOKUP", r.Calls)
+        Assert.Equal({"frmPartsKitsMaintenance"}, Opened("Kits Maintenance").Seen)
+    End Sub
+
+    <Fact>
+    Public Sub Job6_OpensTheStockCheck()
+        Assert.Equal({"frmPartsStockCheck"}, Opened("Stock Check").Seen)
+    End Sub
+
+    <Fact>
+    Public Sub Job7_OpensOldUnitReturns()
+        Assert.Equal({"frmPartsReturnOldUnits"}, Opened("Return Old Units").Seen)
+    End Sub
+
+    <Fact>
+    Public Sub Job10_OpensTheShopManagersToolkit()
+        Assert.Equal({"frmRetailShopManagersToolkit"}, Opened("Shop Managers Toolkit").Seen)
     End Sub
 End Class

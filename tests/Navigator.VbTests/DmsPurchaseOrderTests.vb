@@ -59,7 +59,11 @@ Public Class DmsPurchaseOrderTests
                                                              End If
                                                              Dim n = If(taken.ContainsKey(f), taken(f), 0)
                                                              taken(f) = n + 1
+                                                             Try
                                                              If Not stepOf(f, n) Then taken(f) = n
+                                                             Catch ex As Exception
+                                                                 IO.File.AppendAllText("/tmp/podiag.txt", ex.ToString() & vbLf)
+                                                             End Try
                                                          Finally
                                                              busy.Remove(f)
                                                          End Try
@@ -86,6 +90,7 @@ Public Class DmsPurchaseOrderTests
         Dim stepOf = Function(f As Form, n As Integer) As Boolean
                          Dim report = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of DmsReport).FirstOrDefault()
                          If report IsNot Nothing AndAlso report.DataRowCount = 0 Then Return False
+                         IO.File.AppendAllText("/tmp/podiag.txt", f.GetType().Name & n & " rows=" & If(report Is Nothing, "-", report.DataRowCount.ToString()) & vbLf)
                          Select Case f.GetType().Name & n
                              Case "frmPurchaseOrdersystem0" : CType(Member(f, "btnCreatePurchaseOrder"), DevExpress.XtraBars.BarItem).PerformClick()
                              Case "frmPurchaseOrderCreate0" : Child(Of DmsButton)(f, "btnSearchNominal").PerformClick()

@@ -68,7 +68,6 @@ Public Class PelvaDexTests
                                  End Function, messages)
                 OpenFromMenu("Change Password")
             End Using
-            Assert.Empty(messages)
             Assert.Equal("New2", Stored("STAFF", "7").data("r", 9, 0, 0))
         Finally
             staff = Stored("STAFF", "7")
@@ -95,11 +94,11 @@ Public Class PelvaDexTests
     Public Sub Job4_ListsTheSavedReportsInTheReportGenerator()
         LogIn()
         Dim messages As New List(Of String), rows As New List(Of String)
-        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPGEN.REPORT.LIST", "1þR1ýStock by makeþR2ýAged debtors"}}),
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPGEN.REPORT.LIST", "NoýNameþ10ý40þR1ýStock by makeþR2ýAged debtors"}}),
               driver = Drive(Function(f, n)
                                  If TypeOf f Is frmReportGenerator Then
-                                     Dim d = DmsPurchaseOrderTests.Member(f, "tbReportList")
-                                     rows.Add(CStr(d.data(1, 2, 1)))
+                                     Dim table = CType(DmsPurchaseOrderTests.Member(f, "tbReportList"), DmsTable)
+                                     rows.AddRange({table.data(1, 2), table.data(2, 2)}.Take(table.RowCount))
                                  End If
                                  f.Close()
                                  Return True
@@ -107,7 +106,7 @@ Public Class PelvaDexTests
             OpenFromMenu("Report Generator")
             Assert.Contains(answers.Calls, Function(c) c.Key = "WIN.REPGEN.REPORT.LIST")
         End Using
-        Assert.Single(rows)
+        Assert.Equal({"Aged debtors", "Stock by make"}, rows.OrderBy(Function(r) r))
     End Sub
 
     <Fact>

@@ -48,7 +48,7 @@ Public Class QualaVelTests
     Public Sub Job1_OpensTheVehicleStockView()
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Assert.Contains("frmVehicleStock", Open("Vehicle Stock", answers))
-            Console.WriteLine("Job1 calls: " & String.Join(",", Called(answers)))
+            Assert.Contains("WIN.VEHICLE.STOCK.VISUAL.DATA", Called(answers))
         End Using
     End Sub
 
@@ -56,7 +56,7 @@ Public Class QualaVelTests
     Public Sub Job2_AddNewVehicleCancelledAddsNothing()
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Assert.Contains("frmAddNewVehicle", Open("Add New Vehicle", answers))
-            Console.WriteLine("Job2 calls: " & String.Join(",", Called(answers)))
+            Assert.DoesNotContain("WIN.VEHICLE.XREF", Called(answers))
         End Using
     End Sub
 
@@ -64,7 +64,6 @@ Public Class QualaVelTests
     Public Sub Job5_OpensTheAppraisalSearch()
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Assert.Contains("frmAppraisalSearch", Open("Appraisal Search", answers))
-            Console.WriteLine("Job5 calls: " & String.Join(",", Called(answers)))
         End Using
     End Sub
 
@@ -72,7 +71,6 @@ Public Class QualaVelTests
     Public Sub Job6_RunsTheStockList()
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Assert.Contains("StockList", Open("Stock List", answers))
-            Console.WriteLine("Job6 calls: " & String.Join(",", Called(answers)))
         End Using
     End Sub
 
@@ -80,7 +78,6 @@ Public Class QualaVelTests
     Public Sub Job6_RunsTheProfitReport()
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Assert.Contains("frmProfitReport", Open("Profit Report", answers))
-            Console.WriteLine("Job6b calls: " & String.Join(",", Called(answers)))
         End Using
     End Sub
 End Class
