@@ -34,15 +34,15 @@ Public Class DmsSalesOrderTests
             NavigatorMainWindowTests.LogInStaff7()
             ResetUser()
             Dim messages As New List(Of String)
-            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.SALESMANAGER.APPROVAL.LIST", "Q1ý01/01/2024ýANNA SMITH"}})
+            Using answers = _server.Answering(New Dictionary(Of String, String) )
                 Using driver = DmsPurchaseOrderTests.Drive(Function(f, n)
-                                                               If Not answers.Calls.Any(Function(c) c.Key = "WIN.SALESMANAGER.APPROVAL.LIST") Then Return False
+                                                               If Not answers.Calls.Any(Function(c) c.Key = "WIN.REPORT.POPULATE") Then Return False
                                                                f.Close()
                                                                Return True
                                                            End Function, messages)
                     OpenFromMenu("Deal Approvals")
                 End Using
-                Assert.Equal("7þ1", answers.Calls.First(Function(c) c.Key = "WIN.SALESMANAGER.APPROVAL.LIST").Value)
+                Assert.Equal("WIN.SALESMANAGER.APPROVAL.LISTþ7þ1", answers.Calls.First(Function(c) c.Key = "WIN.REPORT.POPULATE").Value)
             End Using
         Finally
             Extensions.Global.DmsUser.Licence = saved

@@ -57,11 +57,11 @@ Public Class DmsSalesTests
             NavigatorMainWindowTests.LogInStaff7()
             ResetUser()
             Dim messages As New List(Of String)
-            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.STAFF.ACTIVITY", "C1ýANNA SMITHýTest drive"}})
+            Using answers = _server.Answering(New Dictionary(Of String, String) )
                 Using driver = DmsPurchaseOrderTests.Drive(Function(f, n)
                                                                If n = 0 Then
                                                                    DmsPurchaseOrderTests.Child(Of DmsButton)(f, "DmsButton1").PerformClick()
-                                                               ElseIf answers.Calls.Any(Function(c) c.Key = "WIN.STAFF.ACTIVITY") Then
+                                                               ElseIf answers.Calls.Any(Function(c) c.Key = "WIN.REPORT.POPULATE") Then
                                                                    f.Close()
                                                                Else
                                                                    Return False
@@ -70,7 +70,7 @@ Public Class DmsSalesTests
                                                            End Function, messages)
                     OpenFromMenu("Showroom Log")
                 End Using
-                Assert.StartsWith("7", answers.Calls.Single(Function(c) c.Key = "WIN.STAFF.ACTIVITY").Value)
+                Assert.StartsWith("WIN.STAFF.ACTIVITYþ7", answers.Calls.Single(Function(c) c.Key = "WIN.REPORT.POPULATE").Value)
             End Using
         Finally
             Extensions.Global.DmsUser.Licence = saved
