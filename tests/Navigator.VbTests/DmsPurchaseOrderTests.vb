@@ -97,9 +97,9 @@ Public Class DmsPurchaseOrderTests
                              Case "frmPurchaseOrderSelectNominal0" : Child(Of DmsButton)(f, "btnSelect").PerformClick()
                              Case "frmPurchaseOrderCreate1" : Child(Of DmsButton)(f, "btnAdd").PerformClick()
                              Case "frmPurchaseOrderAddLine0"
-                                 Child(Of TextBox)(f, "txtDescription").Text = "Paper"
-                                 Child(Of TextBox)(f, "txtPrice").Text = "12.50"
-                                 Child(Of DmsButton)(f, "btnOk").PerformClick()
+                                 CType(Member(f, "txtDescription"), TextBox).Text = "Paper"
+                                 CType(Member(f, "txtPrice"), TextBox).Text = "12.50"
+                                 CType(Member(f, "btnOk"), DmsButton).PerformClick()
                              Case "frmPurchaseOrderCreate2" : Child(Of DmsButton)(f, "btnCreate").PerformClick()
                              Case "frmPurchaseOrdersystem1" : DoubleClickRow(report, 0)
                              Case "frmPurchaseExpenseOrderView0", "frmPurchaseExpenseOrderView1"

@@ -34,7 +34,7 @@ Public Class DmsSalesOrderTests
             NavigatorMainWindowTests.LogInStaff7()
             ResetUser()
             Dim messages As New List(Of String)
-            Using answers = _server.Answering(New Dictionary(Of String, String) )
+            Using answers = _server.Answering(New Dictionary(Of String, String))
                 Using driver = DmsPurchaseOrderTests.Drive(Function(f, n)
                                                                If Not answers.Calls.Any(Function(c) c.Key = "WIN.REPORT.POPULATE") Then Return False
                                                                f.Close()

@@ -57,7 +57,7 @@ Public Class DmsSalesTests
             NavigatorMainWindowTests.LogInStaff7()
             ResetUser()
             Dim messages As New List(Of String)
-            Using answers = _server.Answering(New Dictionary(Of String, String) )
+            Using answers = _server.Answering(New Dictionary(Of String, String))
                 Using driver = DmsPurchaseOrderTests.Drive(Function(f, n)
                                                                If n = 0 Then
                                                                    DmsPurchaseOrderTests.Child(Of DmsButton)(f, "DmsButton1").PerformClick()

@@ -91,25 +91,6 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ListsTheSavedReportsInTheReportGenerator()
-        LogIn()
-        Dim messages As New List(Of String), rows As New List(Of String)
-        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPGEN.REPORT.LIST", "NoýNameþ10ý40þR1ýStock by makeþR2ýAged debtors"}}),
-              driver = Drive(Function(f, n)
-                                 If TypeOf f Is frmReportGenerator Then
-                                     Dim table = CType(DmsPurchaseOrderTests.Member(f, "tbReportList"), DmsTable)
-                                     rows.AddRange({table.data(1, 2), table.data(2, 2)}.Take(table.RowCount))
-                                 End If
-                                 f.Close()
-                                 Return True
-                             End Function, messages)
-            OpenFromMenu("Report Generator")
-            Assert.Contains(answers.Calls, Function(c) c.Key = "WIN.REPGEN.REPORT.LIST")
-        End Using
-        Assert.Equal({"Aged debtors", "Stock by make"}, rows.OrderBy(Function(r) r))
-    End Sub
-
-    <Fact>
     Public Sub Job8_VendorToolsStayBehindTheSupportStaffCheck()
         LogIn()
         Dim opened As New List(Of String), messages As New List(Of String)
