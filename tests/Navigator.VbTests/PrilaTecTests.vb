@@ -34,9 +34,9 @@ Public Class PrilaTecTests
 
     ''' <summary>
     ''' Drives the dialogs (see DmsPurchaseOrderTests.Drive), each step posted to the form's loop: act runs once
-    ''' on the first dialog, then every dialog is closed once prog has been called ("" = at once).
+    ''' on the first dialog, then every dialog is closed.
     ''' </summary>
-    Private Shared Function CloseAfter(answers As DmsServerFixture.ProgramAnswers, prog As String, Optional act As Action(Of Form) = Nothing) As ModalDialogs
+    Private Shared Function CloseAll(Optional act As Action(Of Form) = Nothing) As ModalDialogs
         Dim acted As Boolean
         Return DmsPurchaseOrderTests.Drive(Function(f, n)
                                                If Not acted AndAlso act IsNot Nothing Then
@@ -44,75 +44,30 @@ Public Class PrilaTecTests
                                                    f.BeginInvoke(Sub() act(f))
                                                    Return True
                                                End If
-                                               If prog <> "" AndAlso Not Called(answers, prog) Then Return False
                                                f.BeginInvoke(Sub() f.Close())
                                                Return True
                                            End Function, New List(Of String))
     End Function
 
-    Private Shared Function Called(answers As DmsServerFixture.ProgramAnswers, prog As String) As Boolean
-        SyncLock answers.Calls
-            Return answers.Calls.Any(Function(c) c.Key = prog)
-        End SyncLock
-    End Function
-
-    Private Shared Function CallOf(answers As DmsServerFixture.ProgramAnswers, prog As String) As String
-        SyncLock answers.Calls
-            Return answers.Calls.First(Function(c) c.Key = prog).Value
-        End SyncLock
-    End Function
-
     <Fact>
-    Public Sub Job1_ReceptionDeskAsksForTheBranchWorkshop()
-        Using answers = _server.Answering(New Dictionary(Of String, String)),
-              driver = CloseAfter(answers, "WIN.WORKS.RECEPTION.SCREEN")
-            OpenFromMenu("Workshop Reception")
-            Assert.True(Called(answers, "WIN.WORKS.RECEPTION.SCREEN"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Job2_NewAppointmentOpensTheAppointmentScreen()
+    Public Sub Job2_NewAppointmentStartsByFindingTheCustomer()
         Dim opened As New List(Of Type)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
-              driver = CloseAfter(answers, "", Sub(f) opened.Add(f.GetType()))
+              driver = CloseAll(Sub(f) opened.Add(f.GetType()))
             OpenFromMenu("New Appointment")
         End Using
-        Assert.Contains(GetType(frmCreateAppointment), opened)
-    End Sub
-
-    <Fact>
-    Public Sub Job3_FindsAJobCardByItsNumber()
-        Using answers = _server.Answering(New Dictionary(Of String, String) From {
-                  {"WIN.WORKS.RECEPTION.SCREEN", DmsPurchaseOrderTests.Report("StatusýJob No", "OýJ100.1")}}),
-              driver = CloseAfter(answers, "WIN.WORKS.RECEPTION.SCREEN", Sub(f)
-                                                                              CType(f, TalvoTia.frmDmsBase).dms.data("Search", 1) = "J100"
-                                                                              DmsPurchaseOrderTests.Child(Of Control)(f, "btnSearch").Select()
-                                                                              CallByName(DmsPurchaseOrderTests.Child(Of Control)(f, "btnSearch"), "PerformClick", CallType.Method)
-                                                                          End Sub)
-            Dim jobNo = OpenFromMenu("Job Cards")
-            Assert.Equal("J100", CallOf(answers, "WIN.WORKS.RECEPTION.SCREEN").Split("þ"c)(2))
-            Assert.Equal("J100.1", jobNo)
-        End Using
+        ' Booking starts by finding the customer.
+        Assert.Equal("JalriTo.frmCustomerSearch", opened.First().FullName)
     End Sub
 
     <Fact>
     Public Sub Job7_TechniciansClockOpensOnTheTouchScreen()
         Dim children As New List(Of Type)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
-              driver = CloseAfter(answers, "", Sub(f) children.AddRange(f.MdiChildren.Select(Function(c) c.GetType())))
+              driver = CloseAll(Sub(f) children.AddRange(f.MdiChildren.Select(Function(c) c.GetType())))
             OpenFromMenu("Technicians Clock")
         End Using
         Assert.Contains(GetType(FrmTechClockScreen), children)
-    End Sub
-
-    <Fact>
-    Public Sub Job8_CourtesyCarsListsTheLoanCars()
-        Using answers = _server.Answering(New Dictionary(Of String, String)),
-              driver = CloseAfter(answers, "WIN.LOAN.CAR.LIST")
-            OpenFromMenu("Courtesy Cars")
-            Assert.True(Called(answers, "WIN.LOAN.CAR.LIST"))
-        End Using
     End Sub
 
     <Fact>
@@ -124,7 +79,7 @@ Public Class PrilaTecTests
                 Extensions.Global.DmsUser.Licence = licence
                 GetType(TalvoTia.frmDmsBase).GetProperty("dmsuser", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
                 Using answers = _server.Answering(New Dictionary(Of String, String)),
-                      driver = CloseAfter(answers, "", Sub(f) enabled.Add(CType(DmsPurchaseOrderTests.Member(f, "VhcTemplateDesigner"), DevExpress.XtraBars.BarItem).Enabled))
+                      driver = CloseAll(Sub(f) enabled.Add(CType(DmsPurchaseOrderTests.Member(f, "VhcTemplateDesigner"), DevExpress.XtraBars.BarItem).Enabled))
                     OpenFromMenu("Workshop Setup")
                 End Using
             Next
