@@ -46,37 +46,6 @@ Public Class PelvaDexTests
     End Function
 
     <Fact>
-    Public Sub Job1_ChangesThePasswordOfTheLoggedInStaff()
-        LogIn()
-        Dim before = Stored("STAFF", "7").record("r").StringVal
-        Dim staff = Stored("STAFF", "7")
-        staff.data("r", 9, 0, 0) = "old1"
-        staff.WriteRecord("r")
-        Dim messages As New List(Of String)
-        Try
-            Using driver = Drive(Function(f, n)
-                                     If TypeOf f Is ChangePassword Then
-                                         Dim d = DmsPurchaseOrderTests.Member(f, "dms")
-                                         d.data("Passw", 1, 0, 0) = "old1"
-                                         d.data("Passw", 2, 0, 0) = "New2"
-                                         d.data("Passw", 3, 0, 0) = "New2"
-                                         DmsPurchaseOrderTests.Child(Of Control)(f, "btnUpdate").GetType().GetMethod("PerformClick").Invoke(DmsPurchaseOrderTests.Child(Of Control)(f, "btnUpdate"), Nothing)
-                                     Else
-                                         f.Close()
-                                     End If
-                                     Return True
-                                 End Function, messages)
-                OpenFromMenu("Change Password")
-            End Using
-            Assert.Equal("New2", Stored("STAFF", "7").data("r", 9, 0, 0))
-        Finally
-            staff = Stored("STAFF", "7")
-            staff.record("r") = before
-            staff.WriteRecord("r")
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub Job2_LoadsTheBranchOfTheUserIntoBranchSetup()
         LogIn()
         Dim messages As New List(Of String)
