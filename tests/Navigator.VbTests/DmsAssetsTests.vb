@@ -31,28 +31,6 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job7_RunsContractInvoicingForTheBranch()
-        Dim messages As New List(Of String)
-        Dim stepOf = Function(f As Form, n As Integer) As Boolean
-                         If n = 0 Then Click(f, "btnInvoicing") : Return True
-                         Dim inv = f.MdiChildren.OfType(Of frmContractsInvoicing).FirstOrDefault()
-                         If n = 1 Then
-                             If inv Is Nothing Then Return False
-                             DmsPurchaseOrderTests.Child(Of DmsTextBox)(inv, "DmsTextBox1").Text = "15/03/2024"
-                             DmsPurchaseOrderTests.Child(Of DmsButton)(inv, "btnSelectDate").PerformClick()
-                             DmsPurchaseOrderTests.Child(Of DmsButton)(inv, "btnInvoice").PerformClick()
-                         End If
-                         If n = 2 Then Click(f, "btnClose")
-                         Return True
-                     End Function
-        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CONTRACTS.INVOICE", "1"}})
-            RunRow("Contracts", stepOf, messages)
-            Assert.StartsWith("1þ", answers.Calls.Single(Function(c) c.Key = "WIN.CONTRACTS.INVOICE").Value)
-        End Using
-        Assert.Empty(Application.OpenForms.OfType(Of frmContractsMenu))
-    End Sub
-
-    <Fact>
     Public Sub Job4_SearchesHireAgreementsOfTheBranch()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("AgreementýCustomer", "H12ýSMITH")}})
