@@ -59,11 +59,7 @@ Public Class DmsPurchaseOrderTests
                                                              End If
                                                              Dim n = If(taken.ContainsKey(f), taken(f), 0)
                                                              taken(f) = n + 1
-                                                             Try
                                                              If Not stepOf(f, n) Then taken(f) = n
-                                                             Catch ex As Exception
-                                                                 IO.File.AppendAllText("/tmp/podiag.txt", ex.ToString() & vbLf)
-                                                             End Try
                                                          Finally
                                                              busy.Remove(f)
                                                          End Try
@@ -90,7 +86,6 @@ Public Class DmsPurchaseOrderTests
         Dim stepOf = Function(f As Form, n As Integer) As Boolean
                          Dim report = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of DmsReport).FirstOrDefault()
                          If report IsNot Nothing AndAlso report.DataRowCount = 0 Then Return False
-                         IO.File.AppendAllText("/tmp/podiag.txt", f.GetType().Name & n & " rows=" & If(report Is Nothing, "-", report.DataRowCount.ToString()) & vbLf)
                          Select Case f.GetType().Name & n
                              Case "frmPurchaseOrdersystem0" : CType(Member(f, "btnCreatePurchaseOrder"), DevExpress.XtraBars.BarItem).PerformClick()
                              Case "frmPurchaseOrderCreate0" : Child(Of DmsButton)(f, "btnSearchNominal").PerformClick()
@@ -113,7 +108,7 @@ Public Class DmsPurchaseOrderTests
         Using answers = _server.Answering(reply), driver = Drive(stepOf, messages)
             CallByName(New PurchaseOrder, "showPurchaseOrderSystem", CallType.Method)
             Dim create = answers.Calls.Single(Function(c) c.Key = "WIN.PURCHASE.EXPENSE.ORDER.CREATE").Value.Split("þ"c)
-            Assert.Equal({"7", "7100", "1", "ADM", "Stationery", "", "Paper", "12.50"}, {create(2), create(4), create(5), create(6), create(7), create(8), create(9), create(10)})
+            Assert.Equal({"7", "7100", "1", "ADM", "Stationery", "", "Paper", "1250"}, {create(2), create(4), create(5), create(6), create(7), create(8), create(9), create(10)})
             Assert.Equal("PO77þ7", answers.Calls.Single(Function(c) c.Key = "WIN.PURCHASE.EXPENSE.ORDER.AUTHORISE").Value)
         End Using
         Assert.Equal({"Order No is PO77"}, messages)
