@@ -1,4 +1,5 @@
 using System;
+using System.Collections.Concurrent;
 using System.Collections.Generic;
 using System.IO;
 using System.Linq;
@@ -27,6 +28,7 @@ namespace Navigator.Tests
 	{
 		private readonly Extensions.User _user = Extensions.Global.DmsUser;
 		private readonly SynchronizationContext _context = SynchronizationContext.Current;
+		private static readonly ConcurrentQueue<Action> Posted = new ConcurrentQueue<Action>();
 		private readonly LoopbackHttpServer _dms;
 		private readonly Dictionary<string, string> _replies = new Dictionary<string, string>
 		{
@@ -49,7 +51,8 @@ namespace Navigator.Tests
 			NavigatorSessionManager.LegacyHandShake(new ConnectionSettings { DmsServerName = "127.0.0.1", IsSecure = true, WebserverQty = 3, SelectedWebServer = 1 });
 			NavigatorSessionManager.Login(NavigatorSessionManager.GetCurrentSession().Settings);
 			Extensions.Global.DmsUser = new Extensions.User { StaffNo = "7", BranchNo = "1", CompanyNo = "01", GlobalSessionId = "session-7", LoggedIn = true };
-			SynchronizationContext.SetSynchronizationContext(new WindowsFormsSynchronizationContext());
+			WindowsFormsSynchronizationContext.AutoInstall = false;
+			SynchronizationContext.SetSynchronizationContext(new PumpedContext());
 		}
 
 		public void Dispose()
@@ -60,7 +63,19 @@ namespace Navigator.Tests
 				form.Dispose();
 			Extensions.Global.DmsUser = _user;
 			SynchronizationContext.SetSynchronizationContext(_context);
+			WindowsFormsSynchronizationContext.AutoInstall = true;
 			_dms.Dispose();
+		}
+
+		/// <summary>The UI thread's context: what the plug-in posts back runs on this thread when the test pumps.</summary>
+		private sealed class PumpedContext : SynchronizationContext
+		{
+			public override void Post(SendOrPostCallback d, object state) => Posted.Enqueue(() => d(state));
+		}
+
+		private static void RunPosted()
+		{
+			while (Posted.TryDequeue(out var posted)) posted();
 		}
 
 		private static T Pump<T>(Func<T> found) where T : class
@@ -69,6 +84,7 @@ namespace Navigator.Tests
 			T result;
 			while ((result = found()) == null && DateTime.Now < until)
 			{
+				RunPosted();
 				Application.DoEvents();
 				Thread.Sleep(10);
 			}
@@ -108,6 +124,7 @@ namespace Navigator.Tests
 			{
 				dialogs.Tick += (s, e) =>
 				{
+					RunPosted();
 					var form = Application.OpenForms.OfType<PhoneConfigurationForm>().SingleOrDefault();
 					var providers = (ComboBox)form?.Controls.Find("cboProvider", true).Single();
 					if (providers == null || providers.Items.Count == 0) return;
