@@ -228,6 +228,7 @@ Public Class MainMenuBuilder
         ("Utilities", "Help", "PelvaDex.dll", "PelvaDex.Utilities", "ShowHelp", "", ""),
         ("Utilities", "DMS Billing", "PelvaDex.dll", "PelvaDex.DmsInternal", "DmsBilling", "", ""),
         ("Utilities", "DMS Email Test", "PelvaDex.dll", "PelvaDex.DmsInternal", "DmsEmailTest", "", ""),
+        ("Utilities", "New Message", "Navigator.exe", "Navigator.frmNewMessage", "", "", ""),
         ("Utilities", "V2 Test", "Navigator.exe", "Navigator.frmV2Test", "", "", "")
     }
 
