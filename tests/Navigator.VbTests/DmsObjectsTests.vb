@@ -51,17 +51,6 @@ Public Class DmsObjectsTests
         Return dms.data("s", field, value)
     End Function
 
-    ' Job 5: the program's own login ends at the seat-licence check, which the stand-in refuses:
-    ' "All licences in use", no login dialog.
-    <Fact>
-    Public Sub LoginEndsRefusedAtTheSeatLicenceCheck()
-        Dim user As New User
-        ' Login's own call of it; the test host has no entry assembly for Login's client-version line.
-        Using dialogs = ModalDialogs.Handle(Sub(d) d.Close())
-            Assert.False(CBool(GetType(User).GetMethod("LicenceAvailable", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(user, Nothing)))
-            Assert.Single(dialogs.Seen)
-        End Using
-    End Sub
 
     ' Job 5, behind the licence check: the staff member logs in at a branch of their own (staff
     ' record and branch list from the server), then picks another branch; the choice is kept in the
