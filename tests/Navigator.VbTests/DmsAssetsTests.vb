@@ -1,9 +1,10 @@
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports DmsAssets
 Imports DorleVo
 Imports Xunit
 
-' Jobs of DmsAssets (007): Hire System and Contracts rows of the main menu, run as a click runs
+' Jobs of DmsAssets (007): Accounts and Hire System rows of the main menu, run as a click runs
 ' them, behind the licence check, against the DMS server stand-in.
 <Collection("DmsServer")>
 Public Class DmsAssetsTests
@@ -13,7 +14,7 @@ Public Class DmsAssetsTests
         _server = server
     End Sub
 
-    ''' <summary>Runs the main-menu row of this caption; stepOf drives each modal form seen.</summary>
+    ''' <summary>Runs the main-menu row of this caption as a click runs it (a form row shown modal, so the driver reaches it); stepOf drives each modal form seen.</summary>
     Private Shared Sub RunRow(caption As String, stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String))
         NavigatorMainWindowTests.LogInStaff7()
         Using driver = DmsPurchaseOrderTests.Drive(stepOf, messages),
@@ -22,12 +23,106 @@ Public Class DmsAssetsTests
             Assert.True(item.Enabled)
             Dim row = CType(item.Tag, (Group As String, Caption As String, DllFile As String, ClassName As String, Method As String, Privilege As String, Licence As String))
             Assert.Equal("DmsAssets.dll", row.DllFile)
-            CallByName(Activator.CreateInstance(GetType(Hire).Assembly.GetType(row.ClassName, True)), row.Method, CallType.Method)
+            Dim target = Activator.CreateInstance(GetType(Hire).Assembly.GetType(row.ClassName, True))
+            If row.Method = "" Then
+                Using f = CType(target, Form)
+                    f.ShowDialog()
+                End Using
+            Else
+                CallByName(target, row.Method, CallType.Method)
+            End If
         End Using
     End Sub
 
     Private Shared Sub Click(f As Form, name As String)
         CType(DmsPurchaseOrderTests.Member(f, name), DevExpress.XtraBars.BarItem).PerformClick()
+    End Sub
+
+    Private Shared Sub Press(f As Form, name As String)
+        DmsPurchaseOrderTests.Child(Of DmsButton)(f, name).PerformClick()
+    End Sub
+
+    Private Shared Function Mdi(f As Form, name As String) As TalvoTia.frmDmsBase
+        Return CType(f.MdiChildren.Single(Function(c) c.GetType().Name = name), TalvoTia.frmDmsBase)
+    End Function
+
+    ''' <summary>The data prog got (a report asks for its rows through WIN.REPORT.POPULATE, prog first), or Nothing.</summary>
+    Private Shared Function Called(answers As DmsServerFixture.ProgramAnswers, prog As String) As String
+        SyncLock answers.Calls
+            Return answers.Calls.Where(Function(c) c.Key = prog OrElse c.Key = "WIN.REPORT.POPULATE" AndAlso c.Value.StartsWith(prog & "þ")).
+                Select(Function(c) If(c.Key = prog, c.Value, c.Value.Substring(prog.Length + 1))).FirstOrDefault()
+        End SyncLock
+    End Function
+
+    ''' <summary>
+    ''' Runs the row; each step does the next act on the topmost modal form (the row's form, then the
+    ''' dialogs the acts open); once prog was called the forms are closed. Returns the data prog got.
+    ''' </summary>
+    Private Function CallOf(caption As String, prog As String, replies As Dictionary(Of String, String), ParamArray acts As Action(Of Form)()) As String
+        Dim messages As New List(Of String), done = 0
+        Using answers = _server.Answering(replies)
+            RunRow(caption, Function(f, n)
+                                If done < acts.Length Then
+                                    done += 1
+                                    Try
+                                        acts(done - 1)(f)
+                                    Catch ex As Exception
+                                        messages.Add(ex.ToString())
+                                        f.Close()
+                                    End Try
+                                ElseIf Called(answers, prog) IsNot Nothing Then
+                                    f.Close()
+                                End If
+                                Return True
+                            End Function, messages)
+            Assert.True(Called(answers, prog) IsNot Nothing, prog & " not called; " & String.Join(" | ", messages))
+            Return Called(answers, prog)
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub Job1_RechargesANewAssetOfTheRegister()
+        Dim data = CallOf("Asset Maintenance", "WIN.ASSETS.RECHARGE.INVOICE",
+                          New Dictionary(Of String, String) From {{"WIN.ASSETS.GET", "A100"}, {"WIN.ASSETS.RECHARGE.INVOICE", "1"}},
+                          Sub(f) Click(f, "barBtnNew"),
+                          Sub(f)
+                              Dim asset = f.MdiChildren.OfType(Of frmDmsAssetsMaintainAsset).Single()
+                              asset.GetType().GetMethod("btnManualRecharge_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(asset, {Nothing, EventArgs.Empty})
+                          End Sub,
+                          Sub(f)
+                              Dim dms = CType(f, TalvoTia.frmDmsBase).dms
+                              dms.data("Invoice", 10) = "C100" : dms.data("Invoice", 11) = "Tyres" : dms.data("Invoice", 12) = "250"
+                              Press(f, "btnInvoice")
+                          End Sub).Split("þ"c)
+        Assert.Equal({"C100", "Tyres", "250", "A100"}, data.Skip(9).Take(4))
+        Assert.Equal("7", data(16))
+    End Sub
+
+    <Fact>
+    Public Sub Job2_PostsTheMaintenanceInvoiceOfAPurchaseOrder()
+        Dim data = CallOf("Asset Maintenance", "WIN.ASSETS.POST.MAINTENANCE.INVOICE",
+                          New Dictionary(Of String, String) From {{"WIN.ASSETS.RETRIEVE.PURCHASE.ORDER", "PO5þS10þþ20800þ120þþþþþþþþþþþþþ20"}, {"WIN.ASSETS.POST.MAINTENANCE.INVOICE", "1"}},
+                          Sub(f) Click(f, "btnPostMaintenanceInvoice"),
+                          Sub(f)
+                              Dim invoice = Mdi(f, "frmAssetPostMaintenananceInvoice")
+                              invoice.dms.data("Invoice", 1) = "PO5"
+                              Press(invoice, "btnSearchPurchaseOrder")
+                              Press(invoice, "btnPost")
+                          End Sub).Split("þ"c)
+        Assert.Equal({"PO5", "S10"}, data.Take(2))
+        Assert.Equal("7", data(16))
+    End Sub
+
+    <Fact>
+    Public Sub Job3_PostsTheMonthlyAssetAccruals()
+        Dim data = CallOf("Asset Maintenance", "WIN.ASSETS.MONTHLY.ACCRUAL", New Dictionary(Of String, String),
+                          Sub(f) Click(f, "barbtnPost"),
+                          Sub(f)
+                              Dim accrual = Mdi(f, "frmAssetMonthlyAccrual")
+                              accrual.dms.data("RunDate", 1) = "20800"
+                              Press(accrual, "btnPrrocess")
+                          End Sub)
+        Assert.Equal("20800þ1þ7", data)
     End Sub
 
     <Fact>
@@ -54,5 +149,47 @@ Public Class DmsAssetsTests
             Assert.True(searched())
         End Using
         Assert.Empty(Application.OpenForms.OfType(Of frmHireSystemMain))
+    End Sub
+
+    <Fact>
+    Public Sub Job5_LendsAVehicleToAnotherBranch()
+        Dim data = CallOf("Hire System", "WIN.HIRE.LOAN.CREATE", New Dictionary(Of String, String) From {{"WIN.HIRE.LOAN.CREATE", "1"}},
+                          Sub(f) Click(f, "btnLoanVehicle"),
+                          Sub(f)
+                              Dim loan = Mdi(f, "frmHireLoanVehicle")
+                              loan.dms.data("Loan", 6) = "A100" : loan.dms.data("Loan", 7) = "2"
+                              Press(loan, "btnConfirm")
+                          End Sub).Split("þ"c)
+        Assert.Equal({"1", "A100", "2", "7"}, {data(0), data(5), data(6), data(7)})
+    End Sub
+
+    <Fact>
+    Public Sub Job6_ReadsTheHireHistoryOfADriverLicence()
+        Dim data = CallOf("Hire System", "WIN.HIRE.LICENCE.HISTORY", New Dictionary(Of String, String),
+                          Sub(f) Click(f, "btnLicenceUpdate"),
+                          Sub(f) DmsPurchaseOrderTests.Child(Of DmsTextBox)(Mdi(f, "frmHireLicenceUpdate"), "DmsTextBox1").Text = "SMITH705127AB9CD")
+        Assert.Equal("SMITH705127AB9CD", data)
+    End Sub
+
+    <Fact>
+    Public Sub Job7_InvoicesTheContractsOfTheBranch()
+        ' The dates are typed, and the server's WIN.OCONV writes them, as in the UK.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Dim data = CallOf("Contracts", "WIN.CONTRACTS.INVOICE", New Dictionary(Of String, String) From {{"WIN.CONTRACTS.INVOICE", "1"}, {"WIN.OCONV", "15/03/2025"}},
+                              Sub(f) Click(f, "btnInvoicing"),
+                              Sub(f)
+                                  Dim invoicing = Mdi(f, "frmContractsInvoicing")
+                                  DmsPurchaseOrderTests.Child(Of DmsTextBox)(invoicing, "DmsTextBox1").Text = "15/03/2025"
+                                  Press(invoicing, "btnSelectDate")
+                                  Press(invoicing, "btnInvoice")
+                              End Sub)
+            ' Day numbers from 31/12/1967; the invoice date is the 28th of the month before.
+            Dim day = Function(d As Date) CStr((d - New Date(1967, 12, 31)).TotalDays)
+            Assert.Equal("1þ" & day(#3/15/2025#) & "þ" & day(#2/28/2025#), data)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 End Class
