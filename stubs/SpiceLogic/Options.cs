@@ -14,7 +14,7 @@ namespace SpiceLogic.HtmlEditorControl.Domain.BOs.UserOptions
         public string Host { get; set; }
         public string UserName { get; set; }
         public string Password { get; set; }
-        public int Port { get; set; }
+        public int? Port { get; set; }
         public int Timeout { get; set; }
         public string RemoteFolderPath { get; set; }
         public string UrlOfTheRemoteFolderPath { get; set; }

@@ -285,10 +285,16 @@ namespace DevExpress.XtraBars
 
 	public class BarLinkContainerItem : BarCustomContainerItem { }
 
+	/// <summary>The entries of a BarListItem; the designer adds them as objects.</summary>
+	public class BarListItemStrings : System.Collections.Specialized.StringCollection
+	{
+		public void AddRange(object[] items) { foreach (var item in items) Add(System.Convert.ToString(item)); }
+	}
+
 	/// <summary>Lists its Strings as menu entries; a click sets ItemIndex and raises ListItemClick.</summary>
 	public class BarListItem : BarItem
 	{
-		public System.Collections.Specialized.StringCollection Strings { get; } = new System.Collections.Specialized.StringCollection();
+		public BarListItemStrings Strings { get; } = new BarListItemStrings();
 		public int ItemIndex { get; set; } = -1;
 		public bool ShowChecks { get; set; }
 		public event ListItemClickEventHandler ListItemClick;
