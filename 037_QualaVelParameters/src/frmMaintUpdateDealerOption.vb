@@ -92,6 +92,8 @@ Public Class frmMaintUpdateDealerOption
 
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmMaintUpdateDealerOption.btnUpdate_Click - Error: " & ex.Message, Nothing)
+            ' Hide has already ended the dialog on Windows; under Mono it must be closed too, or its owner stays disabled.
+            Me.Close()
         End Try
     End Sub
 

@@ -74,6 +74,15 @@ Public Class QualaVelParametersTests
         DmsPurchaseOrderTests.Child(Of Control)(f, name).GetType().GetMethod("PerformClick").Invoke(DmsPurchaseOrderTests.Child(Of Control)(f, name), Nothing)
     End Sub
 
+    ''' <summary>Sets value vmc of attributes 1.. of a record on the form (as its bound controls would), then clicks the button.</summary>
+    Private Shared Function Fill(f As Form, record As String, vmc As Integer, fields As String(), button As String) As Boolean
+        For i = 0 To fields.Length - 1
+            CType(f, TalvoTia.frmDmsBase).dms.data(record, i + 1, vmc) = fields(i)
+        Next
+        Click(f, button)
+        Return True
+    End Function
+
     <Fact>
     Public Sub Job1_MaintainsTheRoadTaxTable()
         Write("MODEL.DATA", "RFL.PRICES", "BAND AýBAND Bþ1000ý2000þ12ý12")
@@ -85,5 +94,49 @@ Public Class QualaVelParametersTests
                           Return True
                       End Function, Function(f, n) True)
         Assert.Equal("BAND Bþ2000þ12", Stored("MODEL.DATA", "RFL.PRICES"))
+    End Sub
+
+    <Fact>
+    Public Sub Job2_MaintainsFinanceCompaniesAndRates()
+        Write("PARAMETERS", "SALES.FINANCE.COMPANIES.1", "Alpha FinýBeta FinþAB1ýCD2þC1ýC2")
+        Using answers = _server.Answering(New Dictionary(Of String, String))
+            Run("btnFinanceCo", Function(fc, n) As Boolean?
+                                    Select Case n
+                                        Case 0 : Invoke(fc, "DmsTable1_RowClick", 2) : Click(fc, "btnRates")
+                                        Case 1 : Invoke(fc, "DmsTable1_RowClick", 1) : Click(fc, "btnDelete")
+                                        Case Else : Return Nothing
+                                    End Select
+                                    Return True
+                                End Function, Function(rates, n) Fill(rates, "Finance", 0, {"6.9"}, "btnUpdate"))
+            Assert.Contains(New KeyValuePair(Of String, String)("WIN.VEHICLES.PARAMETERS.UPDATE.FINCO", "Beta FinþCD2þC2" & New String("þ"c, 13) & "1"), answers.Calls)
+        End Using
+        Assert.Equal("6.9", Stored("PARAMETERS", "FINANCE.C2"))
+    End Sub
+
+    <Fact>
+    Public Sub Job3_AddsADealerFittedOption()
+        Write("MODEL.DATA", "DEALER.OPTION.TABLES", "StandardýAccessories")
+        Write("MODEL.DATA", "D.OPTS.TABLE.2", "Mats")
+        Run("btnAccessories", Function(opts, n) As Boolean?
+                                  If n > 0 Then Return Nothing
+                                  Invoke(opts, "tablePage_RowClick", 2) : Click(opts, "btnAddAccessory")
+                                  Return True
+                              End Function, Function(opt, n) Fill(opt, "Option", 2, {"Tow bar", "250"}, "btnUpdate"))
+        Assert.Equal("MatsýTow barþý250þþý1", Stored("MODEL.DATA", "D.OPTS.TABLE.2"))
+    End Sub
+
+    <Fact>
+    Public Sub Job4_AddsAnEnquiryUserDefinedField()
+        Run("btnEnquiryManager", Function(enq, n) As Boolean?
+                                     Select Case n
+                                         Case 0
+                                             CType(DmsPurchaseOrderTests.Member(enq, "TabControl1"), DorleVo.NavTabControl).SelectedTabPage = CType(DmsPurchaseOrderTests.Member(enq, "tabUserDefined"), DevExpress.XtraTab.XtraTabPage)
+                                             Click(enq, "btnAddUserDefined")
+                                         Case 1 : Click(enq, "btnSaveUserDefined")
+                                         Case Else : Return Nothing
+                                     End Select
+                                     Return True
+                                 End Function, Function(udf, n) Fill(udf, "Data", 0, {"Trade In", "S", "Part Ex"}, "btnOk"))
+        Assert.Equal("Trade InþSþþ1þPart Ex", Stored("PARAMETERS", "WIN.ENQUIRY.MANAGER.USER.DEFINED"))
     End Sub
 End Class
