@@ -31,26 +31,62 @@ Public Class PelvaDexTests
         End Using
     End Sub
 
-    ''' <summary>Each step posted to the form's message loop (see DmsManufacturerInterfacesTests.Drive); any other modal box is closed.</summary>
-    Private Shared Function Drive(stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As ModalDialogs
-        Return DmsPurchaseOrderTests.Drive(Function(f, n)
-                                               f.BeginInvoke(Sub() stepOf(f, n))
-                                               Return True
-                                           End Function, messages)
-    End Function
-
     Private Shared Function Stored(file As String, id As String) As clsDmsData
         Dim dms As New clsDmsData
         dms.createrecord("r", file, id, clsDmsData.ReadAction.ReadRecord)
         Return dms
     End Function
 
+    Private Shared Function Dms(f As Object) As clsDmsData
+        Return CType(f, TalvoTia.frmDmsBase).dms
+    End Function
+
+    ''' <summary>A button or bar item of the form, pressed.</summary>
+    Private Shared Sub Click(f As Object, name As String)
+        CallByName(DmsPurchaseOrderTests.Member(f, name), "PerformClick", CallType.Method)
+    End Sub
+
+    Private Shared Function Grid(f As Object, name As String) As DmsReport
+        Return CType(DmsPurchaseOrderTests.Member(f, name), DmsReport)
+    End Function
+
+    ''' <summary>Replies by program; a grid's WIN.REPORT.POPULATE by the program it names first.</summary>
+    Private Shared Function Answer(replies As IDictionary(Of String, String)) As Func(Of String, String, String)
+        Return Function(prog, data)
+                   Dim key = If(prog = "WIN.REPORT.POPULATE", data.Split("þ"c)(0), prog)
+                   Return If(replies.ContainsKey(key), replies(key), Nothing)
+               End Function
+    End Function
+
+    <Fact>
+    Public Sub Job1_SavesAStaffRecordAndAuditsTheChange()
+        LogIn()
+        Dim staff = Stored("STAFF", "7")
+        staff.data("r", 9) = "secret"
+        staff.WriteRecord("r")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 CType(DmsPurchaseOrderTests.Member(f, "txtStaffNo"), DmsTextBox).Text = "7"
+                                 Click(f, "btnLoadSave")
+                                 Dms(f).data("Staff", 1) = "ANNA JONES"
+                                 Click(f, "btnLoadSave")
+                                 f.Close()
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Staff Records")
+            Assert.Equal("7þ7", answers.Calls.Single(Function(c) c.Key = "WIN.WRITE.STAFF.RECORD.AUDIT").Value)
+            Assert.Contains(answers.Calls, Function(c) c.Key = "WIN.WRITE.ITEM" AndAlso c.Value.StartsWith("STAFFþ7þ") AndAlso c.Value.Contains("ANNA JONESþ"))
+        End Using
+        Assert.Empty(messages)
+    End Sub
+
     <Fact>
     Public Sub Job2_LoadsTheBranchOfTheUserIntoBranchSetup()
         LogIn()
         Dim messages As New List(Of String)
-        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.BRANCH.SETUP.GET", "MAIN STREET BRANCH"}}),
-              driver = Drive(Function(f, n)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.BRANCH.SETUP.GET", "MAIN STREET BRANCH"}, {"WIN.WORKS.GET.JOBTYPES", "Service"}}),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
                                  f.Close()
                                  Return True
                              End Function, messages)
@@ -60,10 +96,126 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
+    Public Sub Job3_ExportsThePayrollOfTheChosenWeekAndBranch()
+        LogIn()
+        Dim shown As String = Nothing, messages As New List(Of String)
+        Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
+                {"WIN.ATTENDANCE.PAYROLL.EXPORT", DmsPurchaseOrderTests.Report("StaffýHours", "7ý37.5")}})),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 If n = 0 Then Click(f, "btnExportPayroll")
+                                 Dim export = f.MdiChildren.OfType(Of frmAttendanceExportPayroll).Single()
+                                 If n = 0 Then
+                                     Dms(export).data("Report", 1) = "21000"
+                                     Dms(export).data("Report", 2) = "21006"
+                                     Dms(export).data("Report", 3) = "1"
+                                     Click(export, "btnReport")
+                                 ElseIf Grid(export, "DmsReport").DataRowCount = 0 Then
+                                     Return False
+                                 Else
+                                     shown = Grid(export, "DmsReport")(0, 1)
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Attendance")
+            Assert.Contains(answers.Calls, Function(c) c.Value = "WIN.ATTENDANCE.PAYROLL.EXPORTþ21000þ21006þ1")
+        End Using
+        Assert.Equal("37.5", shown)
+    End Sub
+
+    <Fact>
+    Public Sub Job4_BuildsAReportAndRunsIt()
+        LogIn()
+        Dim shown As String = Nothing, messages As New List(Of String)
+        Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
+                {"WIN.GET.NEXT.NUMBER", "RG1"}, {"WIN.REPGEN.REPORT.LIST", "NameýTitleþ10ý10þRG1ýMonthly sales"},
+                {"WIN.REPGEN.REPORT.RUN", DmsPurchaseOrderTests.Report("CustomerýTotal", "SMITHý120")}})),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 Select Case f.GetType().Name & n
+                                     Case "frmReportGenerator0" : Click(f, "BarButtonItem1")
+                                     Case "frmReportGeneratorCreate0"
+                                         Dms(f).data("Report", 1) = "Monthly sales"
+                                         Dms(f).data("Report", 3) = "CUSTOMERS"
+                                         Click(f, "btnClose")
+                                     Case "frmReportGenerator1"
+                                         Dim list = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(DmsPurchaseOrderTests.Member(f, "tbReportList")).OfType(Of ListView).First()
+                                         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+                                     Case "frmReportGeneratorRunReport0"
+                                         If Grid(f, "rptReport").DataRowCount = 0 Then Return False
+                                         shown = Grid(f, "rptReport")(0, 0)
+                                         Click(f, "btnClose")
+                                     Case Else : f.Close()
+                                 End Select
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Report Generator")
+            Assert.Contains(answers.Calls, Function(c) c.Value = "WIN.REPGEN.REPORT.RUNþRG1þ1þ7")
+        End Using
+        Assert.Equal("Monthly sales", Stored("REPORTS", "RG1").data("r", 1))
+        Assert.Equal("SMITH", shown)
+    End Sub
+
+    <Fact>
+    Public Sub Job5_QuickMergesTheSimilarsOfTheListedCustomer()
+        LogIn()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
+                {"DUPLICATE.CUSTOMERS.REPORT", DmsPurchaseOrderTests.Report("Customer IDýSimilar IDs", "C100ýC200")}})),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 If n = 0 Then
+                                     If Grid(f, "rptDupeList").DataRowCount = 0 Then Return False
+                                     Click(f, "btnQuickMerg")
+                                 ElseIf messages.Count < 3 Then
+                                     Return False
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Customer De-Duplication")
+            Assert.Equal("C100þ7", answers.Calls.Single(Function(c) c.Key = "DUPLICATE.QUICK.MERGE.CUSTOMERS").Value)
+        End Using
+        Assert.StartsWith("Similar customers have been merged", messages(2))
+    End Sub
+
+    <Fact>
+    Public Sub Job6_LoadsTheLabelPrinterSettingsOfTheBranch()
+        LogIn()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 f.Close()
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Label Setup")
+            Assert.Equal("1", answers.Calls.Single(Function(c) c.Key = "WIN.BARCODE.PARAMS").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job7_ListsTheWebServiceKeysFromTheServer()
+        LogIn()
+        Dim rows As New List(Of String), messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.WEBSVC.INIT", "VrmýStockýPartsþ1þDealer siteþ4142ý01/02/2026ý999999ý1,3"}}),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 For Each item As ListViewItem In CType(DmsPurchaseOrderTests.Member(f, "lvwKeys"), ListView).Items
+                                     rows.Add(String.Join("|", item.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text)))
+                                 Next
+                                 f.Close()
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Web Service API Keys")
+            Assert.Equal("1", answers.Calls.Single(Function(c) c.Key = "WIN.WEBSVC.INIT").Value)
+        End Using
+        Assert.Equal({"Dealer site|01/02/2026|na|Vrm, Parts|AB"}, rows)
+    End Sub
+
+    <Fact>
     Public Sub Job8_VendorToolsStayBehindTheSupportStaffCheck()
         LogIn()
         Dim opened As New List(Of String), messages As New List(Of String)
-        Using driver = Drive(Function(f, n)
+        Using driver = DmsPurchaseOrderTests.Drive(Function(f, n)
                                  opened.Add(f.GetType().Name & ":" & f.Text)
                                  f.Close()
                                  Return True
@@ -73,5 +225,25 @@ Public Class PelvaDexTests
         End Using
         Assert.DoesNotContain(opened, Function(o) o.StartsWith("frmDms"))
         Assert.Equal(2, opened.Count + messages.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Job9_ListsBilledCustomersAndImplementationProjects()
+        LogIn()
+        Dim shown As New List(Of String), messages As New List(Of String)
+        Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
+                {"WIN.DMS.CUSTOMER.LIST", DmsPurchaseOrderTests.Report("IdýCustomer", "D1ýNorth Motors")},
+                {"DMS.PROJECTS.LIST", DmsPurchaseOrderTests.Report("IdýProject", "P1ýGo live")}})),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 Dim report = Grid(f, If(TypeOf f Is frmDmsBillingSystem, "rptCustomers", "DmsReport1"))
+                                 If n = 0 AndAlso report.DataRowCount = 0 Then Return False
+                                 If n = 0 Then shown.Add(report(0, 1))
+                                 If n = 0 AndAlso TypeOf f Is frmDmsBillingSystem Then Click(f, "BarButtonItem1") Else f.Close()
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("DMS Billing")
+            Assert.Equal({"WIN.DMS.CUSTOMER.LISTþ0", "DMS.PROJECTS.LISTþ1"}, answers.Calls.Where(Function(c) c.Key = "WIN.REPORT.POPULATE").Select(Function(c) c.Value))
+        End Using
+        Assert.Equal({"North Motors", "Go live"}, shown)
     End Sub
 End Class

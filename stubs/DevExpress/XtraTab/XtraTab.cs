@@ -145,7 +145,7 @@ namespace DevExpress.XtraTab
 		public bool AllowHtmlDraw { get; set; }
 		public int TabPageWidth { get; set; }
 		public object Images { get => ImageList; set => ImageList = value as ImageList; }
-		public object Transition { get; set; }
+		public TabTransition Transition { get; } = new TabTransition();
 		public DefaultBoolean MultiLine { get => Multiline ? DefaultBoolean.True : DefaultBoolean.Default; set => Multiline = value == DefaultBoolean.True; }
 		/// <summary>DefaultBoolean.False hides the tab headers (the pages are still switched by code).</summary>
 		public DefaultBoolean ShowTabHeader
@@ -252,6 +252,8 @@ namespace DevExpress.XtraTab
 			if (page != null) TextRenderer.DrawText(e.Graphics, page.Text, (page == SelectedTabPage ? AppearancePage.HeaderActive.UsedFont : null) ?? AppearancePage.Header.UsedFont ?? Font, e.Bounds, ForeColor);
 		}
 	}
+	/// <summary>The page-change animation options; kept, nothing animates.</summary>
+	public class TabTransition { public DefaultBoolean AllowTransition { get; set; } }
 }
 
 namespace DevExpress.XtraTab.ViewInfo
