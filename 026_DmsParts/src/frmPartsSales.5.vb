@@ -455,7 +455,7 @@ Partial Public Class FrmPartsSales
 
             For Each datRow In _ds.Tables(0).Rows
                 ' Dcount + 1 appends each row after the positions already filled.
-                itemCount = dms.Dcount("PartsInvoice") + 1
+                itemCount = dms.Dcount("PartsInvoice", PartsInvoiceFields.PartNo) + 1
                 dms.data("PartsInvoice", PartsInvoiceFields.PartNo, itemCount) = datRow.Item("Part_No")
                 dms.data("PartsInvoice", PartsInvoiceFields.Description, itemCount) = datRow.Item("Description")
                 dms.data("PartsInvoice", PartsInvoiceFields.ProductQuantity, itemCount) = datRow.Item("Qty")

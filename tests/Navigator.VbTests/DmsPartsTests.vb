@@ -18,10 +18,12 @@ Public Class DmsPartsTests
     Private Shared Function OpenFromMenu(caption As String, stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As List(Of String)
         Dim seen As New List(Of String)
         NavigatorMainWindowTests.LogInStaff7()
-        Using driver = DmsPurchaseOrderTests.Drive(Function(f, n)
-                                                       seen.Add(f.GetType().Name)
-                                                       Return stepOf(f, n)
-                                                   End Function, messages),
+        ' A granted login leaves its settings with the User class too (User.Parameter reads them).
+        GetType(DmsObjects.User).GetField("sessionSettings", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Extensions.Global.Settings)
+        Using driver = Drive(Function(f, n)
+                                 seen.Add(f.GetType().Name)
+                                 Return stepOf(f, n)
+                             End Function, messages),
               menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()
             Dim item = menu.Elements.SelectMany(Function(g) g.Elements).First(Function(i) i.Text = caption)
             Assert.True(item.Enabled)
@@ -32,62 +34,334 @@ Public Class DmsPartsTests
         Return seen
     End Function
 
-    Private Shared Function CloseIt(f As Form, n As Integer) As Boolean
-        f.Close()
-        Return True
+    ''' <summary>
+    ''' DmsPurchaseOrderTests.Drive with a 90-second give-up (server round trips through the stand-in
+    ''' were seen to stall for up to 50 s in a class run) and Mono's own message boxes (MessageBoxForm,
+    ''' shown by XtraMessageBox and MsgBox) closed with their caption noted in messages.
+    ''' </summary>
+    Private Shared Function Drive(stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As ModalDialogs
+        Dim taken As New Dictionary(Of Form, Integer), busy As New HashSet(Of Form), giveUp = Now.AddSeconds(90)
+        Return ModalDialogs.Handle(Sub(f)
+                                       If Now > giveUp Then f.Close() : Exit Sub
+                                       If busy.Contains(f) OrElse f IsNot Application.OpenForms.Cast(Of Form).Last(Function(x) x.Modal AndAlso x.Visible) Then Exit Sub
+                                       busy.Add(f)
+                                       f.BeginInvoke(Sub()
+                                                         Try
+                                                             If f.IsDisposed OrElse Not f.Visible Then Exit Sub
+                                                             If TypeOf f Is frmDmsMessageBox Then
+                                                                 messages.Add(DmsPurchaseOrderTests.Child(Of Control)(f, "lblText").Text)
+                                                                 DmsPurchaseOrderTests.Child(Of DmsButton)(f, "DmsButton1").PerformClick()
+                                                             ElseIf f.GetType().Name = "MessageBoxForm" Then
+                                                                 messages.Add(f.Text)
+                                                                 f.Close()
+                                                             Else
+                                                                 Dim n = If(taken.ContainsKey(f), taken(f), 0)
+                                                                 taken(f) = n + 1
+                                                                 If Not stepOf(f, n) Then taken(f) = n
+                                                             End If
+                                                         Finally
+                                                             busy.Remove(f)
+                                                         End Try
+                                                     End Sub)
+                                   End Sub)
     End Function
 
-    ''' <summary>Opens the row, closing its screen at once; the screen's type and the server programs it asked for.</summary>
-    Private Function Opened(caption As String) As (Seen As List(Of String), Calls As List(Of String))
-        Dim messages As New List(Of String)
-        Using answers = _server.Answering(Function(p, d) Nothing)
-            Dim seen = OpenFromMenu(caption, AddressOf CloseIt, messages)
-            Assert.Empty(messages)
+    ''' <summary>Runs the row with the server answering through reply (Nothing hands a call on); the calls made.</summary>
+    Private Function Run(caption As String, reply As Func(Of String, String, String), stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As List(Of KeyValuePair(Of String, String))
+        Using answers = _server.Answering(reply)
+            OpenFromMenu(caption, stepOf, messages)
             SyncLock answers.Calls
-                Return (seen, answers.Calls.Select(Function(k) k.Key).ToList())
+                Return answers.Calls.ToList()
             End SyncLock
         End Using
     End Function
 
+    Private Shared Function Sent(calls As List(Of KeyValuePair(Of String, String)), prog As String) As String()
+        Return calls.Last(Function(c) c.Key = prog).Value.Split("þ"c)
+    End Function
+
+    Private Shared Sub Press(f As Object, name As String)
+        CallByName(DmsPurchaseOrderTests.Member(f, name), "PerformClick", CallType.Method)
+    End Sub
+
+    Private Shared Function Dms(f As Object) As clsDmsData
+        Return CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData)
+    End Function
+
+    Private Shared Sub ShowTab(f As Form, page As String)
+        CType(DmsPurchaseOrderTests.Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = CType(DmsPurchaseOrderTests.Member(f, page), DevExpress.XtraTab.XtraTabPage)
+    End Sub
+
+    ''' <summary>True once the report holds rows; then its first row is double-clicked.</summary>
+    Private Shared Function PickFirst(f As Object, report As String) As Boolean
+        Dim r = CType(DmsPurchaseOrderTests.Member(f, report), DmsReport)
+        If r.DataRowCount = 0 Then Return False
+        DmsPurchaseOrderTests.DoubleClickRow(r, 0)
+        Return True
+    End Function
+
     <Fact>
-    Public Sub Job1_OpensTheCounterSaleWithThePickListCount()
-        Dim r = Opened("Parts Sales")
-        Assert.Equal({"FrmPartsSales"}, r.Seen)
-        Assert.Contains("WIN.POS.PICKLIST.COUNT", r.Calls)
+    Public Sub Job1_SellsTwoOfAPartOverTheCounterForCash()
+        Dim messages As New List(Of String), rows = -1
+        Dim calls = Run("Parts Sales", Function(p, d)
+                                           Select Case p
+                                               Case "WIN.PARTS.DETAILS" : Return "1þP100þMirrorþ1999þ1999þ20þA1þþþþ5þþþþ1200"
+                                               Case "WIN.PARTS.INVOICE" : Return "1þINV42þþ4798"
+                                           End Select
+                                           Return Nothing
+                                       End Function,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "FrmPartsSales0"
+                                    DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "TxtPartNo").Text = "p100"
+                                    Dms(f).data("Part", 3) = "2"
+                                    Press(f, "BtnAddPart")
+                                    rows = CType(DmsPurchaseOrderTests.Member(f, "RptInvoice"), DmsReport).DataRowCount
+                                    Press(f, "BtnCompleteReceipt2")
+                                Case "frmPaymentMethod0"
+                                    CType(DmsPurchaseOrderTests.Member(f, "DmsMultiPaymentMethod1"), DmsMultiPaymentMethod).AmountTendered = "4798"
+                                    Press(f, "btnConfirm")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal(1, rows)
+        Assert.Equal({"P100", "", "1", "7"}, Sent(calls, "WIN.PARTS.DETAILS").Take(4))
+        Dim invoice = Sent(calls, "WIN.PARTS.INVOICE")
+        Assert.Equal({"P100", "Mirror", "2", "1999", "1999", "800", "5", "1", "1", "7", "4798"}, {invoice(0), invoice(1), invoice(2), invoice(3), invoice(4), invoice(5), invoice(23), invoice(28), invoice(31), invoice(32), invoice(41)})
+        Assert.Equal("INV42", Sent(calls, "WIN.INVOICE.PRINT.TILL")(0))
     End Sub
 
     <Fact>
-    Public Sub Job2_OpensGoodsInWithTheBranchBarcodeSettings()
-        Dim r = Opened("Parts Goods In")
-        Assert.Equal({"frmPartsGoodsIn"}, r.Seen)
-        Assert.Contains("WIN.BARCODE.PARAMS", r.Calls)
+    Public Sub Job2_BooksInTheLinesOfAnOrderChosenFromTheList()
+        Dim messages As New List(Of String), rows = -1
+        Dim calls = Run("Parts Goods In", Function(p, d)
+                                              Select Case p
+                                                  Case "WIN.REPORT.POPULATE" : Return DmsPurchaseOrderTests.Report("OrderýSupplier", "ORD5ýSUP1")
+                                                  Case "WIN.PARTS.RETRIEVE.ORDER" : Return "SUP1þþþ21533þþþþORD5þþP100þ2þ1250þMirrorþA1þ1999þ0þþ2399"
+                                                  Case "WIN.PARTS.GOODS.IN" : Return "1þþGN77"
+                                              End Select
+                                              Return Nothing
+                                          End Function,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmPartsGoodsIn0" : Press(f, "btnSelectOrder")
+                                Case "frmRetrieveOrder0" : Return PickFirst(f, "DmsReport1")
+                                Case "frmPartsGoodsIn1"
+                                    rows = CType(DmsPurchaseOrderTests.Member(f, "DmsReport1"), DmsReport).DataRowCount
+                                    Dms(f).data("GoodsNote", 3) = "DN1"
+                                    Press(f, "btnFinished")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal({"ORD5", "1"}, Sent(calls, "WIN.PARTS.RETRIEVE.ORDER"))
+        Assert.Equal(1, rows)
+        Dim note = Sent(calls, "WIN.PARTS.GOODS.IN")
+        Assert.Equal({"SUP1", "DN1", "1", "7", "ORD5", "P100", "2", "1250", "1"}, {note(0), note(2), note(5), note(6), note(7), note(9), note(10), note(11), note(19)})
+        Assert.Equal({"Complete Goods In?", "Goods In Note No is: GN77", "Print BarCode Labels for relevant Parts?"}, messages)
     End Sub
 
     <Fact>
-    Public Sub Job3_OpensStockOrders()
-        Assert.Equal({"frmStockOrderMain"}, Opened("Stock Orders").Seen)
+    Public Sub Job3_RaisesAStockOrderAndShowsIt()
+        Dim messages As New List(Of String), tabs As New List(Of String)
+        Dim calls = Run("Stock Orders", Function(p, d) If(p = "WIN.PARTS.CREATE.STOCK.ORDER", "Order SO9 raisedþþSO9", Nothing),
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmStockOrderMain0" : Press(f, "btnNew")
+                                Case "frmCreateStockOrder0"
+                                    Dms(f).data("Order", 1) = "DR1"
+                                    Dms(f).data("Order", 2) = "MR1"
+                                    Dms(f).data("Order", 3) = "FORD"
+                                    Press(f, "btnProcess")
+                                Case "frmStockOrderMain1"
+                                    tabs.AddRange(CType(DmsPurchaseOrderTests.Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl).TabPages.Cast(Of TabPage).Select(Function(t) t.Text))
+                                    f.Close()
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal({"DR1", "MR1", "FORD", "", "1", "7"}, Sent(calls, "WIN.PARTS.CREATE.STOCK.ORDER").Take(6))
+        Assert.Contains("Order SO9", tabs)
     End Sub
 
     <Fact>
-    Public Sub Job5_OpensThePartRecordWithItsLookups()
-        Dim r = Opened("Part Records")
-        Assert.Equal({"frmViewPart"}, r.Seen)
-        Assert.Contains("WIN.GET.LOOKUP", r.Calls)
-        Assert.Equal({"frmPartsKitsMaintenance"}, Opened("Kits Maintenance").Seen)
+    Public Sub Job5_LoadsAPartRecordAndSavesItsNewRetailPrice()
+        Dim messages As New List(Of String)
+        Dim calls = Run("Part Records", Function(p, d)
+                                            Select Case p
+                                                Case "WIN.PARTS.GET.DETAIL" : Return "1þP100þMirrorþþþ1999"
+                                                Case "WIN.PARTS.WRITE.DETAIL" : Return d
+                                            End Select
+                                            Return Nothing
+                                        End Function,
+                        Function(f, n)
+                            If n = 0 Then
+                                DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtPartNo").Text = "p100"
+                                Press(f, "btnUpdate")
+                                DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtRetail").Text = "24.99"
+                                Press(f, "btnUpdate")
+                            End If
+                            f.Close()
+                            Return True
+                        End Function, messages)
+        Assert.Equal({"P100", "1", "1"}, Sent(calls, "WIN.PARTS.GET.DETAIL").Take(3))
+        Dim saved = Sent(calls, "WIN.PARTS.WRITE.DETAIL")
+        Assert.Equal({"P100", "Mirror", "24.99", "1", "7"}, {saved(1), saved(2), saved(5), saved(48), saved(92)})
     End Sub
 
     <Fact>
-    Public Sub Job6_OpensTheStockCheck()
-        Assert.Equal({"frmPartsStockCheck"}, Opened("Stock Check").Seen)
+    Public Sub Job6_PostsACountedPartInTheStockCheck()
+        Dim messages As New List(Of String), rows = -1
+        Dim calls = Run("Stock Check", Function(p, d)
+                                           Select Case p
+                                               Case "WIN.PARTS.GET.DETAIL" : Return "1þP100þMirror"
+                                               Case "WIN.PARTS.STOCK.ADJ" : Return "1þSC4þB1"
+                                           End Select
+                                           Return Nothing
+                                       End Function,
+                        Function(f, n)
+                            If n = 0 Then
+                                DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtPartNo").Text = "p100"
+                                DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtQty").Text = "3"
+                                Press(f, "btnCheck")
+                                rows = CType(DmsPurchaseOrderTests.Member(f, "DmsReport1"), DmsReport).DataRowCount
+                            End If
+                            f.Close()
+                            Return True
+                        End Function, messages)
+        Assert.Equal({"p100", "1"}, Sent(calls, "WIN.PARTS.GET.DETAIL").Take(2))
+        Assert.Equal({"1", "7", "P100", "3", "", "", "1"}, Sent(calls, "WIN.PARTS.STOCK.ADJ"))
+        Assert.Equal(1, rows)
+        Assert.Empty(messages)
     End Sub
 
     <Fact>
     Public Sub Job7_OpensOldUnitReturns()
-        Assert.Equal({"frmPartsReturnOldUnits"}, Opened("Return Old Units").Seen)
+        Dim messages As New List(Of String)
+        Assert.Equal({"frmPartsReturnOldUnits"}, OpenFromMenu("Return Old Units", Function(f, n)
+                                                                                      f.Close()
+                                                                                      Return True
+                                                                                  End Function, messages))
+        Assert.Empty(messages)
     End Sub
 
     <Fact>
-    Public Sub Job10_OpensTheShopManagersToolkit()
-        Assert.Equal({"frmRetailShopManagersToolkit"}, Opened("Shop Managers Toolkit").Seen)
+    Public Sub Job10_RaisesAShopOrderAndOpensItsView()
+        Dim messages As New List(Of String), seen As New List(Of String)
+        Dim calls = Run("Shop Managers Toolkit", Function(p, d) If(p = "WIN.PARTS.CREATE.STOCK.ORDER", "1þþSO123", Nothing),
+                        Function(f, n)
+                            seen.Add(f.GetType().Name)
+                            Select Case f.GetType().Name & n
+                                Case "frmRetailShopManagersToolkit0" : Press(f, "btnCreateOrder")
+                                Case "frmRetailShopOrder0"
+                                    Dms(f).data("Order", 1) = "WEEK1"
+                                    Dms(f).data("Order", 3) = "SUP1"
+                                    Press(f, "btnProcess")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal({"WEEK1", "", "SUP1", "", "1", "7", "", "1"}, Sent(calls, "WIN.PARTS.CREATE.STOCK.ORDER"))
+        Assert.Equal({"123", "1"}, Sent(calls, "WIN.PARTS.STOCK.ORDER.HEADER"))
+        Assert.Contains("frmRetailOrderView", seen)
+    End Sub
+
+    <Fact>
+    Public Sub Job4_OrdersAPartSpeciallyFromTheCounterSale()
+        Dim messages As New List(Of String)
+        Dim calls = Run("Parts Sales", Function(p, d) If(p = "WIN.PARTS.CREATE.SPECIAL.ORDER", "1þSO55þ", Nothing),
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "FrmPartsSales0" : Press(f, "BtnSpecialOrder")
+                                Case "frmCreateSpecialOrder0"
+                                    Dms(f).data("SpecOrder", 3) = "STK9"
+                                    Dms(f).data("SpecOrder", 4) = "Wing mirror"
+                                    Dms(f).data("SpecOrder", 5) = "SUP1"
+                                    Press(f, "btnCreate")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Dim order = Sent(calls, "WIN.PARTS.CREATE.SPECIAL.ORDER")
+        Assert.Equal({"STK9", "Wing mirror", "SUP1", "1", "7"}, {order(2), order(3), order(4), order(6), order(7)})
+        Assert.Contains("Spot on!", messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job9_AuthorisesATransferRequestFromAnotherBranch()
+        Dim messages As New List(Of String)
+        Dim calls = Run("Parts Managers Toolkit", Function(p, d)
+                                                      Select Case p
+                                                          Case "WIN.REPORT.POPULATE" : Return DmsPurchaseOrderTests.Report("RefýFrom", "TR12ý2")
+                                                          Case "WIN.PARTS.TRANSFER.DETAIL" : Return "þþþþþþþP100þMirrorþ2þ1999"
+                                                          Case "WIN.PARTS.TRANSFER.AUTHORISE.REQUEST" : Return "1"
+                                                      End Select
+                                                      Return Nothing
+                                                  End Function,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmPartsManagersToolkit0" : Press(f, "btnTransfers")
+                                Case "frmPartsManagersToolkit1"
+                                    Dim transfers = f.MdiChildren.OfType(Of frmPartsTransfers).Single()
+                                    ShowTab(transfers, "tabToAuthorise")
+                                    Return PickFirst(transfers, "rptToAuthorise")
+                                Case "frmPartsTransferView0" : Press(f, "btnAuthorise")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal({"TR12", "7"}, Sent(calls, "WIN.PARTS.TRANSFER.AUTHORISE.REQUEST"))
+        Assert.Equal({"Authorise Request", "Authorise complete."}, messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job11_NotesAMailOrderFromTheShopToolkit()
+        Dim stored As New clsDmsData
+        stored.createrecord("MailOrder", "MAIL.ORDERS", "MO5", clsDmsData.ReadAction.ReadRecord)
+        stored.data("MailOrder", 1) = "ONLINE"
+        stored.WriteRecord("MailOrder")
+        Dim messages As New List(Of String)
+        Dim calls = Run("Shop Managers Toolkit", Function(p, d) If(d.StartsWith("WIN.RETAIL.MAILORDER.LIST"), DmsPurchaseOrderTests.Report("OrderýName", "MO5ýJ Bloggs"), Nothing),
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmRetailShopManagersToolkit0" : Press(f, "btnMailOrderProcessing")
+                                Case "frmRetailMailOrderProcessing0" : Return PickFirst(f, "DmsReport1")
+                                Case "frmRetailMailOrder0"
+                                    ShowTab(f, "tabNotes")
+                                    DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "DmsTextBox15").Text = "Rang customer"
+                                    Press(f, "btnAddNote")
+                                Case "frmRetailMailOrder1" : Press(f, "btnClose")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal({"MO5", "Rang customer", "7"}, Sent(calls, "WIN.RETAIL.MAIL.ORDER.NOTE").Take(3))
+        Assert.Equal("MO5", Sent(calls, "WIN.RETAIL.MAILORDER.TEST.CLOSE")(0))
+        Assert.Empty(messages)
+    End Sub
+    <Fact>
+    Public Sub Job8_ImportsASupplierPriceFileFromTheManagersToolkit()
+        Dim csv = IO.Path.GetTempFileName(), content = "PartNo,Description,Price,CostPrice" & vbLf & "P100,Mirror,1999,1200" & vbLf
+        IO.File.WriteAllText(csv, content)
+        Dim messages As New List(Of String)
+        Dim calls = Run("Parts Managers Toolkit", Function(p, d) If(p = "WIN.PARTS.PRICE.FILE.IMPORT", "1", Nothing),
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmPartsManagersToolkit0" : Press(f, "btnPartsPriceImport")
+                                Case "frmPartPriceFileImport0"
+                                    Dms(f).data("Data", 1) = "FORD"
+                                    Dms(f).data("Data", 2) = csv
+                                    Press(f, "BtnImport")
+                                Case "frmPartPriceFileImport1" : If Not messages.Contains("Import Complete!") Then Return False Else f.Close()
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        IO.File.Delete(csv)
+        Dim import = Sent(calls, "WIN.PARTS.PRICE.FILE.IMPORT")
+        Assert.Equal("FORD", import(0))
+        Assert.Equal(content, Text.Encoding.UTF8.GetString(New clsDmsData().ReadFile(import(1))))
+        Assert.Equal({"Import Complete!"}, messages)
     End Sub
 End Class

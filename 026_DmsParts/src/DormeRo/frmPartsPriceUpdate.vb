@@ -25,7 +25,7 @@ Public Class frmPartsPriceUpdate
             Dim FTP As New EnterpriseDT.Net.Ftp.FTPConnection
             FTP.UserName = "ftpuser"
             FTP.Password = "<FTP_PASSWORD>"
-            FTP.ServerAddress = "ftp.supplier.example"
+            FTP.ServerAddress = Global.DmsParts.My.Settings.PartsFtpServer
             FTP.Connect()
             FTP.Login()
 
