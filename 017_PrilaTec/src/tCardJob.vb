@@ -16,7 +16,9 @@ Public Class tCardJob
         Public Enum JobListFields
             JobNo = 2
             JobCardStatus = 17
-            ' Guessed: no reader of these positions is in the tree (free slots, in reading order).
+            ' Guessed: no reader or writer of these positions is in the tree (free slots, in reading
+            ' order). The same program's report grid (frmSearchJob) hides columns 0, 7 and 11-16,
+            ' i.e. fields 1, 8 and 12-17 if column n is field n+1 (job number column 1 = field 2).
             TagNo = 4
             Registration1 = 5
             Customer = 6

@@ -33,21 +33,302 @@ Public Class PrilaTecTests
     End Function
 
     ''' <summary>
-    ''' Drives the dialogs (see DmsPurchaseOrderTests.Drive), each step posted to the form's loop: act runs once
-    ''' on the first dialog, then every dialog is closed.
+    ''' Drives the dialogs (see DmsPurchaseOrderTests.Drive), each step posted to the form's loop: once ready
+    ''' holds on the first dialog, act runs once on it, then every dialog is closed.
     ''' </summary>
-    Private Shared Function CloseAll(Optional act As Action(Of Form) = Nothing) As ModalDialogs
+    Private Shared Function Until(ready As Func(Of Form, Boolean), Optional act As Action(Of Form) = Nothing) As ModalDialogs
         Dim acted As Boolean
         Return DmsPurchaseOrderTests.Drive(Function(f, n)
-                                               If Not acted AndAlso act IsNot Nothing Then
+                                               If Not acted Then
+                                                   If Not ready(f) Then Return False
                                                    acted = True
-                                                   f.BeginInvoke(Sub() act(f))
-                                                   Return True
+                                                   If act IsNot Nothing Then f.BeginInvoke(Sub() act(f)) : Return True
                                                End If
                                                f.BeginInvoke(Sub() f.Close())
                                                Return True
                                            End Function, New List(Of String))
     End Function
+
+    Private Shared Function CloseAll(Optional act As Action(Of Form) = Nothing) As ModalDialogs
+        Return Until(Function(f) True, act)
+    End Function
+
+    ''' <summary>Answers the report of this server program (WIN.REPORT.POPULATE with data "prog þ ...") with one row.</summary>
+    Private Shared Function ReportOf(prog As String, headers As String, row As String) As Func(Of String, String, String)
+        Return Function(p, data) If(p = "WIN.REPORT.POPULATE" AndAlso data.StartsWith(prog & "þ"), DmsPurchaseOrderTests.Report(headers, row), Nothing)
+    End Function
+
+    Private Shared Function CallOf(answers As DmsServerFixture.ProgramAnswers, prog As String) As String
+        SyncLock answers.Calls
+            Dim found = answers.Calls.FirstOrDefault(Function(c) c.Key = prog OrElse (c.Key = "WIN.REPORT.POPULATE" AndAlso c.Value.StartsWith(prog & "þ")))
+            Return If(found.Key = prog, found.Value, found.Value?.Substring(prog.Length + 1))
+        End SyncLock
+    End Function
+
+    Private Shared Function Report(f As Object, name As String) As DorleVo.DmsReport
+        Return CType(DmsPurchaseOrderTests.Member(f, name), DorleVo.DmsReport)
+    End Function
+
+    Private Shared ReadOnly Property Branch As String
+        Get
+            Return CStr(Extensions.Global.DmsUser.BranchNo)
+        End Get
+    End Property
+
+    <Fact>
+    Public Sub Job1_ReceptionListsTheBranchJobs()
+        Dim shown As String = Nothing
+        Using answers = _server.Answering(ReportOf("WIN.WORKS.RECEPTION.SCREEN", "KeyýJob NoýName", "1ý1234ýSMITH")),
+              driver = Until(Function(f) Report(f, "rptReception").DataRowCount > 0, Sub(f) shown = Report(f, "rptReception").Item(0, 1))
+            OpenFromMenu("Workshop Reception")
+            Assert.StartsWith(Branch & "þ", CallOf(answers, "WIN.WORKS.RECEPTION.SCREEN"))
+        End Using
+        Assert.Equal("1234", shown)
+    End Sub
+
+    <Fact>
+    Public Sub Job3_ReceptionFindsTheJobAndOpensItsCard()
+        Dim loanCar As String = Nothing
+        Dim card = String.Join("þ", Enumerable.Range(1, 51).Select(Function(i) If(i = 14, "LC1", If(i = 51, "Appointmentý5", ""))))
+        Using answers = _server.Answering(Function(p, d) If(p = "WIN.WORKS.SCREEN.DATA", card, ReportOf("WIN.WORKS.RECEPTION.SCREEN", "KeyýJob No", "1ý1234")(p, d))),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       ' Reception's Search Job finds job 1234 (one match is taken at once) and opens its card.
+                                                       If TypeOf f Is frmSearchJob Then
+                                                           CType(f, frmSearchJob).dms.data("Search", 1) = "1234"
+                                                           f.BeginInvoke(Sub() DmsPurchaseOrderTests.Child(Of Button)(f, "btnSearch").PerformClick())
+                                                       ElseIf n = 0 Then
+                                                           f.BeginInvoke(Sub() CType(DmsPurchaseOrderTests.Member(f, "btnSearchJob"), DevExpress.XtraBars.BarItem).PerformClick())
+                                                       Else
+                                                           Dim cards = Application.OpenForms.OfType(Of frmWorkshopJobProcessing).ToList()
+                                                           loanCar = cards.Select(Function(c) DmsPurchaseOrderTests.Child(Of Control)(c, "lblLoanCarInfo").Text).FirstOrDefault()
+                                                           If loanCar Is Nothing OrElse Not loanCar.EndsWith("]") Then Return False
+                                                           f.Close()
+                                                       End If
+                                                       Return True
+                                                   End Function, New List(Of String))
+            Try
+                OpenFromMenu("Workshop Reception")
+            Finally
+                Application.OpenForms.OfType(Of frmWorkshopJobProcessing).ToList().ForEach(Sub(c) c.Close())
+            End Try
+            Assert.StartsWith("1234." & Branch & "þ", CallOf(answers, "WIN.WORKS.SCREEN.DATA"))
+        End Using
+        Assert.Equal("Loan car available until: [Indefinitely]", loanCar)
+    End Sub
+
+    ''' <summary>The user as a login with these privileges leaves it; the base forms' shared user made again.</summary>
+    Private Shared Sub Privileged(ParamArray codes As String())
+        Extensions.Global.DmsUser.PrivilegeRecord = "Managerþ" & String.Join("ý", codes)
+        GetType(TalvoTia.frmDmsBase).GetProperty("dmsuser", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' The job card of job 1234 (at this stage) as FrmLoanCarReassignment.DisplayJob opens it, for a user with
+    ''' the job card privilege (980); its data answers WIN.WORKS.SCREEN.DATA, the steps start once it is read.
+    ''' </summary>
+    Private Sub ShowJobCard(stage As String, steps As Func(Of Form, Integer, Boolean), Optional answer As Func(Of String, String, String) = Nothing)
+        Dim card = String.Join("þ", Enumerable.Range(1, 51).Select(Function(i) If(i = 51, "Jobý" & stage, "")))
+        Privileged("980")
+        Try
+            Using answers = _server.Answering(Function(p, d) If(p = "WIN.WORKS.SCREEN.DATA", card, answer?.Invoke(p, d))),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                           If TypeOf f Is frmWorkshopJobProcessing AndAlso n = 0 AndAlso CType(f, frmWorkshopJobProcessing).dms.data("Jobcard", 51, 2) <> stage Then Return False
+                                                           Return steps(f, n)
+                                                       End Function, New List(Of String)),
+                  form As New frmWorkshopJobProcessing("1234." & Branch)
+                form.ShowDialog()
+            End Using
+        Finally
+            Privileged()
+        End Try
+    End Sub
+
+    Private Shared Sub Press(f As Control, name As String)
+        CallByName(DmsPurchaseOrderTests.Child(Of Control)(f, name), "PerformClick", CallType.Method)
+    End Sub
+
+    Private Shared Function Click(f As Form, name As String) As Boolean
+        Dim item = DmsPurchaseOrderTests.Member(f, name)
+        f.BeginInvoke(Sub() CallByName(item, "PerformClick", CallType.Method))
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub Job4_InvoicesTheCompletedJobToTheCustomer()
+        Dim costed As String = Nothing, invoice As String = Nothing
+        ShowJobCard("6", Function(f, n)
+                             If TypeOf f Is frmCreateInvoice AndAlso n = 0 Then Return Click(f, "btnInvoice")
+                             If TypeOf f Is frmCreateInvoice Then
+                                 If Report(f, "RptInvoices").DataRowCount = 0 Then Return False
+                                 invoice = Report(f, "RptInvoices").Item(0, 0) & "/" & Report(f, "RptInvoices").Item(0, 1)
+                             ElseIf n = 0 Then
+                                 Return Click(f, "btnCreateInvoice")
+                             End If
+                             f.Close()
+                             Return True
+                         End Function, Function(p, d)
+                                           If p <> "WIN.WORKS.COSTING" Then Return Nothing
+                                           costed = d
+                                           Return "1þ5001"
+                                       End Function)
+        Assert.Equal("Customer/5001", invoice)
+        ' The job goes to costing as invoiced by the user (field 37), as a final invoice (field 112).
+        Assert.Equal({"7", "1"}, {costed.Split("þ"c)(36), costed.Split("þ"c)(111)})
+    End Sub
+
+    <Fact>
+    Public Sub Job8_ACarWithBookingsIsReassignedBeforeItIsDeleted()
+        Dim shown As String = Nothing
+        Dim cars = ReportOf("WIN.LOAN.CAR.LIST", "IdýRegýMake", "LC1ýAB12CDEýFORD")
+        Using answers = _server.Answering(Function(p, d) If(p = "WIN.LOANCARS.GETBOOKINGS", "1þ2þ3", cars(p, d))),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If TypeOf f Is FrmLoanCarReassignment Then
+                                                           shown = DmsPurchaseOrderTests.Child(Of Control)(f, "LblLoanCar").Text
+                                                       ElseIf n = 0 Then
+                                                           If Report(f, "rptCourtesyCars").DataRowCount = 0 Then Return False
+                                                           f.BeginInvoke(Sub() DmsPurchaseOrderTests.Child(Of Button)(f, "DmsButton1").PerformClick())
+                                                           Return True
+                                                       End If
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, New List(Of String))
+            OpenFromMenu("Courtesy Cars")
+            Assert.Equal("LC1", CallOf(answers, "WIN.LOANCARS.GETBOOKINGS"))
+        End Using
+        Assert.StartsWith("Loan car #LC1 is allocated", shown)
+    End Sub
+
+    <Fact>
+    Public Sub Job11_ManagerSavesAStaffMemberAsTechnician()
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       Select Case n
+                                                           Case 0 : Return Click(f, "btnAddTechnician")
+                                                           Case 1
+                                                               Dim tech = f.MdiChildren.OfType(Of frmUpdateTechnician).Single()
+                                                               tech.dms.data("TechsId", 1) = "7"
+                                                               Press(tech, "btnLoad")
+                                                               Press(tech, "btnSave")
+                                                           Case Else
+                                                               If CallOf(answers, "WIN.WORKS.TECHNICIAN.UPDATE") Is Nothing Then Return False
+                                                               f.Close()
+                                                       End Select
+                                                       Return True
+                                                   End Function, New List(Of String))
+            OpenFromMenu("Managers Toolkit")
+            ' Staff member 7 (no technician record yet) is saved as technician 7 (field 100).
+            Assert.Equal("7", CallOf(answers, "WIN.WORKS.TECHNICIAN.UPDATE").Split("þ"c)(99))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job5_VhcLabourIsPricedAtTheCustomersRate()
+        Dim rate As String = Nothing
+        Dim vhc As New DorleVo.clsDmsData
+        vhc.createrecord("Vhc", "VEHICLE.HEALTH.CHECK", "1234." & Branch, DorleVo.clsDmsData.ReadAction.ReadRecord)
+        vhc.data("Vhc", 5, 1) = "Brakes"
+        vhc.data("Vhc", 9, 1) = "2"
+        vhc.WriteRecord("Vhc")
+        Dim previous = Extensions.Global.DmsUser.Licence
+        Extensions.Global.DmsUser.Licence = "NAVIGATORVHC"
+        Try
+            ShowJobCard("3", Function(f, n)
+                                 If TypeOf f Is FrmVhcAddLabour Then
+                                     rate = CType(f, FrmVhcAddLabour).dms.data("vhcLabour", 2)
+                                     If rate = "" Then Return False
+                                 ElseIf n = 0 Then
+                                     f.BeginInvoke(Sub() CType(DmsPurchaseOrderTests.Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = CType(DmsPurchaseOrderTests.Member(f, "TbpVhc"), DevExpress.XtraTab.XtraTabPage))
+                                     Return True
+                                 ElseIf n = 1 Then
+                                     ' The red item is clicked, then Manage Labour.
+                                     Dim grid = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(Report(f, "RptVhc")).OfType(Of DataGridView).First()
+                                     If grid.Rows.Count = 0 Then Return False
+                                     f.BeginInvoke(Sub()
+                                                       GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                                                       Press(f, "BtnVhcAddLabour")
+                                                   End Sub)
+                                     Return True
+                                 End If
+                                 f.Close()
+                                 Return True
+                             End Function, Function(p, d) If(p = "WIN.GET.CUSTOMER.LABOUR.RATE" AndAlso d = "1234." & Branch, "4550", Nothing))
+        Finally
+            Extensions.Global.DmsUser.Licence = previous
+            Privileged()
+        End Try
+        Assert.Equal("45.50", rate)
+    End Sub
+
+    <Fact>
+    Public Sub Job9_AListedClaimOpensInItsOwnTab()
+        Dim tabs As New List(Of String)
+        Dim view As frmWarrantyView = Nothing
+        Using answers = _server.Answering(ReportOf("WIN.WORKS.WARRANTY.CLAIM.LIST", String.Join("ý", Enumerable.Range(0, 14)), "C77" & New String("ý"c, 13))),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       Select Case n
+                                                           Case 0 : Return Click(f, "btnWarrantyClaims")
+                                                           Case 1
+                                                               view = f.MdiChildren.OfType(Of frmWarrantyView).Single()
+                                                               Press(view, "btnSearch")
+                                                           Case 2
+                                                               If Report(view, "DmsReport1").DataRowCount = 0 Then Return False
+                                                               DmsPurchaseOrderTests.DoubleClickRow(Report(view, "DmsReport1"), 0)
+                                                           Case Else
+                                                               If CallOf(answers, "WIN.WORKS.WARRANTY.CLAIM.GET") Is Nothing Then Return False
+                                                               tabs.AddRange(DmsPurchaseOrderTests.Child(Of DevExpress.XtraTab.XtraTabControl)(view, "TabControl1").TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).Select(Function(p) p.Text))
+                                                               f.Close()
+                                                       End Select
+                                                       Return True
+                                                   End Function, New List(Of String))
+            OpenFromMenu("Warranty Claims")
+            Assert.StartsWith("C77", CallOf(answers, "WIN.WORKS.WARRANTY.CLAIM.GET"))
+            Assert.StartsWith(Branch, CallOf(answers, "WIN.WORKS.WARRANTY.CLAIM.LIST"))
+        End Using
+        Assert.Contains("Claim C77", tabs)
+    End Sub
+
+    <Fact>
+    Public Sub Job6_TabletTapOnAnIncomingJobOpensItsCheckIn()
+        Dim opened As New List(Of Type)
+        Using answers = _server.Answering(Function(p, d) If(p = "WIN.REPORT.POPULATE" AndAlso d.StartsWith("WIN.WORKS.JOBS.RECEPTION.TABLETþ"), "Listþ1þJobýRegýNameýModelýTimeýBranchþ1ý1ý1ý1ý1ý1þ1234ýAB12CDEýSMITHýFOCUSý09:00ý" & Branch, Nothing)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       opened.Add(f.GetType())
+                                                       If n = 0 AndAlso TypeOf f Is frmServiceDigitalReception Then
+                                                           Dim list = CType(DmsPurchaseOrderTests.Member(f, "rptReception"), Control)
+                                                           CType(DmsPurchaseOrderTests.Member(list, "GridView1"), DevExpress.XtraGrid.Views.Base.ColumnView).FocusedRowHandle = 0
+                                                           Dim grid = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(list).OfType(Of DataGridView).First()
+                                                           f.BeginInvoke(Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty}))
+                                                           Return True
+                                                       End If
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, New List(Of String))
+            OpenFromMenu("Digital Reception")
+            ' The jobs in today are listed (field 2 = 1); the tapped job is read for its check-in.
+            Assert.Equal(Branch & "þ1", CallOf(answers, "WIN.WORKS.JOBS.RECEPTION.TABLET"))
+            Assert.Equal("1234." & Branch, CallOf(answers, "WIN.WORKS.SCREEN.DATA"))
+        End Using
+        Assert.Contains(GetType(frmDigitalAcceptJob), opened)
+    End Sub
+
+    <Fact>
+    Public Sub Job10_ABodyshopRequestOpensTheEstimate()
+        Dim shown As New List(Of Type)
+        ShowJobCard("3", Function(f, n)
+                             shown.Add(f.GetType())
+                             If TypeOf f Is frmCustomerRequest AndAlso n = 0 Then
+                                 f.BeginInvoke(Sub() DmsPurchaseOrderTests.Child(Of CheckBox)(f, "chkBodyShop").Checked = True)
+                                 Return True
+                             ElseIf TypeOf f Is frmWorkshopJobProcessing AndAlso n = 0 Then
+                                 ' A new request on the job card; bodyshop work is offered on request 1.
+                                 f.BeginInvoke(Sub() Press(CType(DmsPurchaseOrderTests.Member(f, "DmsJobList4"), Control), "btnAddRequest"))
+                                 Return True
+                             End If
+                             f.Close()
+                             Return True
+                         End Function, Function(p, d) If(p = "WIN.WORKS.GET.JOBTYPES", "GENERAL", Nothing))
+        Assert.Contains(GetType(frmBodyshop), shown)
+    End Sub
 
     <Fact>
     Public Sub Job2_NewAppointmentStartsByFindingTheCustomer()
