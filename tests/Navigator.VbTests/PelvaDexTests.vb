@@ -179,17 +179,27 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job6_LoadsTheLabelPrinterSettingsOfTheBranch()
+    Public Sub Job6_SavesTheWorkstationSettingsAndItsScanLicence()
         LogIn()
-        Dim messages As New List(Of String)
-        Using answers = _server.Answering(New Dictionary(Of String, String)),
-              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
-                                 f.Close()
-                                 Return True
-                             End Function, messages)
-            OpenFromMenu("Label Setup")
-            Assert.Equal("1", answers.Calls.Single(Function(c) c.Key = "WIN.BARCODE.PARAMS").Value)
-        End Using
+        Dim before As New PersistentSettings, shown As String = Nothing, messages As New List(Of String)
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.ACCUSOFT.LICENCE", "þAK-1"}}),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                     shown = Dms(f).data("scan", 2)
+                                     Dms(f).data("Printers", 5) = "UPDATEPC"
+                                     Click(f, "btnSave")
+                                     Return True
+                                 End Function, messages)
+                OpenFromMenu("Workstation Setup")
+                Dim machine = Environment.MachineName.ToUpper()
+                Assert.Equal({machine, machine & "þAK-1"}, answers.Calls.Where(Function(c) c.Key = "WIN.ACCUSOFT.LICENCE").Select(Function(c) c.Value.TrimEnd("þ"c)))
+            End Using
+            Assert.Equal("UPDATEPC", New PersistentSettings().Settings.UpdateServer)
+        Finally
+            before.saveSettings()
+        End Try
+        Assert.Equal("AK-1", shown)
+        Assert.Empty(messages)
     End Sub
 
     <Fact>
