@@ -126,7 +126,6 @@ Public Class MainMenuBuilder
         ("Workshop", "VHC Reception", "PrilaTec.dll", "PrilaTec.Reception", "ShowReceptionVhc", "", ""),
         ("Workshop", "Digital Reception", "PrilaTec.dll", "PrilaTec.Reception", "ShowDigitalReception", "", ""),
         ("Workshop", "New Appointment", "PrilaTec.dll", "PrilaTec.JobCard", "CreateAppointment", "", ""),
-        ("Workshop", "Job Cards", "PrilaTec.dll", "PrilaTec.JobCard", "SearchJob", "", ""),
         ("Workshop", "Technicians Clock", "PrilaTec.dll", "PrilaTec.Technician", "ShowClock", "", ""),
         ("Workshop", "Courtesy Cars", "PrilaTec.dll", "PrilaTec.frmCourtesyCars", "", "", ""),
         ("Workshop", "Warranty Claims", "PrilaTec.dll", "PrilaTec.Reception", "ShowWarranty", "", ""),
