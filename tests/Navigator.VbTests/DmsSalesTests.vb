@@ -77,4 +77,77 @@ Public Class DmsSalesTests
             ResetUser()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Job4_SavesANewSmsTemplateToTheServer()
+        Using answers = _server.Answering(New Dictionary(Of String, String))
+            Dim f = CType(OpenFromMenu("Sales SMS Templates"), frmSalesSmsTemplateEditor)
+            Try
+                DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "TamplateName").Text = "Welcome"
+                DmsPurchaseOrderTests.Child(Of DmsButton)(f, "BtnSaveTemplate").PerformClick()
+                Assert.StartsWith("10þWelcome", answers.Calls.Last(Function(c) c.Key = "WIN.EMAIL.TEMPLATE.MANAGE" AndAlso Not c.Value.StartsWith("9")).Value)
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job5_AsksTheServerForTheDocSettingsOfTheBranch()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.APIKEY.SETTINGS.GEN", "0þNo key"}})
+            Dim f = CType(OpenFromMenu("Vehicle Admin Toolkit"), Form)
+            Try
+                Using driver = DmsPurchaseOrderTests.Drive(Function(g, n) False, messages)
+                    CType(DmsPurchaseOrderTests.Member(f, "bbtnDOCSettings"), DevExpress.XtraBars.BarItem).PerformClick()
+                End Using
+                Assert.Equal("1", answers.Calls.Single(Function(c) c.Key = "WIN.APIKEY.SETTINGS.GEN").Value)
+                Assert.Equal({"Error generating API settings for DOC: No key"}, messages)
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job1_ShowsTheDaysAppointmentsOnTheSalesDesk()
+        Dim saved = Extensions.Global.DmsUser.Licence
+        Try
+            NavigatorMainWindowTests.LogInStaff7()
+            ResetUser()
+            Dim subjects As New List(Of String)
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.SALES.ENQUIRY.CALENDAR", "E1þ36000þ39600þFord FocusþMr Jones"}})
+                Using driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                               Dim items = CType(DmsPurchaseOrderTests.Member(f, "todayCalendarStorage"), DevExpress.XtraScheduler.SchedulerStorage).Appointments.Items
+                                                               If items.Count = 0 Then Return False
+                                                               subjects.AddRange(items.Select(Function(a) a.Subject))
+                                                               f.Close()
+                                                               Return True
+                                                           End Function, New List(Of String))
+                    OpenFromMenu("Sales 360")
+                End Using
+                Assert.Equal("7", answers.Calls.First(Function(c) c.Key = "WIN.SALES.ENQUIRY.CALENDAR").Value.Split("þ"c)(0))
+            End Using
+            Assert.Equal({"Ford Focus"}, subjects)
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+            ResetUser()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job2_AsksForTheTestDriveBookingsOfThePeriod()
+        Using answers = _server.Answering(New Dictionary(Of String, String))
+            Dim f = CType(OpenFromMenu("Test Drive Log"), frmSalesTestDriveLog)
+            Try
+                CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData).data("Report", 1, 0, 0) = "21500"
+                CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData).data("Report", 2, 0, 0) = "21530"
+                DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnReport").PerformClick()
+                ModalDialogs.WaitFor(Function() answers.Calls.Any(Function(c) c.Key = "WIN.REPORT.POPULATE"))
+                Assert.Equal("WIN.SALES.TEST.DRIVE.LOGþ21500þ21530þ0", answers.Calls.Single(Function(c) c.Key = "WIN.REPORT.POPULATE").Value)
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
 End Class
