@@ -1,9 +1,10 @@
 Imports System.Windows.Forms
+Imports DorleVo
 Imports QualaVel
 Imports Xunit
 
 ' Jobs of QualaVel (031): each Vehicles row of the main menu run as a click runs it, behind the
-' licence check, against the DMS server stand-in; the modal window it opens is seen and closed.
+' licence check, against the DMS server stand-in; the screens it opens are driven as a user would.
 <Collection("DmsServer")>
 Public Class QualaVelTests
     Private ReadOnly _server As DmsServerFixture
@@ -13,71 +14,270 @@ Public Class QualaVelTests
         NavigatorMainWindowTests.LogInStaff7()
     End Sub
 
-    ''' <summary>Runs the menu row; each modal window is closed on its first step. Returns the windows' types.</summary>
-    Private Function Open(caption As String, answers As DmsServerFixture.ProgramAnswers) As List(Of String)
-        Dim opened As New List(Of String), messages As New List(Of String)
+    ''' <summary>Runs the menu row while stepOf drives its modal windows (see DmsPurchaseOrderTests.Drive).</summary>
+    Private Shared Sub Run(caption As String, stepOf As Func(Of Form, Integer, Boolean), Optional messages As List(Of String) = Nothing)
         ' The logger factory as Sub Main creates it (Vehicle's constructor asks it for a logger).
         Dim factory = Navigator.Core.Common.Logging.ApplicationLogging.LoggerFactory
         If factory Is Nothing Then Navigator.Core.Common.Logging.ApplicationLogging.CreateLoggerFactory()
         Try
-        Using driver = DmsPurchaseOrderTests.Drive(Function(f, n)
-                                                       opened.Add(f.GetType().Name)
-                                                       f.BeginInvoke(Sub() f.Close())
-                                                       Return True
-                                                   End Function, messages)
-            Using menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()
+            Using driver = DmsPurchaseOrderTests.Drive(stepOf, If(messages, New List(Of String))),
+                  menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()
                 Dim item = menu.Elements.First(Function(g) g.Text = "Vehicles").Elements.First(Function(i) i.Text = caption)
                 Assert.True(item.Enabled)
                 Dim row = CType(item.Tag, (Group As String, Caption As String, DllFile As String, ClassName As String, Method As String, Privilege As String, Licence As String))
-                CallByName(Activator.CreateInstance(GetType(Vehicle).Assembly.GetType(row.ClassName, True)), row.Method, CallType.Method)
+                Dim target = Activator.CreateInstance(GetType(Vehicle).Assembly.GetType(row.ClassName, True))
+                If row.Method = "" Then
+                    Using f = CType(target, Form)
+                        f.ShowDialog()
+                    End Using
+                Else
+                    CallByName(target, row.Method, CallType.Method)
+                End If
             End Using
-        End Using
         Finally
             Navigator.Core.Common.Logging.ApplicationLogging.LoggerFactory = factory
+            For Each f In Application.OpenForms.OfType(Of FrmViewVehicleStatus).ToList() : f.Dispose() : Next
         End Try
-        Return opened
-    End Function
+    End Sub
 
-    Private Shared Function Called(answers As DmsServerFixture.ProgramAnswers) As String()
+    Private Shared Function CallOf(answers As DmsServerFixture.ProgramAnswers, prog As String) As String
         SyncLock answers.Calls
-            Return answers.Calls.Select(Function(c) c.Key).Distinct().ToArray()
+            Return answers.Calls.LastOrDefault(Function(c) c.Key = prog).Value
         End SyncLock
     End Function
 
+    Private Shared Sub Click(f As Form, item As String)
+        CType(DmsPurchaseOrderTests.Member(f, item), DevExpress.XtraBars.BarItem).PerformClick()
+    End Sub
+
+    Private Shared Function Report(f As Form, name As String) As DmsReport
+        Return DmsPurchaseOrderTests.Child(Of DmsReport)(f, name)
+    End Function
+
+    ''' <summary>Answers stock 1234.1 (sold when sold is set): its Stock Analysis row and its WIN.VEHICLE.DETAILS record.</summary>
+    Private Function AnsweringStock(more As Dictionary(Of String, String), Optional sold As Boolean = False) As DmsServerFixture.ProgramAnswers
+        Dim vehicle = Enumerable.Repeat("", 100).ToArray()
+        vehicle(2) = "Needs valet"
+        vehicle(99) = "1234.1"
+        If sold Then vehicle(16) = "SO9" : vehicle(24) = "INV5"
+        more("WIN.REPORT.POPULATE") = DmsPurchaseOrderTests.Report("StockýMake", "1234ýFORD")
+        more("WIN.VEHICLE.DETAILS") = String.Join("þ", vehicle)
+        Return _server.Answering(more)
+    End Function
+
+    ''' <summary>
+    ''' Stock Analysis (menu), its row opens the vehicle's status screen; once loaded, act works it,
+    ''' then (when not loading) both close. Other modal windows (the dialogs act opens) go to dialog.
+    ''' </summary>
+    Private Shared Sub WorkStockVehicle(act As Action(Of FrmViewVehicleStatus), Optional dialog As Action(Of Form) = Nothing, Optional messages As List(Of String) = Nothing)
+        Run("Stock Analysis", Function(f, n)
+                                  Dim view = Application.OpenForms.OfType(Of FrmViewVehicleStatus).LastOrDefault()
+                                  If TypeOf f IsNot frmStockAnalysis Then
+                                      If dialog IsNot Nothing Then dialog(f) Else f.Close()
+                                  ElseIf n = 0 Then
+                                      If Report(f, "DmsReport1").DataRowCount = 0 Then Return False
+                                      DmsPurchaseOrderTests.DoubleClickRow(Report(f, "DmsReport1"), 0)
+                                  ElseIf If(view Is Nothing, n = 1, Not view.Text.StartsWith("View Status") OrElse CBool(DmsPurchaseOrderTests.Member(view, "_isPopulating"))) Then
+                                      Return False
+                                  ElseIf n = 1 Then
+                                      act(view)
+                                  ElseIf view IsNot Nothing Then
+                                      view.Close()
+                                      Return False
+                                  Else
+                                      f.Close()
+                                  End If
+                                  Return True
+                              End Function, messages)
+    End Sub
+
     <Fact>
-    Public Sub Job1_OpensTheVehicleStockView()
-        Using answers = _server.Answering(New Dictionary(Of String, String))
-            Assert.Contains("frmVehicleStock", Open("Vehicle Stock", answers))
-            Assert.Contains("WIN.VEHICLE.STOCK.VISUAL.DATA", Called(answers))
+    Public Sub Job1_ChangesAStockVehicleFromTheStockAnalysis()
+        Using answers = AnsweringStock(New Dictionary(Of String, String))
+            WorkStockVehicle(Sub(view) DmsPurchaseOrderTests.Child(Of DmsTextBox)(view, "DmsTextBox2").Text = "Valeted, ready for sale")
+            Assert.Equal("1234.1", CallOf(answers, "WIN.VEHICLE.DETAILS"))
+            Dim update = CallOf(answers, "WIN.VEHICLE.UPDATE").Split("þ"c)
+            Assert.Equal({"1234.1", "", "", "Valeted, ready for sale", "7"}, {update(0), update(1), update(2), update(3), update(209)})
         End Using
     End Sub
 
     <Fact>
-    Public Sub Job2_AddNewVehicleCancelledAddsNothing()
-        Using answers = _server.Answering(New Dictionary(Of String, String))
-            Assert.Contains("frmAddNewVehicle", Open("Add New Vehicle", answers))
-            Assert.DoesNotContain("WIN.VEHICLE.XREF", Called(answers))
+    Public Sub Job3_PostsABonusOnAStockVehicle()
+        Dim messages As New List(Of String)
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.BONUS.POSTING", "1"}})
+            WorkStockVehicle(Sub(view) Click(view, "rmnuPostBonus"),
+                             Sub(f)
+                                 If CallOf(answers, "WIN.VEHICLES.BONUS.POSTING") IsNot Nothing Then f.Close() : Exit Sub
+                                 DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "DmsTextBox1").Text = "250.00"
+                                 DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnPost").PerformClick()
+                             End Sub, messages)
+            Assert.Equal("1234.1þ1þ250.00þ1234/þ" & clsDmsData.Date() & "þ7", CallOf(answers, "WIN.VEHICLES.BONUS.POSTING"))
+        End Using
+        Assert.Equal({"Post another bonus?"}, messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job4_ClosesTheDealOnASoldVehicle()
+        Dim today = CStr(clsDmsData.Date())
+        Dim messages As New List(Of String)
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.TEST.CLOSE.DEAL", "1þþþ" & today & "þ0"}, {"WIN.VEHICLES.CLOSE.DEAL", "1"}}, sold:=True)
+            WorkStockVehicle(Sub(view) Click(view, "rmnuCloseDeal"),
+                             Sub(f) DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnClose").PerformClick(), messages)
+            Assert.Equal("1234.1þ" & today & "þ7þ", CallOf(answers, "WIN.VEHICLES.CLOSE.DEAL"))
+        End Using
+        Assert.Equal({"Deal Closed Ok"}, messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_AddsANewVehicleToStock()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.GET.NEXT.NUMBER", "501"}})
+            Run("Add New Vehicle", Function(f, n)
+                                       If TypeOf f Is frmAddNewVehicle Then
+                                           Dim dms = CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData)
+                                           dms.data("tmpVehicle", 1) = "FO.FI.ZETEC"
+                                           dms.data("tmpVehicle", 3) = "RED"
+                                           dms.data("tmpVehicle", 5) = "S100"
+                                           dms.data("tmpVehicle", 7) = "01/02/2027"
+                                           DmsPurchaseOrderTests.Child(Of DmsButton)(f, "txtCreate").PerformClick()
+                                       End If
+                                       Return True
+                                   End Function, messages)
+            Assert.Equal("501.1", CallOf(answers, "WIN.VEHICLE.XREF"))
+            Assert.Equal("FO.FI.ZETEC", CallOf(answers, "WIN.VEHICLE.FACT.OPT.LIST").Split("þ"c)(0))
+        End Using
+        Assert.Equal({"Stock No 501 Created"}, messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job5_SearchesTheAppraisalsOfAVehicle()
+        Dim shown As String = Nothing, appraisal As String = Nothing
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.APPRAISAL.SEARCH", "1234.1þFORD FIESTAþ1þA77ý01/12/2026ýSMITH"}})
+            Run("Appraisal Search", Function(f, n)
+                                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "DmsTextBox1").Text = "ab12 cde"
+                                        shown = DmsPurchaseOrderTests.Child(Of Label)(f, "lblStock").Text & " " & DmsPurchaseOrderTests.Child(Of Label)(f, "lblDesc").Text
+                                        appraisal = DmsPurchaseOrderTests.Child(Of DmsTable)(f, "tblAppraisals").data(1, 1)
+                                        f.Close()
+                                        Return True
+                                    End Function)
+            Assert.Equal("AB12CDEþ1", CallOf(answers, "WIN.APPRAISAL.SEARCH"))
+        End Using
+        Assert.Equal("1234.1 FORD FIESTA", shown)
+        Assert.Equal("A77", appraisal)
+    End Sub
+
+    <Fact>
+    Public Sub Job6_FillsTheStockList()
+        Dim stock As String = Nothing
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("STOCKýMAKE", "1234.1ýFORD")}})
+            Run("Stock List", Function(f, n)
+                                  If n = 0 Then DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnSearch").PerformClick() : Return True
+                                  If Report(f, "rptStockList").DataRowCount = 0 Then Return False
+                                  stock = Report(f, "rptStockList").Item(0, "STOCK")
+                                  f.Close()
+                                  Return True
+                              End Function)
+            Assert.StartsWith("WIN.VEHICLE.REPORT.STOCK.ANALYSIS", CallOf(answers, "WIN.REPORT.POPULATE"))
+        End Using
+        Assert.Equal("1234.1", stock)
+    End Sub
+    <Fact>
+    Public Sub Job7_MovesAVehicleToTheNextPrepStageOnTheDashboard()
+        Dim stages As String = Nothing
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.VEHICLES.STOCK.DASHBOARD.SETTINGS", "PREPýVALETýREADYþþþ30ý60ý90"},
+                {"WIN.VEHICLES.STOCK.DASHBOARD", "makeModelýpriceýageýregýcolourýstockIdýstatusýenableýsortýnoteþLýLýLýLýLýLýLýLýLýLþFORD FIESTAý9995ý45 daysýAB12CDEýREDý1234.1ý1ý1ý1ý"}})
+            Run("Stock Dashboard", Function(f, n)
+                                       If n = 1 Then
+                                           If CallOf(answers, "WIN.VEHICLES.STOCK.DASHBOARD.UPDATE") Is Nothing Then Return False
+                                           f.Close()
+                                           Return True
+                                       End If
+                                       Dim tiles = CType(DmsPurchaseOrderTests.Member(f, "TileView1"), DevExpress.XtraGrid.Views.Tile.TileView)
+                                       stages = String.Join(",", tiles.OptionsKanban.Groups.Select(Function(g) g.GroupValue & g.Caption))
+                                       ' The tile is dropped on the second stage: the grid's status becomes 2, then ItemDrop.
+                                       CType(CType(DmsPurchaseOrderTests.Member(f, "gridEnquiries"), DevExpress.XtraGrid.GridControl).DataSource, DataView)(0)("status") = "2"
+                                       CType(DmsPurchaseOrderTests.Member(tiles, "ItemDrop"), [Delegate]).DynamicInvoke(tiles, New DevExpress.XtraGrid.Views.Tile.ItemDropEventArgs(0))
+                                       Return True
+                                   End Function)
+            Assert.StartsWith("PREPýVALETýREADYþþþ30ý60ý90þþ1", CallOf(answers, "WIN.VEHICLES.STOCK.DASHBOARD"))
+            Assert.Equal("1234.1þ2", CallOf(answers, "WIN.VEHICLES.STOCK.DASHBOARD.UPDATE"))
+        End Using
+        Assert.Equal("1PREP,2VALET,3READY", stages)
+    End Sub
+
+    <Fact>
+    Public Sub Job8_ListsTheAutoTraderAdvertsAndSchedulesASync()
+        Dim messages As New List(Of String), advert As String = Nothing
+        ' The dealer's AutoTrader settings: advertiser, API and sign-in addresses (a local port nothing listens on).
+        Dim dms As New clsDmsData, local = $"http://127.0.0.1:{DmsServerFixture.FreePort()}/"
+        dms.createrecord("Settings", "PARAMETERS", "AUTOTRADER.STOCK.MANAGEMENT.API.SETTINGS", clsDmsData.ReadAction.ReadRecord)
+        dms.record("Settings").StringVal = "A1þ" & local & "þ" & local
+        dms.WriteRecord("Settings")
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                    {"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("StockýRegýSearch IdýStock Id", "1234.1ýAB12CDEý2027001ýAT55")},
+                    {"WIN.AUTOTRADER.SCHEDULE.SYNC", "Sync scheduled"}})
+                Run("AutoTrader Adverts", Function(f, n)
+                                              If Report(f, "RptMyAdverts").DataRowCount = 0 Then Return False
+                                              advert = Report(f, "RptMyAdverts").Item(0, 2)
+                                              DmsPurchaseOrderTests.Child(Of DevExpress.XtraEditors.SimpleButton)(f, "BtnSync").PerformClick()
+                                              f.Close()
+                                              Return True
+                                          End Function, messages)
+                Assert.StartsWith("WIN.VEHICLE.GET.AUTOTRADER.ADS", CallOf(answers, "WIN.REPORT.POPULATE"))
+                Assert.Equal("ANNA SMITHþWIN.VEHICLE.AUTOTRADER.SYNC.ALL", CallOf(answers, "WIN.AUTOTRADER.SCHEDULE.SYNC"))
+            End Using
+        Finally
+            dms.record("Settings").StringVal = ""
+            dms.WriteRecord("Settings")
+        End Try
+        Assert.Equal("2027001", advert)
+        Assert.Equal({"Sync scheduled"}, messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job9_CreatesAnAuctionAndListsIt()
+        Dim day = CStr(clsDmsData.Date() + 7)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.AUCTION.CREATE", "1"}})
+            Run("Auction System", Function(f, n)
+                                      If TypeOf f Is frmAuctionCreate Then
+                                          Dim dms = CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData)
+                                          dms.data("Auction", 1) = "BCA1"
+                                          dms.data("Auction", 2) = day
+                                          DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnCreate").PerformClick()
+                                      ElseIf n = 0 Then
+                                          Click(f, "btnCreateAuction")
+                                      ElseIf CallOf(answers, "WIN.REPORT.POPULATE") Is Nothing Then
+                                          Return False
+                                      Else
+                                          f.Close()
+                                      End If
+                                      Return True
+                                  End Function)
+            Assert.Equal("BCA1þ" & day & "þ1", CallOf(answers, "WIN.AUCTION.CREATE"))
+            Assert.StartsWith("WIN.VEHICLE.AUCTIONS.LIST", CallOf(answers, "WIN.REPORT.POPULATE"))
         End Using
     End Sub
 
     <Fact>
-    Public Sub Job5_OpensTheAppraisalSearch()
-        Using answers = _server.Answering(New Dictionary(Of String, String))
-            Assert.Contains("frmAppraisalSearch", Open("Appraisal Search", answers))
+    Public Sub Job10_SendsAStockVehicleToTheWorkshopForItsPdi()
+        Dim rows As New List(Of String)
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.WORKS.PDI.JOBS", "NEW CAR PDIþUSED CAR PDI"}, {"WIN.GET.NEXT.NUMBER", "88"}})
+            WorkStockVehicle(Sub(view) Click(view, "btnCreateWorkshopJob"),
+                             Sub(f)
+                                 Dim table = DmsPurchaseOrderTests.Child(Of DmsTable)(f, "DmsTable1")
+                                 rows.Add(table.data(1, 1) & " " & table.data(1, 2))
+                                 DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnCreate").PerformClick()
+                             End Sub)
+            Assert.Equal("1234.1", CallOf(answers, "WIN.WORKS.LIVE.VEHICLE.JOB"))
         End Using
+        Assert.Equal({"PDI NEW CAR PDI"}, rows)
+        Dim dms As New clsDmsData
+        dms.createrecord("Job", "WORKS.JOBS", "88.1", clsDmsData.ReadAction.ReadRecord)
+        dms.createrecord("Card", "WORKS.DATA", "88.1", clsDmsData.ReadAction.ReadRecord)
+        Assert.Equal("1", dms.data("Job", 1))
+        Assert.Equal("1234.1", dms.data("Card", 1, 5))
     End Sub
 
-    <Fact>
-    Public Sub Job6_RunsTheStockList()
-        Using answers = _server.Answering(New Dictionary(Of String, String))
-            Assert.Contains("StockList", Open("Stock List", answers))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub Job6_RunsTheProfitReport()
-        Using answers = _server.Answering(New Dictionary(Of String, String))
-            Assert.Contains("frmProfitReport", Open("Profit Report", answers))
-        End Using
-    End Sub
 End Class
