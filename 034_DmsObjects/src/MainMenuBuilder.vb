@@ -153,7 +153,6 @@ Public Class MainMenuBuilder
         ("Vehicles", "Stock Dashboard", "QualaVel.dll", "QualaVel.frmVehicleStatusDashboard", "", "", ""),
         ("Vehicles", "AutoTrader Adverts", "QualaVel.dll", "QualaVel.FrmAutoTraderManageAdverts", "", "", ""),
         ("Vehicles", "Auction System", "QualaVel.dll", "QualaVel.frmAuctionSystem", "", "", ""),
-        ("Vehicles", "Workshop Order for Stock", "QualaVel.dll", "QualaVel.Vehicle", "CreateWorkshopOrder", "", ""),
         ("Vehicles", "Sales 360", "DmsSales.dll", "DmsSales.DmsSalesToolkit", "DisplayNewSalesToolkit", "", ""),
         ("Vehicles", "Sales Managers Toolkit", "DmsSales.dll", "DmsSales.DmsSalesToolkit", "DisplaySalesmanagersToolkit", "", ""),
         ("Vehicles", "Salesman Calendars", "DmsSales.dll", "DmsSales.frmSalesManagerViewSalesmanCalendar", "", "", ""),
