@@ -285,8 +285,9 @@ Public Class Enquiry
                 frmEnquiryLog.Salesman = Salesman
                 frmEnquiryLog.Manager = Manager
                 frmEnquiryLog.GeneralManager = GeneralManager
-                frmEnquiryLog.Show()
-                frmEnquiryLog.Visible = False ' because the Datagrid's Property manager doest dispose properly
+                ' Not shown and hidden first (once done because the Datagrid's Property manager did not
+                ' dispose properly): Mono's ShowDialog disables every open form, so a form shown before
+                ' would disable itself and could not be used or closed.
                 ' Populate runs while the form is hidden, so data is loaded before the modal
                 ' dialog appears.
                 frmEnquiryLog.Populate()

@@ -119,7 +119,6 @@ Public Class MainMenuBuilder
         ("Utilities", "Phone Configuration", "Navigator.Plugins.NavigatorPhone.dll", "Navigator.Plugins.NavigatorPhone.NavigatorPhone", "ShowPhoneConfigurationForm", "", ""),
         ("Marketing", "Customers", "JalriTo.dll", "JalriTo.Customer", "ViewCustomer", "", ""),
         ("Marketing", "New Customer List", "JalriTo.dll", "JalriTo.Customer", "ViewNewCustomerList", "", ""),
-        ("Marketing", "Merge Customer Records", "JalriTo.dll", "JalriTo.frmCustomerMerge", "", "", ""),
         ("Marketing", "CRM Setup", "JalriTo.dll", "JalriTo.Customer", "ViewSetup", "", ""),
         ("Workshop", "Receptionist Toolkit", "JalriTo.dll", "JalriTo.Customer", "ViewReceptionistToolkit", "", ""),
         ("Workshop", "Workshop Reception", "PrilaTec.dll", "PrilaTec.Reception", "ShowReception", "", ""),

@@ -32,13 +32,9 @@ Public Class JalriToTests
         End Using
     End Sub
 
-    ''' <summary>Drives the dialogs (see DmsPurchaseOrderTests.Drive), each step posted to the form's loop.</summary>
+    ''' <summary>Drives the dialogs (see DmsPurchaseOrderTests.Drive, which posts each step to the form's loop); a step returning False is taken again.</summary>
     Private Shared Function Drive(stepOf As Func(Of Form, Integer, Boolean), Optional messages As List(Of String) = Nothing) As ModalDialogs
-        Return DmsPurchaseOrderTests.Drive(Function(f, n)
-                                               Dim done As Boolean
-                                               f.BeginInvoke(Sub() done = stepOf(f, n))
-                                               Return True
-                                           End Function, If(messages, New List(Of String)))
+        Return DmsPurchaseOrderTests.Drive(stepOf, If(messages, New List(Of String)))
     End Function
 
     ''' <summary>A driver that waits for the program to be called, then closes every dialog.</summary>
@@ -77,6 +73,12 @@ Public Class JalriToTests
         CallByName(Child(Of Control)(f, name), "PerformClick", CallType.Method)
     End Sub
 
+    ''' <summary>A click on the report's first row, as the grid raises it.</summary>
+    Private Shared Sub ClickRow(f As Control, name As String)
+        Dim grid = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(Child(Of DmsReport)(f, name)).OfType(Of DataGridView).First()
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellMouseEventArgs(0, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+    End Sub
+
     Private Shared Function Stored(file As String, id As String) As String
         Dim dms As New clsDmsData
         dms.createrecord("r", file, id, clsDmsData.ReadAction.ReadRecord)
@@ -95,20 +97,20 @@ Public Class JalriToTests
         End Using
     End Sub
 
-    <Fact(Skip:="Fails: the search grid's row is not selected for Add New Vehicle; no WIN.CUSTOMER.ADD.REPLACE.VEHICLE call.")>
+    <Fact>
     Public Sub Job2_AddsAVehicleToTheCustomer()
         Dim shown As New List(Of String)
         Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.CUSTOMER.ADD.REPLACE.VEHICLE", "1þAB12CDE", If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing))),
               driver = Drive(Function(f, n)
                                  shown.Add(f.GetType().Name & n)
-                                 If f.GetType().Name = "frmCustomerSearch" Then
-                                     Select Case n
-                                         Case 0 : Press(f, "btnSearch")
-                                         Case 1
-                                             If Not Called(answers, "POPULATE.CUSTOMER.TABLE") Then Return False
-                                         Case 2 : Press(f, "BtnAddNewVehicle")
-                                         Case Else : f.Close()
-                                     End Select
+                                 If f.GetType().Name <> "frmCustomerSearch" Then
+                                     f.Close()
+                                 ElseIf n = 0 Then
+                                     Press(f, "btnSearch")
+                                 ElseIf n = 1 Then
+                                     If Child(Of DmsReport)(f, "grdSearchList").DataRowCount = 0 Then Return False
+                                     ClickRow(f, "grdSearchList")
+                                     Press(f, "BtnAddNewVehicle")
                                  Else
                                      f.Close()
                                  End If
@@ -120,11 +122,33 @@ Public Class JalriToTests
         Assert.Contains(shown, Function(s) s.StartsWith("frmCustomerVehicle"))
     End Sub
 
-    <Fact(Skip:="Hangs under Mono: the enquiry log dialog is not closed by the driver; being looked into.")>
-    Public Sub Job3_OpensTheBranchEnquiryLog()
-        Using answers = _server.Answering(New Dictionary(Of String, String)), driver = CloseAfter(answers, "WIN.CUSTOMER.ENQUIRY.LOG")
-            OpenFromMenu("Branch Enquiry Log")
-            Assert.True(Called(answers, "WIN.CUSTOMER.ENQUIRY.LOG"))
+    <Fact>
+    Public Sub Job3_OpensAnEnquiryFromTheBranchLog()
+        Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.READ.ENQUIRY.RECORD", "C100þþþþ7", If(data.StartsWith("WIN.CUSTOMER.ENQUIRY.LOGþ"), DmsPurchaseOrderTests.Report("EnquiryýCustomer", "42ýSMITH"), Nothing))),
+              driver = Drive(Function(f, n)
+                                 If TypeOf f IsNot frmEnquiryLog Then
+                                     f.Close()
+                                 ElseIf n = 0 Then
+                                     Dim log = Child(Of DmsReport)(f, "rptEnquiryLog")
+                                     If log.DataRowCount = 0 Then Return False
+                                     DmsPurchaseOrderTests.DoubleClickRow(log, 0)
+                                 ElseIf Called(answers, "WIN.WRITE.ENQUIRY.RECORD") Then
+                                     f.Close()
+                                 Else
+                                     Return False
+                                 End If
+                                 Return True
+                             End Function)
+            Try
+                OpenFromMenu("Branch Enquiry Log")
+                Assert.Equal("42", CallOf(answers, "WIN.READ.ENQUIRY.RECORD"))
+                Dim held = CallOf(answers, "WIN.WRITE.ENQUIRY.RECORD").Split("þ"c) ' the enquiry, marked as open by its user
+                Assert.Equal({"42", "C100", "ANNA SMITH"}, {held(0), held(1), held(116)})
+            Finally
+                For Each f In Application.OpenForms.OfType(Of iEnquiry).Cast(Of Form).ToList()
+                    f.Close()
+                Next
+            End Try
         End Using
     End Sub
 
@@ -137,17 +161,24 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job5_OpensTheContactPageOfTheCustomer()
-        Dim pages As New List(Of String)
-        Using answers = _server.Answering(New Dictionary(Of String, String)),
+    Public Sub Job5_RecordsAContactWithTheCustomer()
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}}),
               driver = Drive(Function(f, n)
-                                 pages.AddRange(TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of Form).Select(Function(p) p.GetType().Name))
-                                 f.Close()
+                                 Dim page = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of TalvoTia.frmDmsBase).FirstOrDefault(Function(p) p.GetType().Name = "frmCustomerContact")
+                                 If page Is Nothing OrElse n > 0 Then
+                                     If n = 0 OrElse Not Called(answers, "WIN.CUSTOMER.CONTACT") Then Return False
+                                     f.Close()
+                                 Else
+                                     page.dms.data("Contact", 1) = "Rang"
+                                     page.dms.data("Contact", 3) = "21000"
+                                     Press(page, "btnSave")
+                                 End If
                                  Return True
                              End Function)
-            Assert.False(New Customer().CreateContact("C100"))
+            Call New Customer().CreateContact("C100")
+            Dim contact = CallOf(answers, "WIN.CUSTOMER.CONTACT").Split("þ"c)
+            Assert.Equal({"Rang", "21000", "7", "7"}, {contact(0), contact(2), contact(4), contact(9)})
         End Using
-        Assert.Contains("frmCustomerContact", pages)
     End Sub
 
     <Fact>
@@ -158,14 +189,30 @@ Public Class JalriToTests
         End Using
     End Sub
 
-    <Fact(Skip:="Fails: Save makes no WIN.NEWACM.WRITE.PARAMS call here; being looked into.")>
-    Public Sub Job7_SavesTheAftersalesContactSettings()
-        Using answers = _server.Answering(New Dictionary(Of String, String)),
-              driver = CloseAfter(answers, "WIN.NEWACM.WRITE.PARAMS", Sub(f) Press(f, "btnSave"))
+    <Fact>
+    Public Sub Job7_SavesTheAftersalesContactSettingsOfABranch()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.NEWACM.BRANCHES.ALL", "21þMAIN"}}),
+              driver = Drive(Function(f, n)
+                                 Dim branches = Child(Of ListView)(f, "lvwBranches")
+                                 Select Case n
+                                     Case 0
+                                         If branches.Items.Count = 0 Then Return False
+                                         branches.Items(0).Selected = True
+                                         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(branches, {EventArgs.Empty})
+                                     Case 1
+                                         Child(Of CheckBox)(f, "chkReadReceipt").Checked = True
+                                         Press(f, "btnSave")
+                                     Case Else : f.Close()
+                                 End Select
+                                 Return True
+                             End Function, messages)
             OpenFromMenu("Aftersales Contact Configuration")
             Assert.True(Called(answers, "WIN.NEWACM.GET.SMS.PARAMS"))
-            Assert.True(Called(answers, "WIN.NEWACM.WRITE.PARAMS"))
+            Dim saved = CallOf(answers, "WIN.NEWACM.WRITE.PARAMS").Split("þ"c)
+            Assert.Equal({"1", "1", "21"}, {saved(0), saved(9), saved(13)})
         End Using
+        Assert.Empty(messages)
     End Sub
 
     <Fact>
@@ -186,37 +233,61 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job10_ListsTheNewCustomers()
+    Public Sub Job10_QueuesACustomerDataCleanse()
         Using answers = _server.Answering(New Dictionary(Of String, String)),
-              driver = CloseAfter(answers, "WIN.VIEW.NEW.CUSTOMERS", Sub(f) Press(f, "DmsButton1"))
+              driver = Drive(Function(f, n)
+                                 Select Case n
+                                     Case 0 : CType(DmsPurchaseOrderTests.Member(f, "btnDataCleansing"), DevExpress.XtraBars.BarItem).PerformClick()
+                                     Case 1
+                                         If Not TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).Any(Function(c) c.Name = "btnNewCleanse") Then Return False
+                                         Press(f, "btnNewCleanse")
+                                     Case Else
+                                         If Not Called(answers, "WIN.CUSTOMER.DATA.CLEANSE.CREATE") Then Return False
+                                         f.Close()
+                                 End Select
+                                 Return True
+                             End Function)
             OpenFromMenu("New Customer List")
-            Assert.True(Called(answers, "WIN.VIEW.NEW.CUSTOMERS"))
+            Assert.StartsWith("7", CallOf(answers, "WIN.CUSTOMER.DATA.CLEANSE.CREATE"))
         End Using
     End Sub
 
     <Fact>
     Public Sub Job11_PopsTheCallersCustomer()
-        Using answers = _server.Answering(New Dictionary(Of String, String))
+        Dim popUp As Func(Of FrmIncomingCall) = Function() Application.OpenForms.OfType(Of FrmIncomingCall).FirstOrDefault(Function(f) f.Visible)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"POPULATE.CUSTOMER.TABLE", "þþC100ýMRýJOHNýSMITH"}})
             Dim customer As New Customer
             customer.IncomingCall("01234567890")
-            ModalDialogs.WaitFor(Function() Called(answers, "POPULATE.CUSTOMER.TABLE"))
-            Assert.Contains("01234567890", CallOf(answers, "POPULATE.CUSTOMER.TABLE"))
-            For Each f In Application.OpenForms.OfType(Of FrmIncomingCall).ToList()
-                f.BeginInvoke(Sub() f.Close())
-            Next
+            ModalDialogs.WaitFor(Function() popUp() IsNot Nothing)
+            Dim f = popUp()
+            Try
+                Assert.Contains("01234567890", CallOf(answers, "POPULATE.CUSTOMER.TABLE"))
+                Assert.StartsWith("Incoming Call - MR JOHN SMITH", f.Text)
+            Finally
+                f?.BeginInvoke(Sub() f.Close())
+                ModalDialogs.WaitFor(Function() popUp() Is Nothing)
+            End Try
         End Using
     End Sub
 
-    <Fact(Skip:="Fails: the stored GDPR settings do not reach WIN.GDPR.CALCULATE here; being looked into.")>
+    <Fact>
     Public Sub Job12_SavesTheGdprOptions()
-        Dim dms As New clsDmsData
+        Dim dms As New clsDmsData, culture = Threading.Thread.CurrentThread.CurrentCulture
         dms.createrecord("g", "PARAMETERS", "GDPR.SETTINGS", clsDmsData.ReadAction.Insert)
         dms.data("g", 1) = "1"
         dms.WriteRecord("g")
-        Using answers = _server.Answering(New Dictionary(Of String, String)), driver = CloseAfter(answers, "WIN.FOLLOWUP.LIST")
-            OpenFromMenu("CRM Setup")
-            Assert.True(Called(answers, "WIN.GDPR.CALCULATE"))
-        End Using
-        Assert.StartsWith("7ý", Stored("PARAMETERS", "GDPR.SETTINGS").Split("þ"c)(11))
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB") ' the date stamp is written as the dealer's users write dates
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String)),
+                  driver = CloseAfter(answers, "WIN.FOLLOWUP.LIST", Sub(f) Child(Of CheckBox)(f, "iNclCus").Checked = True)
+                OpenFromMenu("CRM Setup")
+                Assert.True(Called(answers, "WIN.GDPR.CALCULATE"))
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Dim saved = Stored("PARAMETERS", "GDPR.SETTINGS").Split("þ"c)
+        Assert.Equal({"1", "0"}, {saved(7), saved(8)})
+        Assert.StartsWith("7ý", saved(11))
     End Sub
 End Class
