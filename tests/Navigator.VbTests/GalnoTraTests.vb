@@ -3,8 +3,9 @@ Imports System.Windows.Forms
 Imports GalnoTra
 Imports Xunit
 
-' Jobs 1-10 of GalnoTra (044): each opened through its Accounts menu row (the row's class and
-' method), or from the screen that opens it in the code, against the DMS server stand-in.
+' Jobs 1-10 of GalnoTra (044): each opened through its menu row (the row's class and method), or
+' from the screen that opens it in the code, against the DMS server stand-in; HMRC's VAT service
+' is a listener on 127.0.0.1 whose address the DMS's MTD setup gives.
 <Collection("DmsServer")>
 Public Class GalnoTraTests
     Implements IDisposable
@@ -25,14 +26,13 @@ Public Class GalnoTraTests
         Privileged()
     End Sub
 
-    ''' <summary>The Accounts row of this caption, run as a click runs it (a form row shown modal, so the driver reaches it).</summary>
-    Private Shared Sub OpenFromMenu(caption As String)
+    ''' <summary>The row of this caption (under Accounts unless named), run as a click runs it (a form row shown modal, so the driver reaches it).</summary>
+    Private Shared Sub OpenFromMenu(caption As String, Optional group As String = "Accounts")
         Using menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()
-            Dim item = menu.Elements.First(Function(g) g.Text = "Accounts").Elements.First(Function(i) i.Text = caption)
+            Dim item = menu.Elements.First(Function(g) g.Text = group).Elements.First(Function(i) i.Text = caption)
             Assert.True(item.Enabled)
             Dim row = CType(item.Tag, (Group As String, Caption As String, DllFile As String, ClassName As String, Method As String, Privilege As String, Licence As String))
-            Assert.Equal("GalnoTra.dll", row.DllFile)
-            Dim target = Activator.CreateInstance(GetType(SalesLedger).Assembly.GetType(row.ClassName, True))
+            Dim target = Activator.CreateInstance(Type.GetType(row.ClassName & ", " & IO.Path.GetFileNameWithoutExtension(row.DllFile), True))
             If row.Method = "" Then
                 Using f = CType(target, Form)
                     f.ShowDialog()
@@ -111,15 +111,26 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ListsTheTransactionsOfASupplier()
+    Public Sub Job3_PostsASupplierInvoiceWhoseNominalLinesMakeItsNet()
         Privileged()
-        Dim data = CallsOf("Purchase Ledger", "WIN.PL.TRANSACTION.LIST", Sub(f)
-                                                                              Run(f, "AccountEnquiry")
-                                                                              Dim account = Mdi(f, "frmPurchaseLedgerAccount")
-                                                                              Dms(account).data("PurchaseLedgerId", 1) = "S200"
-                                                                              Run(account, "PopulateAccount")
-                                                                          End Sub)
-        Assert.Contains("S200", data)
+        Dim data As String = Nothing
+        British(Sub() data = CallsOf("Purchase Ledger", "WIN.PL.POST.INVOICE",
+                                     Sub(f)
+                                         Run(f, "PostInvoice")
+                                         Dim post = Mdi(f, "frmPurchaseLedgerInvoicePost")
+                                         ' Supplier S200's invoice INV9, dated on the nominal date, of 120.00 with 20.00 VAT, all on nominal 5000.
+                                         For Each v In {"4=S200", "5=INV9", "6=F1", "7=" & Dms(post).data("Invoice", 2), "8=12000", "9=2000"}
+                                             Dms(post).data("Invoice", CInt(v.Split("="c)(0))) = v.Split("="c)(1)
+                                         Next
+                                         Dms(post).data("Nominal", 1) = "5000"
+                                         Dms(post).data("Nominal", 2) = "10000"
+                                         Run(post, "AddNominal")
+                                         Run(post, "btnPost_Click", Nothing, EventArgs.Empty)
+                                     End Sub))
+        Dim sent = data.Split("þ"c)
+        Assert.Equal({"S200", "INV9", "F1"}, sent.Skip(3).Take(3))
+        Assert.Equal({"5000", "10000", "1"}, sent.Skip(10).Take(3))
+        Assert.Equal({"1", "7"}, sent.Skip(18).Take(2))
     End Sub
 
     <Fact>
@@ -133,18 +144,93 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job5_OpensTheNominalLedger()
+    Public Sub Job5_ReversesAJournalBatchAndPostsTheReversal()
         Privileged()
-        Dim opened As String = Nothing
-        CallsOf("Nominal Ledger", "none", Sub(f) opened = f.GetType().Name)
-        Assert.Equal("frmNominalLedger", opened)
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.NL.REVERSE.BATCH", "20030þþ7000ý7100þ-100.00ý100.00þ1ý1þB55ýB55"}}),
+              driver = Drive(Function(f, n)
+                                 Select Case f.GetType().Name
+                                     Case "frmNominalLedger"
+                                         If n = 0 Then Run(f, "ReverseJournal")
+                                         Return n = 0
+                                     Case "frmNominalReverseJournal" : Dms(f).data("Ref", 1) = "B55" : DmsPurchaseOrderTests.Child(Of Button)(f, "btnReverse").PerformClick()
+                                     Case "FrmNominalLedgerJournal" : DmsPurchaseOrderTests.Member(f, "btnPostJournal").PerformClick()
+                                 End Select
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Nominal Ledger")
+            Assert.Equal("B55", Called(answers, "WIN.NL.REVERSE.BATCH"))
+            Assert.Equal("20030þþ7000ý7100þ-100.00ý100.00þ1ý1þB55ýB55þ7þ1", Called(answers, "WIN.NL.JOURNAL.POST"))
+        End Using
     End Sub
 
-    <Fact(Skip:="Passes on its own; in the class run the cash book screen kept from an earlier test does not ask for the balance again (not yet found why).")>
-    Public Sub Job6_ReadsTheCashBookBalanceToReconcile()
-        Privileged()
-        Dim data = CallsOf("Cash Book", "WIN.CASH.BOOK.GET.CURRENT.BALANCE", Sub(f) Run(f, "Reconcile"))
-        Assert.NotNull(data)
+    ''' <summary>Runs act with dates typed and shown as the dealer's (British) users write them.</summary>
+    Private Shared Sub British(act As Action)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            act()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    ''' <summary>The Cash Book row's Reconcile on bank account 2, chosen as the user chooses it, with this licence; finish(screen) runs once it may act (False: done).</summary>
+    Private Function Reconciling(screen As String, licence As String, answer As Func(Of String, String, String), finish As Func(Of Form, Boolean), messages As List(Of String)) As DmsServerFixture.ProgramAnswers
+        Dim saved = Extensions.Global.DmsUser.Licence
+        Try
+            Extensions.Global.DmsUser.Licence = licence
+            Privileged()
+            Using answers = _server.Answering(answer),
+                  driver = Drive(Function(f, n)
+                                     If f.GetType().Name = "frmChooseCashBook" Then Dms(f).data("Bank", 1) = "2" : Run(f, "btnOk_Click", Nothing, EventArgs.Empty)
+                                     If f.GetType().Name <> "frmCashBook" Then Return True
+                                     If n = 0 Then Run(f, "Reconcile") : Return True
+                                     Return finish(Mdi(f, screen))
+                                 End Function, messages)
+                British(Sub() OpenFromMenu("Cash Book"))
+                Return answers
+            End Using
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+            Privileged()
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub Job6_CompletesTheBankReconciliationOnceNothingIsOutstanding()
+        Dim messages As New List(Of String)
+        ' Opening 1000.00 on day 20000, closing 1400.00 on day 20030, 250.00 and 150.00 cleared: nothing outstanding.
+        Dim answers = Reconciling("frmCashBookReconciliation", "", Function(prog, data) If(prog = "WIN.CASH.BOOK.GET.CURRENT.BALANCE", "þ20000þ1000.00þ20030þ1400.00þþ250.00ý150.00", If(prog = "WIN.CASH.BOOK.COMPLETE.RECONCILIATION", "1", Nothing)),
+                                  Function(rec)
+                                      If Dms(rec).data("CashBookHeader", 4) = "" Then Return True
+                                      Run(rec, "btnClose_Click", Nothing, EventArgs.Empty)
+                                      Return False
+                                  End Function, messages)
+        Assert.Contains("Complete Bank Reconciliation?", messages)
+        Assert.Equal("01þ2þ7þ20000þ20030þ1400.00", Called(answers, "WIN.CASH.BOOK.COMPLETE.RECONCILIATION"))
+    End Sub
+
+    <Fact>
+    Public Sub Job6_MatchesAnOpenBankingLineToTheCashBook()
+        Dim messages As New List(Of String)
+        Dim answers = Reconciling("frmCashBookNewReconciliation", "OpenBanking",
+                                  Function(prog, data)
+                                      If prog = "WIN.CASH.BOOK.GET.CURRENT.BALANCE" Then Return "þ20000þ1000.00þ20030þ1400.00"
+                                      If data.StartsWith("WIN.CASH.BOOK.GET.BANK.TRANSACTIONS") Then Return DmsPurchaseOrderTests.Report("LinkýClearedýRefýPayeeýAmount", "BT9ý20031ýFPýACMEý-125.50")
+                                      If data.StartsWith("WIN.CASH.BOOK.GET.TRANSACTIONS") Then Return DmsPurchaseOrderTests.Report("IdýNom. DateýRefýDetailsýPaid OutýPaid InýBranchýNominalýKeyýDate ClearedýLink", "CB7ý20030ýCHQ1ýACME LTDý125.50")
+                                      Return Nothing
+                                  End Function,
+                                  Function(rec)
+                                      Dim cashBook = DmsPurchaseOrderTests.Member(rec, "rptUnreconciled").DataSource
+                                      If cashBook Is Nothing OrElse cashBook.Count = 0 Then Return True
+                                      Run(rec, "rptBankTransactions_RowClicked", 0)
+                                      Run(rec, "rptUnreconciled_RowSelected", 0)
+                                      Return False
+                                  End Function, messages)
+        Dim sent = Called(answers, "WIN.CASH.BOOK.RECONCILE.TRANSACTION").Split("þ"c)
+        Assert.Equal({"CB7", "20031", "BT9"}, sent.Skip(6).Take(3))
+        Assert.Equal("1", sent(20))
     End Sub
 
     <Fact>
@@ -163,11 +249,79 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job8_ShowsTheVatSummaryOfTheCompany()
+    Public Sub Job8_ReadsTheCompanysVatQuarterForItsBoxes()
         Privileged()
-        Dim data = CallsOf("VAT Status", "WIN.VAT.SUMMARY.SCREEN", Sub(f)
-                                                                        End Sub)
+        Dim quarter As String = Nothing
+        Dim data = CallsOf("VAT Status", "WIN.VAT.SUMMARY.SCREEN", Sub(f) quarter = Dms(f).record("Vat").StringVal,
+                           New Dictionary(Of String, String) From {{"WIN.VAT.SUMMARY.SCREEN", "20455þ20545þ20454"}})
         Assert.Equal("01", data)
+        Assert.Equal("20455þ20545þ20454", quarter)
+    End Sub
+
+    <Fact>
+    Public Sub Job8_SubmitsTheVatReturnToHmrcAndClosesThePeriod()
+        Privileged()
+        Const vrn = "123456789"
+        ' The client's own app-data folder (its read cache, HMRC's grant) is a fresh one for this test.
+        Dim root = IO.Path.Combine(IO.Path.GetTempPath(), "mtd-" & Guid.NewGuid().ToString("N")), xdg = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
+        Dim hmrc As New Net.HttpListener, hmrcUrl = $"http://127.0.0.1:{DmsServerFixture.FreePort()}", sent As String = Nothing
+        hmrc.Prefixes.Add(hmrcUrl & "/")
+        hmrc.Start()
+        Task.Run(Sub()
+                     While hmrc.IsListening
+                         Try
+                             Dim ctx = hmrc.GetContext()
+                             Dim body = New IO.StreamReader(ctx.Request.InputStream).ReadToEnd()
+                             If ctx.Request.HttpMethod = "POST" Then sent = body : ctx.Response.StatusCode = 201
+                             Dim reply = If(sent Is Nothing, "{""obligations"":[{""start"":""2024-01-01"",""end"":""2024-03-31"",""due"":""2024-05-07"",""status"":""O"",""periodKey"":""24A1""}]}",
+                                            "{""processingDate"":""2024-04-10T09:30:00Z"",""paymentIndicator"":""BANK"",""formBundleNumber"":""256660290587"",""chargeRefNumber"":""XM002610011594""}")
+                             Dim bytes = Text.Encoding.UTF8.GetBytes(reply)
+                             ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                             ctx.Response.Close()
+                         Catch
+                             Return
+                         End Try
+                     End While
+                 End Sub)
+        ' The DMS's MTD setup (HMRC's address), the branch's VAT number and the current report (boxes in pence, period as day numbers).
+        Dim replies = Function(prog As String, data As String) As String
+                          If data.StartsWith("DMS.TEXTþMTD.SETUP") Then Return "ý" & hmrcUrl & "þ8400þýclientþýsecretþ0"
+                          If data.StartsWith("PARAMETERSþBRANCHES.ALL") Then Return "ýý" & vrn & "þýý" & vrn & "þýý" & vrn
+                          If prog = "WIN.VAT.CURRENT.REPORT" Then Return New String("þ"c, 17) & "100000ý2000ý102000ý40000ý62000ý500000ý200000ý0ý0þ20455ý20545þ42þþþ9876"
+                          Return If(prog = "WIN.SAVE.HMRC.VATRETURN.SUBMISSION.RECEIPT", "1", Nothing)
+                      End Function
+        Dim messages As New List(Of String), submitted = False
+        Try
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", root)
+            Dim tokens = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DmsNavigator", "Hmrc") & IO.Path.DirectorySeparatorChar
+            IO.Directory.CreateDirectory(tokens)
+            Call New Navigator.Authentication.Oauth2.JsonTokenRepository(tokens).CreateTokenAsync(vrn, New Navigator.Authentication.Oauth2.Models.AccessToken With {.Token = "granted", .RefreshToken = "r1", .Scope = "read:vat write:vat"}).Wait()
+            Using answers = _server.Answering(replies),
+                  driver = Drive(Function(f, n)
+                                     Select Case f.GetType().Name
+                                         Case "frmVatReturn"
+                                             If n = 0 Then Run(f, "OpenMakingTaxDigital")
+                                             Return n = 0
+                                         Case "FrmMakingTaxDigital" ' submits once HMRC's open obligation is shown
+                                             If Not submitted AndAlso DmsPurchaseOrderTests.Child(Of Control)(f, "tbHmrcDueDate").Text <> "" Then submitted = True : DmsPurchaseOrderTests.Child(Of Button)(f, "BtnSubmitVatReturn").PerformClick()
+                                         Case "FrmCloseVatPeriodDialog"
+                                             DmsPurchaseOrderTests.Child(Of Control)(f, "tbNextPeriodEnd").Text = "30/06/24"
+                                             DmsPurchaseOrderTests.Child(Of Button)(f, "btnClose").PerformClick()
+                                     End Select
+                                     If f.Text = "Declaration" Then f.DialogResult = DialogResult.Yes
+                                     Return f.GetType().Name <> "FrmMtdRegistrationCheck"
+                                 End Function, messages)
+                British(Sub() OpenFromMenu("VAT Return"))
+                Assert.Contains("""periodKey"":""24A1""", sent)
+                Dim close = Called(answers, "WIN.VAT.CLOSE.PERIOD").Split("þ"c)
+                Assert.Equal({"7", "62000", "XM002610011594"}, close.Skip(1).Take(3))
+                Assert.Equal({"20545", "20636"}, close.Skip(6).Take(2))
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", xdg)
+            hmrc.Close()
+            If IO.Directory.Exists(root) Then IO.Directory.Delete(root, True)
+        End Try
     End Sub
 
     <Fact>
@@ -183,15 +337,20 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job10_ListsInternalInvoicesToAuthorise()
+    Public Sub Job10_AuthorisesAnInternalInvoiceFromTheManagersToolkit()
         Privileged()
         Dim messages As New List(Of String)
-        Using answers = _server.Answering(New Dictionary(Of String, String)),
-              driver = Drive(Function(f, n) Called(answers, "WIN.SL.INTERNAL.INVOICES.REPORT") Is Nothing, messages)
-            Using f As New frmSalesLedgerAuthoriseInternal
-                f.ShowDialog()
-            End Using
-            Assert.NotNull(Called(answers, "WIN.SL.INTERNAL.INVOICES.REPORT"))
+        Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("WIN.SL.INTERNAL.INVOICES.REPORT"), DmsPurchaseOrderTests.Report("A/C NoýInvoice NoýDateýValueýDetailsýNote", "INT1ý50012ý20030ý120.00ýVALETý"), Nothing)),
+              driver = Drive(Function(f, n)
+                                 If n = 0 Then Run(f, "AuthoriseInternal") : Return True
+                                 Dim internal = Mdi(f, "frmSalesLedgerAuthoriseInternal"), list = DmsPurchaseOrderTests.Member(internal, "DmsReport1")
+                                 If list.DataSource Is Nothing OrElse list.DataSource.Count = 0 Then Return True
+                                 Run(internal, "DmsReport1_RowClicked", 0)
+                                 DmsPurchaseOrderTests.Member(internal, "btnAuthorise").PerformClick()
+                                 Return False
+                             End Function, messages)
+            OpenFromMenu("Managers Toolkit", "Workshop")
+            Assert.Equal("INT1þ50012þ7þ1", Called(answers, "WIN.SL.INTERNAL.INVOICE.CLEAR"))
         End Using
     End Sub
 End Class
