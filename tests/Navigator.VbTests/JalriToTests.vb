@@ -182,10 +182,30 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job6_OpensTheAftersalesContactLists()
-        Using answers = _server.Answering(New Dictionary(Of String, String)), driver = CloseAfter(answers, "WIN.MIMETO.GET.BASE.PARAMS")
+    Public Sub Job6_RecordsACompletedReminderCall()
+        Dim item = "V1ýSERVICE" & New String("ý"c, 9) & "C100" & New String("ý"c, 10) & "01234 567890" ' a service reminder to call C100 on V1
+        Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.MIMETO.GET.BASE.PARAMS", "Tþ1þ0þTelephone", If(prog = "WIN.GET.MIMETO.ITEMS", "þþþ1þ" & item, If(prog = "WIN.MIMETO.UPDATE", "1", Nothing)))),
+              driver = Drive(Function(f, n)
+                                 If TypeOf f Is frmDmsTelephoneCalls Then
+                                     Child(Of DmsCheckBox)(f, "cmdChkComplete").Checked = True
+                                     Child(Of DmsTextBox)(f, "dmsTxtCallNotes").Text = "Booked in"
+                                     f.Close()
+                                 ElseIf n = 0 Then
+                                     Dim list = Child(Of DmsTable)(f, "dmsTblData")
+                                     If list.RowCount = 0 Then Return False
+                                     list.RowChecked(1) = True
+                                     Press(f, "dmsBtnProcess")
+                                 ElseIf Called(answers, "WIN.MIMETO.UPDATE") Then
+                                     f.Close()
+                                 Else
+                                     Return False
+                                 End If
+                                 Return True
+                             End Function)
             OpenFromMenu("Aftersales Contact Management")
-            Assert.True(Called(answers, "WIN.MIMETO.GET.BASE.PARAMS"))
+            Assert.Equal("T", CallOf(answers, "WIN.GET.MIMETO.ITEMS").Split("þ"c)(1)) ' the telephone list asked for
+            Dim update = CallOf(answers, "WIN.MIMETO.UPDATE").Split("ý"c)
+            Assert.Equal({"C100", "01234567890", "T", "Booked in", "V1", "5"}, {update(0), update(1), update(3), update(5), update(10), update(11)}) ' 5: call complete
         End Using
     End Sub
 
