@@ -42,4 +42,29 @@ Public Class DorleVoFileLibraryTests
             File.Delete(local)
         End Try
     End Sub
+    ' Viewing: a double-click on a listed document reads it from the server into the temp documents
+    ' folder and hands it to the desktop's viewer (none here: Process.Start then throws).
+    <Fact>
+    Public Sub ViewsADocumentFromTheLibrary()
+        Const stored As String = "docs/VEH-100.2-1.pdf"
+        Dim content As Byte() = {37, 80, 68, 70, 1, 254}
+        Dim dms As New clsDmsData
+        dms.WriteFile(stored, content)
+        Dim local = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory, "VEH-100.2-1.pdf")
+        Using form As New Form, library As New DmsNewFileLibrary With {.FileContext = DmsNewFileLibrary.NavigatorFile.Vehicle}
+            form.Controls.Add(library)
+            form.Show()
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.NEW.FILE.LIBRARY", stored & "ýV5Cþnone"}})
+                library.SetId("100.2")
+            End Using
+            Dim list = CType(library.Controls.Find("FileListC", True)(0), ListView)
+            list.Items(1).Focused = True
+            Try
+                list.GetType().GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list, {EventArgs.Empty})
+            Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is System.ComponentModel.Win32Exception
+            End Try
+        End Using
+        Assert.Equal(content, File.ReadAllBytes(local))
+        File.Delete(local)
+    End Sub
 End Class

@@ -40,4 +40,26 @@ Public Class DorleVoLookupTests
             Assert.Equal("Mrs Jones", dms.data("Enquiry", 1))
         End Using
     End Sub
+    ' An account number typed short is padded ("12" -> "0012"), stored in the bound field and shown
+    ' with the name from the ledger record (SALES.LEDGER, keyed company & account).
+    <Fact>
+    Public Sub PicksAnAccountByItsNumber()
+        Dim dms As New clsDmsData
+        dms.createrecord("sl", "SALES.LEDGER", Extensions.Global.DmsUser.CompanyNo & "0012", clsDmsData.ReadAction.ReadRecord)
+        dms.data("sl", 1) = "SMITH MOTORS"
+        dms.WriteRecord("sl")
+        dms.CreateRecordOnly("Invoice")
+        Using form As New Form, account As New DmsAccountList With {.Name = "accCustomer", .Type = DmsAccountList.AccountType.SalesLedger, .RecordName = "Invoice", .Amc = 3}
+            form.Controls.Add(account)
+            form.Show()
+            account.DmsDataControl = dms
+            Dim selected = 0
+            AddHandler account.AccountSelected, Sub() selected += 1
+            account.AssignText("12")
+            account.ButtonSearch()
+            Assert.Equal("0012", dms.data("Invoice", 3))
+            Assert.Equal("0012-SMITH MOTORS", account.Controls.Find("TextBox1", True)(0).Text)
+            Assert.Equal(1, selected)
+        End Using
+    End Sub
 End Class

@@ -79,4 +79,91 @@ Public Class DorleVoPaymentTests
             listener.Close()
         End Try
     End Sub
+    ' Pay-link refund: the report lists the audit rows (PAYLINK.REFUND.REPORT); a double-click
+    ' looks the card up at the pay-link service (address in DMS.TEXT EMAIL.LINK.SETTINGS, answered
+    ' here) and the Refund button posts the refund with the service's cross reference.
+    <Fact>
+    Public Sub RefundsAPayLinkPayment()
+        Dim url = $"http://127.0.0.1:{DmsServerFixture.FreePort()}/"
+        Dim listener As New HttpListener
+        listener.Prefixes.Add(url)
+        listener.Start()
+        Dim requests As New List(Of String)
+        Task.Run(Sub()
+                     While listener.IsListening
+                         Dim ctx As HttpListenerContext
+                         Try
+                             ctx = listener.GetContext()
+                         Catch
+                             Return
+                         End Try
+                         Dim body = New StreamReader(ctx.Request.InputStream).ReadToEnd()
+                         SyncLock requests
+                             requests.Add($"{ctx.Request.HttpMethod} {ctx.Request.Url.PathAndQuery} {body}")
+                         End SyncLock
+                         Dim reply = If(ctx.Request.HttpMethod = "POST", "{""Status"":0}", "{""crossReference"":""X9"",""CardName"":""J SMITH"",""CardNumber"":""****1234"",""BillingAddress"":{""Postcode"":""AB1 2CD""}}")
+                         Dim bytes = Encoding.UTF8.GetBytes(reply)
+                         ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                         ctx.Response.Close()
+                     End While
+                 End Sub)
+        Dim dms As New clsDmsData
+        dms.createrecord("s", "DMS.TEXT", "EMAIL.LINK.SETTINGS", clsDmsData.ReadAction.ReadRecord)
+        dms.data("s", 1, 1) = url.TrimEnd("/"c)
+        dms.WriteRecord("s")
+        dms.createrecord("a", "PAYMENTSENSE.AUDIT", "L1", clsDmsData.ReadAction.ReadRecord)
+        dms.data("a", 1, 1) = "1250"
+        dms.data("a", 2, 1) = "INV1"
+        dms.data("a", 4, 1) = "TOK"
+        dms.data("a", 5, 1) = "T5"
+        dms.WriteRecord("a")
+        Dim shown As New List(Of String)
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub() CloseDialog(closer, shown)
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", "Refundsþ1þLogýRefþ10ý10þL1ýINV1"}}),
+                  form As New frmPayLinkRefundReport(frmPayLinkRefundReport.ReportType.PayLinkRefunds)
+                form.Show()
+                CType(form.Controls.Find("btnMimetoReport", True)(0), Button).PerformClick()
+                Dim report = CType(form.Controls.Find("refundReport", True)(0), DmsReport)
+                Dim waitFor = Sub(done As Func(Of Boolean))
+                                  Dim giveUp = Date.Now.AddSeconds(30)
+                                  While Not done() AndAlso Date.Now < giveUp
+                                      Application.DoEvents()
+                                  End While
+                              End Sub
+                waitFor(Function() report.DataRowCount = 1)
+                closer.Start()
+                Dim grid = CType(report.GridControl1.GetType().GetField("Grid", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(report.GridControl1), DataGridView)
+                Dim cell = grid.GetCellDisplayRectangle(0, 0, False)
+                report.GridControl1.GetType().GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(report.GridControl1, {New MouseEventArgs(MouseButtons.Left, 2, cell.X + 2, cell.Y + 2, 0)})
+                waitFor(Function() answers.Calls.Where(Function(c) c.Key = "WIN.REPORT.POPULATE").Count() = 2)
+            End Using
+            Assert.Equal(2, shown.Count)
+            Assert.Equal({"GET /payments/refunds?site=127&order=INV1&token=TOK ", "POST /payments/refunds {""Reference"":""INV1"",""TransactionId"":""X9"",""InvoiceValue"":""1250"",""Site"":""127"",""Token"":""TOK""}"}, requests)
+            Assert.Contains("Invoice value: £12.5", shown(0))
+            Assert.Contains("Card number: ****1234", shown(0))
+            Assert.Equal("The refund is done.", shown(1))
+        Finally
+            closer.Dispose()
+            listener.Close()
+        End Try
+    End Sub
+
+    ' Notes what the modal dialog on show says, then presses Refund on the card details or closes it.
+    Private Shared Sub CloseDialog(closer As Timer, shown As List(Of String))
+        Dim f = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Modal)
+        If f Is Nothing Then Return
+        closer.Stop()
+        Dim refund = TryCast(f, frmPayLinkRefund)
+        f.BeginInvoke(New MethodInvoker(Sub()
+                                            If refund IsNot Nothing Then
+                                                CType(f.Controls.Find("BtnOK", True)(0), Button).PerformClick()
+                                            Else
+                                                f.Close()
+                                            End If
+                                            closer.Start()
+                                        End Sub))
+        shown.Add(If(refund IsNot Nothing, refund.CardDetails, f.Controls.Find("lblText", True)(0).Text))
+    End Sub
 End Class

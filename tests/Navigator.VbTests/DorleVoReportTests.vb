@@ -35,6 +35,30 @@ Public Class DorleVoReportTests
             Assert.Equal("100.3", report(1, "Stock No"))
             report.ClearFilterView()
             Assert.Equal(3, report.VisibleRows)
+
+            ' Print opens the preview (laid out on A4 landscape, or the grid's picture where no
+            ' printer is set up); it is closed here once it shows.
+            Dim preview As Object = Nothing
+            Dim closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick, Sub() ClosePreview(closer, preview)
+            closer.Start()
+            Try
+                report.Print()
+            Finally
+                closer.Dispose()
+            End Try
+            Assert.False(report.GridView1.OptionsPrint.AutoWidth)
+            Assert.Equal(If(TypeOf preview Is Boolean, CObj(True), report.GridControl1.Size), preview)
         End Using
+    End Sub
+
+    ' Notes the preview's page orientation (print preview) or picture size (no printer), then closes it.
+    Private Shared Sub ClosePreview(closer As Timer, ByRef preview As Object)
+        Dim f = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Modal)
+        If f Is Nothing Then Return
+        closer.Stop()
+        Dim print = TryCast(f, PrintPreviewDialog)
+        f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
+        preview = If(print IsNot Nothing, CObj(print.Document.DefaultPageSettings.Landscape), f.Controls.OfType(Of PictureBox)().Single().Image.Size)
     End Sub
 End Class

@@ -35,6 +35,7 @@ namespace DevExpress.XtraGrid
 			Grid.MouseMove += (s, e) => OnMouseMove(Translate(e));
 			Grid.MouseDown += (s, e) => OnMouseDown(Translate(e));
 			Grid.MouseUp += (s, e) => OnMouseUp(Translate(e));
+			Grid.MouseDoubleClick += (s, e) => OnMouseDoubleClick(Translate(e));
 			Grid.AllowDrop = true;
 			Grid.DragEnter += (s, e) => { if (AllowDrop) OnDragEnter(e); };
 			Grid.DragOver += (s, e) => { if (AllowDrop) OnDragOver(e); };
