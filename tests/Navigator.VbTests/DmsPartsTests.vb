@@ -237,12 +237,36 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job7_OpensOldUnitReturns()
-        Dim messages As New List(Of String)
-        Assert.Equal({"frmPartsReturnOldUnits"}, OpenFromMenu("Return Old Units", Function(f, n)
-                                                                                      f.Close()
-                                                                                      Return True
-                                                                                  End Function, messages))
+    Public Sub Job7_ReturnsAnOldUnitToTheSupplier()
+        Dim messages As New List(Of String), rows = -1
+        Dim calls = Run("Return Old Units", Function(p, d)
+                                                Select Case p
+                                                    Case "WIN.PARTS.GET.DETAIL" : Return "1þP100þMirror"
+                                                    Case "WIN.GET.SURCHARGE.PRICE" : Return "1500"
+                                                    Case "WIN.PARTS.RETURN.OLD.UNITS" : Return "1þGN8"
+                                                End Select
+                                                Return Nothing
+                                            End Function,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmPartsReturnOldUnits0" : Press(f, "btnReturnoldUnits")
+                                Case "frmPartsReturnOldUnits1"
+                                    Dim note = f.MdiChildren.OfType(Of frmPartsOldUnitReturnsNote).Single()
+                                    DmsPurchaseOrderTests.Child(Of DmsTextBox)(note, "txtPart").Text = "P100"
+                                    DmsPurchaseOrderTests.Child(Of DmsTextBox)(note, "TXTqTY").Text = "2"
+                                    Press(note, "btnAdd")
+                                    rows = CType(DmsPurchaseOrderTests.Member(note, "tblReturnsNoteDetails"), DmsTable).RowCount
+                                    Dms(note).data("Data", 3) = "SUP1"
+                                    Press(note, "btnComplete")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal({"P100", "1"}, Sent(calls, "WIN.PARTS.GET.DETAIL").Take(2))
+        Assert.Equal({"P100", "1", "2"}, Sent(calls, "WIN.GET.SURCHARGE.PRICE"))
+        Assert.Equal(1, rows)
+        Assert.Equal({"1", "7", "SUP1", "P100", "2"}, Sent(calls, "WIN.PARTS.RETURN.OLD.UNITS").Take(5))
+        Assert.Equal("GN8", Sent(calls, "WIN.GETDOC")(2))
         Assert.Empty(messages)
     End Sub
 
