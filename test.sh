@@ -7,12 +7,18 @@ cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build Navigator.slnx -nologo -v q || exit 1
 status=0
-xvfb-run -a dotnet test tests/Navigator.Tests/Navigator.Tests.csproj --no-build -nologo \
-  --logger "trx;LogFileName=Tests.trx" --results-directory TestResults || status=1
+# run <trx name> <dotnet test arguments>: a test host that dies before its first test (an X display
+# taken at the same moment) is started once more.
+run() {
+  local trx=$1; shift
+  timeout 600 xvfb-run -a dotnet test "$@" --no-build -nologo --logger "trx;LogFileName=$trx" --results-directory TestResults && return 0
+  grep -q '<Counters total="0"' "TestResults/$trx" 2>/dev/null || return 1
+  timeout 600 xvfb-run -a dotnet test "$@" --no-build -nologo --logger "trx;LogFileName=$trx" --results-directory TestResults
+}
+run Tests.trx tests/Navigator.Tests/Navigator.Tests.csproj || status=1
 for file in tests/Navigator.VbTests/*Tests.vb; do
   class=$(basename "$file" .vb)
-  timeout 600 xvfb-run -a dotnet test tests/Navigator.VbTests/Navigator.VbTests.vbproj --no-build -nologo \
-    --filter "FullyQualifiedName~Navigator.VbTests.$class." \
-    --logger "trx;LogFileName=VbTests.$class.trx" --results-directory TestResults || { echo "$class: failed or timed out"; status=1; }
+  run "VbTests.$class.trx" tests/Navigator.VbTests/Navigator.VbTests.vbproj \
+    --filter "FullyQualifiedName~Navigator.VbTests.$class." || { echo "$class: failed or timed out"; status=1; }
 done
 exit $status
