@@ -14,7 +14,7 @@ Public Class frmSalesOrder
     Private ReadOnly _customer As JalriTo.Customer
     Private ReadOnly _fromRecommendation As Boolean
     Private ReadOnly _summary As New Label With {.Dock = DockStyle.Fill, .AutoSize = False, .Padding = New Padding(8)}
-    Private ReadOnly _buttons As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 72, .FlowDirection = FlowDirection.LeftToRight}
+    Private ReadOnly _buttons As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 104, .FlowDirection = FlowDirection.LeftToRight}
     Private _isSalesManager As Boolean
 
     Public Sub New(ByVal dmsData As clsDmsData, ByVal vehicle As QualaVel.Vehicle, ByVal pxVehicles() As QualaVel.Vehicle, ByVal salesOrder As SalesOrder, ByVal customer As JalriTo.Customer, Optional ByVal fromRecommendation As Boolean = False)
@@ -39,7 +39,9 @@ Public Class frmSalesOrder
         AddButton("GAP Insurance", "btnGapInsurance", AddressOf PriceInsurance)
         AddButton("Update Deposit", "btnUpdateDeposit", AddressOf UpdateDeposit)
         AddButton("Save", "btnSave", Sub() _salesOrder.Save())
-        AddButton("Print Quote", "btnPrintQuote", Sub() _salesOrder.PrintQuote(True))
+        AddButton("Print Quote", "btnPrintQuote", AddressOf PrintQuote)
+        AddButton("Salesman", "btnSalesman", AddressOf ChooseSalesman)
+        AddButton("Commission Only", "btnCommissionOnly", AddressOf CommissionOnly)
         AddButton("Raise Order", "btnRaiseOrder", AddressOf RaiseOrder)
         AddButton("Approve", "btnApprove", AddressOf ApproveDeal)
         AddButton("Close", "btnClose", Sub() Close())
@@ -118,6 +120,30 @@ Public Class frmSalesOrder
         Using frm As New frmUpdateDeposit(_salesOrder.StockNo)
             frm.ShowDialog(Me)
             If frm.DepositAmount <> "" Then _salesOrder.DepositAmount = frm.DepositAmount
+        End Using
+    End Sub
+
+    ''' <summary>The print options pick the quotation (SALESQUOTE) and/or the order form (SALESORDER), and preview.</summary>
+    Private Sub PrintQuote()
+        Using frm As New frmSalesOrderPrintOptions(_salesOrder.IsOrderRaisedAlready)
+            frm.ShowDialog(Me)
+            If frm.PrintQuote Then _salesOrder.PrintQuoteOnly(frm.PreviewOnly)
+            If frm.PrintOrder Then _salesOrder.PrintQuote(frm.PreviewOnly)
+        End Using
+    End Sub
+
+    ''' <summary>The salesman picked from the staff the current user manages goes on the order.</summary>
+    Private Sub ChooseSalesman()
+        Using frm As New frmChooseSalesman(dmsuser.StaffNo, _salesOrder.SalesManNo)
+            frm.ShowDialog(Me)
+            _salesOrder.SalesManNo = frm.Salesman
+        End Using
+    End Sub
+
+    ''' <summary>The form sets the invoice account and calls SalesOrder.MakeCommissionOnly itself.</summary>
+    Private Sub CommissionOnly()
+        Using frm As New frmSalesOrderCommissionOnly(_salesOrder)
+            frm.ShowDialog(Me)
         End Using
     End Sub
 

@@ -225,4 +225,23 @@ Public Class DmsSalesOrderTests
             Assert.Equal({"5.1", "6300", "4800"}, {order(0), order(8).Split("ý"c)(line), order(32).Split("ý"c)(line)})
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Job3_MakesTheRecalledDealCommissionOnly()
+        Using answers = RecallDeal(Nothing, Function(f, n)
+                                                Select Case f.GetType().Name & n
+                                                    Case "frmSalesOrder0" : Press(f, "btnCommissionOnly")
+                                                    Case "frmSalesOrderCommissionOnly0"
+                                                        Dms(f).data("Account", 1) = "A200"
+                                                        Press(f, "btnCreate")
+                                                    Case "frmSalesOrder1" : Press(f, "btnSave")
+                                                    Case Else : Return False
+                                                End Select
+                                                Return True
+                                            End Function)
+            ' Invoiced to the account (17.19) with the vehicle price (4) zeroed.
+            Dim order = CallOf(answers, "WIN.VEHICLE.WRITE.SALESORDER").Split("þ"c)
+            Assert.Equal({"5.1", "0", "A200"}, {order(0), order(4), order(17).Split("ý"c)(18)})
+        End Using
+    End Sub
 End Class
