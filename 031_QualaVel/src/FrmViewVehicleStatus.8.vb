@@ -68,6 +68,14 @@ Partial Public Class FrmViewVehicleStatus
         PopulateData()
     End Sub
 
+    Private Sub rMnuAllocateReg_ItemClick(sender As Object, e As EventArgs) Handles rMnuAllocateReg.ItemClick
+        UpdateData()
+        Using frm As New frmAllocateReg(_stockNo)
+            frm.ShowDialog()
+        End Using
+        PopulateData()
+    End Sub
+
     Private Sub btnCostsAnalysis_Click(sender As System.Object, e As System.EventArgs)
         DisplayCostsAnalysis()
     End Sub

@@ -135,6 +135,16 @@ Partial Public Class frmAuctionSystem
         End Try
     End Sub
 
+    Private Sub btnParameters_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnParameters.ItemClick
+        Try
+            Using frm As New frmAuctionParameters
+                frm.ShowDialog()
+            End Using
+        Catch ex As Exception
+            WriteDiagnostics("QualaVel.Auction.frmAuctionSystem_btnParameters_ItemClick. Error :" & ex.Message, Nothing)
+        End Try
+    End Sub
+
     Private Sub btnListAll_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnListAll.ItemClick
         Try
             ListAllVehicles()

@@ -280,4 +280,17 @@ Public Class QualaVelTests
         Assert.Equal("1234.1", dms.data("Card", 1, 5))
     End Sub
 
+    <Fact>
+    Public Sub Job1_AllocatesARegToAStockVehicle()
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.ALLOCATE.REG", "1"}})
+            WorkStockVehicle(Sub(view) Click(view, "rMnuAllocateReg"),
+                             Sub(f)
+                                 CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData).data("Reg", 2) = "ab12 cde"
+                                 DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnConfirm").PerformClick()
+                                 If Not f.IsDisposed Then f.Close()
+                             End Sub)
+            Assert.Equal("1234.1þAB12 CDEþ1", CallOf(answers, "WIN.VEHICLES.ALLOCATE.REG"))
+        End Using
+    End Sub
+
 End Class
