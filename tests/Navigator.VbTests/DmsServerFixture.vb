@@ -25,6 +25,9 @@ Public Class DmsServerFixture
     Private ReadOnly _server As Process
 
     Public Sub New()
+        ' The client blocks pool threads on its own async calls; a pool that Mono grows slowly
+        ' would hold their replies back for many seconds, so the test host starts with enough threads.
+        Threading.ThreadPool.SetMinThreads(64, 64)
         Dim port = FreePort()
         Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DmsServer.exe")
         _server = Process.Start(New ProcessStartInfo("mono", $"""{exe}"" {port} ""{DataFolder}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
