@@ -202,7 +202,9 @@ Partial Public Class frmAftersalesContactMangagement
     End Sub
 
     Private Sub ShowProcessedReport()
-
+        Dim FrmPr As New frmMimetoProcessReport
+        FrmPr.ShowDialog()
+        FrmPr.Dispose()
     End Sub
 
     Private Sub tabCtlMain_Selected(sender As Object, e As TabPageEventArgs) Handles tabCtlMain.Selected

@@ -122,6 +122,9 @@ Partial Public Class frmAftersalesContactMangagement
 
 
     Private Sub dmsBtnConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dmsBtnConfig.Click
+        Dim FrmCfg As New frmMimetoConfig
+        FrmCfg.ShowDialog()
+        FrmCfg.Dispose()
     End Sub
 
     Private Sub dmsChkAll_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dmsChkAll.CheckedChanged

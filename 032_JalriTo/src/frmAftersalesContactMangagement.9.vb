@@ -472,8 +472,9 @@ Partial Public Class frmAftersalesContactMangagement
 
     End Sub
     Private Sub ViewFollowUpOverview()
-
-
+        Dim FrmFuOv As New frmFollowUpOverview
+        FrmFuOv.ShowDialog()
+        FrmFuOv.Dispose()
     End Sub
     Private Sub dmsTblData_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dmsTblData.KeyUp
 

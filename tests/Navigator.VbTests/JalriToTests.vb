@@ -253,6 +253,30 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
+    Public Sub Job9_ReportsFollowUpsAndProcessedItemsFromTheContactScreen()
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.MIMETO.GET.BASE.PARAMS", "Tþ1þ0þTelephone"}}),
+              driver = Drive(Function(f, n)
+                                 Dim prog = If(f.Name = "frmFollowUpOverview", "WIN.CUSTOMER.FOLLOW.UP.REPORT", "WIN.MIMETO.PROCESS.REPORT")
+                                 If f.Name = "frmAftersalesContactMangagement" Then
+                                     Child(Of DevExpress.XtraTab.XtraTabControl)(f, "tabCtlMain").SelectedTabPage = Child(Of DevExpress.XtraTab.XtraTabPage)(f, "TabPage2") ' Reports
+                                     If n < 2 Then Press(f, {"DmsButton6", "DmsButton7"}(n)) Else f.Close() ' Follow Up Overview, then Process Report
+                                 ElseIf n = 0 Then
+                                     If f.Name = "frmMimetoProcessReport" Then Child(Of CheckBox)(f, "chkAllBranches").Checked = True
+                                     Press(f, If(f.Name = "frmFollowUpOverview", "btnReport", "dmsBtnReport"))
+                                 ElseIf Called(answers, prog) Then
+                                     f.Close()
+                                 Else
+                                     Return False
+                                 End If
+                                 Return True
+                             End Function)
+            OpenFromMenu("Aftersales Contact Management")
+            Assert.True(Called(answers, "WIN.CUSTOMER.FOLLOW.UP.REPORT"))
+            Assert.Equal("ALL", CallOf(answers, "WIN.MIMETO.PROCESS.REPORT").Split("þ"c)(1))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Job10_QueuesACustomerDataCleanse()
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = Drive(Function(f, n)
