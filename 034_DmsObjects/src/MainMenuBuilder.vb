@@ -112,6 +112,7 @@ Public Class MainMenuBuilder
         ("Accounts", "Asset Maintenance", "DmsAssets.dll", "DmsAssets.frmDmsAssetsMaintenance", "", "", ""),
         ("Hire System", "Hire System", "DmsAssets.dll", "DmsAssets.Hire", "DisplayHireMenu", "", ""),
         ("Hire System", "Contracts", "DmsAssets.dll", "DmsAssets.Contracts", "DisplayContractMenu", "", ""),
+        ("Hire System", "Maintain Hire Budget", "DmsAssets.dll", "DmsAssets.frmAssetMaintainHireBudget", "", "", ""),
         ("Vehicles", "HPI Interface Test", "MinoZa.dll", "MinoZa.Hpi", "HpiTest", "", ""),
         ("Utilities", "Provenance Setup", "MinoZa.dll", "MinoZa.Hpi", "setupProvenance", "", ""),
         ("Vehicles", "Vehicle Parameters", "QualaVelParameters.dll", "QualaVelParameters.VehicleParameters", "displayVehicleParameters", "", ""),
@@ -225,6 +226,7 @@ Public Class MainMenuBuilder
         ("Utilities", "Help", "PelvaDex.dll", "PelvaDex.Utilities", "ShowHelp", "", ""),
         ("Utilities", "DMS Billing", "PelvaDex.dll", "PelvaDex.DmsInternal", "DmsBilling", "", ""),
         ("Utilities", "DMS Email Test", "PelvaDex.dll", "PelvaDex.DmsInternal", "DmsEmailTest", "", ""),
+        ("Utilities", "DMS Test Report", "GalnoTra.dll", "GalnoTra.dmstest", "TestReport", "", ""),
         ("Utilities", "New Message", "Navigator.exe", "Navigator.frmNewMessage", "", "", ""),
         ("Utilities", "V2 Test", "Navigator.exe", "Navigator.frmV2Test", "", "", "")
     }
