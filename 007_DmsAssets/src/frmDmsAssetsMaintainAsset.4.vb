@@ -122,12 +122,12 @@ Partial Public Class frmDmsAssetsMaintainAsset
 
     ''' <summary>
     ''' Written here (called by rptHistory_RowSelected, defined nowhere): shows a non-workshop history
-    ''' row's order as the asset maintenance purchase order it is; the document name PURCHASEORDER is
-    ''' inferred from 021/031's purchase order views.
+    ''' row's order in frmAssetDisplayOrder, the part's order details form that takes an order number.
     ''' </summary>
     Private Sub DisplayOrderNo(ByVal OrderNo As String)
-        Dim funcs As New DmsObjects.Functions
-        funcs.GetDocument("PURCHASEORDER", OrderNo, True, dmsuser.BranchNo, False, 5, 1, True)
+        Dim frm As New frmAssetDisplayOrder(OrderNo)
+        frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub DmsAccountList1_AccountSelected() Handles DmsAccountList1.AccountSelected

@@ -126,6 +126,30 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
+    Public Sub Job3_ShowsTheOrderOfAnAssetHistoryRow()
+        Dim messages As New List(Of String), scheduled = False
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.ASSETS.GET", "A100"}, {"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("DateýOrderýSupplierýType", "20800ýPO5ýS10ýGARAGE")}, {"WIN.ASSETS.RETRIEVE.PURCHASE.ORDER", "PO5þS10þþ20800þ120þþþ1"}})
+            RunRow("Asset Maintenance", Function(f, n)
+                                            If TypeOf f Is frmAssetDisplayOrder Then
+                                                scheduled = DmsPurchaseOrderTests.Child(Of DmsLabel)(f, "Label10").Visible
+                                                f.Close()
+                                            ElseIf n = 0 Then
+                                                Click(f, "barBtnNew")
+                                            ElseIf n = 1 Then
+                                                Dim history = DmsPurchaseOrderTests.Child(Of DmsReport)(Mdi(f, "frmDmsAssetsMaintainAsset"), "rptHistory")
+                                                If history.DataRowCount = 0 Then Return False
+                                                DmsPurchaseOrderTests.DoubleClickRow(history, 0)
+                                            Else
+                                                f.Close()
+                                            End If
+                                            Return True
+                                        End Function, messages)
+            Assert.Equal("PO5", Called(answers, "WIN.ASSETS.RETRIEVE.PURCHASE.ORDER"))
+        End Using
+        Assert.True(scheduled)
+    End Sub
+
+    <Fact>
     Public Sub Job4_SearchesHireAgreementsOfTheBranch()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("AgreementýCustomer", "H12ýSMITH")}})
