@@ -25,14 +25,21 @@ Public Class DmsManufacturerInterfacesTests
         GetType(TalvoTia.frmDmsBase).GetProperty("dmsuser", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
     End Sub
 
-    ''' <summary>The main-menu row of this caption, run as a click on it runs it; False when the item is disabled.</summary>
+    ''' <summary>The main-menu row of this caption, run as a click on it runs it (a form row shown modally); False when the item is disabled.</summary>
     Private Shared Function OpenFromMenu(caption As String) As Boolean
         Using menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()
             Dim item = menu.Elements.SelectMany(Function(g) g.Elements).First(Function(i) i.Text = caption)
             If Not item.Enabled Then Return False
             Dim row = CType(item.Tag, (Group As String, Caption As String, DllFile As String, ClassName As String, Method As String, Privilege As String, Licence As String))
             Assert.Equal("DmsManufacturerInterfaces.dll", row.DllFile)
-            CallByName(Activator.CreateInstance(GetType(Interfaces).Assembly.GetType(row.ClassName, True)), row.Method, CallType.Method)
+            Dim target = Activator.CreateInstance(GetType(Interfaces).Assembly.GetType(row.ClassName, True))
+            If row.Method = "" Then
+                Using f = CType(target, Form)
+                    f.ShowDialog()
+                End Using
+            Else
+                CallByName(target, row.Method, CallType.Method)
+            End If
         End Using
         Return True
     End Function
@@ -169,6 +176,21 @@ Public Class DmsManufacturerInterfacesTests
         End Using
         Assert.Equal("P1,10" & vbCrLf & "P2,4" & vbCrLf, IO.File.ReadAllText(file))
         Assert.StartsWith("F123", Stored("PARAMETERS", "FIAT.PARTS.EXPORT.1"))
+    End Sub
+
+    <Fact>
+    Public Sub Job4_SavesTheTickedPeugeotBrands()
+        Licensed("PSA")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.PSA.SETUP.LOAD", "DLR9þþPEUGEOT"}}),
+              driver = Drive(Function(f, n)
+                                 DmsPurchaseOrderTests.Child(Of CheckedListBox)(f, "CheckedListBoxControl1").SetItemCheckState(0, CheckState.Checked)
+                                 Click(f, "btnSave")
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("Peugeot Setup"))
+            Assert.Equal("DLR9þ1þCITROENüPEUGEOT", answers.Calls.Single(Function(c) c.Key = "WIN.PSA.SETUP.SAVE").Value)
+        End Using
     End Sub
 
     <Fact>
