@@ -81,7 +81,7 @@ Public Class DmsServerFixture
 
     Public Class ProgramAnswers
         Implements IDisposable
-        Public ReadOnly Calls As New List(Of KeyValuePair(Of String, String))
+        Private ReadOnly _calls As New List(Of KeyValuePair(Of String, String))
         Private ReadOnly _listener As New HttpListener
         Private ReadOnly _previous As String = ServerAddress
 
@@ -103,8 +103,8 @@ Public Class DmsServerFixture
                                  Dim fields = Encoding.UTF8.GetString(body).Split({"~"c}, 4)
                                  Dim prog = fields(2).Split(":"c)(0)
                                  Dim data = fields(3).Replace(vbCr, "þ").Replace(vbLf, "ý").Replace(vbTab, "ü")
-                                 SyncLock Calls
-                                     Calls.Add(New KeyValuePair(Of String, String)(prog, data))
+                                 SyncLock _calls
+                                     _calls.Add(New KeyValuePair(Of String, String)(prog, data))
                                  End SyncLock
                                  Dim text = answer(prog, data)
                                  If text IsNot Nothing Then reply = Encoding.UTF8.GetBytes(text.Replace("þ", vbCr).Replace("ý", vbLf).Replace("ü", vbTab))
@@ -120,6 +120,15 @@ Public Class DmsServerFixture
                      End Sub)
             ServerAddress = url
         End Sub
+
+        ''' <summary>A copy of the calls so far, safe to read while the client goes on calling.</summary>
+        Public ReadOnly Property Calls As List(Of KeyValuePair(Of String, String))
+            Get
+                SyncLock _calls
+                    Return _calls.ToList()
+                End SyncLock
+            End Get
+        End Property
 
         Public Sub Dispose() Implements IDisposable.Dispose
             ServerAddress = _previous
