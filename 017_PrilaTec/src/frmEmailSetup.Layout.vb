@@ -132,6 +132,7 @@ Partial Class frmEmailSetup
         Me.DmsLookup1.Amc = 1
         Me.DmsLookup1.LookupFileName = "PROFILE.TABLES"
         Me.DmsLookup1.LookupItemName = "WORKSHOP.STANDARD.NOTES"
+        Me.DmsLookup1.LookupAmc = "1"
         Me.DmsLookup1.SetBounds(90, 10, 400, 24)
         SetLabel(Me.Label7, "Text", 8, 44)
         SetText(Me.txtStandardNotes, "StandardNotes", 2, 90, 42, 600, 200)

@@ -21,7 +21,7 @@ Public Class frmSalesKpis
         ' Zero rows means no panels are shown.
         Dim kpiCount = dms.Dcount("KpiSetup", 1)
         For r = 1 To kpiCount
-            Dim kpiName = dms("KpiSetup", 1, r, 0)
+            Dim kpiName = dms.data("KpiSetup", 1, r, 0)
             ' Unqualified Type.GetType searches only this assembly and mscorlib; names with no
             ' matching class here are skipped.
             Dim obType As Type = Type.GetType(Me.GetType().Namespace & "." & kpiName)
@@ -31,12 +31,12 @@ Public Class frmSalesKpis
                 ' The record is rebuilt per panel: fields 1-2 are shared, fields 3-6 come from row
                 ' r.
                 dms.CreateRecordOnly("frmsetup")
-                dms("frmSetup", 1, 0, 0) = dms("Setup", 1, 0, 0)
-                dms("frmSetup", 2, 0, 0) = dms("Setup", 2, 0, 0)
-                dms("frmSetup", 3, 0, 0) = dms("KpiSetup", 3, r, 0)
-                dms("frmSetup", 4, 0, 0) = dms("KpiSetup", 4, r, 0)
-                dms("frmSetup", 5, 0, 0) = dms("KpiSetup", 5, r, 0)
-                dms("frmSetup", 6, 0, 0) = dms("KpiSetup", 6, r, 0)
+                dms("frmSetup", 1, 0, 0) = dms.data("Setup", 1, 0, 0)
+                dms("frmSetup", 2, 0, 0) = dms.data("Setup", 2, 0, 0)
+                dms("frmSetup", 3, 0, 0) = dms.data("KpiSetup", 3, r, 0)
+                dms("frmSetup", 4, 0, 0) = dms.data("KpiSetup", 4, r, 0)
+                dms("frmSetup", 5, 0, 0) = dms.data("KpiSetup", 5, r, 0)
+                dms("frmSetup", 6, 0, 0) = dms.data("KpiSetup", 6, r, 0)
 
                 _KpiForms.Add(Activator.CreateInstance(obType))
                 ' Setup is optional, but an overloaded Setup would make GetMethod throw.

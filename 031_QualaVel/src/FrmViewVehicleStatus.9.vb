@@ -182,6 +182,19 @@ Partial Public Class FrmViewVehicleStatus
     End Sub
 
     Private Sub dmsBtnEmailImages_Click(sender As Object, e As EventArgs) Handles btnEmailImages.ItemClick
+        Try
+            Dim vehImages As New JalriTo.VehicleImages(dms.record("Vehicle").StringVal.Split(CChar(AM)), _stockNo)
+            If vehImages.Count > 0 Then
+                Using frm As New JalriTo.frmEmailStockImages(vehImages)
+                    frm.ShowDialog()
+                End Using
+                vehImages.DisposeMe()
+            Else
+                DmsMsgbox("There are currently no images attached to this vehicle", MsgBoxStyle.Information, "No Images Found")
+            End If
+        Catch ex As Exception
+            WriteDiagnostics("QualaVel.ViewVehicleStatus.dmsBtnEmailImages_Click - Error: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub btnCreateSubContract_Click(sender As Object, e As EventArgs) Handles btnCreatePurchaseOrder2.ItemClick

@@ -25,6 +25,7 @@ Public Class frmViewAppraisal
         Me.New()
 
         _appraisalNumber = AppraisalNumber
+        _stockNumber = StockNumber
     End Sub
 
 #Region "Windows Form Events"

@@ -63,8 +63,9 @@ namespace Navigator.Updater.Squirrel
                 if (releasesAsAppServerVersion.Any())
                 {
                     _logger?.Info("Releases to apply as server version found ...");
-                    // Releases newer than the server version are never downloaded, yet
-                    // InstallUpdateAsync passes the whole _updateInfo to ApplyReleases.
+                    // Releases newer than the server version are never downloaded, so they are
+                    // dropped from _updateInfo, which InstallUpdateAsync passes to ApplyReleases.
+                    _updateInfo.ReleasesToApply.RemoveAll(release => !releasesAsAppServerVersion.Contains(release));
                     await _updateManager.DownloadReleases(releasesAsAppServerVersion);
                     _updateReportService?.OnUpdateDownloaded();
                     return true;

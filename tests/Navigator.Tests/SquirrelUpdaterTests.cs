@@ -73,5 +73,15 @@ namespace Navigator.Tests
             Assert.False(Directory.Exists(Path.Combine(Root, "app-3.0.0")));
             Assert.Equal(0, app.Downloaded);
         }
+
+        [Fact]
+        public async Task OfTwoNewReleasesTheServersVersionIsInstalled()
+        {
+            Publish("1.5.0");
+            Publish("2.0.0");
+            var app = await Update("1.0.0", "1.5.0");
+            Assert.Equal("build 1.5.0", File.ReadAllText(Path.Combine(Root, "app-1.5.0", "Navigator.exe")));
+            Assert.Equal(1, app.Installed);
+        }
     }
 }

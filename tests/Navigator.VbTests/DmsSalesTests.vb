@@ -35,11 +35,14 @@ Public Class DmsSalesTests
         Try
             NavigatorMainWindowTests.LogInStaff7()
             ResetUser()
-            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.SALES.KPI.SCREEN", "NoSuchKpi"}})
+            ' Two KPIs of the branch: each gets its panel, whose program is called.
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.SALES.KPI.SCREEN", "frmSalesKpiNoEnquiriesýfrmSalesKpiEnquiryFunnel"}})
                 Dim f = CType(OpenFromMenu("Sales KPIs"), Form)
                 Try
-                    ModalDialogs.WaitFor(Function() answers.Calls.Any(Function(c) c.Key = "WIN.SALES.KPI.SCREEN"))
+                    ModalDialogs.WaitFor(Function() answers.Calls.Where(Function(c) c.Key.StartsWith("WIN.SALES.KPI.ENQUIRY")).Count() = 2)
                     Assert.Equal("1", answers.Calls.First(Function(c) c.Key = "WIN.SALES.KPI.SCREEN").Value)
+                    Assert.Equal({GetType(frmSalesKpiEnquiryFunnel), GetType(frmSalesKpiNoEnquiries)}, f.Controls.OfType(Of frmSalesKpiBaseInterface).Select(Function(k) k.GetType()).OrderBy(Function(t) t.Name))
+                    Assert.Equal({"WIN.SALES.KPI.ENQUIRY.FUNNEL", "WIN.SALES.KPI.ENQUIRYCOUNT"}, answers.Calls.Select(Function(c) c.Key).Where(Function(k) k.StartsWith("WIN.SALES.KPI.ENQUIRY")).OrderBy(Function(k) k))
                 Finally
                     f.Close()
                 End Try

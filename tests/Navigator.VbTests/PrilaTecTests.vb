@@ -370,4 +370,24 @@ Public Class PrilaTecTests
         End Try
         Assert.Equal({False, True}, enabled)
     End Sub
+
+    <Fact>
+    Public Sub Job13_PickingAStandardNoteOnTheEmailSetupEditsItsText()
+        Dim vmc = 0
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.GET.LOOKUP", "Booked inýReady to collect"}}),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If n = 0 Then Return Click(f, "btnEmailSms")
+                                                       Dim setup = f.MdiChildren.OfType(Of frmEmailSetup).FirstOrDefault()
+                                                       Dim notes = CType(If(setup Is Nothing, Nothing, DmsPurchaseOrderTests.Member(setup, "DmsLookup1")), DorleVo.DmsLookup)
+                                                       If notes Is Nothing OrElse Not notes.IsLoaded Then Return False
+                                                       CType(DmsPurchaseOrderTests.Member(notes, "txtLookup"), DevExpress.XtraEditors.LookUpEdit).ItemIndex = 1
+                                                       vmc = CType(DmsPurchaseOrderTests.Member(setup, "txtStandardNotes"), DorleVo.DmsTextBox).Vmc
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, New List(Of String))
+            OpenFromMenu("Workshop Setup")
+            Assert.Equal("PROFILE.TABLESþWORKSHOP.STANDARD.NOTESþ1", CallOf(answers, "WIN.GET.LOOKUP").TrimEnd("þ"c))
+        End Using
+        Assert.Equal(2, vmc) ' the text box now edits note 2
+    End Sub
 End Class

@@ -54,10 +54,11 @@ Public Class QualaVelTests
         Return DmsPurchaseOrderTests.Child(Of DmsReport)(f, name)
     End Function
 
-    ''' <summary>Answers stock 1234.1 (sold when sold is set): its Stock Analysis row and its WIN.VEHICLE.DETAILS record.</summary>
-    Private Function AnsweringStock(more As Dictionary(Of String, String), Optional sold As Boolean = False) As DmsServerFixture.ProgramAnswers
-        Dim vehicle = Enumerable.Repeat("", 100).ToArray()
+    ''' <summary>Answers stock 1234.1 (sold when sold is set, its image files in field 127): its Stock Analysis row and its WIN.VEHICLE.DETAILS record.</summary>
+    Private Function AnsweringStock(more As Dictionary(Of String, String), Optional sold As Boolean = False, Optional images As String = "") As DmsServerFixture.ProgramAnswers
+        Dim vehicle = Enumerable.Repeat("", 127).ToArray()
         vehicle(2) = "Needs valet"
+        vehicle(126) = images
         vehicle(99) = "1234.1"
         If sold Then vehicle(16) = "SO9" : vehicle(24) = "INV5"
         more("WIN.REPORT.POPULATE") = DmsPurchaseOrderTests.Report("StockýMake", "1234ýFORD")
@@ -150,17 +151,21 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job5_SearchesTheAppraisalsOfAVehicle()
+    Public Sub Job5_SearchesTheAppraisalsOfAVehicleAndViewsOne()
         Dim shown As String = Nothing, appraisal As String = Nothing
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.APPRAISAL.SEARCH", "1234.1þFORD FIESTAþ1þA77ý01/12/2026ýSMITH"}})
             Run("Appraisal Search", Function(f, n)
+                                        If TypeOf f Is frmViewAppraisal OrElse n = 1 Then f.Close() : Return True
                                         DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "DmsTextBox1").Text = "ab12 cde"
                                         shown = DmsPurchaseOrderTests.Child(Of Label)(f, "lblStock").Text & " " & DmsPurchaseOrderTests.Child(Of Label)(f, "lblDesc").Text
-                                        appraisal = DmsPurchaseOrderTests.Child(Of DmsTable)(f, "tblAppraisals").data(1, 1)
-                                        f.Close()
+                                        Dim table = DmsPurchaseOrderTests.Child(Of DmsTable)(f, "tblAppraisals")
+                                        appraisal = table.data(1, 1)
+                                        ' A double click on the row views the appraisal.
+                                        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(table.Controls.OfType(Of ListView).First(), {EventArgs.Empty})
                                         Return True
                                     End Function)
             Assert.Equal("AB12CDEþ1", CallOf(answers, "WIN.APPRAISAL.SEARCH"))
+            Assert.Equal("A77þ1234.1", CallOf(answers, "WIN.GET.APPRAISALDATA"))
         End Using
         Assert.Equal("1234.1 FORD FIESTA", shown)
         Assert.Equal("A77", appraisal)
@@ -291,6 +296,20 @@ Public Class QualaVelTests
                              End Sub)
             Assert.Equal("1234.1þAB12 CDEþ1", CallOf(answers, "WIN.VEHICLES.ALLOCATE.REG"))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job11_EmailsTheImagesOfAStockVehicle()
+        Call New clsDmsData().WriteFile("d:\dms\images\front.jpg", New Byte() {1, 2, 3})
+        Dim listed As New List(Of String)
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLE.IMAGES.INIT", "d:\dms\images\"}}, images:="front.jpg")
+            WorkStockVehicle(Sub(view) Click(view, "btnEmailImages"),
+                             Sub(f)
+                                 If TypeOf f Is JalriTo.frmEmailStockImages Then listed.Add(DmsPurchaseOrderTests.Child(Of DmsTable)(f, "dmsTblImages").data(1, 1))
+                                 f.Close()
+                             End Sub)
+        End Using
+        Assert.Equal({"front.jpg"}, listed)
     End Sub
 
 End Class
