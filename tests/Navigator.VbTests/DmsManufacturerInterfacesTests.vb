@@ -268,6 +268,74 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
+    Public Sub AutoTraderLeads_ShowsTheLeadsSendsAMessageAndSetsAStatus()
+        Licensed("AUTOTRADER")
+        Const lead = "{""id"":""L1"",""retailerId"":""10012345"",""status"":""New"",""createdDate"":""2024-05-01T09:30:00Z"",""updatedDate"":""2024-05-01T09:30:00Z"",""contact"":{""firstName"":""Jane"",""surname"":""Smith"",""telephone"":""07700900123""},""advert"":{""stockReference"":""S100"",""vehicle"":{""make"":""Ford"",""model"":""Focus"",""derivative"":""1.0 EcoBoost Titanium"",""vrm"":""AB12CDE""}}}"
+        Dim replies As New Dictionary(Of String, String) From {
+            {"GET /service/leads-v1/leads/summary", "{""results"":[" & lead & ",{""id"":""L2"",""status"":""In Progress"",""createdDate"":""2024-05-02T14:00:00Z"",""updatedDate"":""2024-05-03T10:00:00Z"",""contact"":{""firstName"":""Tom"",""surname"":""Jones"",""telephone"":""07700900456""},""advert"":{""stockReference"":""S200"",""vehicle"":{""make"":""Kia"",""model"":""Ceed"",""derivative"":""1.5 T-GDi GT-Line"",""vrm"":""CD34EFG""}}}],""pager"":{""size"":20,""totalElements"":2,""totalPages"":1,""number"":0}}"},
+            {"GET /service/leads-v1/leads/L1", lead},
+            {"GET /service/leads-v1/leads/L1/messages", "[{""payload"":{""type"":""text"",""content"":""Is it still available?""},""sender"":""consumer"",""createdDate"":""2024-05-01T09:30:00Z""}]"},
+            {"POST /service/leads-v1/leads/L1/messages", "{""sender"":""retailer"",""payload"":{""type"":""text"",""content"":""Yes, come and see it""}}"},
+            {"PUT /service/leads-v1/leads/L1/status", ""}}
+        Dim url = $"http://127.0.0.1:{DmsServerFixture.FreePort()}/", requests As New List(Of String), listener As New Net.HttpListener
+        listener.Prefixes.Add(url)
+        listener.Start()
+        Task.Run(Sub()
+                     While listener.IsListening
+                         Dim ctx As Net.HttpListenerContext
+                         Try
+                             ctx = listener.GetContext()
+                         Catch
+                             Return
+                         End Try
+                         Dim key = ctx.Request.HttpMethod & " " & ctx.Request.Url.AbsolutePath
+                         SyncLock requests
+                             requests.Add($"{key} {ctx.Request.Headers("Authorization")} {New StreamReader(ctx.Request.InputStream).ReadToEnd()}")
+                         End SyncLock
+                         Dim bytes = Text.Encoding.UTF8.GetBytes(replies(key))
+                         ctx.Response.ContentType = "application/json"
+                         ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                         ctx.Response.Close()
+                     End While
+                 End Sub)
+        TestSettings.Of("DmsManufacturerInterfaces")("AutoTraderLeadsApiUrl") = url
+        Dim view = Function(f As Form, name As String) CType(DmsPurchaseOrderTests.Member(f, name), DevExpress.XtraGrid.Views.Base.ColumnView)
+        Dim shown As New List(Of String), messages As New List(Of String)
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.GET.JWT.TOKEN", "tok7þ2030-01-01T00:00:00Z"}}),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                           Select Case n
+                                                               Case 0
+                                                                   If view(f, "gvMessages").RowCount = 0 Then Return False
+                                                                   shown.AddRange({CStr(view(f, "gvLeads").GetRowCellValue(0, "Surname")), CStr(view(f, "gvLeads").GetRowCellValue(1, "Surname")), CStr(view(f, "gvMessages").GetRowCellValue(0, "Content"))})
+                                                                   DmsPurchaseOrderTests.Child(Of Control)(f, "txtMessage").Text = "Yes, come and see it"
+                                                                   Click(f, "btnSend")
+                                                               Case 1
+                                                                   If messages.Count < 1 Then Return False
+                                                                   CType(DmsPurchaseOrderTests.Member(f, "cboStatus"), DevExpress.XtraEditors.ComboBoxEdit).EditValue = "In Progress"
+                                                                   Click(f, "btnStatus")
+                                                               Case Else
+                                                                   If messages.Count < 2 Then Return False
+                                                                   f.Close()
+                                                           End Select
+                                                           Return True
+                                                       End Function, messages)
+                Assert.True(OpenFromMenu("AutoTrader Leads API"))
+            End Using
+        Finally
+            TestSettings.Of("DmsManufacturerInterfaces")("AutoTraderLeadsApiUrl") = "https://api-sandbox.autotrader.co.uk/"
+            listener.Close()
+        End Try
+        Assert.Equal({"Smith", "Jones", "Is it still available?"}, shown)
+        Assert.Equal({"GET /service/leads-v1/leads/summary Bearer tok7 ",
+                      "GET /service/leads-v1/leads/L1 Bearer tok7 ",
+                      "GET /service/leads-v1/leads/L1/messages Bearer tok7 ",
+                      "POST /service/leads-v1/leads/L1/messages Bearer tok7 {""sender"":""retailer"",""payload"":{""type"":""text"",""content"":""Yes, come and see it""}}",
+                      "PUT /service/leads-v1/leads/L1/status Bearer tok7 In Progress"}, requests)
+        Assert.Equal({"Message created Successfully", "Status Updated Successfully"}, messages)
+    End Sub
+
+    <Fact>
     Public Sub MenuEnablesTheManufacturerItemsOfTheLicensedMakesOnly()
         Licensed("Ford")
         Using menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()
