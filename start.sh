@@ -31,9 +31,12 @@ if ! grep -q '<applicationSettings>' "$config"; then
 fi
 sed -i "/name=\"DmsServerAddress\"/{n;s#<value>.*</value>#<value>$address</value>#}" "$config"
 
-export MONO_IOMAP=all
+# The client is made for UK dealers (dates day-first): Mono takes its culture from LANG. It runs
+# from its own folder, as installed, where it finds DmsFormPrinter.exe.
+export MONO_IOMAP=all LANG=en_GB.UTF-8
+cd bin
 if [ -z "${DISPLAY:-}" ]; then
-  xvfb-run -a mono bin/Navigator.exe
+  xvfb-run -a mono Navigator.exe
 else
-  mono bin/Navigator.exe
+  mono Navigator.exe
 fi

@@ -4,15 +4,16 @@
 # runs in a test host of its own; a class that does not finish in 10 minutes counts as failed.
 set -u
 cd "$(dirname "$0")"
-export MONO_IOMAP=all
+# The client is made for UK dealers (dates day-first): Mono takes its culture from LANG.
+export MONO_IOMAP=all LANG=en_GB.UTF-8
 dotnet build Navigator.slnx -nologo -v q || exit 1
 status=0
-# run <trx name> <dotnet test arguments>: a test host that dies before its first test (an X display
-# taken at the same moment) is started once more.
+# run <trx name> <dotnet test arguments>: a test host that dies before its first test or finds no X
+# display (one taken at the same moment) is started once more.
 run() {
   local trx=$1; shift
   timeout 600 xvfb-run -a dotnet test "$@" --no-build -nologo --logger "trx;LogFileName=$trx" --results-directory TestResults && return 0
-  grep -q '<Counters total="0"' "TestResults/$trx" 2>/dev/null || return 1
+  grep -q '<Counters total="0"\|Could not open display' "TestResults/$trx" 2>/dev/null || return 1
   timeout 600 xvfb-run -a dotnet test "$@" --no-build -nologo --logger "trx;LogFileName=$trx" --results-directory TestResults
 }
 run Tests.trx tests/Navigator.Tests/Navigator.Tests.csproj || status=1

@@ -11,4 +11,10 @@ Public Class frmSolrifen
         Me.Text = "Navigator"
     End Sub
 
+    ' Runs after the base's Load has logged in: connects the workstation's phone line with its saved
+    ' settings (none saved: it stays unconnected).
+    Private Sub frmSolrifen_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Plugins.NavigatorPhone.PhoneCallService.Start()
+    End Sub
+
 End Class

@@ -52,6 +52,22 @@ Public Class DorleVoReportTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ShowsEachColumnOfTheReportOnce()
+        Using form As New Form, report As New DmsReport With {.Name = "rptCustomers", .Dock = DockStyle.Fill}
+            form.Controls.Add(report)
+            form.Show()
+            Using _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", "Customersþ1þIdýNameþ10ý10þC100ýSMITH"}})
+                Dim populate = report.PopulateCallAsync("WIN.CUSTOMER.SEARCH", New PrideRel.DynamicArray)
+                While Not populate.IsCompleted
+                    Application.DoEvents()
+                End While
+            End Using
+            Dim shown = report.GridControl1.Controls.OfType(Of DataGridView)().Single().Columns.Cast(Of DataGridViewColumn)()
+            Assert.Equal({"Id", "Name"}, shown.Select(Function(c) c.HeaderText))
+        End Using
+    End Sub
+
     ' Notes the preview's page orientation (print preview) or picture size (no printer), then closes it.
     Private Shared Sub ClosePreview(closer As Timer, ByRef preview As Object)
         Dim f = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Modal)

@@ -48,4 +48,22 @@ Public Class NavigatorMainWindowTests
             Assert.Equal("Branch 1", field("tbBranchNo"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ConnectsThePhoneLineWithItsSavedSettingsOnceLoggedIn()
+        LogInStaff7()
+        Dim cti = Navigator.NavigatorPhone.Core.PhoneEnvironment.SpecialFolder.CtiDirectory
+        IO.Directory.CreateDirectory(cti)
+        IO.File.WriteAllText(cti & "\PhoneSettings.json", "{""AssemblyFullName"":""PhoneProvider.dll"",""TapiLine"":""201""}")
+        Try
+            Using main As New Global.Navigator.frmSolrifen
+                main.Show()
+                Dim provider = Assert.IsType(Of PhoneProvider.StandInPhoneProvider)(Navigator.Plugins.NavigatorPhone.PhoneCallService.Provider)
+                Assert.Equal((True, "201"), (provider.Connected, provider.TapiLine))
+                provider.Disconnect()
+            End Using
+        Finally
+            IO.File.Delete(cti & "\PhoneSettings.json")
+        End Try
+    End Sub
 End Class

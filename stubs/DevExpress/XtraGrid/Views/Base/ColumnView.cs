@@ -206,7 +206,8 @@ namespace DevExpress.XtraGrid.Views.Base
 			if (column.SortOrder != DevExpress.Data.ColumnSortOrder.None) SortInfo.Add(new GridColumnSortInfo(column, column.SortOrder));
 			ApplySort();
 		}
-		public void PopulateColumns() { Columns.Clear(); AutoPopulate(); }
+		// Clearing a shown view's columns already fills them again from the data.
+		public void PopulateColumns() { Columns.Clear(); if (Columns.Count == 0) AutoPopulate(); }
 		public void PopulateColumns(object dataSource) { PopulateColumns(); }
 
 		// ---- events ----
