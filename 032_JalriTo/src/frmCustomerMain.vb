@@ -516,9 +516,9 @@ Public Class frmCustomerMain
 
             dms.CreateRecordOnly("GarsatroUpdate")
             dms.data("GarsatroUpdate", 1, 0, 0) = CustomerId
-            dms.data("Egmupdate", 2, 0, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
+            dms.data("GarsatroUpdate", 2, 0, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
             ' Sends the full CustomerId together with the user's branch.
-            dms.CallProg("WIN.GARSATRO.NEW.CUSTOMER", dms.record("Egmupdate"))
+            dms.CallProg("WIN.GARSATRO.NEW.CUSTOMER", dms.record("GarsatroUpdate"))
         Catch ex As Exception
             writeDiagnostics("JalriTo.frmCustomerMain.CloseForms - Error: " & ex.Message)
         End Try

@@ -624,7 +624,8 @@ Public Class Functions
     ''' <summary>
     ''' Loads vstrAssemblyName from the application folder, or failing that from DMS\DMS Navigator
     ''' under Program Files, and creates vstrClassName with vArgs as constructor arguments. Never
-    ''' throws: every failure is logged with the step reached, and the function returns Nothing.
+    ''' throws: every failure is logged with the step reached, kept in LastErrorMessage, and the
+    ''' function returns Nothing.
     ''' </summary>
     Public Shared Function LoadMeByName(ByVal vstrAssemblyName As String, ByVal vstrClassName As String, Optional ByVal vArgs() As Object = Nothing) As Object
         Dim logString As String = String.Concat(DateTime.Now.ToShortDateString, " - ", DateTime.Now.ToShortTimeString, " [DmsObjects.vb Functions.LoadMeByName()] : ")
@@ -699,7 +700,7 @@ Public Class Functions
                 ' picks the constructor; Nothing means the parameterless one.
                 oObject = objSource.CreateInstance(vstrClassName, True, Reflection.BindingFlags.CreateInstance, Nothing, vArgs, Nothing, Nothing)
             Catch ex As Exception
-                cMessage = ex.Message
+                cMessage = ex.GetBaseException().Message
             End Try
             ' CreateInstance returns Nothing when the type is not found, so this turns that case
             ' into an exception that reaches the log.
@@ -707,6 +708,7 @@ Public Class Functions
             Return oObject
 
         Catch ex As Exception
+            LastErrorMessage = ex.Message
             Try
                 If System.IO.File.Exists(DorleVo.clsDmsData.LogFile) Then
                     Using error_log As System.IO.StreamWriter = System.IO.File.AppendText(DorleVo.clsDmsData.LogFile)
@@ -720,6 +722,9 @@ Public Class Functions
             Return Nothing
         End Try
     End Function
+
+    ''' <summary>Why the last LoadMeByName that returned Nothing failed.</summary>
+    Public Shared Property LastErrorMessage As String
 
     Public Async Function EmailMultiDocument(documents As List(Of EvlaTo.EmailDocumentParameters),
     emailAddress As String,

@@ -107,7 +107,7 @@ Public Class MainMenuBuilder
         ("Accounts", "Cutol Mapping", "GalnoTra.dll", "GalnoTra.NominalLedger", "MapCutol", "", ""),
         ("Accounts", "Cutol Export", "GalnoTra.dll", "GalnoTra.NominalLedger", "ExportCutol", "", ""),
         ("Accounts", "Alison Export", "GalnoTra.dll", "GalnoTra.NominalLedger", "ExportAlison", "", ""),
-        ("Accounts", "Cash Book", "GalnoTra.dll", "GalnoTra.frmCashBook", "", "", ""),
+        ("Accounts", "Cash Book", "GalnoTra.dll", "GalnoTra.CashBook", "Display", "", ""),
         ("Accounts", "Cash Reconciliation", "GalnoTra.dll", "GalnoTra.CashReconciliation", "Display", "", ""),
         ("Accounts", "Sage Setup", "GalnoTra.dll", "GalnoTra.Sage", "DisplaySageParameters", "", "Sage"),
         ("Accounts", "Sage 200 Setup", "GalnoTra.dll", "GalnoTra.Sage", "DisplaySage200Parameters", "", "Sage200"),
@@ -135,8 +135,8 @@ Public Class MainMenuBuilder
         ("Workshop", "Warranty Claims", "PrilaTec.dll", "PrilaTec.Reception", "ShowWarranty", "", ""),
         ("Workshop", "Managers Toolkit", "PrilaTec.dll", "PrilaTec.Reception", "ShowManagersToolkit", "", ""),
         ("Workshop", "Workshop Setup", "PrilaTec.dll", "PrilaTec.Reception", "ShowParameters", "", ""),
-        ("Vehicles", "New Enquiry", "JalriTo.dll", "JalriTo.Enquiry", "CreateEnquiry", "", ""),
-        ("Vehicles", "New Enquiry (Manager)", "JalriTo.dll", "JalriTo.Enquiry", "CreateEnquiryAsManager", "", ""),
+        ("Vehicles", "New Enquiry", "JalriTo.dll", "JalriTo.Enquiry", "CreateEnquiryAsync", "", ""),
+        ("Vehicles", "New Enquiry (Manager)", "JalriTo.dll", "JalriTo.Enquiry", "CreateEnquiryAsManagerAsync", "", ""),
         ("Vehicles", "Branch Enquiry Log", "JalriTo.dll", "JalriTo.Enquiry", "ShowBranchEnquiryLog", "", ""),
         ("Vehicles", "New Appraisal", "JalriTo.dll", "JalriTo.frmAppraisalNew", "", "", ""),
         ("Vehicles", "New Sales Order", "DmsSalesOrder.dll", "DmsSalesOrder.SalesOrder", "Create", "", ""),
@@ -231,6 +231,7 @@ Public Class MainMenuBuilder
         ("Utilities", "DMS Billing", "PelvaDex.dll", "PelvaDex.DmsInternal", "DmsBilling", "", ""),
         ("Utilities", "DMS Email Test", "PelvaDex.dll", "PelvaDex.DmsInternal", "DmsEmailTest", "", ""),
         ("Utilities", "DMS Test Report", "GalnoTra.dll", "GalnoTra.dmstest", "TestReport", "", ""),
+        ("Utilities", "Form Designer", "EvlaTo.dll", "EvlaTo.DmsForm", "Design", "", ""),
         ("Utilities", "New Message", "Navigator.exe", "Navigator.frmNewMessage", "", "", ""),
         ("Utilities", "V2 Test", "Navigator.exe", "Navigator.frmV2Test", "", "", "")
     }
@@ -262,7 +263,7 @@ Public Class MainMenuBuilder
         Dim row = CType(CType(sender, AccordionControlElement).Tag, (Group As String, Caption As String, DllFile As String, ClassName As String, Method As String, Privilege As String, Licence As String))
         Dim target As Object = Functions.LoadMeByName(row.DllFile, row.ClassName, Nothing)
         If target Is Nothing Then
-            DevExpress.XtraEditors.XtraMessageBox.Show($"{row.Caption} could not be opened ({row.DllFile} not found).", row.Caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            DevExpress.XtraEditors.XtraMessageBox.Show($"{row.Caption} could not be opened: {Functions.LastErrorMessage}", row.Caption, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
         If row.Method = "" Then

@@ -45,9 +45,9 @@ Partial Public Class DiaryDay
             DiaryDate = dms.Oconv(m_DiaryDate, "D2")
         End Get
         Set(ByVal Value As String)
-            ' A numeric value is taken as already internal; anything else is converted with Iconv
-            ' "D". An empty result skips the refresh.
-            If IsNumeric(Value) Then
+            ' A numeric value is taken as already internal and an empty one stays empty; anything
+            ' else is converted with Iconv "D". An empty result skips the refresh.
+            If IsNumeric(Value) OrElse Value = "" Then
                 m_DiaryDate = Value
             Else
                 m_DiaryDate = dms.Iconv(Value, "D")

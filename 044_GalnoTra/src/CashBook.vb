@@ -1,6 +1,6 @@
 ''' <summary>
-''' Cash book helpers the cash book screens call (CashBook.SelectBankAccount); the class was not in
-''' the tree and is written from its callers.
+''' Cash book helpers the cash book screens call (CashBook.SelectBankAccount), and the Cash Book
+''' menu row's opener (Display); the class was not in the tree and is written from its callers.
 ''' </summary>
 Public Class CashBook
 
@@ -14,5 +14,14 @@ Public Class CashBook
             Return frm.Bank
         End Using
     End Function
+
+    ''' <summary>
+    ''' Opens the cash book hub (the Cash Book menu row) on the bank account the user chooses.
+    ''' </summary>
+    Public Sub Display()
+        Using hub As New frmCashBook With {.BankAccount = SelectBankAccount()}
+            hub.ShowDialog()
+        End Using
+    End Sub
 
 End Class

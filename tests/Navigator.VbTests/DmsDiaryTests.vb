@@ -117,4 +117,28 @@ Public Class DmsDiaryTests
         End Using
     End Sub
 
+    ' The Diary row (issue 29): the diary opens on this week from its weekday 1, each day's panel
+    ' asking for the user's entries of that day.
+    <Fact>
+    Public Sub Job5_TheDiaryRowShowsThisWeek()
+        NavigatorMainWindowTests.LogInStaff7()
+        Dim day = Function(data As String) New Date(1967, 12, 31).AddDays(CInt(data.Split("þ"c)(1)))
+        Dim week = Enumerable.Range(0, 7).Select(Function(i) Today.AddDays(i - (Today.DayOfWeek + 6) Mod 7)).ToList()
+        Using answers = _server.Answering(Function(prog, data) If(prog <> "WIN.OCONV", Nothing, If(data.StartsWith("DWþ"), CStr((day(data).DayOfWeek + 6) Mod 7 + 1), day(data).ToString(If(data.StartsWith("D2þ"), "dd/MM/yy", "dddd"))))),
+              menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build(),
+              dialogs = ModalDialogs.Handle(Sub(d) d.Close())
+            TalvoTiaMenuTests.Click(menu, "Diary")
+            Assert.Empty(dialogs.Seen)
+            Dim diary = Application.OpenForms.Cast(Of Form).Single(Function(f) f.GetType().Name = "frmDiary")
+            Try
+                Assert.Equal(week.Select(Function(d) d.ToString("dddd dd/MM/yy")), Enumerable.Range(1, 7).Select(Function(i) DmsPurchaseOrderTests.Child(Of Control)(diary, "txtHeading" & i).Text))
+                Dim asked = Function() answers.Calls.ToList().Where(Function(c) c.Key = "WIN.POPULATE.DIARY").Select(Function(c) c.Value).OrderBy(Function(v) v)
+                ModalDialogs.WaitFor(Function() asked().Count() = 7)
+                Assert.Equal(week.Select(Function(d) "7þ" & d.ToString("dd/MM/yy")).OrderBy(Function(v) v), asked())
+            Finally
+                diary.Close()
+            End Try
+        End Using
+    End Sub
+
 End Class

@@ -102,6 +102,27 @@ Public Class EvlaToTests
         End Try
     End Sub
 
+    ' Issue 29: the Form Designer row (Utilities) opens the designer on the user's branch's forms.
+    <Fact>
+    Public Sub TheFormDesignerRowOpensTheDesigner()
+        NavigatorMainWindowTests.LogInStaff7()
+        Dim listed = ""
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.REPORT.POPULATE", "FORMSþ1þFormýDescriptionýServerþ10ý10ý10þINVOICEýInvoiceý1"}}),
+              menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build(),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       Dim list = DmsPurchaseOrderTests.Child(Of DmsReport)(f, "DmsReport2")
+                                                       If list.DataRowCount = 0 Then Return False
+                                                       listed = f.Text & ": " & list(0, 0)
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, New List(Of String))
+            TalvoTiaMenuTests.Click(menu, "Form Designer")
+            Assert.Equal("WIN.FORMSLISTþ1", answers.Calls.First(Function(c) c.Key = "WIN.REPORT.POPULATE").Value)
+        End Using
+        Assert.Equal("EvlaTo Designer: INVOICE", listed)
+    End Sub
+
     ' Job 4: a letter from the server's letters folder merged with each customer of the list and
     ' printed (the Word stand-in prints to <letter>.prn).
     <Fact>

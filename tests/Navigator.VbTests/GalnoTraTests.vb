@@ -233,6 +233,24 @@ Public Class GalnoTraTests
         Assert.Equal("1", sent(20))
     End Sub
 
+    ' Issue 29: the Cash Book row opens the hub on the account chosen, whose statement-import flag
+    ' then opens the new reconciliation.
+    <Fact>
+    Public Sub Job6_OpensTheNewReconciliationForTheChosenAccountThatImportsStatements()
+        TestItems.Put("PARAMETERS", "BANK.STATEMENT.IMPORT.2.01", "1")
+        Try
+            Dim account = ""
+            Reconciling("frmCashBookNewReconciliation", "", Function(prog, data) Nothing,
+                        Function(rec)
+                            account = CType(rec, frmCashBookNewReconciliation).BankAccount
+                            Return False
+                        End Function, New List(Of String))
+            Assert.Equal("2", account)
+        Finally
+            TestItems.Put("PARAMETERS", "BANK.STATEMENT.IMPORT.2.01", "")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Job7_PrintsTheTillReconciliation()
         Privileged("290")

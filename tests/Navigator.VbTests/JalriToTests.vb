@@ -85,6 +85,18 @@ Public Class JalriToTests
         Return dms.record("r").StringVal
     End Function
 
+    ''' <summary>The customer search's driver step: search, then choose the first customer listed.</summary>
+    Private Shared Function ChooseCustomer(f As Form, n As Integer) As Boolean
+        If n = 0 Then
+            Press(f, "btnSearch")
+        Else
+            Dim list = Child(Of DmsReport)(f, "grdSearchList")
+            If list.DataRowCount = 0 Then Return False
+            DmsPurchaseOrderTests.DoubleClickRow(list, 0)
+        End If
+        Return True
+    End Function
+
     <Fact>
     Public Sub Job1_SearchesCustomersBySurname()
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -122,6 +134,20 @@ Public Class JalriToTests
         Assert.Contains(shown, Function(s) s.StartsWith("frmCustomerVehicle"))
     End Sub
 
+    ' Issue 29: closing the customer chosen from the Customers row tells eGM of it and the branch.
+    <Fact>
+    Public Sub Job2_ClosingTheCustomerSendsItToEgm()
+        Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing)),
+              driver = Drive(Function(f, n)
+                                 If f.GetType().Name = "frmCustomerSearch" AndAlso Not Called(answers, "WIN.GARSATRO.NEW.CUSTOMER") Then Return ChooseCustomer(f, n)
+                                 f.Close()
+                                 Return True
+                             End Function)
+            OpenFromMenu("Customers")
+            Assert.Equal("C100þ1", CallOf(answers, "WIN.GARSATRO.NEW.CUSTOMER"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Job3_OpensAnEnquiryFromTheBranchLog()
         Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.READ.ENQUIRY.RECORD", "C100þþþþ7", If(data.StartsWith("WIN.CUSTOMER.ENQUIRY.LOGþ"), DmsPurchaseOrderTests.Report("EnquiryýCustomer", "42ýSMITH"), Nothing))),
@@ -144,6 +170,29 @@ Public Class JalriToTests
                 Assert.Equal("42", CallOf(answers, "WIN.READ.ENQUIRY.RECORD"))
                 Dim held = CallOf(answers, "WIN.WRITE.ENQUIRY.RECORD").Split("þ"c) ' the enquiry, marked as open by its user
                 Assert.Equal({"42", "C100", "ANNA SMITH"}, {held(0), held(1), held(116)})
+            Finally
+                For Each f In Application.OpenForms.OfType(Of iEnquiry).Cast(Of Form).ToList()
+                    f.Close()
+                Next
+            End Try
+        End Using
+    End Sub
+
+    ' Issue 29: the New Enquiry row's enquiry goes out with the customer chosen in the search.
+    <Fact>
+    Public Sub Job3_TheNewEnquiryRowKeepsTheChosenCustomer()
+        Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing)),
+              driver = Drive(Function(f, n)
+                                 If f.GetType().Name = "frmCustomerSearch" Then Return ChooseCustomer(f, n)
+                                 f.Close()
+                                 Return True
+                             End Function)
+            Try
+                OpenFromMenu("New Enquiry")
+                ModalDialogs.WaitFor(Function() Called(answers, "WIN.CUSTOMER.ENQUIRY.HISTORY")) ' the enquiry screen's Load has run
+                Dim enquiry = Application.OpenForms.OfType(Of iEnquiry).Cast(Of Form).Single()
+                CType(DmsPurchaseOrderTests.Member(enquiry, "btnSendEmail"), DevExpress.XtraBars.BarItem).PerformClick() ' writes the enquiry first
+                Assert.Equal("C100", CallOf(answers, "WIN.WRITE.ENQUIRY.RECORD").Split("þ"c)(1))
             Finally
                 For Each f In Application.OpenForms.OfType(Of iEnquiry).Cast(Of Form).ToList()
                     f.Close()

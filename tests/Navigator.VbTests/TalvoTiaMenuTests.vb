@@ -14,7 +14,7 @@ Public Class TalvoTiaMenuTests
     End Sub
 
     ''' <summary>A mouse click on the menu entry with this caption.</summary>
-    Private Shared Sub Click(menu As DorleVo.NavigatorMainMenuControl, caption As String)
+    Friend Shared Sub Click(menu As DorleVo.NavigatorMainMenuControl, caption As String)
         Dim tree = menu.Controls.OfType(Of TreeView).Single()
         Dim find As Func(Of TreeNodeCollection, TreeNode) =
             Function(nodes) nodes.Cast(Of TreeNode).Select(Function(n) If(n.Text = caption, n, find(n.Nodes))).FirstOrDefault(Function(n) n IsNot Nothing)
