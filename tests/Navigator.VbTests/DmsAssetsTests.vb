@@ -48,10 +48,8 @@ Public Class DmsAssetsTests
 
     ''' <summary>The data prog got (a report asks for its rows through WIN.REPORT.POPULATE, prog first), or Nothing.</summary>
     Private Shared Function Called(answers As DmsServerFixture.ProgramAnswers, prog As String) As String
-        SyncLock answers.Calls
-            Return answers.Calls.Where(Function(c) c.Key = prog OrElse c.Key = "WIN.REPORT.POPULATE" AndAlso c.Value.StartsWith(prog & "þ")).
-                Select(Function(c) If(c.Key = prog, c.Value, c.Value.Substring(prog.Length + 1))).FirstOrDefault()
-        End SyncLock
+        Return answers.Calls.Where(Function(c) c.Key = prog OrElse c.Key = "WIN.REPORT.POPULATE" AndAlso c.Value.StartsWith(prog & "þ")).
+            Select(Function(c) If(c.Key = prog, c.Value, c.Value.Substring(prog.Length + 1))).FirstOrDefault()
     End Function
 
     ''' <summary>
@@ -154,9 +152,7 @@ Public Class DmsAssetsTests
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("AgreementýCustomer", "H12ýSMITH")}})
             Dim searched = Function()
-                               SyncLock answers.Calls
-                                   Return answers.Calls.Any(Function(c) c.Value.StartsWith("WIN.HIRE.AGREEMENT.SEARCH"))
-                               End SyncLock
+                               Return answers.Calls.Any(Function(c) c.Value.StartsWith("WIN.HIRE.AGREEMENT.SEARCH"))
                            End Function
             Dim stepOf = Function(f As Form, n As Integer) As Boolean
                              Dim find = f.MdiChildren.OfType(Of frmHireAgreementFind).FirstOrDefault()

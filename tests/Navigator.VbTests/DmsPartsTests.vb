@@ -70,9 +70,7 @@ Public Class DmsPartsTests
     Private Function Run(caption As String, reply As Func(Of String, String, String), stepOf As Func(Of Form, Integer, Boolean), messages As List(Of String)) As List(Of KeyValuePair(Of String, String))
         Using answers = _server.Answering(reply)
             OpenFromMenu(caption, stepOf, messages)
-            SyncLock answers.Calls
-                Return answers.Calls.ToList()
-            End SyncLock
+            Return answers.Calls
         End Using
     End Function
 

@@ -96,9 +96,7 @@ Public Class DmsSalesOrderTests
 
     ''' <summary>The one call of this program the client made.</summary>
     Private Shared Function CallOf(answers As DmsServerFixture.ProgramAnswers, prog As String) As String
-        SyncLock answers.Calls
-            Return answers.Calls.Single(Function(c) c.Key = prog).Value
-        End SyncLock
+        Return answers.Calls.Single(Function(c) c.Key = prog).Value
     End Function
 
     <Fact>

@@ -65,11 +65,9 @@ Public Class GalnoTraTests
     End Function
 
     Private Shared Function Called(answers As DmsServerFixture.ProgramAnswers, prog As String) As String
-        SyncLock answers.Calls
-            ' A report asks for its rows through WIN.REPORT.POPULATE with the program's name first.
-            Return answers.Calls.Where(Function(c) c.Key = prog OrElse c.Key.StartsWith("WIN.REPORT.POPULATE") AndAlso c.Value.StartsWith(prog & "þ")).
-                Select(Function(c) If(c.Key = prog, c.Value, c.Value.Substring(prog.Length + 1))).FirstOrDefault()
-        End SyncLock
+        ' A report asks for its rows through WIN.REPORT.POPULATE with the program's name first.
+        Return answers.Calls.Where(Function(c) c.Key = prog OrElse c.Key.StartsWith("WIN.REPORT.POPULATE") AndAlso c.Value.StartsWith(prog & "þ")).
+            Select(Function(c) If(c.Key = prog, c.Value, c.Value.Substring(prog.Length + 1))).FirstOrDefault()
     End Function
 
     ''' <summary>Opens the row; on the first step act(form) runs, later steps close the form once prog was called (or after the driver's time).</summary>

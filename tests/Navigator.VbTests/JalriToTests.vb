@@ -53,16 +53,12 @@ Public Class JalriToTests
     End Function
 
     Private Shared Function Called(answers As DmsServerFixture.ProgramAnswers, prog As String) As Boolean
-        SyncLock answers.Calls
-            Return answers.Calls.Any(Function(c) c.Key = prog OrElse (c.Key = "WIN.REPORT.POPULATE" AndAlso c.Value.StartsWith(prog & "þ")))
-        End SyncLock
+        Return answers.Calls.Any(Function(c) c.Key = prog OrElse (c.Key = "WIN.REPORT.POPULATE" AndAlso c.Value.StartsWith(prog & "þ")))
     End Function
 
     Private Shared Function CallOf(answers As DmsServerFixture.ProgramAnswers, prog As String) As String
-        SyncLock answers.Calls
-            Dim found = answers.Calls.First(Function(c) c.Key = prog OrElse (c.Key = "WIN.REPORT.POPULATE" AndAlso c.Value.StartsWith(prog & "þ")))
-            Return If(found.Key = prog, found.Value, found.Value.Substring(prog.Length + 1))
-        End SyncLock
+        Dim found = answers.Calls.First(Function(c) c.Key = prog OrElse (c.Key = "WIN.REPORT.POPULATE" AndAlso c.Value.StartsWith(prog & "þ")))
+        Return If(found.Key = prog, found.Value, found.Value.Substring(prog.Length + 1))
     End Function
 
     Private Shared Function Child(Of T As Control)(f As Control, name As String) As T

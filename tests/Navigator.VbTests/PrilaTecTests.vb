@@ -59,10 +59,8 @@ Public Class PrilaTecTests
     End Function
 
     Private Shared Function CallOf(answers As DmsServerFixture.ProgramAnswers, prog As String) As String
-        SyncLock answers.Calls
-            Dim found = answers.Calls.FirstOrDefault(Function(c) c.Key = prog OrElse (c.Key = "WIN.REPORT.POPULATE" AndAlso c.Value.StartsWith(prog & "þ")))
-            Return If(found.Key = prog, found.Value, found.Value?.Substring(prog.Length + 1))
-        End SyncLock
+        Dim found = answers.Calls.FirstOrDefault(Function(c) c.Key = prog OrElse (c.Key = "WIN.REPORT.POPULATE" AndAlso c.Value.StartsWith(prog & "þ")))
+        Return If(found.Key = prog, found.Value, found.Value?.Substring(prog.Length + 1))
     End Function
 
     Private Shared Function Report(f As Object, name As String) As DorleVo.DmsReport

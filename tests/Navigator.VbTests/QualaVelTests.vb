@@ -41,9 +41,7 @@ Public Class QualaVelTests
     End Sub
 
     Private Shared Function CallOf(answers As DmsServerFixture.ProgramAnswers, prog As String) As String
-        SyncLock answers.Calls
-            Return answers.Calls.LastOrDefault(Function(c) c.Key = prog).Value
-        End SyncLock
+        Return answers.Calls.LastOrDefault(Function(c) c.Key = prog).Value
     End Function
 
     Private Shared Sub Click(f As Form, item As String)
