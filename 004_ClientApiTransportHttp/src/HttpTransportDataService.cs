@@ -74,6 +74,7 @@ namespace ClientApi.Transport.Http
 			{
 				_postStream?.Close();
 			}
+			_request.GetResponse().Close();
 
 			// The upload is confirmed by asking for the file's size, and anything not above zero
 			// raises error 11000. This call replaces the shared request and response fields.

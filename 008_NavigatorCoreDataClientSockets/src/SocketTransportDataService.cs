@@ -17,8 +17,8 @@ namespace Navigator.Core.Data.Client.Sockets
         public SocketTransportDataService(ConnectionSettings settings)
         {
             _connectionsSettings = settings;
-            TcpClientChannel ch = new TcpClientChannel();
-            ChannelServices.RegisterChannel(ch, false);
+            if (ChannelServices.GetChannel("tcp") == null)
+                ChannelServices.RegisterChannel(new TcpClientChannel(), false);
             _socketServer = (SocketServer)Activator.GetObject(typeof(SocketServer),
                     string.Format("TCP://{0}:50010/SocketServer2", _connectionsSettings.DmsServerName));
         }

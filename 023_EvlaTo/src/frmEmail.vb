@@ -25,6 +25,7 @@ Public Class frmEmail
     Dim SmtpKey As String = "SMTP.SERVER." & [Global].DmsUser.BranchNo
     dms.createrecord("SmtpServer", "PARAMETERS", SmtpKey, 1)
 
+    _StaffNo = [Global].DmsUser.StaffNo
     dms.createrecord("Staff", "STAFF", [Global].DmsUser.StaffNo, 1)
 
     'Set up mailman

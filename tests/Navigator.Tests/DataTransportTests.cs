@@ -13,9 +13,11 @@ using System.Runtime.Remoting.Channels.Tcp;
 using System.Text;
 using System.Threading;
 using System.Threading.Tasks;
+using ClientApi.Transport.Http;
 using Navigator.Core.Common;
 using Navigator.Core.Common.Connection_Management.Connection;
 using Navigator.Core.Data.ClientApi.Core;
+using Navigator.Core.Data.Client.Sockets;
 using Newtonsoft.Json.Linq;
 using Xunit;
 
@@ -46,6 +48,31 @@ namespace Navigator.Tests
 				Assert.Equal(data, server.Files[@"forms\scan.txt"]);
 				Assert.Equal(data, await service.GetFileAsync(@"forms\scan.txt"));
 				Assert.Equal(data.Length, await service.GetFileSizeAsync(@"forms\scan.txt"));
+			}
+		}
+
+		// Uploads in a row over HTTP: each upload frees its connection, so the next one goes through.
+		[Fact]
+		public async Task UploadsTwoFilesInARowOverHttp()
+		{
+			using (var server = new LocalDmsServer("WebService V1"))
+			{
+				var service = new HttpTransportDataService(new ConnectionSettings { BaseUrl = server.BaseUrl });
+				await service.PostFileAsync("a.txt", new byte[] { 1 });
+				await service.PostFileAsync("b.txt", new byte[] { 2 });
+				Assert.Equal(new byte[] { 2 }, server.Files["b.txt"]);
+			}
+		}
+
+		// Every clsDmsData makes its own socket transport: a second one calls the server like the first.
+		[Fact]
+		public async Task SecondSocketTransportCallsTheServer()
+		{
+			using (new LocalDmsServer("Sockets"))
+			{
+				var settings = new ConnectionSettings { DmsServerName = "127.0.0.1" };
+				new SocketTransportDataService(settings);
+				Assert.Equal("WIN.VERSIONþA", await new SocketTransportDataService(settings).CallProgAsync("WIN.VERSION", "A"));
 			}
 		}
 	}

@@ -71,6 +71,33 @@ Public Class EvlaToTests
         Extensions.Global.DmsUser.StaffNo = "7"
     End Sub
 
+    ' Send Email (the customer screen's Business page): the contact noted in the customer's
+    ' history names the logged-in staff member (fields 5 and 10).
+    <Fact>
+    Public Sub NotesTheStaffMemberOnTheCustomerContact()
+        Using smtp As New SmtpListener
+            TestSettings.Of("EvlaTo")("SmtpPort") = smtp.Port
+            TestItems.Put("PARAMETERS", "SMTP.SERVER.1", "127.0.0.1")
+            TestItems.Put("STAFF", "23", "Sam StaffþþþýýSam@dealer.example")
+            ' The login reads the staff record into the workstation's cache.
+            Call New clsDmsData().createrecord("s", "STAFF", "23", clsDmsData.ReadAction.ReadRecord)
+            Extensions.Global.DmsUser.StaffNo = "23"
+            Try
+                Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}}), dialogs = ModalDialogs.Handle(Sub(d) d.Close())
+                    Dim form As New frmEmail With {.CustomerId = "C100"}
+                    form.AddTo("Mr Smith", "smith@example.com")
+                    form.AddSubject("Service due")
+                    form.AddBody("Your car is due.")
+                    Assert.True(form.SendEmail(), String.Join(" ", dialogs.Seen))
+                    Dim contact = answers.Calls.Single(Function(c) c.Key = "WIN.CUSTOMER.CONTACT").Value.Split("þ"c)
+                    Assert.Equal({"23", "23"}, {contact(4), contact(9)})
+                End Using
+            Finally
+                Extensions.Global.DmsUser.StaffNo = "7"
+            End Try
+        End Using
+    End Sub
+
     ' Job 3: the form designer lists the layouts of the user's branch, opens one from the server
     ' in the designer and writes it back for that branch only.
     <Fact>
