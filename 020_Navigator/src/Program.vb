@@ -146,13 +146,13 @@ Module Program
             FolderHelper.ClearDirectory(FolderHelper.TempViewersDirectory)
 
             ' Additional code to delete files in the local application data cache folder
-            If Not System.IO.Directory.Exists(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\SolrifenNavigator\cache") Then
+            If Not System.IO.Directory.Exists(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache") Then
                 ' The folder is created first so that GetFiles below does not throw for a missing
                 ' directory.
-                System.IO.Directory.CreateDirectory(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\SolrifenNavigator\cache")
+                System.IO.Directory.CreateDirectory(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache")
             End If
             ' Create an array to store the files in the cache folder
-            Dim strCacheFiles As String() = System.IO.Directory.GetFiles(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\SolrifenNavigator\cache")
+            Dim strCacheFiles As String() = System.IO.Directory.GetFiles(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache")
 
             ' Delete the files in the cache folder
             For Each strFileInList As String In strCacheFiles

@@ -66,4 +66,14 @@ Public Class NavigatorMainWindowTests
             IO.File.Delete(cti & "\PhoneSettings.json")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ClearsTheRecordsCachedInTheLastSessionAtStart()
+        Dim cached = IO.Path.Combine(Navigator.Core.Common.Helpers.FolderHelper.AppDataDirectory, "cache", "STAFF-99.record")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(cached))
+        IO.File.WriteAllText(cached, "OLD NAME")
+        ' The start's clearing step, as Sub Main runs it before the connection is made.
+        GetType(Global.Navigator.frmSolrifen).Assembly.GetType("Navigator.Program").GetMethod("ClearTemporaryFolders", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, Nothing)
+        Assert.False(IO.File.Exists(cached))
+    End Sub
 End Class
