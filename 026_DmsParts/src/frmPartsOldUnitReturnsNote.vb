@@ -80,9 +80,9 @@ Public Class frmPartsOldUnitReturnsNote
             dms.data("gspin", 2) = dmsuser.BranchNo
             dms.data("gspin", 3) = qty
             dms.record("gspout") = dms.CallProg("WIN.GET.SURCHARGE.PRICE", dms.record("gspin"))
-            ' Adds one grid row per value in gspout, with price from field 1 and quantity from
-            ' field 2, while Data gets only one entry per part.
-            For Lup = 1 To dms.Dcount("gspout")
+            ' Adds one grid row per value in gspout's field 1, with price from field 1 and quantity
+            ' from field 2, while Data gets only one entry per part.
+            For Lup = 1 To dms.Dcount("gspout", 1)
                 Price = dms.datamr2("gspout", 1, Lup)
                 tblReturnsNoteDetails.AddRow(New String() {dms.data("Part"), dms.data("PartDetails", 3), dms.data("gspout", 2, Lup), Price})
             Next Lup

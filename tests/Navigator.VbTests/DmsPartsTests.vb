@@ -240,7 +240,7 @@ Public Class DmsPartsTests
         Dim calls = Run("Return Old Units", Function(p, d)
                                                 Select Case p
                                                     Case "WIN.PARTS.GET.DETAIL" : Return "1þP100þMirror"
-                                                    Case "WIN.GET.SURCHARGE.PRICE" : Return "1500"
+                                                    Case "WIN.GET.SURCHARGE.PRICE" : Return "1500þ2"
                                                     Case "WIN.PARTS.RETURN.OLD.UNITS" : Return "1þGN8"
                                                 End Select
                                                 Return Nothing
