@@ -63,4 +63,8 @@ Public Class frmAuctionParameters
             WriteDiagnostics("QualaVel.Auction.frmAuctionParameters_btnStandardDescriptions_ItemClick. Error :" & ex.Message, Nothing)
         End Try
     End Sub
+
+    Private Sub btnClose_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnClose.ItemClick
+        Me.Close()
+    End Sub
 End Class
