@@ -132,7 +132,7 @@ Public Class DmsDiaryTests
             Dim diary = Application.OpenForms.Cast(Of Form).Single(Function(f) f.GetType().Name = "frmDiary")
             Try
                 Assert.Equal(week.Select(Function(d) d.ToString("dddd dd/MM/yy")), Enumerable.Range(1, 7).Select(Function(i) DmsPurchaseOrderTests.Child(Of Control)(diary, "txtHeading" & i).Text))
-                Dim asked = Function() answers.Calls.ToList().Where(Function(c) c.Key = "WIN.POPULATE.DIARY").Select(Function(c) c.Value).OrderBy(Function(v) v)
+                Dim asked = Function() answers.Calls.Where(Function(c) c.Key = "WIN.POPULATE.DIARY").Select(Function(c) c.Value).OrderBy(Function(v) v)
                 ModalDialogs.WaitFor(Function() asked().Count() = 7)
                 Assert.Equal(week.Select(Function(d) "7þ" & d.ToString("dd/MM/yy")).OrderBy(Function(v) v), asked())
             Finally
