@@ -12,9 +12,14 @@ Public Class frmSolrifen
     End Sub
 
     ' Runs after the base's Load has logged in: connects the workstation's phone line with its saved
-    ' settings (none saved: it stays unconnected).
+    ' settings (none saved: it stays unconnected; one that cannot be connected: says why, and the
+    ' window goes on).
     Private Sub frmSolrifen_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Plugins.NavigatorPhone.PhoneCallService.Start()
+        Try
+            Plugins.NavigatorPhone.PhoneCallService.Start()
+        Catch ex As Exception
+            MessageBox.Show("The phone system could not be connected: " & ex.Message, Me.Text)
+        End Try
     End Sub
 
 End Class

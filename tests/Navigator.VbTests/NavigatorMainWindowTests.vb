@@ -68,6 +68,29 @@ Public Class NavigatorMainWindowTests
     End Sub
 
     <Fact>
+    Public Sub OpensAndSaysWhyWhenTheSavedPhoneLineCannotBeConnected()
+        LogInStaff7()
+        Dim cti = Navigator.NavigatorPhone.Core.PhoneEnvironment.SpecialFolder.CtiDirectory
+        IO.Directory.CreateDirectory(cti)
+        IO.File.WriteAllText(cti & "\PhoneSettings.json", "{""AssemblyFullName"":""Other.dll"",""TapiLine"":""201""}")
+        Dim messages As New List(Of String)
+        Try
+            Using dialogs = ModalDialogs.Handle(Sub(d)
+                                                    messages.Add(CStr(DmsPurchaseOrderTests.Member(d, "msgbox_text")))
+                                                    d.Close()
+                                                End Sub), main As New Global.Navigator.frmSolrifen
+                main.Show()
+                Assert.True(main.Visible)
+            End Using
+            ' The reason as the runtime words the missing provider (Mono: "Invalid Image").
+            Dim reason = Assert.Throws(Of IO.FileNotFoundException)(Sub() Navigator.Plugins.NavigatorPhone.PhoneCallService.Start()).Message
+            Assert.Equal({"The phone system could not be connected: " & reason}, messages)
+        Finally
+            IO.File.Delete(cti & "\PhoneSettings.json")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ClearsTheRecordsCachedInTheLastSessionAtStart()
         Dim cached = IO.Path.Combine(Navigator.Core.Common.Helpers.FolderHelper.AppDataDirectory, "cache", "STAFF-99.record")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(cached))
