@@ -208,7 +208,7 @@ Partial Public Class frmWorkshopJobProcessing
                 btnCreateInvoice.Enabled = False
                 btnReleaseJob.Enabled = False
                 btnAllocateJobs.Enabled = False
-                DmsJobList3.Enabled = False
+                DmsJobList4.Enabled = False
             End If
 
             populateNotes()

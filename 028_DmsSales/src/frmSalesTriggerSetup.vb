@@ -36,7 +36,7 @@ Public Class frmSalesTriggerSetup
 
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         ' Clearing stops values from the last trigger carrying into the new one.
-        dms.ClearFile("New.Trigger")
+        dms.resetrecord("New.Trigger")
         Me.SmsNameBox.Text = ""
         Me.TriggerPanel.Visible = True
 

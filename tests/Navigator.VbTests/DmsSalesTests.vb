@@ -153,4 +153,49 @@ Public Class DmsSalesTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Job4_ASecondTriggerCarriesNoneOfTheFirstOnesValues()
+        Dim saved = Extensions.Global.DmsUser.Licence
+        Try
+            NavigatorMainWindowTests.LogInStaff7()
+            ResetUser()
+            Dim eventId = "MAIN.EVENT." & Extensions.Global.DmsUser.BranchNo
+            TestItems.Put("DMS.TEXT", "ENQUIRY.TRIGGER.TYPE", "ENQUIRYþEMAILýSMSþSALES MANAGERýCUSTOMERþ1ý0")
+            TestItems.Put("PARAMETERS", eventId, "1")
+            ' Triggers on the sales managers' toolkit: an e-mail to the sales manager (template picked
+            ' by Browse), then an SMS to the customer.
+            Using answers = _server.Answering(New Dictionary(Of String, String)),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                           If TypeOf f IsNot frmSalesTriggerSetup Then
+                                                               If n = 0 Then CType(DmsPurchaseOrderTests.Member(f, "BarButtonItem5"), DevExpress.XtraBars.BarItem).PerformClick() Else f.Close()
+                                                               Return True
+                                                           End If
+                                                           Dim dms = CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData)
+                                                           DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnNew").PerformClick()
+                                                           dms.data("New.Trigger", 1) = "1"
+                                                           If n = 0 Then
+                                                               dms.data("New.Trigger", 2) = "1"
+                                                               dms.data("New.Trigger", 3) = "1"
+                                                               dms.data("New.Trigger", 4) = "sales.manager@dealer.co.uk"
+                                                               dms.data("New.Trigger", 5) = "T12"
+                                                           Else
+                                                               dms.data("New.Trigger", 2) = "2"
+                                                               dms.data("New.Trigger", 3) = "2"
+                                                           End If
+                                                           DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnUpdate").PerformClick()
+                                                           If n = 1 Then f.Close()
+                                                           Return True
+                                                       End Function, New List(Of String))
+                OpenFromMenu("Sales Managers Toolkit")
+            End Using
+            Dim stored As New clsDmsData
+            stored.createrecord("Event", "PARAMETERS", eventId, clsDmsData.ReadAction.ReadRecord)
+            Assert.Equal({"ENQUIRY", "1", "1", "T12", "1", "sales.manager@dealer.co.uk"}, Enumerable.Range(2, 6).Select(Function(field) stored.data("Event", field, 1)))
+            Assert.Equal({"ENQUIRY", "1", "2", "", "2", ""}, Enumerable.Range(2, 6).Select(Function(field) stored.data("Event", field, 2)))
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+            ResetUser()
+        End Try
+    End Sub
 End Class

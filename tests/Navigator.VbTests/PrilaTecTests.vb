@@ -114,6 +114,38 @@ Public Class PrilaTecTests
         Assert.Equal("Loan car available until: [Indefinitely]", loanCar)
     End Sub
 
+    <Fact>
+    Public Sub Job3_WithoutPrivilege980TheCardLocksItsJobListAndFillsTheRest()
+        Dim jobList = True, cardType As String = Nothing
+        Privileged()
+        Dim card = String.Join("þ", Enumerable.Range(1, 158).Select(Function(i) If(i = 51, "Jobý3", If(i = 158, "1", ""))))
+        Using answers = _server.Answering(Function(p, d) If(p = "WIN.WORKS.SCREEN.DATA", card, ReportOf("WIN.WORKS.RECEPTION.SCREEN", "KeyýJob No", "1ý1234")(p, d))),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       ' The user (no privilege 980) finds job 1234 by Search Job on Reception.
+                                                       If TypeOf f Is frmSearchJob Then
+                                                           CType(f, frmSearchJob).dms.data("Search", 1) = "1234"
+                                                           f.BeginInvoke(Sub() DmsPurchaseOrderTests.Child(Of Button)(f, "btnSearch").PerformClick())
+                                                       ElseIf n = 0 Then
+                                                           f.BeginInvoke(Sub() CType(DmsPurchaseOrderTests.Member(f, "btnSearchJob"), DevExpress.XtraBars.BarItem).PerformClick())
+                                                       Else
+                                                           Dim shown = Application.OpenForms.OfType(Of frmWorkshopJobProcessing).FirstOrDefault()
+                                                           If shown Is Nothing OrElse DmsPurchaseOrderTests.Child(Of Control)(shown, "lblJobCardType").Text <> "Warranty Job Card" Then Return False
+                                                           jobList = DmsPurchaseOrderTests.Child(Of Control)(shown, "DmsJobList4").Enabled
+                                                           cardType = DmsPurchaseOrderTests.Child(Of Control)(shown, "lblJobCardType").Text
+                                                           f.Close()
+                                                       End If
+                                                       Return True
+                                                   End Function, New List(Of String))
+            Try
+                OpenFromMenu("Workshop Reception")
+            Finally
+                Application.OpenForms.OfType(Of frmWorkshopJobProcessing).ToList().ForEach(Sub(c) c.Close())
+            End Try
+        End Using
+        ' The job list is locked, and the populate goes on past it (field 158 names the card).
+        Assert.Equal(("Warranty Job Card", False), (cardType, jobList))
+    End Sub
+
     ''' <summary>The user as a login with these privileges leaves it; the base forms' shared user made again.</summary>
     Private Shared Sub Privileged(ParamArray codes As String())
         Extensions.Global.DmsUser.PrivilegeRecord = "Managerþ" & String.Join("ý", codes)
