@@ -880,7 +880,7 @@ Partial Public Class DmsTextBox
                 ' The cache is keyed on the raw stored value. Changing Type or MultiLineSeperator
                 ' alone does not reformat until the stored value changes or ClearText runs. VB
                 ' compares Nothing as equal to an empty string, so an empty stored value hits the
-                ' cache even right after ClearText.
+                ' cache on a fresh box and right after ClearText, which both leave it empty.
                 If val = _rawtext Then
                     Return _returnedText
                 End If
@@ -1212,7 +1212,7 @@ Partial Public Class DmsTextBox
                         value = _dmsControl.Iconv(value, "MT")
                     Case DataType.NominalCode, DataType.NominalCodeAllowCrossCompany
                         _dmsControl.NoEvents = True
-                        ' Exit Property skips both the NoEvents reset below and the write, so a
+                        ' Exit Property skips the write (ValidateNomCode turns NoEvents off), so a
                         ' rejected code leaves the stored value unchanged. Empty input is always
                         ' rejected, so clearing a nominal box never writes an empty value. TabStop
                         ' on the Lookup button lets the user tab to it after a rejection.
@@ -1343,6 +1343,7 @@ Partial Public Class DmsTextBox
     ''' </summary>
     Private Overloads Function ValidateNomCode(ByRef NominalCode As String) As Boolean
         If NominalCode = String.Empty Then
+            _dmsControl.NoEvents = False
             Return False
         End If
 
@@ -1756,7 +1757,7 @@ Partial Public Class DmsTextBox
     End Sub
 
     Private _rawtext As String
-    Private _returnedText As String
+    Private _returnedText As String = String.Empty
 
     ''' <summary>
     ''' Does nothing when disabled, already present, or for non-date types. The 21-pixel button sits

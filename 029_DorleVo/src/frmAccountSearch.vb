@@ -115,10 +115,6 @@ Friend Class frmAccountSearch
         Try
             isDisplayTranTypes()
 
-            ' Cancel is the default, so closing without picking a row reports Cancel and AccountNo
-            ' stays Nothing.
-            Me.DialogResult = DialogResult.Cancel
-
             ' Runs the search at once when SearchText was set before the form was shown.
             If txtSearch.Text <> "" Then
                 btnSearch.PerformClick()

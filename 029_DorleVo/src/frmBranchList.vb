@@ -53,10 +53,10 @@ Public Class frmBranchList
             End If
             Dim loc As Integer
             For Each Branch As String In list
-                If dms.locate("BranchList", Branch) = 0 Then
+                If dms.locate("BranchList", Branch, 1) = 0 Then
                     dms.data("BranchList", 1, -1, 0) = Branch
                 End If
-                loc = dms.locate("Branches", Branch)
+                loc = dms.locate("Branches", Branch, 1)
                 ' DmsTable1 row numbers equal positions in Branches field 1 because populate adds
                 ' rows in that order.
                 If loc > 0 Then
@@ -96,7 +96,7 @@ Public Class frmBranchList
                 For i As Integer = 1 To n
                     .AddRow(New String() {dms.data("Branches", 1, i), dms.data("Branches", 2, i)})
                     ' Branches already in the list start ticked; group rows always start unticked.
-                    If dms.locate("BranchList", dms.data("Branches", 1, i)) <> 0 Then
+                    If dms.locate("BranchList", dms.data("Branches", 1, i), 1) <> 0 Then
                         .RowChecked(i) = True
                     End If
 
@@ -146,7 +146,7 @@ Public Class frmBranchList
         Try
 
             ' Group rows containing this branch stay ticked.
-            dms.Delete("BranchList", 1, dms.locate("BranchList", DmsTable1.data(rowno, 1)))
+            dms.Delete("BranchList", 1, dms.locate("BranchList", DmsTable1.data(rowno, 1), 1))
         Catch ex As Exception
             LogError("frmBranchList_DmsTable1_RowdeSelected" & " - Error: " & ex.Message)
         End Try
@@ -169,8 +169,8 @@ Public Class frmBranchList
 
             Dim loc As Integer
             For i As Integer = 1 To dms.Dcount("tmp", 1)
-                dms.Delete("BranchList", 1, dms.locate("BranchList", dms.data("tmp", 1, i)))
-                loc = dms.locate("Branches", dms.data("tmp", 1, i))
+                dms.Delete("BranchList", 1, dms.locate("BranchList", dms.data("tmp", 1, i), 1))
+                loc = dms.locate("Branches", dms.data("tmp", 1, i), 1)
 
 
                 If loc > 0 Then

@@ -96,6 +96,24 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
+    Public Sub Job4_AsksForANameBeforeSavingANewEmailTemplate()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String))
+            Dim f = CType(OpenFromMenu("Sales E-mail Templates"), frmSalesEmailTemplateEditor)
+            Try
+                Using driver = DmsPurchaseOrderTests.Drive(Function(g, n) False, messages)
+                    DmsPurchaseOrderTests.Child(Of DmsButton)(f, "NewButton").PerformClick()
+                    DmsPurchaseOrderTests.Child(Of DmsButton)(f, "SaveButton").PerformClick()
+                End Using
+                Assert.Equal({"Please enter a name for this tamplate"}, messages)
+                Assert.DoesNotContain(answers.Calls, Function(c) c.Key = "WIN.EMAIL.TEMPLATE.MANAGE" AndAlso c.Value.StartsWith("8"))
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Job5_AsksTheServerForTheDocSettingsOfTheBranch()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.APIKEY.SETTINGS.GEN", "0þNo key"}})

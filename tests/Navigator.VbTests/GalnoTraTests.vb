@@ -132,6 +132,55 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
+    Public Sub Job3_StillShowsTheInvoiceAfterACancelledNominalPick()
+        Privileged()
+        Dim shown As String = Nothing, messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If f.GetType().Name = "frmNominalCode" Then
+                                                           CallByName(DmsPurchaseOrderTests.Member(f, "btnSelectShortcut"), "PerformClick", CallType.Method)
+                                                           Return True
+                                                       End If
+                                                       Run(f, "PostInvoice")
+                                                       Dim post = Mdi(f, "frmPurchaseLedgerInvoicePost")
+                                                       CallByName(DmsPurchaseOrderTests.Member(DmsPurchaseOrderTests.Member(post, "txtNomCode"), "btnNominalSearch"), "PerformClick", CallType.Method)
+                                                       Dms(post).data("Invoice", 5) = "INV9"
+                                                       shown = CType(DmsPurchaseOrderTests.Member(DmsPurchaseOrderTests.Member(post, "DmsTextBox4"), "MemoEdit1"), Control).Text
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, messages)
+            OpenFromMenu("Purchase Ledger")
+        End Using
+        Assert.Equal("INV9", shown)
+    End Sub
+
+    <Fact>
+    Public Sub Job3_PicksTheSupplierOfTheInvoiceByName()
+        Privileged()
+        Dim picked As String = Nothing, messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.SEARCH.ACCOUNT", "AccountýNameþ10ý30þS300ýTYRE WORLD"}}),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If f.GetType().Name = "frmAccountSearch" Then
+                                                           If CType(DmsPurchaseOrderTests.Member(f, "DmsTable1"), DorleVo.DmsTable).RowCount = 0 Then Return False
+                                                           Run(f, "DmsTable1_RowSelected", 1)
+                                                           Return True
+                                                       End If
+                                                       Run(f, "PostInvoice")
+                                                       Dim post = Mdi(f, "frmPurchaseLedgerInvoicePost")
+                                                       Dim account = DmsPurchaseOrderTests.Member(post, "DmsAccountList1")
+                                                       CType(DmsPurchaseOrderTests.Member(account, "TextBox1"), Control).Text = "TYRE"
+                                                       CallByName(DmsPurchaseOrderTests.Member(account, "btnSearch"), "PerformClick", CallType.Method)
+                                                       picked = Dms(post).data("Invoice", 4)
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, messages)
+            OpenFromMenu("Purchase Ledger")
+            Assert.StartsWith("2þTYRE", Called(answers, "WIN.SEARCH.ACCOUNT"))
+        End Using
+        Assert.Equal("S300", picked)
+    End Sub
+
+    <Fact>
     Public Sub Job4_PostsSupplierPayments()
         Privileged()
         Dim data = CallsOf("Purchase Ledger", "WIN.PL.PAYMENTS", Sub(f)

@@ -124,6 +124,36 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
+    Public Sub Job3_KeepsTheTickedBranchesAndGroupOfTheAttendanceReport()
+        LogIn()
+        Dim chosen As String = Nothing, ticked As New List(Of Integer), messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.STAFF.BRANCHLIST", "1ý2ý3þHarrogateýLeedsýYorkþ2,3þNorth Yorkshire"}}),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 If TypeOf f Is frmBranchList Then
+                                     Dim branches = CType(DmsPurchaseOrderTests.Member(f, "DmsTable1"), DmsTable)
+                                     If chosen Is Nothing Then
+                                         ' York, then the group North Yorkshire (Leeds and York), ticked as a user ticks them.
+                                         CType(DmsPurchaseOrderTests.Member(branches, "myDataGrid"), ListView).Items(2).Checked = True
+                                         CType(DmsPurchaseOrderTests.Member(DmsPurchaseOrderTests.Member(f, "tblGroups"), "myDataGrid"), ListView).Items(0).Checked = True
+                                     Else
+                                         ticked.AddRange(Enumerable.Range(1, branches.RowCount).Where(Function(r) branches.RowChecked(r)))
+                                     End If
+                                     Click(f, "btnClose")
+                                     Return True
+                                 End If
+                                 Click(DmsPurchaseOrderTests.Member(f, "DmsBranchList1"), "btnUpdate")
+                                 chosen = Dms(f).data("Report", 1)
+                                 Click(DmsPurchaseOrderTests.Member(f, "DmsBranchList1"), "btnUpdate")
+                                 f.Close()
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Attendance Report")
+        End Using
+        Assert.Equal("1ý3ý2", chosen)
+        Assert.Equal({1, 2, 3}, ticked)
+    End Sub
+
+    <Fact>
     Public Sub Job4_BuildsAReportAndRunsIt()
         LogIn()
         Dim shown As String = Nothing, messages As New List(Of String)
