@@ -1652,14 +1652,14 @@ Lockcheck:
         COPYBINARY = ReadRecord
         Create = ReadCreateRecord
         CREATE_ALL_FIELDS = CreateRecordOnly
-        CreateAlways = CreateRecordOnly
+        CreateAlways = ReadCreateRecord
         CreateEmpty = CreateRecordOnly
         CreateIfMissing = ReadCreateRecord
         CreateNew = CreateRecordOnly
         CreateNewMem = CreateRecordOnly
-        CreateNewRecord = CreateRecordOnly
+        CreateNewRecord = ReadCreateRecord
         CreateNoInit = CreateRecordOnly
-        CreateOnly = CreateRecordOnly
+        CreateOnly = ReadCreateRecord
         CreateOnNextRead = ReadCreateRecord
         CreateOrOpen = ReadCreateRecord
         CreateRecord = ReadCreateRecord
@@ -1680,7 +1680,7 @@ Lockcheck:
         Edit = ReadLockRecord
         EDIT_RECORD = ReadLockRecord
         EditDelete = ReadLockRecord
-        EraseRecord = CreateRecordOnly
+        EraseRecord = ReadCreateRecord
         Exact = ReadRecord
         exclusive = ReadLockRecord
         ExclusiveWrite = ReadLockRecord
@@ -1731,7 +1731,7 @@ Lockcheck:
         MasterKeyOverride = ReadRecord
         MultiValued = ReadRecord
         MustExist = ReadRecord
-        NEW_RECORD = CreateRecordOnly
+        NEW_RECORD = ReadCreateRecord
         NoAction = ReadRecord
         NoCase = ReadRecord
         NoInput = ReadRecord

@@ -144,6 +144,32 @@ Public Class JalriToTests
         End Using
     End Sub
 
+    ' Issue 35: the customer's Vehicle page shows the customer's stored vehicle (it made a blank one), and closing keeps it.
+    <Fact>
+    Public Sub Job2_TheVehiclePageShowsTheStoredVehicleAndKeepsIt()
+        TestItems.Put("CUSTOMERS.VEHICLES", "C100", "MITSUBISHIýOUTLANDERþYK19ABC")
+        Dim shown As String = Nothing
+        Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing)),
+              driver = Drive(Function(f, n)
+                                 If f.GetType().Name = "frmCustomerSearch" AndAlso shown Is Nothing Then Return ChooseCustomer(f, n)
+                                 If f.GetType().Name = "frmCustomerMain" AndAlso n = 0 Then
+                                     CType(DmsPurchaseOrderTests.Member(f, "btnVehicle"), DevExpress.XtraBars.BarItem).PerformClick()
+                                     Return True
+                                 End If
+                                 If f.GetType().Name = "frmCustomerMain" Then
+                                     Dim page = CType(DmsPurchaseOrderTests.Member(f, "frm3"), TalvoTia.frmDmsBase)
+                                     If Not page.isActivated Then Return False
+                                     shown = Child(Of DmsTextBox)(page, "txtReg").Text
+                                 End If
+                                 f.Close()
+                                 Return True
+                             End Function)
+            OpenFromMenu("Customers")
+        End Using
+        Assert.Equal("YK19ABC", shown)
+        Assert.StartsWith("MITSUBISHIýOUTLANDERþYK19ABC", Stored("CUSTOMERS.VEHICLES", "C100"))
+    End Sub
+
     <Fact>
     Public Sub Job3_OpensAnEnquiryFromTheBranchLog()
         Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.READ.ENQUIRY.RECORD", "C100þþþþ7", If(data.StartsWith("WIN.CUSTOMER.ENQUIRY.LOGþ"), DmsPurchaseOrderTests.Report("EnquiryýCustomer", "42ýSMITH"), Nothing))),

@@ -174,6 +174,31 @@ Public Class PrilaTecTests
         Assert.Equal({"7", "1"}, {costed.Split("þ"c)(36), costed.Split("þ"c)(111)})
     End Sub
 
+    ' Issue 35: "Invoice All Joblines To" Warranty on a Mitsubishi job (make 7 of MODEL.DATA MAKES, field 42) opens its warranty cost screen.
+    <Fact>
+    Public Sub Job4_WarrantyForAllLinesOfAMitsubishiJobOpensItsWarrantyCostScreen()
+        TestItems.Put("MODEL.DATA", "MAKES", "ýýýýýýMITSUBISHI")
+        Dim shown As New List(Of Type), previous = Extensions.Global.DmsUser.Licence
+        Extensions.Global.DmsUser.Licence = "Mitsubishi"
+        Try
+            ShowJobCard("3", Function(f, n)
+                                 shown.Add(f.GetType())
+                                 If TypeOf f Is frmWorkshopJobProcessing AndAlso n = 0 Then
+                                     CType(f, frmWorkshopJobProcessing).dms.data("Jobcard", 42) = "7.3"
+                                     Return Click(f, "BtnChangeAllInvoiceTo")
+                                 ElseIf TypeOf f Is frmChangeInvoiceTypeAllJobs AndAlso n = 0 Then
+                                     f.BeginInvoke(Sub() DmsPurchaseOrderTests.Child(Of ComboBox)(f, "ComboBox1").SelectedIndex = 1)
+                                     Return True
+                                 End If
+                                 f.Close()
+                                 Return True
+                             End Function)
+        Finally
+            Extensions.Global.DmsUser.Licence = previous
+        End Try
+        Assert.Contains(GetType(DmsManufacturerInterfaces.frmMitsubishiCostWarrantyJobLine), shown)
+    End Sub
+
     <Fact>
     Public Sub Job8_ACarWithBookingsIsReassignedBeforeItIsDeleted()
         Dim shown As String = Nothing
