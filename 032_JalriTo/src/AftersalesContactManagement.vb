@@ -1,8 +1,8 @@
 Imports DorleVo
 Imports System.Threading
 ''' <summary>
-''' Fetches the mimeto items for one contact method and branch when constructed, then loads them on a
-''' background thread. DataItem returns Nothing until loading finishes and ItemsLoaded is raised.
+''' Fetches the mimeto items for one contact method and branch when constructed, then StartLoading loads
+''' them on a background thread. DataItem returns Nothing until loading finishes and ItemsLoaded is raised.
 ''' </summary>
 Public Class AftersalesContactManagement
     Implements IDisposable
@@ -214,13 +214,20 @@ Public Class AftersalesContactManagement
             Catch
                 'ignore
             End Try
-            ' Started only after _mimetoRecordCount is set, because LoadItems reads it to know how
-            ' many attributes to load.
-            _thread = New Thread(AddressOf LoadItems)
-            _thread.Start()
         Catch Ex As Exception
             WriteDiagnostics("JalriTo.mimeto.New - Error: " & Ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Called once the caller handles ItemsLoaded: a loader started by the constructor could raise
+    ''' it before the caller's WithEvents field held this object, and the items were never shown.
+    ''' </summary>
+    Public Sub StartLoading()
+        ' Started only after _mimetoRecordCount is set, because LoadItems reads it to know how
+        ' many attributes to load.
+        _thread = New Thread(AddressOf LoadItems)
+        _thread.Start()
     End Sub
 
     ''' <summary>

@@ -231,6 +231,7 @@ Partial Public Class frmAftersalesContactMangagement
             ' If the constructor throws, the button text, column header and _currentMethod keep
             ' their old values while the table is cleared.
             _mimetoClass = New AftersalesContactManagement(cmt, CStr(dmsuser.BranchNo), dmsuser.StaffName)
+            _mimetoClass.StartLoading()
             dmsBtnProcess.Text = ActionDesc
             dmsTblData.ColHeaderDesc(_LAST_FIELD) = GetLastColumnHeader(ContactMethodCode)
             dmsChkAll.Checked = False

@@ -28,6 +28,17 @@ Public Class DmsServerFixture
         ' The client blocks pool threads on its own async calls; a pool that Mono grows slowly
         ' would hold their replies back for many seconds, so the test host starts with enough threads.
         Threading.ThreadPool.SetMinThreads(64, 64)
+        ' Mono's list view can leave the window of its item area behind when it is disposed, and X
+        ' then hands that window mouse and cursor messages, whose handler throws ObjectDisposedException.
+        ' A test host (not interactive) answers an exception in the message loop with Application.Exit,
+        ' which closes the dialogs of the test that runs: such messages are dropped, and any other
+        ' exception is answered as Mono answers it.
+        AddHandler System.Windows.Forms.Application.ThreadException,
+            Sub(sender, e)
+                If TypeOf e.Exception Is ObjectDisposedException AndAlso e.Exception.StackTrace.Contains("ListView+ItemControl") Then Return
+                Console.WriteLine(e.Exception)
+                System.Windows.Forms.Application.Exit()
+            End Sub
         Dim port = FreePort()
         Dim exe = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DmsServer.exe")
         _server = Process.Start(New ProcessStartInfo("mono", $"""{exe}"" {port} ""{DataFolder}""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
