@@ -80,7 +80,7 @@ namespace Navigator.Core.Data.DataService.Api
         {
             _logger.LogInformation("PostFile hit to write to " + serverFilePath);
 
-            // Failures are logged but never rethrown, so callers cannot tell a failed upload from
+            // Failures are logged and then rethrown, so callers can tell a failed upload from
             // a successful one.
             try
             {
@@ -102,6 +102,7 @@ namespace Navigator.Core.Data.DataService.Api
             catch (Exception ex)
             {
                 _logger.LogError("DataServiceApi.cs_PostFileAsync - Error: " + ex.Message);
+                throw;
             }
         }//PostFileAsync
 
@@ -213,6 +214,7 @@ namespace Navigator.Core.Data.DataService.Api
                 var httpClient = _clientFactory.CreateClient("DataServiceHttpClient"); //NOTE: c# client with BaseAddress from settings
                 var targetUrl = _connectionSettings.BaseUrl + "api/callprog";
                 var response = await httpClient.PostAsync(targetUrl, data);
+                response.EnsureSuccessStatusCode();
 
                 string vCallProgResults = await response.Content.ReadAsStringAsync();   
                 // now, replace the control characters w/ the unicode chars
@@ -223,7 +225,7 @@ namespace Navigator.Core.Data.DataService.Api
             }
             catch (Exception)
             {
-                // Only exceptions yield null. An error status still returns its body, converted.
+                // Exceptions, including those from an error status, yield null.
                 return null;
             }
         }//CallProgAsync
