@@ -60,12 +60,12 @@ namespace Navigator.Tests
 		}
 
 		[Fact]
-		public void RefusesMissingSettingsFileAndNonBooleanStagingLine()
+		public void RefusesMissingSettingsFileAndReadsAStagingLineOf1()
 		{
 			using (new AppDataFolder())
 				Assert.Throws<ArgumentNullException>(() => new ConnectionFactory("http://127.0.0.1:1/"));
 			using (new AppDataFolder("127.0.0.1", "1", "3", "1"))
-				Assert.Throws<FormatException>(() => new ConnectionFactory("http://127.0.0.1:1/").DoHandShakeUsingFallBack());
+				Assert.True(new ConnectionFactory("http://127.0.0.1:1/").DoHandShakeUsingFallBack().IsStaging);
 			using (new AppDataFolder("127.0.0.1", "0", "3", "1"))
 				Assert.False(new ConnectionFactory("http://127.0.0.1:1/").DoHandShakeUsingFallBack().IsSecure);
 		}

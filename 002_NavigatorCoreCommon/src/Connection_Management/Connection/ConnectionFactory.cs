@@ -76,9 +76,10 @@ namespace Navigator.Core.Common.Connection_Management.Connection
 
                 if (_iniFileData.Length > 3)
                 {
-                    // bool.Parse accepts only "true" or "false" and throws on anything else,
-                    // including "1".
-                    returnSetting.IsStaging = bool.Parse(_iniFileData[3]);
+                    // Staging when line 4 trims to "1" or to "true"; anything else, including a
+                    // blank line, leaves it off.
+                    var stagingValue = _iniFileData[3].Trim();
+                    returnSetting.IsStaging = stagingValue == "1" || (bool.TryParse(stagingValue, out var isStaging) && isStaging);
                 }
             }
 
@@ -120,15 +121,15 @@ namespace Navigator.Core.Common.Connection_Management.Connection
         #endregion Connection Method Four - Legacy using .ini file for dms server name
 
         /// <summary>
-        /// The upper bound is n + 1 and exclusive, so the result is 0..n inclusive: 0..3 for the
-        /// default of 3.
+        /// Web servers are numbered from 1, so the result is 1..n inclusive: 1..3 for the default
+        /// of 3.
         /// </summary>
         private int RandomNumber(int n)
         {
             // Seeding from the millisecond means calls within the same millisecond give the same
             // number.
             var generator = new Random(DateTime.Now.Millisecond);
-            return generator.Next(0, n + 1);
+            return generator.Next(1, n + 1);
         }
 
         public string GetServerNameFromIniFile()
