@@ -47,11 +47,11 @@ namespace ClientApi.Transport.Http
 			_request.Method = "POST";
 			_request.ContentType = "text/text";
 
-			// The header is encoded as ASCII, so any non-ASCII character in the path is sent as
-			// '?'.
+			// The header is encoded as UTF-8, matching the other calls, so non-ASCII characters in
+			// the path are kept.
 			var dataToSend = _connectionsSetting.ApiKey + "~" + "~" + "~" + serverFilePath + "~";
 
-			_byteData = Encoding.ASCII.GetBytes(dataToSend.ToString());
+			_byteData = Encoding.UTF8.GetBytes(dataToSend.ToString());
 			// The buffer is one byte longer than header plus data, so the body always ends with a
 			// single zero byte after the file contents.
 			byte[] finalBuffer = new byte[data.Length + _byteData.Length + 1];

@@ -108,10 +108,10 @@ namespace DmsServer
                             }
                         case "WriteFile":
                             {
-                                // ASCII path ~ bytes, plus the one trailing 0x00 the client always adds.
+                                // UTF-8 path ~ bytes, plus the one trailing 0x00 the client always adds.
                                 int t3 = Array.IndexOf(body, (byte)'~', start);
                                 if (t3 < 0) t3 = body.Length;
-                                string path = Encoding.ASCII.GetString(body, start, t3 - start);
+                                string path = Encoding.UTF8.GetString(body, start, t3 - start);
                                 int dataStart = Math.Min(t3 + 1, body.Length);
                                 int dataLen = body.Length - dataStart;
                                 if (dataLen > 0 && body[body.Length - 1] == 0) dataLen--;

@@ -64,6 +64,18 @@ namespace Navigator.Tests
 			}
 		}
 
+		// A file name that is not ASCII reaches the server unchanged over HTTP.
+		[Fact]
+		public async Task UploadsAFileWhoseNameIsNotAsciiOverHttp()
+		{
+			using (var server = new LocalDmsServer("WebService V1"))
+			{
+				var service = new HttpTransportDataService(new ConnectionSettings { BaseUrl = server.BaseUrl });
+				await service.PostFileAsync(@"forms\Müller.txt", new byte[] { 1 });
+				Assert.Equal(new byte[] { 1 }, server.Files[@"forms\Müller.txt"]);
+			}
+		}
+
 		// Every clsDmsData makes its own socket transport: a second one calls the server like the first.
 		[Fact]
 		public async Task SecondSocketTransportCallsTheServer()
