@@ -121,7 +121,7 @@ public class MtdPortalFactory
                 GetMacAddress()
             },
             {"Gov-Client-User-IDs", "os="+Environment.UserName},
-            {"Gov-Client-Timezone","UTC+00:00" },
+            {"Gov-Client-Timezone","UTC" + DateTimeOffset.Now.ToString("zzz", System.Globalization.CultureInfo.InvariantCulture) },
             {"Gov-Client-Local-IPs",String.Join(",", NetworkParams.GetLocalIpAddresses())??"" },
             {"Gov-Client-Local-IPs-Timestamp",ToHmrcTimestamp( DateTime.UtcNow) },
             {"Gov-Client-Screens", HttpUtility.UrlEncode("width="+screenWidth+"&height="+screenHeight+"&scaling-factor=1")},
