@@ -359,7 +359,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             // dmsTextBox9
             // 
             dmsTextBox9.AccessibleName = "DorleVo.DmsTextBox";
-            dmsTextBox9.Amc = 16;
+            dmsTextBox9.Amc = 21;
             dmsTextBox9.Appearance.Font = new System.Drawing.Font("Microsoft Sans Serif", 8.25F);
             dmsTextBox9.Appearance.Options.UseFont = true;
             dmsTextBox9.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink;
