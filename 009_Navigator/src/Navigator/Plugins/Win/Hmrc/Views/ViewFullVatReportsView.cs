@@ -189,9 +189,9 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             _dms.Table = await _viewModel.LoadHmrcReportFullAsync(reportId);
 
             rptFull.SetReportParameter("ControlReport_ReportId", reportId);
-            // The refresh runs on a thread-pool thread. Awaiting it resumes on the UI thread
-            // before the next tab is loaded.
-            await Task.Run(() => rptFull.RefreshData());
+            // The refresh runs on the UI thread, since it touches the report control, and it
+            // finishes before the next tab is loaded.
+            rptFull.RefreshData();
         }
 
 
@@ -200,7 +200,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             _dms.Table = await _viewModel.LoadHmrcReportJournalsAsync(reportId);
 
             rptJournalsNotOnReport.SetReportParameter("ControlReport_ReportId", reportId);
-            await Task.Run(() => rptJournalsNotOnReport.RefreshData());
+            rptJournalsNotOnReport.RefreshData();
         }
 
 
@@ -209,7 +209,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             _dms.Table = await _viewModel.LoadHmrcReportPostVatAsync(reportId);
 
             rptPostVat.SetReportParameter("ControlReport_ReportId", reportId);
-            await Task.Run(() => rptPostVat.RefreshData());
+            rptPostVat.RefreshData();
         }
 
 
@@ -218,7 +218,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             _dms.Table = await _viewModel.LoadHmrcReportBackAsync(reportId);
 
             rptBackdatedEntries.SetReportParameter("ControlReport_ReportId", reportId);
-            await Task.Run(() => rptBackdatedEntries.RefreshData());
+            rptBackdatedEntries.RefreshData();
         }
 
 
@@ -227,7 +227,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             _dms.Table = await _viewModel.LoadHmrcReportEcSalesAsync(reportId);
 
             rptEcSales.SetReportParameter("ControlReport_ReportId", reportId);
-            await Task.Run(() => rptEcSales.RefreshData());
+            rptEcSales.RefreshData();
         }
 #endif
 
