@@ -288,7 +288,7 @@ namespace Core.Services.DataService
 
         public virtual async Task PostFileAsync(string serverFilePath, byte[] data)
         {
-            string requestPath = "/files";
+            string requestPath = "files";
             StringContent content = new StringContent(JsonConvert.SerializeObject(new FileFormModel
             {
                 DestinationFilePath = serverFilePath, FileContent = Convert.ToBase64String(data)
