@@ -54,9 +54,13 @@ namespace Core.Services.FileService
                 using (FileStream stream = File.OpenRead(serverFilePath))
                 {
                     byte[] fileContent = new byte[(int)length];
-                    stream.Position = (long)offset;
-                    await stream.ReadAsync(fileContent, 0, (int)length);
-                    return Convert.ToBase64String(fileContent);
+                    stream.Position = offset ?? 0;
+                    int totalRead = 0, bytesRead;
+                    while (totalRead < (int)length && (bytesRead = await stream.ReadAsync(fileContent, totalRead, (int)length - totalRead)) > 0)
+                    {
+                        totalRead += bytesRead;
+                    }
+                    return Convert.ToBase64String(fileContent, 0, totalRead);
                 }
             }
 
