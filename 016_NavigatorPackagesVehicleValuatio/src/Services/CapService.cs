@@ -5,6 +5,7 @@ using Navigator.Packages.VehicleValuation.Cap.ConnectedServices.CapSoapService;
 using Navigator.Packages.VehicleValuation.Cap.Models;
 using Navigator.Packages.VehicleValuation.Core.Services;
 using Navigator.Packages.VehicleValuation.Cap;
+using Navigator.Packages.VehicleValuation.Core;
 using Navigator.Packages.VehicleValuation.Core.Models;
 using System.Threading.Tasks;
 
@@ -38,9 +39,10 @@ namespace Navigator.Packages.VehicleValuation.Cap.Services
         {
 
 
-            // The success and fail-reason fields are not checked, so a failed lookup can yield
-            // zero prices or a null reference when Valuation or CAPIDLookup is absent.
+            // A failed lookup raises VehicleValuationException with the service's fail reason.
             var apiResult = await _capSoapClient.CAPIDValuationAsync(_capCredentials.SubscriberId, _capCredentials.Password, dataBase, capId, regDate, mileage, true);
+            if (!apiResult.Success)
+                throw new VehicleValuationException(apiResult.FailReason);
 
             // The service returns whole-number ints, so each decimal price has no fractional part,
             // e.g. 12450 becomes 12450m.
@@ -62,6 +64,8 @@ namespace Navigator.Packages.VehicleValuation.Cap.Services
         public async Task<UsedVehicleValuation> GetVehicleValuationAsync(string regNo, int mileage, Dictionary<string, object> additionalParams = null)
         {
             var apiResult = await _capSoapClient.VRMValuationAsync(_capCredentials.SubscriberId, _capCredentials.Password, regNo, mileage, true);
+            if (!apiResult.Success)
+                throw new VehicleValuationException(apiResult.FailReason);
 
             var result = new CapValuationResult
             {
