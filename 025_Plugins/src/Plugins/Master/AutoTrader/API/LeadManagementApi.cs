@@ -59,14 +59,16 @@ namespace Plugins.Master.AutoTrader.API
 
         public async Task<LeadsSummary> GetSummaryAsync(ArrayList optionalParameters, string retailerId = "", string status = "", string fromDate = null, string toDate = "", int page = 0, int pageSize = 0)
         {
+            if (optionalParameters == null || optionalParameters.Count == 0)
+                optionalParameters = new ArrayList { retailerId ?? "", status ?? "", fromDate ?? "", toDate ?? "", page > 0 ? page.ToString() : "", pageSize > 0 ? pageSize.ToString() : "" };
             HttpClient client = _clientFactory.CreateClient();
             var policy = _authenticationService.EnsureAuthorisationPolicy();
             HttpResponseMessage response = await policy.ExecuteAsync(
                 context =>
                 {
                     client.DefaultRequestHeaders.Authorization = new AuthenticationHeaderValue("Bearer", context["AccessToken"].ToString());
-                    // The query string comes only from optionalParameters, so their order must
-                    // follow the positions urlBuilder expects.
+                    // The query string comes from optionalParameters, or from the named parameters
+                    // when that list is empty, so their order must follow the positions urlBuilder expects.
                     return client.GetAsync(urlBuilder(_envoUrl + "/leads/summary", optionalParameters) ?? "");
                 }, await _authenticationService.GetAuthenticationContextAsync()
             );
