@@ -69,7 +69,6 @@ namespace Plugins.Master.AutoTrader.API
         {
             var client = _clientFactory.CreateClient();
             var stringPayload = JsonConvert.SerializeObject(vehicleAdvert, _serializerSettings);
-            var httpContentString = new StringContent(stringPayload, Encoding.UTF8, "application/json");
             var validationResponsePhraseForICStatus = string.Empty;
             var policy = _authenticationService.EnsureAuthorisationPolicy();
             var response = new HttpResponseMessage();
@@ -81,7 +80,7 @@ namespace Plugins.Master.AutoTrader.API
                 response = await policy.ExecuteAsync(context =>
                 {
                     client.DefaultRequestHeaders.Authorization = new AuthenticationHeaderValue("Bearer", context["AccessToken"].ToString());
-                    return client.PostAsync($"{_envoUrl}/stock?advertiserId={_advertiserId}", httpContentString);
+                    return client.PostAsync($"{_envoUrl}/stock?advertiserId={_advertiserId}", new StringContent(stringPayload, Encoding.UTF8, "application/json"));
                 }, await _authenticationService.GetAuthenticationContextAsync());
             }
             catch (Exception ex)
@@ -131,9 +130,11 @@ namespace Plugins.Master.AutoTrader.API
                 var response = await policy.ExecuteAsync(context =>
                 {
                     client.DefaultRequestHeaders.Authorization = new AuthenticationHeaderValue("Bearer", context["AccessToken"].ToString());
-                    // The same multipart content object is posted on every policy attempt. It is
-                    // disposed when the using block ends.
-                    return client.PostAsync($"{_envoUrl}/images?advertiserId={_advertiserId}", content);
+                    // Each policy attempt posts its own multipart content object built from the
+                    // same image bytes. The outer content is disposed when the using block ends.
+                    var attemptContent = new MultipartFormDataContent();
+                    attemptContent.Add(new ByteArrayContent(image, 0, image.Length), "file", imageId ?? "");
+                    return client.PostAsync($"{_envoUrl}/images?advertiserId={_advertiserId}", attemptContent);
                 }, await _authenticationService.GetAuthenticationContextAsync());
 
                 var result = new ResponseWrapper<Image>();
