@@ -79,14 +79,14 @@ namespace Navigator.Authentication.Oauth2
             if (context.Request.QueryString.Get("error") != null)
             {
                 _logger.Log(String.Format("OAuth authorization error: {0}.", context.Request.QueryString.Get("error")));
-                return "error retrieving code - check logs for details";
+                throw new InvalidOperationException("error retrieving code - check logs for details");
             }
 
             if (context.Request.QueryString.Get("code") == null
             || context.Request.QueryString.Get("state") == null)
             {
                 _logger.Log("Malformed authorization response. " + context.Request.QueryString);
-                return "error retrieving code - check logs for details";
+                throw new InvalidOperationException("error retrieving code - check logs for details");
             }
 
             // extract the code
@@ -98,7 +98,7 @@ namespace Navigator.Authentication.Oauth2
             if (incomingState != request.RequestState)
             {
                 _logger.Log(String.Format("Received request with invalid state ({0})", incomingState));
-                return "";
+                throw new InvalidOperationException("error retrieving code - check logs for details");
             }
 
             _logger.Log("Authorization code received.");
