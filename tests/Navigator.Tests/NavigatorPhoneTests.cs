@@ -11,6 +11,7 @@ using Navigator.Core.Common;
 using Navigator.Core.Common.Session_Management;
 using Navigator.NavigatorPhone.Core;
 using Navigator.Plugins.NavigatorPhone;
+using Navigator.Plugins.NavigatorPhone.Models;
 using Navigator.Plugins.NavigatorPhone.Models.Config;
 using Navigator.Plugins.NavigatorPhone.Views;
 using PhoneProvider;
@@ -110,6 +111,25 @@ namespace Navigator.Tests
 			var enquiries = Field<DmsTable>(popup, "seReport");
 			Assert.Equal(("J500", "IN PROGRESS", "BOB"), (jobs.get_data(1, 1), jobs.get_data(1, 2), jobs.get_data(1, 5)));
 			Assert.Equal(("E77", "SUE"), (enquiries.get_data(1, 1), enquiries.get_data(1, 3)));
+		}
+
+		// Several customers share the caller's number: clicking a row opens that row's customer.
+		[Fact]
+		public void OpensTheClickedCustomerWhenSeveralShareTheCallersNumber()
+		{
+			var customers = new List<CustomerSummary> { new CustomerSummary { CustomerId = "C100", FullName = "JOHN SMITH" }, new CustomerSummary { CustomerId = "C200", FullName = "JANE SMITH" } };
+			var callers = new MultipleRecords(customers, customers.ToDictionary(c => c.CustomerId, c => new List<Activity>()), AlertType.IncomingCall);
+			callers.Show();
+			var rows = Field<DmsTable>(callers, "multitable").Controls.OfType<ListView>().Single();
+			rows.Items.Cast<ListViewItem>().Single(i => (int)i.Tag == 2).Selected = true;
+			using (var dialogs = new System.Windows.Forms.Timer { Interval = 50 })
+			{
+				dialogs.Tick += (s, e) => Application.OpenForms.OfType<SingleRecord>().SingleOrDefault()?.Close();
+				dialogs.Start();
+				typeof(Control).GetMethod("OnClick", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(rows, new object[] { EventArgs.Empty });
+			}
+
+			Assert.Equal("C200", callers.SelectedCustomer.CustomerId);
 		}
 
 		[Fact]

@@ -72,9 +72,9 @@ namespace Navigator.Plugins.NavigatorPhone.Views
 
         private void multitable_RowClick(int RowNo)
         {
-            // Indexes by rowNumber rather than the clicked RowNo; rowNumber is set only by
-            // multiCustomerReport_RowSelected2, so it stays 0 unless that handler is wired.
-            SelectedCustomer = _customerSummaries[rowNumber];
+            // Rows count from 1, so the clicked row N is _customerSummaries[N - 1].
+            this.rowNumber = RowNo;
+            SelectedCustomer = _customerSummaries[rowNumber - 1];
             var singleRecord = new SingleRecord(SelectedCustomer, jobsAndEnqu,AlertType.CallConnected);
             singleRecord.ShowDialog();
         }
