@@ -190,9 +190,10 @@ namespace Navigator.Plugins.NavigatorPhone.Views
             Customer jalriTo = new Customer();
             var success = true;
             // Creates a customer holding only the caller's phone number, then reloads by that
-            // number to show the new name.
+            // number to show the new name; a cancelled customer form leaves CustomerId empty.
             jalriTo.CreateCustomer("","","",customer.PhoneNumber,"",false,ref success);
-            reloadCustomerFromNew();
+            if (jalriTo.CustomerId != "")
+                reloadCustomerFromNew();
 
         }
 
