@@ -260,13 +260,12 @@ namespace Plugins.Master.AutoTrader.API
             // The default serializer settings are used here, not the camelCase, null-omitting
             // settings used for adverts.
             var stringPayload = await Task.Run(() => JsonConvert.SerializeObject(vehicleMetrics));
-            HttpContent httpContentString = new StringContent(stringPayload, Encoding.UTF8, "application/json");
             var client = _clientFactory.CreateClient();
             var policy = _authenticationService.EnsureAuthorisationPolicy();
             var response = await policy.ExecuteAsync(context =>
             {
                 client.DefaultRequestHeaders.Authorization = new AuthenticationHeaderValue("Bearer", context["AccessToken"].ToString());
-                return client.PostAsync($"{_envoUrl}/vehicleMetrics", httpContentString);
+                return client.PostAsync($"{_envoUrl}/vehicleMetrics", new StringContent(stringPayload, Encoding.UTF8, "application/json"));
             }, await _authenticationService.GetAuthenticationContextAsync());
             // The response is read without a status check, so the caller cannot tell a failure
             // apart from success.
@@ -276,7 +275,6 @@ namespace Plugins.Master.AutoTrader.API
         public async Task<VehicleValuation> PostVehicleValuationAsync(VehicleBaseUpdate vehicleMetrics)
         {
             var stringPayload = await Task.Run(() => JsonConvert.SerializeObject(vehicleMetrics));
-            HttpContent httpContentString = new StringContent(stringPayload, Encoding.UTF8, "application/json");
             var client = _clientFactory.CreateClient();
             var policy = _authenticationService.EnsureAuthorisationPolicy();
             var response = await policy.ExecuteAsync(context =>
@@ -284,7 +282,7 @@ namespace Plugins.Master.AutoTrader.API
                 client.DefaultRequestHeaders.Authorization = new AuthenticationHeaderValue("Bearer", context["AccessToken"].ToString());
                 // This posts to the same metrics endpoint as PostVehicleMetricsAsync and reads the
                 // reply as a valuation.
-                return client.PostAsync($"{_envoUrl}/vehicleMetrics", httpContentString);
+                return client.PostAsync($"{_envoUrl}/vehicleMetrics", new StringContent(stringPayload, Encoding.UTF8, "application/json"));
             }, await _authenticationService.GetAuthenticationContextAsync());
             return (await response.Content.ReadAsStreamAsync()).ReadAndDeserializeFromJson<VehicleValuation>(); ;
         }
