@@ -94,9 +94,8 @@ namespace Plugins.Master.AutoTrader.API
         public async Task<MessageRawResponse> PostLeadMessageAsync(string leadId, MessageRaw messageToPost)
         {
             string content = Task.Run(() => JsonConvert.SerializeObject(messageToPost)).Result;
-            // The body is serialised once, before the policy runs, and the same content object is
-            // passed to every attempt.
-            StringContent httpContentString = new StringContent(content, Encoding.UTF8, "application/json");
+            // The body is serialised once, before the policy runs, and each attempt posts its own
+            // content object.
 
             HttpClient client = _clientFactory.CreateClient();
             var policy = _authenticationService.EnsureAuthorisationPolicy();
@@ -105,7 +104,7 @@ namespace Plugins.Master.AutoTrader.API
                 context =>
                 {
                     client.DefaultRequestHeaders.Authorization = new AuthenticationHeaderValue("Bearer", context["AccessToken"].ToString());
-                    return client.PostAsync(_envoUrl + $"/leads/{leadId}/messages", httpContentString);
+                    return client.PostAsync(_envoUrl + $"/leads/{leadId}/messages", new StringContent(content, Encoding.UTF8, "application/json"));
                 }, await _authenticationService.GetAuthenticationContextAsync()
             );
 
@@ -116,7 +115,6 @@ namespace Plugins.Master.AutoTrader.API
         {
             // The status is sent as the raw request body with StringContent's default text/plain
             // UTF-8 content type, not as JSON.
-            StringContent httpContentString = new StringContent(status);
 
             HttpClient client = _clientFactory.CreateClient();
             var policy = _authenticationService.EnsureAuthorisationPolicy();
@@ -125,7 +123,7 @@ namespace Plugins.Master.AutoTrader.API
             context =>
             {
                 client.DefaultRequestHeaders.Authorization = new AuthenticationHeaderValue("Bearer", context["AccessToken"].ToString());
-                return client.PutAsync(_envoUrl + $"/leads/{leadId}/status", httpContentString);
+                return client.PutAsync(_envoUrl + $"/leads/{leadId}/status", new StringContent(status));
             }, await _authenticationService.GetAuthenticationContextAsync()
             );
 
