@@ -38,7 +38,7 @@ Public Class AutoTraderLeads : Implements IDisposable
         Dim responseMessage = String.Empty
 
         Dim ds As New DataSet
-        Dim response As Object = Await _aTLeadAPI.GetSummaryAsync(optionalParameter, "", "", Nothing, "", 0, 0)
+        Dim response As Object = Await _aTLeadAPI.GetSummaryAsync(optionalParameter, retailerId, status, fromDate, toDate, page, pageSize)
 
         ' A response counts as success when either errorCode or code is empty; the error
         ' branch runs only when both are set.
