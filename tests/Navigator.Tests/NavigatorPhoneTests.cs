@@ -20,7 +20,7 @@ using Xunit;
 namespace Navigator.Tests
 {
 	/// <summary>
-	/// Jobs 1-2 of the phone plug-in (038): the DMS server is a listener on 127.0.0.1 (the client's
+	/// The phone plug-in (038): the DMS server is a listener on 127.0.0.1 (the client's
 	/// setting DmsServerAddress), the session is as a granted login leaves it, and the phone system
 	/// is the stand-in provider DLL the plug-in loads by name.
 	/// </summary>

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports DorleVo
 Imports Xunit
 
-' Jobs 1-4 of DmsDiary (040): each opened as the main menu or the calling parts open it, through
+' DmsDiary (040): each opened as the main menu or the calling parts open it, through
 ' DmsDiary.Message loaded by name from DMSDiary.dll or the form the menu row names.
 <Collection("DmsServer")>
 Public Class DmsDiaryTests
@@ -117,7 +117,7 @@ Public Class DmsDiaryTests
         End Using
     End Sub
 
-    ' The Diary row (issue 29): the diary opens on this week from its weekday 1, each day's panel
+    ' The Diary row: the diary opens on this week from its weekday 1, each day's panel
     ' asking for the user's entries of that day.
     <Fact>
     Public Sub Job5_TheDiaryRowShowsThisWeek()

@@ -6,7 +6,7 @@ Imports DorleVo
 Imports Navigator.Core.Common.Helpers
 Imports Xunit
 
-' Jobs 1-8 of DmsManufacturerInterfaces (043): each screen opened as its main-menu row opens it
+' DmsManufacturerInterfaces (043): each screen opened as its main-menu row opens it
 ' (the row's class and method, with the user holding the row's licence), or, for the workshop
 ' screens, through Interfaces as the job card (017) does.
 <Collection("DmsServer")>

@@ -9,7 +9,7 @@ Public Class DmsObjectsLicenceTests
     Public Sub New(server As DmsServerFixture)
     End Sub
 
-    ' Job 5: the program's own login ends at the seat-licence check, which the stand-in refuses:
+    ' The program's own login ends at the seat-licence check, which the stand-in refuses:
     ' "All licences in use", no login dialog.
     <Fact>
     Public Sub LoginEndsRefusedAtTheSeatLicenceCheck()

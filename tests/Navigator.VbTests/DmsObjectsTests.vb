@@ -7,7 +7,7 @@ Imports DmsObjects
 Imports Navigator.Core.Common.Helpers
 Imports Xunit
 
-' DmsObjects' jobs (issue 7, 5-7), against the DMS server stand-in.
+' DmsObjects' jobs, against the DMS server stand-in.
 <Collection("DmsServer")>
 Public Class DmsObjectsTests
     Private ReadOnly _server As DmsServerFixture
@@ -52,7 +52,7 @@ Public Class DmsObjectsTests
     End Function
 
 
-    ' Job 5, behind the licence check: the staff member logs in at a branch of their own (staff
+    ' Behind the licence check: the staff member logs in at a branch of their own (staff
     ' record and branch list from the server), then picks another branch; the choice is kept in the
     ' session and in the workstation's USER* parameters.
     <Fact>
@@ -123,7 +123,7 @@ Public Class DmsObjectsTests
         End Using
     End Sub
 
-    ' Job 6: another module's class opened by name from its X.dll in the program's folder, the
+    ' Another module's class opened by name from its X.dll in the program's folder, the
     ' file and class named in any case; an unknown module gives Nothing.
     <Fact>
     Public Sub OpensAnotherModulesClassByName()
@@ -136,7 +136,7 @@ Public Class DmsObjectsTests
         Assert.Null(Functions.LoadMeByName("NoSuchModule.dll", "NoSuchModule.Form1"))
     End Sub
 
-    ' Job 7, in the program: a server document (WIN.GETDOC) e-mailed in the background as a PDF of
+    ' In the program: a server document (WIN.GETDOC) e-mailed in the background as a PDF of
     ' its form.
     <Fact>
     Public Sub EmailsAServerDocument()
@@ -151,7 +151,7 @@ Public Class DmsObjectsTests
             Assert.Equal("%PDF", Encoding.ASCII.GetString(New clsDmsData().ReadFile(send(5)), 0, 4))
         End Using
     End Sub
-    ' Job 7, through DmsFormPrinter.exe (started as Functions starts it, here with the e-mail
+    ' Through DmsFormPrinter.exe (started as Functions starts it, here with the e-mail
     ' arguments): the program prints the server document and then e-mails it; its DMS server
     ' address comes from its settings file.
     <Fact>

@@ -4,7 +4,7 @@ Imports DmsPurchaseOrder
 Imports DorleVo
 Imports Xunit
 
-' Jobs 1 and 2 of DmsPurchaseOrder (021): its Accounts menu entries (a new PurchaseOrder and the
+' DmsPurchaseOrder (021): its Accounts menu entries (a new PurchaseOrder and the
 ' method the menu row names, called as the menu calls it) raise and authorise an expense order and
 ' post a sub-contract invoice. (Functions.LoadMeByName looks beside the test host, not in bin.)
 <Collection("DmsServer")>

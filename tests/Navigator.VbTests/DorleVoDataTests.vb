@@ -1,7 +1,7 @@
 Imports DorleVo
 Imports Xunit
 
-' Job 1 of DorleVo (and issue 5): server programs, records and files through clsDmsData, against
+' DorleVo: server programs, records and files through clsDmsData, against
 ' the DMS server stand-in, behind the licence check (the session as a granted login leaves it).
 <Collection("DmsServer")>
 Public Class DorleVoDataTests

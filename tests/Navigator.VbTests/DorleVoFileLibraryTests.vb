@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports DorleVo
 Imports Xunit
 
-' Job 5 of DorleVo: a document dropped on a record's file library is registered with
+' DorleVo: a document dropped on a record's file library is registered with
 ' WIN.NEW.FILE.LIBRARY (answered here), stored on the server and listed.
 <Collection("DmsServer")>
 Public Class DorleVoFileLibraryTests

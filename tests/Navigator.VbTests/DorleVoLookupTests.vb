@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports DorleVo
 Imports Xunit
 
-' Job 3 of DorleVo: picking from a lookup and typing into a text box, both bound to a record
+' DorleVo: picking from a lookup and typing into a text box, both bound to a record
 ' through the form's clsDmsData; the lookup's entries come from WIN.GET.LOOKUP (answered here).
 <Collection("DmsServer")>
 Public Class DorleVoLookupTests

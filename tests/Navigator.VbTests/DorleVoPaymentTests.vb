@@ -6,7 +6,7 @@ Imports DorleVo
 Imports Microsoft.Win32
 Imports Xunit
 
-' Job 2 of DorleVo: a card payment on a PaymentSense terminal and its refund. The terminal
+' DorleVo: a card payment on a PaymentSense terminal and its refund. The terminal
 ' service is an outside web service at the address in the branch's PAYMENTSENSE.SETTINGS; the
 ' test answers it on 127.0.0.1.
 <Collection("DmsServer")>

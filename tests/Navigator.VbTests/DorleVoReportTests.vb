@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports DorleVo
 Imports Xunit
 
-' Job 4 of DorleVo: a grid report filled from a server program's reply (WIN.REPORT.POPULATE,
+' DorleVo: a grid report filled from a server program's reply (WIN.REPORT.POPULATE,
 ' answered here in place of the server program) and filtered.
 <Collection("DmsServer")>
 Public Class DorleVoReportTests

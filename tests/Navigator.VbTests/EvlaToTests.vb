@@ -8,7 +8,7 @@ Imports EvlaTo
 Imports Navigator.Core.Common.Helpers
 Imports Xunit
 
-' EvlaTo's jobs (issue 7, 1-4), against the DMS server stand-in, behind the licence check.
+' EvlaTo's jobs, against the DMS server stand-in, behind the licence check.
 <Collection("DmsServer")>
 Public Class EvlaToTests
     Private ReadOnly _server As DmsServerFixture
@@ -18,7 +18,7 @@ Public Class EvlaToTests
         LocalFolders.Prepare()
     End Sub
 
-    ' Job 1: a DMS document (WIN.GETDOC) laid on its form, the form read from the server, e-mailed
+    ' A DMS document (WIN.GETDOC) laid on its form, the form read from the server, e-mailed
     ' in the background: the PDF goes to the server and WIN.SEND.HTML.EMAIL sends it.
     <Fact>
     Public Sub EmailsADmsDocumentOnItsServerForm()
@@ -38,7 +38,7 @@ Public Class EvlaToTests
         End Using
     End Sub
 
-    ' Job 2: a plain e-mail to a customer through the branch's SMTP server (host from the branch's
+    ' A plain e-mail to a customer through the branch's SMTP server (host from the branch's
     ' SMTP.SERVER parameters, port from the settings), from the staff member, noted in the
     ' customer's contact history.
     <Fact>
@@ -98,7 +98,7 @@ Public Class EvlaToTests
         End Using
     End Sub
 
-    ' Job 3: the form designer lists the layouts of the user's branch, opens one from the server
+    ' The form designer lists the layouts of the user's branch, opens one from the server
     ' in the designer and writes it back for that branch only.
     <Fact>
     Public Sub DesignsAFormLayoutOfTheUsersBranch()
@@ -129,7 +129,7 @@ Public Class EvlaToTests
         End Try
     End Sub
 
-    ' Issue 29: the Form Designer row (Utilities) opens the designer on the user's branch's forms.
+    ' The Form Designer row (Utilities) opens the designer on the user's branch's forms.
     <Fact>
     Public Sub TheFormDesignerRowOpensTheDesigner()
         NavigatorMainWindowTests.LogInStaff7()
@@ -150,7 +150,7 @@ Public Class EvlaToTests
         Assert.Equal("EvlaTo Designer: INVOICE", listed)
     End Sub
 
-    ' Job 4: a letter from the server's letters folder merged with each customer of the list and
+    ' A letter from the server's letters folder merged with each customer of the list and
     ' printed (the Word stand-in prints to <letter>.prn).
     <Fact>
     Public Sub PrintsALetterForEachCustomer()
@@ -164,7 +164,7 @@ Public Class EvlaToTests
         Assert.Equal("Dear Mr Smith , your AB12 CDE  is due." & vbFormFeed, File.ReadAllText(printed))
     End Sub
 
-    ' Job 4: a DocMail postal mailing: created, submitted and followed until DocMail reports it
+    ' A DocMail postal mailing: created, submitted and followed until DocMail reports it
     ' submitted, at the DocMail address the settings name (here the test's own listener).
     <Fact>
     Public Sub SubmitsADocMailMailing()

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports GalnoTra
 Imports Xunit
 
-' Jobs 1-10 of GalnoTra (044): each opened through its menu row (the row's class and method), or
+' GalnoTra (044): each opened through its menu row (the row's class and method), or
 ' from the screen that opens it in the code, against the DMS server stand-in; HMRC's VAT service
 ' is a listener on 127.0.0.1 whose address the DMS's MTD setup gives.
 <Collection("DmsServer")>
@@ -280,7 +280,7 @@ Public Class GalnoTraTests
         Assert.Equal("1", sent(20))
     End Sub
 
-    ' Issue 29: the Cash Book row opens the hub on the account chosen, whose statement-import flag
+    ' The Cash Book row opens the hub on the account chosen, whose statement-import flag
     ' then opens the new reconciliation.
     <Fact>
     Public Sub Job6_OpensTheNewReconciliationForTheChosenAccountThatImportsStatements()

@@ -3,7 +3,7 @@ Imports DorleVo
 Imports JalriTo
 Imports Xunit
 
-' Jobs 1-12 of JalriTo (032): each screen opened as its main-menu row opens it (the row's class and
+' JalriTo (032): each screen opened as its main-menu row opens it (the row's class and
 ' method), or through Customer as the code opens it, against the DMS server stand-in.
 <Collection("DmsServer")>
 Public Class JalriToTests
@@ -130,7 +130,7 @@ Public Class JalriToTests
         Assert.Contains(shown, Function(s) s.StartsWith("frmCustomerVehicle"))
     End Sub
 
-    ' Issue 29: closing the customer chosen from the Customers row tells eGM of it and the branch.
+    ' Closing the customer chosen from the Customers row tells eGM of it and the branch.
     <Fact>
     Public Sub Job2_ClosingTheCustomerSendsItToEgm()
         Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing)),
@@ -144,7 +144,7 @@ Public Class JalriToTests
         End Using
     End Sub
 
-    ' Issue 35: the customer's Vehicle page shows the customer's stored vehicle (it made a blank one), and closing keeps it.
+    ' The customer's Vehicle page shows the customer's stored vehicle, and closing keeps it.
     <Fact>
     Public Sub Job2_TheVehiclePageShowsTheStoredVehicleAndKeepsIt()
         TestItems.Put("CUSTOMERS.VEHICLES", "C100", "MITSUBISHIýOUTLANDERþYK19ABC")
@@ -200,7 +200,7 @@ Public Class JalriToTests
         End Using
     End Sub
 
-    ' Issue 29: the New Enquiry row's enquiry goes out with the customer chosen in the search.
+    ' The New Enquiry row's enquiry goes out with the customer chosen in the search.
     <Fact>
     Public Sub Job3_TheNewEnquiryRowKeepsTheChosenCustomer()
         Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing)),

@@ -6,7 +6,7 @@ Imports DorleVo
 Imports MinoZa
 Imports Xunit
 
-' Jobs 1 to 3 of MinoZa (022): an Experian history check through Hpi (the class other parts load by
+' MinoZa (022): an Experian history check through Hpi (the class other parts load by
 ' name), the VRM and MOT look-ups other modules make through it, and its Utilities/Vehicles menu
 ' entries that set up and test the provenance/HPI interface. Outside services are this test's own
 ' listener on 127.0.0.1, reached through the part's settings.

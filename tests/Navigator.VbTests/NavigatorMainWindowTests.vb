@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports DorleVo
 Imports Xunit
 
-' Job 1 of Navigator (020) and issue 8: behind the licence check (the session and user as a granted
+' Navigator (020): behind the licence check (the session and user as a granted
 ' login leaves them), the main window opens with the menu of the user and fills its status bar.
 <Collection("DmsServer")>
 Public Class NavigatorMainWindowTests

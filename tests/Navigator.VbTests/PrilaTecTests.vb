@@ -206,7 +206,7 @@ Public Class PrilaTecTests
         Assert.Equal({"7", "1"}, {costed.Split("þ"c)(36), costed.Split("þ"c)(111)})
     End Sub
 
-    ' Issue 35: "Invoice All Joblines To" Warranty on a Mitsubishi job (make 7 of MODEL.DATA MAKES, field 42) opens its warranty cost screen.
+    ' "Invoice All Joblines To" Warranty on a Mitsubishi job (make 7 of MODEL.DATA MAKES, field 42) opens its warranty cost screen.
     <Fact>
     Public Sub Job4_WarrantyForAllLinesOfAMitsubishiJobOpensItsWarrantyCostScreen()
         TestItems.Put("MODEL.DATA", "MAKES", "ýýýýýýMITSUBISHI")

@@ -4,7 +4,7 @@ Imports DorleVo
 Imports QualaVelParameters
 Imports Xunit
 
-' Jobs 1-4 of QualaVelParameters (037): the vehicle parameters window opened as its main-menu row
+' QualaVelParameters (037): the vehicle parameters window opened as its main-menu row
 ' opens it (VehicleParameters.displayVehicleParameters, modal), its ribbon buttons opening the
 ' maintenance screens as MDI children, each screen's work done against the DMS server stand-in.
 <Collection("DmsServer")>

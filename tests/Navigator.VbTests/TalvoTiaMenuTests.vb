@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports Navigator.Core.Common.Helpers
 Imports Xunit
 
-' Jobs 1 and 2 of TalvoTia (019): open modules from the navigator menu (here frmV2Test of 020, its
+' TalvoTia (019): open modules from the navigator menu (here frmV2Test of 020, its
 ' Utilities entry), and the pop-up menu a screen shows from its window icon.
 <Collection("DmsServer")>
 Public Class TalvoTiaMenuTests
