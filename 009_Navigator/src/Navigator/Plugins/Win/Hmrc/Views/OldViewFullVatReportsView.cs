@@ -169,7 +169,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             await PopulateEcSalesReport("ec_sales_visibility_report");
         }
 
-#if false // repeat: OldViewFullVatReportsView.2.cs builds these five
+#if false // repeat: OldViewFullVatReportsView.ReportPopulation.cs builds these five
         private async Task PopulateFullReportAsync(string reportId)
         {
             // PARAM1 must be read only after this commit, so that it comes from the record

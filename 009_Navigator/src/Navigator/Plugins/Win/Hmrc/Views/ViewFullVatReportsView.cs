@@ -153,7 +153,7 @@ namespace Navigator.Plugins.Win.Hmrc.Views
             _viewModel = mvvmContext1.GetViewModel<ViewFullVatReportsViewModel>();
         }
 
-#if false // repeat: ViewFullVatReportsView.2.cs builds the report population (DispatchViewAsync)
+#if false // repeat: ViewFullVatReportsView.ReportPopulation.cs builds the report population (DispatchViewAsync)
         /// <summary>
         /// Loads the selected return, fills the header from it, then fills each tab. If ReportId is
         /// empty or whitespace, no tab is loaded.
