@@ -27,7 +27,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		public void BeginDataUpdate() { BeginUpdate(); }
 		public void EndDataUpdate() { EndUpdate(); }
 		public virtual void RefreshData() { grid?.RefreshDataSource(); }
-		public virtual object DataSource => grid?.Binding.List;
+		public virtual object DataSource => grid?.DataSource == null ? null : grid.Binding.List;
 
 		public event EventHandler Click;
 		public event EventHandler DoubleClick;
