@@ -30,8 +30,8 @@ namespace Plugins.Master.CAP_HPI.Vehicle_Valuation.Services
 
         /// <summary>
         /// Explicit interface implementation, so this method can only be reached through an
-        /// ICapHpiVehicleValuationService reference. It does not check FailReason, and usage is
-        /// logged whenever the SOAP call returns.
+        /// ICapHpiVehicleValuationService reference. A failed lookup returns only FailReason and is
+        /// not logged, as in GetVehicleValuationAsync.
         /// </summary>
         async Task<CapVehicleValuationResult> ICapHpiVehicleValuationService.GetValuationByCapIdAsync(
             int capId,
@@ -47,6 +47,14 @@ namespace Plugins.Master.CAP_HPI.Vehicle_Valuation.Services
                 regDate,
                 mileage,
                 true);
+
+            if (capValuationResult.FailReason != null && capValuationResult.FailReason != "")
+            {
+                return new CapVehicleValuationResult
+                {
+                    FailReason = capValuationResult.FailReason
+                };
+            }
 
             await LogUsageAsync();
 
