@@ -73,8 +73,7 @@ namespace Navigator.Plugins.NavigatorPhone.Views
         private void multitable_RowClick(int RowNo)
         {
             // Rows count from 1, so the clicked row N is _customerSummaries[N - 1].
-            this.rowNumber = RowNo;
-            SelectedCustomer = _customerSummaries[rowNumber - 1];
+            SelectedCustomer = _customerSummaries[RowNo - 1];
             var singleRecord = new SingleRecord(SelectedCustomer, jobsAndEnqu,AlertType.CallConnected);
             singleRecord.ShowDialog();
         }

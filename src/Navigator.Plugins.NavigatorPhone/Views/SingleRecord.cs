@@ -188,10 +188,10 @@ namespace Navigator.Plugins.NavigatorPhone.Views
         private void newCustBtn_Click(object sender, EventArgs e)
         {
             Customer jalriTo = new Customer();
-            var success = true;
+            var isNew = true;
             // Creates a customer holding only the caller's phone number, then reloads by that
             // number to show the new name; a cancelled customer form leaves CustomerId empty.
-            jalriTo.CreateCustomer("","","",customer.PhoneNumber,"",false,ref success);
+            jalriTo.CreateCustomer("","","",customer.PhoneNumber,"",false,ref isNew);
             if (jalriTo.CustomerId != "")
                 reloadCustomerFromNew();
 
