@@ -96,7 +96,6 @@ namespace Plugins.Master.AutoTrader.API
             string content = Task.Run(() => JsonConvert.SerializeObject(messageToPost)).Result;
             // The body is serialised once, before the policy runs, and each attempt posts its own
             // content object.
-
             HttpClient client = _clientFactory.CreateClient();
             var policy = _authenticationService.EnsureAuthorisationPolicy();
 
@@ -113,9 +112,6 @@ namespace Plugins.Master.AutoTrader.API
 
         public async Task<ErrorWrapper> PutLeadStatusAsync(string leadId, string status)
         {
-            // The status is sent as the raw request body with StringContent's default text/plain
-            // UTF-8 content type, not as JSON.
-
             HttpClient client = _clientFactory.CreateClient();
             var policy = _authenticationService.EnsureAuthorisationPolicy();
 
@@ -123,6 +119,8 @@ namespace Plugins.Master.AutoTrader.API
             context =>
             {
                 client.DefaultRequestHeaders.Authorization = new AuthenticationHeaderValue("Bearer", context["AccessToken"].ToString());
+                // The status is sent as the raw request body with StringContent's default text/plain
+                // UTF-8 content type, not as JSON.
                 return client.PutAsync(_envoUrl + $"/leads/{leadId}/status", new StringContent(status));
             }, await _authenticationService.GetAuthenticationContextAsync()
             );
