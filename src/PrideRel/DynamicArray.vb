@@ -375,7 +375,7 @@ Public Class DynamicArray
 				'	Find attribute
 				For i As Integer = 0 To _atts.Count - 1
 					' With both positions 0, only the first value of each attribute is compared.
-					If _atts(i)(0) = SearchVal Then
+					If _atts(i).Length > 0 AndAlso _atts(i)(0) = SearchVal Then
 						retVal = i + 1
 						Exit For
 					End If
@@ -430,7 +430,7 @@ Public Class DynamicArray
 
 		' Each AM-separated piece fills the next attribute, starting at AttNo. VM-separated parts
 		' become that attribute's values.
-		If Value.Contains(AM) Then
+		If Value.Contains(AM) OrElse Value.Contains(VM) Then
 			Dim attvals As String() = Value.Split(CChar(AM))
 
 			'	Loop through each Value (and sub value
@@ -438,6 +438,7 @@ Public Class DynamicArray
 			Dim valNum As Integer = 0
 			For Each attVal As String In attvals
 				If attVal.Contains(VM) Then
+					Replace(attNum, "")
 					valNum = 1
 					For Each val As String In attVal.Split(CChar(VM))
 						Replace(attNum, valNum, val)
@@ -648,8 +649,6 @@ Public Class DynamicArray
 					Next
 
 					retVal.Append(Value)
-				ElseIf Value.Contains(SVM) Then
-					retVal.Append(Value)
 				Else
 					subVals(SubNo - 1) = Value
 					retVal.Clear()
@@ -673,7 +672,7 @@ Public Class DynamicArray
 		AttNo -= 1
 
 		If AttNo >= _atts.Count Then
-			For i As Integer = _atts.Count To AttNo
+			For i As Integer = _atts.Count To AttNo - 1
 				_atts.Add(New String() {""})
 			Next
 		End If
@@ -685,6 +684,7 @@ Public Class DynamicArray
 				AttNo += 1
 			Next
 		ElseIf Value.Contains(VM) Then
+			If AttNo > -1 Then _atts.Insert(AttNo, New String() {""})
 			Dim cnt As Integer = 1
 			For Each val As String In Value.Split(CChar(VM))
 				Insert(AttNo + 1, cnt, val)
@@ -697,10 +697,9 @@ Public Class DynamicArray
 				cnt += 1
 			Next
 		Else
-			' At the last index, including one just created by padding, the attribute is
-			' overwritten instead of being moved down.
-			If _atts.Count - 1 = AttNo Then
-				_atts(AttNo) = New String() {Value}
+			' One past the last index, after any padding, the attribute is appended.
+			If _atts.Count = AttNo Then
+				_atts.Add(New String() {Value})
 			Else
 				' Later attributes move down one position.
 				_atts.Insert(AttNo, New String() {Value})
