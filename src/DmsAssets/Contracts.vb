@@ -4,6 +4,7 @@ Public Class Contracts
         Dim menu As New frmContractsMenu
         ' ShowDialog is modal, so this returns only after the menu closes.
         menu.ShowDialog()
+        menu.Dispose()
 
     End Sub
 
