@@ -58,8 +58,10 @@ Public Class frmAssetLocation
     End Sub
 
     Private Sub populateHistory()
+        Dim reportDate As String = CStr(dms.get_data("tmp", 2, 0, 0))
         dms.CreateRecordOnly("tmp")
         dms.set_data("tmp", 1, 0, 0, dms.get_data("asset", 1, 0, 0))
         rptHistory.PopulateCallAsync("WIN.ASSET.HISTORY", dms.get_record("tmp"), False)
+        dms.set_data("tmp", 2, 0, 0, reportDate)
     End Sub
 End Class
