@@ -13,10 +13,12 @@ Public Class frmAssetPoSearch
         dms.CreateRecordOnly("OrderNo")
         dms.set_data("OrderNo", 1, 0, 0, _frm.OrderId)
         dms.set_record("Order", dms.callProg("WIN.ASSETS.RETRIEVE.PURCHASE.ORDER", Dms.get_record("OrderNo")))
-        ' Invoice details stay hidden unless field 2 of the returned order is non-empty; nothing
-        ' here hides them again.
+        ' Invoice details stay hidden unless field 2 of the returned order is non-empty; otherwise
+        ' they are hidden again.
         If dms.get_data("Order", 2, 0, 0) <> "" Then
             Me.GroupBox2.Visible = True
+        Else
+            Me.GroupBox2.Visible = False
         End If
     End Sub
 
