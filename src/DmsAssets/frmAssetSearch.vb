@@ -32,7 +32,9 @@ Public Class frmAssetSearch
         _DateFrom = DateAvailableFrom
         _DateTo = DateAvailableTo
         dms.CreateRecordOnly("Search")
-        dms.data("Search", 4, 0, 0) = 1
+        If _HireOnly Then
+            dms.data("Search", 4, 0, 0) = 1
+        End If
         dms.data("Search", 3, 0, 0) = dmsuser.BranchNo
         dms.data("Search", 5, 0, 0) = _VehicleGroup
         dms.data("Search", 6, 0, 0) = _DateFrom
@@ -107,6 +109,7 @@ Public Class frmAssetSearch
     ''' before it.
     ''' </summary>
     Private Async Sub searchAsset()
+        Try
         If _HireOnly = True Then
             dms.data("Search", 4, 0, 0) = 1 'add Hire only 1=yes
             If Not _AssetSearch Then
@@ -130,5 +133,8 @@ Public Class frmAssetSearch
                 End If
             End If
         End If
+        Catch ex As Exception
+            WriteDiagnostics("frmAssetSearch.vb_searchAsset - Error: " & ex.Message, Nothing)
+        End Try
     End Sub
 End Class
