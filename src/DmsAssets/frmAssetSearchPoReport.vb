@@ -44,6 +44,7 @@ Public Class frmAssetSearchPoReport
         dms.set_data("tmp", 2, 0, 0, dmsuser.StaffNo)
         dms.CallProg("WIN.ASSETS.DELETE.PO", dms.get_record("tmp"))
         Report()
+        btnCancelOrder.Enabled = False
 
 
     End Sub
