@@ -723,7 +723,7 @@ Partial Class frmContractsContractMaintenance
         '
         'DmsTextBox12
         '
-        Me.DmsTextBox12.Amc = 17
+        Me.DmsTextBox12.Amc = 18
         Me.DmsTextBox12.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DmsTextBox12.Appearance.Options.UseFont = True
         Me.DmsTextBox12.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
