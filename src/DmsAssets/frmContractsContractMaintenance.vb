@@ -46,8 +46,6 @@ Public Class frmContractsContractMaintenance
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
 
         saveContract()
-        dms.CreateRecordOnly("Result")
-        dms.Record("Result") = dms.CallProg("WIN.CONTRACTS.WRITE", dms.Record("Contract"))
         ' Field 1 stays "New" for a contract opened without a number, because the write result
         ' goes to "Result" and never back into "Contract". The new number is read from field 2 of
         ' that result.
@@ -125,8 +123,7 @@ Public Class frmContractsContractMaintenance
 
     Private Sub btnAddVehicle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddVehicle.Click
 
-        Dim NewThread As New Thread(AddressOf addVehicle)
-        NewThread.Start()
+        addVehicle()
 
     End Sub
 
