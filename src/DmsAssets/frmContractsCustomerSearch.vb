@@ -63,5 +63,6 @@ Public Class frmContractsCustomerSearch
         ' The search closes only if the view returns OK, without setting its own DialogResult to
         ' OK.
         If DMF.DialogResult = DialogResult.OK Then Me.Close()
+        DMF.Dispose()
     End Sub
 End Class
