@@ -20,7 +20,7 @@ Public Class frmContractsCustomerView
     End Sub
 
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
-        DialogResult = DialogResult.OK
+        DialogResult = DialogResult.Cancel
         Me.Close()
     End Sub
 
