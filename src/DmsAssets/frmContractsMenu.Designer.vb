@@ -191,7 +191,7 @@ Partial Class frmContractsMenu
         '
         Me.btnContractsExpiry.Caption = "Expiry Report"
         Me.btnContractsExpiry.CausesValidation = True
-        Me.btnContractsExpiry.Id = 6
+        Me.btnContractsExpiry.Id = 7
         Me.btnContractsExpiry.ImageOptions.Image = CType(resources.GetObject("btnContractsExpiry.ImageOptions.Image"), System.Drawing.Image)
         Me.btnContractsExpiry.ImageOptions.LargeImage = CType(resources.GetObject("btnContractsExpiry.ImageOptions.LargeImage"), System.Drawing.Image)
         Me.btnContractsExpiry.ImageOptions.LargeImageIndex = 20
