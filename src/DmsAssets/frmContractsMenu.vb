@@ -43,10 +43,10 @@ Public Class frmContractsMenu
         .ResumeLayout()
       End With
     Catch ex As Exception
-      ' Clearing the cached form makes the repeated call below build a new instance instead of
+      ' Clearing the cached form makes the next call build a new instance instead of
       ' reusing the one that failed.
       MyForm = Nothing
-      SearchCustomer()
+      Me.WriteDiagnostics("frmContractsMenu.vb_ SearchCustomer - Error: " + ex.Message, Nothing)
     End Try
   End Sub
   ''' <summary>
@@ -70,7 +70,7 @@ Public Class frmContractsMenu
       End With
     Catch ex As Exception
       MyForm = Nothing
-      SearchContract()
+      Me.WriteDiagnostics("frmContractsMenu.vb_ SearchContract - Error: " + ex.Message, Nothing)
     End Try
   End Sub
   ''' <summary>
@@ -94,7 +94,7 @@ Public Class frmContractsMenu
       End With
     Catch ex As Exception
       MyForm = Nothing
-      Invoicing()
+      Me.WriteDiagnostics("frmContractsMenu.vb_ Invoicing - Error: " + ex.Message, Nothing)
     End Try
   End Sub
   ''' <summary>
@@ -118,7 +118,7 @@ Public Class frmContractsMenu
       End With
     Catch ex As Exception
       MyForm = Nothing
-      MonthlyAccounting()
+      Me.WriteDiagnostics("frmContractsMenu.vb_ MonthlyAccounting - Error: " + ex.Message, Nothing)
     End Try
   End Sub
 
@@ -144,7 +144,7 @@ Public Class frmContractsMenu
       End With
     Catch ex As Exception
       MyForm = Nothing
-      ContractsSchedule()
+      Me.WriteDiagnostics("frmContractsMenu.vb_ ContractsSchedule - Error: " + ex.Message, Nothing)
     End Try
   End Sub
 
@@ -169,7 +169,7 @@ Public Class frmContractsMenu
       End With
     Catch ex As Exception
       MyForm = Nothing
-      ContractsExpiry()
+      Me.WriteDiagnostics("frmContractsMenu.vb_ ContractsExpiry - Error: " + ex.Message, Nothing)
     End Try
   End Sub
 
