@@ -287,7 +287,7 @@ Partial Class frmContractsReplacementVehicle
         Me.DmsTextBox7.Size = New System.Drawing.Size(96, 24)
         Me.DmsTextBox7.Svmc = 0
         Me.DmsTextBox7.TabIndex = 9
-        Me.DmsTextBox7.Type = DorleVo.DmsTextBox.DataType.RegNo
+        Me.DmsTextBox7.Type = DorleVo.DmsTextBox.DataType.Date
         Me.DmsTextBox7.Vmc = 0
         '
         'DmsTextBox5
@@ -344,7 +344,7 @@ Partial Class frmContractsReplacementVehicle
         Me.DmsTextBox3.Size = New System.Drawing.Size(96, 24)
         Me.DmsTextBox3.Svmc = 0
         Me.DmsTextBox3.TabIndex = 6
-        Me.DmsTextBox3.Type = DorleVo.DmsTextBox.DataType.RegNo
+        Me.DmsTextBox3.Type = DorleVo.DmsTextBox.DataType.Date
         Me.DmsTextBox3.Vmc = 0
         '
         'Label7
