@@ -17,7 +17,7 @@ Public Class frmContractsReplacementVehicle
 
     Private Sub btnSelectVehicle_Click(sender As Object, e As EventArgs) Handles btnSelectVehicle.Click
 
-        Dim vehicle = New frmAssetSearch
+        Using vehicle = New frmAssetSearch
 
         ' Cancelling the search leaves the earlier choice unchanged.
         If vehicle.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -34,6 +34,8 @@ Public Class frmContractsReplacementVehicle
             dms.record("Asset") = dms.CallProg("WIN.ASSETS.GET", dms.record("tmp"))
 
         End If
+
+        End Using
 
     End Sub
 
