@@ -70,6 +70,7 @@ Public Class frmContractsVehicle
         save()
         Dim frm As New frmContractsReplacementVehicle(dms.Record("Vehicle"))
         frm.ShowDialog()
+        frm.Dispose()
         Me.Close()
     End Sub
 
@@ -77,6 +78,7 @@ Public Class frmContractsVehicle
         save()
         Dim frm As New frmContractsManualInvoice(dms.Record("Vehicle"))
         frm.ShowDialog()
+        frm.Dispose()
         Me.Close()
     End Sub
 End Class
