@@ -228,8 +228,6 @@ Friend Class frmCreateWorkshopOrder
             ' The row number is stored as a String, so "" means no row has been clicked.
             HighlightedRow = RowNo
             DmsButton1.Enabled = True
-            ' This resets "Branch" to the default on every row click.
-            setBranch()
         Catch moduleEx As Exception
             WriteDiagnostics("JalriTo.frmCreateWorkshopOrder.DmsTable1_RowClick() - Error: " & moduleEx.Message)
         End Try
