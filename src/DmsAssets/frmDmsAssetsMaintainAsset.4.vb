@@ -56,6 +56,7 @@ Partial Public Class frmDmsAssetsMaintainAsset
             Me.UpdateData()
             Dim termform As New frmAssetTerminate(_AssetNo)
             termform.ShowDialog()
+            termform.Dispose()
             DisplayVehicleAsset(_AssetNo)
         End If
     End Sub
@@ -138,6 +139,7 @@ Partial Public Class frmDmsAssetsMaintainAsset
         Me.UpdateData()
         Dim rechargeForm As New frmAssetManualRecharge(_AssetNo)
         rechargeForm.ShowDialog()
+        rechargeForm.Dispose()
         populateRecharges()
     End Sub
 
@@ -160,7 +162,7 @@ Partial Public Class frmDmsAssetsMaintainAsset
             Else
                 ' An expiry three or more years back, or one in a later year, gives the same day
                 ' and month in the current year.
-                dms.set_data("asset", 26, 2, 0, dms.oconv(expiredate.Day & "/" & expiredate.Month & "/" & Now.Year, "D"))
+                dms.set_data("asset", 26, 2, 0, dms.iconv(expiredate.Day & "/" & expiredate.Month & "/" & Now.Year, "D"))
             End If
         End If
     End Sub
