@@ -381,7 +381,7 @@ Partial Public Class frmDmsAssetsMaintainAsset
         Me.txtPurchStartDate.SelectionStart = 0
         Me.txtPurchStartDate.Size = New System.Drawing.Size(90, 24)
         Me.txtPurchStartDate.Svmc = 0
-        Me.txtPurchStartDate.TabIndex = _defaultMinAge
+        Me.txtPurchStartDate.TabIndex = 21
         Me.txtPurchStartDate.Type = DorleVo.DmsTextBox.DataType.Calendar
         Me.txtPurchStartDate.Vmc = 0
         Me.txtPurchStartDate.WordWrap = False

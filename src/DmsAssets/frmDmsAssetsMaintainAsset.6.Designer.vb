@@ -219,7 +219,7 @@ Partial Public Class frmDmsAssetsMaintainAsset
         Me.DmsLookup4.Name = "DmsLookup4"
         Me.DmsLookup4.Size = New System.Drawing.Size(345, 24)
         Me.DmsLookup4.Svmc = 0
-        Me.DmsLookup4.TabIndex = _defaultMinAge
+        Me.DmsLookup4.TabIndex = 21
         Me.DmsLookup4.Value = Nothing
         Me.DmsLookup4.Vmc = 0
         Me.Label87.FlatStyle = System.Windows.Forms.FlatStyle.Flat
