@@ -79,8 +79,8 @@ Public Class frmDmsAssetsMaintenance
 
     ''' <summary>
     ''' Creates a new asset window on every call, so the same asset can be open in more than one
-    ''' child at once. On an exception the error is logged and the method calls itself again with
-    ''' the same asset number.
+    ''' child at once. On an exception the error is logged, the failed window is disposed and the
+    ''' wait message is cleared.
     ''' </summary>
     Private Sub DisplayAsset(AssNo As String)
         Dim frmPart As New frmDmsAssetsMaintainAsset
@@ -99,8 +99,9 @@ Public Class frmDmsAssetsMaintenance
             frmPart.Show()
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
+            If frmPart IsNot Nothing Then frmPart.Dispose()
             frmPart = Nothing
-            DisplayAsset(AssNo)
+            dms.PleaseWaitClear()
         End Try
     End Sub
 
@@ -143,17 +144,17 @@ Public Class frmDmsAssetsMaintenance
 
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
-            ' Clearing the Static local makes the retry below build a fresh instance instead of
+            ' Clearing the Static local makes the next call build a fresh instance instead of
             ' reusing the one that failed.
             frmPart = Nothing
-            ShowOutstandingPO()
+            dms.PleaseWaitClear()
 
         End Try
     End Sub
 
     ''' <summary>
     ''' Same single-window pattern as ShowOutstandingPO: the form is reused until closed, and
-    ''' cleared and rebuilt after an exception.
+    ''' cleared after an exception so that the next call rebuilds it.
     ''' </summary>
     Sub showMonthlyAccruals()
         Static frmPart As New frmAssetMonthlyAccrual
@@ -171,14 +172,14 @@ Public Class frmDmsAssetsMaintenance
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frmPart = Nothing
-            showMonthlyAccruals()
+            dms.PleaseWaitClear()
 
         End Try
     End Sub
 
     ''' <summary>
     ''' Same single-window pattern as ShowOutstandingPO: the form is reused until closed, and
-    ''' cleared and rebuilt after an exception.
+    ''' cleared after an exception so that the next call rebuilds it.
     ''' </summary>
     Sub showPostMaintenanceInvoice()
         Static frmPart As New frmAssetPostMaintenananceInvoice
@@ -196,7 +197,7 @@ Public Class frmDmsAssetsMaintenance
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frmPart = Nothing
-            showPostMaintenanceInvoice()
+            dms.PleaseWaitClear()
 
         End Try
     End Sub
@@ -275,8 +276,8 @@ Public Class frmDmsAssetsMaintenance
     End Sub
 
     ''' <summary>
-    ''' Unlike the other openers, this one neither clears the wait message nor retries. An exception
-    ''' is only logged.
+    ''' Unlike the other openers, this one does not clear the wait message. An exception is only
+    ''' logged.
     ''' </summary>
     Sub ShowPurchaseOrderDetails()
         Dim frmPart As New frmAssetPoSearch
@@ -305,8 +306,8 @@ Public Class frmDmsAssetsMaintenance
         ShowVehicleMaintInvoicePosting()
     End Sub
     ''' <summary>
-    ''' Each call opens a new window. On an exception the error is logged and the method calls
-    ''' itself again.
+    ''' Each call opens a new window. On an exception the error is logged and the wait message is
+    ''' cleared.
     ''' </summary>
     Sub ShowRflExpiries()
         Dim frmPart As New frmDmsAssetsRflExpiries
@@ -325,7 +326,7 @@ Public Class frmDmsAssetsMaintenance
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frmPart = Nothing
-            ShowRflExpiries()
+            dms.PleaseWaitClear()
 
         End Try
 
@@ -363,8 +364,8 @@ Public Class frmDmsAssetsMaintenance
 
     End Sub
     ''' <summary>
-    ''' Each call opens a new window. On an exception the error is logged and the method calls
-    ''' itself again.
+    ''' Each call opens a new window. On an exception the error is logged and the wait message is
+    ''' cleared.
     ''' </summary>
     Sub ShowTerminations()
         Dim frmPart As New frmDmsAssetsTerminationReport
@@ -383,14 +384,14 @@ Public Class frmDmsAssetsMaintenance
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frmPart = Nothing
-            ShowTerminations()
+            dms.PleaseWaitClear()
 
         End Try
 
     End Sub
     ''' <summary>
-    ''' Each call opens a new window. On an exception the error is logged and the method calls
-    ''' itself again.
+    ''' Each call opens a new window. On an exception the error is logged and the wait message is
+    ''' cleared.
     ''' </summary>
     Private Sub ShowYearReport()
         Dim frmPart As New frmYearEndreport
@@ -409,7 +410,7 @@ Public Class frmDmsAssetsMaintenance
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frmPart = Nothing
-            ShowYearReport()
+            dms.PleaseWaitClear()
 
         End Try
 
@@ -431,7 +432,7 @@ Public Class frmDmsAssetsMaintenance
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frmPart = Nothing
-            AssetLocation()
+            dms.PleaseWaitClear()
 
         End Try
     End Sub
@@ -452,7 +453,7 @@ Public Class frmDmsAssetsMaintenance
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frmPart = Nothing
-            SchedulesReport()
+            dms.PleaseWaitClear()
 
         End Try
     End Sub
@@ -473,7 +474,7 @@ Public Class frmDmsAssetsMaintenance
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frmPart = Nothing
-            MaintenanceReport()
+            dms.PleaseWaitClear()
 
         End Try
     End Sub
@@ -495,7 +496,7 @@ Public Class frmDmsAssetsMaintenance
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frmPart = Nothing
-            SalesReport()
+            dms.PleaseWaitClear()
 
         End Try
 
@@ -506,7 +507,7 @@ Public Class frmDmsAssetsMaintenance
     End Sub
     ''' <summary>
     ''' Each call opens a new workshop request window. On an exception the error is logged and the
-    ''' method calls itself again.
+    ''' wait message is cleared.
     ''' </summary>
     Private Sub CreateWorkshopJob()
         Dim frmPart As New frmCreateWorkshopOrder
@@ -525,7 +526,7 @@ Public Class frmDmsAssetsMaintenance
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frmPart = Nothing
-            CreateWorkshopJob()
+            dms.PleaseWaitClear()
 
         End Try
     End Sub
