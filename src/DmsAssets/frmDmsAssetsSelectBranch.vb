@@ -49,9 +49,13 @@ Public Class frmDmsAssetsSelectBranch
         If _busy = False Then
             Call UncheckOthers(e.Index)            
         End If
-        ' Runs after UncheckOthers, so the clicked item's index overwrites any index set by the
-        ' nested uncheck events.
-        _iSelected = e.Index
+        ' Runs after UncheckOthers, so a ticked item's index overwrites any value set by the
+        ' nested uncheck events; unticking the selected item clears the selection.
+        If e.NewValue = CheckState.Checked Then
+            _iSelected = e.Index
+        ElseIf e.Index = _iSelected Then
+            _iSelected = -1
+        End If
     End Sub
 
     Private Sub DmsButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton1.Click
