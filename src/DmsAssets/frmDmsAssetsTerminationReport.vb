@@ -27,6 +27,8 @@ Public Class frmDmsAssetsTerminationReport
         Call Populate()
     End Sub
 
+    Private mShowAssetRetrying As Boolean = False
+
     Private Sub ShowAsset(ByVal AssNo As String)
         Dim NewForm As frmDmsAssetsMaintainAsset
         NewForm = New frmDmsAssetsMaintainAsset
@@ -43,8 +45,18 @@ Public Class frmDmsAssetsTerminationReport
             NewForm.Show()
         Catch ex As System.Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
+            If NewForm IsNot Nothing AndAlso Not NewForm.IsDisposed Then
+                NewForm.Dispose()
+            End If
             NewForm = Nothing
-            ShowAsset(AssNo)
+            If Not mShowAssetRetrying Then
+                mShowAssetRetrying = True
+                Try
+                    ShowAsset(AssNo)
+                Finally
+                    mShowAssetRetrying = False
+                End Try
+            End If
         End Try
 
     End Sub
