@@ -67,8 +67,8 @@ Public Class frmDmsAssetsVehMaintAuth
         Me.dms.set_data("main", 3, 0, 0, Me.dms.get_data("temp", 2, 0, 0))
 
         Me.dms.set_data("main", 4, 0, 0, "Unallocated")
-        If Me.dms.get_data("main", 137, 0, 0) <> "" Then Me.dms.set_data("main", 4, 0, 0, "Hire")
-        If Me.dms.get_data("main", 131, 0, 0) <> "" Then Me.dms.set_data("main", 4, 0, 0, "Contracts")
+        If Me.dms.get_data("temp", 137, 0, 0) <> "" Then Me.dms.set_data("main", 4, 0, 0, "Hire")
+        If Me.dms.get_data("temp", 131, 0, 0) <> "" Then Me.dms.set_data("main", 4, 0, 0, "Contracts")
 
         Me.dms.set_data("main", 5, 0, 0, Me.dms.get_data("temp", 4, 0, 0))
         Me.dms.set_data("main", 6, 0, 0, Me.dms.get_data("temp", 19, 0, 0))
