@@ -20,7 +20,7 @@ Public Class frmHireAdditonalItems
         Dim SortOrder As Integer
         Dim Limit As Integer
 
-        Limit = dms.Dcount("Extras")
+        Limit = dms.Dcount("Extras", 1)
         Dim PerDay As String
         With tblExtras
             .Cols = 4
