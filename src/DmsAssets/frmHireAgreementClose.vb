@@ -23,8 +23,8 @@ Public Class frmHireAgreementClose
     End Property
 
     ''' <summary>
-    ''' On failure, the offending date or time is reset to now and False is returned. The caller
-    ''' then skips flagging a recalculation.
+    ''' On failure, the offending date or time is reset to now, a recalculation is flagged and
+    ''' False is returned.
     ''' </summary>
     Private Function ValidateDateAndTimeOfReturn() As Boolean
         'The date of hire forms part of the key.... Therefore it is assumed that the
@@ -35,6 +35,7 @@ Public Class frmHireAgreementClose
             'Error pop up required as the return date is before date hire commenced
             clsDmsData.DmsMsgbox("Error: Date Returned must be after date hire commenced!", MsgBoxStyle.Exclamation, "Return Vehicle")
             dms.Data("Hire", 4, 0, 0) = clsDmsData.Date
+            SetRequiredCalculation()
             Return False
 
             'error pop up required as the return time is before time hire commenced
@@ -42,6 +43,7 @@ Public Class frmHireAgreementClose
                    dms.DataNumeric("Hire", 5, 0, 0) < dms.DataNumeric("Hire", 3, 0, 0) Then
             clsDmsData.DmsMsgbox("Error: Time Returned must be after date hire commenced!", MsgBoxStyle.Exclamation, "Return Vehicle")
             dms.Data("Hire", 5, 0, 0) = clsDmsData.Time
+            SetRequiredCalculation()
             Return False
         Else
             'Time of return and date of return are valid.
@@ -54,6 +56,7 @@ Public Class frmHireAgreementClose
         ' The save must come first so the price program works on the stored agreement, including
         ' unsaved edits. It also sets Hire(1), which the next steps pass on.
         SaveNoTest()
+        If dms.Data("Result", 1, 0, 0) = "0" Then Exit Sub
 
         'Perform price calculation - must pass in exhange mileage so pass tariff types!!
         dms.CreateRecordOnly("Id")
@@ -75,6 +78,11 @@ Public Class frmHireAgreementClose
         '############################################
         dms.CreateRecordOnly("Result")
         dms.Record("Result") = dms.CallProg("WIN.HIRE.AGREEMENT.SAVE", dms.Record("Hire"))
+        ' A "0" in Result field 1 means the save failed and field 2 holds the message, not a key.
+        If dms.Data("Result", 1, 0, 0) = "0" Then
+            clsDmsData.DmsMsgbox("Error: " & dms.Data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Error Updating Agreement")
+            Exit Sub
+        End If
         dms.Data("Id", 1, 0, 0) = dms.Data("Result", 2, 0, 0)
         ' The agreement number returned by the save replaces the key. ReLoadAgreement then loads
         ' by this number.
