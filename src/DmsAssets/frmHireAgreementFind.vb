@@ -53,11 +53,13 @@ Public Class frmHireAgreementFind
 
     End Sub
 
-    Private Sub populateAgreements()
+    Private Async Sub populateAgreements()
         Try
-            DmsReport.PopulateCallAsync("WIN.HIRE.AGREEMENT.SEARCH", dms.record("Report"), False)
+            Await DmsReport.PopulateCallAsync("WIN.HIRE.AGREEMENT.SEARCH", dms.record("Report"), False)
         Catch ex As Exception
             dms.PleaseWaitClear()
+            WriteDiagnostics("populateAgreements - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("The agreement search could not be completed: " & ex.Message, MsgBoxStyle.Exclamation, "Agreement Search")
         End Try
     End Sub
 
