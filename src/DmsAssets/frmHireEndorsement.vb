@@ -36,9 +36,12 @@ Public Class frmHireEndorsement
             Return dms.data("Endorsement", 3, 0, 0)
         End Get
         Set(ByVal Value As String)
-            ' CInt throws on empty or non-numeric text and rounds halves to even, so "2.5" is
-            ' stored as "2".
-            dms.data("Endorsement", 3, 0, 0) = CStr(CInt(Value))
+            ' Empty text is stored as empty; other text must be numeric and is stored unrounded.
+            If String.IsNullOrEmpty(Trim(Value)) Then
+                dms.data("Endorsement", 3, 0, 0) = ""
+            Else
+                dms.data("Endorsement", 3, 0, 0) = CStr(CDec(Value))
+            End If
         End Set
     End Property
     Public Property Fine() As String
@@ -46,8 +49,12 @@ Public Class frmHireEndorsement
             Return dms.data("Endorsement", 4, 0, 0)
         End Get
         Set(ByVal Value As String)
-            ' CDec also throws on empty or non-numeric text.
-            dms.data("Endorsement", 4, 0, 0) = CStr(CDec(Value))
+            ' Empty text is stored as empty; CDec throws on non-numeric text.
+            If String.IsNullOrEmpty(Trim(Value)) Then
+                dms.data("Endorsement", 4, 0, 0) = ""
+            Else
+                dms.data("Endorsement", 4, 0, 0) = CStr(CDec(Value))
+            End If
         End Set
     End Property
     Public Property Ban() As String
