@@ -20,6 +20,7 @@ Public Class frmHireInsuranceSearch
     End Sub
 
     Private Sub DmsReport1_RowSelected(ByVal RowNo As Integer) Handles DmsReport1.RowSelected
+        _CurrentRow = RowNo
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
