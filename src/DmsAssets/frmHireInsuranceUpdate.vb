@@ -20,7 +20,7 @@ Partial Public Class frmHireInsuranceUpdate
     Private Sub tblPolicies_RowSelected(RowNo As Integer) Handles rptPolicies.RowSelected
         dms.CreateRecordOnly("tmp")
         dms.data("tmp") = _CustomerId
-        dms.data("tmp", 2) = RowNo
+        dms.data("tmp", 2) = RowNo + 1
         dms.record("Insurance") = dms.CallProg("WIN.HIRE.INSURANCE.GET", dms.record("tmp"))
         TabControl1.SelectedTabPage = tabDetails
     End Sub
