@@ -26,8 +26,8 @@ Public Class frmHireLicenceUpdate
         Me.Close()
     End Sub
 
-    Private Sub DmsTextBox7_DmsUpdated()
-        If CDbl(dms.data("Licence", 7, 0, 0)) > clsDmsData.Date() Then
+    Private Sub DmsTextBox7_DmsUpdated() Handles DmsTextBox7.DmsUpdated
+        If dms.datanumeric("Licence", 7, 0, 0) > clsDmsData.Date() Then
             clsDmsData.DmsMsgbox("Error: Date is incorrect", MsgBoxStyle.Exclamation, "Driving Licence")
         End If
     End Sub
