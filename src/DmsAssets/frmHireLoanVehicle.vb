@@ -42,7 +42,7 @@ Public Class frmHireLoanVehicle
     End Sub
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
-        Dim form As New frmAssetSearch(dms.data("Loan", 10, 0, 0), dms.data("Loan", 2, 0, 0), dms.data("Loan", 2, 0, 0))
+        Dim form As New frmAssetSearch(dms.data("Loan", 10, 0, 0), dms.data("Loan", 2, 0, 0), dms.data("Loan", 4, 0, 0))
         If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
             dms.data("Loan", 6, 0, 0) = form.AssetNo
             ' Vehicle is rebuilt from the chosen asset number so it matches Loan field 6.
@@ -61,7 +61,7 @@ Public Class frmHireLoanVehicle
             clsDmsData.DmsMsgbox("Must select a vehicle/group and a branch!", MsgBoxStyle.Exclamation, "Transfer Vehicle")
             Exit Sub
         Else
-            If dms.data("Loan", 7, 0, 0) = dmsuser.BranchNo Then clsDmsData.DmsMsgbox("Must select a different branch to transfer to!", MsgBoxStyle.Exclamation, "Transfer Vehicle")
+            If dms.data("Loan", 7, 0, 0) = dmsuser.BranchNo Then clsDmsData.DmsMsgbox("Must select a different branch to transfer to!", MsgBoxStyle.Exclamation, "Transfer Vehicle") : Exit Sub
         End If
 
         dms.data("Loan", 8, 0, 0) = dmsuser.StaffNo
@@ -76,7 +76,7 @@ Public Class frmHireLoanVehicle
     Private Sub DmsTextBox5_DmsUpdated() Handles DmsTextBox5.DmsUpdated
         ' Vehicle field 3 is what was typed into the vehicle box, and it is used as the search
         ' term.
-        Dim form As New frmAssetSearch("", dms.data("Loan", 2, 0, 0), dms.data("Loan", 2, 0, 0), dms.data("Vehicle", 3, 0, 0))
+        Dim form As New frmAssetSearch("", dms.data("Loan", 2, 0, 0), dms.data("Loan", 4, 0, 0), dms.data("Vehicle", 3, 0, 0))
         If form.ShowDialog() = Windows.Forms.DialogResult.OK Then
             dms.data("Loan", 6, 0, 0) = form.AssetNo
             dms.CreateRecordOnly("Vehicle")

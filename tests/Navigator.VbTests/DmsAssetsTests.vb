@@ -177,10 +177,22 @@ Public Class DmsAssetsTests
                           Sub(f) Click(f, "btnLoanVehicle"),
                           Sub(f)
                               Dim loan = Mdi(f, "frmHireLoanVehicle")
-                              loan.dms.data("Loan", 6) = "A100" : loan.dms.data("Loan", 7) = "2"
+                              ' A loan to the user's own branch is refused; the loan to branch 2 goes through.
+                              loan.dms.data("Loan", 6) = "A100" : loan.dms.data("Loan", 7) = "1"
+                              Press(loan, "btnConfirm")
+                              loan.dms.data("Loan", 7) = "2"
                               Press(loan, "btnConfirm")
                           End Sub).Split("þ"c)
         Assert.Equal({"1", "A100", "2", "7"}, {data(0), data(5), data(6), data(7)})
+    End Sub
+
+    <Fact>
+    Public Sub Job5_SearchesLoanVehiclesUpToTheLoanEndDate()
+        Dim data = CallOf("Hire System", "WIN.ASSET.SEARCH", New Dictionary(Of String, String),
+                          Sub(f) Click(f, "btnLoanVehicle"),
+                          Sub(f) Press(Mdi(f, "frmHireLoanVehicle"), "btnSelect")).Split("þ"c)
+        ' A new loan runs from today to tomorrow: the search's fields 6 and 7.
+        Assert.Equal(CInt(data(5)) + 1, CInt(data(6)))
     End Sub
 
     <Fact>
