@@ -14,6 +14,8 @@ Public Class frmHireLoanVehicleReport
         dms.CreateRecordOnly("tmp")
         dms.data("tmp", 1, 0, 0) = dmsuser.BranchNo
 
+        ' Rows may move on reload, so the last clicked row no longer applies.
+        btnCancel.Enabled = False
         DmsReport1.PopulateCallAsync("WIN.HIRE.LOAN.REPORT", dms.record("tmp"), False)
 
     End Sub
