@@ -81,5 +81,8 @@ Public Class frmHireTillRec
         dms.data("Report", 3) = TalvoTia.frmDmsBase.dmsuser.StaffNo
         dms.CallProg("WIN.HIRE.TILL.CLOSE", dms.record("Report"))
 
+        btnClose.Enabled = False
+        Populate()
+
     End Sub
 End Class
