@@ -279,9 +279,12 @@ Public Class frmMaintainHireRates
     End Sub
 
     Private Sub btnDeleteSupplement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteSupplement.Click
+        If _CurrentSupplementRatesRow = Nothing Then Exit Sub
         ' Date and amount are removed together to keep fields 18 and 19 aligned.
         dms.Delete("RateTable", 18, _CurrentSupplementRatesRow)
         dms.Delete("RateTable", 19, _CurrentSupplementRatesRow)
+        _CurrentSupplementRatesRow = 0
+        Call populateRates()
     End Sub
 
     Private Sub rptSupplementRate_RowClicked(ByVal rowno As Integer) Handles rptSupplementRate.RowClicked
