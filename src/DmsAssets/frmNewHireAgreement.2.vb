@@ -33,8 +33,9 @@ Partial Public Class frmNewHireAgreement
             Me.DmsAddress2.GetAddress()
             Me.txtDriverAddress.GetAddress()
         Catch ex As Exception
-            ' Errors during load are only logged, and the form stays open.
+            ' Errors during load are logged, and the form is closed.
             MyBase.WriteDiagnostics("frmNewHireAgreement_Shown - Error: " & ex.Message, Nothing)
+            Me.Close()
         End Try
     End Sub
 
@@ -53,7 +54,7 @@ Partial Public Class frmNewHireAgreement
             Return False
         Else
             SaveNoTest()
-            Return True
+            Return dms.get_data("Result", 1, 0, 0) <> "0"
         End If
     End Function
     Private Sub SaveNoTest()
@@ -68,6 +69,7 @@ Partial Public Class frmNewHireAgreement
         If dms.get_data("Result", 1, 0, 0) = "0" Then
             clsDmsData.DmsMsgbox("Error: " & dms.get_data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Error Updating Agreement")
             Me.Close()
+            Exit Sub
         End If
         ' Result field 2 becomes the agreement key in Hire field 1. reLoadAgreement,
         ' printAgreement and viewAgreement all read the key from there.
@@ -236,6 +238,7 @@ Partial Public Class frmNewHireAgreement
         With tblPayments
             Dim total As String = ""
             Dim tmp As String
+            .ClearTable()
             .Cols = 4
             .ColHeaderDesc(1) = "Date"
             .ColHeaderDesc(2) = "Method"
@@ -258,6 +261,8 @@ Partial Public Class frmNewHireAgreement
                         total = "Cheque"
                     Case "1"
                         total = "Card"
+                    Case Else
+                        total = ""
                 End Select
                 .AddRow({dms.get_dataDate("Hire", 53, ptr, 0), total, _
                          dms.get_data("Hire", 55, ptr, 1), _
@@ -268,6 +273,7 @@ Partial Public Class frmNewHireAgreement
 
         'invoices
         With tblInvoices
+            .ClearTable()
             .Cols = 3
             .ColHeaderDesc(1) = "Invoice No"
             .ColHeaderDesc(2) = "Date"
@@ -434,7 +440,9 @@ Partial Public Class frmNewHireAgreement
 
     Private Sub btnCustomerSearch_Click(sender As Object, e As EventArgs) Handles btnCustomerSearch.Click
         Dim custsearch As New JalriTo.Customer
-        dms.set_data("Hire", 11, 0, 0, custsearch.SearchCustomerHire())
+        Dim custId As String = custsearch.SearchCustomerHire()
+        If custId = "" Then Exit Sub
+        dms.set_data("Hire", 11, 0, 0, custId)
         If dms.get_data("Hire", 11, 0, 0) <> "" Then
             dms.set_data("Hire", 12, 0, 0, custsearch.CustomerName)
         End If
