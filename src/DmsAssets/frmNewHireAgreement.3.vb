@@ -36,7 +36,7 @@ Partial Public Class frmNewHireAgreement
                 Dim DayExpire As String = S(8) & S(9)
                 Dim MonthExpire As String = S(6) & S(7)
                 If S(6) = "5" Or S(6) = "6" Then
-                    MonthExpire = CInt(MonthExpire) - 5
+                    MonthExpire = CInt(MonthExpire) - 50
                     If MonthExpire < 10 Then MonthExpire = "0" & MonthExpire
                 End If
                 Dim Year As String = "19" & S(5) & S(10)
@@ -47,13 +47,13 @@ Partial Public Class frmNewHireAgreement
         End If
         ' Licence details already on the agreement are kept; lookup values are copied only when
         ' the agreement's field is empty.
-        If dms.data("Driver", 21, 0, 0) <> "" AndAlso dms.data("Hire", 80, 0, 0) = "" Then
+        If dms.data("Driver", 21, 0, 0) <> "" AndAlso dms.data("Hire", 80, _driverVmc, 0) = "" Then
             dms.data("Hire", 80, _driverVmc, 0) = dms.data("Driver", 22, 0, 0)
             dms.data("Hire", 81, _driverVmc, 0) = dms.data("Driver", 23, 0, 0)
             dms.data("Hire", 82, _driverVmc, 0) = dms.data("Driver", 24, 0, 0)
             populateOffenses()
         End If
-        If dms.data("Driver", 23, 0, 0) <> "" AndAlso dms.data("Hire", 83, 0, 0) = "" Then
+        If dms.data("Driver", 23, 0, 0) <> "" AndAlso dms.data("Hire", 83, _driverVmc, 0) = "" Then
             dms.data("Hire", 83, _driverVmc, 0) = dms.data("Driver", 25, 0, 0)
             dms.data("Hire", 84, _driverVmc, 0) = dms.data("Driver", 26, 0, 0)
             dms.data("Hire", 85, _driverVmc, 0) = dms.data("Driver", 27, 0, 0)
@@ -212,7 +212,7 @@ Partial Public Class frmNewHireAgreement
                 If dms.data("Hire", 18, X, 0) = "" Then TestOK = False
                 If dms.data("Hire", 19, X, 0) = "" Then TestOK = False
                 If dms.data("Hire", 21, X, 0) = "" Then TestOK = False
-                If dms.data("Hire", 30, X, 0) = "" And dms.data("Hire", 31, 1, 0) = "" And dms.data("Hire", 32, 1, 0) = "" Then TestOK = False
+                If dms.data("Hire", 30, X, 0) = "" And dms.data("Hire", 31, X, 0) = "" And dms.data("Hire", 32, X, 0) = "" Then TestOK = False
                 If dms.data("DriverAddress", 1, 0, 0) = "" Then TestOK = False
                 If TestOK = False Then
                     DmsMsgbox("All Driving Licence Details of main driver must be entered!", MsgBoxStyle.Exclamation, "Unable to Hire")
@@ -469,7 +469,7 @@ Partial Public Class frmNewHireAgreement
     Private Sub txtDateTo_DmsUpdated() Handles txtTimeTo.DmsUpdated, txtTimeFrom.DmsUpdated, txtDateTo.DmsUpdated
         ' The to date may be at most 365 days after the from date; beyond that it is reset to the
         ' next day and the other checks are skipped.
-        If dms.data("Hire", 4, 0, 0) > dms.data("Hire", 2, 0, 0) + 365 Then
+        If dms.data("Hire", 2, 0, 0) <> "" AndAlso dms.datanumeric("Hire", 4, 0, 0) > dms.datanumeric("Hire", 2, 0, 0) + 365 Then
             DmsMsgbox("Error: Can only book up to a year in advance!", MsgBoxStyle.Exclamation, "Hire Dates Incorrect")
             dms.datanumeric("Hire", 4, 0, 0) = dms.datanumeric("Hire", 2, 0, 0) + 1
         Else
