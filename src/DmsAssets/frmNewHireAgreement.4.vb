@@ -92,6 +92,7 @@ Partial Public Class frmNewHireAgreement
             dms.data("Hire", 82, vmc, svm) = Frm.Ban
             populateOffenses()
         End If
+        Frm.Dispose()
     End Sub
 
 
@@ -112,7 +113,9 @@ Partial Public Class frmNewHireAgreement
                 dms.data("Hire", 87, vmc, svm) = Frm.Fault
                 populateAccidents()
             End If
-        Catch
+            Frm.Dispose()
+        Catch ex As Exception
+            DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Accidents")
         End Try
     End Sub
 
@@ -245,6 +248,7 @@ Partial Public Class frmNewHireAgreement
             frm.ShowDialog()
             ' The record is replaced with whatever the dialog returns, however it was closed.
             dms.record("Hire") = frm.HireRecord
+            frm.Dispose()
             Calculate()
         End If
     End Sub
@@ -282,6 +286,7 @@ Partial Public Class frmNewHireAgreement
         ' As with charge lines, the record is taken back from the dialog before Calculate and
         ' populate run.
         dms.record("Hire") = frm.HireAgreement
+        frm.Dispose()
         Calculate()
         populate()
 
@@ -370,6 +375,7 @@ Partial Public Class frmNewHireAgreement
             ' The chosen licence is stored on the current driver before LookupDriver is called.
             LookupDriver()
         End If
+        searchForm.Dispose()
     End Sub
 
     ''' <summary>
@@ -408,6 +414,7 @@ Partial Public Class frmNewHireAgreement
             End If
 
         End If
+        search.Dispose()
     End Sub
 
     Private Sub txtPlanCode_DmsChanged() Handles txtPlanCode.DmsChanged
@@ -426,6 +433,9 @@ Partial Public Class frmNewHireAgreement
         ' before the refresh.
         dms.NoEvents = True
         For i As Integer = 15 To 35
+            dms.Delete("Hire", i, vmc, 0)
+        Next
+        For i As Integer = 80 To 87
             dms.Delete("Hire", i, vmc, 0)
         Next
         dms.data("DriverAddress", 1, 0, 0) = ""
@@ -447,6 +457,8 @@ Partial Public Class frmNewHireAgreement
         Try
             If chkHealthIssueDeclare.Checked Then
                 txtHeathIssueDeclare.Visible = True
+            Else
+                txtHeathIssueDeclare.Visible = False
             End If
         Catch
 
