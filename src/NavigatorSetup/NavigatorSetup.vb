@@ -91,8 +91,8 @@ Public Class NavigatorSetup
         If TextBox1.Text.Contains(".") = False Then
             TextBox1.Text = TextBox1.Text & "."
         End If
-        ' The trailing "1" line is what Load reads back as the secure flag.
-        sw.Write(TextBox1.Text.Replace(" ", "") & Environment.NewLine & "1")
+        ' The trailing line, "1" when secure, is what Load reads back as the secure flag.
+        sw.Write(TextBox1.Text.Replace(" ", "") & Environment.NewLine & If(chkSecure.Checked, "1", "0"))
         sw.Close()
 
         Close()

@@ -28,6 +28,14 @@ Public Class NavigatorSetupTests
                 Assert.Equal("dms01.", factory.GetServerNameFromIniFile())
                 Assert.True(factory.DoHandShakeUsingFallBack().IsSecure)
             End Using
+            Using form As New Global.NavigatorSetup.NavigatorSetup
+                form.Show()
+                CType(form.Controls("chkSecure"), CheckBox).Checked = False
+                CType(form.Controls("btnConfirm"), Button).PerformClick()
+            End Using
+            Using factory As New ConnectionFactory("")
+                Assert.False(factory.DoHandShakeUsingFallBack().IsSecure)
+            End Using
         Finally
             Environment.SetEnvironmentVariable("XDG_DATA_HOME", old)
             If Directory.Exists(root) Then Directory.Delete(root, True)
