@@ -192,7 +192,7 @@ Public Class DmsGdprTablet
             DmsControl.CallProg("WIN.CUSTOMER.WRITE", DmsControl.record("wCust"))
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
