@@ -61,14 +61,14 @@ Public Class DmsColRetAddress
             If dms.Data(JobCard, 48) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 48).Replace(Chr(253), ","))
             If dms.Data(JobCard, 49) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 49).Replace(Chr(253), ","))
             ' The stored address goes in as free text, so it need not match either listed choice.
-            If dms.Data(JobCard, 20) <> "" Then txtAddress.Text = dms.Data(JobCard, 20)
+            txtAddress.Text = dms.Data(JobCard, 20)
             txtInstructions3.Amc = 21
             GroupBox1.Text = "Collection Details"
         Else
             txtAddress.Items.Clear()
             If dms.Data(JobCard, 48) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 48).Replace(Chr(253), ","))
             If dms.Data(JobCard, 49) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 49).Replace(Chr(253), ","))
-            If dms.Data(JobCard, 63) <> "" Then txtAddress.Text = dms.Data(JobCard, 63)
+            txtAddress.Text = dms.Data(JobCard, 63)
             txtInstructions3.Amc = 64
             GroupBox1.Text = "Return Details"
         End If

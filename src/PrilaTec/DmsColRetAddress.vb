@@ -61,7 +61,7 @@ Public Class DmsColRetAddress
                 ' gets stored on selection.
                 If dms2.data(JobCard, 48, 0, 0) <> "" Then txtAddress.Items.Add(dms2.data(JobCard, 48, 0, 0).Replace(Chr(253), ","))
                 If dms2.data(JobCard, 49, 0, 0) <> "" Then txtAddress.Items.Add(dms2.data(JobCard, 49, 0, 0).Replace(Chr(253), ","))
-                If dms2.data(JobCard, 20, 0, 0) <> "" Then txtAddress.Text = dms2.data(JobCard, 20, 0, 0)
+                txtAddress.Text = dms2.data(JobCard, 20, 0, 0)
                 ' The instructions box follows the address field: 20 pairs with 21, 63 with 64.
                 txtInstructions3.Amc = 21
                 GroupBox1.Text = "Collection Details"
@@ -69,7 +69,7 @@ Public Class DmsColRetAddress
                 txtAddress.Items.Clear()
                 If dms2.data(JobCard, 48, 0, 0) <> "" Then txtAddress.Items.Add(dms2.data(JobCard, 48, 0, 0).Replace(Chr(253), ","))
                 If dms2.data(JobCard, 49, 0, 0) <> "" Then txtAddress.Items.Add(dms2.data(JobCard, 49, 0, 0).Replace(Chr(253), ","))
-                If dms2.data(JobCard, 63, 0, 0) <> "" Then txtAddress.Text = dms2.data(JobCard, 63, 0, 0)
+                txtAddress.Text = dms2.data(JobCard, 63, 0, 0)
                 txtInstructions3.Amc = 64
                 GroupBox1.Text = "Return Details"
             End If
