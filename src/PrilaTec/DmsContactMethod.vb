@@ -79,8 +79,8 @@ Public Class DmsContactMethod
                 DmsReport1.DataSource.Table.Rows(e.RowHandle).Item(2) = StrContact
                 dsContacts.Tables("Data").Rows(e.RowHandle).Item(2) = StrContact
                 dsContacts.AcceptChanges()
-                ' Gives 11 slots, 0 to 10, matching grid rows 0 to 9 and one more; a higher row
-                ' handle throws here and the remaining writes are skipped.
+                ' Only the ten standard rows 0 to 9 are held in field 73; an extra row stops here.
+                If e.RowHandle >= 10 Then Exit Sub
                 ReDim Preserve _dContact(10)
                 _dContact(e.RowHandle) = StrContact
                 ' Arrays are reference types, so both fields share one array.
@@ -96,11 +96,13 @@ Public Class DmsContactMethod
                 If CBool(e.Value.ToString) = False Then
                     Dim SelectContact As String = DmsReport1.DataSource.Table.Rows(e.RowHandle).Item(2)
 
-                    ' An empty contact is not searched for; position 0 is used instead.
+                    ' An empty contact, or one not found in field 25, deletes nothing.
                     Dim selectedrow As Integer = dms2.locate(JobCard, SelectContact, 25, 0)
                     If SelectContact = "" Then selectedrow = 0
-                    dms2.Delete(JobCard, 25, selectedrow)
-                    dms2.Delete(JobCard, 26, selectedrow)
+                    If selectedrow > 0 Then
+                        dms2.Delete(JobCard, 25, selectedrow)
+                        dms2.Delete(JobCard, 26, selectedrow)
+                    End If
                 Else
                     ' Next free position in field 25; fields 25 and 26 share that position.
                     Dim n As Integer = dms2.Dcount(JobCard, 25, 0) + 1
@@ -357,6 +359,8 @@ Public Class DmsContactMethod
             dms2.CallProg("WIN.UPDATE.CONTACT.DETAILS", dms2.record("tmp"))
         Catch exception As Exception
             WriteDiagnostics("DmsContactMethod_WriteChanges - Error: " & exception.Message)
+        Finally
+            If Not IsNothing(dms2) Then dms2.NoEvents = False
         End Try
     End Sub
 
