@@ -184,6 +184,8 @@ Public Class DmsContactMethodTablet
 
         Catch ex As Exception
             WriteDiagnostics("DmsContactMethod_WriteChanges - Error: " & ex.Message)
+        Finally
+            If Not IsNothing(Dms) Then Dms.NoEvents = False
         End Try
     End Sub
 
@@ -233,8 +235,8 @@ Public Class DmsContactMethodTablet
                         Dim _dContactNu As String = DmsReport1.DataSource.Table.Rows(e.RowHandle)(2)
 
                         loc = Dms.locate(_jobCard, _dContactNu, 25)
-                        ' A blank contact is not held in field 25, so nothing is deleted.
-                        If _dContactNu = "" Then Exit Sub
+                        ' A blank contact, or one not found in field 25, deletes nothing.
+                        If _dContactNu = "" Or loc = 0 Then Exit Sub
                         Dms.Delete(_jobCard, 25, loc)
                         Dms.Delete(_jobCard, 26, loc)
                     Else
@@ -263,6 +265,7 @@ Public Class DmsContactMethodTablet
                 ' Mobile) writes position 5.
                 Case "colContact" ''''COLUMN 2
                     Dim strVal As String = e.Value.ToString
+                    If e.RowHandle >= 10 Then Exit Select
                     ReDim Preserve _dContact(10)
                     _dContact(e.RowHandle) = strVal
                     ' This shares the array rather than copying it. ReDim Preserve in PopulateData
