@@ -147,6 +147,14 @@ Public Class DmsJobList
 
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         Dim s As Integer = 0
+        Dim DarkGrayPen As New Pen(Color.DarkGray)
+        Dim GrayPen As New Pen(Color.Gray)
+        Dim BlackBrush As New SolidBrush(Color.Black)
+        Dim DarkBlueBrush As New SolidBrush(Color.DarkBlue)
+        Dim LightGrayBrush As New SolidBrush(Color.LightGray)
+        Dim WhiteBrush As New SolidBrush(Color.White)
+        Dim JobBrush As New SolidBrush(Color.Blue)
+        Dim LineBrush As New SolidBrush(Color.White)
 
         Try
             If DesignMode = True Or Painting = True Then Exit Sub
@@ -159,7 +167,7 @@ Public Class DmsJobList
 
 
             ' Dms events are held off while the hit-box record is rewritten during paint. The flag
-            ' is reset only on the normal path; the Catch below leaves it as set.
+            ' is reset on the normal path and in the Catch below.
             Dms.NoEvents = True
 
             GR = New Rectangle(0, 0, Width, Height)
@@ -280,7 +288,7 @@ Public Class DmsJobList
                 ' 37.50. Only a positive total switches the header to Time/Taken and appends the
                 ' total to the first line's time.
                 Dim PriceGreaterThanZero As Boolean = MenuTotal > 0
-                R2 = DrawText(e, Dms.get_data(Me.JobCard, 5, REQ, 0), RequestFont, New SolidBrush(Color.DarkBlue), R1, r - s, 580)
+                R2 = DrawText(e, Dms.get_data(Me.JobCard, 5, REQ, 0), RequestFont, DarkBlueBrush, R1, r - s, 580)
 
                 ' Offset from the top of the request title to its last text line: R2 is the full
                 ' title height minus one line height. A title wrapped onto two 16 pixel lines
@@ -288,12 +296,12 @@ Public Class DmsJobList
                 Dim R4 As Integer = CInt(R2 - RequestFont.GetHeight(e.Graphics))
 
                 If IsQuotation = False Then
-                    e.Graphics.DrawRectangle(New Pen(Color.Gray), New Rectangle(R1 + 295 + 36 + 175, r - s + R4, CInt(165 + RequestFont.GetHeight(e.Graphics)), CInt(RequestFont.GetHeight(e.Graphics) + 2)))
-                    e.Graphics.FillRectangle(New SolidBrush(Color.White), New RectangleF(CSng(R1 + 296 + 36 + 175), CSng((r - s) + 1 + R4), 164 + RequestFont.GetHeight(e.Graphics), RequestFont.GetHeight(e.Graphics) + 1))
-                    e.Graphics.DrawString(SO, JobFont, New SolidBrush(Color.Black), CSng(R1 + 297 + 36 + 175), CSng((r - s) + 1 + R4))
+                    e.Graphics.DrawRectangle(GrayPen, New Rectangle(R1 + 295 + 36 + 175, r - s + R4, CInt(165 + RequestFont.GetHeight(e.Graphics)), CInt(RequestFont.GetHeight(e.Graphics) + 2)))
+                    e.Graphics.FillRectangle(WhiteBrush, New RectangleF(CSng(R1 + 296 + 36 + 175), CSng((r - s) + 1 + R4), 164 + RequestFont.GetHeight(e.Graphics), RequestFont.GetHeight(e.Graphics) + 1))
+                    e.Graphics.DrawString(SO, JobFont, BlackBrush, CSng(R1 + 297 + 36 + 175), CSng((r - s) + 1 + R4))
 
-                    e.Graphics.FillRectangle(New SolidBrush(Color.LightGray), New Rectangle(R1 + 460 + 36 + 175, r - s + 1 + R4, CInt(RequestFont.GetHeight(e.Graphics)), CInt(RequestFont.GetHeight(e.Graphics) + 1)))
-                    e.Graphics.DrawString("*", RequestFont, New SolidBrush(Color.White), CSng(R1 + 461 + 36 + 175), CSng((r - s) + 2 + R4))
+                    e.Graphics.FillRectangle(LightGrayBrush, New Rectangle(R1 + 460 + 36 + 175, r - s + 1 + R4, CInt(RequestFont.GetHeight(e.Graphics)), CInt(RequestFont.GetHeight(e.Graphics) + 1)))
+                    e.Graphics.DrawString("*", RequestFont, WhiteBrush, CSng(R1 + 461 + 36 + 175), CSng((r - s) + 2 + R4))
                 End If
 
                 ' Each request header is recorded as a hit box in tmpRecord: field 1 left, 2 top,
@@ -314,29 +322,29 @@ Public Class DmsJobList
                 R1 = l + 15
 
                 'DISPLAY THE DESCRIPTION LIST REQUIREMENTS
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightGray), New RectangleF(CSng(R1 + 14), CSng(r - s + 1), 426, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 + 14, r - s, 426, CInt(JobFont.GetHeight(e.Graphics) + 4)))
-                e.Graphics.DrawString("Instruction Description", JobFont, New SolidBrush(Color.Black), CSng(R1 + 15), CSng((r - s) + 1))
+                e.Graphics.FillRectangle(LightGrayBrush, New RectangleF(CSng(R1 + 14), CSng(r - s + 1), 426, JobFont.GetHeight(e.Graphics) + 2))
+                e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 + 14, r - s, 426, CInt(JobFont.GetHeight(e.Graphics) + 4)))
+                e.Graphics.DrawString("Instruction Description", JobFont, BlackBrush, CSng(R1 + 15), CSng((r - s) + 1))
 
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightGray), New RectangleF(CSng(R1 + 315 + 125), CSng(r - s + 1), 70, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 + 315 + 125, r - s, 70, CInt(JobFont.GetHeight(e.Graphics) + 4)))
+                e.Graphics.FillRectangle(LightGrayBrush, New RectangleF(CSng(R1 + 315 + 125), CSng(r - s + 1), 70, JobFont.GetHeight(e.Graphics) + 2))
+                e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 + 315 + 125, r - s, 70, CInt(JobFont.GetHeight(e.Graphics) + 4)))
                 Dim TimeHeader As String = "Time"
                 If PriceGreaterThanZero Then
                     TimeHeader = "Time/Taken"
                 End If
-                e.Graphics.DrawString(TimeHeader, JobFont, New SolidBrush(Color.Black), CSng(R1 + 316 + 125), CSng((r - s) + 1))
+                e.Graphics.DrawString(TimeHeader, JobFont, BlackBrush, CSng(R1 + 316 + 125), CSng((r - s) + 1))
 
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightGray), New RectangleF(CSng(R1 + 350 + 125 + 3 + 32), CSng(r - s + 1), 60, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 + 350 + 125 + 3 + 32, r - s, 60, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Set Price", JobFont, New SolidBrush(Color.Black), CSng(R1 + 351 + 125 + 3 + 32), CSng((r - s) + 1))
+                e.Graphics.FillRectangle(LightGrayBrush, New RectangleF(CSng(R1 + 350 + 125 + 3 + 32), CSng(r - s + 1), 60, JobFont.GetHeight(e.Graphics) + 2))
+                e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 + 350 + 125 + 3 + 32, r - s, 60, CInt(JobFont.GetHeight(e.Graphics) + 3)))
+                e.Graphics.DrawString("Set Price", JobFont, BlackBrush, CSng(R1 + 351 + 125 + 3 + 32), CSng((r - s) + 1))
 
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightGray), New RectangleF(CSng(R1 + 402 + 125 + 11 + 32), CSng(r - s + 1), 67, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 + 402 + 125 + 11 + 32, r - s, 67, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Menu Price", JobFont, New SolidBrush(Color.Black), CSng(R1 + 403 + 125 + 11 + 32), CSng((r - s) + 1))
+                e.Graphics.FillRectangle(LightGrayBrush, New RectangleF(CSng(R1 + 402 + 125 + 11 + 32), CSng(r - s + 1), 67, JobFont.GetHeight(e.Graphics) + 2))
+                e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 + 402 + 125 + 11 + 32, r - s, 67, CInt(JobFont.GetHeight(e.Graphics) + 3)))
+                e.Graphics.DrawString("Menu Price", JobFont, BlackBrush, CSng(R1 + 403 + 125 + 11 + 32), CSng((r - s) + 1))
 
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightGray), New RectangleF(CSng(R1 + 461 + 125 + 19 + 32), CSng(r - s + 1), 44, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 + 461 + 125 + 19 + 32, r - s, 44, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Notes", JobFont, New SolidBrush(Color.Black), CSng(R1 + 462 + 125 + 19 + 32), CSng((r - s) + 1))
+                e.Graphics.FillRectangle(LightGrayBrush, New RectangleF(CSng(R1 + 461 + 125 + 19 + 32), CSng(r - s + 1), 44, JobFont.GetHeight(e.Graphics) + 2))
+                e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 + 461 + 125 + 19 + 32, r - s, 44, CInt(JobFont.GetHeight(e.Graphics) + 3)))
+                e.Graphics.DrawString("Notes", JobFont, BlackBrush, CSng(R1 + 462 + 125 + 19 + 32), CSng((r - s) + 1))
 
                 r = CInt(r + JobFont.GetHeight(e.Graphics) + 4)
 
@@ -348,6 +356,7 @@ Public Class DmsJobList
                     Else
                         LineColor = Color.White
                     End If
+                    LineBrush.Color = LineColor
 
                     ' Column 55 values 1 and 2 draw the line in blue, and anything else in grey.
                     ' Value 3 marks a superseded or rebooked line; such a line is also struck
@@ -357,6 +366,7 @@ Public Class DmsJobList
                     Else
                         JobColor = Color.Blue
                     End If
+                    JobBrush.Color = JobColor
 
                     ' A ~ in stored text marks a line break.
                     Dim JOBDESC = Dms.get_data(Me.JobCard, 8, REQ, LINE).Replace("~", vbCrLf)
@@ -375,16 +385,16 @@ Public Class DmsJobList
                     ' background fill below covers it, and the text is drawn again on top. Without
                     ' this call, R4 would still hold the request-title offset when the line box is
                     ' sized.
-                    R4 = DrawText(e, JOBDESC & rebooked, JobFont, New SolidBrush(JobColor), R1, r - s, 425)
+                    R4 = DrawText(e, JOBDESC & rebooked, JobFont, JobBrush, R1, r - s, 425)
 
-                    e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 - 1, r - s - 1, 426, R4 + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(LineColor), New RectangleF(CSng(R1), CSng(r - s), 425, CSng(R4 + 1)))
-                    R4 = DrawText(e, JOBDESC & rebooked, JobFont, New SolidBrush(JobColor), R1, r - s, 425)
+                    e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 - 1, r - s - 1, 426, R4 + 3))
+                    e.Graphics.FillRectangle(LineBrush, New RectangleF(CSng(R1), CSng(r - s), 425, CSng(R4 + 1)))
+                    R4 = DrawText(e, JOBDESC & rebooked, JobFont, JobBrush, R1, r - s, 425)
 
                     R1 = l + 15
 
-                    e.Graphics.FillRectangle(New SolidBrush(LineColor), New RectangleF(CSng(R1 - 1), CSng(r - s - 1), 12, JobFont.GetHeight(e.Graphics) + 2))
-                    e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 - 1, r - s - 1, 12, CInt(JobFont.GetHeight(e.Graphics) + 2)))
+                    e.Graphics.FillRectangle(LineBrush, New RectangleF(CSng(R1 - 1), CSng(r - s - 1), 12, JobFont.GetHeight(e.Graphics) + 2))
+                    e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 - 1, r - s - 1, 12, CInt(JobFont.GetHeight(e.Graphics) + 2)))
                     Dim JOBSTATUS As String
                     ' Status codes in column 87: 1 complete, 2 awaiting parts, 3 awaiting
                     ' instructions, 4 awaiting both. Blank or 0 means not complete, and unknown
@@ -411,12 +421,12 @@ Public Class DmsJobList
                     If JOBSTATUS = "" And Dms.get_datanumeric("JobCard", 51, 2, 0) > 6 Then
                         JOBSTATUS = "C"
                     End If
-                    e.Graphics.DrawString(JOBSTATUS, JobFont, New SolidBrush(JobColor), CSng(R1), CSng(r - s))
+                    e.Graphics.DrawString(JOBSTATUS, JobFont, JobBrush, CSng(R1), CSng(r - s))
 
                     R1 = R1 + 15
 
-                    e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 + 426 - 1, r - s - 1, 70, R4 + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(LineColor), New RectangleF(CSng(R1 + 426), CSng(r - s), 70, CSng(R4 + 1)))
+                    e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 + 426 - 1, r - s - 1, 70, R4 + 3))
+                    e.Graphics.FillRectangle(LineBrush, New RectangleF(CSng(R1 + 426), CSng(r - s), 70, CSng(R4 + 1)))
 
                     Dim _so As String
                     If Dms.get_data(Me.JobCard, 7, REQ, LINE) = "S" Then
@@ -436,27 +446,27 @@ Public Class DmsJobList
 
                     ' Right-aligned inside the 70 pixel Time column by subtracting the measured
                     ' text width from 68.
-                    e.Graphics.DrawString(_soText, JobFont, New SolidBrush(JobColor), R1 + 426 + (68 - e.Graphics.MeasureString(_soText, JobFont).Width), CSng(r - s))
+                    e.Graphics.DrawString(_soText, JobFont, JobBrush, R1 + 426 + (68 - e.Graphics.MeasureString(_soText, JobFont).Width), CSng(r - s))
 
-                    e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 + 335 + 125 - 1 + 3 + 33, r - s - 1, 60, R4 + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(LineColor), New RectangleF(CSng(R1 + 336 + 125 + 3 + 33), CSng(r - s), 60, CSng(R4 + 1)))
+                    e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 + 335 + 125 - 1 + 3 + 33, r - s - 1, 60, R4 + 3))
+                    e.Graphics.FillRectangle(LineBrush, New RectangleF(CSng(R1 + 336 + 125 + 3 + 33), CSng(r - s), 60, CSng(R4 + 1)))
                     If Dms.get_data(Me.JobCard, 11, REQ, LINE) <> "" Then
-                        e.Graphics.DrawString(Dms.get_datamr2(Me.JobCard, 11, REQ, LINE), JobFont, New SolidBrush(JobColor), R1 + 336 + 125 + 3 + 29 +
+                        e.Graphics.DrawString(Dms.get_datamr2(Me.JobCard, 11, REQ, LINE), JobFont, JobBrush, R1 + 336 + 125 + 3 + 29 +
                                                 (62 - e.Graphics.MeasureString(Dms.get_datamr2(Me.JobCard, 11, REQ, LINE), JobFont).Width), CSng(r - s))
                     ElseIf Dms.get_data(Me.JobCard, 12, REQ, LINE) <> "" Then
-                        e.Graphics.DrawString(Dms.get_datamr2(Me.JobCard, 12, REQ, LINE), JobFont, New SolidBrush(JobColor), R1 + 336 + 125 + 3 + 29 +
+                        e.Graphics.DrawString(Dms.get_datamr2(Me.JobCard, 12, REQ, LINE), JobFont, JobBrush, R1 + 336 + 125 + 3 + 29 +
                                                 (62 - e.Graphics.MeasureString(Dms.get_datamr2(Me.JobCard, 12, REQ, LINE), JobFont).Width), CSng(r - s))
                     End If
 
-                    e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 + 386 + 125 + 11 + 33, r - s - 1, 67, R4 + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(LineColor), New RectangleF(CSng(R1 + 387 + 125 + 11 + 33), CSng(r - s), 65, CSng(R4 + 1)))
+                    e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 + 386 + 125 + 11 + 33, r - s - 1, 67, R4 + 3))
+                    e.Graphics.FillRectangle(LineBrush, New RectangleF(CSng(R1 + 387 + 125 + 11 + 33), CSng(r - s), 65, CSng(R4 + 1)))
                     If Dms.get_data(Me.JobCard, 10, REQ, LINE) <> "" Then
-                        e.Graphics.DrawString(Dms.get_datamr2(Me.JobCard, 10, REQ, LINE), JobFont, New SolidBrush(JobColor), R1 + 412 + 11 + 135 +
+                        e.Graphics.DrawString(Dms.get_datamr2(Me.JobCard, 10, REQ, LINE), JobFont, JobBrush, R1 + 412 + 11 + 135 +
                                                 (63 - e.Graphics.MeasureString(Dms.get_datamr2(Me.JobCard, 10, REQ, LINE), JobFont).Width), CSng(r - s))
                     End If
 
                     If Dms.get_data(Me.JobCard, 55, REQ, LINE) = "3" Then
-                        e.Graphics.DrawLine(New Pen(Color.Gray), R1 + 1, CInt(r - s + Int((R4 / 2) + 0.5)), R1 + 444 + 125 + 11, CInt(r - s + Int((JobFont.GetHeight(e.Graphics) / 2) + 0.5)))
+                        e.Graphics.DrawLine(GrayPen, R1 + 1, CInt(r - s + Int((R4 / 2) + 0.5)), R1 + 444 + 125 + 11, CInt(r - s + Int((R4 / 2) + 0.5)))
                     End If
 
                     R1 = l + 475 + 125 + 11 + 9 + 33
@@ -469,10 +479,11 @@ Public Class DmsJobList
                     Else
                         JobColor = Color.Blue
                     End If
+                    JobBrush.Color = JobColor
 
-                    e.Graphics.FillRectangle(New SolidBrush(LineColor), New RectangleF(CSng(R1 - 1), CSng(r - s - 1), 14, R4 + 2))
-                    e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 - 1, r - s - 1, 14, R4 + 2))
-                    e.Graphics.DrawString("C", JobFont, New SolidBrush(JobColor), CSng(R1), CSng(r - s))
+                    e.Graphics.FillRectangle(LineBrush, New RectangleF(CSng(R1 - 1), CSng(r - s - 1), 14, R4 + 2))
+                    e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 - 1, r - s - 1, 14, R4 + 2))
+                    e.Graphics.DrawString("C", JobFont, JobBrush, CSng(R1), CSng(r - s))
 
                     R1 = l + 487 + 125 + 13 + 9 + 33
 
@@ -481,10 +492,11 @@ Public Class DmsJobList
                     Else
                         JobColor = Color.Blue
                     End If
+                    JobBrush.Color = JobColor
 
-                    e.Graphics.FillRectangle(New SolidBrush(LineColor), New RectangleF(CSng(R1 - 1), CSng(r - s - 1), 15, R4 + 2))
-                    e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 - 1, r - s - 1, 15, R4 + 2))
-                    e.Graphics.DrawString("W", JobFont, New SolidBrush(JobColor), CSng(R1), CSng(r - s))
+                    e.Graphics.FillRectangle(LineBrush, New RectangleF(CSng(R1 - 1), CSng(r - s - 1), 15, R4 + 2))
+                    e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 - 1, r - s - 1, 15, R4 + 2))
+                    e.Graphics.DrawString("W", JobFont, JobBrush, CSng(R1), CSng(r - s))
 
                     R1 = l + 499 + 125 + 15 + 10 + 33
 
@@ -493,10 +505,11 @@ Public Class DmsJobList
                     Else
                         JobColor = Color.Blue
                     End If
+                    JobBrush.Color = JobColor
 
-                    e.Graphics.FillRectangle(New SolidBrush(LineColor), New RectangleF(CSng(R1 - 1), CSng(r - s - 1), 14, R4 + 2))
-                    e.Graphics.DrawRectangle(New Pen(Color.DarkGray), New Rectangle(R1 - 1, r - s - 1, 14, R4 + 2))
-                    e.Graphics.DrawString("J", JobFont, New SolidBrush(JobColor), CSng(R1), CSng(r - s))
+                    e.Graphics.FillRectangle(LineBrush, New RectangleF(CSng(R1 - 1), CSng(r - s - 1), 14, R4 + 2))
+                    e.Graphics.DrawRectangle(DarkGrayPen, New Rectangle(R1 - 1, r - s - 1, 14, R4 + 2))
+                    e.Graphics.DrawString("J", JobFont, JobBrush, CSng(R1), CSng(r - s))
 
                     BOXID = (Dms.get_Dcount(tmpRecord, 1, 0)) + 1
 
@@ -535,7 +548,17 @@ Public Class DmsJobList
             Dms.NoEvents = False
 
         Catch ex As Exception
+            If Dms IsNot Nothing Then Dms.NoEvents = False
             WriteDiagnostics("OnPaint - Error: " & ex.Message)
+        Finally
+            DarkGrayPen.Dispose()
+            GrayPen.Dispose()
+            BlackBrush.Dispose()
+            DarkBlueBrush.Dispose()
+            LightGrayBrush.Dispose()
+            WhiteBrush.Dispose()
+            JobBrush.Dispose()
+            LineBrush.Dispose()
         End Try
 
     End Sub
@@ -560,8 +583,8 @@ Public Class DmsJobList
                 btnSupercede.Enabled = True
                 btnAddNonLabour.Enabled = True
                 btnRebook.Enabled = True
-                btnRenameRequest.Visible = True
-                BtnReorderJoblines.Visible = True
+                btnRenameRequest.Visible = Not _TechnicianOnly
+                BtnReorderJoblines.Visible = Not _TechnicianOnly
                 NoEvents = False
             End If
             If SelectedRequest > 0 And SelectedJobLine > 0 Then
@@ -712,13 +735,13 @@ Public Class DmsJobList
 
                         ' The note tooltips use fixed pixel ranges and replace the status text
                         ' while the pointer is inside them.
-                        If MouseX >= 619 And MouseX < 631 Then
+                        If MouseX >= 652 And MouseX < 666 Then
                             cn = "Customer Notes : " & vbCr & Dms.get_data(Me.JobCard, 90, req, ln)
                         End If
-                        If MouseX >= 633 And MouseX < 641 Then
+                        If MouseX >= 666 And MouseX < 681 Then
                             cn = "Warranty Diagnosis Notes : " & vbCr & Dms.get_data(Me.JobCard, 88, req, ln)
                         End If
-                        If MouseX >= 644 And MouseX < 656 Then
+                        If MouseX >= 681 And MouseX < 695 Then
                             cn = "Job Notes : " & vbCr & Dms.get_data(Me.JobCard, 89, req, ln)
                         End If
 
@@ -843,7 +866,7 @@ Public Class DmsJobList
         End Try
     End Sub
 
-    Private Sub DmsJobList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DoubleClick
+    Private Async Sub DmsJobList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DoubleClick
         Try
             If SelectedRequest = 0 Or SelectedJobLine = 0 Then Exit Sub
 
@@ -855,7 +878,7 @@ Public Class DmsJobList
                 If Frm.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
                     Dms.set_record(JobCard, Frm.Jobcard)
                     If IsQuotation = False Then
-                        reloadData()
+                        Await reloadData()
                     End If
                 End If
 
@@ -878,7 +901,7 @@ Public Class DmsJobList
                 frm.ShowDialog()
                 Dms.set_record("Jobcard", frm.JobCard)
                 If IsQuotation = False Then
-                    reloadData()
+                    Await reloadData()
                 End If
                 Invalidate()
 
@@ -907,7 +930,7 @@ Public Class DmsJobList
 
                     If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Dms.set_record("JobCard", frm.Jobcard)
-                        reloadData()
+                        Await reloadData()
                         Invalidate()
                     End If
 
@@ -926,7 +949,8 @@ Public Class DmsJobList
                 If Frm.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
                     Dms.set_record(Me.JobCard, Frm.Jobcard)
                     If IsQuotation = False Then
-                        reloadData()
+                        Await reloadData()
+                        Invalidate()
                     End If
 
                 End If
@@ -1114,6 +1138,7 @@ Public Class DmsJobList
                             Dim accountClosed As Object = CheckSLClosed(frm.AccountNumber)
                             If accountClosed <> True Then
                                 MsgBox("SL Account: " & frm.AccountNumber & " is closed. Please choose another account.")
+                                frm.Dispose()
                                 Exit Sub
                             Else
                                 Dms.set_data(Me.JobCard, 103, ReqNo, 1, frm.AccountNumber)
