@@ -46,6 +46,14 @@ Public Class DmsJobListTablet
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         Dim pageTop As Integer
+        Dim LinePen As New Pen(Color.LightGray)
+        Dim GrayPen As New Pen(Color.Gray)
+        Dim SiennaBrush As New SolidBrush(Color.Sienna)
+        Dim WhiteBrush As New SolidBrush(Color.White)
+        Dim BlackBrush As New SolidBrush(Color.Black)
+        Dim HeaderBrush As New SolidBrush(Color.LightSkyBlue)
+        Dim JobBrush As New SolidBrush(Color.SteelBlue)
+        Dim CellBrush As New SolidBrush(Color.White)
         Try
             Dim RequestColor As Color
             Dim RecCount As Integer
@@ -140,15 +148,15 @@ Public Class DmsJobListTablet
                 AddonWidth = Width - 785
                 ' DrawText returns the height of the wrapped text, not a position. Every later row
                 ' step depends on it.
-                textleft = DrawText(e, Dms.data(JobCard, 5, RecCount), RequestFont, New SolidBrush(Color.Sienna), x + 15, Top - ScrollFactor, 400 + AddonWidth)
+                textleft = DrawText(e, Dms.data(JobCard, 5, RecCount), RequestFont, SiennaBrush, x + 15, Top - ScrollFactor, 400 + AddonWidth)
                 ' offset lines the cost box up with the last line of a wrapped request text.
                 ' Example: three lines at 29 pixels give a height of 87 and an offset of 58.
                 offset = CInt(textleft - RequestFont.GetHeight(e.Graphics))
                 ' The click handler tests fixed pixel positions for this box, so moving it here
                 ' needs matching changes in OnClick.
-                e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 225 + 35 + 36 + 150 + 100 + AddonWidth, Top - ScrollFactor + offset, CInt(+145 + RequestFont.GetHeight(e.Graphics)), CInt(RequestFont.GetHeight(e.Graphics) - 1)))
-                e.Graphics.FillRectangle(New SolidBrush(Color.White), New RectangleF(x + 226 + 35 + 36 + 150 + 100 + AddonWidth, Top - ScrollFactor + 1 + offset, 143 + RequestFont.GetHeight(e.Graphics), RequestFont.GetHeight(e.Graphics) - 3))
-                e.Graphics.DrawString(CostedType, JobFont, New SolidBrush(Color.Black), x + 230 + 35 + 36 + 150 + 100 + AddonWidth, Top - ScrollFactor + 1 + offset)
+                e.Graphics.DrawRectangle(LinePen, New Rectangle(x + 225 + 35 + 36 + 150 + 100 + AddonWidth, Top - ScrollFactor + offset, CInt(+145 + RequestFont.GetHeight(e.Graphics)), CInt(RequestFont.GetHeight(e.Graphics) - 1)))
+                e.Graphics.FillRectangle(WhiteBrush, New RectangleF(x + 226 + 35 + 36 + 150 + 100 + AddonWidth, Top - ScrollFactor + 1 + offset, 143 + RequestFont.GetHeight(e.Graphics), RequestFont.GetHeight(e.Graphics) - 3))
+                e.Graphics.DrawString(CostedType, JobFont, BlackBrush, x + 230 + 35 + 36 + 150 + 100 + AddonWidth, Top - ScrollFactor + 1 + offset)
 
                 ' Hit-test row layout: 1 = left, 2 = top on screen, 3 = width, 4 = height, 5 =
                 ' kind (1 = request heading, 2 = job line), 6 = request number, 7 = job line
@@ -168,21 +176,21 @@ Public Class DmsJobListTablet
 
                 x = left
 
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightSkyBlue), New RectangleF(x + 3, Top - ScrollFactor + 1, 494 + AddonWidth, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 2, Top - ScrollFactor, 493 + AddonWidth, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Instruction Description", JobFont, New SolidBrush(Color.Black), x + 18, Top - ScrollFactor + 1)
+                e.Graphics.FillRectangle(HeaderBrush, New RectangleF(x + 3, Top - ScrollFactor + 1, 494 + AddonWidth, JobFont.GetHeight(e.Graphics) + 2))
+                e.Graphics.DrawRectangle(LinePen, New Rectangle(x + 2, Top - ScrollFactor, 493 + AddonWidth, CInt(JobFont.GetHeight(e.Graphics) + 3)))
+                e.Graphics.DrawString("Instruction Description", JobFont, BlackBrush, x + 18, Top - ScrollFactor + 1)
 
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightSkyBlue), New RectangleF(x + 240 + 125 + 100 + AddonWidth, Top - ScrollFactor + 1, 68, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 240 + 125 + 100 + AddonWidth, Top - ScrollFactor, 68, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Time", JobFont, New SolidBrush(Color.Black), x + 250 + 125 + 100 + AddonWidth, Top - ScrollFactor + 1)
+                e.Graphics.FillRectangle(HeaderBrush, New RectangleF(x + 240 + 125 + 100 + AddonWidth, Top - ScrollFactor + 1, 68, JobFont.GetHeight(e.Graphics) + 2))
+                e.Graphics.DrawRectangle(LinePen, New Rectangle(x + 240 + 125 + 100 + AddonWidth, Top - ScrollFactor, 68, CInt(JobFont.GetHeight(e.Graphics) + 3)))
+                e.Graphics.DrawString("Time", JobFont, BlackBrush, x + 250 + 125 + 100 + AddonWidth, Top - ScrollFactor + 1)
 
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightSkyBlue), New RectangleF(x + 305 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor + 1, 83, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 305 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor, 83, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Set Price", JobFont, New SolidBrush(Color.Black), x + 308 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor + 1)
+                e.Graphics.FillRectangle(HeaderBrush, New RectangleF(x + 305 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor + 1, 83, JobFont.GetHeight(e.Graphics) + 2))
+                e.Graphics.DrawRectangle(LinePen, New Rectangle(x + 305 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor, 83, CInt(JobFont.GetHeight(e.Graphics) + 3)))
+                e.Graphics.DrawString("Set Price", JobFont, BlackBrush, x + 308 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor + 1)
 
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightSkyBlue), New RectangleF(x + 380 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor + 1, 103, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 380 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor, 103, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Menu Price", JobFont, New SolidBrush(Color.Black), x + 383 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor + 1)
+                e.Graphics.FillRectangle(HeaderBrush, New RectangleF(x + 380 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor + 1, 103, JobFont.GetHeight(e.Graphics) + 2))
+                e.Graphics.DrawRectangle(LinePen, New Rectangle(x + 380 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor, 103, CInt(JobFont.GetHeight(e.Graphics) + 3)))
+                e.Graphics.DrawString("Menu Price", JobFont, BlackBrush, x + 383 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor + 1)
 
                 Top = CInt(Top + JobFont.GetHeight(e.Graphics) + 4)
                 Dim counter As Integer = Dms.Dcount(JobCard, 7, RecCount)
@@ -198,6 +206,8 @@ Public Class DmsJobListTablet
                     Else
                         RequestColor = Color.White
                     End If
+                    JobBrush.Color = JobColor
+                    CellBrush.Color = RequestColor
                     ' Line breaks are stored as "~" and turned back into breaks only for display.
                     Dim txt As String = Dms.data(JobCard, 8, RecCount, RequestLineCount).Replace("~", vbCrLf)  ' added 7.28 to fix vbcrlf displays
                     x = left
@@ -214,13 +224,13 @@ Public Class DmsJobListTablet
                     End If
                     ' This first draw is only there to get the height. The cell fill below paints
                     ' over it, and the text is drawn again on top.
-                    textleft = DrawText(e, txt & rebookedMoved, JobFont, New SolidBrush(JobColor), x + 15, Top - ScrollFactor, 462 + AddonWidth)
+                    textleft = DrawText(e, txt & rebookedMoved, JobFont, JobBrush, x + 15, Top - ScrollFactor, 462 + AddonWidth)
 
                     Dim SaveHeight As Integer = textleft
 
-                    e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 2, Top - ScrollFactor - 1, 463 + AddonWidth, textleft + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(RequestColor), New RectangleF(x + 3, Top - ScrollFactor, 462 + AddonWidth, textleft + 1))
-                    textleft = DrawText(e, txt & rebookedMoved, JobFont, New SolidBrush(JobColor), x + 15, Top - ScrollFactor, 462 + AddonWidth)
+                    e.Graphics.DrawRectangle(LinePen, New Rectangle(x + 2, Top - ScrollFactor - 1, 463 + AddonWidth, textleft + 3))
+                    e.Graphics.FillRectangle(CellBrush, New RectangleF(x + 3, Top - ScrollFactor, 462 + AddonWidth, textleft + 1))
+                    textleft = DrawText(e, txt & rebookedMoved, JobFont, JobBrush, x + 15, Top - ScrollFactor, 462 + AddonWidth)
                     ' The height from the first draw is kept so the cell box, the hit-test row and
                     ' the step to the next row all use the same value.
                     If Not textleft = SaveHeight Then textleft = SaveHeight
@@ -229,8 +239,8 @@ Public Class DmsJobListTablet
 
                     x = x
 
-                    e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 361 + 5 - 1 + 100 + AddonWidth, Top - ScrollFactor - 1, 68, textleft + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(RequestColor), New RectangleF(x + 361 + 5 + 100 + AddonWidth, Top - ScrollFactor, 67, textleft + 1))
+                    e.Graphics.DrawRectangle(LinePen, New Rectangle(x + 361 + 5 - 1 + 100 + AddonWidth, Top - ScrollFactor - 1, 68, textleft + 3))
+                    e.Graphics.FillRectangle(CellBrush, New RectangleF(x + 361 + 5 + 100 + AddonWidth, Top - ScrollFactor, 67, textleft + 1))
 
                     Dim AmendPrice As String
                     If Dms.data(JobCard, 7, RecCount, RequestLineCount) = "S" Then
@@ -240,27 +250,27 @@ Public Class DmsJobListTablet
                     End If
                     ' Right-aligns the value so it ends 54 pixels into the column. Example: a
                     ' string 30 pixels wide starts 24 pixels in.
-                    e.Graphics.DrawString(AmendPrice, JobFont, New SolidBrush(JobColor), x + 361 + 5 + 100 + AddonWidth + (54 - e.Graphics.MeasureString(AmendPrice, JobFont).Width), Top - ScrollFactor)
+                    e.Graphics.DrawString(AmendPrice, JobFont, JobBrush, x + 361 + 5 + 100 + AddonWidth + (54 - e.Graphics.MeasureString(AmendPrice, JobFont).Width), Top - ScrollFactor)
 
-                    e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 301 + 5 + 125 - 1 + 3 + 100 + AddonWidth, Top - ScrollFactor - 1, 83, textleft + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(RequestColor), New RectangleF(x + 301 + 5 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor, 82, textleft + 1))
+                    e.Graphics.DrawRectangle(LinePen, New Rectangle(x + 301 + 5 + 125 - 1 + 3 + 100 + AddonWidth, Top - ScrollFactor - 1, 83, textleft + 3))
+                    e.Graphics.FillRectangle(CellBrush, New RectangleF(x + 301 + 5 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor, 82, textleft + 1))
                     ' The set price is taken from 11. If 11 is empty, 12 is shown instead. If both
                     ' are empty the cell stays blank.
                     If Not Dms.data(JobCard, 11, RecCount, RequestLineCount) = "" Then
-                        e.Graphics.DrawString(Dms.datamr2(JobCard, 11, RecCount, RequestLineCount), JobFont, New SolidBrush(JobColor), x + 300 + 5 + 125 + 100 + AddonWidth + 3 + (62 - e.Graphics.MeasureString(Dms.datamr2(JobCard, 11, RecCount, RequestLineCount), JobFont).Width), Top - ScrollFactor)
+                        e.Graphics.DrawString(Dms.datamr2(JobCard, 11, RecCount, RequestLineCount), JobFont, JobBrush, x + 300 + 5 + 125 + 100 + AddonWidth + 3 + (62 - e.Graphics.MeasureString(Dms.datamr2(JobCard, 11, RecCount, RequestLineCount), JobFont).Width), Top - ScrollFactor)
                     ElseIf Not Dms.data(JobCard, 12, RecCount, RequestLineCount) = "" Then
-                        e.Graphics.DrawString(Dms.datamr2(JobCard, 12, RecCount, RequestLineCount), JobFont, New SolidBrush(JobColor), x + 305 + 5 + 125 + 100 + AddonWidth + 3 + (62 - e.Graphics.MeasureString(Dms.datamr2(JobCard, 12, RecCount, RequestLineCount), JobFont).Width), Top - ScrollFactor)
+                        e.Graphics.DrawString(Dms.datamr2(JobCard, 12, RecCount, RequestLineCount), JobFont, JobBrush, x + 305 + 5 + 125 + 100 + AddonWidth + 3 + (62 - e.Graphics.MeasureString(Dms.datamr2(JobCard, 12, RecCount, RequestLineCount), JobFont).Width), Top - ScrollFactor)
                     End If
 
-                    e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 376 + 5 - 1 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor - 1, 103, textleft + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(RequestColor), New RectangleF(x + 376 + 5 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor, 102, textleft + 1))
+                    e.Graphics.DrawRectangle(LinePen, New Rectangle(x + 376 + 5 - 1 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor - 1, 103, textleft + 3))
+                    e.Graphics.FillRectangle(CellBrush, New RectangleF(x + 376 + 5 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor, 102, textleft + 1))
                     If Not Dms.data(JobCard, 10, RecCount, RequestLineCount) = "" Then
-                        e.Graphics.DrawString(Dms.datamr2(JobCard, 10, RecCount, RequestLineCount), JobFont, New SolidBrush(JobColor), x + 390 + 100 + AddonWidth + 5 + 11 + 125 + (63 - e.Graphics.MeasureString(Dms.datamr2(JobCard, 10, RecCount, RequestLineCount), JobFont).Width), Top - ScrollFactor)
+                        e.Graphics.DrawString(Dms.datamr2(JobCard, 10, RecCount, RequestLineCount), JobFont, JobBrush, x + 390 + 100 + AddonWidth + 5 + 11 + 125 + (63 - e.Graphics.MeasureString(Dms.datamr2(JobCard, 10, RecCount, RequestLineCount), JobFont).Width), Top - ScrollFactor)
                     End If
                     ' Status "3" on the job line marks it superseded or rebooked. Supercede and
                     ' Rebook both write this value.
                     If Dms.data(JobCard, 55, RecCount, RequestLineCount) = "3" Then ' strikethough for a superceded request line
-                        e.Graphics.DrawLine(New Pen(Color.Gray), x + 1, CInt(Top - ScrollFactor + Int(textleft / 2 + 0.5)), x + 390 + 100 + AddonWidth + 5 + 125 + 11, CInt(Top - ScrollFactor + Int(JobFont.GetHeight(e.Graphics) / 2 + 0.5)))
+                        e.Graphics.DrawLine(GrayPen, x + 1, CInt(Top - ScrollFactor + Int(textleft / 2 + 0.5)), x + 390 + 100 + AddonWidth + 5 + 125 + 11, CInt(Top - ScrollFactor + Int(textleft / 2 + 0.5)))
                     End If
 
                     i = Dms.Dcount(tmpRecord, 1) + 1
@@ -292,6 +302,15 @@ Public Class DmsJobListTablet
             TotalPageHeight = CInt(Top * 1.25)
             Dms.NoEvents = False
         Catch
+        Finally
+            LinePen.Dispose()
+            GrayPen.Dispose()
+            SiennaBrush.Dispose()
+            WhiteBrush.Dispose()
+            BlackBrush.Dispose()
+            HeaderBrush.Dispose()
+            JobBrush.Dispose()
+            CellBrush.Dispose()
         End Try
     End Sub
 
@@ -426,17 +445,17 @@ Public Class DmsJobListTablet
             If Dms.data(JobCard, 7, SelectedRequest) = "O" Then
                 Select Case txtCostedType.SelectedIndex + 1
                     Case Is = "1"
-                        Dms.data(JobCard, 103, SelectedRequest) = ""
+                        Dms.data(JobCard, 103, OptionIndex(SelectedRequest)) = ""
                     ' The manufacturer interface returns a re-costed record. If it has already set
                     ' code 14 or 15 on the first value, the method exits so the plain warranty
                     ' code does not overwrite it.
                     Case Is = "2", "14", "15"
                         Dim man As New DmsManufacturerInterfaces.Interfaces
                         Dms.record(JobCard) = man.ServiceWarrantyCostJobLine(Dms.record(JobCard), SelectedRequest, 1)
-                        If Dms.data(JobCard, 104, SelectedRequest, 1) = "14" Then
+                        If Dms.data(JobCard, 104, OptionIndex(SelectedRequest), 1) = "14" Then
                             Exit Sub
                         End If
-                        If Dms.data(JobCard, 104, SelectedRequest, 1) = "15" Then
+                        If Dms.data(JobCard, 104, OptionIndex(SelectedRequest), 1) = "15" Then
                             Exit Sub
                         End If
                     ' A cancelled account choice exits before the code is written, so the request
@@ -444,7 +463,7 @@ Public Class DmsJobListTablet
                     Case Is = "3"
                         Dim frm As New frmChooseAccountNo(frmChooseAccountNo.Acctype.SlInternal)
                         If frm.ShowDialog = DialogResult.OK Then
-                            Dms.data(JobCard, 103, SelectedRequest) = frm.AccountNumber
+                            Dms.data(JobCard, 103, OptionIndex(SelectedRequest)) = frm.AccountNumber
                             Try
                                 frm.Dispose()
                                 frm = Nothing
@@ -470,7 +489,7 @@ Public Class DmsJobListTablet
                                     ' The chosen lease account is stored on the vehicle, with 1 in
                                     ' value 4, and also on the request.
                                     Dms.data(JobCard, 99, 4) = CStr(1)
-                                    Dms.data(JobCard, 103, SelectedRequest) = leaseform.AccountNumber
+                                    Dms.data(JobCard, 103, OptionIndex(SelectedRequest)) = leaseform.AccountNumber
                                 End If
                                 Try
                                     leaseform.Dispose()
@@ -481,7 +500,7 @@ Public Class DmsJobListTablet
                                 Exit Sub
                             End If
                         Else
-                            Dms.data(JobCard, 103, SelectedRequest) = Dms.data(JobCard, 99, 3)
+                            Dms.data(JobCard, 103, OptionIndex(SelectedRequest)) = Dms.data(JobCard, 99, 3)
                         End If
                     Case Is = "5"
                         ' The insurance form runs only when attribute 175 is empty. The code is
@@ -517,14 +536,14 @@ Public Class DmsJobListTablet
                         End Try
                         Exit Sub
                     Case Is = "8"
-                        Dms.data(JobCard, 104, SelectedRequest, 1) = "14"
+                        Dms.data(JobCard, 104, OptionIndex(SelectedRequest), 1) = "14"
                         Exit Sub
                     Case Is = "9"
-                        Dms.data(JobCard, 104, SelectedRequest, 1) = "15"
+                        Dms.data(JobCard, 104, OptionIndex(SelectedRequest), 1) = "15"
                         Exit Sub
                 End Select
                 ' Stores the code only for cases that did not exit above.
-                Dms.data(JobCard, 104, SelectedRequest) = CStr(txtCostedType.SelectedIndex + 1)
+                Dms.data(JobCard, 104, OptionIndex(SelectedRequest)) = CStr(txtCostedType.SelectedIndex + 1)
             Else
                 Select Case txtCostedType.SelectedIndex + 1
                     Case Is = "1"
@@ -653,6 +672,17 @@ Public Class DmsJobListTablet
         End Try
     End Function
 
+    ''' <summary>
+    ''' Running count of option requests up to and including the given request, as used by the list.
+    ''' </summary>
+    Private Function OptionIndex(request As Integer) As Integer
+        Dim count As Integer = 0
+        For r As Integer = 1 To request
+            If Dms.data(JobCard, 7, r, 1) = "O" Then count += 1
+        Next r
+        Return count
+    End Function
+
     Private Sub listStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles listStatus.SelectedIndexChanged
         Try
             If SelectedJobLine = 0 Then Exit Sub
@@ -682,7 +712,7 @@ Public Class DmsJobListTablet
 
     Private Sub DmsJobListTablet_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         Try
-            RedrawTable(CType(CObj(e), PaintEventArgs))
+            Invalidate()
         Catch
         End Try
     End Sub
