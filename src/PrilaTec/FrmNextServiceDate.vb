@@ -28,7 +28,7 @@ Public Class frmNextServiceDate
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' Both fields are joined as text before the numeric test, so zeros count as empty: years
         ' "0" and months "0" give "00", which equals 0, while years 1 with empty months gives "1".
-        If dms.get_data("ServiceDateParams", 2, 0, 0) & dms.get_data("ServiceDateParams", 3, 0, 0) = 0 Then
+        If Val(dms.get_data("ServiceDateParams", 2, 0, 0) & dms.get_data("ServiceDateParams", 3, 0, 0)) = 0 Then
             dms.DmsMsgbox("Disabling custom service date as both fields are empty", MsgBoxStyle.Critical, "Disabling custom service date")
             ' Attribute 1 is cleared before WriteRecord so the record is saved switched off.
             dms.set_data("ServiceDateParams", 1, 0, 0, 0)
@@ -38,14 +38,14 @@ Public Class frmNextServiceDate
 
     Private Sub tbxYears_DmsUpdated() Handles tbxYears.DmsUpdated
         ' Out-of-range years are reset to 0 rather than kept.
-        If dms.get_data("ServiceDateParams", 2, 0, 0) > 10 Or dms.get_data("ServiceDateParams", 2, 0, 0) < 0 Then
+        If Val(dms.get_data("ServiceDateParams", 2, 0, 0)) > 10 Or Val(dms.get_data("ServiceDateParams", 2, 0, 0)) < 0 Then
             dms.DmsMsgbox("Please enter a value between 0 and 10 for years", MsgBoxStyle.Critical, "Invalid Input!")
             dms.set_data("ServiceDateParams", 2, 0, 0, 0)
         End If
     End Sub
 
     Private Sub tbxMonths_DmsUpdated() Handles tbxMonths.DmsUpdated
-        If dms.get_data("ServiceDateParams", 3, 0, 0) > 11 Or dms.get_data("ServiceDateParams", 3, 0, 0) < 0 Then
+        If Val(dms.get_data("ServiceDateParams", 3, 0, 0)) > 11 Or Val(dms.get_data("ServiceDateParams", 3, 0, 0)) < 0 Then
             dms.DmsMsgbox("Please enter a value between 0 and 11 for months", MsgBoxStyle.Critical, "Invalid Input!")
             dms.set_data("ServiceDateParams", 3, 0, 0, 0)
         End If
