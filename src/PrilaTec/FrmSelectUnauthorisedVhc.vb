@@ -127,9 +127,10 @@ Public Class FrmSelectUnauthorisedVhc
             Next
             PopulateReport()
         Catch ex As Exception
-            ' On failure the error is only logged and PopulateReport is skipped, so neither the
-            ' report nor the no-results label is refreshed.
+            ' On failure the error is logged and shown to the user, and PopulateReport is skipped, so
+            ' neither the report nor the no-results label is refreshed.
             WriteDiagnostics("FrmSelectUnauthorisedVhc.vb_PopulateOutstandingVhcLines - Error: " & ex.Message, Nothing)
+            MessageBox.Show(Me, "Unable to check previous VHC history: " & ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             dms.PleaseWaitClear()
         End Try
