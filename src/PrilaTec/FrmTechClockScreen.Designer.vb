@@ -24,7 +24,8 @@ Partial Class FrmTechClockScreen
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmTechClockScreen))
         Me.DmsReport1 = New DorleVo.DmsReport
-        Me.Timer1 = New System.Windows.Forms.Timer
+        Me.components = New System.ComponentModel.Container
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'imgIcons
