@@ -30,7 +30,7 @@ Public Class FrmTechClockScreen
                 ' A non-empty field 6 in the verified record means the technician is on a job, so
                 ' the tile offers clock-off; otherwise it offers clock-on.
                 If dms.data("Technician", 6, 0, 0) <> "" Then
-                    Dim FrmTech As New frmTechniciansClockOffJob(tech.CurrentJobNo, tech.TechnicianNo, False)
+                    Dim FrmTech As New frmTechniciansClockOffJob(dms.data("Technician", 6, 0, 0), tech.TechnicianNo, False)
                     FrmTech.ShowDialog()
                     Try
                         FrmTech.Dispose()
@@ -96,7 +96,7 @@ Public Class FrmTechClockScreen
                 DisplayTech(t)
             End If
         Catch ex As Exception
-
+            WriteDiagnostics("FrmTechClockScreen.vb_TCardClicked - Error: " & ex.Message, Nothing)
         End Try
 
     End Sub
@@ -117,13 +117,17 @@ Public Class FrmTechClockScreen
     ''' later. A timer tick can start a new load while an earlier one is still pending.
     ''' </summary>
     Public Async Sub PopulateScreen()
-        dms.CreateRecordOnly("TMP")
-        dms.data("TMP", 1, 0, 0) = dmsUser.BranchNo
-        dms.data("TMP", 2, 0, 0) = 0
-        Await DmsReport1.PopulateCallAsync("WIN.WORKS.NEW.TECHS.SCREEN", dms.record("TMP"), False)
-        DmsReport1.GridControl1.MainView = DmsReport1.TechTcard
-        DmsReport1.TechTcard.OptionsTiles.HorizontalContentAlignment = DevExpress.Utils.HorzAlignment.Near
-        DmsReport1.TechTcard.OptionsTiles.VerticalContentAlignment = DevExpress.Utils.VertAlignment.Top
+        Try
+            dms.CreateRecordOnly("TMP")
+            dms.data("TMP", 1, 0, 0) = dmsUser.BranchNo
+            dms.data("TMP", 2, 0, 0) = 0
+            Await DmsReport1.PopulateCallAsync("WIN.WORKS.NEW.TECHS.SCREEN", dms.record("TMP"), False)
+            DmsReport1.GridControl1.MainView = DmsReport1.TechTcard
+            DmsReport1.TechTcard.OptionsTiles.HorizontalContentAlignment = DevExpress.Utils.HorzAlignment.Near
+            DmsReport1.TechTcard.OptionsTiles.VerticalContentAlignment = DevExpress.Utils.VertAlignment.Top
+        Catch ex As Exception
+            WriteDiagnostics("FrmTechClockScreen.vb_PopulateScreen - Error: " & ex.Message, Nothing)
+        End Try
 
     End Sub
 End Class

@@ -127,7 +127,7 @@ Public Class frmTechniciansTouchScreen2
                 ' A non-empty field 6 from the verify call opens the clock-off form; an empty one
                 ' opens clock-on.
                 If dms.get_data("Technician", 6, 0, 0) <> "" Then
-                    Dim f As New PrilaTec.frmTechniciansClockOffJob(Tech.CurrentJobNo, Tech.TechnicianNo, TechniciansScreen)
+                    Dim f As New PrilaTec.frmTechniciansClockOffJob(dms.get_data("Technician", 6, 0, 0), Tech.TechnicianNo, TechniciansScreen)
                     f.ShowDialog()
                     Try
                         f.Dispose()
