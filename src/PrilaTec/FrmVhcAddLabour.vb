@@ -140,6 +140,7 @@ Public Class FrmVhcAddLabour
 
             ' The discount cuts the rate before pricing. For example, 10% off 60.00 gives 54.00. A
             ' zero or negative discount leaves the rate as it is.
+            Dim baseRate As Decimal = labourRate
             If discount > 0 And labourRate > 0 Then
                 labourRate = labourRate - (labourRate * discount / 100)
             End If
@@ -150,7 +151,7 @@ Public Class FrmVhcAddLabour
             ' Time, rate and code are written before pricing, so if pricing throws they stay
             ' updated while net and total keep their old values.
             dms.data("vhcLabour", 1, 0, 0) = labourTime
-            dms.data("vhcLabour", 2, 0, 0) = labourRate
+            dms.data("vhcLabour", 2, 0, 0) = baseRate
             dms.data("vhcLabour", 3, 0, 0) = RptVhcLabourTypes.Item(rowNo, 0)
 
 
