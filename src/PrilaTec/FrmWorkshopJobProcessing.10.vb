@@ -137,7 +137,13 @@ Partial Public Class frmWorkshopJobProcessing
 
             If result = DialogResult.OK Then
                 _vhcEdited = True
-                Await SaveVhcRecord()
+                Dim saveResult = Await SaveVhcRecord()
+                If Not saveResult.Success Then
+                    XtraMessageBox.Show(
+                          $"Got an error while saving the vhc changes:{vbCrLf}{saveResult.Message}",
+                          "Oops!", MessageBoxButtons.OK)
+                    Exit Sub
+                End If
                 PopulateVhcTable()
             End If
 
@@ -167,7 +173,12 @@ Partial Public Class frmWorkshopJobProcessing
         dms.data("vhc", 60) = If(chkKlarnaAllow.Checked, "1", "0")
 
         _vhcEdited = True
-        Await Me.SaveVhcRecord()
+        Dim saveResult = Await Me.SaveVhcRecord()
+        If Not saveResult.Success Then
+            XtraMessageBox.Show(
+                      $"Got an error while saving the vhc changes:{vbCrLf}{saveResult.Message}",
+                      "Oops!", MessageBoxButtons.OK)
+        End If
     End Sub
 
     Private Async Sub btnAuthoriseAllVhc_Click(sender As Object, e As EventArgs) Handles btnAuthoriseAllVhc.Click
