@@ -280,16 +280,18 @@ Public Class JobCard
                 If _dms.get_data("WorksData", 2, 0, 0) <> _dms.get_data("CustomerVehicle", 2, 0, 0) Then
                     ' The customer record keyed by the customer id holds the first vehicle. When
                     ' its registration differs, the vehicle ids in attribute 30 are read one by
-                    ' one until a registration matches or the count is passed. The record read
-                    ' last then replaces "CustomerVehicle".
+                    ' one until a registration matches or the last id is read. A matching record
+                    ' then replaces "CustomerVehicle".
                     Dim v_count As Integer = _dms.get_Dcount("CustomerVehicle", 30, 0)
                     count = 0
                     Do
                         count += 1
                         _dms.createrecord("CustomerVehicle2", "CUSTOMERS.VEHICLES", _dms.get_data("CustomerVehicle", 30, count, 0), clsDmsData.ReadAction.View)
-                    Loop Until count > v_count Or _dms.get_data("CustomerVehicle2", 2, 0, 0) = _dms.get_data("WorksData", 2, 0, 0)
-                    _customerVehicleId = _dms.get_data("CustomerVehicle", 30, count, 0)
-                    _dms.set_record("CustomerVehicle", _dms.get_record("CustomerVehicle2"))
+                    Loop Until count >= v_count Or _dms.get_data("CustomerVehicle2", 2, 0, 0) = _dms.get_data("WorksData", 2, 0, 0)
+                    If _dms.get_data("CustomerVehicle2", 2, 0, 0) = _dms.get_data("WorksData", 2, 0, 0) Then
+                        _customerVehicleId = _dms.get_data("CustomerVehicle", 30, count, 0)
+                        _dms.set_record("CustomerVehicle", _dms.get_record("CustomerVehicle2"))
+                    End If
                 End If
             End If
         Catch ex As Exception
@@ -790,7 +792,8 @@ Public Class JobCard
             Dim objFunctions As New Functions
             objFunctions.Printer = Functions.PrintType.Modern
             objFunctions.GetDocument("BODYSHOPESTIMATE", JobNo & Chr(253) & "3", False, JobNo.Split(".")(1), False, 5, 1, True)
-        Catch
+        Catch ex As Exception
+            LogError("JobCard_printEstimate - Error: " & ex.Message)
         End Try
     End Sub
 
@@ -799,7 +802,7 @@ Public Class JobCard
             Dim PrintThread As New _PrintJobCard
             PrintThread._JobNo = JobNo
 
-            Dim _dms As New clsDmsData
+            Using _dms As New clsDmsData
             _dms.CreateRecordOnly("tmp")
             _dms.set_data("tmp", 1, 0, 0, JobNo)
             _dms.CreateRecordOnly("Result")
@@ -820,6 +823,7 @@ Public Class JobCard
                 Dim pt As New Thread(AddressOf PrintThread.Print)
                 pt.Start()
             End If
+            End Using
         Catch ex As Exception
             LogError("JobCard_PrintJobCard - Error: " & ex.Message)
         End Try
@@ -847,7 +851,7 @@ Public Class JobCard
 
     Public Shared Async Function PrintBatchJobcard(branchNumber As Integer, [date] As String) As Task
         Try
-            Dim dms As New clsDmsData
+            Using dms As New clsDmsData
             dms.CreateRecordOnly("batchPrint")
             dms.set_data("batchPrint", 1, 0, 0, branchNumber)
             dms.set_data("batchPrint", 2, 0, 0, [date])
@@ -857,6 +861,7 @@ Public Class JobCard
             For i As Integer = 1 To dms.get_Dcount("batchPrint", 1, 0)
                 PrintJobCard2(dms, dms.get_data("batchPrint", 1, i, 0))
             Next
+            End Using
         Catch ex As Exception
             LogError(String.Format("JobCard_PrintBatchJobcard - Error: {0}", ex.Message))
         End Try
@@ -864,7 +869,7 @@ Public Class JobCard
 
     Public Shared Sub PrintJobCardTablet(jobNo As String)
         Try
-            Dim _dms As New clsDmsData
+            Using _dms As New clsDmsData
             _dms.CreateRecordOnly("tmp")
             _dms.set_data("tmp", 1, 0, 0, jobNo)
             _dms.CreateRecordOnly("Result")
@@ -878,6 +883,7 @@ Public Class JobCard
                 PrintThread._JobCardType = _PrintJobCard.JobCardType.Combined
             End If
             PrintThread.PrintTablet()
+            End Using
         Catch ex As Exception
             LogError("JobCard_PrintJobCard - Error: " & ex.Message)
         End Try
@@ -885,7 +891,7 @@ Public Class JobCard
 
     Public Shared Sub EmailJobCardTablet(jobNo As String, emailAddress As String, branchNumber As String)
         Try
-            Dim _dms As New clsDmsData
+            Using _dms As New clsDmsData
             _dms.CreateRecordOnly("tmp")
             _dms.set_data("tmp", 1, 0, 0, jobNo)
             _dms.CreateRecordOnly("Result")
@@ -899,6 +905,7 @@ Public Class JobCard
                 PrintThread._JobCardType = _PrintJobCard.JobCardType.Combined
             End If
             PrintThread.EmailTablet(emailAddress, branchNumber)
+            End Using
         Catch ex As Exception
             LogError("JobCard_PrintJobCard - Error: " & ex.Message)
         End Try
@@ -911,7 +918,7 @@ Public Class JobCard
         If srch.ShowDialog = Windows.Forms.DialogResult.OK Then
             RetValue = srch.JobNo
         Else
-            Return String.Empty
+            RetValue = String.Empty
         End If
         Try
             srch.Dispose()
@@ -1011,7 +1018,7 @@ Public Class JobCard
         If srch.ShowDialog = Windows.Forms.DialogResult.OK Then
             RetValue = srch._JobNo
         Else
-            Return String.Empty
+            RetValue = String.Empty
         End If
         Try
             srch.Dispose()
@@ -1032,7 +1039,7 @@ Public Class JobCard
             'create the dynamic array from the temp\jobstatuslist.txt file
             'if file timestamp is the date then get data from this file
             'else get the data from the wincustomers and create the file in the temp folder
-            Dim _dms As New clsDmsData
+            Using _dms As New clsDmsData
             Dim File As String = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory, "jobstatuslist.txt")
             If System.IO.File.Exists(File) Then
                 _dms.CreateRecordOnly("ExtraStatus")
@@ -1056,6 +1063,7 @@ Public Class JobCard
             sw.Close()
             sw = Nothing
             Return _dms.get_record("ExtraStatus")
+            End Using
         Catch ex As Exception
             LogError("JobCard_getExtraStatus - Error: " & ex.Message)
             Return Nothing
@@ -1064,9 +1072,10 @@ Public Class JobCard
 
     Public Shared Function getExtraBodyshopStatus() As DynamicArray
         Try
-            Dim _dms As New clsDmsData
+            Using _dms As New clsDmsData
             _dms.createrecord("ExtraBodyshopStatus", "PARAMETERS", "BODYSHOP.STATUS.LIST", clsDmsData.ReadAction.View)
             Return _dms.get_record("ExtraBodyshopStatus")
+            End Using
         Catch ex As Exception
             LogError("JobCard_getExtraBodyshopStatus - Error: " & ex.Message)
             Return Nothing
@@ -1168,13 +1177,17 @@ Public Class JobCard
                         ObjFunctions.GetDocument("JOBCARD", _JobNo & Chr(253) & "1", False, _JobNo.Split(".")(1), False, 5, 1, True)
                         ObjFunctions.GetDocument("JOBCARD", _JobNo & Chr(253) & "2", False, _JobNo.Split(".")(1), False, 5, 1, True)
                     End If
-                Catch
+                Catch ex As Exception
+                    LogError("JobCard_Print - Error: " & ex.Message)
+                    Return
                 End Try
                 If _extrajobcard <> "" Then
                     ObjFunctions.GetDocument(_extrajobcard, _JobNo, False, _JobNo.Split(".")(1), False, 5, 1, True)
                 End If
             Catch ex As Exception
                 LogError("JobCard_Print - Error: " & ex.Message)
+            Finally
+                _dms2.Dispose()
             End Try
         End Sub
 
@@ -1208,6 +1221,8 @@ Public Class JobCard
                 End If
             Catch ex As Exception
                 LogError("JobCard_Print - Error: " & ex.Message)
+            Finally
+                _dms2.Dispose()
             End Try
         End Sub
 
@@ -1227,7 +1242,7 @@ Public Class JobCard
                     If _dms2.get_data("jobData", 12, 2, 0) <> String.Empty Then
                         _functions = New Functions
                         _functions.Printer = Functions.PrintType.Pdf
-                        _functions.EmailDocument("LOANCARFORM", _JobNo, branchNumber, emailAddress, "Loan Car form", $"Please find attached the loan car form for job no {_dms2.get_data("Jobcard", 47, 0, 0)}.", True, "")
+                        _functions.EmailDocument("LOANCARFORM", _JobNo, branchNumber, emailAddress, "Loan Car form", $"Please find attached the loan car form for job no {_dms2.get_data("jobData", 47, 0, 0)}.", True, "")
                     End If
                 Catch
                 End Try
@@ -1238,6 +1253,8 @@ Public Class JobCard
                 End If
             Catch ex As Exception
                 LogError("JobCard_Print - Error: " & ex.Message)
+            Finally
+                _dms2.Dispose()
             End Try
         End Sub
         ''' <summary>
@@ -1258,6 +1275,7 @@ Public Class JobCard
                         Using picStream As New System.IO.MemoryStream
                             picData = _dms2.ReadFile(Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.ServerSignaturesDirectory, picImage))
                             picStream.Write(picData, 0, picData.GetLongLength(0))
+                            picStream.Position = 0
                             picPictBox.Image = System.Drawing.Image.FromStream(picStream)
                             If i = 1 Then
                                 jpgFileName = "SignLoan.jpg"
