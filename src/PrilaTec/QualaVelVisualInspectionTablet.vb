@@ -105,17 +105,20 @@ Public Class QualaVelVisualInspectionTablet
 
             ErrorPosition &= DorleVo.clsDmsData.AM & "Graphics Data: " & String.Join(DorleVo.clsDmsData.AM, Retrieve)
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ErrorPosition & vbCrLf & ex.Message)
         End Try
     End Sub
     ''' <summary>
-    ''' Errors are swallowed, so BtnSave_Click closes the form even when saving fails.
+    ''' Errors are shown and passed on, so BtnSave_Click does not close the form when saving fails.
     ''' </summary>
     Private Sub Save()
         Try
             SaveVisualCheck()
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Throw
         End Try
     End Sub
     Private Sub SaveVisualCheck()
@@ -160,6 +163,7 @@ Public Class QualaVelVisualInspectionTablet
                 pbCar.Image.Save(tempPath, System.Drawing.Imaging.ImageFormat.Jpeg)
             End If
         Catch
+            Throw
         End Try
     End Sub
     Private Sub QualaVelVisualInspectionTablet_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -172,8 +176,10 @@ Public Class QualaVelVisualInspectionTablet
     Private Sub PbCar_Click(sender As Object, e As EventArgs) Handles pbCar.Click
         ' This uses whatever _x and _y the last MouseMove left, so a click with no MouseMove
         ' before it draws at an earlier point, or at (0, 0).
-        CtlClass.DrawCircle(_x, _y, QualaVelGraphicsTablet.PenSizes.Small)
-        pbCar.Refresh()
+        If Not CtlClass Is Nothing Then
+            CtlClass.DrawCircle(_x, _y, QualaVelGraphicsTablet.PenSizes.Small)
+            pbCar.Refresh()
+        End If
     End Sub
 
     Private Sub PbCar_MouseMove(sender As Object, e As MouseEventArgs) Handles pbCar.MouseMove
