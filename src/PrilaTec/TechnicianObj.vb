@@ -154,7 +154,7 @@ Public Class TechnicianObj
         Try
             ' The rectangle is one pixel smaller than the control so its right and bottom edges
             ' stay inside the client area.
-            e.Graphics.DrawRectangle(New Pen(Color.DarkBlue), 0, 0, Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawRectangle(Pens.DarkBlue, 0, 0, Me.Width - 1, Me.Height - 1)
 
         Catch ex As Exception
             WriteDiagnostics("TechnicianObj.vb_TechnicianObj_Paint - Error: " & ex.Message)
