@@ -83,6 +83,7 @@ Public Class frmAcceptJob
             dms.set_data("Jobcard", 80, 0, 0, "1")
             dms.PleaseWait("Accepting Job and Producing Job Card")
             AcceptJob()
+            If dms.get_data("Result", 1, 0, 0) <> "1" Then Exit Sub
 
             If Me.dms.get_data("JobCard", 159, 0, 0) <> "" Then
                 dms.CreateRecordOnly("oldJobCard")
@@ -101,11 +102,12 @@ Public Class frmAcceptJob
                 dms.set_data("JobCard", 19, 0, 0, dms.get_data("oldJobCard", 19, 0, 0))
                 dms.set_data("JobCard", 78, 0, 0, dms.get_data("oldJobCard", 78, 0, 0))
                 dms.set_data("JobCard", 24, 0, 0, dms.get_data("oldJobCard", 24, 0, 0))
-                dms.set_data("JobCard", 25, 0, 0, dms.get_data("oldJobCard", 26, 0, 0))
-                dms.set_data("JobCard", 25, 0, 0, dms.get_data("oldJobCard", 26, 0, 0))
+                dms.set_data("JobCard", 25, 0, 0, dms.get_data("oldJobCard", 25, 0, 0))
+                dms.set_data("JobCard", 26, 0, 0, dms.get_data("oldJobCard", 26, 0, 0))
                 dms.set_data("JobCard", 151, 0, 0, dms.get_data("oldJobCard", 151, 0, 0))
 
                 AcceptJob()
+                If dms.get_data("Result", 1, 0, 0) <> "1" Then Exit Sub
             End If
 
             Me.Close()
@@ -128,6 +130,7 @@ Public Class frmAcceptJob
             ' and nothing is re-read or printed.
             If dms.get_data("Result", 1, 0, 0) <> "1" Then
                 clsDmsData.DmsMsgbox("Error: " & dms.get_data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Accept Job")
+                dms.PleaseWaitClear()
                 Exit Sub
             End If
 
@@ -270,6 +273,7 @@ Public Class frmAcceptJob
 
             _locanCar = loanCarCalendar.SelectedVehicle
             _loanCarDateTime = loanCarCalendar.SelectedDateTime
+            loanCarCalendar.Dispose()
             dms.set_data("LoanCar", 1, 0, 0, _locanCar(1) & " - " & _locanCar(2))
 
             If Not dms.RecordExists("loanveh") Then
@@ -313,7 +317,7 @@ Public Class frmAcceptJob
 
             ' Field 11 is "1" only when value 2 of field 51 is above 2. For example, 2.5 gives "1"
             ' and 2 gives "0".
-            If dms.get_data("JobCard", 51, 2, 0) > 2.0 Then
+            If Val(dms.get_data("JobCard", 51, 2, 0)) > 2.0 Then
                 dms.set_data("loanveh", 11, 0, 0, "1")
             Else
                 dms.set_data("loanveh", 11, 0, 0, "0")

@@ -57,8 +57,8 @@ Partial Public Class frmWorkshopJobProcessing
                 dms.Data("JobCard", 19, 0, 0) = dms.Data("oldJobCard", 19, 0, 0)
                 dms.Data("JobCard", 78, 0, 0) = dms.Data("oldJobCard", 78, 0, 0)
                 dms.Data("JobCard", 24, 0, 0) = dms.Data("oldJobCard", 24, 0, 0)
-                dms.Data("JobCard", 25, 0, 0) = dms.Data("oldJobCard", 26, 0, 0)
-                dms.Data("JobCard", 25, 0, 0) = dms.Data("oldJobCard", 26, 0, 0)
+                dms.Data("JobCard", 25, 0, 0) = dms.Data("oldJobCard", 25, 0, 0)
+                dms.Data("JobCard", 26, 0, 0) = dms.Data("oldJobCard", 26, 0, 0)
                 dms.Data("JobCard", 151, 0, 0) = dms.Data("oldJobCard", 151, 0, 0)
                 AutoAcceptJobProc()
             End If
