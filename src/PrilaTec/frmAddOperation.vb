@@ -244,7 +244,12 @@ Public Class frmAddOperation
         Me.AcceptButton = btnAddJobDesc
         btnAddJobDesc.Text = "Update"
         Me.DialogResult = DialogResult.OK
-        TabControl1.SelectedTabPage = tabJobDescription
+        If dms.get_data("JobCard", 7, _RequestNo, JobLine) = "S" Then
+            TabControl1.SelectedTabPage = tabSubContract
+            Me.AcceptButton = btnAddSubContract
+        Else
+            TabControl1.SelectedTabPage = tabJobDescription
+        End If
     End Sub
 
     Public Property TechnicianOnly As Boolean
@@ -545,8 +550,8 @@ Public Class frmAddOperation
             ' Each button selects the job line field for its notes and the tmpData field that
             ' shows them, matching the copies made in the edit constructor.
             If sender.name = "btnAddCustomerNote" Then Amc = 90 : jobAmc = 1
-            If sender.name = "btnAddWarrantyNote" Then Amc = 88 : jobAmc = 2
-            If sender.name = "btnAddJobCardNote" Then Amc = 89 : jobAmc = 3
+            If sender.name = "btnAddWarrantyNote" Then Amc = 88 : jobAmc = 3
+            If sender.name = "btnAddJobCardNote" Then Amc = 89 : jobAmc = 2
             ' An empty new note does nothing and leaves the form open.
             If dms.get_data("tmpData", 4, 0, 0) <> "" Then
                 If dms.get_data("JobCard", Amc, _RequestNo, JobLine) = "" Then

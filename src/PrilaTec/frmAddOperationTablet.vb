@@ -246,7 +246,12 @@ Public Class frmAddOperationTablet
         ' An edit reports OK however the form is closed, because the Closing handler forces OK
         ' when Edit is set.
         DialogResult = DialogResult.OK
-        TabControl1.SelectedTabPage = tabJobDescription
+        If dms.data("JobCard", 7, _RequestNo, JobLine) = "S" Then
+            TabControl1.SelectedTabPage = tabSubContract
+            AcceptButton = btnAddSubContract
+        Else
+            TabControl1.SelectedTabPage = tabJobDescription
+        End If
         dms.CreateRecordOnly("bkp")
         dms.record("bkp") = dms.record("JobCard")
 
@@ -550,11 +555,11 @@ Public Class frmAddOperationTablet
             End If
             If sender.name = "btnAddWarrantyNote" Then
                 jobCardParam = 88
-                tmpDataParam = 2
+                tmpDataParam = 3
             End If
             If sender.name = "btnAddJobCardNote" Then
                 jobCardParam = 89
-                tmpDataParam = 3
+                tmpDataParam = 2
             End If
             ' An empty new note does nothing and the form stays open.
             If dms.data("tmpData", 4, 0, 0) <> "" Then
