@@ -157,6 +157,7 @@ Public Class frmAllocateParts
             _NoJobListAfterSelect = False
 
         Catch ex As Exception
+            _NoJobListAfterSelect = False
             WriteDiagnostics("PopulateData - Error: " & ex.Message, Nothing)
         End Try
 
