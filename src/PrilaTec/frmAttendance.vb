@@ -11,7 +11,7 @@ Public Class frmAttendance
             ' branch.
             If dms.data("Details", 1, 0, 0) = "0" Or Not dms.datanumeric("Details", 4, 0, 0) = dmsuser.BranchNo Then
                 clsDmsData.DmsMsgbox("Invalid Technician Number for this branch", MsgBoxStyle.OkOnly, Nothing)
-                dms.resetrecord("Technician")
+                dms.resetrecord("Attendance")
             End If
             If dms.data("Details", 5, 0, 0) = "0" Then
                 btnClock.Text = "Clock In"
@@ -27,7 +27,7 @@ Public Class frmAttendance
         End If
     End Sub
 
-    Private Shared Sub frmAttendance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmAttendance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -37,10 +37,12 @@ Public Class frmAttendance
             ' clocked in. It must match the choice made when the number was entered.
             If dms.data("Details", 5, 0, 0) = "0" Then
                 ClockIn()
-                ' ClockIn reports its own errors and does not throw, so this runs whether or not
+                ' ClockIn reports its own errors and does not throw; Details is only reset when
                 ' the clock-in was accepted.
-                lblNonProductive.Visible = False
-                txtNonProductive.Visible = False
+                If Not dms.data("Details", 5, 0, 0) = "0" Then
+                    lblNonProductive.Visible = False
+                    txtNonProductive.Visible = False
+                End If
             Else
                 ClockOut()
             End If
@@ -84,6 +86,7 @@ Public Class frmAttendance
 
         Catch ex As Exception
             WriteDiagnostics("frmAttendance.vb_ClockIn - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Attendance")
         End Try
 
     End Sub
