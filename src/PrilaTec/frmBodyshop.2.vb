@@ -147,6 +147,7 @@ Partial Public Class frmBodyshop
         ' Both fields go at the same index so descriptions and values stay paired.
         dms.Delete("Jobcard", 173, RowNo, 0)
         dms.Delete("Jobcard", 174, RowNo, 0)
+        PopulateBetterments()
 
     End Sub
 
@@ -251,6 +252,7 @@ Partial Public Class frmBodyshop
             dms.datamr2("JobCard", 175, 0, 0) = frm.TotalLabour
 
         End If
+        frm.Dispose()
 
         LoadJob()
 
@@ -265,6 +267,7 @@ Partial Public Class frmBodyshop
         Dim frm As New frmBodyshopPartLine(dms.data("JobCard", 47, 0, 0), "")
 
         frm.ShowDialog()
+        frm.Dispose()
 
         LoadJob()
 
@@ -278,6 +281,8 @@ Partial Public Class frmBodyshop
         ' Disabled first so the button needs a fresh row click after the delete, since the lines
         ' after the deleted one move up.
         btnDeleteLabourLine.Enabled = False
+
+        SaveJob()
 
         dms.CreateRecordOnly("tmp")
         dms.data("tmp", 1, 0, 0) = dms.data("JobCard", 47, 0, 0)
