@@ -254,7 +254,7 @@ Partial Public Class frmBodyshop
         End If
         frm.Dispose()
 
-        LoadJob()
+        Await LoadJob()
 
         Await populateLabour()
 
@@ -269,7 +269,7 @@ Partial Public Class frmBodyshop
         frm.ShowDialog()
         frm.Dispose()
 
-        LoadJob()
+        Await LoadJob()
 
         Await populateParts()
 
@@ -291,7 +291,7 @@ Partial Public Class frmBodyshop
 
         dms.CallProg("WIN.BODYSHOP.DELETE.LABOUR.LINE", dms.record("tmp"))
 
-        LoadJob()
+        Await LoadJob()
 
         Await populateLabour()
 
@@ -309,7 +309,7 @@ Partial Public Class frmBodyshop
 
         dms.CallProg("WIN.BODYSHOP.DELETE.PARTS.LINE", dms.record("tmp"))
 
-        LoadJob()
+        Await LoadJob()
 
         Await populateParts()
 
