@@ -192,10 +192,14 @@ Public Class frmBodyshopNew
     End Sub
 
     Private Sub tblBetterments_RowSelected(ByVal RowNo As Integer) Handles tblBetterments.RowSelected
-        ' Description and value are deleted at the same position so the remaining pairs stay
-        ' aligned.
-        dms.Delete("Jobcard", 173, RowNo)
-        dms.Delete("Jobcard", 174, RowNo)
+        If clsDmsData.DmsMsgbox("Are you sure you want to delete this line", MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2) = MsgBoxResult.Yes Then
+            ' Description and value are deleted at the same position so the remaining pairs stay
+            ' aligned.
+            dms.Delete("Jobcard", 173, RowNo)
+            dms.Delete("Jobcard", 174, RowNo)
+
+            PopulateBetterments()
+        End If
     End Sub
 
     Private Sub populateEstimateRequests()
@@ -424,25 +428,40 @@ Public Class frmBodyshopNew
         If clsDmsData.DmsMsgbox("Are you sure you want to delete this line", MsgBoxStyle.Information Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2) = MsgBoxResult.Yes Then
 
             ' The same position is removed from each parallel attribute to keep the lines aligned.
-            dms.Delete("JobCard", 8, _rowNo)
+            Dim pos As Integer = estimateLinePosition(_rowNo)
+            dms.Delete("JobCard", 8, pos)
 
             'Caption
-            dms.Delete("JobCard", 208, _rowNo)
+            dms.Delete("JobCard", 208, pos)
 
-            dms.Delete("JobCard", 209, _rowNo)
-            dms.Delete("JobCard", 210, _rowNo)
-            dms.Delete("JobCard", 211, _rowNo)
-            dms.Delete("JobCard", 212, _rowNo)
-            dms.Delete("JobCard", 213, _rowNo)
+            dms.Delete("JobCard", 209, pos)
+            dms.Delete("JobCard", 210, pos)
+            dms.Delete("JobCard", 211, pos)
+            dms.Delete("JobCard", 212, pos)
+            dms.Delete("JobCard", 213, pos)
+            dms.Delete("JobCard", 214, pos)
 
             populateEstimateRequests()
 
         End If
     End Sub
 
+    Private Function estimateLinePosition(ByVal tableRow As Integer) As Integer
+        Dim shown As Integer = 0
+        Dim pos As Integer
+        For pos = 1 To dms.Dcount("JobCard", 208)
+            If dms.data("JobCard", 208, pos, 0) <> "Bodyshop Estimate" Then
+                shown += 1
+                If shown = tableRow Then Return pos
+            End If
+        Next
+        Return tableRow
+    End Function
+
     Private Sub tbLabourRate_DmsUpdated() Handles tbLabourRate.DmsUpdated
         ' Typed text becomes the rate, and the labour figures are recomputed from it.
-        _LabourRate = tbLabourRate.Text
+        Dim rate As Double
+        If Double.TryParse(tbLabourRate.Text, rate) Then _LabourRate = rate
         populateEstimateRequests()
     End Sub
 
@@ -455,21 +474,25 @@ Public Class frmBodyshopNew
                 dms.record("PartDetails") = frmAddPart.record
 
 
+                ' Cost = sale price × qty, e.g. 12.50 × 4 = 50.
+                Dim cost As Double = dms.data("PartDetails", 31, 0, 0) * dms.data("PartDetails", 36, 0, 0)
+
                 Dim nextline As Integer = dms.Dcount("Jobcard", 56) + 1
                 dms.data("Jobcard", 56, nextline) = dms.data("PartDetails", 2, 0, 0)
                 dms.data("Jobcard", 58, nextline) = dms.data("PartDetails", 3, 0, 0)
                 dms.data("Jobcard", 57, nextline, 1) = dms.data("PartDetails", 36, 0, 0)
                 dms.data("Jobcard", 57, nextline, 2) = dms.data("PartDetails", 10, 0, 0)
                 dms.data("Jobcard", 59, nextline) = dms.data("PartDetails", 31, 0, 0)
-                ' Cost = sale price × qty, e.g. 12.50 × 4 = 50.
-                dms.data("Jobcard", 57, nextline, 3) = dms.data("PartDetails", 31, 0, 0) * dms.data("PartDetails", 36, 0, 0)
+                dms.data("Jobcard", 57, nextline, 3) = cost
 
             End If
             ' The table is rebuilt even when the dialog was cancelled.
             populateParts()
             dms.NoEvents = False
             dms.RefreshControls()
-        Catch
+        Catch ex As Exception
+            WriteDiagnostics("frmBodyshop_btnAddPart_Click - Error: " & ex.Message)
+            populateParts()
         End Try
 
     End Sub
