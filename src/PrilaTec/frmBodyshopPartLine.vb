@@ -21,7 +21,7 @@ Public Class frmBodyshopPartLine
             dms.data("Part", 2) = lineData(2)                 'Part Description
             dms.data("Part", 3) = lineData(3)                 'Quantity
             ' Incoming price is scaled by 100, so "12.50" is stored as "1250".
-            dms.data("Part", 4) = CStr(CDbl(lineData(4)) * 100)  'Price
+            dms.data("Part", 4) = CStr(Math.Round(CDbl(lineData(4)) * 100))  'Price
         Else
             dms.data("Part", 3) = "1"
         End If
