@@ -89,6 +89,7 @@ Public Class frmBookSalesJob
             End If
         Catch ex As Exception
             WriteDiagnostics("btnConfirm_Click - Error: " & ex.Message)
+            Call DmsMsgbox("Error Booking Sales Job" & vbCrLf & ex.Message, vbExclamation, "Book in Sales Job")
         End Try
     End Sub
 End Class
