@@ -30,6 +30,7 @@ Public Class frmBranchSelect
     Private _selectedBranches As String
     Private _brList As ArrayList
     Private _cancelled As Boolean = False
+    Private _loadFailed As Boolean = False
 
     Public Sub New()
 
@@ -98,6 +99,7 @@ Public Class frmBranchSelect
                 lvwBranches.Items.Add(itmX)
             Next
         Catch ex As Exception
+            _loadFailed = True
             WriteDiagnostics("frmBranchSelect.vb_GetBranchesFromServer - Error: " & ex.Message)
         End Try
     End Sub
@@ -116,6 +118,11 @@ Public Class frmBranchSelect
 
     Private Sub DmsButton1_Click(sender As Object, e As EventArgs) Handles DmsButton1.Click
         Try
+            ' If the list did not load fully, keep the value that was set.
+            If _loadFailed Then
+                Me.Close()
+                Return
+            End If
             ' Rebuilt from ticked rows in list order, with VM only between entries. For example,
             ' "01", VM, "04". No ticks gives an empty string.
             _selectedBranches = String.Empty
