@@ -49,8 +49,8 @@ Public Class frmChangeInvoiceTypeAllJobs
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        ' Any exception is discarded, so edits made before it stay on the card until Cancel
-        ' restores the backup.
+        ' On any exception the card is put back to the backup taken in the DmsDataControl
+        ' setter and the error is shown to the user.
         Try
             Dim i As Integer = 1
             ' The two Select blocks mirror each other, using fields 104/103 for "O" lines and
@@ -226,6 +226,8 @@ Public Class frmChangeInvoiceTypeAllJobs
                 End Select
             End If
         Catch ex As Exception
+            dms.record(JobCard) = dms.record("JobCardBak")
+            clsDmsData.DmsMsgbox(ex.Message, vbExclamation, "Invoice Type")
         End Try
     End Sub
 
