@@ -1,6 +1,7 @@
 Public Class frmClockCardUpdateClocking : Inherits TalvoTia.frmDmsBase
     Private ReadOnly _Manager As Boolean
     Private ReadOnly _NonProductive As Boolean
+    Private ReadOnly _OriginalPay As Decimal
     Sub New(ByVal Techno As String, ByVal jobno As String, ByVal jobdate As String, ByVal starttime As String, ByVal endtime As String, pay As String, NonProductive As Boolean, Manager As Boolean)
 
         ' This call is required by the Windows Form Designer.
@@ -31,6 +32,7 @@ Public Class frmClockCardUpdateClocking : Inherits TalvoTia.frmDmsBase
         dms.set_data("Clock", 6, 0, 0, endtime)
         dms.set_data("Clock", 7, 0, 0, Techno)
         dms.set_data("Clock", 9, 0, 0, pay)
+        _OriginalPay = dms.get_datanumeric("Clock", 9)
 
         If jobdate = "" Then
             txtDate.Enabled = True
@@ -101,6 +103,7 @@ Public Class frmClockCardUpdateClocking : Inherits TalvoTia.frmDmsBase
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmClockCardUpdateClocking.vb_btnUpdate_Click - Error: " & ex.Message)
+            DorleVo.clsDmsData.DmsMsgbox("The clocking could not be saved.", MsgBoxStyle.Exclamation, "Add/Update Clocking")
         End Try
     End Sub
 
@@ -125,7 +128,7 @@ Public Class frmClockCardUpdateClocking : Inherits TalvoTia.frmDmsBase
             ' Derives a rate from the original pay and original span (fields 3 and 4), then scales
             ' it to the edited span (fields 5 and 6). For example, pay 40 over an original span of
             ' 8 gives 5 per unit; an edited span of 6 gives 30.
-            payrate = dms.get_datanumeric("Clock", 9) / (dms.get_datanumeric("Clock", 4) - dms.get_datanumeric("Clock", 3))
+            payrate = _OriginalPay / (dms.get_datanumeric("Clock", 4) - dms.get_datanumeric("Clock", 3))
             dms.set_datanumeric("Clock", 9, 0, 0, payrate * (dms.get_datanumeric("Clock", 6) - dms.get_datanumeric("Clock", 5)))
         Catch ex As Exception
             WriteDiagnostics("frmClockCardUpdateClocking.vb_UpdatePay - Error: " & ex.Message)
