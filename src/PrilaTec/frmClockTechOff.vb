@@ -136,10 +136,10 @@ Public Class frmClockTechOff
             dms.CallProg("WIN.WORKS.UPDATE.JOB.DATA", dms.get_record("JobCard"))
 
             dms.createrecord("Result", "PARAMETERS", "JUNK", clsDmsData.ReadAction.CreateNew)
-            ' The status sent is not the lookup value but the code from ClockData field 1. In this
+            ' When ClockData field 1 holds a code, that code is sent instead of the lookup value. In this
             ' form only txtStatus_DmsChanged fills that field, by mapping the selected text
             ' through ClockStatusData.
-            dms.set_data("ClockOff", 4, 0, 0, dms.get_data("ClockData", 1, 0, 0))
+            If dms.get_data("ClockData", 1, 0, 0) <> "" Then dms.set_data("ClockOff", 4, 0, 0, dms.get_data("ClockData", 1, 0, 0))
             dms.set_record("Result", dms.CallProg("WIN.WORKS.CLOCK.ON", dms.get_record("ClockOff")))
 
             ' A "1" in Result field 1 means success and closes the form. Anything else leaves the
@@ -189,6 +189,7 @@ Public Class frmClockTechOff
                 If dms.get_Dcount("JobCard", 97, 1) > 1 Then
                     clsDmsData.DmsMsgbox("Cannot mark as complete until the last technician clocks out!", MsgBoxStyle.Exclamation, "More than one technician on job!")
                     dms.set_data("ClockOff", 4, 0, 0, 2)
+                    dms.set_data("ClockData", 1, 0, 0, dms.get_data("ClockStatusData", 2, 2, 0))
                 End If
             End If
 
@@ -223,10 +224,9 @@ Public Class frmClockTechOff
 
     Private Sub CheckBodyshopBranch()
         dms.createrecord("BodyshopBranches", "PARAMETERS", "BODYSHOPS", clsDmsData.ReadAction.Read)
-        ' A field value of 1 at the user's branch number marks a bodyshop branch. CInt throws on
-        ' an empty or non-numeric field, and Load's handler then logs it and skips the remaining
-        ' Load steps.
-        If CInt(dms.get_data("BodyshopBranches", dmsuser.BranchNo, 0, 0)) = 1 Then
+        ' A field value of 1 at the user's branch number marks a bodyshop branch. An empty or
+        ' non-numeric field counts as not a bodyshop branch.
+        If Val(dms.get_data("BodyshopBranches", dmsuser.BranchNo, 0, 0)) = 1 Then
             dms.createrecord("ClockStatusData", "PROFILE.TABLES", "BODYSHOP.CLOCK.STATUS", clsDmsData.ReadAction.Read)
             txtStatus.LookupItemName = "BODYSHOP.CLOCK.STATUS"
             dms.set_data("ClockOff", 4, 0, 0, 1)
