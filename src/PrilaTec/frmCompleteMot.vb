@@ -6,7 +6,7 @@ Public Class frmCompleteMot
         dms.CreateRecordOnly("Jobcard")
         dms.record("Jobcard") = Jobcard
     End Sub
-    Dim MOTDate As Integer
+    Dim MOTDate As String
     ''' <summary>
     ''' Mileage read at load; Confirm rejects anything lower.
     ''' </summary>
@@ -65,6 +65,7 @@ Public Class frmCompleteMot
 
         Catch ex As Exception
             WriteDiagnostics("btnConfirm_Click - Error: " & ex.Message, Nothing)
+            Return
         End Try
         DialogResult = DialogResult.OK
         Close()
