@@ -92,7 +92,7 @@ Public Class frmConfirmAppointment
 
             ' Value 1 of field 28 enables the text and value 2 the email; either one loads
             ' customer details, and each sender checks its own flag again.
-            If dms.data("JobCard", 28, 1, 0) = "1" Or dms.data("JobCard", 28, 2, 0) = "1" Then
+            If dms.data("Result", 1, 0, 0) = "1" And (dms.data("JobCard", 28, 1, 0) = "1" Or dms.data("JobCard", 28, 2, 0) = "1") Then
                 ' JobNo is set only here, and both senders read it for the {JobNo} token.
                 JobNo = dms.data("JobCard", 47, 0, 0)
                 customer = New JalriTo.Customer
@@ -113,8 +113,8 @@ Public Class frmConfirmAppointment
                 SendSmsConfirmation()
             End If
 
-            ' Result is checked only after any email or text has been attempted, so a notification
-            ' goes out whatever the booking outcome.
+            ' Result is checked after any email or text has been attempted; a notification goes
+            ' out only when the booking succeeded.
             If dms.data("Result", 1, 0, 0) = "1" Then
                 Close()
                 Exit Sub
@@ -148,8 +148,8 @@ Public Class frmConfirmAppointment
             text = TextReplace(text, "{Make}", dms.data("CustomerDetails", 6, 1, 0))
             text = TextReplace(text, "{Model}", dms.data("CustomerDetails", 6, 2, 0))
             text = TextReplace(text, "{JobNo}", JobNo)
-            text = TextReplace(text, "{JobDate}", dms.dataDate("JobCard", 16, 1, 0))
-            text = TextReplace(text, "{JobTime}", dms.dataTime("JobCard", 17, 1, 0))
+            text = TextReplace(text, "{JobDate}", dms.dataDate("SalesJob", 2, 0, 0))
+            text = TextReplace(text, "{JobTime}", dms.dataTime("SalesJob", 3, 0, 0))
             text = TextReplace(text, "{Name}", dms.data("CustomerDetails", 14, 0, 0))
             text = TextReplace(text, "{From}", dmsuser.StaffName)
 
@@ -199,8 +199,8 @@ Public Class frmConfirmAppointment
             Text = TextReplace(Text, "{Make}", dms.data("CustomerDetails", 6, 1, 0))
             Text = TextReplace(Text, "{Model}", dms.data("CustomerDetails", 6, 2, 0))
             Text = TextReplace(Text, "{JobNo}", JobNo)
-            Text = TextReplace(Text, "{JobDate}", dms.dataDate("JobCard", 16, 1, 0))
-            Text = TextReplace(Text, "{JobTime}", dms.dataTime("JobCard", 17, 1, 0))
+            Text = TextReplace(Text, "{JobDate}", dms.dataDate("SalesJob", 2, 0, 0))
+            Text = TextReplace(Text, "{JobTime}", dms.dataTime("SalesJob", 3, 0, 0))
             Text = TextReplace(Text, "{Name}", dms.data("CustomerDetails", 14, 0, 0))
             Text = TextReplace(Text, "{From}", dmsuser.StaffName)
 
