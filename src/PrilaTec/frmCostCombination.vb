@@ -84,8 +84,8 @@ Public Class frmCostCombination
     End Property
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
-        ' Only the two validation messages keep the dialog open. If either check throws, the error
-        ' is logged and the form still closes.
+        ' The two validation messages keep the dialog open. If either check throws, the error
+        ' is logged and the dialog also stays open.
         Try
             If Not CombinationValid() Then
                 DorleVo.clsDmsData.DmsMsgbox("Percentages must add to 100!", MsgBoxStyle.Exclamation, "Combination Job Costing") : Exit Sub
@@ -97,6 +97,7 @@ Public Class frmCostCombination
 
         Catch exc As Exception
             WriteDiagnostics("frmCostCombination.vb_btnOk_Click - Error: " & exc.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("Combination could not be validated!", MsgBoxStyle.Exclamation, "Combination Job Costing") : Exit Sub
 
         End Try
         Me.Close()
