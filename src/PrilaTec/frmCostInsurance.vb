@@ -96,6 +96,7 @@ Public Class frmCostInsurance
             ' position so each description keeps its amount.
             dms.Delete("Jobcard", 114, 9, RowNo)
             dms.Delete("Jobcard", 114, 10, RowNo)
+            PopulateBetterments()
         Catch ex As Exception
             Me.WriteDiagnostics("frmCostInsurance.vb_tblBetterments_RowSelected - Error: " & ex.Message, Nothing)
         End Try
