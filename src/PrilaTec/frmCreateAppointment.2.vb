@@ -197,7 +197,10 @@ Partial Public Class frmCreateAppointment
                 ' If you select cancel then nothing happens
                 Dim addOp As New frmAddOperation(dms.record("JobCard"), 1, True)
                 addOp.DefaultPageRef = "MOT"
-                addOp.ShowDialog()
+                If addOp.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+                    addOp.Dispose()
+                    Return
+                End If
                 dms.record("JobCard") = addOp.Jobcard
                 Try
                     addOp.Dispose()
@@ -377,7 +380,7 @@ Partial Public Class frmCreateAppointment
 
             ' A zero in this value shows the MOT label and hides the extra field. Any other
             ' value switches to PMI.
-            If dms.data("CustomerDetails", 7, 5) = 0 Then  '137 - PMI Restructure
+            If Val(dms.data("CustomerDetails", 7, 5)) = 0 Then  '137 - PMI Restructure
                 Label9.Text = "Next MOT"
                 DmsLabel1.Visible = False
                 DmsTextBox30.Visible = False
@@ -404,7 +407,7 @@ Partial Public Class frmCreateAppointment
             If countNo > 0 Then
                 pnlServiceAlertsOuter.Visible = True
                 lblServiceAlerts.ForeColor = Color.Red
-                If alerts = 1 Then
+                If countNo = 1 Then
                     lblServiceAlerts.Text = "1 Service Alert"
                 Else
                     lblServiceAlerts.Text = countNo & " Service Alerts"
@@ -422,6 +425,7 @@ Partial Public Class frmCreateAppointment
                 Dim cArr() As String = dms.record("CustomerDetails").StringVal.Split(CChar(clsDmsData.AM))
 
                 Dim fsa As New DmsManufacturerInterfaces.FSA_Web(dms, dmsuser)
+                Try
                 ' At minimum a query must be supplied to this call.
                 'Viper 26064
                 If CBool(dms.hasLicence(fsa.NavigatorLicenceCode)) AndAlso fsa.ValidMake(dms.data("CustomerDetails", 6, 1).Trim) AndAlso _
@@ -437,7 +441,9 @@ Partial Public Class frmCreateAppointment
                     End If
                 End If
 
-                fsa.Terminate()
+                Finally
+                    fsa.Terminate()
+                End Try
 
             Catch ex As Exception
                 WriteDiagnostics("Error utilising Interfaces.FordFsa: " & ex.Message)
@@ -451,6 +457,7 @@ Partial Public Class frmCreateAppointment
                 Dim cArr() As String = dms.record("CustomerDetails").StringVal.Split(CChar(clsDmsData.AM))
 
                 Dim fsa As New DmsManufacturerInterfaces.ServiceAlerts(dms, dmsuser)
+                Try
                 ' At minimum a query must be supplied to this call.
                 If CBool(dms.hasLicence(fsa.NavigatorLicenceCode)) AndAlso fsa.ValidMake(dms.data("CustomerDetails", 6, 1).Trim) AndAlso fsa.GetVehicle(dms.data("Jobcard", 1), dms.data("Jobcard", 2)) = True Then
 
@@ -464,7 +471,9 @@ Partial Public Class frmCreateAppointment
 
                 End If
 
-                fsa.Terminate()
+                Finally
+                    fsa.Terminate()
+                End Try
 
             Catch ex As Exception
                 WriteDiagnostics("Error utilising Interfaces.HyundaiFsa: " & ex.Message)
@@ -556,6 +565,8 @@ Partial Public Class frmCreateAppointment
 
         End If
 
+        phrl4.Dispose()
+
     End Sub
 
     Private Sub AddFsaToNotes(ByVal fsaNote As String)
@@ -589,13 +600,9 @@ Partial Public Class frmCreateAppointment
             d.TotalTime = dms.sumdata("JobCard", 9)
 
             If d.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                ' These two checks are independent. A pre-estimate that is not parts-only also
-                ' runs the Else branch and sets the diary date after the appointment click.
-                If d.PreEstimate Then
-                    dms.data("JobCard", 15, 0, 0) = "3." & d.preEstimateType
-                    Me.btnCreateAppointment.PerformClick()
-                End If
-                If d.PartsOnly Then
+                ' A pre-estimate runs the Else branch, so the diary date and shift are set
+                ' before the appointment click.
+                If d.PartsOnly AndAlso Not d.PreEstimate Then
                     dms.data("Jobcard", 15, 0, 0) = "2"
                     btnCreateAppointment.PerformClick()
                 Else
@@ -607,6 +614,10 @@ Partial Public Class frmCreateAppointment
 
                     Dim newTime3 = DmsTextBox1.Text
 
+                    If d.PreEstimate Then
+                        dms.data("JobCard", 15, 0, 0) = "3." & d.preEstimateType
+                        Me.btnCreateAppointment.PerformClick()
+                    End If
                 End If
 
             End If
