@@ -391,8 +391,8 @@ Partial Public Class frmCreateAppointment
 
         ' A row with a link in column 8 opens in the browser. Otherwise, the invoice is fetched by
         ' the serial in column 0.
-        If (tblServHist.Item(rowNo, 8) <> "") Then
-            dms.DisplayWebBrowser(tblServHist.Item(rowNo, 8))
+        If (tblServHist.Item(tblServHist.RowBookmark(rowNo), 8) <> "") Then
+            dms.DisplayWebBrowser(tblServHist.Item(tblServHist.RowBookmark(rowNo), 8))
         Else
             Dim fn As New Functions
             Dim serial As String
@@ -506,6 +506,7 @@ Partial Public Class frmCreateAppointment
     End Sub
 
     Private Async Sub DmsButton3_Click(sender As Object, e As EventArgs) Handles DmsButton3.Click
+        Try
 
         ' The lookup is keyed by the vehicle registration.
         Dim mot = Await _motCheckService.MotSearchAsync(dms.data("CustomerDetails", 6, 3, 0))
@@ -520,6 +521,9 @@ Partial Public Class frmCreateAppointment
             AssignMotServiceDates()
         End If
 
+        Catch ex As Exception
+            Me.WriteDiagnostics("frmCreateAppointment.vb_DmsButton3_Click - Error: " & ex.Message, Nothing)
+        End Try
     End Sub
 
 End Class
