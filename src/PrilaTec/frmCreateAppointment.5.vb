@@ -16,6 +16,7 @@ Partial Public Class frmCreateAppointment
 
             ' Show the Select Unauthorised VHC Form for this vehicle
             Dim unauthorisedForm As New FrmSelectUnauthorisedVhc(registration, _BranchNo, "")
+            Try
             unauthorisedForm.ShowDialog()
 
             ' If user selected some lines and clicked OK, add them as requests
@@ -45,6 +46,7 @@ Partial Public Class frmCreateAppointment
                 dms.RefreshControls()
             End If
 
+            Finally
             ' Clean up the form
             Try
                 ' A form shown with ShowDialog is not disposed when it closes, so it is released
@@ -52,6 +54,7 @@ Partial Public Class frmCreateAppointment
                 unauthorisedForm.Dispose()
                 unauthorisedForm = Nothing
             Catch
+            End Try
             End Try
 
         Catch ex As Exception
