@@ -146,7 +146,7 @@ Public Class frmCreateInvoice
 
                 ' The service date defaults to one year from today. When parameter field 1 is "1",
                 ' it is today plus field 3 months and field 2 years, so 0 and 6 give six months. A
-                ' blank field there makes CInt throw, which Load catches.
+                ' blank field there counts as 0.
                 If dms.get_data("JobCard", 5, Outer, 0) = "Due for Service" And dms.get_data("JobCard", 55, Outer, index) = "1" Then
                     Dim fullYear As Date = DateTime.Now
                     Dim ServiceDate As String
@@ -154,8 +154,8 @@ Public Class frmCreateInvoice
                     ServiceDate = fullYear.ToShortDateString
                     If dms.get_data("ServiceDateParams", 1, 0, 0) = "1" Then
                         fullYear = DateTime.Now
-                        fullYear = fullYear.AddMonths(CInt(dms.get_data("ServiceDateParams", 3, 0, 0)))
-                        fullYear = fullYear.AddYears(CInt(dms.get_data("ServiceDateParams", 2, 0, 0)))
+                        fullYear = fullYear.AddMonths(CInt(Val(dms.get_data("ServiceDateParams", 3, 0, 0))))
+                        fullYear = fullYear.AddYears(CInt(Val(dms.get_data("ServiceDateParams", 2, 0, 0))))
                         ServiceDate = fullYear.ToShortDateString
                     End If
                     DmsTextBox1.Text = ServiceDate
@@ -195,9 +195,7 @@ Public Class frmCreateInvoice
         End Try
         InvoiceJob()
         ' InvoiceJob is an Async Sub, so control comes back here at its first Await, not when it
-        ' finishes. When field 238 is set, this saves page images of the invoice in the last slot
-        ' of "Result".
-        If dms.get_data("jobcard", 238, 0, 0) <> "" Then down(dms.get_data("Result", 2, dms.get_Dcount("Result", 2, 0), 0))
+        ' finishes.
     End Sub
 
     ''' <summary>
@@ -293,7 +291,7 @@ Public Class frmCreateInvoice
             If dms.get_data("Result", 2, 2, 0) <> "" Or dms.get_data("Result", 2, 14, 0) <> "" Then
                 dRow = dataTable.NewRow
                 dRow("Invoice_To") = "Customer Warranty Report"
-                dRow("Invoice_No") = dms.get_data("Result", 2, 2, 0)
+                dRow("Invoice_No") = If(dms.get_data("Result", 2, 2, 0) <> "", dms.get_data("Result", 2, 2, 0), dms.get_data("Result", 2, 14, 0))
                 dRow("Email") = ""
                 dRow("Print?") = True
                 dataTable.Rows.Add(dRow)
@@ -471,6 +469,7 @@ Public Class frmCreateInvoice
 
     Private Async Sub BtnEmail_Click(sender As Object, e As EventArgs) Handles btnEmail.Click
         Dim linecount As Integer
+        Dim allSent As Boolean = True
         Try
             ' Check if one or more invoices should be
             ' Send an email for each invoice or a mail with 2 invoices 
@@ -500,7 +499,7 @@ Public Class frmCreateInvoice
                     Dim sDocType As String = "INVOICE"
                     Dim sDocNo As String = "Invoice No : "
                     Dim dmsfunction As New Functions
-                    DmsObjects.User.Diag.ShowMsg("Sending email of invoice : " & dms.get_data("Result", 2, counter, 0) & " to " & dms.get_data("Result", 3, 0, 0))
+                    DmsObjects.User.Diag.ShowMsg("Sending email of invoice : " & dms.get_data("Result", 2, counter, 0) & " to " & dms.get_data("Result", 3, counter, 0))
                     ' The invoice is sent alone only when there is no field 226 and the checkbox
                     ' is clear. Otherwise the health check goes as a second attachment.
                     If dms.get_data("JobCard", 226, 0, 0).IsNullOrEmpty() AndAlso Not ChkIncludeVhc.Checked Then
@@ -510,16 +509,26 @@ Public Class frmCreateInvoice
                     Else
 
                         'get multiple documents
-                        Await dmsfunction.EmailMultiDocument(Await BuildMultiDocumentsParameters(counter), dms.get_data("Result", 3, counter, 0),
+                        Dim documents = Await BuildMultiDocumentsParameters(counter)
+                        Try
+                            Await dmsfunction.EmailMultiDocument(documents, dms.get_data("Result", 3, counter, 0),
                                                       String.Format("Invoice No : {0} and vehicle health check report", dms.get_data("Result", 2, counter, 0)),
                                                       dms.get_data("emailBody", 1, 0, 0).Replace(clsDmsData.VM, vbCrLf), "", True)
+                        Finally
+                            DeleteTemporaryPdfs(documents)
+                        End Try
 
                     End If
                 Catch ex As Exception
                     WriteDiagnostics(String.Format("frmCreateInvoice_BtnEmail_Click - Error: {0}", ex.Message), Nothing)
+                    allSent = False
                 End Try
             Next
-            DevExpress.XtraEditors.XtraMessageBox.Show("Invoice(s) sent successfully!", "Email Sent", MessageBoxButtons.OK)
+            If allSent Then
+                DevExpress.XtraEditors.XtraMessageBox.Show("Invoice(s) sent successfully!", "Email Sent", MessageBoxButtons.OK)
+            Else
+                DevExpress.XtraEditors.XtraMessageBox.Show("One or more invoices could not be sent.", "Email Failed", MessageBoxButtons.OK)
+            End If
         Catch ex As Exception
             WriteDiagnostics("frmCreateInvoice.vb_btnEmail_Click - Error: " & ex.Message, Nothing)
         End Try
@@ -536,8 +545,10 @@ Public Class frmCreateInvoice
         emailList.Add(New EmailDocumentParameters() With {.Type = "INVOICE", .Id = $"{dms.get_data("Result", 2, invoiceNo, 0)}X", .BranchNumber = dmsuser.BranchNo})
 
         If (dms.get_data("JobCard", 258, 0, 0) <> "") Then
-            Dim reportPath As String = String.Concat(System.IO.Path.GetTempFileName(), ".pdf")
+            Dim tempFile As String = System.IO.Path.GetTempFileName()
+            Dim reportPath As String = String.Concat(tempFile, ".pdf")
             Await dms.DownloadWebPageAsPdf(dms.get_data("JobCard", 258, 0, 0), reportPath, True)
+            System.IO.File.Delete(tempFile)
             emailList.Add(New EmailDocumentParameters() With {.Type = "PDF", .Id = reportPath, .BranchNumber = dmsuser.BranchNo})
         Else
             emailList.Add(New EmailDocumentParameters() With {.Type = "VEHICLEHEALTHCHECK", .Id = dms.get_data("JobCard", 47, 0, 0), .BranchNumber = dmsuser.BranchNo})
@@ -546,6 +557,18 @@ Public Class frmCreateInvoice
         Return emailList
 
     End Function
+
+    Private Sub DeleteTemporaryPdfs(documents As List(Of EmailDocumentParameters))
+        For Each doc In documents
+            If doc.Type = "PDF" Then
+                Try
+                    System.IO.File.Delete(CStr(doc.Id))
+                Catch ex As Exception
+                    WriteDiagnostics("frmCreateInvoice.vb_DeleteTemporaryPdfs - Error: " & ex.Message, Nothing)
+                End Try
+            End If
+        Next
+    End Sub
 
 #End Region
 
@@ -641,6 +664,9 @@ Public Class frmCreateInvoice
             btnClose.Enabled = True
             grpInvoices.Enabled = True
             Me.AcceptButton = btnPrint
+            ' When field 238 is set, this saves page images of the invoice in the last slot of
+            ' "Result".
+            If dms.get_data("jobcard", 238, 0, 0) <> "" Then down(dms.get_data("Result", 2, dms.get_Dcount("Result", 2, 0), 0))
         Catch ex As Exception
             WriteDiagnostics("frmCreateInvoice.vb_InvoiceJob - Error: " & ex.Message, Nothing)
         End Try
