@@ -24,7 +24,7 @@ Public Class frmCreatePartialInvoice
     Private Sub btnInvoice_Click(sender As Object, e As EventArgs) Handles btnInvoice.Click
 
         ' Amounts above the uninvoiced figures are allowed once the user confirms.
-        If dms.get_datamr2("Invoice", 4, 0, 0) > _LabourHrsUnInv Or dms.get_datamr2("Invoice", 5, 0, 0) > _TotalUnInv Then
+        If Val(dms.get_datamr2("Invoice", 4, 0, 0)) > Val(_LabourHrsUnInv) Or Val(dms.get_datamr2("Invoice", 5, 0, 0)) > Val(_TotalUnInv) Then
             If DorleVo.clsDmsData.DmsMsgbox("The totals entered are greater than the amounts needed. Continue?", MsgBoxStyle.YesNo, "Totals Greater Than Cap!") = MsgBoxResult.No Then
                 Exit Sub
             End If
