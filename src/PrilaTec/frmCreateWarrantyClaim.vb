@@ -34,7 +34,8 @@ Public Class frmCreateWarrantyClaim
                 DmsMsgbox("VRM Check Unsuccessful!", MsgBoxStyle.Exclamation, "VRM Lookup")
             End If
         Catch EX As Exception
-            ' Only logged: the user sees no message and the claim button keeps its earlier state.
+            ' Logged and the claim button disabled; the user sees no message.
+            CreateClaimButton.Enabled = False
             WriteDiagnostics(String.Concat("frmCreateWarrantyClaim.vb_VrmCheckButton_Click - Error: ", EX.Message))
         End Try
     End Sub
@@ -65,6 +66,7 @@ Public Class frmCreateWarrantyClaim
             End If
         Catch EX As Exception
             WriteDiagnostics(String.Concat("frmCreateWarrantyClaim.vb_CreateClaimButton_Click - Error: ", EX.Message))
+            DmsMsgbox("Error: " & EX.Message & " - the claim may not have been created.", MsgBoxStyle.Exclamation, "Warranty Claim Creation")
         End Try
     End Sub
 End Class
