@@ -223,6 +223,7 @@ Public Class frmCsiSetup
 
         Catch ex As Exception
             WriteDiagnostics("frmCsiSetup.vb_SaveJangoMailConfig - Error: " & ex.Message)
+            DmsMsgbox(ex.Message)
         End Try
 
     End Sub
@@ -257,6 +258,7 @@ Public Class frmCsiSetup
 
         Catch ex As Exception
             WriteDiagnostics("frmCsiSetup.vb_SaveJangoMailTemplate - Error: " & ex.Message)
+            DmsMsgbox(ex.Message)
         End Try
 
     End Sub
@@ -706,6 +708,7 @@ Public Class frmCsiSetup
 
         Catch ex As Exception
             WriteDiagnostics("frmCsiSetup.vb_SaveSMS - Error: " & ex.Message)
+            DmsMsgbox(ex.Message)
         End Try
 
     End Sub
@@ -750,6 +753,7 @@ Public Class frmCsiSetup
 
         Catch ex As Exception
             WriteDiagnostics("frmCsiSetup.vb_SaveWebpageSetup - Error: " & ex.Message)
+            DmsMsgbox(ex.Message)
         End Try
 
     End Sub
