@@ -375,8 +375,9 @@ Public Class frmCustomerRequest
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        ' Default job lines are added here only when the dialog was not opened from a component.
-        If Not FromComponenet Then
+        ' Default job lines are added here only on the first opening for this job card and when the
+        ' dialog was not opened from a component.
+        If Not FromComponenet AndAlso Not _exitAfterOnce AndAlso Not _edit Then
             'Check for Default components here
             dms.createrecord("DefJobLines", "PARAMETERS", "DEFAULT.JOB.LINES." & CStr(dmsuser.BranchNo), clsDmsData.ReadAction.LockForUpdate)
             ' An empty first requirement in the defaults means there are no default lines to add.
@@ -489,9 +490,9 @@ Public Class frmCustomerRequest
     End Sub
 
     Private Sub SetRequestNo()
-        ' The next request goes after the last requirement. For example, 2 requirements give
-        ' request 3.
-        _requestNo = dms.get_Dcount("JobCard", 5, 0) + 1
+        ' The next request goes after the last requirement or instruction. For example, 2
+        ' requirements give request 3.
+        _requestNo = Math.Max(dms.get_Dcount("JobCard", 5, 0), dms.get_Dcount("JobCard", 7, 0)) + 1
         SetRequestNo(_requestNo)
         Try
             ' The chargeable party defaults to Sales Dept ("4") when attribute 35 is "1" or on a

@@ -301,9 +301,9 @@ Public Class frmCustomerRequestTablet
         End If
     End Sub
     Private Sub SetRequestNo()
-        ' The next request is one past the number of requirement values. For example, a card with
-        ' 2 requirements gives request 3.
-        RequestNo = dms.get_Dcount("JobCard", 5, 0) + 1
+        ' The next request is one past the number of requirement or instruction values. For
+        ' example, a card with 2 requirements gives request 3.
+        RequestNo = Math.Max(dms.get_Dcount("JobCard", 5, 0), dms.get_Dcount("JobCard", 7, 0)) + 1
         SetRequestNo(RequestNo)
         'check to see if this is a dut as we need to change the voidrequest to 4'
         If dms.get_data("JobCard", 35, 0, 0) = "1" Then
