@@ -61,8 +61,8 @@ Public Class frmDiaryDisplay
     Private Sub frmDiaryDisplay_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadData()
         ' LoadData returns at its first Await, so this runs before the grid is filled. It also
-        ' hides Display Day after the weekly check in LoadData showed it.
-        BtnDisplayDay.Visible = False
+        ' keeps Display Day in step with the weekly check that LoadData may have set.
+        BtnDisplayDay.Visible = DmsWeeklyDisplay.Checked
     End Sub
 
     Private Sub rptDiary_CustomRowCellEdit(sender As Object, e As CustomRowCellEditEventArgs) Handles rptDiary.CustomRowCellEdit
@@ -233,7 +233,7 @@ Public Class frmDiaryDisplay
         LoadData()
         dms.RefreshControls()
     End Sub
-    Private Sub DmsLoadingPrev_Click(sender As Object, e As EventArgs) Handles DmsLoadingPrev.Click
+    Private Async Sub DmsLoadingPrev_Click(sender As Object, e As EventArgs) Handles DmsLoadingPrev.Click
         _CurrentWeeklyDay = _CurrentWeeklyDay - 1
         ' Prev wraps below day 1 to the last day in the WeeklyData entry for the current row.
         ' CurrentRow is zero-based, and the WeeklyData positions start at 1, hence the + 1.
@@ -245,16 +245,20 @@ Public Class frmDiaryDisplay
             _Date = CDate(newDate).Subtract(New DateTime("1967", "12", 31)).TotalDays
             _Shift = dms.Data("WeeklyData", CurrentRow + 1, _CurrentWeeklyDay, 4)
             lblLoading.Text = "Daily Loading for " & newDate
-            frmLoading = New frmViewLoading(_Date, _Shift)
-            pnlLoadingC.Controls.Add(frmLoading.MakeContained)
-            frmLoading.Show()
+            If IsNothing(frmLoading) = True Then
+                frmLoading = New frmViewLoading(_Date, _Shift)
+                pnlLoadingC.Controls.Add(frmLoading.MakeContained)
+                frmLoading.Show()
+            Else
+                Await frmLoading.populateDate(_Date, _Shift)
+            End If
             If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("1061") Then
                 BtnAddNote.Visible = True
                 BtnAddNote.Enabled = True
             End If
         End If
     End Sub
-    Private Sub DmsLoadingNext_Click(sender As Object, e As EventArgs) Handles DmsLoadingNext.Click
+    Private Async Sub DmsLoadingNext_Click(sender As Object, e As EventArgs) Handles DmsLoadingNext.Click
         _CurrentWeeklyDay = _CurrentWeeklyDay + 1
         ' Next wraps past the last day of the week back to day 1.
         If (_CurrentWeeklyDay > dms.Dcount("WeeklyData", CurrentRow + 1)) Then _CurrentWeeklyDay = 1
@@ -264,9 +268,13 @@ Public Class frmDiaryDisplay
             _Date = CDate(NewDate).Subtract(New DateTime("1967", "12", 31)).TotalDays
             _Shift = dms.Data("WeeklyData", CurrentRow + 1, _CurrentWeeklyDay, 4)
             lblLoading.Text = "Daily Loading for " & NewDate
-            frmLoading = New frmViewLoading(_Date, _Shift)
-            pnlLoadingC.Controls.Add(frmLoading.MakeContained)
-            frmLoading.Show()
+            If IsNothing(frmLoading) = True Then
+                frmLoading = New frmViewLoading(_Date, _Shift)
+                pnlLoadingC.Controls.Add(frmLoading.MakeContained)
+                frmLoading.Show()
+            Else
+                Await frmLoading.populateDate(_Date, _Shift)
+            End If
             If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("1061") Then
                 BtnAddNote.Visible = True
                 BtnAddNote.Enabled = True
@@ -307,26 +315,30 @@ Public Class frmDiaryDisplay
             If dms.Data("IsWeekly", 1) = "1" Then
                 If _Date <> CDate(Diary).Subtract(New DateTime("1967", "12", 31)).TotalDays Then
                     _Date = CDate(Diary).Subtract(New DateTime("1967", "12", 31)).TotalDays
+                    ' A new row starts its week from the first day again.
+                    CurrentRow = rowno
+                    _CurrentWeeklyDay = 1
                     _Shift = dms.Data("WeeklyData", CurrentRow + 1, _CurrentWeeklyDay, 4)
                     lblLoading.Text = "Daily Loading for " & Diary
-                    frmLoading = New frmViewLoading(_Date, _Shift)
-                    pnlLoadingC.Controls.Add(frmLoading.MakeContained)
-                    frmLoading.Show()
+                    If IsNothing(frmLoading) = True Then
+                        frmLoading = New frmViewLoading(_Date, _Shift)
+                        pnlLoadingC.Controls.Add(frmLoading.MakeContained)
+                        frmLoading.Show()
+                    Else
+                        Await frmLoading.populateDate(_Date, _Shift)
+                    End If
                     If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("1061") Then
                         BtnAddNote.Visible = True
                         BtnAddNote.Enabled = True
-                        CurrentRow = rowno
                     End If
-                    ' A new row starts its week from the first day again.
-                    _CurrentWeeklyDay = 1
                 End If
             Else
                 If _Date <> CDate(Diary).Subtract(New DateTime("1967", "12", 31)).TotalDays Then
                     _Date = CDate(Diary).Subtract(New DateTime("1967", "12", 31)).TotalDays
                     _Shift = rptDiary.Item(rowno, 3)
                     lblLoading.Text = "Daily Loading for " & Diary
-                    ' The daily view is built once and then repopulated. The weekly path above
-                    ' adds a new one to the panel on every change.
+                    ' The daily view is built once and then repopulated, as in the weekly path
+                    ' above.
                     If IsNothing(frmLoading) = True Then
                         frmLoading = New frmViewLoading(_Date, _Shift)
                         pnlLoadingC.Controls.Add(frmLoading.MakeContained)
@@ -338,10 +350,9 @@ Public Class frmDiaryDisplay
                     If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("1061") Then
                         BtnAddNote.Visible = True
                         BtnAddNote.Enabled = True
-                        ' CurrentRow feeds Add Note and the WeeklyData lookups, and it is updated
-                        ' only for users with privilege 1061.
-                        CurrentRow = rowno
                     End If
+                    ' CurrentRow feeds Add Note and the WeeklyData lookups.
+                    CurrentRow = rowno
                 End If
             End If
         Catch ex As Exception
