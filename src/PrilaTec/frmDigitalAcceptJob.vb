@@ -89,7 +89,7 @@ Public Class frmDigitalAcceptJob
                 dms.set_data("tempArgs", 1, 0, 0, tmpLoanCar)
                 dms.set_data("tempArgs", 2, 0, 0, tmpCustId)
                 dms.set_record("LoanCar", dms.CallProg("WIN.LOANCARS.ACCEPTJOB", dms.get_record("tempArgs")))
-                Dim _desc() As String = dms.get_data("LoanCar", 1, 0, 0).Split(" "c)
+                Dim _desc() As String = (dms.get_data("LoanCar", 1, 0, 0) & " ").Split(" "c)
                 ' Layout: id, the first two space-separated words of the description, then two
                 ' date/time pairs. For example, "AB12 Focus Blue" gives "AB12" and "Focus".
                 _locanCar = {tmpLoanCar, _desc(0), _desc(1), dms.get_dataDate("LoanCar", 2, 0, 0), dms.get_dataTime("LoanCar", 3, 0, 0),
@@ -233,7 +233,8 @@ Public Class frmDigitalAcceptJob
             If dms.get_data("Jobcard", 73, 3, 1) <> String.Empty Then
                 custEmail = dms.get_data("Jobcard", 73, 3, 1)
             Else
-                Dim custNo As String = dms.get_data("Jobcard", 1, 1, 0).Substring(0, dms.get_data("Jobcard", 47, 0, 0).IndexOf(".")).Trim
+                Dim custKey As String = dms.get_data("Jobcard", 1, 1, 0)
+                Dim custNo As String = If(custKey.IndexOf(".") >= 0, custKey.Substring(0, custKey.IndexOf(".")), custKey).Trim
                 dms.createrecord("cust", "CUSTOMERS", custNo, ReadAction.Read)
                 custEmail = dms.get_data("cust", 4, 3, 1)
             End If
@@ -245,7 +246,9 @@ Public Class frmDigitalAcceptJob
             End If
 
 
-        Catch
+        Catch ex As Exception
+            Me.WriteDiagnostics("EmailJobCard - Error: " & ex.Message, Nothing)
+            dms.DmsMsgbox("The job card email could not be sent.", vbOKOnly, "Unable to send email!")
         End Try
     End Sub
 
