@@ -58,7 +58,7 @@ Public Class frmDigitalReleaseJob
     End Sub
     ''' <summary>
     ''' Returns True when the job has no loan car or the loan car record does not exist. Any
-    ''' exception inside the Try leaves the result as it already stood.
+    ''' exception inside the Try returns False.
     ''' </summary>
     Private Function ValidateLoanCar() As Boolean
         Dim validLoanCar As Boolean = True
@@ -92,8 +92,10 @@ Public Class frmDigitalReleaseJob
                     End If
                 End If
             End If
-        Catch
-
+        Catch ex As Exception
+            validLoanCar = False
+            WriteDiagnostics("ValidateLoanCar - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Loan car details could not be saved:" & Environment.NewLine & Environment.NewLine & ex.Message, MsgBoxStyle.Exclamation, "Loan Car Fields")
         End Try
         Return validLoanCar
     End Function

@@ -563,8 +563,8 @@ Public Class frmReleaseJob
     End Sub
 
     ''' <summary>
-    ''' True lets the release continue. Only a loan car record with an empty mileage, return date or
-    ''' return time returns False.
+    ''' True lets the release continue. A loan car record with an empty mileage, return date or
+    ''' return time, or one that could not be saved, returns False.
     ''' </summary>
     Private Function ValidateLoanCar() As Boolean
 
@@ -619,8 +619,9 @@ Public Class frmReleaseJob
             End If
 
         Catch ex As Exception
-            ' An exception is only logged and leaves the result True, so the release carries on.
+            ValidateLoanCar = False
             WriteDiagnostics("frmReleaseJob.vb_ValidateLoanCar - Error: " & ex.Message)
+            DorleVo.clsDmsData.DmsMsgbox("Loan car details could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, "Loan Car Fields")
         End Try
 
     End Function
