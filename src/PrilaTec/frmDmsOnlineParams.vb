@@ -64,6 +64,7 @@ Public Class frmDmsOnlineParams
         dms.Delete("params", 2, _currentRowno, )
         dms.Delete("params", 3, _currentRowno, )
         populate()
+        btnDelete.Enabled = False
     End Sub
 
     Private Sub DmsTable1_RowSelected(ByVal RowNo As Integer) Handles DmsTable1.RowSelected
