@@ -126,6 +126,11 @@ Public Class frmJobCopyParts
                 tblPartsTo.DeleteRow(RowNo)
                 _ReceivingJobParts.RemoveAt(CounterpartItem.CounterpartIndexNo)
                 _SourceJobParts.RemoveAt(ModItem.CounterpartIndexNo)
+                For idx As Integer = 0 To _ReceivingJobParts.Count - 1
+                    If _ReceivingJobParts(idx).RowNumber > RowNo Then _ReceivingJobParts(idx).RowNumber -= 1
+                    _ReceivingJobParts(idx).CounterpartIndexNo = idx
+                    _SourceJobParts(idx).CounterpartIndexNo = idx
+                Next
                 lblToPartQtyIfno.Text = String.Empty
                 pnlQtyMod.Enabled = False
             End If
@@ -241,10 +246,11 @@ Public Class frmJobCopyParts
     Private Sub DmsTextBox2_DmsUpdated() Handles DmsTextBox2.DmsUpdated
         Try
             Try
-                ' If the source job number has no "." segment, the empty Catch skips this same-job
-                ' check.
-                If dms.data("Job", 1).Split(CChar("."))(1) = dms.data("Job", 2) Then
+                ' The typed job number is compared with the whole source job number. It is checked
+                ' again once the back end has returned its own form of the number.
+                If dms.data("Job", 1) = dms.data("Job", 2) Then
                     clsDmsData.DmsMsgbox("It is not possible to transfer parts to the same job number", MsgBoxStyle.Exclamation, "Transfer Error")
+                    dms.data("Job", 2) = ""
                     Exit Sub
                 End If
             Catch
@@ -256,6 +262,11 @@ Public Class frmJobCopyParts
             ' Job field 2 is replaced by JobCard field 47. Later calls and the branch comparison
             ' use the value the back end returned, not the text that was typed.
             dms.data("Job", 2) = dms.data("JobCard", 47)
+            If dms.data("Job", 1) = dms.data("Job", 2) Then
+                clsDmsData.DmsMsgbox("It is not possible to transfer parts to the same job number", MsgBoxStyle.Exclamation, "Transfer Error")
+                dms.data("Job", 2) = ""
+                Exit Sub
+            End If
             ' A branch is only compared when both job numbers have a second "." segment. If either
             ' split fails, recBranch is blank and no alert is shown.
             If dms.data("Job", 2).IndexOf(".") > 0 Then
