@@ -53,10 +53,24 @@ Public Class frmJobPartsLine
             ' truncates. Retail 50, sale 40 gives Int(80) = 80, so (100 - 80) * 100 = 2000, i.e.
             ' 20%.
             dms.datanumeric("Disc", 1) = (100 - Int(dms.datanumeric("Part", 5) * 100 / dms.datanumeric("Part", 4))) * 100
+            If StaffDiscountExceeded() Then
+                DmsMsgbox("Staff record is setup to only give discount less than what was entered")
+                btnUpdate.Enabled = False
+            End If
         Catch ex As Exception
             WriteDiagnostics("frmJobPartsLine.vb_DmsTextBox5_DmsUpdated - Error: " & ex.Message)
         End Try
     End Sub
+
+    Private Function StaffDiscountExceeded() As Boolean
+        dms.createrecordonly("discin")
+        dms.createrecordonly("discout")
+        dms.data("discin", 1) = dmsuser.StaffNo
+        dms.record("discout") = dms.callprog("WIN.GET.STAFF.PARTS.DISC", dms.record("discin"))
+        Dim _staff_parts_disc As String = dms.data("discout", 1)
+        If _staff_parts_disc < 0 Then Return False
+        Return CInt(dms.data("disc", 1)) > _staff_parts_disc
+    End Function
 
     Private Sub CheckPrice()
         Try
