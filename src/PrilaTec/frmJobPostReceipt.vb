@@ -29,6 +29,7 @@ Public Class frmJobPostReceipt
     End Sub
 
     Private Async Sub ProcessTransaction()
+        Try
 
         ' Lookup value "1" is Credit Card; a zero amount skips the card service.
         If dms.data("Data", 5) = "1" And dms.dataNumeric("Data", 2) <> 0 Then 'Credit Card
@@ -36,12 +37,14 @@ Public Class frmJobPostReceipt
             Dim result As Object
             ' Cancel stays disabled while the card is charged and is re-enabled on failure.
             btnCancel.Enabled = False
+            btnPost.Enabled = False
             result = Await New CardPayment(dmsuser.BranchNo).ProcessCreditCardTransaction(dms.data("Data", 2))
             If result(0) Then
                 dms.data("Data", 8) = result(1)
             ElseIf Not (result(1) = "NoSetUp") Then
                 clsDmsData.DmsMsgbox("Card payments error: " & result(1), MsgBoxStyle.OkOnly, Nothing)
                 btnCancel.Enabled = True
+                btnPost.Enabled = True
                 Exit Sub
             End If
         End If
@@ -54,6 +57,12 @@ Public Class frmJobPostReceipt
         End If
         btnCancel.Enabled = True
         Me.Close()
+        Catch ex As Exception
+            btnCancel.Enabled = True
+            ' Post stays off once the card has been charged (field 8 holds its reference).
+            btnPost.Enabled = dms.data("Data", 8) = ""
+            WriteDiagnostics("frmJobPostReceipt.vb_ProcessTransaction - Error: " & ex.Message, Nothing)
+        End Try
 
     End Sub
 
