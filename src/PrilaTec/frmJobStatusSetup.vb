@@ -14,7 +14,16 @@ Public Class frmJobStatusSetup
             dms.record("tmp") = dms.CallProg("WIN.LIST.JOB.STATUS", dms.record("tmp"))
             ' Attributes 1 and 2 are refreshed from WIN.LIST.JOB.STATUS and written back on every
             ' load, so the controller list follows the current job statuses. Attribute 3, the
-            ' selected flags, is left untouched and is matched to statuses only by position.
+            ' selected flags, is carried over to each status by its description.
+            Dim oldStatus As String() = Convert.ToString(dms.data("WorkshopControlStatus", 1, 0, 0)).Split(New String() {"ý"}, StringSplitOptions.None)
+            Dim oldFlag As String() = Convert.ToString(dms.data("WorkshopControlStatus", 3, 0, 0)).Split(New String() {"ý"}, StringSplitOptions.None)
+            Dim newStatus As String() = Convert.ToString(dms.data("tmp", 1, 0, 0)).Split(New String() {"ý"}, StringSplitOptions.None)
+            Dim newFlag(newStatus.Length - 1) As String
+            For i As Integer = 0 To newStatus.Length - 1
+                Dim j As Integer = Array.IndexOf(oldStatus, newStatus(i))
+                newFlag(i) = If(j >= 0 AndAlso j < oldFlag.Length, oldFlag(j), "")
+            Next
+            dms.data("WorkshopControlStatus", 3, 0, 0) = String.Join("ý", newFlag)
             dms.data("WorkshopControlStatus", 1, 0, 0) = dms.data("tmp", 1, 0, 0)
             dms.data("WorkshopControlStatus", 2, 0, 0) = dms.data("tmp", 2, 0, 0)
             dms.WriteRecord("WorkshopControlStatus")
@@ -139,6 +148,7 @@ Public Class frmJobStatusSetup
             ' Auto sizses the controllers report
             rptControllerStatus.AutoWidthColumn()
         Catch ex As Exception
+            Me.WriteDiagnostics("frmJobStatusSetup.vb_populate_rptControllerStatus - Error: " & ex.Message)
         End Try
     End Sub
 
@@ -172,6 +182,7 @@ Public Class frmJobStatusSetup
     Private Sub btnWorkshopAdd_Click(sender As Object, e As EventArgs) Handles btnWorkshopAdd.Click
         Try
             Dim description As String = dms.InputBox("Status Description", "Status")
+            If String.IsNullOrEmpty(description) Then Exit Sub
             ' A new status is appended one past the current count of attribute 1.
             Dim iCount As Integer = dms.Dcount("WorkshopJobStatus", 1, 0) + 1
             dms.data("WorkshopJobStatus", 1, iCount, 0) = description
@@ -188,6 +199,7 @@ Public Class frmJobStatusSetup
     Private Sub btnBodyshopAdd_Click(sender As Object, e As EventArgs) Handles btnBodyshopAdd.Click
         Try
             Dim description As String = dms.InputBox("Status Description", "Status")
+            If String.IsNullOrEmpty(description) Then Exit Sub
             Dim iCount As Integer = dms.Dcount("BodyshopJobStatus", 1, 0) + 1
             dms.data("BodyshopJobStatus", 1, iCount, 0) = description
             dms.data("BodyshopJobStatus", 2, iCount, 0) = "5.9" & iCount
@@ -254,11 +266,13 @@ Public Class frmJobStatusSetup
         Dim rowIndex As Integer = rptControllerStatus.GridView1.GetRowHandle(rowNo)
         If rowIndex >= 0 Then
             Try
+                Dim flagNo As Integer = ControlStatusPosition(rowIndex)
+                If flagNo < 1 Then Exit Sub
                 ' Update the 'selected' column value
-                If dms.data("WorkshopControlStatus", 3, rowNo + 1, 0) = "0" Then
-                    dms.data("WorkshopControlStatus", 3, rowNo + 1, 0) = "1"
+                If dms.data("WorkshopControlStatus", 3, flagNo, 0) = "0" Then
+                    dms.data("WorkshopControlStatus", 3, flagNo, 0) = "1"
                 Else
-                    dms.data("WorkshopControlStatus", 3, rowNo + 1, 0) = "0"
+                    dms.data("WorkshopControlStatus", 3, flagNo, 0) = "0"
                 End If
                 'Fix bug with DMS report
                 Dim selectedColumn As DevExpress.XtraGrid.Columns.GridColumn = rptControllerStatus.GridView1.Columns("Selected")
@@ -269,14 +283,14 @@ Public Class frmJobStatusSetup
                     ' new value, and any other value is inverted.
                     If currentValue Is Nothing OrElse IsDBNull(currentValue) Then
                         ' Handle the case where currentValue is Nothing or DBNull.Value
-                        selectedValue = Convert.ToString(dms.data("WorkshopControlStatus", 3, rowNo + 1, 0)) = "1"
+                        selectedValue = Convert.ToString(dms.data("WorkshopControlStatus", 3, flagNo, 0)) = "1"
                     Else
                         ' Convert currentValue to a Boolean
                         Try
                             selectedValue = Not Convert.ToBoolean(currentValue)
                         Catch
                             ' Handle the case where the conversion fails
-                            selectedValue = Convert.ToString(dms.data("WorkshopControlStatus", 3, rowNo + 1, 0)) = "1"
+                            selectedValue = Convert.ToString(dms.data("WorkshopControlStatus", 3, flagNo, 0)) = "1"
                         End Try
                     End If
                     ' Set the new value of the cell
@@ -288,12 +302,19 @@ Public Class frmJobStatusSetup
         End If
     End Sub
 
+    Private Function ControlStatusPosition(rowIndex As Integer) As Integer
+        Dim status As String = Convert.ToString(rptControllerStatus.GridView1.GetRowCellValue(rowIndex, "Status"))
+        Dim statusArray As String() = Convert.ToString(dms.data("WorkshopControlStatus", 1, 0, 0)).Split(New String() {"ý"}, StringSplitOptions.None)
+        Return Array.IndexOf(statusArray, status) + 1
+    End Function
+
     Private Sub btnControllerSave_Click(sender As Object, e As EventArgs) Handles btnControllerSave.Click
         Try
             ' No confirmation is shown here, unlike the workshop and bodyshop saves.
             dms.WriteRecord("WorkshopControlStatus")
         Catch ex As Exception
-
+            Me.WriteDiagnostics("frmJobStatusSetup.vb_btnControllerSave_Click - Error: " & ex.Message)
+            DorleVo.clsDmsData.DmsMsgbox("Controller Status not saved", MsgBoxStyle.Critical, "Error")
         End Try
 
     End Sub
