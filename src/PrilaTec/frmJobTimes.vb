@@ -40,11 +40,12 @@ Public Class frmJobTimes
 
             dms.WriteRecord("JobTime")
             ' Closes only after the write succeeds; on failure the dialog stays open and the error
-            ' is only logged.
+            ' is logged and shown to the user.
             Me.Close()
 
         Catch ex As Exception
             WriteDiagnostics("frmJobTimes.vb_btnUpdate_Click - Error: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("The job time could not be saved: " & ex.Message, MsgBoxStyle.Critical, "Job Time")
         End Try
 
     End Sub
@@ -62,6 +63,7 @@ Public Class frmJobTimes
 
         Catch ex As Exception
             WriteDiagnostics("frmJobTimes.vb_tbtnDelete_Click - Error: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("The job time could not be deleted: " & ex.Message, MsgBoxStyle.Critical, "Job Time")
         End Try
     End Sub
 
