@@ -116,6 +116,7 @@ Public Class frmLabourRateSetup
             dms.CallProg("WIN.WORKS.WARRANTY.RATES.SET", dms.get_record("Warranty"))
         Catch ex As Exception
             WriteDiagnostics("frmLabourRateSetup.vb_SaveWarranty - Error: " & ex.Message, Nothing)
+            Throw
         End Try
     End Sub
 
@@ -319,8 +320,9 @@ Public Class frmLabourRateSetup
         Try
             Dim defaultRateName As String = labourRatesReport.Item(rowNo, 0)
             Dim defaultRateValue As String = labourRatesReport.Item(rowNo, 1)
-            Dim form As New frmLabourRatesChange(defaultRateName, defaultRateValue)
-            form.ShowDialog()
+            Using form As New frmLabourRatesChange(defaultRateName, defaultRateValue)
+                form.ShowDialog()
+            End Using
             populateLabourRates()
         Catch ex As Exception
 
