@@ -20,23 +20,22 @@ Public Class frmLabourRatesChange
 
     Private Sub saveBtn_Click(sender As Object, e As EventArgs) Handles saveBtn.Click
         updateLabourRate("POST")
-        ' The dialog closes even when nothing was sent.
-        Me.Close()
     End Sub
 
-    Private Sub updateLabourRate(request As String)
+    Private Async Sub updateLabourRate(request As String)
         Try
             ' Sends only when both name and cost are non-empty.
             If dms.data("rate", 1, 0, 0) <> "" And dms.data("rate", 2, 0, 0) <> "" Then
                 dms.data("rate", 3, 0, 0) = dmsuser.BranchNo
                 dms.data("rate", 4, 0, 0) = dmsuser.StaffNo
                 dms.data("rate", 5, 0, 0) = request
-                Dim retstr = dms.CallProgAsync("WIN.WORKS.LABOUR.RATE.SET.CUSTOM", dms.record("rate"))
+                Dim retstr = Await dms.CallProgAsync("WIN.WORKS.LABOUR.RATE.SET.CUSTOM", dms.record("rate"))
+                Me.Close()
             Else
                 clsDmsData.DmsMsgbox("Enter a name and cost")
             End If
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message)
         End Try
 
     End Sub
