@@ -306,10 +306,11 @@ Public Class frmLoanCarCalendar
 
     Private Sub btnTemp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTemp.Click
         Try
-            Dim carsAlloc As New frmTempCarsAlloc(dms.data("DateTime", 1, 0, 0), dms.data("DateTime", 2, 0, 0), dms.data("DateTime", 3, 0, 0), dms.data("DateTime", 4, 0, 0))
-            carsAlloc.ShowDialog()
+            Using carsAlloc As New frmTempCarsAlloc(dms.data("DateTime", 1, 0, 0), dms.data("DateTime", 2, 0, 0), dms.data("DateTime", 3, 0, 0), dms.data("DateTime", 4, 0, 0))
+                carsAlloc.ShowDialog()
 
-            SelectedVehicle = carsAlloc.VehicleSelected
+                SelectedVehicle = carsAlloc.VehicleSelected
+            End Using
 
             ' If the temp dialog returns no vehicle, this form stays open.
             If SelectedVehicle IsNot Nothing AndAlso SelectedVehicle.Length > 0 Then
