@@ -137,7 +137,7 @@ Public Class frmLoanCarConfirm : Inherits TalvoTia.frmDmsBase
             dTo = Date.Parse(dms.dataDate("confirm", 3))
 
             ' Check that end date is after the start date
-            If dTo.Subtract(dFrom).TotalDays >= 0 Then
+            If dTo.Subtract(dFrom).TotalDays > 0 OrElse (dTo = dFrom AndAlso Date.Parse(dms.dataTime("confirm", 4)).TimeOfDay >= Date.Parse(dms.dataTime("confirm", 2)).TimeOfDay) Then
                 ' An empty _maxDate sets no upper limit on the return date.
                 If _maxDate.Length > 0 Then
                     ' A return later than _maxDate needs a Yes. Answering No leaves res False, so
