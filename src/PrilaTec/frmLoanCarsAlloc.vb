@@ -44,7 +44,10 @@ Public Class frmLoanCarsAlloc
             Dim x = dmsRepCars.Item(_currRow)   'And get the information from that row.
             _selectedItem = x.Row.ItemArray
             lblSelected.Text = _selectedItem(1).ToString & " " & _selectedItem(2).ToString
-        Catch
+        Catch ex As Exception
+            _selectedItem = Nothing
+            lblSelected.Text = String.Empty
+            WriteDiagnostics("Error reading Loan Car row " & rowno.ToString & ": " & ex.Message)
         End Try
 
     End Sub
@@ -118,8 +121,8 @@ Public Class frmLoanCarsAlloc
             Exit Sub
         End If
 
-        ' Stays Nothing until a row click has read a row, so Allocate or a row selection before
-        ' that only shows this prompt.
+        ' Stays Nothing until a row click has read a row, and is reset when a read fails, so
+        ' Allocate or a row selection without a read row only shows this prompt.
         If IsNothing(_selectedItem) Then
             DmsMsgbox("Please """"Click"""" a vehicle to select", MsgBoxStyle.Information, "No Vehicle Selected")
             Exit Sub

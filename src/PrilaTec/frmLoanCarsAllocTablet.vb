@@ -123,7 +123,10 @@ Public Class frmLoanCarsAllocTablet
                 Dim selectrow As Object = tmprow.Row.ItemArray()
                 _selectedItem = selectrow
                 lblSelected.Text = _selectedItem(1).ToString & " " & _selectedItem(2).ToString
-            Catch
+            Catch ex As Exception
+                _selectedItem = Nothing
+                lblSelected.Text = String.Empty
+                WriteDiagnostics("Error reading Loan Car row " & rowno.ToString & ": " & ex.Message, Nothing)
             End Try
         End If
     End Sub
