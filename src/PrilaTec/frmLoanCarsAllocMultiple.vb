@@ -5,7 +5,7 @@ Imports DorleVo
 
 Public Class frmLoanCarsAllocMultiple
 
-    Private _selectedRow As Integer = 0
+    Private _selectedRow As Integer = -1
     Public SelectedVehicle() As String = {}
     Public SelectedDateTime() As String = {}
     Public ApptTime As String = String.Empty
@@ -174,9 +174,13 @@ Public Class frmLoanCarsAllocMultiple
     ''' with the new values.
     ''' </summary>
     Private Sub updateReport()
-        parseDateTime()
-        rptAllocate.PopulateCallAsync("WIN.LOANCARS.GET.DISPLAY", dms.record("datesRecord"), False)
-        dms.RefreshControls()
+        Try
+            parseDateTime()
+            rptAllocate.PopulateCallAsync("WIN.LOANCARS.GET.DISPLAY", dms.record("datesRecord"), False)
+            dms.RefreshControls()
+        Catch ex As Exception
+            Me.WriteDiagnostics("frmLoanCarsAllocMultiple.updateReport - Error: " & ex.Message, Nothing)
+        End Try
     End Sub
 
     Private Sub txtBookDate_DmsUpdated() Handles txtBookDate.DmsUpdated
