@@ -5,6 +5,9 @@
 ''' </summary>
 Public Class frmManagersToolkit
 
+    ' Set while a launcher calls itself once after clearing its cached form.
+    Private launcherRetrying As Boolean
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -58,11 +61,13 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 ' Any failure while preparing or showing the form throws away the cached instance.
-                ' The method then calls itself so that a fresh form is built and shown.
+                ' The method then calls itself once so that a fresh form is built and shown.
                 frmClockCard = Nothing
+                launcherRetrying = True
                 ClockCard()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -94,9 +99,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmTechReport = Nothing
+                launcherRetrying = True
                 TechsReport()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -126,9 +133,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmWIPReport = Nothing
+                launcherRetrying = True
                 WipReport()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -160,9 +169,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmTillRec = Nothing
+                launcherRetrying = True
                 TillRec()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -192,9 +203,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmInvoiceReport = Nothing
+                launcherRetrying = True
                 InvoiceReport()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -224,10 +237,12 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 ' The cached usage report is cleared here, so the next click builds a fresh one.
                 frmUsageReport = Nothing
-                InvoiceReport()
+                launcherRetrying = True
+                UsageReport()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -257,9 +272,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmSalesReport = Nothing
+                launcherRetrying = True
                 StaffSalesReport()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -289,9 +306,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmUpdateTechnician = Nothing
+                launcherRetrying = True
                 UpdateTechnician()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -321,9 +340,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmBookingReport = Nothing
+                launcherRetrying = True
                 BookingReport()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -353,9 +374,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmParcAnalysis = Nothing
+                launcherRetrying = True
                 ParcAnalysis()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -385,9 +408,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmContactLog = Nothing
+                launcherRetrying = True
                 ContactLog()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -417,9 +442,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmTechsTimeAnalysis = Nothing
+                launcherRetrying = True
                 TechsTimeAnalysis()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -449,10 +476,12 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 ' The cached job report is cleared here, so the next click builds a fresh one.
                 frmTechsTimeReport = Nothing
-                TechsTimeAnalysis()
+                launcherRetrying = True
+                TechsJobReport()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -482,9 +511,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmWorksInvoiceAnalysis = Nothing
+                launcherRetrying = True
                 InvoiceAnalysis()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -513,9 +544,11 @@ Public Class frmManagersToolkit
                     .BringToFront()
                     .Show()
                 End With
-            Catch ex As Exception
+            Catch ex As Exception When Not launcherRetrying
                 frmInternal = Nothing
+                launcherRetrying = True
                 AuthoriseInternal()
+                launcherRetrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmManagersToolkit.vb_AuthoriseInternal - Error: " + ex.Message, Nothing)
@@ -539,9 +572,11 @@ Public Class frmManagersToolkit
                     .BringToFront()
                     .Show()
                 End With
-            Catch ex As Exception
+            Catch ex As Exception When Not launcherRetrying
                 frmClockCardReport = Nothing
+                launcherRetrying = True
                 ClockCardReport()
+                launcherRetrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmManagersToolkit.vb_ClockCardReport - Error: " + ex.Message, Nothing)
@@ -565,9 +600,11 @@ Public Class frmManagersToolkit
                     .BringToFront()
                     .Show()
                 End With
-            Catch ex As Exception
+            Catch ex As Exception When Not launcherRetrying
                 frmCourtesyCars = Nothing
+                launcherRetrying = True
                 CourtesyCars()
+                launcherRetrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmManagersToolkit.vb_CourtesyCars - Error: " + ex.Message, Nothing)
@@ -592,9 +629,11 @@ Public Class frmManagersToolkit
                     .BringToFront()
                     .Show()
                 End With
-            Catch ex As Exception
+            Catch ex As Exception When Not launcherRetrying
                 frmSignOffClockCard = Nothing
+                launcherRetrying = True
                 SignOffClockCard()
+                launcherRetrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmManagersToolkit.vb_SignOffClockCard - Error: " + ex.Message, Nothing)
@@ -618,9 +657,11 @@ Public Class frmManagersToolkit
                     .BringToFront()
                     .Show()
                 End With
-            Catch ex As Exception
+            Catch ex As Exception When Not launcherRetrying
                 frmGoodsInHistory = Nothing
+                launcherRetrying = True
                 GoodsInHistory()
+                launcherRetrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmManagersToolkit.vb_GoodsInHistory - Error: " + ex.Message, Nothing)
@@ -644,9 +685,11 @@ Public Class frmManagersToolkit
                     .BringToFront()
                     .Show()
                 End With
-            Catch ex As Exception
+            Catch ex As Exception When Not launcherRetrying
                 frmLoanCarHistory = Nothing
+                launcherRetrying = True
                 LoanCarHistory()
+                launcherRetrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmManagersToolkit.vb_LoanCarHistory - Error: " + ex.Message, Nothing)
@@ -670,9 +713,11 @@ Public Class frmManagersToolkit
                     .BringToFront()
                     .Show()
                 End With
-            Catch ex As Exception
+            Catch ex As Exception When Not launcherRetrying
                 frmLoanCarReport = Nothing
+                launcherRetrying = True
                 LoanCarReport()
+                launcherRetrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmManagersToolkit.vb_LoanCarReport - Error: " + ex.Message, Nothing)
@@ -696,9 +741,11 @@ Public Class frmManagersToolkit
                     .BringToFront()
                     .Show()
                 End With
-            Catch ex As Exception
+            Catch ex As Exception When Not launcherRetrying
                 frmCsiReport = Nothing
+                launcherRetrying = True
                 CsiReport()
+                launcherRetrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmManagersToolkit.vb_CsiReport - Error: " + ex.Message, Nothing)
@@ -722,9 +769,11 @@ Public Class frmManagersToolkit
                     .BringToFront()
                     .Show()
                 End With
-            Catch ex As Exception
+            Catch ex As Exception When Not launcherRetrying
                 frmOnlineBookings = Nothing
+                launcherRetrying = True
                 OnlineBookings()
+                launcherRetrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmManagersToolkit.vb_OnlineBookings - Error: " + ex.Message, Nothing)
@@ -751,9 +800,10 @@ Public Class frmManagersToolkit
                 End With
 
             Catch ex As Exception
-                ' On failure the cached form is only cleared. Nothing is shown or logged until the
-                ' button is clicked again, which then builds a new form.
+                ' On failure the cached form is cleared and the error is logged. Nothing is shown
+                ' until the button is clicked again, which then builds a new form.
                 frmGetCancelledJobs = Nothing
+                WriteDiagnostics("frmManagersToolkit.vb_ShowCancelledJobs - Error: " + ex.Message, Nothing)
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmManagersToolkit.vb_OnlineBookings - Error: " + ex.Message, Nothing)
@@ -782,9 +832,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmPartsWIPReport = Nothing
+                launcherRetrying = True
                 PartsWipReport()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -814,9 +866,11 @@ Public Class frmManagersToolkit
                     .Show()
                     .ResumeLayout()
                 End With
-            Catch
+            Catch When Not launcherRetrying
                 frmUpcomingAppointments = Nothing
+                launcherRetrying = True
                 UpcomingAppointmentsReport()
+                launcherRetrying = False
             End Try
 
         Catch ex As Exception
@@ -1009,6 +1063,7 @@ Public Class frmManagersToolkit
         Dim wscFrm As New PrilaTec.frmWorkshopController
 
         wscFrm.ShowDialog()
+        wscFrm.Dispose()
     End Sub
 
     Private Sub btnBookingReport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnBookingReport.ItemClick
@@ -1020,6 +1075,7 @@ Public Class frmManagersToolkit
         ' on every click.
         Dim freport As New DorleVo.frmReporting("WORKSHOP")
         freport.ShowDialog()
+        freport.Dispose()
     End Sub
 
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem6.ItemClick
@@ -1066,10 +1122,11 @@ Public Class frmManagersToolkit
                         .Show()
                         .ResumeLayout()
                     End With
-                Catch
-                    ' Unlike the launchers, a failure only clears the cached form and does not
-                    ' retry. The next click builds a new one.
+                Catch ex As Exception
+                    ' Unlike the launchers, a failure clears the cached form and logs the error but
+                    ' does not retry. The next click builds a new one.
                     frmTimeConfig = Nothing
+                    WriteDiagnostics("frmManagersToolkit.vb_btnConfigureTimeframes_ItemClick - Error: " + ex.Message, Nothing)
 
                 End Try
 
