@@ -84,9 +84,9 @@ RefreshData:
         ' Cancel or blank input changes nothing.
         If NewSkill <> "" Then
             For i = 1 To dms.Dcount("JobTypes", 1, 0)
-                ' A case-insensitive match on an inactive type reactivates it instead of appending
-                ' another entry.
-                If UCase(dms.data("JobTypes", 1, i, 0)) = UCase(NewSkill) And dms.data("JobTypes", 2, i, 0) <> "1" Then
+                ' A case-insensitive match on an existing type marks it active (reactivating it if
+                ' inactive) instead of appending another entry.
+                If UCase(dms.data("JobTypes", 1, i, 0)) = UCase(NewSkill) Then
                     dms.data("JobTypes", 2, i, 0) = "1"
                     dms.WriteRecord("JobTypes")
                     refreshSkills()
