@@ -52,7 +52,7 @@ Public Class frmMotDiary
     Private Function makeDiary(ByVal id As String, ByVal schMotDiaryStorage As SchedulerStorage, ByVal TimerRuler As DevExpress.XtraScheduler.TimeRuler) As DevExpress.XtraScheduler.SchedulerControl
         Dim SC As DevExpress.XtraScheduler.SchedulerControl = New DevExpress.XtraScheduler.SchedulerControl
         SC.Height = Me.Height - 20
-        SC.Width = Me.Width / NoOfBay
+        SC.Width = Me.Width / (NoOfBay + 1)
 
         ' Tall forms get 30-minute slots; short ones get 15-minute slots so the working day still
         ' fits.
@@ -266,7 +266,8 @@ Public Class frmMotDiary
             dms.record("Result") = dms.CallProg("WIN.WORKS.MOVE.MOT.BOOKING", dms.record("tmp"))
             PopulateWhileYouWait()
         Catch ex As Exception
-
+            WriteDiagnostics("frmMotDiary.vb_AppointmentDrop - Error: " & ex.Message)
+            PopulateWhileYouWait()
         End Try
 
     End Sub
@@ -277,7 +278,7 @@ Public Class frmMotDiary
     Public Sub RefreshDate(ByVal [Date] As String)
         Try
             _Date = [Date]
-            addMenus(NoOfBay)
+            If listControl.Count = 0 Then addMenus(NoOfBay)
             PopulateWhileYouWait()
         Catch ex As Exception
             WriteDiagnostics("frmMotDiary.vb_RefreshDate - Error: " & ex.Message)
@@ -346,6 +347,7 @@ Public Class frmMotDiary
         End If
 
         If e.ClickedItem.Name = "Cut" Then
+            If CurrentSc.SelectedAppointments.Count = 0 Then Exit Sub
 
             ' The tmpmove record is created on Cut and only filled on Paste, so field 5 set here
             ' is still present when it is sent.
@@ -479,13 +481,13 @@ Public Class frmMotDiary
 
                         apt1 = listStorage.Item(i).CreateAppointment(AppointmentType.Normal)
                         ' Start and end times in seconds, shown as H:MM. For example, 34200 gives
-                        ' "9:30". Only a zero minute is padded, to "00".
+                        ' "9:30". A single-digit minute is padded with a leading zero.
                         Dim HS As String = Int(dms.datanumeric("WYW", 5, iPlusOne, j) / 3600)
                         Dim MS As String = (dms.datanumeric("WYW", 5, iPlusOne, j) Mod 3600) / 60
-                        If MS = "0" Then MS = "00"
+                        If MS.Length = 1 Then MS = "0" & MS
                         Dim HE As String = Int(dms.datanumeric("WYW", 6, iPlusOne, j) / 3600)
                         Dim [ME] As String = (dms.datanumeric("WYW", 6, iPlusOne, j) Mod 3600) / 60
-                        If [ME] = "0" Then [ME] = "00"
+                        If [ME].Length = 1 Then [ME] = "0" & [ME]
                         Dim timeStr As String
                         timeStr = HS & ":" & MS & " - " & HE & ":" & [ME]
                         Dim desc As String = dms.data("WYW", 8, iPlusOne, j) & " " & dms.data("WYW", 7, iPlusOne, j) & ", " & dms.data("WYW", 10, iPlusOne, j)
