@@ -65,6 +65,10 @@ Public Class frmMovePartsOrderToJob
 
             Dim frmcreate As New frmCreateAppointment(dms.get_record("Jobcard"), 0, 0)
             frmcreate.ShowDialog()
+            If String.IsNullOrEmpty(CStr(frmcreate.JobNo)) Then
+                frmcreate.Dispose()
+                Exit Sub
+            End If
 
             dms.CreateRecordOnly("tmp")
             dms.set_data("tmp", 1, 0, 0, _OrderNo)
