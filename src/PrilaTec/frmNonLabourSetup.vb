@@ -117,6 +117,7 @@ Public Class frmNonLabourSetup
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
             dms.Delete("NonLabour", currentRow)
+            btnDelete.Enabled = False
             PopulateNonLabour()
         Catch ex As Exception
             WriteDiagnostics("frmNonLabourSetup.vb_btnDelete_Click - Error: " & ex.Message)
