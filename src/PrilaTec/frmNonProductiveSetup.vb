@@ -111,7 +111,10 @@ Public Class frmNonProductiveSetup
 
     Private Sub btnDeleteLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteLine.Click
         Try
-            dms.Delete("Data", 1, _CurrentLine, 0)
+            For A As Integer = 1 To 5
+                dms.Delete("Data", A, _CurrentLine, 0)
+            Next
+            btnDeleteLine.Enabled = False
             PopulateTable()
         Catch ex As Exception
             WriteDiagnostics("frmNonProductiveSetup.vb_btnDeleteLine_Click - Error: " & ex.Message, Nothing)
