@@ -104,7 +104,8 @@ Public Class frmPrintJobCardTablet
 
             ' The fixed name must match the one RemoveImages deletes after printing.
             pbCar.Image.Save(ImagePath, ImageFormat.Jpeg)
-        Catch
+        Catch ex As Exception
+            DmsMsgbox("The visual inspection image could not be prepared, so the job card will be printed without it." & vbCrLf & "Error Details: " & ex.Message, , "Error")
         End Try
     End Sub
 
