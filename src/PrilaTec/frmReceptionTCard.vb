@@ -164,7 +164,9 @@ Public Class frmReceptionTCard
 
             ' _MaxHeight is only ever raised in this class, so the form never shrinks after a
             ' refresh.
-            Me.Height = _MaxHeight
+            If _MaxHeight > 0 Then
+                Me.Height = _MaxHeight
+            End If
             Try
                 If Not dms.Is64BitOperatingSystem Then
                     ' Passing -1 for both sizes asks Windows to trim the process working set;
@@ -203,21 +205,21 @@ Public Class frmReceptionTCard
                         ' status text in field 17 of JobList, or jobs with that status find no
                         ' column.
                         AddPanel("Not Started", 3)
-                        AddPanel("Awaiting Restart", 5.01)
+                        AddPanel("Awaiting Restart", "5.01")
                         AddPanel("Strip", 5)
-                        AddPanel("Panel", 5.07)
-                        AddPanel("Paint", 5.08)
-                        AddPanel("Refit", 5.09)
+                        AddPanel("Panel", "5.07")
+                        AddPanel("Paint", "5.08")
+                        AddPanel("Refit", "5.09")
                         AddPanel("Valet/QC", "5.5")
                         AddPanel("At Subcontractor", "5.04")
                         AddPanel("Completed", 6)
-                        AddPanel("Completed with Invoice Query", 6.6)
+                        AddPanel("Completed with Invoice Query", "6.6")
                         AddPanel("Invoiced", 10)
                 End Select
             Else
                 AddPanel("Appointment", "1")
                 AddPanel("Not Started", 3)
-                AddPanel("Awaiting Restart", 5.01)
+                AddPanel("Awaiting Restart", "5.01")
                 AddPanel("In Work", 5)
                 AddPanel("Parts On Order", "5.02")
                 AddPanel("Awaiting Authorisation", "5.03")
@@ -232,7 +234,7 @@ Public Class frmReceptionTCard
                 Next
 
                 AddPanel("Completed", 6)
-                AddPanel("Awaiting Warranty Costing", 6.5)
+                AddPanel("Awaiting Warranty Costing", "6.5")
                 AddPanel("Invoiced", 10)
             End If
         Catch ex As Exception
@@ -260,6 +262,7 @@ Public Class frmReceptionTCard
                 Panels(CurrentPanel).Add(oPanel, PanelType)
             Catch ex As Exception
                 DmsMsgbox("Problems in adding job status: " + oPanel.PanelDescription, MsgBoxStyle.OkOnly, Nothing)
+                Panels(CurrentPanel).Add(oPanel)
             End Try
 
             PanelToBuild(CurrentPanel).Controls.Add(oPanel)
