@@ -9,6 +9,7 @@ Public Class frmReleaseJob
     Private ReadOnly _motCheckService As MinoZa.MotCheck
     Dim cusID As String
     Private _loanCar As LoanCarRelease
+    Private _releaseInProgress As Boolean
 
     Public Sub New(jobcard As PrideRel.DynamicArray)
 
@@ -255,9 +256,9 @@ Public Class frmReleaseJob
                 Dim jangoMailDataItem As New DorleVo.DmsJangomail.NavigatorDataItem
 
 
-                jangoMailDataItem.CustomersTitle = email(3)
-                jangoMailDataItem.CustomersFirstName = email(4)
-                jangoMailDataItem.CustomersLastName = email(5)
+                jangoMailDataItem.CustomersTitle = email(2)
+                jangoMailDataItem.CustomersFirstName = email(1)
+                jangoMailDataItem.CustomersLastName = email(3)
 
                 ' Only the part before a dot is kept when the dot is not the first character, e.g.
                 ' "12345.2" gives "12345".
@@ -270,7 +271,7 @@ Public Class frmReleaseJob
                 jangoMailDataItem.VehicleRegNumber = dms.get_data("Jobcard", 2, 0, 0)
                 jangoMailDataItem.VehicleMake = _Make
                 jangoMailDataItem.VehicleModel = _Model
-                jangoMailDataItem.VehicleRegDate = email(12)
+                jangoMailDataItem.VehicleRegDate = email(11)
 
 
                 Dim jangoMailTransGroup As JalriTo.JangoMailTransactionGroup = acms.JangoMailTransGroup("0")
@@ -346,7 +347,7 @@ Public Class frmReleaseJob
                 ' "0" from WIN.CSI.CHECK.SMS means the branch has no CSI SMS setup.
                 If dms.get_data("res", 1, 0, 0).ToString = "0" Then
                     errorList.Add("You are not set up for CSI SMS")
-                    Return False
+                    errors = True
                 End If
 
             End If
@@ -355,7 +356,7 @@ Public Class frmReleaseJob
 
                 If Not _jmail.valid Then
                     errorList.Add("You are not set up for CSI Email")
-                    Return False
+                    errors = True
                 End If
 
             End If
@@ -392,11 +393,11 @@ Public Class frmReleaseJob
             Dim ofs As Integer = text.IndexOf(">>")
             If Not ofs.Equals(0) Then
                 'loop through the array and replace any field names with actual data
-                Dim arr() As String = text.Replace(">>", "£").Split(CChar("£"))
+                Dim arr() As String = text.Split(New String() {">>"}, StringSplitOptions.None)
                 ofs = 0
                 Do Until ofs >= arr.Length
                     Dim line As String = arr(ofs)
-                    Dim arr1() As String = line.Replace("<<", "£").Split(CChar("£"))
+                    Dim arr1() As String = line.Split(New String() {"<<"}, StringSplitOptions.None)
                     Dim field As String = String.Empty
                     Dim strreplace As String = String.Empty
                     If arr1.Length > 1 Then
@@ -790,6 +791,9 @@ Public Class frmReleaseJob
     ''' </summary>
     Private Async Sub ProcessTransaction()
 
+        If _releaseInProgress Then Exit Sub
+        _releaseInProgress = True
+
         Try
 
             ' Checks run in this order so that nothing is charged or released until CSI setup,
@@ -811,10 +815,10 @@ Public Class frmReleaseJob
             End If
 
             'hide cancel btn if card process
-            If DmsPaymentMethod1.PaymentType = 0 And dms.get_datanumeric("Release", 9, , ) <> 0 Then
+            If DmsPaymentMethod1.PaymentType = 0 And dms.get_datanumeric("Release", 9, , ) <> 0 And dms.get_data("Release", 20, , ) = "" Then
 
-                ' Cancel is disabled while the card payment is awaited. It is re-enabled only on a
-                ' card error, so after a payment is taken it stays disabled.
+                ' Cancel is disabled while the card payment is awaited. It is re-enabled on a
+                ' card error or an exception.
                 Me.btnCancel.Enabled = False
 
                 Dim results As Object
@@ -890,6 +894,11 @@ Public Class frmReleaseJob
 
         Catch ex As Exception
             WriteDiagnostics("frmReleaseJob.vb_btnRelease_Click - Error: " & ex.Message)
+            DorleVo.clsDmsData.DmsMsgbox("There was a problem releasing the job: " & ex.Message,
+                                              MsgBoxStyle.Exclamation, "Release Job")
+            Me.btnCancel.Enabled = True
+        Finally
+            _releaseInProgress = False
         End Try
 
 
