@@ -28,15 +28,19 @@ Public Class frmReorderJoblines
         JobNo = _JobNo
         dms = _dms
         If JobNo = "" Then
-            Me.Close()
+            Return
         End If
         If dms.Record("Jobcard").StringVal = "" Then
-            Me.Close()
+            Return
         End If
         JobCount = dms.Dcount("Jobcard", 5, 0)
 
     End Sub
     Private Sub frmReorderJoblines_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If JobNo = "" OrElse dms.Record("Jobcard").StringVal = "" Then
+            Me.Close()
+            Return
+        End If
         Try
             Dim Jobs As New List(Of MyItem)
             'Add lines that are not of type "O" to the list
@@ -84,6 +88,7 @@ Public Class frmReorderJoblines
 
         Catch ex As Exception
             WriteDiagnostics("frmReorderJoblines_Load - Error: " & ex.Message, Nothing)
+            Me.Close()
         End Try
     End Sub
     ''' <summary>
