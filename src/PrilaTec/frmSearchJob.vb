@@ -103,6 +103,12 @@ Public Class frmSearchJob
 
             Try
                 Await DmsReport1.PopulateCallAsync("WIN.WORKS.RECEPTION.SCREEN", dms.get_record("Data"))
+            Catch ex As Exception
+                WriteDiagnostics("frmSearchJob.vb_btnSearch_Click - Search error: " & ex.Message)
+                clsDmsData.DmsMsgbox("The search could not be completed: " & ex.Message, MsgBoxStyle.Exclamation, "Search")
+                Exit Sub
+            End Try
+            Try
                 DmsReport1.SourceDataView.Sort = "StatusCode,Date"
             Catch
             End Try
