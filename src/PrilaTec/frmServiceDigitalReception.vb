@@ -17,10 +17,6 @@ Public Class frmServiceDigitalReception
         Try
 
 
-            lblJobs.Text = "Jobs in Today"
-            ' Centres the label, e.g. width 1008 and label 186 gives 504 - 93 = 411.
-            lblJobs.Left = Me.ClientSize.Width / 2 - lblJobs.Width / 2
-
             dms.createrecord("Data", "PARAMETERS", "JUNK")
             dms.set_data("Data", 1, 0, 0, dmsuser.BranchNo)
             ' The second parameter picks the list: 1 for incoming jobs, 2 for jobs to release.
@@ -29,12 +25,17 @@ Public Class frmServiceDigitalReception
 
             rptReception.AutoWidthColumn()
 
+            lblJobs.Text = "Jobs in Today"
+            ' Centres the label, e.g. width 1008 and label 186 gives 504 - 93 = 411.
+            lblJobs.Left = Me.ClientSize.Width / 2 - lblJobs.Width / 2
+
             ' Set only after the report loads; if the load throws, the previous mode stays and row
             ' taps open the matching dialog.
             _InOut = True
 
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -44,9 +45,6 @@ Public Class frmServiceDigitalReception
             Try
 
 
-                lblJobs.Text = "Jobs to Release"
-                lblJobs.Left = Me.ClientSize.Width / 2 - lblJobs.Width / 2
-
                 dms.createrecord("Data", "PARAMETERS", "JUNK")
                 dms.set_data("Data", 1, 0, 0, dmsuser.BranchNo)
                 dms.set_data("Data", 2, 0, 0, 2)
@@ -54,10 +52,14 @@ Public Class frmServiceDigitalReception
 
                 rptReception.AutoWidthColumn()
 
+                lblJobs.Text = "Jobs to Release"
+                lblJobs.Left = Me.ClientSize.Width / 2 - lblJobs.Width / 2
+
                 _InOut = False
 
 
-            Catch
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         Catch
 
@@ -133,6 +135,7 @@ Public Class frmServiceDigitalReception
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
