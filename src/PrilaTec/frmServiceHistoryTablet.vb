@@ -32,7 +32,9 @@ Public Class frmServiceHistoryTablet
             dms.data("tmpServHist", 2, 0, 0) = _RegNo
             Me.rptSerivceHistory.PopulateCall("WIN.GET.SERVICE.HISTORY", dms.record("tmpServHist"), False)
             lblText.Text = "Serivice History for reg: " & _RegNo
-        Catch
+        Catch ex As Exception
+            WriteDiagnostics("frmServiceHistoryTablet_populate - Error: " & ex.Message)
+            lblText.Text = "Service history could not be loaded for reg: " & _RegNo
         End Try
     End Sub
 
