@@ -145,6 +145,6 @@ Public Class frmShowDiary
     End Sub
 
     Private Async Sub DmsButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DmsButton1.Click
-        Await JobCard.PrintBatchJobcard(dmsuser.BranchNo, dms.data("Date", 1, 0, 0))
+        Await JobCard.PrintBatchJobcard(_BranchNo, dms.data("Date", 1, 0, 0))
     End Sub
 End Class
