@@ -314,7 +314,6 @@ Partial Class frmSpreadHours
         Me.btnOk.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnOk.Appearance.Options.UseFont = True
         Me.btnOk.DefaultButton = False
-        Me.btnOk.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOk.DmsDataControl = Nothing
         Me.btnOk.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnOk.Location = New System.Drawing.Point(322, 326)

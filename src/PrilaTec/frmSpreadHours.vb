@@ -83,11 +83,15 @@ Public Class frmSpreadHours
                 splitData()
             Else
                 DmsMsgbox("Please enter all details for Date/Skill/Hours to proceed!", MsgBoxStyle.OkOnly, Nothing)
+                Exit Sub
             End If
         Catch ex As Exception
             WriteDiagnostics("frmSpreadHours.vb_btnOk_Click - Error: " + ex.Message, Nothing)
+            DmsMsgbox(ex.Message, vbCritical, "Spreading Hours")
+            deleteLine()
         End Try
-        ' Closes after every OK click, including when details were missing.
+        ' Closes after the OK click once all details were entered.
+        DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 
