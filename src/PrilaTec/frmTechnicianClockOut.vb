@@ -46,8 +46,9 @@ Public Class frmTechnicianClockOut
             Me.Close()
 
         Catch ex As Exception
-            ' Failures are only logged, so the form stays open with no message.
+            ' Failures are logged and shown; the form stays open for another try.
             WriteDiagnostics($"frmTechnicianClockOut.vb_btnClockOut_Click - Error: {ex.Message}", Nothing)
+            DorleVo.clsDmsData.DmsMsgbox($"Error: {ex.Message}", MsgBoxStyle.Exclamation, "Attendance")
         End Try
 
     End Sub
