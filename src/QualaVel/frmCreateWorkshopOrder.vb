@@ -344,7 +344,7 @@ Friend Class frmCreateWorkshopOrder
         End Try
     End Sub
     ''' <summary>
-    ''' This runs from setBranch on every row click and after every workshop-number change, so for a
+    ''' This runs from setBranch and after every workshop-number change, so for a
     ''' bodyshop branch the table is cleared and rebuilt each time, dropping any rows the user
     ''' added.
     ''' </summary>
@@ -503,15 +503,10 @@ Friend Class frmCreateWorkshopOrder
         End Try
     End Sub
 
-    ''' <summary>
-    ''' setBranch resets Branch field 1 to the default workshop, and with a "999" parameter and
-    ''' _checkParam set it closes the form.
-    ''' </summary>
     Private Sub DmsTable1_RowClick(ByVal RowNo As Integer) Handles DmsTable1.RowClick
         Try
             HighlightedRow = RowNo
             DmsButton1.Enabled = True
-            setBranch()
         Catch ex As Exception
             Me.WriteDiagnostics("JalriTo.frmCreateWorkshopOrder.DmsTable1_RowClick() - Error: " & ex.Message, Nothing)
 
