@@ -224,4 +224,36 @@ Public Class DmsAssetsTests
             Threading.Thread.CurrentThread.CurrentCulture = culture
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Job7_WritesANewContractOnceOnClose()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CONTRACTS.WRITE", "1þC42"}})
+            RunRow("Contracts", Function(f, n)
+                                    Select Case n
+                                        Case 0 : Click(f, "btnContract")
+                                        Case 1 : Press(Mdi(f, "frmContractsContractMaintenance"), "btnClose")
+                                        Case Else : f.Close()
+                                    End Select
+                                    Return True
+                                End Function, messages)
+            Assert.Single(answers.Calls.Where(Function(c) c.Key = "WIN.CONTRACTS.WRITE"))
+        End Using
+        Assert.Contains("Contract No: C42Created", messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job3_RenewsTheRoadFundLicenceOfAnAsset()
+        Dim day = Function(d As Date) CStr((d - New Date(1967, 12, 31)).TotalDays)
+        Dim data = CallOf("Asset Maintenance", "WIN.ASSETS.POST.RFL",
+                          New Dictionary(Of String, String) From {{"WIN.ASSETS.GET", "A100" & New String("þ"c, 13) & day(#3/31/2025#) & "þ12" & New String("þ"c, 113) & "165"}, {"WIN.ASSETS.POST.RFL", "1"}},
+                          Sub(f) Click(f, "bbtnPostRfl"),
+                          Sub(f)
+                              CType(f, frmAssetSearch).AssetNo = "A100"
+                              f.Close()
+                          End Sub,
+                          Sub(f) Press(Mdi(f, "frmDmsAssetsPostRfl"), "DmsButton1")).Split("þ"c)
+        ' The new licence starts the day after the old expiry and ends a year on, at the end of the month before.
+        Assert.Equal({"A100", "12", day(#4/1/2025#), day(#3/31/2026#), "165", "7"}, data.Take(6))
+    End Sub
 End Class
