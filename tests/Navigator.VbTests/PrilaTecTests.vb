@@ -445,4 +445,50 @@ Public Class PrilaTecTests
         End Using
         Assert.Equal(2, vmc) ' the text box now edits note 2
     End Sub
+
+    ' Deleting the first of two non-productive codes takes its whole line, so the code left keeps its own settings.
+    <Fact>
+    Public Sub Job12_DeletingANonProductiveCodeLeavesTheNextWithItsOwnSettings()
+        TestItems.Put("PROFILE.TABLES", "NON.PRODUCTIVE.CODES", "LUNCHýTRAININGþ0ý1þBýAþXýYþ0ý1")
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If n = 0 Then Return Click(f, "btnNonProductive")
+                                                       Dim setup = f.MdiChildren.OfType(Of frmNonProductiveSetup).FirstOrDefault()
+                                                       Dim grid = If(setup Is Nothing, Nothing, CType(DmsPurchaseOrderTests.Member(DmsPurchaseOrderTests.Member(setup, "DmsTable1"), "myDataGrid"), ListView))
+                                                       If grid Is Nothing OrElse grid.Items.Count < 2 Then Return False
+                                                       grid.Items(0).Selected = True
+                                                       GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+                                                       Press(setup, "btnDeleteLine")
+                                                       Press(setup, "btnClose")
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, New List(Of String))
+            OpenFromMenu("Workshop Setup")
+        End Using
+        Dim dms As New DorleVo.clsDmsData
+        dms.createrecord("Np", "PROFILE.TABLES", "NON.PRODUCTIVE.CODES", DorleVo.clsDmsData.ReadAction.ReadRecord)
+        Assert.Equal({"TRAINING", "1", "A", "Y", "1"}, Enumerable.Range(1, 5).Select(Function(a) CStr(dms.data("Np", a))))
+    End Sub
+
+    ' Saving the next service date with years and months left empty switches the custom date off.
+    <Fact>
+    Public Sub Job12_SavingAnEmptyNextServiceDateSwitchesItOff()
+        TestItems.Put("PARAMETERS", "CUSTOM.SERVICE.DATE." & Branch, "1")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If n = 0 Then Return Click(f, "btnNextServiceDate")
+                                                       Dim setup = f.MdiChildren.OfType(Of frmNextServiceDate).FirstOrDefault()
+                                                       If setup Is Nothing Then Return False
+                                                       Press(setup, "btnSave")
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, messages)
+            OpenFromMenu("Workshop Setup")
+        End Using
+        Assert.Contains("Disabling custom service date as both fields are empty", messages)
+        Dim dms As New DorleVo.clsDmsData
+        dms.createrecord("Sd", "PARAMETERS", "CUSTOM.SERVICE.DATE." & Branch, DorleVo.clsDmsData.ReadAction.ReadRecord)
+        Assert.Equal("0", dms.data("Sd", 1))
+    End Sub
 End Class
