@@ -146,6 +146,28 @@ Public Class PrilaTecTests
         Assert.Equal(("Warranty Job Card", False), (cardType, jobList))
     End Sub
 
+    <Fact>
+    Public Sub Job3_AnAcceptTheBookingRefusesLeavesTheAcceptDialogOpen()
+        Dim refused = False, staysOpen = False
+        ShowJobCard("2", Function(f, n)
+                             If TypeOf f Is frmAcceptJob Then
+                                 If n = 0 Then f.BeginInvoke(Sub() Press(f, "btnAccept")) : Return True
+                                 If Not refused Then Return False
+                                 staysOpen = True
+                             ElseIf n = 0 Then
+                                 Return Click(f, "btnAcceptJob")
+                             End If
+                             f.Close()
+                             Return True
+                         End Function, Function(p, d)
+                                           If p <> "WIN.WORKS.BOOK.IN" Then Return Nothing
+                                           refused = True
+                                           Return "0þNo bay free"
+                                       End Function)
+        ' The refused booking is shown and the dialog stays open with what was entered.
+        Assert.True(refused AndAlso staysOpen)
+    End Sub
+
     ''' <summary>The user as a login with these privileges leaves it; the base forms' shared user made again.</summary>
     Private Shared Sub Privileged(ParamArray codes As String())
         Extensions.Global.DmsUser.PrivilegeRecord = "Managerþ" & String.Join("ý", codes)
