@@ -513,4 +513,48 @@ Public Class PrilaTecTests
         dms.createrecord("Sd", "PARAMETERS", "CUSTOM.SERVICE.DATE." & Branch, DorleVo.clsDmsData.ReadAction.ReadRecord)
         Assert.Equal("0", dms.data("Sd", 1))
     End Sub
+
+    <Fact>
+    Public Sub Job3_SpreadingHoursWithTheHoursMissingKeepsTheFormOpen()
+        Dim messages As New List(Of String), stillOpen = False, result As DialogResult
+        ' Line 1 of the job: 20000, shift AM, skill SERVICE with 2 hours.
+        Dim card = String.Join("þ", Enumerable.Range(1, 120).Select(Function(i) If(i = 118, "20000", If(i = 119, "AMüSERVICE", If(i = 120, "200", "")))))
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If n = 0 Then
+                                                           ' The new day and shift are picked from the diary; the hours are left out.
+                                                           CType(f, frmSpreadHours).dms.data("Jobcard", 118, 2) = "20001"
+                                                           CType(f, frmSpreadHours).dms.data("Jobcard", 119, 2, 1) = "AM"
+                                                           f.BeginInvoke(Sub() DmsPurchaseOrderTests.Child(Of Button)(f, "btnOk").PerformClick())
+                                                           Return True
+                                                       End If
+                                                       stillOpen = True
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, messages),
+              form As New frmSpreadHours(New PrideRel.DynamicArray With {.StringVal = card}, 1)
+            result = form.ShowDialog()
+        End Using
+        Assert.Contains("Please enter all details for Date/Skill/Hours to proceed!", messages)
+        Assert.Equal((True, DialogResult.Cancel), (stillOpen, result))
+    End Sub
+
+    <Fact>
+    Public Sub Job2_TheDiaryOfAnotherBranchPrintsThatBranchsJobCards()
+        Dim other = CStr(CInt(Branch) + 1)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If n = 0 Then
+                                                           f.BeginInvoke(Sub() DmsPurchaseOrderTests.Child(Of Button)(f, "DmsButton1").PerformClick())
+                                                           Return True
+                                                       End If
+                                                       If CallOf(answers, "WIN.WORKS.PRINT.BATCH.JOBS.FOR.DAY") Is Nothing Then Return False
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, New List(Of String)),
+              form As New frmShowDiary("20000", other)
+            form.ShowDialog()
+            Assert.Equal(other & "þ20000", CallOf(answers, "WIN.WORKS.PRINT.BATCH.JOBS.FOR.DAY").TrimEnd("þ"c))
+        End Using
+    End Sub
 End Class
