@@ -407,6 +407,24 @@ Public Class PrilaTecTests
         Assert.Contains(GetType(frmBodyshop), shown)
     End Sub
 
+    ' Request 1 holds an instruction but no requirement; a new request takes number 2, not 1 again.
+    <Fact>
+    Public Sub Job10_ANewRequestFollowsAnInstructionWithoutRequirement()
+        Dim title As String = Nothing
+        ShowJobCard("3", Function(f, n)
+                             If TypeOf f Is frmCustomerRequest Then
+                                 title = f.Text
+                             ElseIf TypeOf f Is frmWorkshopJobProcessing AndAlso n = 0 Then
+                                 CType(f, frmWorkshopJobProcessing).dms.data("Jobcard", 7, 1) = "L"
+                                 f.BeginInvoke(Sub() Press(CType(DmsPurchaseOrderTests.Member(f, "DmsJobList4"), Control), "btnAddRequest"))
+                                 Return True
+                             End If
+                             f.Close()
+                             Return True
+                         End Function, Function(p, d) If(p = "WIN.WORKS.GET.JOBTYPES", "GENERAL", Nothing))
+        Assert.StartsWith("Customer Request No. 2 ", title)
+    End Sub
+
     <Fact>
     Public Sub Job2_NewAppointmentStartsByFindingTheCustomer()
         Dim opened As New List(Of Type)
@@ -446,6 +464,24 @@ Public Class PrilaTecTests
             GetType(TalvoTia.frmDmsBase).GetProperty("dmsuser", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
         End Try
         Assert.Equal({False, True}, enabled)
+    End Sub
+
+    ' Status B was ticked for the controllers; the list now starts with a new status A.
+    <Fact>
+    Public Sub Job12_AControllerStatusKeepsItsTickWhenTheStatusListChanges()
+        TestItems.Put("PARAMETERS", "WORKS.CONTROL.STATUSES", "Bþ5.1þ1")
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.LIST.JOB.STATUS", "AýBþ5.0ý5.1"}}),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If n = 0 Then Return Click(f, "btnJobStatus")
+                                                       If Not f.MdiChildren.OfType(Of frmJobStatusSetup).Any() Then Return False
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, New List(Of String))
+            OpenFromMenu("Workshop Setup")
+        End Using
+        Dim stored As New DorleVo.clsDmsData
+        stored.createrecord("Statuses", "PARAMETERS", "WORKS.CONTROL.STATUSES", DorleVo.clsDmsData.ReadAction.ReadRecord)
+        Assert.Equal(("", "1"), (stored.data("Statuses", 3, 1), stored.data("Statuses", 3, 2)))
     End Sub
 
     <Fact>
