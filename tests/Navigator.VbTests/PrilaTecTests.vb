@@ -253,6 +253,36 @@ Public Class PrilaTecTests
         Assert.Contains(GetType(DmsManufacturerInterfaces.frmMitsubishiCostWarrantyJobLine), shown)
     End Sub
 
+    ' "Invoice All Joblines To" Insurance opens the insurance costing; picking a betterment row removes it from the list.
+    <Fact>
+    Public Sub Job4_ARemovedBettermentLeavesTheInsuranceList()
+        Dim rows = -1
+        ShowJobCard("3", Function(f, n)
+                             If TypeOf f Is frmWorkshopJobProcessing AndAlso n = 0 Then
+                                 Dim card = CType(f, frmWorkshopJobProcessing).dms
+                                 card.data("Jobcard", 114, 9, 1) = "Wing" : card.data("Jobcard", 114, 10, 1) = "10000"
+                                 card.data("Jobcard", 114, 9, 2) = "Door" : card.data("Jobcard", 114, 10, 2) = "20000"
+                                 Return Click(f, "BtnChangeAllInvoiceTo")
+                             ElseIf TypeOf f Is frmChangeInvoiceTypeAllJobs AndAlso n = 0 Then
+                                 f.BeginInvoke(Sub() DmsPurchaseOrderTests.Child(Of ComboBox)(f, "ComboBox1").SelectedIndex = 4)
+                                 Return True
+                             ElseIf TypeOf f Is frmCostInsurance AndAlso n = 0 Then
+                                 Dim grid = CType(DmsPurchaseOrderTests.Member(DmsPurchaseOrderTests.Member(f, "tblBetterments"), "myDataGrid"), ListView)
+                                 If grid.Items.Count = 0 Then Return False
+                                 grid.Items(0).Selected = True
+                                 For Each handler In {"OnClick", "OnDoubleClick"}
+                                     GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+                                 Next
+                                 Return True
+                             ElseIf TypeOf f Is frmCostInsurance Then
+                                 rows = CType(DmsPurchaseOrderTests.Member(f, "tblBetterments"), DorleVo.DmsTable).RowCount
+                             End If
+                             f.Close()
+                             Return True
+                         End Function)
+        Assert.Equal(1, rows)
+    End Sub
+
     <Fact>
     Public Sub Job8_ACarWithBookingsIsReassignedBeforeItIsDeleted()
         Dim shown As String = Nothing
