@@ -1,6 +1,5 @@
 Imports DevExpress.XtraEditors
 Imports PrideRel
-Imports System.Threading
 Imports DorleVo
 
 Public Class frmContractsContractMaintenance

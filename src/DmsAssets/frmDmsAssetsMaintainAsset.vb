@@ -29,12 +29,6 @@ Partial Public Class frmDmsAssetsMaintainAsset
     ''' </summary>
     Private _brList As AssetsBranchList
 
-    ''' <summary>
-    ''' A Const can't be changed at run time. Every read in this class sees the same value, so a
-    ''' value per asset would need a field instead.
-    ''' </summary>
-    Private Const _defaultMinAge As Integer = 21
-
 #Region "Reports"
 
     ''' <summary>

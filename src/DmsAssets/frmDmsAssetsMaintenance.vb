@@ -99,7 +99,7 @@ Public Class frmDmsAssetsMaintenance
             frmPart.Show()
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
-            If frmPart IsNot Nothing Then frmPart.Dispose()
+            frmPart.Dispose()
             frmPart = Nothing
             dms.PleaseWaitClear()
         End Try

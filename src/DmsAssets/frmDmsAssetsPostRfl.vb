@@ -33,8 +33,9 @@ Public Class frmDmsAssetsPostRfl
         ' Field 14 is a day count, so adding 1 makes the start date the following day.
         dms.set_data("data", 3, 0, 0, CDbl(dms.get_data("asset", 14, 0, 0)) + 1)
         DateSerial(dms.get_dataDate("asset", 14, 0, 0).Split("/")(2), dms.get_dataDate("asset", 14, 0, 0).Split("/")(1), 0)
-        ' Expiry is the last day of the month before the start month in the following year, since day 0 of month 3 gives
-        ' the last day of month 2. It is stored as a day count from 31 Dec 1967, like field 14.
+        ' Expiry is the last day of the month before the start month in the following year, since
+        ' day 0 of month 3 gives the last day of month 2. It is stored as a day count from 31 Dec
+        ' 1967, like field 14.
         Dim startDate As Date = DateSerial(1967, 12, 31).AddDays(CDbl(dms.get_data("asset", 14, 0, 0)) + 1)
         dms.set_data("data", 4, 0, 0, DateSerial(startDate.Year + 1, startDate.Month, 0).Subtract(DateSerial(1967, 12, 31)).TotalDays)
         dms.set_data("data", 5, 0, 0, dms.get_data("asset", 128, 1, 0))

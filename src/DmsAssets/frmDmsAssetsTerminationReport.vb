@@ -45,9 +45,7 @@ Public Class frmDmsAssetsTerminationReport
             NewForm.Show()
         Catch ex As System.Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
-            If NewForm IsNot Nothing AndAlso Not NewForm.IsDisposed Then
-                NewForm.Dispose()
-            End If
+            NewForm.Dispose()
             NewForm = Nothing
             If Not mShowAssetRetrying Then
                 mShowAssetRetrying = True
