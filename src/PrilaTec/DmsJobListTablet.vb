@@ -443,19 +443,20 @@ Public Class DmsJobListTablet
             ' Option requests write to 103 and 104. Other requests write to 102 and 101 in the
             ' branch below.
             If Dms.data(JobCard, 7, SelectedRequest) = "O" Then
+                Dim optionNo As Integer = OptionIndex(SelectedRequest)
                 Select Case txtCostedType.SelectedIndex + 1
                     Case Is = "1"
-                        Dms.data(JobCard, 103, OptionIndex(SelectedRequest)) = ""
+                        Dms.data(JobCard, 103, optionNo) = ""
                     ' The manufacturer interface returns a re-costed record. If it has already set
                     ' code 14 or 15 on the first value, the method exits so the plain warranty
                     ' code does not overwrite it.
                     Case Is = "2", "14", "15"
                         Dim man As New DmsManufacturerInterfaces.Interfaces
                         Dms.record(JobCard) = man.ServiceWarrantyCostJobLine(Dms.record(JobCard), SelectedRequest, 1)
-                        If Dms.data(JobCard, 104, OptionIndex(SelectedRequest), 1) = "14" Then
+                        If Dms.data(JobCard, 104, optionNo, 1) = "14" Then
                             Exit Sub
                         End If
-                        If Dms.data(JobCard, 104, OptionIndex(SelectedRequest), 1) = "15" Then
+                        If Dms.data(JobCard, 104, optionNo, 1) = "15" Then
                             Exit Sub
                         End If
                     ' A cancelled account choice exits before the code is written, so the request
@@ -463,7 +464,7 @@ Public Class DmsJobListTablet
                     Case Is = "3"
                         Dim frm As New frmChooseAccountNo(frmChooseAccountNo.Acctype.SlInternal)
                         If frm.ShowDialog = DialogResult.OK Then
-                            Dms.data(JobCard, 103, OptionIndex(SelectedRequest)) = frm.AccountNumber
+                            Dms.data(JobCard, 103, optionNo) = frm.AccountNumber
                             Try
                                 frm.Dispose()
                                 frm = Nothing
@@ -489,7 +490,7 @@ Public Class DmsJobListTablet
                                     ' The chosen lease account is stored on the vehicle, with 1 in
                                     ' value 4, and also on the request.
                                     Dms.data(JobCard, 99, 4) = CStr(1)
-                                    Dms.data(JobCard, 103, OptionIndex(SelectedRequest)) = leaseform.AccountNumber
+                                    Dms.data(JobCard, 103, optionNo) = leaseform.AccountNumber
                                 End If
                                 Try
                                     leaseform.Dispose()
@@ -500,7 +501,7 @@ Public Class DmsJobListTablet
                                 Exit Sub
                             End If
                         Else
-                            Dms.data(JobCard, 103, OptionIndex(SelectedRequest)) = Dms.data(JobCard, 99, 3)
+                            Dms.data(JobCard, 103, optionNo) = Dms.data(JobCard, 99, 3)
                         End If
                     Case Is = "5"
                         ' The insurance form runs only when attribute 175 is empty. The code is
@@ -536,14 +537,14 @@ Public Class DmsJobListTablet
                         End Try
                         Exit Sub
                     Case Is = "8"
-                        Dms.data(JobCard, 104, OptionIndex(SelectedRequest), 1) = "14"
+                        Dms.data(JobCard, 104, optionNo, 1) = "14"
                         Exit Sub
                     Case Is = "9"
-                        Dms.data(JobCard, 104, OptionIndex(SelectedRequest), 1) = "15"
+                        Dms.data(JobCard, 104, optionNo, 1) = "15"
                         Exit Sub
                 End Select
                 ' Stores the code only for cases that did not exit above.
-                Dms.data(JobCard, 104, OptionIndex(SelectedRequest)) = CStr(txtCostedType.SelectedIndex + 1)
+                Dms.data(JobCard, 104, optionNo) = CStr(txtCostedType.SelectedIndex + 1)
             Else
                 Select Case txtCostedType.SelectedIndex + 1
                     Case Is = "1"
@@ -919,217 +920,6 @@ Public Class DmsJobListTablet
     Private Sub Dms_RefreshData() Handles Dms.RefreshData
         Try
             Refresh()
-        Catch
-        End Try
-    End Sub
-
-
-    ''' <summary>
-    ''' Same layout and hit-test rows as OnPaint. Any change to positions must be made in both
-    ''' places and in OnClick. This version has no option-job handling: costing always comes from
-    ''' 101 by request number.
-    ''' </summary>
-    Private Sub RedrawTable(e As PaintEventArgs)
-        Dim ScrollFactor As Integer
-        Dim pageTop As Integer
-
-        Try
-
-            Dim RequestColor As Color
-
-            Dim RecCount As Integer
-            Dim i As Integer
-            Dim x As Integer
-            Dim textleft As Integer
-            Dim RebookMoved As String
-
-            Dim offset As Integer
-            Dim AddonWidth As Integer = 0
-
-
-            If DesignMode Or Painting Then
-                Exit Sub
-            End If
-
-            REQUESTFONTHEIGHT = CInt(RequestFont.GetHeight(e.Graphics))
-            Dms.NoEvents = True
-
-            Dim rect As Rectangle = New Rectangle(0, 0, Width, Height)
-
-            Dim left As Integer = rect.X
-            Dim Top As Integer = rect.Y
-            Dim rectHeight As Integer = rect.Height
-            Dim rectWidth As Integer = rect.Width
-
-            If Dms.RecordExists(tmpRecord) Then
-                Dms.resetrecord(tmpRecord)
-            Else
-                Dms.createrecord(tmpRecord, "PARAMETERS", "JUNK", clsDmsData.ReadAction.All)
-            End If
-            Dim workActivities As Integer = Dms.Dcount(JobCard, 5)
-
-            pageTop = Top
-            If TotalPageHeight = 0 Then
-                VScrollBar1.Value = 0
-            Else
-                ScrollFactor = CInt(Int(TotalPageHeight * VScrollBar1.Value / VScrollBar1.Maximum))
-            End If
-
-            For RecCount = 1 To workActivities
-                x = left
-                Dim theText As Integer = Dms.Dcount("JobCard", 101, RecCount)
-                Dim CostedType As String
-                If theText > 1 Then
-                    CostedType = "Combination..."
-                Else
-                    Select Case Dms.data(JobCard, 101, RecCount)
-                        Case Is = "1"
-                            CostedType = "Customer"
-                        Case Is = "2"
-                            CostedType = "Warranty"
-                        Case Is = "3"
-                            CostedType = "Internal"
-                        Case "4"
-                            CostedType = "Sales Dept"
-                        Case "5"
-                            CostedType = "Insurance"
-                        Case "6"
-                            CostedType = "Lease Co."
-                        Case "8"
-                            CostedType = "Other Account"
-                        Case "14"
-                            CostedType = "Warranty (Cust Services)"
-                        Case "15"
-                            CostedType = "Warranty (Service Contract)"
-                        Case Else
-                            CostedType = "Unknown"
-                    End Select
-                End If
-
-                AddonWidth = Width - 785
-                textleft = DrawText(e, Dms.data(JobCard, 5, RecCount), RequestFont, New SolidBrush(Color.Sienna), x + 15, Top - ScrollFactor, 400 + AddonWidth)
-                offset = CInt(textleft - RequestFont.GetHeight(e.Graphics))
-                e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 225 + 35 + 36 + 150 + 100 + AddonWidth, Top - ScrollFactor + offset, CInt(+145 + RequestFont.GetHeight(e.Graphics)), CInt(RequestFont.GetHeight(e.Graphics) - 1)))
-                e.Graphics.FillRectangle(New SolidBrush(Color.White), New RectangleF(x + 226 + 35 + 36 + 150 + 100 + AddonWidth, Top - ScrollFactor + 1 + offset, 143 + RequestFont.GetHeight(e.Graphics), RequestFont.GetHeight(e.Graphics) - 3))
-                e.Graphics.DrawString(CostedType, JobFont, New SolidBrush(Color.Black), x + 230 + 35 + 36 + 150 + 100 + AddonWidth, Top - ScrollFactor + 1 + offset)
-
-                i = Dms.Dcount(tmpRecord, 1) + 1
-                Dms.data(tmpRecord, 1, i) = CStr(x)
-                Dms.data(tmpRecord, 2, i) = CStr(Top - ScrollFactor + offset)
-                Dms.data(tmpRecord, 3, i) = CStr(Width)
-                Dms.data(tmpRecord, 4, i) = CStr(textleft)
-                Dms.data(tmpRecord, 5, i) = CStr(1)
-                Dms.data(tmpRecord, 6, i) = CStr(RecCount)
-                Dms.data(tmpRecord, 9, i) = Dms.data(JobCard, 5, RecCount)
-                Top = Top + textleft + 5
-
-                x = left
-
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightSkyBlue), New RectangleF(x + 3, Top - ScrollFactor + 1, 494 + AddonWidth, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 2, Top - ScrollFactor, 493 + AddonWidth, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Instruction Description", JobFont, New SolidBrush(Color.Black), x + 18, Top - ScrollFactor + 1)
-
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightSkyBlue), New RectangleF(x + 240 + 125 + 100 + AddonWidth, Top - ScrollFactor + 1, 68, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 240 + 125 + 100 + AddonWidth, Top - ScrollFactor, 68, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Time", JobFont, New SolidBrush(Color.Black), x + 250 + 125 + 100 + AddonWidth, Top - ScrollFactor + 1)
-
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightSkyBlue), New RectangleF(x + 305 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor + 1, 83, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 305 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor, 83, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Set Price", JobFont, New SolidBrush(Color.Black), x + 308 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor + 1)
-
-                e.Graphics.FillRectangle(New SolidBrush(Color.LightSkyBlue), New RectangleF(x + 380 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor + 1, 103, JobFont.GetHeight(e.Graphics) + 2))
-                e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 380 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor, 103, CInt(JobFont.GetHeight(e.Graphics) + 3)))
-                e.Graphics.DrawString("Menu Price", JobFont, New SolidBrush(Color.Black), x + 383 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor + 1)
-
-                Top = CInt(Top + JobFont.GetHeight(e.Graphics) + 4)
-
-                Dim counter As Integer = Dms.Dcount(JobCard, 7, RecCount)
-                For RequestLineCount = 1 To counter
-                    If RecCount = SelectedRequest And RequestLineCount = SelectedJobLine Then
-                        RequestColor = Color.LemonChiffon
-                    Else
-                        RequestColor = Color.White
-                    End If
-                    ' Here the grey text follows each line's own status: any value other than "1"
-                    ' or "2" is grey. The cell colour still follows the selection.
-                    If Dms.data(JobCard, 55, RecCount, RequestLineCount) <> "1" And Dms.data(JobCard, 55, RecCount, RequestLineCount) <> "2" Then
-                        JobColor = Color.Gray
-                    Else
-                        JobColor = Color.SteelBlue
-                    End If
-                    Dim txt As String = Dms.data(JobCard, 8, RecCount, RequestLineCount).Replace("~", vbCrLf)  ' added 7.28 to fix vbcrlf displays
-                    x = left
-                    If Not Dms.data(JobCard, 139, RecCount, RequestLineCount) = "" Then
-                        RebookMoved = vbCrLf & "Rebooked on Job No " & Dms.data(JobCard, 139, RecCount, RequestLineCount)
-                    Else
-                        RebookMoved = ""
-                    End If
-                    If Not Dms.data(JobCard, 140, RecCount, RequestLineCount) = "" Then
-                        RebookMoved = vbCrLf & "Moved from Job No " & Dms.data(JobCard, 140, RecCount, RequestLineCount)
-                    End If
-                    textleft = DrawText(e, txt & RebookMoved, JobFont, New SolidBrush(JobColor), x + 15, Top - ScrollFactor, 462 + AddonWidth)
-
-                    Dim SaveHeight As Integer = textleft
-
-                    e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 2, Top - ScrollFactor - 1, 463 + AddonWidth, textleft + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(RequestColor), New RectangleF(x + 3, Top - ScrollFactor, 462 + AddonWidth, textleft + 1))
-                    textleft = DrawText(e, txt & RebookMoved, JobFont, New SolidBrush(JobColor), x + 15, Top - ScrollFactor, 462 + AddonWidth)
-                    If Not textleft = SaveHeight Then textleft = SaveHeight
-
-                    x = left
-
-                    x = x
-
-                    e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 361 + 5 - 1 + 100 + AddonWidth, Top - ScrollFactor - 1, 68, textleft + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(RequestColor), New RectangleF(x + 361 + 5 + 100 + AddonWidth, Top - ScrollFactor, 67, textleft + 1))
-
-                    Dim AmendPrice As String
-                    If Dms.data(JobCard, 7, RecCount, RequestLineCount) = "S" Then
-                        AmendPrice = "Sub"
-                    Else
-                        AmendPrice = Dms.datamr2(JobCard, 9, RecCount, RequestLineCount)
-                    End If
-                    e.Graphics.DrawString(AmendPrice, JobFont, New SolidBrush(JobColor), x + 361 + 5 + 100 + AddonWidth + (54 - e.Graphics.MeasureString(AmendPrice, JobFont).Width), Top - ScrollFactor)
-
-                    e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 301 + 5 + 125 - 1 + 3 + 100 + AddonWidth, Top - ScrollFactor - 1, 83, textleft + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(RequestColor), New RectangleF(x + 301 + 5 + 125 + 3 + 100 + AddonWidth, Top - ScrollFactor, 82, textleft + 1))
-                    If Not Dms.data(JobCard, 11, RecCount, RequestLineCount) = "" Then
-                        e.Graphics.DrawString(Dms.datamr2(JobCard, 11, RecCount, RequestLineCount), JobFont, New SolidBrush(JobColor), x + 300 + 5 + 125 + 100 + AddonWidth + 3 + (62 - e.Graphics.MeasureString(Dms.datamr2(JobCard, 11, RecCount, RequestLineCount), JobFont).Width), Top - ScrollFactor)
-                    ElseIf Not Dms.data(JobCard, 12, RecCount, RequestLineCount) = "" Then
-                        e.Graphics.DrawString(Dms.datamr2(JobCard, 12, RecCount, RequestLineCount), JobFont, New SolidBrush(JobColor), x + 305 + 5 + 125 + 100 + AddonWidth + 3 + (62 - e.Graphics.MeasureString(Dms.datamr2(JobCard, 12, RecCount, RequestLineCount), JobFont).Width), Top - ScrollFactor)
-                    End If
-
-                    e.Graphics.DrawRectangle(New Pen(Color.LightGray), New Rectangle(x + 376 + 5 - 1 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor - 1, 103, textleft + 3))
-                    e.Graphics.FillRectangle(New SolidBrush(RequestColor), New RectangleF(x + 376 + 5 + 125 + 11 + 100 + AddonWidth, Top - ScrollFactor, 102, textleft + 1))
-                    If Not Dms.data(JobCard, 10, RecCount, RequestLineCount) = "" Then
-                        e.Graphics.DrawString(Dms.datamr2(JobCard, 10, RecCount, RequestLineCount), JobFont, New SolidBrush(JobColor), x + 390 + 100 + AddonWidth + 5 + 11 + 125 + (63 - e.Graphics.MeasureString(Dms.datamr2(JobCard, 10, RecCount, RequestLineCount), JobFont).Width), Top - ScrollFactor)
-                    End If
-                    If Dms.data(JobCard, 55, RecCount, RequestLineCount) = "3" Then ' strikethough for a superceded request line
-                        e.Graphics.DrawLine(New Pen(Color.Gray), x + 1, CInt(Top - ScrollFactor + Int(textleft / 2 + 0.5)), x + 390 + 100 + AddonWidth + 5 + 125 + 11, CInt(Top - ScrollFactor + Int(JobFont.GetHeight(e.Graphics) / 2 + 0.5)))
-                    End If
-                    i = Dms.Dcount(tmpRecord, 1) + 1
-
-                    Dms.data(tmpRecord, 1, i) = CStr(x + 15)
-                    Dms.data(tmpRecord, 2, i) = CStr(Top - ScrollFactor)
-                    Dms.data(tmpRecord, 3, i) = CStr(675)
-                    Dms.data(tmpRecord, 4, i) = CStr(textleft)
-                    Dms.data(tmpRecord, 5, i) = CStr(2)
-                    Dms.data(tmpRecord, 6, i) = CStr(RecCount)
-                    Dms.data(tmpRecord, 7, i) = CStr(RequestLineCount)
-                    Dms.data(tmpRecord, 9, i) = Dms.data(JobCard, 8, RecCount, RequestLineCount)
-                    Top = Top + textleft + 3
-                Next RequestLineCount
-                Top = Top + 3
-            Next RecCount
-
-            If Top > rect.Y + rect.Height Then
-                VScrollBar1.Visible = True
-            Else
-                VScrollBar1.Visible = False
-            End If
-            TotalPageHeight = CInt(Top * 1.25)
-            Dms.NoEvents = False
-
         Catch
         End Try
     End Sub

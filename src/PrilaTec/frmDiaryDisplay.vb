@@ -240,22 +240,12 @@ Public Class frmDiaryDisplay
         If (_CurrentWeeklyDay < 1) Then _CurrentWeeklyDay = dms.Dcount("WeeklyData", CurrentRow + 1)
         Dim newDate As String = dms.Data("WeeklyData", CurrentRow + 1, _CurrentWeeklyDay, 3)
         ' _Date holds a day count from 31 Dec 1967: the day after gives 1, and a year on gives 366
-        ' or 367. A new loading view is built only when that count changes.
+        ' or 367. The loading view changes only when that count changes.
         If (_Date <> CDate(newDate).Subtract(New DateTime("1967", "12", 31)).TotalDays) Then
             _Date = CDate(newDate).Subtract(New DateTime("1967", "12", 31)).TotalDays
             _Shift = dms.Data("WeeklyData", CurrentRow + 1, _CurrentWeeklyDay, 4)
             lblLoading.Text = "Daily Loading for " & newDate
-            If IsNothing(frmLoading) = True Then
-                frmLoading = New frmViewLoading(_Date, _Shift)
-                pnlLoadingC.Controls.Add(frmLoading.MakeContained)
-                frmLoading.Show()
-            Else
-                Await frmLoading.populateDate(_Date, _Shift)
-            End If
-            If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("1061") Then
-                BtnAddNote.Visible = True
-                BtnAddNote.Enabled = True
-            End If
+            Await ShowLoading()
         End If
     End Sub
     Private Async Sub DmsLoadingNext_Click(sender As Object, e As EventArgs) Handles DmsLoadingNext.Click
@@ -268,19 +258,26 @@ Public Class frmDiaryDisplay
             _Date = CDate(NewDate).Subtract(New DateTime("1967", "12", 31)).TotalDays
             _Shift = dms.Data("WeeklyData", CurrentRow + 1, _CurrentWeeklyDay, 4)
             lblLoading.Text = "Daily Loading for " & NewDate
-            If IsNothing(frmLoading) = True Then
-                frmLoading = New frmViewLoading(_Date, _Shift)
-                pnlLoadingC.Controls.Add(frmLoading.MakeContained)
-                frmLoading.Show()
-            Else
-                Await frmLoading.populateDate(_Date, _Shift)
-            End If
-            If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("1061") Then
-                BtnAddNote.Visible = True
-                BtnAddNote.Enabled = True
-            End If
+            Await ShowLoading()
         End If
     End Sub
+    ''' <summary>
+    ''' The loading view is built once and then repopulated for _Date and _Shift. A user with
+    ''' privilege 1061 can then add a note.
+    ''' </summary>
+    Private Async Function ShowLoading() As Threading.Tasks.Task
+        If IsNothing(frmLoading) = True Then
+            frmLoading = New frmViewLoading(_Date, _Shift)
+            pnlLoadingC.Controls.Add(frmLoading.MakeContained)
+            frmLoading.Show()
+        Else
+            Await frmLoading.populateDate(_Date, _Shift)
+        End If
+        If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("1061") Then
+            BtnAddNote.Visible = True
+            BtnAddNote.Enabled = True
+        End If
+    End Function
     Private Sub btnRebuildDiary_Click(sender As Object, e As EventArgs) Handles btnRebuildDiary.Click
         Try
             ' The button stays disabled while the rebuild runs and is enabled again on both
@@ -320,37 +317,14 @@ Public Class frmDiaryDisplay
                     _CurrentWeeklyDay = 1
                     _Shift = dms.Data("WeeklyData", CurrentRow + 1, _CurrentWeeklyDay, 4)
                     lblLoading.Text = "Daily Loading for " & Diary
-                    If IsNothing(frmLoading) = True Then
-                        frmLoading = New frmViewLoading(_Date, _Shift)
-                        pnlLoadingC.Controls.Add(frmLoading.MakeContained)
-                        frmLoading.Show()
-                    Else
-                        Await frmLoading.populateDate(_Date, _Shift)
-                    End If
-                    If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("1061") Then
-                        BtnAddNote.Visible = True
-                        BtnAddNote.Enabled = True
-                    End If
+                    Await ShowLoading()
                 End If
             Else
                 If _Date <> CDate(Diary).Subtract(New DateTime("1967", "12", 31)).TotalDays Then
                     _Date = CDate(Diary).Subtract(New DateTime("1967", "12", 31)).TotalDays
                     _Shift = rptDiary.Item(rowno, 3)
                     lblLoading.Text = "Daily Loading for " & Diary
-                    ' The daily view is built once and then repopulated, as in the weekly path
-                    ' above.
-                    If IsNothing(frmLoading) = True Then
-                        frmLoading = New frmViewLoading(_Date, _Shift)
-                        pnlLoadingC.Controls.Add(frmLoading.MakeContained)
-                        frmLoading.Show()
-                    Else
-
-                        Await frmLoading.populateDate(_Date, _Shift)
-                    End If
-                    If TalvoTia.frmDmsBase.dmsuser.HasPrivilege("1061") Then
-                        BtnAddNote.Visible = True
-                        BtnAddNote.Enabled = True
-                    End If
+                    Await ShowLoading()
                     ' CurrentRow feeds Add Note and the WeeklyData lookups.
                     CurrentRow = rowno
                 End If

@@ -53,7 +53,8 @@ Public Class frmJobPartsLine
             ' truncates. Retail 50, sale 40 gives Int(80) = 80, so (100 - 80) * 100 = 2000, i.e.
             ' 20%.
             dms.datanumeric("Disc", 1) = (100 - Int(dms.datanumeric("Part", 5) * 100 / dms.datanumeric("Part", 4))) * 100
-            If StaffDiscountExceeded() Then
+            Dim _staff_parts_disc As String = StaffPartsDiscountLimit()
+            If _staff_parts_disc >= 0 AndAlso CInt(dms.data("disc", 1)) > _staff_parts_disc Then
                 DmsMsgbox("Staff record is setup to only give discount less than what was entered")
                 btnUpdate.Enabled = False
             End If
@@ -62,14 +63,16 @@ Public Class frmJobPartsLine
         End Try
     End Sub
 
-    Private Function StaffDiscountExceeded() As Boolean
+    ''' <summary>
+    ''' The signed-in user's parts discount limit, in hundredths of a percent; a negative limit sets
+    ''' none.
+    ''' </summary>
+    Private Function StaffPartsDiscountLimit() As String
         dms.createrecordonly("discin")
         dms.createrecordonly("discout")
         dms.data("discin", 1) = dmsuser.StaffNo
         dms.record("discout") = dms.callprog("WIN.GET.STAFF.PARTS.DISC", dms.record("discin"))
-        Dim _staff_parts_disc As String = dms.data("discout", 1)
-        If _staff_parts_disc < 0 Then Return False
-        Return CInt(dms.data("disc", 1)) > _staff_parts_disc
+        Return dms.data("discout", 1)
     End Function
 
     Private Sub CheckPrice()
@@ -155,12 +158,8 @@ Public Class frmJobPartsLine
 
     Private Sub DmsTextBox6_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles DmsTextBox6.Validating
         Try
-            dms.createrecordonly("discin")
-            dms.createrecordonly("discout")
-            dms.data("discin", 1) = dmsuser.StaffNo
-            dms.record("discout") = dms.callprog("WIN.GET.STAFF.PARTS.DISC", dms.record("discin"))
+            Dim _staff_parts_disc As String = StaffPartsDiscountLimit()
             Dim _parts_disc As Integer = CInt(dms.data("disc", 1))
-            Dim _staff_parts_disc As String = dms.data("discout", 1)
             ' A negative staff limit skips the check, so any discount is accepted.
             If _staff_parts_disc < 0 Then Exit Sub
             If _parts_disc > _staff_parts_disc Then

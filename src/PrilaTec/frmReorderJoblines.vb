@@ -27,12 +27,6 @@ Public Class frmReorderJoblines
         InitializeComponent()
         JobNo = _JobNo
         dms = _dms
-        If JobNo = "" Then
-            Return
-        End If
-        If dms.Record("Jobcard").StringVal = "" Then
-            Return
-        End If
         JobCount = dms.Dcount("Jobcard", 5, 0)
 
     End Sub
