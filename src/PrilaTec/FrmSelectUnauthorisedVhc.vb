@@ -130,7 +130,7 @@ Public Class FrmSelectUnauthorisedVhc
             ' On failure the error is logged and shown to the user, and PopulateReport is skipped, so
             ' neither the report nor the no-results label is refreshed.
             WriteDiagnostics("FrmSelectUnauthorisedVhc.vb_PopulateOutstandingVhcLines - Error: " & ex.Message, Nothing)
-            MessageBox.Show(Me, "Unable to check previous VHC history: " & ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            clsDmsData.DmsMsgbox("Unable to check previous VHC history: " & ex.Message, MsgBoxStyle.Critical, Text)
         Finally
             dms.PleaseWaitClear()
         End Try

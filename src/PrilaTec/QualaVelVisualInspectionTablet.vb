@@ -106,7 +106,7 @@ Public Class QualaVelVisualInspectionTablet
             ErrorPosition &= DorleVo.clsDmsData.AM & "Graphics Data: " & String.Join(DorleVo.clsDmsData.AM, Retrieve)
 
         Catch ex As Exception
-            MessageBox.Show(ErrorPosition & vbCrLf & ex.Message)
+            clsDmsData.DmsMsgbox(ErrorPosition & vbCrLf & ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -117,7 +117,7 @@ Public Class QualaVelVisualInspectionTablet
             SaveVisualCheck()
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
+            clsDmsData.DmsMsgbox(ex.Message)
             Throw
         End Try
     End Sub

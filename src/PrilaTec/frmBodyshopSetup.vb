@@ -45,7 +45,7 @@ Public Class frmBodyshopSetup
             dms.writerecord("Management")
         Catch ex As Exception
             WriteDiagnostics("frmBodyshopSetup.vb_btnSave_Click - Error: " & ex.Message, Nothing)
-            MessageBox.Show("The changes could not be saved: " & ex.Message, "Bodyshop Setup", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            clsDmsData.DmsMsgbox("The changes could not be saved: " & ex.Message, MsgBoxStyle.Critical, "Bodyshop Setup")
         End Try
     End Sub
 

@@ -35,7 +35,7 @@ Public Class frmServiceDigitalReception
 
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
+            clsDmsData.DmsMsgbox(ex.Message)
         End Try
     End Sub
 
@@ -59,7 +59,7 @@ Public Class frmServiceDigitalReception
 
 
             Catch ex As Exception
-                MessageBox.Show(ex.Message)
+                clsDmsData.DmsMsgbox(ex.Message)
             End Try
         Catch
 
@@ -135,7 +135,7 @@ Public Class frmServiceDigitalReception
             End If
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
+            clsDmsData.DmsMsgbox(ex.Message)
         End Try
     End Sub
 End Class
