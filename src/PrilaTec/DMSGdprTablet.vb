@@ -187,8 +187,8 @@ Public Class DmsGdprTablet
             DmsControl.dataDate(_dmsRecordName, 39) = Date.Now
             DmsControl.createRecordOnly("wCust")
             DmsControl.record("wCust").StringVal = _custId & clsDmsData.AM & DmsControl.record(_dmsRecordName).StringVal
-            ' If any earlier step throws, the exception is caught above this call and the call
-            ' does not run, so the record can hold values that were never sent.
+            ' If any earlier step throws, the exception is passed on and this call does not run, so
+            ' the record can hold values that were never sent.
             DmsControl.CallProg("WIN.CUSTOMER.WRITE", DmsControl.record("wCust"))
 
         Catch ex As Exception
