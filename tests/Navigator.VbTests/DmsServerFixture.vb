@@ -100,6 +100,9 @@ Public Class DmsServerFixture
             Dim url = $"http://127.0.0.1:{FreePort()}/"
             _listener.Prefixes.Add(url)
             _listener.Start()
+            ' Each call is answered on its own, as the stand-in answers them: the client gives a call 5 s
+            ' and then sends it again, so a call that waits behind a slow one must not be held back, and
+            ' the reply to a call the client gave up on must not end the listener.
             Task.Run(Sub()
                          While _listener.IsListening
                              Dim ctx As HttpListenerContext
@@ -108,28 +111,36 @@ Public Class DmsServerFixture
                              Catch
                                  Return
                              End Try
-                             Dim body = New BinaryReader(ctx.Request.InputStream).ReadBytes(CInt(ctx.Request.ContentLength64))
-                             Dim reply As Byte() = Nothing
-                             If ctx.Request.Url.AbsolutePath.EndsWith("/CallProg") Then
-                                 Dim fields = Encoding.UTF8.GetString(body).Split({"~"c}, 4)
-                                 Dim prog = fields(2).Split(":"c)(0)
-                                 Dim data = fields(3).Replace(vbCr, "þ").Replace(vbLf, "ý").Replace(vbTab, "ü")
-                                 SyncLock _calls
-                                     _calls.Add(New KeyValuePair(Of String, String)(prog, data))
-                                 End SyncLock
-                                 Dim text = answer(prog, data)
-                                 If text IsNot Nothing Then reply = Encoding.UTF8.GetBytes(text.Replace("þ", vbCr).Replace("ý", vbLf).Replace("ü", vbTab))
-                             End If
-                             If reply Is Nothing Then
-                                 Using client As New WebClient
-                                     reply = client.UploadData(standIn & ctx.Request.Url.AbsolutePath.TrimStart("/"c), body)
-                                 End Using
-                             End If
-                             ctx.Response.OutputStream.Write(reply, 0, reply.Length)
-                             ctx.Response.Close()
+                             Task.Run(Sub() Reply(ctx, standIn, answer))
                          End While
                      End Sub)
             ServerAddress = url
+        End Sub
+
+        Private Sub Reply(ctx As HttpListenerContext, standIn As String, answer As Func(Of String, String, String))
+            Try
+                Dim body = New BinaryReader(ctx.Request.InputStream).ReadBytes(CInt(ctx.Request.ContentLength64))
+                Dim reply As Byte() = Nothing
+                If ctx.Request.Url.AbsolutePath.EndsWith("/CallProg") Then
+                    Dim fields = Encoding.UTF8.GetString(body).Split({"~"c}, 4)
+                    Dim prog = fields(2).Split(":"c)(0)
+                    Dim data = fields(3).Replace(vbCr, "þ").Replace(vbLf, "ý").Replace(vbTab, "ü")
+                    SyncLock _calls
+                        _calls.Add(New KeyValuePair(Of String, String)(prog, data))
+                    End SyncLock
+                    Dim text = answer(prog, data)
+                    If text IsNot Nothing Then reply = Encoding.UTF8.GetBytes(text.Replace("þ", vbCr).Replace("ý", vbLf).Replace("ü", vbTab))
+                End If
+                If reply Is Nothing Then
+                    Using client As New WebClient
+                        reply = client.UploadData(standIn & ctx.Request.Url.AbsolutePath.TrimStart("/"c), body)
+                    End Using
+                End If
+                ctx.Response.OutputStream.Write(reply, 0, reply.Length)
+                ctx.Response.Close()
+            Catch
+                ctx.Response.Abort()
+            End Try
         End Sub
 
         ''' <summary>A copy of the calls so far, safe to read while the client goes on calling.</summary>
