@@ -20,9 +20,9 @@ Public Class frmTechniciansClock
     End Sub
     Private Sub showAttendance()
         Try
-            ' One attendance window is kept per screen and reused. MdiParent is set only when it
-            ' is first created, so later clicks just restore it and bring it forward.
-            If IsNothing(frmAttendance) Then
+            ' One attendance window is kept per screen and reused while open. MdiParent is set only
+            ' when it is created, so later clicks just restore it and bring it forward.
+            If IsNothing(frmAttendance) OrElse frmAttendance.IsDisposed Then
                 frmAttendance = New frmAttendance
                 frmAttendance.MdiParent = Me
             End If
@@ -35,7 +35,7 @@ Public Class frmTechniciansClock
     End Sub
     Private Sub showClockJob()
         Try
-            If IsNothing(frmTechsClock) Then
+            If IsNothing(frmTechsClock) OrElse frmTechsClock.IsDisposed Then
                 frmTechsClock = New frmJobClockTech
                 frmTechsClock.MdiParent = Me
             End If
@@ -48,7 +48,7 @@ Public Class frmTechniciansClock
     End Sub
     Private Sub ShowTechsTouchScreen()
         Try
-            If IsNothing(hr) Then
+            If IsNothing(hr) OrElse hr.IsDisposed Then
                 hr = New FrmTechClockScreen
                 hr.MdiParent = Me
             End If
@@ -66,7 +66,7 @@ Public Class frmTechniciansClock
     End Sub
     Private Sub showValetTouchScreen()
         Try
-            If IsNothing(hs) Then
+            If IsNothing(hs) OrElse hs.IsDisposed Then
                 hs = New frmTechniciansTouchScreen
                 hs.MdiParent = Me
             End If
@@ -88,7 +88,7 @@ Public Class frmTechniciansClock
         Try
             ' Reused like the other children. This path is only reachable when privilege "991"
             ' enabled the button on load.
-            If IsNothing(ht) Then
+            If IsNothing(ht) OrElse ht.IsDisposed Then
                 ht = New frmTechniciansManualClock
                 ht.MdiParent = Me
             End If
