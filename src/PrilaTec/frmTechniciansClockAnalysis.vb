@@ -92,13 +92,13 @@ Public Class frmTechniciansClockAnalysis
                 ' A job with no entries gets no total row and no spacer row.
                 If DurationCount > 0 Then
                     ' Stored sums are in hundredths, so a sum of 150 shows as 1.5.
-                    tblClock.AddRow({"", "Total", "", "", CStr(dms.sumdata("ClockCardDetails", 13, JobNoCount) / 100), "", CStr(dms.sumdata("ClockCardDetails", 37, JobNoCount, TagCount) / 100)}, False)
+                    tblClock.AddRow({"", "Total", "", "", CStr(dms.sumdata("ClockCardDetails", 13, JobNoCount) / 100), "", CStr(dms.sumdata("ClockCardDetails", 37, JobNoCount) / 100)}, False)
                     tblClock.AddRow({" ", " ", "", "", "", "", ""}, False)
                 End If
                 ' This is added even when a job has no entries, so the overall total covers every
                 ' job returned.
                 SubTotal += dms.sumdata("ClockCardDetails", 13, JobNoCount) / 100
-                PaySubTotal += dms.sumdata("ClockCardDetails", 37, JobNoCount, TagCount) / 100
+                PaySubTotal += dms.sumdata("ClockCardDetails", 37, JobNoCount) / 100
             Next
             tblClock.AddRow({" ", " ", "", "", "", "", ""}, False)
             tblClock.AddRow({"", "Month Total", "", "", CStr(SubTotal), "", CStr(PaySubTotal)}, False)
