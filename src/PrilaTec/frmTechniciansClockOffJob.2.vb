@@ -287,6 +287,7 @@ Partial Public Class frmTechniciansClockOffJob
 
         Catch ex As Exception
             WriteDiagnostics("frmTechniciansClockOffJob.vb_ClockOff - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Clock Technician Off")
         Finally
         End Try
 
