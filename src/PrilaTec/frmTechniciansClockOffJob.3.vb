@@ -30,14 +30,17 @@ Partial Public Class frmTechniciansClockOffJob
         '
         ' Technician was clocked on a LABOUR line for one job but then wants to swap to another job/line 
         '
+        Dim dlg As frmTechniciansChooseJobLine = Nothing
         Try
             '
             ' Display the technicians job lines for this technician (clocked on) 
             '
             Dim JobCard = dms.get_data("JobCard", 47)
 
-            Dim dlg As New frmTechniciansChooseJobLine(JobCard)
+            dlg = New frmTechniciansChooseJobLine(JobCard)
             dlg.ShowDialog()
+            ' The chooser closes without a DialogResult; JobLine stays Nothing only when no choice was made.
+            If dlg.JobLine Is Nothing Then Exit Sub
 
             '
             ' Clock off the current job 
@@ -75,8 +78,13 @@ Partial Public Class frmTechniciansClockOffJob
             Me.Close()
 
         Catch ex As Exception
-            ' Errors are only logged; the user is not shown a message.
+            ' Errors are logged and shown to the user.
             WriteDiagnostics("frmTechniciansClockOffJob.vb_btnSwitchJobs_Click - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox("Switching jobs did not complete: " & ex.Message, MsgBoxStyle.Exclamation, "Switch Jobs")
+        Finally
+            If dlg IsNot Nothing Then
+                dlg.Dispose()
+            End If
         End Try
     End Sub
 
