@@ -3,8 +3,7 @@ Imports DorleVo
 Public Class frmTechniciansManualClock
 
     ''' <summary>
-    ''' Set to the clicked table row by RowClick, and overwritten from hidden column 9 by the menu
-    ''' handler. btnDeleteLine reads it as a table row.
+    ''' Set to the clicked table row by RowClick. btnDeleteLine reads it as a table row.
     ''' </summary>
     Private _CurrentClockLine As Integer
 
@@ -50,7 +49,7 @@ Public Class frmTechniciansManualClock
                 .ColHeaderDesc(3) = "Time On" : .ColWidth(3) = 80
                 .ColHeaderDesc(4) = "Time Off" : .ColWidth(4) = 80
                 .ColHeaderDesc(5) = "Total Time" : .ColWidth(5) = 80
-                .ColHeaderDesc(6) = "Time added to Wip" : .ColWidth(6) = 80 : .ColJustification(5) = HorizontalAlignment.Right
+                .ColHeaderDesc(6) = "Time added to Wip" : .ColWidth(6) = 80 : .ColJustification(6) = HorizontalAlignment.Right
                 .ColHeaderDesc(7) = "Pay" : .ColWidth(7) = 80 : .ColJustification(7) = HorizontalAlignment.Right
                 .ColHeaderDesc(8) = "#" : .ColWidth(8) = 0
                 .ColHeaderDesc(9) = "##" : .ColWidth(9) = 0
@@ -87,7 +86,7 @@ Public Class frmTechniciansManualClock
                         "",
                         (dms.sumdata("ClockCardDetails", 13, clockRow, 0) / 100),
                         "",
-                        (dms.sumdata("ClockCardDetails", 37, clockRow, clockElement) / 100)}, False, False)
+                        (dms.sumdata("ClockCardDetails", 37, clockRow, 0) / 100)}, False, False)
                         ' The total and spacer rows leave column 1 and hidden columns 8 and 9
                         ' empty, so handlers must not treat them as clockings.
                         .AddRow({" ",
@@ -101,7 +100,7 @@ Public Class frmTechniciansManualClock
 
                     ' Added for every day, whether or not it produced rows.
                     decTotal += (dms.sumdata("ClockCardDetails", 13, clockRow, 0) / 100)
-                    decTotalPay += (dms.sumdata("ClockCardDetails", 37, clockRow, clockElement) / 100)
+                    decTotalPay += (dms.sumdata("ClockCardDetails", 37, clockRow, 0) / 100)
                 End With
             Next
             'add a final total row
@@ -249,10 +248,11 @@ Public Class frmTechniciansManualClock
         Dim IsNonProdCode As Boolean
         Dim firstDigit As Double
         Dim overhead As Integer
+        Dim clockLine As Integer
         Try
             ' Column 9 holds the clocking index and column 8 the day index, as written by
             ' populate.
-            _CurrentClockLine = tblClock.data(RowNo, 9, 1)
+            clockLine = tblClock.data(RowNo, 9, 1)
             overhead = tblClock.data(RowNo, 8, 1)
             Select Case MenuNo
                 Case 0 ' Update Clocking
@@ -260,9 +260,9 @@ Public Class frmTechniciansManualClock
                     JobNpCode = tblClock.data(RowNo, 1, 1)
                     ' Converts the displayed date back to internal form before it is passed on.
                     Date1 = dms.Iconv(tblClock.data(RowNo, 2, 1), "D")
-                    TimeOn = dms.data("ClockCardDetails", 11, overhead, _CurrentClockLine)
-                    TimeOff = dms.data("ClockCardDetails", 12, overhead, _CurrentClockLine)
-                    TimeOnOff = dms.data("ClockCardDetails", 37, overhead, _CurrentClockLine)
+                    TimeOn = dms.data("ClockCardDetails", 11, overhead, clockLine)
+                    TimeOff = dms.data("ClockCardDetails", 12, overhead, clockLine)
+                    TimeOnOff = dms.data("ClockCardDetails", 37, overhead, clockLine)
 
                     ' Total and spacer rows have an empty column 1. Leaving here avoids Substring
                     ' throwing on them.
@@ -289,12 +289,12 @@ Public Class frmTechniciansManualClock
 
                 Case 1 ' Delete Clocking
                     ' The JobNpCode pick on line sand datalength is different so take from parent row item 1 
-                    JobNpCode = tblClock.data(_CurrentClockLine, 1, 1)
+                    JobNpCode = tblClock.data(RowNo, 1, 1)
 
                     Date1 = dms.Iconv(tblClock.data(RowNo, 2, 1), "D")
-                    TimeOn = dms.data("ClockCardDetails", 11, overhead, _CurrentClockLine)
-                    TimeOff = dms.data("ClockCardDetails", 12, overhead, _CurrentClockLine)
-                    TimeOnOff = dms.data("ClockCardDetails", 37, overhead, _CurrentClockLine)
+                    TimeOn = dms.data("ClockCardDetails", 11, overhead, clockLine)
+                    TimeOff = dms.data("ClockCardDetails", 12, overhead, clockLine)
+                    TimeOnOff = dms.data("ClockCardDetails", 37, overhead, clockLine)
 
                     ' Same non-productive lookup as in btnDeleteLine_Click. An empty code throws
                     ' here and is logged.
