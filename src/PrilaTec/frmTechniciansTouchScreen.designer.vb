@@ -23,8 +23,9 @@ Partial Class frmTechniciansTouchScreen
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmTechniciansTouchScreen))
+        Me.components = New System.ComponentModel.Container
         Me.Panel1 = New System.Windows.Forms.Panel
-        Me.Timer1 = New System.Windows.Forms.Timer
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'StatusBar1
