@@ -22,6 +22,12 @@ Public Class frmTechniciansTouchScreen2
         Dim Top, Left, TopIn, LeftIn, IdxIn, ctrlidx As Int32
 
         Try
+            For i As Integer = grpOut.Controls.Count - 1 To 0 Step -1
+                grpOut.Controls(i).Dispose()
+            Next
+            For i As Integer = grpIn.Controls.Count - 1 To 0 Step -1
+                grpIn.Controls(i).Dispose()
+            Next
             grpOut.Controls.Clear()
             grpIn.Controls.Clear()
             Technician = Nothing
@@ -150,6 +156,8 @@ Public Class frmTechniciansTouchScreen2
             End If
         Catch ex As Exception
             WriteDiagnostics("frmTechniciansTouchScreen2.vb_TechSelected - Error: " & ex.Message, Nothing)
+        Finally
+            NoClose = False
         End Try
     End Sub
 
