@@ -144,6 +144,8 @@ Public Class frmTempCarsAllocTablet
 
         Catch ex As Exception
             WriteDiagnostics("frmTempCarsAlloc_VrmLookUp - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            dms.DmsMsgbox("Unable to retrieve any information for this VRM, please try again", MsgBoxStyle.Information, "Vehicle Not Found")
         End Try
     End Sub
 
@@ -181,6 +183,7 @@ Public Class frmTempCarsAllocTablet
                         _locancarId = .data("checkres", 3)
                         _makemodel = .data("checkres", 4)
                         .RefreshControls()
+                        dmsBtnConfirm.Enabled = True
 
                         ' Returning False after Yes keeps the stored details and id and skips the
                         ' vehicle data lookup. A No answer falls through to True, so the lookup
