@@ -6,7 +6,8 @@ Public Class frmUpcomingAppointments
             dms.CreateRecordOnly("UpApps")
             dms.data("UpApps", 1, 0, 0) = CStr(dmsuser.BranchNo)
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Upcoming Appointments")
+            Me.Close()
         End Try
     End Sub
 
@@ -16,7 +17,7 @@ Public Class frmUpcomingAppointments
             Await rptUpcomingAppointments.PopulateCallAsync("WIN.WORKS.UPCOMING.APPOINTMENTS", dms.record("UpApps"), False)
 
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Upcoming Appointments")
         End Try
 
 
