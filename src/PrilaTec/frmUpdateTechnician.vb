@@ -112,7 +112,9 @@ Public Class frmUpdateTechnician
             ' closes after a save or delete.
             If _Close = True Then Me.Close()
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmUpdateTechnician.vb_save - Error: " & ex.Message)
+            dms.DmsMsgbox("Technician could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, "Save Technician")
         End Try
     End Sub
 
@@ -140,6 +142,7 @@ Public Class frmUpdateTechnician
             Dim tmp2 As String
             With tableHolidays
                 .ClearTable()
+                btnDeleteAbsence.Enabled = False
                 .Cols = 6
 
                 .ColHeaderDesc(1) = "Date"
@@ -280,6 +283,8 @@ Public Class frmUpdateTechnician
             btnDelete.Enabled = False
             btnLoad.Enabled = True
             Me.AcceptButton = btnLoad
+            txtTechNo.Enabled = True
+            txtTechsIdLookup.Enabled = True
             If _Close = True Then Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmUpdateTechnician.vb_btnDelete_Click - Error: " & ex.Message)
