@@ -37,6 +37,7 @@ Public Class frmUsageReport
             ' Column 0 holds the job code; it stays set after Populate reloads the list, until
             ' another row is clicked.
             JobCode = Me.rptJobs.Item(RowNo, 0)
+            JobText = JobCode
 
         Catch e As Exception
             WriteDiagnostics("frmUsageReport.vb_rptJobs_RowClicked - Error: " & e.Message, Nothing)
