@@ -181,7 +181,7 @@ Partial Public Class frmVHCTemplateDesigner
     Private Sub btnLoad_Click(sender As Object, e As EventArgs) Handles btnLoad.Click
         Dim id As String = ddlTemplateId.SelectedText
         ' Template attribute 1 holds the id currently loaded.
-        If id = dms.Data("Template", 1, 0, 0) Then
+        If id <> "" AndAlso id = dms.Data("Template", 1, 0, 0) Then
             clsDmsData.DmsMsgbox("Already Loaded", MsgBoxStyle.Exclamation, "Load Template")
             Return
         End If
@@ -473,7 +473,7 @@ Partial Public Class frmVHCTemplateDesigner
                 End If
             Next
             ' delIndex stays 0 when the old id is not in the list.
-            dms.Record("TemplateIDList").Delete(1, delIndex)
+            If delIndex > 0 Then dms.Record("TemplateIDList").Delete(1, delIndex)
             dms.WriteRecord("TemplateIDList")
 
             dms.CreateRecordOnly("del")
@@ -507,7 +507,7 @@ Partial Public Class frmVHCTemplateDesigner
                 End If
             Next
             ' idIndex stays 0 when the id is not in the list.
-            dms.Record("TemplateIDList").Delete(1, idIndex)
+            If idIndex > 0 Then dms.Record("TemplateIDList").Delete(1, idIndex)
             dms.WriteRecord("TemplateIDList")
 
             dms.CreateRecordOnly("del")
