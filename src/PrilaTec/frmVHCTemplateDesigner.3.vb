@@ -23,7 +23,7 @@ Partial Public Class frmVHCTemplateDesigner
             ' is named.
             If dms.data("Template", 1, 0, 0).Trim = "" Then Exit Sub
 
-            Dim OFD As New OpenFileDialog
+            Using OFD As New OpenFileDialog
             With OFD
                 .Reset()
                 .Filter = "JPEG Files (*.jpg)|*.jpg"
@@ -46,6 +46,7 @@ Partial Public Class frmVHCTemplateDesigner
                 End If
 
             End With
+            End Using
         Catch ex As Exception
             ' Errors are only logged, and no message is shown.
             WriteDiagnostics("frmVHCTemplateDesigner.btnUpload_Click - Error: " & ex.Message, Nothing)
