@@ -16,7 +16,7 @@ Public Class frmVehicleGraphicsOptionsTablet
     Private _loading As Boolean = True
 
     ''' <summary>
-    ''' Must be set before the form loads and hold at least one item; a null or empty array throws
+    ''' Must be set before the form loads and hold at least one item; a null array throws
     ''' in Load, and the error is only logged.
     ''' </summary>
     Public Opts As String()
@@ -58,9 +58,9 @@ Public Class frmVehicleGraphicsOptionsTablet
                 Me.lbOptions.Items.Add(Opt)
             Next
 
-            ' This raises SelectedIndexChanged, which is ignored here because _loading is still
-            ' True.
-            Me.lbOptions.SelectedIndex = 0
+            ' No item starts selected, so a tap on any option, the first included, raises
+            ' SelectedIndexChanged.
+            Me.lbOptions.SelectedIndex = -1
 
             Me.lbOptions.Focus()
 
