@@ -7,6 +7,7 @@ Public Class frmVhcToaster
     ' -------------------------------------------------------------------------
     Private Shared _stackLock As New Object()
     Private Shared _openCount As Integer = 0
+    Private Shared _usedSlots As New System.Collections.Generic.List(Of Integer)()
 
     Private Const ToasterWidth As Integer = 420
     ''' <summary>
@@ -47,7 +48,11 @@ Public Class frmVhcToaster
 
         SyncLock _stackLock
             ' The slot is fixed here once and never recalculated when other toasters close.
-            _stackIndex = _openCount
+            _stackIndex = 0
+            While _usedSlots.Contains(_stackIndex)
+                _stackIndex += 1
+            End While
+            _usedSlots.Add(_stackIndex)
             _openCount += 1
         End SyncLock
 
@@ -93,6 +98,7 @@ Public Class frmVhcToaster
         SyncLock _stackLock
             ' The guard keeps the shared count from going below zero.
             If _openCount > 0 Then _openCount -= 1
+            _usedSlots.Remove(_stackIndex)
         End SyncLock
     End Sub
 
@@ -105,7 +111,8 @@ Public Class frmVhcToaster
         Try
             Dim recForm As New Reception()
             recForm.ShowReceptionVhc()
-        Catch
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox("Unable to open the VHC screen: " & ex.Message, MsgBoxStyle.Critical, "VHC")
         End Try
         ' This runs even if opening the screen fails, so the slot is still released.
         Me.Close()
