@@ -261,11 +261,11 @@ Public Class frmVhcTyreSettings
     End Sub
 
     Private Sub btnAddBrand_Click(sender As Object, e As EventArgs) Handles btnAddBrand.Click
-        ' Blank or whitespace-only selections are ignored. The value is appended after the last
-        ' counted entry, with no check for duplicates.
+        ' Blank or whitespace-only selections are ignored. The value is placed after the last
+        ' non-blank entry, with no check for duplicates.
         Dim brand = ddlBrands.SelectedText.Trim()
         If brand <> "" Then
-            Dim pos = dms.Dcount("TyreSettings", 1, 0) + 1
+            Dim pos = NextVhcMvPos(1)
             dms.data("TyreSettings", 1, pos, 0) = brand
             populateBrands()
         End If
@@ -275,7 +275,7 @@ Public Class frmVhcTyreSettings
     Private Sub btnAddSize_Click(sender As Object, e As EventArgs) Handles btnAddSize.Click
         Dim Size = ddlSizes.SelectedText.Trim()
         If Size <> "" Then
-            Dim pos = dms.Dcount("TyreSettings", 2, 0) + 1
+            Dim pos = NextVhcMvPos(2)
             dms.data("TyreSettings", 2, pos, 0) = Size
             populateSizes()
         End If
@@ -284,7 +284,7 @@ Public Class frmVhcTyreSettings
     Private Sub btnAddSpeed_Click(sender As Object, e As EventArgs) Handles btnAddSpeed.Click
         Dim Speed = ddlSpeed.SelectedText.Trim()
         If Speed <> "" Then
-            Dim pos = dms.Dcount("TyreSettings", 3, 0) + 1
+            Dim pos = NextVhcMvPos(3)
             dms.data("TyreSettings", 3, pos, 0) = Speed
             populateSpeeds()
         End If
@@ -294,12 +294,24 @@ Public Class frmVhcTyreSettings
     Private Sub btnAddLoad_Click(sender As Object, e As EventArgs) Handles btnAddLoad.Click
         Dim Load = ddlLoad.SelectedText.Trim()
         If Load <> "" Then
-            Dim pos = dms.Dcount("TyreSettings", 4, 0) + 1
+            Dim pos = NextVhcMvPos(4)
             dms.data("TyreSettings", 4, pos, 0) = Load
             populateLoads()
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' The position after the last non-blank value of a list attribute, so that a value added
+    ''' after a removal takes the blank that RemoveVhcMvAt leaves at the end.
+    ''' </summary>
+    Private Function NextVhcMvPos(attr As Integer) As Integer
+        Dim pos = dms.Dcount("TyreSettings", attr, 0)
+        Do While pos > 0 AndAlso dms.data("TyreSettings", attr, pos, 0) = ""
+            pos -= 1
+        Loop
+        Return pos + 1
+    End Function
 
     ''' <summary>
     ''' Removes one value from a list attribute by shifting the later values down one place and
