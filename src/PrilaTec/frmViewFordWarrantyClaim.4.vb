@@ -3,15 +3,12 @@ Partial Public Class frmViewFordWarrantyClaim
 
 
     Private Sub frmViewFordWarrantyClaim_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        SaveClaim()
-        Me.Close()
     End Sub
 
     Private Sub frmViewFordWarrantyClaim_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Any failure inside SaveClaim is logged, not raised, so a failed save does not stop the
         ' form closing.
         SaveClaim()
-        Me.Close()
     End Sub
 
     Private Sub frmViewFordWarrantyClaim_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -27,7 +24,6 @@ Partial Public Class frmViewFordWarrantyClaim
         t.ReshowDelay = 500
         t.ShowAlways = True
         t.SetToolTip(PartInvoiceNoTextBox, "This is required for non Ford parts")
-        t.Show("jdoe", PartInvoiceNoTextBox)
 
         t.SetToolTip(LabourCodeTextBox, "LON 6 + 3 digit derivative code + 2 digit model code")
 
@@ -291,6 +287,7 @@ Partial Public Class frmViewFordWarrantyClaim
         dms.Delete("FordWarrData", 37, mNo, 0)
         dms.Delete("FordWarrData", 38, mNo, 0)
         dms.Delete("FordWarrData", 39, mNo, 0)
+        dms.Delete("FordWarrData", 43, mNo, 0)
 
         ResetMiscDisplay()
 
