@@ -185,9 +185,9 @@ Partial Public Class frmViewFordWarrantyClaim
 
                 If dms.data("FordWarrData", 13, I, 0) <> "" And dms.data("FordWarrData", 14, I, 0) <> "" Then
                     ' Lines missing either hours or rate are skipped rather than counted as zero.
-                    Dim NoHrs = CDec(dms.datamr2("FordWarrData", 13, I, 0))
-                    Dim CostPerHr = CDec(dms.data("FordWarrData", 14, I, 0))
-                    If IsNumeric(NoHrs) And IsNumeric(CostPerHr) Then
+                    If IsNumeric(dms.datamr2("FordWarrData", 13, I, 0)) And IsNumeric(dms.data("FordWarrData", 14, I, 0)) Then
+                        Dim NoHrs = CDec(dms.datamr2("FordWarrData", 13, I, 0))
+                        Dim CostPerHr = CDec(dms.data("FordWarrData", 14, I, 0))
                         TotalLabourCost += NoHrs * CostPerHr
                     End If
 
@@ -213,9 +213,9 @@ Partial Public Class frmViewFordWarrantyClaim
             For I = 1 To COUNT
 
                 If dms.data("FordWarrData", 19, I, 0) <> "" And dms.data("FordWarrData", 20, I, 0) <> "" Then
-                    Dim UnitCost = CDec(dms.data("FordWarrData", 19, I, 0))
-                    Dim NoParts = CDec(dms.data("FordWarrData", 20, I, 0))
-                    If IsNumeric(UnitCost) And IsNumeric(NoParts) Then
+                    If IsNumeric(dms.data("FordWarrData", 19, I, 0)) And IsNumeric(dms.data("FordWarrData", 20, I, 0)) Then
+                        Dim UnitCost = CDec(dms.data("FordWarrData", 19, I, 0))
+                        Dim NoParts = CDec(dms.data("FordWarrData", 20, I, 0))
                         PartCost = UnitCost * NoParts
 
 
@@ -255,8 +255,8 @@ Partial Public Class frmViewFordWarrantyClaim
 
             For I = 1 To COUNT
                 If dms.data("FordWarrData", 38, I, 0) <> "" Then
-                    Dim MiscCost As Decimal = CDec(dms.data("FordWarrData", 38, I, 0))
-                    If IsNumeric(MiscCost) Then
+                    If IsNumeric(dms.data("FordWarrData", 38, I, 0)) Then
+                        Dim MiscCost As Decimal = CDec(dms.data("FordWarrData", 38, I, 0))
 
                         TotalMiscCost += MiscCost
                     End If
@@ -459,9 +459,8 @@ Partial Public Class frmViewFordWarrantyClaim
 
 
         If dms.data("FordWarrData", 61, 0, 0) <> "" Then
-            Dim PercentageDAWA As Decimal = CDec(dms.data("FordWarrData", 61, 0, 0))
-
-            If IsNumeric(PercentageDAWA) Then
+            If IsNumeric(dms.data("FordWarrData", 61, 0, 0)) Then
+                Dim PercentageDAWA As Decimal = CDec(dms.data("FordWarrData", 61, 0, 0))
                 PercentageDAWA = PercentageDAWA / 100
 
                 Dim ClaimTotalLabourValue As Decimal
@@ -497,9 +496,8 @@ Partial Public Class frmViewFordWarrantyClaim
     Private Sub UpdateTotalParts()
 
         If dms.data("FordWarrData", 63, 0, 0) <> "" Then
-            Dim PercentageDAWA As Decimal = CDec(dms.data("FordWarrData", 63, 0, 0))
-
-            If IsNumeric(PercentageDAWA) Then
+            If IsNumeric(dms.data("FordWarrData", 63, 0, 0)) Then
+                Dim PercentageDAWA As Decimal = CDec(dms.data("FordWarrData", 63, 0, 0))
                 PercentageDAWA = PercentageDAWA / 100
 
                 Dim ClaimTotalPartsValue As Decimal
@@ -531,9 +529,8 @@ Partial Public Class frmViewFordWarrantyClaim
     Private Sub UpdateTotalMisc()
 
         If dms.data("FordWarrData", 65, 0, 0) <> "" Then
-            Dim PercentageDAWA As Decimal = CDec(dms.data("FordWarrData", 65, 0, 0))
-
-            If IsNumeric(PercentageDAWA) Then
+            If IsNumeric(dms.data("FordWarrData", 65, 0, 0)) Then
+                Dim PercentageDAWA As Decimal = CDec(dms.data("FordWarrData", 65, 0, 0))
                 PercentageDAWA = PercentageDAWA / 100
 
                 Dim ClaimTotalMiscValue As Decimal
