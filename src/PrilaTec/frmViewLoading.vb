@@ -135,14 +135,17 @@ Public Class frmViewLoading
         ' returns at once.
         If _hoursPopulated Then Return
         _hoursPopulated = True
+        Try
+            dms.CreateRecordOnly("techs")
 
-        dms.CreateRecordOnly("techs")
-
-        dms.data("techs", 1) = _date
-        dms.data("techs", 2) = _shift
-        ' The server call reads the fields in this order: date, shift, branch.
-        dms.data("techs", 3) = dmsuser.BranchNo
-        Await Me.RptTechniciansHours.PopulateCallAsync("WIN.WORKS.VIEW.TECHNICIANS.HOURS", dms.record("techs"))
+            dms.data("techs", 1) = _date
+            dms.data("techs", 2) = _shift
+            ' The server call reads the fields in this order: date, shift, branch.
+            dms.data("techs", 3) = dmsuser.BranchNo
+            Await Me.RptTechniciansHours.PopulateCallAsync("WIN.WORKS.VIEW.TECHNICIANS.HOURS", dms.record("techs"))
+        Finally
+            _hoursPopulated = False
+        End Try
     End Function
     Private Async Function PopulateLoading() As Task
 
@@ -157,25 +160,31 @@ Public Class frmViewLoading
 
         If _skillsPopulated Then Return
         _skillsPopulated = True
+        Try
+            dms.CreateRecordOnly("skills")
 
-        dms.CreateRecordOnly("skills")
-
-        dms.data("skills", 1) = _date
-        dms.data("skills", 2) = _shift
-        dms.data("skills", 3) = dmsuser.BranchNo
-        Await RptSkillsLoading.PopulateCallAsync("WIN.WORKS.VIEW.DIARY.SKILLS.LOADING", dms.record("skills"))
+            dms.data("skills", 1) = _date
+            dms.data("skills", 2) = _shift
+            dms.data("skills", 3) = dmsuser.BranchNo
+            Await RptSkillsLoading.PopulateCallAsync("WIN.WORKS.VIEW.DIARY.SKILLS.LOADING", dms.record("skills"))
+        Finally
+            _skillsPopulated = False
+        End Try
     End Function
 
     Private Async Function PopulateLoanCarReport() As Task
         If _loanCarPopulated Then Return
         _loanCarPopulated = True
+        Try
+            dms.CreateRecordOnly("datesRecord")
 
-        dms.CreateRecordOnly("datesRecord")
-
-        ' The loan car call takes no shift: field 1 is the date and field 2 is the branch.
-        dms.data("datesRecord", 1) = _date
-        dms.data("datesRecord", 2) = dmsuser.BranchNo
-        Await RptLoanCar.PopulateCallAsync("WIN.LOANCARS.REPORT", dms.record("datesRecord"))
+            ' The loan car call takes no shift: field 1 is the date and field 2 is the branch.
+            dms.data("datesRecord", 1) = _date
+            dms.data("datesRecord", 2) = dmsuser.BranchNo
+            Await RptLoanCar.PopulateCallAsync("WIN.LOANCARS.REPORT", dms.record("datesRecord"))
+        Finally
+            _loanCarPopulated = False
+        End Try
     End Function
 
     Private Async Sub FrmViewLoading_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -189,22 +198,19 @@ Public Class frmViewLoading
     End Sub
 
     ''' <summary>
-    ''' Loan car, hours and skills clear their populated flag before loading, so those grids
-    ''' re-query on every visit to their tab. The MOT diary keeps its flag, so its embedded form is
+    ''' Loan car, hours and skills clear their populated flag once loading finishes, so those grids
+    ''' re-query on every visit to their tab unless a load is still running. The MOT diary keeps its flag, so its embedded form is
     ''' built and added to the tab only once per form.
     ''' </summary>
     Private Async Sub TabControl1_SelectedPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles TabControl1.SelectedPageChanged
         Try
             If e.Page Is TbpLoanCar Then
-                ' Without this reset the guard in PopulateLoanCarReport would return early after
-                ' the first visit.
-                _loanCarPopulated = False
+                ' PopulateLoanCarReport clears its flag when its load finishes, so a later visit
+                ' re-queries while a visit during a running load returns early.
                 Await PopulateLoanCarReport()
             ElseIf e.Page Is TbpTechniciansHours Then
-                _hoursPopulated = False
                 Await PopulateTechniciansHours()
             ElseIf e.Page Is TbpSkillsLoading Then
-                _skillsPopulated = False
                 Await PopulateSkillsLoading()
             ElseIf e.Page Is tabMot Then
                 PopulateMotDiary()
