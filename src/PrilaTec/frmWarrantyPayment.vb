@@ -104,7 +104,7 @@ Public Class frmWarrantyPayment
             Catch ex As Exception
             End Try
             Try
-                tr.Item("Claim Date") = "#" & dms.dataDate("Ref", 3, 0, 0) & "#"
+                tr.Item("Claim Date") = CDate(dms.dataDate("Ref", 3, 0, 0))
             Catch ex As Exception
             End Try
             Try
@@ -243,10 +243,12 @@ Public Class frmWarrantyPayment
                 dms.dataDate("Claim", 2, 0, 0) = f._paidDate
                 dms.data("Claim", 3, 0, 0) = f._paymentVal
                 dms.data("Claim", 4, 0, 0) = f._vatVal
-                ' Fields 7 and 8 are emptied first so the imported lines replace earlier
+                ' Fields 7 to 10 are emptied first so the imported lines replace earlier
                 ' allocations on the record; rows already in the grid are kept.
                 dms.data("Claim", 7, 0, 0) = ""
                 dms.data("Claim", 8, 0, 0) = ""
+                dms.data("Claim", 9, 0, 0) = ""
+                dms.data("Claim", 10, 0, 0) = ""
 
                 dms.data("Claim", 13, 0, 0) = f.dmsData.Extract(13)
                 dms.data("Claim", 14, 0, 0) = f.dmsData.Extract(14)
@@ -269,7 +271,7 @@ Public Class frmWarrantyPayment
                     End Try
                     Try
                         ' Imported rows show the payment date, not a date per claim.
-                        tr.Item("Claim Date") = "#" & dms.dataDate("Claim", 2, 0, 0) & "#"
+                        tr.Item("Claim Date") = CDate(dms.dataDate("Claim", 2, 0, 0))
                     Catch ex As Exception
                     End Try
                     Try
