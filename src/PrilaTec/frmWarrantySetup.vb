@@ -15,11 +15,12 @@ Public Class frmWarrantySetup
 
     Private Sub btnSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
         Try
-            ' Failures are only logged, never shown to the user.
+            ' Failures are logged and shown to the user.
             dms.WriteRecord("WarrantySetup")
             dms.WriteRecord("WarrantyClocking")
         Catch ex As Exception
             WriteDiagnostics("frmWarrantySetup.vb_btnSave_Click - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("The warranty settings could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
 End Class
