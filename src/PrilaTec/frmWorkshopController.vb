@@ -136,8 +136,9 @@ Public Class frmWorkshopController
     Private Sub ReceptionCommunication(sender As Object, e As EventArgs)
         Try
 
-            Dim frm As New frmWorkshopControllerReceptionContact(jobNo, CustomerID)
-            frm.ShowDialog()
+            Using frm As New frmWorkshopControllerReceptionContact(jobNo, CustomerID)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             DmsMsgbox(ex.Message, MsgBoxStyle.Information, Nothing)
         End Try
@@ -350,11 +351,12 @@ Public Class frmWorkshopController
     ''' </summary>
     Private Sub AssignTechnicianToJob()
         Try
-            Dim frm As New frmWorkshopControllerAssignTechToJob(jobNo, dms.get_record("TechsGrid"))
-            frm.ShowDialog()
-            If frm.DialogResult = DialogResult.OK Then
-                appointmentRef.Location = frm.GetAssignedTech
-            End If
+            Using frm As New frmWorkshopControllerAssignTechToJob(jobNo, dms.get_record("TechsGrid"))
+                frm.ShowDialog()
+                If frm.DialogResult = DialogResult.OK Then
+                    appointmentRef.Location = frm.GetAssignedTech
+                End If
+            End Using
         Catch ex As Exception
             DmsMsgbox(ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
