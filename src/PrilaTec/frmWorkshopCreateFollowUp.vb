@@ -57,7 +57,7 @@ Public Class frmWorkshopCreateFollowUp
     Private Sub SaveContact()
         Try
             dms.set_data("param", 1, 0, 0, jobNo)
-            dms.set_data("param", 2, 0, 0, dmsuser.StaffNo)
+            dms.set_data("param", 2, 0, 0, dms.get_data("contact", 5, 0, 0))
             dms.set_data("param", 3, 0, 0, dms.get_data("contact", 3, 0, 0))
             dms.set_data("param", 4, 0, 0, dms.get_data("contact", 4, 0, 0))
             ' Contact field numbers follow the controls' Amc values: 3 is the date, 4 the reminder
@@ -71,6 +71,7 @@ Public Class frmWorkshopCreateFollowUp
 
 
         Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Create Follow Up")
 
         End Try
     End Sub
