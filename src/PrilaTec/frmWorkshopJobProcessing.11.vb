@@ -183,7 +183,7 @@ Public Class LoanCarRelease
     Protected Sub GetData()
         _dms.set_record("dataLoanCar", _dms.CallProg("WIN.LOANCARS.RELEASE", _dms.get_record("argsLoanCar")))
         _raw = _dms.get_record("dataLoanCar").StringVal.Split(clsDmsData.AM)
-        If _raw.Length > 1 Then
+        If _raw.Length > 16 Then
             FindJobNumber()
         End If
     End Sub
