@@ -83,7 +83,7 @@ Partial Public Class frmWorkshopJobProcessing
             Dim return_codes As New List(Of String)(txtStatusWipBodyshop.Value)
 
             ' iterate through and add all values and codes to the end of the list
-            For i As Integer = 0 To Maxvalues
+            For i As Integer = 0 To Maxvalues - 1
                 return_values.Add(dms.get_data("ExtraBodyshopStatus", 1, i + 1, 0))
                 return_codes.Add(dms.get_data("ExtraBodyshopStatus", 2, i + 1, 0))
             Next
