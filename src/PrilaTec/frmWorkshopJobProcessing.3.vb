@@ -511,6 +511,7 @@ Partial Public Class frmWorkshopJobProcessing
                     repository.WordWrap = True
                 End With
             Catch ex As Exception
+                WriteDiagnostics("frmWorkshopJobProcessing.vb_populateNotes - Error: " & ex.Message, Nothing)
             End Try
         End If
     End Sub
