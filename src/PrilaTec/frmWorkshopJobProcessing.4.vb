@@ -234,6 +234,7 @@ Partial Public Class frmWorkshopJobProcessing
                     .resizeTable()
 
                     Dim r As Integer
+                    Dim negHours As Double = 0
                     For r = 1 To i
 
                         ' Val yields a number, so "0" is compared as the number 0 and only
@@ -253,10 +254,10 @@ Partial Public Class frmWorkshopJobProcessing
                             }, False, False
                             )
                         Else
-                            ' Negative hours are zeroed in the in-memory record, and the Taken
-                            ' cell is left blank. The Total row below sums field 72 after this, so
-                            ' the negative hours are left out of it.
-                            dms.data("Jobcard", 72, r, 0) = "0"
+                            ' Negative hours are collected here, and the Taken cell is left blank.
+                            ' The Total row below subtracts them from the sum of field 72, so the
+                            ' negative hours are left out of it.
+                            negHours += Val(dms.data("Jobcard", 72, r, 0))
                             tblClockings.addRow(
                                 {
                                 dms.data("Jobcard", 66, r, 0),
@@ -274,7 +275,7 @@ Partial Public Class frmWorkshopJobProcessing
 
                     ' Hours are held in hundredths, so a stored sum of 150 shows as "1.50". This
                     ' row is added after the loop, so it always comes last.
-                    tblClockings.addRow({"Total", "", "", "", "", "", Format(dms.sumdata("Jobcard", 72, 0, 0) / 100, "0.00"), Format(dms.sumdata("Jobcard", 189, 0, 0) / 100, "0.00")}, False, False)
+                    tblClockings.addRow({"Total", "", "", "", "", "", Format((dms.sumdata("Jobcard", 72, 0, 0) - negHours) / 100, "0.00"), Format(dms.sumdata("Jobcard", 189, 0, 0) / 100, "0.00")}, False, False)
 
                 End With
 
@@ -464,7 +465,8 @@ Partial Public Class frmWorkshopJobProcessing
             End With
 
         Catch ex As Exception
-
+            WriteDiagnostics("frmWorkshopJobProcessing.vb_AcceptJob - Error: " & ex.Message, Nothing)
+            DmsMsgbox("The job could not be accepted: " & ex.Message, MsgBoxStyle.Exclamation, "Accept Job")
         End Try
         ' This reload runs after the dialog closes and also after any exception above. It is
         ' skipped on the early exit.
@@ -791,6 +793,7 @@ Partial Public Class frmWorkshopJobProcessing
                         Me.Close()
                     End If
                 End If
+                .Dispose()
             End With
 
         Catch ex As Exception
