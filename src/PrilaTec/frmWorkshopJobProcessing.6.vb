@@ -300,7 +300,10 @@ Partial Public Class frmWorkshopJobProcessing
 
                         frm.Dispose()
                         frm = Nothing
-                    Catch
+                    Catch ex As Exception
+                        WriteDiagnostics("frmWorkshopJobProcessing.vb_tblClockings_RowSelected - Error: " & ex.Message)
+                        clsDmsData.DmsMsgbox("The clocking could not be deleted: " & ex.Message, MsgBoxStyle.Exclamation, "Add/Update Clocking")
+                        frm.Dispose()
                     End Try
                     PopulateJobHistory()
                 End If
@@ -520,7 +523,8 @@ Partial Public Class frmWorkshopJobProcessing
                     dms.RefreshControls()
                 End If
             Catch ex As Exception
-
+                WriteDiagnostics("frmWorkshopJobProcessing.vb_DmsTextBox17_DmsUpdated - Error: " & ex.Message)
+                clsDmsData.DmsMsgbox("Loan car availability could not be checked for the new wanted time: " & ex.Message, MsgBoxStyle.Exclamation, "Loan Car")
             End Try
         End If
     End Sub
