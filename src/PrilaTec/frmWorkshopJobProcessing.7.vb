@@ -256,6 +256,13 @@ Partial Public Class frmWorkshopJobProcessing
         Ds.Relations.Add("LaboursOnRequest", fkColumnRepair, fkColumnLabours)
 
         RptVhc.DataSource = Ds.Tables("vhc").DefaultView
+        For Each oldNode As DevExpress.XtraGrid.GridLevelNode In RptVhc.GridControl1.LevelTree.Nodes
+            If oldNode.LevelTemplate IsNot Nothing Then
+                RptVhc.GridControl1.ViewCollection.Remove(oldNode.LevelTemplate)
+                oldNode.LevelTemplate.Dispose()
+            End If
+        Next
+        RptVhc.GridControl1.LevelTree.Nodes.Clear()
         Dim childViewParts As New CardView(RptVhc.GridControl1)
 
         ' The level names must equal the relation names added above, or the child views are not
@@ -419,8 +426,9 @@ Partial Public Class frmWorkshopJobProcessing
         ' email form opens.
         dms.data("vhc", 3, 2, 0) = dms.data("vhcLink", 1, 0, 0)
         SaveVhcRecord()
-        Dim _sendVhcEmail As New frmJobCardSendEmail(_jobNo, dms.data("JobCard", 29, 2, 0))
-        _sendVhcEmail.ShowDialog()
+        Using _sendVhcEmail As New frmJobCardSendEmail(_jobNo, dms.data("JobCard", 29, 2, 0))
+            _sendVhcEmail.ShowDialog()
+        End Using
         ReloadData()
     End Sub
     Private Sub btnSendVhcSms_Click(sender As Object, e As EventArgs) Handles btnSendVhcSms.Click
@@ -443,6 +451,7 @@ Partial Public Class frmWorkshopJobProcessing
             With frmParts
                 .PriceVhc(_jobNo, _selectedVhcItem)
                 .showdialog()
+                .Dispose()
             End With
         Catch ex As Exception
             MsgBox(ex.Message)
