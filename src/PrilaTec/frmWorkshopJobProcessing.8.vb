@@ -52,11 +52,10 @@ Partial Public Class frmWorkshopJobProcessing
         Dim args As DevExpress.Utils.DXMouseEventArgs = TryCast(e, DevExpress.Utils.DXMouseEventArgs)
         Dim view As DevExpress.XtraGrid.Views.Layout.LayoutView = gridworkShopComHistory.GetViewAt(args.Location)
 
-        Dim itemId As String = view.GetFocusedRowCellValue("id").ToString
-        Dim itemDetails As String = view.GetFocusedRowCellValue("details").ToString
-        Dim itemType As String = view.GetFocusedRowCellValue("type").ToString
-
         Try
+            Dim itemId As String = view.GetFocusedRowCellValue("id").ToString
+            Dim itemDetails As String = view.GetFocusedRowCellValue("details").ToString
+            Dim itemType As String = view.GetFocusedRowCellValue("type").ToString
 
 
             ViewHistoryItem(itemId, itemDetails, itemType)
