@@ -124,6 +124,8 @@ Partial Public Class frmWorkshopJobProcessing
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmWorkshopJobProcessing.vb_CloseJob - Error: " & ex.Message, Nothing)
+            XtraMessageBox.Show($"Got an error while closing the job:{vbCrLf}{ex.Message}", "Oops!", MessageBoxButtons.OK)
+            Me.Show()
         End Try
     End Sub
 
@@ -179,7 +181,7 @@ Partial Public Class frmWorkshopJobProcessing
             If dms.get_data("JobCard", 14, 1, 0) <> "" Then
                 ' With no time set, the loan car is shown as available indefinitely.
                 If dms.get_data("JobCard", 14, 23, 0) <> String.Empty Then
-                    lblLoanCarInfo.Text = "Loan car available until: " & dms.get_data("JobCard", 41, 24, 0) & " " & dms.get_data("JobCard", 14, 23, 0)
+                    lblLoanCarInfo.Text = "Loan car available until: " & dms.get_data("JobCard", 14, 24, 0) & " " & dms.get_data("JobCard", 14, 23, 0)
                 Else
                     lblLoanCarInfo.Text = "Loan car available until: [Indefinitely]"
                 End If
@@ -196,6 +198,7 @@ Partial Public Class frmWorkshopJobProcessing
             dms.NoEvents = False
             PopulateParts()
         Catch ex As Exception
+            dms.NoEvents = False
             WriteDiagnostics("frmWorkshopJobProcessing.vb_ReloadData - Error:  " & ex.Message, Nothing)
         End Try
     End Function
