@@ -65,7 +65,6 @@ Public Class frmWorkshopLoanCar
             Exit Sub
         End If
         updateAvaliablity("POST")
-        populateUnavaliable()
     End Sub
 
     Private Sub dmsBtnCancel_Click(sender As Object, e As EventArgs) Handles dmsBtnCancel.Click
@@ -173,6 +172,7 @@ Public Class frmWorkshopLoanCar
 
         Catch ex As Exception
             WriteDiagnostics("frmWorkshopLoanCar.vb_LoadExisting - Error: " & ex.Message)
+            Throw
         End Try
 
     End Sub
@@ -389,7 +389,6 @@ Public Class frmWorkshopLoanCar
     End Sub
     Private Sub updateBtn_Click(sender As Object, e As EventArgs)
         updateAvaliablity("PATCH")
-        populateUnavaliable()
     End Sub
     ''' <summary>
     ''' This deletes the period at rownumber, which is the last clicked row or the first period if
@@ -397,7 +396,6 @@ Public Class frmWorkshopLoanCar
     ''' </summary>
     Private Sub deleteBTN_Click(sender As Object, e As EventArgs) Handles deleteBTN.Click
         updateAvaliablity("DELETE")
-        populateUnavaliable()
     End Sub
 
     ''' <summary>
@@ -410,10 +408,9 @@ Public Class frmWorkshopLoanCar
             Exit Sub
         End If
         If _isNew Then
-            ' The new number is taken before the server call and kept in _createdLoanCarId, so a
-            ' parent form can read it through CreatedLoanCarId once the dialog closes.
-            _createdLoanCarId = NextLoanCarNumber()
-            updateLoanCarData("POST", _createdLoanCarId)
+            ' The new number is taken before the server call and kept in _createdLoanCarId once the
+            ' call returns, so a parent form can read it through CreatedLoanCarId once the dialog closes.
+            updateLoanCarData("POST", NextLoanCarNumber())
         Else
             updateLoanCarData("PATCH", dms.get_data("Id", 1))
         End If
@@ -540,6 +537,7 @@ Public Class frmWorkshopLoanCar
         dms.set_record("response", Await dms.CallProgAsync("WIN.WORKS.UPDATE.AVALIABLE", dms.get_record("data")))
         clsDmsData.DmsMsgbox(dms.get_data("response", 2), MsgBoxStyle.Information, "Response")
         dms.RefreshControls()
+        populateUnavaliable()
     End Sub
     ''' <summary>
     ''' creates or updates the loan car record
@@ -565,6 +563,9 @@ Public Class frmWorkshopLoanCar
         dms.set_data("data", 8, , , dms.get_data("loancar", 8))
         dms.set_data("data", 9, , , requestType)
         dms.set_record("response", Await dms.CallProgAsync("WIN.WORKS.UPDATE.LOANCAR", dms.get_record("data")))
+        If requestType = "POST" Then
+            _createdLoanCarId = id
+        End If
         clsDmsData.DmsMsgbox(dms.get_data("response", 2), MsgBoxStyle.Information, "Response")
         dms.RefreshControls()
         ' Only a new car closes after saving. That is what returns control to a retire-and-replace
