@@ -242,10 +242,8 @@ Public Class frmWorkshopQuotation
         QuoteId = dms.get_data("CustomerDetails", 45, 0, 0)
       End If
 
-      ' Once set, the exempt flag stays True for the life of the form.
-      If dms.get_data("CustomerDetails", 44, 0, 0) = "1" Then
-        _isVatExempt = True
-      End If
+      ' The exempt flag follows the customer details last loaded.
+      _isVatExempt = (dms.get_data("CustomerDetails", 44, 0, 0) = "1")
     Catch ex As Exception
       WriteDiagnostics($"frmCreateAppointment.vb_PopulateCustomer - Error: {ex.Message}", Nothing)
     End Try
@@ -285,7 +283,7 @@ Public Class frmWorkshopQuotation
         If IsNothing(vatPrice) Then vatPrice = 0
         dataRow.Item("Part #") = dms.get_DataObject("Parts", 1, i, 0)
         dataRow.Item("Description") = dms.get_data("Parts", 2, i, 0)
-        dataRow.Item("Qty") = dms.get_datanumeric("Parts", 3, i, 0)
+        dataRow.Item("Qty") = Val(dms.get_data("Parts", 3, i, 0))
         dataRow.Item("Sales Price") = salesPrice
         ' The listed VAT is rounded half away from zero, so 10.125 is shown as 10.13.
         dataRow.Item("Vat Price") = Decimal.Round(vatPrice, 2, MidpointRounding.AwayFromZero)
@@ -330,6 +328,7 @@ Public Class frmWorkshopQuotation
       frmCreateAppointment.ShowDialog()
       jobNo = frmCreateAppointment.JobNo
     End Using
+    If String.IsNullOrEmpty(jobNo) Then Exit Sub
     ' The job number is whatever the appointment form holds after its dialog closes.
     ConvertQuotationToJob(jobNo)
     If dms.get_data("create", 1, 0, 0) = "OK" Then
@@ -491,7 +490,7 @@ Public Class frmWorkshopQuotation
             requestHours = CDec(dms.get_datamr2("JobCard", 10, jobIndex, requestIndex))               ' Labour hours
             ' Labour-hours requests add the hours value itself to the net figure, and VAT here is
             ' derived from that same value.
-            requestVat = (requestHours / (100 + dms.get_VatRate(vatCode))) * 100
+            requestVat = (requestHours * dms.get_VatRate(vatCode)) / 100
             _netRequests += requestHours
             If Not _isVatExempt Then
               _vatRequests += requestVat
@@ -561,12 +560,12 @@ Public Class frmWorkshopQuotation
 
   Private Sub CalculatePartsTotals()
     ResetPartsTotals()
-    Dim bookedQty As Integer
+    Dim bookedQty As Decimal
     Dim partCost As Decimal
     Dim partVat As Decimal
     Dim partCount = dms.get_Dcount("Parts", 1, 0)
     For partIndex As Integer = 1 To partCount
-      bookedQty = dms.get_datanumeric("Parts", 3, partIndex, 0)
+      bookedQty = Val(dms.get_data("Parts", 3, partIndex, 0))
       ' The line cost is unit price times quantity. For example, 12.50 × 4 = 50.00, and a VAT
       ' percentage of 20 gives 10.00.
       partCost = dms.get_datamr2("Parts", 5, partIndex, 0) * bookedQty
