@@ -135,7 +135,7 @@ Partial Public Class frmWorkshopReception
 
     End Sub
     Private Sub ApplyFormatting()
-        rptReception.SetConditionalFormatting("Status Code", "[Status Code] == '1')", Color.DarkSlateBlue, Color.Black, True)
+        rptReception.SetConditionalFormatting("Status Code", "[Status Code] == '1'", Color.DarkSlateBlue, Color.Black, True)
     End Sub
     Private Sub rptReception_FetchRowStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles rptReception.FetchRowStyle
         Try
@@ -265,6 +265,7 @@ Partial Public Class frmWorkshopReception
             Try
                 _frmTCard.filterbyReceptionist()
             Catch ex As Exception
+                Throw
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmWorkshopReception.vb_mnuFilterReceptionist_Click - Error: " & ex.Message)
