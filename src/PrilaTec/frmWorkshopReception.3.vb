@@ -322,6 +322,9 @@ Partial Public Class frmWorkshopReception
                 pnlFollowups.BackColor = Color.Transparent
             End If
         Catch ex As Exception
+            ' Shown on the label, not in a box: the auto-refresh timer reloads this every 90 seconds.
+            WriteDiagnostics("frmWorkshopReception.vb_PopulateControlFollowUps - Error: " & ex.Message, Nothing)
+            lbFollowups.Text = "Follow ups could not be loaded"
         End Try
     End Function
 
