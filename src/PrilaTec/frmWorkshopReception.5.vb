@@ -32,6 +32,7 @@ Partial Public Class frmWorkshopReception
     End Sub
 
     Private Async Sub RefrashMotDiary(ByVal refDate As Integer)
+        Try
 
         ' Only the value "1" shows the diary; any other value hides the panel and the day
         ' controls.
@@ -96,6 +97,9 @@ Partial Public Class frmWorkshopReception
 
         dms.RefreshControls()
         Await PopulateTableAsync(False)
+        Catch ex As Exception
+            WriteDiagnostics("frmWorkshopReception.vb_RefrashMotDiary - Error: " & ex.Message, Nothing)
+        End Try
     End Sub
 
     Private Async Sub btnPrevDay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevDay.Click
@@ -121,8 +125,12 @@ Partial Public Class frmWorkshopReception
     End Sub
 
     Private Async Sub txtDiaryDate_DmsUpdated() Handles txtDiaryDate.DmsUpdated
-        Await PopulateTableAsync(True)
-        RefrashMotDiary(CInt(dms.datanumeric("DiaryDate", 1, 0, 0)))
+        Try
+            Await PopulateTableAsync(True)
+            RefrashMotDiary(CInt(dms.datanumeric("DiaryDate", 1, 0, 0)))
+        Catch ex As Exception
+            WriteDiagnostics("frmWorkshopReception.vb_txtDiaryDate_DmsUpdated - Error: " & ex.Message, Nothing)
+        End Try
     End Sub
 
 End Class
