@@ -49,13 +49,15 @@ Partial Public Class frmWorkshopReception
                     End If
 
                     If Not IsNothing(_frmTCard) Then _frmTCard.Stop()
-                    ' The estimates card is built and started only on the first visit. Later
-                    ' visits keep the existing instance and do not call Start here.
+                    ' The estimates card is built only on the first visit. Later
+                    ' visits keep the existing instance and start it again.
                     If IsNothing(_frmTCardEstimates) Then
                         _frmTCardEstimates = New frmReceptionTCard
                         _frmTCardEstimates.Estimates = True
                         _frmTCardEstimates.MakeContained(Me.tabEstimates)
                         _frmTCardEstimates.Show()
+                        _frmTCardEstimates.Start()
+                    Else
                         _frmTCardEstimates.Start()
                     End If
                     btnMyJobsOnly.Enabled = False
@@ -163,17 +165,22 @@ Partial Public Class frmWorkshopReception
     End Sub
 
     Private Async Sub ToggleSwitch1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ToggleSwitch1.ItemClick
-        ' Any view other than TcardView switches to the card view. Only the card view switches
-        ' back to the grid.
-        If rptReception.MainView IsNot rptReception.TcardView Then
-            SwitchToTcard()
-        Else
-            ' The scrollbar is hidden when switching back to the grid.
-            VScrollBar1.Visible = False
-            ToggleSwitch1.Caption = "TCard View"
-            rptReception.MainView = rptReception.GridView1
-            Await PopulateTableAsync(True)
-        End If
+        Try
+            ' Any view other than TcardView switches to the card view. Only the card view switches
+            ' back to the grid.
+            If rptReception.MainView IsNot rptReception.TcardView Then
+                SwitchToTcard()
+            Else
+                ' The scrollbar is hidden when switching back to the grid.
+                VScrollBar1.Visible = False
+                ToggleSwitch1.Caption = "TCard View"
+                rptReception.MainView = rptReception.GridView1
+                Await PopulateTableAsync(True)
+            End If
+        Catch ex As Exception
+            WriteDiagnostics("frmWorkshopReception.vb_ToggleSwitch1_ItemClick - Error: " & ex.Message, Nothing)
+
+        End Try
     End Sub
 
 End Class
