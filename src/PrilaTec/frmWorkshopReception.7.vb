@@ -62,7 +62,7 @@ Partial Public Class frmWorkshopReception
             Await PopulateControlFollowUps()
             JobCard.DisplayJobProgress(jobNumber)
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Follow Ups")
         End Try
     End Sub
 
@@ -92,6 +92,7 @@ Partial Public Class frmWorkshopReception
         If dms.data("JobWorkType", 1) = "" Then Exit Sub
         dms.data("JobWorkType", 1) = ""
         lblCategory.Text = ""
+        btnCategoryFilter.Down = False
         Await PopulateTableAsync(False)
     End Sub
 End Class
