@@ -42,11 +42,12 @@ Public Class frmWorkshopShifts
             dms.CreateRecordOnly("TMP")
             dms.data("TMP", 1, 0, 0) = dmsuser.BranchNo
             dms.CallProg("WIN.WORKS.CALCULATE.DIARY", dms.record("TMP"))
-            ' Reached only on success; on an error the form stays open and the error is only
-            ' logged.
+            ' Reached only on success; on an error the form stays open and the error is logged
+            ' and shown.
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmWorkshopShifts.vb_btnOk_Click - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Information, "Workshop Shifts")
         End Try
     End Sub
 
