@@ -158,7 +158,7 @@ Public Class tCardJob
             Try
                 ' This has its own Try so an unparsable due date skips only the red header, and
                 ' the warranty highlight still runs. It comes after the grey setting, so red wins.
-                Dim PromisedDate As Date = dms.data("JobList", LineNo, clsDmsData.JobListFields.DueDate)
+                Dim PromisedDate As Date = dms.data("JobList", LineNo, clsDmsData.JobListFields.DueDate).Replace("#", "")
                 ' A negative number of seconds means the promised time has already passed.
                 If DateDiff(DateInterval.Second, Now, PromisedDate) < 0 Then
                     Me.lblName.BackColor = Color.Red
