@@ -168,6 +168,7 @@ Partial Public Class SalesOrder
                 _dms.Delete("SalesOrder", 14, dno + 1)
                 _dms.Delete("SalesOrder", 31, dno)
                 _dms.Delete("SalesOrder", 36, dno)
+                _dms.Delete("SalesOrder", 43, dno)
             End If
             _vehicle.DmsObject.record("SalesOrder") = _dms.record("SalesOrder")
             RaiseEvent RefreshFigures()
@@ -203,6 +204,7 @@ Partial Public Class SalesOrder
                 discountForm.ShowDialog()
                 _dms.datamr2("SalesOrder", 36, pNo) = discountForm.Retail
                 _dms.datamr2("SalesOrder", 6, pNo) = discountForm.SalePrice
+                discountForm.Dispose()
                 discountForm = Nothing
                 ' Relisting rebuilds the table from the record so the row shows the new prices.
                 FactoryOptionTable(FactOptTable)
@@ -235,9 +237,9 @@ Partial Public Class SalesOrder
 
             _dms.record("Result") = _dms.CallProg("WIN.ADD.FACT.OPT", _dms.record("Params"))
 
-            ' The new option number is appended only when the model already lists factory options.
-            ' The option list is then rebuilt from Model 23 as it stands.
-            If _dms.data("Model", 23) <> "" Then _dms.data("Model", 23, _dms.Dcount("Model", 23) + 1) = _dms.data("Result", 1, 0)
+            ' The new option number is appended to the model's factory options, or starts the list
+            ' when there are none. The option list is then rebuilt from Model 23 as it stands.
+            If _dms.data("Model", 23) <> "" Then _dms.data("Model", 23, _dms.Dcount("Model", 23) + 1) = _dms.data("Result", 1, 0) Else _dms.data("Model", 23) = _dms.data("Result", 1, 0)
 
             _dms.data("tmpFactOpts", 1) = _vehicle.ModelCode
             _dms.data("tmpFactOpts", 2) = _dms.data("Model", 23)
@@ -481,6 +483,7 @@ Partial Public Class SalesOrder
         If _isUpdateable Then
             ' Rows past the stored option count are the trailing add row.
             If RowNo > _dms.Dcount("SalesOrder", 7) Then
+                If FrmDealerOption IsNot Nothing Then FrmDealerOption.Dispose()
                 FrmDealerOption = New frmDealerOptions(Me, _dms)
                 FrmDealerOption.ShowDialog()
             End If
@@ -533,6 +536,7 @@ Partial Public Class SalesOrder
                 RaiseEvent RefreshFigures()
 
             Case "1" 'Add Dealer Option
+                If FrmDealerOption IsNot Nothing Then FrmDealerOption.Dispose()
                 FrmDealerOption = New frmDealerOptions(Me, _dms)
                 FrmDealerOption.ShowDialog()
 
