@@ -169,7 +169,7 @@ Partial Public Class SalesOrder
     Public Property PxSalePrice(PxNo As Integer) As String
 
         Get
-            Return _dms.data("SalesOrder", 23, PxNo, 31)
+            Return _dms.datamr2("SalesOrder", 23, PxNo, 31)
         End Get
         Set(value As String)
             _dms.datamr2("SalesOrder", 23, PxNo, 31) = value
