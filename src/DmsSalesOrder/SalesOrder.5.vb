@@ -53,10 +53,10 @@ Partial Public Class SalesOrder
             Dim taxamount As Integer = 0
             ' The delivery VAT uses rate code "2" and is taxed on the sale price in field 14,1.
             If VatRate("2") > 0 Then
-                taxamount = _dms.datamr2("SalesOrder", 14, 1) * VatRate("2") / 10000
+                taxamount = Int(_dms.datanumeric("SalesOrder", 14, 1) * VatRate("2") / 10000)
             End If
 
-            Using NewDispay As New frmDiscount("Delivery Charge", _dms.datamr2("SalesOrder", 39), _dms.datamr2("SalesOrder", 14, 1), VatRate("2"), taxamount, (_dms.datanumeric("SalesOrder", 14, 1) + taxamount) / 100, False)
+            Using NewDispay As New frmDiscount("Delivery Charge", _dms.datamr2("SalesOrder", 39), _dms.datamr2("SalesOrder", 14, 1), VatRate("2"), taxamount / 100, (_dms.datanumeric("SalesOrder", 14, 1) + taxamount) / 100, False)
                 NewDispay.AllowRetailChange = True
                 NewDispay.ShowDialog()
                 Dim newRetail As Decimal
@@ -97,6 +97,7 @@ Partial Public Class SalesOrder
             ' This runs even if the dialog failed; SetOnRoadPrice rejects a value that is not
             ' numeric.
             SetOnRoadPrice(newdisp.SalePrice)
+            newdisp.Dispose()
 
         End If
     End Sub
@@ -111,6 +112,7 @@ Partial Public Class SalesOrder
             newdisp.ShowDialog()
             _dms.set_datamr2("SalesOrder", 35, 0, 0, newdisp.Retail)
             _dms.set_datamr2("SalesOrder", 4, 0, 0, newdisp.SalePrice)
+            newdisp.Dispose()
             RaiseEvent RefreshFigures()
         End If
     End Sub
@@ -412,7 +414,7 @@ Partial Public Class SalesOrder
         _dms.createrecord("SalesOrder", "VEHICLES.QUOTES", _dms.Id("SalesOrder"), 1)
 
         ' A reply that does not start with a digit is treated as an error text.
-        If Not IsNumeric(vararray.Extract(1).Substring(0, 1)) Then
+        If vararray.Extract(1) = "" OrElse Not IsNumeric(vararray.Extract(1).Substring(0, 1)) Then
             clsDmsData.DmsMsgbox("Error : " & vararray.Extract(1), MsgBoxStyle.OkOnly, Nothing)
             Return False
         Else
