@@ -523,6 +523,7 @@ Partial Public Class SalesOrder
         frm.ShowDialog()
         ' The dialog's copy replaces the order record however the dialog closed.
         _dms.record("SalesOrder") = frm.SalesOrder
+        frm.Dispose()
         RaiseEvent RefreshFigures()
     End Sub
 
@@ -592,7 +593,7 @@ Partial Public Class SalesOrder
                     Return _dms.data("Vehicle63", 75, 15, 0)
 
                 Else
-                    Return ""
+                    Return _dms.data("Vehicle63", 75, 15, 0)
                 End If
 
 
