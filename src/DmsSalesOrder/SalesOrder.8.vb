@@ -104,7 +104,7 @@ Partial Public Class SalesOrder
         ' Notification settings are read per branch, from the SALES.NOTIFICATION.<branch>
         ' parameter record.
         _dms.createrecord("SalesNotification", "PARAMETERS", "SALES.NOTIFICATION." & _dmsUser.BranchNo, clsDmsData.ReadAction.NoAction)
-        If emailAction <> _dms.data("SalesNotification", 1, 0, 0) & "" = "1" Then
+        If emailAction <> "Order" AndAlso _dms.data("SalesNotification", 1, 0, 0) & "" = "1" Then
             _dms.CreateRecordOnly("TempEmail")
             _dms.data("TempEmail", 1, 0, 0) = "Sales Manager"
             _dms.data("TempEmail", 2, 0, 0) = _dms.data("SalesNotification", 2, 0, 0)
