@@ -62,7 +62,7 @@ Partial Public Class SalesOrder
         End Get
         Set(ByVal value As Boolean)
 
-            _canRaiseSO = False
+            _canRaiseSO = value
 
         End Set
     End Property
@@ -74,7 +74,7 @@ Partial Public Class SalesOrder
         End Get
         Set(ByVal value As Boolean)
 
-            _newVehiclePassed = False
+            _newVehiclePassed = value
 
         End Set
     End Property
@@ -106,7 +106,7 @@ Partial Public Class SalesOrder
         Id = salesOrderNo
         Using SalesOrderForm As New frmSalesOrder(_dms, _vehicle, _pxVehicles, Me, _customer)
             If Not SalesOrderForm.CancelLoad Then
-                SalesOrderForm.Show()
+                SalesOrderForm.ShowDialog()
             End If
         End Using
 
@@ -235,6 +235,8 @@ Partial Public Class SalesOrder
         Catch ex As Exception
 
             WriteDiagnostics("SalesOrder_WriteSalesOrderRecord - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Unable to save Sales Order")
+            Throw
 
         End Try
 
@@ -292,6 +294,8 @@ Partial Public Class SalesOrder
 
             Call WriteSalesOrderRecord()
 
+            If _dms.data("Result", 1) = "0" Then Exit Sub
+
             ' The activity log is written at most once per instance, even when Save runs many
             ' times.
             If Not _logged Then
@@ -321,6 +325,7 @@ Partial Public Class SalesOrder
         Catch ex As Exception
 
             WriteDiagnostics("SalesOrder_Save - Error: " & ex.Message)
+            Throw
 
 
         End Try
