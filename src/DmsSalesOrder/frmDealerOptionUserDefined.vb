@@ -58,15 +58,16 @@ Friend Class frmDealerOptionUserDefined
         ' With no description nothing is written and the dialog stays open.
         If DmsTextBox1.Text <> "" Then
             Try
+                ' VatRate is the stored rate times 10000, so dividing by 10000 gives VAT = net ×
+                ' stored rate, cut to a whole number by Int. With a stored rate of 0.2 and a net
+                ' of 1000: 1000 × 2000 / 10000 = 200.
+                Dim vatAmount = Int(dms.datanumeric("OneOff", 2, 0, 0) * Me.VatRate(dms.data("OneOff", 3, 0, 0)) / 10000)
                 ' Appends after the last value in field 7. The properties below read this dct,
                 ' which is 0 until Add runs.
                 dct = dms.Dcount("SalesOrder", 7, 0) + 1
                 dms.set_data("SalesOrder", 7, dct, 0, dms.data("OneOff", 1, 0, 0))
                 dms.set_data("SalesOrder", 8, dct, 0, dms.data("OneOff", 2, 0, 0))
-                ' VatRate is the stored rate times 10000, so dividing by 10000 gives VAT = net ×
-                ' stored rate, cut to a whole number by Int. With a stored rate of 0.2 and a net
-                ' of 1000: 1000 × 2000 / 10000 = 200.
-                dms.set_data("SalesOrder", 9, dct, 0, Int(dms.datanumeric("OneOff", 2, 0, 0) * Me.VatRate(dms.data("OneOff", 3, 0, 0)) / 10000))
+                dms.set_data("SalesOrder", 9, dct, 0, vatAmount)
                 dms.set_data("SalesOrder", 32, dct, 0, dms.data("OneOff", 4, 0, 0))
                 dms.set_data("SalesOrder", 37, dct, 0, dms.data("OneOff", 2, 0, 0))
                 dms.set_data("SalesOrder", 41, dct, 0, dms.data("OneOff", 3, 0, 0))
