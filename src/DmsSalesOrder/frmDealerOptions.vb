@@ -201,7 +201,6 @@ Friend Class frmDealerOptions
             Dim ctr As Integer
             ' The option is appended as a new value after the last one in attribute 7.
             ctr = dms.Dcount("SalesOrder", 7, 0) + 1
-            dms.data("SalesOrder", 7, ctr, 0) = dms.data("Page", 1, rowno, 0)
             ' Attribute 16 names a pricing class that is loaded from DmsSalesOrder.dll and whose
             ' result supplies the price, VAT and cost.
             If dms.data("Page", 16, rowno, 0) <> "" Then
@@ -220,6 +219,7 @@ Friend Class frmDealerOptions
                     Cost = retValuePricing.Cost
                 Catch
                     DorleVo.clsDmsData.DmsMsgbox("Error Loading Accessory : " & Err.Description, MsgBoxStyle.OkOnly, Nothing)
+                    Exit Sub
                 End Try
             Else
 
@@ -248,6 +248,7 @@ Friend Class frmDealerOptions
                 dms.data("SalesOrder", 37, ctr, 0) = dms.data("Page", 2, rowno, 0)
             End If
 
+            dms.data("SalesOrder", 7, ctr, 0) = dms.data("Page", 1, rowno, 0)
             dms.data("SalesOrder", 41, ctr, 0) = dms.data("Page", 4, rowno, 0)
             ' The line sequence is one more than the value held by the last entry of attribute 42.
             dms.data("SalesOrder", 42, ctr, 1) = dms.datanumeric("SalesOrder", 42, dms.Dcount("SalesOrder", 42, 0), 1) + 1
