@@ -4,9 +4,10 @@ Public Class frmDeliveryDetails
 Inherits TalvoTia.frmDmsBase
     Public Sub New(ByVal PartsInvoice As PrideRel.DynamicArray)
         InitializeComponent()
-        dms.CreateRecordOnly("PartsInvoice")
+        ' The name and address boxes are bound to record "Inv", so the invoice is loaded under it.
+        dms.CreateRecordOnly("Inv")
 
-        dms.record("PartsInvoice") = PartsInvoice
+        dms.record("Inv") = PartsInvoice
     End Sub
 
     Public ReadOnly Property DeliveryDetailsName() As String
