@@ -60,7 +60,9 @@ Friend Class frmDiscount
         _isWarranty = isWarranty
         ' VAT and total are taken as supplied and not recalculated, so the caller's figures show
         ' unchanged until the user edits.
+        _noCalc = True
         CalculateDiscount()
+        _noCalc = False
         txtRetail.Text = Format(_retailPrice, "N")
         txtSalePrice.Text = Format(_salePrice, "N")
         txtDiscount.Text = Format(_retailPrice - _salePrice, "N")
@@ -275,7 +277,7 @@ Friend Class frmDiscount
             End If
         End If
         ' The total is the first field offered for editing.
-        txtTotal.Focus()
+        Me.ActiveControl = txtTotal
         If Modal Then Me.BringToFront()
     End Sub
     Private Sub TxtDiscount_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles txtDiscount.Validated
