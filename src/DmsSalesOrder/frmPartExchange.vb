@@ -143,6 +143,7 @@ Friend Class frmPartExchange
     ''' False makes frmPartExchange_Load disable every input and action button.
     ''' </summary>
     Private _IsAmendable As Boolean = True
+    Private _regNoLocked As Boolean = False
     Private _hpi As New MinoZa.Hpi
 
     Private Sub frmPartExchange_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -177,6 +178,8 @@ Friend Class frmPartExchange
                 btnHpi.Enabled = False
                 btnProvenanceCheck.Enabled = False
                 btnRecallAppraisal.Enabled = False
+                btnConfirm.Enabled = False
+                _regNoLocked = True
             End If
 
             txtVatStatus2.DefaultValue = Dms.data("SalesOrder", 23, txtRegNo.Vmc, 28)
@@ -637,6 +640,7 @@ Friend Class frmPartExchange
                         Dms.data("SalesOrder", 23, i, 3) = "REG" & Dms.GetNextNumber("CARAVAN.INDEX.NUMBER")
                     End If
             End Select
+            If _regNoLocked Then txtRegNo.Enabled() = False
 
             ' Bound controls show values changed directly in the record only after this refresh.
             Dms.RefreshControls()
@@ -680,6 +684,7 @@ Friend Class frmPartExchange
                 txtVehicle.Enabled = False
                 txtMotExpiry.Enabled = False
                 txtRegNo.Enabled = False
+                _regNoLocked = True
 
                 SetVehicleType()
 
