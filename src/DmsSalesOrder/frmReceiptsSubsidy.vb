@@ -108,6 +108,7 @@ Public Class frmReceiptsSubsidy
             Dms.Delete("SalesOrder", 131, _CurrentRow, 0)
             Dms.Delete("SalesOrder", 132, _CurrentRow, 0)
             PopulateTable()
+            Me.btnRemove.Enabled = False
         Catch ex As Exception
             Me.WriteDiagnostics("frmReceiptsSubsidy_btnRemove_Click - Error: " & ex.Message)
         End Try
