@@ -188,10 +188,6 @@ Friend Class frmRoadFundLicence
         Try
             If m_currentRow > 0 Then
                 Call add(m_currentRow)
-                dms.data("SalesOrder", 15, 1) = dms.data("RflPrices", 3, m_currentRow, 0)
-                dms.data("SalesOrder", 15, 2) = dms.data("RflPrices", 2, m_currentRow, 0)
-                dms.data("SalesOrder", 15, 3) = dms.data("RflPrices", 1, m_currentRow, 0)
-                RaiseEvent RflAdded(dms.data("RflPrices", 1, m_currentRow, 0), dms.data("RflPrices", 3, m_currentRow, 0), dms.data("RflPrices", 2, m_currentRow, 0))
                 If Me.TopLevel Then Me.Close()
             End If
         Catch ex As Exception
@@ -216,9 +212,9 @@ Friend Class frmRoadFundLicence
             ' The one-off entry is read back from SalesOrder field 15 after the modal closes.
             UserModal = New frmRoadFundLicenceOneOff(dms)
             UserModal.ShowDialog()
-            RaiseEvent RflAdded(dms.data("SalesOrder", 15, 3), dms.data("SalesOrder", 15, 1), dms.data("SalesOrder", 15, 2))
-            If dms.data("SalesOrder", 15, 1) <> CStr(Me.TopMost) Then
-                Me.Close()
+            If dms.data("SalesOrder", 15, 1) <> "" Then
+                RaiseEvent RflAdded(dms.data("SalesOrder", 15, 3), dms.data("SalesOrder", 15, 1), dms.data("SalesOrder", 15, 2))
+                If Me.TopLevel Then Me.Close()
             End If
 
         Catch ex As Exception
