@@ -566,13 +566,14 @@ Partial Public Class SalesOrder
                 _dms.data("SalesOrder", 35, c, 0) = CStr(0)
                 _dms.data("SalesOrder", 31, c, 0) = CStr(0)
             Next
-            ' The flag is set only when every field was zeroed. Errors are logged, not rethrown,
-            ' so some fields may already be zero.
+            ' The flag is set only when every field was zeroed. Errors are logged and rethrown,
+            ' so the caller can tell the user; some fields may already be zero.
             _commissionAdopted = True
 
         Catch x As Exception
 
             WriteDiagnostics("SalesOrder_MakeCommissionOnly - Error: " & x.Message)
+            Throw
 
         End Try
 

@@ -23,13 +23,20 @@ Public Class frmSalesOrderCommissionOnly
                 Exit Sub
             End If
             ' The account is set before MakeCommissionOnly, so if that call throws, the order
-            ' keeps the new invoice account.
+            ' gets its previous invoice account back.
+            Dim previousAccount = _SalesOrder.InvoiceToAccount
             _SalesOrder.InvoiceToAccount = dms.data("Account", 1, 0, 0)
-            _SalesOrder.MakeCommissionOnly()
+            Try
+                _SalesOrder.MakeCommissionOnly()
+            Catch
+                _SalesOrder.InvoiceToAccount = previousAccount
+                Throw
+            End Try
             Me.Close()
         Catch ex As Exception
-            ' Errors are only logged, and Close is skipped, so the dialog stays open.
+            ' Errors are logged and shown, and Close is skipped, so the dialog stays open.
             WriteDiagnostics("frmSalesOrderCommissionOnly_btnCreate_Click - Error: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Commission Only")
         End Try
     End Sub
     Public ReadOnly Property SalesOrder() As SalesOrder
