@@ -33,14 +33,17 @@ Public Class frmUpdateDeposit
 
     Private Sub btnUpdate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUpdate.Click
         Try
-            ' The amount is captured before the update runs. If any step throws, the form stays
-            ' open and PayLinkChk keeps its previous value.
-            DepositAmount = dms.get_data("Deposit", 2, 0, 0)
+            ' The amount is captured before the update runs and is only published once it succeeds.
+            ' If any step throws, the form stays open, the user is told, and DepositAmount and
+            ' PayLinkChk keep their previous values.
+            Dim newDeposit As String = dms.get_data("Deposit", 2, 0, 0)
             dms.CallProg("WIN.VEHICLE.SALESORDER.UPDATE.DEPOSIT", dms.get_record("Deposit"))
+            DepositAmount = newDeposit
             PayLinkChk = PayViaEmailChk.Checked
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmUpdateDeposit_" & "btnUpdate_Click - Error: " & ex.Message, Nothing)
+            DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 End Class
