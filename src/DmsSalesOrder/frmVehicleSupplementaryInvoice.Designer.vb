@@ -121,7 +121,7 @@ Partial Class frmVehicleSupplementaryInvoice
         'DmsLookup2
         '
         Me.DmsLookup2.AllowCreate = False
-        Me.DmsLookup2.Amc = 3
+        Me.DmsLookup2.Amc = 20
         Me.DmsLookup2.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DmsLookup2.Appearance.Options.UseFont = True
         Me.DmsLookup2.DefaultValue = "0"

@@ -243,6 +243,7 @@ Public Class frmVehicleSupplementaryInvoice
                         dms.Delete("Inv", 7, accIndex, 0)
                         dms.Delete("Inv", 8, accIndex, 0)
                         dms.Delete("Inv", 9, accIndex, 0)
+                        dms.Delete("Inv", 19, accIndex, 0)
                     Case "2"
                         dms.Delete("Inv", 10, 0, 0)
                         dms.Delete("Inv", 11, 0, 0)
@@ -256,6 +257,7 @@ Public Class frmVehicleSupplementaryInvoice
                         dms.Delete("Inv", 18, 0, 0)
                 End Select
             End If
+            frmSupplementaryDiscount.Dispose()
             Call Populate()
 
         Catch ex As Exception
@@ -281,21 +283,21 @@ Public Class frmVehicleSupplementaryInvoice
             ' Lookup values follow the designer list: 2 is Private (Account), 3 is Business
             ' (Account), 4 is Other Account, and anything else clears the account number in
             ' attribute 21.
-            If dms.get_datanumeric("Inv", 3) = "2" Then
+            If dms.get_datanumeric("Inv", 20) = "2" Then
                 If dms.get_data("Vehicle", 117) = "" Then
                     DmsMsgbox("No Private Account Set up on Customer Record!", MsgBoxStyle.Exclamation, "Vehicle Invoice")
                     dms.set_datanumeric("Inv", 20, 0, 0, "0")
                 Else
                     dms.set_data("Inv", 21, 0, 0, dms.get_data("Vehicle", 117))
                 End If
-            ElseIf dms.get_datanumeric("Inv", 3) = "3" Then
+            ElseIf dms.get_datanumeric("Inv", 20) = "3" Then
                 If dms.get_data("Vehicle", 118) = "" Then
                     DmsMsgbox("No Business Account Set up on Customer Record!", MsgBoxStyle.Exclamation, "Vehicle Invoice")
                     dms.set_datanumeric("Inv", 20, 0, 0, "0")
                 Else
                     dms.set_data("Inv", 21, 0, 0, dms.get_data("Vehicle", 118))
                 End If
-            ElseIf dms.get_datanumeric("Inv", 3) = "4" Then
+            ElseIf dms.get_datanumeric("Inv", 20) = "4" Then
                 Dim oAccount As New QualaVel.frmSelectAccount
                 oAccount.ShowDialog()
                 dms.set_data("Inv", 21, 0, 0, oAccount.AccountNo)
