@@ -238,6 +238,8 @@ Friend Class frmDiscount
         End Try
     End Sub
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+        ' Accept gives OK; closing from the title bar gives Cancel.
+        DialogResult = DialogResult.OK
         Close()
     End Sub
 

@@ -133,7 +133,7 @@ Partial Friend Class frmWarranty
             dms.Data("SalesOrder", 38) = dms.Data("Warranties", 3, RowNo)     ' sale ex vat
             dms.Data("SalesOrder", 10, 2) = dms.Data("Warranties", 6, RowNo)  ' Description
 
-            RaiseEvent AddWarranty(dms.Data("Warranties", 2, RowNo), dms.Data("Warranties", 1, RowNo), dms.Data("Warranties", 3, RowNo), dms.Data("Warranties", 5, RowNo), CStr(vat), dms.Data("Warranties", 6, RowNo))
+            RaiseEvent AddWarranty(dms.Data("Warranties", 1, RowNo), dms.Data("Warranties", 2, RowNo), dms.Data("Warranties", 3, RowNo), dms.Data("Warranties", 5, RowNo), CStr(vat), dms.Data("Warranties", 6, RowNo))
 
             ' When the form is embedded rather than top level, it stays open and the caller only
             ' receives the event.
@@ -173,8 +173,9 @@ Partial Friend Class frmWarranty
                 Dim cashPriceEx_VAT As String = dms.Oconv(CStr(dms.DataNumeric("Warranties", 3, RowNo)), "MR2")
                 ' The percentage is (gross - net) / net * 100. For example, 600.00 and 500.00 give
                 ' 20.
-                With New frmDiscount(dms.Data("Warranties", 1, RowNo) & "k Miles, " & dms.Data("Warranties", 2, RowNo) & " years", cashPriceEx_VAT, cashPriceEx_VAT, CStr((CDbl(vatMoney) - CDbl(cashPriceEx_VAT)) / CDbl(cashPriceEx_VAT) * 100), vatValue, vatMoney, True)
-                    .ShowDialog()
+                Using discountForm As New frmDiscount(dms.Data("Warranties", 1, RowNo) & "k Miles, " & dms.Data("Warranties", 2, RowNo) & " years", cashPriceEx_VAT, cashPriceEx_VAT, CStr((CDbl(vatMoney) - CDbl(cashPriceEx_VAT)) / CDbl(cashPriceEx_VAT) * 100), vatValue, vatMoney, True)
+                With discountForm
+                    If .ShowDialog() <> DialogResult.OK Then Exit Sub
                     ' The dialog returns amounts in whole currency, and they are stored in
                     ' hundredths, so 12.50 becomes 1250. The discounted VAT is written back into
                     ' the warranty record too, so fields 13 and 292 read it from there.
@@ -188,8 +189,9 @@ Partial Friend Class frmWarranty
                     dms.Data("SalesOrder", 38) = dms.Data("Warranties", 3, RowNo)
                     dms.Data("SalesOrder", 10, 2) = dms.Data("Warranties", 6, RowNo)
 
-                    RaiseEvent AddWarranty(dms.Data("Warranties", 2, RowNo), dms.Data("Warranties", 1, RowNo), CStr(CDec(.SalePrice) * 100), dms.Data("Warranties", 5, RowNo), dms.Data("Warranties", 4, RowNo), dms.Data("Warranties", 6, RowNo))
+                    RaiseEvent AddWarranty(dms.Data("Warranties", 1, RowNo), dms.Data("Warranties", 2, RowNo), CStr(CDec(.SalePrice) * 100), dms.Data("Warranties", 5, RowNo), dms.Data("Warranties", 4, RowNo), dms.Data("Warranties", 6, RowNo))
                 End With
+                End Using
 
                 If TopLevel Then
                     Me.Close()
@@ -202,7 +204,7 @@ Partial Friend Class frmWarranty
 
     Private Sub BtnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
         Try
-            Dim wrnty As New frmCreateWarranty
+            Using wrnty As New frmCreateWarranty
             If wrnty.ShowDialog = DialogResult.OK Then
                 dms.Data("SalesOrder", 10) = wrnty.WarrantyMiles
                 dms.Data("SalesOrder", 11) = wrnty.WarrantyTerm
@@ -220,6 +222,7 @@ Partial Friend Class frmWarranty
                     Close()
                 End If
             End If
+            End Using
         Catch ex As Exception
             WriteDiagnostics("frmWarranty_btnAdd_Click - Error: " & ex.Message)
         End Try
