@@ -471,6 +471,8 @@ Partial Public Class frmDmsBaseMaster
                     Application.DoEvents()
                 Loop Until isActivated
             End If
+            If printdocument1 IsNot Nothing Then printdocument1.Dispose()
+            If formImage IsNot Nothing Then formImage.Dispose()
             printdocument1 = New System.Drawing.Printing.PrintDocument
             Dim g As Graphics = Me.CreateGraphics
             If fullWindow Then
@@ -513,8 +515,10 @@ Partial Public Class frmDmsBaseMaster
             If Not PreviewOnly Then
                 printdocument1.Print()
             Else
-                previewdocument1.Document = printdocument1
-                Me.ShowDialog()
+                Using preview As New PrintPreviewDialog
+                    preview.Document = printdocument1
+                    preview.ShowDialog()
+                End Using
             End If
 
             g.Dispose()
@@ -649,9 +653,11 @@ Partial Public Class frmDmsBaseMaster
     Const HTSYSMENU As Integer = 3
     Protected Overrides Sub WndProc(ByRef m As Message) 'Stops the menu appearing when clicking the close [X] on the form.
         If m.Msg = WM_NCHITTEST Then
-            If m.WParam.ToInt32() = HTSYSMENU Then
+            MyBase.WndProc(m)
+            If m.Result.ToInt32() = HTSYSMENU Then
                 If _menuDisplayed = True Then frmDmsMenu.BringToFront()
             End If
+            Exit Sub
         End If
 
         ' A right-click on the system menu area toggles the pop-up menu. The method returns
