@@ -208,6 +208,7 @@ Public Class frmDmsBasePopUpMenu
             System.Diagnostics.Process.GetCurrentProcess.Kill()
             Application.Exit()
         End If
+        frm.Dispose()
     End Sub
 
     ''' <summary>
@@ -416,6 +417,8 @@ Public Class frmDmsBasePopUpMenu
                 Loop While Not isActivated
             End If
 
+            printdocument1?.Dispose()
+            formImage?.Dispose()
             printdocument1 = New System.Drawing.Printing.PrintDocument
             Dim g1 As Drawing.Graphics = CreateGraphics()
             ' Create image.
@@ -451,8 +454,10 @@ Public Class frmDmsBasePopUpMenu
             If Not PreviewOnly Then
                 printdocument1.Print()
             Else
-                previewdocument1.Document = printdocument1
-                Me.ShowDialog()
+                Using previewDialog As New PrintPreviewDialog
+                    previewDialog.Document = printdocument1
+                    previewDialog.ShowDialog()
+                End Using
             End If
 
             g1.Dispose()
@@ -717,6 +722,7 @@ Public Class frmDmsBasePopUpMenu
     End Sub
 
     Private Sub frmDmsBasePopUpMenu_MouseLeave(sender As Object, e As EventArgs) Handles Me.MouseLeave
+        If Me.ClientRectangle.Contains(Me.PointToClient(Control.MousePosition)) Then Return
         RaiseEvent CloseMenuRequest()
         Me.Close()
     End Sub
