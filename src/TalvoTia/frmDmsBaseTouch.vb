@@ -106,9 +106,11 @@ Public Class frmDmsBaseTouch
     ''' </summary>
     Private Sub ExitAllInstances()
         Dim instances() As Process = Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)
+        Dim current As Process = Process.GetCurrentProcess
         For Each instance In instances
-            instance.Kill()
+            If instance.Id <> current.Id Then instance.Kill()
         Next
+        current.Kill()
         Application.Exit()
     End Sub
 
