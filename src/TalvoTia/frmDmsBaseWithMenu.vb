@@ -81,6 +81,8 @@ Public Class frmDmsBaseWithMenu
     Private Const SRCCOPY As Integer = &HCC0020
 
     Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal Width As Integer, ByVal Height As Integer, ByVal hdcSrc As IntPtr, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Boolean
+    Private Declare Function GetWindowDC Lib "user32.dll" (ByVal hWnd As IntPtr) As IntPtr
+    Private Declare Function ReleaseDC Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hDC As IntPtr) As Integer
 
     Public Sub New()
 
@@ -593,6 +595,7 @@ Public Class frmDmsBaseWithMenu
 
             Dim g As Graphics = Me.CreateGraphics()
 
+            If formImage IsNot Nothing Then formImage.Dispose()
             If fullWindow Then
                 formImage = New Bitmap(Me.Width, Me.Height, g)
             Else
@@ -603,24 +606,27 @@ Public Class frmDmsBaseWithMenu
             Dim dc1 As IntPtr = g.GetHdc()
             Dim dc2 As IntPtr = mg.GetHdc()
 
-            If fullWindow Then
-                Dim horizontalBorderWidth As Integer = Me.Width - Me.ClientRectangle.Width
-                Dim verticalBorderWidth As Integer = Me.Height - Me.ClientRectangle.Height
-                ' The source offset backs up over the window frame. Example: Width 1366 with
-                ' client 1350 gives a border of 16 and x offset -8. Height 768 with client 729
-                ' gives 39 and y offset -(39 - 8) = -31, the title bar plus the top edge.
-                BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + horizontalBorderWidth, Me.ClientRectangle.Height + verticalBorderWidth, dc1, -horizontalBorderWidth \ 2, -(verticalBorderWidth - horizontalBorderWidth \ 2), SRCCOPY)
-            Else
-                BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, Me.ClientRectangle.X, Me.ClientRectangle.Y, SRCCOPY)
+            Try
+                If fullWindow Then
+                    Dim horizontalBorderWidth As Integer = Me.Width - Me.ClientRectangle.Width
+                    Dim verticalBorderWidth As Integer = Me.Height - Me.ClientRectangle.Height
+                    ' The whole window, title bar and borders included, is copied from the window's
+                    ' own device context starting at its top-left corner.
+                    Dim wdc As IntPtr = GetWindowDC(Me.Handle)
+                    BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + horizontalBorderWidth, Me.ClientRectangle.Height + verticalBorderWidth, wdc, 0, 0, SRCCOPY)
+                    ReleaseDC(Me.Handle, wdc)
+                Else
+                    BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, Me.ClientRectangle.X, Me.ClientRectangle.Y, SRCCOPY)
 
-            End If
-
-            ' GetHdc locks each Graphics until ReleaseHdc, so both handles are released before
-            ' disposing.
-            g.ReleaseHdc(dc1)
-            g.Dispose()
-            mg.ReleaseHdc(dc2)
-            mg.Dispose()
+                End If
+            Finally
+                ' GetHdc locks each Graphics until ReleaseHdc, so both handles are released before
+                ' disposing.
+                g.ReleaseHdc(dc1)
+                g.Dispose()
+                mg.ReleaseHdc(dc2)
+                mg.Dispose()
+            End Try
             If Not PreviewOnly Then
                 printdocument1.Print()
             Else
