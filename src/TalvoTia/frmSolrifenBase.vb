@@ -617,6 +617,7 @@ Public Class frmDmsBase
             ' Create a Graphic from the Me client area and a Bitmap, and  
             ' then create another Graphics from the Bitmap.
             Dim myGraphics As System.Drawing.Graphics = Me.CreateGraphics()
+            If formImage IsNot Nothing Then formImage.Dispose()
             'Full window
             If fullWindow Then
                 formImage = New System.Drawing.Bitmap(Me.Width, _
@@ -658,8 +659,10 @@ Public Class frmDmsBase
             If Not PreviewOnly Then
                 printdocument1.Print()
             Else
-                previewdocument1.Document = printdocument1
-                Me.ShowDialog()
+                Using dlgPreview As New PrintPreviewDialog
+                    dlgPreview.Document = printdocument1
+                    dlgPreview.ShowDialog(Me)
+                End Using
             End If
             myGraphics.Dispose()
             Me.Visible = True
@@ -1105,11 +1108,13 @@ Public Class frmDmsBase
         'Disable  right clich take care of right mouse click
         'Got this technique from Ctl.NewufTextBox() use application
         If m.Msg = WM_NCHITTEST Then
-            If m.WParam.ToInt32() = HTSYSMENU Then
+            MyBase.WndProc(m)
+            If m.Result.ToInt32() = HTSYSMENU Then
                 If _menuDisplayed Then
                     frmSolrifenMenu.BringToFront()
                 End If
             End If
+            Exit Sub
         End If
         ' &HA1 is the non-client left-button message; WParam carries the hit-test code, and
         ' HTSYSMENU (3) is the window icon.
