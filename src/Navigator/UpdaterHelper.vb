@@ -84,10 +84,17 @@ Public Class UpdaterHelper
                 Process.Start(processStartInfo)
 
                 logger?.Info($"Finding and killing all running Navigator processes ...")
-                Dim runningProcesses = Process.GetProcessesByName(Process.GetCurrentProcess().ProcessName)
+                Dim currentProcess = Process.GetCurrentProcess()
+                Dim runningProcesses = Process.GetProcessesByName(currentProcess.ProcessName)
                 For Each p In runningProcesses
-                    p.Kill()
+                    If p.Id = currentProcess.Id Then Continue For
+                    Try
+                        p.Kill()
+                    Catch killEx As Exception
+                        logger?.Warn(killEx, $"Not able to kill process {p.Id}")
+                    End Try
                 Next
+                currentProcess.Kill()
             End If
             Return True
         Catch ex As Exception
