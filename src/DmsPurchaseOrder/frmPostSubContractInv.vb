@@ -45,10 +45,12 @@ Public Class frmPostSubContractInv
     End Sub
 
     Private Sub BtnPost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        Dim supplier As String = Nothing
         Try
+            supplier = dms.get_data("GoodsIn", 1, 0, 0)
             ' The company prefix is added only at post time, so DmsAccountList1 (bound to field 1)
             ' shows the bare supplier while editing.
-            dms.set_data("GoodsIn", 1, 0, 0, dmsuser.CompanyNo & dms.get_data("GoodsIn", 1, 0, 0))
+            dms.set_data("GoodsIn", 1, 0, 0, dmsuser.CompanyNo & supplier)
             dms.CreateRecordOnly("Result")
             dms.set_record("Result", dms.CallProg("WIN.GOODS.IN", dms.get_record("GoodsIn")))
             If dms.get_data("Result", 3, 0, 0) <> "" Then
@@ -62,6 +64,9 @@ Public Class frmPostSubContractInv
             ' This is reached only when posting raised no error; otherwise the form stays open.
             Me.Close()
         Catch ex As Exception
+            If supplier IsNot Nothing Then
+                dms.set_data("GoodsIn", 1, 0, 0, supplier)
+            End If
             WriteDiagnostics("frmPostSubContractInv_btnPost_Click - Error: " & ex.Message, Nothing)
         End Try
     End Sub
