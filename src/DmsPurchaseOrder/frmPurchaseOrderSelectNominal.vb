@@ -38,6 +38,7 @@ Public Class frmPurchaseOrderSelectNominal
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         Try
+            If String.IsNullOrEmpty(NominalCode) Then Exit Sub
             DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         Catch ex As Exception
