@@ -89,7 +89,7 @@ Public Class Experian : Implements IDisposable
             _dms.data("ExtendedInfo", 1, 7) = res.PerformanceAndConsumptionData.CombinedMpg
             _dms.data("ExtendedInfo", 1, 8) = res.PerformanceAndConsumptionData.UrbanColdMpg
             _dms.data("ExtendedInfo", 1, 9) = res.PerformanceAndConsumptionData.ExtraUrbanLkm
-            _dms.data("ExtendedInfo", 1, 10) = res.PerformanceAndConsumptionData.CombinedMpg
+            _dms.data("ExtendedInfo", 1, 10) = res.PerformanceAndConsumptionData.CombinedLkm
             _dms.data("ExtendedInfo", 1, 11) = ""
             _dms.data("ExtendedInfo", 1, 12) = res.PerformanceAndConsumptionData.MaxSpeedMph
             _dms.data("ExtendedInfo", 1, 13) = res.PerformanceAndConsumptionData.AccelerationKph
@@ -342,7 +342,7 @@ Public Class Experian : Implements IDisposable
     Protected Overridable Sub Dispose(disposing As Boolean)
         If Not Me.disposedValue Then
             If disposing Then
-                _dms.Dispose()
+                If _dms IsNot Nothing Then _dms.Dispose()
             End If
 
         End If
