@@ -49,6 +49,7 @@ Public Class MINOZACheck
         End Get
         Set(ByVal value As Boolean)
             _testMode = value
+            LoadTestVrms()
         End Set
     End Property
 
@@ -103,7 +104,7 @@ Public Class MINOZACheck
 
             If File.Exists("hpitestdata.txt") Then
                 For Each entry In File.ReadAllText("hpitestdata.txt").Split(ControlChars.Cr)
-                    Result.Add(entry)
+                    Result.Add(entry.TrimStart(ControlChars.Lf))
                 Next
             End If
 
@@ -123,7 +124,7 @@ Public Class MINOZACheck
 
                 If File.Exists("hpitestdata.txt") Then
                     For Each entry In File.ReadAllText("hpitestdata.txt").Split(ControlChars.Cr)
-                        _testVrms.Add(entry)
+                        _testVrms.Add(entry.TrimStart(ControlChars.Lf))
                     Next
                 End If
 
@@ -174,21 +175,21 @@ Public Class MINOZACheck
 
             _initialised = (_dealerCode.Trim <> String.Empty) And (_password <> String.Empty)
 
+            _queueItem = New HpiQueueItem
+
+            With _queueItem
+
+
+                .RegNumber = Reg
+                .VIN = VIN
+                .HPINumber = HPINo
+                .Mileage = Mileage
+                .Condition = Condition
+                .Product = Product
+
+            End With
+
             If _initialised Then
-
-                _queueItem = New HpiQueueItem
-
-                With _queueItem
-
-
-                    .RegNumber = Reg
-                    .VIN = VIN
-                    .HPINumber = HPINo
-                    .Mileage = Mileage
-                    .Condition = Condition
-                    .Product = Product
-
-                End With
 
                 'may we have a proxy server?
                 If _dms.get_data("HpiParam", 3, 0, 0).Trim <> "" Then
@@ -205,7 +206,9 @@ Public Class MINOZACheck
                 End If
 
 
-        Catch
+        Catch ex As Exception
+            _err = ex.Message
+            _initialised = False
         End Try
     End Sub
 
@@ -251,7 +254,7 @@ Public Class MINOZACheck
         Try
 
 
-            If Not IsNothing(_queueItem) Then
+            If Not IsNothing(_queueItem) AndAlso Initialised Then
 
                 pUrl &= pUser & "&password=" & pPass & "&initials=nv"
                 pUrl &= "&function=SEARCH"
@@ -272,8 +275,8 @@ Public Class MINOZACheck
                 '----------------------------------------------------------------------
                 If _queueItem.Mileage <> "" Then
                     If _queueItem.Product.ToUpper <> "HP001" Then
-                        pUrl &= "&odoTotal=" & String.Format(CInt(_queueItem.Mileage) / 1000, "######")
-                        pUrl &= "&odoReading=" & String.Format(CInt(_queueItem.Mileage) / 1000, "######")
+                        pUrl &= "&odoTotal=" & String.Format("{0:######}", CInt(_queueItem.Mileage) / 1000)
+                        pUrl &= "&odoReading=" & String.Format("{0:######}", CInt(_queueItem.Mileage) / 1000)
                     Else
                         pUrl &= "&odoTotal=" & String.Format(CInt(_queueItem.Mileage), "#####")
                         pUrl &= "&odoReading=" & String.Format(CInt(_queueItem.Mileage), "#####")
@@ -294,7 +297,7 @@ Public Class MINOZACheck
                     Req.Proxy = _proxy
                 End If
 
-                Dim HpiResponse As WebResponse = Req.GetResponse
+                Using HpiResponse As WebResponse = Req.GetResponse
                 Dim HpiStream As Stream = HpiResponse.GetResponseStream()
 
 
@@ -318,6 +321,7 @@ Public Class MINOZACheck
 
                 End If
                 HpiResponse.Close()
+                End Using
 
 
             End If
@@ -367,6 +371,7 @@ Public Class MINOZACheck
 
 
         Catch
+            Throw
 
         End Try
 
@@ -487,6 +492,7 @@ Public Class MINOZACheck
                         ' As 2 levels that we are not interested in and therefore we use the 'case 0' to 
                         ' deal with everything.
                         '
+                        NodeCount = 0
 
                     Case 1
 
@@ -531,8 +537,6 @@ Public Class MINOZACheck
 
                 _dms.set_data("XmlAttributes", 1, pos, 0, reader.Name)
                 _dms.set_data("XmlAttributes", 2, pos, 0, reader.Value)
-
-                NodeCount = 0
 
             Case "Text"
 
