@@ -160,8 +160,8 @@ Public Class MinoZaV2
                 If .Condition <> "" Then q += "&condition=" & QueryValue(.Condition)
                 If .Mileage <> "" Then
                     If .Product.ToUpper <> "HP001" Then
-                        q += "&odoTotal=" & String.Format(CInt(.Mileage) / 1000, "######")
-                        q &= "&odoReading=" & String.Format(CInt(.Mileage) / 1000, "######")
+                        q += "&odoTotal=" & String.Format("{0:######}", CInt(.Mileage) \ 1000)
+                        q &= "&odoReading=" & String.Format("{0:######}", CInt(.Mileage) \ 1000)
                     Else
                         q += "&odoTotal=" & String.Format(CInt(.Mileage), "#####")
                         q &= "&odoReading=" & String.Format(CInt(.Mileage), "#####")
@@ -175,6 +175,7 @@ Public Class MinoZaV2
             s = q
         Catch Ex As Exception
             s = String.Empty
+            _queryError = Ex.Message
         End Try
         Return s
     End Function
@@ -196,32 +197,36 @@ Public Class MinoZaV2
                     'Ensure contains information
                     If .Device = String.Empty Then .Device = _defaultDevice
                     If .HPINumber = String.Empty Then .HPINumber = GetNextHpiNumber()
+                    _currentHPINumber = .HPINumber
                     If .Product = String.Empty Then .Product = "HPI11"
                     q = BuildQueryString(Query)
+                    If q = String.Empty Then Return d
                     'Do query
                     Dim wr As System.Net.WebRequest = System.Net.WebRequest.Create(q)
                     wr.Timeout = 30000 'Set time out to 30 seconds.
                     If Not IsNothing(_proxy) Then wr.Proxy = _proxy
                     Dim wresp As System.Net.WebResponse = wr.GetResponse
+                    Try
+                        s = wresp.GetResponseStream()
 
-                    s = wresp.GetResponseStream()
-
-                    Select Case [Return]
-                        Case ReturnType.Class
-                            x = New HPICheck_Query
-                            Dim xs As New System.Xml.Serialization.XmlSerializer(x.GetType())
-                            x = CType(xs.Deserialize(s), HPICheck_Query)
-                            d = x
-                            ConvertClass(x)
-                        Case ReturnType.Stream
-                            d = s
-                        Case ReturnType.String
-                            r = New System.IO.StreamReader(s)
-                            Reply = r.ReadToEnd()
-                            d = Reply
-                            ConvertXml(Reply)
-                    End Select
-                    wresp.Close()
+                        Select Case [Return]
+                            Case ReturnType.Class
+                                x = New HPICheck_Query
+                                Dim xs As New System.Xml.Serialization.XmlSerializer(x.GetType())
+                                x = CType(xs.Deserialize(s), HPICheck_Query)
+                                d = x
+                                ConvertClass(x)
+                            Case ReturnType.Stream
+                                d = s
+                            Case ReturnType.String
+                                r = New System.IO.StreamReader(s)
+                                Reply = r.ReadToEnd()
+                                d = Reply
+                                ConvertXml(Reply)
+                        End Select
+                    Finally
+                        If [Return] <> ReturnType.Stream OrElse d Is Nothing Then wresp.Close()
+                    End Try
                 End With
             End If
         Catch ex As Exception
@@ -264,7 +269,7 @@ Public Class MinoZaV2
             For j = 0 To p.Length - 1
                 Dim pi As PropertyInfo = p(j)
                 name = pi.Name
-                s = pi.GetValue(pi, Nothing).ToString
+                s = Convert.ToString(pi.GetValue(Query, Nothing))
             Next
             For Each p1 As PropertyInfo In p
                 name = p1.Name
@@ -276,6 +281,7 @@ Public Class MinoZaV2
             Dim s1 As HPICheck_QueryBasic
             s1 = Query.Basic
         Catch Ex As Exception
+            _queryError = Ex.Message
         End Try
     End Sub
     Private Sub CreateXmlDataRecord(ByVal Number As String, ByVal RecName As String)
@@ -409,16 +415,15 @@ Public Class MinoZaV2
                 AttNumber = _dms.Dcount("XmlAttributes", 1) + 1
                 _dms.set_data("XmlAttributes", 1, AttNumber, 0, reader.Name)
                 _dms.set_data("XmlAttributes", 2, AttNumber, 0, reader.Value)
-                ElementNumber = 0
             Case "Text"
                 'Get the attribute depth
-                AttDepth = _dms.Dcount("Xml", 3, Item) + 1
+                AttDepth = _dms.Dcount("Xml" & lastElem, 3, Item) + 1
                 If reader.Value <> "" Then
                     _dms.set_data("Xml" & lastElem, 1, 0, 0, bm)
                     _dms.set_data("Xml" & lastElem, 2, Item, 0, Map)
                     _dms.set_data("Xml" & lastElem, 3, Item, AttDepth, IsSub)
                     If SubNumber <> "" Then
-                        _dms.set_data("Xml" & lastElem, 3, Item, AttDepth, _dms.get_data("Xml", 3, Item, AttDepth) & "." & SubNumber)
+                        _dms.set_data("Xml" & lastElem, 3, Item, AttDepth, _dms.get_data("Xml" & lastElem, 3, Item, AttDepth) & "." & SubNumber)
                     End If
                     _dms.set_data("Xml" & lastElem, 4, Item, AttDepth, reader.Value)
                 End If
