@@ -35,9 +35,9 @@ Public Class MotCheck
             If _dms.get_data("Result", 2, 0, 0) = "1" Then
                 DorleVo.clsDmsData.DmsMsgbox(_dms.get_data("Result", 1, 0, 0), MsgBoxStyle.OkOnly, "Error")
 
-                ' Both failure paths return the date string instead of a result, after the user
+                ' Both failure paths return Nothing instead of a result, after the user
                 ' has been shown a message.
-                Return CStr(DorleVo.clsDmsData.Date())
+                Return Nothing
             End If
 
             Return result
@@ -45,7 +45,7 @@ Public Class MotCheck
             DorleVo.clsDmsData.DmsMsgbox("MOT check not available!", vbOKOnly, "Error")
             ' The user sees only a generic message; the exception text goes to the log.
             DorleVo.clsDmsData.LogError("MotCheck.MotSearchAsync - Error: " & ex.Message)
-            Return CStr(DorleVo.clsDmsData.Date())
+            Return Nothing
         End Try
     End Function
 End Class
