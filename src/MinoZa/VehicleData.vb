@@ -115,7 +115,7 @@ Public Class VehicleData
                 FuelConsumptionCombinedMPG = .FuelConsumptionCombinedMPG
                 FuelComsumptionUrbanColdMPG = .FuelComsumptionUrbanColdMPG
                 FuelConsumptionExtraUrbanLtr100Km = .FuelConsumptionExtraUrbanLtr100Km
-                FuelConsumptionCombinedMPG = .FuelConsumptionCombinedMPG
+                FuelConsumptionCombined = .FuelConsumptionCombined
                 FuelConsumptionUrbanColdLtr100Km = .FuelConsumptionUrbanColdLtr100Km
                 MaximumSpeedMPH = .MaximumSpeedMPH
                 AccelerationTo100KPHSecs = .AccelerationTo100KPHSecs
