@@ -59,7 +59,7 @@ Public Class VehicleIdentity
     ''' </summary>
     Public Sub New(RegNumber As String, CustomerId As String, UserName As String, DmsData As clsDmsData)
 
-        Dim proxy As New Net.WebProxy
+        Dim proxy As Net.IWebProxy = New Net.WebProxy
 
         If RegNumber.Equals(String.Empty) Or
            CustomerId.Equals(String.Empty) Or
@@ -81,7 +81,7 @@ Public Class VehicleIdentity
             _vrm2Service.AllowAutoRedirect = True
             _vrm2Service.Url = _svcUrl
             proxy = CType(_vrm2Service.Proxy, Net.WebProxy)
-            proxy = CType(Net.WebRequest.GetSystemWebProxy(), System.Net.WebProxy)
+            proxy = Net.WebRequest.GetSystemWebProxy()
             proxy.Credentials = System.Net.CredentialCache.DefaultCredentials
             _vrm2Service.Proxy = proxy
         Catch ex As Exception
@@ -169,8 +169,8 @@ Public Class VehicleIdentity
 
             Try
 
-                ' SolvaTixVer.Standard matches no case. CurrCount and MaxLimit stay 0, so the Else
-                ' branch below runs, including its message box.
+                ' SolvaTixVer.Standard reads no counts and goes straight to the standard lookup,
+                ' without the message box.
                 Select Case SolvaTixVersion
                     Case SolvaTixVer.ETG
                         GetCounts()
@@ -198,8 +198,10 @@ Public Class VehicleIdentity
                         End If
                         ErrorDesc = "You have exceeded your monthly limit for Cap Network queries. " & vbCrLf
                         ErrorDesc = ErrorDesc & vbCrLf & "Please contact the Navigator helpdesk to request an extension to your account."
+                    Case SolvaTixVer.Standard
+                        SolvaTixVers = SolvaTixVersions.SolvaTixStd
                 End Select
-                If CurrCount < MaxLimit Then
+                If CurrCount < MaxLimit OrElse SolvaTixVersion = SolvaTixVer.Standard Then
                     _cwv = SolvaTixVers
                     _solvaTixData = _vrm2Service.VrmLookup(_regNo, _cust, _uName, SolvaTixVers)
                     PropagateData()
@@ -241,6 +243,7 @@ Public Class VehicleIdentity
             With _dmsData
                 If Not .RecordExists("vrm2SetResult") Then .CreateRecordOnly("vrm2SetResult")
                 .data("vrm2CountParams", CountParams.GlassMax + 1) = "SET"
+                ' SET takes the Cap count at 2 and the Glass count at 4, as QualaVelWebServiceSettings writes them.
                 .data("vrm2CountParams", CountParams.GlassCount + 1) = CStr(_counters(CountParams.CapCount))
                 .data("vrm2CountParams", CountParams.CapCount + 1) = CStr(_counters(CountParams.GlassCount))
                 .record("vrm2SetResult") = .CallProg("WIN.VRM2.COUNTS", _dmsData.record("vrm2CountParams"))
