@@ -53,8 +53,8 @@ Partial Public Class frmDisplayProvenance
                 If dms.get_data("Experian", 1, 0, 0) = "1" Then
                     Try
                         ' The old file is deleted first. If decoding or writing then fails, the
-                        ' inner Catch swallows the error and navigation goes to a file that is no
-                        ' longer there.
+                        ' inner Catch passes the error on to the outer Catch and no navigation
+                        ' takes place.
                         If System.IO.File.Exists(filePath) Then System.IO.File.Delete(filePath)
                         Dim Content As String = dms.get_data("Experian", 3, 0, 0)
                         ' Content that starts with neither "b64" nor "<" is decoded as Base64 and
@@ -70,6 +70,7 @@ Partial Public Class frmDisplayProvenance
                             fWrite.Close()
                         End If
                     Catch
+                        Throw
                     End Try
                     Dim URL As String = filePath
                     ' Example: C:\\Docs\experian_R.htm becomes C:/Docs/experian_R.htm.
