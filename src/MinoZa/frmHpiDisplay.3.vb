@@ -75,7 +75,7 @@ Partial Class frmHpiDisplay
     End Sub
     ''' <summary>
     ''' Runs each time the tab is entered. With fewer than 2 records the buttons are left as they
-    ''' are. Otherwise both buttons are shown and Prev is disabled.
+    ''' are. Otherwise both buttons are shown and enabled to match the current position.
     ''' </summary>
     Private Sub tabFinance_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabFinance.Enter
         Try
@@ -86,7 +86,8 @@ Partial Class frmHpiDisplay
             Else
                 btnFinNext.Visible = True
                 btnFinPrev.Visible = True
-                btnFinPrev.Enabled = False
+                btnFinPrev.Enabled = (fin1.Svmc > 1)
+                btnFinNext.Enabled = (fin1.Svmc < maxSv)
                 ' The position comes from fin1 and is not reset, so re-entering the tab shows the
                 ' record last paged to, e.g. "2 of 3".
                 txtFinCount.Text = fin1.Svmc & " of " & dms.Dcount("HpiRecord", 3, 1)
