@@ -2118,7 +2118,7 @@ Partial Class frmHpiDisplay
         '
         'Stolen5
         '
-        Me.Stolen5.Amc = 6
+        Me.Stolen5.Amc = 9
         Me.Stolen5.Location = New System.Drawing.Point(120, 144)
         Me.Stolen5.MultiLine = False
         Me.Stolen5.MultiLineSeperator = "ü"
@@ -2706,7 +2706,7 @@ Partial Class frmHpiDisplay
         '
         'DmsTextBox43
         '
-        Me.DmsTextBox43.Amc = 3
+        Me.DmsTextBox43.Amc = 8
         Me.DmsTextBox43.Location = New System.Drawing.Point(120, 136)
         Me.DmsTextBox43.MultiLine = False
         Me.DmsTextBox43.MultiLineSeperator = "ü"
@@ -2714,10 +2714,10 @@ Partial Class frmHpiDisplay
         Me.DmsTextBox43.Password = False
         Me.DmsTextBox43.RecordName = "HpiRecord"
         Me.DmsTextBox43.Size = New System.Drawing.Size(312, 24)
-        Me.DmsTextBox43.Svmc = 1
+        Me.DmsTextBox43.Svmc = 24
         Me.DmsTextBox43.TabIndex = 28
         Me.DmsTextBox43.Type = DorleVo.DmsTextBox.DataType.String
-        Me.DmsTextBox43.Vmc = 7
+        Me.DmsTextBox43.Vmc = 1
         '
         'Label86
         '
