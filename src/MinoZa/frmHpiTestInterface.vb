@@ -29,6 +29,7 @@ Public Class frmHpiTestInterface
             DmsLookup1.Description = DmsLookup1.Value
         Catch ex As Exception
             _vrmList = New List(Of String)
+            clsDmsData.DmsMsgbox(ex.Message, vbCritical, "Oops")
         End Try
     End Sub
     Private Sub btnVrm_Click(sender As System.Object, e As System.EventArgs) Handles btnVrm.Click
@@ -42,6 +43,7 @@ Public Class frmHpiTestInterface
                 clsDmsData.DmsMsgbox("Please select a Reg Number first", vbCritical, "Oops")
             End If
         Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, vbCritical, "Oops")
         End Try
     End Sub
     Private Sub RunTest()
@@ -71,10 +73,10 @@ Public Class frmHpiTestInterface
             dms.set_record("HpiCheck", dms.CallProg("WIN.HPI.V2.DATA", dms.get_record("hpitemp")))
             Dim am() As String = dms.get_record("HpiCheck").StringVal.Split(clsDmsData.AM)
             ' am(49) is the 50th attribute of the returned record. A shorter record throws here,
-            ' the error is swallowed, and the box keeps showing "Running test...".
+            ' and the error is shown in the box.
             TextBox1.Text = am(49)
         Catch ex As Exception
-
+            TextBox1.Text = "Test failed: " & ex.Message
         End Try
 
     End Sub
