@@ -595,6 +595,7 @@ Public Class MailingList
         Get
             ' Split on an empty string returns one element, so an erased list reports a count of
             ' 1.
+            If _widths Is Nothing Then Return 0
             Return _widths.Split(",").Length
         End Get
     End Property
@@ -682,8 +683,8 @@ Public Class MailingList
         Try
 
             If _fileUtil IsNot Nothing Then
-                ' If the file does not exist, Nothing is returned and nothing is read.
-                If _fileUtil.FileExists(FilePath) Then
+                ' If a local file does not exist, Nothing is returned and nothing is read.
+                If _serverSide OrElse _fileUtil.FileExists(FilePath) Then
                     Return _fileUtil.ReadFile(FilePath, _serverSide)
                 Else
                     Return rtnByte
@@ -715,9 +716,9 @@ Public Class MailingList
         Get
             Try
                 Dim rtn As Boolean = True
-                ' Existence is tested with System.IO.File.Exists on the given path, whichever
-                ' source the list was created for.
-                If _fileUtil.FileExists(_filePath) Then
+                ' Existence is tested with System.IO.File.Exists on the given path, only for a
+                ' local list; a server list is read from the server.
+                If _serverSide OrElse _fileUtil.FileExists(_filePath) Then
                     Select Case _fileFrmt
                         Case DocMailParameters.MailingListFormats.Excel
                             ' ExcelSheetNumber defaults to 0, which passes this check. Only a
@@ -737,8 +738,8 @@ Public Class MailingList
                                 Return rtn
                             End If
                         Case DocMailParameters.MailingListFormats.Fixed
-                            Dim w() As String = _widths.Split(",")
-                            If w.Length = 0 Then
+                            Dim w() As String = If(_widths, String.Empty).Split(",")
+                            If w.Length = 1 AndAlso w(0) = String.Empty Then
                                 _error = "For fixed width files you must specify a column mapping list"
                                 Return False
                             Else
@@ -820,7 +821,7 @@ Public Class FileUtility
                         img = Image.FromFile(localfile)
                     End If
                 Else
-                    Dim fs As New IO.FileStream(localfile, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
+                    Dim fs As New IO.FileStream(localfile, IO.FileMode.Create, IO.FileAccess.ReadWrite)
                     fs.Write(fileBuffer, 0, fileBuffer.Length)
                     fs.Close()
                     img = Image.FromFile(localfile)
