@@ -115,7 +115,7 @@ Public Class DmsEmail
 
             If _builder.Length > 0 Then _builder.Append(Environment.NewLine)
             _builder.Append("From: ")
-            If Not From.Address = "" Then _builder.Append("""" + From.DisplayName + """ <" + From.Address + ">")
+            If From IsNot Nothing AndAlso Not From.Address = "" Then _builder.Append("""" + From.DisplayName + """ <" + From.Address + ">")
             If _builder.Length > 0 Then _builder.Append(Environment.NewLine)
             _builder.Append("Subject: " + Subject)
             ' The blank line separates the headers from the body.
