@@ -314,7 +314,7 @@ Public Class DmsHtmlEmailTemplates
 								Dim tmp As String = "<a href="""
 								' The job number passed to online booking is the follow-up code
 								' found from the description, not the description itself.
-								url = url & "?custNo=" & _encryptedKey & "?jobNo=" & _fuCode
+								url = url & "?custNo=" & _encryptedKey & "&jobNo=" & _fuCode
 								tmp = tmp & url & """>Click Here for Online Bookings</a>"
 								url = tmp
 							End If
@@ -411,12 +411,14 @@ Public Class DmsHtmlEmailTemplates
 	Private Function GetFollowUpTypeByDesc(ByVal Desc As String) As String
 		' locates the relevant follow up code for the specified description
 		Dim template As DmsHtmlTemplate
+		Dim item As DmsHtmlTemplate
 		template = Nothing
 
 		Try
 			For index As Integer = 1 To _templates.Count
-				template = DirectCast(_templates(index), DmsHtmlTemplate)
-				If template.FollowUpDescription.ToUpper().Equals(Desc.ToUpper()) Then
+				item = DirectCast(_templates(index), DmsHtmlTemplate)
+				If item.FollowUpDescription.ToUpper().Equals(Desc.ToUpper()) Then
+					template = item
 					Exit For
 				End If
 			Next
@@ -424,19 +426,25 @@ Public Class DmsHtmlEmailTemplates
 			frmDmsBase.LogError("DmsHtmlEmailTemplates_GetFollowUpTypeByDesc - Error: " & ex.Message)
 		End Try
 
-		GetFollowUpTypeByDesc = template.FollowUpCode
+		If IsNothing(template) Then
+			GetFollowUpTypeByDesc = String.Empty
+		Else
+			GetFollowUpTypeByDesc = template.FollowUpCode
+		End If
 	End Function
 
 	Private Function GetHtmlItemByFollowUpCode(ByVal Code As String) As DmsHtmlTemplate
 		' locates the collectio item by the specified follow up code
 		Dim template As DmsHtmlTemplate
+		Dim item As DmsHtmlTemplate
 		template = Nothing
 
 		Try
 			For index As Integer = 1 To _templates.Count
-				template = DirectCast(_templates(index), DmsHtmlTemplate)
+				item = DirectCast(_templates(index), DmsHtmlTemplate)
 				' Compares the description, not the code, ignoring case.
-				If template.FollowUpDescription.ToUpper().Equals(Code.ToUpper()) Then
+				If item.FollowUpDescription.ToUpper().Equals(Code.ToUpper()) Then
+					template = item
 					Exit For
 				End If
 			Next
