@@ -22,7 +22,7 @@ Public Class DmsRawPrint
                 Public Shared Function OpenPrinter(
                                                     ByVal src As String,
                                                     ByRef hPrinter As IntPtr,
-                                                    ByVal pd As Int64) As Boolean
+                                                    ByVal pd As IntPtr) As Boolean
 End Function
 
     <DllImport("winspool.Drv",
@@ -125,7 +125,7 @@ End Function
         Dim bSuccess As Boolean = False
 
         Try
-            If OpenPrinter(szPrinterName, hPrinter, 0) Then
+            If OpenPrinter(szPrinterName, hPrinter, IntPtr.Zero) Then
                 If StartDocPrinter(hPrinter, 1, di) Then
                     If StartPagePrinter(hPrinter) Then
                         bSuccess = WritePrinter(hPrinter, pBytes, dwCount, dwWritten)
@@ -141,6 +141,7 @@ End Function
 
         If bSuccess = False Then
             Dim dwError As Int32 = Marshal.GetLastWin32Error()
+            frmDmsBase.LogError("DmsRawPrint_SendBytesToPrinter - Printing to '" & szPrinterName & "' failed, Win32 error: " & dwError.ToString())
         End If
         Return bSuccess
     End Function
@@ -155,18 +156,19 @@ End Function
         Try
 
             Dim pBytes As IntPtr
-            ' This is a character count. It equals the byte count only when the system ANSI code
-            ' page uses one byte per character.
-            Dim dwCount = szString.Length  'Length returns the number of characters in the string.
+            ' This is the byte count of the string in the system ANSI code page, which can be larger
+            ' than the character count when characters take two bytes.
+            Dim dwCount = System.Text.Encoding.Default.GetByteCount(szString)
             ' The buffer is unmanaged, so it must be released with FreeCoTaskMem. It is released
             ' only after SendBytesToPrinter returns, because WritePrinter reads from it during the
             ' call.
             pBytes = Marshal.StringToCoTaskMemAnsi(szString)
 
             'Sends the string "as is" in ansi to the printer
-            SendBytesToPrinter(szPrinterName, pBytes, dwCount)
+            Dim bSent As Boolean = SendBytesToPrinter(szPrinterName, pBytes, dwCount)
             'Frees the unmanaged memory (Marshal Class)
             Marshal.FreeCoTaskMem(pBytes)
+            Return bSent
         Catch ex As Exception
             frmDmsBase.LogError("DmsRawPrint_SendStringToPrinter - Error: " & ex.Message)
         End Try
@@ -250,6 +252,7 @@ End Function
             cPrinter.ShowDialog()
             szPrinterName = cPrinter.PrinterName
             SelectPrinter(cPrinter.PrinterName)
+            cPrinter.Dispose()
 
 
             cPrinter = Nothing
