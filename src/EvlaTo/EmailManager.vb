@@ -59,10 +59,12 @@ Public Class EmailManager
         Try
             ' Opened for ReadWrite with no sharing, so a read-only file or one held open elsewhere
             ' fails here.
-            Dim _stream = IO.File.Open(filepath, IO.FileMode.Open, IO.FileAccess.ReadWrite)
-            Dim _reader = New emlreader(_stream)
-            ' The stream is closed before the reader's fields are used below.
-            _stream.Close()
+            Dim _reader As emlreader
+            Using _stream = IO.File.Open(filepath, IO.FileMode.Open, IO.FileAccess.ReadWrite)
+                _reader = New emlreader(_stream)
+                ' The stream is closed before the reader's fields are used below.
+                _stream.Close()
+            End Using
 
             Dim _email = New DmsEmail
             _email.Subject = _reader.subject
