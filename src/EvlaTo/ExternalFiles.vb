@@ -41,7 +41,7 @@ Public Class ExternalFiles
     Public Shared Sub ViewServerFileInProg(Filename As String)
         Dim solrifen As New clsDmsData
         'get the file name part of the pathname
-        Dim NewFileName As String = "c:\program files\solrifen\solrifen Navigator\" & Path.GetFileName(Filename)
+        Dim NewFileName As String = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory, Path.GetFileName(Filename))
 
         Dim si As System.Diagnostics.ProcessStartInfo
         si = New System.Diagnostics.ProcessStartInfo
@@ -50,8 +50,8 @@ Public Class ExternalFiles
         DocImage = solrifen.ReadFile(Filename)
         Try
             ' Unlike ViewServerFile, an empty read still writes and opens a zero-length file here.
-            If Not Directory.Exists("c:\program files\solrifen\Solrifen Navigator\") Then
-                Directory.CreateDirectory("c:\program files\solrifen\Solrifen Navigator\")
+            If Not Directory.Exists(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory) Then
+                Directory.CreateDirectory(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory)
             End If
             If File.Exists(NewFileName) Then
                 File.Delete(NewFileName)
@@ -74,13 +74,16 @@ Public Class ExternalFiles
             Dim solrifen As New clsDmsData
             Dim fs As FileStream
             Dim bi() As Byte
-            fs = File.Open(LocalFileName, FileMode.Open)
-            ' CInt limits this to files under 2 GB, and larger ones end in the logged error; a
-            ' zero-length file gives an empty array.
-            ReDim bi(CInt(fs.Length) - 1)
-            fs.Read(bi, 0, CInt(fs.Length))
-            solrifen.WriteFile(RemoteFileName, bi)
-            fs.Close()
+            fs = File.Open(LocalFileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            Try
+                ' CInt limits this to files under 2 GB, and larger ones end in the logged error; a
+                ' zero-length file gives an empty array.
+                ReDim bi(CInt(fs.Length) - 1)
+                fs.Read(bi, 0, CInt(fs.Length))
+                solrifen.WriteFile(RemoteFileName, bi)
+            Finally
+                fs.Close()
+            End Try
         Catch ex As Exception
             frmDmsBase.LogError("ExternalFiles_UploadFileToServer - Error: " & ex.Message)
         End Try
