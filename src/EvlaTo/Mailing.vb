@@ -123,12 +123,14 @@ Partial Public Class Mailing
                     If _serverTemplatePath.Length = 0 Then _serverTemplatePath = _TEMPLATEPATH
                     ' The allowed extensions arrive as one value separated by VM.
                     _allowedTemplates = oData.get_data("params", 6, 0, 0).Split(DorleVo.clsDmsData.VM)
-                    If _allowedTemplates.Length = 0 Then
-                        _allowedTemplates = _templateTypes
+                    If _allowedTemplates.Length = 0 OrElse (_allowedTemplates.Length = 1 AndAlso _allowedTemplates(0).Length = 0) Then
+                        _allowedTemplates = Array.ConvertAll(Of String, String)(_templateTypes, Function(s) s.TrimStart("."c))
                     End If
 
                     'Validate payment method
-                    _paymentMethod = CType(Integer.Parse(oData.get_data("params", 8, 0, 0)), DocMailParameters.PaymentMethods)
+                    Dim iPayMeth As Integer
+                    Integer.TryParse(oData.get_data("params", 8, 0, 0), iPayMeth)
+                    _paymentMethod = CType(iPayMeth, DocMailParameters.PaymentMethods)
                     If _paymentMethod <> DocMailParameters.PaymentMethods.Invoice Or _paymentMethod = 0 Then
                         _paymentMethod = DocMailParameters.PaymentMethods.TopUp
                     End If
@@ -137,8 +139,7 @@ Partial Public Class Mailing
                     _strPayMeth = IIf(_paymentMethod = DocMailParameters.PaymentMethods.Invoice, "Invoice", "TopUp")
 
                     'Validate price
-                    _maxPrice = Double.Parse(oData.get_data("params", 9, 0, 0))
-                    If Not IsNumeric(_maxPrice) Then
+                    If Not Double.TryParse(oData.get_data("params", 9, 0, 0), _maxPrice) Then
                         _maxPrice = 0D
                     End If
 
@@ -1187,14 +1188,16 @@ Partial Public Class Mailing
         'This function returns nothing, 
         'raises the Process_Error event if an error is detected as
         'well as throwing an exception
+        Dim sErr As String = Nothing
         Try
             If Not CStr(oResultHash("Error code")) Is Nothing Then
+                sErr = String.Format("Error {0}: {1} - {2}", oResultHash("Error code"), oResultHash("Error code string"), oResultHash("Error message"))
                 RaiseEvent Process_Error(String.Format("Error {0}: {1} - {2}", oResultHash("Error code"), oResultHash("Error code string"), oResultHash("Error message")))
-                Throw New Exception(String.Format("Error {0}: {1} - {2}", oResultHash("Error code"), oResultHash("Error code string"), oResultHash("Error message")))
             End If
         Catch
             'Do nothing - not in error space
         End Try
+        If sErr IsNot Nothing Then Throw New Exception(sErr)
     End Sub
 
     Private Function GetResultGUID(ByVal oResultHash As Hashtable, ByVal sField As String) As System.Guid
@@ -1208,7 +1211,8 @@ Partial Public Class Mailing
                 Throw New Exception(_lastError)
             End If
         Catch
-            'Do nothing - potential Table error
+            'Missing field, unreadable or empty GUID
+            Throw
         End Try
 
     End Function
