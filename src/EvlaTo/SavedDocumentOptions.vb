@@ -117,7 +117,7 @@ Public Class SavedDocumentOptions
     Public ReadOnly Property PopulatedFromServer() As Boolean
         Get
             ' This is true only after a read or save has returned a non-empty details record.
-            Return _savedData.Length > 0
+            Return Not String.IsNullOrEmpty(_savedData)
         End Get
     End Property
 
@@ -205,7 +205,7 @@ Public Class SavedDocumentOptions
                 .data("details", 2, 0, 0) = DocFormat.ToString
                 .data("details", 3, 0, 0) = isDuplex.ToString
                 .data("details", 4, 0, 0) = TemplateFormat.ToString
-                .data("details", 5, 0, 0) = FontCode.ToString()
+                .data("details", 5, 0, 0) = FontCode
                 .data("details", 6, 0, 0) = FontSize.ToString
                 .data("details", 7, 0, 0) = FilePath
                 .data("details", 8, 0, 0) = EncryptionPassword
