@@ -197,6 +197,7 @@ Partial Public Class WordMerge : Implements IDisposable
                 SendEmail()
             Next
             dms.pleasewaitclear()
+            dms.Dispose()
             dms = Nothing
         Catch ex As Exception
             frmDmsBase.LogError("WordMerge_SendEmails - Error: " & ex.Message)
@@ -253,9 +254,11 @@ Partial Public Class WordMerge : Implements IDisposable
 
             Next
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            dms.Dispose()
             dms = Nothing
             clsDmsData.DmsMsgbox("Sending the SMS is done.", vbOKOnly, "SMS Sending")
         Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             frmDmsBase.LogError("WordMerge_SendSms - Error: " & ex.Message)
         End Try
     End Sub
@@ -275,11 +278,13 @@ Partial Public Class WordMerge : Implements IDisposable
             Dim bal As Net.WebRequest = Net.WebRequest.Create("https://secure.itagg.com/smsg/plat_wallet.mes?usr=" & dms.data("Setup", 2) & "&pwd=" & dms.data("Setup", 3))
             ' 30000 ms is 30 seconds.
             bal.Timeout = 30000
-            Dim restext As IO.StreamReader = New IO.StreamReader(bal.GetResponse.GetResponseStream)
-            ' The reply is a list of key=value pairs separated by ";". Only smsavailableincloan is
-            ' read, so "a=1;smsavailableincloan=250" gives 250, and a reply without that key gives
-            ' 0.
-            Dim result() As String = restext.ReadToEnd.Split(";")
+            Dim result() As String
+            Using response As Net.WebResponse = bal.GetResponse, restext As IO.StreamReader = New IO.StreamReader(response.GetResponseStream)
+                ' The reply is a list of key=value pairs separated by ";". Only smsavailableincloan is
+                ' read, so "a=1;smsavailableincloan=250" gives 250, and a reply without that key gives
+                ' 0.
+                result = restext.ReadToEnd.Split(";")
+            End Using
             For index = 0 To result.Length - 1
                 If result(index).Split("=")(0) = "smsavailableincloan" Then
                     available = result(index).Split("=")(1)
@@ -376,12 +381,20 @@ Partial Public Class WordMerge : Implements IDisposable
                 Catch
                     Return Nothing
                 End Try
+                If objecthinstance Is Nothing OrElse objecthinstance.Length = 0 Then
+                    Return Nothing
+                End If
 
                 Try
                     fs = File.Create(emlPath)
                     fs.Write(objecthinstance, 0, objecthinstance.Length)
-                Catch
-
+                Catch ex As Exception
+                    frmDmsBase.LogError("WordMerge_OpenEmail - Error: " & ex.Message)
+                    If Not IsNothing(fs) Then
+                        fs.Close()
+                        fs = Nothing
+                    End If
+                    File.Delete(emlPath)
                 Finally
                     If Not IsNothing(fs) Then
                         fs.Close()
@@ -802,6 +815,7 @@ Partial Public Class WordMerge : Implements IDisposable
             app = objWord
             docx = app.Documents.Add
             docx.MailMerge.MainDocumentType = Microsoft.Office.Interop.Word.WdMailMergeMainDocType.wdMailingLabels
+            docx.MailMerge.OpenDataSource(filename)
 
             Dim currentField As Object
 
@@ -859,6 +873,8 @@ Partial Public Class WordMerge : Implements IDisposable
         selx = Nothing
         docx = Nothing
         app = Nothing
+        objWord = Nothing
+        FirstPrint = True
 
         If Completed = True Then
             Call clsDmsData.DmsMsgbox("Labels completed ok", MsgBoxStyle.OkOnly, "Label Print")
@@ -891,6 +907,7 @@ Partial Public Class WordMerge : Implements IDisposable
         If camp Then
             LetterDir = dms.data("LETTERSPATH", 2)
         End If
+        Dim downloaded As Boolean = False
         Try
             Dim objecthinstance() As Byte
             objecthinstance = dms.ReadFile(LetterDir & filename)
@@ -904,11 +921,12 @@ Partial Public Class WordMerge : Implements IDisposable
             Dim fs As FileStream = File.Create(LocalDir)
             fs.Write(objecthinstance, 0, objecthinstance.Length)
             fs.Close()
+            downloaded = objecthinstance.Length > 0
         Catch ex As Exception
             Diagnostics("Error copying from server in EditLetter(): " & ex.Message)
         End Try
         Try
-            File.Copy(ExeDir & "\Dms Mailmerge.dot", LocalDir, True)
+            If Not downloaded Then File.Copy(ExeDir & "\Dms Mailmerge.dot", LocalDir, True)
         Catch ex As Exception
             Dim exx As String = "Error copying files " & ExeDir & "\Dms Mailmerge.dot to " & LocalDir & ": " & ex.Message
 

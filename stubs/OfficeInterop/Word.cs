@@ -128,13 +128,16 @@ namespace Microsoft.Office.Interop.Word
             object PrintZoomColumn = null, object PrintZoomRow = null, object PrintZoomPaperWidth = null)
         {
             var target = OutputFileName as string;
+            int copies = Copies is int c && c > 0 ? c : 1;
+            WritePrint(Enumerable.Repeat(Merged(), copies), target);
+        }
+
+        /// <summary>Writes the pages, each ended by a form feed, to the target or to <document>.prn.</summary>
+        internal void WritePrint(IEnumerable<string> pages, string target = null)
+        {
             if (string.IsNullOrEmpty(target))
                 target = Path.Combine(FullName == null ? Path.GetTempPath() : Path.GetDirectoryName(Path.GetFullPath(FullName)), Name + ".prn");
-            int copies = Copies is int c && c > 0 ? c : 1;
-            var page = Merged();
-            var sb = new StringBuilder();
-            for (int i = 0; i < copies; i++) sb.Append(page).Append('\f');
-            File.WriteAllText(target, sb.ToString());
+            File.WriteAllText(target, string.Concat(pages.Select(page => page + "\f")));
             LastPrintFile = target;
         }
 
@@ -237,10 +240,31 @@ namespace Microsoft.Office.Interop.Word
         public WdMailMergeDestination Destination { get; set; }
         public bool SuppressBlankLines { get; set; }
         public MailMergeDataSource DataSource { get; } = new MailMergeDataSource();
-        /// <summary>With no data source attached the merge fields print as their names.</summary>
+        private string[] _names;
+        private readonly List<string[]> _records = new List<string[]>();
+
+        /// <summary>Attaches a data file: a header line of field names, then a record a line, tab- or comma-separated.</summary>
+        public void OpenDataSource(object Name)
+        {
+            var lines = File.ReadAllLines(Convert.ToString(Name)).Where(line => line.Length > 0).ToArray();
+            char separator = lines.Length > 0 && lines[0].Contains('\t') ? '\t' : ',';
+            _names = lines.Length > 0 ? lines[0].Split(separator) : new string[0];
+            _records.Clear();
+            _records.AddRange(lines.Skip(1).Select(line => line.Split(separator)));
+        }
+
+        /// <summary>Prints a page a record; with no data source attached the merge fields print as their names.</summary>
         public void Execute(object Pause = null)
         {
-            if (Destination == WdMailMergeDestination.wdSendToPrinter) _doc.PrintOut();
+            if (Destination != WdMailMergeDestination.wdSendToPrinter) return;
+            if (_names == null) { _doc.PrintOut(); return; }
+            _doc.WritePrint(_records.Select(record =>
+            {
+                var page = _doc.Text.ToString();
+                for (int i = 0; i < _names.Length; i++)
+                    page = page.Replace("{MERGEFIELD " + _names[i].Trim() + "}", i < record.Length ? record[i] : "");
+                return page;
+            }));
         }
     }
 }
