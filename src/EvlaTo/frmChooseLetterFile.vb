@@ -187,6 +187,7 @@ Public Class frmChooseLetterFile
                 Dim theForm As New frmEditEmail("")
                 theForm.ShowDialog()
                 _LetterName = theForm.EmailName
+                theForm.Dispose()
 
 
                 If _LetterName <> "" And EditLetter = False Then
@@ -201,7 +202,9 @@ Public Class frmChooseLetterFile
             If Me.LetterType = LetterTypes.Docmail Then
 
                 ' .doc is always appended, so the name typed should have no extension.
-                Dim myNewName As String = solrifen.InputBox("Letter Name", "New Letter Name", "") + ".doc"
+                Dim myNewName As String = solrifen.InputBox("Letter Name", "New Letter Name", "")
+                If myNewName = "" Then Exit Sub
+                myNewName = myNewName + ".doc"
                 'ask for detail for letter
                 Dim FileName As String = myNewName
                 _LetterName = myNewName
@@ -214,16 +217,19 @@ Public Class frmChooseLetterFile
                 newWord.Visible = False
 
                 With newWord
-                    Dim WrdDoc As Microsoft.Office.Interop.Word._Document
-                    WrdDoc = .Documents.Add()
+                    Try
+                        Dim WrdDoc As Microsoft.Office.Interop.Word._Document
+                        WrdDoc = .Documents.Add()
 
-                    WrdDoc.SaveAs(fromFile, WdSaveFormat.wdFormatDocument)
-                    Dim SaveChges As Object
-                    SaveChges = False
-                    ' SaveChanges False stops Word from prompting, since SaveAs has already
-                    ' written the file.
-                    WrdDoc.Close(SaveChges)
-                    .Quit(SaveChges)
+                        WrdDoc.SaveAs(fromFile, WdSaveFormat.wdFormatDocument)
+                        Dim SaveChges As Object
+                        SaveChges = False
+                        ' SaveChanges False stops Word from prompting, since SaveAs has already
+                        ' written the file.
+                        WrdDoc.Close(SaveChges)
+                    Finally
+                        .Quit(False)
+                    End Try
                 End With
 
                 Try
