@@ -23,7 +23,7 @@ Public Class frmEditEmail
                 _EmailName = dms.InputBox("Name", "Email Title", "")
                 ' An empty reply closes the form; otherwise the title gets the .eml extension,
                 ' e.g. "Welcome" becomes "Welcome.eml".
-                If _EmailName = "" Then Me.Close() Else _EmailName &= ".eml"
+                If _EmailName = "" Then Me.Close() : Exit Sub Else _EmailName &= ".eml"
                 Email = New DmsEmail
                 dms.CreateRecordOnly("Mail")
 
