@@ -8,6 +8,7 @@ Public Class frmEmail
 
   Private MailMan As New EmailManager
   Private Email As New DmsEmail
+  Private AttachedItems As New System.Collections.Generic.List(Of ListViewItem)
   Private _BranchNo As String
   Private _StaffNo As String
   Private regkey As Microsoft.Win32.RegistryKey
@@ -149,7 +150,10 @@ Public Class frmEmail
     Try
       ' Attachments picked in the list are only added to the message at send time.
       For Each item As ListViewItem In lvwAttachments.Items
-        Email.AddFileAttachment(item.Tag)
+        If Not AttachedItems.Contains(item) Then
+          Email.AddFileAttachment(item.Tag)
+          AttachedItems.Add(item)
+        End If
       Next
 
       ' On failure the error text is shown, False is returned and the form stays open.
