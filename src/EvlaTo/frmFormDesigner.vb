@@ -18,6 +18,9 @@ Public Class frmFormDesigner
             ' set at the last Populate.
             dms.datanumeric("Branch", 1, 0, 0) = DmsUser.BranchNo
             DmsReport2.PopulateCallAsync("WIN.FORMSLIST", dms.record("Branch"), False)
+            ' The new list makes the clicked row stale, so Delete and Copy wait for a new click.
+            btnDelete.Enabled = False
+            btnCopyToBranch.Enabled = False
         Catch ex As Exception
             LogError("frmFormDesigner_populate - Error: " & ex.Message)
         End Try
@@ -57,11 +60,12 @@ Public Class frmFormDesigner
                 ' Design shows the designer modally, so the saves below run only after the user
                 ' closes it.
                 Report.Design()
-                ' A failed server write is dropped without a message; only the local save below
-                ' reports errors.
+                ' A failed write is reported to the user, as is a failed local save below
+                ' (clsDmsData.WriteFile keeps network errors to itself and asks for a retry).
                 Try
                     dms.WriteFile(formPath, Report.SaveToByteArray)
                 Catch
+                    clsDmsData.DmsMsgbox("Err=" & Err.Description, MsgBoxStyle.OkOnly, Nothing)
                 End Try
                 If IO.File.Exists(formName) Then
                     IO.File.Delete(formName)
@@ -85,6 +89,7 @@ Public Class frmFormDesigner
                 Try
                     dms.WriteFile(formPath, Report.SaveToByteArray)
                 Catch
+                    clsDmsData.DmsMsgbox("Err=" & Err.Description, MsgBoxStyle.OkOnly, Nothing)
                 End Try
                 If IO.File.Exists(formName) Then
                     IO.File.Delete(formName)
@@ -167,7 +172,7 @@ Public Class frmFormDesigner
                     dms.data("Data", 1, 0, 0) = DmsReport2(_currentRow, 0) & dms.data("Branch", 1, 0, 0) & ".mrt"
                     dms.data("Data", 2, 0, 0) = DmsReport2(_currentRow, 0) & selector.BranchNo & ".mrt"
                     Dim name As String = String.Format("{0}{1}.mrt", DmsReport2(_currentRow, 0), selector.BranchNo)
-                    Dim f As String = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempScannerDirectory, name)
+                    Dim f As String = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempFormsDirectory, name)
                     dms.CallProg("WIN.COPY.FORM", dms.record("Data"))
                     Try
                         IO.File.Delete(f)
