@@ -131,12 +131,14 @@ Public Class frmHTMLEmail
         Dim ipos As Integer
         ipos = (solrifen.Dcount("Files", 0, 0))
 
+        Dim added As Integer = 0
         For x = 0 To Filecount - 1 Step 1
-            ' The path is stored whatever the size check decides.
-            solrifen.data("Files", ipos + x + 1, 1, 0) = filelocations(x)
             ' FileLen is in bytes, so dividing by 1024 and rounding gives KB. A 4,915,200-byte
             ' file gives 4800 KB, which is refused.
             If Math.Round(FileLen(filelocations(x)) / 1024, 0) < 4800 Then
+                ' The path is stored only when the size check accepts it.
+                added = added + 1
+                solrifen.data("Files", ipos + added, 1, 0) = filelocations(x)
                 filelist.Items.Add(Path.GetFileName(filelocations(x)))
             Else
                 DmsMsgbox("File" & Path.GetFileName(filelocations(x)) & " too big! 4.5mb Limit!", MsgBoxStyle.OkOnly, Nothing)
@@ -190,7 +192,7 @@ Public Class frmHTMLEmail
                     Dim uploadedFileName As String = Path.GetFileName(solrifen.data("Files", x, 1, 0))
                     Dim stream As New MemoryStream
 
-                    Dim zFile As FileStream = File.Open(solrifen.data("Files", x, 1, 0), FileMode.Open)
+                    Dim zFile As FileStream = File.Open(solrifen.data("Files", x, 1, 0), FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
                     Dim zBytes(CInt(zFile.Length - 1)) As Byte
 
                     zFile.Read(zBytes, 0, CInt(zFile.Length))
@@ -240,11 +242,12 @@ Public Class frmHTMLEmail
                     solrifen.CallProg("WIN.DELETE.SERVER.FILE", solrifen.record("del"))
                 End If
 
+                'update customer history with email send
+                UpdateCustomerHistory()
+                Me.Close()
+            Else
+                DmsMsgbox("The email could not be sent.", MsgBoxStyle.OkOnly, "Email Sending")
             End If
-
-            'update customer history with email send
-            UpdateCustomerHistory()
-            Me.Close()
 
         End If
     End Sub
@@ -254,7 +257,7 @@ Public Class frmHTMLEmail
         solrifen.CreateRecordOnly("tmp")
         solrifen.data("tmp", 11, 0, 0) = custIDem 'customer id
         solrifen.data("tmp", 2, 0, 0) = CStr(3) 'telesales
-        solrifen.data("tmp", 1, 1, 1) = "TO: " + CusName + "(" + CusEmail + ")"
+        solrifen.data("tmp", 1, 1, 1) = "TO: " + CusName + "(" + txtTo.Text + ")"
         solrifen.data("tmp", 1, 1, 2) = "Subject: " + txtSubject.Text
 
         If EmailEditor.Content.GetBodyText <> "" Then
@@ -326,6 +329,8 @@ Public Class frmHTMLEmail
 
                     'save , release, delete
                     img.Save(kraj, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    newphoto.Dispose()
+                    img.Dispose()
                     filesize = Math.Round(FileLen(kraj) / 1024, 0)
                     ' The percentage is capped at 99, so later passes keep reusing the 99%
                     ' reduction.
@@ -333,6 +338,7 @@ Public Class frmHTMLEmail
                         resizredpercent = resizredpercent + 1
                     End If
                 Loop
+                men1.Dispose()
                 ' The shrunken copy in the startup folder is uploaded in place of the chosen file
                 ' and deleted after the upload.
                 tofile = kraj
