@@ -14,6 +14,7 @@ Public Class frmSelectBranch
             DmsReport2.PopulateCallAsync("WIN.STAFF.SELECT.BRANCH", dms.record("tmp"), False)
         Catch ex As Exception
             frmDmsBase.LogError("frmSelectBranch_frmSelectBranch_Load - Error: " & ex.Message)
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
         End Try
     End Sub
     Private Sub DmsReport1_RowSelected(ByVal RowNo As Integer) Handles DmsReport2.RowSelected
