@@ -39,6 +39,7 @@ Public Class frmSetupDocmail
 	Private _docName As String
 	Private _proofFile As String
 	Private _DelProofFile As String
+	Private _proofImage As Image
 	Private _AppExecPath As String = String.Empty
 	Private _AppExecDir As String = String.Empty
 	Private _testCust As TestCust
@@ -308,11 +309,16 @@ Public Class frmSetupDocmail
 		Dim mailList As MailingList
 		Dim testName As String
 		Dim trackCode As String
+		Dim blnStarted As Boolean = False
 
 		Try
 			picProof.Image = _fUtil.GetDummyImage()
-			' Runs after the dummy image is shown; an earlier proof loaded with Image.FromFile may
-			' still hold its file open, and that delete then only logs.
+			If _proofImage IsNot Nothing Then
+				_proofImage.Dispose()
+				_proofImage = Nothing
+			End If
+			' Runs after the dummy image is shown and the earlier proof image is released, so its
+			' file can be deleted; a delete that still fails only logs.
 			ClearProofs()
 			If _dmsDocMail.username = "" Then
 				' Assigning a new instance to this WithEvents field moves the
@@ -407,12 +413,19 @@ Public Class frmSetupDocmail
 							' ProcessMailAsync_Completed or Process_Error, and both re-enable the
 							' Test button.
 							.ProcessMailAsync(strProofFile, False, True, 0, False)
+							blnStarted = True
 						End If
 					End If
 				End If
 			End With
+			If Not blnStarted Then
+				dmsBtnTest.Enabled = True
+				lblTestInfo.Text = "The DocMail test could not be started."
+			End If
 		Catch ex As Exception
 			LogError("frmSetupDocmail_TestMail - Error: " & ex.Message)
+			dmsBtnTest.Enabled = True
+			lblTestInfo.Text = ex.Message
 		End Try
 	End Sub
 
@@ -498,13 +511,13 @@ Public Class frmSetupDocmail
 
 		Catch ex As Exception
 			LogError("frmSetupDocmail_frmSetupDocmail_Load - Error: " & ex.Message)
-			clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, _dmsDocMail.ProductName)
+			clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Navigator Click-to-Mail")
 		End Try
 
 	End Sub
 
 	Private Sub openFileDialog_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles openFileDialog.FileOk
-		Dim FileUpload As IO.FileStream
+		Dim FileUpload As IO.FileStream = Nothing
 		Dim strFilePath As String = openFileDialog.FileName.ToString()
 		Dim strServerFileName As String = ""
 		Try
@@ -547,6 +560,8 @@ Public Class frmSetupDocmail
 		Catch ex As Exception
 			clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, _dmsDocMail.ProductName)
 			LogError("frmSetupDocmail_openFileDialog_FileOk - Error: " & ex.Message)
+		Finally
+			If FileUpload IsNot Nothing Then FileUpload.Close()
 		End Try
 	End Sub
 
@@ -560,12 +575,14 @@ Public Class frmSetupDocmail
 
 	Private Sub dmsDocMail_ProcessMailAsync_Completed() Handles _dmsDocMail.ProcessMailAsync_Completed
 		Dim oImage As Image
+		lblTestInfo.Text = ""
 		Try
 			' Since this is a proof only, re-enable the Test button now that we have finished
 			dmsBtnTest.Enabled = True
 			lblTestInfo.Text = "Test eDoc & proof completed"
 			' Choose the first page of Test Doc Output and display it in the Pic area
 			oImage = Image.FromFile(_proofFile)
+			_proofImage = oImage
 			picProof.Image = oImage
 			picProof.Width = picProof.Image.Width
 			picProof.Height = picProof.Image.Height
@@ -587,7 +604,6 @@ Public Class frmSetupDocmail
 			lblTestInfo.Text = ex.Message
 			LogError("frmSetupDocmail_dmsDocMail_ProcessMailAsync_Completed - Error: " & ex.Message)
 		End Try
-		lblTestInfo.Text = ""
 	End Sub
 
 	Private Sub dmsBtnTest_Click(sender As Object, e As EventArgs) Handles dmsBtnTest.Click
