@@ -3,6 +3,7 @@ Friend Class frmStimulsoftViewPrint
 
     Public Sub New(ByVal rpt As StiReport)
         InitializeComponent()
+        StiViewerControl1.Report = rpt
     End Sub
 
     ''' <summary>
