@@ -116,8 +116,8 @@ Friend Class frmStimulsoftViewPrint2
             Dim objPersistentSettings As New DorleVo.PersistentSettings
             objSettings.PrinterName = (objPersistentSettings).Settings.InvoicePrinter
             ' Only the presence of a "DuplexPrint" variable in the report is checked, not its
-            ' value. The invoice printer uses Vertical, while the other two print paths use
-            ' Horizontal.
+            ' value. The invoice and portrait report printers use Vertical, while the dialog
+            ' print path uses Horizontal.
             If Me.StiPreviewControl1.Report.IsVariableExist("DuplexPrint") Then objSettings.Duplex = Duplex.Vertical
             ' False prints without showing a print dialog.
             Me.StiPreviewControl1.Report.Print(False, objSettings)
@@ -131,7 +131,7 @@ Friend Class frmStimulsoftViewPrint2
             Dim objSettings As New PrinterSettings()
             Dim objPersistentSettings As New DorleVo.PersistentSettings
             objSettings.PrinterName = (objPersistentSettings).Settings.PortraitReportPrinter
-            If Me.StiPreviewControl1.Report.IsVariableExist("DuplexPrint") Then objSettings.Duplex = Duplex.Horizontal
+            If Me.StiPreviewControl1.Report.IsVariableExist("DuplexPrint") Then objSettings.Duplex = Duplex.Vertical
             Me.StiPreviewControl1.Report.Print(False, objSettings)
         Catch ex As Exception
             LogError("frmStimulsoftViewPrint2_btnPrintToReport_ItemClick" & " - Error: " & ex.Message)
