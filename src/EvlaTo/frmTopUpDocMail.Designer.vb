@@ -25,7 +25,6 @@ Partial Class frmTopUpDocMail
     Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frmTopUpDocMail))
         Me.webBrwsr = New System.Windows.Forms.WebBrowser()
-        CType(Me.webBrwsr, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'StatusBar1
@@ -40,7 +39,6 @@ Partial Class frmTopUpDocMail
         Me.webBrwsr.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.webBrwsr.Enabled = True
         Me.webBrwsr.Location = New System.Drawing.Point(8, 16)
         Me.webBrwsr.Size = New System.Drawing.Size(736, 536)
         Me.webBrwsr.TabIndex = 1
@@ -56,7 +54,6 @@ Partial Class frmTopUpDocMail
         Me.Text = "Navigator MailaDoc TopUp"
         Me.Controls.SetChildIndex(Me.webBrwsr, 0)
         Me.Controls.SetChildIndex(Me.StatusBar1, 0)
-        CType(Me.webBrwsr, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
