@@ -121,12 +121,12 @@ Public Class JangoMail
                         Desc = DescList(i) : Code = FollowupsList(i) : GroupID = GroupList(i)
                     Catch
                     End Try
-                    _settings.Add(New JangoMailSettings(Desc, Code, GroupID))
+                    _settings.Add(New JangoMailSettings(Code, Desc, GroupID))
                 Next
-                ' valid is set before the group check, so it stays True even if
+                ' valid is set after the group check, so it stays False if
                 ' CheckGroupsExists throws.
-                _paramsValid = True
                 CheckGroupsExists()
+                _paramsValid = True
             Else
                 ' The whole reply record is split on attribute marks for the event handler.
                 RaiseEvent Processing_Error(_dms.record("jangomailParameters").StringVal.Split(clsDmsData.AM))
@@ -229,12 +229,13 @@ Public Class JangoMail
                         ' not stop here.
                         If Not Me.CheckProcessError(Result) Then
                             RaiseEvent Processing_Error(_response)
+                        Else
+                            ' The third reply line (index 2) is taken as the new group ID. For
+                            ' example, a reply split into {"0", x, "123"} gives "123". A reply
+                            ' with fewer than three lines throws here and ends the loop.
+                            _settings(i).jmTransactionGroup = _response(2)
+                            _save = True
                         End If
-                        ' The third reply line (index 2) is taken as the new group ID. For
-                        ' example, a reply split into {"0", x, "123"} gives "123". A reply
-                        ' with fewer than three lines throws here and ends the loop.
-                        _settings(i).jmTransactionGroup = _response(2)
-                        _save = True
                     End If
                 Next
             End If
