@@ -4,8 +4,8 @@ Public Class VehicleIdentification
     Private _header As ServiceHeader
     Private _etgService As vehicleident.IdentificationStub
     Private _etgVehicleList() As vehicleident.Vehicle
-    Private _makeList As Collection
-    Private _vehicleTypeList As Collection
+    Private _makeList As New Collection
+    Private _vehicleTypeList As New Collection
 
     Public Sub New(ByVal EtgHeader As ServiceHeader)
         Try
@@ -78,7 +78,7 @@ Public Class VehicleIdentification
             _etgService.GetListMake(_header(ServiceHeader.ServiceTypes.Identification), _etgVehicleList)
 
             'If the service returns a list from the service then populate a list with the type Manufacturer
-            If _etgVehicleList.Length > 0 Then
+            If Not (_etgVehicleList Is Nothing) AndAlso _etgVehicleList.Length > 0 Then
                 'Loads the _makeList
                 DoVehicleMakes()
             End If
