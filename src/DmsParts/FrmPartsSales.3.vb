@@ -77,6 +77,7 @@ Partial Public Class FrmPartsSales
                      "Please correct supercessions on the part records in this list", MsgBoxStyle.Exclamation, _
                      "Parts Loop Supercession Detected")
                 ResetScreen()
+                Exit Sub
             End If
             If dms.data("PartDetail", 43) = "0" Then
                 sLog += AM & "Invalid Part Number [" & dms.data("Part", 1) & "]" 'Detailed Logging
@@ -177,6 +178,7 @@ Partial Public Class FrmPartsSales
             sLog += AM & "Error: " & ex.Message 'Detailed Logging
             LogException(New DmsNavigatorException(ex.Message, ex, "DmsParts", dms.dbVersion, dms.navUser, System.Reflection.MethodBase.GetCurrentMethod.Name))
         Finally
+            dms.NoEvents = False
             LogMemberEvents(CLSID, ".LoadPart", sLog.Split(AM)) 'Detailed Logging
             WriteDiagnostics("in LoadPart")
         End Try
