@@ -45,7 +45,7 @@ Partial Public Class FrmPartsSales
             If String.IsNullOrEmpty(dms.data("Staff", 58)) Then dms.data("Staff", 58) = 0
             ' Selling below PartDetail field 5 counts as a discount. It is refused when field 58
             ' is 10000, which the message reports as 100%.
-            If dms.data("Part", 4) < dms.data("PartDetail", 5) And dms.data("Staff", 58) = 10000 Then
+            If dms.datanumeric("Part", 4) < dms.datanumeric("PartDetail", 5) And dms.data("Staff", 58) = 10000 Then
                 clsDmsData.DmsMsgbox($"Unable to discount part, staff member {dmsuser.StaffName}'s parts margin is set to 100%!", MsgBoxStyle.Exclamation, "Parts Margin Is 100%")
                 Return 0
             End If
@@ -151,8 +151,9 @@ Partial Public Class FrmPartsSales
                 ' example, 1200 at 20% gives 1200 × 20 / 120 = 200 pence, shown as 2.00.
                 NewRec.Item("Vat") = (CDbl(dms.FormatCurrency((dms.datanumeric("Part", 6) * CDec(dms.data("PartDetail", 6))) / (100 + CDec(dms.data("PartDetail", 6))) * dms.data("Part", 3)))) / 100
                 If _eposCreditNote = True Then
-                    ' Here VAT is added on top of field 6. For example, 1000 at 20% gives 12.00
-                    ' per unit.
+                    ' Field 6 holds the net exchange surcharge here, so VAT is added on top, as on
+                    ' the E/U line. For example, 1000 at 20% gives 2.00 VAT and 12.00 per unit.
+                    NewRec.Item("Vat") = Format(dms.datanumeric("Part", 6) * CDec(dms.data("PartDetail", 6)) / 10000 * dms.data("Part", 3), "N")
                     NewRec.Item("Total") = Format((dms.datanumeric("Part", 6) * (100 + CDec(dms.data("PartDetail", 6))) / 10000) * dms.data("Part", 3), "N")
                 Else
                     ' If the entered price differs from the PartDetail price, the entered price is
