@@ -119,7 +119,7 @@ Partial Public Class FrmPartsSales
     Private Sub CompleteTransfer()
         LoadInvoiceData()
 
-        Dim screen As New frmConfirmTransfer()
+        Using screen As New frmConfirmTransfer()
         ' The branch already on the invoice is offered as the default choice in the dialog.
         If dms.data("PartsInvoice", 28, 0, 0) <> "" Then
             screen.BranchNo = dms.data("PartsInvoice", 28, 0, 0)
@@ -138,6 +138,7 @@ Partial Public Class FrmPartsSales
             ' field is shown as the message.
             If dms.data("Result", 1, 0, 0) <> "1" Then
                 clsDmsData.DmsMsgbox(dms.data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Transfer Request Failed")
+                Exit Sub
             End If
             ' A non-empty second field is taken as the number of the confirmed document to print.
             ' An empty one means the request is still waiting for the receiving branch.
@@ -157,6 +158,7 @@ Partial Public Class FrmPartsSales
                 ResetScreen()
             End If
         End If
+        End Using
     End Sub
 
 
@@ -316,7 +318,7 @@ Partial Public Class FrmPartsSales
     ''' is not confirmed with OK.
     ''' </summary>
     Private Sub btnPxAwning_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnPxAwning.ItemClick
-        Dim screen As New frmPxAwning()
+        Using screen As New frmPxAwning()
         If screen.ShowDialog() = DialogResult.OK Then
 
             dms.resetrecord("PartDetail")
@@ -345,6 +347,7 @@ Partial Public Class FrmPartsSales
             dms.datanumeric("Part", 6, 0, 0) = dms.datanumeric("Part", 4, 0, 0)
             AddPart()
         End If
+        End Using
     End Sub
 
     Private Sub btnSelectCustomer2_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BtnSelectCustomer2.ItemClick
@@ -599,8 +602,8 @@ Partial Public Class FrmPartsSales
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedPageChanged
         Try
-            ' Pages are matched by name. Any error while loading the pick list, including having
-            ' no page selected, is ignored.
+            ' Pages are matched by name; having no page selected is ignored. LoadPickListItems
+            ' reports its own errors.
             If TabControl1.SelectedTabPage.Name = "TabPickList" Then
                 LoadPickListItems()
             End If

@@ -518,6 +518,7 @@ Partial Public Class FrmPartsSales
             ShowPickListCount()
         Catch ex As Exception
             WriteDiagnostics("Error loading Pick-List items: " & ex.Message)
+            clsDmsData.DmsMsgbox("Error loading Pick-List items: " & ex.Message, MsgBoxStyle.Exclamation, "Pick List")
         End Try
     End Sub
 
