@@ -205,6 +205,7 @@ Partial Public Class FrmPartsSales
             PartsResult = Nothing
             Exit Sub
         End If
+        PartsResult.Dispose()
         ' The type is set before the save so the stored quotation carries it.
         SetInvoiceType("3")
         dms.CreateRecordOnly("QuoteNo")
@@ -431,7 +432,7 @@ Partial Public Class FrmPartsSales
                     _ds.Tables(0).Rows.Remove(row)  ' DEV001 REMOVE THAT ITEM FROM BASKET/TABLE ITSELF 
                 Next
 
-                dms.CreateRecordOnly("tmp2")
+                dms.CreateRecordOnly("tmp3")
                 dms.Data("tmp3", 1) = dms.Data("Quote", 29)
                 dms.CallProg("WIN.CLEAR.QUOTE", dms.get_record("tmp3"))
                 ' Blanking the id stops a later QuoteCustomer from updating the cleared quote;
@@ -510,7 +511,7 @@ Partial Public Class FrmPartsSales
                     Dim dateDue = dms.Data("picklist", i, 4)
                     Dim orderTotal = dms.Data("picklist", i, 5)
                     Dim reference = dms.Data("picklist", i, 6)
-                    Dim rowData() As String = {reference, listNo, jobNo, dateDue, staffName, orderTotal}
+                    Dim rowData() As String = {listNo, jobNo, staffName, dateDue, orderTotal, reference}
                     .AddRow(rowData)
                 Next
             End With
