@@ -143,6 +143,8 @@ Public Class frmStockCheckSheets
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmStockCheckSheets_btnPrint_Click - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock check sheets could not be printed: " & ex.Message, MsgBoxStyle.Exclamation, "Stock Check Sheets")
         End Try
     End Sub
 
