@@ -85,8 +85,9 @@ Public Class Parts
     End Sub
     Public Sub ShoweBayImport()
         Try
-            Dim F As New frmeBayImport
-            F.ShowDialog()
+            Using F As New frmeBayImport
+                F.ShowDialog()
+            End Using
 
         Catch ex As Exception
             Me.WriteDiagnostics("Parts_ShowPartsEpos - Error: " & ex.Message)
@@ -287,10 +288,12 @@ Public Class Parts
         Dim d1 As String = "|"
         Dim nl As String = vbCrLf
         Dim x As String = ""
-        ' BarCodeModel defaults to SRP770 only when the value is absent. If a key in the
-        ' Software\Dms\Setup chain is missing, OpenSubKey returns Nothing and the next call
-        ' throws.
-        Dim printer As String = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software").OpenSubKey("Dms").OpenSubKey("Setup").GetValue("BarCodeModel", "SRP770")
+        ' BarCodeModel defaults to SRP770 when the value is absent or the Software\Dms\Setup
+        ' key is missing.
+        Dim printer As String = "SRP770"
+        Using setupKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Dms\Setup")
+            If setupKey IsNot Nothing Then printer = setupKey.GetValue("BarCodeModel", "SRP770")
+        End Using
         Dim oPrint As New EvlaTo.DmsRawPrint
         oPrint.SelectBarCodePrinter()
 
@@ -467,10 +470,10 @@ Public Class Parts
                 EPL &= String.Join(",", PriceArgs) & ",""" & ts + Price & """" & vbLf
 
                 ' Add qty if required
-                If QtyArgs.Length > 0 Then EPL &= String.Join(",", QtyArgs) & ",""Qty:  " & Qty & """" & vbLf
+                If Params(5).Length > 0 Then EPL &= String.Join(",", QtyArgs) & ",""Qty:  " & Qty & """" & vbLf
 
                 ' Add bin if required
-                If BinLocArgs.Length > 0 Then EPL &= String.Join(",", BinLocArgs) & ",""Bin:  " & Bin & """" & vbLf
+                If Params(4).Length > 0 Then EPL &= String.Join(",", BinLocArgs) & ",""Bin:  " & Bin & """" & vbLf
 
                 ' Print command
                 EPL &= "P" & Qty & vbLf
