@@ -13,9 +13,10 @@ Public Class Retail
         ' Any exception from building or showing the form stops here and is never rethrown to the
         ' caller.
         Try
-            Dim _frmRetailHeadOfficeToolkit As New frmRetailHeadOfficeToolkit
-            ' Blocks until the user closes the window.
-            _frmRetailHeadOfficeToolkit.ShowDialog()
+            Using _frmRetailHeadOfficeToolkit As New frmRetailHeadOfficeToolkit
+                ' Blocks until the user closes the window.
+                _frmRetailHeadOfficeToolkit.ShowDialog()
+            End Using
 
         Catch ex As Exception
             WriteDiagnostics("Retail_ShowHeadOfficeToolkit - Error: " & ex.Message)
@@ -26,8 +27,9 @@ Public Class Retail
     Public Sub ShowShopManagersToolkit()
 
         Try
-            Dim _frmRetailShopManagersToolkit As New frmRetailShopManagersToolkit
-            _frmRetailShopManagersToolkit.ShowDialog()
+            Using _frmRetailShopManagersToolkit As New frmRetailShopManagersToolkit
+                _frmRetailShopManagersToolkit.ShowDialog()
+            End Using
 
         Catch ex As Exception
             WriteDiagnostics("Retail_ShowShopManagersToolkit - Error: " & ex.Message)
