@@ -55,6 +55,9 @@ Public Class frmAddPartToKit
 
         Catch ex As Exception
             WriteDiagnostics("frmAddPartToKit_LoadPart - Error: " & ex.Message)
+            dms.Data("Part", , 1) = ""
+            dms.Data("Part", , 2) = ""
+            dms.resetrecord("Details")
         End Try
 
     End Sub
