@@ -78,6 +78,7 @@ Public Class frmConfirmCustomer
                 dms.CreateRecord("CashAccount", "PARAMETERS", "PARTS.CASH.ACCOUNT." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.LogicalLock)
 
                 Dim salesLedger As String = dms.Data("CashAccount", 1, 0, 0)
+                dms.ReleaseRecord("CashAccount")
 
                 If salesLedger = "" Then
                     DorleVo.clsDmsData.DmsMsgbox("Pay By Link has not been configured with a Sales Ledger Account. Please contact your system administrator.", _
@@ -118,6 +119,7 @@ Public Class frmConfirmCustomer
 
                 radPrivateAccount.Checked = True
             Else
+                If _usingPayByLinkAccount Then dms.Data("PartsInvoice", 25, 3, 0) = dms.Data("Customer", 3, 0, 0)
                 _usingPayByLinkAccount = False
                 _payByLinkAccountNo = ""
 
