@@ -43,6 +43,7 @@ Public Class frmConfirmJob
                 dms.data("PartsInvoice", 26) = ""
                 MyClass.DialogResult = DialogResult.Cancel
                 MyClass.Close()
+                Exit Sub
             End If
 
             ' An empty company on the job skips the warning.
@@ -51,6 +52,7 @@ Public Class frmConfirmJob
                     dms.data("PartsInvoice", 26) = ""
                     MyClass.DialogResult = DialogResult.Cancel
                     MyClass.Close()
+                    Exit Sub
                 End If
             End If
 
@@ -72,7 +74,7 @@ Public Class frmConfirmJob
 
     Private Sub btnConfirm_Click(sender As Object, e As EventArgs) Handles btnCancel.Click, btnConfirm.Click
 
-        updatePrePick()
+        If sender Is btnConfirm Then updatePrePick()
         MyClass.Close()
 
     End Sub
