@@ -108,6 +108,7 @@ Public Class frmCreateSpecialOrder
 
         Catch ex As Exception
             WriteDiagnostics(String.Format("frmCreateSpecialOrder_CreateSpecialOrder() - Error: {0}", ex.Message))
+            clsDmsData.DmsMsgbox("Error: " & ex.Message & vbCrLf & "Please check whether the special order was created.", MsgBoxStyle.Exclamation, "Special Order")
         End Try
     End Sub
 
@@ -158,7 +159,11 @@ Public Class frmCreateSpecialOrder
     Private Sub BtnSelectCustomer_Click(sender As Object, e As EventArgs) Handles btnSelectCustomer.Click
         Try
             Dim cust As New JalriTo.Customer()
-            dms.data("SpecOrder", 1) = cust.SearchCustomer("")
+            Dim custNo As String = CStr(cust.SearchCustomer(""))
+            If String.IsNullOrEmpty(custNo) Then
+                Exit Sub
+            End If
+            dms.data("SpecOrder", 1) = custNo
             dms.data("Customer", 1) = cust.CustomerName
             ' The deposit stays disabled until a customer is chosen, so a deposit always has a
             ' customer.
