@@ -29,6 +29,8 @@ Public Class frmCreateStockOrder
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmCreateStockOrder_btnProcess_Click - Error: " + ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
         End Try
     End Sub
 End Class
