@@ -38,6 +38,7 @@ Partial Public Class frmCreateVorOrder
 
             Me.Close()
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmCreateVorOrder_btnCreate_Click - Error: " & ex.Message, Nothing)
         End Try
     End Sub
