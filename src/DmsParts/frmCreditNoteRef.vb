@@ -143,7 +143,7 @@ Public Class frmCreditNoteRef
                 dms.data("CreditDetails", 2) = _jobNo
                 ' If the part already carries a job number, the search runs as soon as the form
                 ' loads. When the lookup succeeds, the dialog closes before the user sees it.
-                Me.btnSearch.PerformClick()
+                btnSearch_Click(Me.btnSearch, EventArgs.Empty)
             End If
         Catch exp As Exception
             WriteDiagnostics("frmCreditNoteRef_frmCreditNoteRef_Load - Error: " & exp.Message)
@@ -192,7 +192,7 @@ Public Class frmCreditNoteRef
                 Me._paymentMethod = dms.data("Result", 3)
             End If
 
-            If Me._override = True Or dms.data("Result", 1) <> "" Then
+            If Me._override = True Or dms.data("Result", 5) <> "" Then
                 If dms.data("Result", 5) <> "" Then
                     Me._price = dms.data("Result", 5)
                 End If
@@ -269,6 +269,7 @@ Public Class frmCreditNoteRef
                 clsDmsData.DmsMsgbox("Part does not have an Exchange Unit Surcharge!", MsgBoxStyle.Exclamation, "Exchange Unit Credit")
                 dms.resetrecord("Part")
                 dms.resetrecord("PartDetail")
+                dms.data("CreditDetails", 5) = ""
                 dms.RefreshControls()
             End If
         Catch exp As Exception
