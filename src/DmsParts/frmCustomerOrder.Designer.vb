@@ -547,7 +547,7 @@ Partial Class frmCustomerOrder
         Me.txtAlreadyOnOrder.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAlreadyOnOrder.Properties.Appearance.Options.UseFont = True
         Me.txtAlreadyOnOrder.Properties.Caption = "Already on Order"
-        Me.txtAlreadyOnOrder.RecordName = "OrderDetails"
+        Me.txtAlreadyOnOrder.RecordName = "OrderDetail"
         Me.txtAlreadyOnOrder.Size = New System.Drawing.Size(128, 19)
         Me.txtAlreadyOnOrder.Svmc = 0
         Me.txtAlreadyOnOrder.TabIndex = 22
