@@ -68,6 +68,7 @@ Public Class frmCustomerOrder
         txtNRE.Visible = False
         txtEmetteur.Visible = False
         txtRoue.Visible = False
+        txtPneumatique.Visible = False
 
         ' Each of the six values of PartDetail attribute 45 turns on the matching vehicle detail
         ' field, in the order Vin, CLE, NRE, Emetteur, Roue, Pneumatique.
