@@ -117,14 +117,14 @@ Public Class frmCustomiseReceipts
                         ' There is one file per branch, so a new upload replaces that branch's
                         ' earlier header image.
                         HeaderImageFileName = "ReceiptHeader_" & dmsuser.BranchNo.ToString() & ".txt"
-                        dms.data("CustomReceipt", 3) = HeaderImageFileName
                         dms.WriteFile(Path.Combine(FolderHelper.ServerImagesDirectory, HeaderImageFileName), fileData)
+                        dms.data("CustomReceipt", 3) = HeaderImageFileName
                     Case Else
                         ' For branch 12 this gives "ReceiptFooter_12", which overwrites that
                         ' branch's earlier footer.
                         FooterImageFileName = "ReceiptFooter_" & dmsuser.BranchNo.ToString()
-                        dms.data("CustomReceipt", 4) = FooterImageFileName
                         dms.WriteFile(Path.Combine(FolderHelper.ServerImagesDirectory, FooterImageFileName), fileData)
+                        dms.data("CustomReceipt", 4) = FooterImageFileName
                 End Select
 
 
@@ -146,7 +146,10 @@ Public Class frmCustomiseReceipts
             .Multiselect = False
             .Title = "Search for Image"
             .ShowHelp = True
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then
+                .Dispose()
+                Return
+            End If
             .Dispose()
         End With
 
@@ -165,7 +168,10 @@ Public Class frmCustomiseReceipts
             .Multiselect = False
             .Title = "Search for Image"
             .ShowHelp = True
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then
+                .Dispose()
+                Return
+            End If
             .Dispose()
         End With
 
