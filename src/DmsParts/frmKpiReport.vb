@@ -23,7 +23,7 @@ Public Class frmKpiReport
             Timer1.Enabled = False
             Timer1.Stop()
             dms.CreateRecordOnly("Data")
-            ' A failure while fetching or filling the table is swallowed here, so the timer state
+            ' A failure while fetching or filling the table is logged and caught here, so the timer state
             ' below is still set.
             Try
                 dms.record("Data") = dms.CallProg("WIN.RETAIL.KPI.INFO", dms.record("Report"))
@@ -85,6 +85,7 @@ Public Class frmKpiReport
                     End If
                 End With
             Catch ex As Exception
+                WriteDiagnostics("frmKpiReport_Populate - Data Error: " & ex.Message, Nothing)
             End Try
             ' Auto-refresh only runs while the range ends today; older ranges do not change.
             If dms.datanumeric("Report", 3, 0, 0) = [Date]() Then
