@@ -75,7 +75,7 @@ Partial Class frmLostSaleType
         Me.DmsButton1.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DmsButton1.Appearance.Options.UseFont = True
         Me.DmsButton1.DefaultButton = False
-        Me.DmsButton1.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.DmsButton1.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.DmsButton1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.DmsButton1.Location = New System.Drawing.Point(324, 79)
         Me.DmsButton1.Name = "DmsButton1"
