@@ -46,17 +46,17 @@ Public Class frmPartDiscount
             ' instead of subtracted.
             Select Case dms.datanumeric("PartDiscount", 4)
                 Case "1"
-                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 4) * (100 - (dms.datanumeric("PartDiscount", 1) / 100)) / 100
+                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 4) * (100 - dms.datanumeric("PartDiscount", 1)) / 100
                 Case "2"
-                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 12) * (100 - (dms.datanumeric("PartDiscount", 1) / 100)) / 100
+                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 12) * (100 - dms.datanumeric("PartDiscount", 1)) / 100
                 Case "3"
-                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 13) * (100 - (dms.datanumeric("PartDiscount", 1) / 100)) / 100
+                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 13) * (100 - dms.datanumeric("PartDiscount", 1)) / 100
                 Case "4"
-                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 14) * (100 - (dms.datanumeric("PartDiscount", 1) / 100)) / 100
+                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 14) * (100 - dms.datanumeric("PartDiscount", 1)) / 100
                 Case "5"
-                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 15) * (100 + (dms.datanumeric("PartDiscount", 1) / 100)) / 100
+                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 15) * (100 + dms.datanumeric("PartDiscount", 1)) / 100
                 Case "6"
-                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 35) * (100 - (dms.datanumeric("PartDiscount", 1) / 100)) / 100
+                    dms.datanumeric("PartDiscount", 2) = dms.datanumeric("PartDetail", 35) * (100 - dms.datanumeric("PartDiscount", 1)) / 100
             End Select
             dms.datanumeric("PartDiscount", 3) = (dms.datanumeric("PartDiscount", 2) * (100 + dms.data("PartDetail", 6)) / 100)
         Catch ex As Exception
