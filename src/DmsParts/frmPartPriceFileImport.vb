@@ -11,7 +11,7 @@ Public Class frmPartPriceFileImport
             .Multiselect = False
             .DefaultExt = "csv"
             .ShowHelp = True
-            Me.OpenFileDialog1.ShowDialog()
+            If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         End With
         dms.data("Data", 2) = Me.OpenFileDialog1.FileName
         dms.RefreshControls()
@@ -59,10 +59,25 @@ Public Class frmPartPriceFileImport
             Exit Sub
         End If
 
-        Dim lines As String() = File.ReadAllLines(dms.data("Data", 2))
+        Dim lines As String() = Nothing
+        Try
+            lines = File.ReadAllLines(dms.data("Data", 2))
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox(
+                "The file could not be read: " & ex.Message,
+                MsgBoxStyle.Critical,
+                "Failed to import"
+            )
+            BtnImport.Enabled = True
+            Exit Sub
+        End Try
         ' An empty file yields no lines, so there is no header to check.
         If lines.Length = 0 Then
-            Console.WriteLine("CSV file is empty.")
+            clsDmsData.DmsMsgbox(
+                "CSV file is empty.",
+                MsgBoxStyle.Exclamation,
+                "Invalid File!"
+            )
             BtnImport.Enabled = True
             Exit Sub
         End If
@@ -92,7 +107,7 @@ Public Class frmPartPriceFileImport
 
         Try
 
-            Dim fileStream As System.IO.FileStream = System.IO.File.OpenRead(dms.data("Data", 2))
+            Using fileStream As System.IO.FileStream = System.IO.File.OpenRead(dms.data("Data", 2))
             Dim fileBytes(fileStream.Length - 1) As Byte
             fileStream.Read(fileBytes, 0, fileStream.Length)
             ' The server copy is named after this workstation's host name, so each import from the
@@ -105,14 +120,15 @@ Public Class frmPartPriceFileImport
             dms.data("Data", 2) = stemp
 
             fileStream.Close()
+            End Using
 
             dms.CreateRecordOnly("tmp")
             dms.record("tmp") = Await dms.CallProgAsync("WIN.PARTS.PRICE.FILE.IMPORT", dms.record("Data"))
 
         Catch ex As Exception
-            ' Every exception in this block, including a failed server import, shows this same
-            ' message.
-            System.Windows.Forms.MessageBox.Show("The file you are trying to import is currently in use!", "Failed to import", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' Every exception in this block, including a failed server import, is reported with its
+            ' own message.
+            System.Windows.Forms.MessageBox.Show("The file could not be imported: " & ex.Message, "Failed to import", MessageBoxButtons.OK, MessageBoxIcon.Error)
             BtnImport.Enabled = True
             ' The path is cleared so the user must locate the file again before retrying.
             Me.dms.data("Data", 2) = ""
