@@ -166,7 +166,7 @@ Public Class frmPartsDiscountCodeUpdate
                 ' Splits on commas that are followed by an even number of double quotes, so commas
                 ' inside quoted fields are kept. For example, a,"b,c",d gives three fields.
                 Dim Pattern As String = ",(?=([^\" & Chr(34) & "]*\" & Chr(34) & "[^\" & Chr(34) & "]*\" & Chr(34) & ")*(?![^\" & Chr(34) & "]*\" & Chr(34) & "))"
-                Dim words() As String = New System.Text.RegularExpressions.Regex(Pattern).Split(sr.ReadLine())
+                Dim words() As String = New System.Text.RegularExpressions.Regex(Pattern).Split(If(sr.ReadLine(), ""))
                 Dim ipos As Integer = 0
 
                 'find positions of critical data
