@@ -197,6 +197,7 @@ Partial Public Class frmPartsGoodsIn
                     If r("PartNo") = dms.data("Part", 1) Then
                         clsDmsData.DmsMsgbox("Part already on Goods In, update existing quantity!", MsgBoxStyle.Exclamation, "Goods In")
                         dms.data("Part", 1) = ""
+                        dms.resetrecord("PartsDetail")
                         txtPartNo.Focus()
                         Exit Sub
                     End If
@@ -274,7 +275,7 @@ Partial Public Class frmPartsGoodsIn
             If dms.datanumeric("PartsDetail", 48) = 1 Then
                 btnUpdate.Visible = False
             Else
-                btnUpdate.Visible = True
+                btnUpdate.Visible = Not _Retail
             End If
             ' Enter in the form adds the line.
             Me.AcceptButton = btnAddLine
@@ -324,6 +325,7 @@ Partial Public Class frmPartsGoodsIn
                         dms.data("Part", 34) = frm.CustomerRef
                     End If
                 End If
+                frm.Dispose()
             End If
 
             If ((dms.data("Part", 40) = "") And (_DefaultOrderRef <> "")) Then
