@@ -11,6 +11,7 @@ Partial Public Class frmPartsGoodsIn
     Inherits TalvoTia.frmDmsBase
 
     Private Sub btnFinished_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFinished.Click
+        Dim blnPosted As Boolean = False
         Try
 
             Dim blnBarCode As Boolean = False
@@ -40,6 +41,7 @@ Partial Public Class frmPartsGoodsIn
                 Dim dlg As DialogResult = frm.ShowDialog
 
                 If dlg = DialogResult.Cancel Then
+                    frm.Dispose()
                     Exit Sub
                 End If
 
@@ -51,6 +53,7 @@ Partial Public Class frmPartsGoodsIn
                     ' 20.00 gives 100.00.
                     dms.data("GoodsNote", 33) = CDbl((frm.InvoiceValue)) - CDbl((frm.VAT))
                 End If
+                frm.Dispose()
             Else
                 If dms.DmsMsgbox("Complete Goods In?", MsgBoxStyle.YesNo, "Goods In") = MsgBoxResult.No Then Exit Sub
             End If
@@ -99,7 +102,7 @@ Partial Public Class frmPartsGoodsIn
                 Try
                     If Not IsNothing(dr("BarCode")) Then
                         dms.data("GoodsNote", 17, l) = dr("BarCode")
-                        blnBarCode = True
+                        If Not IsDBNull(dr("BarCode")) AndAlso dr("BarCode").ToString <> "" Then blnBarCode = True
                     End If
                 Catch
                 End Try
@@ -111,9 +114,12 @@ Partial Public Class frmPartsGoodsIn
             ' A result of "0" means the posting failed, with the reason in field 2. Leaving here
             ' keeps the goods note and grid so the user can try again.
             If dms.data("Result", 1) = "0" Then
+                dms.PleaseWaitClear()
+                dms.data("GoodsNote", 6) = dms.data("GoodsNote", 20)
                 Call dms.DmsMsgbox("Error: " & dms.data("Result", 2), MsgBoxStyle.Exclamation, "Goods In")
                 Exit Sub
             End If
+            blnPosted = True
 
             'Print document
             If dms.datanumeric("Print", 1) = 1 Then
@@ -144,7 +150,7 @@ Partial Public Class frmPartsGoodsIn
                 If DmsMsgbox("Print BarCode Labels for relevant Parts?", MsgBoxStyle.YesNo, "Bar Code Labels") = MsgBoxResult.Yes Then
                     For Each dr As DataRow In ds.Tables(0).Rows
                         Try
-                            If Not IsNothing(dr("BarCode")) Then
+                            If Not IsDBNull(dr("BarCode")) AndAlso dr("BarCode").ToString <> "" Then
 
                                 ' Printer parameters are passed only when there is more than one
                                 ' element, and Diag is passed as well when it is set.
@@ -180,6 +186,21 @@ Partial Public Class frmPartsGoodsIn
             If _CloseAfterOne Then Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmPartsGoodsIn_btnFinished_Click - Error: " & ex.Message)
+            Try
+                dms.PleaseWaitClear()
+                Call dms.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Goods In")
+                If blnPosted Then
+                    dms.resetrecord("GoodsNote")
+                    dms.resetrecord("Part")
+                    dms.resetrecord("PartsDetail")
+                    Me.txtSupplier.Enabled = True
+                    dms.data("GoodsNote", 4) = [Date]()
+                    CreateDataView()
+                    dms.RefreshControls()
+                End If
+            Catch ex2 As Exception
+                WriteDiagnostics("frmPartsGoodsIn_btnFinished_Click - Error: " & ex2.Message)
+            End Try
         End Try
     End Sub
 
@@ -206,6 +227,7 @@ Partial Public Class frmPartsGoodsIn
                 calctots()
                 txtDeliveryNote.Focus()
             End If
+            frm.Dispose()
         Catch ex As Exception
             WriteDiagnostics("frmPartsGoodsIn_RetrieveOrder - Error: " & ex.Message)
         End Try
@@ -338,6 +360,7 @@ Partial Public Class frmPartsGoodsIn
             dms.datamr2("Part", 3) = strCost
             dms.data("Part", 40) = strOrderRef
             dms.data("Part", 41) = DmsReport1.item(RowNo, "BinLocation")
+            dms.data("Part", 41, 2) = DmsReport1.item(RowNo, "BinLocation 2")
             ' A row bin location replaces the part's bin only when it is not empty.
             If dms.data("Part", 41, 1) <> "" Then dms.data("Part", 4, 1) = dms.data("Part", 41, 1)
             If dms.data("Part", 41, 2) <> "" Then dms.data("Part", 4, 2) = dms.data("Part", 41, 2)
