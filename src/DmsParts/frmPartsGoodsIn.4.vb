@@ -6,12 +6,13 @@ Partial Public Class frmPartsGoodsIn
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         Try
-            Dim _frm As New frmSearchPart
+            Using _frm As New frmSearchPart
 
-            If _frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                dms.data("Part") = _frm.PartNo
-                addPart()
-            End If
+                If _frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    dms.data("Part") = _frm.PartNo
+                    addPart()
+                End If
+            End Using
         Catch ex As Exception
             WriteDiagnostics("frmPartsGoodsIn_btnSearch_Click - Error: " & ex.Message)
         End Try
@@ -172,7 +173,8 @@ Partial Public Class frmPartsGoodsIn
                 dms.record("Result") = dms.callprog("WIN.PARTS.INVOICE", dms.record("PartsInvoice"))
             End If
         Catch ex As Exception
-
+            WriteDiagnostics("frmPartsGoodsIn_AutoRaisePartSale - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox("The parts sale was not raised: " & ex.Message, MsgBoxStyle.Exclamation, "Goods In")
         End Try
     End Sub
 
@@ -185,18 +187,22 @@ Partial Public Class frmPartsGoodsIn
             WriteDiagnostics("frmPartsGoodsIn_frmPartsGoodsIn_Load - Error: " & ex.Message)
         End Try
 
-        If _OrderNo <> "" Then
-            RetrieveOrder(_OrderNo)
-        End If
-        ' Lets the form see F2 in KeyUp even while a child control such as txtPartNo has focus.
-        Me.KeyPreview = True
+        Try
+            If _OrderNo <> "" Then
+                RetrieveOrder(_OrderNo)
+            End If
+            ' Lets the form see F2 in KeyUp even while a child control such as txtPartNo has focus.
+            Me.KeyPreview = True
 
-        ' This check runs last in Load, after any preset order has been recalled. Until it
-        ' completes, the duty label and box keep their designer visibility.
-        Dim _showDuty = Await IsImportAllowedAsync()
+            ' This check runs last in Load, after any preset order has been recalled. Until it
+            ' completes, the duty label and box keep their designer visibility.
+            Dim _showDuty = Await IsImportAllowedAsync()
 
-        lblImportDuty.Visible = _showDuty
-        txtImportDuty.Visible = _showDuty
+            lblImportDuty.Visible = _showDuty
+            txtImportDuty.Visible = _showDuty
+        Catch ex As Exception
+            WriteDiagnostics("frmPartsGoodsIn_frmPartsGoodsIn_Load - Error: " & ex.Message)
+        End Try
     End Sub
 
     Private Async Function IsImportAllowedAsync() As Task(Of Boolean)
