@@ -327,7 +327,7 @@ Public Class frmPartsKitsMaintenance
         Try
             If clsDmsData.DmsMsgbox("Create a duplicate of this kit?", MsgBoxStyle.YesNo, "Duplicate Kit") = vbNo Then Exit Sub
 
-            Save()
+            If Not Save() Then Exit Sub
             dms.data("Kit", 1) = dms.GetNextNumber("PARTS.KIT")
 
             dms.RefreshControls()
@@ -393,7 +393,7 @@ Public Class frmPartsKitsMaintenance
     ''' </summary>
     Private Sub btnPrintKit_Click(sender As Object, e As EventArgs) Handles btnPrintKit.Click
         Try
-            Save()
+            If Not Save() Then Exit Sub
             Dim Tgetdoc As New Functions
             Tgetdoc.GetDocument("KIT", dms.data("Kit", 1), True, dmsuser.BranchNo, False, 5, 1, True)
         Catch ex As Exception
