@@ -5,6 +5,10 @@
 Public Class frmPartsManagersToolkit
     Inherits TalvoTia.frmDmsBase
 
+    ' Set while a failed open is tried once more, so that a second failure ends there instead
+    ' of recursing until the stack overflows.
+    Private _retrying As Boolean
+
     ''' <summary>
     ''' Shows the toolkit modally. The child windows it opens live inside it and close with it.
     ''' </summary>
@@ -51,7 +55,7 @@ Public Class frmPartsManagersToolkit
             ' Clearing the cached reference makes the recursive call build a new instance instead
             ' of reusing the one that threw.
             staffSalesForm = Nothing
-            DisplayStaffSales()
+            If Not _retrying Then _retrying = True : DisplayStaffSales() : _retrying = False
         End Try
 
     End Sub
@@ -79,7 +83,7 @@ Public Class frmPartsManagersToolkit
             WriteDiagnostics("frmPartsManagersToolkit_DisplayDiscountCode - Error: " & exError.Message, Nothing)
             ' Dropping the reference lets the recursive call below construct a replacement form.
             discountCodeForm = Nothing
-            DisplayDiscountCode()
+            If Not _retrying Then _retrying = True : DisplayDiscountCode() : _retrying = False
         End Try
     End Sub
 
@@ -107,7 +111,7 @@ Public Class frmPartsManagersToolkit
             ' No diagnostics are written here. The failed form is discarded and the method calls
             ' itself to open a new one.
             tillRecForm = Nothing
-            DisplayTillRec()
+            If Not _retrying Then _retrying = True : DisplayTillRec() : _retrying = False
         End Try
 
     End Sub
@@ -133,7 +137,7 @@ Public Class frmPartsManagersToolkit
 
         Catch exError As Exception
             invoiceReportForm = Nothing
-            InvoiceReport()
+            If Not _retrying Then _retrying = True : InvoiceReport() : _retrying = False
 
         End Try
 
@@ -160,7 +164,7 @@ Public Class frmPartsManagersToolkit
 
         Catch exError As Exception
             cashAccountsForm = Nothing
-            CashAccounts()
+            If Not _retrying Then _retrying = True : CashAccounts() : _retrying = False
 
         End Try
 
@@ -189,7 +193,7 @@ Public Class frmPartsManagersToolkit
 
         Catch exError As Exception
             stockListForm = Nothing
-            StockList()
+            If Not _retrying Then _retrying = True : StockList() : _retrying = False
 
         End Try
 
@@ -217,7 +221,7 @@ Public Class frmPartsManagersToolkit
 
         Catch exError As Exception
             binListForm = Nothing
-            BinList()
+            If Not _retrying Then _retrying = True : BinList() : _retrying = False
 
         End Try
 
@@ -242,7 +246,7 @@ Public Class frmPartsManagersToolkit
             userDefinedForm.Show()
         Catch exError As Exception
             userDefinedForm = Nothing
-            UserDefined()
+            If Not _retrying Then _retrying = True : UserDefined() : _retrying = False
         End Try
 
     End Sub
@@ -263,7 +267,7 @@ Public Class frmPartsManagersToolkit
             stockAdjReportForm.Show()
         Catch exError As Exception
             stockAdjReportForm = Nothing
-            StockAdjustmentReport()
+            If Not _retrying Then _retrying = True : StockAdjustmentReport() : _retrying = False
         End Try
     End Sub
 
@@ -285,7 +289,7 @@ Public Class frmPartsManagersToolkit
             transferReportForm.Show()
         Catch exError As Exception
             transferReportForm = Nothing
-            PartsTransferReport()
+            If Not _retrying Then _retrying = True : PartsTransferReport() : _retrying = False
         End Try
     End Sub
 
@@ -307,7 +311,7 @@ Public Class frmPartsManagersToolkit
             authoriseInternalForm.Show()
         Catch exError As Exception
             authoriseInternalForm = Nothing
-            AuthoriseInternal()
+            If Not _retrying Then _retrying = True : AuthoriseInternal() : _retrying = False
         End Try
     End Sub
 
@@ -325,7 +329,7 @@ Public Class frmPartsManagersToolkit
             transfersForm.Show()
         Catch exError As Exception
             transfersForm = Nothing
-            Transfers()
+            If Not _retrying Then _retrying = True : Transfers() : _retrying = False
         End Try
     End Sub
 
@@ -343,7 +347,7 @@ Public Class frmPartsManagersToolkit
             goodsInReportForm.Show()
         Catch exError As Exception
             goodsInReportForm = Nothing
-            GoodsInReport()
+            If Not _retrying Then _retrying = True : GoodsInReport() : _retrying = False
         End Try
     End Sub
 
@@ -361,7 +365,7 @@ Public Class frmPartsManagersToolkit
             movementReportForm.Show()
         Catch exError As Exception
             movementReportForm = Nothing
-            MovementReport()
+            If Not _retrying Then _retrying = True : MovementReport() : _retrying = False
         End Try
     End Sub
 
@@ -382,7 +386,7 @@ Public Class frmPartsManagersToolkit
             noStockReportForm.BeginInvoke(CType(AddressOf noStockReportForm.Show, MethodInvoker))
         Catch exError As Exception
             noStockReportForm = Nothing
-            NoStockReport()
+            If Not _retrying Then _retrying = True : NoStockReport() : _retrying = False
         End Try
     End Sub
 
@@ -401,7 +405,7 @@ Public Class frmPartsManagersToolkit
             stockTurnForm.Show()
         Catch exError As Exception
             stockTurnForm = Nothing
-            rptStockTurn()
+            If Not _retrying Then _retrying = True : rptStockTurn() : _retrying = False
         End Try
     End Sub
 
@@ -419,7 +423,7 @@ Public Class frmPartsManagersToolkit
             salesByCustomerForm.Show()
         Catch exError As Exception
             salesByCustomerForm = Nothing
-            rptSalesbyCustomer()
+            If Not _retrying Then _retrying = True : rptSalesbyCustomer() : _retrying = False
         End Try
     End Sub
 
@@ -437,7 +441,7 @@ Public Class frmPartsManagersToolkit
             agedStockListForm.Show()
         Catch exError As Exception
             agedStockListForm = Nothing
-            rptAgedStockList()
+            If Not _retrying Then _retrying = True : rptAgedStockList() : _retrying = False
         End Try
     End Sub
     Private Sub rptDetailedSales()
@@ -454,7 +458,7 @@ Public Class frmPartsManagersToolkit
             detailedSalesForm.Show()
         Catch exError As Exception
             detailedSalesForm = Nothing
-            rptDetailedSales()
+            If Not _retrying Then _retrying = True : rptDetailedSales() : _retrying = False
         End Try
     End Sub
 
@@ -478,7 +482,7 @@ Public Class frmPartsManagersToolkit
             surchargeRepForm.Show()
         Catch exError As Exception
             surchargeRepForm = Nothing
-            rptSurchargeCustUnreturned()
+            If Not _retrying Then _retrying = True : rptSurchargeCustUnreturned() : _retrying = False
         End Try
     End Sub
     Private Sub rptSurchargeReceived()
@@ -495,7 +499,7 @@ Public Class frmPartsManagersToolkit
             surchargeReceivedForm.Show()
         Catch exError As Exception
             surchargeReceivedForm = Nothing
-            rptSurchargeCustUnreturned()
+            If Not _retrying Then _retrying = True : rptSurchargeReceived() : _retrying = False
         End Try
     End Sub
     Private Sub rptSurchargeReturned()
@@ -512,7 +516,7 @@ Public Class frmPartsManagersToolkit
             surchargeReturnedForm.Show()
         Catch exError As Exception
             surchargeReturnedForm = Nothing
-            rptSurchargeCustUnreturned()
+            If Not _retrying Then _retrying = True : rptSurchargeReturned() : _retrying = False
         End Try
     End Sub
 
@@ -531,7 +535,7 @@ Public Class frmPartsManagersToolkit
             extDiscTableForm.Show()
         Catch exError As Exception
             extDiscTableForm = Nothing
-            extDiscTable()
+            If Not _retrying Then _retrying = True : extDiscTable() : _retrying = False
         End Try
 
     End Sub
@@ -550,7 +554,7 @@ Public Class frmPartsManagersToolkit
             salesByDcodeForm.Show()
         Catch exError As Exception
             salesByDcodeForm = Nothing
-            SalesByDcode()
+            If Not _retrying Then _retrying = True : SalesByDcode() : _retrying = False
         End Try
 
     End Sub
@@ -573,7 +577,7 @@ Public Class frmPartsManagersToolkit
             historyReportForm.BeginInvoke(CType(AddressOf historyReportForm.Show, MethodInvoker))
         Catch exError As Exception
             historyReportForm = Nothing
-            HistoryReport()
+            If Not _retrying Then _retrying = True : HistoryReport() : _retrying = False
         End Try
         ' This runs after both the normal path and the retry path, so the wait indicator is
         ' cleared either way.
@@ -759,7 +763,7 @@ Public Class frmPartsManagersToolkit
         Catch exError As System.Exception
             ' The broken instance is discarded before the method retries with a new one.
             importForm = Nothing
-            Me.eCommerceImport()
+            If Not _retrying Then _retrying = True : Me.eCommerceImport() : _retrying = False
         End Try
 
 
@@ -780,6 +784,7 @@ Public Class frmPartsManagersToolkit
     Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
         Dim frm As New DorleVo.frmReporting("PARTS")
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub btnPartsPriceImport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPartsPriceImport.ItemClick
