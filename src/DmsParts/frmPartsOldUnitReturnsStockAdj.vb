@@ -52,20 +52,21 @@ Public Class frmPartsOldUnitReturnsStockAdj
             dms.data("Part", 6) = _BatchNo
             dms.CreateRecordOnly("Result")
             dms.Record("Result") = dms.CallProg("WIN.PARTS.OLD.UNIT.STOCK.CHECK", dms.Record("Part"))
+            ' The stock check and batch numbers returned here are sent with the next part, so
+            ' every part checked on this screen joins the same check and batch. They are empty for
+            ' the first part.
+            _StockCheckNo = dms.data("Result", 2)
+            _BatchNo = dms.data("Result", 3)
             ' The row is added before the reset because the reset clears the values it shows.
             DmsTable1.AddRow(New String() {dms.data("Part", 1), dms.data("PartDetails", 3), dms.data("Part", 2)}, False, False)
             dms.resetrecord("Part")
             dms.resetrecord("PartDetails")
             txtPartNo.Focus()
             Me.AcceptButton = btnComplete
-            ' The stock check and batch numbers returned here are sent with the next part, so
-            ' every part checked on this screen joins the same check and batch. They are empty for
-            ' the first part.
-            _StockCheckNo = dms.data("Result", 2)
-            _BatchNo = dms.data("Result", 3)
 
         Catch ex As Exception
             WriteDiagnostics("frmPartsOldUnitReturnsStockAdj_btnAdd_Click - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Unable to check part: " & ex.Message, vbExclamation, "Part No")
         End Try
     End Sub
 
