@@ -1,6 +1,12 @@
 Public Class frmPartsRenameBinLocs
     Inherits TalvoTia.frmDmsBase
 
+    Private mLastSearch As String = Nothing
+
+    Private Function SearchCriteria() As String
+        Return CStr(dms.data("data", 2, 0, 0)) & vbTab & CStr(IIf(chkSW.Checked, "1", "0"))
+    End Function
+
     ' Procedure : RecordError
     ' Purpose   : writes errors to diagnostics
     Private Sub RecordError(ByVal Ex As Exception, ByVal SubName As String)
@@ -9,6 +15,12 @@ Public Class frmPartsRenameBinLocs
 
     Private Sub ReplaceBins()
         Try
+
+            If SearchCriteria() <> mLastSearch Then
+                GroupBox2.Enabled = False
+                lblInfo.Text = "The search criteria have changed. Please search again."
+                Exit Sub
+            End If
 
             lblInfo.Text = "Replacing Bin Location names..."
 
@@ -53,6 +65,7 @@ Public Class frmPartsRenameBinLocs
                 ' "1" means starts-with, "0" means an exact match.
                 dms.data("data", 3, 0, 0) = IIf(chkSW.Checked, "1", "0")
                 dms.data("data", 4, 0, 0) = System.Environment.MachineName.ToString
+                mLastSearch = SearchCriteria()
 
                 Cursor.Current = Cursors.WaitCursor
                 dms.record("res") = dms.CallProg("WIN.SEARCH.BIN.LOCATIONS", dms.record("data"))
