@@ -10,8 +10,7 @@ Public Class frmCustomerVehicleGraphicsOptions
 
     Private Sub lbOptions_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbOptions.SelectedIndexChanged
         Try
-            ' Setting SelectedIndex during Load fires this handler; without this flag the popup
-            ' would report the first option and close before it is shown.
+            ' A change made during Load is not a choice and is not reported.
             If _loading Then Exit Sub
             RaiseEvent TextSelected(lbOptions.Items(lbOptions.SelectedIndex))
             Me.Close()
@@ -24,15 +23,17 @@ Public Class frmCustomerVehicleGraphicsOptions
         Try
             _loading = True
             lbOptions.Items.Clear()
-            ' Opts must be filled before the form is shown; Nothing or an empty array makes Load
-            ' throw and log, leaving _loading True so no selection is ever reported.
+            ' Opts must be filled before the form is shown; Nothing makes Load throw and log,
+            ' leaving _loading True so no selection is ever reported.
             For Each Opt As String In Opts
                 lbOptions.Items.Add(Opt)
             Next
             Me.Width = 200
             ' One 16-pixel row per option, so 5 options give a height of 80.
             Me.Height = (16 * lbOptions.Items.Count)
-            lbOptions.SelectedIndex = 0
+            ' No item starts selected, so a click on any option, the first included, raises
+            ' SelectedIndexChanged.
+            lbOptions.SelectedIndex = -1
             lbOptions.Focus()
             _loading = False
         Catch ex As Exception
