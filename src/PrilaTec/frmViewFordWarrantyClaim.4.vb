@@ -382,11 +382,10 @@ Partial Public Class frmViewFordWarrantyClaim
                     If (dms.get_data("FordWarrData", 19, i, 0) <> "") And (dms.get_data("FordWarrData", 20, i, 0) <> "") Then
 
 
-                        ' A price or quantity that cannot convert to Decimal throws here. The
-                        ' outer handler logs it and no further rows are added.
-                        Dim Price1 As Decimal = dms.get_data("FordWarrData", 19, i, 0)
-                        Dim Qty1 As Decimal = dms.get_data("FordWarrData", 20, i, 0)
-                        If IsNumeric(Price1) And IsNumeric(Qty1) Then
+                        ' A line whose values are not numeric keeps a total of 0.
+                        If IsNumeric(dms.get_data("FordWarrData", 19, i, 0)) And IsNumeric(dms.get_data("FordWarrData", 20, i, 0)) Then
+                            Dim Price1 As Decimal = dms.get_data("FordWarrData", 19, i, 0)
+                            Dim Qty1 As Decimal = dms.get_data("FordWarrData", 20, i, 0)
                             Total = Price1 * Qty1
 
                             ' Markup applies only when the line's field 23 is "1" and the record's
