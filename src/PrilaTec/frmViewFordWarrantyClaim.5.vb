@@ -85,10 +85,9 @@ Partial Public Class frmViewFordWarrantyClaim
         ' 3750, plus 375 gives 4125, which shows as 41.25.
         If dms.get_data("FordWarrData", 19, pNo, 0) <> "" And dms.get_data("FordWarrData", 20, pNo, 0) <> "" Then
 
-            Dim Tqty As Decimal = dms.get_data("FordWarrData", 19, pNo, 0)
-            Dim Tcost As Decimal = dms.get_data("FordWarrData", 20, pNo, 0)
-
-            If IsNumeric(Tqty) And IsNumeric(Tcost) Then
+            If IsNumeric(dms.get_data("FordWarrData", 19, pNo, 0)) And IsNumeric(dms.get_data("FordWarrData", 20, pNo, 0)) Then
+                Dim Tqty As Decimal = dms.get_data("FordWarrData", 19, pNo, 0)
+                Dim Tcost As Decimal = dms.get_data("FordWarrData", 20, pNo, 0)
 
                 partTotal = Tqty * Tcost
 
@@ -318,10 +317,9 @@ Partial Public Class frmViewFordWarrantyClaim
             Dim partTotal As Decimal = 0
             If dms.get_data("FordWarrData", 19, pNo, 0) <> "" And dms.get_data("FordWarrData", 20, pNo, 0) <> "" Then
 
-                Dim Tqty As Decimal = dms.get_data("FordWarrData", 19, pNo, 0)
-                Dim Tcost As Decimal = dms.get_data("FordWarrData", 20, pNo, 0)
-
-                If IsNumeric(Tqty) And IsNumeric(Tcost) Then
+                If IsNumeric(dms.get_data("FordWarrData", 19, pNo, 0)) And IsNumeric(dms.get_data("FordWarrData", 20, pNo, 0)) Then
+                    Dim Tqty As Decimal = dms.get_data("FordWarrData", 19, pNo, 0)
+                    Dim Tcost As Decimal = dms.get_data("FordWarrData", 20, pNo, 0)
 
                     partTotal = Tqty * Tcost
 
