@@ -70,7 +70,7 @@ Public Class frmTechniciansClockAnalysis
 
                 .ColHeaderDesc(6) = "Time added to Wip"
                 .ColWidth(6) = 80
-                .ColJustification(5) = HorizontalAlignment.Right
+                .ColJustification(6) = HorizontalAlignment.Right
 
                 .ColHeaderDesc(7) = "Pay"
                 .ColWidth(7) = 80
