@@ -52,9 +52,10 @@ Public Class frmTechniciansClockOnJob
                 dms.data("tmp", 17) = x.JobLine
                 Try
                     x.Dispose()
-                    x = Nothing
                 Catch
                 End Try
+                ' JobLine stays Nothing when the chooser is closed without a choice.
+                If x.JobLine Is Nothing Then Exit Sub
             End If
 
             ' Clock-on request fields by position: 1 job, 2 technician, 13 branch, 17 job line.
