@@ -182,6 +182,8 @@ Public Class frmTempCarsAlloc
         Catch ex As Exception
 
             Call WriteDiagnostics("frmTempCarsAlloc_VrmLookUp - Error: " & ex.Message, Nothing)
+            Call dms.PleaseWaitClear()
+            DmsMsgbox("Unable to retrieve any information for this VRM, please try again", MsgBoxStyle.Information, "Vehicle Not Found")
 
         End Try
     End Sub
@@ -230,6 +232,7 @@ Public Class frmTempCarsAlloc
                         _makemodel = .get_data("checkres", 4, 0, 0)
 
                         .RefreshControls()
+                        dmsBtnConfirm.Enabled = True
                         ' The details came from file, so no lookup is needed.
                         Return False
 
