@@ -84,6 +84,110 @@ Public Class PrilaTecTests
         Assert.Equal("1234", shown)
     End Sub
 
+    ' The touch screen, closed by the user, opens again from its button.
+    <Fact>
+    Public Sub Job7_AClosedTouchScreenOpensAgainFromItsButton()
+        Dim reopened = False
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       Dim screens = f.MdiChildren.OfType(Of FrmTechClockScreen)().ToList()
+                                                       If n = 0 Then
+                                                           If screens.Count = 0 Then Return False
+                                                           screens.ForEach(Sub(s) s.Close())
+                                                           Return Click(f, "BarButtonItem3")
+                                                       End If
+                                                       reopened = screens.Any(Function(s) s.Visible)
+                                                       If Not reopened Then Return False
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, New List(Of String))
+            OpenFromMenu("Technicians Clock")
+        End Using
+        Assert.True(reopened)
+    End Sub
+
+    ' Switching jobs: the job line chooser closed without a choice clocks nothing; "Just clock on" then
+    ' clocks the technician off the job and on again.
+    <Fact>
+    Public Sub Job7_SwitchingJobsClocksNothingUntilTheChooserIsAnswered()
+        Dim card = String.Join("þ", Enumerable.Range(1, 97).Select(Function(i) If(i = 47, "1234", If(i = 87, "W", If(i = 97, "5", "")))))
+        Dim choosers = 0, clockedAfterClose = -1
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.WORKS.SCREEN.DATA", card}}),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If TypeOf f Is frmTechniciansChooseJobLine Then
+                                                           choosers += 1
+                                                           If choosers = 1 Then f.Close() Else Press(f, "btnJustClockOn")
+                                                       ElseIf n < 2 Then
+                                                           If n = 1 Then clockedAfterClose = answers.Calls.Where(Function(c) c.Key = "WIN.WORKS.CLOCK.ON").Count()
+                                                           f.BeginInvoke(Sub() Press(f, "btnSwitchJobs"))
+                                                       Else
+                                                           f.Close()
+                                                       End If
+                                                       Return True
+                                                   End Function, New List(Of String)),
+              form As New frmTechniciansClockOffJob("1234", "5")
+            form.ShowDialog()
+            Assert.Equal((0, 2), (clockedAfterClose, answers.Calls.Where(Function(c) c.Key = "WIN.WORKS.CLOCK.ON").Count()))
+        End Using
+    End Sub
+
+    ' Delete Clocking on the clocking of the second day deletes that clocking (job 2222).
+    <Fact>
+    Public Sub Job7_ManualClockDeletesTheClockingOfItsRow()
+        Dim clockCard = String.Join("þ", Enumerable.Range(1, 12).Select(Function(i) If(i = 1, "7", If(i = 3, "20000ý20001", If(i = 10, "1111ý2222", If(i = 11, "36000ý36000", If(i = 12, "39600ý39600", "")))))))
+        Privileged("991")
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.WORKS.CLOCK.CARD", clockCard}}),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                           If n = 0 Then Return Click(f, "btnManualClock")
+                                                           If n = 1 Then
+                                                               Dim manual = f.MdiChildren.OfType(Of frmTechniciansManualClock).FirstOrDefault()
+                                                               Dim grid = If(manual Is Nothing, Nothing, CType(DmsPurchaseOrderTests.Member(DmsPurchaseOrderTests.Member(manual, "tblClock"), "myDataGrid"), ListView))
+                                                               If grid Is Nothing OrElse grid.Items.Count < 4 Then Return False
+                                                               ' Rows: day 1's clocking, its total, a spacer, day 2's clocking.
+                                                               grid.Items(3).Selected = True
+                                                               GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+                                                               grid.ContextMenu.MenuItems(1).PerformClick()
+                                                               Return True
+                                                           End If
+                                                           If CallOf(answers, "WIN.WORKS.UPDATE.CLOCK.LINE") Is Nothing Then Return False
+                                                           f.Close()
+                                                           Return True
+                                                       End Function, New List(Of String))
+                OpenFromMenu("Technicians Clock")
+                Assert.Equal("2222", CallOf(answers, "WIN.WORKS.UPDATE.CLOCK.LINE").Split("þ"c)(0))
+            End Using
+        Finally
+            Privileged()
+        End Try
+    End Sub
+
+    ' After deleting a technician the manager can enter the next one.
+    <Fact>
+    Public Sub Job11_AfterDeletingATechnicianTheNextCanBeEntered()
+        Dim enabled = False
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       Select Case n
+                                                           Case 0 : Return Click(f, "btnAddTechnician")
+                                                           Case 1
+                                                               Dim tech = f.MdiChildren.OfType(Of frmUpdateTechnician).Single()
+                                                               tech.dms.data("TechsId", 1) = "7"
+                                                               Press(tech, "btnLoad")
+                                                               f.BeginInvoke(Sub() Press(tech, "btnDelete"))
+                                                           Case Else
+                                                               If CallOf(answers, "WIN.WORKS.CALCULATE.DIARY") Is Nothing Then Return False
+                                                               enabled = DmsPurchaseOrderTests.Child(Of Control)(f.MdiChildren.OfType(Of frmUpdateTechnician).Single(), "txtTechNo").Enabled
+                                                               f.Close()
+                                                       End Select
+                                                       Return True
+                                                   End Function, New List(Of String))
+            OpenFromMenu("Managers Toolkit")
+            Assert.Equal("7", CallOf(answers, "WIN.WORKS.TECHNICIAN.DELETE").Split("þ"c)(0))
+        End Using
+        Assert.True(enabled)
+    End Sub
+
     <Fact>
     Public Sub Job3_ReceptionFindsTheJobAndOpensItsCard()
         Dim loanCar As String = Nothing
