@@ -251,6 +251,7 @@ TidyUpAndExit:
                         ' final update and reload.
                         If dms.Data("Jobcard", 143, 0, 0) <> "" Then
                             clsDmsData.DmsMsgbox("There are outstanding parts order on this job!", MsgBoxStyle.OkOnly, "Cant't Invoice")
+                            cm.Dispose()
                             Exit Sub
                         Else
                             Dim i As New frmCreateInvoice(dms.Record("Jobcard"))
@@ -441,6 +442,7 @@ TidyUpAndExit:
 
             _locanCar = lc.SelectedVehicle
             _loanCarDateTime = lc.SelectedDateTime
+            lc.Dispose()
             ' Elements 1 and 2 of the selection are shown as "x - y". Elements 3 to 6 supply the
             ' dates and times when no separate date and time were chosen.
             dms.Data("Temp", 3, 0, 0) = _locanCar(1) & " - " & _locanCar(2)
