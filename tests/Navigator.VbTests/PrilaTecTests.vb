@@ -727,4 +727,88 @@ Public Class PrilaTecTests
             Assert.Equal(other & "þ20000", CallOf(answers, "WIN.WORKS.PRINT.BATCH.JOBS.FOR.DAY").TrimEnd("þ"c))
         End Using
     End Sub
+
+    ' A follow-up raised on the job card goes to the staff member picked in its Assign To field.
+    <Fact>
+    Public Sub Job3_AFollowUpGoesToTheStaffMemberItIsAssignedTo()
+        Dim sent As String = Nothing
+        ShowJobCard("3", Function(f, n)
+                             If TypeOf f Is frmWorkshopCreateFollowUp AndAlso n = 0 Then
+                                 CType(f, frmWorkshopCreateFollowUp).dms.data("Contact", 5) = "9"
+                                 f.BeginInvoke(Sub() Press(f, "btnSave"))
+                                 Return True
+                             ElseIf TypeOf f Is frmWorkshopJobProcessing AndAlso n = 0 Then
+                                 Return Click(f, "BarButtonItem8")
+                             End If
+                             f.Close()
+                             Return True
+                         End Function, Function(p, d)
+                                           If p = "WIN.WORKS.CREATE.FOLLOWUP" Then sent = d
+                                           Return Nothing
+                                       End Function)
+        Assert.Equal({"1234." & Branch, "9"}, sent.Split("þ"c).Take(2))
+    End Sub
+
+    ' Quote Q1 sells 100.00 of labour hours at VAT code 1 (20%) and 2.5 litres of oil at 10.00.
+    <Fact>
+    Public Sub Job2_AQuoteTakesVatOnItsLabourAndCostsItsPartsByTheirQuantity()
+        For Each id In {"VAT.RATES", "VAT.RATES." & Extensions.Global.DmsUser.CompanyNo}
+            TestItems.Put("PARAMETERS", id, "1þ0.2")
+        Next
+        TestItems.Put("JOB.TEXT", "SERVICE", "þþþþþ1")
+        Dim card = String.Join("þ", Enumerable.Range(1, 55).Select(Function(i) If(i = 5, "1", If(i = 7, "SERVICE", If(i = 10, "10000", If(i = 55, "1", ""))))))
+        Dim totals As String() = Nothing
+        Using answers = _server.Answering(Function(p, d)
+                                              If p <> "WIN.OPEN.WS.QUOTATIONS" Then Return ReportOf("WIN.OPEN.WS.QUOTATIONS", "Quote No", "Q1")(p, d)
+                                              If d.StartsWith("OPENþQ1") Then Return card
+                                              Return If(d.StartsWith("PARTþQ1"), "P1þOilþ2.5þþ1000þþ20", Nothing)
+                                          End Function),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If n = 0 Then
+                                                           If Report(f, "RptQuotations").DataRowCount = 0 Then Return False
+                                                           DmsPurchaseOrderTests.DoubleClickRow(Report(f, "RptQuotations"), 0)
+                                                           totals = {"LblVatRequests", "LblNetParts"}.Select(Function(l) CType(DmsPurchaseOrderTests.Member(f, l), Control).Text).ToArray()
+                                                       End If
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, New List(Of String)),
+              form As New frmWorkshopQuotation
+            form.ShowDialog()
+        End Using
+        Assert.Equal({"£20.00", "£25.00"}, totals)
+    End Sub
+
+    ' Job 1234 has a technician clocked on (negative hours); the job is saved from its card.
+    <Fact>
+    Public Sub Job3_SavingAJobWithATechnicianClockedOnKeepsTheClocking()
+        Dim card = String.Join("þ", Enumerable.Range(1, 72).Select(Function(i) If(i = 51, "Jobý3", If(i = 65, "T1", If(i = 72, "-150", "")))))
+        Dim saved As String = Nothing
+        Privileged("980")
+        Try
+            Using answers = _server.Answering(Function(p, d)
+                                                  If p = "WIN.WORKS.UPDATE.JOB.DATA" Then saved = d
+                                                  Return If(p = "WIN.WORKS.SCREEN.DATA", card, Nothing)
+                                              End Function),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                           If n = 0 Then
+                                                               ' The user opens the History tab, then edits the job and saves it.
+                                                               Dim tabs = CType(DmsPurchaseOrderTests.Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl)
+                                                               tabs.SelectedTabPage = CType(DmsPurchaseOrderTests.Member(f, "tabHistory"), DevExpress.XtraTab.XtraTabPage)
+                                                               Return True
+                                                           ElseIf n = 1 Then
+                                                               If CType(DmsPurchaseOrderTests.Member(f, "tblClockings"), DorleVo.DmsTable).RowCount = 0 Then Return False
+                                                               CType(f, frmWorkshopJobProcessing).dms.data("Jobcard", 24) = "Customer waiting"
+                                                               Return Click(f, "btnSaveJob")
+                                                           End If
+                                                           f.Close()
+                                                           Return True
+                                                       End Function, New List(Of String)),
+                  form As New frmWorkshopJobProcessing("1234." & Branch)
+                form.ShowDialog()
+            End Using
+        Finally
+            Privileged()
+        End Try
+        Assert.Equal("-150", saved.Split("þ"c)(71))
+    End Sub
 End Class
