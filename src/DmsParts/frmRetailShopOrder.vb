@@ -58,6 +58,8 @@ Public Class frmRetailShopOrder
 
         Catch ex As Exception
             Me.WriteDiagnostics("frmRetailShopOrder_btnProcess_Click - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Create Stock Order")
         End Try
     End Sub
 
