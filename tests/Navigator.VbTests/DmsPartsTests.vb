@@ -131,6 +131,40 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
+    Public Sub Job1_ReportsARefusedTransferRequestWithoutPrintingIt()
+        Dim messages As New List(Of String)
+        Dim calls = Run("Parts Sales", Function(p, d) If(p = "WIN.PARTS.TRANSFER.REQUEST", "0þBranch 2 is closed", Nothing),
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "FrmPartsSales0" : Press(f, "BtnCompleteTransfer2")
+                                Case "frmConfirmTransfer0"
+                                    CType(f, frmConfirmTransfer).BranchNo = "2"
+                                    Press(f, "btnOk")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal("2", Sent(calls, "WIN.PARTS.TRANSFER.REQUEST")(27))
+        Assert.Equal({"Branch 2 is closed"}, messages)
+        Assert.DoesNotContain(calls, Function(c) c.Key = "WIN.GETDOC")
+    End Sub
+
+    <Fact>
+    Public Sub Job1_RecallsThePickListOfTheRowChosen()
+        Dim messages As New List(Of String)
+        Dim calls = Run("Parts Sales", Function(p, d) If(p = "WIN.POS.GET.PICKLIST", "1þPL5ýJ9ýA SmithýTodayý1999ýREF1", Nothing),
+                        Function(f, n)
+                            If n = 0 Then
+                                ShowTab(f, "TabPickList")
+                                f.GetType().GetMethod("tblPickList_RowSelected", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {1})
+                            End If
+                            f.Close()
+                            Return True
+                        End Function, messages)
+        Assert.Equal({"PL5", "1"}, Sent(calls, "WIN.PARTS.RECALL.QUOTE").Take(2))
+    End Sub
+
+    <Fact>
     Public Sub Job2_BooksInTheLinesOfAnOrderChosenFromTheList()
         Dim messages As New List(Of String), rows = -1
         Dim calls = Run("Parts Goods In", Function(p, d)
