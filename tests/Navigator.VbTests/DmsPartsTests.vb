@@ -165,6 +165,24 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
+    Public Sub Job1_SendsNoPrePickWhenTheJobIsCancelled()
+        Dim messages As New List(Of String)
+        Dim calls = Run("Parts Sales", Function(p, d) Nothing,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "FrmPartsSales0"
+                                    Dms(f).data("PartsInvoice", 26) = "J9"
+                                    Press(f, "BtnQuoteJob")
+                                Case "frmConfirmJob0" : Press(f, "btnCancel")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal("J9", Sent(calls, "WIN.WORKS.SCREEN.DATA")(0))
+        Assert.DoesNotContain(calls, Function(c) c.Key = "WIN.WORKS.UPDATE.PREPICK.CHECKED")
+    End Sub
+
+    <Fact>
     Public Sub Job2_BooksInTheLinesOfAnOrderChosenFromTheList()
         Dim messages As New List(Of String), rows = -1
         Dim calls = Run("Parts Goods In", Function(p, d)
