@@ -183,6 +183,29 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
+    Public Sub Job1_RefusesALowerPriceToStaffWithAFullMargin()
+        TestItems.Put("STAFF", "7", "ANNA SMITH" & StrDup(19, "þ"c) & "MGR" & StrDup(38, "þ"c) & "10000")
+        Try
+            Dim messages As New List(Of String), rows = -1
+            Run("Parts Sales", Function(p, d) If(p = "WIN.PARTS.DETAILS", "1þP100þMirrorþ1999þ1999þ20þA1þþþþ5þþþþ1200", Nothing),
+                Function(f, n)
+                    If n = 0 Then
+                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "TxtPartNo").Text = "p100"
+                        Dms(f).data("Part", 4) = "999"
+                        Press(f, "BtnAddPart")
+                        rows = CType(DmsPurchaseOrderTests.Member(f, "RptInvoice"), DmsReport).DataRowCount
+                    End If
+                    f.Close()
+                    Return True
+                End Function, messages)
+            Assert.Equal(0, rows)
+            Assert.Equal({"Unable to discount part, staff member ANNA SMITH's parts margin is set to 100%!"}, messages)
+        Finally
+            TestItems.Put("STAFF", "7", "ANNA SMITH" & StrDup(19, "þ"c) & "MGR")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Job2_BooksInTheLinesOfAnOrderChosenFromTheList()
         Dim messages As New List(Of String), rows = -1
         Dim calls = Run("Parts Goods In", Function(p, d)
