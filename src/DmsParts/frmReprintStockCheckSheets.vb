@@ -60,6 +60,8 @@ Public Class frmReprintStockCheckSheets
         Catch ex As Exception
             ' Any failure stops the run and leaves the form open.
             WriteDiagnostics("frmReprintStockCheckSheets_btnPrint_Click - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            DmsMsgbox("Stock check sheets could not be printed: " & ex.Message, MsgBoxStyle.Exclamation, "Stock Check Sheets")
         End Try
     End Sub
 
