@@ -11,6 +11,10 @@ Imports PrideRel
 ''' </summary>
 Public Class frmRetailShopManagersToolkit
 
+    ' Set while a failed open is tried once more, so that a second failure ends there instead
+    ' of recursing until the stack overflows.
+    Private _retrying As Boolean
+
     Private Sub frmRetailShopManagersToolkit_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             ' Start on the Toolkit page rather than whichever page the ribbon would otherwise
@@ -48,7 +52,7 @@ Public Class frmRetailShopManagersToolkit
             ' Clearing the reference before the recursive call forces the retry to construct a new
             ' invoice report rather than reuse the one that failed.
             inv_report = Nothing
-            Call InvoiceReport()
+            If Not _retrying Then _retrying = True : Call InvoiceReport() : _retrying = False
         End Try
     End Sub
 
@@ -70,7 +74,7 @@ Public Class frmRetailShopManagersToolkit
             End With
         Catch ex As Exception
             inv_detailed = Nothing
-            Call DetailedInvoiceReport()
+            If Not _retrying Then _retrying = True : Call DetailedInvoiceReport() : _retrying = False
         End Try
     End Sub
 
@@ -94,7 +98,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_DisplayTillRec - Error: " & ex.Message, Nothing)
             tillrec = Nothing
-            Call DisplayTillRec()
+            If Not _retrying Then _retrying = True : Call DisplayTillRec() : _retrying = False
         End Try
     End Sub
 
@@ -130,7 +134,7 @@ Public Class frmRetailShopManagersToolkit
             ' The catch drops the cached form and calls this method again, so the next attempt
             ' starts from a freshly constructed instance.
             product_maintenance = Nothing
-            Call ProductMaintenance()
+            If Not _retrying Then _retrying = True : Call ProductMaintenance() : _retrying = False
         End Try
     End Sub
 
@@ -152,7 +156,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_StockList - Error: " & ex.Message, Nothing)
             stock_list = Nothing
-            Call StockList()
+            If Not _retrying Then _retrying = True : Call StockList() : _retrying = False
         End Try
     End Sub
 
@@ -174,7 +178,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_GoodsIn - Error: " & ex.Message, Nothing)
             goods_in = Nothing
-            Call GoodsIn()
+            If Not _retrying Then _retrying = True : Call GoodsIn() : _retrying = False
         End Try
     End Sub
 
@@ -196,7 +200,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_SalesAnalysis - Error: " & ex.Message, Nothing)
             sales_analysis = Nothing
-            Call SalesAnalysis()
+            If Not _retrying Then _retrying = True : Call SalesAnalysis() : _retrying = False
         End Try
     End Sub
 
@@ -221,7 +225,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_KPIReport - Error: " & ex.Message, Nothing)
             kpi_report = Nothing
-            Call KPIReport()
+            If Not _retrying Then _retrying = True : Call KPIReport() : _retrying = False
         End Try
     End Sub
 
@@ -247,7 +251,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_PartsTransferReport - Error: " & ex.Message, Nothing)
             kpi_report = Nothing
-            Call PartsTransferReport()
+            If Not _retrying Then _retrying = True : Call PartsTransferReport() : _retrying = False
         End Try
     End Sub
     ''' <summary>
@@ -271,7 +275,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_Transfers - Error: " & ex.Message, Nothing)
             dm = Nothing
-            Call Transfers()
+            If Not _retrying Then _retrying = True : Call Transfers() : _retrying = False
         End Try
     End Sub
 
@@ -297,7 +301,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_MailorderKPIReport - Error: " & ex.Message, Nothing)
             KPIReport = Nothing
-            Call MailorderKPIReport()
+            If Not _retrying Then _retrying = True : Call MailorderKPIReport() : _retrying = False
         End Try
     End Sub
 
@@ -319,7 +323,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_GoodsInReport - Error: " & ex.Message, Nothing)
             dm = Nothing
-            Call GoodsInReport()
+            If Not _retrying Then _retrying = True : Call GoodsInReport() : _retrying = False
         End Try
     End Sub
 
@@ -341,7 +345,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_NegativeStockReport - Error: " & ex.Message, Nothing)
             dm = Nothing
-            Call NegativeStockReport()
+            If Not _retrying Then _retrying = True : Call NegativeStockReport() : _retrying = False
         End Try
     End Sub
 
@@ -363,7 +367,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_PriceChangeReport - Error: " & ex.Message, Nothing)
             dm = Nothing
-            Call PriceChangeReport()
+            If Not _retrying Then _retrying = True : Call PriceChangeReport() : _retrying = False
         End Try
     End Sub
 
@@ -388,7 +392,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_AuthoriseInternal - Error: " & ex.Message, Nothing)
             dm = Nothing
-            Call AuthoriseInternal()
+            If Not _retrying Then _retrying = True : Call AuthoriseInternal() : _retrying = False
         End Try
     End Sub
 
@@ -410,7 +414,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_CreditsRequired - Error: " & ex.Message, Nothing)
             dm = Nothing
-            Call CreditsRequired()
+            If Not _retrying Then _retrying = True : Call CreditsRequired() : _retrying = False
         End Try
     End Sub
 
@@ -435,7 +439,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_ReplenReport - Error: " & ex.Message, Nothing)
             dm = Nothing
-            Call ReplenReport()
+            If Not _retrying Then _retrying = True : Call ReplenReport() : _retrying = False
         End Try
     End Sub
 
