@@ -6,6 +6,10 @@ Imports TalvoTia.frmDmsBase
 ''' </summary>
 Public Class frmPartsReturnOldUnits
 
+    ' Set while a failed open is tried once more, so that a second failure ends there instead
+    ' of recursing until the stack overflows.
+    Private _retrying As Boolean
+
     Private Sub frmPartsReturnOldUnits_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Load errors are only logged, so the form still opens without the branch number in
@@ -113,9 +117,9 @@ Public Class frmPartsReturnOldUnits
                     .ResumeLayout()
                 End With
             Catch ex As Exception
-                ' Drops the cached form so the next click starts from a new instance.
+                ' Drops the cached form so the retry starts from a new instance.
                 rep = Nothing
-                ReturnOldUnits()
+                If Not _retrying Then _retrying = True : StockAdj() : _retrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmPartsReturnOldUnits_StockAdj - Error: " & ex.Message, Nothing)
@@ -156,7 +160,7 @@ Public Class frmPartsReturnOldUnits
                 End With
             Catch ex As Exception
                 rep = Nothing
-                rptSurchargeCustUnreturned()
+                If Not _retrying Then _retrying = True : rptSurchargeCustUnreturned() : _retrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmPartsReturnOldUnits_rptSurchargeCustUnreturned - Error: " & ex.Message, Nothing)
@@ -184,7 +188,7 @@ Public Class frmPartsReturnOldUnits
                 End With
             Catch ex As Exception
                 rep = Nothing
-                rptSurchargeCustUnreturned()
+                If Not _retrying Then _retrying = True : rptSurchargeReceived() : _retrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmPartsReturnOldUnits_rptSurchargeReceived - Error: " & ex.Message, Nothing)
@@ -208,7 +212,7 @@ Public Class frmPartsReturnOldUnits
                 End With
             Catch ex As Exception
                 rep = Nothing
-                rptSurchargeCustUnreturned()
+                If Not _retrying Then _retrying = True : rptSurchargeReturned() : _retrying = False
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmPartsReturnOldUnits_rptSurchargeReturned - Error: " & ex.Message, Nothing)
