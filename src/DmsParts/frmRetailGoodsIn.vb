@@ -128,6 +128,7 @@ Public Class frmRetailGoodsIn
                     If row("PartNo") = dms.get_data("Part", 1, 0, 0) Then
                         DmsMsgbox("Part already on Goods In, update existing quantity!", MsgBoxStyle.Exclamation, "Goods In")
                         dms.set_data("Part", 1, 0, 0, "")
+                        dms.resetrecord("PartsDetail")
                         Me.txtPartNo.Focus()
                         Exit Sub 'Exit if already on GoodsIn
                     End If
@@ -446,6 +447,7 @@ Public Class frmRetailGoodsIn
     '   Purpose:    Finished
     '-------------------------------------------------------------------------------------------
     Private Sub BtnFinished_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFinished.Click
+        Dim posted As Boolean = False
         Try
             Dim fLg As Boolean = False
             If dms.get_data("GoodsNote", 1, 0, 0) = "" Then
@@ -497,7 +499,7 @@ Public Class frmRetailGoodsIn
                     ' is not set by it.
                     If Not IsNothing(trow("BarCode")) Then
                         dms.set_data("GoodsNote", 17, i, 0, CStr(trow("BarCode")))
-                        fLg = True
+                        If CStr(trow("BarCode")) <> "" Then fLg = True
                     End If
                 Catch
 
@@ -511,9 +513,12 @@ Public Class frmRetailGoodsIn
             ' A Result value of "0" means the posting failed; the message is in value 2 and the
             ' form stays open.
             If dms.get_data("Result", 1, 0, 0) = "0" Then
+                dms.PleaseWaitClear()
+                dms.set_data("GoodsNote", 6, 0, 0, dms.get_data("GoodsNote", 20, 0, 0))
                 DmsMsgbox("Error: " & dms.get_data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Goods In")
                 Exit Sub
             Else
+                posted = True
                 ' Print value 1 is the "Print Goods In Note" check box. The note number is in
                 ' Result value 3.
                 If dms.get_datanumeric("Print", 1, 0, 0) = 1 Then
@@ -538,7 +543,7 @@ Public Class frmRetailGoodsIn
                 If DmsMsgbox("Print BarCode Labels for relevant Parts?", MsgBoxStyle.YesNo, "Bar Code Labels") = MsgBoxResult.Yes Then
                     For Each trow As DataRow In _dsDelivered.Tables(0).Rows
                         Try
-                            If Not IsNothing(trow("BarCode")) Then
+                            If Not IsDBNull(trow("BarCode")) AndAlso CStr(trow("BarCode")) <> "" Then
                                 ' The barcode parameters go to PrintBarCode only when more than
                                 ' one entry was loaded.
                                 If _bcodepars IsNot Nothing Then
@@ -563,6 +568,10 @@ Public Class frmRetailGoodsIn
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmRetailGoodsIn_btnFinished_Click - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Goods In")
+            ' A posted goods in is not left on screen to be posted twice.
+            If posted Then Me.Close()
         End Try
     End Sub
 
