@@ -214,7 +214,7 @@ Public Class frmRetailKitsMaintenance
     Private Sub btnDuplicate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             If clsDmsData.DmsMsgbox("Create a duplicate of this kit?", MsgBoxStyle.YesNo, "Duplicate Kit") = MsgBoxResult.No Then Exit Sub
-            Save()
+            If Not Save() Then Exit Sub
             ' The current kit is saved under its old number first. The copy then exists only in
             ' memory under the new number until it is saved.
             dms.data("Kit", 1) = dms.GetNextNumber("PARTS.KIT")
@@ -263,7 +263,7 @@ Public Class frmRetailKitsMaintenance
     Private Sub btnPrintKit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintKit.Click
         Try
             ' The kit is saved first so the printed document reflects the current edits.
-            Save()
+            If Not Save() Then Exit Sub
             Dim Func As New DmsObjects.Functions
             Func.GetDocument("KIT", dms.data("Kit", 1), True, dmsuser.BranchNo)
         Catch ex As Exception
