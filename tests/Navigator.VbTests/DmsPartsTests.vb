@@ -232,7 +232,7 @@ Public Class DmsPartsTests
         Assert.Equal(1, rows)
         Dim note = Sent(calls, "WIN.PARTS.GOODS.IN")
         Assert.Equal({"SUP1", "DN1", "1", "7", "ORD5", "P100", "2", "1250", "1"}, {note(0), note(2), note(5), note(6), note(7), note(9), note(10), note(11), note(19)})
-        Assert.Equal({"Complete Goods In?", "Goods In Note No is: GN77", "Print BarCode Labels for relevant Parts?"}, messages)
+        Assert.Equal({"Complete Goods In?", "Goods In Note No is: GN77"}, messages)
     End Sub
 
     <Fact>
