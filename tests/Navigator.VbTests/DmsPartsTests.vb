@@ -461,4 +461,113 @@ Public Class DmsPartsTests
         Assert.Equal(content, Text.Encoding.UTF8.GetString(New clsDmsData().ReadFile(import(1))))
         Assert.Equal({"Import Complete!"}, messages)
     End Sub
+
+    <Fact>
+    Public Sub Job8_RenamesBinLocationsOnlyAfterASearchWithTheSameCriteria()
+        Dim messages As New List(Of String), refused = ""
+        Dim calls = Run("Parts Managers Toolkit", Function(p, d) If(p = "WIN.SEARCH.BIN.LOCATIONS", "þ3", Nothing),
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmPartsManagersToolkit0" : Press(f, "btnItmBinLocationsChange")
+                                Case "frmPartsRenameBinLocs0"
+                                    Dms(f).data("data", 2) = "A1"
+                                    Press(f, "dmsBtnFind")
+                                    Dms(f).data("data", 5) = "B1"
+                                    Press(f, "dmsBtnReplace")
+                                    Press(f, "dmsBtnFind")
+                                    CType(DmsPurchaseOrderTests.Member(f, "chkSW"), CheckBox).Checked = True
+                                    Press(f, "dmsBtnReplace")
+                                    refused = CType(DmsPurchaseOrderTests.Member(f, "lblInfo"), Control).Text
+                                    f.Close()
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal("The search criteria have changed. Please search again.", refused)
+        Dim renames = calls.Where(Function(c) c.Key = "WIN.REPLACE.BIN.LOCATIONS").ToList()
+        Assert.Single(renames)
+        Assert.Equal({"1", "A1", "0", Environment.MachineName, "B1"}, renames(0).Value.Split("þ"c).Take(5))
+    End Sub
+
+    <Fact>
+    Public Sub Job1_TakesTheWholePercentEnteredOffThePartsPrice()
+        Dim messages As New List(Of String), price = ""
+        Run("Parts Sales", Function(p, d) If(p = "WIN.PARTS.DETAILS", "1þP100þMirrorþ1999þ1999þ20þA1þþþþ5þþþþ1200", Nothing),
+            Function(f, n)
+                Select Case f.GetType().Name & n
+                    Case "FrmPartsSales0"
+                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "TxtPartNo").Text = "p100"
+                        Press(f, "BtnUpdatePrice")
+                        price = Dms(f).data("Part", 4)
+                        f.Close()
+                    Case "frmPartDiscount0"
+                        Dms(f).data("PartDiscount", 4) = "1"
+                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtDiscount").Text = "10"
+                        Press(f, "btnOk")
+                    Case Else : f.Close()
+                End Select
+                Return True
+            End Function, messages)
+        Assert.Equal("1799", price)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_PostsAGoodsInAgainWithTheOrdersCostLevelAfterAFailedPosting()
+        Dim messages As New List(Of String), failed = False
+        Dim calls = Run("Parts Goods In", Function(p, d)
+                                              Select Case p
+                                                  Case "WIN.REPORT.POPULATE" : Return DmsPurchaseOrderTests.Report("OrderýSupplier", "ORD5ýSUP1")
+                                                  Case "WIN.PARTS.RETRIEVE.ORDER" : Return "SUP1þþþ21533þþ2þþORD5þþP100þ2þ1250þMirrorþA1þ1999þ0þþ2399"
+                                                  Case "WIN.PARTS.GOODS.IN"
+                                                      If failed Then Return "1þþGN77"
+                                                      failed = True
+                                                      Return "0þSupplier on stop"
+                                              End Select
+                                              Return Nothing
+                                          End Function,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmPartsGoodsIn0" : Press(f, "btnSelectOrder")
+                                Case "frmRetrieveOrder0" : Return PickFirst(f, "DmsReport1")
+                                Case "frmPartsGoodsIn1"
+                                    Dms(f).data("GoodsNote", 3) = "DN1"
+                                    Press(f, "btnFinished")
+                                    Press(f, "btnFinished")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Dim posts = calls.Where(Function(c) c.Key = "WIN.PARTS.GOODS.IN").Select(Function(c) c.Value.Split("þ"c)).ToList()
+        Assert.Equal(2, posts.Count)
+        Assert.All(posts, Sub(note) Assert.Equal({"1", "2"}, {note(5), note(19)}))
+        Assert.Equal({"Complete Goods In?", "Error: Supplier on stop", "Complete Goods In?", "Goods In Note No is: GN77"}, messages)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_ClearsAPartEnteredAgainInsteadOfShowingTheLastOneLookedUp()
+        Dim messages As New List(Of String), entered = "?"
+        Run("Parts Goods In", Function(p, d)
+                                  Select Case p
+                                      Case "WIN.REPORT.POPULATE" : Return DmsPurchaseOrderTests.Report("OrderýSupplier", "ORD5ýSUP1")
+                                      Case "WIN.PARTS.RETRIEVE.ORDER" : Return "SUP1þþþ21533þþþþORD5þþP100þ2þ1250þMirrorþA1þ1999þ0þþ2399"
+                                      Case "WIN.PARTS.GET.DETAIL" : Return "1þP200þWiper blade"
+                                  End Select
+                                  Return Nothing
+                              End Function,
+            Function(f, n)
+                Select Case f.GetType().Name & n
+                    Case "frmPartsGoodsIn0" : Press(f, "btnSelectOrder")
+                    Case "frmRetrieveOrder0" : Return PickFirst(f, "DmsReport1")
+                    Case "frmPartsGoodsIn1"
+                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtPartNo").Text = "p200"
+                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtPartNo").Text = "p100"
+                        entered = Dms(f).data("Part", 1)
+                        f.Close()
+                    Case Else : f.Close()
+                End Select
+                Return True
+            End Function, messages)
+        Assert.Equal({"Part already on Goods In, update existing quantity!"}, messages)
+        Assert.Equal("", entered)
+    End Sub
 End Class
