@@ -177,7 +177,8 @@ Partial Class frmHpiDisplay
             Else
                 btnInsNext.Visible = True
                 btnInsPrev.Visible = True
-                btnInsPrev.Enabled = False
+                btnInsPrev.Enabled = (Ins1.Svmc > 1)
+                btnInsNext.Enabled = (Ins1.Svmc < maxSv)
                 txtInsCount.Text = Ins1.Svmc & " of " & dms.Dcount("HpiRecord", 5, 1)
             End If
         Catch ex As Exception
@@ -252,7 +253,8 @@ Partial Class frmHpiDisplay
             Else
                 btnInspectionsNext.Visible = True
                 btnInspectionsPrev.Visible = True
-                btnInspectionsPrev.Enabled = False
+                btnInspectionsPrev.Enabled = (Inspections1.Svmc > 1)
+                btnInspectionsNext.Enabled = (Inspections1.Svmc < maxSv)
                 txtInspectionsCount.Text = Inspections1.Svmc & " of " & dms.Dcount("HpiRecord", 5, 10)
             End If
         Catch ex As Exception
@@ -332,7 +334,8 @@ Partial Class frmHpiDisplay
             Else
                 btnErrorNext.Visible = True
                 btnErrorPrev.Visible = True
-                btnErrorPrev.Enabled = False
+                btnErrorPrev.Enabled = (Error1.Svmc > 1)
+                btnErrorNext.Enabled = (Error1.Svmc < maxSv)
                 txtErrorCount.Text = Error1.Svmc & " of " & dms.Dcount("HpiRecord", 6, 1)
             End If
         Catch ex As Exception
@@ -405,7 +408,8 @@ Partial Class frmHpiDisplay
             Else
                 btnPlateNext.Visible = True
                 btnPlatePrev.Visible = True
-                btnPlatePrev.Enabled = False
+                btnPlatePrev.Enabled = (Plate1.Vmc > 1)
+                btnPlateNext.Enabled = (Plate1.Vmc < maxVm)
                 txtPlateCount.Text = Plate1.Vmc & " of " & dms.Dcount("HpiRecord", 8, 0)
             End If
         Catch ex As Exception
@@ -477,7 +481,8 @@ Partial Class frmHpiDisplay
             Else
                 btnStolenNext.Visible = True
                 btnStolenPrev.Visible = True
-                btnStolenPrev.Enabled = False
+                btnStolenPrev.Enabled = (Stolen1.Svmc > 1)
+                btnStolenNext.Enabled = (Stolen1.Svmc < maxSv)
                 txtStolenCount.Text = Stolen1.Svmc & " of " & dms.Dcount("HpiRecord", 9, 1)
             End If
         Catch ex As Exception
