@@ -103,7 +103,7 @@ Public Class MinoZaTests
         NavigatorMainWindowTests.LogInStaff7()
         WriteItem("PARAMETERS", "EXPERIAN.CDC", "solvatixýACC9")
         Const ns As String = "xmlns=""http://vrm2.vehicledata.example/"""
-        Using service As New WebService(Function(r) WebService.Soap($"<VrmLookupResponse xmlns=""http://vehicle-lookup.example/""><VrmLookupResult><VrmCurr {ns}>AB12CDE</VrmCurr><CombinedMake {ns}>FORD</CombinedMake><CombinedModel {ns}>FOCUS</CombinedModel><ErrorMessage {ns}></ErrorMessage><CapNetworkCodes {ns}><string>CAP1</string></CapNetworkCodes></VrmLookupResult></VrmLookupResponse>")),
+        Using service As New WebService(Function(r) WebService.Soap($"<VrmLookupResponse xmlns=""http://vehicle-lookup.example/""><VrmLookupResult><VrmCurr {ns}>AB12CDE</VrmCurr><CombinedMake {ns}>FORD</CombinedMake><CombinedModel {ns}>FOCUS</CombinedModel><FuelConsumptionCombined {ns}>5.6</FuelConsumptionCombined><ErrorMessage {ns}></ErrorMessage><CapNetworkCodes {ns}><string>CAP1</string></CapNetworkCodes></VrmLookupResult></VrmLookupResponse>")),
               answers = _server.Answering(Function(prog, data) If(prog = "WIN.VRM2.COUNTS", If(data.StartsWith("GET"), "100þ100þ5þ10", "1"), If(prog = "WIN.MOT.CHECK", "12/05/2026þ0", Nothing)))
             Settings()("MinoZa_VehicleIdentity_QualaVelService") = service.Url & "QualaVelService.asmx"
             Try
@@ -113,6 +113,7 @@ Public Class MinoZaTests
                 Assert.Equal({"AB12CDE", "FORD", "FOCUS"}, hpi.GetHpiData.StringVal.Split("þ"c).Take(3))
                 Assert.Contains("<RegNo>AB12CDE</RegNo><CustomerId>ACC9</CustomerId>", service.Requests.Single())
                 Assert.Contains("CapNetwork", service.Requests.Single())
+                Assert.Equal("5.6", hpi.QualaVelData.Vehicle.SolvaTixExtendedStringVal.Split(CChar(clsDmsData.VM))(9))
                 Assert.Equal("SETþ11þþ5", answers.Calls.Last(Function(c) c.Key = "WIN.VRM2.COUNTS").Value)
                 Dim mot = New MotCheck().MotSearchAsync("AB12CDE")
                 ModalDialogs.WaitFor(Function() mot.IsCompleted)
@@ -139,6 +140,7 @@ Public Class MinoZaTests
                                                     Dim dms = CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData)
                                                     dms.data("vrms", 1, 1) = "AB12CDE"
                                                     dms.data("products", 1) = "HPI11"
+                                                    dms.data("products", 2) = "12345"
                                                     DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnVrm").PerformClick()
                                                 ElseIf TypeOf f Is frmHpiTestInterface Then
                                                     shown = DmsPurchaseOrderTests.Child(Of TextBox)(f, "TextBox1").Text
@@ -154,10 +156,41 @@ Public Class MinoZaTests
 
                 CallByName(New Hpi, "HpiTest", CallType.Method)
                 Assert.StartsWith("?forward=YES&efxid=TEST&password=PW&initials=nv&function=SEARCH&vrm=AB12CDE&XML=NO&product=HPI11", service.Requests.Single())
+                Assert.Contains("&odoTotal=12&odoReading=12", service.Requests.Single())
                 Assert.Equal("Stolen: no", shown)
             Finally
                 Settings()("HpiGateSecure") = "https://xmlgate.hpi.co.uk/servlet/HpiGate1_0"
             End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LooksUpAStandardVehicleRecordWithoutAServiceLimitWarning()
+        NavigatorMainWindowTests.LogInStaff7()
+        WriteItem("PARAMETERS", "EXPERIAN.CDC", "solvatixýACC9")
+        Const ns As String = "xmlns=""http://vrm2.vehicledata.example/"""
+        Using service As New WebService(Function(r) WebService.Soap($"<VrmLookupResponse xmlns=""http://vehicle-lookup.example/""><VrmLookupResult><VrmCurr {ns}>AB12CDE</VrmCurr><CombinedMake {ns}>FORD</CombinedMake><ErrorMessage {ns}></ErrorMessage></VrmLookupResult></VrmLookupResponse>")),
+              dialogs = ModalDialogs.Handle(Sub(d) d.Close())
+            Settings()("MinoZa_VehicleIdentity_QualaVelService") = service.Url & "QualaVelService.asmx"
+            Try
+                Dim hpi As New Hpi
+                Assert.True(hpi.RetrieveExtendedSolvaTix("AB12CDE", VehicleIdentity.SolvaTixVer.Standard))
+                Assert.Equal({"AB12CDE", "FORD"}, hpi.GetHpiData.StringVal.Split("þ"c).Take(2))
+                Assert.Empty(dialogs.Seen)
+            Finally
+                Settings()("MinoZa_VehicleIdentity_QualaVelService") = "http://vrm.lookup.example/QualaVelService.asmx"
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GivesNoMotDateWhenTheMotServiceReportsAnError()
+        NavigatorMainWindowTests.LogInStaff7()
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.MOT.CHECK", "No MOT record for AB12CDEþ1"}}),
+              dialogs = ModalDialogs.Handle(Sub(d) d.Close())
+            Dim mot = New MotCheck().MotSearchAsync("AB12CDE")
+            ModalDialogs.WaitFor(Function() mot.IsCompleted)
+            Assert.Null(mot.Result)
         End Using
     End Sub
 End Class
