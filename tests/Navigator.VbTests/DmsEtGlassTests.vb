@@ -9,9 +9,12 @@ Public Class DmsEtGlassTests
     Private Const Ns As String = "http://www.eurotax.com/Webservices/Identification/"
 
     ' Answers each SOAP call by its SOAPAction, in the service's literal (bare) style.
-    Private Shared Function Answer(action As String) As String
+    Private Shared Function Answer(action As String, Optional listed As Boolean = True) As String
         Dim list As String
-        If action.Contains("GetListVehicleType") Then
+        If Not listed Then
+            Return "<?xml version=""1.0"" encoding=""utf-8""?><soap:Envelope xmlns:soap=""http://schemas.xmlsoap.org/soap/envelope/""><soap:Body>" &
+                   $"<Settings xmlns=""{Ns}""><ISOcountryCode>UK</ISOcountryCode></Settings></soap:Body></soap:Envelope>"
+        ElseIf action.Contains("GetListVehicleType") Then
             list = "<Vehicle><VehicleType><VehicleTypeCode>10</VehicleTypeCode><Name>Passenger car</Name><ShortName>PC</ShortName><SortCode>1</SortCode></VehicleType></Vehicle>"
         Else
             list = "<Vehicle><Make><MakeCode>7</MakeCode><Name>FORD</Name><Company>Ford Motor Company</Company></Make></Vehicle>" &
@@ -58,6 +61,37 @@ Public Class DmsEtGlassTests
             Assert.Equal(9, ident.Make(2).Code)
             Assert.Contains("dealer", requests(0))
             Assert.Contains("SIG1", requests(0))
+        Finally
+            settings(key) = original
+            listener.Close()
+        End Try
+    End Sub
+
+    ' A service that lists no vehicle types and no makes gives an identification with none of either.
+    <Fact>
+    Public Sub CountsNoVehicleTypesOrMakesWhenTheGlassServiceListsNone()
+        Dim listener As New HttpListener
+        Dim port = DmsServerFixture.FreePort()
+        listener.Prefixes.Add($"http://127.0.0.1:{port}/")
+        listener.Start()
+        Dim server = Task.Run(Sub()
+                                  For i = 1 To 2
+                                      Dim ctx = listener.GetContext()
+                                      Dim body = Encoding.UTF8.GetBytes(Answer(ctx.Request.Headers("SOAPAction"), False))
+                                      ctx.Response.ContentType = "text/xml; charset=utf-8"
+                                      ctx.Response.OutputStream.Write(body, 0, body.Length)
+                                      ctx.Response.Close()
+                                  Next
+                              End Sub)
+        Dim settings = CType(GetType(VehicleIdentification).Assembly.GetType("DmsEtGlass.My.MySettings").GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
+        Const key As String = "DmsEtGlass_com_eurotaxglass_webservices_vehicleident_IdentificationStub"
+        Dim original = settings(key)
+        settings(key) = $"http://127.0.0.1:{port}/webservices/Identification.wsa"
+        Try
+            Dim ident As New VehicleIdentification(New ServiceHeader("dealer", "secret", "SIG1"))
+            Assert.True(server.Wait(10000))
+            Assert.Equal(0, ident.VehicleTypeCount)
+            Assert.Equal(0, ident.MakeCount)
         Finally
             settings(key) = original
             listener.Close()
