@@ -630,8 +630,10 @@ Public Class frmDmsBaseWithMenu
             If Not PreviewOnly Then
                 printdocument1.Print()
             Else
-                previewdocument1.Document = printdocument1
-                Me.ShowDialog()
+                Using preview As New PrintPreviewDialog
+                    preview.Document = printdocument1
+                    preview.ShowDialog()
+                End Using
             End If
             g.Dispose()
 
