@@ -62,6 +62,8 @@ Public Class frmDmsBase
                              ByVal xSrc As Integer, _
                              ByVal ySrc As Integer, _
                              ByVal dwRop As Integer) As Boolean
+    Private Declare Function GetWindowDC Lib "user32.dll" (ByVal hWnd As IntPtr) As IntPtr
+    Private Declare Function ReleaseDC Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hDC As IntPtr) As Integer
 
     Private Const SRCCOPY As Integer = &HCC0020
     Private _parentForm As System.Windows.Forms.Form = Nothing
@@ -635,25 +637,28 @@ Public Class frmDmsBase
             'Get handles to the graphics buffer  
             Dim dc1 As IntPtr = myGraphics.GetHdc()
             Dim dc2 As IntPtr = memoryGraphics.GetHdc()
-            If fullWindow Then
-                'Compute the difference between the Form Window and Form Client rectangle Widt and Height
-                Dim borderX As Integer = Me.Width - Me.ClientRectangle.Width
-                Dim borderY As Integer = Me.Height - Me.ClientRectangle.Height
-                ' The source offsets step back over the frame: x by one side border, y by the
-                ' caption plus top border, taken as the total border height less one side border.
-                ' With a 1268x726 window around a 1252x687 client area, borderX is 16 and borderY
-                ' is 39, so copying starts at (-8, -31) from the client origin.
-                BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + borderX, Me.ClientRectangle.Height + borderY, dc1, -borderX \ 2, -(borderY - borderX \ 2), SRCCOPY)
-            Else
-                'Just the client rectangle
-                BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, Me.ClientRectangle.X, Me.ClientRectangle.Y, SRCCOPY)
-            End If
-            ' Device contexts are released before their Graphics objects are disposed, as GetHdc
-            ' requires.
-            myGraphics.ReleaseHdc(dc1)
-            myGraphics.Dispose()
-            memoryGraphics.ReleaseHdc(dc2)
-            memoryGraphics.Dispose()
+            Try
+                If fullWindow Then
+                    'Compute the difference between the Form Window and Form Client rectangle Widt and Height
+                    Dim borderX As Integer = Me.Width - Me.ClientRectangle.Width
+                    Dim borderY As Integer = Me.Height - Me.ClientRectangle.Height
+                    ' The whole window, title bar and borders included, is copied from the
+                    ' window's own device context starting at its top-left corner.
+                    Dim wdc As IntPtr = GetWindowDC(Me.Handle)
+                    BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + borderX, Me.ClientRectangle.Height + borderY, wdc, 0, 0, SRCCOPY)
+                    ReleaseDC(Me.Handle, wdc)
+                Else
+                    'Just the client rectangle
+                    BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, Me.ClientRectangle.X, Me.ClientRectangle.Y, SRCCOPY)
+                End If
+            Finally
+                ' Device contexts are released before their Graphics objects are disposed, as GetHdc
+                ' requires.
+                myGraphics.ReleaseHdc(dc1)
+                myGraphics.Dispose()
+                memoryGraphics.ReleaseHdc(dc2)
+                memoryGraphics.Dispose()
+            End Try
 
             'PrintPop the new image onto the printdoc
             If Not PreviewOnly Then
