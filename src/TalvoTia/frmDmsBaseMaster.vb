@@ -458,6 +458,8 @@ Partial Public Class frmDmsBaseMaster
     End Sub
 
     Private Declare Function BitBlt Lib "gdi32" (ByVal hdcDest As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal Width As Integer, ByVal Height As Integer, ByVal hdcSrc As IntPtr, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Boolean
+    Private Declare Function GetWindowDC Lib "user32" (ByVal hWnd As IntPtr) As IntPtr
+    Private Declare Function ReleaseDC Lib "user32" (ByVal hWnd As IntPtr, ByVal hDC As IntPtr) As Integer
     Private Const SRCCOPY As Integer = &HCC0020
 
     'Replace virtual method PrintForm with below
@@ -486,31 +488,29 @@ Partial Public Class frmDmsBaseMaster
             Dim dc1 As IntPtr = g.GetHdc
             Dim dc2 As IntPtr = m.GetHdc
 
-            If fullWindow Then
-                Dim w As Integer = Me.Width - Me.ClientRectangle.Width
-                Dim h As Integer = Me.Height - Me.ClientRectangle.Height
-                ' The source offsets start the copy at the outer window corner, measured from the
-                ' client origin. This assumes the side borders are each w \ 2 wide and that the
-                ' caption plus top border make up the rest of h. Example: Width 1366 with client
-                ' 1350 gives w = 16; Height 768 with client 729 gives h = 39; the source starts at
-                ' (-8, -31).
-                BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + w, _
-                       Me.ClientRectangle.Height + h, dc1, _
-                       0 - (w \ 2), _
-                       0 - (h - w \ 2), _
-                       SRCCOPY)
-            Else
+            Try
+                If fullWindow Then
+                    Dim w As Integer = Me.Width - Me.ClientRectangle.Width
+                    Dim h As Integer = Me.Height - Me.ClientRectangle.Height
+                    ' The whole window, title bar and borders included, is copied from the
+                    ' window's own device context starting at its top-left corner.
+                    Dim wdc As IntPtr = GetWindowDC(Me.Handle)
+                    BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + w, _
+                           Me.ClientRectangle.Height + h, wdc, 0, 0, SRCCOPY)
+                    ReleaseDC(Me.Handle, wdc)
+                Else
 
-                BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, Me.ClientRectangle.X, Me.ClientRectangle.Y, SRCCOPY)
+                    BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, Me.ClientRectangle.X, Me.ClientRectangle.Y, SRCCOPY)
 
-            End If
-
-            ' Each HDC must be released before its Graphics is disposed, because a Graphics cannot
-            ' be drawn on or disposed cleanly while GetHdc holds it.
-            g.ReleaseHdc(dc1)
-            g.Dispose()
-            m.ReleaseHdc(dc2)
-            m.Dispose()
+                End If
+            Finally
+                ' Each HDC must be released before its Graphics is disposed, because a Graphics
+                ' cannot be drawn on or disposed cleanly while GetHdc holds it.
+                g.ReleaseHdc(dc1)
+                g.Dispose()
+                m.ReleaseHdc(dc2)
+                m.Dispose()
+            End Try
 
             If Not PreviewOnly Then
                 printdocument1.Print()
