@@ -57,6 +57,8 @@ Public Class frmDmsBasePopUpMenu
     Private Const SRCCOPY As Integer = &HCC0020
 
     Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal Width As Integer, ByVal Height As Integer, ByVal hdcSrc As IntPtr, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Boolean
+    Private Declare Function GetWindowDC Lib "user32.dll" (ByVal hWnd As IntPtr) As IntPtr
+    Private Declare Function ReleaseDC Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hDC As IntPtr) As Integer
 
     Public Sub New()
         InitializeComponent()
@@ -434,22 +436,25 @@ Public Class frmDmsBasePopUpMenu
             Dim dc1 As IntPtr = g1.GetHdc
             Dim dc2 As IntPtr = g2.GetHdc
 
-            If fullWindow Then
-                'Copy whole form
-                Dim borderWidth As Integer = Me.Width - Me.ClientRectangle.Width
-                Dim borderHeight As Integer = Me.Height - Me.ClientRectangle.Height
-                'this doesn't copy the whole form, the sides
-                BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + borderWidth, Me.ClientRectangle.Height + borderHeight, dc1, -(borderWidth \ 2), -(borderHeight - borderWidth \ 2), SRCCOPY)
-            Else
-                'copy clientarea only
-                BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, Me.ClientRectangle.X, Me.ClientRectangle.Y, SRCCOPY)
-            End If
-
-            ' Each HDC must be released before its Graphics is disposed.
-            g1.ReleaseHdc(dc1)
-            g1.Dispose()
-            g2.ReleaseHdc(dc2)
-            g2.Dispose()
+            Try
+                If fullWindow Then
+                    'Copy whole form, from the window's own device context
+                    Dim borderWidth As Integer = Me.Width - Me.ClientRectangle.Width
+                    Dim borderHeight As Integer = Me.Height - Me.ClientRectangle.Height
+                    Dim wdc As IntPtr = GetWindowDC(Me.Handle)
+                    BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + borderWidth, Me.ClientRectangle.Height + borderHeight, wdc, 0, 0, SRCCOPY)
+                    ReleaseDC(Me.Handle, wdc)
+                Else
+                    'copy clientarea only
+                    BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, Me.ClientRectangle.X, Me.ClientRectangle.Y, SRCCOPY)
+                End If
+            Finally
+                ' Each HDC must be released before its Graphics is disposed.
+                g1.ReleaseHdc(dc1)
+                g1.Dispose()
+                g2.ReleaseHdc(dc2)
+                g2.Dispose()
+            End Try
 
             If Not PreviewOnly Then
                 printdocument1.Print()
