@@ -1008,9 +1008,11 @@ Public Class frmDmsBase
         If Not LoggedIn AndAlso Not IsNothing(dmsuser) Then
             If Not dmsuser.Login Then
                 Dim allprocs() As Process = System.Diagnostics.Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)
+                Dim current As Process = Process.GetCurrentProcess
                 For Each proc As Process In allprocs
-                    proc.Kill()
+                    If proc.Id <> current.Id Then proc.Kill()
                 Next
+                current.Kill()
                 Application.Exit()
             End If
         End If
