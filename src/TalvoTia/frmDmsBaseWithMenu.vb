@@ -677,9 +677,11 @@ Public Class frmDmsBaseWithMenu
         ' A failed login kills every process with this name, including this one.
         If Not dmsuser.Login() Then
             'In case something has not closed properly and left the process running.
-            For Each PROC As Process In Process.GetProcessesByName(Process.GetCurrentProcess().ProcessName)
-                PROC.Kill()
+            Dim current As Process = Process.GetCurrentProcess()
+            For Each PROC As Process In Process.GetProcessesByName(current.ProcessName)
+                If PROC.Id <> current.Id Then PROC.Kill()
             Next
+            current.Kill()
             Application.Exit()
 
         Else
