@@ -497,12 +497,13 @@ Public Class frmDmsBasePopUpMenu
         If Not DmsObjects.User.Initialised Or IsNothing(dmsuser) Then
             dmsuser = New DmsObjects.User(ServerForm)
         End If
-        ' The process list includes this process, so the loop ends the application once it reaches
-        ' it. Every other running process with the same name is killed too.
+        ' Every other running process with the same name is killed first, then this one.
         If Not dmsuser.Login(False) Then
-            For Each p As System.Diagnostics.Process In System.Diagnostics.Process.GetProcessesByName(System.Diagnostics.Process.GetCurrentProcess.ProcessName)
-                p.Kill()
+            Dim current As System.Diagnostics.Process = System.Diagnostics.Process.GetCurrentProcess
+            For Each p As System.Diagnostics.Process In System.Diagnostics.Process.GetProcessesByName(current.ProcessName)
+                If p.Id <> current.Id Then p.Kill()
             Next
+            current.Kill()
             Application.Exit()
             Exit Sub
         End If
