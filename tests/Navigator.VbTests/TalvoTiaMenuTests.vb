@@ -58,4 +58,21 @@ Public Class TalvoTiaMenuTests
         End Using
         Helplinks.Links.Clear()
     End Sub
+
+    <Fact>
+    Public Sub KeepsTheScreensPopUpMenuOpenWhileThePointerMovesOntoItsControls()
+        NavigatorMainWindowTests.LogInStaff7()
+        Using screen As New Global.Navigator.frmV2Test
+            screen.Show()
+            Dim m = Message.Create(screen.Handle, &HA1, New IntPtr(3), IntPtr.Zero)
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(screen, {m})
+            Dim popUp = Application.OpenForms.OfType(Of TalvoTia.frmDmsBasePopUpMenu).Single()
+            Dim userName = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(popUp).First(Function(c) c.Name = "tbUserName")
+            ' The form's MouseLeave comes as the pointer enters one of its controls.
+            Cursor.Position = userName.PointToScreen(New Drawing.Point(userName.Width \ 2, userName.Height \ 2))
+            GetType(Control).GetMethod("OnMouseLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(popUp, {EventArgs.Empty})
+            Assert.False(popUp.IsDisposed)
+            popUp.Dispose()
+        End Using
+    End Sub
 End Class
