@@ -116,6 +116,21 @@ Public Class DmsPurchaseOrderTests
     End Sub
 
     <Fact>
+    Public Sub KeepsTheNominalChoiceOpenWhenTheBranchHasNoNominalCodes()
+        NavigatorMainWindowTests.LogInStaff7()
+        Using f As New frmPurchaseOrderSelectNominal
+            f.Show()
+            Dim until = Now.AddSeconds(2)
+            While Now < until
+                Application.DoEvents()
+            End While
+            Child(Of DmsButton)(f, "btnSelect").PerformClick()
+            Assert.NotEqual(DialogResult.OK, f.DialogResult)
+            Assert.False(f.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PostsASubContractInvoiceAgainstAnOrder()
         NavigatorMainWindowTests.LogInStaff7()
         Dim dms As New clsDmsData
