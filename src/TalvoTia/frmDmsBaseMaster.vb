@@ -187,7 +187,10 @@ Partial Public Class frmDmsBaseMaster
 
         ' Cancelling the dialog leaves the user logged in, but NavigatorClosing has already been
         ' set to True.
-        If closeForm.ShowDialog = DialogResult.Cancel Then Exit Sub
+        If closeForm.ShowDialog = DialogResult.Cancel Then
+            closeForm.Dispose()
+            Exit Sub
+        End If
 
         If forced Then
             dmsuser.Logout(False, forced)
