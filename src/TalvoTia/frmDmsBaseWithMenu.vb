@@ -251,6 +251,7 @@ Public Class frmDmsBaseWithMenu
         If frmExit.ShowDialog = Windows.Forms.DialogResult.Cancel Then
             Me.Show()
             NavigatorClosing = False
+            frmExit.Dispose()
             Return
 
         End If
