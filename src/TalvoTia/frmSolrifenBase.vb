@@ -393,6 +393,7 @@ Public Class frmDmsBase
             Process.GetCurrentProcess().Kill()
             System.Windows.Forms.Application.Exit()
         End If
+        frm.Dispose()
 
     End Sub
     Public Sub MakeContained(ByRef myControl As Control)
