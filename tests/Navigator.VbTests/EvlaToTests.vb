@@ -194,6 +194,79 @@ Public Class EvlaToTests
         Assert.False(mailing.CreateNew(New MailingOptions With {.DeliverToMe = True}, "x", "y"))
         Assert.False(mailing.CreateNew(New MailingOptions With {.AddressNamePrefix = New String("a"c, 31)}, "x", "y"))
     End Sub
+
+    ' A template DocMail answers with an error is not taken as added.
+    <Fact>
+    Public Sub RefusesATemplateDocMailAnswersWithAnError()
+        Dim letter = Path.Combine(FolderHelper.TempDocsDirectory, "reminder.pdf")
+        File.WriteAllText(letter, "%PDF-1.4")
+        Using docMail As New SoapListener(Function(operation) If(operation = "CreateMailing", $"MailingGUID: {Guid.NewGuid()}",
+                                                                "Error code: 12" & vbLf & "Error code string: Template" & vbLf & "Error message: Unreadable file"))
+            TestSettings.Of("EvlaTo")("EvlaTo_test_com_cfhdocmail_www_DMWS") = docMail.Url
+            Dim mailing As New Mailing("dealer", "secret", "", "")
+            Assert.True(mailing.CreateNew(New MailingOptions, "Service reminders", "March"))
+            Assert.False(mailing.AddTemplate(New Template(letter, False), 1))
+            Assert.Equal({"CreateMailing", "AddTemplateFile"}, docMail.Requests.Select(Function(r) r.Key).ToArray())
+        End Using
+    End Sub
+
+    ' Edit Letter: the letter is opened as the server holds it, not as the blank template, and
+    ' written back so.
+    <Fact>
+    Public Sub EditsTheLetterAsTheServerHoldsIt()
+        Dim blank = Path.Combine(Application.StartupPath, "Dms Mailmerge.dot")
+        File.WriteAllText(blank, "blank template")
+        Try
+            Call New clsDmsData().WriteFile("d:\dms\letters\welcome.doc", Encoding.UTF8.GetBytes("Dear customer"))
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"GET.LETTERS.PATH", "d:\dms\letters"}})
+                Assert.Equal("welcome.doc", New WordMerge().EditLetter("welcome.doc"))
+            End Using
+            Assert.Equal("Dear customer", Encoding.UTF8.GetString(New clsDmsData().ReadFile("d:\dms\letters\welcome.doc")))
+        Finally
+            File.Delete(blank)
+        End Try
+    End Sub
+
+    ' Send Email (HTML): when the server reports the send failed, the user is told, the e-mail
+    ' stays open and nothing is noted in the customer's history.
+    <Fact>
+    Public Sub KeepsAnHtmlEmailTheServerCouldNotSend()
+        Dim told As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.SEND.HTML.EMAIL", "0"}, {"WIN.CUSTOMER.CONTACT", "1"}}),
+              dialogs = ModalDialogs.Handle(Sub(d)
+                                                told.Add(DmsPurchaseOrderTests.Child(Of Control)(d, "lblText").Text)
+                                                d.Close()
+                                            End Sub)
+            Using form As New frmHTMLEmail With {.CusName = "Mr Smith", .CusEmail = "smith@example.com", .custIDem = "C100", .typeofemail = "2"}
+                form.Show()
+                DmsPurchaseOrderTests.Child(Of DmsTextBox)(form, "txtSubject").Text = "Service due"
+                GetType(frmHTMLEmail).GetMethod("btnSend_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {Nothing, EventArgs.Empty})
+                Assert.False(form.IsDisposed)
+                Assert.Equal({"The email could not be sent."}, told)
+            End Using
+            Assert.DoesNotContain(answers.Calls, Function(c) c.Key = "WIN.CUSTOMER.CONTACT")
+        End Using
+    End Sub
+
+    ' The Click-to-Mail top-up opens its page.
+    <Fact>
+    Public Sub OpensTheClickToMailTopUp()
+        Using dialogs = ModalDialogs.Handle(Sub(d) d.Close())
+            Call New Mailing("dealer", "secret", "", "").TopUpAccount()
+            Assert.Equal({"Navigator Click-to-Mail TopUp"}, dialogs.Seen)
+        End Using
+    End Sub
+
+    ' A branch's JangoMail groups are found by their activity's description.
+    <Fact>
+    Public Sub FindsTheJangoMailGroupOfAnActivity()
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+            {"WIN.JANGOMAIL.MASTER.PARAMS.GET", "1þ77þpasswordþþServiceýMOTþSVýMOþ11ý12þdealer"}})
+            Dim jangoMail As New JangoMail("1")
+            Assert.True(jangoMail.valid)
+            Assert.Equal("12", jangoMail.GroupId("MOT"))
+        End Using
+    End Sub
 End Class
 
 ''' <summary>The workstation folders of the program (as its start leaves them) and server forms.</summary>
