@@ -377,7 +377,7 @@ Public Class frmHTMLEmail
         Dim uploadedFileName As String = Path.Combine(FolderHelper.ServerIncomingDirectory, TargetName)
         Dim stream As New MemoryStream
 
-        Dim zFile As FileStream = File.Open(FileName, FileMode.Open)
+        Dim zFile As FileStream = File.Open(FileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
         Dim zBytes(CInt(zFile.Length - 1)) As Byte
 
         zFile.Read(zBytes, 0, CInt(zFile.Length))
