@@ -409,7 +409,7 @@ Public Class DmsForm
                         For x As Integer = 1 To dms.Dcount("file")
                             Dim localfilename As String = Path.GetFileName(dms.Data("file", x, 1))
                             Dim mscv As New IO.MemoryStream
-                            Dim fs As IO.FileStream = IO.File.Open(dms.Data("file", x, 1), FileMode.Open)
+                            Dim fs As IO.FileStream = IO.File.Open(dms.Data("file", x, 1), FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
                             Dim filebyte(fs.Length - 1) As Byte
                             fs.Read(filebyte, 0, fs.Length)
                             fs.Close()
@@ -490,7 +490,7 @@ Public Class DmsForm
             For x As Integer = 1 To dms.Dcount("file")
                 Dim localfilename As String = Path.GetFileName(dms.Data("file", x, 1))
                 Dim mscv As New IO.MemoryStream
-                Dim fs As IO.FileStream = IO.File.Open(dms.Data("file", x, 1), System.IO.FileMode.Open)
+                Dim fs As IO.FileStream = IO.File.Open(dms.Data("file", x, 1), System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
                 Dim filebyte(fs.Length - 1) As Byte
                 fs.Read(filebyte, 0, fs.Length)
                 fs.Close()
