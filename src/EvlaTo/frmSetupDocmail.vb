@@ -539,7 +539,7 @@ Public Class frmSetupDocmail
 			End With
 
 			' Read the file and store it in a byte array
-			FileUpload = System.IO.File.Open(strFilePath, IO.FileMode.Open, IO.FileAccess.Read)
+			FileUpload = System.IO.File.Open(strFilePath, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
 			' VB array bounds are inclusive, so Length - 1 gives exactly Length bytes; an empty
 			' file gives an empty array.
 			Dim byteFile(FileUpload.Length - 1) As Byte
