@@ -856,7 +856,7 @@ Public Class FileUtility
             Try
                 ' The whole file is read into a buffer the size of the file. A zero-length file
                 ' gives an empty array, not Nothing.
-                fileStream = System.IO.File.OpenRead(FilePath)
+                fileStream = System.IO.File.Open(FilePath, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
                 ' FileStream.Length is a Long. Converting a file of more than Integer.MaxValue
                 ' bytes overflows; that error is caught, and the method returns Nothing.
                 Dim filesize As Integer = fileStream.Length
