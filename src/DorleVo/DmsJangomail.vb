@@ -1405,7 +1405,7 @@ Public Class DmsJangomail
       Dim htmlItem As DmsHtmlTemplate
       ' Looks up by description only, ignoring case.
       htmlItem = GetHtmlItemByFollowUpCode(FollowUp)
-      ' Needs at least one template loaded. The code found becomes jobNo in the online-booking
+      ' The code found (empty when no template matches) becomes jobNo in the online-booking
       ' link.
       Dim jobNo As String = GetFollowUpTypeByDesc(FollowUp)
       _custTit = GetField(0, Item)
@@ -1506,8 +1506,8 @@ Public Class DmsJangomail
               Dim onlineBooking As String = Me.OnlineUrl
               If onlineBooking.Length > 0 Then
                 ' The whole URL is HTML-encoded for the href attribute. With URL "U", key "K"
-                ' and code "J", the link target is "U?custNo=K?jobNo=J".
-                onlineBooking = "<a href=""" & System.Net.WebUtility.HtmlEncode(onlineBooking & "?custNo=" & _encryptedKey & "?jobNo=" & jobNo) & """>Click Here for Online Bookings</a>"
+                ' and code "J", the link target is "U?custNo=K&jobNo=J".
+                onlineBooking = "<a href=""" & System.Net.WebUtility.HtmlEncode(onlineBooking & "?custNo=" & _encryptedKey & "&jobNo=" & jobNo) & """>Click Here for Online Bookings</a>"
               End If
               .html = .html.Replace("&&online&&", onlineBooking)
             Catch
@@ -1603,9 +1603,9 @@ Public Class DmsJangomail
       Dim templateObj As DmsHtmlTemplate = Nothing
       For Ix As Integer = 1 To count
         templateObj = _templates.Item(Ix)
-        If templateObj.FollowUpDescription.ToUpper.Equals(Desc.ToUpper) Then Exit For
+        If templateObj.FollowUpDescription.ToUpper.Equals(Desc.ToUpper) Then Return templateObj.FollowUpCode
       Next
-      Return templateObj.FollowUpCode
+      Return String.Empty
     End Function
     ''' <summary>
     ''' GetHTml
@@ -1622,9 +1622,9 @@ Public Class DmsJangomail
       Dim templateObj As DmsHtmlTemplate = Nothing
       For Ix As Integer = 1 To count
         templateObj = _templates.Item(Ix)
-        If templateObj.FollowUpDescription.ToUpper.Equals(Code.ToUpper) Then Exit For
+        If templateObj.FollowUpDescription.ToUpper.Equals(Code.ToUpper) Then Return templateObj
       Next
-      Return templateObj
+      Return Nothing
     End Function
   End Class
   ''' <summary>
