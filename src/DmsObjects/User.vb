@@ -1034,10 +1034,12 @@ Public Class User
             procInfo.UseShellExecute = True
             Process.Start(procInfo)
             _dms.PleaseWaitClear()
-            Dim processes = Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)
+            Dim current As Process = Process.GetCurrentProcess
+            Dim processes = Process.GetProcessesByName(current.ProcessName)
             For Each p In processes
-                p.Kill()
+                If p.Id <> current.Id Then p.Kill()
             Next
+            current.Kill()
             Return True
         Catch ex As Exception
             Return False
