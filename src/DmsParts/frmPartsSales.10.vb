@@ -362,6 +362,13 @@ Partial Public Class FrmPartsSales
             vhcDataSet.Relations.Add("PartsOnRequest", dcParent, dcChild)
 
             RptVhcItems.DataSource = vhcDataSet.Tables("vhc").DefaultView
+            For Each oldNode As DevExpress.XtraGrid.GridLevelNode In RptVhcItems.GridControl1.LevelTree.Nodes
+                If oldNode.LevelTemplate IsNot Nothing Then
+                    RptVhcItems.GridControl1.ViewCollection.Remove(oldNode.LevelTemplate)
+                    oldNode.LevelTemplate.Dispose()
+                End If
+            Next
+            RptVhcItems.GridControl1.LevelTree.Nodes.Clear()
 
             Dim cardView1 As New DevExpress.XtraGrid.Views.Card.CardView(RptVhcItems.GridControl1)
             RptVhcItems.GridControl1.LevelTree.Nodes.Add("PartsOnRequest", cardView1)
