@@ -192,6 +192,13 @@ Public Class frmVhcAuthorise
 
         'final
         RptVhc.DataSource = vhc.Tables("vhc").DefaultView
+        For Each oldNode As DevExpress.XtraGrid.GridLevelNode In RptVhc.GridControl1.LevelTree.Nodes
+            If oldNode.LevelTemplate IsNot Nothing Then
+                RptVhc.GridControl1.ViewCollection.Remove(oldNode.LevelTemplate)
+                oldNode.LevelTemplate.Dispose()
+            End If
+        Next
+        RptVhc.GridControl1.LevelTree.Nodes.Clear()
         Dim cv As CardView = New CardView(RptVhc.GridControl1)
         ' The level names must match the relation names exactly, or the grid will not bind the
         ' detail views.
