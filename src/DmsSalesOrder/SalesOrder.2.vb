@@ -447,6 +447,7 @@ Partial Public Class SalesOrder
                     _dms.Delete("SalesOrder", 14, lngLocate + 1)
                     _dms.Delete("SalesOrder", 31, lngLocate)
                     _dms.Delete("SalesOrder", 36, lngLocate)
+                    _dms.Delete("SalesOrder", 43, lngLocate)
 
                 End If
                 _vehicle.DmsObject.set_record("SalesOrder", _dms.get_record("SalesOrder"))
