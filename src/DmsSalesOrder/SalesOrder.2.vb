@@ -608,6 +608,7 @@ Partial Public Class SalesOrder
                     ' result is not checked.
                     _dms.set_datamr2("SalesOrder", 36, lngRecord, 0, frmDiscount.Retail)
                     _dms.set_datamr2("SalesOrder", 6, lngRecord, 0, frmDiscount.SalePrice)
+                    frmDiscount.Dispose()
                     frmDiscount = Nothing
                     FactoryOptionReport(FactOptReport)
                     RaiseEvent RefreshFigures()

@@ -338,6 +338,7 @@ Partial Public Class SalesOrder
         _fromRecommendationForm = True
         ' Cleared first, so AccessoryAdded is true only when the dialog has added an accessory.
         Me.AccessoryAdded = False
+        If FrmDealerOption IsNot Nothing Then FrmDealerOption.Dispose()
         FrmDealerOption = New frmDealerOptions(Me, _dms)
         FrmDealerOption.ShowDialog()
     End Sub
