@@ -599,9 +599,9 @@ Partial Public Class SalesOrder
                     ' The discount uses the VAT rate chosen by Model field 20, not rate 1 as in
                     ' the table and report.
                     If Me.VatRate(_dms.get_data("Model", 20)) > 0 Then
-                        sng_VatAmount = (_dms.get_datamr2("SalesOrder", 6, lngRecord) * CDbl(Me.VatRate(_dms.get_data("Model", 20))) / 10000)
+                        sng_VatAmount = (_dms.get_datanumeric("SalesOrder", 6, lngRecord) * CDbl(Me.VatRate(_dms.get_data("Model", 20))) / 10000)
                     End If
-                    frmDiscount = New frmDiscount(_dms.get_data("FactoryOptions", 2, lngFactOptRecord), _dms.get_datamr2("SalesOrder", 36, lngRecord), _dms.get_datamr2("SalesOrder", 6, lngRecord), Me.VatRate(_dms.get_data("Model", 20)), sng_VatAmount, (_dms.get_datanumeric("SalesOrder", 6, lngRecord) + sng_VatAmount) / 100, False)
+                    frmDiscount = New frmDiscount(_dms.get_data("FactoryOptions", 2, lngFactOptRecord), _dms.get_datamr2("SalesOrder", 36, lngRecord), _dms.get_datamr2("SalesOrder", 6, lngRecord), Me.VatRate(_dms.get_data("Model", 20)), sng_VatAmount / 100, (_dms.get_datanumeric("SalesOrder", 6, lngRecord) + sng_VatAmount) / 100, False)
                     frmDiscount.AllowRetailChange = True
                     frmDiscount.ShowDialog()
                     ' Whatever the dialog holds when it closes is written back, since the dialog

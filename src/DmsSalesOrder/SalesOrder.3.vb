@@ -198,8 +198,8 @@ Partial Public Class SalesOrder
                 vatAmount = 0
                 ' The VAT passed to the dialog stays 0 when the model's VAT code gives a zero
                 ' rate.
-                If VatRate(_dms.data("Model", 20)) > 0 Then vatAmount = CInt((_dms.datamr2("SalesOrder", 6, pNo) * VatRate(_dms.data("Model", 20))) / 10000)
-                discountForm = New frmDiscount(_dms.data("FactoryOptions", 2, iFactOpt), _dms.datamr2("SalesOrder", 36, pNo), _dms.datamr2("SalesOrder", 6, pNo), VatRate(_dms.data("Model", 20)), vatAmount, (_dms.datanumeric("SalesOrder", 6, pNo) + vatAmount) / 100)
+                If VatRate(_dms.data("Model", 20)) > 0 Then vatAmount = CInt((_dms.datanumeric("SalesOrder", 6, pNo) * VatRate(_dms.data("Model", 20))) / 10000)
+                discountForm = New frmDiscount(_dms.data("FactoryOptions", 2, iFactOpt), _dms.datamr2("SalesOrder", 36, pNo), _dms.datamr2("SalesOrder", 6, pNo), VatRate(_dms.data("Model", 20)), vatAmount / 100, (_dms.datanumeric("SalesOrder", 6, pNo) + vatAmount) / 100)
                 discountForm.AllowRetailChange = True
                 discountForm.ShowDialog()
                 _dms.datamr2("SalesOrder", 36, pNo) = discountForm.Retail
