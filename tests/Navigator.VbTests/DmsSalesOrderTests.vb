@@ -166,6 +166,65 @@ Public Class DmsSalesOrderTests
     End Sub
 
     ''' <summary>
+    ''' Raises a supplementary invoice on sold vehicle 77.1 (its field 117 the private account A117)
+    ''' while invoiceStep works the invoice form (step 0) and its dialogs; gives the invoice sent.
+    ''' </summary>
+    Private Function SupplementaryInvoice(invoiceStep As Func(Of Form, Integer, Boolean)) As String()
+        LogIn()
+        Dim vehicle As New PrideRel.DynamicArray
+        vehicle.Replace(25, "18500")
+        vehicle.Replace(100, "77.1")
+        vehicle.Replace(117, "A117")
+        Dim stepOf = Function(f As Form, n As Integer) As Boolean
+                         Select Case f.GetType().Name & n
+                             Case "frmVehicleSupplementaryInvoice1" : Press(f, "btnInvoice")
+                             Case Else : If Not invoiceStep(f, n) Then f.Close()
+                         End Select
+                         Return True
+                     End Function
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.GET.STANDARD.PARAMETERS", "NominalBackPostDateþ18000"}, {"WIN.VEHICLES.SUPPLEMENTARY.INVOICE", "1þINV9"}}),
+              driver = DmsPurchaseOrderTests.Drive(stepOf, New List(Of String))
+            DmsObjects.Functions.LoadMeByName("DmsSalesOrder.dll", "DmsSalesOrder.SalesOrder", Nothing).SupplementaryInvoice(vehicle)
+            Return CallOf(answers, "WIN.VEHICLES.SUPPLEMENTARY.INVOICE").Split("þ"c)
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub Job2_InvoicesADiscountedWarrantyWithItsMilesAndTerm()
+        Dim seed As New clsDmsData
+        seed.createrecord("W", "MODEL.DATA", "GENERAL.WARRANTIES", clsDmsData.ReadAction.ReadRecord)
+        seed.record("W").StringVal = "60þ3þ30000þ20000þ6000" ' 60k miles, 3 years, sale, cost, VAT
+        seed.WriteRecord("W")
+        Dim inv = SupplementaryInvoice(Function(f, n)
+                                           Select Case f.GetType().Name & n
+                                               Case "frmVehicleSupplementaryInvoice0"
+                                                   ' The warranty tab's Discount menu on the first row, then Accept.
+                                                   CType(Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = CType(Member(f, "tabWarranty"), DevExpress.XtraTab.XtraTabPage)
+                                                   Dim page = Member(f, "frmWarrantyPage")
+                                                   page.GetType().GetMethod("DmsTable1_MenuClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(page, {1, 0})
+                                               Case "frmDiscount0" : Press(f, "Button1")
+                                               Case Else : Return False
+                                           End Select
+                                           Return True
+                                       End Function)
+        ' Miles (10) and term (11) of the warranty, then its sale price (12).
+        Assert.Equal({"60", "3", "30000"}, {inv(9), inv(10), CDec(inv(11)).ToString("0")})
+    End Sub
+
+    <Fact>
+    Public Sub Job2_InvoicesToThePrivateAccountPicked()
+        Dim inv = SupplementaryInvoice(Function(f, n)
+                                           If f.GetType().Name & n <> "frmVehicleSupplementaryInvoice0" Then Return False
+                                           ' "Private (Account)" picked in the invoice-to box.
+                                           Member(Member(f, "DmsLookup2"), "txtLookup").ItemIndex = 2
+                                           Return True
+                                       End Function)
+        ' The staff number (3) stays; account type 2 (20) invoices to the customer's private account (21).
+        Assert.Equal({"7", "2", "A117"}, {inv(2), inv(19), inv(20)})
+    End Sub
+
+    ''' <summary>
     ''' Quote 5.1 (customer C100, vehicle 77.1) picked from the Deal Approvals list: recall is the
     ''' recall form's button (Nothing: the form is closed), dealStep then works the deal's windows.
     ''' </summary>
@@ -221,6 +280,31 @@ Public Class DmsSalesOrderTests
             Dim order = CallOf(answers, "WIN.VEHICLE.WRITE.SALESORDER").Split("þ"c)
             Dim line = Array.IndexOf(order(7).Split("ý"c), "GAP Insurance")
             Assert.Equal({"5.1", "6300", "4800"}, {order(0), order(8).Split("ý"c)(line), order(32).Split("ý"c)(line)})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job4_PutsABandedRoadFundLicenceOnTheDeal()
+        Dim seed As New clsDmsData
+        seed.createrecord("P", "MODEL.DATA", "RFL.PRICES", clsDmsData.ReadAction.ReadRecord)
+        seed.record("P").StringVal = "þ14000þ12þþ1" ' band 1 for 12 months at 140.00
+        seed.WriteRecord("P")
+        seed.createrecord("B", "PROFILE.TABLES", "RFL.BANDS", clsDmsData.ReadAction.ReadRecord)
+        seed.record("B").StringVal = "Aþ0þ100"
+        seed.WriteRecord("B")
+        Using answers = RecallDeal(Nothing, Function(f, n)
+                                                Select Case f.GetType().Name & n
+                                                    Case "frmSalesOrder0" : Press(f, "btnRoadFund")
+                                                    Case "frmRoadFundLicence0"
+                                                        f.GetType().GetMethod("DmsTable1_RowClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {1})
+                                                        Press(f, "btnAdd")
+                                                    Case "frmSalesOrder1" : Press(f, "btnSave")
+                                                    Case Else : Return False
+                                                End Select
+                                                Return True
+                                            End Function)
+            ' Term, amount and the band's description (new vehicle: with FRF) in field 15.
+            Assert.Equal("12ý14000ýBand A RFL + FRF", CallOf(answers, "WIN.VEHICLE.WRITE.SALESORDER").Split("þ"c)(15))
         End Using
     End Sub
 
