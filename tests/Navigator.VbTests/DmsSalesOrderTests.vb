@@ -224,6 +224,24 @@ Public Class DmsSalesOrderTests
         Assert.Equal({"7", "2", "A117"}, {inv(2), inv(19), inv(20)})
     End Sub
 
+    <Fact>
+    Public Sub Job2_InvoicesTheDeliveryNameAsEdited()
+        Dim inv = SupplementaryInvoice(Function(f, n)
+                                           Select Case f.GetType().Name & n
+                                               Case "frmVehicleSupplementaryInvoice0"
+                                                   Dms(f).data("Inv", 22) = "J SMITH"
+                                                   Press(f, "btnDeliveryAddress")
+                                               Case "frmDeliveryDetails0"
+                                                   ' The name box shows the invoice's delivery name; the user adds to it.
+                                                   Dms(f).data("Inv", 22) = Dms(f).data("Inv", 22) & " LTD"
+                                                   Press(f, "btnClose")
+                                               Case Else : Return False
+                                           End Select
+                                           Return True
+                                       End Function)
+        Assert.Equal("J SMITH LTD", inv(21))
+    End Sub
+
     ''' <summary>
     ''' Quote 5.1 (customer C100, vehicle 77.1) picked from the Deal Approvals list: recall is the
     ''' recall form's button (Nothing: the form is closed), dealStep then works the deal's windows.
