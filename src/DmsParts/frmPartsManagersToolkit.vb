@@ -10,6 +10,16 @@ Public Class frmPartsManagersToolkit
     Private _retrying As Boolean
 
     ''' <summary>
+    ''' Opens a form once more after its first open failed; a failure during that retry ends there.
+    ''' </summary>
+    Private Sub RetryOnce(open As Action)
+        If _retrying Then Exit Sub
+        _retrying = True
+        open()
+        _retrying = False
+    End Sub
+
+    ''' <summary>
     ''' Shows the toolkit modally. The child windows it opens live inside it and close with it.
     ''' </summary>
     Public Sub DmsShowDialog()
@@ -55,7 +65,7 @@ Public Class frmPartsManagersToolkit
             ' Clearing the cached reference makes the recursive call build a new instance instead
             ' of reusing the one that threw.
             staffSalesForm = Nothing
-            If Not _retrying Then _retrying = True : DisplayStaffSales() : _retrying = False
+            RetryOnce(AddressOf DisplayStaffSales)
         End Try
 
     End Sub
@@ -83,7 +93,7 @@ Public Class frmPartsManagersToolkit
             WriteDiagnostics("frmPartsManagersToolkit_DisplayDiscountCode - Error: " & exError.Message, Nothing)
             ' Dropping the reference lets the recursive call below construct a replacement form.
             discountCodeForm = Nothing
-            If Not _retrying Then _retrying = True : DisplayDiscountCode() : _retrying = False
+            RetryOnce(AddressOf DisplayDiscountCode)
         End Try
     End Sub
 
@@ -111,7 +121,7 @@ Public Class frmPartsManagersToolkit
             ' No diagnostics are written here. The failed form is discarded and the method calls
             ' itself to open a new one.
             tillRecForm = Nothing
-            If Not _retrying Then _retrying = True : DisplayTillRec() : _retrying = False
+            RetryOnce(AddressOf DisplayTillRec)
         End Try
 
     End Sub
@@ -137,7 +147,7 @@ Public Class frmPartsManagersToolkit
 
         Catch exError As Exception
             invoiceReportForm = Nothing
-            If Not _retrying Then _retrying = True : InvoiceReport() : _retrying = False
+            RetryOnce(AddressOf InvoiceReport)
 
         End Try
 
@@ -164,7 +174,7 @@ Public Class frmPartsManagersToolkit
 
         Catch exError As Exception
             cashAccountsForm = Nothing
-            If Not _retrying Then _retrying = True : CashAccounts() : _retrying = False
+            RetryOnce(AddressOf CashAccounts)
 
         End Try
 
@@ -193,7 +203,7 @@ Public Class frmPartsManagersToolkit
 
         Catch exError As Exception
             stockListForm = Nothing
-            If Not _retrying Then _retrying = True : StockList() : _retrying = False
+            RetryOnce(AddressOf StockList)
 
         End Try
 
@@ -221,7 +231,7 @@ Public Class frmPartsManagersToolkit
 
         Catch exError As Exception
             binListForm = Nothing
-            If Not _retrying Then _retrying = True : BinList() : _retrying = False
+            RetryOnce(AddressOf BinList)
 
         End Try
 
@@ -246,7 +256,7 @@ Public Class frmPartsManagersToolkit
             userDefinedForm.Show()
         Catch exError As Exception
             userDefinedForm = Nothing
-            If Not _retrying Then _retrying = True : UserDefined() : _retrying = False
+            RetryOnce(AddressOf UserDefined)
         End Try
 
     End Sub
@@ -267,7 +277,7 @@ Public Class frmPartsManagersToolkit
             stockAdjReportForm.Show()
         Catch exError As Exception
             stockAdjReportForm = Nothing
-            If Not _retrying Then _retrying = True : StockAdjustmentReport() : _retrying = False
+            RetryOnce(AddressOf StockAdjustmentReport)
         End Try
     End Sub
 
@@ -289,7 +299,7 @@ Public Class frmPartsManagersToolkit
             transferReportForm.Show()
         Catch exError As Exception
             transferReportForm = Nothing
-            If Not _retrying Then _retrying = True : PartsTransferReport() : _retrying = False
+            RetryOnce(AddressOf PartsTransferReport)
         End Try
     End Sub
 
@@ -311,7 +321,7 @@ Public Class frmPartsManagersToolkit
             authoriseInternalForm.Show()
         Catch exError As Exception
             authoriseInternalForm = Nothing
-            If Not _retrying Then _retrying = True : AuthoriseInternal() : _retrying = False
+            RetryOnce(AddressOf AuthoriseInternal)
         End Try
     End Sub
 
@@ -329,7 +339,7 @@ Public Class frmPartsManagersToolkit
             transfersForm.Show()
         Catch exError As Exception
             transfersForm = Nothing
-            If Not _retrying Then _retrying = True : Transfers() : _retrying = False
+            RetryOnce(AddressOf Transfers)
         End Try
     End Sub
 
@@ -347,7 +357,7 @@ Public Class frmPartsManagersToolkit
             goodsInReportForm.Show()
         Catch exError As Exception
             goodsInReportForm = Nothing
-            If Not _retrying Then _retrying = True : GoodsInReport() : _retrying = False
+            RetryOnce(AddressOf GoodsInReport)
         End Try
     End Sub
 
@@ -365,7 +375,7 @@ Public Class frmPartsManagersToolkit
             movementReportForm.Show()
         Catch exError As Exception
             movementReportForm = Nothing
-            If Not _retrying Then _retrying = True : MovementReport() : _retrying = False
+            RetryOnce(AddressOf MovementReport)
         End Try
     End Sub
 
@@ -386,7 +396,7 @@ Public Class frmPartsManagersToolkit
             noStockReportForm.BeginInvoke(CType(AddressOf noStockReportForm.Show, MethodInvoker))
         Catch exError As Exception
             noStockReportForm = Nothing
-            If Not _retrying Then _retrying = True : NoStockReport() : _retrying = False
+            RetryOnce(AddressOf NoStockReport)
         End Try
     End Sub
 
@@ -405,7 +415,7 @@ Public Class frmPartsManagersToolkit
             stockTurnForm.Show()
         Catch exError As Exception
             stockTurnForm = Nothing
-            If Not _retrying Then _retrying = True : rptStockTurn() : _retrying = False
+            RetryOnce(AddressOf rptStockTurn)
         End Try
     End Sub
 
@@ -423,7 +433,7 @@ Public Class frmPartsManagersToolkit
             salesByCustomerForm.Show()
         Catch exError As Exception
             salesByCustomerForm = Nothing
-            If Not _retrying Then _retrying = True : rptSalesbyCustomer() : _retrying = False
+            RetryOnce(AddressOf rptSalesbyCustomer)
         End Try
     End Sub
 
@@ -441,7 +451,7 @@ Public Class frmPartsManagersToolkit
             agedStockListForm.Show()
         Catch exError As Exception
             agedStockListForm = Nothing
-            If Not _retrying Then _retrying = True : rptAgedStockList() : _retrying = False
+            RetryOnce(AddressOf rptAgedStockList)
         End Try
     End Sub
     Private Sub rptDetailedSales()
@@ -458,7 +468,7 @@ Public Class frmPartsManagersToolkit
             detailedSalesForm.Show()
         Catch exError As Exception
             detailedSalesForm = Nothing
-            If Not _retrying Then _retrying = True : rptDetailedSales() : _retrying = False
+            RetryOnce(AddressOf rptDetailedSales)
         End Try
     End Sub
 
@@ -482,7 +492,7 @@ Public Class frmPartsManagersToolkit
             surchargeRepForm.Show()
         Catch exError As Exception
             surchargeRepForm = Nothing
-            If Not _retrying Then _retrying = True : rptSurchargeCustUnreturned() : _retrying = False
+            RetryOnce(AddressOf rptSurchargeCustUnreturned)
         End Try
     End Sub
     Private Sub rptSurchargeReceived()
@@ -499,7 +509,7 @@ Public Class frmPartsManagersToolkit
             surchargeReceivedForm.Show()
         Catch exError As Exception
             surchargeReceivedForm = Nothing
-            If Not _retrying Then _retrying = True : rptSurchargeReceived() : _retrying = False
+            RetryOnce(AddressOf rptSurchargeReceived)
         End Try
     End Sub
     Private Sub rptSurchargeReturned()
@@ -516,7 +526,7 @@ Public Class frmPartsManagersToolkit
             surchargeReturnedForm.Show()
         Catch exError As Exception
             surchargeReturnedForm = Nothing
-            If Not _retrying Then _retrying = True : rptSurchargeReturned() : _retrying = False
+            RetryOnce(AddressOf rptSurchargeReturned)
         End Try
     End Sub
 
@@ -535,7 +545,7 @@ Public Class frmPartsManagersToolkit
             extDiscTableForm.Show()
         Catch exError As Exception
             extDiscTableForm = Nothing
-            If Not _retrying Then _retrying = True : extDiscTable() : _retrying = False
+            RetryOnce(AddressOf extDiscTable)
         End Try
 
     End Sub
@@ -554,7 +564,7 @@ Public Class frmPartsManagersToolkit
             salesByDcodeForm.Show()
         Catch exError As Exception
             salesByDcodeForm = Nothing
-            If Not _retrying Then _retrying = True : SalesByDcode() : _retrying = False
+            RetryOnce(AddressOf SalesByDcode)
         End Try
 
     End Sub
@@ -577,7 +587,7 @@ Public Class frmPartsManagersToolkit
             historyReportForm.BeginInvoke(CType(AddressOf historyReportForm.Show, MethodInvoker))
         Catch exError As Exception
             historyReportForm = Nothing
-            If Not _retrying Then _retrying = True : HistoryReport() : _retrying = False
+            RetryOnce(AddressOf HistoryReport)
         End Try
         ' This runs after both the normal path and the retry path, so the wait indicator is
         ' cleared either way.
@@ -763,7 +773,7 @@ Public Class frmPartsManagersToolkit
         Catch exError As System.Exception
             ' The broken instance is discarded before the method retries with a new one.
             importForm = Nothing
-            If Not _retrying Then _retrying = True : Me.eCommerceImport() : _retrying = False
+            RetryOnce(AddressOf Me.eCommerceImport)
         End Try
 
 

@@ -10,6 +10,16 @@ Public Class frmPartsReturnOldUnits
     ' of recursing until the stack overflows.
     Private _retrying As Boolean
 
+    ''' <summary>
+    ''' Opens a form once more after its first open failed; a failure during that retry ends there.
+    ''' </summary>
+    Private Sub RetryOnce(open As Action)
+        If _retrying Then Exit Sub
+        _retrying = True
+        open()
+        _retrying = False
+    End Sub
+
     Private Sub frmPartsReturnOldUnits_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Load errors are only logged, so the form still opens without the branch number in
@@ -119,7 +129,7 @@ Public Class frmPartsReturnOldUnits
             Catch ex As Exception
                 ' Drops the cached form so the retry starts from a new instance.
                 rep = Nothing
-                If Not _retrying Then _retrying = True : StockAdj() : _retrying = False
+                RetryOnce(AddressOf StockAdj)
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmPartsReturnOldUnits_StockAdj - Error: " & ex.Message, Nothing)
@@ -160,7 +170,7 @@ Public Class frmPartsReturnOldUnits
                 End With
             Catch ex As Exception
                 rep = Nothing
-                If Not _retrying Then _retrying = True : rptSurchargeCustUnreturned() : _retrying = False
+                RetryOnce(AddressOf rptSurchargeCustUnreturned)
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmPartsReturnOldUnits_rptSurchargeCustUnreturned - Error: " & ex.Message, Nothing)
@@ -188,7 +198,7 @@ Public Class frmPartsReturnOldUnits
                 End With
             Catch ex As Exception
                 rep = Nothing
-                If Not _retrying Then _retrying = True : rptSurchargeReceived() : _retrying = False
+                RetryOnce(AddressOf rptSurchargeReceived)
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmPartsReturnOldUnits_rptSurchargeReceived - Error: " & ex.Message, Nothing)
@@ -212,7 +222,7 @@ Public Class frmPartsReturnOldUnits
                 End With
             Catch ex As Exception
                 rep = Nothing
-                If Not _retrying Then _retrying = True : rptSurchargeReturned() : _retrying = False
+                RetryOnce(AddressOf rptSurchargeReturned)
             End Try
         Catch ex As Exception
             WriteDiagnostics("frmPartsReturnOldUnits_rptSurchargeReturned - Error: " & ex.Message, Nothing)

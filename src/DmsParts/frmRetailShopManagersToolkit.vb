@@ -15,6 +15,16 @@ Public Class frmRetailShopManagersToolkit
     ' of recursing until the stack overflows.
     Private _retrying As Boolean
 
+    ''' <summary>
+    ''' Opens a form once more after its first open failed; a failure during that retry ends there.
+    ''' </summary>
+    Private Sub RetryOnce(open As Action)
+        If _retrying Then Exit Sub
+        _retrying = True
+        open()
+        _retrying = False
+    End Sub
+
     Private Sub frmRetailShopManagersToolkit_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             ' Start on the Toolkit page rather than whichever page the ribbon would otherwise
@@ -52,7 +62,7 @@ Public Class frmRetailShopManagersToolkit
             ' Clearing the reference before the recursive call forces the retry to construct a new
             ' invoice report rather than reuse the one that failed.
             inv_report = Nothing
-            If Not _retrying Then _retrying = True : Call InvoiceReport() : _retrying = False
+            RetryOnce(AddressOf InvoiceReport)
         End Try
     End Sub
 
@@ -74,7 +84,7 @@ Public Class frmRetailShopManagersToolkit
             End With
         Catch ex As Exception
             inv_detailed = Nothing
-            If Not _retrying Then _retrying = True : Call DetailedInvoiceReport() : _retrying = False
+            RetryOnce(AddressOf DetailedInvoiceReport)
         End Try
     End Sub
 
@@ -98,7 +108,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_DisplayTillRec - Error: " & ex.Message, Nothing)
             tillrec = Nothing
-            If Not _retrying Then _retrying = True : Call DisplayTillRec() : _retrying = False
+            RetryOnce(AddressOf DisplayTillRec)
         End Try
     End Sub
 
@@ -134,7 +144,7 @@ Public Class frmRetailShopManagersToolkit
             ' The catch drops the cached form and calls this method again, so the next attempt
             ' starts from a freshly constructed instance.
             product_maintenance = Nothing
-            If Not _retrying Then _retrying = True : Call ProductMaintenance() : _retrying = False
+            RetryOnce(AddressOf ProductMaintenance)
         End Try
     End Sub
 
@@ -156,7 +166,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_StockList - Error: " & ex.Message, Nothing)
             stock_list = Nothing
-            If Not _retrying Then _retrying = True : Call StockList() : _retrying = False
+            RetryOnce(AddressOf StockList)
         End Try
     End Sub
 
@@ -178,7 +188,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_GoodsIn - Error: " & ex.Message, Nothing)
             goods_in = Nothing
-            If Not _retrying Then _retrying = True : Call GoodsIn() : _retrying = False
+            RetryOnce(AddressOf GoodsIn)
         End Try
     End Sub
 
@@ -200,7 +210,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_SalesAnalysis - Error: " & ex.Message, Nothing)
             sales_analysis = Nothing
-            If Not _retrying Then _retrying = True : Call SalesAnalysis() : _retrying = False
+            RetryOnce(AddressOf SalesAnalysis)
         End Try
     End Sub
 
@@ -225,7 +235,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_KPIReport - Error: " & ex.Message, Nothing)
             kpi_report = Nothing
-            If Not _retrying Then _retrying = True : Call KPIReport() : _retrying = False
+            RetryOnce(AddressOf KPIReport)
         End Try
     End Sub
 
@@ -251,7 +261,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_PartsTransferReport - Error: " & ex.Message, Nothing)
             kpi_report = Nothing
-            If Not _retrying Then _retrying = True : Call PartsTransferReport() : _retrying = False
+            RetryOnce(AddressOf PartsTransferReport)
         End Try
     End Sub
     ''' <summary>
@@ -275,7 +285,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_Transfers - Error: " & ex.Message, Nothing)
             dm = Nothing
-            If Not _retrying Then _retrying = True : Call Transfers() : _retrying = False
+            RetryOnce(AddressOf Transfers)
         End Try
     End Sub
 
@@ -301,7 +311,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_MailorderKPIReport - Error: " & ex.Message, Nothing)
             KPIReport = Nothing
-            If Not _retrying Then _retrying = True : Call MailorderKPIReport() : _retrying = False
+            RetryOnce(AddressOf MailorderKPIReport)
         End Try
     End Sub
 
@@ -323,7 +333,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_GoodsInReport - Error: " & ex.Message, Nothing)
             dm = Nothing
-            If Not _retrying Then _retrying = True : Call GoodsInReport() : _retrying = False
+            RetryOnce(AddressOf GoodsInReport)
         End Try
     End Sub
 
@@ -345,7 +355,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_NegativeStockReport - Error: " & ex.Message, Nothing)
             dm = Nothing
-            If Not _retrying Then _retrying = True : Call NegativeStockReport() : _retrying = False
+            RetryOnce(AddressOf NegativeStockReport)
         End Try
     End Sub
 
@@ -367,7 +377,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_PriceChangeReport - Error: " & ex.Message, Nothing)
             dm = Nothing
-            If Not _retrying Then _retrying = True : Call PriceChangeReport() : _retrying = False
+            RetryOnce(AddressOf PriceChangeReport)
         End Try
     End Sub
 
@@ -392,7 +402,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_AuthoriseInternal - Error: " & ex.Message, Nothing)
             dm = Nothing
-            If Not _retrying Then _retrying = True : Call AuthoriseInternal() : _retrying = False
+            RetryOnce(AddressOf AuthoriseInternal)
         End Try
     End Sub
 
@@ -414,7 +424,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_CreditsRequired - Error: " & ex.Message, Nothing)
             dm = Nothing
-            If Not _retrying Then _retrying = True : Call CreditsRequired() : _retrying = False
+            RetryOnce(AddressOf CreditsRequired)
         End Try
     End Sub
 
@@ -439,7 +449,7 @@ Public Class frmRetailShopManagersToolkit
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopManagersToolkit_ReplenReport - Error: " & ex.Message, Nothing)
             dm = Nothing
-            If Not _retrying Then _retrying = True : Call ReplenReport() : _retrying = False
+            RetryOnce(AddressOf ReplenReport)
         End Try
     End Sub
 
