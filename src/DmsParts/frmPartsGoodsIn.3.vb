@@ -174,34 +174,32 @@ Partial Public Class frmPartsGoodsIn
                     Next
                 End If
             End If
-            ' Reset only after a successful posting. The supplier box is enabled again because a
-            ' retrieved order or pack note disables it, and the date goes back to today.
-            dms.resetrecord("GoodsNote")
-            dms.resetrecord("Part")
-            dms.resetrecord("PartsDetail")
-            Me.txtSupplier.Enabled = True
-            dms.data("GoodsNote", 4) = [Date]()
-            CreateDataView()
-            dms.RefreshControls()
+            ClearPostedGoodsIn()
             If _CloseAfterOne Then Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmPartsGoodsIn_btnFinished_Click - Error: " & ex.Message)
             Try
                 dms.PleaseWaitClear()
                 Call dms.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Goods In")
-                If blnPosted Then
-                    dms.resetrecord("GoodsNote")
-                    dms.resetrecord("Part")
-                    dms.resetrecord("PartsDetail")
-                    Me.txtSupplier.Enabled = True
-                    dms.data("GoodsNote", 4) = [Date]()
-                    CreateDataView()
-                    dms.RefreshControls()
-                End If
+                If blnPosted Then ClearPostedGoodsIn()
             Catch ex2 As Exception
                 WriteDiagnostics("frmPartsGoodsIn_btnFinished_Click - Error: " & ex2.Message)
             End Try
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Resets the screen, only after a successful posting. The supplier box is enabled again
+    ''' because a retrieved order or pack note disables it, and the date goes back to today.
+    ''' </summary>
+    Private Sub ClearPostedGoodsIn()
+        dms.resetrecord("GoodsNote")
+        dms.resetrecord("Part")
+        dms.resetrecord("PartsDetail")
+        Me.txtSupplier.Enabled = True
+        dms.data("GoodsNote", 4) = [Date]()
+        CreateDataView()
+        dms.RefreshControls()
     End Sub
 
     Private Sub RetrieveOrder()
