@@ -6,7 +6,6 @@ Public Class frmVhcToaster
     ' each toaster stacks above the previous ones so they never overlap.
     ' -------------------------------------------------------------------------
     Private Shared _stackLock As New Object()
-    Private Shared _openCount As Integer = 0
     Private Shared _usedSlots As New System.Collections.Generic.List(Of Integer)()
 
     Private Const ToasterWidth As Integer = 420
@@ -53,7 +52,6 @@ Public Class frmVhcToaster
                 _stackIndex += 1
             End While
             _usedSlots.Add(_stackIndex)
-            _openCount += 1
         End SyncLock
 
         ' This overrides the designer's tool-window border, so the 420 by 180 size is the whole
@@ -96,8 +94,6 @@ Public Class frmVhcToaster
 
     Private Sub frmVhcToaster_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         SyncLock _stackLock
-            ' The guard keeps the shared count from going below zero.
-            If _openCount > 0 Then _openCount -= 1
             _usedSlots.Remove(_stackIndex)
         End SyncLock
     End Sub
