@@ -61,9 +61,8 @@ Public Class EmailManager
             ' fails here.
             Dim _reader As emlreader
             Using _stream = IO.File.Open(filepath, IO.FileMode.Open, IO.FileAccess.ReadWrite)
+                ' The stream is closed at End Using, before the reader's fields are used below.
                 _reader = New emlreader(_stream)
-                ' The stream is closed before the reader's fields are used below.
-                _stream.Close()
             End Using
 
             Dim _email = New DmsEmail

@@ -1192,7 +1192,7 @@ Partial Public Class Mailing
         Try
             If Not CStr(oResultHash("Error code")) Is Nothing Then
                 sErr = String.Format("Error {0}: {1} - {2}", oResultHash("Error code"), oResultHash("Error code string"), oResultHash("Error message"))
-                RaiseEvent Process_Error(String.Format("Error {0}: {1} - {2}", oResultHash("Error code"), oResultHash("Error code string"), oResultHash("Error message")))
+                RaiseEvent Process_Error(sErr)
             End If
         Catch
             'Do nothing - not in error space
