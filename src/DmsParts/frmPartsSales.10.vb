@@ -546,10 +546,12 @@ Partial Public Class FrmPartsSales
 
     Private Sub btnNewPart_Click(sender As Object, e As EventArgs) Handles btnNewPart.Click
 
-        Dim newPart As New frmCreatePartShort
-        newPart.ShowDialog()
-        dms.set_data("Part", 1, 0, 0, newPart.PartNo)
-        LoadPart(False)
+        Using newPart As New frmCreatePartShort
+            If newPart.ShowDialog() = DialogResult.OK Then
+                dms.set_data("Part", 1, 0, 0, newPart.PartNo)
+                LoadPart(False)
+            End If
+        End Using
 
     End Sub
 
@@ -563,13 +565,14 @@ Partial Public Class FrmPartsSales
                 Return
             End If
 
-            Dim freePart As New frmFreePart
-            If freePart.ShowDialog = DialogResult.OK Then
-                ' AddFreePartToVhcItem adds the fifth argument to the value as an amount, not a
-                ' rate. Val returns 0 for non-numeric text instead of throwing.
-                AddFreePartToVhcItem(freePart.PartNo, freePart.PartDescription, freePart.Qty, Val(freePart.Value), Val(freePart.VatRate))
-                PopulateVhcDetails()
-            End If
+            Using freePart As New frmFreePart
+                If freePart.ShowDialog = DialogResult.OK Then
+                    ' AddFreePartToVhcItem adds the fifth argument to the value as an amount, not a
+                    ' rate. Val returns 0 for non-numeric text instead of throwing.
+                    AddFreePartToVhcItem(freePart.PartNo, freePart.PartDescription, freePart.Qty, Val(freePart.Value), Val(freePart.VatRate))
+                    PopulateVhcDetails()
+                End If
+            End Using
 
         Catch ex As Exception
 
