@@ -36,11 +36,13 @@ Partial Public Class FrmPartsSales
 
             setInvoiceType("5")
 
-            PrintReceipt(CreateInvoice())
-
-            ' This is set only after CreateInvoice, so the invoice call for this sale does not
-            ' carry it.
+            ' This is set before CreateInvoice, so the invoice call for this sale carries it.
             dms.data("PartsInvoice", PartsInvoiceFields.LinkMethodNo) = "1"
+
+            Dim strInvoiceNo As String = CreateInvoice()
+            If strInvoiceNo = VBNullString Then Exit Sub
+
+            PrintReceipt(strInvoiceNo)
 
             ' An empty _orderNo means the screen was opened on its own, so it is reset for the
             ' next sale. Otherwise it was opened for an order and closes.
@@ -128,6 +130,10 @@ Partial Public Class FrmPartsSales
                 ' The pick note needs the invoice number, so it can only print after
                 ' CreateInvoice.
                 Dim invoiceNo As String = CreateInvoice()
+                If invoiceNo = VBNullString Then
+                    objConfirmJob.Dispose()
+                    Exit Sub
+                End If
 
                 If objConfirmJob.PrintPickNote = True Then
                     WriteDiagnostics("Printing PickNote!")
@@ -261,7 +267,10 @@ Partial Public Class FrmPartsSales
 
             WriteDiagnostics("Printing Invoice...")
 
-            InvoicePrint(CreateInvoice())
+            Dim strInvoiceNo As String = CreateInvoice()
+            If strInvoiceNo = VBNullString Then Exit Sub
+
+            InvoicePrint(strInvoiceNo)
 
             If (_orderNo = VBNullString) Then
                 ' After invoicing, the linked goods-in order is deleted on the server when order
@@ -315,6 +324,7 @@ Partial Public Class FrmPartsSales
             WriteDiagnostics("Confirmed as Vehicle Issue")
             F_SUB &= am & "Confirmed as Vehicle Issue"
             strInvoiceNo = CreateInvoice()
+            If strInvoiceNo = VBNullString Then Exit Sub
 
             ' A receipt is printed for a vehicle issue only on EPOS.
             If _epos = True Then
@@ -349,17 +359,19 @@ Partial Public Class FrmPartsSales
     ''' </summary>
     Private Function getPaymentMethod() As Boolean
         Dim F_SUB As String = "Enter getPaymentMethod()"
+        Dim frm As frmPaymentMethod = Nothing
 
         Try
             'Get Payment Method Object
             getPaymentMethod = True
 
-            Dim frm As New frmPaymentMethod(TxtTotal.Text, dms.datanumeric("PartsInvoice", PartsInvoiceFields.LoyaltyPointsAvailable)) With {
+            frm = New frmPaymentMethod(TxtTotal.Text, dms.datanumeric("PartsInvoice", PartsInvoiceFields.LoyaltyPointsAvailable)) With {
                 .InvoiceTotal = CDbl(TxtTotal.Text) * 100
                 }
             frm.ShowDialog()
             If frm.DialogResult = DialogResult.Cancel Then
                 getPaymentMethod = False
+                Exit Function
             End If
             Dim PayCount As String() = frm.PaymentMethod.Split(VM)
 
@@ -429,6 +441,7 @@ Partial Public Class FrmPartsSales
             Throw
 
         Finally
+            If frm IsNot Nothing Then frm.Dispose()
             LogMemberEvents(CLSID, ".getPaymentMethod", F_SUB.Split(am))
             WriteDiagnostics("in getPaymentMethod")
 
@@ -602,8 +615,9 @@ Partial Public Class FrmPartsSales
     End Sub
 
     ''' <summary>
-    ''' Sends the invoice to the server and returns the invoice number from result field 2. The
-    ''' result also updates _invoiceNo, _localOrderNo and the total shown on screen.
+    ''' Sends the invoice to the server and returns the invoice number from result field 2, or an
+    ''' empty string when the server rejects it. A successful result also updates _invoiceNo,
+    ''' _localOrderNo and the total shown on screen.
     ''' </summary>
     Private Function CreateInvoice() As String
         Dim methodName As String = System.Reflection.MethodBase.GetCurrentMethod.Name
@@ -620,6 +634,7 @@ Partial Public Class FrmPartsSales
             ' to the user.
             If dms.data("Result", 1, 0, 0) <> "1" Then
                 clsDmsData.DmsMsgbox(dms.data("Result", 2, 0, 0), vbExclamation, "Parts Invoice")
+                Return VBNullString
             End If
 
             ' _localOrderNo is only replaced when the server returns a value in field 3.
