@@ -439,7 +439,7 @@ Partial Public Class FrmPartsSales
                 ' This only runs when the stored VAT is blank. It replaces the VAT set above,
                 ' including any accessory price added on the last line.
                 If dms.data("PartsInvoice", 6, iCount, 0) = "" Then
-                    NewRow("VAT") = Format(((NewRow("Price") * NewRow("VatRate")) / 100) + 0.5, "N")
+                    NewRow("VAT") = Format(Math.Round(NewRow("Price") * NewRow("Qty") * NewRow("VatRate")) / 100, "N")
                 End If
 
                 If _epos Then
@@ -508,7 +508,7 @@ Partial Public Class FrmPartsSales
             Return True
         End If
         Try
-            Dim t As New frmCreditNoteRef(dms.record("Part"))
+            Using t As New frmCreditNoteRef(dms.record("Part"))
 
             If t.ShowDialog = Windows.Forms.DialogResult.OK Then
 
@@ -614,6 +614,7 @@ Partial Public Class FrmPartsSales
             Else
                 Return False
             End If
+            End Using
         Catch ex As Exception
             DiagsData = DiagsData & AM & "Error: " & ex.Message
             LogException(New DmsNavigatorException( _
