@@ -425,6 +425,7 @@ Partial Public Class FrmPartsSales
                 AddPart()
                 _credEx = False
             End If
+            form.Dispose()
         Catch ex As Exception
             'Add any error handling code here
             procLog &= AM & "Error: " & ex.Message
@@ -546,6 +547,7 @@ Partial Public Class FrmPartsSales
         ' Both flags are cleared after every dialog, whether or not a credit was made.
         _oldUnitToBeReturnedFromJob = False
         _partCreditedFromJob = False
+        frm.Dispose()
     End Sub
 
     ''' <summary>
