@@ -86,7 +86,9 @@ Public Class frmPartsSupercede
 
             dms.record("Result") = dms.callprog("WIN.PARTS.SUPERCEDE", dms.record("Data"))
             dms.data("Data", 3, 0, 0) = dmsuser.BranchNo
-            dms.record("SResult") = dms.CallProg("WIN.RETAIL.ONLINE.SUPERCEDE.PRODUCT", dms.record("Data"))
+            If dms.data("Result", 1, 0, 0) = "1" Then
+                dms.record("SResult") = dms.CallProg("WIN.RETAIL.ONLINE.SUPERCEDE.PRODUCT", dms.record("Data"))
+            End If
 
             ' Both calls must return "1". The parts call has already run before the online call,
             ' so an online failure still shows the error with the parts change in place.
@@ -98,6 +100,7 @@ Public Class frmPartsSupercede
             End If
         Catch ex As Exception
             WriteDiagnostics("frmPartsSupercede_btnSuperced_Click - Error: " & ex.Message, Nothing)
+            DmsMsgbox("Error superceding part!", MsgBoxStyle.Exclamation, "Parts Supercession")
         End Try
     End Sub
 
