@@ -31,7 +31,7 @@ Public Class frmPartsSurchargeParams
 
     Private Sub frmPartsSurchargeParams_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Try
-            ' Empty until a franchise is picked, so there is nothing to save.
+            ' Empty until a franchise is picked and read, so there is nothing to save.
             If _currentFranchise.Length > 0 Then
                 Save()
             End If
@@ -93,11 +93,17 @@ Public Class frmPartsSurchargeParams
                 'read current
                 dms.set_data("args", 1, , , _currentFranchise.Trim)
                 dms.set_record("fran", dms.CallProg("WIN.FRANCHISE", dms.get_record("args")))
-                dms.set_data("surcharge", 2, , , dms.get_data("fran", 2))
-                dms.set_data("surcharge", 3, , , dms.get_data("fran", 3))
+                If dms.get_data("fran", 1) = "0" Then
+                    DmsMsgbox("Error: " & dms.get_data("fran", 2), MsgBoxStyle.Critical, "Database Error!")
+                    _currentFranchise = String.Empty
+                Else
+                    dms.set_data("surcharge", 2, , , dms.get_data("fran", 2))
+                    dms.set_data("surcharge", 3, , , dms.get_data("fran", 3))
+                End If
                 dms.RefreshControls()
             Catch ex As Exception
                 WriteDiagnostics("Error: " & ex.Message)
+                _currentFranchise = String.Empty
             End Try
 
         End If
