@@ -127,10 +127,10 @@ Public Class frmPartsTransferView
                 dms.data("tmp", 2, 0, 0) = dmsuser.StaffNo
                 dms.CreateRecordOnly("Result")
                 dms.record("Result") = dms.CallProg("WIN.PARTS.TRANSFER.AUTHORISE.REQUEST", dms.record("tmp"))
+                Call populateParts()
+                Call checkButtons()
+                DorleVo.clsDmsData.DmsMsgbox("Authorise complete.", MsgBoxStyle.OkOnly, "Authorise")
             End If
-            Call populateParts()
-            Call checkButtons()
-            DorleVo.clsDmsData.DmsMsgbox("Authorise complete.", MsgBoxStyle.OkOnly, "Authorise")
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmPartsTransferView_btnAuthorise_ItemClick - Error: " & ex.Message, Nothing)
