@@ -79,8 +79,9 @@ Public Class frmPartsTransfers
 
     Private Sub ViewTransfer(ByVal Ref As String)
         Try
-            Dim frm As New frmPartsTransferView(Ref)
-            frm.ShowDialog()
+            Using frm As New frmPartsTransferView(Ref)
+                frm.ShowDialog()
+            End Using
 
             ' ShowDialog blocks until the details form closes, so this refresh picks up changes
             ' made there and reloads only the tab now selected.
