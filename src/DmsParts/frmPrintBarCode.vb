@@ -9,6 +9,7 @@ Public Class frmPrintBarCode
             _barcodePars = GetBarcodePars(dmsuser.BranchNo)
         Catch ex As Exception
             WriteDiagnostics("frmPrintBarCode_frmPrintBarCode_Load - Error: " & ex.Message)
+            _barcodePars = New String() {}
         End Try
     End Sub
 
