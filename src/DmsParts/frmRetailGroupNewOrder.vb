@@ -21,8 +21,10 @@ Public Class frmRetailGroupNewOrder
             dms.PleaseWaitClear()
             Me.Close()
         Catch ex As Exception
-            ' On failure the dialog stays open and the error is only logged.
+            ' On failure the dialog stays open, and the error is logged and shown to the user.
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmRetailGroupNewOrder_btnOk_Click - Error: " & ex.Message, Nothing)
+            DmsMsgbox("Unable to build order: " & ex.Message, MsgBoxStyle.Exclamation, "Create New Group Order")
         End Try
     End Sub
 End Class
