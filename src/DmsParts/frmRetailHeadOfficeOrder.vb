@@ -71,6 +71,7 @@ Public Class frmRetailHeadOfficeOrder
             ' ShowDialog blocks until the order window closes, so the caller's refresh runs after
             ' it.
             Call FRM.ShowDialog()
+            Call FRM.Dispose()
         Catch ex As Exception
             Call WriteDiagnostics("frmRetailHeadOfficeOrder_ShowOrder - Error: " & ex.Message, Nothing)
         End Try
