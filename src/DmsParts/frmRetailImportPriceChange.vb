@@ -33,7 +33,7 @@ Public Class frmRetailImportPriceChange
             dms.CreateRecordOnly("tmp")
             ' The whole file goes to the back-end routine as one string in a single call; no CSV
             ' parsing happens here.
-            Dim fs As String = System.IO.File.OpenText(dms.data("FileName", 1, 0, 0)).ReadToEnd
+            Dim fs As String = System.IO.File.ReadAllText(dms.data("FileName", 1, 0, 0))
             dms.record("tmp").StringVal = fs
 
             dms.CreateRecordOnly("Result")
@@ -43,6 +43,8 @@ Public Class frmRetailImportPriceChange
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmRetailImportPriceChange_btnImport_Click - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            DorleVo.clsDmsData.DmsMsgbox("Import Failed: " & ex.Message, MsgBoxStyle.Critical, "Price Import")
         End Try
 
     End Sub
