@@ -47,6 +47,7 @@ Public Class frmRetailMailOrder
             If dms.get_data("MailOrder", 1, 0, 0) = "" Then
                 _Cleared = True
                 dms.createrecord("MailOrder", "MAIL.ORDERS,CLEARED", _OrderNo, clsDmsData.ReadAction.ReadLock)
+                dms.set_record("MailOrderBak", dms.get_record("MailOrder"))
                 btnInvoice.Enabled = False
                 btnPickNote.Enabled = False
             End If
@@ -114,6 +115,8 @@ Public Class frmRetailMailOrder
 
     Private Sub ConvertOrderToInvoice()
 
+        Dim Invoiced As Boolean = False
+
         Try
 
             Dim frmMailOrderDeliveryDetails As New frmMailOrderDeliveryDetails(dms.get_record("MailOrder"))
@@ -165,6 +168,7 @@ Public Class frmRetailMailOrder
                 clsDmsData.DmsMsgbox("Error: " & dms.get_data("Invoice", 2, 0, 0), MsgBoxStyle.Exclamation, "Invoice Mail Order")
                 Return
             End If
+            Invoiced = True
 
             Select Case dms.get_data("MailOrder", 42, 1, 0)
                 Case "1"
@@ -175,12 +179,15 @@ Public Class frmRetailMailOrder
             WriteDiagnostics("frmRetailMailOrder_ConvertOrderToInvoice - Error: " & ex.Message, Nothing)
         End Try
 
-        ' Runs after a successful invoice, and also after an exception above. The reload brings
+        ' Runs after a successful invoice, and also after an exception above. The document is
+        ' printed only after a successful invoice. The reload brings
         ' the order, lines and notes up to date.
         Try
 
-            Dim Func As New DmsObjects.Functions
-            Func.GetDocument("INVOICE", dms.get_data("Invoice", 2, 0, 0), False, TalvoTia.frmDmsBase.dmsuser.BranchNo, False, 5, 1, True)
+            If Invoiced Then
+                Dim Func As New DmsObjects.Functions
+                Func.GetDocument("INVOICE", dms.get_data("Invoice", 2, 0, 0), False, TalvoTia.frmDmsBase.dmsuser.BranchNo, False, 5, 1, True)
+            End If
 
             LoadData()
             Populate()
