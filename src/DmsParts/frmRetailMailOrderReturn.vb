@@ -27,6 +27,8 @@ Public Class frmRetailMailOrderReturn
 
         Catch ex As Exception
             WriteDiagnostics("frmRetailMailOrderReturn_frmRetailMailOrderReturn_Load - Error: " & ex.Message, Nothing)
+            btnAccept.Enabled = False
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Mail Order Return")
         End Try
 
     End Sub
