@@ -248,6 +248,11 @@ Public Class frmRetailMasterSetup
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         Dms.resetrecord("Part")
+        Dms.RefreshControls()
+        txtCategory.LookupItemName = ""
+        txtSubCategory.LookupItemName = ""
+        txtCategory.Enabled = False
+        txtSubCategory.Enabled = False
         btnSave.Enabled = False
         DmsTextBox1.Enabled = True
         DmsTextBox1.Focus()
