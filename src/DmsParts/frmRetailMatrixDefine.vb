@@ -11,6 +11,8 @@ Public Class frmRetailMatrixDefine
             dms.CreateRecord("Matrix", "PROFILE.TABLES", "RETAIL.MATRIX." & txtMatrixDescription.Vmc)
         Catch ex As Exception
             WriteDiagnostics("frmRetailMatrixDefine_frmRetailMatrixDefine_Load - Error: " & ex.Message)
+            btnCreate.Enabled = False
+            clsDmsData.DmsMsgbox("The matrix records could not be prepared: " & ex.Message, MsgBoxStyle.Critical, "Define Matrix")
         End Try
     End Sub
 
@@ -20,12 +22,13 @@ Public Class frmRetailMatrixDefine
 
     Private Sub btnCreate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCreate.Click
         Try
-            dms.WriteRecord("MatrixMain")
             dms.WriteRecord("Matrix")
+            dms.WriteRecord("MatrixMain")
             ' Reached only when both writes succeed; otherwise the dialog stays open.
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmRetailMatrixDefine_btnCreate_Click - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("The matrix could not be saved: " & ex.Message, MsgBoxStyle.Critical, "Define Matrix")
         End Try
     End Sub
 End Class
