@@ -14,6 +14,7 @@ Public Class frmRetailOrderView
     Private _Create As Boolean = False
     Private BranchList() As String
     Private _CurrentRow As Integer
+    Private _SaveFailed As Boolean = False
 
 
     ''' <summary>
@@ -99,6 +100,10 @@ Public Class frmRetailOrderView
 
             Try
                 For Each tbl As DmsTable In RptBranch
+                    If tbl IsNot Nothing Then
+                        RemoveHandler tbl.FullRowSelected, AddressOf BranchRowClicked
+                        RemoveHandler tbl.FullPopulated, AddressOf AddToTotal
+                    End If
                 Next
             Catch
             End Try
@@ -106,6 +111,11 @@ Public Class frmRetailOrderView
             ReDim RptBranch(BranchList.GetLength(0) - 1)
             'setup tab control - one tab per branch
             Offset = 0
+            Do While TabControl1.TabPages.Count > 0
+                Dim pg As XtraTabPage = TabControl1.TabPages(0)
+                TabControl1.TabPages.Remove(pg)
+                pg.Dispose()
+            Loop
             TabControl1.TabPages.Clear()
 
             'add tabs for branches
@@ -132,7 +142,7 @@ Public Class frmRetailOrderView
             btnConfirmSubmitted.Enabled = False
 
             ' Once authority is requested the order is locked: no new parts, no confirm and no
-            ' date or notes changes; only Received becomes available.
+            ' date or notes changes; Received, email and export become available.
             If dms.data("Order", 7, 0, 0) <> "" Then
                 'authority requested
                 tbAddStockOrder.Enabled = False
@@ -141,6 +151,8 @@ Public Class frmRetailOrderView
                 btnAddPart.Enabled = False
                 txtEstDate.Enabled = False
                 txtNotes.Enabled = False
+                btnEmailOrder.Enabled = True
+                btnExportOrder.Enabled = True
                 If dms.data("Order", 7, 0, 0) <> "" Then
                     btnConfirmSubmitted.Enabled = True
                 End If
@@ -305,6 +317,10 @@ Public Class frmRetailOrderView
                     txtEstDate.Focus()
                     txtNotes.Focus()
                     UpdateData()
+                    If _SaveFailed Then
+                        DorleVo.clsDmsData.DmsMsgbox("Order could not be saved!", MsgBoxStyle.Exclamation, "Close Order")
+                        Exit Sub
+                    End If
                     Me.Close()
 
                 Case "5"
@@ -426,9 +442,8 @@ Public Class frmRetailOrderView
                 Fnc.Printer = Functions.PrintType.Report
                 Fnc.GetDocument("STOCKORDER", dms.data("Order", 10, 0, 0), True, dmsuser.BranchNo, False, 5, 1, True)
             Else
-                ' Offset indexes RptBranch and BranchList together, so both must stay in tab
-                ' order.
-                RptBranch(Offset).Print("Stock Order " & _OrderNo & " - Branch " & BranchList(Offset), True)
+                ' The title names the branch held in the printed table's Tag.
+                RptBranch(Offset).Print("Stock Order " & _OrderNo & " - Branch " & CStr(RptBranch(Offset).Tag), True)
             End If
         Catch ex As Exception
             WriteDiagnostics("frmRetailOrderView_PrintOrder - Error: " & ex.Message, Nothing)
@@ -454,6 +469,7 @@ Public Class frmRetailOrderView
 
     Private Sub UpdateData()
         Try
+            _SaveFailed = False
 
 
             ' Reads the order record keyed by field 10, changes only the listed fields and writes
@@ -497,6 +513,7 @@ Public Class frmRetailOrderView
             dms.WriteRecord("tmp2")
         Catch ex As Exception
             WriteDiagnostics("frmRetailOrderView_UpdateData - Error: " & ex.Message, Nothing)
+            _SaveFailed = True
         End Try
     End Sub
 
@@ -525,6 +542,7 @@ Public Class frmRetailOrderView
                     ' 3 of the line.
                     If CInt(s.Qty) > CInt(sender.data(rowno, 3, 1)) Then
                         DorleVo.clsDmsData.DmsMsgbox("Qty can only be reduced once Authorisation requested!", MsgBoxStyle.Exclamation, "Update Order Qty")
+                        s.Dispose()
                         Exit Sub
                     End If
                 Catch
