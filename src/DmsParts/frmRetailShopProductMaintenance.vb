@@ -60,6 +60,7 @@ Public Class frmRetailShopProductMaintenance
                 clsDmsData.DmsMsgbox("Invalid Product Code!", MsgBoxStyle.Exclamation, "Invailid Product")
                 dms.data("Part", 1) = ""
                 dms.resetrecord("Part")
+                _partNo = ""
                 DmsTextBox1.Focus()
                 DmsTextBox1.Select()
                 Exit Sub
@@ -103,12 +104,13 @@ Public Class frmRetailShopProductMaintenance
 
     Private Sub BtnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         Try
-            Dim frmSearch As New frmSearchPart()
+            Using frmSearch As New frmSearchPart()
 
-            If frmSearch.ShowDialog() = DialogResult.OK Then
-                dms.data("Part") = frmSearch.PartNo
-                LoadPart()
-            End If
+                If frmSearch.ShowDialog() = DialogResult.OK Then
+                    dms.data("Part") = frmSearch.PartNo
+                    LoadPart()
+                End If
+            End Using
         Catch ex As Exception
             WriteDiagnostics("frmRetailShopProductMaintenance_btnSearch_Click - Error: " & ex.Message)
         End Try
