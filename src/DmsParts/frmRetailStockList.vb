@@ -34,6 +34,8 @@ Public Class frmRetailStockList
 
         Catch ex As Exception
             Me.WriteDiagnostics("frmRetailStockList_Populate - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Unable to build the stock list: " & ex.Message, MsgBoxStyle.Exclamation, "Stock List")
         End Try
 
 
@@ -45,12 +47,14 @@ Public Class frmRetailStockList
 
                 ' Column 0 of the row goes to the screen; the list is not reloaded after the
                 ' dialog closes.
-                Dim frm As New frmRetailProductMaintenance(DmsReport.Item(RowNo, 0))
-                frm.ShowDialog()
+                Using frm As New frmRetailProductMaintenance(DmsReport.Item(RowNo, 0))
+                    frm.ShowDialog()
+                End Using
             Else
 
-                Dim frm As New frmRetailShopProductMaintenance(DmsReport.Item(RowNo, 0))
-                frm.ShowDialog()
+                Using frm As New frmRetailShopProductMaintenance(DmsReport.Item(RowNo, 0))
+                    frm.ShowDialog()
+                End Using
             End If
 
         Catch ex As Exception
