@@ -25,19 +25,21 @@ Public Class frmRetailSupercedeProduct
 
         Try
 
-            Dim frmSearch As New frmSearchPart()
+            Using frmSearch As New frmSearchPart()
 
-            If (frmSearch.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+                If (frmSearch.ShowDialog() = Windows.Forms.DialogResult.OK) Then
 
-                Dim selectedPart As String
+                    Dim selectedPart As String
 
-                selectedPart = frmSearch.PartNo
+                    selectedPart = frmSearch.PartNo
 
-                dms.data("Supercede", 3) = selectedPart
+                    dms.data("Supercede", 3) = selectedPart
 
-                PopulatePart()
+                    PopulatePart()
 
-            End If
+                End If
+
+            End Using
 
         Catch ex As Exception
 
