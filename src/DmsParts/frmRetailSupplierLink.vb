@@ -19,8 +19,9 @@ Public Class frmRetailSupplierLink
         Try
             ' Report rows count from 0 but the dialog's value positions count from 1, so row 0
             ' opens position 1.
-            Dim f As New frmRetailSupplierLinkUpdate(RowNo + 1)
-            f.ShowDialog()
+            Using f As New frmRetailSupplierLinkUpdate(RowNo + 1)
+                f.ShowDialog()
+            End Using
             Populate()
         Catch ex As Exception
             WriteDiagnostics("frmRetailSupplierLink_DmsReport1_RowSelected - Error: " + ex.Message, Nothing)
@@ -30,8 +31,9 @@ Public Class frmRetailSupplierLink
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Try
             ' One past the last listed row, so a new link takes the next position.
-            Dim f As New frmRetailSupplierLinkUpdate(DmsReport1.Splits(0).Rows.Count + 1)
-            f.ShowDialog()
+            Using f As New frmRetailSupplierLinkUpdate(DmsReport1.Splits(0).Rows.Count + 1)
+                f.ShowDialog()
+            End Using
             Populate()
         Catch ex As Exception
             WriteDiagnostics("frmRetailSupplierLink_btnAdd_Click - Error: " + ex.Message, Nothing)
