@@ -42,6 +42,7 @@ Public Class frmRetailSupplierLinkUpdate
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmRetailSupplierLinkUpdate_btnClose_Click - Error: " + ex.Message, Nothing)
+            DmsMsgbox("The supplier link or the account email could not be saved. Please check and try again." & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 
