@@ -33,6 +33,7 @@ Public Class frmStockCheckExceptionReport
             dms.PleaseWaitClear()
             Me.Close()
         Catch ex As Exception
+            dms.PleaseWaitClear()
             Me.WriteDiagnostics("frmStockCheckExceptionReport_btnPrint_Click - Error: " & ex.Message)
         End Try
     End Sub
