@@ -1,4 +1,5 @@
 Imports Navigator.Core.Common 'Added for LookupItem
+Imports System.Linq
 Imports DorleVo
 Imports TalvoTia
 Imports DevExpress.XtraEditors
@@ -143,15 +144,14 @@ Partial Public Class frmStockOrderMain
             Dim tbRemaining As New NavTabControl
             Dim tbp As DevExpress.XtraTab.XtraTabPage
 
-            For Each tbp In TabControl1.TabPages
-                ' Tabs are matched by caption, so every open tab with the same text as the closing
-                ' one is removed too, not just the sender's page.
-                If tbp.Text <> tbCurPage.Text Then
+            For Each tbp In TabControl1.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage)().ToList()
+                ' Tabs are matched by reference, so only the sender's page is removed.
+                If tbp IsNot tbCurPage Then
                     tbRemaining.TabPages.Add(tbp)
                 End If
             Next
             TabControl1.TabPages.Clear()
-            For Each tbp In tbRemaining.TabPages
+            For Each tbp In tbRemaining.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage)().ToList()
                 TabControl1.TabPages.Add(tbp)
             Next
             'Refresh report from DB database
