@@ -86,7 +86,7 @@ Partial Public Class frmStockOrderParameters
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
-            rptParams.DataSource.Table.Rows(txtSalesTo.Vmc - 1).Delete()
+            rptParams.DataSource.Table.Rows.RemoveAt(txtSalesTo.Vmc - 1)
         Catch ex As Exception
             WriteDiagnostics("frmStockOrderParameters_btnDelete_Click - Error: " & ex.Message)
         End Try
@@ -99,7 +99,7 @@ Partial Public Class frmStockOrderParameters
         Try
             Dim dv As DataView = rptParams.DataSource
             dv.Table.Rows.Add(dv.Table.NewRow())
-            UpdateRow(rptParams.Splits(0).Rows.Count)
+            UpdateRow(rptParams.Splits(0).Rows.Count - 1)
         Catch ex As Exception
             WriteDiagnostics("frmStockOrderParameters_btnCreate_Click - Error: " & ex.Message)
         End Try
