@@ -30,10 +30,16 @@ Public Class frmUploadFile
             If dms.data("File", 1) = "" Or dms.data("File", 2) = "" Then
                 DmsMsgbox("Fill in Description and select file!", MsgBoxStyle.Exclamation, "Upload File")
             Else
-                ' Only the bare name is kept, so files with the same name share one destination
+                ' The bare name is kept, with a numbered suffix when that name is already taken
                 ' under files.
                 _FileName = IO.Path.GetFileName(dms.data("File", 2))
                 Dim DestinationFndName = IO.Path.Combine(Helpers.FolderHelper.ServerRootFolder, "files\" & _FileName)
+                Dim suffix As Integer = 1
+                While dms.GetFileSize(DestinationFndName) > 0
+                    _FileName = IO.Path.GetFileNameWithoutExtension(dms.data("File", 2)) & "_" & suffix & IO.Path.GetExtension(dms.data("File", 2))
+                    DestinationFndName = IO.Path.Combine(Helpers.FolderHelper.ServerRootFolder, "files\" & _FileName)
+                    suffix += 1
+                End While
                 EvlaTo.ExternalFiles.UploadFileToServer(dms.data("File", 2), DestinationFndName)
                 ' Reached only if the upload did not throw; on an exception the dialog stays open
                 ' without OK.
@@ -42,6 +48,7 @@ Public Class frmUploadFile
             End If
         Catch ex As Exception
             WriteDiagnostics("frmUploadFile_btnUpload_Click - Error: " & ex.Message)
+            DmsMsgbox("Upload failed: " & ex.Message, MsgBoxStyle.Critical, "Upload File")
         End Try
     End Sub
 
