@@ -32,6 +32,8 @@ Public Class frmVanDeliverySheet
 
         Catch ex As Exception
             WriteDiagnostics("frmVanDeliverySheet_DmsButton1_Click - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Printing Van Delivery Sheets failed: " & ex.Message, MsgBoxStyle.Exclamation, "Van Delivery Sheets")
         End Try
     End Sub
 
