@@ -88,7 +88,7 @@ Public Class frmViewCustomerOrders
             _notesValues = New List(Of String)
 
             ' Sized from VisibleRowCount, so any row number at or beyond that count has no flag.
-            ' AddNoteToItem's inner Try swallows the resulting index error.
+            ' AddNoteToItem extends both lists when a note is edited on such a row.
             For rows As Integer = 0 To DmsReport1.VisibleRowCount - 1
                 _notesChanged.Add(False)
                 _notesValues.Add("")
@@ -176,6 +176,10 @@ Public Class frmViewCustomerOrders
 
             If Not oldNotes = newNotes Then
                 Try
+                    While _notesChanged.Count <= _rowSelected
+                        _notesChanged.Add(False)
+                        _notesValues.Add("")
+                    End While
                     _notesChanged(_rowSelected) = True
                     _notesValues(_rowSelected) = newNotes
                     DmsReport1.Item(_rowSelected, 11) = newNotes
