@@ -40,6 +40,7 @@ Public Class frmViewMaster
             End If
         Catch ex As Exception
             WriteDiagnostics("frmViewMaster_btnLoad_Click - Error: " & ex.Message, Nothing)
+            DmsMsgbox("The part could not be loaded or saved: " & ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 
