@@ -21,12 +21,13 @@ Partial Public Class frmViewPart
             Return dms.data("PartNo")
         End Get
         Set(ByVal Value As String)
-            ' Setting the part number loads the part and puts the form into Save mode, the same
-            ' state btnUpdateclick reaches after a successful Load.
+            ' Setting the part number loads the part and, if it loads, puts the form into Save mode,
+            ' the same state btnUpdateclick reaches after a successful Load.
             dms.data("PartNo") = Value
-            readPart()
-            _PartLoaded = True
-            btnUpdate.Text = "Save"
+            If readPart() Then
+                _PartLoaded = True
+                btnUpdate.Text = "Save"
+            End If
         End Set
     End Property
 #End Region
@@ -329,38 +330,42 @@ Partial Public Class frmViewPart
 
     Private Function ResizeImage(fileName As String) As String
         Try
-            Dim bmp As New Bitmap(fileName)
-            Dim newWidth As Integer = bmp.Width
-            Dim newHeight As Integer = bmp.Height
+            Using bmp As New Bitmap(fileName)
+                Dim newWidth As Integer = bmp.Width
+                Dim newHeight As Integer = bmp.Height
 
-            'loop ten times resizing the image until the resized image is under the threshold
-            For i As Integer = 1 To 10
-                ' Each pass shrinks both sides by another 10%. After ten passes a side is about
-                ' 0.35 of the original, e.g. 4000 x 3000 ends near 1395 x 1046.
-                newWidth = newWidth * 0.9
-                newHeight = newHeight * 0.9
+                'loop ten times resizing the image until the resized image is under the threshold
+                For i As Integer = 1 To 10
+                    ' Each pass shrinks both sides by another 10%. After ten passes a side is about
+                    ' 0.35 of the original, e.g. 4000 x 3000 ends near 1395 x 1046.
+                    newWidth = newWidth * 0.9
+                    newHeight = newHeight * 0.9
 
-                Dim resized As Bitmap = New Bitmap(newWidth, newHeight, PixelFormat.Format24bppRgb)
-                ' Every pass draws from the original bitmap, so rescaling loss does not build up
-                ' across passes.
-                Graphics.FromImage(resized).DrawImage(bmp, 0, 0, resized.Width + 1, resized.Height + 1)
+                    Using resized As Bitmap = New Bitmap(newWidth, newHeight, PixelFormat.Format24bppRgb)
+                        ' Every pass draws from the original bitmap, so rescaling loss does not build up
+                        ' across passes.
+                        Using g As Graphics = Graphics.FromImage(resized)
+                            g.DrawImage(bmp, 0, 0, resized.Width + 1, resized.Height + 1)
+                        End Using
 
-                Dim myEncoderParameters As New EncoderParameters(1)
-                ' The quality setting applies only to the JPEG encoder it is passed with.
-                myEncoderParameters.Param(0) = New EncoderParameter(System.Drawing.Imaging.Encoder.Quality, 90)
-                Dim myImageCodecInfo As ImageCodecInfo
-                myImageCodecInfo = GetEncoderInfo("image/jpeg")
-                ' All passes share one temp file name, so the returned path must be read before
-                ' another resize overwrites it.
-                resized.Save(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"), myImageCodecInfo, myEncoderParameters)
-                Dim fileinfo As New IO.FileInfo(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))
-                If fileinfo.Length < (1024 * 1024 * 4.5) Then
-                    Return FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg")
-                Else
-                    'if the file is still larger than the threshold delete it and try again
-                    IO.File.Delete(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))
-                End If
-            Next
+                        Dim myEncoderParameters As New EncoderParameters(1)
+                        ' The quality setting applies only to the JPEG encoder it is passed with.
+                        myEncoderParameters.Param(0) = New EncoderParameter(System.Drawing.Imaging.Encoder.Quality, 90)
+                        Dim myImageCodecInfo As ImageCodecInfo
+                        myImageCodecInfo = GetEncoderInfo("image/jpeg")
+                        ' All passes share one temp file name, so the returned path must be read before
+                        ' another resize overwrites it.
+                        resized.Save(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"), myImageCodecInfo, myEncoderParameters)
+                        Dim fileinfo As New IO.FileInfo(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))
+                        If fileinfo.Length < (1024 * 1024 * 4.5) Then
+                            Return FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg")
+                        Else
+                            'if the file is still larger than the threshold delete it and try again
+                            IO.File.Delete(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))
+                        End If
+                    End Using
+                Next
+            End Using
             ' An empty string means ten passes did not get under the threshold.
             Return ""
         Catch ex As Exception
@@ -600,7 +605,7 @@ Partial Public Class frmViewPart
     Private Sub PopulateLinks()
         Try
 
-            rptLinks.PopulateToDynArray(dms.record("asset"), New Integer() {73, 72}, New String() {"Description", "Filename"}, New String() {"100", "100"})
+            rptLinks.PopulateToDynArray(dms.record("Part"), New Integer() {73, 72}, New String() {"Description", "Filename"}, New String() {"100", "100"})
 
         Catch ex As Exception
             WriteDiagnostics("frmViewPart_PopulateLinks - Error: " & ex.Message)
