@@ -122,7 +122,9 @@ Partial Public Class frmViewPart
 
     Private Sub btnAddAlternate_Click(sender As Object, e As EventArgs) Handles btnAddAlternate.Click
         Try
-            dms.data("Part", 38, -1) = dms.InputBox("Part No", "Add Alternative Part No", "")
+            Dim sAlternate As String = dms.InputBox("Part No", "Add Alternative Part No", "")
+            If String.IsNullOrWhiteSpace(sAlternate) Then Return
+            dms.data("Part", 38, -1) = sAlternate
             PopulateAlternates()
 
         Catch ex As Exception
@@ -276,15 +278,20 @@ Partial Public Class frmViewPart
         ' load; nothing loads until a part is loaded.
         If TabControl1.SelectedTabPage.Name = "tbAudit" And Not _isAuditPopulated And _PartLoaded Then
             _isAuditPopulated = True
-            dms.CreateRecordOnly("tmpAudit")
-            dms.data("tmpAudit", 1) = dms.data("PartNo")
-            dms.data("tmpAudit", 2) = dmsuser.BranchNo
-            ' Starts the audit 365 days before today, so only the last year is reported.
-            dms.data("tmpAudit", 3) = clsDmsData.Date() - 365
-            Await rptAudit.PopulateCallAsync("WIN.PARTS.AUDIT.REPORT", dms.record("tmpAudit"))
-            ' Column 10 can only be hidden after population, since the columns come from the
-            ' call's result.
-            rptAudit.Splits(0).DisplayColumns(10).Visible = False
+            Try
+                dms.CreateRecordOnly("tmpAudit")
+                dms.data("tmpAudit", 1) = dms.data("PartNo")
+                dms.data("tmpAudit", 2) = dmsuser.BranchNo
+                ' Starts the audit 365 days before today, so only the last year is reported.
+                dms.data("tmpAudit", 3) = clsDmsData.Date() - 365
+                Await rptAudit.PopulateCallAsync("WIN.PARTS.AUDIT.REPORT", dms.record("tmpAudit"))
+                ' Column 10 can only be hidden after population, since the columns come from the
+                ' call's result.
+                rptAudit.Splits(0).DisplayColumns(10).Visible = False
+            Catch ex As Exception
+                _isAuditPopulated = False
+                WriteDiagnostics("frmViewPart_TabControl1_SelectedIndexChanged - Error: " & ex.Message)
+            End Try
 
         End If
         ' Kits are loaded with the Links tab, with the part number in position 3 of the search
