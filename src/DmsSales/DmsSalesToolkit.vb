@@ -13,11 +13,13 @@ Public Class DmsSalesToolkit
         ' Users with the NewEnquiry licence get the newer sales screen; everyone else gets the
         ' older one.
         If currentUser.HasLicence("NewEnquiry") Then
-            Dim frmNewSales360 As New frmSales360New()
-            frmNewSales360.ShowDialog()
+            Using frmNewSales360 As New frmSales360New()
+                frmNewSales360.ShowDialog()
+            End Using
         Else
-            Dim frmSales360 As New frmSales360()
-            frmSales360.ShowDialog()
+            Using frmSales360 As New frmSales360()
+                frmSales360.ShowDialog()
+            End Using
         End If
     End Sub
     Public Sub DisplaySalesmanagersToolkit()
