@@ -146,7 +146,7 @@ Public Class FrmVehicleAdminToolkit
 
         Using _frmNewOrder As New DmsSalesOrder.SalesOrder
 
-            Task.Run(Sub() _frmNewOrder.Create())
+            _frmNewOrder.Create()
 
         End Using 'dispose of form
 
@@ -155,7 +155,7 @@ Public Class FrmVehicleAdminToolkit
 
         Using CustomerForm As New JalriTo.Customer
 
-            Task.Run(Sub() CustomerForm.ViewCustomer())
+            CustomerForm.ViewCustomer()
 
         End Using 'Dispose of form
 
@@ -165,7 +165,7 @@ Public Class FrmVehicleAdminToolkit
 
         Using _approval As New DmsSalesOrder.Approval
 
-            Task.Run(Sub() _approval.Display())
+            _approval.Display()
 
         End Using 'dispose of form
     End Sub
@@ -327,11 +327,11 @@ Public Class FrmVehicleAdminToolkit
                 ' gives "ABC,2".
                 sDocFileName = dms.get_data("docres", 2, 0, 0) & "," & dmsuser.BranchNo
 
-                ' When doc.npf is present, the text is appended to doc.txt without a line break.
+                ' When doc.npf is present, the text is appended to doc.txt as a new line.
                 ' Otherwise doc.txt is overwritten with a single line.
                 If System.IO.File.Exists(DefaultFolder & "doc.npf") Then
                     Dim sw As StreamWriter = System.IO.File.AppendText(DefaultFolder & "doc.txt")
-                    sw.Write(sDocFileName)
+                    sw.WriteLine(sDocFileName)
                     sw.Flush()
                     sw.Close()
                 Else
@@ -347,8 +347,9 @@ Public Class FrmVehicleAdminToolkit
             End If
 
         Catch ex As Exception
-            ' Only a fixed text is logged here; the exception message is not included.
-            WriteDiagnostics("Error getting DOC settings data", Nothing)
+            ' The exception message is logged and shown to the user.
+            WriteDiagnostics("Error getting DOC settings data: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Error generating API settings for DOC: " & ex.Message, MsgBoxStyle.Exclamation, "API Settings")
 
 
         End Try
@@ -468,7 +469,11 @@ Public Class FrmVehicleAdminToolkit
                     .Multiselect = True
                     .Title = "Uploading Photos"
                     .ShowHelp = True
-                    .ShowDialog()
+                    If .ShowDialog() <> DialogResult.OK Then
+                        OneFD.Dispose()
+                        dms.ReleaseRecord("files")
+                        Return
+                    End If
 
                 End With
             End If
@@ -554,7 +559,12 @@ Public Class FrmVehicleAdminToolkit
 
                 ''Update the picture status and number of pictures in the database, delete the files records
                 dms.set_data("files", 1, 1, 0, CStr(CDbl(dms.get_data("files", 1, 1, 0)) - 1))
-                dms.Delete("files", 2, 0, 0)
+                For fileAttr As Integer = 2 To dms.get_Dcount("files", 0, 0)
+                    If dms.get_data("files", fileAttr, 0, 0) = ApFile Then
+                        dms.Delete("files", fileAttr, 0, 0)
+                        Exit For
+                    End If
+                Next
                 dms.WriteRecord("files")
 
                 ''Chek the posibbilities to uploading
@@ -641,7 +651,7 @@ Public Class FrmVehicleAdminToolkit
                     Dim bfile2 As MemoryStream = New MemoryStream
 
                     Dim fsr As System.IO.FileStream = System.IO.File.Open(ApFile,
-                                                                          System.IO.FileMode.Open)
+                                                                          System.IO.FileMode.Open, System.IO.FileAccess.Read)
                     ReDim bfile(CInt(fsr.Length - 1))
 
                     ''read from the file to the buffer
@@ -679,6 +689,8 @@ Public Class FrmVehicleAdminToolkit
         Try
             showVehicleDashboard()
         Catch ex As Exception
+            WriteDiagnostics("frmVehicleAdminToolkit_showVehicleDashboard - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Error opening the vehicle dashboard: " & ex.Message, MsgBoxStyle.Exclamation, "Vehicle Dashboard")
         End Try
     End Sub
 
@@ -753,10 +765,16 @@ Public Class FrmVehicleAdminToolkit
             SplashScreenManager.ShowForm(Me, GetType(DorleVo.DmsProgressControl), True, True, False)
             ' The CSV is parsed on the UI thread before the host call starts. Only the call itself
             ' is awaited, with the progress form shown meanwhile.
-            dms.set_record("importResult", Await dms.CallProgAsync("WIN.VEHICLE.UPDATE.STOCK.FROM.CSV.PHANTOM", CreateVehicleImportRecordFromCsv(OpenFileDialog1.FileName)))
+            Try
+                dms.set_record("importResult", Await dms.CallProgAsync("WIN.VEHICLE.UPDATE.STOCK.FROM.CSV.PHANTOM", CreateVehicleImportRecordFromCsv(OpenFileDialog1.FileName)))
 
-            SplashScreenManager.CloseForm(False)
-            DisplayImportResult()
+                SplashScreenManager.CloseForm(False)
+                DisplayImportResult()
+            Catch ex As Exception
+                SplashScreenManager.CloseForm(False)
+                WriteDiagnostics("frmVehicleAdminToolkit_UpdateVehiclesFromCsv - Error: " & ex.Message, Nothing)
+                clsDmsData.DmsMsgbox("Error updating vehicles from CSV: " & ex.Message, MsgBoxStyle.Exclamation, "Import")
+            End Try
         End If
     End Function
 End Class
