@@ -42,7 +42,15 @@ Public Class frmDepreciationImport
             Exit Sub
         End If
 
-        Dim rows() As String = File.ReadAllLines(dms.data("Data", 2))
+        Dim rows() As String = Nothing
+        Try
+            rows = File.ReadAllLines(dms.data("Data", 2))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Failed to import", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            DmsButton2.Enabled = True
+            DmsButton3.Enabled = True
+            Exit Sub
+        End Try
 
         If rows.Length = 0 Then
             Console.WriteLine("CSV file is empty.")
@@ -100,8 +108,9 @@ Public Class frmDepreciationImport
             End If
         Next
 
+        Dim fs As FileStream = Nothing
         Try
-            Dim fs As FileStream = File.OpenRead(dms.data("Data", 2))
+            fs = File.OpenRead(dms.data("Data", 2))
             Dim buff((fs.Length) - 1) As Byte
 
             fs.Read(buff, 0, fs.Length)
@@ -111,12 +120,13 @@ Public Class frmDepreciationImport
             Dim path As String = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(FolderHelper.ServerImagesDirectory, $"{Dns.GetHostName()}.csv")
 
             dms.WriteFile(path, buff)
-            ' The server path replaces the local one, because that record is what the server
-            ' routine receives.
+            ' The server path goes in field 1, beside the local path in field 2, because that
+            ' record is what the server routine receives.
             dms.data("Data") = path
 
             fs.Close()
         Catch ex As Exception
+            If fs IsNot Nothing Then fs.Close()
             MessageBox.Show("The file you are trying to import is currently in use!", "Failed to import", MessageBoxButtons.OK, MessageBoxIcon.Error)
             DmsButton2.Enabled = True
             DmsButton3.Enabled = True
@@ -130,6 +140,8 @@ Public Class frmDepreciationImport
         Catch ex As Exception
             WriteDiagnostics($"frmDepreciationImport - Error: {ex.Message}")
             XtraMessageBox.Show($"Error while running depreciation!{vbNewLine}{ex.Message}", "Oh no!", MessageBoxButtons.OK)
+            DmsButton2.Enabled = True
+            DmsButton3.Enabled = True
         End Try
     End Sub
 
