@@ -11,8 +11,12 @@ Public Class frmPxQuotation
         End Try
     End Sub
 
-    Private Sub btnQuote_Click(sender As Object, e As EventArgs) Handles btnQuote.Click
-        GetValuationAsync()
+    Private Async Sub btnQuote_Click(sender As Object, e As EventArgs) Handles btnQuote.Click
+        Try
+            Await GetValuationAsync()
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox("Cannot Quote", MsgBoxStyle.Exclamation, ex.Message)
+        End Try
     End Sub
 
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
