@@ -23,10 +23,10 @@ Partial Public Class frmSales360
             End If
         End If
         Await Me.PopulateTasks()
-        ' Only the tab named "tpgOverdue" shows outstanding enquiries. Any other tab falls through
-        ' to reminders.
+        ' Only the tab named "tpgOverdue" shows outstanding enquiries, except on the all-enquiry
+        ' screen, where it keeps the all-enquiry list. Any other tab falls through to reminders.
         If Me.tabActivity.SelectedTabPage.Name = "tpgOverdue" Then
-            Await PopulateOutstandingEnquiries()
+            If Not Me._allEnqScreen Then Await PopulateOutstandingEnquiries()
         Else
             Await PopulateReminders()
         End If
