@@ -103,6 +103,7 @@ Partial Public Class frmSales360
 
             End Using
 
+            e.Handled = True
             ' The dialog may have changed appointments, so the current view is reloaded after it
             ' closes.
             If Me.todayCalendar.ActiveViewType = SchedulerViewType.FullWeek Then
