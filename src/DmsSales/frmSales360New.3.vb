@@ -64,13 +64,15 @@ Partial Public Class frmSales360New
   End Sub
 
   Private Sub btnViewOtherSalesExec_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnViewOtherSalesExec.ItemClick
-    Dim frm As New frmChooseSalesExec
+    Using frm As New frmChooseSalesExec
 
-    If frm.ShowDialog = DialogResult.OK Then
-      ' A second instance of this dashboard opens modally for the chosen executive.
-      Dim frm2 As New frmSales360New(frm.StaffNo)
-      frm2.ShowDialog()
-    End If
+      If frm.ShowDialog = DialogResult.OK Then
+        ' A second instance of this dashboard opens modally for the chosen executive.
+        Using frm2 As New frmSales360New(frm.StaffNo)
+          frm2.ShowDialog()
+        End Using
+      End If
+    End Using
   End Sub
 
   Private Sub populateDate()
