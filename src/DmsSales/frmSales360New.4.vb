@@ -25,11 +25,10 @@ Partial Public Class frmSales360New
 
             If _date = "" Then
                 dms.CreateRecordOnly("date")
-                dms.dataDate("date", 1, 0, 0) = Now().DayOfWeek
+                dms.dataDate("date", 1, 0, 0) = Now()
                 _date = dms.data("date", 1, 0, 0)
                 populateDate()
             End If
-            Dim DateO As Date = dms.DateOConv(_date)
 
             ' The server is asked for the week starting at the view's first visible day, not at
             ' _date.
@@ -65,8 +64,8 @@ Partial Public Class frmSales360New
 
                     Dim _num As Integer = dms.Dcount("calendar", 1, i)
 
-                    Dim d1 As Date = Date.Parse(currentDateStr)
-                    d1.AddDays(i - 1)
+                    Dim d1 As Date = d.Date
+                    d1 = d1.AddDays(i - 1)
 
                     ' Turns the view's first day into a day number and adds i - 1, so day i of the
                     ' week always lands on Start plus i - 1 days.
@@ -190,7 +189,7 @@ Partial Public Class frmSales360New
 
             dms.createrecord("stages",
                             "PROFILE.TABLES",
-                            "DMS.SALES360.PIPELINE." & dms.data("Pipeline", 1, 0, 0),
+                            "DMS.SALES360.PIPELINE." & dms.data("tmp", 3, 0, 0),
                             clsDmsData.ReadAction.UNLOCKED_READ)
             ' A failure while building the board groups is swallowed so the enquiries still load.
             Try
