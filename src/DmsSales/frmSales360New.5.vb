@@ -106,6 +106,8 @@ Partial Public Class frmSales360New
             Await PopulateOutstandingEnquiries()
         Catch ex As Exception
             ' Do not rethrow; allow app to continue
+            WriteDiagnostics("frmSales360New.vb_HandleCreated - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Sales 360")
         End Try
     End Sub
 
