@@ -29,6 +29,7 @@ Public Class frmSalesAppointment
         dms.data("Appointment", 5, 0) = CStr(dms.Iconv(dateStart, "D"))
         _type = type
         _idTask = idTask
+        _idEnq = idEnquiry
         _newA = True
 
         txtTimeS.Time = Convert.ToDateTime(timeStart)
