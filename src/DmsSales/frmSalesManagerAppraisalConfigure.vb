@@ -54,6 +54,7 @@ Public Class frmSalesManagerAppraisalConfigure
         dms.record("PageList") = dms.CallProg("WIN.APPRAISAL.PAGE.LIST", dms.record("VehicleType"))
 
         'Now populate the first page.
+        PageCount = 0
 
         Await displayPage(1)
 
@@ -64,13 +65,14 @@ Public Class frmSalesManagerAppraisalConfigure
     ''' </summary>
     Private Async Function displayPage(tmpPageNo As Integer) As Task
         PageNo = tmpPageNo
-        PageCount = dms.Dcount("PageList", 0, 0)
+        Dim listCount As Integer = dms.Dcount("PageList", 0, 0)
+        If listCount > PageCount Then PageCount = listCount
         If PageNo = 1 Then
             btnPrevPage.Enabled = False
         Else
             btnPrevPage.Enabled = True
         End If
-        If PageCount > 1 Then
+        If PageNo < PageCount Then
             btnNextPage.Enabled = True
         Else
             btnNextPage.Enabled = False
@@ -147,8 +149,8 @@ Public Class frmSalesManagerAppraisalConfigure
     Private Async Sub btnAddPage_Click(sender As Object, e As EventArgs) Handles btnAddPage.Click
         'Add a page with an 
         PageCount = PageCount + 1
-        ' The new page number is one past the old count; displayPage then recounts PageCount from
-        ' PageList.
+        ' The new page number is one past the old count; displayPage keeps PageCount unless
+        ' PageList holds more pages.
         PageNo = PageCount
         Await displayPage(PageNo)
 
