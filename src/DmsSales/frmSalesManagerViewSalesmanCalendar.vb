@@ -313,7 +313,7 @@ Public Class frmSalesManagerViewSalesmanCalendar
                 Dim shoDay As DateTime = salesmanCalendar.Start.ToShortDateString
 
                 If salesmanCalendar.ActiveViewType = DevExpress.XtraScheduler.SchedulerViewType.Day Then
-                    shoDay.AddDays(-(day - 1))
+                    shoDay = shoDay.AddDays(-(day - 1))
                 End If
 
                 ' StatusKey is built in LoadCalendar as "field1-field10". The text before the
@@ -371,11 +371,8 @@ Public Class frmSalesManagerViewSalesmanCalendar
 
     Private Sub BtnNewTask_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNewTask.ItemClick
         Try
-            ' The dialog is shown from a new thread set to STA, which Windows Forms dialogs
-            ' require.
-            Dim thread As New System.Threading.Thread(AddressOf CreateTask)
-            thread.SetApartmentState(ApartmentState.STA)
-            thread.Start()
+            ' The dialog is shown on the UI thread once this click has been processed.
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf CreateTask))
             RadialMenu1.HidePopup()
 
         Catch ex As Exception
@@ -385,9 +382,7 @@ Public Class frmSalesManagerViewSalesmanCalendar
 
     Private Sub BtnNewAppointment_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnNewAppointment.ItemClick
         Try
-            Dim thread As New System.Threading.Thread(AddressOf CreateAppointment)
-            thread.SetApartmentState(ApartmentState.STA)
-            thread.Start()
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf CreateAppointment))
             RadialMenu1.HidePopup()
 
         Catch ex As Exception
