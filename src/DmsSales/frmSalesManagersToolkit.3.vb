@@ -103,14 +103,16 @@ Partial Public Class frmSalesManagersToolkit
                                 Exit Select
                             End If
 
-                            ' Any failure loading or displaying the job is ignored without a
-                            ' message, and the reminder is still deleted below.
+                            ' Any failure loading or displaying the job is reported to the user,
+                            ' and the reminder is then kept.
                             Try
                                 Dim ofunc As New Functions
                                 Dim otype As Object
                                 otype = ofunc.LoadMeByName("PrilaTec.dll", "PrilaTec.JobCard")
                                 otype.DisplayJobProgress(dms.data("Activity", 16))
                             Catch ex As Exception
+                                DmsMsgbox("Error : " & ex.Message)
+                                Exit Select
                             End Try
 
                             DeleteActivity(strKey)
@@ -321,10 +323,11 @@ Partial Public Class frmSalesManagersToolkit
     Private Sub btnVehPriceAuditReport_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnVehPriceAuditReport.ItemClick
         Try
             ' The report object is typed as Object, so this call is late-bound, and any failure is
-            ' swallowed without a message.
+            ' reported to the user and written to diagnostics.
             _vehicleReports.DisplayPriceAuditReport()
         Catch ex As Exception
-
+            DmsMsgbox("Error : " & ex.Message)
+            WriteDiagnostics("frmSalesManagersToolkit_btnVehPriceAuditReport_ItemClick - Error: " & ex.Message)
         End Try
     End Sub
 
