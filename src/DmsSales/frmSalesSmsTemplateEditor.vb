@@ -144,30 +144,34 @@ Public Class frmSalesSmsTemplateEditor
         Try
             txt = "SMS"
             Dim linkForm As New JalriTo.frmCreateLink(lnk, txt, dms.get_record("Data"))
-            linkForm.ShowDialog()
-            If linkForm.CloseF = "C" Then
-                dms.set_record("Data", linkForm.Data)
-                Dim i As Integer
-                i = CInt(TbDescription.SelectionStart)
-                ' A caret at 0 reuses the position of the existing /LINK/ marker.
-                If i = 0 Then
-                    i = TbDescription.Text.IndexOf("/LINK/")
+            Try
+                linkForm.ShowDialog()
+                If linkForm.CloseF = "C" Then
+                    dms.set_record("Data", linkForm.Data)
+                    Dim i As Integer
+                    i = CInt(TbDescription.SelectionStart)
+                    ' A caret at 0 reuses the position of the existing /LINK/ marker.
+                    If i = 0 Then
+                        i = Math.Max(TbDescription.Text.IndexOf("/LINK/"), 0)
+                    End If
+                    ' The old marker is removed first so the message holds only one /LINK/.
+                    i = TbDescription.Text.Substring(0, i).Replace("/LINK/", "").Length
+                    TbDescription.Text = TbDescription.Text.Replace("/LINK/", "")
+                    TbDescription.Text = TbDescription.Text.Insert(Math.Min(i, TbDescription.Text.Length), "/LINK/")
+                    lnk = linkForm.link
                 End If
-                ' The old marker is removed first so the message holds only one /LINK/.
-                TbDescription.Text = TbDescription.Text.Replace("/LINK/", "")
-                TbDescription.Text = TbDescription.Text.Insert(i, "/LINK/")
-                lnk = linkForm.link
-            End If
-            ' "D" removes the link: the marker goes, and "Data" is recreated empty.
-            If linkForm.CloseF = "D" Then
-                TbDescription.Text = TbDescription.Text.Replace("/LINK/", "")
-                dms.CreateRecordOnly("Data")
+                ' "D" removes the link: the marker goes, and "Data" is recreated empty.
+                If linkForm.CloseF = "D" Then
+                    TbDescription.Text = TbDescription.Text.Replace("/LINK/", "")
+                    dms.CreateRecordOnly("Data")
 
-                lnk = ""
+                    lnk = ""
 
-            End If
-            linkForm.Dispose()
-            linkForm = Nothing
+                End If
+            Finally
+                linkForm.Dispose()
+                linkForm = Nothing
+            End Try
         Catch ex As Exception
             WriteDiagnostics("DmsSales.frmSalesSmsTemplateEditor.AddLink_Click - Error: " & ex.Message, Nothing)
         End Try
@@ -207,6 +211,9 @@ Public Class frmSalesSmsTemplateEditor
                 dms.set_data("Data", 4, 0, 0, dms.get_data("SMS", 4, 0, 0))
                 dms.set_data("Data", 5, 0, 0, dms.get_data("SMS", 5, 0, 0))
                 lnk = dms.get_data("SMS", 4, 1, 1)
+            Else
+                dms.CreateRecordOnly("Data")
+                lnk = ""
             End If
 
             newTemp = False
