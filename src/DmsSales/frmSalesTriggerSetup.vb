@@ -107,6 +107,7 @@ Public Class frmSalesTriggerSetup
             Next
             dms.WriteRecord("Main.Event")
             PopulateReport()
+            rowSelect = -1
         End If
 
     End Sub
@@ -119,7 +120,7 @@ Public Class frmSalesTriggerSetup
     Private Sub BtnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBrowse.Click
 
         ' Field 2 is the message type. Any value other than 1 or 2 opens no picker.
-        Select Case dms.get_data("New.Trigger", 2, 0, 0)
+        Select Case Val(dms.get_data("New.Trigger", 2, 0, 0))
             Case 1  'email
                 Call EmailTemplate()
             Case 2  'SMS
