@@ -15,6 +15,8 @@ Public Class AsyncLogger
     Private _logDir As String
     Private _logFilePath As String
     Private _writer As StreamWriter
+    ' Lines accepted by Log and not yet written by WriteBatch
+    Private _unwritten As Integer
     Private _appName As String = "DmsNavigator"
     Private ReadOnly _lineSep As String = Environment.NewLine
 
@@ -29,9 +31,6 @@ Public Class AsyncLogger
         _logDir = Path.Combine(appDataRoot, _appName, "Logs")
         Directory.CreateDirectory(_logDir)
 
-        ' Clean up old log files (delete those older than 7 days)
-        CleanupOldLogs(_logDir, 7)
-
         ' Prepare current day log file (open for append)
         _logFilePath = Path.Combine(_logDir, DateTime.Now.ToString("yyyy-MM-dd") & ".log")
         ' Open FileStream and StreamWriter with large encoding buffer
@@ -41,12 +40,16 @@ Public Class AsyncLogger
         _writer.AutoFlush = False
 
         ' Create a bounded queue to prevent unbounded memory growth (e.g., capacity 32768 entries)
+        _unwritten = 0
         _queue = New BlockingCollection(Of String)(boundedCapacity:=32768)
 
         ' Start the background logging worker
         _cts = New CancellationTokenSource()
         ' The token is captured once; Shutdown cancels it only after the worker has had its wait.
         _worker = Task.Run(Sub() ProcessQueue(_cts.Token))
+
+        ' Clean up old log files (delete those older than 7 days)
+        CleanupOldLogs(_logDir, 7)
 
         ' Hook into shutdown events to flush/stop gracefully
         AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf OnProcessExit
@@ -63,12 +66,14 @@ Public Class AsyncLogger
         ' TryAdd without a timeout fails at once when 32768 lines are queued. One oldest line is
         ' dropped and the add retried; if another producer takes the slot first, this line is
         ' lost.
+        Interlocked.Increment(_unwritten)
         If Not _queue.TryAdd(line) Then
             ' Queue full: drop oldest message and enqueue new one
             Dim dummy As String = Nothing
             If _queue.TryTake(dummy) Then
-                _queue.TryAdd(line)
+                If Not _queue.TryAdd(line) Then Interlocked.Decrement(_unwritten)
             End If
+            Interlocked.Decrement(_unwritten)
         End If
     End Sub
 
@@ -92,8 +97,8 @@ Public Class AsyncLogger
     ' Flush all queued messages to the log file (blocks until flushed)
     Public Sub Flush()
         If _queue Is Nothing Then Return
-        ' Wait until queue is drained by background thread
-        While _queue.Count > 0
+        ' Wait until queued and batched lines are written by background thread
+        While (_queue.Count > 0 OrElse Volatile.Read(_unwritten) > 0) AndAlso Not _worker.IsCompleted
             Thread.Sleep(10)
         End While
         ' StreamWriter is not thread-safe; the same lock as WriteBatch keeps this flush out of a
@@ -135,9 +140,8 @@ Public Class AsyncLogger
         Flush()
         ' 2. Compute today's log file path
         Dim logDir As String = _logDir
-        ' The date is taken now, so this names the file Init opened only when both fall on the
-        ' same day.
-        Dim todayLogPath As String = Path.Combine(logDir, DateTime.Now.ToString("yyyy-MM-dd") & ".log")
+        ' This is the file Init opened, even when the date has changed since.
+        Dim todayLogPath As String = _logFilePath
         ' 3. Compute destination ZIP filename: include machine name and current date (yyMMdd)
         Dim machine As String = Environment.MachineName
         Dim dateStamp As String = DateTime.Now.ToString("yyMMdd")
@@ -230,6 +234,7 @@ Public Class AsyncLogger
             Next
             sw.Flush()
         End SyncLock
+        Interlocked.Add(_unwritten, -batch.Count)
         ' The batch is cleared only after a successful write. A write failure ends the worker with
         ' those lines unwritten.
         batch.Clear()
@@ -265,8 +270,8 @@ Public Class AsyncLogger
     Private Sub OnUnhandled(sender As Object, e As UnhandledExceptionEventArgs)
         Try
             Log("Unhandled exception terminating: " & e.ExceptionObject.ToString(), LogLevel.Fatal)
-            ' Flush waits only until the queue is empty, then flushes whatever the worker has
-            ' written.
+            ' Flush waits until the worker has written every queued line, then flushes the
+            ' writer.
             Flush()
         Catch
         End Try
