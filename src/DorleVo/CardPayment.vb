@@ -31,7 +31,7 @@ Public Class CardPayment
             installerId = _dms.get_data("PSenseSettingsSTATIC", 2, 0, 0)
             apiVer = _dms.get_data("PSenseSettingsSTATIC", 3, 0, 0)
         End If
-        apiVer = _dms.get_data("PSenseSettingsSTATIC", 3, 0, 0)
+        If _dms.get_data("PSenseSettingsSTATIC", 3, 0, 0) <> "" Then apiVer = _dms.get_data("PSenseSettingsSTATIC", 3, 0, 0)
         Dim ManageSetting As New PersistentSettings
         _tpiId = ManageSetting.Settings.PaymentSenseTpi
         ' The reference is built once, from the local time with separators stripped, so its format
@@ -125,7 +125,7 @@ Public Class CardPayment
         Dim ds As New DataSet
         Using ops As New ConnectPaymentSense.Operations(_baseAddress, _apiKey, _user, softwareHouseId, installerId, apiVer)
             Dim Results As List(Of terminal) = (Await ops.GetTerminalListAsync)
-            If Results.ToString = vbNullString Then
+            If Results Is Nothing OrElse Results.Count = 0 Then
                 clsDmsData.DmsMsgbox("Unauthorized connection: please check your host and password!", MsgBoxStyle.OkOnly, Nothing)
                 Return New Boolean() {False, False}
             Else
@@ -247,9 +247,9 @@ Public Class CardPayment
                             ' and the escaped pound sign becomes £.
                             respString = respString.Replace("}", ")" & vbCrLf).Replace("{", "(" & vbCrLf).Replace("\u00a3", "   £").Replace(",", vbCrLf)
                             Dim Dat As DateTime = Date.Now
-                            ' The date parts are not zero-padded and stop at the minute. A second
-                            ' report in the same minute overwrites the earlier file.
-                            Dim filePath As String = Dat.Year & Dat.Month & Dat.Day & Dat.Hour & Dat.Minute
+                            ' The date parts are zero-padded and run to the millisecond, so each
+                            ' report gets its own file.
+                            Dim filePath As String = Dat.ToString("yyyyMMddHHmmssfff")
                             Dim savepath As String = ManageSetting.Settings.PaymentSenseReportDirectory
                             Dim FinalRes As New IO.StreamWriter(savepath & "\PaymentSenseReport" & filePath & ".txt")
                             FinalRes.Write(respString)
@@ -265,10 +265,10 @@ Public Class CardPayment
                 Return New Object() {usingCsv, DT}
             End Using
         Catch ex As Exception
-            ' Every exception, including a failed file write, is shown as a host address problem,
-            ' and the method then returns Nothing.
-            clsDmsData.DmsMsgbox("Unauthorized connection: please check the host address!", MsgBoxStyle.OkOnly, Nothing)
+            ' Every exception, including a failed file write, is shown with its own message,
+            ' and the method then returns {False, False}.
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
-        Return Nothing
+        Return New Boolean() {False, False}
     End Function
 End Class
