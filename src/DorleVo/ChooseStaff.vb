@@ -43,11 +43,11 @@ Public Class ChooseStaff
             If txtStaff.SelectedIndex < 0 Then Exit Sub
             Dim staffIndex As Integer
             Dim destinationIndex As Integer
-            ' Converts to the 1-based value index of StaffList. It is stored in StaffChosen field
-            ' 1 so removeStaff can put the name back at this position.
+            ' Converts to the 1-based value index of StaffList. Its position in the list loaded at
+            ' Form_Load is stored in StaffChosen field 1 so removeStaff can put the name back.
             staffIndex = txtStaff.SelectedIndex + 1
             destinationIndex = dms.Dcount("StaffChosen", 1, 0) + 1
-            dms.data("StaffChosen", 1, destinationIndex, 0) = CStr(staffIndex)
+            dms.data("StaffChosen", 1, destinationIndex, 0) = CStr(originalPosition(staffIndex))
             ' Reads the name before the Delete below removes it from StaffList.
             dms.data("StaffChosen", 2, destinationIndex, 0) = dms.data("StaffList", 1, staffIndex, 0)
 
@@ -80,6 +80,7 @@ Public Class ChooseStaff
             Dim destinationIndex As Integer
             destinationIndex = txtSendTo.SelectedIndex + 1
             staffIndex = CInt(dms.data("StaffChosen", 1, destinationIndex, 0))
+            staffIndex -= chosenBelow(staffIndex)
             ' Must run before the txtStaff insert below, which reads the value back from
             ' StaffList.
             dms.InsertData("StaffList", 1, staffIndex, 0) = dms.data("StaffChosen", 2, destinationIndex, 0)
@@ -103,6 +104,23 @@ Public Class ChooseStaff
             clsDmsData.LogError("frmChooseStaff_removeStaff - Error: " & ex.Message)
         End Try
     End Sub
+
+    Private Function chosenBelow(ByVal position As Integer) As Integer
+        Dim count As Integer = 0
+        Dim i As Integer
+        For i = 1 To dms.Dcount("StaffChosen", 1, 0)
+            If CInt(dms.data("StaffChosen", 1, i, 0)) < position Then count += 1
+        Next i
+        Return count
+    End Function
+
+    Private Function originalPosition(ByVal position As Integer) As Integer
+        Dim original As Integer = position
+        Do While position + chosenBelow(original + 1) <> original
+            original = position + chosenBelow(original + 1)
+        Loop
+        Return original
+    End Function
 
     Private Sub btnDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.Click
         Try
