@@ -60,13 +60,14 @@ Public Class ClickToMailV2
         If _uname = String.Empty Or _pword = String.Empty Then Throw New Exception("Username/Password not set")
 
         Dim BalanceHash As Hashtable = ResultHashTable(_svc.GetBalance(_uname, _pword, "Topup", "Text"))
+        If BalanceHash.ContainsKey("Error message") Then Throw New Exception(CStr(BalanceHash("Error message")))
 
         Try
-            ' A missing key or an unparsable value returns 0, so 0 does not tell an empty account
-            ' apart from an error reply. Double.Parse uses the current culture.
-            Return Double.Parse(BalanceHash("Current balance"))
+            ' A missing key or an unparsable value throws, as does an error reply. The value is
+            ' parsed with the invariant culture.
+            Return Double.Parse(CStr(BalanceHash("Current balance")), System.Globalization.CultureInfo.InvariantCulture)
         Catch ex As Exception
-            Return 0
+            Throw
         End Try
     End Function
 
@@ -94,15 +95,18 @@ Public Class ClickToMailV2
 
         If File.Exists(FilePath) Then
             Dim fs As FileStream = File.OpenRead(FilePath)
-            ' Converting the Long length to Integer throws OverflowException for files of 2 GB or
-            ' more.
-            Dim FileLength As Integer = fs.Length
-            Dim fileData As Byte() = New Byte((FileLength - 1)) _
-            {}
-            fs.Read(fileData, 0, FileLength)
-            fs.Close()
+            Try
+                ' Converting the Long length to Integer throws OverflowException for files of 2 GB or
+                ' more.
+                Dim FileLength As Integer = fs.Length
+                Dim fileData As Byte() = New Byte((FileLength - 1)) _
+                {}
+                fs.Read(fileData, 0, FileLength)
 
-            Return fileData
+                Return fileData
+            Finally
+                fs.Close()
+            End Try
         Else
             Throw New Exception("File does not exist")
         End If
@@ -116,13 +120,16 @@ Public Class ClickToMailV2
 
         If File.Exists(FilePath) Then
             Dim fs As FileStream = File.OpenRead(FilePath)
-            Dim FileLength As Integer = fs.Length
-            Dim fileData As Byte() = New Byte((FileLength - 1)) _
-            {}
-            fs.Read(fileData, 0, FileLength)
-            fs.Close()
+            Try
+                Dim FileLength As Integer = fs.Length
+                Dim fileData As Byte() = New Byte((FileLength - 1)) _
+                {}
+                fs.Read(fileData, 0, FileLength)
 
-            Return fileData
+                Return fileData
+            Finally
+                fs.Close()
+            End Try
         Else
             Throw New Exception("File does not exist")
         End If
@@ -131,8 +138,11 @@ Public Class ClickToMailV2
     Public Sub SaveFileFromByteArray(FileData As Byte(), FilePath As String)
         ' FileMode.Create overwrites any existing file at this path.
         Dim fs As FileStream = New FileStream(FilePath, FileMode.Create)
-        fs.Write(FileData, 0, FileData.Length)
-        fs.Close()
+        Try
+            fs.Write(FileData, 0, FileData.Length)
+        Finally
+            fs.Close()
+        End Try
     End Sub
 
     ''' <summary>
