@@ -584,6 +584,7 @@ Public Class DmsLookup
                 ' entry.
                 If (Me.CacheResults) Then
                     Dim dc As String = _lookupFileName.ToString() & "-" & _lookupItemName.ToString() & "-" & _lookupAmc.ToString()
+                    If Not IsNullOrEmpty(_lookupData) Then dc &= "-" & String.Join("_", _lookupData.Split(Path.GetInvalidFileNameChars()))
                     If File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & dc & ".cache") Then
                         'Delete Cache and recreate
                         File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & dc & ".cache")
@@ -806,6 +807,7 @@ Public Class DmsLookup
                 Catch ex As Exception
                     txtLookup.ItemIndex = -1
                 End Try
+                _noListBoxUpdate = False
 
             Else
                 If (IsNullOrEmpty(_lookupFileName)) OrElse IsNullOrEmpty(_lookupItemName) OrElse _lookupAmc = 0 Then
@@ -1003,10 +1005,11 @@ Public Class DmsLookup
                     Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache")
                 End If
                 ' The cache file is named from file, item and LookupAmc. For example,
-                ' PROFILE.TABLES, item A and LookupAmc 5 give PROFILE.TABLES-A-5.cache. LookupData
-                ' is not part of the name, so lookups differing only in LookupData read the same
-                ' cache file.
+                ' PROFILE.TABLES, item A and LookupAmc 5 give PROFILE.TABLES-A-5.cache. A non-empty
+                ' LookupData is appended to the name, so lookups differing in LookupData read
+                ' separate cache files.
                 Dim dc As String = _lookupFileName.ToString() & "-" & _lookupItemName.ToString() & "-" & _lookupAmc.ToString()
+                If Not IsNullOrEmpty(_lookupData) Then dc &= "-" & String.Join("_", _lookupData.Split(Path.GetInvalidFileNameChars()))
                 If (Me.CacheResults = True) Then
                     ' A cached file is used as it is, with no expiry. In this class only
                     ' Button1_Click deletes it.
