@@ -5,7 +5,10 @@ Imports System.Drawing
 Public Class DerivedLookup
 	Inherits AbstractLookup
 
+	Private rescaling As Boolean
+
 	Private Sub DerivedLookup_FontChanged(sender As Object, e As EventArgs) Handles Me.FontChanged
+		If rescaling Then Return
 
 		Dim screenResolutionWidth As Integer = Screen.PrimaryScreen.Bounds.Width
 		' Only a primary screen wider than 1920 pixels is rescaled. Narrower screens keep the
@@ -15,11 +18,16 @@ Public Class DerivedLookup
 			Dim myFont As System.Drawing.Font
 			Dim fontResize As Single
 			fontResize = Me.Font.Size * (screenResolutionWidth / 1366)
-			' For example, width 2560 and size 9 give 9 × 2560 / 1366 ≈ 16.87, and ×10 gives a
-			' size of about 168.7.
-			myFont = New System.Drawing.Font(Me.Font.FontFamily, fontResize * 10, FontStyle.Regular)
-			Me.Font = myFont
-			Me.Properties.Appearance.Font = myFont
+			' For example, width 2560 and size 9 give 9 × 2560 / 1366 ≈ 16.87, which is used as the
+			' new size.
+			myFont = New System.Drawing.Font(Me.Font.FontFamily, fontResize, FontStyle.Regular)
+			rescaling = True
+			Try
+				Me.Font = myFont
+				Me.Properties.Appearance.Font = myFont
+			Finally
+				rescaling = False
+			End Try
 		End If
 	End Sub
 
