@@ -295,20 +295,20 @@ Partial Public Class DmsAccountListTablet
 #Region " Text Box Selected Events "
 
   ' Handles the Enter event of TextBox1
-  Private Sub TextBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub TextBox1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.Enter
     TextBox1.Text = ""
     TextBox1.BackColor = Color.LemonChiffon
   End Sub
 
   ' Handles the Leave event of TextBox1
-  Private Sub TextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub TextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.Leave
     TextBox1.BackColor = Color.White
     ' btnSearch_Click sets NewText back to True, so leaving again does not search twice.
     If Not NewText Then btnSearch.PerformClick()
   End Sub
 
   ' Event handler for the KeyDown event of the control
-  Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+  Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
     ' The first keystroke after entering or searching clears the shown "number-name" text. NewText
     ' then stays False until the next search, so leaving the box runs a search.
     If NewText Then
