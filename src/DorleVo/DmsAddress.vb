@@ -168,14 +168,14 @@ Public Class DmsAddress
         Set(value As String)
             Try
                 ' Empty postcodes are ignored. GetAddress runs first so the address record exists
-                ' before it is written. Failures are swallowed.
+                ' before it is written. Failures are passed on to the caller.
                 If value <> "" Then
                     GetAddress()
                     _postCode = value
                     _dmsDataControl.Data(_intRecordName, 1, 0, 0) = value
                 End If
             Catch ex As Exception
-
+                Throw
             End Try
 
         End Set
