@@ -67,7 +67,7 @@ Public Class DmsApplicationLogging
                 ' on the same day maps to one file. For example, an OADate of 45000.5 gives
                 ' Navigator_45000.log. Here the name is rebuilt from the current date rather than
                 ' read from _logfileName.
-                Dim LD As Long = CDbl(TodayDate.ToOADate()).ToString.Split(".")(0)
+                Dim LD As Long = CLng(Math.Floor(TodayDate.ToOADate()))
                 LogFileName = "Navigator_" & LD.ToString & ".log"
                 ' _logDir always ends with "\" once AssignConfigs has set it, so plain
                 ' concatenation gives a valid path.
@@ -310,7 +310,7 @@ Public Class DmsApplicationLogging
 
         Try
             TodayDate = Date.Now
-            LD = CDbl(TodayDate.ToOADate()).ToString.Split(".")(0)
+            LD = CLng(Math.Floor(TodayDate.ToOADate()))
             LogFileName = "Navigator_" & LD.ToString & ".log"
             _logfileName = LogFileName
         Catch
@@ -394,6 +394,7 @@ Public Class DmsApplicationLogging
         Dim ErrList As New System.Text.StringBuilder
 
         Try
+            If CDbl(_maxLogDays) < 1 Then Exit Sub
             Files = System.IO.Directory.GetFiles(_logDir, "*.log")
             DateCheck = Date.Now.AddDays(CDbl(_maxLogDays) * -1)
 
@@ -437,6 +438,7 @@ Public Class DmsApplicationLogging
         Try
             If _active Then
 
+                _logfileName = "Navigator_" & CLng(Math.Floor(Date.Now.ToOADate())).ToString & ".log"
                 ' The header is written only when the day's file does not exist yet, so it appears
                 ' once at the top.
                 If Not System.IO.File.Exists(Fn & _logfileName) Then
