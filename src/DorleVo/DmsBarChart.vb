@@ -58,7 +58,7 @@ Public Class DmsBarChart
             Return _XLabelType
         End Get
         Set(ByVal Value As XLabelSequence)
-            ' NumericSingleStep reads _Data, so Data must be set before choosing it.
+            ' NumericSingleStep reads _Data, so its labels are built once Data is set.
             _XLabelType = Value
             setXLabels()
         End Set
@@ -91,11 +91,13 @@ Public Class DmsBarChart
                 _XLabels(10) = "Nov"
                 _XLabels(11) = "Dec"
             Case XLabelSequence.NumericSingleStep
-                ReDim _XLabels(_Data.GetLength(0) - 1)
-                Dim I As Integer
-                For I = 1 To _Data.GetLength(0)
-                    _XLabels(I - 1) = I
-                Next
+                If Not IsNothing(_Data) Then
+                    ReDim _XLabels(_Data.GetLength(0) - 1)
+                    Dim I As Integer
+                    For I = 1 To _Data.GetLength(0)
+                        _XLabels(I - 1) = I
+                    Next
+                End If
             Case XLabelSequence.MonthsStarting12MonthsAgo
                 ReDim _XLabels(11)
 
@@ -153,6 +155,13 @@ Public Class DmsBarChart
     ''' </summary>
     Private Sub DmsBarChart_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
 
+        Dim AxePen As Pen = Nothing
+        Dim TextBrush As SolidBrush = Nothing
+        Dim AxisStringFormat As StringFormat = Nothing
+        Dim LabelStringFormat As StringFormat = Nothing
+        Dim BarBrush As SolidBrush = Nothing
+        Dim BarPen As Pen = Nothing
+
         Try
 
             '-----------------------------------------------------------------------------------------------------
@@ -171,11 +180,11 @@ Public Class DmsBarChart
             '--------------------------------------------------------------------------------------
             'Draw Axes
             '--------------------------------------------------------------------------------------
-            Dim AxePen As New Pen(Color.Black)
-            Dim TextBrush As New SolidBrush(Color.Black)
-            Dim AxisStringFormat As New StringFormat
+            AxePen = New Pen(Color.Black)
+            TextBrush = New SolidBrush(Color.Black)
+            AxisStringFormat = New StringFormat
             AxisStringFormat.LineAlignment = StringAlignment.Center
-            Dim LabelStringFormat As New StringFormat
+            LabelStringFormat = New StringFormat
             LabelStringFormat.Alignment = StringAlignment.Center
 
             '----------------------------------------------------------------
@@ -228,8 +237,8 @@ Public Class DmsBarChart
             GrpW = CInt(Int((Me.Width - AreaPadding) / NoOfBars * 0.9))
 
             ' Draw Bars.
-            Dim BarBrush As New SolidBrush(Color.DarkBlue)
-            Dim BarPen As New Pen(Color.DarkBlue)
+            BarBrush = New SolidBrush(Color.DarkBlue)
+            BarPen = New Pen(Color.DarkBlue)
             Dim CurY As Integer
 
             For BarVal = 1 To NoOfBars
@@ -249,6 +258,13 @@ Public Class DmsBarChart
 
         Catch ex As Exception
             LogError("DmsBarChart_DmsBarChart_Paint - Error: " & ex.Message)
+        Finally
+            If Not IsNothing(AxePen) Then AxePen.Dispose()
+            If Not IsNothing(TextBrush) Then TextBrush.Dispose()
+            If Not IsNothing(AxisStringFormat) Then AxisStringFormat.Dispose()
+            If Not IsNothing(LabelStringFormat) Then LabelStringFormat.Dispose()
+            If Not IsNothing(BarBrush) Then BarBrush.Dispose()
+            If Not IsNothing(BarPen) Then BarPen.Dispose()
         End Try
 
     End Sub
