@@ -92,6 +92,7 @@ Public Class DmsBranchList
         frmDialog.ShowDialog()
         ' The list is written back however the picker closes; it has no cancel path.
         dms.data(_RecordName, _Amc) = frmDialog.BranchList
+        frmDialog.Dispose()
         ' With SungleBranch set, only the first chosen value is kept.
         If _SingleBranch = True Then
             dms.data(_RecordName, _Amc) = dms.data(_RecordName, _Amc, 1)
