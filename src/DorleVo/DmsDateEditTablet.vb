@@ -99,7 +99,7 @@ Public Class DmsDateEditTablet
                 Dim mm As TimeSpan
                 Try
                     ' The text is read in the current culture's date order.
-                    oDate = CType(value, Date)
+                    oDate = CType(value, Date).Date
                     mm = oDate.Subtract(New Date("1967", "12", 31))
                     ' 01/01/1968 at midnight stores as 1.
                     value = mm.TotalDays
