@@ -101,7 +101,7 @@ Partial Class DmsDiagnostics
         'saveDlg
         '
         Me.saveDlg.DefaultExt = "log"
-        Me.saveDlg.Filter = "*.log|log"
+        Me.saveDlg.Filter = "log|*.log"
         Me.saveDlg.Title = "Save Diagnostic Log"
         '
         'Button3
