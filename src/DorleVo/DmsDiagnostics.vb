@@ -76,7 +76,7 @@ Public Class DmsDiagnostics
             Me.ShowMsg("Server Time (int)   : " & dtaAccess.get_data("version", 3, 0, 0))
             Me.ShowMsg("Server Time         : " & dtaAccess.get_data("version", 5, 0, 0))
             Me.ShowMsg("Telnet IP           : " & dtaAccess.get_data("version", 9, 0, 0))
-            Me.ShowMsg("Socket IP           : " & dtaAccess.get_data("version", 12, 0, 0))
+            Me.ShowMsg("Socket IP           : " & dtaAccess.get_data("version", 4, 0, 0))
             Me.ShowMsg("Platform Type       : " & dtaAccess.get_data("version", 10, 0, 0))
             Me.ShowMsg("Platform Name       : " & dtaAccess.get_data("version", 11, 0, 0))
             Me.ShowMsg("System ID           : " & dtaAccess.get_data("version", 13, 0, 0))
@@ -258,7 +258,7 @@ Public Class DmsDiagnostics
         Dim dtaAccess As New clsDmsData()
         Try
 
-            dtaAccess.CreateRecordOnly("time")
+            dtaAccess.CreateRecordOnly("diag")
             dtaAccess.CreateRecordOnly("res")
             dtaAccess.set_data("diag", 1, 0, 0, "")
             dtaAccess.set_record("res", dtaAccess.CallProg("WIN.SERVER.DATETIME.STAMP", dtaAccess.get_record("diag")))
