@@ -53,11 +53,11 @@ Public Class DmsGdpr
                 UTelephone.Enabled = True
                 USMedia.Enabled = True
 
-                PEmail.Enabled = True
-                PSms.Enabled = True
-                PLetter.Enabled = True
-                PTelephone.Enabled = True
-                PSMedia.Enabled = True
+                PEmail.Enabled = Not anonymousChk.Checked
+                PSms.Enabled = Not anonymousChk.Checked
+                PLetter.Enabled = Not anonymousChk.Checked
+                PTelephone.Enabled = Not anonymousChk.Checked
+                PSMedia.Enabled = Not anonymousChk.Checked
 
                 MMess.Enabled = True
                 SFoll.Enabled = True
@@ -183,7 +183,10 @@ Public Class DmsGdpr
             m_DmsControl.RefreshControls()
             editCH = False
         Catch ex As Exception
-
+            editCH = False
+            If m_DmsControl IsNot Nothing Then
+                m_DmsControl.NoEvents = False
+            End If
         End Try
     End Sub
     Private Sub m_DmsControl_RefreshData() Handles m_DmsControl.RefreshData
@@ -430,11 +433,11 @@ Public Class DmsGdpr
             PTelephone.Enabled = False
             PSMedia.Enabled = False
         Else
-            PEmail.Enabled = True
-            PSms.Enabled = True
-            PLetter.Enabled = True
-            PTelephone.Enabled = True
-            PSMedia.Enabled = True
+            PEmail.Enabled = Not _gdprReadOnly
+            PSms.Enabled = Not _gdprReadOnly
+            PLetter.Enabled = Not _gdprReadOnly
+            PTelephone.Enabled = Not _gdprReadOnly
+            PSMedia.Enabled = Not _gdprReadOnly
         End If
         ' Anonymous is saved through the same full rewrite as the other boxes.
         If editCH = False Then
