@@ -78,6 +78,7 @@ Public Class DmsGroupControl
         Using borderPen As New Pen(DmsStyleConfig.DMSGROUPCONTROL_NEW_BORDERCOLOR, 1)
             g.DrawPath(borderPen, path)
         End Using
+        path.Dispose()
 
         ' An empty Text draws no title band, divider, dot or text.
         If Me.Text <> "" Then
@@ -87,7 +88,9 @@ Public Class DmsGroupControl
             Using titleBrush As New SolidBrush(DmsStyleConfig.DMSGROUPCONTROL_NEW_TITLEBACKCOLOR)
                 ' Only the top corners are rounded, so the band's bottom meets the divider
                 ' squarely.
-                g.FillPath(titleBrush, GetRoundedRectangle(titleRect, 12, True))
+                Using titlePath = GetRoundedRectangle(titleRect, 12, True)
+                    g.FillPath(titleBrush, titlePath)
+                End Using
             End Using
 
             ' Divider line under title
