@@ -172,6 +172,7 @@ Public Class DmsItemList
                 ' Assigned before Start so the worker thread sees it. Passing Nothing is ignored
                 ' and keeps the previous data control.
                 m_DmsControl = Value
+                NoEvents = True
                 t.Start()
             End If
         End Set
@@ -208,6 +209,18 @@ Public Class DmsItemList
         End Try
 
         ' Runs even when the call failed, so the items are rebuilt from whatever tmpList holds.
+        Try
+            If Me.InvokeRequired Then
+                Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf FinishSetup))
+            Else
+                FinishSetup()
+            End If
+        Catch ex As Exception
+            LogError("DmsItemList_SetupData - Error: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub FinishSetup()
         refreshdata()
         NoEvents = False
     End Sub
