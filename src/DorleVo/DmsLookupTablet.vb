@@ -564,6 +564,7 @@ Imports DevExpress.XtraPrinting.Native
             Refreshed = True
             isLoaded = True
         Catch ex As Exception
+            m_DmsControl.NoEvents = False
             LogError("DmsLookup_refreshdata - Error: " & ex.Message)
         End Try
     End Sub
@@ -574,10 +575,12 @@ Imports DevExpress.XtraPrinting.Native
     ''' Entering and leaving re-run the layout so the create button shows or hides.
     ''' </summary>
     Protected Overloads Overrides Sub OnEnter(ByVal e As System.EventArgs)
+        MyBase.OnEnter(e)
         Has_Focus = True
         ResizeControl()
     End Sub
     Protected Overloads Overrides Sub OnLeave(ByVal e As System.EventArgs)
+        MyBase.OnLeave(e)
         Has_Focus = False
         ResizeControl()
     End Sub
@@ -623,7 +626,7 @@ Imports DevExpress.XtraPrinting.Native
     Private Sub txtLookup_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLookup.LostFocus
         ' Typed text is committed on leaving: the first item that starts with the typed prefix
         ' becomes the selection.
-        If _ManualEdit = True Then
+        If _ManualEdit = True And _ManualText <> "" Then
             txtLookup.SelectedIndex = txtLookup.FindString(_ManualText)
             Commitchange()
         End If
@@ -730,7 +733,11 @@ Imports DevExpress.XtraPrinting.Native
                         _ManualText = _ManualText.Remove(_ManualText.Length - 1, 1)
                     End If
                 Loop Until TheIndex <> -1 Or _ManualText = ""
-                txtLookup.SelectedIndex = txtLookup.FindString(_ManualText)
+                If _ManualText = "" Then
+                    txtLookup.SelectedIndex = -1
+                Else
+                    txtLookup.SelectedIndex = txtLookup.FindString(_ManualText)
+                End If
                 txtLookup.DroppedDown = True
                 ' Setting SelectedIndex replaces the text with the item's full text. Restoring the
                 ' prefix and putting the caret at its end lets typing continue.
