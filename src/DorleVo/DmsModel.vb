@@ -192,9 +192,8 @@ Public Class DmsModel
                     Try
                         ' Part i of the dot-separated code decides whether field i of the model
                         ' record is shown; a part equal to "99" leaves that field out. A code with
-                        ' fewer than eight parts throws for each missing part, which is logged and
-                        ' skipped, so "A.B" logs six errors.
-                        If string1.Split(Chr(46))(i - 1) <> "99" Then
+                        ' fewer than eight parts shows the fields beyond its last part.
+                        If string1.Split(Chr(46)).Length < i OrElse string1.Split(Chr(46))(i - 1) <> "99" Then
                             Text = Text & m_DmsControl.Data("tmpModel" & Me.Name, i, 0, 0) & " "
                         End If
                     Catch ex As Exception
@@ -214,13 +213,13 @@ Public Class DmsModel
     Public Function Refresh()
         Try
             Dim string1 As String
-            ' NoEvents stays set while the record and the box are filled and is cleared only on
-            ' the success path.
+            ' NoEvents stays set while the record and the box are filled and is cleared on
+            ' both the success and the error path.
             m_DmsControl.NoEvents = True
             string1 = m_DmsControl.Data(m_DmsRecordName, m_Amc, m_Vmc, m_Svmc)
             Try
                 ' Multi-valued mode is switched on here but never switched off by a later value.
-                If string1.IndexOf(Chr(253)) > 0 And string1.IndexOf(".") = 0 Then m_MultiValued = True
+                If string1.IndexOf(Chr(253)) > 0 And string1.IndexOf(".") < 0 Then m_MultiValued = True
             Catch
             End Try
             If Me.m_MultiValued = True Then
@@ -229,9 +228,9 @@ Public Class DmsModel
                 Catch
                 End Try
             End If
-            ' Unlike the Text getter, an empty code skips the lookup, so the previous model
-            ' record's fields stay in place and are shown again.
-            If string1 <> "" AndAlso (m_DmsControl.RecordExists("tmpModel" & Me.Name) = False Or _
+            ' As in the Text getter, an empty code is looked up too, so the previous model
+            ' record's fields are replaced.
+            If (m_DmsControl.RecordExists("tmpModel" & Me.Name) = False Or _
                 m_DmsControl.Id("tmpModel" & Me.Name) <> string1) Then
                 m_DmsControl.CreateRecord("tmpModel" & Me.Name, "VEHICLE.MODELS", string1, clsDmsData.ReadAction.ReadRecord)
             End If
@@ -245,6 +244,7 @@ Public Class DmsModel
             Return Nothing
         Catch
             LogError("DmsModel_Refresh - Error: " & Err.Description)
+            If IsNothing(m_DmsControl) = False Then m_DmsControl.NoEvents = False
             Return Nothing
         End Try
     End Function
