@@ -34,7 +34,8 @@ Public Class DmsMultiPaymentMethod
     Private _LoyaltyPointsAllocated As Integer
     Private _LoyaltyPointsRedeemed As Integer
     ''' <summary>
-    ''' The last string passed to the InvoiceTotal setter. PaymentTmp attribute 1 holds the current
+    ''' The last string passed to the InvoiceTotal setter, or the outstanding amount after a loyalty
+    ''' discount. PaymentTmp attribute 1 holds the current
     ''' outstanding amount.
     ''' </summary>
     Private _InvoiceTotal As String
@@ -419,8 +420,10 @@ Public Class DmsMultiPaymentMethod
                 dms.datanumeric("PaymentTmp", 4, 0, 0) = LoyaltyD.loyaltyDiscountAmount
                 dms.datanumeric("PaymentTmp", 5, 0, 0) = LoyaltyD.LoyaltyPointsAllocated
                 ' The loyalty discount is taken off the outstanding amount, for example 50.00 -
-                ' 5.00 = 45.00.
-                dms.datanumeric("PaymentTmp", 1, 0, 0) = dms.datanumeric("PaymentTmp", 1, 0, 0) - dms.datanumeric("PaymentTmp", 4, 0, 0)
+                ' 5.00 = 45.00. _InvoiceTotal is set first, as each write reruns PopulateData,
+                ' which writes it to attribute 1.
+                _InvoiceTotal = dms.datanumeric("PaymentTmp", 1, 0, 0) - dms.datanumeric("PaymentTmp", 4, 0, 0)
+                dms.datanumeric("PaymentTmp", 1, 0, 0) = _InvoiceTotal
                 lblLoyaltyDiscount.Visible = True
                 txtLoyaltyDiscount.Visible = True
                 lblLoyaltyPointsAwarded.Visible = True
@@ -527,7 +530,7 @@ Public Class DmsMultiPaymentMethod
 
             End If
         Catch ex As Exception
-
+            LogError("DmsMultiPaymentMethod_BtnAddPayment_Click - Error: " & ex.Message)
         End Try
 
     End Sub
@@ -585,7 +588,7 @@ Public Class DmsMultiPaymentMethod
 
             End If
         Catch ex As Exception
-
+            LogError("DmsMultiPaymentMethod_ReversePayment - Error: " & ex.Message)
         End Try
 
     End Sub
@@ -617,6 +620,7 @@ Public Class DmsMultiPaymentMethod
             Dim CalcTotal As Integer = CInt(InvoiceTotal) + CInt(dms.data("PaymentTmp", 2, _Vmc))
             If CalcTotal = 0 Then
                 FinaliseReversal()
+                _IsFullyPaid = True
                 Return True
             End If
 
@@ -632,6 +636,7 @@ Public Class DmsMultiPaymentMethod
 
             If totalLeftToPay = 0 Then
                 FinaliseReversal()
+                _IsFullyPaid = True
                 Return True
             End If
         End If
