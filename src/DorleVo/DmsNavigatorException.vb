@@ -56,7 +56,7 @@ Public Class DmsNavigatorException
             If Not IsNothing(_innerEx) Then
                 ' Splits on single spaces, so the array holds the words of the trace rather than
                 ' one entry per frame; Nothing when no inner exception was given.
-                Return LTrim(_innerEx.StackTrace.ToString()).Split(" "c)
+                Return LTrim(If(_innerEx.StackTrace, String.Empty)).Split(" "c)
             Else
                 Return Nothing
             End If
@@ -66,7 +66,7 @@ Public Class DmsNavigatorException
     Public ReadOnly Property outerStack() As String()
         Get
             ' Same word split as innerStack, applied to this exception's own trace.
-            Return LTrim(StackTrace.ToString()).Split(" "c)
+            Return LTrim(If(StackTrace, String.Empty)).Split(" "c)
         End Get
     End Property
 
