@@ -30,14 +30,14 @@ Public Class DmsNetTest
                 Dim sr As New IO.StreamReader(_dmsDir & _serverIni)
                 _DatabaseLocation = sr.ReadLine
                 If IsNothing(_DatabaseLocation) Then _DatabaseLocation = String.Empty
-                sr = Nothing
+                sr.Close()
 
                 ' Read Web address From ini file
                 Dim webReader As New IO.StreamReader(_dmsDir & _webIni)
                 _WebLocation = webReader.ReadLine
                 ' An empty address makes WebAvailable return True without a request.
                 If IsNothing(_WebLocation) Then _WebLocation = String.Empty
-                webReader = Nothing
+                webReader.Close()
 
                 ' Define nav calss
                 _datClass = DatControl
@@ -145,6 +145,7 @@ Public Class DmsNetTest
 
         End Try
 
+        webClient.Dispose()
         Return isWebAvailable
 
     End Function
@@ -165,7 +166,7 @@ Public Class DmsNetTest
                 Next
             End If
 
-            Return folder
+            Return String.Empty
         Catch ex As Exception
             clsDmsData.LogError("DmsServerCl_GetDmsFolder - Error: " & ex.Message)
             Return Nothing
