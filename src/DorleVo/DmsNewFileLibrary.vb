@@ -168,15 +168,24 @@ Public Class DmsNewFileLibrary
         fname = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory, IO.Path.GetFileName(remoteFilePath))
         ' SaveFromByteArray opens the file with CreateNew, which fails if the file already exists.
         ' Deleting it first lets a fresh copy be written.
-        If IO.File.Exists(fname) Then IO.File.Delete(fname)
+        Try
+            If IO.File.Exists(fname) Then IO.File.Delete(fname)
+        Catch ex As IOException
+            ' The earlier copy is still open elsewhere, so write this copy under a unique name.
+            fname = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory, IO.Path.GetFileNameWithoutExtension(remoteFilePath) & "_" & Guid.NewGuid().ToString("N") & IO.Path.GetExtension(remoteFilePath))
+        End Try
         SaveFromByteArray(FileContents, fname)
+        If Not IO.File.Exists(fname) Then
+            clsDmsData.DmsMsgbox("Unable to open the document.", MsgBoxStyle.Exclamation, "Document Archive")
+            Exit Sub
+        End If
 
         Process.Start(fname)
     End Sub
 
     Public Sub SaveFromByteArray(ByVal FileData() As Byte, ByVal FilePath As String)
         Try
-            ' Any failure is caught and ignored, so the caller cannot tell whether the file was
+            ' Any failure is caught and ignored here, so the caller checks whether the file was
             ' written.
             Dim Str = New IO.FileStream(FilePath, IO.FileMode.CreateNew, IO.FileAccess.ReadWrite)
             Str.Write(FileData, 0, FileData.Length)
@@ -215,6 +224,7 @@ Public Class DmsNewFileLibrary
         myFrm.IdOfRec = _IDitm
         myFrm.TypeOfRec = FileContext
         myFrm.ShowDialog()
+        myFrm.Dispose()
         ' Refreshes after the dialog closes so that newly scanned documents appear.
         refershList(_IDitm)
     End Sub
@@ -236,6 +246,7 @@ Public Class DmsNewFileLibrary
 
 
     Private Sub FileListC_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles FileListC.DragDrop
+        FileListC.BorderStyle = BorderStyle.Fixed3D
         If _IDitm = "" Then
             clsDmsData.DmsMsgbox("Unable to upload until details are entered!", MsgBoxStyle.Exclamation, "Document Archive")
             Exit Sub
