@@ -205,7 +205,12 @@ Public Class DmsNewFileLibraryForm
         Dim Fname = FolderHelper.CombinedPath(FolderHelper.TempDocsDirectory, Path.GetFileName(remoteFilePath))
         ' SaveFromByteArray uses FileMode.CreateNew, which fails if the file already exists, so
         ' any earlier copy is removed first.
-        If File.Exists(Fname) Then File.Delete(Fname)
+        If File.Exists(Fname) Then
+            Try
+                File.Delete(Fname)
+            Catch ex As IOException
+            End Try
+        End If
         SaveFromByteArray(FileData, Fname)
         System.Diagnostics.Process.Start(Fname)
     End Sub
@@ -224,7 +229,7 @@ Public Class DmsNewFileLibraryForm
     End Sub
 
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
-        If FileListC.FocusedItem IsNot Nothing AndAlso FileListC.FocusedItem.Index <> -1 Then
+        If FileListC.FocusedItem IsNot Nothing AndAlso FileListC.FocusedItem.Index <> -1 AndAlso FileListC.FocusedItem.Index <> 0 Then
             Dim remotePath As String = FileListC.Items.Item(FileListC.FocusedItem.Index).SubItems(2).Text
 
             ' Files under \webs\vhc\ can never be deleted from here, whatever the case of the
@@ -284,6 +289,7 @@ Public Class DmsNewFileLibraryForm
     End Sub
 
     Private Sub FileListC_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles FileListC.DragDrop
+        FileListC.BorderStyle = BorderStyle.Fixed3D
         If _IDitm = "" Then
             clsDmsData.DmsMsgbox("Unable to upload until details are entered!", MsgBoxStyle.Exclamation, "Document Archive")
             Return
@@ -388,8 +394,11 @@ Public Class DmsNewFileLibraryForm
             ' first.
             DisplayDocument(FileListC.Items(1).SubItems(2).Text)
         End If
-        ' With no records the gallery is left as it was.
-        If cDms.Dcount("List") = 0 Then Exit Sub
+        ' With no records the gallery is cleared and nothing is loaded.
+        If cDms.Dcount("List") = 0 Then
+            GalleryControl1.Gallery.Groups.Clear()
+            Exit Sub
+        End If
 
         Await LoadGalleryImagesAsync()
         Exit Sub
@@ -403,6 +412,12 @@ Public Class DmsNewFileLibraryForm
     Private Async Function LoadGalleryImagesAsync() As Task(Of Task())
 
         Dim total = cDms.Dcount("List")
+        For m As Integer = 1 To total
+            If cDms.data("List", m, 1) = "none" Then
+                total = m - 1
+                Exit For
+            End If
+        Next
         Dim fImagesGroup As New GalleryItemGroup()
         GalleryControl1.Gallery.Groups.Clear()
         ' A nonzero count converts to True.
@@ -435,8 +450,8 @@ Public Class DmsNewFileLibraryForm
                     For bi As Integer = 0 To batch.Length - 1
                         Dim index As Integer = start + bi
                         ' refershList is Async Sub and can run again during the await, rebuilding
-                        ' the gallery. The slot is checked before it is written.
-                        If index < GalleryControl1.Gallery.Groups(0).Items.Count Then
+                        ' the gallery. The group and slot are checked before it is written.
+                        If GalleryControl1.Gallery.Groups.Count > 0 AndAlso GalleryControl1.Gallery.Groups(0) Is fImagesGroup AndAlso index < fImagesGroup.Items.Count Then
                             ' Invoke is synchronous, so the captured bi and index are still
                             ' current when the item is updated.
                             GalleryControl1.Invoke(
