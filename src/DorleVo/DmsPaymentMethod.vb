@@ -339,22 +339,25 @@ Public Class DmsPaymentMethod
 
     Private Sub btnAllocatePoints_Click(sender As Object, e As EventArgs) Handles btnLoyaltyPoints.Click
         Try
-            Dim frmSelectLoyaltyPoint As New frmLoyaltyPoints(LoyaltyPointsAvailable)
+            Using frmSelectLoyaltyPoint As New frmLoyaltyPoints(LoyaltyPointsAvailable)
 
             If frmSelectLoyaltyPoint.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 _CustomerId = frmSelectLoyaltyPoint.CustomerId
                 _LoyaltyPointsAllocated = frmSelectLoyaltyPoint.LoyaltyPointsAllocated
                 _LoyaltyPointsRedeemed = frmSelectLoyaltyPoint.LoyaltyPointsRedeemed
 
+                ' Restores any earlier redemption before the new one is taken off.
+                Dim undiscounted As Long = dms.datanumeric("PaymentTmp", 1, 0, 0) + dms.datanumeric("PaymentTmp", 4, 0, 0)
                 dms.datanumeric("PaymentTmp", 4, 0, 0) = frmSelectLoyaltyPoint.loyaltyDiscountAmount
                 dms.datanumeric("PaymentTmp", 5, 0, 0) = frmSelectLoyaltyPoint.LoyaltyPointsAllocated
                 ' Takes the redemption off the amount due, so 100 due with 5 redeemed leaves 95.
-                dms.datanumeric("PaymentTmp", 1, 0, 0) = dms.datanumeric("PaymentTmp", 1, 0, 0) - dms.datanumeric("PaymentTmp", 4, 0, 0)
+                dms.datanumeric("PaymentTmp", 1, 0, 0) = undiscounted - dms.datanumeric("PaymentTmp", 4, 0, 0)
                 lblLoyaltyDiscount.Visible = True
                 txtLoyaltyDiscount.Visible = True
                 lblLoyaltyPointsAwarded.Visible = True
                 txtLoyaltyPointsAwareded.Visible = True
             End If
+            End Using
 
         Catch ex As Exception
             LogError("DmsPaymentMethod_btnAllocatePoints_Click - Error: " & ex.Message)
