@@ -206,7 +206,7 @@ Partial Class DmsPaymentMethodTablet
         '
         'txtLoyaltyPointsAwareded
         '
-        Me.txtLoyaltyPointsAwareded.Amc = 0
+        Me.txtLoyaltyPointsAwareded.Amc = 5
         Me.txtLoyaltyPointsAwareded.BackColor = System.Drawing.Color.Transparent
         Me.txtLoyaltyPointsAwareded.DmsDataControl = Nothing
         Me.txtLoyaltyPointsAwareded.Font = New System.Drawing.Font("Segoe UI Light", 17.0!)
