@@ -267,32 +267,34 @@ Public Class DmsPaymentMethodTablet
     Private Sub BtnAllocatePoints_Click(sender As Object, e As EventArgs) Handles btnLoyaltyPoints.Click
         Try
             'Show frmLoyaltyPoints to load points
-            Dim frmLoyaltpoints As New frmLoyaltyPoints(LoyaltyPointsAvailable)
+            Using frmLoyaltpoints As New frmLoyaltyPoints(LoyaltyPointsAvailable)
 
-            ' Only OK applies results. Cancel leaves the fields and properties unchanged.
-            If frmLoyaltpoints.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                ' Only OK applies results. Cancel leaves the fields and properties unchanged.
+                If frmLoyaltpoints.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
-                _customerId = frmLoyaltpoints.CustomerId
-                ' CInt throws on non-numeric text. The catch then logs it, leaving any values
-                ' already assigned above in place.
-                _loyaltyPointsAllocated = CInt(frmLoyaltpoints.LoyaltyPointsAllocated)
-                _loyaltyPointsRedeemed = CInt(frmLoyaltpoints.LoyaltyPointsRedeemed)
+                    _customerId = frmLoyaltpoints.CustomerId
+                    ' CInt throws on non-numeric text. The catch then logs it, leaving any values
+                    ' already assigned above in place.
+                    _loyaltyPointsAllocated = CInt(frmLoyaltpoints.LoyaltyPointsAllocated)
+                    _loyaltyPointsRedeemed = CInt(frmLoyaltpoints.LoyaltyPointsRedeemed)
 
-                Dms.datanumeric("PaymentTmp", 4, 0, 0) = frmLoyaltpoints.loyaltyDiscountAmount
+                    Dms.datanumeric("PaymentTmp", 1, 0, 0) = Dms.datanumeric("PaymentTmp", 1, 0, 0) + Dms.datanumeric("PaymentTmp", 4, 0, 0)
+                    Dms.datanumeric("PaymentTmp", 4, 0, 0) = frmLoyaltpoints.loyaltyDiscountAmount
 
-                'store our generated loyalty points as reference
-                Dms.datanumeric("PaymentTmp", 5, 0, 0) = frmLoyaltpoints.LoyaltyPointsAllocated
+                    'store our generated loyalty points as reference
+                    Dms.datanumeric("PaymentTmp", 5, 0, 0) = frmLoyaltpoints.LoyaltyPointsAllocated
 
-                ' The discount is taken off field 1 itself. For example, a total of 50.00 with a
-                ' 5.00 discount leaves 45.00. Field 4 keeps the 5.00 for display.
-                Dms.datanumeric("PaymentTmp", 1, 0, 0) = Dms.datanumeric("PaymentTmp", 1, 0, 0) - Dms.datanumeric("PaymentTmp", 4, 0, 0)
+                    ' The discount is taken off field 1 itself. For example, a total of 50.00 with a
+                    ' 5.00 discount leaves 45.00. Field 4 keeps the 5.00 for display.
+                    Dms.datanumeric("PaymentTmp", 1, 0, 0) = Dms.datanumeric("PaymentTmp", 1, 0, 0) - Dms.datanumeric("PaymentTmp", 4, 0, 0)
 
-                lblLoyaltyDiscount.Visible = True
-                txtLoyaltyDiscount.Visible = True
-                lblLoyaltyPointsAwarded.Visible = True
-                txtLoyaltyPointsAwareded.Visible = True
+                    lblLoyaltyDiscount.Visible = True
+                    txtLoyaltyDiscount.Visible = True
+                    lblLoyaltyPointsAwarded.Visible = True
+                    txtLoyaltyPointsAwareded.Visible = True
 
-            End If
+                End If
+            End Using
         Catch ex As Exception
             Me.LogError("DmsPaymentMethod_btnAllocatePoints_Click - Error: " & ex.Message)
         End Try
