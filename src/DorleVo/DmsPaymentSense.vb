@@ -37,8 +37,10 @@ Public Class DmsPaymentSense
             installerId = _dms.get_data("PSenseSettingsSTATIC", 2, 0, 0)
             apiVer = _dms.get_data("PSenseSettingsSTATIC", 3, 0, 0)
         End If
-        ' apiVer always ends up taken from the static record, whatever the check above found.
-        apiVer = _dms.get_data("PSenseSettingsSTATIC", 3, 0, 0)
+        ' apiVer is also taken from the static record whenever that record holds one.
+        If _dms.get_data("PSenseSettingsSTATIC", 3, 0, 0) <> "" Then
+            apiVer = _dms.get_data("PSenseSettingsSTATIC", 3, 0, 0)
+        End If
         Dim sets As New PersistentSettings
         ' A saved terminal id makes ProcessCreditCardTransaction skip the terminal chooser.
         _tpiId = sets.Settings.PaymentSenseTpi
@@ -102,8 +104,8 @@ Public Class DmsPaymentSense
                 End Try
             Next
 
-            ' Only the first row decides the columns. A key that appears only in later rows makes
-            ' dr(key) throw, and that value is silently skipped below.
+            ' The first row decides the starting columns. A key that appears only in later rows is
+            ' added as a column when the data is loaded below.
             Exit For
         Next
 
@@ -127,9 +129,12 @@ Public Class DmsPaymentSense
                     Dim key As String = keyValue.Substring(0, idx - 1).Replace("""", "")
                     Dim value As String = keyValue.Substring(idx + 1).Replace("""", "")
 
+                    If Not dt.Columns.Contains(key) Then
+                        dt.Columns.Add(key)
+                    End If
                     dr(key) = value
                 Catch ex As Exception
-                    'bury
+                    Throw New Exception(String.Format("Error Parsing Column Name : {0}", keyValue))
                 End Try
             Next
             dt.Rows.Add(dr)
@@ -223,16 +228,16 @@ Public Class DmsPaymentSense
 
                             Dim dt As DateTime
                             dt = DateTime.Now
-                            ' Parts are not zero-padded, so month 1 day 12 and month 11 day 2 give
-                            ' the same text. StreamWriter(path) overwrites an existing file of
-                            ' that name.
-                            Dim datestring As String = dt.Year & dt.Month & dt.Day & dt.Hour & dt.Minute
+                            ' Parts are zero-padded, so different dates and times give different
+                            ' text. StreamWriter(path) overwrites an existing file of that name.
+                            Dim datestring As String = dt.ToString("yyyyMMddHHmm")
 
                             Dim dir As String = _sets.Settings.PaymentSenseReportDirectory
 
-                            Dim outfile As New IO.StreamWriter(dir & "\PaymentSenseReport" & datestring & ".txt")
-                            outfile.Write(paymentResultFormatted)
-                            outfile.Close()
+                            Using outfile As New IO.StreamWriter(dir & "\PaymentSenseReport" & datestring & ".txt")
+                                outfile.Write(paymentResultFormatted)
+                                outfile.Close()
+                            End Using
                             ' True as the first element means a report file was written. TIMED_OUT
                             ' returns False.
                             _moreResultsExpected = True
@@ -255,8 +260,9 @@ Public Class DmsPaymentSense
             End Using
         Catch ex As Exception
             ' Any failure, including writing the report file, ends up here, and the function then
-            ' returns Nothing rather than an array.
-            clsDmsData.DmsMsgbox("Unauthorized connection: please check the host address!", MsgBoxStyle.OkOnly, Nothing)
+            ' returns {False, Nothing}.
+            clsDmsData.DmsMsgbox("Report request failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
+            result = {False, Nothing}
         End Try
         Return result
     End Function
@@ -271,7 +277,7 @@ Public Class DmsPaymentSense
 
             Dim terminals As List(Of terminal) = Await connect.GetTerminalListAsync
 
-            If terminals.ToString = Nothing Then
+            If terminals Is Nothing OrElse terminals.Count = 0 Then
                 clsDmsData.DmsMsgbox("Unauthorized connection: please check your host and password!", MsgBoxStyle.OkOnly, Nothing)
                 Return {False, Nothing}
             Else
