@@ -55,6 +55,7 @@ Public Class DmsPrint
             Dim Pages() As String
             'Split into pages.
             Pages = Report.Split(Chr(12))
+            Dim pageCount As Integer = 0
             'Set the font type.
             StdFont = New Font("Courier", 9, FontStyle.Regular, GraphicsUnit.Point)
             For Each Page As String In Pages
@@ -71,7 +72,8 @@ Public Class DmsPrint
                     printText(line, 0, CDec((linenumber / 60) * 100) & "%", "100%", HorizontalAlignment.Left, False)
                     linenumber += 1 'inc line count
                 Next line
-                NextPage()
+                pageCount += 1
+                If pageCount < Pages.Length Then NextPage()
             Next Page
             ' Must be set before PrintPreview, which reads m_landscape when it builds the
             ' document.
@@ -173,6 +175,8 @@ Public Class DmsPrint
         Catch ex As Exception
             LogError("DmsPrint_PrintPreview - Error: " & ex.Message)
 
+        Finally
+            printPreviewDlg.Dispose()
         End Try
     End Sub
 
@@ -185,7 +189,7 @@ Public Class DmsPrint
             AddHandler pd.PrintPage, AddressOf PrintPage
             pd.DefaultPageSettings.Landscape = False
             PrintDialog.Document = pd
-            PrintDialog.ShowDialog()
+            If PrintDialog.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
             pd.DocumentName = "DMS Printout"
             pd.Print()
         Catch ex As Exception
@@ -252,8 +256,10 @@ Public Class DmsPrint
 
                         'print details of pagingdetails
                         text = PageWidget.text 'Get the text
-                        ' The width is computed with the text's left position as its margin.
+                        ' The width is computed with the text's left position as its margin, so a
+                        ' percentage width comes back as the right edge.
                         colNum = setxcoordinate(PageWidget.width, box(1), ev)
+                        If PageWidget.width.EndsWith("%") Then colNum -= box(1)
 
                         ' Drops one character at a time until the text fits. An empty string
                         ' measures 0, so a negative column width makes Substring throw and ends
@@ -299,7 +305,7 @@ Public Class DmsPrint
                         rectBox.Height = box(4) - box(2)
                         rectBox.Width = box(3) - box(1)
 
-                        ev.Graphics.DrawRectangle(New Pen(Color.Black), rectBox)
+                        ev.Graphics.DrawRectangle(Pens.Black, rectBox)
                 End Select
             Next
 
@@ -317,9 +323,12 @@ Public Class DmsPrint
         'Given a percent string or a numeric string in, gives the equivalent
         'value of the given percent or measurement string.
         Try
+            Dim pageLeft As Boolean = (margin = 0)
             If margin = 0 Then margin = ev.MarginBounds.Left
             If data.EndsWith("%") Then
-                Return Int(CDec((data.Substring(0, data.Length - 1) / 100) * (ev.MarginBounds.Width / 100)) + margin)
+                ' MarginBounds is in hundredths of an inch; 0.254 turns it into millimetres.
+                If pageLeft Then margin = margin * 0.254
+                Return Int(CDec((data.Substring(0, data.Length - 1) / 100) * ev.MarginBounds.Width * 0.254) + margin)
             Else
                 Return Int(data * 1 + (margin / ev.Graphics.DpiX))
             End If
@@ -334,11 +343,13 @@ Public Class DmsPrint
     Private Function setycoordinate(ByVal data As String, ByVal margin As Integer, ByVal ev As Drawing.Printing.PrintPageEventArgs)
         'Given a percent string or a numeric string in, gives the equivalent
         'value of the given percent or measurement string.
+        Dim pageTop As Boolean = (margin = 0)
         If margin = 0 Then margin = ev.MarginBounds.Top
 
         If data.EndsWith("%") Then
-            ' Example: "50%" with MarginBounds.Height 1000 and margin 100 gives 600.
-            Return Int(CDec((data.Substring(0, data.Length - 1) / 100) * ev.MarginBounds.Height) + margin)
+            ' Example: "50%" with MarginBounds.Height 1000 and a default top margin of 100 gives 152 (millimetres).
+            If pageTop Then margin = margin * 0.254
+            Return Int(CDec((data.Substring(0, data.Length - 1) / 100) * ev.MarginBounds.Height * 0.254) + margin)
         Else
             Return Int(data * 1 + (margin / ev.Graphics.DpiY))
         End If
