@@ -95,6 +95,12 @@ Public Class DmsReact
     Private debug As Boolean = False
 
     Private Sub startListener(port As Object)
+        If listener IsNot Nothing Then
+            listener.Close()
+        End If
+        If listenerThread IsNot Nothing Then
+            listenerThread.Abort()
+        End If
         listener = New HttpListener()
         listener.Prefixes.Add("http://localhost:" & port & "/")
         listener.Start()
@@ -121,10 +127,11 @@ Public Class DmsReact
 
 
         ' An exception anywhere in this block, including bad JSON or a throwing host handler, ends
-        ' the callback before the response below is written.
+        ' the block early; the Catch below logs it and answers with 500.
+        Dim context As HttpListenerContext = Nothing
         Try
             Dim listener As HttpListener = CType(ar.AsyncState, HttpListener)
-            Dim context As HttpListenerContext = listener.EndGetContext(ar)
+            context = listener.EndGetContext(ar)
             Dim request As HttpListenerRequest = context.Request
             Dim reader As New IO.StreamReader(request.InputStream, request.ContentEncoding)
 
@@ -164,6 +171,16 @@ Public Class DmsReact
             response.Close()
 
         Catch ex As Exception
+            ' With no context the listener was closed, which is no error of a request.
+            If context IsNot Nothing Then
+                clsDmsData.LogError("DmsReact_ListenerCallBack - Error: " & ex.Message)
+                Try
+                    context.Response.StatusCode = 500
+                    context.Response.Close()
+                Catch
+                    context.Response.Abort()
+                End Try
+            End If
         End Try
 
     End Sub
