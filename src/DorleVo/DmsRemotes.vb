@@ -481,7 +481,7 @@ Public Class DmsRemotes
             ' reason to switch servers.
             Err.Raise(11000, "Http web service error")
         Finally
-            _poststream.Close()
+            If _poststream IsNot Nothing Then _poststream.Close()
         End Try
 
         ' --- Get the result as a string value and return as a string
@@ -492,7 +492,7 @@ Public Class DmsRemotes
             _response.Close()
             _request = Nothing
         Catch
-            _response.Close()
+            If _response IsNot Nothing Then _response.Close()
             Err.Raise(11000, "Http web service error")
             _request = Nothing
             httpResult = ""
@@ -540,7 +540,8 @@ Public Class DmsRemotes
 
             _response.Close()
             _request = Nothing
-        Catch
+        Catch ex As Exception
+            TryCast(ex, WebException)?.Response?.Close()
             _response.Close()
             Err.Raise(11000, "Http web service error")
             _request = Nothing
@@ -611,9 +612,8 @@ Public Class DmsRemotes
         _request.Method = "POST"
         _request.ContentType = "text/text"
         Dim strContent As String = String.Concat(_apiKey, "~", DmsUser.GlobalSessionId, "~", fileName, "~")
-        ' The header is ASCII-encoded here, unlike the UTF-8 of the other requests, so non-ASCII
-        ' characters in fileName become "?".
-        _byteData = System.Text.Encoding.ASCII.GetBytes(strContent.ToString)
+        ' The header is UTF-8-encoded, as in the other requests.
+        _byteData = System.Text.Encoding.UTF8.GetBytes(strContent.ToString)
         ' New Byte(n) {} gives an upper bound of n, so the body is one byte longer than header
         ' plus data and ends with a zero byte. ContentLength includes that byte.
         Dim byteOut = New Byte(byteArray.Length + _byteData.Length) {}
