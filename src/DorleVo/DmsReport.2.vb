@@ -254,7 +254,7 @@ Partial Public Class DmsReport
         End Get
         Set(ByVal value As String)
             Try
-                Dim rowhandle As Integer = GridView1.GetDataSourceRowIndex(RowNo)
+                Dim rowhandle As Integer = RowNo
                 _currRowHandle = GridView1.GetRowHandle(rowhandle)
                 Dim col As DevExpress.XtraGrid.Columns.GridColumn = GridView1.Columns(ColName)
                 GridView1.SetRowCellValue(_currRowHandle, col, value)
@@ -335,7 +335,7 @@ Partial Public Class DmsReport
         Set(ByVal value As String)
             Try
                 Dim col As DevExpress.XtraGrid.Columns.GridColumn = GridView1.Columns(ColNo)
-                GridView1.SetRowCellValue(RowNo, col, value)
+                GridView1.SetRowCellValue(GridView1.GetRowHandle(RowNo), col, value)
 
             Catch ex As Exception
                 clsDmsData.LogError("DmsReport_Item - Error: " & ex.Message)
