@@ -44,15 +44,14 @@ Partial Public Class DmsReport
 
     Public Sub ExportXml(ByVal FileName As String)
         Try
-            Dim xmlFile As StreamWriter
             ' CreateText overwrites any existing file of that name.
-            xmlFile = File.CreateText(FileName)
-            ' GetXml is resolved at run time on the data source, so the source must expose it, as
-            ' a DataSet does. Any other source throws, and the catch below ignores it.
-            xmlFile.Write(GridView1.DataSource.GetXml())
-            xmlFile.Close()
+            Using xmlFile As StreamWriter = File.CreateText(FileName)
+                ' GetXml is resolved at run time on the data source, so the source must expose it, as
+                ' a DataSet does. Any other source throws, and the catch below reports it.
+                xmlFile.Write(GridView1.DataSource.GetXml())
+            End Using
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -73,7 +72,7 @@ Partial Public Class DmsReport
             Dim options = New DevExpress.XtraPrinting.CsvExportOptions
             options.QuoteStringsWithSeparators = True
             GridView1.ExportToCsv(FileName, options)
-            GridView1.ExportToCsv(FileName)
+            GridView1.ExportToCsv(FileName, options)
             ExportInProgress = False
 
             ' Unless NoView is set, the written file is opened with whatever program the shell
@@ -89,7 +88,7 @@ Partial Public Class DmsReport
 
             End If
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -336,7 +335,7 @@ Partial Public Class DmsReport
             dms.Delete("Temp_" & Name, 1, 0, 0)
             dms.Delete("Temp_" & Name, 1, 0, 0)
         Catch ex As Exception
-
+            clsDmsData.LogError("DmsReport_RemoteCall - Error: " & ex.Message)
         End Try
 
     End Sub
