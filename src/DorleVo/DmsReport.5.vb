@@ -104,7 +104,8 @@ Partial Public Class DmsReport
         End Try
     End Sub
     Private Sub CopyCell()
-        Clipboard.SetText(GridView1.GetFocusedDisplayText)
+        Dim cellText As String = GridView1.GetFocusedDisplayText
+        If cellText <> "" Then Clipboard.SetText(cellText)
     End Sub
     Private Sub CopyCellToClipboard()
 
@@ -135,7 +136,7 @@ Partial Public Class DmsReport
     Private Sub CopyGridToClipboard()
         Try
             Dim image As New Bitmap(GridControl1.Width, GridControl1.Height)
-            GridControl1.DrawToBitmap(image, GridControl1.Bounds)
+            GridControl1.DrawToBitmap(image, New Rectangle(0, 0, GridControl1.Width, GridControl1.Height))
             Clipboard.SetImage(image)
         Catch ex As Exception
             Dim errormessage As String = ex.Message
