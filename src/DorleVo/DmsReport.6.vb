@@ -79,8 +79,7 @@ Partial Public Class DmsReport
                     Dim rowList As New List(Of Object)
 
                     For i As Integer = 0 To _view.RowCount - 1
-                        Dim sourceIndex = _view.GetDataSourceRowIndex(i)
-                        Dim visIdx = _view.GetVisibleRowHandle(sourceIndex)
+                        Dim visIdx = _view.GetVisibleRowHandle(i)
                         rowList.Add(_view.GetRow(visIdx))
                     Next
 
@@ -170,7 +169,7 @@ Partial Public Class DmsReport
             Set(ByVal value As String)
                 Try
                     If (_currRowHandle >= 0) Then
-                        _gridView.SetRowCellValue(_currRowHandle, _col, value)
+                        _gridView.SetRowCellValue(_gridView.GetRowHandle(_currRowHandle), _col, value)
                     End If
                 Catch ex As Exception
 
