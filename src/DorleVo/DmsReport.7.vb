@@ -38,7 +38,7 @@ Partial Public Class DmsReport
                 Try
                     ' A negative row handle makes the write a no-op.
                     If _currRowHandle >= 0 Then
-                        _gridView.SetRowCellValue(_currRowHandle, _col, value)
+                        _gridView.SetRowCellValue(_gridView.GetRowHandle(_currRowHandle), _col, value)
                     End If
                 Catch generatedExceptionName As Exception
                 End Try
@@ -59,7 +59,7 @@ Partial Public Class DmsReport
             Set(value As String)
                 Try
                     If _currRowHandle >= 0 Then
-                        _gridView.SetRowCellValue(_currRowHandle, _col, value)
+                        _gridView.SetRowCellValue(_gridView.GetRowHandle(_currRowHandle), _col, value)
                     End If
                 Catch generatedExceptionName As Exception
                 End Try
@@ -144,9 +144,9 @@ Partial Public Class DmsReport
         Public ReadOnly Property CellText(RowNo As Integer) As String
             Get
                 Try
-                    ' RowNo is a visible row index and is turned into a row handle first.
+                    ' RowNo is a data source row index and is turned into a row handle first.
                     Dim rowHandle = _gridView.GetRowHandle(RowNo)
-                    Return CType(_gridView.GetListSourceRowCellValue(rowHandle, _col), String)
+                    Return CType(_gridView.GetRowCellValue(rowHandle, _col), String)
                 Catch generatedExceptionName As Exception
                     Return Nothing
                 End Try
@@ -211,10 +211,10 @@ Partial Public Class DmsReport
 
             ' Only parameter strings under 100 characters are cached.
             If CacheResults AndAlso Parameters.StringVal.Length < 100 Then
-                ' Cache key is ProgName, a colon, then the parameters with the VM and AM marks
+                ' Cache key is ProgName, an underscore, then the parameters with the VM and AM marks
                 ' turned into "_". For example, ProgName "P" with values "A" and "B" gives
-                ' "P:A_B".
-                v = ProgName & ":" & Parameters.StringVal.Replace(clsDmsData.VM, "_").Replace(clsDmsData.AM, "_")
+                ' "P_A_B".
+                v = ProgName & "_" & Parameters.StringVal.Replace(clsDmsData.VM, "_").Replace(clsDmsData.AM, "_")
                 Me.GridView1.SaveLayoutToXml(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & v & ".layout")
                 Me.GridControl1.DataSource.table.writexml(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\dmsnavigator\cache\" & v & ".table")
             End If
@@ -237,7 +237,7 @@ Partial Public Class DmsReport
         Me.ResumeLayout()
 
         If CacheResults AndAlso Parameters.StringVal.Length < 100 Then
-            v = ProgName & ":" & Parameters.StringVal.Replace(clsDmsData.VM, "_").Replace(clsDmsData.AM, "_")
+            v = ProgName & "_" & Parameters.StringVal.Replace(clsDmsData.VM, "_").Replace(clsDmsData.AM, "_")
             Me.GridView1.SaveLayoutToXml(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & v & ".layout")
             Me.GridControl1.DataSource.table.writexml(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\dmsnavigator\cache\" & v & ".table")
         End If
@@ -250,12 +250,13 @@ Partial Public Class DmsReport
             End If
             ' The lookup has no length limit, but keys of 100 or more characters are never written
             ' by these methods.
-            Dim v As String = progName & ":" & parameters.StringVal.Replace(clsDmsData.VM, "_").Replace(clsDmsData.AM, "_")
+            Dim v As String = progName & "_" & parameters.StringVal.Replace(clsDmsData.VM, "_").Replace(clsDmsData.AM, "_")
             ' The .layout file alone decides a cache hit. The matching .table file is then read
             ' and the server is not called.
             If IO.File.Exists(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & v & ".layout") Then
-                Dim tf As New DataTable
-                tf.ReadXml(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & v & ".table")
+                Dim ds As New DataSet
+                ds.ReadXml(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & v & ".table")
+                Dim tf As DataTable = ds.Tables(0)
                 Me.GridControl1.DataSource = tf
                 Me.GridView1.RestoreLayoutFromXml(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & v & ".layout")
                 Me.FormatTable()
@@ -292,7 +293,7 @@ Partial Public Class DmsReport
 
         Me.ApplySavedFilter()
         If CacheResults AndAlso parameters.StringVal.Length < 100 Then
-            Dim v As String = progName & ":" & parameters.StringVal.Replace(clsDmsData.VM, "_").Replace(clsDmsData.AM, "_")
+            Dim v As String = progName & "_" & parameters.StringVal.Replace(clsDmsData.VM, "_").Replace(clsDmsData.AM, "_")
             Me.GridView1.SaveLayoutToXml(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & v & ".layout")
             Me.GridControl1.DataSource.table.writexml(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\dmsnavigator\cache\" & v & ".table")
         End If
