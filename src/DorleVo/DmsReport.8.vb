@@ -364,8 +364,11 @@ Partial Public Class DmsReport
         popParams.StringVal = PopulateProgName & "þ" & PopulateParams.StringVal
 
         dms.NoEvents = True
-        dms.record("Temp_" & Name) = Await dms.CallProgAsync("WIN.REPORT.POPULATE.PHANTOM", popParams)
-        dms.NoEvents = False
+        Try
+            dms.record("Temp_" & Name) = Await dms.CallProgAsync("WIN.REPORT.POPULATE.PHANTOM", popParams)
+        Finally
+            dms.NoEvents = False
+        End Try
 
         ' Only the first field, the report name, is returned.
         _ReportName = dms.data("Temp_" & Name, 1)
