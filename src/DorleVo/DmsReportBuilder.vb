@@ -24,12 +24,12 @@ Public Class DmsReportBuilder
     End Sub
 
     Public Function AddRow(rowData As String()) As DmsReportBuilder
+        Dim col As Integer = 1
         For Each row In rowData
-            For col As Integer = 1 To _colCount - 1
-                _dms.data("Report", _rowCount, col, 0) = row
-                _rowCount += 1
-            Next
+            _dms.data("Report", _rowCount, col, 0) = row
+            col += 1
         Next
+        _rowCount += 1
         Return Me
     End Function
 
