@@ -589,7 +589,7 @@ Public Class DmsReportTablet
         End Get
         Set(ByVal value As String)
             Try
-                Dim hndl As Integer = GridView1.GetDataSourceRowIndex(RowNo)
+                Dim hndl As Integer = RowNo
                 _currRowHandle = GridView1.GetRowHandle(hndl)
                 Dim Col As DevExpress.XtraGrid.Columns.GridColumn = GridView1.Columns(ColName)
                 GridView1.SetRowCellValue(_currRowHandle, Col, value)
@@ -807,6 +807,8 @@ Public Class DmsReportTablet
         Catch ex As Exception
             clsDmsData.LogError("DmsReport_Refreshdata - Error: " & ex.Message)
             Exit Sub
+        Finally
+            If Not (_RecordName = "" Or IsNothing(dms)) Then dms.NoEvents = False
         End Try
 
     End Sub
@@ -844,6 +846,7 @@ Public Class DmsReportTablet
                 ' Every started thread is kept so that Dispose can abort any that are still
                 ' running.
                 _threadsLaunched.Add(ThreadPopulate)
+                ThreadPopulate.IsBackground = True
                 ThreadPopulate.Start()
             Else
                 _BuildingTable = False
@@ -866,17 +869,23 @@ Public Class DmsReportTablet
         Try
             Dim dataset As DataSet
             For i As Integer = 2 To _PageCount
-                dms.CreateRecordOnly("temp2")
-                dms.CreateRecordOnly("temp3")
-                ' Request layout: position 1 holds the report name returned by RemoteCall, and
-                ' position 2 holds the page number, starting at 2.
-                dms.data("temp3", 1) = _ReportName
-                dms.data("temp3", 2) = i
-                dms.record("temp2") = dms.CallProg("WIN.REPORT.GETPAGE", dms.record("temp3"))
-                dataset = dms.BuildDataSet("temp2")
-                ' DataSet.Merge matches tables by name. Each page must therefore come back with
-                ' the same table name as page 1, or its rows will not join the bound table.
-                DmsDataSet.Merge(dataset.Tables(0))
+                Dim page As Integer = i
+                Dim getPage As New MethodInvoker(Sub()
+                                                     dms.CreateRecordOnly("temp2")
+                                                     dms.CreateRecordOnly("temp3")
+                                                     ' Request layout: position 1 holds the report name returned by RemoteCall, and
+                                                     ' position 2 holds the page number, starting at 2.
+                                                     dms.data("temp3", 1) = _ReportName
+                                                     dms.data("temp3", 2) = page
+                                                     dms.record("temp2") = dms.CallProg("WIN.REPORT.GETPAGE", dms.record("temp3"))
+                                                     dataset = dms.BuildDataSet("temp2")
+                                                     ' DataSet.Merge matches tables by name. Each page must therefore come back with
+                                                     ' the same table name as page 1, or its rows will not join the bound table.
+                                                     DmsDataSet.Merge(dataset.Tables(0))
+                                                 End Sub)
+                ' The shared data object and the bound DataSet are touched on the UI thread once the
+                ' control has one; a report filled before its form has a window runs it here.
+                If Me.InvokeRequired Then Me.Invoke(getPage) Else getPage()
             Next
             _BuildingTable = False
             RaiseEvent PopulateComplete(Me)
@@ -896,6 +905,7 @@ Public Class DmsReportTablet
             Dim i As Integer
             Dim gCol As GridColumnSummaryItem
             Dim gCol2 As GridGroupSummaryItem
+            GridView1.GroupSummary.Clear()
             ' If m_TotalCols is Nothing, the For Each throws, the outer Catch logs it, and the
             ' footer stays hidden.
             For Each col As String In m_TotalCols
@@ -1084,15 +1094,13 @@ Public Class DmsReportTablet
             colCount = GridView1.Columns.Count
             rowcount = GridView1.RowCount
 
-            ' Create the CSV file to which grid data will be exported.
             Dim stringBuilder As New System.Text.StringBuilder
-            Dim csvFile As TextWriter = File.CreateText(FileName)
             ' First, export the column header text.
 
             For i As Integer = 0 To colCount - 1
 
                 stringBuilder.Append("""")
-                stringBuilder.Append(GridView1.Columns(i).GetCaption)
+                stringBuilder.Append(GridView1.Columns(i).GetCaption.Replace("""", """"""))
                 stringBuilder.Append("""")
 
                 If (i <> colCount - 1) Then stringBuilder.Append(",")
@@ -1108,7 +1116,7 @@ Public Class DmsReportTablet
                     ' Values come from the DataRow by position, not from the grid's display text.
                     ' Date formats therefore do not apply, and grid column i must be table column
                     ' i.
-                    stringBuilder.Append(GridView1.GetDataRow(iRow).Item(iColumn).ToString)
+                    stringBuilder.Append(GridView1.GetDataRow(iRow).Item(iColumn).ToString.Replace("""", """"""))
                     stringBuilder.Append("""")
 
                     If (iColumn <> colCount - 1) Then stringBuilder.Append(",")
@@ -1118,6 +1126,8 @@ Public Class DmsReportTablet
 
             Next
 
+            ' Create the CSV file to which grid data will be exported.
+            Dim csvFile As TextWriter = File.CreateText(FileName)
             ' Write the resulting string to a file using the StreamWriter object.
             csvFile.WriteLine(stringBuilder.ToString)
             stringBuilder = Nothing
@@ -1228,7 +1238,7 @@ Public Class DmsReportTablet
                 Try
                     Dim _rows As New List(Of Object)
                     For i As Integer = 0 To _view.RowCount - 1
-                        Dim hndl As Integer = _view.GetDataSourceRowIndex(i)
+                        Dim hndl As Integer = i
                         Dim Hndll As Integer = _view.GetVisibleRowHandle(hndl)
                         _rows.Add(_view.GetRow(Hndll))
                     Next
@@ -1564,10 +1574,13 @@ Public Class DmsReportTablet
     <System.STAThread()>
     Private Sub CopyCellToClipboard()
         Try
-            Dim val = GridView1.GetRowCellDisplayText(GridView1.FocusedRowHandle, GridView1.FocusedColumn)
-            ' When the focused cell has no display text, the focused view's own focused text is
-            ' tried instead. If both are empty, the clipboard is left unchanged.
-            If val = "" Then val = CType(GridControl1.FocusedView, Grid.GridView).GetFocusedDisplayText
+            Dim val As String = String.Empty
+            Me.Invoke(New MethodInvoker(Sub()
+                                            val = GridView1.GetRowCellDisplayText(GridView1.FocusedRowHandle, GridView1.FocusedColumn)
+                                            ' When the focused cell has no display text, the focused view's own focused text is
+                                            ' tried instead. If both are empty, the clipboard is left unchanged.
+                                            If val = "" Then val = CType(GridControl1.FocusedView, Grid.GridView).GetFocusedDisplayText
+                                        End Sub))
             If Not val = "" Then Clipboard.SetText(val)
         Catch ex As Exception
             Dim msg As String = ex.Message
@@ -1588,18 +1601,20 @@ Public Class DmsReportTablet
     <System.STAThread()>
     Private Sub CopyRowToClipboard()
         Try
-            Dim ColCnt As Integer
-            Dim view As Grid.GridView = CType(GridControl1.FocusedView, Grid.GridView)
             Dim rowText As String = String.Empty
-            For ColCnt = 0 To view.Columns.Count - 1
-                ' Empty cells are skipped and the rest are joined with "]", so column positions
-                ' are not kept: values "5", "", "Box" give "5]Box".
-                Dim val = GridView1.GetRowCellDisplayText(GridView1.FocusedRowHandle, view.Columns(ColCnt))
-                If Not val = "" Then
-                    If Not rowText = "" Then rowText &= "]"
-                    rowText &= val
-                End If
-            Next
+            Me.Invoke(New MethodInvoker(Sub()
+                                            Dim ColCnt As Integer
+                                            Dim view As Grid.GridView = CType(GridControl1.FocusedView, Grid.GridView)
+                                            For ColCnt = 0 To view.Columns.Count - 1
+                                                ' Empty cells are skipped and the rest are joined with "]", so column positions
+                                                ' are not kept: values "5", "", "Box" give "5]Box".
+                                                Dim val = GridView1.GetRowCellDisplayText(GridView1.FocusedRowHandle, view.Columns(ColCnt))
+                                                If Not val = "" Then
+                                                    If Not rowText = "" Then rowText &= "]"
+                                                    rowText &= val
+                                                End If
+                                            Next
+                                        End Sub))
             If Not rowText = "" Then Clipboard.SetText(rowText)
         Catch ex As Exception
             Dim msg As String = ex.Message
@@ -1782,6 +1797,7 @@ Public Class DmsReportTablet
         Dim totalColumns() As String = Nothing
         Try
             _DisplayDataType = Nothing
+            _HiddenCols = Nothing
             i = dms.locate("Temp_" & Name, "#", 1, 0)
             ' The "#" heading of the row-number column is renamed before BuildDataSet, so the
             ' column appears as "No.".
@@ -1867,8 +1883,8 @@ Public Class DmsReportTablet
                     Else
                         ReDim Preserve _HiddenCols(_HiddenCols.Length)
                     End If
-                    ' _HiddenCols is not cleared in this method, so indexes added by an earlier
-                    ' load are hidden again on the next one.
+                    ' _HiddenCols is cleared at the start of this method, so only this load's
+                    ' indexes are hidden.
                     _HiddenCols(_HiddenCols.Length - 1) = i - 1
                 End If
                 If dms.data("Temp_" & Name, 2, i).IndexOf("B") <> -1 Then
