@@ -77,8 +77,11 @@ Partial Public Class DmsReport
         Set(value As Font)
             Try
                 ' Keep the caller's auto-width setting so BestFitColumns runs with auto width on
-                ' and the original setting is restored afterwards. The value passed in is not
-                ' assigned anywhere in this setter.
+                ' and the original setting is restored afterwards. The value passed in is first
+                ' assigned to every appearance object of the view.
+                For Each appearance As Object In GridView1.Appearance.Cast(Of Object)()
+                    appearance.Font = value
+                Next
                 Dim autoWidth As Boolean = GridView1.OptionsView.ColumnAutoWidth
                 GridView1.OptionsView.ColumnAutoWidth = True
                 GridView1.BestFitColumns()
@@ -101,12 +104,13 @@ Partial Public Class DmsReport
         Try
             If Anchored Then
                 ' FixedStyle.Left keeps the column visible at the left edge during horizontal
-                ' scrolling. A bad index is ignored silently.
+                ' scrolling. A bad index is logged and otherwise ignored.
                 GridView1.Columns(ColIndex).Fixed = FixedStyle.Left
             Else
                 GridView1.Columns(ColIndex).Fixed = FixedStyle.None
             End If
         Catch ex As Exception
+            clsDmsData.LogError("DmsReport_AnchorColumn - Error: " & ex.Message)
         End Try
     End Sub
 
@@ -127,6 +131,7 @@ Partial Public Class DmsReport
                 CType(columnEdit, RepositoryItemImageComboBox).ReadOnly = Not show
             End If
         Catch ex As Exception
+            clsDmsData.LogError("DmsReport_EditColumn - Error: " & ex.Message)
         End Try
     End Sub
 
@@ -152,6 +157,7 @@ Partial Public Class DmsReport
             ' column must hold Boolean values.
             GridView1.ActiveFilterString = "[" & column & "] = True"
         Catch ex As Exception
+            clsDmsData.LogError("DmsReport_FilterView - Error: " & ex.Message)
         End Try
     End Sub
 
