@@ -524,7 +524,7 @@ Public Class DmsTable
         Dim rowlines() As Integer
 
         Try
-            maxrows = RowData.DCount() + 2
+            maxrows = RowData.DCount() - 2
             ReDim rowlines(maxrows - 1)
 
             ' Creates a new row and populates the background as required
@@ -933,7 +933,7 @@ Public Class DmsTable
             Do
                 myDataGrid.Items(newitemindex).Selected = True
                 newitemindex = newitemindex + 1
-            Loop Until newitemindex >= myDataGrid.Items.Count - 1 OrElse myDataGrid.Items(newitemindex).Tag <> newnum
+            Loop Until newitemindex >= myDataGrid.Items.Count OrElse myDataGrid.Items(newitemindex).Tag <> newnum
 
             myDataGrid.EndUpdate()
             RaiseEvent RowClick(myDataGrid.Items(m_CurRowSel).Tag)
@@ -980,15 +980,17 @@ Public Class DmsTable
     End Sub
 
     Public Sub HighlightRow(ByVal RowNo As Integer)
-        ' Highlights the current line (every second row)
+        ' Highlights the given row in the darker shade of its band (every second row is banded)
         Try
-            If m_Rows / 2 = CInt(m_Rows / 2) Then
-                Backcolor = Nothing
-                Backcolor = System.Drawing.Color.LightSteelBlue
-
-            Else
-                Backcolor = System.Drawing.Color.White
-            End If
+            For Each item As ListViewItem In myDataGrid.Items
+                If item.Tag = RowNo Then
+                    If RowNo / 2 = CInt(RowNo / 2) Then
+                        item.BackColor = System.Drawing.Color.LightSteelBlue
+                    Else
+                        item.BackColor = System.Drawing.Color.LightBlue
+                    End If
+                End If
+            Next
         Catch ex As Exception
             LogError("DmsTable_HighlightRow - Error: " & ex.Message)
         End Try
@@ -1066,7 +1068,7 @@ Public Class DmsTable
     Public Sub SortColumn(ByVal ColNo As Integer, ByVal Order As System.Windows.Forms.SortOrder)
         Try
             lvwColumnSorter.Order = Order
-            lvwColumnSorter.SortColumn = ColNo - 1
+            lvwColumnSorter.SortColumn = ColNo
             lvwColumnSorter.SortType = TableSorter.TypeofSort._Default
             myDataGrid.Sort()
             ReHighlight()
@@ -1152,7 +1154,7 @@ Public Class DmsTable
             AddHandler pd.PrintPage, AddressOf Me.PrintPage
             pd.DefaultPageSettings.Landscape = Landscape
             PrintDialog.Document = pd
-            PrintDialog.ShowDialog()
+            If PrintDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
             pd.DocumentName = Heading
             ' PrintPage reads the heading from m_HeaderText, so it must be set before pd.Print.
             m_HeaderText = Heading
@@ -1326,7 +1328,7 @@ Public Class DmsTable
         ' Do nothing if table is still populating
         Try
             If Not IsNothing(CallThread) Then
-                If CallThread.ThreadState = System.Threading.ThreadState.Running Then Exit Sub
+                If CallThread.IsAlive Then Exit Sub
                 If CallThread.ThreadState = System.Threading.ThreadState.Stopped Or
                     CallThread.ThreadState = System.Threading.ThreadState.Aborted Then
                     CallThread = Nothing
@@ -1405,15 +1407,16 @@ Public Class DmsTable
                 ' The key is the program name plus the parameter string, with characters 254, 253
                 ' and 252 replaced by "-". Each distinct call therefore maps to its own file name.
                 cachekey = PopulateProgname & "-" & PopulateParams.StringVal.Replace(Chr(254), "-").Replace(Chr(253), "-").Replace(Chr(252), "-")
-                fullfilename = System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & cachekey & ".cache"
-                If IO.File.Exists(fullfilename) Then
-                    dataitems = New DynamicArray
-                    dataitems.StringVal = IO.File.ReadAllText(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & cachekey & ".table")
-                End If
+                fullfilename = System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & cachekey & ".table"
+            End If
+            If CacheResults AndAlso IO.File.Exists(fullfilename) Then
+                dataitems = New DynamicArray
+                dataitems.StringVal = IO.File.ReadAllText(fullfilename)
             Else
                 dataitems = m_DmsControl.CallProg(PopulateProgname, PopulateParams)
                 If CacheResults Then
                     filename = PopulateProgname & "-" & PopulateParams.StringVal.Replace(Chr(254), "-").Replace(Chr(253), "-").Replace(Chr(252), "-")
+                    IO.Directory.CreateDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache")
                     IO.File.WriteAllText(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & filename & ".table", dataitems.StringVal)
                 End If
             End If
@@ -1453,9 +1456,11 @@ Public Class DmsTable
                 Catch
                     Me.ColWidth(j) = 0
                 End Try
-                If defcolumn = 0 And CDbl(dataitems.Extract(2, j)) <> 0 Then
-                    defcolumn = j
-                End If
+                Try
+                    If defcolumn = 0 And CDbl(dataitems.Extract(2, j)) <> 0 Then
+                        defcolumn = j
+                    End If
+                Catch : End Try
             Next j
             LogError("DorleVo.DmsTable.RemoteCall() - resizing table...")
             resizeTable()
@@ -1712,7 +1717,7 @@ Public Class DmsTable
                         ' Only the first value line of each row is exported, through data's
                         ' default offset. Row numbers that were deleted give lines of empty
                         ' fields.
-                        linetext = linetext & """" & data(i, colcount) & """"
+                        linetext = linetext & """" & data(i, colcount).Replace("""", """""") & """"
                     Catch : End Try
 
                     If colcount <> Cols Then
