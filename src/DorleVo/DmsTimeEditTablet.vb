@@ -214,7 +214,7 @@ Public Class DmsTimeEditTablet
     Public Function Refresh()
 
         DmsTimeEdit1.Text = Text
-        DmsTimeEdit1.Time = CDate(Text)
+        If Text <> "" Then DmsTimeEdit1.Time = CDate(Text)
 
         Return Nothing
     End Function
@@ -240,7 +240,7 @@ Public Class DmsTimeEditTablet
         ' validation events write nothing and raise DmsUpdated only on a real change.
         If Text <> DmsTimeEdit1.Text Then
             Text = DmsTimeEdit1.Text
-            DmsTimeEdit1.Time = CDate(Text)
+            If Text <> "" Then DmsTimeEdit1.Time = CDate(Text)
         End If
         resizeok = True
     End Sub
