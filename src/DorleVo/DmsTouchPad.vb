@@ -87,6 +87,7 @@ Public Class DmsTouchPad
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click, Label8.Click, Label7.Click, Label6.Click, Label5.Click, Label4.Click, Label3.Click, Label2.Click, Label16.Click, Label15.Click, Label10.Click, Label9.Click
         ' Only the first tap on this instance clears the field. _clicked is never reset here, so
         ' later taps edit the existing value.
+        If IsNothing(m_dmscontrol) Then Exit Sub
         If Not _clicked Then
             Me.m_dmscontrol.data(_RecordName, _Amc, _vmc, 0) = ""
         End If
