@@ -127,7 +127,8 @@ Public Class DmsXtraDateEdit
                     value = ts.TotalDays
 
                 Catch ex As Exception
-                    Dim dt As Date = CDate(value)
+                    Dim dt As Date
+                    If Date.TryParse(value, dt) = False Then Exit Property
                     Dim ts As TimeSpan = dt.Subtract(Today.Date)
                     value = ts.TotalDays
                 End Try
