@@ -69,6 +69,9 @@ Public Class DmsXtraMemoEdit
             _isMandatory = value
             If value = True Then
                 SetDxValidation()
+            Else
+                DxValidationProvider1.SetValidationRule(Me, Nothing)
+                DxValidationProvider1.RemoveControlError(Me)
             End If
         End Set
         Get
@@ -129,12 +132,12 @@ Public Class DmsXtraMemoEdit
             Return Text
         End Get
         Set(ByVal value As String)
-            ' An empty value returns without writing, so clearing the text through this setter
-            ' leaves the stored data as it was.
-            If String.IsNullOrEmpty(value) = False Then
+            ' An empty value is written only when DmsDataControl is assigned; otherwise the setter
+            ' returns without writing.
+            If String.IsNullOrEmpty(value) = False OrElse IsNothing(DmsControl) = False Then
                 ' This is the reverse of the getter. Only CR+LF pairs are converted; a lone LF is
                 ' stored unchanged.
-                value = value.Replace(vbCrLf, MultiLineSeperator)
+                value = If(value, String.Empty).Replace(vbCrLf, MultiLineSeperator)
 
                 If IsMandatory = True AndAlso String.IsNullOrWhiteSpace(Text) = False Then
                     DxValidationProvider1.RemoveControlError(Me)
