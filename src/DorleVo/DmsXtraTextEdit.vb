@@ -52,6 +52,8 @@ Partial Public Class DmsXtraTextEdit
 
     Private _isMandatory As Boolean = False
 
+    Private _qmDataSetFailed As Boolean = False
+
     ''' <summary>
     ''' The static constructor allows you to avoid the AlphaColor control being removed from the toolbox.
     ''' </summary>
@@ -117,7 +119,12 @@ Partial Public Class DmsXtraTextEdit
             _isMandatory = value
             ' A rule is installed only when set to True. Validate runs at once, so an empty
             ' box shows the warning straight away.
-            If value Then SetDxValidation()
+            If value Then
+                SetDxValidation()
+            Else
+                DxValidationProvider1.SetValidationRule(Me, Nothing)
+                DxValidationProvider1.RemoveControlError(Me)
+            End If
         End Set
     End Property
 
@@ -188,10 +195,13 @@ Partial Public Class DmsXtraTextEdit
 
 
         Set(value As String)
+            _qmDataSetFailed = False
             Try
-                ' A null or empty value exits before any write, so the stored field keeps its
-                ' previous content.
+                ' A null or empty value clears the stored field and skips the conversions
+                ' below.
                 If String.IsNullOrEmpty(value) Then
+                    DmsControl.set_data(RecordName, Amc, Vmc, Svmc, String.Empty)
+                    RaiseEvent DmsUpdated()
                     Exit Property
                 End If
 
@@ -242,14 +252,19 @@ Partial Public Class DmsXtraTextEdit
                                 ' check runs. "1" means run it.
                                 If DmsControl.data("tmpMobileCheck", 2, 0, 0) = "1" Then
                                     _mobileValidationProgress = True
-                                    Dim mobileValidator = New uk.co.data8.webservices.mobilevalidation.MobileValidation()
-                                    Dim validationresult = mobileValidator.IsValid("DATA8_USERNAME", "DATA8_PASSWORD", value, Nothing)
-                                    If validationresult.Result = uk.co.data8.webservices.mobilevalidation.MobileValidationStatus.Invalid Then
-                                        ' An invalid result only warns. The number is still
-                                        ' stored below.
-                                        clsDmsData.DmsMsgbox("Mobile No " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Mobile No Invalid")
-                                    End If
-                                    _mobileValidationProgress = False
+                                    Try
+                                        Dim mobileValidator = New uk.co.data8.webservices.mobilevalidation.MobileValidation()
+                                        Dim validationresult = mobileValidator.IsValid("DATA8_USERNAME", "DATA8_PASSWORD", value, Nothing)
+                                        If validationresult.Result = uk.co.data8.webservices.mobilevalidation.MobileValidationStatus.Invalid Then
+                                            ' An invalid result only warns. The number is still
+                                            ' stored below.
+                                            clsDmsData.DmsMsgbox("Mobile No " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Mobile No Invalid")
+                                        End If
+                                    Catch ex As Exception
+                                        clsDmsData.LogError("DmsXtraTextEdit_MobileValidation - Error: " & ex.Message)
+                                    Finally
+                                        _mobileValidationProgress = False
+                                    End Try
                                 End If
 
 
@@ -306,6 +321,8 @@ Partial Public Class DmsXtraTextEdit
                 End If
 
             Catch ex As Exception
+                _qmDataSetFailed = True
+                clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Update Failed")
             End Try
         End Set
 
@@ -379,10 +396,10 @@ Partial Public Class DmsXtraTextEdit
         End If
 
         ' Only edited text is written back. The write goes through the QmData setter
-        ' conversions, and the field is then flagged as modified.
+        ' conversions, and the field is then flagged as modified if the write succeeded.
         If Me.IsModified Then
             UpdateQmData()
-            DmsControl.AddModifiedField(RecordName, Amc, Vmc, Svmc)
+            If Not _qmDataSetFailed Then DmsControl.AddModifiedField(RecordName, Amc, Vmc, Svmc)
 
         End If
 
