@@ -59,6 +59,9 @@ Public Class EmailList
             Exit Sub
         End If
         ' The whole edited body goes back into field 7 alone.
+        For count As Integer = 8 To dms.Dcount("Email")
+            dms.data("Email", count) = ""
+        Next
         dms.data("Email", 7) = Me.DmsHTMLEmail.HTMBody
         If Me.ItsANew Then
             ' A new template is numbered "SALES." plus the next number; the record read under that
