@@ -1235,7 +1235,7 @@ Partial Class FordVista
         '
         'DmsTextBox1
         '
-        Me.DmsTextBox1.Amc = 29
+        Me.DmsTextBox1.Amc = 30
         Me.DmsTextBox1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.DmsTextBox1.DmsDataControl = Nothing
         Me.DmsTextBox1.Enabled = False
