@@ -7,7 +7,7 @@ Public Class LookupCompanyNumber
         If clsDmsData.DmsMsgbox("!!!WARNING - You are about to change the company no for this branch, are you sure?", MsgBoxStyle.YesNo, Nothing) = MsgBoxResult.Yes Then
             Dim c As LookUpEdit = sender
             ' The audit record is sent before CommitChange runs.
-            AuditChange(c.SelectedText)
+            AuditChange(Convert.ToString(c.EditValue))
             CommitChange()
         End If
     End Sub
