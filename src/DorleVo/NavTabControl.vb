@@ -37,9 +37,11 @@ Public Class NavTabControl
     Private _hoveredTabIndex As Integer = -1
     ''' <summary>
     ''' Filled only while headers are drawn and keyed by page index. Until the first paint,
-    ''' hit-testing finds nothing. Entries are overwritten but never removed.
+    ''' hit-testing finds nothing. The cache is cleared at the start of each paint, so it holds
+    ''' only the headers drawn last.
     ''' </summary>
     Private _tabBoundsCache As New Dictionary(Of Integer, Rectangle)
+    Private _heightDriverFont As Font
 
     Public Sub New()
         MyBase.New()
@@ -58,6 +60,7 @@ Public Class NavTabControl
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
         If Not _lastStyleState Then ApplyStyle()
+        _tabBoundsCache.Clear()
         MyBase.OnPaint(e)
     End Sub
 
@@ -71,9 +74,10 @@ Public Class NavTabControl
 
         ' These 15pt fonts only make the headers tall. The visible text uses the 9.25pt fonts in
         ' OnCustomDrawTabHeader, because default header drawing is suppressed there.
-        Me.AppearancePage.Header.Font = New Font(TAB_FONT_FACE, TAB_HEIGHT_DRIVER_PT, FontStyle.Regular)
+        If _heightDriverFont Is Nothing Then _heightDriverFont = New Font(TAB_FONT_FACE, TAB_HEIGHT_DRIVER_PT, FontStyle.Regular)
+        Me.AppearancePage.Header.Font = _heightDriverFont
 
-        Me.AppearancePage.HeaderActive.Font = New Font(TAB_FONT_FACE, TAB_HEIGHT_DRIVER_PT, FontStyle.Regular)
+        Me.AppearancePage.HeaderActive.Font = _heightDriverFont
 
         For Each tp As XtraTabPage In Me.TabPages
             tp.Appearance.PageClient.BackColor = Color.White
@@ -135,6 +139,7 @@ Public Class NavTabControl
         Using br As New SolidBrush(textColor)
             g.DrawString(e.TabHeaderInfo.Page.Text, textFont, br, textRect, sf)
         End Using
+        sf.Dispose()
 
 
         If isActive Then
@@ -144,7 +149,7 @@ Public Class NavTabControl
             Dim iw As Integer = bounds.Width - (indicatorInset * 2)
             Dim iy As Integer = bounds.Bottom - INDICATOR_HEIGHT
             Using igp As New Drawing2D.GraphicsPath()
-                AppendRoundedRect(igp, New Rectangle(ix, iy, iw, INDICATOR_HEIGHT), INDICATOR_RADIUS)
+                AppendRoundedRect(igp, New Rectangle(ix, iy, iw, INDICATOR_HEIGHT), Math.Min(INDICATOR_RADIUS, INDICATOR_HEIGHT \ 2))
                 Using br As New SolidBrush(COL_INDICATOR)
                     g.FillPath(br, igp)
                 End Using
@@ -220,6 +225,7 @@ Public Class NavTabControl
             RemoveHandler Me.MouseLeave, AddressOf OnMouseLeave
             If _normalFont IsNot Nothing Then _normalFont.Dispose()
             If _boldFont IsNot Nothing Then _boldFont.Dispose()
+            If _heightDriverFont IsNot Nothing Then _heightDriverFont.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
