@@ -39,10 +39,10 @@ Public Class NewFileLibrary
             Try
                 Dim SERVERPATHFILE As String = Dms.data("receive", 2, 0, 0)
                 Dim ms As New System.IO.MemoryStream
-                Dim MyFile = IO.File.Open(filename, IO.FileMode.Open)
-                ReDim Datafromfile(MyFile.Length - 1)
-                MyFile.Read(Datafromfile, 0, MyFile.Length)
-                MyFile.Close()
+                Using MyFile = IO.File.Open(filename, IO.FileMode.Open)
+                    ReDim Datafromfile(MyFile.Length - 1)
+                    MyFile.Read(Datafromfile, 0, MyFile.Length)
+                End Using
 
                 Dms.WriteFile(SERVERPATHFILE, Datafromfile)
 
