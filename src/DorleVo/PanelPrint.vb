@@ -68,11 +68,12 @@ Public Class PanelPrint
     Private Function DoPanelPrint() As System.Drawing.Bitmap
         Try
 
-            Dim b As Bitmap
+            Dim b As Bitmap = Nothing
+            Dim gr As Graphics = Nothing
             Dim ptr As IntPtr
-            ' Keeps only the segments whose 1-based position is below path.Length - 1, then
-            ' appends "\outpnl.bmp". For example, "C:\a\b\outpnl.bmp" has 4 parts, keeps "C:" and
-            ' "a", and gives "C:\a\outpnl.bmp". The field is overwritten, so each call starts from
+            ' Keeps every segment except the last one (the file name), then appends
+            ' "\outpnl.bmp". For example, "C:\a\b\outpnl.bmp" has 4 parts, keeps "C:", "a" and
+            ' "b", and gives "C:\a\b\outpnl.bmp". The field is overwritten, so each call starts from
             ' the previous result.
             Dim path() As String = _outPnlFile.Split("\")
             Dim x As Integer
@@ -82,7 +83,7 @@ Public Class PanelPrint
             _outPnlFile = String.Empty
             For Each itm As String In path
                 x += 1
-                If (x < path.Length - 1) Then
+                If (x < path.Length) Then
                     If _outPnlFile.Length > 0 Then
                         _outPnlFile &= "\"
                     End If
@@ -96,7 +97,7 @@ Public Class PanelPrint
                 Try
 
                     b = New Bitmap(_pnl.DisplayRectangle.Width, _pnl.DisplayRectangle.Height)
-                    Dim gr As Graphics = Graphics.FromImage(b)
+                    gr = Graphics.FromImage(b)
                     ptr = gr.GetHdc
                     ' &H317 is WM_PRINT. 54 is &H36, which is PRF_OWNED, PRF_CHILDREN, PRF_CLIENT
                     ' and PRF_NONCLIENT together, so the control draws its frame, client area,
@@ -110,6 +111,8 @@ Public Class PanelPrint
 
                     Return b
                 Catch ex As Exception
+                    If gr IsNot Nothing Then gr.Dispose()
+                    If b IsNot Nothing Then b.Dispose()
                     Throw
                 End Try
             Else
