@@ -246,6 +246,7 @@ Public Class frmRetailGoodsIn
                         dms.set_data("Part", 34, 0, 0, fr.CustomerRef)
                     End If
                 End If
+                fr.Dispose()
             End If
 
             'Check if there is a defaultorderref, that if so part is being received 
@@ -271,6 +272,7 @@ Public Class frmRetailGoodsIn
                     If dms.get_data("GoodsNote", 8, 1, 0) = "" Then dms.set_data("GoodsNote", 8, 1, 0, pcred.OrderNo)
 
                 End If
+                pcred.Dispose()
             End If
 
 
@@ -335,6 +337,7 @@ Public Class frmRetailGoodsIn
                 End If
 
             End If
+            If dms.get_data("Part", 6, 0, 0) <> "" Then gTotline("Surcharge Cost") = dms.get_datamr2("Part", 6, 0, 0)
             gTotline("RetailIncVat") = dms.get_datamr2("PartsDetail", 85, 0, 0)
             If fl Then
                 _dsDelivered.Tables(0).Rows.Add(gTotline)
@@ -474,6 +477,10 @@ Public Class frmRetailGoodsIn
             dms.set_data("GoodsNote", 10, 0, 0, "")
             dms.set_data("GoodsNote", 11, 0, 0, "")
             dms.set_data("GoodsNote", 12, 0, 0, "")
+            dms.set_data("GoodsNote", 8, 0, 0, "")
+            dms.set_data("GoodsNote", 17, 0, 0, "")
+            dms.set_data("GoodsNote", 19, 0, 0, "")
+            dms.set_data("GoodsNote", 21, 0, 0, "")
 
             Dim i As Integer = 0
             For Each trow As DataRow In _dsDelivered.Tables(0).Rows
@@ -639,7 +646,7 @@ Public Class frmRetailGoodsIn
                 totLine("Cost (Total)") = Format((dms.get_datanumeric("GoodsNote", 12, x, 0) * dms.get_datanumeric("GoodsNote", 11, x, 0)) / 100, "0.00")
                 totLine("Order_Ref") = dms.get_data("GoodsNote", 8, x, 0)
                 totLine("BarCode") = dms.get_data("GoodsNote", 17, x, 0)
-                totLine("RetailIncVat") = dms.get_data("GoodsNote", 18, x, 0)
+                totLine("RetailIncVat") = dms.get_datamr2("GoodsNote", 18, x, 0)
                 Try
                     totLine("OrderQty") = dms.get_data("GoodsNote", 19, x, 0)
                 Catch
@@ -672,7 +679,8 @@ Public Class frmRetailGoodsIn
                 Try
                     ' IsNothing is False for DBNull, so an empty Surcharge Cost reaches CDec and
                     ' throws. The catch then leaves that row out of the surcharge total. Lines
-                    ' added through BtnAddLine_Click never set this column.
+                    ' added through BtnAddLine_Click set this column only when the part has a
+                    ' surcharge.
                     If Not IsNothing(trow("Surcharge Cost")) Then
                         sTot = sTot + (CDec(trow("Surcharge Cost")) * CInt(trow("Qty")))
                     End If
@@ -705,8 +713,8 @@ Public Class frmRetailGoodsIn
                 fb.ShowDialog()
 
             End Using
-            ' The details are reloaded after maintenance; the duplicate check still applies.
-            AddPart()
+            ' The details are reloaded after maintenance; the duplicate check is bypassed.
+            AddPart(True)
         Catch ex As Exception
             WriteDiagnostics("frmRetailGoodsIn_btnUpdate_Click - Error: " & ex.Message, Nothing)
         End Try
@@ -832,18 +840,23 @@ Public Class frmRetailGoodsIn
             Dim qty As String = DmsReport1.Item(_orderedCurrentRow, "Qty")
             Dim cost As String = DmsReport1.Item(_orderedCurrentRow, "Cost")
             Dim orrf As String = DmsReport1.Item(_orderedCurrentRow, "Order_Ref")
+            Dim bin1 As String = DmsReport1.Item(_orderedCurrentRow, "BinLocation")
+            Dim bin2 As String = DmsReport1.Item(_orderedCurrentRow, "BinLocation 2")
+            Dim estc As String = DmsReport1.Item(_orderedCurrentRow, "EstCost")
+            Dim ordq As String = DmsReport1.Item(_orderedCurrentRow, "OrderQty")
             AddPart(True)
             ' These are set after AddPart because AddPart resets qty to 1 and cost to the part's
             ' own cost.
             dms.set_data("Part", 5, 0, 0, qty)
             dms.set_datamr2("Part", 3, 0, 0, cost)
             dms.set_data("Part", 40, 0, 0, orrf)
-            dms.set_data("Part", 41, 0, 0, DmsReport1.Item(_orderedCurrentRow, "BinLocation"))
+            dms.set_data("Part", 41, 1, 0, bin1)
+            dms.set_data("Part", 41, 2, 0, bin2)
             ' Bin locations from the order override the part's own bins only when present.
             If dms.get_data("Part", 41, 1, 0) <> "" Then dms.set_data("Part", 4, 1, 0, dms.get_data("Part", 41, 1, 0))
             If dms.get_data("Part", 41, 2, 0) <> "" Then dms.set_data("Part", 4, 2, 0, dms.get_data("Part", 41, 2, 0))
-            dms.set_data("Part", 42, 0, 0, DmsReport1.Item(_orderedCurrentRow, "EstCost"))
-            dms.set_data("Part", 43, 0, 0, DmsReport1.Item(_orderedCurrentRow, "OrderQty"))
+            dms.set_data("Part", 42, 0, 0, estc)
+            dms.set_data("Part", 43, 0, 0, ordq)
             CalcTots()
         Catch ex As Exception
             WriteDiagnostics("frmRetailGoodsIn_btnAddUpdate_Click - Error: " & ex.Message, Nothing)
