@@ -327,7 +327,7 @@ Partial Public Class frmPartsGoodsIn
                 dr("Order_Ref") = dms.data("GoodsNote", 8, i)
 
                 dr("BarCode") = dms.data("GoodsNote", 17, i)
-                dr("RetailIncVat") = dms.data("GoodsNote", 18, i)
+                dr("RetailIncVat") = dms.datamr2("GoodsNote", 18, i)
                 Try
                     dr("OrderQty") = dms.data("GoodsNote", 19, i)
                 Catch
