@@ -70,6 +70,10 @@ Partial Public Class frmPartsGoodsIn
             dms.data("GoodsNote", 10) = ""
             dms.data("GoodsNote", 11) = ""
             dms.data("GoodsNote", 12) = ""
+            dms.data("GoodsNote", 8) = ""
+            dms.data("GoodsNote", 17) = ""
+            dms.data("GoodsNote", 19) = ""
+            dms.data("GoodsNote", 21) = ""
 
             Dim l As Integer = 0
             For Each dr As DataRow In ds.Tables(0).Rows
