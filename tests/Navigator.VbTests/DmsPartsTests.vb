@@ -570,4 +570,90 @@ Public Class DmsPartsTests
         Assert.Equal({"Part already on Goods In, update existing quantity!"}, messages)
         Assert.Equal("", entered)
     End Sub
+
+    <Fact>
+    Public Sub Job1_KeepsTheSaleOnScreenWhenTheServerRefusesTheInvoice()
+        Dim messages As New List(Of String), rows = -1
+        Dim calls = Run("Parts Sales", Function(p, d)
+                                           Select Case p
+                                               Case "WIN.PARTS.DETAILS" : Return "1þP100þMirrorþ1999þ1999þ20þA1þþþþ5þþþþ1200"
+                                               Case "WIN.PARTS.INVOICE" : Return "0þAccount on stop"
+                                           End Select
+                                           Return Nothing
+                                       End Function,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "FrmPartsSales0"
+                                    DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "TxtPartNo").Text = "p100"
+                                    Dms(f).data("Part", 3) = "2"
+                                    Press(f, "BtnAddPart")
+                                    Press(f, "BtnCompleteReceipt2")
+                                    rows = CType(DmsPurchaseOrderTests.Member(f, "RptInvoice"), DmsReport).DataRowCount
+                                    f.Close()
+                                Case "frmPaymentMethod0"
+                                    CType(DmsPurchaseOrderTests.Member(f, "DmsMultiPaymentMethod1"), DmsMultiPaymentMethod).AmountTendered = "4798"
+                                    Press(f, "btnConfirm")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Contains("Account on stop", messages)
+        Assert.DoesNotContain(calls, Function(c) c.Key = "WIN.INVOICE.PRINT.TILL")
+        Assert.Equal(1, rows)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_PostsNoManufacturerPartNoOfAnOrderAsItsLinesEstimatedCost()
+        Dim messages As New List(Of String)
+        Dim calls = Run("Parts Goods In", Function(p, d)
+                                              Select Case p
+                                                  Case "WIN.REPORT.POPULATE" : Return DmsPurchaseOrderTests.Report("OrderýSupplier", "ORD5ýSUP1")
+                                                  Case "WIN.PARTS.RETRIEVE.ORDER" : Return "SUP1þþþ21533þþ2þþORD5þþP100þ2þ1250þMirrorþA1þ1999þ0þþ2399þþþMAN1"
+                                                  Case "WIN.PARTS.GOODS.IN" : Return "1þþGN77"
+                                              End Select
+                                              Return Nothing
+                                          End Function,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmPartsGoodsIn0" : Press(f, "btnSelectOrder")
+                                Case "frmRetrieveOrder0" : Return PickFirst(f, "DmsReport1")
+                                Case "frmPartsGoodsIn1"
+                                    Dms(f).data("GoodsNote", 3) = "DN1"
+                                    Press(f, "btnFinished")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Dim note = Sent(calls, "WIN.PARTS.GOODS.IN")
+        Assert.Equal({"P100", ""}, {note(9), note(20)})
+    End Sub
+
+    <Fact>
+    Public Sub Job2_ShowsAnOrdersRetailPriceInPoundsAndPostsNoManufacturerPartNoAsEstimatedCostOnTheRetailGoodsIn()
+        Dim messages As New List(Of String), retailIncVat As Object = Nothing
+        Dim calls = Run("Retail Goods In", Function(p, d)
+                                               Select Case p
+                                                   Case "WIN.REPORT.POPULATE" : Return DmsPurchaseOrderTests.Report("OrderýSupplier", "ORD5ýSUP1")
+                                                   Case "WIN.PARTS.RETRIEVE.ORDER" : Return "SUP1þþþ21533þþ2þþORD5þþP100þ2þ1250þMirrorþA1þ1999þ0þþ2399þþþMAN1"
+                                                   Case "WIN.PARTS.GOODS.IN" : Return "1þþGN77"
+                                               End Select
+                                               Return Nothing
+                                           End Function,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmRetailGoodsIn0" : Press(f, "btnSelectOrder")
+                                Case "frmRetrieveOrder0" : Return PickFirst(f, "DmsReport1")
+                                Case "frmRetailGoodsIn1"
+                                    retailIncVat = CType(DmsPurchaseOrderTests.Member(f, "_dsOrdered"), DataSet).Tables(0).Rows(0)("RetailIncVat")
+                                    Press(f, "btnAddAllOrdered")
+                                    Dms(f).data("GoodsNote", 3) = "DN1"
+                                    Press(f, "btnFinished")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal(23.99D, retailIncVat)
+        Dim note = Sent(calls, "WIN.PARTS.GOODS.IN")
+        Assert.Equal({"P100", ""}, {note(9), note(20)})
+    End Sub
 End Class
