@@ -120,6 +120,7 @@ Public Class frmRetailKitsMaintenance
                 dms.RefreshControls()
                 populate()
             End If
+            frmPart.Dispose()
         Catch ex As Exception
             WriteDiagnostics("frmRetailKitsMaintenance_btnAddPart_Click - Error: " & ex.Message)
         End Try
@@ -193,7 +194,7 @@ Public Class frmRetailKitsMaintenance
         Try
             Dim frmJob As New frmAddJobToKit
             If frmJob.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-                Dim LineNo As Integer = dms.Dcount("Kit", 5)
+                Dim LineNo As Integer = dms.Dcount("Kit", 5) + 1
                 dms.data("Kit", 5, LineNo) = frmJob.JobCode
                 dms.data("Kit", 6, LineNo) = frmJob.Description
                 dms.RefreshControls()
