@@ -42,11 +42,11 @@ Public Class frmRetailShopManagersToolkit
 
     Private Sub InvoiceReport()
         ' The initializer runs only on the first call for this toolkit instance. Later calls reuse
-        ' the same form until the reference is cleared in the catch below.
+        ' the same form until it is disposed or the reference is cleared in the catch below.
         Static inv_report As frmInvoiceReport = New frmInvoiceReport
 
         Try
-            If IsNothing(inv_report) Then
+            If IsNothing(inv_report) OrElse inv_report.IsDisposed Then
                 inv_report = New frmInvoiceReport
             End If
 
@@ -71,7 +71,7 @@ Public Class frmRetailShopManagersToolkit
         Static inv_detailed As frmPartsDetailedInvoiceReport = New frmPartsDetailedInvoiceReport
 
         Try
-            If IsNothing(inv_detailed) Or inv_detailed.IsDisposed Then
+            If IsNothing(inv_detailed) OrElse inv_detailed.IsDisposed Then
                 inv_detailed = New frmPartsDetailedInvoiceReport
             End If
 
@@ -94,7 +94,7 @@ Public Class frmRetailShopManagersToolkit
         Static tillrec As GalnoTra.frmTillReconciliation = New GalnoTra.frmTillReconciliation("10")
 
         Try
-            If IsNothing(tillrec) Then
+            If IsNothing(tillrec) OrElse tillrec.IsDisposed Then
                 tillrec = New GalnoTra.frmTillReconciliation("10")
             End If
 
