@@ -71,15 +71,15 @@ Public Class frmPartsManagersToolkit
     End Sub
     ''' <summary>
     ''' Discount code maintenance child, used for parts invoicing. Its Static is created with an
-    ''' initializer, so the first form exists from the first call. After that only a Nothing
-    ''' reference is replaced.
+    ''' initializer, so the first form exists from the first call. After that a Nothing or
+    ''' disposed (closed) reference is replaced.
     ''' </summary>
     Private Sub DisplayDiscountCode()
         '.....determine discount codes to be used for parts invoicing
         Static discountCodeForm As DmsParts.frmPartsDiscountCodeUpdate = New DmsParts.frmPartsDiscountCodeUpdate()
 
         Try
-            If (IsNothing(discountCodeForm)) Then
+            If (IsNothing(discountCodeForm) OrElse discountCodeForm.IsDisposed) Then
                 discountCodeForm = New DmsParts.frmPartsDiscountCodeUpdate()
             End If
             discountCodeForm.MdiParent = Me
@@ -106,7 +106,7 @@ Public Class frmPartsManagersToolkit
         Static tillRecForm As GalnoTra.frmTillReconciliation = New GalnoTra.frmTillReconciliation("10")
 
         Try
-            If (IsNothing(tillRecForm)) Then
+            If (IsNothing(tillRecForm) OrElse tillRecForm.IsDisposed) Then
                 tillRecForm = New GalnoTra.frmTillReconciliation("10")
             End If
             tillRecForm.MdiParent = Me
@@ -135,7 +135,7 @@ Public Class frmPartsManagersToolkit
         Static invoiceReportForm As DmsParts.frmInvoiceReport = New DmsParts.frmInvoiceReport
 
         Try
-            If (IsNothing(invoiceReportForm)) Then
+            If (IsNothing(invoiceReportForm) OrElse invoiceReportForm.IsDisposed) Then
                 invoiceReportForm = New DmsParts.frmInvoiceReport
             End If
             invoiceReportForm.MdiParent = Me
@@ -161,7 +161,7 @@ Public Class frmPartsManagersToolkit
         Static cashAccountsForm As DmsParts.frmCashAccounts = New DmsParts.frmCashAccounts
 
         Try
-            If (IsNothing(cashAccountsForm)) Then
+            If (IsNothing(cashAccountsForm) OrElse cashAccountsForm.IsDisposed) Then
                 cashAccountsForm = New DmsParts.frmCashAccounts
             End If
             cashAccountsForm.MdiParent = Me
@@ -190,7 +190,7 @@ Public Class frmPartsManagersToolkit
         Static stockListForm As DmsParts.frmPartsStockList = New DmsParts.frmPartsStockList
 
         Try
-            If (IsNothing(stockListForm)) Then
+            If (IsNothing(stockListForm) OrElse stockListForm.IsDisposed) Then
                 stockListForm = New DmsParts.frmPartsStockList
             End If
             stockListForm.MdiParent = Me
@@ -218,7 +218,7 @@ Public Class frmPartsManagersToolkit
         Static binListForm As DmsParts.frmPartsBinList = New DmsParts.frmPartsBinList
 
         Try
-            If (IsNothing(binListForm)) Then
+            If (IsNothing(binListForm) OrElse binListForm.IsDisposed) Then
                 binListForm = New DmsParts.frmPartsBinList
             End If
             binListForm.MdiParent = Me
@@ -244,7 +244,7 @@ Public Class frmPartsManagersToolkit
         Static userDefinedForm As DmsParts.frmSetupUserDefined = New DmsParts.frmSetupUserDefined
 
         Try
-            If (IsNothing(userDefinedForm)) Then
+            If (IsNothing(userDefinedForm) OrElse userDefinedForm.IsDisposed) Then
                 userDefinedForm = New DmsParts.frmSetupUserDefined
             End If
             userDefinedForm.MdiParent = Me
@@ -266,7 +266,7 @@ Public Class frmPartsManagersToolkit
         Static stockAdjReportForm As DmsParts.frmPartsStockAdjustmentReport = New DmsParts.frmPartsStockAdjustmentReport()
 
         Try
-            If (IsNothing(stockAdjReportForm)) Then
+            If (IsNothing(stockAdjReportForm) OrElse stockAdjReportForm.IsDisposed) Then
                 stockAdjReportForm = New DmsParts.frmPartsStockAdjustmentReport()
             End If
             stockAdjReportForm.MdiParent = Me
