@@ -204,6 +204,7 @@ Public Class frmPartsKitsMaintenance
                 populate()
 
             End If
+            newPart.Dispose()
 
         Catch ex As Exception
             WriteDiagnostics("frmPartsKitsMaintenance_" & "btnAddPart_Click" &
