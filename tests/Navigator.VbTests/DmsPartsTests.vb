@@ -656,4 +656,23 @@ Public Class DmsPartsTests
         Dim note = Sent(calls, "WIN.PARTS.GOODS.IN")
         Assert.Equal({"P100", ""}, {note(9), note(20)})
     End Sub
+
+    <Fact>
+    Public Sub Job11_ClosesAClearedMailOrderWithoutSendingItToTheLiveOrders()
+        TestItems.Put("MAIL.ORDERS,CLEARED", "MO6", "ONLINE")
+        Dim messages As New List(Of String)
+        Dim calls = Run("Shop Managers Toolkit", Function(p, d) If(d.StartsWith("WIN.RETAIL.MAILORDER.LIST"), DmsPurchaseOrderTests.Report("OrderýName", "MO6ýJ Bloggs"), Nothing),
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmRetailShopManagersToolkit0" : Press(f, "btnMailOrderProcessing")
+                                Case "frmRetailMailOrderProcessing0" : Return PickFirst(f, "DmsReport1")
+                                Case "frmRetailMailOrder0" : Press(f, "btnClose")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Contains(calls, Function(c) c.Key = "WIN.READ.ITEM" AndAlso c.Value.StartsWith("MAIL.ORDERS,CLEAREDþMO6"))
+        Assert.DoesNotContain(calls, Function(c) c.Key = "WIN.RETAIL.MAIL.ORDER.UPDATE")
+        Assert.Empty(messages)
+    End Sub
 End Class
