@@ -86,6 +86,7 @@ Public Class ExternalFiles
             End Try
         Catch ex As Exception
             frmDmsBase.LogError("ExternalFiles_UploadFileToServer - Error: " & ex.Message)
+            Throw
         End Try
     End Sub
 #Region "View File "
