@@ -675,4 +675,63 @@ Public Class DmsPartsTests
         Assert.DoesNotContain(calls, Function(c) c.Key = "WIN.RETAIL.MAIL.ORDER.UPDATE")
         Assert.Empty(messages)
     End Sub
+
+    ''' <summary>A part reply whose fields 1-3 and the link fields 72 (file) and 73 (description) are filled.</summary>
+    Private Shared Function PartWithLink(file As String, description As String) As String
+        Dim fields(72) As String
+        fields(0) = "1" : fields(1) = "P100" : fields(2) = "Mirror" : fields(71) = file : fields(72) = description
+        Return String.Join("þ", fields)
+    End Function
+
+    <Fact>
+    Public Sub Job5_ListsTheLinksStoredWithTheLoadedPart()
+        Dim messages As New List(Of String), links As New List(Of String)
+        Run("Part Records", Function(p, d) If(p = "WIN.PARTS.GET.DETAIL", PartWithLink("fitting.pdf", "Fitting guide"), Nothing),
+            Function(f, n)
+                If n = 0 Then
+                    DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtPartNo").Text = "p100"
+                    Press(f, "btnUpdate")
+                    Dim report = CType(DmsPurchaseOrderTests.Member(f, "rptLinks"), DmsReport)
+                    For row = 0 To report.DataRowCount - 1
+                        links.Add(report.Item(row, 0) & "|" & report.Item(row, 1))
+                    Next
+                End If
+                f.Close()
+                Return True
+            End Function, messages)
+        Assert.Equal({"Fitting guide|fitting.pdf"}, links)
+    End Sub
+
+    <Fact>
+    Public Sub Job5_UploadsAPartFileBesideAnEarlierFileOfTheSameName()
+        Dim server = IO.Path.Combine(Navigator.Core.Common.Helpers.FolderHelper.ServerRootFolder(), "files\")
+        Call New clsDmsData().WriteFile(server & "wiring.txt", Text.Encoding.UTF8.GetBytes("earlier"))
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(IO.Path.Combine(folder, "wiring.txt"), "new")
+        Dim messages As New List(Of String), linked = ""
+        Run("Part Records", Function(p, d) If(p = "WIN.PARTS.GET.DETAIL", "1þP100þMirror", Nothing),
+            Function(f, n)
+                Select Case f.GetType().Name & n
+                    Case "frmViewPart0"
+                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtPartNo").Text = "p100"
+                        Press(f, "btnUpdate")
+                        ShowTab(f, "tabLinks")
+                        Press(f, "btnUploadFile")
+                        linked = Dms(f).data("Part", 72, 1)
+                        f.Close()
+                    Case "frmUploadFile0"
+                        Dms(f).data("File", 1) = "Wiring diagram"
+                        Dms(f).data("File", 2) = IO.Path.Combine(folder, "wiring.txt")
+                        Press(f, "btnUpload")
+                    Case Else : f.Close()
+                End Select
+                Return True
+            End Function, messages)
+        IO.Directory.Delete(folder, True)
+        Assert.Equal("wiring_1.txt", linked)
+        Assert.Equal("earlier", Text.Encoding.UTF8.GetString(New clsDmsData().ReadFile(server & "wiring.txt")))
+        Assert.Equal("new", Text.Encoding.UTF8.GetString(New clsDmsData().ReadFile(server & "wiring_1.txt")))
+        Assert.Empty(messages)
+    End Sub
 End Class
