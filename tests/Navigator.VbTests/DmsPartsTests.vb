@@ -734,4 +734,39 @@ Public Class DmsPartsTests
         Assert.Equal("new", Text.Encoding.UTF8.GetString(New clsDmsData().ReadFile(server & "wiring_1.txt")))
         Assert.Empty(messages)
     End Sub
+
+    <Fact>
+    Public Sub Job3_EditsTheStockOrderParameterRowPickedAfterDeletingAnEditedOne()
+        Dim messages As New List(Of String)
+        Dim rows = {"Slowý1ý2ý3ý4ý5ý6ý7ý8ý9", "Mediumý1ý2ý3ý4ý5ý6ý7ý8ý9", "Fastý1ý2ý3ý4ý5ý6ý7ý8ý9"}
+        Dim calls = Run("Stock Orders", Function(p, d)
+                                            If p = "WIN.REPORT.POPULATE" AndAlso d.StartsWith("WIN.PARTS.STOCK.ORDER.PARAMS.GETþ") Then
+                                                Return "Listþ1þNameýS1ýS2ýC1ýC2ýA1ýA2ýSafetyýTopUpýWeeksþ" & String.Join("ý", Enumerable.Repeat("10", 10)) & "þ" & String.Join("þ", rows)
+                                            End If
+                                            Return If(p = "WIN.PARTS.STOCK.ORDER.PARAMS.SET", "1", Nothing)
+                                        End Function,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmStockOrderMain0" : Press(f, "btnParameters")
+                                Case "frmStockOrderMain1"
+                                    Dim params = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of frmStockOrderParameters).Single()
+                                    Dim report = CType(DmsPurchaseOrderTests.Member(params, "rptParams"), DmsReport)
+                                    If report.DataRowCount < 3 Then Return False
+                                    DmsPurchaseOrderTests.DoubleClickRow(report, 0)
+                                    DmsPurchaseOrderTests.Child(Of DmsTextBox)(params, "txtDescription").Text = "Slower"
+                                    Press(params, "btnUpdate")
+                                    DmsPurchaseOrderTests.DoubleClickRow(report, 0)
+                                    Press(params, "btnDelete")
+                                    DmsPurchaseOrderTests.DoubleClickRow(report, 1)
+                                    DmsPurchaseOrderTests.Child(Of DmsTextBox)(params, "txtDescription").Text = "Fastest"
+                                    Press(params, "btnUpdate")
+                                    Press(params, "btnClose")
+                                    f.Close()
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal("MediumýFastest", Sent(calls, "WIN.PARTS.STOCK.ORDER.PARAMS.SET")(0))
+        Assert.Empty(messages)
+    End Sub
 End Class
