@@ -454,7 +454,11 @@ Public Class FrmVehicleAdminToolkit
                 .Multiselect = True
                 .Title = "Uploading Photos"
                 .ShowHelp = True
-                .ShowDialog()
+                If .ShowDialog() <> DialogResult.OK Then
+                    OneFD.Dispose()
+                    dms.ReleaseRecord("files")
+                    Return
+                End If
 
             End With
         Else
