@@ -117,7 +117,6 @@ Partial Public Class frmSales360
         Dim arrDate As String()
 
         Try
-            NewDate = Me.dms.DateOConv(_date)
             StartDateStr = Me.todayCalendar.Start.ToString("dd/MM/yyyy")
 
             Me.dms.CreateRecordOnly("tmp")
@@ -140,8 +139,8 @@ Partial Public Class frmSales360
                     For j As Integer = 1 To Me.dms.Dcount("calendar", 1, i)
 
                         Dim TimeSlotsApp As Appointment = Me.todayCalendarStorage.CreateAppointment(AppointmentType.Normal)
-                        NewDate = Date.Parse(StartDateStr)
-                        NewDate.AddDays(i - 1)
+                        NewDate = Me.todayCalendar.Start.Date
+                        NewDate = NewDate.AddDays(i - 1)
                         ' Day i is _date plus i - 1, so i = 3 falls two days after _date.
                         DateCal = _date + i - 1
                         Dim strStartHour As String = Int(Me.dms.datanumeric("calendar", 2, i, j) / 3600)
