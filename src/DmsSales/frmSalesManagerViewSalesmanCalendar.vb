@@ -75,7 +75,7 @@ Public Class frmSalesManagerViewSalesmanCalendar
                 .Views.FullWeekView.WorkTime.End = New TimeSpan(0, shiftEndHr, shiftEndMin, 0)
                 .Views.FullWeekView.VisibleTime.End = New TimeSpan(0, shiftEndHr, shiftEndMin, 0)
 
-                Dim d As Date = dms.DateOConv(_date)
+                Dim d As Date = .Start.Date
                 Dim _ddmmyyy As String = _date
                 Dim _oddmmyyyy As String = .Start.ToString("dd/MM/yyyy")
 
@@ -94,7 +94,7 @@ Public Class frmSalesManagerViewSalesmanCalendar
                     Exit Sub
                 End If
 
-                salesmanCalendar.GoToDate(_oddmmyyyy)
+                salesmanCalendar.GoToDate(.Start.Date)
                 salesmanCalendarStorage.Appointments.Clear()
                 salesmanCalendarStorage.Resources.Clear()
 
@@ -107,8 +107,8 @@ Public Class frmSalesManagerViewSalesmanCalendar
 
                     Dim c As Integer = dms.Dcount("calendar", 1, month)
 
-                    d = Date.Parse(_oddmmyyyy)
-                    d.AddDays(month - 1)
+                    d = .Start.Date
+                    d = d.AddDays(month - 1)
 
                     ' _date is an internal day number, so adding month - 1 steps through the
                     ' week's days.
