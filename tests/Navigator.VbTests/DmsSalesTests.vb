@@ -216,4 +216,25 @@ Public Class DmsSalesTests
             ResetUser()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Job4_ASmsTemplateWithoutALinkIsSavedWithoutTheLinkOfTheOnePickedBefore()
+        TestItems.Put("EMAIL.TEMPLATES", "SMS.T46A", "OfferþþþHTTP://DEALER.EXAMPLE/OFFERþLINK1þþSee /LINK/")
+        TestItems.Put("EMAIL.TEMPLATES", "SMS.T46B", "ThanksþþþþþþThank you for your visit")
+        Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.REPORT.POPULATE" AndAlso data.StartsWith("WIN.EMAIL.TEMPLATE.MANAGE"), DmsPurchaseOrderTests.Report("IdýName", "SMS.T46AýOfferþSMS.T46BýThanks"), Nothing))
+            Dim f = CType(OpenFromMenu("Sales SMS Templates"), frmSalesSmsTemplateEditor)
+            Try
+                Dim list = CType(DmsPurchaseOrderTests.Member(f, "TamplatesList"), DmsReport)
+                ModalDialogs.WaitFor(Function() list.DataSource IsNot Nothing AndAlso list.DataSource.Count = 2)
+                f.GetType().GetMethod("TamplatesList_RowSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {0})
+                f.GetType().GetMethod("TamplatesList_RowSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {1})
+                DmsPurchaseOrderTests.Child(Of DmsButton)(f, "BtnSaveTemplate").PerformClick()
+                Dim sent = answers.Calls.Last(Function(c) c.Key = "WIN.EMAIL.TEMPLATE.MANAGE").Value.Split("þ"c)
+                Assert.Equal({"7ýSMS.T46B", "Thanks", "", ""}, {sent(0), sent(1), sent(4), sent(5)})
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
+
 End Class
