@@ -237,4 +237,38 @@ Public Class DmsSalesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Job4_DeletingATriggerAndPressingDeleteAgainDeletesNoOtherTrigger()
+        Dim saved = Extensions.Global.DmsUser.Licence
+        Try
+            NavigatorMainWindowTests.LogInStaff7()
+            ResetUser()
+            Dim eventId = "MAIN.EVENT." & Extensions.Global.DmsUser.BranchNo
+            TestItems.Put("DMS.TEXT", "ENQUIRY.TRIGGER.TYPE", "ENQUIRYþEMAILýSMSþSALES MANAGERýCUSTOMERþ1ý0")
+            TestItems.Put("PARAMETERS", eventId, "1þENQUIRYýENQUIRYýENQUIRYþ1ý1ý1þ1ý2ý2þT1ýT2ýT3þ1ý2ý2þa@dealer.co.ukýýþ1ý1ý1")
+            ' The first trigger is picked and deleted; Delete is then pressed again with no row
+            ' picked.
+            Using answers = _server.Answering(New Dictionary(Of String, String)),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                           If TypeOf f IsNot frmSalesTriggerSetup Then
+                                                               If n = 0 Then CType(DmsPurchaseOrderTests.Member(f, "BarButtonItem5"), DevExpress.XtraBars.BarItem).PerformClick() Else f.Close()
+                                                               Return True
+                                                           End If
+                                                           f.GetType().GetMethod("TriggerReport_RowClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {0})
+                                                           DmsPurchaseOrderTests.Child(Of DmsButton)(f, "BtnDelete").PerformClick()
+                                                           DmsPurchaseOrderTests.Child(Of DmsButton)(f, "BtnDelete").PerformClick()
+                                                           f.Close()
+                                                           Return True
+                                                       End Function, New List(Of String))
+                OpenFromMenu("Sales Managers Toolkit")
+            End Using
+            Dim stored As New clsDmsData
+            stored.createrecord("Event", "PARAMETERS", eventId, clsDmsData.ReadAction.ReadRecord)
+            Assert.Equal({"T2", "T3"}, {stored.data("Event", 5, 1), stored.data("Event", 5, 2)})
+            Assert.Equal(2, stored.Dcount("Event", 5, 0))
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+            ResetUser()
+        End Try
+    End Sub
 End Class
