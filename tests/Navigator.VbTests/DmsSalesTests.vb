@@ -271,4 +271,31 @@ Public Class DmsSalesTests
             ResetUser()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Job1_TheNewSalesDeskBoardHasAColumnForEachStageOfTheDefaultPipeline()
+        Dim saved = Extensions.Global.DmsUser.Licence
+        Try
+            NavigatorMainWindowTests.LogInStaff7()
+            Extensions.Global.DmsUser.Licence = "NewEnquiry"
+            ResetUser()
+            TestItems.Put("PROFILE.TABLES", "DMS.SALES360.PIPELINE.1", "ContactedýTest DriveýNegotiation")
+            ' No pipeline is picked on opening, so the board takes pipeline 1.
+            Dim captions As New List(Of String)
+            Using answers = _server.Answering(New Dictionary(Of String, String)),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                           If TypeOf f IsNot frmSales360New Then Return False
+                                                           If Not answers.Calls.Any(Function(c) c.Key = "WIN.SALES.ENQUIRY.OUTSTANDING.NEW") Then Return False
+                                                           captions.AddRange(CType(DmsPurchaseOrderTests.Member(f, "TileView1"), DevExpress.XtraGrid.Views.Tile.TileView).OptionsKanban.Groups.Select(Function(g) g.Caption))
+                                                           f.Close()
+                                                           Return True
+                                                       End Function, New List(Of String))
+                OpenFromMenu("Sales 360")
+            End Using
+            Assert.Equal({"New Enquiry", "Contacted", "Test Drive", "Negotiation"}, captions)
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+            ResetUser()
+        End Try
+    End Sub
 End Class
