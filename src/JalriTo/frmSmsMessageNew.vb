@@ -223,12 +223,13 @@ Public Class frmSmsMessageNew
                 ' A caret at 0 counts as no position chosen, so the placeholder goes where the
                 ' existing /LINK/ starts.
                 If insertPos = 0 Then
-                    insertPos = TbDescription.Text.IndexOf("/LINK/")
+                    insertPos = Math.Max(TbDescription.Text.IndexOf("/LINK/"), 0)
                 End If
                 'remove exsisting link
+                insertPos = TbDescription.Text.Substring(0, insertPos).Replace("/LINK/", "").Length
                 TbDescription.Text = TbDescription.Text.Replace("/LINK/", "")
                 'insert new link
-                TbDescription.Text = TbDescription.Text.Insert(insertPos, "/LINK/")
+                TbDescription.Text = TbDescription.Text.Insert(Math.Min(insertPos, TbDescription.Text.Length), "/LINK/")
                 lnk = frmNew.link
 
 
