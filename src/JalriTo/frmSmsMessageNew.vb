@@ -142,11 +142,14 @@ Public Class frmSmsMessageNew
             dms.createrecord("SMS", "EMAIL.TEMPLATES", ID, DorleVo.clsDmsData.ReadAction.Read)
 
             ' Message and link are copied into Data only when SMS attribute 5 is non-empty;
-            ' otherwise Data keeps whatever it held before.
+            ' otherwise Data is emptied, so no earlier link is saved with this template.
             If dms.data("SMS", 5, 0, 0) <> "" Then
                 dms.set_data("Data", 4, 0, 0, dms.data("SMS", 4, 0, 0))
                 dms.set_data("Data", 5, 0, 0, dms.data("SMS", 5, 0, 0))
                 lnk = dms.data("SMS", 4, 1, 1)
+            Else
+                dms.CreateRecordOnly("Data")
+                lnk = ""
             End If
             ' Marks the loaded template so the next save sends the update action for this ID.
             newOrNot = 1
