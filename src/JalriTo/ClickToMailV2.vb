@@ -425,9 +425,9 @@ Public Class ClickToMailV2
             End If
 
             Try
-                ' Double.Parse uses the current culture, so the reply's decimal format must match
-                ' the machine's settings.
-                Return Double.Parse(hshRes("Current balance"))
+                ' The reply's decimal point is read with the invariant culture, whatever the
+                ' machine's settings.
+                Return Double.Parse(hshRes("Current balance"), System.Globalization.CultureInfo.InvariantCulture)
 
             Catch
                 ' An unparsable or missing balance returns 0.999999. Missing credentials or a
