@@ -62,4 +62,28 @@ Public Class DorleVoLookupTests
             Assert.Equal(1, selected)
         End Using
     End Sub
+    ' Chosen staff are given by their numbers in the staff list (PROFILE.TABLES 6), however the
+    ' list of those still to choose has shrunk: BOB, then CAT, then All Staff give 2, 3 and 1.
+    <Fact>
+    Public Sub ChoosesStaffByTheirNumbers()
+        TestItems.Put("PROFILE.TABLES", "6", "ANNýBOBýCAT")
+        Try
+            Using chooser As New ChooseStaff
+                chooser.Show()
+                Dim staff = CType(chooser.Controls.Find("txtStaff", True)(0), DevExpress.XtraEditors.ListBoxControl)
+                Dim add = CType(chooser.Controls.Find("btnAdd", True)(0), Button)
+                staff.SelectedIndex = 1
+                add.PerformClick()
+                Assert.Equal("2", chooser.StaffList)
+                staff.SelectedIndex = 1
+                add.PerformClick()
+                Assert.Equal("2ý3", chooser.StaffList)
+                CType(chooser.Controls.Find("btnAll", True)(0), Button).PerformClick()
+                Assert.Equal("2ý3ý1", chooser.StaffList)
+                Assert.Equal(0, staff.Items.Count)
+            End Using
+        Finally
+            TestItems.Put("PROFILE.TABLES", "6", "")
+        End Try
+    End Sub
 End Class
