@@ -64,4 +64,17 @@ Public Class DorleVoRulesTests
         Assert.True(release.IsCompleted)
         Assert.InRange(watch.ElapsedMilliseconds, 1400, 6000)
     End Sub
+    ' A date picked with a time of day (the tablet picker's afternoon default) is stored as that
+    ' day's number and shows as that day.
+    <Fact>
+    Public Sub StoresADatePickedWithATimeAsItsDay()
+        Dim dms As New clsDmsData
+        dms.CreateRecordOnly("Job")
+        Using picker As New DmsDateEditTablet With {.RecordName = "Job", .Amc = 4}
+            picker.DmsDataControl = dms
+            picker.QmData = New Date(2026, 12, 17, 15, 30, 0).ToString()
+            Assert.Equal("21536", dms.data("Job", 4))
+            Assert.Equal("17/12/2026", picker.QmData)
+        End Using
+    End Sub
 End Class
