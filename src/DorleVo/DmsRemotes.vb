@@ -588,7 +588,8 @@ Public Class DmsRemotes
 
             _response.Close()
             _request = Nothing
-        Catch
+        Catch ex As Exception
+            TryCast(ex, WebException)?.Response?.Close()
             _response.Close()
             Err.Raise(11000, "Http web service error")
             _request = Nothing
