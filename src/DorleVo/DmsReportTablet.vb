@@ -648,8 +648,8 @@ Public Class DmsReportTablet
         End Get
     End Property
     ''' <summary>
-    ''' The getter treats RowNo as a data source index, while the setter passes RowNo straight
-    ''' through as a row handle.
+    ''' RowNo is a data source index, as in Item by column name. The setter maps it to a row handle
+    ''' first.
     ''' </summary>
     Default Public Property Item(ByVal RowNo As Integer, ByVal ColNo As Integer) As String
         Get
@@ -664,7 +664,7 @@ Public Class DmsReportTablet
         Set(ByVal value As String)
             Try
                 Dim Col As DevExpress.XtraGrid.Columns.GridColumn = GridView1.Columns(ColNo)
-                GridView1.SetRowCellValue(RowNo, Col, value)
+                GridView1.SetRowCellValue(GridView1.GetRowHandle(RowNo), Col, value)
             Catch ex As Exception
                 clsDmsData.LogError("DmsReport_Item - Error: " & ex.Message)
             End Try
