@@ -1340,7 +1340,7 @@ Public Class DmsReportTablet
             Set(ByVal value As String)
                 Try
                     If _currRowHandle >= 0 Then
-                        _gridView.SetRowCellValue(_currRowHandle, _col, value)
+                        _gridView.SetRowCellValue(_gridView.GetRowHandle(_currRowHandle), _col, value)
                     End If
                 Catch ex As Exception
                     clsDmsData.LogError("DmsReport_Text - Error: " & ex.Message)
@@ -1366,7 +1366,7 @@ Public Class DmsReportTablet
 
                 Try
                     If _currRowHandle >= 0 Then
-                        _gridView.SetRowCellValue(_currRowHandle, _col, value)
+                        _gridView.SetRowCellValue(_gridView.GetRowHandle(_currRowHandle), _col, value)
                     End If
                 Catch ex As Exception
                     clsDmsData.LogError("DmsReport_Value - Error: " & ex.Message)
@@ -1389,7 +1389,7 @@ Public Class DmsReportTablet
             Set(ByVal value As String)
                 Try
                     If _currRowHandle >= 0 Then
-                        _gridView.SetRowCellValue(_currRowHandle, _col, value)
+                        _gridView.SetRowCellValue(_gridView.GetRowHandle(_currRowHandle), _col, value)
                     End If
                 Catch ex As Exception
                     clsDmsData.LogError("DmsReport_CellText - Error: " & ex.Message)
