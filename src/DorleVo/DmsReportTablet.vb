@@ -1636,8 +1636,11 @@ Public Class DmsReportTablet
         Try
             ' Captures the grid as currently drawn, so only the visible rows and columns are
             ' copied.
-            Dim bmp = New Bitmap(GridControl1.Width, GridControl1.Height)
-            GridControl1.DrawToBitmap(bmp, GridControl1.Bounds)
+            Dim bmp As Bitmap = Nothing
+            Me.Invoke(New MethodInvoker(Sub()
+                                            bmp = New Bitmap(GridControl1.Width, GridControl1.Height)
+                                            GridControl1.DrawToBitmap(bmp, New Rectangle(0, 0, GridControl1.Width, GridControl1.Height))
+                                        End Sub))
             Clipboard.SetImage(bmp)
         Catch ex As Exception
             Dim msg As String = ex.Message
