@@ -78,6 +78,8 @@ Partial Public Class DmsReport
 
         ' Columns must exist before the loop, because every step looks them up by name.
         GridView1.PopulateColumns()
+        ' SetTotals adds the group summaries of this load again, so those of an earlier load go.
+        GridView1.GroupSummary.Clear()
         'setting the type of data displayed
         GridControl1.BeginUpdate()   'suspend update
         For Each col In _colTypeList
@@ -344,6 +346,7 @@ Partial Public Class DmsReport
 
     Public Sub CalcTots()
         Try
+            GridView1.GroupSummary.Clear()
             For Each w In m_TotalCols
                 Try
                     ' A non-numeric entry throws here and is logged, and the remaining columns are
