@@ -68,6 +68,29 @@ Public Class DorleVoReportTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ShowsEachGroupTotalOnceWhenAReportIsLoadedAgain()
+        Dim reply = "Stock Listþ1þStock NoýMakeýPriceþ10ý10ýTR10þ100.1ýFORDý12500þ100.2ýVAUXHALLý8995"
+        Using form As New Form, report As New DmsReport With {.Name = "rptTotals", .Dock = DockStyle.Top}, tablet As New DmsReportTablet With {.Name = "rptTotalsTablet", .Dock = DockStyle.Fill}
+            form.Controls.Add(tablet)
+            form.Controls.Add(report)
+            form.Show()
+            Using _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", reply}})
+                For load As Integer = 1 To 2
+                    Dim populate = report.PopulateCallAsync("WIN.STOCK.LIST", New PrideRel.DynamicArray With {.StringVal = "1"})
+                    While Not populate.IsCompleted
+                        Application.DoEvents()
+                    End While
+                    Assert.True(populate.Result)
+                    tablet.PopulateCall("WIN.STOCK.LIST", New PrideRel.DynamicArray With {.StringVal = "1"})
+                Next
+            End Using
+            Assert.Equal({"Price"}, report.GridView1.GroupSummary.Select(Function(s) s.FieldName))
+            Dim tabletView = CType(tablet.Controls.OfType(Of DevExpress.XtraGrid.GridControl)().Single().MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            Assert.Equal({"Price"}, tabletView.GroupSummary.Select(Function(s) s.FieldName))
+        End Using
+    End Sub
+
     ' Notes the preview's page orientation (print preview) or picture size (no printer), then closes it.
     Private Shared Sub ClosePreview(closer As Timer, ByRef preview As Object)
         Dim f = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Modal)
