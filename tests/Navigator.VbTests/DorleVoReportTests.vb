@@ -91,6 +91,25 @@ Public Class DorleVoReportTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ATabletReportBoundToARecordShowsALineAddedLater()
+        Using form As New Form, report As New DmsReportTablet With {.Name = "rptLines", .Dock = DockStyle.Fill}
+            form.Controls.Add(report)
+            form.Show()
+            Dim dms As New clsDmsData
+            dms.CreateRecordOnly("Lines")
+            dms.data("Lines", 1, 1) = "C100"
+            dms.data("Lines", 2, 1) = "2"
+            report.DmsDataControl = dms
+            report.PopulateToDynArray("Lines", {1, 2}, {"Code", "Qty"}, {"10", "10"})
+            Assert.Equal(1, report.DataRowCount)
+            dms.data("Lines", 1, 2) = "C200"
+            dms.data("Lines", 2, 2) = "1"
+            Assert.Equal(2, report.DataRowCount)
+            Assert.Equal("C200", report(1, "Code"))
+        End Using
+    End Sub
+
     ' Notes the preview's page orientation (print preview) or picture size (no printer), then closes it.
     Private Shared Sub ClosePreview(closer As Timer, ByRef preview As Object)
         Dim f = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Modal)
