@@ -110,6 +110,26 @@ Public Class DorleVoReportTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ATabletReportFilledBeforeItsFormShowsShowsEveryPage()
+        Using form As New Form, report As New DmsReportTablet With {.Name = "rptPages", .Dock = DockStyle.Fill}
+            form.Controls.Add(report)
+            Dim complete As Boolean = False
+            AddHandler report.PopulateComplete, Sub(r) complete = True
+            Using _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", "Stock Listþ2þStock NoýMakeþ10ý10þ100.1ýFORDþ100.2ýVAUXHALL"}, {"WIN.REPORT.GETPAGE", "Stock NoýMakeþ10ý10þ100.3ýFORD"}})
+                report.PopulateCall("WIN.STOCK.LIST", New PrideRel.DynamicArray With {.StringVal = "1"})
+                Dim waited = Stopwatch.StartNew()
+                While Not complete AndAlso waited.Elapsed.TotalSeconds < 10
+                    Application.DoEvents()
+                End While
+            End Using
+            form.Show()
+            Assert.True(complete)
+            Assert.Equal(3, report.DataRowCount)
+            Assert.Equal("100.3", report(2, "Stock No"))
+        End Using
+    End Sub
+
     ' Notes the preview's page orientation (print preview) or picture size (no printer), then closes it.
     Private Shared Sub ClosePreview(closer As Timer, ByRef preview As Object)
         Dim f = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Modal)
