@@ -276,8 +276,8 @@ Public Class DmsJangomail
         .data("args", 4) = .data("params", 4)
         For groupIdx As Integer = 0 To _groups.Count - 1
           txGroup = _groups.Item(groupIdx)
-          .data("args", 5, groupIdx) = txGroup.Id
-          .data("args", 6, groupIdx) = txGroup.Name
+          .data("args", 5, groupIdx + 1) = txGroup.Id
+          .data("args", 6, groupIdx + 1) = txGroup.Name
         Next
         .record("tmp") = .CallProg("WIN.JMAIL.PARAMS.SAVE", .record("args"))
       End With
@@ -1577,7 +1577,7 @@ Public Class DmsJangomail
         Dim template As DmsHtmlTemplate = GetHtmlItemByFollowUpCode(FollowUpCode)
         If Not IsNothing(template) AndAlso template.html.Length = 0 Then
           template.DatabaseRead(_dmsDataClass)
-          SetHtml(FollowUpCode, template.html)
+          SetHtml(template.FollowUpCode, template.html)
         End If
         Return template
       End Get
