@@ -383,7 +383,7 @@ Public Class DmsHtmlEmailTemplates
 			If Not (IsNothing(htmlItem)) Then
 				If htmlItem.html.Length = 0 Then
 					htmlItem.DatabaseRead(_dmsDataClass)
-					SetHtml(FollowUpCode, htmlItem.html)
+					SetHtml(htmlItem.FollowUpCode, htmlItem.html)
 				End If
 			End If
 
