@@ -550,12 +550,14 @@ Public Class DmsLookup
     ''' The + button depends on _has_Focus, so each focus change re-runs the layout.
     ''' </summary>
     Protected Overrides Sub OnEnter(e As EventArgs)
+        MyBase.OnEnter(e)
         _has_Focus = True
         ResizeControl()
 
     End Sub
 
     Protected Overrides Sub OnLeave(e As EventArgs)
+        MyBase.OnLeave(e)
         _has_Focus = False
         ResizeControl()
     End Sub
