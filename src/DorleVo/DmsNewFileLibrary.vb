@@ -199,7 +199,7 @@ Public Class DmsNewFileLibrary
 
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
 
-        If FileListC.FocusedItem IsNot Nothing AndAlso (FileListC.FocusedItem.Index <> -1) Then
+        If FileListC.FocusedItem IsNot Nothing AndAlso (FileListC.FocusedItem.Index <> -1) AndAlso FileListC.FocusedItem.Index <> 0 Then
 
             If clsDmsData.DmsMsgbox("Do you really want to delete this file?", _
              vbYesNo, "Delete file") = vbYes Then
