@@ -212,11 +212,15 @@ Public Class DmsNewFileLibraryForm
             End Try
         End If
         SaveFromByteArray(FileData, Fname)
+        If Not File.Exists(Fname) Then
+            clsDmsData.DmsMsgbox("Unable to open the document.", MsgBoxStyle.Exclamation, "Document Archive")
+            Exit Sub
+        End If
         System.Diagnostics.Process.Start(Fname)
     End Sub
 
     ''' <summary>
-    ''' Write errors are swallowed, so the caller gets no signal that the file was not written.
+    ''' Write errors are swallowed here, so the caller checks whether the file was written.
     ''' </summary>
     Public Sub SaveFromByteArray(ByVal FileData() As Byte, ByVal FilePath As String)
         Try
