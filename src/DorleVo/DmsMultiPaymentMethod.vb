@@ -417,12 +417,14 @@ Public Class DmsMultiPaymentMethod
                 _CustomerId = LoyaltyD.CustomerId
                 _LoyaltyPointsAllocated = LoyaltyD.LoyaltyPointsAllocated
                 _LoyaltyPointsRedeemed = LoyaltyD.LoyaltyPointsRedeemed
+                ' Restores any earlier redemption before the new one is taken off.
+                Dim undiscounted As Long = dms.datanumeric("PaymentTmp", 1, 0, 0) + dms.datanumeric("PaymentTmp", 4, 0, 0)
                 dms.datanumeric("PaymentTmp", 4, 0, 0) = LoyaltyD.loyaltyDiscountAmount
                 dms.datanumeric("PaymentTmp", 5, 0, 0) = LoyaltyD.LoyaltyPointsAllocated
                 ' The loyalty discount is taken off the outstanding amount, for example 50.00 -
                 ' 5.00 = 45.00. _InvoiceTotal is set first, as each write reruns PopulateData,
                 ' which writes it to attribute 1.
-                _InvoiceTotal = dms.datanumeric("PaymentTmp", 1, 0, 0) - dms.datanumeric("PaymentTmp", 4, 0, 0)
+                _InvoiceTotal = undiscounted - dms.datanumeric("PaymentTmp", 4, 0, 0)
                 dms.datanumeric("PaymentTmp", 1, 0, 0) = _InvoiceTotal
                 lblLoyaltyDiscount.Visible = True
                 txtLoyaltyDiscount.Visible = True
