@@ -411,7 +411,7 @@ Public Class DmsMultiPaymentMethod
 
     Private Sub btnAllocatePoints_Click(sender As Object, e As EventArgs) Handles btnLoyaltyPoints.Click
         Try
-            Dim LoyaltyD As New frmLoyaltyPoints(LoyaltyPointsAvailable)
+            Using LoyaltyD As New frmLoyaltyPoints(LoyaltyPointsAvailable)
 
             If LoyaltyD.ShowDialog() = DialogResult.OK Then
                 _CustomerId = LoyaltyD.CustomerId
@@ -431,6 +431,7 @@ Public Class DmsMultiPaymentMethod
                 lblLoyaltyPointsAwarded.Visible = True
                 txtLoyaltyPointsAwareded.Visible = True
             End If
+            End Using
         Catch ex As Exception
             LogError("DmsMultiPaymentMethod_btnAllocatePoints_Click - Error: " & ex.Message)
         End Try
