@@ -351,7 +351,10 @@ Public Class DmsPaymentMethod
                 dms.datanumeric("PaymentTmp", 4, 0, 0) = frmSelectLoyaltyPoint.loyaltyDiscountAmount
                 dms.datanumeric("PaymentTmp", 5, 0, 0) = frmSelectLoyaltyPoint.LoyaltyPointsAllocated
                 ' Takes the redemption off the amount due, so 100 due with 5 redeemed leaves 95.
-                dms.datanumeric("PaymentTmp", 1, 0, 0) = undiscounted - dms.datanumeric("PaymentTmp", 4, 0, 0)
+                ' _InvoiceTotal is set first, as each write reruns PopulateData, which writes it
+                ' to field 1.
+                _InvoiceTotal = undiscounted - dms.datanumeric("PaymentTmp", 4, 0, 0)
+                dms.datanumeric("PaymentTmp", 1, 0, 0) = _InvoiceTotal
                 lblLoyaltyDiscount.Visible = True
                 txtLoyaltyDiscount.Visible = True
                 lblLoyaltyPointsAwarded.Visible = True
