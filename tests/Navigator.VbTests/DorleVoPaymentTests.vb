@@ -166,4 +166,47 @@ Public Class DorleVoPaymentTests
                                         End Sub))
         shown.Add(If(refund IsNot Nothing, refund.CardDetails, f.Controls.Find("lblText", True)(0).Text))
     End Sub
+
+    ' Loyalty points redeemed on a payment panel come off the amount due and stay off while the
+    ' panel reloads; redeeming again replaces the first discount instead of adding to it. The
+    ' loyalty dialog is answered as its Redeem leaves it: Redemption holds the discount in pence.
+    <Theory>
+    <InlineData(GetType(DmsPaymentMethod))>
+    <InlineData(GetType(DmsMultiPaymentMethod))>
+    Public Sub TakesRedeemedLoyaltyPointsOffTheAmountDue(panelType As Type)
+        Dim discount = 0
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    Dim f = Application.OpenForms.OfType(Of frmLoyaltyPoints)().FirstOrDefault()
+                                    If f Is Nothing OrElse Not f.Visible Then Return
+                                    Dim fdms = CType(GetType(frmDmsBase).GetField("dms", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f), clsDmsData)
+                                    fdms.CreateRecordOnly("Redemption")
+                                    fdms.data("Redemption", 1) = CStr(discount)
+                                    CType(f.Controls.Find("btnClose", True)(0), DmsButton).PerformClick()
+                                End Sub
+        Dim dms As New clsDmsData
+        dms.CreateRecordOnly("Pay")
+        Using form As New Form, panel As Control = CType(Activator.CreateInstance(panelType), Control)
+            Dim pay As Object = panel
+            panel.Name = "Pay"
+            form.Controls.Add(panel)
+            pay.RecordName = "Pay"
+            pay.Amc = 1
+            pay.InvoiceTotal = "5000"
+            pay.DmsDataControl = dms
+            form.Show()
+            Dim redeem = panelType.GetMethod("btnAllocatePoints_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            closer.Start()
+            Try
+                discount = 500
+                redeem.Invoke(panel, {panel, EventArgs.Empty})
+                Assert.Equal("4500", CStr(pay.InvoiceTotal))
+                discount = 300
+                redeem.Invoke(panel, {panel, EventArgs.Empty})
+                Assert.Equal("4700", CStr(pay.InvoiceTotal))
+            Finally
+                closer.Dispose()
+            End Try
+        End Using
+    End Sub
 End Class
