@@ -58,4 +58,19 @@ Public Class DorleVoDataTests
             Assert.Equal(DBNull.Value, table.Rows(1)("Bought"))
         End Using
     End Sub
+
+    ' Transactional mail settings: the groups are saved back from the first multivalue on, where
+    ' the settings read them, so a saved group list reads back whole.
+    <Fact>
+    Public Sub SavesTheMailGroupsWhereItReadsThem()
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+            {"WIN.JMAIL.PARAMS", "1þuserþpassþU1þ7þMOT"}, {"WIN.JMAIL.PARAMS.SAVE", "1"}})
+            Dim mail As New DmsJangomail("1")
+            mail.AddNewGroup(New DmsJangomail.TransactionGroup("8", "Service"))
+            mail.SaveSettings()
+            Dim saved = answers.Calls.Last(Function(c) c.Key = "WIN.JMAIL.PARAMS.SAVE").Value.Split("þ"c)
+            Assert.Equal("7ý8", saved(4))
+            Assert.Equal("MOTýSERVICE", saved(5))
+        End Using
+    End Sub
 End Class
