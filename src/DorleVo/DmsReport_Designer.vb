@@ -140,10 +140,11 @@ Partial Public Class DmsReport
             Dim view As ColumnView = GridView1
             Dim filterInfo As New ViewColumnFilterInfo(view.Columns(Column), New ColumnFilterInfo(FilterString, ""))
             ' ActiveFilter.Add appends, so repeated calls combine filters on several columns until
-            ' ClearFilterView or ClearSavedFilter runs. Any failure here is swallowed without
-            ' logging.
+            ' ClearFilterView or ClearSavedFilter runs. Any failure here is logged and
+            ' otherwise ignored.
             view.ActiveFilter.Add(filterInfo)
         Catch ex As Exception
+            clsDmsData.LogError("DmsReport_FilterView - Error: " & ex.Message)
         End Try
     End Sub
 
