@@ -139,4 +139,43 @@ Public Class DorleVoReportTests
         f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
         preview = If(print IsNot Nothing, CObj(print.Document.DefaultPageSettings.Landscape), f.Controls.OfType(Of PictureBox)().Single().Image.Size)
     End Sub
+    ' A list table sorted by its first data column (column 1, beside the blank index column) lists
+    ' its rows by that column and still counts three rows, after one sort and after another.
+    <Fact>
+    Public Sub SortsAListTableByTheColumnAskedFor()
+        Using form As New Form, table As New DmsTable With {.Name = "tblContacts", .Dock = DockStyle.Fill}
+            form.Controls.Add(table)
+            form.Show()
+            Using _server.Answering(New Dictionary(Of String, String) From {{"WIN.CONTACT.LIST", "NameýCodeþ10ý10þSmithýBþAdamsýCþJonesýA"}})
+                table.PopulateCallWaiting("WIN.CONTACT.LIST", New PrideRel.DynamicArray)
+            End Using
+            Dim grid = CType(DmsPurchaseOrderTests.Member(table, "myDataGrid"), ListView)
+            table.SortColumn(1, SortOrder.Ascending)
+            Assert.Equal({"Adams", "Jones", "Smith"}, grid.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text))
+            Assert.Equal(3, table.RowCount)
+            table.SortColumn(2, SortOrder.Ascending)
+            Assert.Equal({"Jones", "Smith", "Adams"}, grid.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text))
+            Assert.Equal(3, table.RowCount)
+        End Using
+    End Sub
+
+    ' A list table that keeps its results on disk (CacheResults) fills from the server program on
+    ' the first call, and from the kept copy on the next.
+    <Fact>
+    Public Sub FillsAListTableThatKeepsItsResults()
+        Dim params As New PrideRel.DynamicArray With {.StringVal = "J" & Guid.NewGuid().ToString("N")}
+        For Each pass In {1, 2}
+            Using form As New Form, table As New DmsTable With {.Name = "TblJobCode", .Dock = DockStyle.Fill, .CacheResults = True}
+                form.Controls.Add(table)
+                form.Show()
+                Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.JOB.CODES", "CodeýDescriptionþ10ý30þSVýServiceþMOTýMOT test"}})
+                    table.PopulateCallWaiting("WIN.JOB.CODES", params)
+                    Assert.Equal(If(pass = 1, 1, 0), answers.Calls.Where(Function(c) c.Key = "WIN.JOB.CODES").Count())
+                End Using
+                Assert.Equal(2, table.RowCount)
+                Assert.Equal("MOT test", table.data(2, 2))
+            End Using
+        Next
+        IO.File.Delete(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DmsNavigator", "cache", "WIN.JOB.CODES-" & params.StringVal & ".table"))
+    End Sub
 End Class
