@@ -40,6 +40,25 @@ Public Class DorleVoLookupTests
             Assert.Equal("Mrs Jones", dms.data("Enquiry", 1))
         End Using
     End Sub
+    ' Clearing a text box bound to a record, and leaving it, blanks its field.
+    <Fact>
+    Public Sub ClearsTheFieldOfATextBoxEmptiedByTheUser()
+        Dim dms As New clsDmsData
+        dms.CreateRecordOnly("Vehicle")
+        dms.data("Vehicle", 1) = "AB12 CDE"
+        Using form As New Form,
+              reg As New DmsXtraTextEdit With {.Name = "txtReg", .RecordName = "Vehicle", .Amc = 1},
+              other As New TextBox With {.Top = 40}
+            form.Controls.AddRange({reg, other})
+            form.Show()
+            reg.DmsDataControl = dms
+            Assert.Equal("AB12 CDE", reg.QmData)
+            reg.Focus()
+            reg.Text = ""
+            other.Focus()
+            Assert.Equal("", dms.data("Vehicle", 1))
+        End Using
+    End Sub
     ' An account number typed short is padded ("12" -> "0012"), stored in the bound field and shown
     ' with the name from the ledger record (SALES.LEDGER, keyed company & account).
     <Fact>
