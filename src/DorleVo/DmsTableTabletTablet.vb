@@ -426,7 +426,7 @@ Public Class DmsTableTabletTablet
             ' RowData layout: attribute 1 holds headings and attribute 2 width codes. Each record
             ' takes one attribute from 3 onward, with one value per column and one subvalue per
             ' sub-line.
-            maxRows = RowData.DCount + 2
+            maxRows = RowData.DCount - 2
             Dim ColumnRows(0 To maxRows - 1) As Integer
             Dim TotalItems As Integer
 
