@@ -1054,9 +1054,9 @@ Public Class DmsTableTabletTablet
 
         Try
             lvwColumnSorter.Order = Order
-            ' ColNo is reduced by one before it reaches the sorter, while header clicks pass the
-            ' ListView column index unchanged.
-            lvwColumnSorter.SortColumn = ColNo - 1
+            ' ColNo is the ListView column index, as header clicks pass it; column 0 is the
+            ' index column.
+            lvwColumnSorter.SortColumn = ColNo
             lvwColumnSorter.SortType = TableSorterTablet.TypeofSort._Default
             ' Perform the sort with these new sort options.
             Me.myDataGrid.Sort()
