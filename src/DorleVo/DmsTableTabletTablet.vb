@@ -1353,7 +1353,7 @@ Public Class DmsTableTabletTablet
             If Not IsNothing(CallThread) Then
                 ' If a previous load is still running, this call returns without starting another.
                 ' A thread that has finished or been aborted is dropped.
-                If CallThread.ThreadState = System.Threading.ThreadState.Running Then
+                If CallThread.IsAlive Then
                     Exit Sub
                 Else
                     If CallThread.ThreadState = System.Threading.ThreadState.Stopped Or CallThread.ThreadState = System.Threading.ThreadState.Aborted Then
