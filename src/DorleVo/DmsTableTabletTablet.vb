@@ -1778,7 +1778,7 @@ Public Class DmsTableTabletTablet
                 row = ""
                 For col = 1 To Cols
                     Try
-                        row += """" & data(r, col) & """"
+                        row += """" & data(r, col).Replace("""", """""") & """"
                     Catch
                     End Try
                     If col <> Cols Then
