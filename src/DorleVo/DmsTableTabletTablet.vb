@@ -1473,9 +1473,12 @@ Public Class DmsTableTabletTablet
                     ColWidth(i) = 0
                 End Try
 
-                If fixcol = 0 And Not d.Extract(2, i) = 0 Then
-                    fixcol = i
-                End If
+                Try
+                    If fixcol = 0 And Not d.Extract(2, i) = 0 Then
+                        fixcol = i
+                    End If
+                Catch
+                End Try
             Next
 
             clsDmsData.LogError("DorleVo.DmsTableTablet.RemoteCall() - resizing table...")
