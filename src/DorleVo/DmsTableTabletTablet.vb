@@ -944,18 +944,21 @@ Public Class DmsTableTabletTablet
 
 
     ''' <summary>
-    ''' Colours the whole grid, not one item, from the parity of m_Rows. CInt rounds, but comparing
-    ''' with the exact half still only matches even counts.
+    ''' Shades the lines of the given row in the darker shade of its band (every second row is
+    ''' banded).
     ''' </summary>
     Public Sub HighlightRow(ByVal RowNo As Integer)
 
         Try
-            If CInt(m_Rows / 2) = m_Rows / 2 Then
-                Backcolor = New Color
-                Backcolor = System.Drawing.Color.LightSteelBlue
-            Else
-                Backcolor = System.Drawing.Color.White
-            End If
+            For Each item As ListViewItem In myDataGrid.Items
+                If item.Tag = RowNo Then
+                    If CInt(RowNo / 2) = RowNo / 2 Then
+                        item.BackColor = System.Drawing.Color.LightSteelBlue
+                    Else
+                        item.BackColor = System.Drawing.Color.LightBlue
+                    End If
+                End If
+            Next
         Catch ex As Exception
             clsDmsData.LogError("DmsTableTablet_HighlightRow - Error: " & ex.Message)
         End Try
