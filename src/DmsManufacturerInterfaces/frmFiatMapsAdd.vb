@@ -39,7 +39,7 @@ Public Class frmFiatMapsAdd
                 tblMapTo.AddRow(New String() {dms.data("data", 5, i, 0), dms.data("data", 6, i, 0)}, False, False)
 
                 If (dms.data("data", 5, i, 0).Equals(FgaValue)) Then
-                    tblMapTo.HighlightRow(Integer.Parse(FgaValue))
+                    tblMapTo.HighlightRow(i)
                 End If
             Next
 

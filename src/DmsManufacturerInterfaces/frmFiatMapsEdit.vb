@@ -42,9 +42,7 @@ Public Class frmFiatMapsEdit
                 For i As Integer = 1 To FG
                     tblMapTo.AddRow(New String() {dms.Data("data", 5, i, 0), dms.Data("data", 6, i, 0)}, False, False)
                     If dms.Data("data", 5, i, 0).Equals(FgaValue) Then
-                        ' Integer.Parse throws on a non-numeric code, and the catch below then
-                        ' ends loading, so later codes and the None row are never added.
-                        tblMapTo.HighlightRow(Integer.Parse(FgaValue))
+                        tblMapTo.HighlightRow(i)
                     End If
                 Next
 
