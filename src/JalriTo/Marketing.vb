@@ -202,15 +202,15 @@ Public Class PanelPrint
         Try
             Dim bmp As Bitmap
             Dim hDC As IntPtr
-            ' Drops the last two path segments and re-adds the file name, so C:\A\Docs\outpnl.bmp
-            ' becomes C:\A\outpnl.bmp. PnlFileName shows the rewritten path only after this runs.
+            ' Drops the last path segment (the file name) and re-adds it, so C:\A\Docs\outpnl.bmp
+            ' stays as it is. PnlFileName shows the rewritten path only after this runs.
             Dim outFiles() As String = _outPnlFile.Split("\"c)
             Dim intCounter As Integer = 0
             _outPnlFile = String.Empty
 
             For Each str As String In outFiles
                 intCounter += 1
-                If intCounter < outFiles.Length - 1 Then
+                If intCounter < outFiles.Length Then
                     If _outPnlFile.Length > 0 Then _outPnlFile += "\"
                     _outPnlFile += str
                 End If
