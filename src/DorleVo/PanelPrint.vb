@@ -134,12 +134,13 @@ Public Class PanelPrint
 
     Private Function DoTabPagePrint() As System.Drawing.Bitmap
         Try
-            Dim bmp As Bitmap
+            Dim bmp As Bitmap = Nothing
+            Dim gr As Graphics = Nothing
             Dim ptr As IntPtr
             If Not IsNothing(_tp) Then
                 Try
                     bmp = New Bitmap(_tp.DisplayRectangle.Width, _tp.DisplayRectangle.Height)
-                    Dim gr As Graphics = Graphics.FromImage(bmp)
+                    gr = Graphics.FromImage(bmp)
                     ptr = gr.GetHdc
                     SendMessage(_tp.Handle, &H317, ptr, 54)
                     gr.ReleaseHdc(ptr)
@@ -147,6 +148,8 @@ Public Class PanelPrint
                     gr.Dispose()
                     Return bmp
                 Catch ex As Exception
+                    If gr IsNot Nothing Then gr.Dispose()
+                    If bmp IsNot Nothing Then bmp.Dispose()
                     Throw
                 End Try
             Else
