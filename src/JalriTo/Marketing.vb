@@ -199,8 +199,9 @@ Public Class PanelPrint
     End Property
 
     Private Function DoPanelPrint() As Bitmap
+        Dim bmp As Bitmap = Nothing
+        Dim g As Graphics = Nothing
         Try
-            Dim bmp As Bitmap
             Dim hDC As IntPtr
             ' Drops the last path segment (the file name) and re-adds it, so C:\A\Docs\outpnl.bmp
             ' stays as it is. PnlFileName shows the rewritten path only after this runs.
@@ -222,7 +223,7 @@ Public Class PanelPrint
                 ' A zero width or height makes the Bitmap constructor throw, which ends in the
                 ' Catch with a Nothing result.
                 bmp = New Bitmap(_pnl.DisplayRectangle.Width, _pnl.DisplayRectangle.Height)
-                Dim g As Graphics = Graphics.FromImage(bmp)
+                g = Graphics.FromImage(bmp)
                 ' 54 is children, client, owned and non-client. Without PRF_CHECKVISIBLE the
                 ' control is drawn even when hidden.
                 Dim flags As Integer = EDrawingOptions.PRF_CHILDREN Or EDrawingOptions.PRF_CLIENT Or EDrawingOptions.PRF_OWNED Or EDrawingOptions.PRF_NONCLIENT
@@ -241,6 +242,8 @@ Public Class PanelPrint
             End If
 
         Catch ex As Exception
+            If g IsNot Nothing Then g.Dispose()
+            If bmp IsNot Nothing Then bmp.Dispose()
 
             WriteDiagnostics("JalriTo.Marketing.DoPanelPrint - Error: " & ex.Message)
 
@@ -251,10 +254,12 @@ Public Class PanelPrint
     End Function
 
     Private Function DoTabPagePrint() As Bitmap
+        Dim bmp As Bitmap = Nothing
+        Dim g As Graphics = Nothing
         Try
             If Not IsNothing(_tp) Then
-                Dim bmp As New Bitmap(_tp.DisplayRectangle.Width, _tp.DisplayRectangle.Height)
-                Dim g As Graphics = Graphics.FromImage(bmp)
+                bmp = New Bitmap(_tp.DisplayRectangle.Width, _tp.DisplayRectangle.Height)
+                g = Graphics.FromImage(bmp)
                 Dim flags As Integer = EDrawingOptions.PRF_CHILDREN Or EDrawingOptions.PRF_CLIENT Or EDrawingOptions.PRF_OWNED Or EDrawingOptions.PRF_NONCLIENT
                 Dim hDC As IntPtr = g.GetHdc()
                 SendMessage(_tp.Handle, &H317, hDC, flags)
@@ -267,6 +272,8 @@ Public Class PanelPrint
             End If
 
         Catch ex As Exception
+            If g IsNot Nothing Then g.Dispose()
+            If bmp IsNot Nothing Then bmp.Dispose()
 
             WriteDiagnostics("JalriTo.Marketing.DoTabPagePrint - Error: " & ex.Message)
 
