@@ -57,6 +57,9 @@ Public Class DmsXtraDateEdit
             _isMandatory = value
             If value = True Then
                 SetDxValidation()
+            Else
+                DxValidationProvider1.SetValidationRule(Me, Nothing)
+                DxValidationProvider1.RemoveControlError(Me)
             End If
         End Set
         Get
