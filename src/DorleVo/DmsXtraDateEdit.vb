@@ -106,7 +106,11 @@ Public Class DmsXtraDateEdit
             Return tmpValue
         End Get
         Set(ByVal value As String)
-            ' An empty value returns without touching the stored data.
+            ' An empty value clears the stored date when DmsDataControl is assigned.
+            If String.IsNullOrEmpty(value) AndAlso IsNothing(DmsControl) = False Then
+                DmsControl.data(RecordName, Amc, Vmc, Svmc) = ""
+                RaiseEvent DmsUpdated()
+            End If
             If String.IsNullOrEmpty(value) = False Then
                 If IsNumeric(value) = True Then
                     ' Numbers up to 31 are a day shorthand completed from the current date: "15"
