@@ -14,7 +14,6 @@ Public Class frmRetailOrderView
     Private _Create As Boolean = False
     Private BranchList() As String
     Private _CurrentRow As Integer
-    Private _SaveFailed As Boolean = False
 
 
     ''' <summary>
@@ -316,8 +315,7 @@ Public Class frmRetailOrderView
                     'close order
                     txtEstDate.Focus()
                     txtNotes.Focus()
-                    UpdateData()
-                    If _SaveFailed Then
+                    If Not UpdateData() Then
                         DorleVo.clsDmsData.DmsMsgbox("Order could not be saved!", MsgBoxStyle.Exclamation, "Close Order")
                         Exit Sub
                     End If
@@ -467,9 +465,11 @@ Public Class frmRetailOrderView
         End Try
     End Sub
 
-    Private Sub UpdateData()
+    ''' <summary>
+    ''' Writes the order's changed header fields back, and returns False when that failed.
+    ''' </summary>
+    Private Function UpdateData() As Boolean
         Try
-            _SaveFailed = False
 
 
             ' Reads the order record keyed by field 10, changes only the listed fields and writes
@@ -511,11 +511,12 @@ Public Class frmRetailOrderView
             End If
 
             dms.WriteRecord("tmp2")
+            Return True
         Catch ex As Exception
             WriteDiagnostics("frmRetailOrderView_UpdateData - Error: " & ex.Message, Nothing)
-            _SaveFailed = True
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub DmsTextBox1_DmsUpdated() Handles DmsTextBox1.DmsUpdated
         ' A change to the order reference is written straight away.
