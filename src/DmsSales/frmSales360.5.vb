@@ -110,14 +110,12 @@ Partial Public Class frmSales360
     End Function
 
     Private Async Function PopulateWeekCalendar() As Task
-        Dim StartDateStr As String
         Dim strTime As String
         Dim DateCal As String
         Dim NewDate As Date
         Dim arrDate As String()
 
         Try
-            StartDateStr = Me.todayCalendar.Start.ToString("dd/MM/yyyy")
 
             Me.dms.CreateRecordOnly("tmp")
             Me.dms.CreateRecordOnly("calendar")

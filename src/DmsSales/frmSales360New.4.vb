@@ -33,7 +33,6 @@ Partial Public Class frmSales360New
             ' The server is asked for the week starting at the view's first visible day, not at
             ' _date.
             Dim d As Date = todayCalendar.Start
-            Dim currentDateStr = d.ToString("dd/MM/yyyy")
 
             dms.CreateRecordOnly("date")
             dms.dataDate("date", 1, 0, 0) = d.ToString("dd/MM/yyyy")

@@ -77,7 +77,6 @@ Public Class frmSalesManagerViewSalesmanCalendar
 
                 Dim d As Date = .Start.Date
                 Dim _ddmmyyy As String = _date
-                Dim _oddmmyyyy As String = .Start.ToString("dd/MM/yyyy")
 
                 dms.CreateRecordOnly("tmp")
                 dms.CreateRecordOnly("calendar")
