@@ -563,6 +563,15 @@ Public Class DmsLookup
     End Sub
 
     ''' <summary>
+    ''' The cache file name, without folder or extension, shared by the fill and Button1's delete.
+    ''' </summary>
+    Private Function CacheName() As String
+        Dim dc As String = _lookupFileName.ToString() & "-" & _lookupItemName.ToString() & "-" & _lookupAmc.ToString()
+        If Not IsNullOrEmpty(_lookupData) Then dc &= "-" & String.Join("_", _lookupData.Split(Path.GetInvalidFileNameChars()))
+        Return dc
+    End Function
+
+    ''' <summary>
     ''' Sends file, item, LookupAmc and the typed text to WIN.LOOKUP.ADD.LINE, then stores field 1
     ''' of the reply, as a number, in the bound field. A cancelled or empty InputBox does nothing.
     ''' </summary>
@@ -585,8 +594,7 @@ Public Class DmsLookup
                 ' The cache file is deleted so the reload below fetches the list including the new
                 ' entry.
                 If (Me.CacheResults) Then
-                    Dim dc As String = _lookupFileName.ToString() & "-" & _lookupItemName.ToString() & "-" & _lookupAmc.ToString()
-                    If Not IsNullOrEmpty(_lookupData) Then dc &= "-" & String.Join("_", _lookupData.Split(Path.GetInvalidFileNameChars()))
+                    Dim dc As String = CacheName()
                     If File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & dc & ".cache") Then
                         'Delete Cache and recreate
                         File.Delete(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & dc & ".cache")
@@ -1010,8 +1018,7 @@ Public Class DmsLookup
                 ' PROFILE.TABLES, item A and LookupAmc 5 give PROFILE.TABLES-A-5.cache. A non-empty
                 ' LookupData is appended to the name, so lookups differing in LookupData read
                 ' separate cache files.
-                Dim dc As String = _lookupFileName.ToString() & "-" & _lookupItemName.ToString() & "-" & _lookupAmc.ToString()
-                If Not IsNullOrEmpty(_lookupData) Then dc &= "-" & String.Join("_", _lookupData.Split(Path.GetInvalidFileNameChars()))
+                Dim dc As String = CacheName()
                 If (Me.CacheResults = True) Then
                     ' A cached file is used as it is, with no expiry. In this class only
                     ' Button1_Click deletes it.

@@ -1386,7 +1386,6 @@ Public Class DmsTable
         Dim maxrows As Integer
         Dim coljust As String
         Dim defcolumn As Integer
-        Dim filename As String
         Dim cachekey As String
         Dim fullfilename As String
         Dim currentsort = myDataGrid.Sorting
@@ -1415,9 +1414,8 @@ Public Class DmsTable
             Else
                 dataitems = m_DmsControl.CallProg(PopulateProgname, PopulateParams)
                 If CacheResults Then
-                    filename = PopulateProgname & "-" & PopulateParams.StringVal.Replace(Chr(254), "-").Replace(Chr(253), "-").Replace(Chr(252), "-")
                     IO.Directory.CreateDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache")
-                    IO.File.WriteAllText(System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & filename & ".table", dataitems.StringVal)
+                    IO.File.WriteAllText(fullfilename, dataitems.StringVal)
                 End If
             End If
             ' adding begin updates stops progress box refreshing
