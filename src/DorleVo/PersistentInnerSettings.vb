@@ -28,14 +28,13 @@ Public Class PersistentInnerSettings
                 Try
                     ' Opening Software writable lets CreateSubKey add Dms and Setup on a profile
                     ' where they do not exist yet.
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    ' GetValue returns an Object that is converted to String on assignment. The
-                    ' field keeps this read, and the caller gets a second read of the same value
-                    ' name.
-                    _token = rg.GetValue("Token")
-                    Return rg.GetValue("Token")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        ' GetValue returns an Object that is converted to String on assignment. The
+                        ' field keeps this read, and the caller gets a second read of the same value
+                        ' name.
+                        _token = rg.GetValue("Token")
+                        Return rg.GetValue("Token")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_Token - Error: " & ex.Message)
                 End Try
@@ -58,11 +57,10 @@ Public Class PersistentInnerSettings
         Get
             If _LandscapeReportPrinter = "" Then
                 Try
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    _LandscapeReportPrinter = rg.GetValue("LandscapeReportPrinter")
-                    Return rg.GetValue("LandscapeReportPrinter")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        _LandscapeReportPrinter = rg.GetValue("LandscapeReportPrinter")
+                        Return rg.GetValue("LandscapeReportPrinter")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_LandscapeReportPrinter - Error: " & ex.Message)
                 End Try
@@ -82,11 +80,10 @@ Public Class PersistentInnerSettings
         Get
             If _InvoicePrinter = "" Then
                 Try
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    _InvoicePrinter = rg.GetValue("InvoicePrinter")
-                    Return rg.GetValue("InvoicePrinter")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        _InvoicePrinter = rg.GetValue("InvoicePrinter")
+                        Return rg.GetValue("InvoicePrinter")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_InvoicePrinter - Error: " & ex.Message)
                 End Try
@@ -109,11 +106,10 @@ Public Class PersistentInnerSettings
             ' registry value returns Nothing from inside the Try, not the invoice printer.
             If _ReceiptPrinter = "" Then
                 Try
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    _ReceiptPrinter = rg.GetValue("ReceiptPrinter")
-                    Return rg.GetValue("ReceiptPrinter")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        _ReceiptPrinter = rg.GetValue("ReceiptPrinter")
+                        Return rg.GetValue("ReceiptPrinter")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_ReceiptPrinter - Error: " & ex.Message)
                 End Try
@@ -137,11 +133,10 @@ Public Class PersistentInnerSettings
         Get
             If _PortraitReportPrinter = "" Then
                 Try
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    _PortraitReportPrinter = rg.GetValue("PortraitReportPrinter")
-                    Return rg.GetValue("PortraitReportPrinter")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        _PortraitReportPrinter = rg.GetValue("PortraitReportPrinter")
+                        Return rg.GetValue("PortraitReportPrinter")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_PortraitReportPrinter - Error: " & ex.Message)
                 End Try
@@ -161,11 +156,10 @@ Public Class PersistentInnerSettings
         Get
             If _JobCardPrinter = "" Then
                 Try
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    _JobCardPrinter = rg.GetValue("JobCardPrinter")
-                    Return rg.GetValue("JobCardPrinter")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        _JobCardPrinter = rg.GetValue("JobCardPrinter")
+                        Return rg.GetValue("JobCardPrinter")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_JobCardPrinter - Error: " & ex.Message)
                 End Try
@@ -180,11 +174,10 @@ Public Class PersistentInnerSettings
         Get
             If _BarCodePrinter = "" Then
                 Try
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    _BarCodePrinter = rg.GetValue("BarCodePrinter")
-                    Return rg.GetValue("BarCodePrinter")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        _BarCodePrinter = rg.GetValue("BarCodePrinter")
+                        Return rg.GetValue("BarCodePrinter")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_BarCodePrinter - Error: " & ex.Message)
                 End Try
@@ -203,11 +196,10 @@ Public Class PersistentInnerSettings
         Get
             If _BarCodeModel = "" Then
                 Try
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    _BarCodeModel = rg.GetValue("BarCodeModel")
-                    Return rg.GetValue("BarCodeModel")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        _BarCodeModel = rg.GetValue("BarCodeModel")
+                        Return rg.GetValue("BarCodeModel")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_BarCodeModel - Error: " & ex.Message)
                 End Try
@@ -228,11 +220,10 @@ Public Class PersistentInnerSettings
         Get
             If _PaymentSenseTpi = "" Then
                 Try
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    _PaymentSenseTpi = rg.GetValue("PaymentSenseTpi")
-                    Return rg.GetValue("PaymentSenseTpi")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        _PaymentSenseTpi = rg.GetValue("PaymentSenseTpi")
+                        Return rg.GetValue("PaymentSenseTpi")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_PaymentSenseTpi - Error: " & ex.Message)
                 End Try
@@ -253,11 +244,10 @@ Public Class PersistentInnerSettings
         Get
             If _PaymentSenseReportDirectory = "" Then
                 Try
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    _PaymentSenseReportDirectory = rg.GetValue("PaymentSenseReportDirectory")
-                    Return rg.GetValue("PaymentSenseReportDirectory")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        _PaymentSenseReportDirectory = rg.GetValue("PaymentSenseReportDirectory")
+                        Return rg.GetValue("PaymentSenseReportDirectory")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_PaymentSenseReportDirectory - Error: " & ex.Message)
                 End Try
@@ -279,11 +269,10 @@ Public Class PersistentInnerSettings
             ' compares equal to "".
             If _EdyenTerminal = "" Then
                 Try
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True)
-                    rg = rg.CreateSubKey("Dms")
-                    rg = rg.CreateSubKey("Setup")
-                    _EdyenTerminal = rg.GetValue("EdyenTerminal")
-                    Return rg.GetValue("EdyenTerminal")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
+                        _EdyenTerminal = rg.GetValue("EdyenTerminal")
+                        Return rg.GetValue("EdyenTerminal")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_UpdateServer - Error: " & ex.Message)
                 End Try
@@ -307,14 +296,12 @@ Public Class PersistentInnerSettings
                     ' Unlike the other settings, Dms and Setup are opened here, not created. If
                     ' either is missing, OpenSubKey returns Nothing and the next call throws,
                     ' which is logged before the cached field is returned.
-                    Dim rg As RegistryKey = Registry.CurrentUser.OpenSubKey("Software")
-                    rg = rg.OpenSubKey("Dms")
                     ' Setup is opened writable because CreateSubKey on it needs write access.
-                    rg = rg.OpenSubKey("Setup", True)
-                    Dim ts As RegistryKey = rg.CreateSubKey("Servers")
-                    ' The value is returned without being cached, so every read goes to the
-                    ' registry until the setter stores a non-empty server.
-                    Return ts.GetValue("UpdateServer", "")
+                    Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software"), dm As RegistryKey = sw.OpenSubKey("Dms"), rg As RegistryKey = dm.OpenSubKey("Setup", True), ts As RegistryKey = rg.CreateSubKey("Servers")
+                        ' The value is returned without being cached, so every read goes to the
+                        ' registry until the setter stores a non-empty server.
+                        Return ts.GetValue("UpdateServer", "")
+                    End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_UpdateServer - Error: " & ex.Message)
                 End Try
