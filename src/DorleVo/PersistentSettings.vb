@@ -36,10 +36,11 @@ Public Class PersistentSettings
             ' Defaults come first, so a missing or unreadable file still leaves Settings usable,
             ' never Nothing.
             Settings = New PersistentInnerSettings
-            Dim _FileReader As New StreamReader(tmpDirectory & "\usersettings.xml")
-            Dim _XmlSerializer As New XmlSerializer(Settings.GetType)
-            Settings = _XmlSerializer.Deserialize(_FileReader)
-            _FileReader.Close()
+            Using _FileReader As New StreamReader(tmpDirectory & "\usersettings.xml")
+                Dim _XmlSerializer As New XmlSerializer(Settings.GetType)
+                Settings = _XmlSerializer.Deserialize(_FileReader)
+                _FileReader.Close()
+            End Using
         Catch ex As Exception
             LogError("PersistentSettings_getSettings - Error: " & ex.Message)
         End Try
@@ -63,12 +64,14 @@ Public Class PersistentSettings
             ' If writing fails after this delete, no file remains, and the next load falls back to
             ' defaults.
             DeleteSettings()
-            Dim _FileWriter As New StreamWriter(tmpDirectory & "\usersettings.xml")
-            ' The serializer uses the runtime type, so that type must stay XML-serializable.
-            Dim _XmlSerializer As New XmlSerializer(Settings.GetType)
-            _XmlSerializer.Serialize(_FileWriter, Settings)
-            _FileWriter.Close()
+            Using _FileWriter As New StreamWriter(tmpDirectory & "\usersettings.xml")
+                ' The serializer uses the runtime type, so that type must stay XML-serializable.
+                Dim _XmlSerializer As New XmlSerializer(Settings.GetType)
+                _XmlSerializer.Serialize(_FileWriter, Settings)
+                _FileWriter.Close()
+            End Using
         Catch ex As Exception
+            DeleteSettings()
             LogError("PersistentSettings_saveSettings - Error: " & ex.Message)
         End Try
     End Sub
