@@ -12,14 +12,15 @@ Public Class QmOauthTokenRepository
 
     Public Async Function CreateTokenAsync(fileId As String, token As AccessToken) As Task(Of String) Implements ITokenRepository.CreateTokenAsync
         _dms.CreateRecordOnly("token")
-        _dms.set_data("token", 1, 0, 0, token.TokenType) 'strTokenType
-        _dms.set_data("token", 2, 0, 0, token.ExpiresIn) ' strExpiresIn
-        _dms.set_data("token", 3, 0, 0, token.Token) 'strAccessToken 
-        _dms.set_data("token", 4, 0, 0, token.RefreshToken) 'strRefreshtoken
-        _dms.set_data("token", 5, 0, 0, token.Scope) 'strScope
+        _dms.set_data("token", 1, 0, 0, fileId)
+        _dms.set_data("token", 2, 0, 0, token.TokenType) 'strTokenType
+        _dms.set_data("token", 3, 0, 0, token.ExpiresIn) ' strExpiresIn
+        _dms.set_data("token", 4, 0, 0, token.Token) 'strAccessToken 
+        _dms.set_data("token", 5, 0, 0, token.RefreshToken) 'strRefreshtoken
+        _dms.set_data("token", 6, 0, 0, token.Scope) 'strScope
         _dms.set_record("token", Await _dms.CallProgAsync("WIN.SET.OAUTH.TOKEN", _dms.get_record("token")))
         ' Returns field 2 of the record sent back by the program. On the way out that field held
-        ' ExpiresIn.
+        ' TokenType.
         Return _dms.get_data("token", 2, 0, 0)
     End Function
 
@@ -45,16 +46,17 @@ Public Class QmOauthTokenRepository
     End Function
 
     ''' <summary>
-    ''' Clears by sending blanks in fields 1 to 5 to the same set program. The reply is discarded
+    ''' Clears by sending fileId in field 1 and blanks in fields 2 to 6 to the same set program. The reply is discarded
     ''' and True is always returned.
     ''' </summary>
     Public Async Function DeleteTokenAsync(fileId As String) As Task(Of Boolean) Implements ITokenRepository.DeleteTokenAsync
         _dms.CreateRecordOnly("token")
-        _dms.set_data("token", 1, 0, 0, String.Empty) 'strTokenType
-        _dms.set_data("token", 2, 0, 0, String.Empty) ' strExpiresIn
-        _dms.set_data("token", 3, 0, 0, String.Empty) 'strAccessToken 
-        _dms.set_data("token", 4, 0, 0, String.Empty) 'strRefreshToken
-        _dms.set_data("token", 5, 0, 0, String.Empty) 'strScope
+        _dms.set_data("token", 1, 0, 0, fileId)
+        _dms.set_data("token", 2, 0, 0, String.Empty) 'strTokenType
+        _dms.set_data("token", 3, 0, 0, String.Empty) ' strExpiresIn
+        _dms.set_data("token", 4, 0, 0, String.Empty) 'strAccessToken 
+        _dms.set_data("token", 5, 0, 0, String.Empty) 'strRefreshToken
+        _dms.set_data("token", 6, 0, 0, String.Empty) 'strScope
         Await _dms.CallProgAsync("WIN.SET.OAUTH.TOKEN", _dms.get_record("token"))
         Return True
     End Function
