@@ -105,19 +105,17 @@ Class TableSorter
                         Try
 
                             ' Numeric order puts "2" before "10", where text order would not.
-                            ' Equal values give -1, so this branch never returns 0.
-                            If CDec(tmpx) > CDec(tmpy) Then
-                                compareResult = 1
-                            Else
-                                compareResult = -1
-                            End If
+                            ' Equal values give 0.
+                            compareResult = Decimal.Compare(CDec(tmpx), CDec(tmpy))
                             Exit Do
 
                         Catch
 
                             ' If a value fails to convert, the type is detected again from this
-                            ' pair alone. The loop then retries with that type.
+                            ' pair alone. The loop then retries with that type, or with text if
+                            ' the values still look numeric.
                             SetSortType(tmpx, tmpy)
+                            If m_SortType = TypeofSort.Number Then m_SortType = TypeofSort.Text
 
                         End Try
 
@@ -130,9 +128,19 @@ Class TableSorter
 
                         Catch
 
-                            ' If either date fails to parse, x sorts after y and no new detection
+                            ' If either date fails to parse, values that parse sort before those
+                            ' that do not, and two unparsed values compare as text. No new detection
                             ' is made.
-                            compareResult = 1
+                            Dim dx, dy As DateTime
+                            Dim okx As Boolean = DateTime.TryParse(tmpx, dx)
+                            Dim oky As Boolean = DateTime.TryParse(tmpy, dy)
+                            If okx = oky Then
+                                compareResult = ObjectCompare.Compare(tmpx, tmpy)
+                            ElseIf okx Then
+                                compareResult = -1
+                            Else
+                                compareResult = 1
+                            End If
                             Exit Do
 
                         End Try
