@@ -188,6 +188,8 @@ Public NotInheritable Class WsPushManager
         ' EndOfMessage.
         Dim buffer = New Byte(16383) {}
         Dim sb = New StringBuilder()
+        Dim utf8Decoder = Encoding.UTF8.GetDecoder()
+        Dim chars = New Char(Encoding.UTF8.GetMaxCharCount(buffer.Length)) {}
 
         While Not ct.IsCancellationRequested AndAlso ws.State = WebSocketState.Open
             ' Reset per message so fragments of one message never leak into the next.
@@ -203,7 +205,8 @@ Public NotInheritable Class WsPushManager
                 ' Binary frames are skipped without appending, and reading continues.
                 If result.MessageType <> WebSocketMessageType.Text Then Continue Do
 
-                sb.Append(Encoding.UTF8.GetString(buffer, 0, result.Count))
+                Dim charCount = utf8Decoder.GetChars(buffer, 0, result.Count, chars, 0, result.EndOfMessage)
+                sb.Append(chars, 0, charCount)
                 If result.EndOfMessage Then Exit Do
             Loop
 
