@@ -68,7 +68,7 @@ Public Class clsDmsData
         ' In the designer none of this runs, so _dmsServer, PICK_EPOCH and _logger stay unset on
         ' design-time instances.
         If LicenseManager.UsageMode = LicenseUsageMode.Runtime Then
-            ' _dmsServer is ReadOnly and assigned only here. CallProg checks UsesTransportFactory
+            ' _dmsServer is ReadOnly and assigned only in the constructors. CallProg checks UsesTransportFactory
             ' on every call, so that setting must already be on when the instance is built.
             If NavigatorSessionManager.GetCurrentSession()?.Settings?.Transport?.UsesTransportFactory Then _dmsServer = New DmsServerV2(NavigatorSessionManager.GetCurrentSession().Settings)
             ' Pick day 0 is 31 December 1967, so day 1 is 1 January 1968. The shared date helpers
@@ -95,7 +95,7 @@ Public Class clsDmsData
         End Try
 
         Using outfile As New StreamWriter(IniFile)
-            Dim contents As String = NavigatorSessionManager.GetCurrentSession()?.Settings?.DmsServerName.Replace(" ", "")
+            Dim contents As String = serverName.Replace(" ", "")
             ' The session and its Settings are dereferenced here without a null check, so a
             ' current session with settings must exist.
             contents &= Environment.NewLine & If(NavigatorSessionManager.GetCurrentSession().Settings.IsSecure, "1", "0")
@@ -105,14 +105,14 @@ Public Class clsDmsData
     End Sub
 
     Public Sub New(ServerName As String, WebService As Boolean)
-        ' This constructor does not call New(), so it creates neither _logger nor _dmsServer. Log
-        ' and the transport-factory paths of CallProg need an instance built by the other
-        ' constructors.
+        ' This constructor does not call New(), so it creates _logger and _dmsServer itself.
         If IsNothing(NavigatorSessionManager.GetCurrentSession().Settings) Then
             GetConnectionSettings(ServerName)
         End If
         PICK_EPOCH = New Date(1968, 1, 1, 0, 0, 0).AddDays(-1)
         GetOSType()
+        If NavigatorSessionManager.GetCurrentSession()?.Settings?.Transport?.UsesTransportFactory Then _dmsServer = New DmsServerV2(NavigatorSessionManager.GetCurrentSession().Settings)
+        _logger = New AsyncLogger()
     End Sub
 
     Public Sub DisplayWebBrowser(url As String)
@@ -733,15 +733,16 @@ Lockcheck:
     Public Property DataBoolean(ByVal recordName As String, ByVal amc As Integer, Optional ByVal vmc As Integer = 0, Optional ByVal svmc As Integer = 0) As Boolean?
         Get
             Try
-                ' Convert.ToBoolean on a string accepts only "True" or "False" text, so "1", "0"
-                ' and "" all return Nothing.
-                Return Convert.ToBoolean(jrcsrecord(recordName).Extract(amc, vmc, svmc))
+                ' The setter writes "1" or "0"; "True" or "False" text is read too, and "" returns
+                ' Nothing.
+                Dim field As String = jrcsrecord(recordName).Extract(amc, vmc, svmc)
+                Return If(field = "1" OrElse field = "0", field = "1", Convert.ToBoolean(field))
             Catch
                 Return Nothing
             End Try
         End Get
         Set(value As Boolean?)
-            IIf(value.Value, (jrcsrecord(recordName).Extract(amc, vmc, svmc) = "1"), (jrcsrecord(recordName).Extract(amc, vmc, svmc) = "0"))
+            data(recordName, amc, vmc, svmc) = If(value.Value, "1", "0")
         End Set
 
     End Property
@@ -1102,7 +1103,10 @@ Lockcheck:
         Dim Index As Integer
         For Index = 1 To _filescontrol.DCount(1)
             If _filescontrol.Extract(1, Index) = recordName Then
-                _records.Remove(Index)
+                _filescontrol.Delete(1, Index)
+                _filescontrol.Delete(2, Index)
+                _filescontrol.Delete(3, Index)
+                If _records.Contains(recordName) Then _records.Remove(recordName)
                 Exit For
             End If
         Next
@@ -1914,6 +1918,7 @@ Lockcheck:
         End With
         ' A non-empty svrName overrides the server name read from the file.
         If svrName <> "" Then dmsConnection.DmsServerName = svrName
+        NavigatorSessionManager.LegacyHandShake(dmsConnection)
     End Sub
 
     ''' <summary>
@@ -1968,7 +1973,7 @@ Lockcheck:
         Dim dmsCalls As New DmsRemotes
         Try
             If ServerName = String.Empty Or Not webService Then
-                dmsCalls.CallProg(progName, parameters)
+                CallProg = dmsCalls.CallProg(progName, parameters)
             Else
                 CallProg = dmsCalls.CallProg(progName, parameters, ServerName)
             End If
@@ -2120,6 +2125,7 @@ Lockcheck:
                 returnName = Output.StringVal
             Catch ex As Exception
             Finally
+                If dmsCalls IsNot Nothing Then dmsCalls.Dispose()
                 dmsCalls = Nothing
             End Try
             Log("[" & guidValue.ToString & "]Finished Calling Progname =" & progName & "          Time (ms): =" & (Now - startTime).TotalMilliseconds)
@@ -2688,20 +2694,20 @@ Lockcheck:
     Public Shared PICK_EPOCH As DateTime
     Public Shared Function FirstOfMonthInternal() As Long
         Dim tmpDate As Date = clsDmsData.FirstOfMonth
-        If IsNothing(PICK_EPOCH) Then PICK_EPOCH = New Date(1968, 1, 1, 0, 0, 0).AddDays(-1)
-        Return DateDiff(DateInterval.Day, tmpDate, PICK_EPOCH)
+        If PICK_EPOCH = Date.MinValue Then PICK_EPOCH = New Date(1968, 1, 1, 0, 0, 0).AddDays(-1)
+        Return DateDiff(DateInterval.Day, PICK_EPOCH, tmpDate)
     End Function
 
     Public Shared Function LastOfMonthInternal() As Long
         Dim tmpDate As Date = clsDmsData.LastOfMonth
-        If IsNothing(PICK_EPOCH) Then PICK_EPOCH = New Date(1968, 1, 1, 0, 0, 0).AddDays(-1)
-        Return DateDiff(DateInterval.Day, tmpDate, PICK_EPOCH)
+        If PICK_EPOCH = Date.MinValue Then PICK_EPOCH = New Date(1968, 1, 1, 0, 0, 0).AddDays(-1)
+        Return DateDiff(DateInterval.Day, PICK_EPOCH, tmpDate)
     End Function
 
     Public Shared Function DateFromPick(DateIn As Long) As DateTime
-        If IsNothing(PICK_EPOCH) Then PICK_EPOCH = New Date(1968, 1, 1, 0, 0, 0).AddDays(-1)
-        ' Adds DateIn days to PICK_EPOCH, so 1 gives 1 January 1968 once a constructor has set the
-        ' epoch.
+        If PICK_EPOCH = Date.MinValue Then PICK_EPOCH = New Date(1968, 1, 1, 0, 0, 0).AddDays(-1)
+        ' Adds DateIn days to PICK_EPOCH, so 1 gives 1 January 1968, with or without an instance
+        ' built first.
         Return clsDmsData.PICK_EPOCH.AddDays(DateIn)
     End Function
 
@@ -2855,8 +2861,7 @@ Lockcheck:
     End Function
 
     Public Async Function DownloadWebPageAsPdf(url As String, filename As String, Optional WaitForPrint As Boolean = False) As Task(Of Task())
-        ' Every exception below ends in the empty Catch, so the task completes normally whether or
-        ' not the PDF was written.
+        ' Every exception below is passed on, so the task faults when the PDF was not written.
         Try
             ' Initialize CEF before creating CefSharp objects
             CefBootstrapper.EnsureInitialized()
@@ -2909,7 +2914,7 @@ Lockcheck:
                 End If
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Function
 
