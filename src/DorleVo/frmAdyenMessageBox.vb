@@ -4,6 +4,7 @@ Public Class frmAdyenMessageBox
 
     Private frmBackground As New frmBlackBackground
     Private _dms As clsDmsData
+    Private _canceled As Boolean
 
     ''' <summary>
     ''' Filled with three entries once the dialog closes: status, auth code, message. Both the poll
@@ -30,6 +31,7 @@ Public Class frmAdyenMessageBox
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         'send request TO the server to stop connecting
+        _canceled = True
         _dms.CreateRecordOnly("ADYEN.CANCEL")
         _dms.data("ADYEN.CANCEL", 1) = reqId
         _dms.data("ADYEN.CANCEL", 2) = refId
@@ -48,12 +50,14 @@ Public Class frmAdyenMessageBox
         Dim UserCanceled = ""
         Dim counter As Integer = 0
         While True
-            System.Threading.Thread.Sleep(1000)
+            Await System.Threading.Tasks.Task.Delay(1000)
+            If _canceled Then Return
             counter = counter + 1
             _dms.CreateRecordOnly("ADYEN.RESPOND")
             _dms.data("ADYEN.RESPOND", 1) = reqId
             _dms.data("ADYEN.RESPOND", 2) = CStr(brID)
             _dms.record("ADYEN.RESPOND") = Await _dms.CallProgAsync("WIN.ADYEN.TERMINAL.PAYMENT.CHECK", _dms.record("ADYEN.RESPOND"))
+            If _canceled Then Return
             UserCanceled = _dms.data("ADYEN.RESPOND", 1)
 
             ' Polls about once a second, so 120 polls give roughly two minutes; any status other
