@@ -62,6 +62,7 @@ Public Class frmDmsMessageBox
                 SetupButton(Me.DmsButton1, "OK", MsgBoxResult.Ok, True)
                 SetupIcon(_buttons)
             Case MsgBoxStyle.SystemModal
+                SetupButton(Me.DmsButton1, "OK", MsgBoxResult.Ok, True)
             Case Else
                 SetupButton(Me.DmsButton1, "OK", MsgBoxResult.Ok, True)
         End Select
