@@ -31,8 +31,8 @@ Public Class frmDmsPopup
     End Sub
 
     ''' <summary>
-    ''' Only stores the arguments in fields; the label, caption, mask and choice boxes keep their
-    ''' designer values.
+    ''' Stores the arguments in fields and applies them to the label, caption, mask and choice
+    ''' boxes.
     ''' </summary>
     Public Sub New(ByVal label As String, ByVal title As String, ByVal password As Boolean, ByVal selectCustType As Boolean)
         MyBase.New()
@@ -42,6 +42,15 @@ Public Class frmDmsPopup
         _title = title
         _password = password
         _selectCustType = selectCustType
+        Me.Label1.Text = label
+        Me.Text = title
+        If password Then
+            TextBox1.Properties.PasswordChar = "*"c
+        End If
+        If selectCustType = True Then
+            RadioButton1.Visible = True
+            RadioButton2.Visible = True
+        End If
 
     End Sub
 
@@ -89,10 +98,11 @@ Public Class frmDmsPopup
     End Property
 
     ''' <summary>
-    ''' No DialogResult is set here, unlike btnCancel, which sets Cancel before closing.
+    ''' Sets OK before closing, as btnCancel sets Cancel before closing.
     ''' </summary>
     Private Sub btnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOk.Click
         Try
+            Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         Catch ex As Exception
             clsDmsData.LogError("frmDmsPopup_btnOk_Click - Error: " & ex.Message)
