@@ -27,20 +27,19 @@ Public Class frmFileLibraryDocumentViewer
         Dim FileExt As String = Path.GetExtension(_ImageFileName)
         FileExt = FileExt.ToLower
         Dim Dms As New clsDmsData()
-        PictureEdit1.Visible = False
-        PdfViewer1.Visible = False
+        PictureEdit1.Invoke(Sub() PictureEdit1.Visible = False)
+        PdfViewer1.Invoke(Sub() PdfViewer1.Visible = False)
 
 Select Case FileExt
     Case ".jpg", ".png", ".svg", ".gif"
-        PictureEdit1.Visible = True
+        PictureEdit1.Invoke(Sub() PictureEdit1.Visible = True)
        Dim Data As Byte() = Dms.ReadFile(_ImageFileName)
        Dim loadedImage As System.Drawing.Image
-       Using stream = New System.IO.MemoryStream(Data)
-           loadedImage = System.Drawing.Image.FromStream(stream)
-       End Using
+       Dim stream = New System.IO.MemoryStream(Data)
+       loadedImage = System.Drawing.Image.FromStream(stream)
        PictureEdit1.Invoke(Sub() PictureEdit1.Image = loadedImage)
     Case ".pdf"
-        PdfViewer1.Visible = True
+        PdfViewer1.Invoke(Sub() PdfViewer1.Visible = True)
         Dim Data As Byte() = Dms.ReadFile(_ImageFileName)
 
         Dim stream = New System.IO.MemoryStream(Data)
@@ -59,7 +58,7 @@ Select Case FileExt
         aFile.Write(data, 0, data.Length)
         aFile.Close()
         Process.Start(pth)
-        Me.Close()
+        Me.Invoke(Sub() Me.Close())
 End Select
     End Function
 
@@ -69,7 +68,14 @@ End Select
 
             Dim dms = New clsDmsData()
             Using m = New MemoryStream()
-                image.Save(m, System.Drawing.Imaging.ImageFormat.Jpeg)
+                Dim fmt As System.Drawing.Imaging.ImageFormat = System.Drawing.Imaging.ImageFormat.Jpeg
+                Select Case Path.GetExtension(_ImageFileName).ToLower
+                    Case ".png"
+                        fmt = System.Drawing.Imaging.ImageFormat.Png
+                    Case ".gif"
+                        fmt = System.Drawing.Imaging.ImageFormat.Gif
+                End Select
+                image.Save(m, fmt)
                 dms.WriteFile(_ImageFileName, m.ToArray())
             End Using
         End If
