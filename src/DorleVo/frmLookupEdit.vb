@@ -58,6 +58,7 @@ Public Class frmLookupEdit
 
 
             LValue = dms.InputBox("Description", "New Line", "")
+            If String.IsNullOrEmpty(LValue) Then Return
 
 
             LValues = dms.Dcount("List", 1, 0)
@@ -142,6 +143,7 @@ Public Class frmLookupEdit
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Try
+            dms.createrecord("List", "PROFILE.TABLES", _LookupTableName, clsDmsData.ReadAction.ReadLockRecord)
             dms.WriteRecord("List")
 
             ' When embedded, the list is only written and the form stays open.
