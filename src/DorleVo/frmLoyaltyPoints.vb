@@ -91,6 +91,10 @@ Public Class frmLoyaltyPoints
                     _LoyaltyPointsAllocated = _LoyaltyPointsAvailable
                     btnAllocatePoints.Visible = False
                 End If
+            Else
+                _CustomerId = Nothing
+                btnAllocatePoints.Enabled = False
+                btnRedeem.Enabled = False
             End If
         Catch ex As Exception
             LogError("frmLoyaltyPoints_btnSearch_Click - Error: " & ex.Message)
