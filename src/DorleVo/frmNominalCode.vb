@@ -174,11 +174,12 @@ Friend Class frmNominalCode
 
     Private Sub btnAdvanced_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdvanced.Click
         Try
-            Dim frm As New frmNominalCodeAdvanced(dms.record("NomCode"))
-            frm.ShowDialog()
+            Using frm As New frmNominalCodeAdvanced(dms.record("NomCode"))
+                frm.ShowDialog()
 
-            ' The NomCode record is replaced by whatever the advanced dialog returns.
-            dms.record("NomCode") = frm.NominalCode
+                ' The NomCode record is replaced by whatever the advanced dialog returns.
+                dms.record("NomCode") = frm.NominalCode
+            End Using
         Catch ex As Exception
             LogError("frmNominalCode_btnAdvanced_Click - Error: " + ex.Message)
         End Try
