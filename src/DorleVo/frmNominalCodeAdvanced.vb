@@ -9,9 +9,9 @@ Public Class frmNominalCodeAdvanced
     Private Sub frmNominalCodeAdvanced_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             txtCategory.Enabled = True
-            ' The first character of attribute 1 picks the category table. An empty code throws
-            ' here, and the error is only logged.
-            Select Case dms.data("NomCode", 1, 0, 0).Substring(0, 1)
+            ' The first character of attribute 1 picks the category table. An empty code matches
+            ' no table and the lookup is disabled.
+            Select Case Microsoft.VisualBasic.Left(dms.data("NomCode", 1, 0, 0), 1)
                 Case "1"
                     txtCategory.LookupItemName = "P1"
                 Case "2"
