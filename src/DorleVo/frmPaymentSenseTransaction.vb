@@ -237,11 +237,30 @@ Public Class frmPaymentSenseTransaction
             End Using
 
         Catch ex As Exception
-            ' Every exception raised in the Try, whatever its cause, shows this same message and
-            ' leaves _transSucc False.
-            lblTranResultMessage.Text = "Unauthorized connection: please check the host address!"
-            imgTransFailed.Visible = True
-            btnClose.Visible = True
+            ' Once the transaction has been created on the terminal the outcome is unknown, so
+            ' staff check the terminal and their answer decides _transSucc. Any other exception
+            ' shows the host address message and leaves _transSucc False.
+            If ReqID <> "" Then
+                transProgressPanel.Visible = False
+                lblTranResultMessage.Text = "Communication with the PDQ has failed and payment may or may not have been taken." & vbNewLine &
+                    " Please manually check if the transaction was successful on the PDQ."
+                Dim TransQuery As Integer = clsDmsData.DmsMsgbox("Please check the transaction on the PDQ." & vbNewLine & "Was the transaction successful?", MsgBoxStyle.YesNo, "Transaction")
+                If TransQuery = vbYes Then
+                    imgTransOk.Visible = True
+                    lblTranResultMessage.Text = "The transaction has been successful and payment has been taken"
+                    lblTransStatus.Text = "Transaction Successful"
+                    _transSucc = True
+                Else
+                    imgTransFailed.Visible = True
+                    lblTranResultMessage.Text = "The transaction has not been successful and payment has not been taken"
+                    lblTransStatus.Text = "Transaction Unsuccessful"
+                End If
+                btnClose.Visible = True
+            Else
+                lblTranResultMessage.Text = "Unauthorized connection: please check the host address!"
+                imgTransFailed.Visible = True
+                btnClose.Visible = True
+            End If
         End Try
 
     End Sub
