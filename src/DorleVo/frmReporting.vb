@@ -11,6 +11,13 @@ Public Class frmReporting
 
         Dim fieldType As String
 
+        RemoveUserDefinedControls(_userDefinedLabels)
+        RemoveUserDefinedControls(_userDefinedTextBoxes)
+        RemoveUserDefinedControls(_userDefinedCheckBoxes)
+        RemoveUserDefinedControls(_userDefinedLookups)
+        Erase _userDefinedLabels, _userDefinedTextBoxes, _userDefinedCheckBoxes, _userDefinedLookups
+        ResetUserDefinedFieldPosition()
+
         ' Entered values go into reportDetails, one attribute per field, so field i binds to Amc
         ' i.
         dms.CreateRecordOnly("reportDetails")
@@ -194,6 +201,16 @@ Public Class frmReporting
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    Private Sub RemoveUserDefinedControls(Of T As System.Windows.Forms.Control)(controls() As T)
+        If controls Is Nothing Then Return
+        For Each ctl As T In controls
+            If ctl IsNot Nothing Then
+                Me.tabReportSelection.Controls.Remove(ctl)
+                ctl.Dispose()
+            End If
+        Next
     End Sub
 
     Private Sub ResetUserDefinedFieldPosition()
