@@ -220,9 +220,9 @@ Friend Class frmVehicle
     Try
       ' The later lists are keyed by make and model, such as "FORD.FOCUS.DERIVATIVES", so nothing
       ' can be looked up until a model is set.
+      comboModel.LookupItemName = Me.dms.data("tmpModel2", 1, 1) & ".MODELS"
       If Me.dms.data("tmpModel2", 1, 2) = "" Then Exit Sub
       Dim itemname As String = Me.dms.data("tmpModel2", 1, 1) & "." & Me.dms.data("tmpModel2", 1, 2) & "."
-      comboModel.LookupItemName = Me.dms.data("tmpModel2", 1, 1) & ".MODELS"
       comboDerivative.LookupItemName = itemname & "DERIVATIVES"
       comboEngineSize.LookupItemName = itemname & "ENGINE CC"
       comboEngineType.LookupItemName = itemname & "ENGINE TYPES"
