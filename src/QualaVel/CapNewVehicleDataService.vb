@@ -188,6 +188,8 @@ Public Class CapNewVehicleDataService
     End Sub
 
     Public Sub BuildVehicleColourRecord(colourTable As ColourTrimLinks)
+        If colourTable Is Nothing Then Return
+
         Dim counter = 0
         ' Values are written from position 1. Nothing here clears positions beyond the new count.
         For Each colours In colourTable.Colours
@@ -255,6 +257,7 @@ Public Class CapNewVehicleDataService
 
             ' Suspends notifications, index upkeep and constraint checks while rows are added.
             ' EndLoadData restores them.
+            If optionBundle.Options Is Nothing Then Return ds.Tables("Data").DefaultView
             .BeginLoadData()
             Dim dr As DataRow
             For Each bundle In optionBundle.Options.ToList
