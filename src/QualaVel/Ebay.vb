@@ -474,7 +474,7 @@ Public Class Ebay
             If clsData.get_dataDate("comm", 58, 0, 0) = "" Then Else _CT.firstRegistrationDateSpecified = True : Dim dDate = Convert.ToDateTime(clsData.get_dataDate("comm", 58, 0, 0)) : Dim dStringDate As String = dDate.ToString("yyyy-MM-dd") : _CT.firstRegistrationDate = dStringDate
             _CT.mileage = clsData.get_data("comm", 59, 0, 0)
             If clsData.get_data("comm", 60, 0, 0) = "" Then Else _CT.engineSizeSpecified = True : _CT.engineSize = clsData.get_data("comm", 60, 0, 0)
-            If clsData.get_data("comm", 61, 0, 0) = "" Then Else _CT.power = -1 : _CT.power = clsData.get_data("comm", 61, 0, 0)
+            If clsData.get_data("comm", 61, 0, 0) = "" Then Else _CT.powerSpecified = True : _CT.power = clsData.get_data("comm", 61, 0, 0)
             If clsData.get_dataDate("comm", 62, 0, 0) = "" Then Else Dim motd = Convert.ToDateTime(clsData.get_dataDate("comm", 62, 0, 0)) : _CT.motDate = motd.ToString("yyyy-MM")
             If clsData.get_dataDate("comm", 63, 0, 0) = "" Then Else Dim wed = Convert.ToDateTime(clsData.get_dataDate("comm", 63, 0, 0)) : _CT.warrantyManufacturerExpirationDate = wed.ToString("yyyy-MM")
             If clsData.get_data("comm", 64, 0, 0) = "" Then Else _CT.transmissionSpecified = True : _CT.transmission = clsData.get_data("comm", 64, 0, 0)
@@ -581,7 +581,7 @@ Public Class Ebay
             ' is not empty.
             If clsData.get_data("comm", 76, 0, 0) = "" Then Else _CT.grossVehicleWeightSpecified = True : _CT.grossVehicleWeight = clsData.get_data("comm", 76, 0, 0)
             If clsData.get_data("comm", 77, 0, 0) = "" Then Else _CT.loadCapacitySpecified = True : _CT.loadCapacity = clsData.get_data("comm", 77, 0, 0)
-            If clsData.get_data("comm", 78, 0, 0) = "" Then Else _CT.loadingSpaceHeight = -1 : _CT.loadingSpaceHeight = clsData.get_data("comm", 78, 0, 0)
+            If clsData.get_data("comm", 78, 0, 0) = "" Then Else _CT.loadingSpaceHeightSpecified = True : _CT.loadingSpaceHeight = clsData.get_data("comm", 78, 0, 0)
             If clsData.get_data("comm", 79, 0, 0) = "" Then Else _CT.loadingSpaceLengthSpecified = True : _CT.loadingSpaceLength = clsData.get_data("comm", 79, 0, 0)
             If clsData.get_data("comm", 80, 0, 0) = "" Then Else _CT.loadingSpaceWidthSpecified = True : _CT.loadingSpaceWidth = clsData.get_data("comm", 80, 0, 0)
             If clsData.get_data("comm", 81, 0, 0) = "" Then Else _CT.numberOfAxlesSpecified = True : _CT.numberOfAxles = clsData.get_data("comm", 81, 0, 0)
