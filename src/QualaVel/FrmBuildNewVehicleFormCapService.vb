@@ -325,6 +325,7 @@ Public Class FrmBuildNewVehicleFormCapService
             LueDerivatives.Enabled = False   ' Required for the first time selection.
             CapId = String.Empty
             CapCode = String.Empty
+            BtnBuild.Enabled = False
             VehicleType = LueVehicleType.EditValue
             VehicleTypeDescription = LueVehicleType.Properties.GetDisplayText(LueVehicleType.EditValue)
 
@@ -347,6 +348,7 @@ Public Class FrmBuildNewVehicleFormCapService
             LueDerivatives.Enabled = False   ' Required for the first time selection.
             CapId = String.Empty
             CapCode = String.Empty
+            BtnBuild.Enabled = False
             VehicleManufacturerCode = LueManufacturer.EditValue
             VehicleManufacturer = LueManufacturer.Properties.GetDisplayText(LueManufacturer.EditValue)
 
@@ -361,6 +363,7 @@ Public Class FrmBuildNewVehicleFormCapService
         Try
             CapId = String.Empty
             CapCode = String.Empty
+            BtnBuild.Enabled = False
             VehicleModelCode = LueModel.EditValue
             VehicleModel = LueModel.Properties.GetDisplayText(LueModel.EditValue)
 
