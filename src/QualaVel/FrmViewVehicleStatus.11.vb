@@ -109,12 +109,13 @@ Partial Public Class FrmViewVehicleStatus
             End If
         Else
 
-            Dim f As New frmVehicleMechanicalWork(dms.record("Vehicle"), _currentNonMechRow)
+            Using f As New frmVehicleMechanicalWork(dms.record("Vehicle"), _currentNonMechRow)
 
-            ' The record is taken back only on OK, but both buttons are disabled either way.
-            If f.ShowDialog() = DialogResult.OK Then
-                dms.record("Vehicle") = f.vehicleRecord
-            End If
+                ' The record is taken back only on OK, but both buttons are disabled either way.
+                If f.ShowDialog() = DialogResult.OK Then
+                    dms.record("Vehicle") = f.vehicleRecord
+                End If
+            End Using
 
             btnNonMechRequest.Enabled = False
             btnNonMechComplete.Enabled = False
