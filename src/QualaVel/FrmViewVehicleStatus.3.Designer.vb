@@ -272,7 +272,7 @@ Partial Class FrmViewVehicleStatus
         Me.DmsCheckBox24.TextAlign = DevExpress.Utils.HorzAlignment.Far
         Me.DmsCheckBox24.TextImageRelation = Nothing
         Me.DmsCheckBox24.UseVisualStyleBackColor = False
-        Me.DmsCheckBox24.Vmc = 7
+        Me.DmsCheckBox24.Vmc = 6
         '
         'DmsCheckBox23
         '
