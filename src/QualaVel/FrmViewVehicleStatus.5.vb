@@ -76,7 +76,7 @@ Partial Public Class FrmViewVehicleStatus
         If dms.data("Vehicle", 28, 0, 0) <> "" Then
             txtRegNo.Enabled = False
         Else
-            txtRegNo.Enabled = True
+            txtRegNo.Enabled = Not dms.data("Vehicle", 5, 0, 0).StartsWith("SOLD, CLOSED-PAID")
         End If
 
         'If "Stock Date" = then set "Est. Date in Stock" else "Date in Stock"
@@ -339,8 +339,8 @@ Partial Public Class FrmViewVehicleStatus
         If dms.data("Vehicle", 5, 0, 0).StartsWith("CANCELLED") Or dms.data("Vehicle", 5, 0, 0).StartsWith("MERGED") Then
             ' This is placed after the accept, delivery, consignment and sales order blocks so
             ' that it hides their actions for cancelled or merged vehicles. The deal-closed block
-            ' below still runs afterwards, and when field 29 is empty it shows the post invoice
-            ' menu and the Adopt button again.
+            ' below still runs afterwards, and when field 29 is empty it shows the Adopt button
+            ' again.
             rMnuAccept.Visibility = BarItemVisibility.Never
             btnAcceptPx2.Visibility = BarItemVisibility.Never
             btnRemoveReg2.Visibility = BarItemVisibility.Never
@@ -433,7 +433,7 @@ Partial Public Class FrmViewVehicleStatus
             VANDmsTextBox.Enabled = True
             btnNonMechComplete.Visible = True
             btnNonMechRequest.Visible = True
-            btnAddMech.Visible = True
+            btnAddMech.Visible = Not (dms.data("Vehicle", 5, 0, 0).StartsWith("CANCELLED") Or dms.data("Vehicle", 5, 0, 0).StartsWith("MERGED"))
             rmnuWriteDown.Enabled = True
             txtSupplier.Enabled = True
             btnChangeSupplier.Visible = True
@@ -444,7 +444,7 @@ Partial Public Class FrmViewVehicleStatus
             txtCloseDate.Amc = 151
             txtCloseDate.Enabled = True
             rmnuCloseDeal.Caption = "Close Deal"
-            rmnuPostInvoice.Visibility = BarItemVisibility.Always
+            rmnuPostInvoice.Visibility = If(dms.data("Vehicle", 5, 0, 0).StartsWith("CANCELLED") Or dms.data("Vehicle", 5, 0, 0).StartsWith("MERGED"), BarItemVisibility.Never, BarItemVisibility.Always)
             btnCreateVehiclePurchaseOrder.Visibility = BarItemVisibility.Always
             rmnuPostInvoice.Enabled = True
             rmnuPostBonus.Enabled = True
