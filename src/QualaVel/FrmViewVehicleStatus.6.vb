@@ -312,7 +312,7 @@ Partial Public Class FrmViewVehicleStatus
         ' before it.
         If dms.data("tmp", 1).IndexOf(".") > -1 Then
             If dms.data("tmp", 1) <> dms.data("Vehicle", 100) Then
-                DorleVo.clsDmsData.DmsMsgbox("Vehicle is in branch " & dms.data("Vehicle", 100).Split(".")(1) & "!", MsgBoxStyle.Exclamation, "Stock Record")
+                DorleVo.clsDmsData.DmsMsgbox("Vehicle is in branch " & (dms.data("Vehicle", 100) & ".").Split(".")(1) & "!", MsgBoxStyle.Exclamation, "Stock Record")
                 ' Both records are reset together after the warning so the vehicle from the other
                 ' branch is not left loaded in either one.
                 dms.resetrecord("Vehicle")
