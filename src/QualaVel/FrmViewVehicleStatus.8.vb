@@ -161,7 +161,12 @@ Partial Public Class FrmViewVehicleStatus
             frm.ShowDialog()
             OpenJob = frm.AutoCreateJob
         End Using
-        PopulateDataAsync()
+        If OpenJob Then
+            PopulateData()
+            AutoCreateJob()
+        Else
+            PopulateDataAsync()
+        End If
     End Sub
 
     Private Sub UnAcceptVehicle()
