@@ -239,6 +239,7 @@ Partial Public Class FrmViewVehicleStatus
             ' or Split/Substring throws.
             Dim test As String() = dms.data("Vehicle", 38, 1).Split(":"c)
             hostDealForm.StockNo = test(1).Substring(0, test(1).IndexOf(" ")).Trim.ToString
+            hostDealForm.ShowDialog()
 
         End Using
     End Sub
@@ -591,7 +592,7 @@ Partial Public Class FrmViewVehicleStatus
             lblSpareKeyNotes.Visible = True : txtSpareKeyNotes.Visible = True
         Else
             lblSpareKeyNotes.Visible = False : txtSpareKeyNotes.Visible = False
-            dms.data("Data", 211, 2) = ""
+            dms.data("Vehicle", 211, 2) = ""
         End If
     End Sub
 
