@@ -31,6 +31,7 @@ Public Class PriceList
         ' Each call gets its own thread, kept in _threads so Dispose can stop it.
         Dim oThread As New Thread(AddressOf IntMaintPriceList)
         _threads.Add(oThread)
+        oThread.SetApartmentState(ApartmentState.STA)
         oThread.Start()
     End Sub
     Private Sub IntMaintPriceList()
@@ -39,6 +40,7 @@ Public Class PriceList
         While priceDlg.ShowDialog = Windows.Forms.DialogResult.OK
             Dim modelCode = priceDlg.ModelCode
         End While
+        priceDlg.Dispose()
     End Sub
 
 
