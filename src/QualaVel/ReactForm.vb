@@ -1,4 +1,5 @@
 Imports DorleVo
+Imports System.Globalization
 
 Public Class ReactForm
 
@@ -16,8 +17,10 @@ Public Class ReactForm
 
     Private Sub DmsReact1_ButtonPressed(ByVal sender As Object, ByVal e As DorleVo.JsonEventArgs) Handles DmsReact1.ButtonPressed
         Dim request As String = e.Json("data")("newPrice")
-        ' The price is stored in hundredths, so "12499.5" becomes 1249950. Non-numeric text makes
-        ' CDbl throw.
-        dms.data("vehicle", 30, 0, 0) = CDbl(request) * 100
+        ' The price is stored in hundredths, so "12499.5" becomes 1249950. Non-numeric text is
+        ' ignored.
+        Dim price As Double
+        If Not Double.TryParse(request, NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.InvariantCulture, price) Then Return
+        dms.data("vehicle", 30, 0, 0) = price * 100
     End Sub
 End Class
