@@ -83,9 +83,9 @@ Public Class SalesOrderReport
     End Property
 
     Private Sub SalesOrderReport_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
-        ' Shown uses the values from the constructor but always passes the logged-in user's staff
-        ' number as the salesman.
-        PopulateData(_sold, _notClosed, dmsuser.StaffNo, _delivered, _scheduled, _estDelivery)
+        ' Shown uses the values from the constructor, falling back to the logged-in user's staff
+        ' number when no salesman was given.
+        PopulateData(_sold, _notClosed, If(_salesmanNo, dmsuser.StaffNo), _delivered, _scheduled, _estDelivery)
     End Sub
 
 
