@@ -252,6 +252,7 @@ Public Class StockList
 
                 If buildVehicleForm.DialogResult = DialogResult.OK Then
                     Me.ModelCode = buildVehicleForm.DmsModelCode
+                    Me.DialogResult = DialogResult.OK
                     Me.Close()
                 End If
             End Using
