@@ -66,6 +66,7 @@ Public Class Vehicle
         End Get
         Set(value As String)
             Me._stockNo = value
+            _defaultPdiCost = String.Empty
             _dms.createrecord("Vehicle", "VEHICLES.DATA", Me._stockNo, clsDmsData.ReadAction.ReadLock)
             If Not _dms.RecordExists("Vehicle") OrElse _dms.record("Vehicle").StringVal = String.Empty Then
                 _dms.createrecord("Vehicle", "VEHICLES.DATA,CLEARED", Me._stockNo, clsDmsData.ReadAction.ReadLock)
@@ -108,6 +109,7 @@ Public Class Vehicle
 
             End If
             Me.Deposit = _dms.sumdata("VehicleCosts", 13).ToString
+            Me.Colour = String.Empty
             ReadStockColour()
         End Set
     End Property
@@ -351,8 +353,8 @@ Public Class Vehicle
 
         Get
 
-            ' VehicleDetails is read once per object and reused, so a new StockNo does not reload
-            ' it. The Post methods below also replace it with a program reply.
+            ' VehicleDetails is read when absent and reloaded by each StockNo change. The Post
+            ' methods below also replace it with a program reply.
             If Not _dms.RecordExists("VehicleDetails") Then
                 _dms.createrecord("VehicleDetails", "CUSTOMERS.VEHICLES", ("VL." & _stockNo), clsDmsData.ReadAction.ReadLock)
             End If
@@ -385,11 +387,9 @@ Public Class Vehicle
                 Return name
             End If
 
-            ' Customer and business records are read once per object, keyed by 16.1.
-            If Not _dms.RecordExists("Customer") Then
-                _dms.createrecord("Customer", "CUSTOMERS", _dms.data("Vehicle", 16, 1), clsDmsData.ReadAction.ReadLock)
-                _dms.createrecord("CustomerBusiness", "CUSTOMERS.BUSINESS", _dms.data("Vehicle", 16, 1), clsDmsData.ReadAction.ReadLock)
-            End If
+            ' Customer and business records are read on every call, keyed by 16.1.
+            _dms.createrecord("Customer", "CUSTOMERS", _dms.data("Vehicle", 16, 1), clsDmsData.ReadAction.ReadLock)
+            _dms.createrecord("CustomerBusiness", "CUSTOMERS.BUSINESS", _dms.data("Vehicle", 16, 1), clsDmsData.ReadAction.ReadLock)
 
 
             ' With 16.3 of "1", or no business name, a name typed in 16.2 wins over the customer's
@@ -569,7 +569,7 @@ Public Class Vehicle
 
 
             If _dms.data("Vehicle", 9) = "0" And _dms.data("Vehicle", 10) = "1" Then
-                InvZeroRated = InvZeroRated + _dms.data("VehicleCosts", 4, 0)
+                InvZeroRated = InvZeroRated + _dms.datanumeric("VehicleCosts", 4)
             Else
                 InvZeroRated = InvZeroRated + (_dms.datanumeric("VehicleCosts", 4) * (1 + CDec(_dms.data("Vat", 2, 1))))
             End If
@@ -656,9 +656,8 @@ Public Class Vehicle
                 PdiCost = _dms.datamr2("Model", 27)
 
             ElseIf _dms.datanumeric("Vehicle", 4, 8) = 0 Then
-                ' The default is cached for the life of this object and is not cleared when
-                ' StockNo changes, so later vehicles of another branch or type get the first value
-                ' read. An empty result is read again on the next call.
+                ' The default is cached until StockNo changes. An empty result is read again on
+                ' the next call.
                 If _defaultPdiCost = String.Empty Then
                     ' The key is built from the branch and field 10 plus one. Example: branch "2"
                     ' with field 10 = 1 reads "USED.DEFAULT.PDI.2.2".
@@ -1027,14 +1026,13 @@ Public Class Vehicle
 
 
     Private Sub ReadStockColour()
-        ' Colour is never cleared, so once set it stays in place across later StockNo changes.
+        ' The StockNo setter clears Colour before each read, so a value set here belongs to the
+        ' current stock number.
         If Me.Colour <> String.Empty Then
             Return
         End If
 
-        If Not _dms.RecordExists("VehicleDetails") Then
-            _dms.createrecord("VehicleDetails", "CUSTOMERS.VEHICLES", ("VL." & _stockNo), clsDmsData.ReadAction.ReadLock)
-        End If
+        _dms.createrecord("VehicleDetails", "CUSTOMERS.VEHICLES", ("VL." & _stockNo), clsDmsData.ReadAction.ReadLock)
         Dim intVal As Integer
         ' A numeric colour is a position in the model's COLOURS list. Example: "3" takes its third
         ' value, while text such as "RED" is used as it stands. A numeric colour with no model
@@ -1528,8 +1526,8 @@ Public Class Vehicle
         _dms.CreateRecordOnly("tmp")
         _dms.data("tmp", 1) = StockNo
 
-        ' Replaces the cached VehicleDetails record. ChassisNo and the colour lookup then reuse
-        ' this reply instead of reading CUSTOMERS.VEHICLES.
+        ' Replaces the cached VehicleDetails record. ChassisNo then reuses this reply instead of
+        ' reading CUSTOMERS.VEHICLES, until the next StockNo change.
         _dms.record("VehicleDetails") = _dms.CallProg("WIN.VEHICLE.DETAILS", _dms.record("tmp"))
 
         Using postConsignment As New frmPostConsignment(StockNo,
@@ -2145,6 +2143,8 @@ Public Class Vehicle
                 _dms.data("Vehicle", 13) = AddNewUsedVehicleForm.PurchasedBy
 
                 _dms.data("Vehicle", 4, 5) = AddNewUsedVehicleForm.WebSite
+            Else
+                Return
             End If
 
             Try
