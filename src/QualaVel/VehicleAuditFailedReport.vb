@@ -2,7 +2,7 @@ Public Class FrmFailedReport
 
     Public Sub New(failedToImportVehicles As IList(Of VehicleImportServiceResult))
         InitializeComponent()
-        Name = "Failed To Import " & failedToImportVehicles.Count & " Records"
+        Text = "Failed To Import " & failedToImportVehicles.Count & " Records"
         GridControl1.DataSource = failedToImportVehicles
         SortGridView()
     End Sub
