@@ -23,10 +23,16 @@ Public Class VehicleDetails
 			Return m_VehicleId
 		End Get
 		Set(ByVal Value As String)
-			' Setting VehicleId reloads every box. Any failure is only logged, so boxes filled
-			' before the error keep their values.
+			' Setting VehicleId reloads every box. Any failure is only logged; boxes are emptied
+			' first, so boxes not filled before the error stay empty.
 			Try
 				m_VehicleId = Value
+				txtRegNo.Text = ""
+				txtRegDate.Text = ""
+				txtChassisNo.Text = ""
+				txtEngineNo.Text = ""
+				txtColour.Text = ""
+				txtTrim.Text = ""
 
                 dms.createrecord("VehicleFile", "CUSTOMERS.VEHICLES", m_VehicleId, DorleVo.clsDmsData.ReadAction.FirstDefault)
 
