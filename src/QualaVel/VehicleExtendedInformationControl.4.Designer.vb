@@ -605,6 +605,7 @@ Partial Class VehicleExtendedInformationControl
         DmsTextBox60.Amc = 60
         DmsTextBox60.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         DmsTextBox60.DmsDataControl = Nothing
+        DmsTextBox60.Enabled = False
         DmsTextBox60.IsModified = False
         DmsTextBox60.IsSage = False
         DmsTextBox60.Location = New System.Drawing.Point(128, 60)
