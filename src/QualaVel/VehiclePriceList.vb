@@ -138,6 +138,7 @@ Friend Class VehiclePriceList
 
         Catch ex As Exception
             WriteDiagnostics("QualaVel.VehiclePriceList.Button1_Click - Error: " & ex.Message, Nothing)
+            Me.Button1.Enabled = True
         End Try
     End Sub
 
