@@ -511,12 +511,12 @@ Public Class VehicleSalesAnalysis
                 ExpectedPercentage = 0
             End Try
             Try
-                ActualPercentage = Int(ExpectedNetProfit / m_Vehicle.DmsObject.DataNumeric("SalesOrder", 33, 0, 0) * 10000)
+                ActualPercentage = Int(ExpectedNetProfit / m_Vehicle.DmsObject.DataNumeric("SalesOrder", 12, 0, 0) * 10000)
             Catch
                 ActualPercentage = 0
             End Try
             Try
-                ExpectedActualCost = Int(NoOfCosts / m_Vehicle.DmsObject.DataNumeric("SalesOrder", 33, 0, 0) * 10000)
+                ExpectedActualCost = Int(NoOfCosts / m_Vehicle.DmsObject.DataNumeric("SalesOrder", 12, 0, 0) * 10000)
             Catch
                 ExpectedActualCost = 0
             End Try
@@ -706,9 +706,8 @@ Public Class VehicleSalesAnalysis
                 Catch
                     strTarray += 0
                 End Try
-                ' Each order record read in this loop is passed to WriteRecord. The loop changes
-                ' none of its fields before that.
-                dms.WriteRecord("tempSPO")
+                ' Each order record read in this loop is only read; the loop changes none of its
+                ' fields.
             Next
             ArrayString.Replace(4, dms.Oconv(strSarray, "MR2"))
             ArrayString.Replace(5, dms.Oconv(strTarray, "MR2"))
@@ -814,6 +813,7 @@ Public Class VehicleSalesAnalysis
 
                 TablePx.AddRow(ArrayString, False, False)
             Next
+            pxVehicle.Dispose()
 
         Catch ex As Exception
             WriteDiagnostics("QualaVel.VehicleSalesAnalysis.BuildPxAnalysis - Error: " & ex.Message, Nothing)
@@ -836,18 +836,19 @@ Public Class VehicleSalesAnalysis
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Try
             ' The print button is hidden and the window set to Normal at 900 by 700 only for the
-            ' print. Because the restore steps sit inside the Try, a failure in NewPrintForm
-            ' leaves the button hidden and the window not maximised.
+            ' print. The restore steps sit in the Finally, so they run even when NewPrintForm
+            ' fails.
             btnPrint.Visible = False
             WindowState = FormWindowState.Normal
             Refresh()
             Size = New Size(900, 700)
             NewPrintForm(True, True)
-            btnPrint.Visible = True
-            WindowState = FormWindowState.Maximized
         Catch ex As Exception
             WriteDiagnostics("QualaVel.VehicleSalesAnalysis.btnPrint_Click - Error: " & ex.Message, Nothing)
             Exit Sub
+        Finally
+            btnPrint.Visible = True
+            WindowState = FormWindowState.Maximized
         End Try
     End Sub
 
