@@ -73,10 +73,10 @@ Public Class frmAcceptVehicle
                     vehicleDetal.Dispose()
                 End If
 
-                ' The spare-key notes are only shown or hidden here for used vehicles. Otherwise
-                ' they stay hidden until the checkbox changes.
-                CheckSpareKey()
             End If
+
+            ' The spare-key notes are shown or hidden here for every vehicle.
+            CheckSpareKey()
 
         Catch Ex As Exception
             ' Errors are only logged, and the dialog still opens.
@@ -123,7 +123,7 @@ Public Class frmAcceptVehicle
                 AutoCreateJob = True
             End If
             Try
-                ' Marking is best effort. Errors are swallowed because the vehicle is already
+                ' Marking is best effort. Errors are only logged because the vehicle is already
                 ' accepted, and the form closes either way.
                 dms.CreateRecordOnly("mark")
                 dms.PleaseWait("")
@@ -131,7 +131,9 @@ Public Class frmAcceptVehicle
                 dms.set_data("mark", 2, 0, 0, "1")
                 dms.CallProg("WIN.VEHICLE.AUDIT.MARK.ENQUIRY", dms.record("mark"))
                 dms.PleaseWaitClear()
-            Catch
+            Catch MarkEx As Exception
+                dms.PleaseWaitClear()
+                WriteDiagnostics("QualaVel.frmAcceptVehicle.btnOk_Click() - Mark Error: " & MarkEx.Message, Nothing)
             End Try
             Me.Close()
         Catch Ex As Exception
