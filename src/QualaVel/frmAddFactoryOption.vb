@@ -50,9 +50,9 @@ Public Class frmAddFactoryOption
            ' A negative handle is not a data row, so it is skipped.
            If tmpint >= 0 Then
                If CBool(rptFactOpts.Item(rowno, 0)) = True Then
-                   rptFactOpts.Item(tmpint, 0) = False
+                   rptFactOpts.Item(rowno, 0) = False
                Else
-                   rptFactOpts.Item(tmpint, 0) = True
+                   rptFactOpts.Item(rowno, 0) = True
                End If
            End If
        Catch ex As Exception
