@@ -7,7 +7,7 @@ Public Class frmAddJobRequest
     Public jobtxt As String
 
     Private Sub chkService_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkService.CheckedChanged
-        If chkMot.Checked = True Then
+        If chkService.Checked = True AndAlso chkMot.Checked = True Then
             chkMot.Checked = False
         End If
         If chkService.Checked = True Then
@@ -26,11 +26,11 @@ Public Class frmAddJobRequest
     End Sub
 
     ''' <summary>
-    ''' The presets exclude each other; clearing the other box re-runs its handler, which only
-    ''' clears. Checking overwrites typed text.
+    ''' The presets exclude each other; clearing the other box re-runs its handler, which then
+    ''' does nothing. Checking overwrites typed text.
     ''' </summary>
     Private Sub chkMot_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkMot.CheckedChanged
-        If chkService.Checked = True Then
+        If chkMot.Checked = True AndAlso chkService.Checked = True Then
             chkService.Checked = False
         End If
         If chkMot.Checked = True Then
