@@ -24,6 +24,8 @@ Public Class frmAddNewVehicle
 
         InitializeComponent()
 
+        _vehicle = New Vehicle
+
         ' Closing other than through Create reports Cancel. The quantity defaults to 1.
         Me.DialogResult = DialogResult.Cancel
         dms.data("tmpVehicle", 8, 0, 0) = "1"
@@ -262,8 +264,8 @@ Public Class frmAddNewVehicle
             lookupColour.Enabled = True
             ComboTrim.Enabled = True
 
-            ' Only the sales order path fills the screen now. Otherwise it fills once a model is
-            ' picked.
+            ' The sales order path fills the screen now, as does a prepopulated model. Otherwise
+            ' it fills once a model is picked.
             PopulateFields()
 
         Else
@@ -277,6 +279,11 @@ Public Class frmAddNewVehicle
             txtOrderNo.Enabled = True
             txtOurOrderNo.Enabled = True
             txtQty.Enabled = True
+            If _vehicle.ModelCode <> "" Then
+                lookupColour.Enabled = True
+                ComboTrim.Enabled = True
+                PopulateFields()
+            End If
         End If
     End Sub
 
@@ -394,9 +401,11 @@ Public Class frmAddNewVehicle
 
             dms.PleaseWait("Downloading Vehicle from SLI - this may take several minutes")
 
-            dms.record("SupplierVehicle") = dms.CallProg("WIN.IMPORT.NEW.VEHICLE", dms.record("tmp"))
-
-            dms.PleaseWaitClear()
+            Try
+                dms.record("SupplierVehicle") = dms.CallProg("WIN.IMPORT.NEW.VEHICLE", dms.record("tmp"))
+            Finally
+                dms.PleaseWaitClear()
+            End Try
 
             dms.record("SupplierVehicle").StringVal.Split(CChar(clsDmsData.AM))
 
@@ -420,12 +429,8 @@ Public Class frmAddNewVehicle
                 dms.data("tmpFOpt", 1, 0, 0) = dms.data("tmpVehicle", 1, 0, 0)
                 dms.data("tmpFOpt", 2, 0, 0) = dms.data("tmpVehicle", 2, 0, 0)
 
-                If dms.data("tmpVehicle", 2, 0, 0) <> "" Then
-                    dms.data("tmpFOpt", 1, 0, 0) = _vehicle.ModelCode
-                    dms.data("tmpFOpt", 2, 0, 0) = dms.data("Model", 23, 0, 0)
-                    rptFactOpts.PopulateCallAsync("WIN.VEHICLE.FACT.OPT.REPORT", dms.record("tmpFOpt"), False)
-                    rptFactOpts.EditColumn(0, True)
-                End If
+                rptFactOpts.PopulateCallAsync("WIN.VEHICLE.FACT.OPT.REPORT", dms.record("tmpFOpt"), False)
+                rptFactOpts.EditColumn(0, True)
             Else
                 If dms.data("SupplierVehicle", 2, 0, 0) = "" Then
                     dms.data("SupplierVehicle", 2, 0, 0) = "Invalid Supplier Order Ref"
@@ -663,12 +668,12 @@ Public Class frmAddNewVehicle
         ' Column 0 is the tick box and column 1 the option code. Unticking removes the code from
         ' attribute 2 of tmpVehicle, and ticking appends it.
         If CBool(rptFactOpts.Item(rowno, 0)) Then ' Remove factory option
-            rptFactOpts.Item(rowId, 0) = CStr(False)
+            rptFactOpts.Item(rowno, 0) = CStr(False)
             ' locate returns 0 when the code is not in the list, and then nothing is deleted.
             Dim lineNumber As Integer = dms.locate("tmpVehicle", rptFactOpts.Item(rowno, 1), 2, 0)
             If lineNumber <> 0 Then dms.Delete("tmpVehicle", 2, lineNumber, 0)
         Else ' Add factory option
-            rptFactOpts.Item(rowId, 0) = CStr(True)
+            rptFactOpts.Item(rowno, 0) = CStr(True)
             ' Value position -1 appends a new value to the factory options list.
             dms.data("tmpVehicle", 2, -1, 0) = rptFactOpts.Item(rowno, 1)
         End If
