@@ -29,6 +29,7 @@ Public Class frmAllocateReg
         Try
             ' Uppercased before the empty check; a blank entry stops without calling the back-end.
             Me.dms.set_data("Reg", 2, 0, 0, Me.dms.get_data("Reg", 2, 0, 0).ToUpper)
+            Me.dms.set_data("Reg", 1, 0, 0, _stockNo)
             Me.dms.set_data("Reg", 3, 0, 0, dmsuser.BranchNo)
             If Me.dms.get_data("Reg", 2, 0, 0) = "" Then
                 DorleVo.clsDmsData.DmsMsgbox("No Reg No Allocated!", vbExclamation, "Allocate Reg No")
