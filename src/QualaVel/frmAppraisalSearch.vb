@@ -160,6 +160,8 @@ Public Class frmAppraisalSearch
                 lblDesc.Text = Desc
             End If
 
+            tblAppraisals.ClearTable()
+
             ' Appraisal i is in field i + 3, e.g. a count of 2 reads fields 4 and 5; an unparsable
             ' count adds no rows.
             For i As Integer = 1 To NoMoves
