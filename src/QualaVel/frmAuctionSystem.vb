@@ -53,6 +53,7 @@ Partial Public Class frmAuctionSystem
                 ' A cancelled dialog leaves the list untouched.
                 btnListAuctions.PerformClick()
             End If
+            frm.Dispose()
         Catch ex As Exception
             WriteDiagnostics("QualaVel.Auction.frmAuctionSystem_CreateAuction. Error :" & ex.Message, Nothing)
         End Try
