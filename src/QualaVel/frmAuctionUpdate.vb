@@ -74,10 +74,13 @@ Public Class frmAuctionUpdate
                 ' Dispose errors are swallowed so the list refresh below still runs.
                 Try
                     frmAuctionVehicleUpdate.Dispose()
-                    v.Dispose()
                 Catch
                 End Try
             End If
+            Try
+                v.Dispose()
+            Catch
+            End Try
             ' This runs even when no vehicle was chosen, so the list always reflects the database.
             populate()
         Catch ex As Exception
