@@ -6,6 +6,7 @@ Public Class frmBatchInvoice
     Dim accountType As String = ""
     Dim invoiceToAccNo As String = ""
     Dim cnt As Int16 = 0
+    Dim posted As Int16 = 0
 
     Private Sub frmBatchInvoice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -76,6 +77,7 @@ Public Class frmBatchInvoice
                         Exit Sub
                     End If
                     invoiceDate = dms.get_data("Invoice", 2, 0, 0)
+                    posted = 0
                 End If
 
                 dms.set_data("tmp", 1, 0, 0, dms.get_data("Invoice", 1, 0, 0))
@@ -130,7 +132,8 @@ Public Class frmBatchInvoice
             Dim i As Integer = 0
             ' Column 1 of each row is the stock number; columns 3 and 4 are hidden with zero
             ' width.
-            For i = 1 To cnt
+            ' Rows already posted by a failed earlier attempt are skipped.
+            For i = posted + 1 To cnt
                 Dim stkNo As String = tblInvoices.data(i, 1, 1)
                 dms.set_data("Invoices", 1, 0, 0, tblInvoices.data(i, 1, 1))
                 dms.set_data("Invoices", 2, 0, 0, invoiceDate)
@@ -138,6 +141,7 @@ Public Class frmBatchInvoice
                 dms.set_data("Invoices", 4, 0, 0, invoiceToAccNo)
                 dms.set_data("Invoices", 10, 0, 0, TalvoTia.frmDmsBase.dmsuser.StaffNo)
                 dms.record("res") = dms.CallProg("WIN.VEHICLES.INVOICE", dms.record("Invoices"))
+                posted += 1
                 dms.PleaseWait("Creating Invoices")
 
                 ' A 0 in field 1 means the invoice was not created and field 2 is the message.
@@ -157,7 +161,10 @@ Public Class frmBatchInvoice
             DmsTextBox1.Enabled = True
             DmsLookup1.Enabled = True
             tblInvoices.ClearTable()
+            cnt = 0
+            posted = 0
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("QualaVel.frmBatchInvoice_btnPostBatchInvoice_Click Error :" + ex.Message, Nothing)
         End Try
     End Sub
@@ -187,6 +194,7 @@ Public Class frmBatchInvoice
                             accountType = "0"
                         Else
                             invoiceToAccNo = dms.get_data("Vehicle", 117, 0, 0)
+                            accountType = "2"
                         End If
                     Case "3"
                         If dms.get_data("Vehicle", 118, 0, 0) = "" Then
@@ -194,6 +202,7 @@ Public Class frmBatchInvoice
                             accountType = "0"
                         Else
                             invoiceToAccNo = dms.get_data("Vehicle", 118, 0, 0)
+                            accountType = "3"
                         End If
                     Case "4"
                         Dim othAcc As New frmSelectAccount
@@ -201,6 +210,7 @@ Public Class frmBatchInvoice
                         ' Read the account number after the dialog closes but before it is
                         ' disposed.
                         invoiceToAccNo = othAcc.AccountNo
+                        accountType = "4"
                         Try
                             othAcc.Dispose()
                         Catch
