@@ -137,6 +137,7 @@ Friend Class frmCloseDeal
             Exit Sub
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             WriteDiagnostics("QualaVel.frmCloseDeal.btnClose_Click() - Error: " & ex.Message)
         End Try
     End Sub
@@ -159,8 +160,9 @@ Friend Class frmCloseDeal
 
     Private Sub btnCostAnalysis_Click(sender As Object, e As EventArgs) Handles btnCostAnalysis.Click
         Try
-            Dim frm As New frmCostsAnalysis(_StockNo)
-            frm.ShowDialog()
+            Using frm As New frmCostsAnalysis(_StockNo)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmCloseDeal.btnCostAnalysis_Click() - Error: " & ex.Message)
         End Try
