@@ -391,7 +391,8 @@ Friend Class frmCreateWorkshopOrder
 
     End Sub
     ''' <summary>
-    ''' Builds one job card from the rows whose column 3 equals branchNo; rows with no workshop
+    ''' Builds one job card from the rows whose column 3 equals branchNo, or from every row with a
+    ''' workshop number when no row has been reassigned to another workshop; rows with no workshop
     ''' number in column 3 are never included.
     ''' </summary>
     Private Sub CreateJob(ByVal branchNo As String)
@@ -401,7 +402,7 @@ Friend Class frmCreateWorkshopOrder
         dms.createrecord("PdiParam", "PARAMETERS", "PDI.READY.DATE." & dmsuser.BranchNo, clsDmsData.ReadAction.RefreshProtect)
 
         For Index As Integer = 1 To Me.DmsTable1.RowCount
-            If Me.DmsTable1.data(Index, 3, 1) = branchNo Then
+            If Me.DmsTable1.data(Index, 3, 1) = branchNo OrElse (Not IsMultiWorkshop AndAlso Me.DmsTable1.data(Index, 3, 1) <> "") Then
                 Select Case Me.DmsTable1.data(Index, 1, 1)
                     Case ""
                     Case "regno"
