@@ -92,17 +92,21 @@ Public Class frmDebtorsList
     ''' grid.
     ''' </summary>
     Private Async Sub Load_Data()
-        ' Columns 8 to 11 get totals. The Integer literals are stored as strings in the array.
-        DmsReport1.TotalCols = New String() {8, 9, 10, 11}
+        Try
+            ' Columns 8 to 11 get totals. The Integer literals are stored as strings in the array.
+            DmsReport1.TotalCols = New String() {8, 9, 10, 11}
 
-        ' Fields 1 and 2 of "Params" are set to "1" on every load, overwriting earlier values,
-        ' before the record is sent with the call.
-        dms.data("Params", 1) = "1"
-        dms.data("Params", 2) = "1"
+            ' Fields 1 and 2 of "Params" are set to "1" on every load, overwriting earlier values,
+            ' before the record is sent with the call.
+            dms.data("Params", 1) = "1"
+            dms.data("Params", 2) = "1"
 
-        Await DmsReport1.PopulateCallAsync("WIN.VEHICLES.LEDGER.DEBTORS", dms.record("Params"))
-        DmsReport1.FilterBar = False
-        DmsReport1.Refresh()
+            Await DmsReport1.PopulateCallAsync("WIN.VEHICLES.LEDGER.DEBTORS", dms.record("Params"))
+            DmsReport1.FilterBar = False
+            DmsReport1.Refresh()
+        Catch ex As Exception
+            WriteDiagnostics("QualaVel.Reports.frmDebtorsList_Load_Data Error :" & ex.Message)
+        End Try
     End Sub
 
 End Class
