@@ -84,6 +84,7 @@ Public Class frmDeliverVehicle
 
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmDeliverVehicle.Load() - Error: " & ex.Message, Nothing)
+            Me.Close()
         End Try
     End Sub
 
