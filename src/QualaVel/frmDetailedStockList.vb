@@ -32,8 +32,8 @@ Friend Class frmDetailedStockList
         Try
             ' 600000 ms is 10 minutes.
             Timer1.Interval = 600000
-            Call RefreshData()
             Timer1.Start()
+            Call RefreshData()
         Catch ex As Exception
             WriteDiagnostics("QualaVel.Reports.frmDetailedStockList_Load Error :" & ex.Message, Nothing)
         End Try
