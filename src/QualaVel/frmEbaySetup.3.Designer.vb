@@ -473,7 +473,7 @@ Partial Class frmEbaySetup
         '
         Label27.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Label27.ImageAlign = Nothing
-        Label27.Location = New System.Drawing.Point(-1042, -126)
+        Label27.Location = New System.Drawing.Point(51, 326)
         Label27.Name = "Label27"
         Label27.Size = New System.Drawing.Size(60, 13)
         Label27.TabIndex = 42
