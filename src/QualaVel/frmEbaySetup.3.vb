@@ -42,7 +42,7 @@ Partial Public Class frmEbaySetup
 
                 Case VehicleType.Commercial
                     If dms.data("ebay", 50) = "" Then FieldArrayNames.Add("Sub Catagory")
-                    If dms.data("ebay", 55) = "" Then FieldArrayNames.Add("Model Year")
+                    If dms.data("ebay", 57) = "" Then FieldArrayNames.Add("Model Year")
                     If dms.data("ebay", 59) = "" Then FieldArrayNames.Add("Mileage")
                     If dms.data("ebay", 70) = "" Then FieldArrayNames.Add("Consumer Price")
 
