@@ -67,7 +67,7 @@ Partial Class frmEbaySetup
         'DmsLookup30
         '
         Me.DmsLookup30.AllowCreate = False
-        Me.DmsLookup30.Amc = 23
+        Me.DmsLookup30.Amc = 113
         Me.DmsLookup30.DefaultValue = Nothing
         Me.DmsLookup30.Description = New String() {"Electric Start", "Kick Start", "Combo", "Other"}
         Me.DmsLookup30.DmsRecordName = "ebay"
