@@ -574,7 +574,7 @@ Partial Public Class frmEbaySetup
         End Try
         ' Values up to and including 999 pass, fractions included, for example "2.45". A failed
         ' conversion leaves d3 at 0, so heightFail is what rejects text.
-        If (heightFail = True Or d3 > 999) And strHeight.Equals("") = False Then
+        If (heightFail = True Or d3 > 999 Or d3 < 0.0) And strHeight.Equals("") = False Then
             e.Cancel = True
             ValidationMsg("Loading Space Height must be between 0 and 999")
         End If
@@ -588,7 +588,7 @@ Partial Public Class frmEbaySetup
         Catch ex As Exception
             heightFail = True
         End Try
-        If (heightFail = True Or d3 > 999) And strHeight.Equals("") = False Then
+        If (heightFail = True Or d3 > 999 Or d3 < 0.0) And strHeight.Equals("") = False Then
             e.Cancel = True
             ValidationMsg("Loading Space Length must be between 0 and 999")
         End If
@@ -602,7 +602,7 @@ Partial Public Class frmEbaySetup
         Catch ex As Exception
             heightFail = True
         End Try
-        If (heightFail = True Or d3 > 999) And strHeight.Equals("") = False Then
+        If (heightFail = True Or d3 > 999 Or d3 < 0.0) And strHeight.Equals("") = False Then
             e.Cancel = True
             ValidationMsg("Loading Space Width must be between 0 and 999")
         End If
@@ -627,7 +627,7 @@ Partial Public Class frmEbaySetup
         Catch ex As Exception
             heightFail = True
         End Try
-        If (heightFail = True Or d3 > 999) And strInsuranceGroup.Equals("") = False Then
+        If (heightFail = True Or d3 > 999 Or d3 < 0.0) And strInsuranceGroup.Equals("") = False Then
             e.Cancel = True
             ValidationMsg("Total Height must be between 0 and 999")
         End If
@@ -641,7 +641,7 @@ Partial Public Class frmEbaySetup
         Catch ex As Exception
             heightFail = True
         End Try
-        If (heightFail = True Or d3 > 999) And strInsuranceGroup.Equals("") = False Then
+        If (heightFail = True Or d3 > 999 Or d3 < 0.0) And strInsuranceGroup.Equals("") = False Then
             e.Cancel = True
             ValidationMsg("Total Width must be between 0 and 999")
         End If
@@ -657,7 +657,7 @@ Partial Public Class frmEbaySetup
         Catch ex As Exception
             vrmFail = True
         End Try
-        If (vrmFail = True Or d5 > 999) And strVRM.Equals("") = False Then
+        If (vrmFail = True Or d5 > 999 Or d5 < 0.0) And strVRM.Equals("") = False Then
             e.Cancel = True
             ValidationMsg("Emissions CO2 must be between 0 and 999")
         End If
