@@ -20,7 +20,7 @@ Partial Public Class frmEbaySetup
         Catch
             bError = True
         End Try
-        If (bError Or iValue > 999) And Not (sData.Equals("")) Then
+        If (bError Or iValue > 999 Or iValue < 0) And Not (sData.Equals("")) Then
             e.Cancel = True
             ValidationMsg("Emissions CO2 must be between 0 and 999")
         End If
@@ -240,7 +240,7 @@ Partial Public Class frmEbaySetup
         Catch
             bError = True
         End Try
-        If (bError Or dValue > 999) And Not (sData.Equals("")) Then
+        If (bError Or dValue > 999 Or dValue < 0) And Not (sData.Equals("")) Then
             e.Cancel = True
             ValidationMsg("Total lenth must to be between 0 and 999")
         End If
@@ -266,7 +266,7 @@ Partial Public Class frmEbaySetup
         Catch
             bError = True
         End Try
-        If (bError Or iValue > 999) And Not (sData.Equals("")) Then
+        If (bError Or iValue > 999 Or iValue < 0) And Not (sData.Equals("")) Then
             e.Cancel = True
             ValidationMsg("Emissions CO2 must be between 0 and 999")
         End If
