@@ -78,9 +78,10 @@ Public Class frmGardXRegister
             dms.set_data("GardX", 25, 0, 0, "") 'Claim Limit
             dms.set_data("GardX", 26, 0, 0, "") 'Retail Price
         Catch ex As Exception
-            ' The error is only shown, and the form still loads with whatever fields were set
-            ' before the failure.
+            ' The error is shown and registration is disabled; the form still loads with whatever
+            ' fields were set before the failure.
             clsDmsData.DmsMsgbox("Error creating record for customer: " & _CustomerId & ". Please try again and if issue persists contact Navigator Helpdesk", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Nothing)
+            Me.btnRegister.Enabled = False
         End Try
 
     End Sub
@@ -92,6 +93,7 @@ Public Class frmGardXRegister
             clsDmsData.DmsMsgbox(dms.get_data("GardX", 2, 0, 0), MsgBoxStyle.Information, Nothing)
         Catch ex As Exception
             clsDmsData.DmsMsgbox("Error building GardX record for customer: " & _CustomerId & ". Please try again and if issue persists contact Navigator Helpdesk", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Nothing)
+            Throw
         End Try
 
     End Sub
@@ -100,11 +102,12 @@ Public Class frmGardXRegister
         Try
             RegisterGardX()
         Catch ex As Exception
-            clsDmsData.DmsMsgbox("Error registering with GardX for customer: " & _CustomerId & ". Please try again and if issue persists contact Navigator Helpdesk", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Nothing)
+            ' RegisterGardX has already shown the error.
+            Exit Sub
         End Try
         ' The registration call replaces the GardX record. Field 1 "1" means registered; any other
-        ' value keeps the form open and shows field 2. If the call failed, field 1 still holds
-        ' what CreateRecords set.
+        ' value keeps the form open and shows field 2. If the call failed, the handler has
+        ' already returned above.
         If dms.get_data("GardX", 1, 0, 0) = "1" Then
             'successfully registered customer
             Me.DialogResult = DialogResult.OK
