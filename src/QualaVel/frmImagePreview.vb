@@ -3,6 +3,7 @@ Public Class frmImagePreview
 
     Public Sub New(ByVal img As System.Drawing.Bitmap, ByVal xco As Integer, ByVal yco As Integer)
         Me.InitializeComponent()
+        tmpPic2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         tmpPic2.Width = xco
         tmpPic2.Height = yco
         tmpPic2.Image = CType(img, System.Drawing.Image)
