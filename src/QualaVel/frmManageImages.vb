@@ -209,11 +209,11 @@ Public Class frmManageImages
 
             Next
             Dim i As Integer
-            ' Logo files are read as logo{n}.png for attribute n + 1 and copied to the temp
-            ' directory for the logo tools. No Try guards this read, so a missing logo ends the
-            ' whole load in the outer catch.
+            ' Logo files are read under the file name stored in value 1 of each attribute and
+            ' copied to the temp directory for the logo tools. No Try guards this read, so a
+            ' missing logo ends the whole load in the outer catch.
             For i = 2 To dms.get_Dcount("picsettings", 0, 0)
-                imgName = "logo" & i - 1 & ".png"
+                imgName = dms.get_data("picsettings", i, 1, 0)
                 Dim ms As New MemoryStream()
 
 
@@ -387,22 +387,25 @@ Public Class frmManageImages
                 End If
                 If tmp_full_file <> "" Then
                     ' The new file takes the next index in the list, e.g. with three entries it
-                    ' becomes 1234_3.jpg in the temp directory. The same name is its picture id on
-                    ' the advert.
+                    ' becomes 1234_3.jpg, stored in the temp directory under that name unless a
+                    ' remaining entry already uses it. That name is its picture id on the advert.
                     Dim tb As Integer = dms.get_Dcount("tabs", 0, 0)
                     Dim part_file As String = String.Format("{0}_{1}.jpg", Me._stockNo.Split(".")(0), tb)
                     imgPath = FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, part_file)
+                    If File.Exists(imgPath) Then
+                        imgPath = FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, Guid.NewGuid().ToString("N") & ".jpg")
+                    End If
                     File.Copy(tmp_full_file, imgPath, True)
                     addpicturebox(imgPath)
                     _numofimages = tb
                     If _mas = "" Then
-                        _mas = " - Add picture " & Path.GetFileNameWithoutExtension(tmp_full_file) & " To " & dms.get_data("status", 1, _tabsel, 0)
+                        _mas = " - Add picture " & Path.GetFileNameWithoutExtension(tmp_full_file) & " To " & dms.get_data("status", 1, _tabsel + 1, 0)
                     Else
-                        _mas = _mas & " - Add picture " & Path.GetFileNameWithoutExtension(tmp_full_file) & " To " & dms.get_data("status", 1, _tabsel, 0)
+                        _mas = _mas & " - Add picture " & Path.GetFileNameWithoutExtension(tmp_full_file) & " To " & dms.get_data("status", 1, _tabsel + 1, 0)
                     End If
                     AddImageToAutoTraderAdvert(part_file)
                 Else
-                    XtraMessageBox.Show(String.Format("Error : Cant resize image '{0}'!", tmp_full_file), "Ops! Unable To add image!", MessageBoxButtons.OK)
+                    XtraMessageBox.Show(String.Format("Error : Cant resize image '{0}'!", imgPath), "Ops! Unable To add image!", MessageBoxButtons.OK)
                 End If
             Next
 
@@ -438,19 +441,23 @@ Public Class frmManageImages
             With bmp2
                 g.DrawImage(bmp, 0, 0, .Width + 1, .Height + 1)
             End With
+            g.Dispose()
 
             Dim encoderParams As New EncoderParameters(1)
             encoderParams.Param(0) = New EncoderParameter(Imaging.Encoder.Quality, CLng(90))
             Dim codecInfo As ImageCodecInfo = GetEncoderInfo("image/jpeg")
             bmp2.Save(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"), codecInfo, encoderParams)
+            bmp2.Dispose()
 
             If (New FileInfo(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))).Length < 4718592 Then
+                bmp.Dispose()
                 Return FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg")
             Else
                 File.Delete(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))
             End If
 
         Next
+        bmp.Dispose()
         Return ""
     End Function
 
@@ -676,7 +683,7 @@ Public Class frmManageImages
                 dms.set_data("tmp", 1, 0, 0, _stockNo)
                 dms.set_data("tmp", 2, 0, 0, "Images")
                 dms.set_data("tmp", 3, 0, 0, dms.navUser)
-                dms.set_data("tmp", 5, 0, 0, "Delete all pictures from " & (dms.get_data("status", 1, _tabsel, 0)))
+                dms.set_data("tmp", 5, 0, 0, "Delete all pictures from " & (dms.get_data("status", 1, _tabsel + 1, 0)))
                 dms.set_record("tmp", dms.CallProg("WIN.VEHICLE.AUDIT.CHANGE", dms.get_record("tmp")))
 
                 DateOfchanges = True
@@ -851,7 +858,9 @@ Public Class frmManageImages
                     dms.set_data("picsettings", settingsNo, 3, 0, YlogPos.Value)
                     dms.set_data("picsettings", settingsNo, 4, 0, LogoList.Text)
                     dms.WriteRecord("picsettings")
-                    LogoList.Items.Add(LogoList.Text)
+                    If mode Then
+                        LogoList.Items.Add(LogoList.Text)
+                    End If
                     File.Copy(logoPath, FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, dms.get_data("picsettings", settingsNo, 1, 0)))
                 Catch ex As Exception
                     WriteDiagnostics("QualaVel.manageimages.logosave - Error: " & ex.Message, Nothing)
@@ -875,6 +884,7 @@ Public Class frmManageImages
 
                     dms.Delete("picsettings", index + 2, 0, 0)
                     dms.WriteRecord("picsettings")
+                    LogoList.Items.RemoveAt(index)
                 End If
             End If
         Catch ex As Exception
@@ -1101,7 +1111,7 @@ Public Class frmManageImages
             Dim bmp = New Bitmap(picEdit.Width, picEdit.Height)
             Dim g = Graphics.FromImage(bmp)
             g.DrawImage(bmpTemp, 1, 1, bmpTemp.Width, bmpTemp.Height)
-            bmp.Save(sNo)
+            bmp.Save(sNo, ImageFormat.Jpeg)
             picEdit.BackgroundImage = Nothing
             tmpPic.BackgroundImage = Nothing
 
