@@ -20,7 +20,8 @@ Public Class frmPostConsignment
         ' "0" in the first field signals failure, with the reason in field 2.
         If dms.data("Temp", 1, 0, 0) = "0" Then
             DmsMsgbox("Error, unable to post consignment note" & vbNewLine & dms.data("Temp", 2, 0, 0), MsgBoxStyle.Exclamation, "Post Consignment Note")
-            Me.Close()
+            _loadFailed = True
+            Exit Sub
         End If
         dms.data("Data", 1, 0, 0) = StockNo
         ' Data field n takes Temp field n-1 here, and btnPost later overwrites fields 4 to 12 from
@@ -51,7 +52,8 @@ Public Class frmPostConsignment
         dms.record("Temp") = dms.callprog("WIN.VEHICLE.PRICE", dms.record("Temp"))
         If dms.data("Temp", 1, 0, 0) = "0" Then
             DmsMsgbox("Error, unable to post consignment note" & vbNewLine & dms.data("Temp", 2, 0, 0), MsgBoxStyle.Exclamation, "Post Consignment Note")
-            Me.Close()
+            _loadFailed = True
+            Exit Sub
         End If
         dms.data("Data", 1, 0, 0) = StockNo
         dms.data("Data", 4, 0, 0) = dms.data("Temp", 3, 0, 0)
@@ -73,6 +75,7 @@ Public Class frmPostConsignment
 
     End Sub
     Private _StockNo As String
+    Private _loadFailed As Boolean
     Dim dsPrices As New DataSet
     Dim dvPrices As New DataView
 
@@ -352,16 +355,19 @@ Public Class frmPostConsignment
             f._editCost = rptPrices(RowNo, 4)
             f._editSale = rptPrices(RowNo, 3)
             f.ShowDialog()
+            If f.iscancled = False Then
 
-            If IsNumeric(rptPrices(RowNo, 3)) Then
-                ' Returned values are divided by 100, so 1250 is shown as 12.50. Cells that are
-                ' not numeric are left as they are.
-                rptPrices(RowNo, 3) = f._editSale / 100
+                If IsNumeric(rptPrices(RowNo, 3)) Then
+                    ' Returned values are divided by 100, so 1250 is shown as 12.50. Cells that are
+                    ' not numeric are left as they are.
+                    rptPrices(RowNo, 3) = f._editSale / 100
+                End If
+                If IsNumeric(rptPrices(RowNo, 4)) Then
+                    rptPrices(RowNo, 4) = f._editCost / 100
+                End If
+                rptPrices.CalcTots()
             End If
-            If IsNumeric(rptPrices(RowNo, 4)) Then
-                rptPrices(RowNo, 4) = f._editCost / 100
-            End If
-            rptPrices.CalcTots()
+            f.Dispose()
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmPostConsignment.rptPrices_RowSelected() - Error: " & ex.Message, Nothing)
         End Try
@@ -370,6 +376,7 @@ Public Class frmPostConsignment
 
 
     Private Sub frmPostConsignment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If _loadFailed Then Me.Close()
 
     End Sub
 
