@@ -55,7 +55,7 @@ Partial Public Class frmPostPurchaseInvoice
             For optionCounter = 1 To vehicleCount
                 dr = dt.NewRow
                 dr.Item("Line") = "2"
-                dr.Item("SubLine") = vehicleCount
+                dr.Item("SubLine") = optionCounter
                 dr.Item("Description") = dms.data("Vehicle", 3, optionCounter)
                 dr.Item("Expected Cost") = dms.datamr2("Vehicle", 53, optionCounter)
                 dr.Item("Posted") = dms.datamr2("Vehicle", 54, optionCounter)
@@ -505,7 +505,7 @@ Partial Public Class frmPostPurchaseInvoice
             End If
             If dms.data("Data", 3) = "" Then
                 ' INPUT BOX GETS INVOICE NO
-                dms.InputBox("Invoice No", "Invoice No", "")
+                dms.data("Data", 3) = dms.InputBox("Invoice No", "Invoice No", "")
             End If
             dms.CreateRecordOnly("tmp")
             dms.data("tmp", 1) = dms.data("Data", 3)
