@@ -62,7 +62,7 @@ Partial Public Class frmPostPurchaseInvoice
         Try
 
             If dms.get_data("Data", 3, 0, 0) = "" Then
-                dms.InputBox("Invoice No", "Invoice No", "")
+                dms.set_data("Data", 3, 0, 0, dms.InputBox("Invoice No", "Invoice No", ""))
             End If
 
             dms.CreateRecordOnly("tmp")
