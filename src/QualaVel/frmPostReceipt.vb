@@ -115,16 +115,17 @@ Public Class frmPostReceipt
                     DorleVo.clsDmsData.DmsMsgbox("Receipt value must be entered!", vbExclamation, "Post Receipt")
                 Else
                     If dms.get_data("Data", 7, 0, 0) = "1" Then 'Credit Card
-                        If dms.get_datanumeric("Data", 5, 0, 0) <> 0 Then
+                        If dms.get_datanumeric("Data", 5, 0, 0) <> 0 AndAlso dms.get_data("Data", 14, 0, 0) = "" Then
 
                             ' Cancel stays disabled while the terminal call is awaited, so the
                             ' form cannot be closed mid-charge.
                             btnCancel.Enabled = False
+                            btnPost.Enabled = False
                             Dim CardPay As New DorleVo.CardPayment(dmsuser.BranchNo)
                             Dim _result As Object
                             If _isRefund Then
                                 ' Refunds send the amount negated.
-                                _result = Await CardPay.ProcessCreditCardTransaction(CInt(dms.get_data("Data", 5, 0, 0)) * -1)
+                                _result = Await CardPay.ProcessCreditCardTransaction(CDec(dms.get_data("Data", 5, 0, 0)) * -1)
                             Else
                                 _result = Await CardPay.ProcessCreditCardTransaction(dms.get_data("Data", 5, 0, 0))
                             End If
@@ -139,6 +140,7 @@ Public Class frmPostReceipt
                                 If Not _result(1) = "NoSetUp" Then
                                     DorleVo.clsDmsData.DmsMsgbox("Card payments error: " & _result(1), MsgBoxStyle.OkOnly, Nothing)
                                     btnCancel.Enabled = True
+                                    btnPost.Enabled = True
                                     Exit Sub
                                 End If
                             End If
@@ -146,7 +148,7 @@ Public Class frmPostReceipt
                         End If
                     End If
 
-                    If isFinanceCheck.Checked Then
+                    If isFinanceCheck.Checked AndAlso Not dms.get_data("Data", 4, 0, 0).EndsWith("[FIN]") Then
                         dms.set_data("Data", 4, 0, 0,
                         dms.get_data("Data", 4, 0, 0) & "[FIN]")
                     End If
@@ -157,6 +159,8 @@ Public Class frmPostReceipt
                     ' 2.
                     If dms.get_data("Result", 1, 0, 0) = "0" Then
                         DorleVo.clsDmsData.DmsMsgbox("Error : " + dms.get_data("Result", 2, 0, 0), vbExclamation, "Post Receipt")
+                        btnCancel.Enabled = True
+                        btnPost.Enabled = True
                     Else
 
                         If dms.get_datanumeric("Data", 10, 0, 0) = 1 Then
@@ -187,6 +191,7 @@ Public Class frmPostReceipt
 
         Catch ex As Exception
             btnCancel.Enabled = True
+            btnPost.Enabled = True
             MyBase.WriteDiagnostics("QualaVel.frmPostReceipt.ProcessTransaction - Error: " & ex.Message, Nothing)
         End Try
     End Sub
