@@ -57,7 +57,7 @@ Public Class frmPostSettlementCheque
         Try
             ' This replaces the date put in field 9 by the constructor with the vehicle value read
             ' at post time.
-            dms.CreateRecordOnly("Result") : dms.set_data("Data", 9, 0, 0, dms.get_data("Vehicle", 90, 1, _PxNo))
+            dms.CreateRecordOnly("Result") : dms.set_data("Data", 9, 0, 0, dms.get_data("Vehicle", 90, _PxNo, 1))
             dms.set_record("Result", dms.CallProg("WIN.VEHICLES.POST.SETTLEMENT.CHEQUE", dms.get_record("Data")))
             ' Any result but "1" is a failure, with the reason in field 2; the dialog stays open
             ' for another try.
