@@ -148,7 +148,7 @@ Partial Class  frmPriceListColour
         '
         'DmsCheckBox1
         '
-        Me.DmsCheckBox1.Amc = 0
+        Me.DmsCheckBox1.Amc = 2
         Me.DmsCheckBox1.CheckAlign = DevExpress.Utils.HorzAlignment.Far
         Me.DmsCheckBox1.enabled = True
         Me.DmsCheckBox1.FlatStyle = Nothing
@@ -156,7 +156,7 @@ Partial Class  frmPriceListColour
         Me.DmsCheckBox1.Name = "DmsCheckBox1"
         Me.DmsCheckBox1.Properties.Caption = "Metallic ?"
         Me.DmsCheckBox1.Properties.GlyphAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.DmsCheckBox1.RecordName = Nothing
+        Me.DmsCheckBox1.RecordName = "Colour"
         Me.DmsCheckBox1.Size = New System.Drawing.Size(128, 19)
         Me.DmsCheckBox1.Svmc = 0
         Me.DmsCheckBox1.TabIndex = 2

@@ -25,8 +25,8 @@ Public Class frmPriceListColour
 
         'create record and load all data held on record
         dms.createrecord("Colour", "PARAMETERS", "JUNK", ReadAction.Normal)
-        ' Field numbers 1, 3 and 4 match the Amc of the description box, prime colour lookup and
-        ' code box, so change both together.
+        ' Field numbers 1 to 4 match the Amc of the description box, metallic check box, prime
+        ' colour lookup and code box, so change both together.
         dms.data("Colour", 1, 0, 0) = Colour
         dms.data("Colour", 2, 0, 0) = Metallic
         dms.data("Colour", 3, 0, 0) = PrimeColour
