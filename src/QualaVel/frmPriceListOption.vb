@@ -107,7 +107,7 @@ Public Class frmPriceListOption
         Try
             If dms.get_datanumeric("Option", 2, 0, 0) > 0 Then
                 Try
-                    dms.set_datanumeric("Option", 4, 0, 0, CLng(Int(dms.get_datanumeric("Option", 1, 0, 0) * (9999 + 1 - dms.get_datanumeric("Option", 2, 0, 0) / 10000 + 0.5))))
+                    dms.set_datanumeric("Option", 4, 0, 0, CLng(Int(dms.get_datanumeric("Option", 2, 0, 0) * (9999 + 1 - dms.get_datanumeric("Option", 3, 0, 0)) / 10000 + 0.5)))
                 Catch ex As Exception
                 End Try
             End If
