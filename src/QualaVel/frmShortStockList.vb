@@ -20,6 +20,8 @@ Public Class frmShortStockList
     Private Sub btnSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         Try
             If dms.data("Data", 1, 0, 0) <> "" Then
+                btnOk.Enabled = False
+                Me.AcceptButton = btnSearch
                 dms.CreateRecordOnly("Vehicle")
                 dms.record("Vehicle") = dms.CallProg("WIN.VEHICLE.DETAILS", dms.record("Data"))
                 ' The closed check runs first, so a closed record from another company shows the
