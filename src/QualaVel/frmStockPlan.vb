@@ -8,6 +8,8 @@ Public Class frmStockPlan
         ' Add any initialization after the InitializeComponent() call.
         dms.CreateRecordOnly("Vehicle")
         dms.set_record("Vehicle", Vehicle)
+        dms.CreateRecordOnly("VehicleBak")
+        dms.set_record("VehicleBak", dms.get_record("Vehicle"))
         ' Documents are filed under the stock number.
         Me.DmsNewFileLibrary1.SetId("Vehicle_Stock_Plan_Inv_" & dms.get_data("Vehicle", 100, 0, 0))
         ' Attachments cannot be changed once the vehicle already has a plan.
