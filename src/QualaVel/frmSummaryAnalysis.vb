@@ -46,7 +46,7 @@ Public Class frmSummaryAnalysis
     Private Sub btnPrint_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         Try
             ' Uses the stock number as passed, so any branch suffix is kept.
-            rptSummary.Heading = "Costs analysis for Stock No " & _stockNo
+            rptSummary.Heading = "Summary analysis for Stock No " & _stockNo
             rptSummary.Print("")
         Catch ex As Exception
             Me.WriteDiagnostics("JalriTo.frmCostsAnalysis.btnPrint_ItemClick() - Error: " & ex.Message, Nothing)
