@@ -5,6 +5,7 @@ Friend Class frmUnCloseDeal
     Inherits TalvoTia.frmDmsBase
 #Region " START UP "
     Private _InvoiceDate As String
+    Private _DateDefaulted As Boolean
 
     ' ** Description	: Unclose a customer deal
     Public Sub New(ByVal StockNo As String)
@@ -69,7 +70,9 @@ Friend Class frmUnCloseDeal
             dms.CallProg("LOG.BACKPOSTING.CODE", dms.Record("BackPostingLog"))
             Me.Close()
         Catch ex As Exception
+            Me.Cursor = System.Windows.Forms.Cursors.Default
             WriteDiagnostics("QualaVel.frmUnCloseDeal.btnClose_Click - Error: " & ex.Message)
+            DmsMsgbox("Error: Deal reopen could not be confirmed - " & ex.Message)
         End Try
     End Sub
 
@@ -113,9 +116,12 @@ Friend Class frmUnCloseDeal
                 ' ** Close the form
                 Me.Close()
             End If
-            ' Activated fires each time the form regains focus, so this runs again after every
-            ' message box and resets the date box (Data 2) to the date returned by the test call.
-            dms.Data("Data", 2) = dms.Data("Record", 4)
+            ' Activated fires each time the form regains focus, so the date box (Data 2) is set
+            ' to the date returned by the test call only the first time.
+            If Not _DateDefaulted Then
+                dms.Data("Data", 2) = dms.Data("Record", 4)
+                _DateDefaulted = True
+            End If
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmUnCloseDeal.frmUnCloseDeal_Activated - Error: " & ex.Message)
         End Try
