@@ -55,10 +55,13 @@ Public Class frmUpdateSpec
 
     Private Sub frmUpdateSpec_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Try
-            ' A failed write is only logged. The close goes ahead.
+            ' A failed write is logged and the user may keep the form open to try again.
             dms.WriteRecord("Vehicle")
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmUpdateSpec.Closing() - Error: " & ex.Message, Nothing)
+            If clsDmsData.DmsMsgbox("The specification changes could not be saved. Keep this form open to try again?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Update Specification") = MsgBoxResult.Yes Then
+                e.Cancel = True
+            End If
         End Try
     End Sub
 
