@@ -132,7 +132,7 @@ Partial Class frmVehicleAddAdditionalCost
         btnAdd.Appearance.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
         btnAdd.Appearance.Options.UseFont = True
         btnAdd.DefaultButton = True
-        btnAdd.DialogResult = DialogResult.Cancel
+        btnAdd.DialogResult = DialogResult.None
         btnAdd.FlatStyle = FlatStyle.Flat
         btnAdd.Location = New Point(365, 81)
         btnAdd.Name = "btnAdd"
