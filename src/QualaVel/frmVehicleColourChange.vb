@@ -40,6 +40,7 @@ Public Class frmVehicleColourChange : Inherits TalvoTia.frmDmsBase
 
         Catch ex As Exception
             Me.WriteDiagnostics("QualaVel.frmVehicleColourChange.btnUpdate_Click - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("The vehicle colour could not be updated: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
 
         End Try
     End Sub
