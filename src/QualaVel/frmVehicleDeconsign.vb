@@ -25,11 +25,12 @@ Public Class frmVehicleDeconsign
             dms.data("tmp", 2, 0, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
             dms.data("tmp", 3, 0, 0) = dms.data("Deconsign", 1, 0, 0)
             dms.CallProg("WIN.VEHICLES.DECONSIGN", dms.Record("tmp"))
-            ' Reached only when CallProg does not throw; on failure the dialog stays open and the
-            ' error goes only to the diagnostics log.
+            ' Reached only when CallProg does not throw; on failure the dialog stays open, the
+            ' error goes to the diagnostics log and the user is shown a message.
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmVehicleDeconsign.btnDeconsign_Click - Error: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("Unable to deconsign vehicle " & _StockNo & ": " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
 
