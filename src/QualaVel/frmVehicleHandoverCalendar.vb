@@ -58,6 +58,7 @@ Public Class frmVehicleHandoverCalendar
             DsHandover.Resources.Clear()
             Dim ds As DataSet = dms.BuildDataSet("Data")
             Dim apt As DevExpress.XtraScheduler.Appointment
+            Dim skipped As Integer = 0
             For Each dr As DataRow In ds.Tables(0).Rows
                 apt = DsHandover.CreateAppointment(DevExpress.XtraScheduler.AppointmentType.Normal)
                 apt.Subject = dr.Item("Customer") & " - " & dr.Item("Reg No")
@@ -65,16 +66,26 @@ Public Class frmVehicleHandoverCalendar
                 ' The stock number is kept in StatusKey so EditAppointmentFormShowing can open the
                 ' vehicle record.
                 apt.StatusKey = dr.Item("Stock No")
-                ' CDate parses with the current culture. A blank or unparseable date throws, which
-                ' ends the loop and keeps only the rows added so far.
-                apt.Start = CDate(dr.Item("Delivery Date"))
+                ' CDate parses with the current culture. A row with a blank or unparseable date is
+                ' skipped and counted, and the remaining rows are still loaded.
+                Try
+                    apt.Start = CDate(dr.Item("Delivery Date"))
+                Catch dateEx As Exception
+                    skipped += 1
+                    Continue For
+                End Try
                 ' Every handover is drawn as a one-hour block, e.g. 10:00 to 11:00.
                 apt.End = apt.Start.AddHours(1)
                 DsHandover.Appointments.Add(apt)
             Next
+            If skipped > 0 Then
+                WriteDiagnostics("frmVehicleHandoverCalendar.RetrieveDiaryData() - Rows without a valid delivery date: " & skipped, Nothing)
+                DorleVo.clsDmsData.DmsMsgbox(skipped & " handover(s) could not be shown because the delivery date is missing or invalid.", MsgBoxStyle.OkOnly, "Warning")
+            End If
         Catch ex As Exception
-            ' Failures are only logged, so the diary shows whatever had loaded before the error.
+            ' Failures are logged and reported, and the diary shows whatever had loaded before the error.
             WriteDiagnostics("frmVehicleHandoverCalendar.RetrieveDiaryData() - Error: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("The handover diary could not be fully loaded.", MsgBoxStyle.OkOnly, "Error")
         End Try
     End Sub
 #End Region
