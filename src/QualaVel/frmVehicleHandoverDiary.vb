@@ -187,25 +187,23 @@ Public Class frmVehicleHandoverDiary
     Private Sub Calendar1_Draw(ByVal sender As Object, ByVal e As MindFusion.Scheduling.WinForms.CustomDrawArgs) Handles Calendar1.Draw
         Try
             If e.Element = MindFusion.Scheduling.WinForms.CustomDrawElements.Timetable Then
-                'draw a line for all cells
-
-                e.Graphics.DrawLine(New Pen(Color.Black), e.Bounds.Left, 0, e.Bounds.Right, 0)
-
                 'draw a line at the top of an hour
                 If (e.StartTime.TotalMinutes Mod 60) = 0 Then
-                    e.Graphics.DrawLine(New Pen(Color.Black), e.Bounds.Left, 0, e.Bounds.Left, e.Bounds.Bottom)
+                    e.Graphics.DrawLine(Pens.Black, e.Bounds.Left, 0, e.Bounds.Left, e.Bounds.Bottom)
                 End If
                 ' Hours are shaded alternately. A 10:15 cell is grey and an 09:15 cell is white.
                 If Int(e.StartTime.TotalHours) Mod 2 = 0 Then
-                    e.Graphics.FillRectangle(New SolidBrush(Color.LightGray), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.LightGray, e.Bounds)
                 Else
-                    e.Graphics.FillRectangle(New SolidBrush(Color.White), e.Bounds)
+                    e.Graphics.FillRectangle(Brushes.White, e.Bounds)
                 End If
+                'draw a line for all cells (after the fill, which would cover it)
+                e.Graphics.DrawLine(Pens.Black, e.Bounds.Left, e.Bounds.Top, e.Bounds.Right, e.Bounds.Top)
                 'if minutes is zero then draw a double line
                 If (e.StartTime.TotalMinutes Mod 60) = 0 Then
                     ' This line is drawn after the fill so the hour line stays on top of the
                     ' shading.
-                    e.Graphics.DrawLine(New Pen(Color.Black), e.Bounds.Left, 0, e.Bounds.Left, e.Bounds.Bottom)
+                    e.Graphics.DrawLine(Pens.Black, e.Bounds.Left, 0, e.Bounds.Left, e.Bounds.Bottom)
                 End If
             End If
         Catch ex As Exception
