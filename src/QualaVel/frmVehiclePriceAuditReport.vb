@@ -17,7 +17,7 @@ Public Class frmVehiclePriceAuditReport
             dms.Data("PriceAudit", 1, 0, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
             Await rptVehPriceAudit.PopulateCallAsync("WIN.VEHICLES.PRICE.AUDIT.REPORT", dms.record("PriceAudit"), False)
         Catch ex As Exception
-            MsgBox("ERROR", MsgBoxStyle.Critical, "ERROR")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ERROR")
         End Try
     End Sub
 End Class
