@@ -13,6 +13,8 @@ Public Class frmVehiclePurchaseOrderAccept
     End Sub
 
     Public Sub populate()
+        btnPost.Enabled = False
+        btnView.Enabled = False
         ' The request record is rebuilt on every load or refresh, so the branch filter always uses
         ' the current user's BranchNo.
         dms.CreateRecordOnly("Report")
