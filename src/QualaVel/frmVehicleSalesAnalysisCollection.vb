@@ -280,7 +280,7 @@ Public Class frmVehicleSalesAnalysisCollection
 
             lblRecord.Text = "Reading...."
 
-            Dim Row As New RecordInfo(Report.Item(_row))
+            Using Row As New RecordInfo(Report.Item(_row))
             ' The panel holds only the current record's form. Resize and the anchoring below both
             ' rely on it being child 0.
             pnlForm.Controls.Clear()
@@ -326,6 +326,7 @@ Public Class frmVehicleSalesAnalysisCollection
             Catch ex As Exception
                 WriteDiagnostics("unbale to anchor the Analysis form: " & ex.Message)
             End Try
+            End Using
 
         Catch ex As Exception
             WriteDiagnostics("QualaVel.Reports.frmVehiclesSalesAnalysisCollection.GetItemRow Error :" & ex.Message)
