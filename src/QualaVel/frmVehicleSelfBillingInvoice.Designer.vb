@@ -235,7 +235,7 @@ Partial Class frmVehicleSelfBillingInvoice
         Me.DmsTextBox3.Size = New System.Drawing.Size(64, 24)
         Me.DmsTextBox3.Svmc = 0
         Me.DmsTextBox3.TabIndex = 4
-        Me.DmsTextBox3.Type = DorleVo.DmsTextBox.DataType.Date
+        Me.DmsTextBox3.Type = DorleVo.DmsTextBox.DataType.String
         Me.DmsTextBox3.Vmc = 1
         '
         'DmsTextBox4
@@ -257,7 +257,7 @@ Partial Class frmVehicleSelfBillingInvoice
         Me.DmsTextBox4.Size = New System.Drawing.Size(184, 24)
         Me.DmsTextBox4.Svmc = 0
         Me.DmsTextBox4.TabIndex = 5
-        Me.DmsTextBox4.Type = DorleVo.DmsTextBox.DataType.Date
+        Me.DmsTextBox4.Type = DorleVo.DmsTextBox.DataType.String
         Me.DmsTextBox4.Vmc = 2
         '
         'DmsTextBox5
