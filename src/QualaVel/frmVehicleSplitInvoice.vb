@@ -58,14 +58,14 @@ Public Class frmVehicleSplitInvoice
             Types(4) = "R" & 100
             Dim i As Integer
             For i = 2 To Total
-                Headings(i + 3) = dms.data("Split", 20, i, 0) & " (" & i & ")"
-                Headings(i + 4) = "Vat (" & i & ")"
+                Headings(i * 2 + 1) = dms.data("Split", 20, i, 0) & " (" & i & ")"
+                Headings(i * 2 + 2) = "Vat (" & i & ")"
                 ' Split n keeps its amount in attribute 8 + 2n and its VAT in 9 + 2n, so split 2
                 ' uses 12 and 13.
-                colarray(i + 3) = 8 + (i * 2)
-                colarray(i + 4) = 9 + (i * 2)
-                Types(i + 3) = "R" & 100
-                Types(i + 4) = "R" & 100
+                colarray(i * 2 + 1) = 8 + (i * 2)
+                colarray(i * 2 + 2) = 9 + (i * 2)
+                Types(i * 2 + 1) = "R" & 100
+                Types(i * 2 + 2) = "R" & 100
             Next
             rptSplit.PopulateToDynArray(dms.record("Split"), colarray, Headings, Types)
             rptSplit.ForceRefresh()
