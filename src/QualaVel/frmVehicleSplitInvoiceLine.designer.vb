@@ -804,7 +804,7 @@ Partial Class frmVehicleSplitInvoiceLine
         Me.txtCustomer4.Svmc = 0
         Me.txtCustomer4.TabIndex = 21
         Me.txtCustomer4.Type = DorleVo.DmsTextBox.DataType.[String]
-        Me.txtCustomer4.Vmc = 3
+        Me.txtCustomer4.Vmc = 4
         '
         'Label11
         '
