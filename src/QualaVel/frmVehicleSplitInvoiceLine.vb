@@ -167,7 +167,9 @@ Partial Public Class frmVehicleSplitInvoiceLine
 
             'if not have a net vat section for any vat options selected on a single line 
 
-            If dms.datanumeric("VatFree", 2, 0, 0) = "1" Then
+            If dms.data("Split", 10, Vmc, 0) = "NO" Then
+                dms.data("Split", 11, Vmc, 0) = "NO"
+            ElseIf dms.datanumeric("VatFree", 2, 0, 0) = "1" Then
                 ' VatFree attributes 2 to 5 are the per-split boxes, and a ticked one zeroes that
                 ' split's VAT whatever the rate. The whole-line box, attribute 1, zeroes the rate
                 ' instead, so no split gets VAT.
@@ -177,20 +179,26 @@ Partial Public Class frmVehicleSplitInvoiceLine
                 dms.datanumeric("Split", 11, Vmc, 0) = dms.datanumeric("Split", 10, Vmc, 0) * amount / 100
             End If
 
-            If dms.datanumeric("VatFree", 3, 0, 0) = "1" Then
+            If dms.data("Split", 12, Vmc, 0) = "NO" Then
+                dms.data("Split", 13, Vmc, 0) = "NO"
+            ElseIf dms.datanumeric("VatFree", 3, 0, 0) = "1" Then
                 dms.datanumeric("Split", 13, Vmc, 0) = 0
             Else
                 dms.datanumeric("Split", 13, Vmc, 0) = dms.datanumeric("Split", 12, Vmc, 0) * amount / 100
             End If
 
-            If dms.datanumeric("VatFree", 4, 0, 0) = "1" Then
+            If dms.data("Split", 14, Vmc, 0) = "NO" Then
+                dms.data("Split", 15, Vmc, 0) = "NO"
+            ElseIf dms.datanumeric("VatFree", 4, 0, 0) = "1" Then
                 dms.datanumeric("Split", 15, Vmc, 0) = 0
             Else
                 dms.datanumeric("Split", 15, Vmc, 0) = dms.datanumeric("Split", 14, Vmc, 0) * amount / 100
             End If
 
 
-            If dms.datanumeric("VatFree", 5, 0, 0) = "1" Then
+            If dms.data("Split", 16, Vmc, 0) = "NO" Then
+                dms.data("Split", 17, Vmc, 0) = "NO"
+            ElseIf dms.datanumeric("VatFree", 5, 0, 0) = "1" Then
                 dms.datanumeric("Split", 17, Vmc, 0) = 0
             Else
                 dms.datanumeric("Split", 17, Vmc, 0) = dms.datanumeric("Split", 16, Vmc, 0) * amount / 100
@@ -252,8 +260,8 @@ Partial Public Class frmVehicleSplitInvoiceLine
 
     Private Sub btnDontShow1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDontShow1.Click
         Try
-            ' The amount is marked "NO" and the VAT is blanked, and SplitRecord returns both as
-            ' "NO".
+            ' The amount is marked "NO" and the VAT is blanked; the recalculation then marks the
+            ' VAT "NO" too, and SplitRecord returns both as "NO".
             dms.data("Split", 10, _Vmc, 0) = "NO"
             dms.data("Split", 11, _Vmc, 0) = ""
             UpdateVat(_Vmc)
