@@ -162,6 +162,8 @@ Public Class frmVehicleStatusDashboard
             ' Clicking the open vehicle's tile again closes the panel.
             If sameStockNo And Not IsNothing(pdiform) Then
 
+                pdiform.Close()
+                pdiform.Dispose()
                 pdiform = Nothing
                 DmsButton1.Visible = False
             Else
@@ -194,6 +196,8 @@ Public Class frmVehicleStatusDashboard
 
     Private Sub DmsButton1_Click(sender As Object, e As EventArgs) Handles DmsButton1.Click
         If Not IsNothing(pdiform) Then
+            pdiform.Close()
+            pdiform.Dispose()
             pdiform = Nothing
             DmsButton1.Visible = False
             scaleitems()
