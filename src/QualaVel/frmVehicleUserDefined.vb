@@ -258,7 +258,7 @@ Public Class frmVehicleUserDefined : Inherits TalvoTia.frmDmsBase
     ''' Labels and check boxes move down 30 pixels for every field after the first, and text boxes
     ''' and lookups reuse the label's row. A field wraps to a new column at top 15 once top + 70
     ''' exceeds the tab control height minus 96. With the designer height of 643, that means a top
-    ''' above 477. Columns after the first shift right by column * 180, so column 2 places a label
+    ''' above 477. Columns after the first shift right by (column - 1) * 360, so column 2 places a label
     ''' at 16 + 360 = 376 and its box at 520.
     ''' </summary>
     Private Function CalculateUserDefinedFieldLocation(leftPosition As Integer, isLabel As Boolean, index As Integer) As Point
@@ -272,7 +272,7 @@ Public Class frmVehicleUserDefined : Inherits TalvoTia.frmDmsBase
         End If
 
         If _userDefinedColumnNumber > 1 Then
-            leftPosition += (_userDefinedColumnNumber * 180)
+            leftPosition += ((_userDefinedColumnNumber - 1) * 360)
         End If
 
         Return New Point(leftPosition, _userDefinedTopPosition)
