@@ -64,6 +64,7 @@ Public Class frmVehicleWriteDown
 
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmVehicleWriteDown.btnPost_Click - Error: " & ex.Message, Nothing)
+            DmsMsgbox("Unable to confirm the write down was posted: " & ex.Message, MsgBoxStyle.Exclamation, "Write Down")
         End Try
     End Sub
 
