@@ -17,8 +17,14 @@ Partial Public Class frmVehiclesToOrderReport
         dms.CreateRecordOnly("tmp")
         dms.data("tmp", 1, 0, 0) = CStr(dmsuser.BranchNo)
         dms.PleaseWait()
-        Await DmsReport1.PopulateCallAsync("WIN.VEHICLES.MANUFACTURER.ORDER.REPORT", dms.record("tmp"), False)
-        dms.PleaseWaitClear()
+        Try
+            Await DmsReport1.PopulateCallAsync("WIN.VEHICLES.MANUFACTURER.ORDER.REPORT", dms.record("tmp"), False)
+        Catch ex As Exception
+            WriteDiagnostics("QualaVel.Reports.frmVehiclesToOrderReport.frmVehiclesToOrderReport_Shown Error :" & ex.Message, Nothing)
+            Return
+        Finally
+            dms.PleaseWaitClear()
+        End Try
         ' Sorting waits for the awaited load to finish so it applies to the loaded rows; index 3
         ' is the fourth column.
         DmsReport1.SortDescending(3)
