@@ -69,6 +69,7 @@ Public Class frmVehiclesTradeSale
 
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmVehiclesTradeSale.DmsButton1_Click - Error: " & ex.Message)
+            DorleVo.clsDmsData.DmsMsgbox("Error: " & ex.Message & vbCrLf & "Please check whether the sale and invoice were completed.", MsgBoxStyle.Exclamation, "Trade Sale")
         End Try
 
 
