@@ -649,7 +649,7 @@ Partial Public Class frmViewReadOnlyAppraisal
         Me.DmsCheckBox11.Properties.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DmsCheckBox11.Properties.Appearance.Options.UseFont = True
         Me.DmsCheckBox11.Properties.Caption = "Personal Loan"
-        Me.DmsCheckBox11.RecordName = Nothing
+        Me.DmsCheckBox11.RecordName = "Appraisal"
         Me.DmsCheckBox11.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.DmsCheckBox11.Size = New System.Drawing.Size(96, 19)
         Me.DmsCheckBox11.Svmc = 0
