@@ -77,11 +77,12 @@ Partial Public Class frmViewReadOnlyAppraisal
 
             strCFN += AM & "Initialising data objects..."
 
-            ' Load does not wait for this thread, so everything below runs while Init may still be
-            ' reading or creating the Appraisal record.
+            ' Load waits for this thread, so everything below runs after Init has read or created
+            ' the Appraisal record.
             Dim tInit As Thread = New Thread(AddressOf Init)
             tInit.IsBackground = True
             tInit.Start()
+            tInit.Join()
 
             Try
                 pnlVal.BackColor = Color.White
@@ -150,7 +151,9 @@ Partial Public Class frmViewReadOnlyAppraisal
                 If dms.get_data("Enquiry", 95, 3) <> "" Then dms.set_data("Appraisal", 86, 0, 0, dms.get_data("Enquiry", 95, 3))
                 ' This runs after all the writes above so the bound controls show them.
                 dms.RefreshControls()
-            Catch
+            Catch ex As Exception
+                strCFN += AM & "Error: " & ex.Message
+                LogException(New DmsNavigatorException(ex.Message, ex, "JalriTo", dms.dbVersion, dms.navUser, MethodBase.GetCurrentMethod.Name))
             End Try
             Visible = True
             If IsReadOnly Then
@@ -167,8 +170,8 @@ Partial Public Class frmViewReadOnlyAppraisal
             ' trade in values 1 to 3. Field 221 holds date, clean, average and below-average in
             ' values 1 to 4. The labels were blanked above so a missing value shows empty.
             lblGlassDatePrevious.Text = dms.get_dataDate("Appraisal", 222, 1, 0)
-            lblGlassesAdjusted.Text = dms.get_data("Appraisal", 222, 2, 0)
-            lblGlassesTrade.Text = dms.get_data("Appraisal", 222, 3, 0)
+            lblGlassPreviousAdj.Text = dms.get_data("Appraisal", 222, 2, 0)
+            lblGlassPreviousTrade.Text = dms.get_data("Appraisal", 222, 3, 0)
             lblCapDatePrevious.Text = dms.get_dataDate("Appraisal", 221, 1, 0)
             lblCapPreviousClean.Text = dms.get_data("Appraisal", 221, 2, 0)
             lblCapPreviousAve.Text = dms.get_data("Appraisal", 221, 3, 0)
@@ -286,18 +289,22 @@ Partial Public Class frmViewReadOnlyAppraisal
 
             ' This tests the same Enquiry field 50 that is copied into Appraisal field 10 on the
             ' create path.
-            If dms.get_data("Enquiry", 50) = "6" Then
-                lblBoatName.Visible = True
-                dmsTxtBoatName.Visible = True
-            Else
-                lblBoatName.Visible = False
-                dmsTxtBoatName.Visible = False
-            End If
+            Dim isBoat As Boolean = dms.get_data("Enquiry", 50) = "6"
+            BeginInvoke(New MethodInvoker(Sub()
+                                              If isBoat Then
+                                                  lblBoatName.Visible = True
+                                                  dmsTxtBoatName.Visible = True
+                                              Else
+                                                  lblBoatName.Visible = False
+                                                  dmsTxtBoatName.Visible = False
+                                              End If
+                                          End Sub))
 
         Catch ex As Exception
             strCFN += AM & "Error: " & ex.Message
             LogException(New DmsNavigatorException(ex.Message, ex, "JalriTo", dms.dbVersion, dms.navUser, MethodBase.GetCurrentMethod.Name))
-            ShowError(ex.Message)
+            Dim errText As String = ex.Message
+            BeginInvoke(New MethodInvoker(Sub() ShowError(errText)))
         Finally
             LogMemberEvents(_CLSID, "Init", strCFN.Split(AM))
         End Try
@@ -400,7 +407,7 @@ Partial Public Class frmViewReadOnlyAppraisal
             ' suspension, electrics and interior.
             Dim arr() = dms.get_data("Appraisal", 83).Split(VM)
             strCFN += AM & "Visual Checks Data=" & dms.get_data("Appraisal", 83)
-            Dim max As Integer = arr.Length
+            Dim max As Integer = arr.Length - 1
             For t = 0 To max
                 ' Each position has its own Try, so one bad value is logged and the rest still
                 ' load.
