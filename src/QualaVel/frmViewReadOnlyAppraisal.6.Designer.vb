@@ -982,7 +982,7 @@ Partial Public Class frmViewReadOnlyAppraisal
         Me.gbChecklist.Controls.Add(Me.DmsCheckBox13)
         Me.gbChecklist.Location = New System.Drawing.Point(8, 405)
         Me.gbChecklist.Name = "gbChecklist"
-        Me.gbChecklist.Size = New System.Drawing.Size(376, 51)
+        Me.gbChecklist.Size = New System.Drawing.Size(376, 120)
         Me.gbChecklist.TabIndex = 107
         Me.gbChecklist.TabStop = False
         Me.gbChecklist.Text = "Checklist"
