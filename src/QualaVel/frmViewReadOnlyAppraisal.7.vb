@@ -1,3 +1,4 @@
+Imports System.Collections.Generic
 Imports DorleVo
 Imports DorleVo.clsDmsData
 
@@ -279,7 +280,7 @@ Partial Public Class frmViewReadOnlyAppraisal
             s = ""
             ' A non-zero field 10 selects the van blueprint. Otherwise an empty name is passed to
             ' Reset.
-            If dms.get_data("Appraisal", 10, 0, 0) <> 0 Then s = "vanBlueprint.png"
+            If Val(dms.get_data("Appraisal", 10, 0, 0)) <> 0 Then s = "vanBlueprint.png"
             If Not _ctlClass Is Nothing Then
                 _ctlClass.Reset(s)
                 lvwAnnotation.Items.Clear()
@@ -328,13 +329,19 @@ Partial Public Class frmViewReadOnlyAppraisal
 
             lvwAnnotation.SuspendLayout()
 
-            ' The loop walks backwards so that removing a mark does not shift the positions of
-            ' lower rows still to be checked. RemoveAt takes a 1-based mark number, so this
-            ' assumes row order matches mark order.
+            ' Marks are removed from the highest number down so that removing a mark does not
+            ' shift the numbers of marks still to be removed. RemoveAt takes the 1-based mark
+            ' number stored in the first column of each row.
+            Dim marks As New List(Of Integer)
             For Idx = lvwAnnotation.Items.Count - 1 To 0 Step -1
                 If lvwAnnotation.Items.Item(Idx).Checked = True Then
-                    _ctlClass.RemoveAt(Idx + 1)
+                    marks.Add(Integer.Parse(lvwAnnotation.Items.Item(Idx).Text))
                 End If
+            Next
+            marks.Sort()
+            marks.Reverse()
+            For Each m As Integer In marks
+                _ctlClass.RemoveAt(m)
             Next
             ' The list is cleared rather than rebuilt after deletion.
             lvwAnnotation.Items.Clear()
@@ -376,10 +383,11 @@ Partial Public Class frmViewReadOnlyAppraisal
             ' record.
             dms.set_record("ownedVehicle", dms.CallProg("WIN.CUSTOMER.APPRAISAL.OWNEDVEHICLE", dms.get_record("tmp")))
 
-            dms.PleaseWaitClear()
         Catch ex As Exception
             LogException(New DmsNavigatorException(ex.Message, ex, "JalriTo", dms.dbVersion, dms.navUser, System.Reflection.MethodInfo.GetCurrentMethod().Name))
             ShowError(ex.Message)
+        Finally
+            dms.PleaseWaitClear()
         End Try
     End Sub
 
@@ -414,10 +422,16 @@ Partial Public Class frmViewReadOnlyAppraisal
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        ' Save catches and logs its own errors, so the form closes even when saving failed. Check
-        ' _saved for the outcome.
+        ' Save catches, logs and shows its own errors; the form closes only when this save
+        ' succeeded.
+        Dim wasSaved As Boolean = _saved
+        _saved = False
         Save()
-        Close()
+        If _saved Then
+            Close()
+        Else
+            _saved = wasSaved
+        End If
     End Sub
 
     Private Sub Save()
@@ -445,6 +459,7 @@ Partial Public Class frmViewReadOnlyAppraisal
             _saved = True
         Catch ex As Exception
             LogException(New DmsNavigatorException(ex.Message, ex, "JalriTo", dms.dbVersion, dms.navUser, System.Reflection.MethodInfo.GetCurrentMethod().Name))
+            ShowError(ex.Message)
         End Try
     End Sub
 
