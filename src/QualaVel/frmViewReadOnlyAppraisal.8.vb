@@ -350,11 +350,11 @@ Partial Public Class frmViewReadOnlyAppraisal
     Dim interior As Double = 0
     TotalPrep = 0
     Try
-      ' Parsed in order. A failure zeroes that term and every later one, e.g. paint 100, mech "x",
-      ' interior 25 gives 100, not 125.
-      paint = Double.Parse(dms.data("Appraisal", 84))
-      mech = Double.Parse(dms.data("Appraisal", 85))
-      interior = Double.Parse(dms.data("Appraisal", 86))
+      ' Parsed in order. A failure zeroes only that term, e.g. paint 100, mech "x",
+      ' interior 25 gives 125.
+      Double.TryParse(dms.data("Appraisal", 84), paint)
+      Double.TryParse(dms.data("Appraisal", 85), mech)
+      Double.TryParse(dms.data("Appraisal", 86), interior)
     Catch ex As Exception
     End Try
     TotalPrep = paint + mech + interior
@@ -500,6 +500,7 @@ Partial Public Class frmViewReadOnlyAppraisal
       LogException(New DmsNavigatorException(ex.Message, ex, "JalriTo", dms.dbVersion, dms.navUser, System.Reflection.MethodBase.GetCurrentMethod().Name))
     End Try
     ' Any non-zero type uses the van blueprint. Both images are read from the executable's folder.
+    Dim oldImage As System.Drawing.Image = pbCar.Image
     If dms.data("Appraisal", 10) <> 0 Then
       pbCar.Image = System.Drawing.Image.FromFile(IO.Path.GetDirectoryName(Application.ExecutablePath) & "\vanBlueprint.png")
       _ctlClass.ImageFileName = "vanBlueprint.png"
@@ -508,6 +509,7 @@ Partial Public Class frmViewReadOnlyAppraisal
       pbCar.Image = System.Drawing.Image.FromFile(IO.Path.GetDirectoryName(Application.ExecutablePath) & "\VehicleBlueprint.png")
       _ctlClass.ImageFileName = "VehicleBlueprint.png"
     End If
+    If oldImage IsNot Nothing Then oldImage.Dispose()
     ' Annotations refer to positions on the previous image, so they are dropped when it changes.
     lvwAnnotation.Items.Clear()
   End Sub
