@@ -70,7 +70,7 @@ Partial Public Class frmViewReadOnlyAppraisal
         Catch ex As Exception
             ' Any failure ends here, including a null result, and fields already written keep
             ' their new values.
-            Throw New InvalidOperationException("Failed to get glass values")
+            Throw New InvalidOperationException("Failed to get glass values", ex)
         End Try
     End Function
 
