@@ -54,7 +54,10 @@ Partial Public Class frmViewVehicleStatusAdvertising
                 ' An empty file is skipped, but the loop goes on to the next number.
                 If (readFileBuffer.Length = 0) Then Continue For
                 memoryStream.Write(readFileBuffer, 0, readFileBuffer.GetLongLength(0))
-                Dim bmp As New Bitmap(memoryStream)
+                Dim bmp As Bitmap
+                Using loadedBmp As New Bitmap(memoryStream)
+                    bmp = New Bitmap(loadedBmp)
+                End Using
                 ' Off the UI thread, the image is added through Invoke. Continue For then skips
                 ' the direct add, so the image is not added twice.
                 If ImageSlider1.InvokeRequired Then
@@ -168,6 +171,12 @@ Partial Public Class frmViewVehicleStatusAdvertising
             ' This raises SelectedIndexChanged, which loads the first report.
             DmsComboBox1.SelectedIndex = 0
 
+            _imagesPopulating = True
+            Try
+                ImageSlider1.Images.Clear()
+            Finally
+                _imagesPopulating = False
+            End Try
             PopulateImagesAsync(0)
         Catch ex As Exception
 
@@ -306,7 +315,7 @@ Partial Public Class frmViewVehicleStatusAdvertising
             returnVehicle()
             populateData()
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message)
         End Try
 
 
@@ -406,6 +415,7 @@ Partial Public Class frmViewVehicleStatusAdvertising
     ''' a file is missing.
     ''' </summary>
     Private Sub ImageSlider1_CurrentImageIndexChanged(sender As Object, e As DevExpress.XtraEditors.Controls.ImageSliderCurrentImageIndexChangedEventArgs) Handles ImageSlider1.CurrentImageIndexChanged
+        If _imagesPopulating Then Return
         Call PopulateImagesAsync(ImageSlider1.Images.Count)
     End Sub
 
