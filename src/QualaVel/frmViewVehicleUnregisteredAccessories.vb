@@ -53,11 +53,13 @@ Public Class frmViewVehicleUnregisteredAccessories
         Select Case dms.data("AccessoryRow", 1, 0, 0)
 
             Case "SUPPLIER 1"
-                Dim form As New frmRTCAccessoryRegistration
-                form.ShowDialog()
+                Using form As New frmRTCAccessoryRegistration
+                    form.ShowDialog()
+                End Using
             Case "SUPPLIER 2"
-                Dim form As New frmFordAccessoryRegistration
-                form.ShowDialog()
+                Using form As New frmFordAccessoryRegistration
+                    form.ShowDialog()
+                End Using
             Case "SUPPLIER 3"
                 DorleVo.clsDmsData.DmsMsgbox("Make a third form!", MsgBoxStyle.Exclamation, Nothing)
             Case Else
