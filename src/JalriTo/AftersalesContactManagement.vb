@@ -56,6 +56,12 @@ Public Class AftersalesContactManagement
             End If
 
             If disposing Then
+                If Not IsNothing(_thread) Then
+                    If _thread.IsAlive() AndAlso Thread.CurrentThread IsNot _thread Then
+                        _thread.Join()
+                        _thread = Nothing
+                    End If
+                End If
                 If Not IsNothing(_dmsCls) Then
                     _dmsCls.Dispose()
                     _dmsCls = Nothing
@@ -65,12 +71,6 @@ Public Class AftersalesContactManagement
                         _mimetoItems.Clear()
                     End If
                     _mimetoItems = Nothing
-                End If
-                If Not IsNothing(_thread) Then
-                    If _thread.IsAlive() Then
-                        _thread.Abort()
-                        _thread = Nothing
-                    End If
                 End If
             End If
 
