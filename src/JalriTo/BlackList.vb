@@ -56,7 +56,7 @@ Public Class BlackList
                 dms.resetrecord("pars")
             End If
             If dms.RecordExists("res") = False Then
-                dms.CreateRecordOnly("pars")
+                dms.CreateRecordOnly("res")
             Else
                 dms.resetrecord("res")
             End If
@@ -163,7 +163,7 @@ Public Class BlackList
     Public Sub DeleteItem(ByVal CustomerNumber As String)
 
         Try
-            For idx As Integer = 1 To _items.Count
+            For idx As Integer = _items.Count To 1 Step -1
                 If CType(_items(idx), BlackListItem).customerNumber = CustomerNumber Then
                     _items.Remove(idx)
                 End If
@@ -196,7 +196,7 @@ Public Class BlackList
 
         Try
             Dim heads() As String = _HEADINGS.Split(CChar(","))
-            If FieldNumber <= heads.Length And FieldNumber >= 0 Then
+            If FieldNumber <= heads.Length And FieldNumber > 0 Then
                 Return heads(FieldNumber - 1)
             Else
                 Return String.Empty
@@ -241,14 +241,14 @@ Public Class BlackListItem
             _customerNumber = CStr(fieldValue(1))
             _emailAddress = CStr(fieldValue(2))
             _mobileNumber = CStr(fieldValue(3))
-            ' A flag is set only when its field is exactly "1". Any other text or a missing field
-            ' leaves it False.
-            _excludeEmail = (fieldValue(4) = "1")
-            _excludeMobile = (fieldValue(5) = "1")
-            _masterRecordOverride = (fieldValue(6) = "1")
+            ' A flag is set only when its field is exactly "1" or "Yes", the form ToString writes.
+            ' Any other text or a missing field leaves it False.
+            _excludeEmail = (fieldValue(4) = "1" OrElse fieldValue(4) = "Yes")
+            _excludeMobile = (fieldValue(5) = "1" OrElse fieldValue(5) = "Yes")
+            _masterRecordOverride = (fieldValue(6) = "1" OrElse fieldValue(6) = "Yes")
             ' A missing or unparsable date falls back to the current time, so every parsed item
             ' has a date.
-            If CStr(fieldValue(7)).Length > 0 Then
+            If CStr(fieldValue(7)) <> "" Then
                 Try
                     _dateLastUpdated = CDate(fieldValue(7))
                 Catch ex As Exception
