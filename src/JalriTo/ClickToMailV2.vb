@@ -618,10 +618,9 @@ Public Class ClickToMailV2
                 ' straight after the delivery type, ahead of MinEnvSz.
                 strPrice = _testSvc.GetPriceEstimate(_uname, _pword, DocType, IsMono, IsDuplex, DelType, DiscCode, MinEnvSz, EnvGroup, Copies, TotSides, AddressCount, SurchAddrCount, EuroAddrCount, ROWAddrCount, "Text")
             Else
-                ' Live mode sends 1 for both total sides and address count, where test mode sends
-                ' TotSides and AddressCount. The two modes can therefore price the same input
-                ' differently.
-                strPrice = _svc.GetPriceEstimate(_uname, _pword, DocType, IsMono, IsDuplex, DelType, DiscCode, MinEnvSz, EnvGroup, Copies, 1, 1, SurchAddrCount, EuroAddrCount, ROWAddrCount, "Text")
+                ' Live mode sends the same arguments as test mode, including TotSides and
+                ' AddressCount.
+                strPrice = _svc.GetPriceEstimate(_uname, _pword, DocType, IsMono, IsDuplex, DelType, DiscCode, MinEnvSz, EnvGroup, Copies, TotSides, AddressCount, SurchAddrCount, EuroAddrCount, ROWAddrCount, "Text")
             End If
 
             Dim hshRes As Hashtable = ResultHashTable(strPrice)
@@ -674,8 +673,8 @@ Public Class ClickToMailV2
                 If hshRes.Contains("Error message") Then
                     _lastErr = hshRes("Error message")
                 End If
-                ' -1 when the reply has no estimate, but the Catch returns 0. LastErrorMessage
-                ' holds the reason in both cases.
+                ' -1 when the reply has no estimate, and the Catch returns -1 as well.
+                ' LastErrorMessage holds the reason in both cases.
                 Return -1
 
             End If
@@ -683,7 +682,7 @@ Public Class ClickToMailV2
         Catch ex As Exception
             WriteDiagnostics("JalriTo.SolrifenClickToMail.GetMailingPriceEstimate - Error: " & ex.Message)
             _lastErr = ex.Message
-            Return 0
+            Return -1
 
         End Try
     End Function
@@ -746,8 +745,13 @@ Public Class ClickToMailV2
             'into an array of bytes that we can pass into the DocMail WebService
             Dim strMailing As String = String.Empty
             ' ReadMailingFile returns Nothing rather than throwing, so a rejected or missing file
-            ' sends Nothing bytes to the service.
+            ' is reported through LastErrorMessage and Nothing is returned, as for a failed upload,
+            ' instead of being sent to the service.
             Dim tBytes() As Byte = ReadMailingFile(FilePath)
+            If IsNothing(tBytes) Then
+                _lastErr = "Error reading Mailing List file: " & FilePath
+                Return Nothing
+            End If
 
             If TestMode Then
                 strMailing = _testSvc.AddMailingListFile(_uname, _pword, MailGuid, FileName, tBytes, DataFormat, HasHeaders, SheetName, MapDelimeter, MapFixedWidthChars, MapName, "Text")
@@ -865,6 +869,7 @@ Public Class ClickToMailV2
                 End If
                 Dim hshRes As Hashtable = ResultHashTable(strStatus)
                 Dim strRes As String = hshRes("Status")
+                strStatus = strRes
 
                 ' The final "<> """ test means any non-empty status ends the loop. The named
                 ' statuses add no case of their own.
@@ -912,9 +917,9 @@ Public Class ClickToMailV2
                 strStatus = "Error"
                 _lastErr = hshRes("Error message")
             Else
-                ' Only these four statuses end the loop. "Awaiting submitting for processing" and
-                ' any other value keep polling once a second with no limit. A reply that fails to
-                ' parse throws and makes the method return Nothing.
+                ' Only these four statuses end the loop, plus "Awaiting submitting for processing"
+                ' when Submit is False. Any other value keeps polling once a second with no limit.
+                ' A reply that fails to parse throws and makes the method return Nothing.
                 While True
                     'Now we will look at the result returned
                     Dim strGetStatus As String = String.Empty
@@ -926,20 +931,18 @@ Public Class ClickToMailV2
                     Dim hshResStatus As Hashtable = ResultHashTable(strGetStatus)
 
                     Dim strStatusRes As String = hshResStatus("Status")
+                    strStatus = strStatusRes
 
                     If strStatusRes = "Error in processing" OrElse _
                        strStatusRes = "Mailing submitted" OrElse _
                        strStatusRes = "Mailing processed" OrElse _
-                       strStatusRes = "Partial processing complete" Then
+                       strStatusRes = "Partial processing complete" OrElse _
+                       (Not Submit AndAlso strStatusRes = "Awaiting submitting for processing") Then
                         Exit While
 
                     End If
 
                     System.Threading.Thread.Sleep(1000)
-                    ' strStatus is set after the sleep, so on exit it holds the status from the
-                    ' previous poll. If the first poll is already a terminal status, the method
-                    ' returns "Waiting".
-                    strStatus = hshResStatus("Status")
                 End While
 
             End If
@@ -1025,8 +1028,11 @@ Public Class ClickToMailV2
 
             ' FileMode.Create overwrites an existing file at FilePath.
             strmTemplate = New FileStream(FilePath, FileMode.Create)
-            strmTemplate.Write(FileData, 0, FileData.Length)
-            strmTemplate.Close()
+            Try
+                strmTemplate.Write(FileData, 0, FileData.Length)
+            Finally
+                strmTemplate.Close()
+            End Try
 
             Return True
 
