@@ -215,13 +215,15 @@ Public Class Customer
     ''' </summary>
     Private Sub ProcCallConnected(PhoneNumber As String)
         Dim frmConCall As FrmCallConnected
-        For Each thrd As Threading.Thread In CtiThreads
-            ' This name must match the one set in IncomingCall, or the incoming-call pop-up is
-            ' left open when the call connects.
-            If thrd.Name = "IncCall" Then
-                thrd.Abort()
-            End If
-        Next
+        SyncLock CtiThreads
+            For Each thrd As Threading.Thread In CtiThreads
+                ' This name must match the one set in IncomingCall, or the incoming-call pop-up is
+                ' left open when the call connects.
+                If thrd.Name = "IncCall" Then
+                    thrd.Abort()
+                End If
+            Next
+        End SyncLock
         frmConCall = New FrmCallConnected(PhoneNumber)
         frmConCall.StartPosition = FormStartPosition.Manual
         Dim scr As System.Windows.Forms.Screen
@@ -243,14 +245,18 @@ Public Class Customer
         Dim ct As New Threading.Thread(AddressOf ProcIncomingCall)
         ' ProcCallConnected finds this thread by this exact name in order to abort it.
         ct.Name = "IncCall"
-        CtiThreads.Add(ct)
+        SyncLock CtiThreads
+            CtiThreads.Add(ct)
+        End SyncLock
         ct.Start(PhoneNumber)
     End Sub
 
     Public Sub CallConnected(PhoneNumber As String)
         Dim ct As New Threading.Thread(AddressOf ProcCallConnected)
         ct.Name = "CallConnected"
-        CtiThreads.Add(ct)
+        SyncLock CtiThreads
+            CtiThreads.Add(ct)
+        End SyncLock
         ct.Start(PhoneNumber)
     End Sub
 
@@ -581,7 +587,7 @@ Public Class Customer
                 ' The trigger is started without waiting for it to finish.
                 dms.CallProgAsync("NEW.CUSTOMER.TRIGGER", dms.get_record("tmp"))
             End If
-            UpdateManagementInfo(NewCust)
+            If NewCust <> "" Then UpdateManagementInfo(NewCust)
 
         Catch myException As Exception
 
@@ -737,8 +743,8 @@ Public Class Customer
         dms.set_data("removeContact", 1, 0, 0, customerId)
         dms.set_data("removeContact", 2, 0, 0, contactId)
         dms.set_data("removeContact", 3, 0, 0, staffNo)
-        dms.CallProg("WIN.REMOVE.CUSTOMER.CONTACT", dms.get_record("removeContact"))
-        ' After CallProg, a "0" in field 1 of the reused request record marks a failed removal.
+        dms.set_record("removeContact", dms.CallProg("WIN.REMOVE.CUSTOMER.CONTACT", dms.get_record("removeContact")))
+        ' After CallProg, a "0" in field 1 of the reply stored in the record marks a failed removal.
         If dms.get_data("removeContact", 1, 0, 0) = "0" Then
             clsDmsData.DmsMsgBox("Unable to remove contact form the list!" & vbCrLf &
                 "Please contact Navigator's helpdesk referring task #" & vbCrLf & contactId.ToString,
@@ -909,7 +915,7 @@ Public Class Customer
                 ReadBusiness()
                 If dms.get_data("Business", 1, 0, 0) = "" Then
                     ReadCustomer()
-                    BusinessMobileNo = dms.get_data("Customer", 4, 4, 0)
+                    BusinessMobileNo = dms.get_data("Customer", 4, 5, 1)
                     Exit Property
                 End If
                 ReadBusiness()
@@ -1221,10 +1227,11 @@ Public Class Customer
     End Sub
 
     Public Sub Dispose1()
+        Me.Dispose()
     End Sub
     ''' <summary>
-    ''' Disposal through the IDisposable interface calls Dispose1, not Dispose(True). Releasing dms
-    ''' and NavigatorDiagnostics therefore needs the public Dispose() or EnsureDisposed.
+    ''' Disposal through the IDisposable interface calls Dispose1, which calls the public Dispose()
+    ''' to release dms and NavigatorDiagnostics.
     ''' </summary>
     Private Sub IDisposable_Dispose() Implements IDisposable.Dispose
         Me.Dispose1()
