@@ -20,6 +20,7 @@ Partial Friend Class frmCustomer
 
     Public mergeData() As String
     Dim _customerid, _tID, _fID As String
+    Dim _writeFailed As Boolean
 
     ''' <summary>
     ''' Sends an SMS to the customer's secondary mobile number.
@@ -89,6 +90,8 @@ Partial Friend Class frmCustomer
     End Sub
 
     Public Sub WriteCustomerPersonalRecord(Optional noReset As Object = False)
+
+        _writeFailed = False
 
         Try
 
@@ -182,6 +185,7 @@ Partial Friend Class frmCustomer
 
         Catch ex As Exception
 
+            _writeFailed = True
             WriteDiagnostics(ex.Message)
 
         End Try
@@ -190,6 +194,11 @@ Partial Friend Class frmCustomer
 
     Public Sub SaveRecord()
         Me.WriteCustomerPersonalRecord()
+
+        If _writeFailed Then
+            clsDmsData.DmsMsgbox("Unable to save the customer record at the moment", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
 
         Me.Close()
 
