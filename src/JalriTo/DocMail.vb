@@ -94,7 +94,7 @@ Public Class DocMail
 
         ' estCost is the price of one letter multiplied by the count and rounded to pence. For
         ' example, 0.85 × 40 = 34.00.
-        If estCost = -1 Or startingbalance = -1 Then
+        If estCost < 0 Or startingbalance = -1 Then
             Call clsDmsData.DmsMsgbox("Error checking estimate cost. please call help desk for future assist.", , "Error")
             Return "Cancel"
         End If
@@ -231,8 +231,8 @@ Public Class DocMail
     End Function
 
     ''' <summary>
-    ''' Polls until the status is one of the four listed values. Any other status keeps the loop
-    ''' going, with no time limit.
+    ''' Polls until the status is one of the four listed values, or the reply has no Status key. Any
+    ''' other status keeps the loop going, with no time limit.
     ''' </summary>
     Private Function MailingResult(docMailData As DocMailParameters) As DocmailResult
         Const _errorInCreatingMailingList As String = "Error in processing"
@@ -246,6 +246,11 @@ Public Class DocMail
             Dim msg = _svc.GetStatus(_docSettings.DocUser, _docSettings.DocPass, docMailData.MailGuid, "Text")
             Dim hsData As Hashtable = ResultHashTable(msg)
             Dim strStatus As String = CType(hsData("Status"), String)
+            If Not hsData.Contains("Status") Then
+                result.Success = False
+                result.ErrorMessage = CType(hsData("Error message"), String)
+                Return result
+            End If
 
             Select Case strStatus
                 Case _errorInCreatingMailingList
@@ -439,6 +444,9 @@ Public Class DocMail
             startingbalance = CheckAccountBalance()
 
             GetDocMailSettings(1, startingbalance)
+            If docTyp = "Canceled" Then
+                Return "Cancel"
+            End If
 
             Dim docMailData As New DocMailParameters
             docMailData.TemplateFileName = IO.Path.GetFileName(Docfile)
@@ -464,15 +472,17 @@ Public Class DocMail
 
             ' We check for proof
             Dim by() As Byte = GetProofFile(docMailData.MailGuid)
-            ' When the proof call fails, by is Nothing. The Length check then throws, and the
-            ' catch returns the stored message.
-            If by.Length > 0 Then
+            ' When the proof call fails, by is Nothing. The mailing is then cancelled and the
+            ' stored message is returned.
+            If by IsNot Nothing AndAlso by.Length > 0 Then
                 Dim ctmProof As String = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory, "ctmproof.pdf")
                 SaveFileFromByteArray(by, ctmProof)
                 If (IO.File.Exists(ctmProof)) Then
                     Call Process.Start(ctmProof)
                 End If
             Else
+                CancelMailing(docMailData.MailGuid)
+                If by Is Nothing Then Return _lastErr
                 Return "Can't submit letter"
             End If
 
@@ -617,7 +627,7 @@ Public Class DocMail
     End Function
 
     Private Function AddKey(ByRef oHashTable As Hashtable, sLine As String) As Hashtable
-        Dim bErrorKey As Boolean = False
+        Dim bErrorKey As Boolean = oHashTable.Contains("Error message")
         Dim sKey As String
         Dim sValue As String
         Dim iPos As Integer
