@@ -92,6 +92,7 @@ Public Class DocMailMimetoSettings
             Else
                 path = _dms.get_data("DOCMAILPARAMS", 10)
             End If
+            If Not path.EndsWith("\") Then path = path + "\"
 
 
             If _dms.ReadFile(path & template).Length > 0 Then
