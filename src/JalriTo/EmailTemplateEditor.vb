@@ -151,8 +151,13 @@ Public Class EmailTemplateEditor
   Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
     Dim bodyHTML As String = HtmlEditor.Content.GetDocumentHtml.Replace(vbCr, "").Replace(vbLf, "")
 
-    dms.data("EmailTemplate", 7, 0, 0) = bodyHTML
-    dms.WriteRecord("EmailTemplate")
+    If _fileToSave <> "" Then
+      For count2 As Integer = 8 To dms.Dcount("EmailTemplate", 0, 0)
+        dms.data("EmailTemplate", count2, 0, 0) = ""
+      Next
+      dms.data("EmailTemplate", 7, 0, 0) = bodyHTML
+      dms.WriteRecord("EmailTemplate")
+    End If
 
     Close()
 
