@@ -29,6 +29,8 @@ Public Class Enquiry
     Public Event EnquiryClosed()
 
     Private Sub WriteDiagnostics(ByVal ex As String)
+        clsDmsData.LogError(ex)
+        clsDmsData.DmsMsgbox(ex, MsgBoxStyle.Exclamation, "Enquiry")
     End Sub
 
     Sub New()
@@ -58,6 +60,7 @@ Public Class Enquiry
                 If openEnquiries.CheckOpenEnquiries() Then
                     openEnquiries.Show()
                 Else
+                    openEnquiries.Dispose()
                     _frmEnquiry = ReturnEnquiry(False)
                     AddHandler _frmEnquiry.EnquirySaved, AddressOf EnquirySaved
                     _frmEnquiry.CreateEnquiry()
