@@ -202,7 +202,7 @@ Public Class FrmContactMethods
                 If dms.data("Result", 1, 0) = "OK" Then
                     Deleteselected(listToDelete)
                 Else
-                    clsDmsData.DmsMsgbox("There was some problem. Please contact Help Desk.", MsgBoxStyle.YesNo, "Error Delete Records")
+                    clsDmsData.DmsMsgbox("There was some problem. Please contact Help Desk.", MsgBoxStyle.OkOnly, "Error Delete Records")
                 End If
                 Showreport()
             End If
@@ -234,7 +234,7 @@ Public Class FrmContactMethods
                 If dms.data("Result", 1, 0) = "OK" Then
                     Deleteselected(listToDelete)
                 Else
-                    clsDmsData.DmsMsgbox("There was some problem. Please contact Help Desk.", MsgBoxStyle.YesNo, "Error Advance Records")
+                    clsDmsData.DmsMsgbox("There was some problem. Please contact Help Desk.", MsgBoxStyle.OkOnly, "Error Advance Records")
                 End If
             End If
             ' Runs whether or not the user confirmed. Showreport reloads and recounts again once
@@ -272,11 +272,13 @@ Public Class FrmContactMethods
         Next
         ' With nothing ticked the calls dialog is never shown, and the list is only reloaded.
         If telephoneCallsForm.ListOfIds.Count = 0 Then
+            telephoneCallsForm.Dispose()
             telephoneCallsForm = Nothing
             Showreport()
             Exit Sub
         End If
         telephoneCallsForm.ShowDialog()
+        telephoneCallsForm.Dispose()
         telephoneCallsForm = Nothing
         Showreport()
     End Sub
@@ -436,9 +438,11 @@ Public Class FrmContactMethods
                     Exit Sub
                 ' An empty result means success, and only then are the letters logged as sent.
                 Case ""
+                    dms.CreateRecordOnly("letterMIMETO")
+                    hownum = 0
                     For i As Integer = 0 To ctmList.Count - 1
-                        ' hownum keeps counting across batches, so each batch's entries in
-                        ' "letterMIMETO" follow the previous batch's instead of overwriting them.
+                        ' hownum restarts for each batch, so "letterMIMETO" holds only this
+                        ' batch's entries, from position 1.
                         hownum += 1
                         Dim elem As String() = ctmList(i).ToString.Split(New Char() {"ý"c})
                         ' Field 53 of the letter line, split on "ý", is the item id recorded as
@@ -489,19 +493,13 @@ Public Class FrmContactMethods
     Private Sub SendSMS()
         Try
             Dim smsBalance As Double
-            Dim smsMerge As New WordMerge
+            Using smsMerge As New WordMerge
             smsBalance = smsMerge.CheckSmsBalance()
             ' A balance of exactly 0 is read as a failed connection, so an empty account also
             ' reports a connection error.
             If smsBalance = 0 Then
                 clsDmsData.DmsMsgbox("Error connecting to SMS server : Can't check balance", MsgBoxStyle.OkOnly, Nothing)
                 Exit Sub
-            End If
-            If Count() = False Then
-                If clsDmsData.DmsMsgbox("Some text message are longer than 160 chars. Do you want to send them anyway?", MsgBoxStyle.YesNo, "Length of SMS") = MsgBoxResult.No Then
-                    CloseProgressPanel()
-                    Exit Sub
-                End If
             End If
             ' At least 2 must be on the account before the per-message cost check below.
             If smsBalance < 2 Then
@@ -540,6 +538,12 @@ Public Class FrmContactMethods
             ' This call returns the messages to send. The second call to the same program, with
             ' "H" in field 1, records the messages that actually went out.
             dms.record("sms") = dms.CallProg("WIN.SEND.MIMETO.SMS.LIST", dms.record("tmp"))
+            If Count() = False Then
+                If clsDmsData.DmsMsgbox("Some text message are longer than 160 chars. Do you want to send them anyway?", MsgBoxStyle.YesNo, "Length of SMS") = MsgBoxResult.No Then
+                    CloseProgressPanel()
+                    Exit Sub
+                End If
+            End If
 
             smsMerge.SendSms(dms.record("sms"))
             ' History is written only when at least one message was sent.
@@ -554,6 +558,7 @@ Public Class FrmContactMethods
             End If
             CloseProgressPanel()
             Showreport()
+            End Using
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmContactMethods.sendSMS - Error: " &
                               ex.Message, Nothing)
@@ -802,6 +807,7 @@ Public Class FrmContactMethods
     ''' the Await.
     ''' </summary>
     Private Async Sub Showreport()
+        Try
 
         Dim selectedIndex As Integer = TabC.SelectedTabPageIndex
         ' The last tab is the final stage, so there is nothing to advance to and the Advance
@@ -863,6 +869,10 @@ Public Class FrmContactMethods
             Refresh_report()
 
         End If
+        Catch ex As Exception
+            WriteDiagnostics("JalriTo.frmContactMethods.Showreport - Error: " &
+                             ex.Message, Nothing)
+        End Try
     End Sub
 
 #End Region
