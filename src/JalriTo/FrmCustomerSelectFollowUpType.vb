@@ -18,10 +18,11 @@ Public Class frmCustomerSelectFollowUpType
 
     Private Sub rptSelectFollowUpType_RowSelected(ByVal RowNo As Integer) Handles rptSelectFollowUpType.RowSelected
         Try
-            _description = rptSelectFollowUpType.Item(RowNo, 1)
+            Dim description As String = rptSelectFollowUpType.Item(RowNo, 1)
             ' Close runs only after both values are read; a failed read is logged and the dialog
             ' stays open.
             _days = CInt(rptSelectFollowUpType.Item(RowNo, 2))
+            _description = description
             Close()
         Catch ex As Exception
             WriteDiagnostics("frmCustomerSelectFollowUpType_rptSelectFollowUpType_RowSelected - Error: " & ex.Message, Nothing)
