@@ -79,6 +79,7 @@ Partial Public Class FrmEnquiryRecommendationForm
 
         Catch ex As Exception
             WriteDiagnostics($"FrmEnquiryRecommendationForm.vb_LoadRecommendation() - Error: {ex.Message}")
+            clsDmsData.DmsMsgbox("Error loading recommendation." & vbNewLine & "Please contact Navigator helpdesk.")
         End Try
     End Sub
 
