@@ -214,7 +214,11 @@ Partial Public Class FrmEnquiryRecommendationForm
                             dms.data("Recommendation", 12, 1) = dms.datanumeric("Recommendation", 12, 2) - dms.datanumeric("Recommendation", 9, 7) - dms.datanumeric("Recommendation", 10, 6)
                         End If
                     Else
-                        dms.data("Recommendation", 11, 1) = _totMaxWarrVeh - dms.datanumeric("Recommendation", 9, 7) - dms.datanumeric("Recommendation", 10, 6)
+                        If _totMaxWarrVeh > 0 Then
+                            dms.data("Recommendation", 11, 1) = _totMaxWarrVeh - dms.datanumeric("Recommendation", 9, 7) - dms.datanumeric("Recommendation", 10, 6)
+                        Else
+                            dms.data("Recommendation", 11, 1) = _maxExtWarrMonths
+                        End If
                         ' A cap of zero means no limit.
                         If CDbl(dms.data("Recommendation", 11, 1)) > _maxExtWarrMonths And _maxExtWarrMonths > 0 Then
                             dms.data("Recommendation", 11, 1) = _maxExtWarrMonths
@@ -388,8 +392,10 @@ Partial Public Class FrmEnquiryRecommendationForm
         CalculateVehiclePrice(actual)
         If Not actual Then
             dms.data("Recommendation", 12, 5) = dms.data("Recommendation", 11, 5)
-            dms.data("Recommendation", 12, 6) = dms.data("Recommendation", 11, 6)
-            dms.data("Recommendation", 14, 8) = dms.data("Recommendation", 13, 8)
+            If _breakDownCoverChanged = False Then
+                dms.data("Recommendation", 12, 6) = dms.data("Recommendation", 11, 6)
+                dms.data("Recommendation", 14, 8) = dms.data("Recommendation", 13, 8)
+            End If
         End If
     End Sub
 
@@ -439,9 +445,11 @@ Partial Public Class FrmEnquiryRecommendationForm
 
         CalculateVehiclePrice(actual)
         If Not actual Then
-            ' Only the price is mirrored here. The actual cover band is left alone so a user's
-            ' choice is not lost.
-            dms.data("Recommendation", 14, 8) = dms.data("Recommendation", 13, 8)
+            ' Only the price is mirrored here, and only while the actual band matches. The actual
+            ' cover band is left alone so a user's choice is not lost.
+            If _breakDownCoverChanged = False Then
+                dms.data("Recommendation", 14, 8) = dms.data("Recommendation", 13, 8)
+            End If
         End If
     End Sub
 
