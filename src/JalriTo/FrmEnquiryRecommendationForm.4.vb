@@ -207,7 +207,7 @@ Partial Public Class FrmEnquiryRecommendationForm
 
             '(B) If Time Period is Warranty Time Period is specifed.
             ' Calculate estimated Manufacturer Mileage by dividing "Stock Vehicle Mileage from Delivery" in Pick Utility by Time Period
-            If Not String.IsNullOrEmpty(dms.data("Recommendation", 7, 4)) Then
+            If Not String.IsNullOrEmpty(dms.data("Recommendation", 7, 4)) AndAlso dms.datanumeric("Recommendation", 7, 4) <> 0 Then
                 'Set this field to zero by default and the above calculation should be result into this field if greater than zero.
                 Dim omandate As Integer = CInt(Math.Truncate(dms.datanumeric("Recommendation", 9, 3) / (dms.datanumeric("Recommendation", 7, 4) / 12)))
                 dms.data("Recommendation", 9, 6) = omandate
@@ -278,7 +278,12 @@ Partial Public Class FrmEnquiryRecommendationForm
         If dms.data("Recommendation", 7, 3) <> "3" Then
             'warranty expires on mileage basis.
             '(A) Calculate and Display Our Warranty Time Left on Enquiry > Our Warranty Time Left 
-            dms.data("Recommendation", 10, 5) = Math.Truncate(dms.datanumeric("Recommendation", 10, 2) / (dms.datanumeric("Recommendation", 7, 4) / 12))
+            If dms.datanumeric("Recommendation", 7, 4) <> 0 Then
+                dms.data("Recommendation", 10, 5) = Math.Truncate(dms.datanumeric("Recommendation", 10, 2) / (dms.datanumeric("Recommendation", 7, 4) / 12))
+            Else
+                ' With no annual mileage the mileage months are unlimited, so the period cap applies.
+                dms.data("Recommendation", 10, 5) = dms.data("Recommendation", 10, 1)
+            End If
 
             '(B) Use deduced figures from the above calculations to set Our warranty end date.
             ' By adding the estimated time  left to the deduced End date from Stock Vehicle mileage ( works in reverse).
