@@ -693,7 +693,7 @@ Partial Class FrmEnquiryRecommendationForm
         DmsXtraTextBox1.Svmc = 0
         DmsXtraTextBox1.TabIndex = 0
         DmsXtraTextBox1.ToolTipIconType = DevExpress.Utils.ToolTipIconType.Information
-        DmsXtraTextBox1.Type = DmsXtraTextEdit.DataType.Date_Type
+        DmsXtraTextBox1.Type = DmsXtraTextEdit.DataType.Text
         DmsXtraTextBox1.Vmc = 2
         Appearance.Options.UseFont = True
         AutoScaleMode = AutoScaleMode.None
