@@ -53,9 +53,9 @@ Public Class MimetoMethodCodes
 
             ' This requires at least one code and exactly as many lead values as codes.
             If Codes.Length > 0 And Codes.Length = Leads.Length Then
-                ReDim _codes(Codes.Length)
-                ReDim _leads(Leads.Length)
-                ReDim _descs(Codes.Length)
+                ReDim _codes(Codes.Length - 1)
+                ReDim _leads(Leads.Length - 1)
+                ReDim _descs(Codes.Length - 1)
 
                 Try
                     For ndx As Integer = 0 To Codes.Length - 1
@@ -110,7 +110,7 @@ Public Class MimetoMethodCodes
             Try
                 ' If construction failed and _codes is Nothing, the access throws and 0 is
                 ' returned.
-                Return _codes.Length + 1
+                Return _codes.Length
 
             Catch
                 Return 0
@@ -511,7 +511,13 @@ Public Class JangoMailTransactionGroup
                     If respItms.Length = 3 Then If respItms(1).ToUpper.Equals("SUCCESS") Then _defaultGroupId = respItms(2)
                     WriteDiagnostics("JalriTo.mimeto.New - Error: " & ex.Message)
 
+                Finally
+                    If wsJMail IsNot Nothing Then wsJMail.Dispose()
+
                 End Try
+
+            Else
+                wsJMail.Dispose()
 
             End If
 
