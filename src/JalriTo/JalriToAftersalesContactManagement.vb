@@ -105,7 +105,7 @@ Public Class JalriToAftersalesContactManagement
     End Property
 
     Public Function OnlineBookingUrl(ByVal Item As MimetoItem) As String
-        Return _onlineUrl & "?customer=" & EncryptString(Item.customerNumber) & "?jobNo=" & _onlineJobNo
+        Return _onlineUrl & "?customer=" & EncryptString(Item.customerNumber) & "&jobNo=" & _onlineJobNo
     End Function
 
     Public Function EncryptString(ByVal StringIn As String) As String
@@ -154,6 +154,7 @@ Public Class JalriToAftersalesContactManagement
             _dmsCls.CreateRecordOnly("acmdata")
             _dmsCls.record("acmdata").StringVal = MimetoDataRecord
             _mimetoItems = New ArrayList
+            _items = New Collection
             _brno = BranchNumber
             _contactType = ContactMethod
             _util = New MimetoUtils(BranchNumber)
@@ -177,6 +178,7 @@ Public Class JalriToAftersalesContactManagement
                     For i As Integer = 5 To vehicleCount
                         mimetoItem = New MimetoItem(_dmsCls.data("acmdata", i, 0, 0), BranchNumber)
                         _mimetoItems.Add(mimetoItem)
+                        _items.Add(mimetoItem)
                         ' The grid has 13 columns. Index 1 is the registration date, index 7
                         ' the last invoice date and index 12 the contact detail. Each of these
                         ' starts as "n/a" or blank and is filled below.
@@ -222,8 +224,9 @@ Public Class JalriToAftersalesContactManagement
                         Viewer.AddRow(rowData, False, False)
                     Next
                 End If
-                Viewer.ResumeLayout()
             Catch
+            Finally
+                Viewer.ResumeLayout()
             End Try
         Catch ex As Exception
             Throw ex
@@ -406,6 +409,7 @@ Public Class JalriToAftersalesContactManagement
             dataItem(ID).customerMobileNumber = oCls.data("res", 6, 0, 0)
             dataItem(ID).customerHomeTelephoneNumber = oCls.data("res", 2, 0, 0).Replace(clsDmsData.SVM, " ")
         End If
+        oCls.Dispose()
         oCls = Nothing
     End Sub
 
