@@ -9,6 +9,7 @@ Public Class JangoMailConfig
     Private _groupIDs As Collection
 
     Private Sub WriteDiagnostics(ByVal ex As String)
+        DorleVo.clsDmsData.LogError(ex)
     End Sub
 
     Public Sub New(ByVal branchNo As String)
