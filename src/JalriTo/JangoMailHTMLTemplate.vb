@@ -142,6 +142,11 @@ Public Class JangoMailHTMLTemplate
             portal.Data("Portal", 1) = Item.CustomerNumber
             portal.Record("Portal") = portal.CallProg("WIN.CUSTOMER.WEB.PORTAL.LINK", portal.Record("Portal"))
             Dim portalText As String = "<a href=""" & portal.Data("Portal", 2) & """>here</a>"
+            If AsText Then
+                portalText = portal.Data("Portal", 2)
+            End If
+            portal.Dispose()
+            portal = Nothing
 
             Dim strString As String = Msg
             ' Values inserted earlier are scanned again by later swaps. In HTML mode encoding
@@ -345,9 +350,9 @@ Public Class JangoMailHTMLTemplate
 
                 strTable = strTable & pgBr
 
-                strTable = strTable & "<tr><td colspan=""2""" & Me.HtmlStyleBody & ">" & _bodyText.Replace(btCh, "<br />") & "</td></tr>"
+                strTable = strTable & "<tr><td colspan=""2"" " & Me.HtmlStyleBody & ">" & _bodyText.Replace(btCh, "<br />") & "</td></tr>"
                 strTable = strTable & pgBr
-                strTable = strTable & "<tr><td colspan=""2""" & Me.HtmlStyleFooter & ">" & _footerText.Replace(btCh, "<br />") & "</td></tr>"
+                strTable = strTable & "<tr><td colspan=""2"" " & Me.HtmlStyleFooter & ">" & _footerText.Replace(btCh, "<br />") & "</td></tr>"
                 strTable = strTable & "</table>"
 
                 Return strTable
@@ -397,7 +402,9 @@ Public Class JangoMailHTMLTemplate
             _footBold = pt.Data("html", 17) = "1"
             _logo = pt.Data("html", 18)
             _logoAlign = pt.Data("html", 19)
-            _logoUrl = pt.Data("html", 20)
+            If pt.Data("html", 20) <> "" Then
+                _logoUrl = pt.Data("html", 20)
+            End If
             ' Trimmed so that a value of only spaces falls back to the branch URL in Substitute.
             _myBookLink = pt.Data("html", 21).Trim()
             _jmUserNo = pt.Data("html", 22)
