@@ -304,9 +304,9 @@ Public MustInherit Class JangomailTemplate
 
         Try
             ' rulebook
-            tmp = Integer.Parse(ServerData.Extract(3, 3))
-            tmp = Integer.Parse(ServerData.Extract(5, 3))
-            tmp = Integer.Parse(ServerData.Extract(7, 3))
+            Integer.TryParse(ServerData.Extract(3, 3), tmp)
+            Integer.TryParse(ServerData.Extract(5, 3), tmp)
+            Integer.TryParse(ServerData.Extract(7, 3), tmp)
 
             ' set private local vars
             _subject = ServerData.Extract(1)
