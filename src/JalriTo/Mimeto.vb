@@ -610,7 +610,7 @@ Public Class MimetoDataItem
     End Property
     Public ReadOnly Property MileageDate As String
         Get
-            Return _dmsCls.data("data", 45)
+            Return _dmsCls.data("data", 1, 45)
         End Get
     End Property
 
@@ -660,6 +660,7 @@ Public Class MimetoDataItem
         End Try
     End Function
     Public Sub Dispose1() Implements IDisposable.Dispose
+        Dispose()
     End Sub
 
 End Class
