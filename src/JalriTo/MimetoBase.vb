@@ -204,6 +204,6 @@ Public Class MimetoBase
     End Property
 
     Public Sub Dispose1() Implements IDisposable.Dispose
-
+        Dispose()
     End Sub
 End Class
