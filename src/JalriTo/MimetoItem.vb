@@ -79,8 +79,8 @@ Public Class MimetoItem
 
    ''' <summary>
    ''' Each value is the attribute position read from the record, starting at 1. Inserting or
-   ''' reordering members shifts every later position. The literals 11 and 45 used below equal
-   ''' customerID and mileageDate but are not tied to this enum.
+   ''' reordering members shifts every later position. The customerID and mileageDate getters
+   ''' below read their positions through this enum.
    ''' </summary>
    Enum DataField
       vehicleID = 1
@@ -238,12 +238,12 @@ Public Class MimetoItem
    End Property
 
    ''' <summary>
-   ''' Reads with 11 and 0 in place of the 1 and DataField arguments used elsewhere. 11 equals
-   ''' DataField.customerID, but renumbering the enum would not move this read.
+   ''' Reads with 1 and DataField.customerID, like the other getters, so renumbering the enum
+   ''' moves this read with it.
    ''' </summary>
    Public ReadOnly Property customerNumber() As String
       Get
-         Return _dmsCls.data("data", 11, 0)
+         Return _dmsCls.data("data", 1, DataField.customerID)
       End Get
    End Property
 
@@ -320,10 +320,10 @@ Public Class MimetoItem
                fullName &= Forename
             End If
 
-            ' The surname always gets a space before it unless the text already ends with one.
-            ' A record with only a surname therefore comes back with a leading space.
+            ' The surname gets a space before it unless the text is empty or already ends with one.
+            ' A record with only a surname therefore comes back without a leading space.
             If Surname.Length > 0 Then
-               If Not fullName.EndsWith(" ") Then
+               If fullName.Length > 0 AndAlso Not fullName.EndsWith(" ") Then
                   fullName &= " "
                End If
                fullName &= Surname
@@ -363,14 +363,14 @@ Public Class MimetoItem
             fullAddress &= address2
 
             If address3.Length > 0 Then
-               If Not fullAddress.EndsWith(LineDelim) Then
+               If fullAddress.Length > 0 AndAlso Not fullAddress.EndsWith(LineDelim) Then
                   fullAddress &= LineDelim
                End If
                fullAddress &= address3
             End If
 
             If address4.Length > 0 Then
-               If Not fullAddress.EndsWith(LineDelim) Then
+               If fullAddress.Length > 0 AndAlso Not fullAddress.EndsWith(LineDelim) Then
                   fullAddress &= LineDelim
                End If
                fullAddress &= address4
@@ -608,11 +608,11 @@ Public Class MimetoItem
    End Property
 
    ''' <summary>
-   ''' Uses 45 and 0 in place of the 1 and DataField arguments. 45 equals DataField.mileageDate.
+   ''' Uses 1 and DataField.mileageDate, like the other getters.
    ''' </summary>
    Public ReadOnly Property MileageDate() As Date
       Get
-         Return DateFromServerString(_dmsCls.data("data", 45, 0))
+         Return DateFromServerString(_dmsCls.data("data", 1, DataField.mileageDate))
       End Get
    End Property
 
