@@ -12,19 +12,18 @@ Public Class MimetoCodes
 
    ''' <summary>
    ''' Codes and Leads must both be non-null and the same non-zero length. Otherwise the thrown
-   ''' exception is caught below and the arrays stay Nothing. A non-integer lead or a Nothing
-   ''' code also ends in that Catch, leaving the arrays allocated but only partly filled.
+   ''' exception is logged below and passed on to the caller. A non-integer lead or a Nothing
+   ''' code also ends in that Catch and is passed on the same way.
    ''' </summary>
    Public Sub New(ByVal Codes() As String, ByVal Leads() As String)
       Try
          Dim stepCode As String = String.Empty
          If Not Codes Is Nothing And Not Leads Is Nothing Then
             If Codes.Length > 0 And Codes.Length = Leads.Length Then
-               ' ReDim takes an upper bound, so each array gets Codes.Length + 1 slots and the
-               ' last slot stays unset.
-               ReDim _codes(Codes.Length)
-               ReDim _leads(Leads.Length)
-               ReDim _descs(Codes.Length)
+               ' ReDim takes an upper bound, so each array gets Codes.Length slots.
+               ReDim _codes(Codes.Length - 1)
+               ReDim _leads(Leads.Length - 1)
+               ReDim _descs(Codes.Length - 1)
                Try
                   For idx As Integer = 0 To Codes.Length - 1
                      stepCode = Codes(idx)
@@ -58,17 +57,18 @@ Public Class MimetoCodes
 
       Catch ex As Exception
          WriteDiagnostics("JalriTo.DmsMimeto.New - Error: " & ex.Message)
+         Throw
       End Try
    End Sub
 
    ''' <summary>
-   ''' Example: 3 codes give 4-slot arrays, so this returns 5. If construction failed, the
-   ''' Nothing array throws here and this returns 0.
+   ''' Example: 3 codes give 3-slot arrays, so this returns 3. If the arrays are Nothing, this
+   ''' returns 0.
    ''' </summary>
    Public ReadOnly Property numberOfSteps() As Integer
       Get
          Try
-            Return _codes.Length + 1
+            Return _codes.Length
 
          Catch
             Return 0
@@ -80,7 +80,7 @@ Public Class MimetoCodes
    Default Public ReadOnly Property code(ByVal StepNumber As Integer) As String
       Get
          ' Step numbers are 1-based. Step 0 passes the check, fails at index -1 and gives an
-         ' empty string, as does the unset last slot. If the arrays are Nothing the length
+         ' empty string. If the arrays are Nothing the length
          ' check throws, because it sits outside the Try.
          If StepNumber <= _codes.Length And StepNumber >= 0 Then
             Try
@@ -141,11 +141,11 @@ Public Class MimetoHistory
    Public Sub New(ByVal Notes() As String, ByVal Dates() As String, ByVal Users() As String)
       Try
          ' Notes and Dates must match in non-zero length, but Users is only checked for
-         ' Nothing. A shorter Users array fails mid-loop, and the Catch below leaves the arrays
-         ' partly filled.
+         ' Nothing. A shorter Users array fails mid-loop, and the Catch below passes the error
+         ' on to the caller.
          If Not Notes Is Nothing And Not Dates Is Nothing And Not Users Is Nothing Then
             If Notes.Length > 0 And Notes.Length = Dates.Length Then
-               ' Unlike MimetoCodes, these arrays are sized exactly to the input.
+               ' As in MimetoCodes, these arrays are sized exactly to the input.
                ReDim _notes(Notes.Length - 1)
                ReDim _dates(Dates.Length - 1)
                ReDim _users(Users.Length - 1)
@@ -172,14 +172,15 @@ Public Class MimetoHistory
 
       Catch ex As Exception
          WriteDiagnostics("JalriTo.DmsMimeto.New - Error: " & ex.Message)
+         Throw
       End Try
    End Sub
 
    Public ReadOnly Property numberOfActions() As Integer
       Get
          Try
-            ' Example: 3 notes give 4. With Nothing arrays this returns 0.
-            Return _notes.Length + 1
+            ' Example: 3 notes give 3. With Nothing arrays this returns 0.
+            Return _notes.Length
 
          Catch
             Return 0
