@@ -185,8 +185,8 @@ Public Structure SmsTextFields
 
    ReadOnly Property Count As Integer
       Get
-         ' This is the character length of _list, not the placeholder count, which is 16.
-         Return _list.Length
+         ' This is the placeholder count in _list, which is 16.
+         Return _list.Split(",").Length
       End Get
    End Property
 
