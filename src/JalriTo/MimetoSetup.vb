@@ -28,6 +28,9 @@ Public Class MimetoSetup
 
     Public Sub ReadMimetoParameters(ByVal CompanyNumber As String)
         Try
+            If Not IsNothing(_dms) Then
+                _dms.Dispose()
+            End If
             _dms = New DorleVo.clsDmsData
             With _dms
                 .CreateRecordOnly("MimetoPars")
@@ -95,6 +98,8 @@ Public Class MimetoSetup
         End With
         ' The global lead is the first attribute of the branch list, which GetBranches skips.
         sRetVal = oDms.data("branches", 1, 0, 0)
+        oDms.Dispose()
+        oDms = Nothing
         Return sRetVal
     End Function
 
@@ -104,9 +109,9 @@ Public Class MimetoSetup
         oDms.CreateRecordOnly("pars")
         oDms.CreateRecordOnly("branches")
         oDms.data("pars", 1, 0, 0) = "DUMMY"
-        oDms.record("branches") = oDms.CallProg("WIN.NEWACM.BRANCHES.ALL", oDms.record("pars"))
 
         Try
+            oDms.record("branches") = oDms.CallProg("WIN.NEWACM.BRANCHES.ALL", oDms.record("pars"))
             ' Drops the first attribute (global lead) and returns the rest. Example: "G" AM "01"
             ' AM "02" gives {"01","02"}. An empty or one-item reply gives {""}, never an empty
             ' array.
@@ -122,11 +127,11 @@ Public Class MimetoSetup
                 End If
             Next
         Catch ex As Exception
-
+            Throw
+        Finally
+            oDms.Dispose()
+            oDms = Nothing
         End Try
-
-        oDms.Dispose()
-        oDms = Nothing
 
         Return sBranches.Split(","c)
     End Function
