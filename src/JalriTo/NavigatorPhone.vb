@@ -38,7 +38,7 @@ Public Class NavigatorPhone
 
         ' When several iterations match, the values from the last one are kept.
         For count As Integer = 1 To dms.get_Dcount("Cti", 1, 0)
-            If dms.get_data("Cti", 2, 0, 0) = DeviceType Or dms.get_data("Cti", 3, 0, 0) = SignInUser Then
+            If dms.get_data("Cti", 2, count, 0) = DeviceType Or dms.get_data("Cti", 3, count, 0) = SignInUser Then
                 Dexpansion = dms.get_data("Cti", 1, count, 0)
                 extension = dms.get_data("Cti", 4, count, 0)
             End If
