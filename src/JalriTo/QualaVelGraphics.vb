@@ -98,6 +98,7 @@ Public Class QualaVelGraphics
         End Get
         Set(value As String)
             _imgName = value
+            _imgFile = Path.GetDirectoryName(Application.ExecutablePath) & "\" & value
             ' reload the image
             _imageClean = Image.FromFile(Path.GetDirectoryName(Application.ExecutablePath) & "\" & value)
         End Set
@@ -114,8 +115,7 @@ Public Class QualaVelGraphics
                 ImageName = _imgName
             End If
             _imgFile = _appPath & "\" & ImageName
-            ' The exception is caught below, so New returns with _pic unset and the later calls
-            ' fail inside their own handlers.
+            ' The exception is caught below, reported, and passed on to the caller.
             If Not File.Exists(_imgFile) Then
                 Throw New System.IO.FileNotFoundException($"The image file {_imgName} cannot be found on this machine!")
             End If
@@ -138,6 +138,7 @@ Public Class QualaVelGraphics
             _pic.Image = _imageClean
         Catch ex As Exception
             WriteDiagnostics("JalriTo.QualaVelGraphics.New - Error: " & ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -195,6 +196,11 @@ Public Class QualaVelGraphics
             ' puts its text at 100+4-50 = 54.
             gf.DrawString(idx.ToString, fnt, br, X + 4 - H, Y + 2)
             _pic.Refresh()
+            gf.Dispose()
+            fnt.Dispose()
+            ff.Dispose()
+            br.Dispose()
+            pn.Dispose()
 
             ' DrawCircle always passes a square, so the order of W and H here makes no difference.
             RegisterClick(X, Y, W, H)
@@ -216,9 +222,9 @@ Public Class QualaVelGraphics
             _tb.Top = y + 15
             _tb.Text = String.Empty
             _pic.Controls.Add(_tb)
-            _tb.Focus()
             _thisTB = DirectCast(_pic.Controls(0), TextBox)
             _tb.Visible = True
+            _tb.Focus()
             _currIndex = Ord
             _currXY.X = x
             _currXY.Y = y
@@ -239,7 +245,9 @@ Public Class QualaVelGraphics
             _pic.SuspendLayout()
             ' Starts from a fresh load of _imgFile so circles already painted on the current image
             ' are discarded before repainting.
+            Dim oldImg As Image = _pic.Image
             _pic.Image = Image.FromFile(_imgFile)
+            If oldImg IsNot Nothing Then oldImg.Dispose()
             _pic.ResumeLayout()
 
             Dim m As Marker
@@ -256,6 +264,11 @@ Public Class QualaVelGraphics
                 ' lists.
                 RaiseEvent Reannotated(m.Annotation, X)
             Next
+            gf.Dispose()
+            fnt.Dispose()
+            ff.Dispose()
+            fnt_brush2.Dispose()
+            pn.Dispose()
         Catch ex As Exception
             WriteDiagnostics("JalriTo.QualaVelGraphics.Redraw - Error: " & ex.Message)
         End Try
@@ -267,9 +280,9 @@ Public Class QualaVelGraphics
             For Item = 1 To _register.Count
                 If Item <> ItemNumber Then
                     Dim m As Marker = CType(_register(Item), Marker)
-                    ' Ordinals become each kept mark's old 1-based position. Only the circles
-                    ' redrawn later are renumbered by position.
-                    m.SetOrdinal(Item)
+                    ' Ordinals become each kept mark's new 0-based position, as RegisterClick
+                    ' assigns them.
+                    m.SetOrdinal(r.Count)
                     r.Add(m)
                 End If
             Next
@@ -340,9 +353,9 @@ Public Class QualaVelGraphics
     Public Sub AddCustomText(ByVal Text As String, ByVal ItemNo As String)
         Try
             For X As Integer = 1 To _register.Count
-                ' Matches on the stored Ordinal, not the position, and updates only the first
-                ' match.
-                If CType(_register(X), Marker).Ordinal.ToString = ItemNo Then
+                ' Matches on the stored Ordinal plus one, which is the number shown, and updates
+                ' only the first match.
+                If (CType(_register(X), Marker).Ordinal + 1).ToString = ItemNo Then
                     CType(_register(X), Marker).AdditionalText = Text
                     Exit For
                 End If
@@ -461,12 +474,13 @@ Public Class QualaVelGraphics
     End Sub
 
     ''' <summary>
-    ''' Losing focus only reports the text. It is stored on the marker only when Enter is pressed.
+    ''' Losing focus stores the text on the marker and reports it, as pressing Enter does.
     ''' </summary>
     Private Sub _tb_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles _tb.LostFocus
         Try
             _tb.Visible = False
             If _tb.Text.Length <> 0 Then
+                CType(_register(_currIndex), Marker).Annotation = _tb.Text.Trim
                 RaiseEvent Annotated(_tb.Text)
             Else
                 RaiseEvent NotAnnotated()
@@ -483,8 +497,15 @@ Public Class QualaVelGraphics
                 ' _currIndex is the 1-based position set by the popup, which is the mark just
                 ' added.
                 CType(_register(_currIndex), Marker).Annotation = txt
+                ' Emptied first, so the LostFocus that hiding the box raises does not report the
+                ' note a second time.
+                _tb.Text = String.Empty
                 _tb.Visible = False
-                RaiseEvent NotAnnotated()
+                If txt.Length <> 0 Then
+                    RaiseEvent Annotated(txt)
+                Else
+                    RaiseEvent NotAnnotated()
+                End If
             End If
         Catch ex As Exception
             WriteDiagnostics("JalriTo.QualaVelGraphics._tb_KeyDown - Error: " & ex.Message)
