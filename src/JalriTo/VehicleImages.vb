@@ -156,6 +156,8 @@ Public Class VehicleImages
             Dim bmp As New Bitmap(img, Convert.ToInt32(img.Width * size.Width), Convert.ToInt32(img.Height * size.Height))
             Dim g As Graphics = Graphics.FromImage(bmp)
             g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
+            g.Dispose()
+            img.Dispose()
             Return bmp
         Catch ex As Exception
             WriteDiagnostics("JalriTo.CustomerVehicleImages.PictureBoxZoom - Error: " & ex.Message)
@@ -177,6 +179,8 @@ Public Class VehicleImages
             WriteDiagnostics("JalriTo.CustomerVehicleImages.SaveImageJpgLocally - Error: " & ex.Message)
             Return False
         Finally
+            If Pix.Image IsNot Nothing Then Pix.Image.Dispose()
+            Pix.Dispose()
             Pix = Nothing
         End Try
     End Function
@@ -248,9 +252,14 @@ Public Class VehicleImages
                     ' ProcessError and the remaining files still load.
                     Dim bin() As Byte = _dms.ReadFile(_serverFolder & imgf)
                     ms.Write(bin, 0, CInt(bin.GetLongLength(0)))
+                    ms.Position = 0
                     _images.Add(ms)
                 Catch ex As Exception
+                    ' A named file keeps its place with an empty stream. The empty name of a
+                    ' vehicle without images adds none, so Count stays 0.
+                    If imgf <> "" Then _images.Add(New IO.MemoryStream())
                     RaiseEvent ProcessError(ex.Message, ErrorCat.Err)
+                    WriteDiagnostics("JalriTo.CustomerVehicleImages.LoadBytes - Error: " & ex.Message)
                 End Try
             Next
         Catch ex As Exception
