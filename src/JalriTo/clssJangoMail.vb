@@ -325,8 +325,8 @@ Public Class JangoMail
     ''' <summary>
     ''' For each setting with an empty group ID, this creates a group named after its
     ''' description and takes the third reply line as the new ID. Settings are written back
-    ''' once, and only if at least one group was added. A reply with fewer than three lines
-    ''' throws, which abandons the rest of the loop and the write-back.
+    ''' once, and only if at least one group was added. A successful reply with fewer than three
+    ''' lines throws, which abandons the rest of the loop and the write-back.
     ''' </summary>
     Private Sub CheckGroupsExists()
         Try
@@ -340,9 +340,10 @@ Public Class JangoMail
                             updatedId = api.AddTransactionalGroup(_uName, _pWord, .followUpDescription)
                             If Not CheckProcessError(updatedId) Then
                                 RaiseEvent Processing_Error(_response)
+                            Else
+                                _settings(cntr).jmTransactionGroup = _response(2)
+                                updated = True
                             End If
-                            _settings(cntr).jmTransactionGroup = _response(2)
-                            updated = True
                         End If
 
                     End With
