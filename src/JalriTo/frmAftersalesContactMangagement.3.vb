@@ -34,10 +34,10 @@ Partial Public Class frmAftersalesContactMangagement
 
     Private Sub frmFollowUpStreams_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Try
-            UnloadMainUI()
             If Not IsNothing(_util) Then
                 UnlockProgram()
             End If
+            UnloadMainUI()
 
             ' Helper threads are aborted on close so they do not keep running against objects that
             ' were just released.
@@ -210,6 +210,7 @@ Partial Public Class frmAftersalesContactMangagement
                 ' in the same order as _mimetoClass.
                 Dim F As New frmCustomerHistory(_mimetoClass.DataItem(lvi.Index).CustomerNumber, True)
                 F.ShowDialog()
+                F.Dispose()
             End If
         Catch
         End Try
@@ -503,6 +504,7 @@ Partial Public Class frmAftersalesContactMangagement
             WriteDiagnostics("Error in LoadMainUI: " & ex.Message)
 
         Finally
+            Me.ResumeLayout()
             dms.PleaseWaitClear()
         End Try
 
