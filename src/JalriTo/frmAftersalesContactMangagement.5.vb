@@ -180,7 +180,7 @@ Partial Public Class frmAftersalesContactMangagement
                     MissingItems &= ". The CC email address is: " & _actionList.JangomailCCEmailAddress & "."
                 End If
                 If _actionList.JangomailBCCEmailAddress <> "" Then
-                    MissingItems &= "The BCC email address is: " & _actionList.JangomailBCCEmailAddress & "."
+                    MissingItems &= If(_actionList.JangomailCCEmailAddress <> "", " ", ". ") & "The BCC email address is: " & _actionList.JangomailBCCEmailAddress & "."
                 End If
             End If
             ' The box appears only if something was collected. It uses the information icon even
