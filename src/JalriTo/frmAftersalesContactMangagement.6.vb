@@ -517,19 +517,24 @@ Partial Public Class frmAftersalesContactMangagement
                         ' "^" without shifting the fields.
                         .Tag = GroupId & "^" & pwd & "^" & uname
                         CType(Host, DevExpress.XtraTab.XtraTabControl).TabPages.Add(NewTabPage)
-                        AddHandler Host.TabIndexChanged, AddressOf LoadEmailReport
                     End With
                 Catch ex As Exception
-
+                    WriteDiagnostics("Error in CreateEmailTransactionsTabs, tab [" & strTabname & "]: " & ex.Message, Nothing)
                 End Try
 
             Next
+            RemoveHandler CType(Host, DevExpress.XtraTab.XtraTabControl).SelectedPageChanged, AddressOf EmailTab_SelectedPageChanged
+            AddHandler CType(Host, DevExpress.XtraTab.XtraTabControl).SelectedPageChanged, AddressOf EmailTab_SelectedPageChanged
 
 
         Catch ex As Exception
-
+            WriteDiagnostics("Error in CreateEmailTransactionsTabs: " & ex.Message, Nothing)
         End Try
         jmTransLists = Nothing
+    End Sub
+
+    Private Sub EmailTab_SelectedPageChanged(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageChangedEventArgs)
+        LoadEmailReport(sender, e)
     End Sub
 
     Private Sub LoadEmailReport(ByVal sender As Object, ByVal e As System.EventArgs)
