@@ -135,9 +135,9 @@ Partial Public Class frmAftersalesContactMangagement : Inherits TalvoTia.frmDmsB
                                       ByVal EmailOnError As String,
                                       ByVal PreviousOptions As String) As String
         'Helper for CTM Job
-        Dim BLA As Double = Ctm.GetAccountBalance()
         Dim Values As String = String.Empty
         If Not IsNothing(Ctm) And CtmList.Count > 0 Then
+            Dim BLA As Double = Ctm.GetAccountBalance()
             Dim TemplateName As String = _actionList.GetCtmTemplateName(JobType)
 
             'Get document options before uploading
@@ -229,7 +229,7 @@ Partial Public Class frmAftersalesContactMangagement : Inherits TalvoTia.frmDmsB
                     Dim CtmError As String = Ctm.GetProcessingError(MailingGuid)
                     If CtmError <> "" Then
                         Try
-                            LogClickToMailError(CtmList, CtmOrderDetail.RefNumber, CtmOrderDetail.GUID.ToString(), CtmError, CtmStatus, TemplateName,
+                            LogClickToMailError(CtmList, If(CtmOrderDetail Is Nothing, "", CtmOrderDetail.RefNumber), If(CtmOrderDetail Is Nothing, MailingGuid.ToString(), CtmOrderDetail.GUID.ToString()), CtmError, CtmStatus, TemplateName,
                                                 Ctm.GetAccountBalance().ToString("0.00"), Ctm.CTMUsername, Ctm.CTMPassword, CtmSubmissionType.UploadTemplate, JobType)
                         Catch
                         End Try
@@ -293,7 +293,7 @@ Partial Public Class frmAftersalesContactMangagement : Inherits TalvoTia.frmDmsB
                         Dim SubSuccess As Boolean = CtmError2.Contains("Success: True")
                         If Not NoErrFail Or Not SubSuccess Then
                             Try
-                                LogClickToMailError(CtmList, CtmOrderDetail.RefNumber, CtmOrderDetail.GUID.ToString(), CtmError2, SubRes, TemplateName,
+                                LogClickToMailError(CtmList, If(CtmOrderDetail Is Nothing, "", CtmOrderDetail.RefNumber), If(CtmOrderDetail Is Nothing, MailingGuid.ToString(), CtmOrderDetail.GUID.ToString()), CtmError2, SubRes, TemplateName,
                                                     Ctm.GetAccountBalance().ToString("0.00"), Ctm.CTMUsername, Ctm.CTMPassword, CtmSubmissionType.SubmitForProcessing, JobType)
                             Catch
                             End Try
@@ -309,7 +309,7 @@ Partial Public Class frmAftersalesContactMangagement : Inherits TalvoTia.frmDmsB
                             ' the cleared list through ByRef.
                             CtmList.Clear()
                         End If
-                        If SubRes.ToUpper().IndexOf("ERROR") > 0 Then
+                        If SubRes.ToUpper().IndexOf("ERROR") >= 0 Then
                             DmsMsgbox("Click-To-Mail " & JobType & " reminder submission has failed with the message of " & Ctm.LastErrorMessage & ", please contact the Navigator Helpdesk for assistance.", MsgBoxStyle.OkOnly, Nothing)
                         Else
                             'Save as printed in mimeto class
@@ -319,7 +319,7 @@ Partial Public Class frmAftersalesContactMangagement : Inherits TalvoTia.frmDmsB
                                 Dim CtmDmData As String = CtmLineData(53)
                                 ' Stored as "<mailing GUID>/<order ref>" against each letter's DM
                                 ' key.
-                                Dim CtmGuid As String = MailingGuid.ToString & "/" & CtmOrderDetail.RefNumber
+                                Dim CtmGuid As String = MailingGuid.ToString & "/" & If(CtmOrderDetail Is Nothing, "", CtmOrderDetail.RefNumber)
                                 _mimetoClass.DataItem(CtmDmData).Guid = CtmGuid
                                 _mimetoClass.DataItem(CtmDmData).Printed = Not MailingGuid.ToString().StartsWith("000")
                             Next
