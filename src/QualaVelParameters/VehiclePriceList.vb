@@ -284,6 +284,7 @@ Friend Class VehiclePriceList
 
         Catch ex As Exception
             Me.WriteDiagnostics("QualaVelParameters.VehiclePriceList.Button1_Click - Error: " & ex.Message, Nothing)
+            Me.Button1.Enabled = True
         End Try
     End Sub
 
