@@ -30,11 +30,13 @@ Public Class frmCrmStats
                     ' Runs on its own thread, so this handler returns without waiting; the profit
                     ' report below runs on the calling thread.
                     Dim oThread As New System.Threading.Thread(AddressOf rp.DisplayDebtorsList)
+                    oThread.SetApartmentState(System.Threading.ApartmentState.STA)
                     oThread.Start()
 
                 Case 2 'Stock Analysis
                     Dim rp As New QualaVel.VehicleReports()
                     Dim oThread As New System.Threading.Thread(AddressOf rp.DisplayStockAnalysis)
+                    oThread.SetApartmentState(System.Threading.ApartmentState.STA)
                     oThread.Start()
 
                 Case 4 'Profitability Report (Current Month)
