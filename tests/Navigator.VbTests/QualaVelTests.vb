@@ -310,4 +310,24 @@ Public Class QualaVelTests
         Assert.Equal({"front.jpg"}, listed)
     End Sub
 
+    <Fact>
+    Public Sub Job12_CreatesTheWorkshopJobChosenOnAcceptingAVehicle()
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.ACCEPT", "1"}, {"WIN.WORKS.PDI.JOBS", "NEW CAR PDIþUSED CAR PDI"}, {"WIN.GET.NEXT.NUMBER", "89"}})
+            WorkStockVehicle(Sub(view) Click(view, "rMnuAccept"),
+                             Sub(f)
+                                 If TypeOf f Is frmAcceptVehicle Then
+                                     CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData).data("Data", 2) = "WF0XXXGAJX1234567"
+                                     CType(DmsPurchaseOrderTests.Member(f, "cbCreateWorkshopJob"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                                     DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnOk").PerformClick()
+                                 ElseIf f.GetType().Name = "frmCreateWorkshopOrder" Then
+                                     DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnCreate").PerformClick()
+                                 Else
+                                     f.Close()
+                                 End If
+                             End Sub)
+            Assert.StartsWith("1234.1þWF0XXXGAJX1234567", CallOf(answers, "WIN.VEHICLES.ACCEPT"))
+            Assert.Equal("1234.1", CallOf(answers, "WIN.WORKS.LIVE.VEHICLE.JOB"))
+        End Using
+    End Sub
+
 End Class
