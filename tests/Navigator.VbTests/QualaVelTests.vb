@@ -330,4 +330,16 @@ Public Class QualaVelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Job1_KeepsTheSatNavTickApartFromItsLocation()
+        Using answers = AnsweringStock(New Dictionary(Of String, String))
+            WorkStockVehicle(Sub(view)
+                                 DmsPurchaseOrderTests.Child(Of DmsTextBox)(view, "DmsTextBox82").Text = "Glovebox"
+                                 DmsPurchaseOrderTests.Child(Of DmsCheckBox)(view, "DmsCheckBox24").Checked = True
+                             End Sub)
+            Dim satNav = CallOf(answers, "WIN.VEHICLE.UPDATE").Split("þ"c)(207).Split("ý"c)
+            Assert.Equal({"1", "Glovebox"}, {satNav(5), satNav(6)})
+        End Using
+    End Sub
+
 End Class
