@@ -342,4 +342,17 @@ Public Class QualaVelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Job1_ClearsTheSpareKeyNotesWhenTheSpareKeyIsUnticked()
+        Dim vehicle = Enumerable.Repeat("", 211).ToArray()
+        vehicle(99) = "1234.1"
+        vehicle(210) = "1ýIn the key safe"
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("StockýMake", "1234ýFORD")},
+                {"WIN.VEHICLE.DETAILS", String.Join("þ", vehicle)}})
+            WorkStockVehicle(Sub(view) DmsPurchaseOrderTests.Child(Of DmsCheckBox)(view, "DmsCheckBox26").Checked = False)
+            Assert.Equal("0", CallOf(answers, "WIN.VEHICLE.UPDATE").Split("þ"c)(211).TrimEnd("ý"c))
+        End Using
+    End Sub
+
 End Class
