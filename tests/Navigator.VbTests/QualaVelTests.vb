@@ -355,4 +355,15 @@ Public Class QualaVelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Job13_CancellingAddUsedVehicleRecordsNoStock()
+        Using answers = _server.Answering(New Dictionary(Of String, String))
+            Run("Add Used Vehicle", Function(f, n)
+                                        f.Close()
+                                        Return True
+                                    End Function)
+            Assert.Null(CallOf(answers, "WIN.VEHICLE.XREF"))
+        End Using
+    End Sub
+
 End Class
