@@ -422,7 +422,7 @@ Public Class frmManageImagesNew
                     GalleryControl1.Gallery.Groups(0).Items.Add(newItem)
                     count += 1
                 Else
-                    XtraMessageBox.Show(String.Format("Error : Cant resize image '{0}'!", finalFileName), "Ops! Unable To add image!", MessageBoxButtons.OK)
+                    XtraMessageBox.Show(String.Format("Error : Cant resize image '{0}'!", sFileName), "Ops! Unable To add image!", MessageBoxButtons.OK)
                 End If
             Next
             ' Lets later drops continue the numbering after these files.
