@@ -336,14 +336,18 @@ Public Class frmManageImagesNew
                 CodecParams.Param(0) = New Imaging.EncoderParameter(System.Drawing.Imaging.Encoder.Quality, 90L)
                 Dim Codec As Imaging.ImageCodecInfo = GetEncoderInfo("image/jpeg")
                 NewBit.Save(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"), Codec, CodecParams)
+                Graph.Dispose()
+                NewBit.Dispose()
                 Dim sizes2 As New FileInfo(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))
                 If sizes2.Length < 4.5 * 1024 * 1024 Then
+                    imgToResize.Dispose()
                     Return FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg")
                 Else
                     File.Delete(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))
                 End If
                 count += 1
             Loop While count < 11
+            imgToResize.Dispose()
             Return ""
         Catch ex As Exception
             MsgBox("Error uploading image " & fileName, MsgBoxStyle.Exclamation, "Image Upload Error")
