@@ -366,4 +366,21 @@ Public Class QualaVelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Job1_AllocatesARegAgainAfterTheServerRefusedIt()
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.ALLOCATE.REG", "Reg in use"}})
+            WorkStockVehicle(Sub(view) Click(view, "rMnuAllocateReg"),
+                             Sub(f)
+                                 ' Refused, the form stays open and the user confirms again.
+                                 For attempt = 1 To 2
+                                     CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData).data("Reg", 2) = "ab12 cde"
+                                     DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnConfirm").PerformClick()
+                                 Next
+                                 If Not f.IsDisposed Then f.Close()
+                             End Sub)
+            Assert.Equal(2, answers.Calls.Where(Function(c) c.Key = "WIN.VEHICLES.ALLOCATE.REG").Count())
+            Assert.Equal("1234.1þAB12 CDEþ1", CallOf(answers, "WIN.VEHICLES.ALLOCATE.REG"))
+        End Using
+    End Sub
+
 End Class
