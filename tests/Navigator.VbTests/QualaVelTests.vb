@@ -383,4 +383,22 @@ Public Class QualaVelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Job5_ShowsOnlyTheAppraisalsOfTheVehicleSearchedLast()
+        Dim appraisals As String = Nothing
+        Using answers = _server.Answering(Function(prog, data) If(prog <> "WIN.APPRAISAL.SEARCH", Nothing,
+                                              If(data.StartsWith("AB12CDE"), "1234.1þFORD FIESTAþ1þA77ý01/12/2026ýSMITH", "5678.1þVW GOLFþ1þB88ý02/12/2026ýJONES")))
+            Run("Appraisal Search", Function(f, n)
+                                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "DmsTextBox1").Text = "ab12 cde"
+                                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "DmsTextBox1").Text = "cd34 efg"
+                                        Dim table = DmsPurchaseOrderTests.Child(Of DmsTable)(f, "tblAppraisals")
+                                        appraisals = table.data(1, 1) & "," & table.data(2, 1)
+                                        f.Close()
+                                        Return True
+                                    End Function)
+            Assert.Equal("CD34EFGþ1", CallOf(answers, "WIN.APPRAISAL.SEARCH"))
+        End Using
+        Assert.Equal("B88,", appraisals)
+    End Sub
+
 End Class
