@@ -401,4 +401,27 @@ Public Class QualaVelTests
         Assert.Equal("B88,", appraisals)
     End Sub
 
+    <Fact>
+    Public Sub Job10_SendsAStockVehicleToTheWorkshopTypedInForItsPdi()
+        ' The dealer has two workshops.
+        Dim dms As New clsDmsData
+        dms.createrecord("BranchesAll", "PARAMETERS", "BRANCHES.ALL", clsDmsData.ReadAction.ReadRecord)
+        dms.record("BranchesAll").StringVal = "2"
+        dms.WriteRecord("BranchesAll")
+        Try
+            Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.WORKS.PDI.JOBS", "NEW CAR PDIþUSED CAR PDI"}, {"WIN.GET.NEXT.NUMBER", "89"}})
+                WorkStockVehicle(Sub(view) Click(view, "btnCreateWorkshopJob"),
+                                 Sub(f)
+                                     DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "DmsTextBox1").Text = "2"
+                                     DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnCreate").PerformClick()
+                                 End Sub)
+            End Using
+        Finally
+            dms.record("BranchesAll").StringVal = ""
+            dms.WriteRecord("BranchesAll")
+        End Try
+        dms.createrecord("Job", "WORKS.JOBS", "89.2", clsDmsData.ReadAction.ReadRecord)
+        Assert.Equal("1", dms.data("Job", 1))
+    End Sub
+
 End Class
