@@ -424,4 +424,40 @@ Public Class QualaVelTests
         Assert.Equal("1", dms.data("Job", 1))
     End Sub
 
+    <Fact>
+    Public Sub BatchInvoice_InvoicesToThePrivateAccountPicked()
+        Dim vehicle = Enumerable.Repeat("", 117).ToArray()
+        vehicle(116) = "A117"
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.BATCH.INVOICE.CHECK.2", "1"}, {"WIN.VEHICLE.DETAILS", String.Join("þ", vehicle)},
+                {"WIN.BATCH.INVOICE.DISPLAY", "1234.1þ20000þþþ9995"}, {"WIN.VEHICLES.INVOICE", "0þNo printer"}})
+            ' The Vehicle Admin Toolkit (menu) opens Batch Invoice.
+            Dim toolkit As Form
+            Using menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build()
+                Dim row = CType(menu.Elements.SelectMany(Function(g) g.Elements).First(Function(i) i.Text = "Vehicle Admin Toolkit").Tag, (Group As String, Caption As String, DllFile As String, ClassName As String, Method As String, Privilege As String, Licence As String))
+                toolkit = CType(Activator.CreateInstance(GetType(DmsSales.DmsSalesToolkit).Assembly.GetType(row.ClassName, True)), Form)
+                toolkit.Show()
+            End Using
+            Try
+                Using driver = DmsPurchaseOrderTests.Drive(Function(g, n) False, messages)
+                    Click(toolkit, "btnBatchInvoice")
+                    Dim f = toolkit.MdiChildren.OfType(Of frmBatchInvoice)().Single()
+                    Dim dms = CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData)
+                    dms.data("Invoice", 1) = "1234.1"
+                    dms.data("Invoice", 2) = "20000"
+                    ' "Private (Account)" picked as the billing type.
+                    DmsPurchaseOrderTests.Member(DmsPurchaseOrderTests.Member(f, "DmsLookup1"), "txtLookup").ItemIndex = 2
+                    DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnAddBatchInvoice").PerformClick()
+                    DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnPostBatchInvoice").PerformClick()
+                End Using
+            Finally
+                toolkit.Close()
+            End Try
+            Dim invoice = CallOf(answers, "WIN.VEHICLES.INVOICE").Split("þ"c)
+            Assert.Equal({"1234.1", "2", "A117"}, {invoice(0), invoice(2), invoice(3)})
+        End Using
+        Assert.Equal({"Cannot print: No printer"}, messages)
+    End Sub
+
 End Class
