@@ -473,7 +473,7 @@ Partial Public Class frmPostVehiclePurchaseInvoice
     Private Sub lookupInvoice()
         Try
             If dms.Data("Data", 3) = "" Then
-                dms.InputBox("Invoice No", "Invoice No", "")
+                dms.Data("Data", 3) = dms.InputBox("Invoice No", "Invoice No", "")
             End If
 
             dms.CreateRecordOnly("tmp")
