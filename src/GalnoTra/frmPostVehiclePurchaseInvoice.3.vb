@@ -504,7 +504,7 @@ Partial Public Class frmPostVehiclePurchaseInvoice
     Private Sub lookupInvoiceByMake()
         Try
             If dms.Data("Data", 3) = "" Then
-                dms.InputBox("Invoice No", "Invoice No", "")
+                dms.Data("Data", 3) = dms.InputBox("Invoice No", "Invoice No", "")
             End If
 
             dms.CreateRecordOnly("tmp")
