@@ -76,7 +76,7 @@ Partial Public Class frmPostVehiclePurchaseInvoice
             For i = 1 To count
                 tvehicleinvoicerow = tvehicleinvoice.NewRow()
                 tvehicleinvoicerow("Line") = "2"
-                tvehicleinvoicerow("SubLine") = count
+                tvehicleinvoicerow("SubLine") = i
                 tvehicleinvoicerow("Description") = dms.Data("Vehicle", 3, i)
                 tvehicleinvoicerow("Expected Cost") = dms.Datamr2("Vehicle", 53, i)
                 tvehicleinvoicerow("Posted") = dms.Datamr2("Vehicle", 54, i)
