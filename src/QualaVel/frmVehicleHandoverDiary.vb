@@ -65,7 +65,8 @@ Public Class frmVehicleHandoverDiary
 
             Dim objAppointment As MindFusion.Scheduling.Item
             Dim dr As DataRow
-            ' An empty result adds no bookings. A result with no table throws and is only logged.
+            Dim skipped As Integer = 0
+            ' An empty result adds no bookings. A result with no table throws; it is logged and reported.
             For Each dr In ds.Tables(0).Rows
 
                 objAppointment = New MindFusion.Scheduling.Appointment
@@ -74,7 +75,13 @@ Public Class frmVehicleHandoverDiary
                 objAppointment.Style.Brush = New MindFusion.Drawing.SolidBrush(Color.FromArgb(dr("Colour")))
                 objAppointment.Style.TextColor = Color.White
                 objAppointment.Tag = dr("Stock No")
-                objAppointment.StartTime = CType(dr("Delivery Date"), Date)
+                ' A row with a blank or unparseable date is skipped and counted.
+                Try
+                    objAppointment.StartTime = CType(dr("Delivery Date"), Date)
+                Catch dateEx As Exception
+                    skipped += 1
+                    Continue For
+                End Try
                 ' Time is a length in hours and may be fractional, so 1.5 gives a 90-minute
                 ' booking.
                 objAppointment.EndTime = objAppointment.StartTime.AddHours(dr("Time"))
@@ -88,9 +95,14 @@ Public Class frmVehicleHandoverDiary
                 objAppointment.Locked = True
                 Calendar1.Schedule.Items.Add(objAppointment)
             Next
+            If skipped > 0 Then
+                WriteDiagnostics("QualaVel.frmVehicleHandoverDiary.PopulateData - Rows without a valid delivery date: " & skipped)
+                clsDmsData.DmsMsgbox(skipped & " handover(s) could not be shown because the delivery date is missing or invalid.", MsgBoxStyle.OkOnly, "Warning")
+            End If
 
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmVehicleHandoverDiary.PopulateData - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox("The handover diary could not be fully loaded.", MsgBoxStyle.OkOnly, "Error")
         End Try
     End Sub
 
