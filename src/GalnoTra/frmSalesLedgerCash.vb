@@ -254,8 +254,10 @@ Friend Class frmSalesLedgerCash
                 ' Cancel is held off while the card call is awaited so the entry cannot be reset
                 ' mid-transaction.
                 btnCancel.Enabled = False
+                btnPost.Enabled = False
                 Dim result As Object
                 result = Await New DorleVo.CardPayment(dmsuser.BranchNo).ProcessCreditCardTransaction(CInt(dms.get_data("SlCash", 2, 0, 0)))
+                btnPost.Enabled = True
                 If result(0) Then
                     SlCash.PaymentSenseTransactionId = result(1)
                 ElseIf Not result(1) = "NoSetUp" Then
@@ -274,6 +276,7 @@ Friend Class frmSalesLedgerCash
             resetScreen()
         Catch ex As Exception
             btnCancel.Enabled = True
+            btnPost.Enabled = True
             WriteDiagnostics("frmSalesLedgerCash.vb_ProcessTransaction - Error: " & ex.Message, Nothing)
         End Try
     End Sub
