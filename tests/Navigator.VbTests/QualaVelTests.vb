@@ -460,4 +460,24 @@ Public Class QualaVelTests
         Assert.Equal({"Cannot print: No printer"}, messages)
     End Sub
 
+    <Fact>
+    Public Sub PostConsignment_CancelledPriceEditLeavesThePrice()
+        Dim opened = False, sale As String = Nothing
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLE.PRICE", "1þþ12.50þ10.00þþþþþþþþ0"}})
+            WorkStockVehicle(Sub(view) Click(view, "rmnuPostConsignment"),
+                             Sub(f)
+                                 If TypeOf f Is frmQualaVelEditCosts Then
+                                     DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnCancel").PerformClick()
+                                 ElseIf Not opened Then
+                                     opened = True
+                                     DmsPurchaseOrderTests.DoubleClickRow(Report(f, "rptPrices"), 0)
+                                 Else
+                                     sale = Report(f, "rptPrices").Item(0, 3)
+                                     f.Close()
+                                 End If
+                             End Sub)
+        End Using
+        Assert.Equal(12.5D, CDec(sale))
+    End Sub
+
 End Class
