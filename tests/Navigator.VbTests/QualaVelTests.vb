@@ -480,4 +480,21 @@ Public Class QualaVelTests
         Assert.Equal(12.5D, CDec(sale))
     End Sub
 
+    <Fact>
+    Public Sub StockPlan_SendsOnlyTheFieldsChangedOnThePlan()
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLE.STOCK.PLAN", "1"}})
+            ' The button sits on a tab page the test does not show, so its click is raised directly.
+            WorkStockVehicle(Sub(view) GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(DmsPurchaseOrderTests.Child(Of DmsButton)(view, "btnUpdateStockPlan"), {EventArgs.Empty}),
+                             Sub(f)
+                                 Dim dms = CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData)
+                                 dms.data("Vehicle", 128) = "PLAN1"
+                                 dms.data("Vehicle", 130) = "21000"
+                                 dms.data("Vehicle", 132) = "21100"
+                                 DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnUpdate").PerformClick()
+                             End Sub)
+            Dim update = CallOf(answers, "WIN.VEHICLE.STOCK.PLAN").Split("þ"c)
+            Assert.Equal({"1234.1", "", "PLAN1"}, {update(0), update(3), update(128)})
+        End Using
+    End Sub
+
 End Class
