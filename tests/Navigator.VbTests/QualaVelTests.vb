@@ -497,4 +497,22 @@ Public Class QualaVelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PostInvoice_LooksUpTheInvoiceNumberTypedAtThePrompt()
+        Using answers = AnsweringStock(New Dictionary(Of String, String))
+            WorkStockVehicle(Sub(view) Click(view, "rmnuPostInvoice"),
+                             Sub(f)
+                                 If TypeOf f Is frmDmsPopup Then
+                                     DmsPurchaseOrderTests.Child(Of Control)(f, "TextBox1").Text = "INV77"
+                                     DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnOk").PerformClick()
+                                 ElseIf CallOf(answers, "WIN.IMPORT.DELIVERY.INVOICE") Is Nothing Then
+                                     DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnLookup").PerformClick()
+                                 Else
+                                     f.Close()
+                                 End If
+                             End Sub)
+            Assert.Equal("INV77þ1", CallOf(answers, "WIN.IMPORT.DELIVERY.INVOICE"))
+        End Using
+    End Sub
+
 End Class
