@@ -515,4 +515,23 @@ Public Class QualaVelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PostReceipt_RetriedFinanceReceiptKeepsOneFinanceMark()
+        Dim posts = 0, messages As New List(Of String)
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.PAYMENTS", "0þOffline"}})
+            WorkStockVehicle(Sub(view) Click(view, "rmnuPostReceipt"),
+                             Sub(f)
+                                 If posts = 2 Then f.Close() : Exit Sub
+                                 Dim dms = CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData)
+                                 dms.data("Data", 5) = "100"
+                                 dms.data("Data", 7) = "2"
+                                 DmsPurchaseOrderTests.Child(Of CheckBox)(f, "isFinanceCheck").Checked = True
+                                 posts += 1
+                                 DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnPost").PerformClick()
+                             End Sub, messages)
+            Assert.Equal("1234[FIN]", CallOf(answers, "WIN.VEHICLES.PAYMENTS").Split("þ"c)(3))
+        End Using
+        Assert.Equal({"Error : Offline", "Error : Offline"}, messages)
+    End Sub
+
 End Class
