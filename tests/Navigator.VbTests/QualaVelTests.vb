@@ -534,4 +534,26 @@ Public Class QualaVelTests
         Assert.Equal({"Error : Offline", "Error : Offline"}, messages)
     End Sub
 
+    <Fact>
+    Public Sub PostSettlement_SendsTheAgreementNoOfTheSecondPartExchange()
+        Dim vehicle = Enumerable.Repeat("", 127).ToArray()
+        vehicle(79) = "AB12CDE" & clsDmsData.VM & "XY34ZZZ"
+        vehicle(88) = "500" & clsDmsData.VM & "700"
+        vehicle(89) = "AGR1" & clsDmsData.SVM & "CHQ1" & clsDmsData.VM & "AGR2"
+        vehicle(99) = "1234.1"
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("StockýMake", "1234ýFORD")},
+                {"WIN.VEHICLE.DETAILS", String.Join("þ", vehicle)},
+                {"WIN.VEHICLES.POST.SETTLEMENT.CHEQUE", "1"}})
+            ' Next part exchange sits on a tab page the test does not show, so its click is raised directly.
+            WorkStockVehicle(Sub(view)
+                                 GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(DmsPurchaseOrderTests.Child(Of DmsButton)(view, "btnNextPx"), {EventArgs.Empty})
+                                 Click(view, "btnPostSettlement2")
+                             End Sub,
+                             Sub(f) DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnPost").PerformClick())
+            Dim posted = CallOf(answers, "WIN.VEHICLES.POST.SETTLEMENT.CHEQUE").Split("þ"c)
+            Assert.Equal({"1234.1", "2", "AGR2"}, {posted(0), posted(1), posted(8)})
+        End Using
+    End Sub
+
 End Class
