@@ -389,8 +389,8 @@ Partial Public Class frmViewReadOnlyAppraisal
    lblGlassesAdjusted.Text = "£" & dms.data("Appraisal", 91, 1)
    lblGlassesTrade.Text = "£" & dms.data("Appraisal", 91, 2)
    lblGlassDatePrevious.Text = dms.dataDate("Appraisal", 222, 1)
-   lblGlassesAdjusted.Text = dms.data("Appraisal", 222, 2)
-   lblGlassesTrade.Text = dms.data("Appraisal", 222, 3)
+   lblGlassPreviousAdj.Text = dms.data("Appraisal", 222, 2)
+   lblGlassPreviousTrade.Text = dms.data("Appraisal", 222, 3)
   End If
  End Sub
 
