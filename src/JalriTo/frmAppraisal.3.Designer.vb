@@ -86,7 +86,7 @@ Partial Class frmAppraisal
         Me.DmsCheckBox11.Properties.Appearance.Options.UseFont = True
         Me.DmsCheckBox11.Properties.Appearance.Options.UseForeColor = True
         Me.DmsCheckBox11.Properties.Caption = "Personal Loan"
-        Me.DmsCheckBox11.RecordName = Nothing
+        Me.DmsCheckBox11.RecordName = "Appraisal"
         Me.DmsCheckBox11.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.DmsCheckBox11.Size = New System.Drawing.Size(96, 19)
         Me.DmsCheckBox11.Svmc = 0
