@@ -501,7 +501,7 @@ Partial Public Class frmViewReadOnlyAppraisal
     End Try
     ' Any non-zero type uses the van blueprint. Both images are read from the executable's folder.
     Dim oldImage As System.Drawing.Image = pbCar.Image
-    If dms.data("Appraisal", 10) <> 0 Then
+    If Val(dms.data("Appraisal", 10)) <> 0 Then
       pbCar.Image = System.Drawing.Image.FromFile(IO.Path.GetDirectoryName(Application.ExecutablePath) & "\vanBlueprint.png")
       _ctlClass.ImageFileName = "vanBlueprint.png"
     Else
