@@ -170,6 +170,7 @@ Partial Public Class frmAppraisal
         End Try
         ' This runs outside the Try, so the blueprint swaps even when the reset above failed and
         ' was logged. Any vehicle type other than 0 gets the van image.
+        Dim oldImage As Image = pbCar.Image
         If Val(dms.data("Appraisal", 10, 0, 0)) <> 0 Then
             pbCar.Image = Image.FromFile(Path.GetDirectoryName(Application.ExecutablePath) & "\vanBlueprint.png")
             _ctlClass.ImageFileName = "vanBlueprint.png"
@@ -177,6 +178,7 @@ Partial Public Class frmAppraisal
             pbCar.Image = Image.FromFile(Path.GetDirectoryName(Application.ExecutablePath) & "\VehicleBlueprint.png")
             _ctlClass.ImageFileName = "VehicleBlueprint.png"
         End If
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
         lvwAnnotation.Items.Clear()
 
