@@ -135,11 +135,10 @@ Partial Public Class frmAppraisal
             lvwAnnotation.SuspendLayout()
 
             ' Walks from the last row back to the first so removing a mark cannot shift the rows
-            ' still to be checked; row i is passed as mark i + 1 because rows are numbered from
-            ' MarkCount as marks are added.
+            ' still to be checked; each row passes the mark number it shows in its first column.
             For iMarks As Integer = lvwAnnotation.Items.Count - 1 To 0 Step -1
                 If lvwAnnotation.Items.Item(iMarks).Checked Then
-                    _ctlClass.RemoveAt(iMarks + 1)
+                    _ctlClass.RemoveAt(CInt(lvwAnnotation.Items.Item(iMarks).Text))
                 End If
             Next
 
