@@ -262,8 +262,8 @@ Public Class QualaVelVisualInspectionTablet
             ' Loop Backwards so removing does not mess order up.
             For lvwIndex As Integer = lvwAnnotation.Items.Count - 1 To 0 Step -1
                 If lvwAnnotation.Items(lvwIndex).Checked Then
-                    ' ListView starts at 0, VisioAnnotation at 1 so add one to remove correct annotation.
-                    CtlClass.RemoveAt(lvwIndex + 1)
+                    ' The first column holds the mark number, which is what RemoveAt takes.
+                    CtlClass.RemoveAt(CInt(lvwAnnotation.Items(lvwIndex).Text))
                 End If
             Next
             ' The list is cleared before Redraw, so any rows shown afterwards are the ones the
