@@ -16,8 +16,13 @@ Partial Public Class frmVehicleEnquiriesMade
         dms.CreateRecordOnly("tmp")
         dms.data("tmp", 1, 0, 0) = _stockNo
         dms.PleaseWait()
-        Await DmsReport1.PopulateCallAsync("WIN.VEHICLE.ENQUIRIES.MADE", dms.record("tmp"), False)
-        dms.PleaseWaitClear()
+        Try
+            Await DmsReport1.PopulateCallAsync("WIN.VEHICLE.ENQUIRIES.MADE", dms.record("tmp"), False)
+        Catch ex As Exception
+            WriteDiagnostics("QualaVel.Reports.frmVehicleEnquiriesMade.frmVehicleEnquiriesMade_Shown Error :" & ex.Message, Nothing)
+        Finally
+            dms.PleaseWaitClear()
+        End Try
     End Sub
 
 End Class
