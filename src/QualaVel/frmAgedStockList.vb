@@ -17,8 +17,13 @@ Partial Public Class frmAgedStockList
         dms.CreateRecordOnly("tmp")
         dms.data("tmp", 1, 0, 0) = CStr(dmsuser.BranchNo)
         dms.PleaseWait()
-        Await DmsReport1.PopulateCallAsync("WIN.VEHICLES.AGED.STOCK.REPORT", dms.record("tmp"), False)
-        dms.PleaseWaitClear()
+        Try
+            Await DmsReport1.PopulateCallAsync("WIN.VEHICLES.AGED.STOCK.REPORT", dms.record("tmp"), False)
+        Catch ex As Exception
+            WriteDiagnostics("QualaVel.Reports.frmAgedStockList.frmAgedStockList_Shown Error :" & ex.Message, Nothing)
+        Finally
+            dms.PleaseWaitClear()
+        End Try
     End Sub
 
 End Class
