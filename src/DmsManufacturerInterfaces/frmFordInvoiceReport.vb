@@ -297,8 +297,13 @@ Public Class frmFordInvoiceReport
             Me.dms.PleaseWait("Reloading Report...")
             Me.dms.createrecordonly("tmp")
             Me.dms.data("tmp", 1, 0, 0) = CStr(Me.dmsuser.BranchNo)
-            Await Me.DmsReport5.PopulateCallAsync("WIN.FORD.VEHICLES.MPS.LIST", Me.dms.record("tmp"))
-            Me.dms.PleaseWaitClear()
+            Try
+                Await Me.DmsReport5.PopulateCallAsync("WIN.FORD.VEHICLES.MPS.LIST", Me.dms.record("tmp"))
+            Catch ex As Exception
+                WriteDiagnostics("frmFordInvoiceReport_DeletePaymentsButton_Click - Error: " & ex.Message)
+            Finally
+                Me.dms.PleaseWaitClear()
+            End Try
             Me.dms.NoEvents = False
             Me.dms.RefreshControls()
             Me.dms.NoEvents = True
