@@ -53,8 +53,13 @@ Public Class frmFordLDSUtilities
         ' The report program takes a record whose first field is empty, the same as on first load.
         dms.CreateRecordOnly("tmp")
         dms.set_data("tmp", 1, 0, 0, "")
-        Await UpdateErrorsReport.PopulateCallAsync("WIN.FORD.LDS.UPDATE.REJECTS.REPORT", dms.get_record("tmp"), False)
-        dms.PleaseWaitClear()
+        Try
+            Await UpdateErrorsReport.PopulateCallAsync("WIN.FORD.LDS.UPDATE.REJECTS.REPORT", dms.get_record("tmp"), False)
+        Catch ex As Exception
+            WriteDiagnostics("frmFordLDSUtilities_btnDelete_Click - Error: " & ex.Message, Nothing)
+        Finally
+            dms.PleaseWaitClear()
+        End Try
         dms.NoEvents = False
         dms.RefreshControls()
         dms.NoEvents = True
