@@ -556,4 +556,26 @@ Public Class QualaVelTests
         End Using
     End Sub
 
+    ''' <summary>Answers stock 1234.1 with one invoice line split three ways (customers ANN, BOB, CAT): amounts 500, 300, 200, VAT 100, 60, 40.</summary>
+    Private Function AnsweringThreeSplits(more As Dictionary(Of String, String)) As DmsServerFixture.ProgramAnswers
+        Dim split = Enumerable.Repeat("", 20).ToArray()
+        split(0) = "C1ýC2ýC3" : split(1) = "1ý1ý1" : split(6) = "CAR" : split(19) = "ANNýBOBýCAT"
+        split(7) = "1000" : split(8) = "200" : split(9) = "500" : split(10) = "100" : split(11) = "300" : split(12) = "60" : split(13) = "200" : split(14) = "40"
+        more("WIN.VEHICLE.SPLIT.INVOICE.GET") = String.Join("þ", split)
+        Return AnsweringStock(more)
+    End Function
+
+    <Fact>
+    Public Sub Job12_ShowsTheVatOfEachOfThreeSplits()
+        Dim vat2 As String = Nothing
+        Using answers = AnsweringThreeSplits(New Dictionary(Of String, String))
+            WorkStockVehicle(Sub(view) Click(view, "rmnnuConfigureSplit"),
+                             Sub(f)
+                                 If TypeOf f Is frmVehicleSplitInvoice Then vat2 = Report(f, "rptSplit").Item(0, "Vat (2)")
+                                 f.Close()
+                             End Sub)
+        End Using
+        Assert.Equal("60", vat2)
+    End Sub
+
 End Class
