@@ -578,4 +578,27 @@ Public Class QualaVelTests
         Assert.Equal("60", vat2)
     End Sub
 
+    <Fact>
+    Public Sub Job12_HidesTheSecondSplitOfAnInvoiceLine()
+        Dim lineShown = False
+        Using answers = AnsweringThreeSplits(New Dictionary(Of String, String) From {{"WIN.VEHICLE.SPLIT.INVOICE.SET", "1"}})
+            WorkStockVehicle(Sub(view) Click(view, "rmnnuConfigureSplit"),
+                             Sub(f)
+                                 If TypeOf f Is frmVehicleSplitInvoiceLine Then
+                                     DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnDontShow2").PerformClick()
+                                     lineShown = True
+                                     f.Close()
+                                 ElseIf TypeOf f Is frmVehicleSplitInvoice AndAlso Not lineShown Then
+                                     DmsPurchaseOrderTests.DoubleClickRow(Report(f, "rptSplit"), 0)
+                                 ElseIf TypeOf f Is frmVehicleSplitInvoice Then
+                                     DmsPurchaseOrderTests.Child(Of DmsButton)(f, "btnClose").PerformClick()
+                                 Else
+                                     f.Close()
+                                 End If
+                             End Sub)
+            Dim saved = CallOf(answers, "WIN.VEHICLE.SPLIT.INVOICE.SET").Split("þ"c)
+            Assert.Equal({"NO", "NO"}, {saved(11), saved(12)})
+        End Using
+    End Sub
+
 End Class
