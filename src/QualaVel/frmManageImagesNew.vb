@@ -35,7 +35,9 @@ Public Class frmManageImagesNew
                                 Dim bvar() = dms.ReadFile(imageFilename)
                                 Dim img As Image
                                 Using ms As New MemoryStream(bvar)
-                                    img = Image.FromStream(ms)
+                                    Using loaded As Image = Image.FromStream(ms)
+                                        img = New Bitmap(loaded)
+                                    End Using
                                 End Using
                                 Return Tuple.Create(img, caption, realFileName)
                             Catch ex As Exception
@@ -174,7 +176,9 @@ Public Class frmManageImagesNew
         Dim newFilename As String = serverpath + _StockNo.Split(".")(0) + "_" & imageN & ".jpg"
         Dim uploadTask As Task
         Using stream As New FileStream(sourceFile, FileMode.Open, FileAccess.Read)
-            img = Image.FromStream(stream)
+            Using loaded As Image = Image.FromStream(stream)
+                img = New Bitmap(loaded)
+            End Using
         End Using
         ' The caption is the number. Close saves only numeric captions, so the number keeps this
         ' photo in the saved order.
@@ -415,7 +419,9 @@ Public Class frmManageImagesNew
                     Dim img As Image
                     Dim newItem As GalleryItem
                     Using stream As New FileStream(finalFileName, FileMode.Open, FileAccess.Read)
-                        img = Image.FromStream(stream)
+                        Using loaded As Image = Image.FromStream(stream)
+                            img = New Bitmap(loaded)
+                        End Using
                     End Using
                     newItem = New GalleryItem(img, count, "")
                     newItem.Tag = sFileName
