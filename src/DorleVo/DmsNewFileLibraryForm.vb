@@ -47,7 +47,9 @@ Public Class DmsNewFileLibraryForm
                                 Dim bytes = cDms.ReadFile(imageFilename)
                                 Dim img As Image
                                 Using ms As New MemoryStream(bytes)
-                                    img = Image.FromStream(ms)
+                                    Using loaded As Image = Image.FromStream(ms)
+                                        img = New Bitmap(loaded)
+                                    End Using
                                 End Using
                                 Return Tuple.Create(img, caption, realFileName)
                             Catch
