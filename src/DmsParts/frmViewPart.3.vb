@@ -102,7 +102,9 @@ Partial Public Class frmViewPart
                     Dim imageBytes As Byte()
                     imageBytes = ByteImage
 
-                    pbImage.Image = Image.FromStream(strm)
+                    Using loaded As Image = Image.FromStream(strm)
+                        pbImage.Image = New Bitmap(loaded)
+                    End Using
                     pbImage.SizeMode = PictureBoxSizeMode.StretchImage
 
                 End Using
@@ -312,7 +314,9 @@ Partial Public Class frmViewPart
                 dms.WriteFile(navFilename, fileBytes)
                 'read image to dmpics
                 Using strm As New MemoryStream(fileBytes)
-                    pbImage.Image = Image.FromStream(strm)
+                    Using loaded As Image = Image.FromStream(strm)
+                        pbImage.Image = New Bitmap(loaded)
+                    End Using
                     pbImage.SizeMode = PictureBoxSizeMode.StretchImage
                 End Using
                 'Update part filenumber 110 Shopify Image Filepath with image filepath from navigator server
