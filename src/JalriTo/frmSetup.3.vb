@@ -75,7 +75,9 @@ Partial Public Class frmSetup
                 Else
                     If fileContent.Length <> 0 Then
                         memoryStream.Write(fileContent, 0, fileContent.GetLongLength(0))
-                        PortalIMG.BackgroundImage = New Bitmap(memoryStream)
+                        Using loaded As New Bitmap(memoryStream)
+                            PortalIMG.BackgroundImage = New Bitmap(loaded)
+                        End Using
                     End If
                     memoryStream.Dispose()
                 End If
