@@ -601,4 +601,22 @@ Public Class QualaVelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Job13_LaysOutThreeColumnsOfUserDefinedFieldsApart()
+        Dim overlaps As New List(Of String), fields = Enumerable.Range(1, 60)
+        Dim layout = "Extrasþ" & String.Join(clsDmsData.SVM, fields.Select(Function(i) "F" & i)) & "þ" & String.Join(clsDmsData.SVM, fields.Select(Function(i) "S")) & "þþþþ" & String.Join(clsDmsData.SVM, fields)
+        Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLE.LOAD.USER.DEFINED.FIELDS", layout}})
+            WorkStockVehicle(Sub(view) Click(view, "btnUserDefined"),
+                             Sub(f)
+                                 If TypeOf f Is frmVehicleUserDefined Then
+                                     Dim page = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Text = "Extras")
+                                     Dim ctls = page.Controls.Cast(Of Control).ToList()
+                                     overlaps.AddRange(From a In ctls, b In ctls Where a IsNot b AndAlso a.Bounds.IntersectsWith(b.Bounds) Select a.Name & "/" & b.Name)
+                                 End If
+                                 f.Close()
+                             End Sub)
+        End Using
+        Assert.Empty(overlaps)
+    End Sub
+
 End Class
