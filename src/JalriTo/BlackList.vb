@@ -150,7 +150,7 @@ Public Class BlackList
     Public Sub DeleteItem(ByVal Item As BlackListItem)
 
         Try
-            For idx As Integer = 1 To _items.Count
+            For idx As Integer = _items.Count To 1 Step -1
                 If CType(_items(idx), BlackListItem).customerNumber = Item.customerNumber Then
                     _items.Remove(idx)
                 End If
