@@ -405,4 +405,27 @@ Public Class JalriToTests
         Assert.Equal({"1", "0"}, {saved(7), saved(8)})
         Assert.StartsWith("7ý", saved(11))
     End Sub
+
+    <Fact>
+    Public Sub Job5_TellsWhenTheCompletedTaskStaysOnTheList()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}, {"WIN.REMOVE.CUSTOMER.CONTACT", "0"}}),
+              driver = Drive(Function(f, n)
+                                 Dim page = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of TalvoTia.frmDmsBase).FirstOrDefault(Function(p) p.GetType().Name = "frmCustomerContact")
+                                 If page Is Nothing OrElse n > 0 Then
+                                     If n = 0 OrElse Not Called(answers, "WIN.CUSTOMER.CONTACT") Then Return False
+                                     f.Close()
+                                 Else
+                                     page.dms.data("Contact", 1) = "Rang"
+                                     page.dms.data("Contact", 3) = "21000"
+                                     Press(page, "btnSave")
+                                 End If
+                                 Return True
+                             End Function, messages)
+            Call New Customer().CreateContact("C100", 12, "7") ' the contact that completes task 12, as the sales 360 reminders make it
+            Assert.StartsWith("C100þ12þ7", CallOf(answers, "WIN.REMOVE.CUSTOMER.CONTACT"))
+        End Using
+        Assert.Contains(messages, Function(m) m.StartsWith("Unable to remove contact")) ' the server answered 0: the task was not removed
+    End Sub
+
 End Class
