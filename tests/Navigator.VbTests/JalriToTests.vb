@@ -428,4 +428,17 @@ Public Class JalriToTests
         Assert.Contains(messages, Function(m) m.StartsWith("Unable to remove contact")) ' the server answered 0: the task was not removed
     End Sub
 
+    <Fact>
+    Public Sub Job7_FindsTheLetterTemplateInAFolderStoredWithoutABackslash()
+        Dim dms As New clsDmsData
+        dms.createrecord("p", "PARAMETERS", "DOCMAIL.PARAMS", clsDmsData.ReadAction.Insert)
+        dms.data("p", 5) = "D:\dms\docmail" ' the letters folder, as a user may type it
+        dms.WriteRecord("p")
+        dms.createrecord("c", "STANDARD.LETTERS", "DOCMAIL.LETTERS.CATEGORIES.1", clsDmsData.ReadAction.Insert)
+        dms.data("c", 1) = "SERVICE"
+        dms.data("c", 2) = "Service.doc"
+        dms.WriteRecord("c")
+        dms.WriteFile("D:\dms\docmail\Service.doc", New Byte() {1, 2, 3})
+        Assert.Equal("D:\dms\docmail\Service.doc", New DocMailMimetoSettings(1).StandardTemplateExists("SERVICE", 1)) ' as FrmContactMethods asks before sending service letters
+    End Sub
 End Class
