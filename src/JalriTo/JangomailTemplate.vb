@@ -418,9 +418,9 @@ Public MustInherit Class JangomailTemplate
             ' set.
             If _hr Then output = output & "<tr><td colspan=""2""><hr></td></tr>" ' is there a HR?
             output = output & vrule
-            output = output & "<tr><td colspan=""2""" & bs & ">" & _bodyText.Replace(vbCrLf, "<br />") & "</td></tr>" ' body text
+            output = output & "<tr><td colspan=""2"" " & bs & ">" & _bodyText.Replace(vbCrLf, "<br />") & "</td></tr>" ' body text
             output = output & vrule
-            output = output & "<tr><td colspan=""2""" & fs & ">" & _footerText.Replace(vbCrLf, "<br />") & "</td></tr>"
+            output = output & "<tr><td colspan=""2"" " & fs & ">" & _footerText.Replace(vbCrLf, "<br />") & "</td></tr>"
 
             output = output & "</table>"
             sl = sl & output & "</body></html>"
