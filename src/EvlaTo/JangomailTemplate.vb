@@ -511,10 +511,10 @@ Public Class JangomailTemplate
             End If
             htmlDoc &= hRule
             'body text and style
-            htmlDoc &= "<tr><td colspan=""2""" & bodyStyle & ">" & _bodyText.Replace(vbCrLf, "<br />") & "</td></tr>"
+            htmlDoc &= "<tr><td colspan=""2"" " & bodyStyle & ">" & _bodyText.Replace(vbCrLf, "<br />") & "</td></tr>"
             htmlDoc &= hRule
             'footer and style 
-            htmlDoc &= "<tr><td colspan=""2""" & footerStyle & ">" & _footerText.Replace(vbCrLf, "<br />") & "</td></tr>"
+            htmlDoc &= "<tr><td colspan=""2"" " & footerStyle & ">" & _footerText.Replace(vbCrLf, "<br />") & "</td></tr>"
             htmlDoc &= "</table>"
             htmlStart &= htmlDoc & "</body></html>"
             ' _rawHtml is replaced only when the whole document has been built. If building fails,
