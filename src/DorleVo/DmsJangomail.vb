@@ -1231,9 +1231,9 @@ Public Class DmsJangomail
         tableHtml &= "<tr><td colspan=""2"" " & hTextFormat & ">" & _headerText.Replace(vbCrLf, "<br />") & "</td></tr>"
         If _hr Then tableHtml &= "<tr><td colspan=""2""><hr></td></tr>"
         tableHtml &= blankRow
-        tableHtml &= "<tr><td colspan=""2""" & bTextFormat & ">" & _bodyText.Replace(vbCrLf, "<br />") & "</td></tr>"
+        tableHtml &= "<tr><td colspan=""2"" " & bTextFormat & ">" & _bodyText.Replace(vbCrLf, "<br />") & "</td></tr>"
         tableHtml &= blankRow
-        tableHtml &= "<tr><td colspan=""2""" & fTextFormat & ">" & _footerText.Replace(vbCrLf, "<br />") & "</td></tr>"
+        tableHtml &= "<tr><td colspan=""2"" " & fTextFormat & ">" & _footerText.Replace(vbCrLf, "<br />") & "</td></tr>"
         tableHtml &= "</table>"
         html &= tableHtml & "</body></html>"
         _rawHtml = html
