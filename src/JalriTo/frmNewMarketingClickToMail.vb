@@ -430,7 +430,7 @@ Public Class frmNewMarketingClickToMail
                             Dim resultSubmit As String = Ctm.SubmitMailing(mailingGuid, True, False, MaxPrice, "", "Topup", _
                                                         True, EmailOnSuccess, EmailOnError, "", "")
                             dms.PleaseWaitClear()
-                            If resultSubmit.ToUpper.IndexOf("ERROR") > 0 Then
+                            If resultSubmit.ToUpper.IndexOf("ERROR") >= 0 Then
                                 If DorleVo.clsDmsData.DmsMsgbox("Click-To-Mail campaign submission has failed with the message of " & Ctm.LastErrorMessage & ", would you like to move the campaign letters to the print queue", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Click-To-Mail Error") = MsgBoxResult.Yes Then
                                     'Cancel the process
                                     For Each Item As String In CtmList
