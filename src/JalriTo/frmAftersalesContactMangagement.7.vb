@@ -249,7 +249,7 @@ Partial Public Class frmAftersalesContactMangagement : Inherits TalvoTia.frmDmsB
                     Dim CtmError As String = Ctm.GetProcessingError(MailingGuid)
                     If CtmError <> "" Then
                         Try
-                            LogClickToMailError(CtmList, CtmOrderDetail.RefNumber, CtmOrderDetail.GUID.ToString(), CtmError, CtmStatus, TemplateName,
+                            LogClickToMailError(CtmList, If(CtmOrderDetail Is Nothing, "", CtmOrderDetail.RefNumber), If(CtmOrderDetail Is Nothing, MailingGuid.ToString(), CtmOrderDetail.GUID.ToString()), CtmError, CtmStatus, TemplateName,
                                                 Ctm.GetAccountBalance().ToString("0.00"), Ctm.CTMUsername, Ctm.CTMPassword, CtmSubmissionType.UploadMailingList, JobType)
                         Catch
                         End Try
