@@ -340,9 +340,9 @@ Public Class MimetoDataItem
                     r &= f
                 End If
                 If s.Length > 0 Then
-                    ' The surname is always preceded by a space unless one is already there, so
-                    ' with no title or forename the result starts with a space.
-                    If Not r.EndsWith(" ") Then r &= " "
+                    ' The surname is preceded by a space unless the text is empty or already ends
+                    ' with one, so with no title or forename the result starts with the surname.
+                    If r.Length > 0 AndAlso Not r.EndsWith(" ") Then r &= " "
                     r &= s
                 End If
                 Return r
