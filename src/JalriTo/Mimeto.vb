@@ -371,11 +371,11 @@ Public Class MimetoDataItem
                 If s.Length > 0 Then s &= LineDelim
                 s &= sl2
                 If sl3.Length > 0 Then
-                    If Not s.EndsWith(LineDelim) Then s &= LineDelim
+                    If s.Length > 0 AndAlso Not s.EndsWith(LineDelim) Then s &= LineDelim
                     s &= sl3
                 End If
                 If sl4.Length > 0 Then
-                    If Not s.EndsWith(LineDelim) Then s &= LineDelim
+                    If s.Length > 0 AndAlso Not s.EndsWith(LineDelim) Then s &= LineDelim
                     s &= sl4
                 End If
                 Return s
