@@ -441,4 +441,23 @@ Public Class JalriToTests
         dms.WriteFile("D:\dms\docmail\Service.doc", New Byte() {1, 2, 3})
         Assert.Equal("D:\dms\docmail\Service.doc", New DocMailMimetoSettings(1).StandardTemplateExists("SERVICE", 1)) ' as FrmContactMethods asks before sending service letters
     End Sub
+
+    ' A call from the customer screen goes out from the extension set up for this user, which
+    ' need not be the first row of the phone setup.
+    <Fact>
+    Public Sub Job2_CallsTheCustomerFromTheUsersExtension()
+        Dim port = DmsServerFixture.FreePort()
+        TestItems.Put("PARAMETERS", "CTI.SETUP", "101ý102þOTHERPCýOTHERPCþ99ý7þ201ý202þKEYþhttp://127.0.0.1:" & port & "/call?ext={{extension}}&from={{fromNumber}}&to={{toNumber}}þGET")
+        Using listener As New System.Net.HttpListener
+            listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+            listener.Start()
+            Dim asked = listener.GetContextAsync().ContinueWith(Function(t)
+                                                                     t.Result.Response.Close()
+                                                                     Return t.Result.Request.Url.Query
+                                                                 End Function)
+            Call New JalriTo.NavigatorPhone().MakePhoneCall("01234 567890")
+            Assert.True(asked.Wait(10000))
+            Assert.Equal("?ext=102&from=202&to=441234567890", asked.Result)
+        End Using
+    End Sub
 End Class
