@@ -460,4 +460,17 @@ Public Class JalriToTests
             Assert.Equal("?ext=102&from=202&to=441234567890", asked.Result)
         End Using
     End Sub
+
+    ' A reminder's plain-text email gives the customer's web portal link as the address itself,
+    ' not as HTML markup.
+    <Fact>
+    Public Sub Job6_ThePlainTextReminderEmailGivesThePortalLinkAsText()
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                  {"WIN.JANGOMAIL.GET.TEMPLATE", "ServiceþþþþþþþView your vehicle at &&WebPortal&&"},
+                  {"WIN.CUSTOMER.WEB.PORTAL.LINK", "C100þhttps://portal.example/C100"}})
+            Dim list As New ActionList("Tþ1þ0þTelephone") With {.DmsUser = New DmsObjects.User()}
+            Dim item As New MimetoDataItem("V1ýSERVICE" & New String("ý"c, 9) & "C100", "1")
+            Assert.Contains("View your vehicle at https://portal.example/C100", list.GetJangoMailHtmlTemplate(1).InsertFieldsPlainText(item))
+        End Using
+    End Sub
 End Class
