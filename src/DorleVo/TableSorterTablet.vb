@@ -76,27 +76,35 @@ Friend Class TableSorterTablet : Implements System.Collections.IComparer
 
                         Try
                             ' Values compare as Decimal, so "9" sorts before "10", unlike text
-                            ' order.
-                            If CDec(listviewXSubItemText) > CDec(listviewYSubItemText) Then
-                                iCompare = 1
-                            Else
-                                iCompare = -1
-                            End If
+                            ' order. Equal values give 0.
+                            iCompare = Decimal.Compare(CDec(listviewXSubItemText), CDec(listviewYSubItemText))
                             Exit Do
                         Catch
                             ' A value that is not numeric, such as "12" against "n/a", switches
-                            ' the type to Text for this and later pairs.
+                            ' the type to Text for this and later pairs, as does one too large
+                            ' for Decimal.
                             SetSortType(listviewXSubItemText, listviewYSubItemText)
+                            If m_SortType = TypeofSort.Number Then m_SortType = TypeofSort.Text
                         End Try
 
                     Case TypeofSort.Date_
 
                         Try
-                            ' DateTime.Parse uses the current culture; a pair that fails to parse
-                            ' keeps the Date type and returns 1.
+                            ' DateTime.Parse uses the current culture; in a pair that fails to
+                            ' parse, a value that parses sorts first, and two that do not compare
+                            ' as text. The Date type is kept.
                             iCompare = DateTime.Compare(DateTime.Parse(listviewXSubItemText), DateTime.Parse(listviewYSubItemText))
                         Catch
-                            iCompare = 1
+                            Dim dx, dy As DateTime
+                            Dim okx As Boolean = DateTime.TryParse(listviewXSubItemText, dx)
+                            Dim oky As Boolean = DateTime.TryParse(listviewYSubItemText, dy)
+                            If okx = oky Then
+                                iCompare = ObjectCompare.Compare(listviewXSubItemText, listviewYSubItemText)
+                            ElseIf okx Then
+                                iCompare = -1
+                            Else
+                                iCompare = 1
+                            End If
                         End Try
                         Exit Do
 
