@@ -73,4 +73,14 @@ Public Class DorleVoDataTests
             Assert.Equal("MOTýSERVICE", saved(5))
         End Using
     End Sub
+
+    ' An instance made for a named server (as the forms download makes it) calls server programs
+    ' like any other.
+    <Fact>
+    Public Sub CallsAServerProgramThroughAnInstanceMadeForAServer()
+        Dim dms As New clsDmsData("127.0.0.1", True)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.STOCK.VALUES", "100.1ý123.45"}})
+            Assert.Equal("100.1ý123.45", dms.CallProg("WIN.STOCK.VALUES", New PrideRel.DynamicArray With {.StringVal = "100.1"}).StringVal)
+        End Using
+    End Sub
 End Class
