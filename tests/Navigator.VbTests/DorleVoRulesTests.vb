@@ -77,4 +77,12 @@ Public Class DorleVoRulesTests
             Assert.Equal("17/12/2026", picker.QmData)
         End Using
     End Sub
+
+    ' The month's first and last days as internal (Pick) day numbers, as the FGA log purge
+    ' defaults its Date From box, turn back into those days.
+    <Fact>
+    Public Sub GivesTheMonthsFirstAndLastDayAsDayNumbers()
+        Assert.Equal(clsDmsData.FirstOfMonth, clsDmsData.DateFromPick(clsDmsData.FirstOfMonthInternal))
+        Assert.Equal(clsDmsData.LastOfMonth, clsDmsData.DateFromPick(clsDmsData.LastOfMonthInternal))
+    End Sub
 End Class
