@@ -178,4 +178,20 @@ Public Class DorleVoReportTests
         Next
         IO.File.Delete(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "DmsNavigator", "cache", "WIN.JOB.CODES-" & params.StringVal & ".table"))
     End Sub
+
+    ' A list table sorted by a date column lists its dated rows in date order and an undated row
+    ' after them.
+    <Fact>
+    Public Sub SortsAListTableByADateColumnWithAnUndatedRow()
+        Using form As New Form, table As New DmsTable With {.Name = "tblContacts", .Dock = DockStyle.Fill}
+            form.Controls.Add(table)
+            form.Show()
+            Using _server.Answering(New Dictionary(Of String, String) From {{"WIN.CONTACT.LIST", "NameýDueþ10ý10þSmithý02/01/2024þAdamsý01/01/2024þJonesýn/a"}})
+                table.PopulateCallWaiting("WIN.CONTACT.LIST", New PrideRel.DynamicArray)
+            End Using
+            Dim grid = CType(DmsPurchaseOrderTests.Member(table, "myDataGrid"), ListView)
+            table.SortColumn(2, SortOrder.Ascending)
+            Assert.Equal({"Adams", "Smith", "Jones"}, grid.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text))
+        End Using
+    End Sub
 End Class
