@@ -75,9 +75,9 @@ Public Class TextItem
          _vrm = StrmItem.vehicleRegistrationMark
          _encryptedKey = StrmItem.EncryptedKey
          ' _baseUrl is still empty here, so the URL starts at "?custNo=". It reads "?custNo=",
-         ' a double quote, the key, "?jobNo=", a double quote, then the follow-up code. Setting
+         ' a double quote, the key, "&jobNo=", a double quote, then the follow-up code. Setting
          ' BaseUrl later does not rebuild it; only assigning OnlineUrl changes it.
-         _onlineUrl = _baseUrl & "?custNo=" & """" & _encryptedKey & "?jobNo=" & """" & FollowUpCodeFromDesc(_type)
+         _onlineUrl = _baseUrl & "?custNo=" & """" & _encryptedKey & "&jobNo=" & """" & FollowUpCodeFromDesc(_type)
          _brName = StrmItem.BranchName
          _brTel = StrmItem.BranchTel
       Catch ex As Exception
