@@ -353,6 +353,6 @@ Public Class AftersalesContactManagement
     End Function
 
     Public Sub Dispose1() Implements IDisposable.Dispose
-
+        Dispose()
     End Sub
 End Class

@@ -1099,10 +1099,6 @@ Public Class ClickToMailV2
 
 #Region "IDisposable Support"
     Private _disposed As Boolean = False
-    ''' <summary>
-    ''' This overload is not the IDisposable member, so a Using block does not call it. Callers must
-    ''' call it by name to release the proxies.
-    ''' </summary>
     Public Sub Dispose()
         Try
             Dispose(True)
@@ -1136,6 +1132,7 @@ Public Class ClickToMailV2
     End Sub
 
     Public Sub Dispose1() Implements IDisposable.Dispose
+        Dispose()
     End Sub
 #End Region
 End Class
