@@ -105,4 +105,22 @@ Public Class DorleVoLookupTests
             TestItems.Put("PROFILE.TABLES", "6", "")
         End Try
     End Sub
+    ' Closing a lookup table's editor keeps an entry that another user added while it was open.
+    <Fact>
+    Public Sub KeepsAnEntryAddedElsewhereWhileTheListIsEdited()
+        TestItems.Put("PROFILE.TABLES", "CLOSE.TYPES", "SOLD")
+        Try
+            Using dialogs = ModalDialogs.Handle(Sub(f)
+                                                    TestItems.Put("PROFILE.TABLES", "CLOSE.TYPES", "SOLDýLOST")
+                                                    CType(f.Controls.Find("btnClose", True)(0), Button).PerformClick()
+                                                End Sub)
+                Call New clsDmsData().EditProfileTable("CLOSE.TYPES", "Close types")
+            End Using
+            Dim dms As New clsDmsData
+            dms.createrecord("List", "PROFILE.TABLES", "CLOSE.TYPES", clsDmsData.ReadAction.ReadRecord)
+            Assert.Equal("SOLDýLOST", dms.data("List", 1))
+        Finally
+            TestItems.Put("PROFILE.TABLES", "CLOSE.TYPES", "")
+        End Try
+    End Sub
 End Class
