@@ -67,4 +67,25 @@ Public Class DorleVoFileLibraryTests
         Assert.Equal(content, File.ReadAllBytes(local))
         File.Delete(local)
     End Sub
+    ' An edited png from the library is stored back as a png.
+    <Fact>
+    Public Sub StoresAnEditedPngAsAPng()
+        Const stored As String = "docs/VEH-100.3-1.png"
+        Dim png As Byte()
+        Using bmp As New Drawing.Bitmap(4, 4), ms As New MemoryStream
+            bmp.Save(ms, Drawing.Imaging.ImageFormat.Png)
+            png = ms.ToArray()
+        End Using
+        Call New clsDmsData().WriteFile(stored, png)
+        ' The stand-in image editor only opens a file, so the viewer is marked as edited.
+        Using dialogs = ModalDialogs.Handle(Sub(f)
+                                                If CType(f, frmFileLibraryDocumentViewer).image Is Nothing Then Return
+                                                GetType(frmFileLibraryDocumentViewer).GetField("_Edited", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(f, True)
+                                                CType(f.Controls.Find("DmsButton1", True)(0), Button).PerformClick()
+                                            End Sub),
+              viewer As New frmFileLibraryDocumentViewer(stored) With {.Editable = True}
+            viewer.ShowDialog()
+        End Using
+        Assert.Equal(png.Take(8).ToArray(), New clsDmsData().ReadFile(stored).Take(8).ToArray())
+    End Sub
 End Class
