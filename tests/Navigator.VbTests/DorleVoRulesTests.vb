@@ -85,4 +85,14 @@ Public Class DorleVoRulesTests
         Assert.Equal(clsDmsData.FirstOfMonth, clsDmsData.DateFromPick(clsDmsData.FirstOfMonthInternal))
         Assert.Equal(clsDmsData.LastOfMonth, clsDmsData.DateFromPick(clsDmsData.LastOfMonthInternal))
     End Sub
+    ' A message box opened system-modal offers OK, and OK answers it.
+    <Fact>
+    Public Sub AnswersASystemModalMessageWithOk()
+        Using dialogs = ModalDialogs.Handle(Sub(f)
+                                                Dim ok = f.Controls.Find("DmsButton1", True)(0)
+                                                If ok.Visible Then CType(ok, Windows.Forms.Button).PerformClick() Else f.Close()
+                                            End Sub)
+            Assert.Equal(MsgBoxResult.Ok, clsDmsData.DmsMsgbox("Stock updated", MsgBoxStyle.SystemModal, "Stock"))
+        End Using
+    End Sub
 End Class
