@@ -209,4 +209,26 @@ Public Class DorleVoPaymentTests
             End Try
         End Using
     End Sub
+    ' A loyalty card search that finds no one, after one that found a customer, returns no customer
+    ' and offers no redeeming.
+    <Fact>
+    Public Sub ReturnsNoCustomerAfterASearchForAnUnknownCard()
+        Using answers = _server.Answering(Function(prog, data) If(prog <> "WIN.CUSTOMER.SEARCH.LOYALTY.CARD", Nothing, If(data.StartsWith("C1"), "1þ100þþ500", "0"))),
+              loyalty As New frmLoyaltyPoints(0)
+            loyalty.Show()
+            Dim card = CType(loyalty.Controls.Find("DmsTextBox1", True)(0), DmsTextBox)
+            Dim search = CType(loyalty.Controls.Find("btnSearch", True)(0), Button)
+            card.Text = "C1"
+            card.Focus()
+            search.Focus()
+            search.PerformClick()
+            Assert.Equal("100", loyalty.CustomerId)
+            card.Text = "C2"
+            card.Focus()
+            search.Focus()
+            search.PerformClick()
+            Assert.Null(loyalty.CustomerId)
+            Assert.False(loyalty.Controls.Find("btnRedeem", True)(0).Enabled)
+        End Using
+    End Sub
 End Class
