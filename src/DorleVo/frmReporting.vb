@@ -235,7 +235,7 @@ Public Class frmReporting
         'If we are in a column number other that 1, adjust the left position
         If _userDefinedColumnNumber > 1 Then
             ' Column 2 shifts by 360, so its label lands at 376 and its box at 520.
-            leftPosition = leftPosition + (_userDefinedColumnNumber * 180)
+            leftPosition = leftPosition + ((_userDefinedColumnNumber - 1) * 360)
         End If
         'Return new location
         Return New System.Drawing.Point(leftPosition, _userDefinedTopPosition)
