@@ -25,9 +25,12 @@ Public Class DmsServerFixture
     Private ReadOnly _server As Process
 
     Public Sub New()
-        ' The client blocks pool threads on its own async calls; a pool that Mono grows slowly
-        ' would hold their replies back for many seconds, so the test host starts with enough threads.
-        Threading.ThreadPool.SetMinThreads(64, 64)
+        ' The client blocks pool threads on its own async calls, and the logger of each data object
+        ' keeps one for good; a pool that Mono grows slowly would hold their replies back for many
+        ' seconds, so the test host starts with enough threads (up to the pool's maximum).
+        Dim workers, ports As Integer
+        Threading.ThreadPool.GetMaxThreads(workers, ports)
+        Threading.ThreadPool.SetMinThreads(Math.Min(256, workers), Math.Min(256, ports))
         ' Mono's list view can leave the window of its item area behind when it is disposed, and X
         ' then hands that window mouse and cursor messages, whose handler throws ObjectDisposedException.
         ' A test host (not interactive) answers an exception in the message loop with Application.Exit,
