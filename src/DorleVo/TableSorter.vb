@@ -128,19 +128,8 @@ Class TableSorter
 
                         Catch
 
-                            ' If either date fails to parse, values that parse sort before those
-                            ' that do not, and two unparsed values compare as text. No new detection
-                            ' is made.
-                            Dim dx, dy As DateTime
-                            Dim okx As Boolean = DateTime.TryParse(tmpx, dx)
-                            Dim oky As Boolean = DateTime.TryParse(tmpy, dy)
-                            If okx = oky Then
-                                compareResult = ObjectCompare.Compare(tmpx, tmpy)
-                            ElseIf okx Then
-                                compareResult = -1
-                            Else
-                                compareResult = 1
-                            End If
+                            ' If either date fails to parse, no new detection is made.
+                            compareResult = CompareUnparsedDates(tmpx, tmpy, ObjectCompare)
                             Exit Do
 
                         End Try
@@ -187,6 +176,18 @@ Class TableSorter
             ' In an Integer function Nothing is 0, so any failure makes the pair compare as equal.
             Return Nothing
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Orders a pair in which a date failed to parse: a value that parses sorts before one that
+    ''' does not, and two unparsed values compare as text.
+    ''' </summary>
+    Friend Shared Function CompareUnparsedDates(x As String, y As String, textCompare As IComparer) As Integer
+        Dim dx, dy As DateTime
+        Dim okx As Boolean = DateTime.TryParse(x, dx)
+        Dim oky As Boolean = DateTime.TryParse(y, dy)
+        If okx = oky Then Return textCompare.Compare(x, y)
+        Return If(okx, -1, 1)
     End Function
 
     Private Sub SetSortType(tmpx As String, tmpy As String)

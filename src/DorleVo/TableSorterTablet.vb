@@ -95,16 +95,7 @@ Friend Class TableSorterTablet : Implements System.Collections.IComparer
                             ' as text. The Date type is kept.
                             iCompare = DateTime.Compare(DateTime.Parse(listviewXSubItemText), DateTime.Parse(listviewYSubItemText))
                         Catch
-                            Dim dx, dy As DateTime
-                            Dim okx As Boolean = DateTime.TryParse(listviewXSubItemText, dx)
-                            Dim oky As Boolean = DateTime.TryParse(listviewYSubItemText, dy)
-                            If okx = oky Then
-                                iCompare = ObjectCompare.Compare(listviewXSubItemText, listviewYSubItemText)
-                            ElseIf okx Then
-                                iCompare = -1
-                            Else
-                                iCompare = 1
-                            End If
+                            iCompare = TableSorter.CompareUnparsedDates(listviewXSubItemText, listviewYSubItemText, ObjectCompare)
                         End Try
                         Exit Do
 
