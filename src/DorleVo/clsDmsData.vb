@@ -68,7 +68,7 @@ Public Class clsDmsData
         ' In the designer none of this runs, so _dmsServer, PICK_EPOCH and _logger stay unset on
         ' design-time instances.
         If LicenseManager.UsageMode = LicenseUsageMode.Runtime Then
-            ' _dmsServer is ReadOnly and assigned only in the constructors. CallProg checks UsesTransportFactory
+            ' _dmsServer is ReadOnly and assigned only here. CallProg checks UsesTransportFactory
             ' on every call, so that setting must already be on when the instance is built.
             If NavigatorSessionManager.GetCurrentSession()?.Settings?.Transport?.UsesTransportFactory Then _dmsServer = New DmsServerV2(NavigatorSessionManager.GetCurrentSession().Settings)
             ' Pick day 0 is 31 December 1967, so day 1 is 1 January 1968. The shared date helpers
@@ -105,14 +105,13 @@ Public Class clsDmsData
     End Sub
 
     Public Sub New(ServerName As String, WebService As Boolean)
-        ' This constructor does not call New(), so it creates _logger and _dmsServer itself.
+        ' Runs the parameterless constructor first, so PICK_EPOCH, the logger and the transport
+        ' server are set as for any instance. Settings read here from the file use plain HTTP,
+        ' so they bring no transport server.
+        Me.New()
         If IsNothing(NavigatorSessionManager.GetCurrentSession().Settings) Then
             GetConnectionSettings(ServerName)
         End If
-        PICK_EPOCH = New Date(1968, 1, 1, 0, 0, 0).AddDays(-1)
-        GetOSType()
-        If NavigatorSessionManager.GetCurrentSession()?.Settings?.Transport?.UsesTransportFactory Then _dmsServer = New DmsServerV2(NavigatorSessionManager.GetCurrentSession().Settings)
-        _logger = New AsyncLogger()
     End Sub
 
     Public Sub DisplayWebBrowser(url As String)
