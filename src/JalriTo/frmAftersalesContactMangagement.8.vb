@@ -142,8 +142,7 @@ Partial Public Class frmAftersalesContactMangagement
             End If
         End If
 
-        ' A CTMException aborts printing. Any other error is only logged, so AccountBalance stays
-        ' 0 and CtmInterface may still be Nothing.
+        ' A CTMException aborts printing. Any other error is logged and also aborts printing.
         If CtmService Or CtmMot Or CtmVhc Or CtmPmi Or CtmVosa Then
             Try
                 CtmInterface = New ClickToMailV2(CStr(dmsuser.BranchNo))
@@ -159,6 +158,8 @@ Partial Public Class frmAftersalesContactMangagement
                 Exit Sub
             Catch ex As Exception
                 WriteDiagnostics("Terminal CTM Error: " & ex.Message, Nothing)
+                clsDmsData.DmsMsgbox("There was an error initiating the Cick-To-Mail interface: " & ex.Message & Environment.NewLine & Environment.NewLine & "Please contact Navigator Helpdesk for assistance.", MsgBoxStyle.Information, "Click To Mail Error")
+                Exit Sub
             End Try
         End If
 
