@@ -75,9 +75,9 @@ Partial Public Class frmAftersalesContactMangagement
                 End If
                 ' The column order here must match the header built above, 17 columns in the same
                 ' order. Each MsgData must hold at least 54 entries, since index 53 is read after
-                ' the loop. Values are joined unquoted, so a value containing a comma shifts every
-                ' later column.
-                MsgString = vbCrLf & MsgData(0) & "," & MsgData(50) & "," & MsgData(51) & "," & MsgData(52) & "," & MsgData(1) & "," & MsgData(2) & "," & MsgData(3) & "," & MsgData(4) & "," & MsgData(5) & "," & MsgData(9) & "," & MsgData(7) & "," & MsgData(8) & "," & MsgData(10) & "," & MsgData(11) & "," & MsgData(33) & "," & MsgData(35) & "," & MsgData(36)
+                ' the loop. A value containing a comma, quote or line break is quoted so the later
+                ' columns stay in place.
+                MsgString = vbCrLf & CsvField(MsgData(0)) & "," & CsvField(MsgData(50)) & "," & CsvField(MsgData(51)) & "," & CsvField(MsgData(52)) & "," & CsvField(MsgData(1)) & "," & CsvField(MsgData(2)) & "," & CsvField(MsgData(3)) & "," & CsvField(MsgData(4)) & "," & CsvField(MsgData(5)) & "," & CsvField(MsgData(9)) & "," & CsvField(MsgData(7)) & "," & CsvField(MsgData(8)) & "," & CsvField(MsgData(10)) & "," & CsvField(MsgData(11)) & "," & CsvField(MsgData(33)) & "," & CsvField(MsgData(35)) & "," & CsvField(MsgData(36))
                 MailString.Append(MsgString)
                 _ctmInfoForm.ProgressBar1.Value += 1
             Next
@@ -157,6 +157,9 @@ Partial Public Class frmAftersalesContactMangagement
                         CtmInfo("Estimated cost is £" & FormatNumber(CtmEstimate, 2) & " and you have insufficient credit of £" & FormatNumber(CtmAcc, 2))
                         CtmReset(MailData)
                         _ctmInfoForm.ProgressBar1.Value = 0
+                        If IO.File.Exists(dataLocation & fsDataFileName) Then
+                            IO.File.Delete(dataLocation & fsDataFileName)
+                        End If
                         Return
                     Else
                         CtmInfo("Estimated cost is £" & FormatNumber(CtmEstimate, 2) & " and you have enough credit of £" & FormatNumber(CtmAcc, 2) & " to proceed")
@@ -171,6 +174,9 @@ Partial Public Class frmAftersalesContactMangagement
                                 ' finish.
                                 .ProcessMailAsync("", True, False, MaxCtm, True)
                                 _ctmInfoForm.ProgressBar1.Value += 1
+                                For i = 1 To MailCount
+                                    _mimetoClass.DataItem(CType(MailData.Item(i), String())(53)).Printed = True
+                                Next
                             End If
 
                         End If
@@ -181,17 +187,22 @@ Partial Public Class frmAftersalesContactMangagement
 
 
             End With
-            ' The local CSV is removed once AddMailingList has run or been skipped. This step is
-            ' not reached on the insufficient-credit return.
+            ' The local CSV is removed once AddMailingList has run or been skipped. On the
+            ' insufficient-credit return it is removed in that branch instead.
             If IO.File.Exists(dataLocation & fsDataFileName) Then
                 IO.File.Delete(dataLocation & fsDataFileName)
             End If
             _ctmInfoForm.ProgressBar1.Value = 0
-            _mimetoClass.DataItem(MsgData(53)).Printed = True
         Catch ex As Exception
             DorleVo.clsDmsData.DmsMsgbox("Error: " + ex.Message, MsgBoxStyle.Critical, "Navigator Click-to-Mail")
         End Try
     End Sub
+
+    Private Function CsvField(ByVal Value As String) As String
+        If Value Is Nothing Then Return String.Empty
+        If Value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return Value
+        Return """" & Value.Replace("""", """""") & """"
+    End Function
 
     Private Sub AgencyList()
 
@@ -371,6 +382,9 @@ Partial Public Class frmAftersalesContactMangagement
         Dim ActionCounter As Integer = 0
         Dim ActionDaysMax As Integer = 0
         tblCxHist.ClearTable()
+        lblCxNextDate.Text = ""
+        lblCxNextMeth.Text = ""
+        lblCxNextMethValue.Text = ""
         ' A failure while building the history or parsing the counter skips the next-action block
         ' but still reaches the booking labels.
         Try
@@ -524,6 +538,7 @@ Partial Public Class frmAftersalesContactMangagement
             ' from 0.
             ViewForm.DataItem = _mimetoClass.DataItem(_currentRowSelected - 1)
             ViewForm.ShowDialog()
+            ViewForm.Dispose()
         End If
     End Sub
 
@@ -541,6 +556,7 @@ Partial Public Class frmAftersalesContactMangagement
             Dim ViewForm As New frmMimetoDetail()
             ViewForm.DataItem = _mimetoClass.DataItem(_currentRowSelected - 1)
             ViewForm.ShowDialog()
+            ViewForm.Dispose()
         End If
     End Sub
 
