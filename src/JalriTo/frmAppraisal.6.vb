@@ -83,7 +83,7 @@ Partial Public Class frmAppraisal
         End If
     End Sub
     ''' <summary>
-    ''' A failed save is logged to diagnostics only; the user sees no message.
+    ''' A failed save is logged to diagnostics and the user is shown the error.
     ''' </summary>
     Private Sub btnSaveNotClose_Click(sender As Object, e As EventArgs) Handles btnSaveNotClose.Click
 
@@ -91,6 +91,7 @@ Partial Public Class frmAppraisal
             WriteAppraisalRecord()
         Catch ex As Exception
             WriteDiagnostics("Error frmAppraisal_btnSaveNotClose_Click: " & ex.Message)
+            ShowError(ex.Message)
         End Try
 
     End Sub
@@ -123,8 +124,9 @@ Partial Public Class frmAppraisal
 
             Await Init()
 
-            ' Errors in this block are swallowed so the form still becomes visible and the
-            ' valuation button rules below still run.
+            ' Errors in this block are logged and shown so the form still becomes visible and the
+            ' valuation button rules below still run; closing then does not write the record.
+            Dim loadFailed As Boolean = False
             Try
                 dms.createrecord("HpiParam", "PARAMETERS", "EXPERIAN.CDC", clsDmsData.ReadAction.READ)
                 ResetStaticComponents()
@@ -179,8 +181,10 @@ Partial Public Class frmAppraisal
                 End If
 
                 dms.RefreshControls()
-            Catch
-
+            Catch loadEx As Exception
+                loadFailed = True
+                LogException(New DmsNavigatorException(loadEx.Message, loadEx, "JalriTo", dms.dbVersion, dms.navUser, System.Reflection.MethodBase.GetCurrentMethod().Name))
+                ShowError(loadEx.Message)
             End Try
 
 
@@ -195,7 +199,7 @@ Partial Public Class frmAppraisal
 
             SetStaticComponents()
 
-            _saved = False
+            _saved = loadFailed
         Catch ex As Exception
             Me.ResumeLayout()
             LogException(New DmsNavigatorException(ex.Message, ex, "JalriTo", dms.dbVersion, dms.navUser, System.Reflection.MethodBase.GetCurrentMethod().Name))
