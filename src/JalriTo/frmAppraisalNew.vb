@@ -17,13 +17,13 @@ Public Class frmAppraisalNew
         _appraisalNo = AppraisalNo
     End Sub
     Private Sub frmAppraisalNew_Load(sender As Object, e As EventArgs) Handles Me.Load
-        DmsReact1.RefreshForm()
         dms.CreateRecordOnly("tmp")
         ' The appraisal number is the only value placed in the scratch "tmp" record sent to the
         ' header routine.
         dms.data("tmp", 1, 0, 0) = _appraisalNo
         ' This replaces the "Appraisal" record, which every text box names in RecordName.
         dms.record("Appraisal") = dms.CallProg("WIN.APPRAISALS.HEADER", dms.record("tmp"))
+        DmsReact1.RefreshForm()
     End Sub
 
     Private Sub PanelControl2_Paint(sender As Object, e As PaintEventArgs) Handles PanelControl2.Paint
