@@ -9,7 +9,7 @@ Public Class frmAutotraderFeatures
     End Sub
     ''' <summary>
     ''' Sends the enquiry number and the picked row's column 0 to the change routine, then reloads
-    ''' the grid. Any exception ends the handler silently without a reload.
+    ''' the grid. Any exception shows its message and ends the handler without a reload.
     ''' </summary>
     Private Sub DmsReport1_RowSelected2(rowNo As Integer) Handles DmsReport1.RowSelected2
         Try
@@ -21,7 +21,7 @@ Public Class frmAutotraderFeatures
             dms.set_record("resp", dms.CallProg("WIN.VEHICLE.ADVERT.FEATURES.CHANGE.PX", dms.get_record("param")))
             populateReport()
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Features")
         End Try
     End Sub
     ''' <summary>
@@ -33,7 +33,7 @@ Public Class frmAutotraderFeatures
             dms.set_data("param", 1, 0, 0, enquiryNo)
             Await DmsReport1.PopulateCallAsync("WIN.VEHICLE.ADVERT.FEATURES.REPORT.PX", dms.get_record("param"), False)
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Features")
         End Try
     End Sub
 End Class
