@@ -5,6 +5,7 @@
 Public Class frmChooseSalesman
 
     Private _Salesman As String
+    Private _ClickedSalesman As String
 
     Public Sub New(ByVal SalesManager As String, ByVal CurrentSalesMan As String)
         InitializeComponent()
@@ -29,7 +30,7 @@ Public Class frmChooseSalesman
 #End Region
 
     Private _SalesManager As String
-    Private Sub frmChooseSalesman_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Async Sub frmChooseSalesman_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
             ' Fields 1 and 2 of the temporary record carry manager and branch to the staff lookup.
@@ -37,7 +38,7 @@ Public Class frmChooseSalesman
             dms.set_data("tmp", 1, 0, 0, _SalesManager)
             dms.set_data("tmp", 2, 0, 0, dmsuser.BranchNo)
 
-            Call DmsReport1.PopulateCallAsync("WIN.STAFF.MANAGED.STAFF", dms.get_record("tmp"), False)
+            Await DmsReport1.PopulateCallAsync("WIN.STAFF.MANAGED.STAFF", dms.get_record("tmp"), False)
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmChooseSalesman.frmChooseSalesman_Load - Error: " & ex.Message, Nothing)
@@ -49,7 +50,7 @@ Public Class frmChooseSalesman
 
         Try
             ' Column 0 is the value stored; Ok stays disabled until a row is clicked here.
-            _Salesman = DmsReport1.get_Item(rowno, 0)
+            _ClickedSalesman = DmsReport1.get_Item(rowno, 0)
             btnOk.Enabled = True
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmChooseSalesman.DmsReport1_RowClicked - Error: " & ex.Message, Nothing)
@@ -72,6 +73,7 @@ Public Class frmChooseSalesman
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
 
         Try
+            _Salesman = _ClickedSalesman
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmChooseSalesman.btnOk_Click - Error: " & ex.Message, Nothing)
