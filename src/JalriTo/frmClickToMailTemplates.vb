@@ -159,8 +159,12 @@ Public Class frmClickToMailTemplates
     Try
       For i = 1 To _processes.Count
         Dim ProcessItem As Object = _processes.Item(i - 1)
+        Try
+          ProcessItem.Kill()
+        Catch ex As Exception
+          ' The process may never have started or may already have exited.
+        End Try
         ProcessItem.Close()
-        ProcessItem.Kill()
         ProcessItem.Dispose()
       Next
 
@@ -239,8 +243,11 @@ Public Class frmClickToMailTemplates
           _ctm.SaveFileFromByteArray(FileBytes, LocalFileName)
 
           If IO.File.Exists(LocalFileName) Then
-            _processes.Add(New Process)
-            _processes.Item(_processes.Count - 1).Start(LocalFileName)
+            Dim DocProcess As New Process
+            DocProcess.StartInfo.FileName = LocalFileName
+            DocProcess.StartInfo.UseShellExecute = True
+            _processes.Add(DocProcess)
+            DocProcess.Start()
           End If
         End If
       End If
@@ -520,7 +527,7 @@ Public Class frmClickToMailTemplates
       ' passed to SubmitMailing. A blank or non-numeric value throws here and no proof is
       ' attempted.
       TotalPages = Double.Parse(dms.data("docmailparams", 9, 0, 0))
-      txtDiagnostics.Text = "CTM Credentials - " & _ctm.CTMUsername & ", " & _ctm.CTMPassword
+      txtDiagnostics.Text = "CTM Credentials - " & _ctm.CTMUsername
       If _ctm.TestMode = True Then
         txtDiagnostics.AppendText(Environment.NewLine & "System *IS* running in test-mode!")
       Else
@@ -639,8 +646,11 @@ Public Class frmClickToMailTemplates
               _ctm.SaveFileFromByteArray(ProofFileBytes, TestFile)
 
               If IO.File.Exists(TestFile) Then
-                _processes.Add(New Process)
-                _processes.Item(_processes.Count - 1).Start(TestFile)
+                Dim ProofProcess As New Process
+                ProofProcess.StartInfo.FileName = TestFile
+                ProofProcess.StartInfo.UseShellExecute = True
+                _processes.Add(ProofProcess)
+                ProofProcess.Start()
               End If
             End If
 
