@@ -42,8 +42,6 @@ Public Class frmCloseEnquiry
 
     Private Sub BtnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         Try
-            DialogResult = DialogResult.OK
-            Hide()
             dms.CreateRecordOnly("Result")
             ' The staff number goes into field 5 of the Enquiry record so it is sent with the
             ' close request.
@@ -62,9 +60,10 @@ Public Class frmCloseEnquiry
                 Catch
                 End Try
                 If numActivities > 0 Then
+                    Dim ns As DmsManufacturerInterfaces.NavigatorFga = Nothing
                     Try
                         WriteDiagnostics("FGAUK Active, sending " & numActivities & " activity message(s)", Nothing)
-                        Dim ns As New DmsManufacturerInterfaces.NavigatorFga(dmsuser.BranchNo, "", "")
+                        ns = New DmsManufacturerInterfaces.NavigatorFga(dmsuser.BranchNo, "", "")
                         ' Values are 1-based. With a count of 2, value positions 1 and 2 are read
                         ' from each of fields 4 to 10.
                         For i As Integer = 1 To numActivities
@@ -80,10 +79,17 @@ Public Class frmCloseEnquiry
                                                    typeText, comment, activityDate, activityTime)
                             ns.SendActivity({activity})
                         Next
-                        ns.Terminate()
-                        ns.Dispose()
                     Catch ex As Exception
                         WriteDiagnostics("Error with FGAUK Activity: " & ex.Message, Nothing)
+                    Finally
+                        Try
+                            If ns IsNot Nothing Then
+                                ns.Terminate()
+                                ns.Dispose()
+                            End If
+                        Catch ex As Exception
+                            WriteDiagnostics("Error with FGAUK Activity: " & ex.Message, Nothing)
+                        End Try
                     End Try
                 End If
             End If
@@ -92,9 +98,12 @@ Public Class frmCloseEnquiry
                 clsDmsData.DmsMsgbox("Error: " & dms.data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Closing Enquiry")
                 Exit Sub
             End If
+            DialogResult = DialogResult.OK
+            Hide()
             Close()
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmCloseEnquiry.btnClose_Click - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Closing Enquiry")
         End Try
     End Sub
 
