@@ -20,6 +20,7 @@ Public Class frmCodeweaver
         dms.set_record("Enquiry", enquiry)
 
         Me.branch = branch
+        Me._enquiryNo = _enquiryNo
 
     End Sub
 
@@ -124,8 +125,10 @@ Public Class frmCodeweaver
             response.Close()
 
             If quoteResponseFormat.Length > 120 Then
-                populateFromRequest()
-                populateComboBox()
+                Me.Invoke(New System.Action(Sub()
+                                         populateFromRequest()
+                                         populateComboBox()
+                                     End Sub))
 
             End If
 
