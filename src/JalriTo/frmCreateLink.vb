@@ -83,7 +83,7 @@ Public Class frmCreateLink
         rptGroups.PopulateCallAsync("WIN.SALES.CHOOSE.GROUP", dms.record("tmp"), False)
         dms.createrecord("SalesManList", "PARAMETERS", "STAFF.TEAMS", ReadAction.Read)
         ' locate returns 0 when no staff team matches, which leaves the group blank.
-        Dim rec As Integer = dms.locate("SalesManList", dms.data("Tmpdata", 5, norec + 1, 1), 1, 0)
+        Dim rec As Integer = dms.locate("SalesManList", dms.data("Tmpdata", 5, If(link = "", norec + 1, norec), 1), 1, 0)
         If rec = 0 Then
             SalesGr.Text = ""
         Else
@@ -97,7 +97,7 @@ Public Class frmCreateLink
             DmsMsgbox("Please enter Text and URL", MsgBoxStyle.Exclamation, "Add Link")
             Exit Sub
         End If
-        If DmsURL.Text(1) = "w" Or DmsURL.Text(1) = "W" Then
+        If DmsURL.Text(0) = "w" Or DmsURL.Text(0) = "W" Then
             DmsURL.Text = "http://" + DmsURL.Text + "/"
         End If
         If DmsTextBox2.Text = "" Then
@@ -137,7 +137,7 @@ Public Class frmCreateLink
             dms.data("Tmpdata", 4, 0, 0) = ""
 
 
-        Else
+        ElseIf link <> "" AndAlso norec > 0 Then
             dms.data("Tmpdata", 5, norec, 0) = ""
             DmsCheckBox1.enabled = False
             dms.data("Tmpdata", 4, norec, 0) = ""
@@ -148,7 +148,7 @@ Public Class frmCreateLink
     End Sub
 
     Private Sub rptGroups_RowSelected(ByVal RowNo As Integer) Handles rptGroups.RowSelected
-        dms.data("Tmpdata", 5, norec + 1, 1) = rptGroups(rptGroups.GridView1.FocusedRowHandle, 0)
+        dms.data("Tmpdata", 5, If(link = "", norec + 1, norec), 1) = rptGroups(rptGroups.GridView1.FocusedRowHandle, 0)
         SalesGr.Text = rptGroups(rptGroups.GridView1.FocusedRowHandle, 2)
         rptGroups.Visible = False
 
