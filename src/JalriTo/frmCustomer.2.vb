@@ -61,7 +61,7 @@ Partial Friend Class frmCustomer
 
         _postCode = postcode
 
-        If telno <> "" And dms.get_data("Customer", 4, 1, 0) = "" Then
+        If telno <> "" And dms.get_data("Customer", 4, 1, 2) = "" Then
             dms.set_data("Customer", 4, 1, 2, telno)
         End If
 
@@ -303,7 +303,8 @@ Partial Friend Class frmCustomer
                 Return True
             End If
         Catch ex As Exception
-            Return ex.Message
+            WriteDiagnostics("Error in JalriTo.frmCustomer.AllowClose() - " & ex.Message)
+            Return True
         End Try
 
     End Function
