@@ -487,7 +487,7 @@ Partial Class frmCustomerBusiness
         Me.DmsTextBox10.Size = New System.Drawing.Size(200, 24)
         Me.DmsTextBox10.Svmc = 1
         Me.DmsTextBox10.TabIndex = 19
-        Me.DmsTextBox10.Type = DorleVo.DmsTextBox.DataType.DmsDate
+        Me.DmsTextBox10.Type = DorleVo.DmsTextBox.DataType.DmsString
         Me.DmsTextBox10.Vmc = 5
         Me.DmsTextBox10.WordWrap = False
         '
@@ -803,7 +803,7 @@ Partial Class frmCustomerBusiness
         Me.DmsTextBox14.Size = New System.Drawing.Size(200, 24)
         Me.DmsTextBox14.Svmc = 3
         Me.DmsTextBox14.TabIndex = 52
-        Me.DmsTextBox14.Type = DorleVo.DmsTextBox.DataType.DmsDate
+        Me.DmsTextBox14.Type = DorleVo.DmsTextBox.DataType.DmsString
         Me.DmsTextBox14.Vmc = 5
         Me.DmsTextBox14.WordWrap = False
         '
