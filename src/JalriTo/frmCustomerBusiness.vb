@@ -33,7 +33,9 @@ Friend Class frmCustomerBusiness
 
             ' Assigning SelectedIndex raises SelectedIndexChanged, which writes the same value
             ' straight back to field 4,7.
-            ComboBox1.SelectedIndex = dms.data("Customer", 4, 7, 0)
+            If dms.data("Customer", 4, 7, 0) <> "" Then
+                ComboBox1.SelectedIndex = dms.data("Customer", 4, 7, 0)
+            End If
 
             DmsAddress1.NonUK = If(dms.data("CUSTOMER", 4, 6, 0) = "1", True, False)
 
@@ -141,7 +143,9 @@ Friend Class frmCustomerBusiness
     Public Sub Cancel()
         Try
             dms.ReleaseRecord("CUSTOMER")
+            dms.ReleaseRecord("SMList")
             _Cancel = True
+            allowClose = True
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmCustomerBusiness.Cancel - Error: " & ex.Message, Nothing)
@@ -154,10 +158,11 @@ Friend Class frmCustomerBusiness
             ' Set once closing has begun, so updates raised while saving do not prompt.
             If _Updated Then Exit Sub
             ' The warning appears only when the record had a name when opened. allowClose stays
-            ' False if the user cancels the message.
+            ' False if the user cancels the message, until the original name is put back.
+            allowClose = True
             If dms.data("Customer", 1, 0, 0) <> OriginalName And OriginalName <> "" Then
                 allowClose = False
-                If DmsMsgbox("Warning: Changing customer details should be done carefully.  If you are changing a customer details because the owner of a vehicle has changed, then this is NOT the correct method of doing this.  Create a new customer record, and type in the registration number of the vehicle, which will give you the option of transferring the vehicle to the new customer", MsgBoxStyle.Information, "Changing Customer Name") = MsgBoxResult.Cancel Then
+                If DmsMsgbox("Warning: Changing customer details should be done carefully.  If you are changing a customer details because the owner of a vehicle has changed, then this is NOT the correct method of doing this.  Create a new customer record, and type in the registration number of the vehicle, which will give you the option of transferring the vehicle to the new customer", MsgBoxStyle.OkCancel, "Changing Customer Name") = MsgBoxResult.Cancel Then
                     Exit Sub
                 Else
                     allowClose = True
@@ -178,20 +183,20 @@ Friend Class frmCustomerBusiness
     End Sub
     Private Sub DmsButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton1.Click
         Try
-            If Not IsNothing(customerData) = True AndAlso customerData.RecordExists("Customer") Then
-                customerData.set_data("Customer", 1, 1, 0, "")
-                customerData.set_data("Customer", 1, 2, 0, "")
-                customerData.set_data("Customer", 1, 3, 0, "")
-                customerData.set_data("Customer", 1, 4, 0, dmsuser.StaffNo)
-                customerData.set_dataDate("Customer", 1, 5, 0, Date.Now)
-                customerData.set_dataTime("Customer", 1, 6, 0, TimeOfDay)
-                customerData.set_data("Customer", 2, 0, 0, "")
-                customerData.set_data("Customer", 4, 0, 0, "")
-                customerData.RefreshControls()
-            End If
-
             If DmsMsgbox("Are you sure you want to remove the personal data?",
                 MsgBoxStyle.YesNo, "Confirm") = MsgBoxResult.Yes Then
+                If Not IsNothing(customerData) = True AndAlso customerData.RecordExists("Customer") Then
+                    customerData.set_data("Customer", 1, 1, 0, "")
+                    customerData.set_data("Customer", 1, 2, 0, "")
+                    customerData.set_data("Customer", 1, 3, 0, "")
+                    customerData.set_data("Customer", 1, 4, 0, dmsuser.StaffNo)
+                    customerData.set_dataDate("Customer", 1, 5, 0, Date.Now)
+                    customerData.set_dataTime("Customer", 1, 6, 0, TimeOfDay)
+                    customerData.set_data("Customer", 2, 0, 0, "")
+                    customerData.set_data("Customer", 4, 0, 0, "")
+                    customerData.RefreshControls()
+                End If
+
                 ' The cleared fields are sent as a whole record. Field 1 holds customerid and
                 ' field 2 holds the tmpCus record, and both go to WIN.CUSTOMER.WRITE.
                 Dim rtn As Boolean = dms.createrecord("tmpCus", "CUSTOMERS", MainCustomerId, DorleVo.clsDmsData.ReadAction.DmsWrite)
