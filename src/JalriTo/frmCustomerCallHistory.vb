@@ -23,7 +23,7 @@ Friend Class frmCustomerCallHistory
             dms.createrecord("callHist", "PARAMETERS", "JUNK", clsDmsData.ReadAction.Search)
             ' The parameter record must be filled before the call below, which sends it as the
             ' query's parameters. Field 1 carries the customer id.
-            dms.set_data("callHist", 1, 0, 0, MainCustomerId)
+            dms.set_data("callHist", 1, 0, 0, customerid)
 
             grdCallHistory.PopulateCallAsync("WIN.GET.CUSTOMER.CALL.HISTORY", dms.record("callHist"), False)
             grdCallHistory.Splits(0).DisplayColumns(3).Width = 400
