@@ -449,7 +449,7 @@ Partial Class frmCustomerContact
         Me.btnSendLetter.Appearance.Options.UseFont = True
         Me.btnSendLetter.Appearance.Options.UseForeColor = True
         Me.btnSendLetter.DefaultButton = False
-        Me.btnSendLetter.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnSendLetter.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnSendLetter.DmsDataControl = Nothing
         Me.btnSendLetter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSendLetter.Location = New System.Drawing.Point(720, 493)
@@ -487,7 +487,7 @@ Partial Class frmCustomerContact
         Me.btnMoreReviews.Appearance.Options.UseFont = True
         Me.btnMoreReviews.Appearance.Options.UseForeColor = True
         Me.btnMoreReviews.DefaultButton = False
-        Me.btnMoreReviews.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnMoreReviews.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnMoreReviews.DmsDataControl = Nothing
         Me.btnMoreReviews.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnMoreReviews.Location = New System.Drawing.Point(414, 94)
