@@ -127,8 +127,8 @@ Public Class frmCustomerContactCA
             ' "5" is the code chkNote writes, so a note never needs a review date.
             Dim NoAppointment As Boolean = dms.data("Contact", 8, 1) <> "5"
 
-            ' if date is empty, lost sale is ticked and the contact is not a note
-            If Date1.Equals(String.Empty) And LostSale And NoAppointment Then
+            ' if date is empty, lost sale is not ticked and the contact is not a note
+            If Date1.Equals(String.Empty) And Not LostSale And NoAppointment Then
                 Return False
             Else
                 Return True
@@ -161,7 +161,7 @@ Public Class frmCustomerContactCA
             Dim msg As String
 
             WriteDiagnostics("Saving Contact...")
-            ' if date is empty, lost sale is ticked and the contact is not a note
+            ' if date is empty, lost sale is not ticked and the contact is not a note
             If Not CheckForFollowUpDate() Then
                 ' Reached from the Closing handler. The contact is then dropped without a prompt
                 ' and nothing is sent.
@@ -215,6 +215,7 @@ Public Class frmCustomerContactCA
             ' rejected by IS
             If dms.data("fgaAct", 1) = "0" Then
                 ' contactCreated is not raised for a rejected contact.
+                If Modal Then isClosing = True
                 DialogResult = Windows.Forms.DialogResult.Cancel
                 Exit Sub
             End If
