@@ -29,6 +29,8 @@ Public Class frmCustomerMerge
     End Sub
     Public Sub New(ByVal MergeData As String())
         MyBase.New()
+        InitializeComponent()
+        Me.MergeData = MergeData
         'MergeData(0) - Customer keys; pipe-sep (F,T); MergeData(1) - Orig addr record; MergeData(2) - Newee addr record
         'MergeData(3) - V-Marked group (begin & end) of variables for multi-line address
     End Sub
