@@ -1042,7 +1042,7 @@ Partial Class frmCustomerProfileParts
         Me.DmsTextBox1.HintText = ""
         Me.DmsTextBox1.IsModified = False
         Me.DmsTextBox1.IsSage = False
-        Me.DmsTextBox1.Location = New System.Drawing.Point(293, 568)
+        Me.DmsTextBox1.Location = New System.Drawing.Point(464, 16)
         Me.DmsTextBox1.MultiLine = False
         Me.DmsTextBox1.MultiLineSeperator = "ü"
         Me.DmsTextBox1.Name = "DmsTextBox1"
@@ -1050,7 +1050,7 @@ Partial Class frmCustomerProfileParts
         Me.DmsTextBox1.ReadOnly = False
         Me.DmsTextBox1.RecordName = "PartsProfile"
         Me.DmsTextBox1.SelectionStart = 0
-        Me.DmsTextBox1.Size = New System.Drawing.Size(168, 24)
+        Me.DmsTextBox1.Size = New System.Drawing.Size(96, 24)
         Me.DmsTextBox1.Svmc = 0
         Me.DmsTextBox1.TabIndex = 8
         Me.DmsTextBox1.Type = DorleVo.DmsTextBox.DataType.Text
@@ -1122,7 +1122,6 @@ Partial Class frmCustomerProfileParts
         Me.pnlStock.Controls.Add(Me.Label3)
         Me.pnlStock.Controls.Add(Me.DmsLookup2)
         Me.pnlStock.Controls.Add(Me.Label5)
-        Me.pnlStock.Controls.Add(Me.DmsTextBox1)
         Me.pnlStock.Controls.Add(Me.Label7)
         Me.pnlStock.Controls.Add(Me.Label6)
         Me.pnlStock.Controls.Add(Me.txtRetailLess)
@@ -1336,6 +1335,7 @@ Partial Class frmCustomerProfileParts
         Me.pnlMisc.Controls.Add(Me.Label29)
         Me.pnlMisc.Controls.Add(Me.DmsCheckBox1)
         Me.pnlMisc.Controls.Add(Me.Label16)
+        Me.pnlMisc.Controls.Add(Me.DmsTextBox1)
         Me.pnlMisc.Location = New System.Drawing.Point(0, 646)
         Me.pnlMisc.Name = "pnlMisc"
         Me.pnlMisc.Size = New System.Drawing.Size(1008, 56)
