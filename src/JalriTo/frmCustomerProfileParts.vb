@@ -224,10 +224,13 @@ Public Class frmCustomerProfileParts
             Dim pr As PrintDocument
             pr = New PrintDocument
             AddHandler pr.PrintPage, AddressOf pd_PrintPage
-            pdlg.Document = pr
-            ' The document is disposed whether or not the user confirms printing.
-            If pdlg.ShowDialog = DialogResult.OK Then pr.Print()
-            pr.Dispose()
+            Try
+                pdlg.Document = pr
+                ' The document is disposed whether or not the user confirms printing.
+                If pdlg.ShowDialog = DialogResult.OK Then pr.Print()
+            Finally
+                pr.Dispose()
+            End Try
             pr = Nothing
         Catch ex As Exception
             WriteDiagnostics("frmCustomerProfileParts.PrintPricing() Error: " _
@@ -245,7 +248,6 @@ Public Class frmCustomerProfileParts
             ' Prints the pricing panel as one image on a single page.
             g.DrawImage(img.PrintPanel, 10, 50)
             g.RotateTransform(90)
-            g.Dispose()
             ev.HasMorePages = False
             img = Nothing
             g = Nothing
