@@ -26,8 +26,9 @@ Public Class frmCustomerProfileSales
             End If
 
         Catch ex As Exception
-            ' A failed write is only logged; e.Cancel is not set, so the form still closes.
+            ' A failed write is logged and shown; the customer window still closes, so the edits are lost.
             WriteDiagnostics("JalriTo.frmCustomerProfileSales.frmCustomerProfileParts_Closing - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("The sales profile could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, Me.Text)
 
         End Try
 
