@@ -28,11 +28,12 @@ Public Class frmCustomerProfileService
             End If
 
             dms.CreateRecordOnly("Result")
-            ' Saves on every close unless Cancel was called first. A failed save is only logged
-            ' and the form still closes, since e.Cancel is never set.
+            ' Saves on every close unless Cancel was called first. A failed save is logged
+            ' and shown, and the form still closes.
             dms.record("Result") = dms.CallProg("WIN.CUSTOMER.SERVICE.PROFILE.SET", dms.record("ServiceProfile"))
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmCustomerProfileService.frmCustomerProfileParts_Closing - Error: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("The service profile could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
 
     End Sub
