@@ -240,6 +240,11 @@ Public Class frmCustomerReplaceVehicle
             dms.CreateRecordOnly("Result")
             dms.set_record("Result", dms.CallProg("WIN.CUSTOMER.MOVE.VEHICLE", dms.get_record("tmp")))
 
+            If dms.get_data("Result", 1, 0, 0) = "0" Then
+                clsDmsData.DmsMsgbox("Error: " & dms.get_data("Result", 2, 0, 0), vbExclamation, "Transfer Vehicle")
+                Exit Sub
+            End If
+
             ' Raised before Close so listeners run while this form is still open.
             RaiseEvent CloseCustomer()
 
