@@ -18,6 +18,7 @@ Public Class frmCustomerRequirements
 
 #Region "Event Handlers"
     Private _Cancel As Boolean
+    Private _LoadedModel As String = ""
     Private Sub frmCustomerRequirements_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Try
             ' Cancel has already released the record, so closing must not write it.
@@ -41,6 +42,7 @@ Public Class frmCustomerRequirements
     Private Sub populatedata()
         Try
             dms.NoEvents = True
+            _LoadedModel = dms.data("Requirement", 1, 2, 0)
             ' The model lookup stays disabled until a make is chosen.
             If dms.data("Requirement", 1, 1, 0) <> "" Then
                 Model.IsLoaded = True 'This ensures that we don't wipe out the selection since we will wipe out the lookup after making changes
@@ -73,7 +75,7 @@ Public Class frmCustomerRequirements
 
     Private Sub Model_Validated(sender As Object, e As EventArgs) Handles Model.Validated
         Try
-            If dms.data("Requirement", 1, 1, 0) = Model.LookupItemName.Split("."c)(0) And dms.data("Requirement", 1, 2, 0) = Model.LookupItemName.Split("."c)(0) Then Exit Sub
+            If dms.data("Requirement", 1, 1, 0) = Model.LookupItemName.Split("."c)(0) And dms.data("Requirement", 1, 2, 0) = _LoadedModel Then Exit Sub
             For a As Integer = 3 To 10
                 dms.data("Requirement", 1, a, 0) = ""
             Next
