@@ -256,7 +256,7 @@ Friend Class frmCustomerSearch
       Using vehicleForm As New frmCustomerVehicle(regNO, "", True)
         If vehicleForm.ShowDialog() = Windows.Forms.DialogResult.OK Then
           vehicleForm.Dispose()
-          Call SelectCustomer(regNO)
+          Call SelectCustomer(grdSearchList.Item(grdSearchList.SelectedRowIndex, 0))
         Else
           vehicleForm.Dispose()
         End If
@@ -283,10 +283,11 @@ Friend Class frmCustomerSearch
         dms.data("Xref", 10, 0, 0) = 0
       End If
       Await grdSearchList.PopulateCallAsync("POPULATE.CUSTOMER.TABLE", dms.record("Xref"), False)
-      Cursor = Cursors.Default
     Catch ex As Exception
       WriteDiagnostics("JalriTo.frmCustomerSearch.btnSearch_Click - Error: " & ex.Message)
 
+    Finally
+      Cursor = Cursors.Default
     End Try
 
   End Sub
