@@ -93,6 +93,7 @@ Public Class frmCustomerUserDefined
             TabControl1.SelectedTabPage = TabControl1.TabPages(0)
             Exit Try
         Catch ex As Exception
+            _Cancel = True
             WriteDiagnostics("JalriTo.frmCustomerUserDefined.PopulateData - Error: " & ex.Message, Nothing)
         End Try
     End Sub
@@ -253,22 +254,25 @@ Public Class frmCustomerUserDefined
         Static Top As Integer
         Try
             Static newcolumn As Boolean = False
+            Static columnno As Integer = 0
             Static l_lineno As Integer = 0
             If lineno = 1 And ForceAddRow = False Then
                 Top = 30
                 newcolumn = False
+                columnno = 0
             ElseIf l_lineno <> lineno Or ForceAddRow Then
                 Top += 30
             End If
             ' With TabControl1 at 496 high, a new line whose Top passes 426 wraps back to 30.
-            ' Every later line on that form then shifts 320 to the right.
+            ' Every later line on that form then shifts a further 320 to the right.
             If Top + 70 > TabControl1.Height And l_lineno <> lineno Then
                 Top = 30
                 newcolumn = True
+                columnno += 1
             End If
             l_lineno = lineno
             If newcolumn Then
-                left += 320
+                left += 320 * columnno
             End If
 
             Return New Point(left, Top)
@@ -312,7 +316,7 @@ Public Class frmCustomerUserDefined
 
     Private Sub frmCustomerUserDefined_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Try
-            ' Cancel has to be called before the form closes to skip the write.
+            ' Cancel, or a failed load, must come before the form closes to skip the write.
             If _Cancel Then
                 Return
             End If
