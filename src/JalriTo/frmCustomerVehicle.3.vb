@@ -262,12 +262,14 @@ Partial Public Class frmCustomerVehicle
     Private Function Calclocation(ByVal left As Integer, ByVal lineno As Integer, Optional ByVal ForceAddRow As Boolean = False) As Point
         Static LeftHandColumn As Integer
         Static LimitReached As Boolean = False
+        Static ColumnCount As Integer = 0
         Static PreviousLineNo As Integer = 0
         Dim ThisPoint As Point
 
         If lineno = 1 And ForceAddRow = False Then  ' If we have lines of data like names ie Title First Middle Last etc
             LeftHandColumn = 30
             LimitReached = False
+            ColumnCount = 0
         Else ' Normal processing
             If lineno <> PreviousLineNo Or ForceAddRow = True Then LeftHandColumn += 30
         End If
@@ -279,10 +281,11 @@ Partial Public Class frmCustomerVehicle
         If (LeftHandColumn + 70) > TabControl1.Height And lineno <> PreviousLineNo Then
             LeftHandColumn = 30
             LimitReached = True
+            ColumnCount += 1
         End If
 
         PreviousLineNo = lineno
-        If LimitReached Then left += 320
+        If LimitReached Then left += 320 * ColumnCount
         ThisPoint = New Point(left, LeftHandColumn)
 
         Return ThisPoint
