@@ -43,8 +43,7 @@ Partial Public Class frmCustomerVehicle
     End Sub
     ''' <summary>
     ''' Sets _isNewCustomer before ReadRecord, because ReadRecord uses it to decide whether an
-    ''' unmatched registration is kept or cleared. The other constructor leaves it False and never
-    ''' shows the standalone buttons from Standalone here.
+    ''' unmatched registration is kept or cleared. The other constructor leaves it False.
     ''' </summary>
     Public Sub New(ByVal customerId As String, ByVal registrationNumber As String, ByVal isNewCustomer As Boolean, Optional Standalone As Boolean = False)
         InitializeComponent()
@@ -59,6 +58,11 @@ Partial Public Class frmCustomerVehicle
         End If
         _motCheckService = New MotCheck()
         _serviceHistory = New JalriToServiceHistory
+        If Standalone Then
+            _IsStandalone = True
+            BtnSaveStandalone.Visible = True
+            BtnCancelStandalone.Visible = True
+        End If
     End Sub
 
     Private Sub ShowServiceAlerts()
@@ -255,7 +259,7 @@ Partial Public Class frmCustomerVehicle
         dms.createrecord("Vehicle", "CUSTOMERS.VEHICLES", _customerId, DorleVo.clsDmsData.ReadAction.CreateAlways)
         ' When field 37 value 1 is 1, the record read from the database is discarded for a blank
         ' one.
-        If dms.data("Vehicle", 37, 1, 0) = 1 Then
+        If dms.data("Vehicle", 37, 1, 0) = "1" Then
             dms.CreateRecordOnly("Vehicle")
         End If
     End Sub
