@@ -91,17 +91,13 @@ Partial Public Class frmCustomerVehicle
             _lastRegChecked = dms.Data("Vehicle", 2)
 
             Dim lItems As Integer() = {71, 72, 73, 74, 75, 83}
-            Dim lDataString As String = String.Empty
+            Dim lData(lItems.Length - 1) As String
             _hpi.DescriptiveCheck(dms.Data("Vehicle", 2), False, True)
             If _hpi.HpiSuccessful Then
                 dms.CreateRecordOnly("tmpVeh")
                 For lLoop = 0 To lItems.Length - 1
-                    If lDataString.Length > 0 Then
-                        lDataString &= ","
-                    End If
-                    lDataString &= dms.data("Vehicle", lItems(lLoop))
+                    lData(lLoop) = dms.data("Vehicle", lItems(lLoop))
                 Next
-                Dim lData As String() = lDataString.Split(","c)
                 dms.Record("tmpVeh") = _hpi.BuildCustomerRecord(_customerId)
                 For lLoop = 0 To lItems.Length - 1
                     Dim lItm As Integer = lItems(lLoop)
