@@ -179,16 +179,18 @@ Partial Public Class frmCustomerVehicle
                     dms.DisplayWebBrowser(VehicleHistoryReport.Item(rowNo, 8))
                 Else
                     ' Server images are copied under LocalApplicationData\DmsNavigator\images
-                    ' before display. Any exception here, including a missing folder, is
-                    ' swallowed.
+                    ' before display. Any exception here is logged and shown to the
+                    ' user.
                     Dim fileBytes() As Byte = dms.ReadFile(IO.Path.Combine(Navigator.Core.Common.Helpers.FolderHelper.ServerImagesDirectory, VehicleHistoryReport.Item(rowNo, 8)))
                     Dim localPath As String = System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\images\" & VehicleHistoryReport.Item(rowNo, 8)
+                    IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(localPath))
                     IO.File.WriteAllBytes(localPath, fileBytes)
                     dms.DisplayWebBrowser(localPath)
                 End If
 
             Catch ex As Exception
-                'nop
+                WriteDiagnostics("JalriTo.frmCustomerVehicle.VehicleHistoryReport_RowSelected2 - Error: " & ex.Message)
+                clsDmsData.DmsMsgbox("Unable to display image: " & ex.Message)
             End Try
         Else
             Dim vi_invoice_number As String = VehicleHistoryReport.Item(rowNo, 0)
@@ -261,7 +263,8 @@ Partial Public Class frmCustomerVehicle
         Me.Close()
     End Sub
     Private Sub frmCustomerVehicle_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        ' Saves whenever the record differs from its backup copy, without checking _cancel.
+        ' Saves whenever the record differs from its backup copy, unless the form was cancelled.
+        If _cancel Then Return
         If dms.get_record("Vehicle").StringVal <> dms.get_record("VehicleBak").StringVal Then
             SaveVehicleRecord()
         End If
@@ -294,13 +297,18 @@ Partial Public Class frmCustomerVehicle
             Exit Sub
         End If
         dms.PleaseWait("Checking MOT Database")
-        Dim result As String
-        result = Await _motCheckService.MotSearchAsync(dms.get_data("Vehicle", 2, 0, 0))
-        ' An empty result leaves the stored MOT value unchanged.
-        If result <> "" Then
-            dms.set_data("Vehicle", 20, 6, 0, result)
-        End If
-        dms.PleaseWaitClear()
+        Try
+            Dim result As String
+            result = Await _motCheckService.MotSearchAsync(dms.get_data("Vehicle", 2, 0, 0))
+            ' An empty result leaves the stored MOT value unchanged.
+            If result <> "" Then
+                dms.set_data("Vehicle", 20, 6, 0, result)
+            End If
+        Catch ex As Exception
+            WriteDiagnostics("JalriTo.frmCustomerVehicle.btnUpdateMot_Click - Error: " & ex.Message)
+        Finally
+            dms.PleaseWaitClear()
+        End Try
     End Sub
 
 End Class
