@@ -573,7 +573,7 @@ Partial Class frmCustomerVehicle
         DmsTextBox48.Size = New System.Drawing.Size(252, 24)
         DmsTextBox48.Svmc = 0
         DmsTextBox48.TabIndex = 50
-        DmsTextBox48.Type = DorleVo.DmsTextBox.DataType.NotesLookup
+        DmsTextBox48.Type = DorleVo.DmsTextBox.DataType.Email
         DmsTextBox48.Vmc = 4
         DmsTextBox48.WordWrap = False
         '
@@ -611,7 +611,7 @@ Partial Class frmCustomerVehicle
         DmsTextBox47.Size = New System.Drawing.Size(252, 24)
         DmsTextBox47.Svmc = 0
         DmsTextBox47.TabIndex = 48
-        DmsTextBox47.Type = DorleVo.DmsTextBox.DataType.Email
+        DmsTextBox47.Type = DorleVo.DmsTextBox.DataType.FormatString
         DmsTextBox47.Vmc = 3
         DmsTextBox47.WordWrap = False
         '
