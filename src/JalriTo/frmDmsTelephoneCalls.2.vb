@@ -98,9 +98,9 @@ Partial Public Class frmDmsTelephoneCalls
             btnCustSms.Enabled = Not (lblMobNo.Text = "")
             ShowItemNumber()
             ' This runs after CheckCallStatus and CheckIsBooked, so the final state of the Book
-            ' button depends only on whether the call is AppointmentBooked.
-            btnBookAppt.Enabled = Not MyItem.TelephoneCallDetails.Status = TelephoneCallData.CallStatuses.AppointmentBooked
-            btnCancelAppt.Enabled = Not btnBookAppt.Enabled
+            ' button depends only on the user's privilege and whether the call is AppointmentBooked.
+            btnBookAppt.Enabled = dmsuser.HasPrivilege("980") AndAlso Not MyItem.TelephoneCallDetails.Status = TelephoneCallData.CallStatuses.AppointmentBooked
+            btnCancelAppt.Enabled = MyItem.TelephoneCallDetails.Status = TelephoneCallData.CallStatuses.AppointmentBooked
             If MyItem.History.numberOfActions > 0 Then
                 btnPreviousContact.Enabled = True
             Else
@@ -273,8 +273,8 @@ Partial Public Class frmDmsTelephoneCalls
             ' Each AM-separated entry in _otherVehicles is one matching ErrorList entry, as built
             ' by AnyOtherVehicles.
             Dim oStr() As String = _otherVehicles.ToString.Split(clsDmsData.AM)
-            Dim CallItm As CallItem = Items(_currI)
-            If Not dms.RecordExists("addnl") Then dms.CreateRecordOnly("addnl")
+            Dim CallItm As CallItem = Items(_currI - 1)
+            If Not dms.RecordExists("addnl") Then dms.CreateRecordOnly("addnl") Else dms.resetrecord("addnl")
             RegisterDiagnostics("Looking to load additional vehicle data for " & CallItm.customerName)
             ' Row 0 holds the MimetoId. row is incremented before each write, so entries start at row
             ' 2. For example, three entries go to rows 2, 3 and 4.
