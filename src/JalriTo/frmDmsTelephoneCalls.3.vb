@@ -64,7 +64,7 @@ Partial Public Class frmDmsTelephoneCalls
                     If .TelephoneCallDetails.CallNotes <> String.Empty Then
                         .TelephoneCallDetails.CallNotes &= SVM
                     End If
-                    .TelephoneCallDetails.CallNotes &= lblSts.Text & "Appointment Number " & APPTINFO.AppointmentNumber
+                    .TelephoneCallDetails.CallNotes &= lblSts.Text & " Appointment Number " & APPTINFO.AppointmentNumber
                     ' Copied into the "CallNotes" record so the bound notes control shows the
                     ' appended text.
                     dms.data("CallNotes", 1, 0, 0) = .TelephoneCallDetails.CallNotes
@@ -497,7 +497,7 @@ Partial Public Class frmDmsTelephoneCalls
             pnlAdditional.Refresh()
             System.Threading.Thread.Sleep(500)
             ' Restores LightSteelBlue after the pause.
-            thdFlickerNormal.Start()
+            FlickerNormal()
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmDmsTelephoneCalls.AdditionalFlicker - Error: " & ex.Message)
         End Try
