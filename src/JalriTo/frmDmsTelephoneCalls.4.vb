@@ -232,6 +232,11 @@ Partial Public Class frmDmsTelephoneCalls
 
     Private Sub btnRecNext_ItemClick_1(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRecNext.ItemClick
         Try
+            If pnlAdditionalFrame.Visible Then
+                AdditionalFlicker()
+                Exit Sub
+            End If
+
             ' Moving focus lets the edited field finish before the save. ItemPress has already
             ' moved focus to txtHidden.
             pnlAdditional.Focus()
