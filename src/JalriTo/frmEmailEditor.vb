@@ -56,8 +56,8 @@ Public Class frmEmailEditor
         Loop
 
 
-        ' Assumes at least one field was read; on an empty list, index 0 is out of range.
-        Fields.SelectedIndex = 0
+        ' Selects the first field when at least one was read.
+        If Fields.Items.Count > 0 Then Fields.SelectedIndex = 0
 
 
         LoadList()
@@ -104,9 +104,11 @@ Public Class frmEmailEditor
         dms.CreateRecordOnly("tmpa")
         dms.set_record("tmpa", dms.CallProg("WIN.EMAIL.TEMPLATE.MANAGE", dms.get_record("Email")))
 
-        If dms.get_data("tmpa", 1, 0, 0) = "1" Then
-            editor.Visible = False
+        If dms.get_data("tmpa", 1, 0, 0) <> "1" Then
+            DmsMsgbox("The template could not be saved.", vbExclamation, "Template")
+            Exit Sub
         End If
+        editor.Visible = False
         LoadList()
         HtmlEditor.Content.ClearContent()
         TamplateName.Text = ""
