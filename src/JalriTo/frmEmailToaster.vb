@@ -16,8 +16,8 @@ Public Class frmEmailToaster
         ' The position is offset by the 400x180 size, so a 1920x1040 working area puts the form at
         ' (1520, 860).
         Me.Location = New Point(
-            Screen.PrimaryScreen.WorkingArea.Width - 400,
-            Screen.PrimaryScreen.WorkingArea.Height - 180
+            Screen.PrimaryScreen.WorkingArea.Right - 400,
+            Screen.PrimaryScreen.WorkingArea.Bottom - 180
         )
         _Email = Email
         _EnquiryNo = EnquiryNo
@@ -46,6 +46,7 @@ Public Class frmEmailToaster
         _viewClicked = True
         Dim frmCustomerSearch As New frmCustomerSearch
         frmCustomerSearch.ShowDialog()
+        frmCustomerSearch.Dispose()
         Me.Close()
     End Sub
 
