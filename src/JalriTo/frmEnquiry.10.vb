@@ -104,6 +104,7 @@ Partial Class frmEnquiry
                 f100.Dispose()
                 f100 = Nothing : Exit Sub
             End If
+            f100.Dispose()
             Dim recordTestDrive As Boolean = False
             Dim f101 As New frmEnquiryRecordTestDrive(selectedAppId, _enquiryNo, selectedstockNo, dms.data("Customer", 1))
             f101.ShowDialog()
