@@ -193,7 +193,8 @@ Partial Friend Class frmEnquiry
 
                     End With
                 Catch ex As Exception
-                    app.Dispose()
+                    WriteDiagnostics("Error opening frmAppraisal: " & ex.Message)
+                    If app IsNot Nothing Then app.Dispose()
                     app = Nothing
                 End Try
             Else
