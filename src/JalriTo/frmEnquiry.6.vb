@@ -68,6 +68,7 @@ Partial Friend Class frmEnquiry
             dms.Record("Enquiry") = Await dms.CallProgAsync("WIN.READ.ENQUIRY.RECORD", dms.Record("tmp5"))
         Catch ex As Exception
             WriteDiagnostics($"JalriTo.frmEnquiry.ReadEnquiryRecord - Error: {ex.Message}", Nothing)
+            Throw
         End Try
     End Function
 
