@@ -584,7 +584,7 @@ Partial Class frmEnquiry
         Me.DmsTextBox41.Svmc = 0
         Me.DmsTextBox41.TabIndex = 163
         Me.DmsTextBox41.Type = DorleVo.DmsTextBox.DataType.Number
-        Me.DmsTextBox41.Vmc = 11
+        Me.DmsTextBox41.Vmc = 12
         Me.DmsLabel13.AutoSizeMode = DevExpress.XtraEditors.LabelAutoSizeMode.Vertical
         Me.DmsLabel13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.DmsLabel13.ImageAlign = Nothing
