@@ -10,7 +10,7 @@ Partial Friend Class frmEnquiry
         If dms.hasLicence("CIS") Then
             dms.record("checkCIS") = dms.CallProg("WIN.ENQUIRY.CHECK.CIS.FILLED", dms.record("checkCIS"))
             If dms.data("checkCIS", 1) = 1 Then
-                If clsDmsData.DmsMsgbox("The customer information sheet has been completed." & vbNewLine & "Continue anyway?", MsgBoxStyle.YesNo, "") = MsgBoxResult.No Then Exit Function
+                If clsDmsData.DmsMsgbox("The customer information sheet has not been completed." & vbNewLine & "Continue anyway?", MsgBoxStyle.YesNo, "") = MsgBoxResult.No Then Exit Function
             End If
         End If
         Try
@@ -132,8 +132,9 @@ Partial Friend Class frmEnquiry
             ReloadVehicle(objCreateSO)
 
         Catch ex As Exception
-            ' Any failure is only logged and no message reaches the user.
+            ' Any failure is logged and reported to the user.
             WriteDiagnostics("Catastrophic Error in Quotation: " & ex.Message)
+            clsDmsData.DmsMsgbox("The quotation could not be created." & vbNewLine & ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
 
@@ -142,6 +143,7 @@ Partial Friend Class frmEnquiry
     'DevTrac 4326
     Private Async Function ChooseSalesmanAsync() As Task
 
+        Dim originalEnquiry As String = dms.record("Enquiry").StringVal
         Try
             Using frmSelectSalesGroup As New frmChooseSalesGroup
                 frmSelectSalesGroup.ShowDialog()
@@ -202,7 +204,9 @@ Partial Friend Class frmEnquiry
                 End If
             End Using
         Catch ex As Exception
-            WriteDiagnostics("Error disposing form: " & ex.Message)
+            dms.record("Enquiry").StringVal = originalEnquiry
+            WriteDiagnostics("Error changing staff: " & ex.Message)
+            clsDmsData.DmsMsgbox("The enquiry owner could not be changed." & vbNewLine & ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Function
