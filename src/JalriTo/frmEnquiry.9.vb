@@ -150,9 +150,8 @@ Partial Friend Class frmEnquiry
                     btnAppraisal.Enabled = True
 
                     ' The total is only rebuilt while the label still reads "0.00". For example,
-                    ' 120.5, 80 and 0 give "200.50". A blank or non-numeric entry makes
-                    ' Double.Parse throw, which jumps to the outer Catch and skips the remaining
-                    ' setup.
+                    ' 120.5, 80 and 0 give "200.50". A blank or non-numeric entry reads as "0.00"
+                    ' (datamr2), so it adds nothing.
                     If dms.get_sumdata("Enquiry", 95, 0, 0) <> 0 AndAlso lblTotRefurb.Text = "0.00" Then
                         Dim num As Double = 0
 
