@@ -28,7 +28,7 @@ Public Class frmEnquiryBookDelivery
 
             ' Refuse to book when an enquiry was given but it has no stock number in field 13,
             ' since field 1 of the booking is taken from it.
-            If _EnquiryNo IsNot String.Empty And dms.data("Enquiry", 13) Is String.Empty Then
+            If _EnquiryNo <> "" And dms.data("Enquiry", 13) = "" Then
                 clsDmsData.DmsMsgbox("Vehicle stock number missing! Please add the stock number to this enquiry")
                 Exit Sub
             End If
@@ -38,7 +38,7 @@ Public Class frmEnquiryBookDelivery
             ' The stock number sent is the part before the first "." of the enquiry's field 13, or
             ' of the vehicle number when field 13 is blank. For example, "12345.2" sends "12345".
             ' A value with no "." makes Substring throw, and the Catch below reports it.
-            dms.data("LogisticDetails", 1) = If(dms.data("Enquiry", 13) IsNot String.Empty, dms.data("Enquiry", 13).Substring(0, dms.data("Enquiry", 13).IndexOf(".")), _VehicleNo.Substring(0, _VehicleNo.IndexOf(".")))
+            dms.data("LogisticDetails", 1) = If(dms.data("Enquiry", 13) <> "", dms.data("Enquiry", 13).Substring(0, dms.data("Enquiry", 13).IndexOf(".")), _VehicleNo.Substring(0, _VehicleNo.IndexOf(".")))
             dms.data("LogisticDetails", 2) = dmsuser.BranchNo
             dms.data("LogisticDetails", 3) = _LogisticPartner
             ' Each check below exits with the form still open, so the user can correct the field
@@ -58,7 +58,7 @@ Public Class frmEnquiryBookDelivery
             ' to them: 1 name, 2 to 5 address lines, 6 postcode, 7 telephone, 8 email.
             dms.data("LogisticDetails", 9) = dms.data("PickupAddressTmp", 1)
 
-            If dms.data("PickupAddressTmp", 2) Is String.Empty Then
+            If dms.data("PickupAddressTmp", 2) = "" Then
                 clsDmsData.DmsMsgbox("Please enter address line 1 for the pickup address")
                 Exit Sub
             End If
@@ -66,9 +66,9 @@ Public Class frmEnquiryBookDelivery
             dms.data("LogisticDetails", 11) = dms.data("PickupAddressTmp", 3)
             dms.data("LogisticDetails", 12) = dms.data("PickupAddressTmp", 4)
             ' A blank county is sent as "NONE", never as an empty value.
-            dms.data("LogisticDetails", 13) = If(dms.data("PickupAddressTmp", 5) IsNot String.Empty, dms.data("PickupAddressTmp", 5), "NONE")
+            dms.data("LogisticDetails", 13) = If(dms.data("PickupAddressTmp", 5) <> "", dms.data("PickupAddressTmp", 5), "NONE")
 
-            If dms.data("PickupAddressTmp", 6) Is String.Empty Then
+            If dms.data("PickupAddressTmp", 6) = "" Then
                 clsDmsData.DmsMsgbox("Please enter a postcode for the pickup address")
                 Exit Sub
             End If
@@ -79,16 +79,16 @@ Public Class frmEnquiryBookDelivery
             dms.data("LogisticDetails", 18) = dms.data("DeliveryAddressTmp", 1)
 
 
-            If dms.data("DeliveryAddressTmp", 2) Is String.Empty Then
+            If dms.data("DeliveryAddressTmp", 2) = "" Then
                 clsDmsData.DmsMsgbox("Please enter address line 1 for the delivery address")
                 Exit Sub
             End If
             dms.data("LogisticDetails", 19) = dms.data("DeliveryAddressTmp", 2)
             dms.data("LogisticDetails", 20) = dms.data("DeliveryAddressTmp", 3)
             dms.data("LogisticDetails", 21) = dms.data("DeliveryAddressTmp", 4)
-            dms.data("LogisticDetails", 22) = If(dms.data("DeliveryAddressTmp", 5) IsNot String.Empty, dms.data("DeliveryAddressTmp", 5), "NONE")
+            dms.data("LogisticDetails", 22) = If(dms.data("DeliveryAddressTmp", 5) <> "", dms.data("DeliveryAddressTmp", 5), "NONE")
 
-            If dms.data("DeliveryAddressTmp", 6) Is String.Empty Then
+            If dms.data("DeliveryAddressTmp", 6) = "" Then
                 clsDmsData.DmsMsgbox("Please enter a postcode for the delivery address")
                 Exit Sub
             End If
@@ -116,7 +116,7 @@ Public Class frmEnquiryBookDelivery
         Catch ex As Exception
 
             WriteDiagnostics("Error in frmEnquiryBookDelivery: " & ex.Message)
-            MessageBox.Show("Unable to book delivery: " & dms.data("LogisticsResult", 3).ToString)
+            MessageBox.Show("Unable to book delivery: " & ex.Message)
 
         End Try
 
@@ -132,7 +132,7 @@ Public Class frmEnquiryBookDelivery
         dms.data("Enquiry", 1) = _EnquiryNo
         ' With no enquiry number only field 1 is set, so field 13 stays blank and the vehicle
         ' number supplies the stock number.
-        If _EnquiryNo IsNot String.Empty Then
+        If _EnquiryNo <> "" Then
             dms.record("Enquiry") = dms.CallProg("WIN.READ.ENQUIRY.RECORD", dms.record("Enquiry"))
         End If
 
