@@ -101,8 +101,6 @@ Public Class frmEnquiryCreateAppointment
 
             Me._date = dms.Iconv(calAppointment.Start.ToString("dd/MM/yyyy"), "D")
 
-            Dim StartDate As String = calAppointment.Start.ToString("dd/MM/yyyy")
-
             Dim CurDate As Date = dms.DateOConv(_date)
 
             Dim CurDateC As String = _date
@@ -126,7 +124,7 @@ Public Class frmEnquiryCreateAppointment
                 Exit Sub
             End If
 
-            Me.calAppointment.GoToDate(StartDate)
+            Me.calAppointment.GoToDate(calAppointment.Start.Date)
 
             calAppStorage.Appointments.Clear()
             calAppStorage.Resources.Clear()
@@ -138,7 +136,7 @@ Public Class frmEnquiryCreateAppointment
             ' field 1 map Monday to Sunday.
             For ccount As Integer = 1 To 7 Step 1
                 Dim dCount As Integer = dms.get_Dcount("calendar", 1, ccount)
-                d3 = Date.Parse(StartDate)
+                d3 = calAppointment.Start.Date
                 d3.AddDays(ccount - 1)
 
                 ' _date is an internal day number, so adding ccount - 1 steps one day at a time.
@@ -199,6 +197,7 @@ Public Class frmEnquiryCreateAppointment
 
         Catch ex As Exception
             dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Calendar")
         End Try
 
     End Sub
