@@ -101,9 +101,10 @@ Public Class frmEnquiryCreateFollowUp
             While (point < bufferContent.Length)
                 ' Wraps the contact notes in field 1 into lines of at most 60 characters, breaking
                 ' at the last space within reach. For "aaa bbb" the lines are "aaa" and "bbb". A
-                ' run with no space after point is kept whole, so that line can be longer than 60.
+                ' run with no space within reach is kept whole up to the next space, so that line
+                ' can be longer than 60.
                 Dim location As Integer = bufferContent.LastIndexOf(" ", Math.Min(bufferContent.Length, point + 60))
-                Dim text2 As String = bufferContent.Substring(point, (If(location - point <= 0, bufferContent.Length, location) - point))
+                Dim text2 As String = bufferContent.Substring(point, (If(location - point <= 0, If(bufferContent.IndexOf(" ", point) < 0, bufferContent.Length, bufferContent.IndexOf(" ", point)), location) - point))
 
                 ' The +1 skips the space the line was broken at, so no line starts with it.
                 point += text2.Length + 1
@@ -246,9 +247,11 @@ Public Class frmEnquiryCreateFollowUp
 
                 dms.PleaseWait("Updating NRCA with customer contact details...")
 
-                nrcaObject.addActivity(dms.get_record("nrca"))
-
-                dms.PleaseWaitClear()
+                Try
+                    nrcaObject.addActivity(dms.get_record("nrca"))
+                Finally
+                    dms.PleaseWaitClear()
+                End Try
 
             End If
 
@@ -263,9 +266,11 @@ Public Class frmEnquiryCreateFollowUp
 
                 dms.PleaseWait("Updating Suzuki with customer contact details...")
 
-                sgbObject.addActivity(dms.get_record("sgb"))
-
-                dms.PleaseWaitClear()
+                Try
+                    sgbObject.addActivity(dms.get_record("sgb"))
+                Finally
+                    dms.PleaseWaitClear()
+                End Try
 
             End If
 
