@@ -128,16 +128,23 @@ Public Class frmEnquiryCustomerContact
             Dim newContactLines As New List(Of String)
 
             Dim linesCount = 0
-            ' Splits the notes into lines of at most about 60 characters. Each line ends before
-            ' the last space at or before offset + 60, and that space is dropped. When no space
-            ' follows the offset, the rest of the text becomes one line. For example, 130
+            ' Splits the notes into lines of at most 60 characters. A remainder of 60 characters
+            ' or fewer becomes one line. Otherwise each line ends before the last space at or
+            ' before offset + 60, and that space is dropped; when no such space follows the
+            ' offset, the line is cut at 60 characters. For example, 130
             ' characters with spaces at 55 and 110 give lines of 55, 54 and 19 characters. Empty
             ' notes skip the loop.
             While offset < contactstr.Length
-                Dim sliceLength As Integer = Math.Min(contactstr.Length, offset + 60)
-                Dim index = contactstr.LastIndexOf(" ", sliceLength)
-                Dim line As String = contactstr.Substring(offset, If((index - offset <= 0), contactstr.Length, index) - offset)
-                offset += line.Length + 1
+                Dim sliceLength As Integer = Math.Min(contactstr.Length - offset, 60)
+                Dim index As Integer = If(contactstr.Length - offset <= 60, -1, contactstr.LastIndexOf(" ", offset + 60))
+                Dim line As String
+                If index > offset Then
+                    line = contactstr.Substring(offset, index - offset)
+                    offset = index + 1
+                Else
+                    line = contactstr.Substring(offset, sliceLength)
+                    offset += line.Length
+                End If
 
                 linesCount += 1
                 newContactLines.Add(line)
@@ -298,6 +305,7 @@ Public Class frmEnquiryCustomerContact
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmCustomerContact.SaveContact - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox("The contact could not be saved: " & ex.Message, MsgBoxStyle.Critical, Me.Text)
         End Try
     End Sub
     Private Sub frmEnquiryCustomerContact_Load(sender As Object, e As EventArgs) Handles MyBase.Load
