@@ -456,8 +456,16 @@ Public Class frmEnquiryMultiPX
         End If
 
         WriteDiagnostics("Adding new PX vehicle: " & NewVrm)
-        _partExchangeMasterList.AddVehicle(_currentPartExchangeVehicle)
-        PopulateVehicleList()
+        Try
+            Dim newVehicle As JalriToEnqAdditionalPX = _currentPartExchangeVehicle
+            If IsNothing(newVehicle) OrElse String.Compare(newVehicle.vehicleRegNo, NewVrm, True) <> 0 Then
+                newVehicle = BuildPXObject()
+            End If
+            _partExchangeMasterList.AddVehicle(newVehicle)
+            PopulateVehicleList()
+        Finally
+            _addingNew = False
+        End Try
 Bailout:
         _addingNew = False
     End Sub
@@ -868,7 +876,7 @@ NullReturn:
             'it is replacing that with the appraisalid
             strNewAppraisalID = selectedPX.appraisalNumber
             EnquiryData.Replace(65, strNewAppraisalID)
-            If strNewAppraisalID.Length = 0 Then
+            If strNewAppraisalID.Length > 0 Then
                 dms.Data("PxDets", 16) = strNewAppraisalID
             End If
         End If
