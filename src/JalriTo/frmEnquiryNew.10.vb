@@ -22,7 +22,9 @@ Partial Public Class frmEnquiryNew
   ''' chosen sales team.
   ''' </summary>
   Private Async Function ChooseSalesmanAsync() As Task
+    Dim enquiryBefore As String = Nothing
     Try
+      enquiryBefore = dms.record("Enquiry").StringVal
       Using fcsg As New frmChooseSalesGroup
         fcsg.ShowDialog()
         If fcsg.DialogResult = DialogResult.OK Then
@@ -74,8 +76,13 @@ Partial Public Class frmEnquiryNew
         End If
       End Using
     Catch ex As Exception
-      ' Any failure in this block, including the server call, is only logged and not rethrown.
+      ' Any failure in this block, including the server call, is logged, shown to the user and
+      ' not rethrown, and the local enquiry is restored to its earlier values.
       WriteDiagnostics($"Error disposing form: {ex.Message}")
+      If enquiryBefore IsNot Nothing Then
+        dms.record("Enquiry").StringVal = enquiryBefore
+      End If
+      XtraMessageBox.Show($"The staff change could not be saved: {ex.Message}", "Error", MessageBoxButtons.OK)
     End Try
   End Function
 
@@ -194,8 +201,8 @@ Partial Public Class frmEnquiryNew
         If dms.data("Enquiry", 63, 0, 0).Length > 0 Then
           btnRibbonAppraisal.Enabled = True
           If dms.sumdata("Enquiry", 95) <> 0 Then
-            ' The total is only rebuilt when the label still shows zero. Double.Parse throws on
-            ' a non-numeric amount, and the outer Catch then skips the rest of the load.
+            ' The total is only rebuilt when the label still shows zero. A blank or
+            ' non-numeric amount reads as "0.00" (datamr2), so it adds nothing.
             If lblTotRefurb.Text = "0.00" Then
               Dim refurb As Double = 0
               ' Multivalue positions are counted from 1.
@@ -283,6 +290,10 @@ Partial Public Class frmEnquiryNew
       End If
     Catch ex As Exception
       WriteDiagnostics($"frmEnquiry_Load - Error: {ex.Message}")
+      XtraMessageBox.Show("The enquiry could not be loaded.", "Error", MessageBoxButtons.OK)
+      If Not IsDisposed Then
+        Close()
+      End If
     End Try
   End Sub
 
