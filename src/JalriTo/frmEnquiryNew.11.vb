@@ -54,10 +54,11 @@ Partial Public Class frmEnquiryNew
                     dms.data("tmp", 1) = customerVehicleKey
                     dms.data("tmp", 2) = p_VRM
                     dms.record("tmpCustomerVehicle2") = Await dms.CallProgAsync("WIN.SALES.ENQUIRY.CUSTOMERS.VRM.LOOKUP", dms.record("tmp"))
-                    ' A matching lookup replaces tmpCustomerVehicle and the handler returns at
-                    ' once: no prompt is shown and no Enquiry fields are set.
+                    ' A matching lookup replaces tmpCustomerVehicle and is offered below; with
+                    ' no match the handler returns without using the other customer's record.
                     If dms.data("tmpCustomerVehicle2", 2) = p_VRM Then
                         dms.record("tmpCustomerVehicle") = dms.record("tmpCustomerVehicle2")
+                    Else
                         Exit Sub
                     End If
 
@@ -113,6 +114,8 @@ Partial Public Class frmEnquiryNew
                 frm = Nothing
                 Exit Sub
             End If
+            frm.Dispose()
+            frm = Nothing
 
             Dim f As New frmEnquiryRecordTestDrive(appointmentId, _enquiryNo, stockNo, dms.data("Customer", 1))
             f.ShowDialog()
