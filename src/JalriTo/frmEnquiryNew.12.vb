@@ -27,10 +27,10 @@ Partial Public Class frmEnquiryNew : Inherits TalvoTia.frmDmsBase : Implements i
 
         Try
 
-            WriteEnquiryRecord()
-
             If txtEnquiryNo.Focus() Then
             End If
+
+            WriteEnquiryRecord()
             ' With the compliance licence, the compliance check replaces the document, and
             ' Motorvise is never posted.
             If dms.hasLicence("FCACOMPLIANCE") Then
