@@ -35,7 +35,7 @@ Partial Public Class frmEnquiryNew
             End Using
 
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
