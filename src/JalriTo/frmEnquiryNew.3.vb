@@ -98,7 +98,7 @@ Partial Public Class frmEnquiryNew
     End Property
     Public WriteOnly Property EnqReadOnly() As Boolean Implements iEnquiry.EnqReadOnly
         Set(ByVal value As Boolean)
-            _readOnly = True
+            _readOnly = value
         End Set
     End Property
 #End Region
