@@ -486,7 +486,7 @@ Partial Public Class frmEnquiryNew
         Me.gridEnquiryHistory.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.gridEnquiryHistory.DataSource = Me.ribbonInformation.ReduceOperations
+        Me.gridEnquiryHistory.DataSource = Me.EnquiryHistoryDataSourceBindingSource
         Me.gridEnquiryHistory.EmbeddedNavigator.TextLocation = DevExpress.XtraEditors.NavigatorButtonsTextLocation.None
         Me.gridEnquiryHistory.Location = New System.Drawing.Point(5, 7)
         Me.gridEnquiryHistory.MainView = Me.LayoutView1
@@ -567,7 +567,7 @@ Partial Public Class frmEnquiryNew
         Me.LayoutView1.OptionsView.ShowFilterPanelMode = DevExpress.XtraGrid.Views.Base.ShowFilterPanelMode.Never
         Me.LayoutView1.OptionsView.ShowHeaderPanel = False
         Me.LayoutView1.OptionsView.ViewMode = DevExpress.XtraGrid.Views.Layout.LayoutViewMode.Column
-        Me.LayoutView1.SortInfo.AddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(Me.details, DevExpress.Data.ColumnSortOrder.Ascending)})
+        Me.LayoutView1.SortInfo.AddRange(New DevExpress.XtraGrid.Columns.GridColumnSortInfo() {New DevExpress.XtraGrid.Columns.GridColumnSortInfo(Me.sort, DevExpress.Data.ColumnSortOrder.Ascending)})
         Me.LayoutView1.TemplateCard = Me.LayoutViewCard1
         '
         'sort
