@@ -36,8 +36,8 @@ Partial Public Class frmEnquiryNew
 
         End If
 
-        ' Any exception from here on is only logged, and Save still returns True, so callers such
-        ' as CloseLog carry on as if the enquiry was written.
+        ' Any exception from here on is logged and Save returns False, so callers such as
+        ' CloseLog do not carry on as if the enquiry was written.
         Try
 
             If Not dms.RecordExists("enqupd") Then
@@ -98,9 +98,10 @@ Partial Public Class frmEnquiryNew
 
                 ' Reef has its own Try, so a failure there is logged and the FGAUK and garsatroDemo
                 ' steps still run.
+                Dim reefClient As Reef = Nothing
                 Try
 
-                    Dim reefClient As Reef = New Reef(dmsuser.BranchNo)
+                    reefClient = New Reef(dmsuser.BranchNo)
 
                     If reefClient.IsLicenced Then
 
@@ -114,6 +115,8 @@ Partial Public Class frmEnquiryNew
 
                 Catch ex As Exception
                     WriteDiagnostics($"Error sending data to Reef system: {ex.Message}")
+                Finally
+                    If reefClient IsNot Nothing Then reefClient.Dispose()
                 End Try
 
             End If
@@ -141,6 +144,9 @@ Partial Public Class frmEnquiryNew
 
         Catch ex As Exception
             WriteDiagnostics("Error saving enquiry: " & ex.Message)
+            Me.Show()
+            clsDmsData.DmsMsgbox("The enquiry could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, "Enquiry Not Saved")
+            Return False
         End Try
 
         Return True
@@ -290,7 +296,7 @@ Partial Public Class frmEnquiryNew
                         dms.set_data("updateStaff", 3, 0, 0, dms.get_data("Enquiry", 5, 0, 0))
                         dms.set_data("Enquiry", 5, 0, 0, "")
                     Else
-                        dms.set_data("updateStaff", 3, 0, 0, dms.get_data("Enquiry", 5, 0, 0))
+                        dms.set_data("updateStaff", 3, 0, 0, dms.get_data("Enquiry", 114, 0, 0))
                         dms.set_data("updateStaff", 2, 0, 0, "4")
                     End If
 
@@ -358,7 +364,7 @@ Partial Public Class frmEnquiryNew
                         dms.set_data("updateStaff", 3, 0, 0, dms.get_data("Enquiry", 5, 0, 0))
                         dms.set_data("Enquiry", 5, 0, 0, "")
                     Else
-                        dms.set_data("updateStaff", 3, 0, 0, dms.get_data("Enquiry", 5, 0, 0))
+                        dms.set_data("updateStaff", 3, 0, 0, dms.get_data("Enquiry", 114, 0, 0))
                         dms.set_data("updateStaff", 2, 0, 0, "4")
                     End If
 
