@@ -25,13 +25,15 @@ Partial Public Class frmEnquiryNew
         Me.btnRibbonAppraisal.Enabled = Me.DmsTextBox18.Text.Length > 0
         ' Without the NewAppraisal licence, only the frmAppraisal flow below runs.
         If hasLicence("NewAppraisal") Then
-            ' An empty field 65 means no appraisal exists yet. After that dialog there is no Exit
-            ' Sub, so the frmAppraisal flow below still runs.
+            ' An empty field 65 means no appraisal exists yet. After that dialog the record is
+            ' read back and the frmAppraisal flow below does not run.
             If get_data("Enquiry", 65, 0, 0) = "" Then 'New Appraisal
                 Using newappraisal As New frmAppraisalNew
                     newappraisal.ShowDialog()
                     newappraisal.Dispose()
                 End Using
+                ReadEnquiryRecord()
+                Exit Sub
             ElseIf get_data("Enquiry", 65, 2, 0) = "1" Then
                 Using newappraisal As New frmAppraisalNew(get_data("Enquiry", 65, 1, 0))
                     newappraisal.ShowDialog()
@@ -446,7 +448,7 @@ Partial Public Class frmEnquiryNew
     End Sub
 
     Private Sub TabControl2_Click(sender As Object, e As EventArgs) Handles TabControl2.Click
-        ' Several tabs share ribbonActivity. Keep this list in step with the reverse mapping in
+        ' Each tab maps to its own ribbon page. Keep this list in step with the reverse mapping in
         ' RibbonControl2_SelectedPageChanged.
         If TabControl2.SelectedTabPage Is tabCustomer Then Me.RibbonControl2.SelectedPage = ribbonCustomer
         If TabControl2.SelectedTabPage Is tabVehicleRequired Then Me.RibbonControl2.SelectedPage = ribbonVehicleRequired
@@ -455,8 +457,8 @@ Partial Public Class frmEnquiryNew
         If TabControl2.SelectedTabPage Is tbpFinance Then Me.RibbonControl2.SelectedPage = ribbonFinance
         If TabControl2.SelectedTabPage Is tabInformation Then Me.RibbonControl2.SelectedPage = ribbonInformation
 
-        If TabControl2.SelectedTabPage Is tabCallHistory Then Me.RibbonControl2.SelectedPage = ribbonActivity
-        If TabControl2.SelectedTabPage Is TabNotes Then Me.RibbonControl2.SelectedPage = ribbonActivity
+        If TabControl2.SelectedTabPage Is tabCallHistory Then Me.RibbonControl2.SelectedPage = ribbonCallHistory
+        If TabControl2.SelectedTabPage Is TabNotes Then Me.RibbonControl2.SelectedPage = ribbonNotes
         If TabControl2.SelectedTabPage Is tabSalesProcessing Then Me.RibbonControl2.SelectedPage = ribbonSalesProcessing
 
 
