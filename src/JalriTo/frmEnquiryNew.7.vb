@@ -122,6 +122,7 @@ Partial Public Class frmEnquiryNew
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         Dim frm = New frmAutotraderFeatures(EnquiryNo)
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
@@ -196,19 +197,21 @@ Partial Public Class frmEnquiryNew
         ' refreshed once.
         dms.NoEvents = True
 
-        Call dms.CreateRecordOnly("Customer") ' clear current data
-        dms.data("Customer", 1, 0, 0) = dms.data("Enquiry", 146, 0, 0)
-        dms.data("Customer", 2, 0, 0) = dms.data("Enquiry", 147, 0, 0)
-        dms.data("Customer", 3, 0, 0) = dms.data("Enquiry", 148, 0, 0)
-        dms.data("Customer", 4, 0, 0) = dms.data("Enquiry", 149, 0, 0)
-        ' Customer details cached on the enquiry (fields 146 to 149) are used as they are. The
-        ' customer files are read only when no cached name exists.
-        If dms.data("Customer", 1, 0, 0) = "" Then
-            Await ReadCustomer()
-        End If
-
-        dms.NoEvents = False
-        dms.RefreshControls()
+        Try
+            Call dms.CreateRecordOnly("Customer") ' clear current data
+            dms.data("Customer", 1, 0, 0) = dms.data("Enquiry", 146, 0, 0)
+            dms.data("Customer", 2, 0, 0) = dms.data("Enquiry", 147, 0, 0)
+            dms.data("Customer", 3, 0, 0) = dms.data("Enquiry", 148, 0, 0)
+            dms.data("Customer", 4, 0, 0) = dms.data("Enquiry", 149, 0, 0)
+            ' Customer details cached on the enquiry (fields 146 to 149) are used as they are. The
+            ' customer files are read only when no cached name exists.
+            If dms.data("Customer", 1, 0, 0) = "" Then
+                Await ReadCustomer()
+            End If
+        Finally
+            dms.NoEvents = False
+            dms.RefreshControls()
+        End Try
         Me.Text = "Sales Enquiry - [" & dms.data("Customer", 1, 0, 0) & "]"
     End Function
 
@@ -221,6 +224,7 @@ Partial Public Class frmEnquiryNew
 
             dms.data("Customer", 1, 0, 0) = dms.data("BusinessRec", 1, 0, 0)
             dms.data("Customer", 2, 0, 0) = dms.data("BusinessRec", 4, 1, 1) & " " & dms.data("BusinessRec", 4, 1, 2)
+            dms.data("Customer", 3, 0, 0) = dms.data("BusinessRec", 4, 5, 1)
             dms.data("Customer", 4, 0, 0) = dms.data("BusinessRec", 4, 3, 1)
             dms.data("Customer", 5, 0, 0) = dms.data("BusinessRec", 4, 3, 2)
             Dim businessValue As String = dms.data("BusinessRec", 2, 1, 1)
