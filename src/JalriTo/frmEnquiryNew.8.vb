@@ -61,8 +61,9 @@ Partial Public Class frmEnquiryNew
             End If
             updateIntent()
         Catch ex As Exception
-            ' Errors are only logged, so the record and the controls may be left partly set.
+            ' Errors are logged and passed on, so callers do not go on with a partly set record.
             WriteDiagnostics("JalriTo.frmEnquiry.ReadEnquiryRecord - Error: " & ex.Message)
+            Throw
         End Try
 
     End Function
