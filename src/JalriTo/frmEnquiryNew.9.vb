@@ -131,6 +131,7 @@ Partial Public Class frmEnquiryNew
             ReloadVehicle(htmlEditor)
         Catch ex As Exception
             WriteDiagnostics("Catastrophic Error in Quotation: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("The quotation could not be created." & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Quotation")
         End Try
     End Function
 
