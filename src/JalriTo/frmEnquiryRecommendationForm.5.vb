@@ -479,10 +479,11 @@ Partial Public Class FrmEnquiryRecommendationForm
 
 #Region "Static methods"
     Private Sub FrmEnquiryRecommendationForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim loadFailed As Boolean = False
         Try
             ' Events stay off while the record is built, so no DmsUpdated handler fires on
             ' half-loaded data. They are switched back on after the Try even if loading fails, and
-            ' a failure is only logged.
+            ' a failure is logged and the form is closed without saving.
             dms.NoEvents = True
             ReadSettings()
             If RecommendationId.IsNullOrEmpty Then
@@ -498,8 +499,13 @@ Partial Public Class FrmEnquiryRecommendationForm
             End If
         Catch ex As Exception
             WriteDiagnostics(String.Format("FrmEnquiryRecommendationForm.vb_Load - Error: {0}", ex.Message), Nothing)
+            loadFailed = True
         End Try
         dms.NoEvents = False
+        If loadFailed Then
+            Me.Close()
+            Return
+        End If
         dms.RefreshControls()
     End Sub
 
