@@ -77,7 +77,8 @@ Public Class frmEnquiryRecordTestDrive
                 clsDmsData.DmsMsgbox(dms.data("reply", 1))
             End If
         Catch ex As Exception
-            WriteDiagnostics("frmEnquiryRecordTestDrive_btnChangeVehicle_Click - Error: " & ex.Message)
+            WriteDiagnostics("frmEnquiryRecordTestDrive_btnSave_Click - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox("The test drive could not be saved: " & ex.Message)
         End Try
     End Sub
 
