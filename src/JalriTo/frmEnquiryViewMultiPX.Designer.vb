@@ -363,7 +363,7 @@ Partial Class frmEnquiryViewMultiPX
         Me.Label5.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Appearance.ForeColor = System.Drawing.Color.White
         Me.Label5.Appearance.Options.UseFont = True
-        Me.Label5.Appearance.Options.UseForeColor = False
+        Me.Label5.Appearance.Options.UseForeColor = True
         Me.Label5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Label5.ImageAlign = Nothing
         Me.Label5.Location = New System.Drawing.Point(0, 0)
