@@ -32,7 +32,7 @@ Public Class frmGdpr
                 dms.set_dataDate("ddate", 1, 0, 0, Date.Today)
                 Dim iDays As Integer =
                         dms.get_data("ddate", 1) - 180
-                If dms.get_record("Customer").StringVal.Split(AM) IsNot "" Then
+                If dms.get_record("Customer").StringVal <> "" Then
                     If dms.get_data("Customer", 39) = "" Then
                         dms.set_data("Customer", 39, 0, 0, 0)
                     End If
@@ -101,6 +101,8 @@ Public Class frmGdpr
     End Function
 
     Private Async Sub Save_Click(sender As Object, e As EventArgs) Handles Save.Click
+        If Not Save.Enabled Then Return
+        Save.Enabled = False
         If GDPRCheck Then
             ' Outside a GDPR check, ButtonPress stays empty in the audit record.
             ButtonPress = "S"
