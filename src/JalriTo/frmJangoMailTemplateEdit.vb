@@ -812,8 +812,8 @@ Public Class frmJangoMailTemplateEdit
     End Sub
 
     ''' <summary>
-    ''' Sends every template to the back office, one call per template, edited or not. e.Cancel is
-    ''' never set, so a failure is only logged and the form still closes. A failure part-way leaves
+    ''' Sends every template to the back office, one call per template, edited or not. On a failure
+    ''' the user is told and may cancel the close to keep the edits. A failure part-way leaves
     ''' the later templates unsent.
     ''' </summary>
     Private Sub frmJangoMailTemplateEdit_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
@@ -846,6 +846,7 @@ Public Class frmJangoMailTemplateEdit
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmJangoMailTemplateEdit.frmJangoMailTemplateEdit_Closing - Error: " & ex.Message)
+            e.Cancel = (DorleVo.clsDmsData.DmsMsgbox("The templates could not be saved: " & ex.Message & vbCrLf & "Close without saving?", MsgBoxStyle.YesNo, "Email Template Editor") = MsgBoxResult.No)
         End Try
     End Sub
 
