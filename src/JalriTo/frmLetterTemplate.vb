@@ -88,6 +88,8 @@ Public Class frmLetterTemplate
             InfoLabel.Visible = False
         Catch ex As Exception
             WriteDiagnostics("MIMETOLetter - Error: " & ex.Message, Nothing)
+            InfoLabel.Visible = False
+            clsDmsData.DmsMsgbox("Can't load or save letter: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
