@@ -79,6 +79,7 @@ Public Class frmMIMETOFleet
     ''' This must set the same editable columns as the Load handler.
     ''' </summary>
     Private Async Sub refreshrep()
+        Try
         dms.CreateRecordOnly("fl")
         dms.data("fl", 1) = dmsuser.BranchNo
         Await FleetReport.PopulateCallAsync("WIN.GET.MIMETO.FLEET", dms.record("fl"))
@@ -98,9 +99,13 @@ Public Class frmMIMETOFleet
         FleetReport.EditColumn(15, False)
         FleetReport.EditColumn(16, False)
         FleetReport.EditColumn(17, False)
+        Catch ex As Exception
+            Me.WriteDiagnostics("frmMIMETOFleet.refreshrep - Error: " & ex.Message)
+        End Try
     End Sub
 
     Private Async Sub FLdel_Click(sender As Object, e As EventArgs) Handles FLdel.Click
+        If FleetReport.SelectedRowIndex() = -1 Then Exit Sub
         If clsDmsData.DmsMsgbox("Delete selected records?", MsgBoxStyle.YesNo, "Delete Records") <> MsgBoxResult.Yes Then Exit Sub
         dms.CreateRecordOnly("del")
         dms.data("del", 1) = dmsuser.BranchNo
