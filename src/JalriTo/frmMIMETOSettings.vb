@@ -58,7 +58,7 @@ Public Class frmMIMETOSettings
                     lds.Visible = True
                     ' Only a flag of 1 ticks the job and appends the lead days. Otherwise the
                     ' label shows just its designer text.
-                    If dms.get_data("ACMJOBS", col2, i, 0) = 1 Then
+                    If dms.get_data("ACMJOBS", col2, i, 0) = "1" Then
                         servicechk.Checked = True
                         ' SERVICE and MOT both show the single SERVICE.LEAD value.
                         lds.Text &= dms.get_data("SERVMOTLEAD", 1, 0, 0)
@@ -69,7 +69,7 @@ Public Class frmMIMETOSettings
                     motchk.Visible = True
                     If motchk.Text <> dms.get_data("ACMJOBS", 1, i, 0) Then motchk.BackColor = Color.Red
                     ldm.Visible = True
-                    If dms.get_data("ACMJOBS", col2, i, 0) = 1 Then
+                    If dms.get_data("ACMJOBS", col2, i, 0) = "1" Then
                         motchk.Checked = True
                         ldm.Text &= dms.get_data("SERVMOTLEAD", 1, 0, 0)
                     Else
@@ -81,18 +81,18 @@ Public Class frmMIMETOSettings
                     vhcchk.Visible = True
                     If vhcchk.Text <> dms.get_data("ACMJOBS", 1, i, 0) Then vhcchk.BackColor = Color.Red
                     ldv.Visible = True
-                    If dms.get_data("ACMJOBS", col2, i, 0) = 1 Then
+                    If dms.get_data("ACMJOBS", col2, i, 0) = "1" Then
                         vhcchk.Checked = True
                         ldv.Text &= dms.get_data("VHCLEAD", 1, 0, 0)
                     Else
                         vhcchk.Checked = False
                     End If
                 Case 4
-                    dms.createrecord("PMILEAD", "PARAMETERS", "VHC.LEAD", DorleVo.clsDmsData.ReadAction.Read)
+                    dms.createrecord("PMILEAD", "PARAMETERS", "PMI.LEAD", DorleVo.clsDmsData.ReadAction.Read)
                     pmichk.Visible = True
                     If pmichk.Text <> dms.get_data("ACMJOBS", 1, i, 0) Then pmichk.BackColor = Color.Red
                     ldp.Visible = True
-                    If dms.get_data("ACMJOBS", col2, i, 0) = 1 Then
+                    If dms.get_data("ACMJOBS", col2, i, 0) = "1" Then
                         pmichk.Checked = True
                         ldp.Text &= dms.get_data("PMILEAD", 1, 0, 0)
                     Else
@@ -102,7 +102,7 @@ Public Class frmMIMETOSettings
                     vosachk.Visible = True
                     If vosachk.Text <> dms.get_data("ACMJOBS", 1, i, 0) Then vosachk.BackColor = Color.Red
                     ldvo.Visible = True
-                    If dms.get_data("ACMJOBS", col2, i, 0) = 1 Then
+                    If dms.get_data("ACMJOBS", col2, i, 0) = "1" Then
                         vosachk.Checked = True
                         ldvo.Text &= dms.get_data("PMILEAD", 1, 0, 0)
                     Else
@@ -112,7 +112,7 @@ Public Class frmMIMETOSettings
                     tachochk.Visible = True
                     If tachochk.Text <> dms.get_data("ACMJOBS", 1, i, 0) Then tachochk.BackColor = Color.Red
                     ldt.Visible = True
-                    If dms.get_data("ACMJOBS", col2, i, 0) = 1 Then
+                    If dms.get_data("ACMJOBS", col2, i, 0) = "1" Then
                         tachochk.Checked = True
                         ldt.Text &= dms.get_data("PMILEAD", 1, 0, 0)
                     Else
@@ -264,7 +264,7 @@ Public Class frmMIMETOSettings
         emailB = emailB.Replace("/MAKE/", "Renault")
         emailB = emailB.Replace("/MODEL/", "ZOE")
         emailB = emailB.Replace("/REGNO/", "ABC123")
-        emailB = emailB.Replace("/REGDATE/", "Smith")
+        emailB = emailB.Replace("/REGDATE/", "01/09/2014")
         emailB = emailB.Replace("/MILEAGE/", "5235")
         emailB = emailB.Replace("/SDATE/", "18/09/2019")
         emailB = emailB.Replace("/MDATE/", "23/10/2019")
@@ -527,7 +527,7 @@ Public Class frmMIMETOSettings
                 Exit Sub
             End If
 
-            Dim wm As EvlaTo.WordMerge = New EvlaTo.WordMerge()
+            Using wm As EvlaTo.WordMerge = New EvlaTo.WordMerge()
             ' Sending stops when the balance is below 0.5, in whatever unit WordMerge reports.
             Dim balance As Double = wm.CheckSmsBalance()
             If balance < 0.5 Then
@@ -556,6 +556,7 @@ Public Class frmMIMETOSettings
 
             txtInfo.Text &= vbNewLine & "Sending SMS ...."
             wm.SendSms(dms.get_record("SendSMS"))
+            End Using
 
         Catch ex As Exception
 
@@ -693,8 +694,8 @@ Public Class frmMIMETOSettings
             End Select
 
             ' Set up the data fields needed for the Wordmerge function, since it can't access the temporary data item here generated (and deleted by exit from MimetoDataItem() function)
-            ' maualprint fields used: 1=name, 2=addr1, 3=addr2, 4=addr3, 5=addr4, 6=addr5, 7=addr6, 8=make, 9=model, 10=vrm, 11=to, 12=ys, 14=followuptype, 15=template, 16=from, 19=lettername, 31=todaysdt, 32=mobile, 33=email, 34=tel, 40=vid
-            dms.CreateRecordOnly("maualprint")
+            ' manualprint fields used: 1=name, 2=addr1, 3=addr2, 4=addr3, 5=addr4, 6=addr5, 7=addr6, 8=make, 9=model, 10=vrm, 11=to, 12=ys, 14=followuptype, 15=template, 16=from, 19=lettername, 31=todaysdt, 32=mobile, 33=email, 34=tel, 40=vid
+            dms.CreateRecordOnly("manualprint")
             dms.set_data("manualprint", 1, 1, 0, mimetoItem.CustomerFullName)
             dms.set_data("manualprint", 1, 2, 0, mimetoItem.CustomerAddressLine(1))
             dms.set_data("manualprint", 1, 3, 0, mimetoItem.CustomerAddressLine(2))
