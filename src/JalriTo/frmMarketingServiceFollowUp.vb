@@ -248,6 +248,7 @@ Public Class frmMarketingServiceFollowUp
     ''' </summary>
     Private Sub SendViaClickToMail(ByVal MailData As Collection, ByVal TypeOfLetter As String)
 
+        Dim MailingDone As Boolean = False
         Try
             Dim NoOfCustomersFound As Integer = MailData.Count
             Dim ClickToMailTemplate As String = String.Empty
@@ -290,11 +291,11 @@ Public Class frmMarketingServiceFollowUp
                     ClickToMailTemplate = Path.GetFileName(dat(13))
                 End If
                 ' Value order follows the header: 0, 50, 51, 52 for the name parts, 1 to 5 for the
-                ' address, then 9, 7, 8 as reg, make, model, and 10, 11. Values are joined as they
-                ' are, with no quoting.
-                CustomerData = vbNewLine & dat(0) & "," & dat(50) & "," & dat(51) & "," & dat(52) & "," & dat(1) & "," &
-                               dat(2) & "," & dat(3) & "," & dat(4) & "," & dat(5) & "," & dat(9) & "," & dat(7) &
-                               "," & dat(8) & "," & dat(10) & "," & dat(11)
+                ' address, then 9, 7, 8 as reg, make, model, and 10, 11. Values holding a comma,
+                ' quote or line break are quoted.
+                CustomerData = vbNewLine & CsvField(dat(0)) & "," & CsvField(dat(50)) & "," & CsvField(dat(51)) & "," & CsvField(dat(52)) & "," & CsvField(dat(1)) & "," &
+                               CsvField(dat(2)) & "," & CsvField(dat(3)) & "," & CsvField(dat(4)) & "," & CsvField(dat(5)) & "," & CsvField(dat(9)) & "," & CsvField(dat(7)) &
+                               "," & CsvField(dat(8)) & "," & CsvField(dat(10)) & "," & CsvField(dat(11))
 
                 sb.Append(CustomerData)
                 CtmInfoForm.ProgressBar1.Value += 1
@@ -398,6 +399,7 @@ Public Class frmMarketingServiceFollowUp
                             ClickToMailInfo("Template: " & ClickToMailTemplate & " uploaded")
 
                             If .AddMailingList(MailingStage01) Then
+                                MailingDone = True
                                 CtmInfoForm.ProgressBar1.Value += 1
                                 ClickToMailInfo("Mailing list for " & TypeOfLetter & " uploaded")
 
@@ -408,13 +410,29 @@ Public Class frmMarketingServiceFollowUp
                     End If
                 End If
             End With
+            If Not MailingDone Then
+                CtmReset(MailData)
+                PopulateData()
+            End If
             CtmInfoForm.ProgressBar1.Value = 0
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmMarketingServiceFollowUp.SendViaClickToMail - Error: " & ex.Message, Nothing)
+            If Not MailingDone Then
+                CtmReset(MailData)
+                PopulateData()
+            End If
             clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Critical, "Navigator Click-to-Mail")
         End Try
 
     End Sub
+
+    Private Function CsvField(ByVal Value As String) As String
+        If Value Is Nothing Then Return String.Empty
+        If Value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            Return """" & Value.Replace("""", """""") & """"
+        End If
+        Return Value
+    End Function
 
     ''' <summary>
     ''' Sends each row's value 9 and a type code to the server reset program. "service" gives 1,
