@@ -194,6 +194,8 @@ Public Class frmMergeCustomerRecords
 
         Catch ex As Exception
             WriteDiagnostics("Error in frmMergeCustomerRecords.PopulateData(): " & ex.Message, Nothing)
+            Me.DmsButton1.Enabled = False
+            DorleVo.clsDmsData.DmsMsgbox("Unable to load the customer records for merging.", MsgBoxStyle.Exclamation, "Merge Customer Records")
         End Try
     End Sub
 
@@ -219,7 +221,7 @@ Public Class frmMergeCustomerRecords
     End Sub
 
     ''' <summary>
-    ''' PleaseWaitClear is reached only when no exception is thrown.
+    ''' PleaseWaitClear is reached whether or not an exception is thrown.
     ''' </summary>
     Private Sub SaveData()
         Try
@@ -257,6 +259,8 @@ Public Class frmMergeCustomerRecords
             dms.PleaseWaitClear()
         Catch ex As Exception
             WriteDiagnostics("Error in frmMergeCustomerRecords.SaveData(): " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            DorleVo.clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Merge Unsuccessful")
         End Try
     End Sub
 
@@ -281,6 +285,7 @@ Public Class frmMergeCustomerRecords
             dms.data("mergedata", 8, 0, 0) = dmsuser.BranchNo
         Catch ex As Exception
             WriteDiagnostics("Error in frmCustomerMergeRecords.GetValues(): " & ex.Message, Nothing)
+            Throw
         End Try
     End Sub
 
@@ -290,6 +295,7 @@ Public Class frmMergeCustomerRecords
     ''' </summary>
     Private Sub lvwArchVehicles_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles lvwArchVehicles.ItemCheck, lvwArch.ItemCheck
         Try
+            If sender IsNot Me.lvwArch Then Exit Sub
             ' Both lists have the same rows, so the index from either list selects the matching
             ' pair.
             Dim vUnderlyingItem As ListViewItem = Me.lvwKeep.Items.Item(e.Index)
@@ -308,6 +314,7 @@ Public Class frmMergeCustomerRecords
     ''' </summary>
     Private Sub lvwKeepVehicles_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles lvwKeepVehicles.ItemCheck, lvwKeep.ItemCheck
         Try
+            If sender IsNot Me.lvwKeep Then Exit Sub
             Dim vUnderlyingItem As ListViewItem = Me.lvwKeep.Items.Item(e.Index)
             If Me.lvwArch.Items(vUnderlyingItem.Index).Tag = "1" And vUnderlyingItem.Tag = "1" Then
                 Me.lvwArch.Items(vUnderlyingItem.Index).Checked = e.CurrentValue
