@@ -10,7 +10,7 @@ Public Class frmMimetoBlackListEdit
     Public BListItem As BlackListItem
     Public CustomerNumber As String = String.Empty
     ''' <summary>
-    ''' Set only by CustomerSearch when no account was picked; Load then closes the form.
+    ''' Set only by CustomerSearch when no account was picked or the search failed; Load then closes the form.
     ''' </summary>
     Private _noCust As Boolean = False
 
@@ -30,7 +30,8 @@ Public Class frmMimetoBlackListEdit
             Return cust
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmMimetoBlackListEdit.CustomerSearch - Error: " & ex.Message, Nothing)
-            ' Returns Nothing without setting _noCust.
+            ' Returns Nothing and sets _noCust so Load closes the form.
+            _noCust = True
             Return Nothing
         End Try
     End Function
