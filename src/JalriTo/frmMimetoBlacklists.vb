@@ -110,16 +110,20 @@ Public Class frmMimetoBlacklists
         Try
             Dim newitem As New frmMimetoBlackListEdit() With {.CustomerNumber = DmsTable1.data(RowNo, 1, 1)}
             newitem.ShowDialog()
-            Dim data = newitem.BListItem.ToString().Split(CChar(DorleVo.clsDmsData.VM))
-            ' Only a seven-field result updates the row. Column 1, the customer number used to
-            ' open the edit, is left unchanged.
-            If data.Length = 7 Then
-                DmsTable1.data(RowNo, 2, 1) = data(1)
-                DmsTable1.data(RowNo, 3, 1) = data(2)
-                DmsTable1.data(RowNo, 4, 1) = data(3)
-                DmsTable1.data(RowNo, 5, 1) = data(4)
-                DmsTable1.data(RowNo, 6, 1) = data(5)
-                DmsTable1.data(RowNo, 7, 1) = data(6)
+            If Not IsNothing(newitem.BListItem) Then
+                Dim data = newitem.BListItem.ToString().Split(CChar(DorleVo.clsDmsData.VM))
+                ' Only a seven-field result updates the row. Column 1, the customer number used to
+                ' open the edit, is left unchanged.
+                If data.Length = 7 Then
+                    DmsTable1.data(RowNo, 2, 1) = data(1)
+                    DmsTable1.data(RowNo, 3, 1) = data(2)
+                    DmsTable1.data(RowNo, 4, 1) = data(3)
+                    DmsTable1.data(RowNo, 5, 1) = data(4)
+                    DmsTable1.data(RowNo, 6, 1) = data(5)
+                    DmsTable1.data(RowNo, 7, 1) = data(6)
+                    _blacklist.AddItem(newitem.BListItem)
+                    SetColumns()
+                End If
             End If
             newitem.Dispose()
             newitem = Nothing
