@@ -462,7 +462,7 @@ Public Class frmMimetoConfig
             ' A "$CTM$|" prefix marks a Click-To-Mail template choice.
             If dms.get_data(_PARREC, 3, RowNo).StartsWith("$CTM$|") Then
                 dmsTblLetters.set_data(RowNo, 3, 1, "Yes")
-                dms.set_data(_PARREC, 3, RowNo, 0, Split(dms.get_data(_PARREC, 6), "|")(1))
+                dms.set_data(_PARREC, 3, RowNo, 0, Split(dms.get_data(_PARREC, 3, RowNo), "|")(1))
             Else
                 dmsTblLetters.set_data(RowNo, 3, 1, "No")
             End If
@@ -663,8 +663,8 @@ Public Class frmMimetoConfig
     Private Sub dmsTblLetters_RowSelected(RowNo As Integer) Handles dmsTblLetters.RowSelected
         Try
             ' 0 means no letter row is selected (see dmsTblLetters_RowClick).
-            If _currentRow > 0 Then
-                LetterChoose(dmsTblLetters.get_data(_currentRow, 1, 1), _currentRow)
+            If _currRow > 0 Then
+                LetterChoose(dmsTblLetters.get_data(_currRow, 2, 1), _currRow)
             End If
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmMimetoConfig.dmsTblLetters_RowSelected - Error: " & ex.Message)
@@ -676,8 +676,8 @@ Public Class frmMimetoConfig
     ''' </summary>
     Private Sub DmsButton5_Click(sender As Object, e As EventArgs) Handles DmsButton5.Click
         Try
-            If _currentRow > 0 Then
-                LetterChoose(dmsTblLetters.get_data(_currentRow, 1, 1), _currentRow)
+            If _currRow > 0 Then
+                LetterChoose(dmsTblLetters.get_data(_currRow, 2, 1), _currRow)
             End If
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmMimetoConfig.DmsButton5_Click - Error: " & ex.Message)
@@ -690,12 +690,12 @@ Public Class frmMimetoConfig
     ''' <param name="RowNo"></param>
     Private Sub dmsTblLetters_RowClick(RowNo As Integer) Handles dmsTblLetters.RowClick
         Try
-            ' _currentRow is shared with the stream list. Here it holds a 1-based table row, and
-            ' there a 0-based list index.
-            _currentRow = dmsTblLetters.RowsSelected()(0)
+            ' _currRow holds a 1-based table row, kept apart from the 0-based stream list index
+            ' in _currentRow.
+            _currRow = dmsTblLetters.RowsSelected()(0)
         Catch
             ' With an empty selection there is no first element, and 0 then stands for no row.
-            _currentRow = 0
+            _currRow = 0
         End Try
     End Sub
 
