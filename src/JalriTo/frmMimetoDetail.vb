@@ -188,8 +188,9 @@ Public Class frmMimetoDetail
     Private Sub btnServiceHist_Click(sender As Object, e As System.EventArgs) Handles btnServiceHist.Click
         Try
             ' If DataItem is Nothing this throws, and the error is only logged.
-            Dim frm As New frmCustomerHistory(DataItem.CustomerNumber, True)
-            frm.ShowDialog()
+            Using frm As New frmCustomerHistory(DataItem.CustomerNumber, True)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmMimetoDetail.btnServiceHist_Click - Error: " & ex.Message, Nothing)
         End Try
