@@ -167,11 +167,11 @@ Public Class frmMimetoOverview
                                 ' An empty term, from an empty box or a double space, stops
                                 ' testing the remaining terms for this part.
                                 If scriteria.Length = 0 Then Exit For
-                                ' This is a substring match, and a row is added for every matching
-                                ' part and term pair, so one record can be listed more than once.
-                                ' For example, the name JANE~DOE searched with "J D" gives two
-                                ' rows: JANE matches J and DOE matches D.
-                                If part.IndexOf(scriteria) >= 0 Then
+                                ' This is a substring match, and only the first matching part and
+                                ' term pair adds a row, so one record is listed once.
+                                ' For example, the name JANE~DOE searched with "J D" gives one
+                                ' row, although JANE matches J and DOE matches D.
+                                If Matched = False AndAlso part.IndexOf(scriteria) >= 0 Then
                                     Matched = True
                                     ' Column 3 holds the record index as text; RowClick parses it
                                     ' back into _current, so the column order must stay as set up
