@@ -172,9 +172,9 @@ Public Class DataItem
 			Try
 				Dim sName As String = String.Empty
 				sName = _raw(11)
-				If sName <> "" Then sName &= " "
+				If sName <> "" AndAlso _raw(12) <> "" Then sName &= " "
 				sName &= _raw(12)
-				If sName <> "" Then sName &= " "
+				If sName <> "" AndAlso _raw(13) <> "" Then sName &= " "
 				sName &= _raw(13)
 				Return sName
 			Catch ex As Exception
