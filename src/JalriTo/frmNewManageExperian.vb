@@ -196,7 +196,7 @@ Public Class frmNewManageExperian
         Dim fType As String
         Dim rCount As Integer
         ' The wait message is cleared in reportHidden_PopulateComplete once the CSV has been
-        ' written, not in this method.
+        ' written, or in this method when nothing is exported or the loop stops on an error.
         dms.PleaseWait("Downloading Export File...")
         dms.CreateRecordOnly("export")
         Try
@@ -221,7 +221,11 @@ Public Class frmNewManageExperian
                     UpdateExportDate(lvwExtracts.Items(Indx))
                 End If
             Next
+            If lvwExtracts.SelectedItems.Count = 0 Then
+                dms.PleaseWaitClear()
+            End If
         Catch ex As Exception
+            dms.PleaseWaitClear()
             clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Critical, "Experian Extract")
         End Try
     End Sub
@@ -254,6 +258,7 @@ Public Class frmNewManageExperian
             If dmsuser.StaffNo <> "1" Then
                 clsDmsData.DmsMsgbox("Can only be run by Navigator Helpdesk", MsgBoxStyle.Exclamation, "Experian Extracts")
                 Me.Close()
+                Exit Sub
             End If
             dms.PleaseWait("Initialising..")
             Try
@@ -425,11 +430,12 @@ Public Class frmNewManageExperian
             If fopen.ShowDialog = DialogResult.OK Then
                 dms.PleaseWait("Uploading File")
                 fname = fopen.FileName
-                Dim rea As StreamReader = New System.IO.StreamReader(fname)
+                Using rea As StreamReader = New System.IO.StreamReader(fname)
                 dms.WriteFile(System.IO.Path.Combine(Helpers.FolderHelper.ServerIncomingDirectory, "Experian_" & dms.data("Import") & "_update" & Environment.MachineName & ".csv"), System.Text.Encoding.ASCII.GetBytes(rea.ReadToEnd))
                 dms.CreateRecordOnly("Data")
                 dms.data("Data") = "Experian_" & dms.data("Import") & "_update" & Environment.MachineName & ".csv"
                 rea.Close()
+                End Using
                 dms.CreateRecordOnly("Result")
                 ' The RPC name follows the lookup value, e.g.
                 ' WIN.EXPERIAN.IMPORT.CUSTOMER.UPDATES.
@@ -453,5 +459,11 @@ Public Class frmNewManageExperian
 
     Private Sub DmsTextBox1_DmsUpdated() Handles DmsTextBox1.DmsUpdated
 
+    End Sub
+
+    Private Sub frmNewManageExperian_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If _watcher IsNot Nothing Then
+            _watcher.Dispose()
+        End If
     End Sub
 End Class
