@@ -307,7 +307,7 @@ Partial Public Class frmNewMarketingBuildCampaign
         Try
 
             btnDown.Enabled = True
-            btnUp.Enabled = False
+            btnUp.Enabled = True
 
             _selectedSelection += 1
 
@@ -326,12 +326,12 @@ Partial Public Class frmNewMarketingBuildCampaign
         Try
 
             btnUp.Enabled = True
-            btnDown.Enabled = False
+            btnDown.Enabled = True
 
             _selectedSelection -= 1
 
-            If _selectedSelection = _totSelections Then
-                btnUp.Enabled = False
+            If _selectedSelection = 1 Then
+                btnDown.Enabled = False
             End If
 
             Label4.Text = _selectedSelection
@@ -423,7 +423,7 @@ Partial Public Class frmNewMarketingBuildCampaign
     Private Sub btnEditSelection_Click(sender As Object, e As EventArgs) Handles btnEditSelection.Click
 
         Try
-            EditAdditionalCampaign(dms.get_data("Mailshot", 31, _toEdit, 0))
+            EditAdditionalCampaign(dms.get_data("Mailshot", 31, _toEdit + 1, 0))
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmNewMarketingCampaign.btnEditSelection_Click - Error: " & ex.Message, Nothing)
         End Try
