@@ -77,7 +77,7 @@ Partial Class frmNewMarketingBuildVehicleNewUsed
         '
         Me.DmsLookup1.AllowCreate = False
         Me.DmsLookup1.Amc = 1
-        Me.DmsLookup1.DefaultValue = "0"
+        Me.DmsLookup1.DefaultValue = "1"
         Me.DmsLookup1.Description = New String() {"New", "Used", "Both"}
         Me.DmsLookup1.DmsRecordName = "tmp"
         Me.DmsLookup1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
