@@ -21,9 +21,11 @@ Public Class frmNewMarketingCampaign
             Dim dlg As New frmNewMarketingBuildCampaign
             dlg.ShowDialog()
             dlg.Hide()
-            ' ListNo and Description must be read before Dispose below. The new campaign opens
-            ' with a quantity of 0.
-            DisplayCampaign(dlg.ListNo, dlg.Description, "0")
+            ' ListNo and Description must be read before Dispose below. Only a campaign saved
+            ' there opens, with a quantity of 0.
+            If dlg.DialogResult = DialogResult.OK Then
+                DisplayCampaign(dlg.ListNo, dlg.Description, "0")
+            End If
             dlg.Dispose()
             dlg = Nothing
             Populate()
