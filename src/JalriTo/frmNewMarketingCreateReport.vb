@@ -195,7 +195,7 @@ Public Class frmNewMarketingCreateReport
 
     Private Async Sub btnLoadTemplate_Click(sender As Object, e As EventArgs) Handles btnLoadTemplate.Click
         Try
-            Dim loadtemp As New frmNewMarketingLoadReportTemplate
+            Using loadtemp As New frmNewMarketingLoadReportTemplate
             loadtemp.ShowDialog()
             If loadtemp.DialogResult = Windows.Forms.DialogResult.OK Then
                 ' Refills the available list and clears the reported fields first, so every
@@ -220,6 +220,7 @@ Public Class frmNewMarketingCreateReport
                     Next
                 Next
             End If
+            End Using
 
         Catch ex As Exception
             WriteDiagnostics("Error in :" & ex.Message)
