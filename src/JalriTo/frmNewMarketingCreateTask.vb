@@ -42,8 +42,10 @@ Public Class frmNewMarketingCreateTask
 
             ' Each click adds one value to field 6 and one row to the table, so both lists stay in
             ' the same order.
-            dms.data("Data", 6, -1, 0) = lSelectSalesman.Salesman
-            DmsTable1.AddRow({lSelectSalesman.SalesmanName}, False, False)
+            If lSelectSalesman.Salesman <> "" Then
+                dms.data("Data", 6, -1, 0) = lSelectSalesman.Salesman
+                DmsTable1.AddRow({lSelectSalesman.SalesmanName}, False, False)
+            End If
 
             lSelectSalesman.Dispose()
             lSelectSalesman = Nothing
