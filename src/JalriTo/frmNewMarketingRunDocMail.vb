@@ -21,6 +21,8 @@ Public Class frmNewMarketingRunDocMail
     Private _lastEstimation As EvlaTo.Mailing.Estimation
     Private _proofName As String
     Private _lastMsg As String
+    Private _shownProofImage As Image
+    Private _submissionStarted As Boolean
     ''' <summary>
     ''' Placeholder shown while a proof, estimate or submission is in progress.
     ''' </summary>
@@ -211,9 +213,11 @@ Public Class frmNewMarketingRunDocMail
             Call ProcessMail()
             ' After a submission only Proof stays enabled, so the next mailing starts with a new
             ' proof and estimate.
-            dmsBtnSubmit.Enabled = False
-            dmsBtnEstimate.Enabled = False
-            dmsBtnProof.Enabled = True
+            If _submissionStarted Then
+                dmsBtnSubmit.Enabled = False
+                dmsBtnEstimate.Enabled = False
+                dmsBtnProof.Enabled = True
+            End If
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmNewMarketingRunDocMail.dmsBtnSubmit_Click - Error: " & ex.Message)
@@ -388,6 +392,7 @@ Public Class frmNewMarketingRunDocMail
             If ListId.Length = 0 Then
                 DorleVo.clsDmsData.DmsMsgbox("There are currently no address details attached to this mailshot", MsgBoxStyle.Information, _errorTitle)
                 Me.Close()
+                Exit Sub
             End If
 
             With dms
@@ -470,7 +475,6 @@ Public Class frmNewMarketingRunDocMail
             CheckBalanceOK()
 
             dms.PleaseWaitClear()
-            dms = Nothing
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmNewMarketingRunDocMail.Initiate - Error: " & ex.Message)
@@ -590,13 +594,15 @@ Public Class frmNewMarketingRunDocMail
             Dim sw As TextWriter = New StreamWriter(New FileStream(outputFile,
                                   FileMode.Create,
                                   FileAccess.Write))
+            Try
+                ' Only the first address record is used, so the proof shows one letter. It comes from
+                ' the CustomerID query, not the ListId query that Submit uses.
+                sw.Write(BuildSampleCsvFile(csvFile(0).Split(DorleVo.clsDmsData.VM), user))
 
-            ' Only the first address record is used, so the proof shows one letter. It comes from
-            ' the CustomerID query, not the ListId query that Submit uses.
-            sw.Write(BuildSampleCsvFile(csvFile(0).Split(DorleVo.clsDmsData.VM), user))
-
-            sw.Flush()
-            sw.Close()
+                sw.Flush()
+            Finally
+                sw.Close()
+            End Try
             sw = Nothing
 
 
@@ -655,12 +661,12 @@ Public Class frmNewMarketingRunDocMail
                 ' Fullname from 0, FirstName from 51, Surname from 52, and vehicle reg, make and
                 ' model from 7, 8 and 9. Each record needs at least 53 VM-separated fields. A
                 ' shorter one throws and the whole result comes back as Nothing.
-                TempString = vData(1) & "," & vData(2) & "," & vData(3) & "," & vData(4) & "," & vData(5)
-                TempString &= "," & vData(0) & "," & vData(51) & "," & vData(52) & "," & vData(7) & "," & vData(8) & "," & vData(9)
+                TempString = CsvField(vData(1)) & "," & CsvField(vData(2)) & "," & CsvField(vData(3)) & "," & CsvField(vData(4)) & "," & CsvField(vData(5))
+                TempString &= "," & CsvField(vData(0)) & "," & CsvField(vData(51)) & "," & CsvField(vData(52)) & "," & CsvField(vData(7)) & "," & CsvField(vData(8)) & "," & CsvField(vData(9))
                 ' The first three commas leave BranchName and StaffTitle empty before StaffName.
                 ' The next three leave StaffJobTitle and StaffTelephone empty before StaffEmail.
                 ' This keeps 17 values per row to match the header.
-                TempString &= ",,," & User.StaffName & ",,," & User.Email
+                TempString &= ",,," & CsvField(User.StaffName) & ",,," & CsvField(User.Email)
 
                 'Append if not first time
                 If ReturnString.Length > 0 Then ReturnString.Append(vbCrLf)
@@ -692,9 +698,9 @@ Public Class frmNewMarketingRunDocMail
 
             ' Same column layout as BuildDocmailCsvFile for a single record. Both must change
             ' together so the proof and the order use the same fields.
-            TempString = incoming(1) & "," & incoming(2) & "," & incoming(3) & "," & incoming(4) & "," & incoming(5)
-            TempString &= "," & incoming(0) & "," & incoming(51) & "," & incoming(52) & "," & incoming(7) & "," & incoming(8) & "," & incoming(9)
-            TempString &= ",,," & User.StaffName & ",,," & User.Email
+            TempString = CsvField(incoming(1)) & "," & CsvField(incoming(2)) & "," & CsvField(incoming(3)) & "," & CsvField(incoming(4)) & "," & CsvField(incoming(5))
+            TempString &= "," & CsvField(incoming(0)) & "," & CsvField(incoming(51)) & "," & CsvField(incoming(52)) & "," & CsvField(incoming(7)) & "," & CsvField(incoming(8)) & "," & CsvField(incoming(9))
+            TempString &= ",,," & CsvField(User.StaffName) & ",,," & CsvField(User.Email)
 
             Return Header1 & "," & Header2 & "," & Header3 & vbCrLf & TempString
 
@@ -704,6 +710,16 @@ Public Class frmNewMarketingRunDocMail
             Return Nothing
         End Try
 
+    End Function
+
+
+    ''' <summary>
+    ''' Quotes a CSV field that holds a comma, quote or line break, doubling any quotes inside it.
+    ''' </summary>
+    Private Function CsvField(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        If value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return value
+        Return """" & value.Replace("""", """""") & """"
     End Function
 
 
@@ -719,8 +735,10 @@ Public Class frmNewMarketingRunDocMail
 
             pnlInfoBg.Visible = True
 
+            _submissionStarted = False
             If ConfirmSubmit() Then
                 lblInfo.Text = "Submitting mailshot..."
+                _submissionStarted = True
                 Call Submit()
             Else
                 lblInfo.Text = ""
@@ -828,6 +846,8 @@ Public Class frmNewMarketingRunDocMail
             End With
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmNewMarketingRunDocMail.Submit - Error: " & ex.Message)
+            _submissionStarted = False
+            DorleVo.clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, _errorTitle)
         End Try
     End Sub
 
@@ -1049,6 +1069,8 @@ Public Class frmNewMarketingRunDocMail
                 ' proof PNG stays locked while it is shown.
                 Dim i As Image = Image.FromFile(_proofName)
                 picProof.Image = i
+                If _shownProofImage IsNot Nothing Then _shownProofImage.Dispose()
+                _shownProofImage = i
 
                 'What is the width and height?
                 picProof.Width = picProof.Image.Width + 5
