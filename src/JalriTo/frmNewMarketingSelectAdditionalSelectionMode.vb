@@ -339,8 +339,8 @@ Public Class frmNewMarketingSelectAdditionalSelectionMode
                 ' A Form must have TopLevel False before it can be added to another control's
                 ' Controls collection; otherwise WinForms throws ArgumentException.
                 .TopLevel = False
-                ' Clear takes out the previous sub-form without disposing it and raises
-                ' ControlRemoved, which rebuilds the grid.
+                ' Clear takes out the previous sub-form and raises ControlRemoved, which
+                ' disposes it and rebuilds the grid.
                 panelSelection.Controls.Clear()
                 panelSelection.Controls.Add(frmMarketingBuildInputDataForm)
                 frmMarketingBuildInputDataForm.Dock = DockStyle.Fill
@@ -2103,6 +2103,9 @@ Public Class frmNewMarketingSelectAdditionalSelectionMode
     ''' </summary>
     Private Sub panelSelection_ControlRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles panelSelection.ControlRemoved
         Try
+            ' A sub-form taken out by Clear is not disposed by Clear itself, so it is disposed
+            ' here; one already being disposed by its Add handler is left alone.
+            If e.Control IsNot Nothing AndAlso Not e.Control.IsDisposed AndAlso Not e.Control.Disposing Then e.Control.Dispose()
             Call PopulateSelection()
             ' Clearing the selection lets the user pick the same node again straight away.
             ' TreeView raises no AfterSelect for a click on the node that is already selected.
