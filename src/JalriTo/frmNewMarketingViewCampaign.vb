@@ -242,6 +242,11 @@ Public Class frmNewMarketingViewCampaign
 
     Private Sub FormStartSMS()
 
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf FormStartSMS))
+            Exit Sub
+        End If
+
         Try
 
             Dim ws As New EvlaTo.WordMerge
@@ -502,7 +507,7 @@ Public Class frmNewMarketingViewCampaign
         SetFilter(FilterState.NotEnabled)
         ' This is the same cap as the filter path, but it uses the page size instead of the match
         ' count.
-        If CDbl(Me._qty) < 250 Then
+        If Me._qty <> "" AndAlso CDbl(Me._qty) < 250 Then
             dms.set_datanumeric("Campaign", 6, 0, 0, Me._qty)
         Else
             dms.set_datanumeric("Campaign", 6, 0, 0, 250)
