@@ -228,7 +228,7 @@ Public Class frmNewMimetoEmailEdit
 
             Dim strFinish As String = "</table></body></html>"
 
-            strHtml = "<table width=""100%"">"
+            strHtml += "<table width=""100%"">"
             strHtml += "<tr><td>&nbsp;</td><td>&nbsp;</td><td>&nbsp;</td></tr>"
             Dim strLogoAlign As String = "center"
             ' The match ignores case. Blank or unknown alignments fall back to center.
@@ -342,7 +342,7 @@ Public Class frmNewMimetoEmailEdit
             strFind = SwapBookmark("registrationdate", "12/12/2015", strFind)
             strFind = SwapBookmark("companyname", _branchName, strFind)
             strFind = SwapBookmark("branchname", _branchName, strFind)
-            strFind = SwapBookmark("branchtelephone", _mainSettings.SmsBranchDepartmentTelephoneNumber, strFind)
+            strFind = SwapBookmark("branchtelephone", If(_mainSettings Is Nothing, String.Empty, _mainSettings.SmsBranchDepartmentTelephoneNumber), strFind)
             strFind = SwapBookmark("staffname", dmsuser.StaffName, strFind)
             strFind = SwapBookmark("staffemail", dmsuser.Email, strFind)
             strFind = SwapBookmark("online", strOnline, strFind)
