@@ -229,6 +229,7 @@ Partial Public Class frmNewMimetoSetup
             ' On any failure, editing is switched off. That also clears every field, so no
             ' half-loaded branch can be saved.
             SetFormAccess(False)
+            Throw
         End Try
     End Sub
 
@@ -297,6 +298,7 @@ Partial Public Class frmNewMimetoSetup
             chkEmailsOpened.Checked = False
             txtApiKey.Text = String.Empty
             ClearList(lvwMethodsPmi)
+            ClearList(lvwTacho)
             ClearList(lvwMethodsVosa)
             ClearList(lvwMethodsServiceMot)
             ClearList(lvwJangoGroups)
@@ -348,6 +350,7 @@ Partial Public Class frmNewMimetoSetup
             ' Must run before the Populate/Show calls so values from the previously edited branch
             ' do not linger.
             ClearFields()
+            dms.data("parameters", 1, 0, 0) = _currentBranch
             ShowEmailGroups()
             PopulateBranchParameters()
             SetFormAccess()
