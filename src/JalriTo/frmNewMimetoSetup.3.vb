@@ -74,8 +74,8 @@ Partial Public Class frmNewMimetoSetup
 
     ''' <summary>
     ''' Sends activation, parameters, methods, SMS templates and letter templates as separate
-    ''' back-end calls, in that order. An exception stops the remaining calls, and ClearFields runs
-    ''' in every case.
+    ''' back-end calls, in that order. An exception stops the remaining calls, is shown to the user
+    ''' and passed on to the caller, and ClearFields runs only when every call has completed.
     ''' </summary>
     Private Sub SaveSettings()
         Try
@@ -174,10 +174,11 @@ Partial Public Class frmNewMimetoSetup
 
             Dim error_out_3 As String = dms.CallProg("WIN.NEWACM.SET.LETTERS", dms.get_record("templateupdate")).StringVal
 
+            ClearFields()
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmNewMimetoSetup.SaveSettings - Error: " & ex.Message, Nothing)
-        Finally
-            ClearFields()
+            clsDmsData.DmsMsgbox("The settings could not be saved completely: " & ex.Message, MsgBoxStyle.Exclamation, "Save Failed")
+            Throw
         End Try
     End Sub
 
@@ -203,10 +204,20 @@ Partial Public Class frmNewMimetoSetup
 #Region "Jango Methods"
 
     ''' <summary>
-    ''' This runs on its own thread started by lvwJangoGroups_DoubleClick. Column 2 of the group row
+    ''' lvwJangoGroups_DoubleClick starts this on its own thread, and it then runs itself again on
+    ''' the form's thread. Column 2 of the group row
     ''' holds the group ID and is updated only when the edit form returns a different one.
     ''' </summary>
     Private Sub ShowPreview()
+
+        If Me.InvokeRequired Then
+            Try
+                Me.Invoke(New MethodInvoker(AddressOf ShowPreview))
+            Catch ex As Exception
+                WriteDiagnostics("JalriTo.frmNewMimetoSetup.ShowPreview - Error: " & ex.Message, Nothing)
+            End Try
+            Return
+        End If
 
         Dim lvwi As ListViewItem = GetListViewItem(lvwJangoGroups)
 
@@ -214,9 +225,9 @@ Partial Public Class frmNewMimetoSetup
 
             Dim frm As New frmNewMimetoEmailEdit(_currentBranchNumber, _currentBranchName, lvwi.Text, lvwi.SubItems(2).Text, _setup.BranchActionList.JangomailImageRef & _setup.BranchActionList.JangomailUserNumber & "/")
             frm.MainSettings = _setup.BranchActionList
-            frm.ShowDialog()
+            frm.ShowDialog(Me)
             If lvwi.SubItems(2).Text <> frm.GroupID Then
-                lvwJangoGroups.SelectedItems(0).SubItems(2).Text = frm.GroupID
+                lvwi.SubItems(2).Text = frm.GroupID
             End If
             frm.Dispose()
             frm = Nothing
@@ -267,6 +278,7 @@ Partial Public Class frmNewMimetoSetup
                 If frm.Description <> oldDesc Then
                     lvwMethodsServiceMot.SelectedItems(0).SubItems(1).Text = frm.Description
                 End If
+                frm.Dispose()
 
             End If
 
@@ -331,6 +343,7 @@ Partial Public Class frmNewMimetoSetup
                 If frm.Description <> oldDesc Then
                     lvwMethodsPmi.SelectedItems(0).SubItems(1).Text = frm.Description
                 End If
+                frm.Dispose()
 
             End If
         Catch ex As Exception
@@ -360,6 +373,7 @@ Partial Public Class frmNewMimetoSetup
                 If frm.Description <> oldDesc Then
                     lvwMethodsVosa.SelectedItems(0).SubItems(1).Text = frm.Description
                 End If
+                frm.Dispose()
 
             End If
         Catch ex As Exception
@@ -390,6 +404,7 @@ Partial Public Class frmNewMimetoSetup
                 If frm.Description <> oldDesc Then
                     lvwTacho.SelectedItems(0).SubItems(1).Text = frm.Description
                 End If
+                frm.Dispose()
 
             End If
 
