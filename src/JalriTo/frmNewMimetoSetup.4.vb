@@ -17,9 +17,9 @@ Partial Public Class frmNewMimetoSetup
             With Me.OpenFileDialog
                 .InitialDirectory = Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory
 
-                ' The dialog result is not checked; the File.Exists test below is what stops a
-                ' cancelled or empty selection.
-                .ShowDialog()
+                ' A cancelled dialog ends here; the File.Exists test below stops an empty
+                ' selection.
+                If .ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
                 Filename = .FileName
             End With
 
@@ -32,7 +32,11 @@ Partial Public Class frmNewMimetoSetup
                 Dim Contents As Byte()
                 ' CInt limits this to files under 2 GB; a larger length overflows and lands in the
                 ' Catch.
-                Contents = oBinaryReader.ReadBytes(CInt(oFile.Length))
+                Try
+                    Contents = oBinaryReader.ReadBytes(CInt(oFile.Length))
+                Finally
+                    oBinaryReader.Close()
+                End Try
 
                 ' Plain concatenation, so the template folder value must already end with a path
                 ' separator.
