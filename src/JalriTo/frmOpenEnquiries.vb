@@ -167,6 +167,10 @@ Public Class frmOpenEnquiries
 
             WriteDiagnostics("frmOpenEnquiries_btnCreateNew_Click - Error: " & ex.Message, Nothing)
 
+            If Not Me.IsDisposed Then
+                Me.Show()
+            End If
+
         End Try
 
     End Sub
