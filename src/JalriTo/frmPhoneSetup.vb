@@ -37,8 +37,12 @@ Public Class frmPhoneSetup
     End Sub
 
     Private Sub btnAddExtension_Click(sender As Object, e As EventArgs) Handles btnAddExtension.Click
-        ' The new extension number is one past the rows shown, e.g. three visible rows give "4".
-        Dim lExtensionNo As String = DmsReport1.VisibleRowCount + 1
+        ' The new extension number is one past the highest number shown, e.g. rows "1", "2" and "5" give "6".
+        Dim lHighest As Integer = 0
+        For lRow As Integer = 0 To DmsReport1.VisibleRowCount - 1
+            lHighest = Math.Max(lHighest, CInt(Val(DmsReport1.Item(lRow, 0))))
+        Next
+        Dim lExtensionNo As String = lHighest + 1
         Using form = New frmPhoneExtensionSetup(lExtensionNo)
             form.ShowDialog()
         End Using
