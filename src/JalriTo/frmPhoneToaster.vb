@@ -15,7 +15,7 @@ Public Class frmPhoneToaster
         Me.Size = New Size(400, 240)
         ' Pins the popup to the bottom-right of the primary work area, e.g. a 1920x1040 area puts
         ' it at (1520, 800).
-        Me.Location = New Point(Screen.PrimaryScreen.WorkingArea.Width - 400, Screen.PrimaryScreen.WorkingArea.Height - 240)
+        Me.Location = New Point(Screen.PrimaryScreen.WorkingArea.Right - 400, Screen.PrimaryScreen.WorkingArea.Bottom - 240)
         _PhoneNo = PhoneNo
     End Sub
 
@@ -33,6 +33,7 @@ Public Class frmPhoneToaster
             PickThread.SetApartmentState(Threading.ApartmentState.STA)
             PickThread.IsBackground = True
             PickThread.Start()
+            oApp.Dispose()
 
         Else
             Dim fFind As New frmCustomerSearch
@@ -41,10 +42,11 @@ Public Class frmPhoneToaster
             If fFind.ShowDialog() = DialogResult.OK Then
                 Using c As New Customer
                     c.CustomerId = fFind.Customer
+                    Dim selectedCustomer = fFind.Customer
 
 
                     Dim PickThread As Threading.Thread = New Threading.Thread(Sub()
-                        Application.Run(New JalriTo.frmCustomerMain("1") With {.CustomerId = fFind.Customer})
+                        Application.Run(New JalriTo.frmCustomerMain("1") With {.CustomerId = selectedCustomer})
 
 
                                                                               End Sub)
@@ -55,6 +57,7 @@ Public Class frmPhoneToaster
                 End Using
 
             End If
+            fFind.Dispose()
 
         End If
 
