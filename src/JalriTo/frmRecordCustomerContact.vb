@@ -23,10 +23,10 @@ Public Class frmRecordCustomerContact
 
     Private _calAppointmentLoaded As Boolean = False
     ''' <summary>
-    ''' This holds the internal date of the first day last loaded into a calendar, and both
-    ''' calendars share it.
+    ''' This holds the internal date of the first day last loaded into the appointment calendar.
     ''' </summary>
     Private _date As String = ""
+    Private _testDriveDate As String = ""
     Private _staffno As String = ""
 
     Private _vehId As String = ""
@@ -101,6 +101,7 @@ Public Class frmRecordCustomerContact
 
 
     Private Sub SaveContact()
+        Dim contactSaved As Boolean = False
         Try
 
             WriteDiagnostics("Saving Contact...", Nothing)
@@ -169,6 +170,7 @@ Public Class frmRecordCustomerContact
                 ' The back-end program returns the activities to pass on, and its result replaces
                 ' the fgaAct record.
                 dms.set_record("fgaAct", dms.CallProg("WIN.CUSTOMER.CONTACT", dms.get_record("Contact")))
+                contactSaved = True
 
 
                 '-------------------------------------------------------------------------
@@ -287,8 +289,11 @@ Public Class frmRecordCustomerContact
 
                     Dim API As NavigatorNrca = New NavigatorNrca(dmsuser.BranchNo, dmsuser.StaffNo)
                     dms.PleaseWait("Updating NRCA with customer contact details...")
-                    API.addActivity(dms.get_record("nrca"))
-                    dms.PleaseWaitClear()
+                    Try
+                        API.addActivity(dms.get_record("nrca"))
+                    Finally
+                        dms.PleaseWaitClear()
+                    End Try
 
                 End If
                 'NRCA end -------------------------------------------------------------------------------------------------------
@@ -304,8 +309,11 @@ Public Class frmRecordCustomerContact
 
                     Dim API As NavigatorSGB = New NavigatorSGB(dmsuser.BranchNo, dmsuser.StaffNo)
                     dms.PleaseWait("Updating Suzuki with customer contact details...")
-                    API.addActivity(dms.get_record("sgb"))
-                    dms.PleaseWaitClear()
+                    Try
+                        API.addActivity(dms.get_record("sgb"))
+                    Finally
+                        dms.PleaseWaitClear()
+                    End Try
                 End If
                 'Suzuki end -------------------------------------------------------------------------------------------------------
 
@@ -320,6 +328,12 @@ Public Class frmRecordCustomerContact
             End If
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmCustomerContact.SaveContact - Error: " & ex.Message, Nothing)
+            ' Only a contact the back-end has not yet stored is kept open for another try.
+            If Not contactSaved Then
+                _isClosing = False
+                btnSave.Enabled = True
+                dms.DMSMsgbox("The contact could not be saved: " & ex.Message, MsgBoxStyle.OkOnly, "Customer Contact")
+            End If
         End Try
 
     End Sub
@@ -422,6 +436,7 @@ Public Class frmRecordCustomerContact
             If _isClosing = False Then
                 _isClosing = True
                 SaveContact()
+                If Not _isClosing Then e.Cancel = True
             End If
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmCustomerContact.frmCustomerContact_Closing - Error: " & ex.Message, Nothing)
@@ -630,6 +645,7 @@ Public Class frmRecordCustomerContact
 
         Catch ex As Exception
             dms.PleaseWaitClear()
+            WriteDiagnostics("JalriTo.frmCustomerContact.PopulateAppointmentCalendar() - Error: " & ex.Message, Nothing)
         End Try
     End Sub
 
@@ -638,14 +654,14 @@ Public Class frmRecordCustomerContact
             dms.PleaseWait("Loanding Calendar")
 
             'Get the current date from the calendar control
-            _date = dms.Iconv(calTestDrive.Start.ToString("dd/MM/yyyy"), "D")
+            _testDriveDate = dms.Iconv(calTestDrive.Start.ToString("dd/MM/yyyy"), "D")
             Dim dayStr As String = calTestDrive.Start.ToString("dd/MM/yyyy")
 
             'Get the list of orders
             dms.CreateRecordOnly("tmp")
             dms.CreateRecordOnly("demoCal")
             dms.set_data("tmp", 1, 0, 0, vehicleId)
-            dms.set_data("tmp", 2, 0, 0, _date)
+            dms.set_data("tmp", 2, 0, 0, _testDriveDate)
             dms.set_data("tmp", 3, 0, 0, _staffno)
             dms.set_record("demoCal", dms.CallProg("WIN.DEMO.VEHICLE.DIARY", dms.get_record("tmp")))
 
@@ -696,7 +712,7 @@ Public Class frmRecordCustomerContact
                 appt.Description = ""
 
                 If Not apptLabelKey = "3" Then
-                    appt.Location = dms.get_data("calendar", iLoop, 7, 0)
+                    appt.Location = dms.get_data("demoCal", iLoop, 7, 0)
                 End If
 
                 appt.LabelKey = apptLabelKey
@@ -973,8 +989,8 @@ Public Class frmRecordCustomerContact
 
     Private Sub CalTestDrive_VisibleIntervalChanged(sender As Object, e As EventArgs) Handles calTestDrive.VisibleIntervalChanged
         If Not _isInit Then
-            ' This reloads only when the first visible date differs from the last loaded _date.
-            If dms.Iconv(calTestDrive.Start.ToString("dd/MM/yyyy"), "D") <> _date Then
+            ' This reloads only when the first visible date differs from the last loaded test drive date.
+            If dms.Iconv(calTestDrive.Start.ToString("dd/MM/yyyy"), "D") <> _testDriveDate Then
                 PopulateTestDriveCal(_vehId)
             End If
         End If
