@@ -44,7 +44,7 @@ Public Class frmSMSTemplateEditor
         ' Line breaks are stripped so the stored message is a single line.
         dms.set_data("save", 2, 0, 0, TbDescription.Text.Replace(Chr(13), "").Replace(Chr(10), ""))
         dms.WriteRecord("save")
-        TbDescription.Text = ""
+        TbDescription.Text = dms.get_data("save", 2, 0, 0)
     End Sub
 
     Private Sub DmsFields_RowSelected(RowNo As Integer) Handles DmsFields.RowSelected
@@ -52,6 +52,7 @@ Public Class frmSMSTemplateEditor
         SelText = DmsFields.get_data(RowNo, 1, 1)
         Dim CursorLoc = TbDescription.SelectionStart
         TbDescription.Text = TbDescription.Text.Insert(CursorLoc, SelText)
+        TbDescription.SelectionStart = CursorLoc + SelText.Length
 
     End Sub
 
