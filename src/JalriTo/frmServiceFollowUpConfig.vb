@@ -182,6 +182,7 @@ Public Class frmServiceFollowUpConfig
 
         Catch ex As Exception
             WriteDiagnostics(_CLSID & ".SaveStream - Error: " & ex.Message, Nothing)
+            Throw
         End Try
     End Sub
 
