@@ -54,6 +54,7 @@ Partial Public Class frmSetup
                         Case "B" : fieldType = "Check Box"
                         Case "L" : fieldType = "Lookup"
                         Case "X" : fieldType = "Memo"
+                        Case Else : fieldType = "Text"
                     End Select
 
                     .AddRow({dms.data("UserDefined", 1, loop1), fieldType, dms.data("UserDefined", 5, loop1), CStr(dms.datanumeric("UserDefined", 4, loop1))}, False, False)
@@ -190,6 +191,7 @@ Partial Public Class frmSetup
                         dms.datanumeric("UserDefined", 6, RowNo) = .Deleted
                         PopulateTables()
                     End If
+                    .Dispose()
                 End With
             End With
         Catch ex As Exception
@@ -315,6 +317,7 @@ Partial Public Class frmSetup
                         dms.datanumeric("VehicleUserDefined", 6, rowNo) = .Deleted
                         PopulateTables()
                     End If
+                    .Dispose()
                 End With
             End With
         Catch ex As Exception
@@ -355,6 +358,7 @@ Partial Public Class frmSetup
         FOLLOWUPtoolbar.Visible = False
         If _addNewItem Then
             dms.Delete("followup", _selrow + 1)
+            dms.WriteRecord("followup")
         End If
         _selrow = -1
         _addNewItem = False
