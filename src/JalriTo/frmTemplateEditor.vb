@@ -80,6 +80,7 @@ Public Class frmTemplateEditor
         dms.set_data("save", 2, 0, 0, HtmlEditor.Content.GetDocumentHtml().Replace(vbCr, "").Replace(vbLf, ""))
         dms.WriteRecord("save")
         HtmlEditor.Content.ClearContent()
+        template_SelectedIndexChanged(template, EventArgs.Empty)
     End Sub
 
     Private Sub template_SelectedIndexChanged(sender As Object, e As EventArgs) Handles template.SelectedIndexChanged
@@ -116,7 +117,7 @@ Public Class frmTemplateEditor
         dms.set_data("SendEmail", 4, 0, 0, dmsuser.Email)
         dms.set_data("SendEmail", 5, 0, 0, subject.Text)
         dms.set_data("SendEmail", 6, 0, 0, "")
-        HtmlEditor.Content.SaveDocumentHtmlToFile("D:\test.html")
+        HtmlEditor.Content.SaveDocumentHtmlToFile(IO.Path.Combine(IO.Path.GetTempPath(), "test.html"))
         dms.set_data("SendEmail", 10, 0, 0, HtmlEditor.Content.GetDocumentHtml().Replace(vbCr, "").Replace(vbLf, ""))
         dms.CreateRecordOnly("Answ")
         dms.set_record("Answ", dms.CallProg("WIN.SEND.HTML.EMAIL", dms.get_record("SendEmail")))
