@@ -24,10 +24,12 @@ Public Class frmUserEmailReport
     End Sub
 
     ''' <summary>
-    ''' Uses the values captured in RowClicked rather than RowNo, so without a preceding click these
-    ''' hold the previous row's values or Nothing.
+    ''' Reads the row values from RowNo, so selection without a preceding click uses the selected row.
     ''' </summary>
     Private Sub UserEmailReport_RowSelected(RowNo As Integer) Handles UserEmailReport.RowSelected
+        rowclk = UserEmailReport.Item(RowNo, 0)
+        rowclk2 = UserEmailReport.Item(RowNo, 7)
+        rowclk3 = UserEmailReport.Item(RowNo, 2)
         GroupControl1.Text = rowclk3
         dms.CreateRecordOnly("tmpclick")
 
