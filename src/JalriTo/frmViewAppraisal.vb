@@ -19,6 +19,10 @@ Public Class frmViewAppraisal
     End Sub
 
     Public Sub New(ByVal VehicleRegistration As String)
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
         Try
             ' Trim removes the outer spaces and Replace removes the inner ones, so " AB12 CDE "
             ' becomes "AB12CDE". A Nothing registration gives an empty string.
