@@ -177,6 +177,7 @@ Public Class frmViewNewCustomerList
     Private Sub btnSetupArchiving_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnSetupArchiving.ItemClick
         Dim ArchiveSetup As New frmCustomerDataArchiving
         ArchiveSetup.ShowDialog()
+        ArchiveSetup.Dispose()
     End Sub
 
     Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
