@@ -161,8 +161,8 @@ Public Class iContact
     ''' sends the picked message to it.
     ''' </summary>
     Public Function SendEmail() As String
+        Dim frmSelect As frmiContactSelect = Nothing
         Try
-            Dim frmSelect As frmiContactSelect
             _AccountId = GetAccountId()
             _ClientFolderId = getClientFolderId(_AccountId)
 
@@ -192,6 +192,10 @@ Public Class iContact
         Catch ex As Exception
             WriteDiagnostics("JalriTo.iContact.SendEmail - Error: " & ex.Message)
             Return Nothing
+        Finally
+            If frmSelect IsNot Nothing Then
+                frmSelect.Dispose()
+            End If
         End Try
 
         ' Returns the send id assigned to SendEmail above. It is Nothing on cancel or on any
@@ -312,7 +316,8 @@ Public Class iContact
 
             ' A response with no Content-Length header reports -1 and is treated as empty, giving
             ' "" rather than Nothing. Nothing means an exception was caught.
-            If xmlHttpRequest.GetResponse().ContentLength > 0 Then
+            Using xmlResponse As WebResponse = xmlHttpRequest.GetResponse()
+            If xmlResponse.ContentLength > 0 Then
 
                 xmlstream = New StreamReader(xmlHttpRequest.GetResponse.GetResponseStream)
                 xmlResult = New XmlDocument
@@ -323,6 +328,7 @@ Public Class iContact
             Else
                 Return ""
             End If
+            End Using
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.iContact.GetAccountId - Error: " & ex.Message)
@@ -353,7 +359,8 @@ Public Class iContact
         xmlHttpRequest.Headers.Add("API-Username", "YOUR_API_USERNAME")
         xmlHttpRequest.Headers.Add("API-Password", "YOUR_API_PASSWORD")
 
-        If xmlHttpRequest.GetResponse().ContentLength > 0 Then
+        Using xmlResponse As WebResponse = xmlHttpRequest.GetResponse()
+        If xmlResponse.ContentLength > 0 Then
 
             xmlstream = New StreamReader(xmlHttpRequest.GetResponse.GetResponseStream)
             xmlResult = New XmlDocument
@@ -364,6 +371,7 @@ Public Class iContact
         Else
             Return ""
         End If
+        End Using
     End Function
 
     ''' <summary>
@@ -416,7 +424,8 @@ Public Class iContact
 
             xmlHttpRequest.CookieContainer = New CookieContainer
 
-            If xmlHttpRequest.GetResponse().ContentLength > 0 Then
+            Using xmlResponse As WebResponse = xmlHttpRequest.GetResponse()
+            If xmlResponse.ContentLength > 0 Then
 
                 xmlstream = New StreamReader(xmlHttpRequest.GetResponse.GetResponseStream)
                 xmlResult = New XmlDocument
@@ -425,6 +434,7 @@ Public Class iContact
             Else
                 Return ""
             End If
+            End Using
         Catch ex As Exception
             WriteDiagnostics("JalriTo.iContact.CreateList - Error: " & ex.Message)
             Return Nothing
@@ -488,7 +498,8 @@ Public Class iContact
 
             xmlHttpRequest.CookieContainer = New CookieContainer
 
-            If xmlHttpRequest.GetResponse().ContentLength > 0 Then
+            Using xmlResponse As WebResponse = xmlHttpRequest.GetResponse()
+            If xmlResponse.ContentLength > 0 Then
 
                 xmlstream = New StreamReader(xmlHttpRequest.GetResponse.GetResponseStream)
                 xmlResult = New XmlDocument
@@ -497,6 +508,7 @@ Public Class iContact
             Else
                 Return ""
             End If
+            End Using
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.iContact.CreateCampaign - Error: " & ex.Message)
@@ -550,7 +562,8 @@ Public Class iContact
 
             xmlHttpRequest.CookieContainer = New CookieContainer
 
-            If xmlHttpRequest.GetResponse().ContentLength > 0 Then
+            Using xmlResponse As WebResponse = xmlHttpRequest.GetResponse()
+            If xmlResponse.ContentLength > 0 Then
 
                 xmlstream = New StreamReader(xmlHttpRequest.GetResponse.GetResponseStream)
                 xmlResult = New XmlDocument
@@ -559,6 +572,7 @@ Public Class iContact
             Else
                 Return ""
             End If
+            End Using
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.iContact.CreateWelcomeMessage - Error: " & ex.Message)
@@ -625,7 +639,8 @@ Public Class iContact
 
             xmlHttpRequest.CookieContainer = New CookieContainer
 
-            If xmlHttpRequest.GetResponse().ContentLength > 0 Then
+            Using xmlResponse As WebResponse = xmlHttpRequest.GetResponse()
+            If xmlResponse.ContentLength > 0 Then
 
                 xmlstream = New StreamReader(xmlHttpRequest.GetResponse.GetResponseStream)
                 xmlResult = New XmlDocument
@@ -645,6 +660,7 @@ Public Class iContact
             Else
                 Return Nothing
             End If
+            End Using
         Catch ex As Exception
             WriteDiagnostics("JalriTo.iContact.CreateContactList - Error: " & ex.Message)
             Return Nothing
@@ -701,7 +717,8 @@ Public Class iContact
 
             xmlHttpRequest.CookieContainer = New CookieContainer
 
-            If xmlHttpRequest.GetResponse().ContentLength > 0 Then
+            Using xmlResponse As WebResponse = xmlHttpRequest.GetResponse()
+            If xmlResponse.ContentLength > 0 Then
 
                 xmlstream = New StreamReader(xmlHttpRequest.GetResponse.GetResponseStream)
                 xmlstream.Close()
@@ -710,6 +727,7 @@ Public Class iContact
             Else
                 Return Nothing
             End If
+            End Using
         Catch ex As Exception
             WriteDiagnostics("JalriTo.iContact.CreateSubscription - Error: " & ex.Message)
             Return Nothing
@@ -745,6 +763,7 @@ Public Class iContact
             ' GetResponse throws a WebException for an HTTP error status. The Catch below then
             ' returns Nothing.
             response = CType(request.GetResponse(), HttpWebResponse)
+            Using response
 
             If request.HaveResponse AndAlso response IsNot Nothing Then
                 Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
@@ -773,6 +792,7 @@ Public Class iContact
             Else
                 Return Nothing
             End If
+            End Using
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.iContact.GetMessageList - Error: " & ex.Message)
@@ -825,6 +845,7 @@ Public Class iContact
             Dim response As HttpWebResponse
 
             response = CType(xmlHttpRequest.GetResponse(), HttpWebResponse)
+            Using response
 
             If xmlHttpRequest.HaveResponse AndAlso response IsNot Nothing Then
 
@@ -835,6 +856,7 @@ Public Class iContact
             Else
                 Return ""
             End If
+            End Using
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.iContact.SendMessage - Error: " & ex.Message)
