@@ -76,6 +76,8 @@ Friend Class oldfrmCustomerVehicle
         dms.set_record("Vehicle", Hpi.BuildCustomerRecord(CustomerId))
         DmsLookup1.LookupItemName = DmsLookup1.LookupItemName
         PopulateData()
+        VehicleMake = dms.get_data("Vehicle", 1, 1, 0)
+        VehicleModel = dms.get_data("Vehicle", 1, 2, 0)
     End Sub
 
 End Class
