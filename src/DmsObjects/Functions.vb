@@ -190,9 +190,10 @@ Public Class Functions
                     startInfo.WindowStyle = ProcessWindowStyle.Hidden
                     Process.Start(startInfo)
                     ' Returns at once without waiting for the printer process. A start failure
-                    ' also returns an empty string, with no log entry.
+                    ' is logged and also returns an empty string.
                     Return String.Empty
                 Catch ex As Exception
+                    LogError(String.Concat("Error starting DmsFormPrinter in GetDocument = ", ex.Message))
                     Return String.Empty
                 End Try
             End If
@@ -286,6 +287,7 @@ Public Class Functions
             End If
         Catch ex As Exception
             LogError(String.Concat("Error in GetDocument = ", ex.Message))
+            If Preview Then dms.PleaseWaitClear()
         End Try
         Return tmpdata
     End Function
@@ -460,6 +462,7 @@ Public Class Functions
             End If
         Catch ex As Exception
             LogError(String.Concat("Error in GetDocument2 = ", ex.Message))
+            If Preview Then dms.PleaseWaitClear()
         End Try
         Return tmpdata
     End Function
