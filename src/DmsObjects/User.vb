@@ -263,6 +263,7 @@ Public Class User
                             UserObj.GlobalSessionId = ""
                             Extensions.Global.DmsUser = UserObj
                             AppendDiagnostics("DmsObjects.User.Login() - deleting settings file...")
+                            log.Dispose()
 
                             Return False
                         End If
@@ -347,6 +348,8 @@ Public Class User
                     Catch ex As Exception
 
                         AppendDiagnostics("DmsObjects.User.Login() - Error in Login(): " & ex.Message)
+                        UserObj.LoggedIn = False
+                        Return False
                     End Try
                 End If
             End If
@@ -796,8 +799,9 @@ Public Class User
         ActivityRef As String,
         CustomerId As String)
         AppendDiagnostics("DmsObjects.User.AddActivity() - Begin...")
+        Dim dms As clsDmsData = Nothing
         Try
-            Dim dms As New clsDmsData
+            dms = New clsDmsData
             dms.createrecord("ActivityLog", "CUSTOMERS.INVOICES,STAFF.ACTIVITY", StaffNo & "." & DorleVo.clsDmsData.Date(), 2)
             Dim i As Integer = dms.Dcount("ActivityLog", 2, 0) + 1
             dms.set_data("ActivityLog", 1, i, 0, ActivityRef)
@@ -810,6 +814,7 @@ Public Class User
             dms.Dispose()
         Catch ex As Exception
             AppendDiagnostics("DmsObjects.User.AddActivity() - Error: " & ex.Message)
+            If dms IsNot Nothing Then dms.Dispose()
         End Try
     End Sub
 
@@ -976,13 +981,21 @@ Public Class User
                 i += 1
             Next
 
-            Dim svDouble As Double = 0
-            If Not Double.TryParse(stV & "." & sV, svDouble) Then
-                svDouble = 0
+            Dim svMajor As Long = 0
+            If Not Long.TryParse(stV, svMajor) Then
+                svMajor = 0
             End If
-            Dim csvdouble As Double = 0
-            If Not Double.TryParse(csV & "." & cvV, csvdouble) Then
-                csvdouble = 0
+            Dim svMinor As Long = 0
+            If Not Long.TryParse(sV, svMinor) Then
+                svMinor = 0
+            End If
+            Dim csMajor As Long = 0
+            If Not Long.TryParse(csV, csMajor) Then
+                csMajor = 0
+            End If
+            Dim csMinor As Long = 0
+            If Not Long.TryParse(cvV, csMinor) Then
+                csMinor = 0
             End If
             Dim cvInt As Long = 0
             If Not Long.TryParse(cV, cvInt) Then
@@ -992,9 +1005,9 @@ Public Class User
             If Not Long.TryParse(ccV, ccvLong) Then
                 ccvLong = 0
             End If
-            Dim isNewer As Boolean = svDouble > csvdouble
+            Dim isNewer As Boolean = svMajor > csMajor OrElse (svMajor = csMajor AndAlso svMinor > csMinor)
             If Not isNewer Then
-                If svDouble = csvdouble Then
+                If svMajor = csMajor AndAlso svMinor = csMinor Then
                     isNewer = cvInt > ccvLong
                 End If
             End If
