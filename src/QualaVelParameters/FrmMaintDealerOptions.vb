@@ -172,6 +172,7 @@ Public Class FrmMaintDealerOptions
             Dim PageName As String
 
             PageName = dms.InputBox("Name", "Enter Name of New Dealer Option Page", "")
+            If PageName = "" Then Exit Sub
             ' The list is reread under a read lock before appending, so the write goes against the
             ' current record.
             dms.createrecord("Page", "MODEL.DATA", "DEALER.OPTION.TABLES", clsDmsData.ReadAction.ReadLock)
@@ -196,6 +197,7 @@ Public Class FrmMaintDealerOptions
             Dim UpdateForm As New frmMaintUpdateDealerOption(CStr(_PageNo), pOptionNo, False)
 
             UpdateForm.ShowDialog()
+            UpdateForm.Dispose()
             ' The page is reloaded whatever the dialog result, so edits appear in the grid.
             Call populatePage(_PageNo)
         Catch ex As Exception
@@ -238,11 +240,11 @@ Public Class FrmMaintDealerOptions
         Try
             ' RowNo is used directly as the value position, because PopulatePageList adds rows in
             ' value order starting at 1.
-            dms.createrecord("Page", "MODEL.DATA", "DEALER.OPTION.TABLES", clsDmsData.ReadAction.ReadLock)
-            Dim PageName As String = dms.InputBox("Name", "Enter Page Description (prefix with ""*"" to remove from display)", dms.Data("Page", 1, RowNo))
-            dms.Data("Page", 1, RowNo) = PageName
+            dms.createrecord("PageList", "MODEL.DATA", "DEALER.OPTION.TABLES", clsDmsData.ReadAction.ReadLock)
+            Dim PageName As String = dms.InputBox("Name", "Enter Page Description (prefix with ""*"" to remove from display)", dms.Data("PageList", 1, RowNo))
+            dms.Data("PageList", 1, RowNo) = PageName
 
-            dms.WriteRecord("Page")
+            dms.WriteRecord("PageList")
             Call PopulatePageList()
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmMaintDealerOptions.tablePage_RowSelected - Error: " & ex.Message)
@@ -257,13 +259,18 @@ Public Class FrmMaintDealerOptions
         If vap.DialogResult = DialogResult.OK Then
             Call populatePage(_PageNo)
         End If
+        vap.Dispose()
     End Sub
 
     Private Async Sub BtnImportOptions_Click(sender As Object, e As EventArgs) Handles BtnImportOptions.Click
 
         If clsDmsData.DmsMsgbox("Please note that the only allowed vat codes are 'Q' for qualifying and 'Z' for non qualifying." & vbNewLine &
                       "All other values will result in the option being rejected.", MsgBoxStyle.OkCancel, "Warning!") = MsgBoxResult.Ok Then
-            Await ImportDealerOptionsAsync()
+            Try
+                Await ImportDealerOptionsAsync()
+            Catch ex As Exception
+                WriteDiagnostics("QualaVelParameters.frmMaintDealerOptions.BtnImportOptions_Click - Error: " & ex.Message)
+            End Try
         End If
     End Sub
 
