@@ -19,6 +19,7 @@ Public Class ValueAddedProducts
                     If frmForm.DialogResult = DialogResult.OK Then
                         MsgBox("Product successfully registered!", MsgBoxStyle.Information)
                     End If
+                    frmForm.Dispose()
 
                 Case "GARDX"
                     Dim frmForm As Form = New frmCreateGardXProduct
@@ -27,6 +28,7 @@ Public Class ValueAddedProducts
                     If frmForm.DialogResult = DialogResult.OK Then
                         MsgBox("Product successfully registered!", MsgBoxStyle.Information)
                     End If
+                    frmForm.Dispose()
 
 
                 Case Else
