@@ -45,7 +45,7 @@ Public Class VehicleOptionsService
         ' model.
         _dms.set_data("Temp", 3, 0, 0, _dms.get_data("Model", 30, 0, 0))
         If _dms.get_data("Model", 17, 0, 0) = "" Then
-            _dms.set_data("Model", 15, 0, 0, "1")
+            _dms.set_data("Model", 17, 0, 0, "1")
         End If
         If _dms.get_data("Model", 30, 0, 0) = "" Then
             _dms.set_data("Model", 30, 0, 0, _modelCode)
