@@ -7,7 +7,8 @@ Public Class VehicleParameters
     ''' ShowDialog is modal, so this blocks until the form closes.
     ''' </summary>
     Public Sub displayVehicleParameters()
-        Dim frmVehicleParameters As New frmVehicleParams
-        frmVehicleParameters.ShowDialog()
+        Using frmVehicleParameters As New frmVehicleParams
+            frmVehicleParameters.ShowDialog()
+        End Using
     End Sub
 End Class
