@@ -48,6 +48,8 @@ Public Class frmAddDealeroptionAnalysisCode
         Catch ex As Exception
             ' On error the dialog stays open and the caller gets no result yet.
             WriteDiagnostics("QualaVelParameters.frmAddDealeroptionAnalysisCode.btnOk_Click - Error: " & ex.Message, Nothing)
+            Cursor = System.Windows.Forms.Cursors.Default
+            DorleVo.clsDmsData.DmsMsgbox("Unable to save the analysis code: " & ex.Message, MsgBoxStyle.Exclamation, "Accessory Analysis Code")
         End Try
 
     End Sub
