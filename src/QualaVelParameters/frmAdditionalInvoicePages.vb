@@ -16,7 +16,7 @@ Public Class frmAdditionalInvoicePages
             Try
                 ' The extension test ignores case.
                 If masterForm.ToUpper.EndsWith(".MRT") Then
-                    Me.masterForms.Add(masterForm, masterForm.ToUpper)
+                    Me.masterForms.Add(IO.Path.GetFileNameWithoutExtension(masterForm).ToUpper, masterForm.ToUpper)
                 End If
             Catch
             End Try
@@ -35,6 +35,7 @@ Public Class frmAdditionalInvoicePages
                 .resizeTable()
             End With
             populateData()
+            getMasterFiles()
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmAdditionalInvoicePages.frmMaintUsedCarSpecs_Load - Error: " & ex.Message)
         End Try
@@ -84,7 +85,7 @@ Public Class frmAdditionalInvoicePages
     Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         Try
             For loopCnt As Integer = 1 To dms.Dcount("Pages", 1)
-                If Not FormExists(dms.data("Pages", 1, loopCnt)) Then
+                If Not FormExists(dms.data("Pages", 1, loopCnt) & dmsuser.BranchNo) Then
                     ' The file name is the page name followed by the branch number. For example,
                     ' "Extras" at branch 2 gives Extras2.mrt.
                     Dim newForm = dms.data("Pages", 1, loopCnt) & dmsuser.BranchNo & ".mrt"
@@ -170,7 +171,7 @@ Public Class frmAdditionalInvoicePages
         Try
             ' A zero size counts as absent. An exception also returns False, so that page gets a
             ' default copy.
-            FormExists = dms.GetFileSize(_REMOTEFORMSDIR & newForm) > 0
+            FormExists = dms.GetFileSize(IO.Path.Combine(_REMOTEFORMSDIR, newForm)) > 0
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmAdditionalInvoicePages.FormExists - Error: " & ex.Message)
         End Try
