@@ -36,6 +36,7 @@ Public Class frmBonus
 			Me.Close()
 		Catch ex As Exception
 			WriteDiagnostics("QualaVelParameters.frmBonus.btnClose_Click - Error: " & ex.Message, Nothing)
+			clsDmsData.DmsMsgbox(ex.Message, vbOKOnly Or vbExclamation, "Error Saving Bonus")
 		End Try
 	End Sub
 
