@@ -114,10 +114,15 @@ Public Class frmDealerOptionAnalysisCodes
 
             ' Refresh the table
             PopulateData()
+            btnDelete.Enabled = False
 
             Me.Cursor = System.Windows.Forms.Cursors.Default
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmDealerOptionAnalysisCodes.btnDelete_Click - Error: " & ex.Message, Nothing)
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+            PopulateData()
+            btnDelete.Enabled = False
+            DorleVo.clsDmsData.DmsMsgbox("The code could not be removed: " & ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 
