@@ -77,8 +77,8 @@ Public Class frmMainFinanceRates
     Private Sub DmsReport1_RowSelected(ByVal RowNo As Integer) Handles rptCPI.RowSelected
         Try
 
-            ' RowNo is used as the insurer number, the same numbering the Add button extends.
-            Dim f As New frmEditCPI(dms.record("Finance"), RowNo)
+            ' RowNo plus one is used as the insurer number, the same numbering the Add button extends.
+            Dim f As New frmEditCPI(dms.record("Finance"), RowNo + 1)
 
             f.ShowDialog()
 
