@@ -206,6 +206,7 @@ Partial Public Class frmMaintEnqManager
             ' type.
             dms.Data("tmp",1) = "APPRAISAL.FEATURE.LIST." & dms.Data("AppraisalVehicleType",1)
             dms.Data("tmp",2) = dms.InputBox("New Feature", "Add Feature")
+            If String.IsNullOrWhiteSpace(dms.Data("tmp",2)) Then Exit Sub
             ' Conditions use the same server program. Only the table key prefix differs.
             dms.CallProg("WIN.APPRAISAL.SETUP.TABLE.ADDLINE", dms.Record("tmp"))
             PopulateAppraisalTables()
@@ -219,6 +220,7 @@ Partial Public Class frmMaintEnqManager
             dms.CreateRecordOnly("tmp")
             dms.Data("tmp",1) = "APPRAISAL.BODY.CONDITION." & dms.Data("AppraisalVehicleType",1)
             dms.Data("tmp",2) = dms.InputBox("New Condition", "Add Condition")
+            If String.IsNullOrWhiteSpace(dms.Data("tmp",2)) Then Exit Sub
             dms.CallProg("WIN.APPRAISAL.SETUP.TABLE.ADDLINE", dms.Record("tmp"))
             PopulateAppraisalTables()
         Catch ex As Exception
