@@ -140,9 +140,13 @@ Partial Public Class frmMaintEnqManager
         End Try
     End Sub
 
-    Private Sub BtnSaveCSI_Click(sender As Object, e As EventArgs) Handles BtnSaveCSI.Click
-        SaveCisSettings()
-        clsDmsData.DmsMsgbox("CIS settings saved successfully!")
+    Private Async Sub BtnSaveCSI_Click(sender As Object, e As EventArgs) Handles BtnSaveCSI.Click
+        Try
+            Await SaveCisSettings()
+            clsDmsData.DmsMsgbox("CIS settings saved successfully!")
+        Catch ex As Exception
+            WriteDiagnostics("QualaVelParameters.frmMaintEnqManager.BtnSaveCSI_Click - Error: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub BtnSaveCloseRec_Click(sender As Object, e As EventArgs) Handles btnSaveClose.Click
@@ -211,10 +215,10 @@ Partial Public Class frmMaintEnqManager
     End Sub
 
     ''' <summary>
-    ''' As an Async Sub it cannot be awaited, so the caller's next statement runs before the
+    ''' It returns a Task, so the caller can await it before its next statement runs after the
     ''' back-end call finishes.
     ''' </summary>
-    Private Async Sub SaveCisSettings()
+    Private Async Function SaveCisSettings() As Task
 
         dms.CreateRecordOnly("ToSaveCisSettings")
         dms.set_data("ToSaveCisSettings", 1, 0, 0, CStr(dmsuser.BranchNo))
@@ -237,7 +241,7 @@ Partial Public Class frmMaintEnqManager
 
         Await dms.CallProgAsync("WIN.SALES.CIS.SETTINGS.SET", dms.record("ToSaveCisSettings"))
 
-    End Sub
+    End Function
 
     Private Async Function LoadRecommendationSettings() As Task
 
