@@ -136,6 +136,7 @@ Public Class frmMaintFinanceCo
 
             _CurrentRow = 0
             btnDelete.Enabled = False
+            btnRates.Enabled = False
 
             updateData()
         Catch ex As Exception
