@@ -44,8 +44,8 @@ Public Class frmMaintRFLTable
             Dim rflsNo As Integer
             ' Uses whichever count is larger, so no row counted by only one of them is left out of
             ' the grid.
-            If dms.Dcount("Rfl", 5) < dms.Dcount("Rfl") Then
-                rflsNo = dms.Dcount("Rfl")
+            If dms.Dcount("Rfl", 5) < dms.Dcount("Rfl", 1) Then
+                rflsNo = dms.Dcount("Rfl", 1)
             Else
                 rflsNo = dms.Dcount("Rfl", 5)
             End If
@@ -77,7 +77,7 @@ Public Class frmMaintRFLTable
     Private Sub btnNew_Click(sender As Object, e As EventArgs) Handles btnNew.Click
         Try
             ' The new row goes one past the last value position.
-            Dim n As Integer = dms.Dcount("Rfl") + 1
+            Dim n As Integer = Math.Max(dms.Dcount("Rfl", 1), dms.Dcount("Rfl", 5)) + 1
             txtboxFrf.Vmc = n
             DmsTextBox2.Vmc = n
             DmsTextBox3.Vmc = n
@@ -152,8 +152,9 @@ Public Class frmMaintRFLTable
 
     Private Sub btnAddRflBand_Click(sender As Object, e As EventArgs) Handles btnAddRflBand.Click
         Try
-            Dim frmRflBand As New frmMaintRflBands
-            frmRflBand.ShowDialog()
+            Using frmRflBand As New frmMaintRflBands
+                frmRflBand.ShowDialog()
+            End Using
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmMaintRFLTable.btnAddRflBand_Click - Error: " & ex.Message, Nothing)
         End Try
