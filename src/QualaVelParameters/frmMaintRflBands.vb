@@ -77,6 +77,7 @@ Public Class frmMaintRflBands
             For intElement = 1 To 3
                 dms.Delete("Bands", intElement, _CurrentRow)
             Next
+            Populate()
             btnDelete.Enabled = False
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmMaintRflBands.btnDelete_Click - Error: " & ex.Message)
