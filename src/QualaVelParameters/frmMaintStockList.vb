@@ -144,7 +144,16 @@ Public Class frmMaintStockList
             'Add entry to list
             dms.data("Fields", Amc, newRowNo, 0) = tblAvailable.data(RowNo, 1, 1)
             tblAvailable.DeleteRow(RowNo)
-            btnSpAddField.Enabled = False
+            Select Case Amc
+                Case 2
+                    btnSpAddField.Enabled = False
+                Case 3
+                    btnSmAddField.Enabled = False
+                Case 4
+                    btnVaAddField.Enabled = False
+                Case 5
+                    btnPxAddField.Enabled = False
+            End Select
             Dim listref As Integer
             ' A value starting with "U" is looked up 399 positions past its number in attribute 1,
             ' so "U5" reads the description at position 404; any other value is used as the
