@@ -78,14 +78,22 @@ Public Class frmMaintUpdateDealerOption
             'code to update the accessory supplier file if modified
             dms.createrecord("Accessory", "DMS.TEXT", "ACCESSORIES_SUPPLIERS", ReadAction.NoRetryLockedRecord)
             ' Attribute 18 is the supplier lookup's value at this option's position. CInt needs it
-            ' to be numeric, so a supplier must be chosen.
+            ' to be numeric, so the supplier list is updated only when a supplier is chosen.
             Dim vSupplier As String = dms.get_data("Option", 18, _Vmc, 1)
-            ' vcount is the number of entries under this supplier; a new description goes after
-            ' the last one, so with 3 entries it is written at position 4.
-            Dim vcount As Integer = dms.get_Dcount("Accessory", 2, CInt(vSupplier))
-            'determine if the option is in the supplier's list
-            If Not dms.get_data("Accessory", 2, CInt(vSupplier), vcount).Contains(DmsTextBox2.Text) Then
-                dms.set_data("Accessory", 2, CInt(vSupplier), vcount + 1, DmsTextBox2.Text)
+            If vSupplier <> "" Then
+                ' vcount is the number of entries under this supplier; a new description goes after
+                ' the last one, so with 3 entries it is written at position 4.
+                Dim vcount As Integer = dms.get_Dcount("Accessory", 2, CInt(vSupplier))
+                'determine if the option is in the supplier's list
+                Dim vFound As Boolean = False
+                For i As Integer = 1 To vcount
+                    If dms.get_data("Accessory", 2, CInt(vSupplier), i) = DmsTextBox2.Text Then
+                        vFound = True
+                    End If
+                Next
+                If Not vFound Then
+                    dms.set_data("Accessory", 2, CInt(vSupplier), vcount + 1, DmsTextBox2.Text)
+                End If
             End If
             dms.WriteRecord("Accessory")
             Me.Close()
@@ -101,9 +109,9 @@ Public Class frmMaintUpdateDealerOption
         Try
 
             If DorleVo.clsDmsData.DmsMsgbox("Delete Option?", MsgBoxStyle.YesNo, "Delete Option") = MsgBoxResult.Yes Then
-                ' This clears attributes 1 to 16 at this option's value position before the record
+                ' This clears attributes 1 to 18 at this option's value position before the record
                 ' is saved.
-                For x As Integer = 1 To 16
+                For x As Integer = 1 To 18
                     dms.Delete("Option", x, DmsLookup1.Vmc, 0)
                 Next
                 If _preConfig = True Then
@@ -127,8 +135,8 @@ Public Class frmMaintUpdateDealerOption
     Private Sub DmsTextBox3_DmsUpdated() Handles DmsTextBox3.DmsUpdated
         Try
 
-            If dms.get_data("Option2", 2, _Vmc, 0) <> "" Then
-                dms.set_data("Option2", 17, _Vmc, 0, "")
+            If dms.get_data("Option", 2, _Vmc, 0) <> "" Then
+                dms.set_data("Option", 17, _Vmc, 0, "")
             End If
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmMaintUpdateDealerOption.DmsTextBox3_DmsUpdated - Error: " & ex.Message, Nothing)
@@ -141,8 +149,8 @@ Public Class frmMaintUpdateDealerOption
     Private Sub DmsTextBox7_DmsUpdated() Handles DmsTextBox7.DmsUpdated
         Try
 
-            If dms.get_data("Option2", 17, _Vmc, 0) <> "" Then
-                dms.set_data("Option2", 2, _Vmc, 0, "")
+            If dms.get_data("Option", 17, _Vmc, 0) <> "" Then
+                dms.set_data("Option", 2, _Vmc, 0, "")
             End If
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmMaintUpdateDealerOption.DmsTextBox7_DmsUpdated - Error: " & ex.Message, Nothing)
