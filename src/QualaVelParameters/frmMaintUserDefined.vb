@@ -122,6 +122,7 @@ Public Class frmMaintUserDefined
                 dms.data("UserDefined", 7, RowNo, 0) = frmAdd.Deleted
                 PopulateTables()
             End If
+            frmAdd.Dispose()
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmMaintUserDefined.tableVehicleUserDefined_RowSelected_1 - Error: " & ex.Message, Nothing)
         End Try
