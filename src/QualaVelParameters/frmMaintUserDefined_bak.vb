@@ -148,6 +148,8 @@ Public Class frmMaintUserDefined_bak
                 ' On Cancel the data and the grid are left unchanged.
                 PopulateTables()
             End If
+
+            objfrmAddUserDefinedField.Dispose()
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmMaintUserDefined_bak.tableVehicleUserDefined_RowSelected - Error: " & ex.Message)
         End Try
