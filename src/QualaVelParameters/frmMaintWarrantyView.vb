@@ -26,11 +26,6 @@ Public Class frmMaintWarrantyView
         dms.CreateRecordOnly("WarrantyList")
         dms.Record("WarrantyList").StringVal = _data
         _RowNo = RowNo
-        ' Row numbers start at 1, so zero or less means nothing was selected.
-        If _RowNo <= 0 Then
-            clsDmsData.DmsMsgbox("No record selected", MsgBoxStyle.Exclamation, "Invalid Selection!")
-            Me.Close()
-        End If
         ' The designer binds every box to row 1. Rebinding to _RowNo makes all seven fields show
         ' and edit the selected row.
         DmsTextBox1.Vmc = _RowNo
@@ -51,6 +46,13 @@ Public Class frmMaintWarrantyView
 #End Region
 #Region "Form routines"
     Private Sub frmMaintWarrantyView_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Row numbers start at 1, so zero or less means nothing was selected.
+        If _RowNo <= 0 Then
+            clsDmsData.DmsMsgbox("No record selected", MsgBoxStyle.Exclamation, "Invalid Selection!")
+            Me.DialogResult = DialogResult.Cancel
+            Me.Close()
+            Exit Sub
+        End If
         dms.NoEvents = False
         dms.RefreshControls()
     End Sub
