@@ -15,14 +15,17 @@ Public Class frmModelRemover
         If DmsModelLookup.LookupItemName <> "" And _vehicleModel <> Nothing Then
 
             dms.CreateRecord("CurrentModels", "MODEL.DATA", DmsModelLookup.LookupItemName, DorleVo.clsDmsData.ReadAction.ReadAndRefreshLock)
-            ' Prepends a star instead of deleting the model; clicking again on the same model adds
-            ' another star.
-            dms.set_data("CurrentModels", 1, _vehicleModel, 0, "*" & dms.get_data("CurrentModels", 1, _vehicleModel, 0))
+            ' Prepends a star instead of deleting the model; a model that already has a star
+            ' keeps just the one.
+            Dim currentModel As String = dms.get_data("CurrentModels", 1, _vehicleModel, 0)
+            If Not (currentModel & "").StartsWith("*") Then
+                dms.set_data("CurrentModels", 1, _vehicleModel, 0, "*" & currentModel)
+            End If
             dms.WriteRecord("CurrentModels")
             Me.Refresh()
             dms.RefreshControls()
-            DmsModelLookup.DmsRecordName = Nothing
-            DmsModelLookup.DmsRecordName = _vehicleMake & ".MODELS"
+            DmsModelLookup.LookupItemName = Nothing
+            DmsModelLookup.LookupItemName = _vehicleMake & ".MODELS"
 
         End If
     End Sub
