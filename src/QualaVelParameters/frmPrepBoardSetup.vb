@@ -26,6 +26,7 @@ Public Class frmPrepBoardSetup
     Private Sub DmsButton1_Click(sender As System.Object, e As System.EventArgs) Handles DmsButton1.Click
         ' *** PURPOSE: Add a new prep board status
         Dim pstatus As String = dms.InputBox("Status", "Add New Prep Status", "")
+        If String.IsNullOrEmpty(pstatus) Then Exit Sub
         dms.CreateRecord("PrepStatus", "PARAMETERS", "VEHICLE.SALE.PREPARATION", DorleVo.clsDmsData.ReadAction.Lock)
         dms.Data("PrepStatus", 1, -1, 0) = pstatus
         dms.WriteRecord("PrepStatus")
