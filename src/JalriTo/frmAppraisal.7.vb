@@ -98,7 +98,7 @@ Partial Public Class frmAppraisal
         Catch ex As Exception
             ' Any failure in the call or in copying the values reaches the caller as this one
             ' exception.
-            Throw New InvalidOperationException("Failed to get glass values")
+            Throw New InvalidOperationException("Failed to get glass values", ex)
         End Try
     End Function
     Private Async Sub QualaVelType1_DmsChanged()
@@ -185,7 +185,11 @@ Partial Public Class frmAppraisal
     End Sub
 
     Private Async Sub BtnCapValuation_Click(sender As Object, e As EventArgs) Handles BtnCapValuation.Click
-        Await GetCapValuation()
+        Try
+            Await GetCapValuation()
+        Catch ex As Exception
+            LogException(New DmsNavigatorException(ex.Message, ex, "JalriTo", dms.dbVersion, dms.navUser, System.Reflection.MethodBase.GetCurrentMethod().Name))
+        End Try
     End Sub
 
 
