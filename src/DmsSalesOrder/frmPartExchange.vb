@@ -759,8 +759,8 @@ Friend Class frmPartExchange
             dms.data("Glasses", 1, 0, 0) = result.GlassesAdjusted
             dms.data("Glasses", 2, 0, 0) = result.GlassesTrade
         Catch ex As Exception
-            ' The original exception is not attached, so callers see only this message.
-            Throw New InvalidOperationException("Failed to get glass values")
+            ' The original exception is attached as the inner exception.
+            Throw New InvalidOperationException("Failed to get glass values", ex)
         End Try
     End Function
 
