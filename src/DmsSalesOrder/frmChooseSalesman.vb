@@ -34,13 +34,13 @@ Public Class frmChooseSalesman
         End Set
     End Property
 
-    Private Sub frmChooseSalesman_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Async Sub frmChooseSalesman_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             dms.CreateRecordOnly("tmp")
             ' The staff report reads the sales manager from attribute 1 of tmp.
             dms.set_data("tmp", 1, 0, 0, Me._SalesManager)
 
-            Me.DmsReport1.PopulateCallAsync("WIN.STAFF.MANAGED.STAFF", dms.record("tmp"), False)
+            Await Me.DmsReport1.PopulateCallAsync("WIN.STAFF.MANAGED.STAFF", dms.record("tmp"), False)
         Catch ex As Exception
             ' Failures are only logged, and the form still opens.
             Me.WriteDiagnostics("frmChooseSalesman_frmChooseSalesman_Load - Error: " & ex.Message, Nothing)
