@@ -473,4 +473,27 @@ Public Class JalriToTests
             Assert.Contains("View your vehicle at https://portal.example/C100", list.GetJangoMailHtmlTemplate(1).InsertFieldsPlainText(item))
         End Using
     End Sub
+
+    ' A close the server refuses leaves the enquiry open: the dialog shows the reason and does not
+    ' answer OK, so the enquiry screen does not take the enquiry as closed.
+    <Fact>
+    Public Sub Job3_AnEnquiryCloseTheServerRefusesIsNotTakenAsDone()
+        Dim messages As New List(Of String), result As DialogResult
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.ENQUIRY.CLOSE", "0þEnquiry has an open order"}}),
+              driver = Drive(Function(f, n)
+                                 If n = 0 Then
+                                     Press(f, "btnClose")
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function, messages)
+            Using f As New frmCloseEnquiry("42", "C100")
+                result = f.ShowDialog()
+            End Using
+            Assert.True(Called(answers, "WIN.CUSTOMER.ENQUIRY.CLOSE"))
+        End Using
+        Assert.Contains(messages, Function(m) m.Contains("Enquiry has an open order"))
+        Assert.NotEqual(DialogResult.OK, result)
+    End Sub
 End Class
