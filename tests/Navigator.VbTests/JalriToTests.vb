@@ -496,4 +496,27 @@ Public Class JalriToTests
         Assert.Contains(messages, Function(m) m.Contains("Enquiry has an open order"))
         Assert.NotEqual(DialogResult.OK, result)
     End Sub
+
+    ' The sales group chosen while editing a listed campaign link goes to that link; the next
+    ' link keeps its own group.
+    <Fact>
+    Public Sub Job8_TheGroupChosenForAnEditedLinkGoesToThatLink()
+        Dim data As New PrideRel.DynamicArray With {.StringVal = "þþþhttp://a.exampleü5üCall AýHTTP://b.exampleü3üCall BþG1ýG2"}
+        Dim groups As String() = Nothing
+        Using answers = _server.Answering(Function(prog, d) If(d.StartsWith("WIN.SALES.CHOOSE.GROUPþ"), DmsPurchaseOrderTests.Report("IdýCodeýName", "G9ýT9ýTEAM NINE"), Nothing)),
+              driver = Drive(Function(f, n)
+                                 Dim list = Child(Of DmsReport)(f, "rptGroups")
+                                 If list.DataRowCount = 0 Then Return False
+                                 DmsPurchaseOrderTests.DoubleClickRow(list, 0)
+                                 Press(f, "DmsButton2") ' Save
+                                 Return True
+                             End Function)
+            Using f As New frmCreateLink("http://a.example", "Call A", data) ' as a right click on the link in the email editor opens it
+                f.ShowDialog()
+                Assert.Equal("C", f.CloseF)
+                groups = {f.Data.Extract(5, 1, 1), f.Data.Extract(5, 2, 1)}
+            End Using
+        End Using
+        Assert.Equal({"G9", "G2"}, groups)
+    End Sub
 End Class
