@@ -84,6 +84,7 @@ Partial Public Class frmViewReadOnlyAppraisal
             tInit.Start()
             tInit.Join()
 
+            Dim loadFailed As Boolean = False
             Try
                 pnlVal.BackColor = Color.White
                 lblGlassesAdjusted.Text = ""
@@ -152,6 +153,7 @@ Partial Public Class frmViewReadOnlyAppraisal
                 ' This runs after all the writes above so the bound controls show them.
                 dms.RefreshControls()
             Catch ex As Exception
+                loadFailed = True
                 strCFN += AM & "Error: " & ex.Message
                 LogException(New DmsNavigatorException(ex.Message, ex, "JalriTo", dms.dbVersion, dms.navUser, MethodBase.GetCurrentMethod.Name))
             End Try
@@ -176,8 +178,8 @@ Partial Public Class frmViewReadOnlyAppraisal
             lblCapPreviousClean.Text = dms.get_data("Appraisal", 221, 2, 0)
             lblCapPreviousAve.Text = dms.get_data("Appraisal", 221, 3, 0)
             lblCapPreviousBelowAve.Text = dms.get_data("Appraisal", 221, 4, 0)
-            ' This is reached only when no exception was thrown above.
-            _saved = False
+            ' A failed load leaves _saved set, so closing does not write the partial record back.
+            _saved = loadFailed
         Catch ex As Exception
             ResumeLayout()
             strCFN += AM & "Error: " & ex.Message
