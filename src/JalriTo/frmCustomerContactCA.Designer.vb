@@ -502,7 +502,7 @@ Partial Class frmCustomerContactCA
         '
         Me.btnSendLetter.BackColor = System.Drawing.Color.MediumBlue
         Me.btnSendLetter.DefaultButton = False
-        Me.btnSendLetter.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnSendLetter.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnSendLetter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSendLetter.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSendLetter.ForeColor = System.Drawing.Color.White
@@ -536,7 +536,7 @@ Partial Class frmCustomerContactCA
         '
         Me.btnMoreReviews.BackColor = System.Drawing.Color.MediumBlue
         Me.btnMoreReviews.DefaultButton = False
-        Me.btnMoreReviews.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnMoreReviews.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnMoreReviews.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnMoreReviews.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnMoreReviews.ForeColor = System.Drawing.Color.White
