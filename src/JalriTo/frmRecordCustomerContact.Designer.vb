@@ -219,7 +219,7 @@ Partial Class frmRecordCustomerContact
         Me.btnMoreReviews.Appearance.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnMoreReviews.Appearance.Options.UseFont = True
         Me.btnMoreReviews.DefaultButton = False
-        Me.btnMoreReviews.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnMoreReviews.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnMoreReviews.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnMoreReviews.Location = New System.Drawing.Point(411, 84)
         Me.btnMoreReviews.Name = "btnMoreReviews"
@@ -266,7 +266,7 @@ Partial Class frmRecordCustomerContact
         Me.btnSendLetter.Appearance.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSendLetter.Appearance.Options.UseFont = True
         Me.btnSendLetter.DefaultButton = False
-        Me.btnSendLetter.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnSendLetter.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnSendLetter.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSendLetter.Location = New System.Drawing.Point(524, 84)
         Me.btnSendLetter.Name = "btnSendLetter"
