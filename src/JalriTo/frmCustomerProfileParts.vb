@@ -98,13 +98,14 @@ Public Class frmCustomerProfileParts
     Private Sub frmCustomerProfileParts_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         Try
             ' Cancel only sets this flag, so every other way of closing the form saves the
-            ' profile. A failed save is logged and does not stop the close.
+            ' profile. A failed save is logged and shown, and does not stop the close.
             If _Cancel Then Return
             dms.CreateRecordOnly("Result")
             dms.set_record("Result", dms.CallProg("WIN.CUSTOMER.PARTS.PROFILE.SET", dms.get_record("PartsProfile")))
 
         Catch ex As Exception
             Me.WriteDiagnostics("JalriTo.frmCustomerProfileParts.frmCustomerProfileParts_Closing - Error: " & ex.Message, Nothing)
+            DmsMsgbox("The parts profile could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 
