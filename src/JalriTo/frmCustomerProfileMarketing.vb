@@ -46,13 +46,14 @@ Public Class frmCustomerProfileMarketing
     Protected Overrides Sub OnClosing(ByVal e As System.ComponentModel.CancelEventArgs)
         Try
             ' The whole Marketing record, including the check box edits, is written back on every
-            ' close unless Cancel was called first. Errors are only logged, so the form still
-            ' closes.
+            ' close unless Cancel was called first. Errors are logged and shown, and the form
+            ' still closes.
             If Not _Cancel Then
                 Call dms.CallProg("WIN.CUSTOMER.PROFILE.MARKETING.SET", dms.Record("Marketing"))
             End If
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmCustomerProfileMarketing.OnClosing - Error: " & ex.Message, Nothing)
+            DmsMsgbox("The marketing profile could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
 
