@@ -290,6 +290,10 @@ Partial Public Class frmCreateAppointment
                 dms.data("tmp", 3, 0, 0) = dmsuser.StaffNo
                 dms.CreateRecordOnly("Result")
                 dms.record("Result") = dms.CallProg("WIN.CUSTOMER.MOVE.VEHICLE", dms.record("tmp"))
+                If dms.data("Result", 1, 0, 0) = "0" Then
+                    clsDmsData.DmsMsgbox("Error: " & dms.data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Transfer Vehicle")
+                    Exit Sub
+                End If
                 Me.CustomerId = dms.data("Result", 2, 0, 0)
 
                 Me.SetCustomerId(C)
