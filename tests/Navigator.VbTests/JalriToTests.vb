@@ -519,4 +519,32 @@ Public Class JalriToTests
         End Using
         Assert.Equal({"G9", "G2"}, groups)
     End Sub
+
+    ' Leaving the model box of the customer's wanted vehicle without changing the model keeps
+    ' the rest of the requirement.
+    <Fact>
+    Public Sub Job2_TheWantedVehicleKeepsItsDetailsWhenTheModelIsLeftUnchanged()
+        TestItems.Put("VEHICLES.WANTED", "C100", "FORDýFOCUSýZETECýBLUE")
+        Dim left As Boolean
+        Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing)),
+              driver = Drive(Function(f, n)
+                                 If f.GetType().Name = "frmCustomerSearch" AndAlso Not left Then Return ChooseCustomer(f, n)
+                                 If f.GetType().Name = "frmCustomerMain" AndAlso n = 0 Then
+                                     CType(DmsPurchaseOrderTests.Member(f, "btnVehicleRequired"), DevExpress.XtraBars.BarItem).PerformClick()
+                                     Return True
+                                 End If
+                                 If f.GetType().Name = "frmCustomerMain" Then
+                                     Dim page = CType(DmsPurchaseOrderTests.Member(f, "frm6"), TalvoTia.frmDmsBase)
+                                     If Not page.isActivated Then Return False
+                                     GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Child(Of Control)(page, "Model"), {EventArgs.Empty})
+                                     left = True
+                                 End If
+                                 f.Close()
+                                 Return True
+                             End Function)
+            OpenFromMenu("Customers")
+        End Using
+        Assert.True(left)
+        Assert.StartsWith("FORDýFOCUSýZETECýBLUE", Stored("VEHICLES.WANTED", "C100"))
+    End Sub
 End Class
