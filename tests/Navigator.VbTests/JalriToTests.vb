@@ -547,4 +547,34 @@ Public Class JalriToTests
         Assert.True(left)
         Assert.StartsWith("FORDýFOCUSýZETECýBLUE", Stored("VEHICLES.WANTED", "C100"))
     End Sub
+
+    ' A vehicle added to the customer found in the search and saved goes on with that customer,
+    ' not with the new registration.
+    <Fact>
+    Public Sub Job2_SavingTheAddedVehicleGoesOnWithTheCustomer()
+        Dim chosen As String = Nothing
+        Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.CUSTOMER.ADD.REPLACE.VEHICLE", "1þAB12CDE", If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing))),
+              driver = Drive(Function(f, n)
+                                 If TypeOf f Is frmCustomerMultiVehicleSelect Then
+                                     chosen = CType(f, frmCustomerMultiVehicleSelect).CustomerID
+                                     f.Close()
+                                 ElseIf f.GetType().Name = "frmCustomerVehicle" Then
+                                     Press(f, "BtnSaveStandalone")
+                                 ElseIf f.GetType().Name <> "frmCustomerSearch" Then
+                                     f.Close()
+                                 ElseIf n = 0 Then
+                                     Press(f, "btnSearch")
+                                 ElseIf n = 1 Then
+                                     If Child(Of DmsReport)(f, "grdSearchList").DataRowCount = 0 Then Return False
+                                     ClickRow(f, "grdSearchList")
+                                     Press(f, "BtnAddNewVehicle")
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function)
+            OpenFromMenu("Customers")
+        End Using
+        Assert.Equal("C100", chosen)
+    End Sub
 End Class
