@@ -230,11 +230,9 @@ Public Class frmEnquiryCreateDemoAppointment
     Private Sub PopulateTestDriveCal(ByVal vehicleId As String)
         Try
             dms.PleaseWait("Loading Calendar")
-            Dim dateDay As String
             ' This _date is the value VisibleIntervalChanged compares against to decide on a
             ' reload.
             _date = dms.Iconv(calTestDrive.Start.ToString("dd/MM/yyyy"), "D")
-            dateDay = calTestDrive.Start.ToString("dd/MM/yyyy")
             dms.CreateRecordOnly("tmp")
             dms.CreateRecordOnly("demoCal")
             dms.data("tmp", 1, 0, 0) = vehicleId
@@ -243,7 +241,7 @@ Public Class frmEnquiryCreateDemoAppointment
             ' The request carries the vehicle, the internal date of the view start and the staff
             ' number.
             dms.record("demoCal") = dms.CallProg("WIN.DEMO.VEHICLE.DIARY", dms.record("tmp"))
-            calTestDrive.GoToDate(dateDay)
+            calTestDrive.GoToDate(calTestDrive.Start.Date)
 
             ' Both lists are cleared so a reload does not duplicate bookings; this also removes
             ' the resource added in PopulateTestDrive.
