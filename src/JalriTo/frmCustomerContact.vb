@@ -195,14 +195,19 @@ Friend Class frmCustomerContact 'Adapted from 4.2 bralador.wdm.win.customer.cont
             Dim i As Integer = 0
 
             Do While loc < str.Length
-                ' Each piece ends at the last space at or before loc + 60. If no space lies after
-                ' loc in that window, the whole rest of the text becomes one piece, whatever its
-                ' length. For example, with "aaa bbb", loc 0 finds the space at 3 and gives "aaa",
-                ' then loc 4 finds no later space and gives "bbb". Even a short final stretch is
-                ' split at its last space.
-                Dim pos As Integer = str.LastIndexOf(" ", Math.Min(str.Length, loc + 60))
-                Dim part As String = str.Substring(loc, If(pos - loc <= 0, str.Length, pos) - loc)
-                loc += part.Length + 1
+                ' A rest of 60 characters or fewer is one piece, so "aaa bbb" stays whole.
+                ' Otherwise each piece ends at the last space at or before loc + 60, and that
+                ' space is dropped; if no space lies after loc in that window, the piece is cut
+                ' at 60 characters.
+                Dim pos As Integer = If(str.Length - loc <= 60, -1, str.LastIndexOf(" ", loc + 60))
+                Dim part As String
+                If pos > loc Then
+                    part = str.Substring(loc, pos - loc)
+                    loc = pos + 1
+                Else
+                    part = str.Substring(loc, Math.Min(str.Length - loc, 60))
+                    loc += part.Length
+                End If
                 i += 1
                 lst.Add(part)
                 ' Pieces go to value positions 1, 2, 3… of field 1, and the record is rewritten
