@@ -99,11 +99,11 @@ Public Class frmEnquiryCreateFollowUp
 
             'Process bufferContent
             While (point < bufferContent.Length)
-                ' Wraps the contact notes in field 1 into lines of at most 60 characters, breaking
-                ' at the last space within reach. For "aaa bbb" the lines are "aaa" and "bbb". A
-                ' run with no space within reach is kept whole up to the next space, so that line
-                ' can be longer than 60.
-                Dim location As Integer = bufferContent.LastIndexOf(" ", Math.Min(bufferContent.Length, point + 60))
+                ' Wraps the contact notes in field 1 into lines of at most 60 characters. A rest of
+                ' 60 characters or fewer is one line, so "aaa bbb" stays whole; a longer one breaks
+                ' at the last space within reach. A run with no space within reach is kept whole
+                ' up to the next space, so that line can be longer than 60.
+                Dim location As Integer = If(bufferContent.Length - point <= 60, bufferContent.Length, bufferContent.LastIndexOf(" ", point + 60))
                 Dim text2 As String = bufferContent.Substring(point, (If(location - point <= 0, If(bufferContent.IndexOf(" ", point) < 0, bufferContent.Length, bufferContent.IndexOf(" ", point)), location) - point))
 
                 ' The +1 skips the space the line was broken at, so no line starts with it.
