@@ -62,8 +62,8 @@ Public Class frmVhcToaster
         Size = New Size(ToasterWidth, ToasterHeight)
         ' Each successive toaster sits one height above the previous one
         Location = New Point(
-            Screen.PrimaryScreen.WorkingArea.Width - ToasterWidth,
-            Screen.PrimaryScreen.WorkingArea.Height - (ToasterHeight + 8) * (_stackIndex + 1))
+            Screen.PrimaryScreen.WorkingArea.Right - ToasterWidth,
+            Screen.PrimaryScreen.WorkingArea.Bottom - (ToasterHeight + 8) * (_stackIndex + 1))
     End Sub
 
     Private Sub frmVhcToaster_Load(sender As Object, e As EventArgs) Handles Me.Load
