@@ -43,8 +43,8 @@ Partial Class frmEnquiry
                 Next
                 Await dms.ReadRecordAsync("tmpCustomerVehicle", "CUSTOMERS.VEHICLES", vmcx)
                 ' If field 30 is set and the stored registration differs from the one entered, the
-                ' server lookup is tried. A match there replaces the vehicle record and ends the
-                ' handler without offering the vehicle.
+                ' server lookup is tried. A match there replaces the vehicle record and is offered
+                ' below; with no match the handler ends without using the other vehicle.
                 If Not dms.data("tmpCustomerVehicle", 30).IsNullOrEmpty() AndAlso Not dms.data("tmpCustomerVehicle", 2) = xref Then
                     dms.CreateRecordOnly("tmp")
                     dms.data("tmp", 1) = vmcx
@@ -54,6 +54,7 @@ Partial Class frmEnquiry
                     End With
                     If dms.data("tmpCustomerVehicle2", 2) = xref Then
                         dms.record("tmpCustomerVehicle") = dms.record("tmpCustomerVehicle2")
+                    Else
                         Exit Sub
                     End If
                 End If
