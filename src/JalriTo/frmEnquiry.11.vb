@@ -17,8 +17,8 @@ Partial Friend Class frmEnquiry
 
     Private Async Sub BtnDemandsNeeds2_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnDemandsNeeds2.ItemClick
         Try
-            WriteEnquiryRecord()
             txtEnquiryNo.Focus()
+            WriteEnquiryRecord()
 
             ' With the FCACOMPLIANCE licence, the compliance popup replaces this path, so
             ' neither the document nor the Motorvise post runs.
