@@ -192,6 +192,7 @@ Partial Friend Class frmEnquiry
 
     Private Sub ChooseSalesman()
 
+        Dim originalEnquiry As String = dms.record("Enquiry").stringval
         Try
             Using SalesGrp As New frmChooseSalesGroup
                 SalesGrp.ShowDialog()
@@ -252,7 +253,9 @@ Partial Friend Class frmEnquiry
             End Using
 
         Catch ex As Exception
-            WriteDiagnostics("Error disposing form: " & ex.Message, Nothing)
+            dms.record("Enquiry").stringval = originalEnquiry
+            WriteDiagnostics("Error changing staff: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("The enquiry owner could not be changed." & vbNewLine & ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
@@ -263,6 +266,7 @@ Partial Friend Class frmEnquiry
     ''' </summary>
     Private Sub ChooseSalesmanAndClose()
 
+        Dim originalEnquiry As String = dms.record("Enquiry").stringval
         Try
             Using SalesGrp As New frmChooseSalesGroup
                 SalesGrp.ShowDialog()
@@ -317,7 +321,9 @@ Partial Friend Class frmEnquiry
             Me.Close()
 
         Catch ex As Exception
-            WriteDiagnostics("Error disposing form: " & ex.Message, Nothing)
+            dms.record("Enquiry").stringval = originalEnquiry
+            WriteDiagnostics("Error changing staff: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("The enquiry owner could not be changed." & vbNewLine & ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
