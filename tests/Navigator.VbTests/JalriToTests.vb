@@ -577,4 +577,23 @@ Public Class JalriToTests
         End Using
         Assert.Equal("C100", chosen)
     End Sub
+    ' A short note recorded on the enquiry's contact screen goes to the server as one line.
+    <Fact>
+    Public Sub Job5_TheEnquiryContactSendsAShortNoteAsOneLine()
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}}),
+              driver = Drive(Function(f, n)
+                                 If n = 0 AndAlso TypeOf f Is frmEnquiryCustomerContact Then
+                                     CType(f, TalvoTia.frmDmsBase).dms.data("Contact", 1) = "Rang back"
+                                     Press(f, "DmsButton1")
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function)
+            Using contact As New frmEnquiryCustomerContact("C100", False, "42", "")
+                contact.ShowDialog()
+            End Using
+            Assert.Equal("Rang back", CallOf(answers, "WIN.CUSTOMER.CONTACT").Split("þ"c)(0))
+        End Using
+    End Sub
 End Class
