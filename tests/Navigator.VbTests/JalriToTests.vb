@@ -596,4 +596,26 @@ Public Class JalriToTests
             Assert.Equal("Rang back", CallOf(answers, "WIN.CUSTOMER.CONTACT").Split("þ"c)(0))
         End Using
     End Sub
+    ' The enquiry's finance page shows the fixed interest rate (field 118, value 12) in its own box,
+    ' apart from the total interest payable (value 11).
+    <Fact>
+    Public Sub Job3_TheEnquiryShowsItsFixedInterestRateApartFromTheTotalInterest()
+        Dim record = "C100þþþþ7" & New String("þ"c, 113) & "1000" & New String("ý"c, 10) & "450ý5"
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.READ.ENQUIRY.RECORD", record}}),
+              driver = Drive(Function(f, n)
+                                 f.Close()
+                                 Return True
+                             End Function)
+            Try
+                Call New Enquiry().RetrieveEnquiry("42")
+                ModalDialogs.WaitFor(Function() Called(answers, "WIN.CUSTOMER.ENQUIRY.HISTORY")) ' the enquiry screen's Load has run
+                Dim enquiry = Application.OpenForms.OfType(Of iEnquiry).Cast(Of Form).Single()
+                Assert.Equal({"450", "5"}, {Child(Of DmsTextBox)(enquiry, "DmsTextBox40").Text, Child(Of DmsTextBox)(enquiry, "DmsTextBox41").Text})
+            Finally
+                For Each f In Application.OpenForms.OfType(Of iEnquiry).Cast(Of Form).ToList()
+                    f.Close()
+                Next
+            End Try
+        End Using
+    End Sub
 End Class
