@@ -1101,7 +1101,7 @@ Partial Class frmMimetoConfig
         Me.lblMainTitle.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblMainTitle.Appearance.ForeColor = System.Drawing.Color.White
         Me.lblMainTitle.Appearance.Options.UseFont = True
-        Me.lblMainTitle.Appearance.Options.UseForeColor = False
+        Me.lblMainTitle.Appearance.Options.UseForeColor = True
         Me.lblMainTitle.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.lblMainTitle.ImageAlign = Nothing
         Me.lblMainTitle.Location = New System.Drawing.Point(2, 2)
