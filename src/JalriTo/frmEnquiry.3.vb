@@ -70,9 +70,10 @@ Partial Friend Class frmEnquiry
             If dms.hasLicence("REEF") Then
                 ' Reef and FGAUK each have their own Try, so a failure in one is only logged and
                 ' the later interfaces still run.
+                Dim reef As DmsManufacturerInterfaces.Reef = Nothing
                 Try
 
-                    Dim reef As New DmsManufacturerInterfaces.Reef(dmsuser.BranchNo)
+                    reef = New DmsManufacturerInterfaces.Reef(dmsuser.BranchNo)
                     If reef.IsLicenced Then
                         reef.SendData(_enquiryNo)
                         HandleReef(reef)
@@ -83,6 +84,8 @@ Partial Friend Class frmEnquiry
 
                     WriteDiagnostics("Error sending data to Reef system: " & ex.Message, Nothing)
 
+                Finally
+                    If reef IsNot Nothing Then reef.Dispose()
                 End Try
             End If
 
@@ -109,10 +112,12 @@ Partial Friend Class frmEnquiry
 
         Catch ex As System.Exception
             WriteDiagnostics("Error saving enquiry: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("The enquiry could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, "Enquiry Not Saved")
+            Return False
         End Try
 
-        ' Errors after validation are only written to diagnostics, so callers get True whether or
-        ' not the write or forwarding succeeded.
+        ' Errors after validation are logged and give False, so callers such as CloseLog do not
+        ' carry on as if the enquiry was written.
         Return True
     End Function
 
@@ -237,7 +242,7 @@ Partial Friend Class frmEnquiry
                         ' The staff member is cleared when a group takes over.
                         dms.set_data("Enquiry", 5, 0, 0, "")
                     Else
-                        dms.set_data("updateStaff", 3, 0, 0, dms.data("Enquiry", 5, 0, 0))
+                        dms.set_data("updateStaff", 3, 0, 0, dms.data("Enquiry", 114, 0, 0))
                         dms.set_data("updateStaff", 2, 0, 0, "4")
                     End If
 
@@ -303,7 +308,7 @@ Partial Friend Class frmEnquiry
                         dms.set_data("updateStaff", 3, 0, 0, dms.data("Enquiry", 5, 0, 0))
                         dms.set_data("Enquiry", 5, 0, 0, "")
                     Else
-                        dms.set_data("updateStaff", 3, 0, 0, dms.data("Enquiry", 5, 0, 0))
+                        dms.set_data("updateStaff", 3, 0, 0, dms.data("Enquiry", 114, 0, 0))
                         dms.set_data("updateStaff", 2, 0, 0, "4")
                     End If
 
