@@ -96,16 +96,24 @@ Partial Public Class frmEnquiryNew
         createAppt.ShowDialog()
         ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
         createAppt.Dispose()
-        Await PopulateAsync()
-        Await PopulateHistoryAsync()
+        Try
+            Await PopulateAsync()
+            Await PopulateHistoryAsync()
+        Catch ex As Exception
+            WriteDiagnostics("Error frmEnquiry.vb_btnCreateAppointment_ItemClick: " & ex.Message, Nothing)
+        End Try
     End Sub
     Private Async Sub btnBookTestDrive_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnBookTestDrive.ItemClick
         Save(False)
         Dim createTestDrive As New frmEnquiryCreateDemoAppointment(CustomerId, False, EnquiryNo, dmsuser.StaffNo)
         createTestDrive.ShowDialog()
         createTestDrive.Dispose()
-        Await PopulateAsync()
-        Await PopulateHistoryAsync()
+        Try
+            Await PopulateAsync()
+            Await PopulateHistoryAsync()
+        Catch ex As Exception
+            WriteDiagnostics("Error frmEnquiry.vb_btnBookTestDrive_ItemClick: " & ex.Message, Nothing)
+        End Try
     End Sub
     Private Async Sub CardView1_DoubleClick(sender As Object, e As System.EventArgs) Handles gridEnquiryHistory.DoubleClick
         Dim me2 As DevExpress.Utils.DXMouseEventArgs = TryCast(e, DevExpress.Utils.DXMouseEventArgs)
@@ -127,8 +135,12 @@ Partial Public Class frmEnquiryNew
         Dim createFU As New frmEnquiryCreateFollowUp(CustomerId, EnquiryNo)
         createFU.ShowDialog()
         createFU.Dispose()
-        Await ReadEnquiryRecordAsync()
-        Await PopulateHistoryAsync()
+        Try
+            Await ReadEnquiryRecordAsync()
+            Await PopulateHistoryAsync()
+        Catch ex As Exception
+            WriteDiagnostics("Error frmEnquiry.vb_createFollowUp: " & ex.Message, Nothing)
+        End Try
     End Sub
 
 End Class
