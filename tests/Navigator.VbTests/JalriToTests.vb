@@ -618,4 +618,26 @@ Public Class JalriToTests
             End Try
         End Using
     End Sub
+
+    ' The aftersales contact settings open for a branch that has no job flag stored yet.
+    <Fact>
+    Public Sub Job7_TheContactSettingsOpenForABranchWithNoJobFlagStored()
+        TestItems.Put("PARAMETERS", "MIMETO.JOBS", "SERVICE")
+        TestItems.Put("PARAMETERS", "NEW.MIMETO", "1")
+        Dim collecting As String = Nothing
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 If n = 0 Then
+                                     CType(DmsPurchaseOrderTests.Member(f, "SettingsBUT"), DevExpress.XtraBars.BarItem).PerformClick()
+                                 Else
+                                     Dim settings = f.MdiChildren.OfType(Of frmMIMETOSettings)().FirstOrDefault()
+                                     collecting = If(settings Is Nothing, "", Child(Of Control)(settings, "CollectingData").Text)
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function)
+            OpenFromMenu("Aftersales Contact Setup")
+        End Using
+        Assert.Equal("Overnight collecting data: ON", collecting)
+    End Sub
 End Class
