@@ -640,4 +640,51 @@ Public Class JalriToTests
         End Using
         Assert.Equal("Overnight collecting data: ON", collecting)
     End Sub
+
+    ' Handing an enquiry held by one sales group to another group reports the group it leaves.
+    <Fact>
+    Public Sub Job3_HandingAnEnquiryToAnotherGroupReportsThePreviousGroup()
+        Dim enquiry(114) As String
+        enquiry(0) = "C100"
+        enquiry(113) = "G1" ' held by group G1, no staff member
+        Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.READ.ENQUIRY.RECORD", String.Join("þ", enquiry),
+                                                                  If(data.StartsWith("WIN.CUSTOMER.ENQUIRY.LOGþ"), DmsPurchaseOrderTests.Report("EnquiryýCustomer", "42ýSMITH"),
+                                                                  If(data.StartsWith("WIN.SALES.CHOOSE.GROUPþ"), DmsPurchaseOrderTests.Report("GroupýName", "G2ýUSED CARS"), Nothing)))),
+              driver = Drive(Function(f, n)
+                                 If TypeOf f Is frmChooseSalesGroup Then
+                                     If n = 0 Then
+                                         If Child(Of DmsReport)(f, "rptGroups").DataRowCount = 0 Then Return False
+                                         DmsPurchaseOrderTests.DoubleClickRow(Child(Of DmsReport)(f, "rptGroups"), 0)
+                                     Else
+                                         If Not Child(Of Control)(f, "btnAssigneGroup").Visible Then Return False
+                                         Press(f, "btnAssigneGroup")
+                                     End If
+                                 ElseIf TypeOf f IsNot frmEnquiryLog Then
+                                     f.Close()
+                                 ElseIf n = 0 Then
+                                     Dim log = Child(Of DmsReport)(f, "rptEnquiryLog")
+                                     If log.DataRowCount = 0 Then Return False
+                                     DmsPurchaseOrderTests.DoubleClickRow(log, 0)
+                                 ElseIf n = 1 Then
+                                     If Not Called(answers, "WIN.WRITE.ENQUIRY.RECORD") Then Return False ' the enquiry screen's Load has run
+                                     Dim screen = Application.OpenForms.OfType(Of iEnquiry).Cast(Of Form).Single()
+                                     screen.BeginInvoke(Sub() Press(screen, "btnChangeSalesman"))
+                                 ElseIf Called(answers, "WIN.SALES.ENQUIRY.CHANGE.STAFF") Then
+                                     f.Close()
+                                 Else
+                                     Return False
+                                 End If
+                                 Return True
+                             End Function)
+            Try
+                OpenFromMenu("Branch Enquiry Log")
+                Dim change = CallOf(answers, "WIN.SALES.ENQUIRY.CHANGE.STAFF").Split("þ"c)
+                Assert.Equal({"42", "4", "G1", "G2"}, change.Take(4).ToArray())
+            Finally
+                For Each f In Application.OpenForms.OfType(Of iEnquiry).Cast(Of Form).ToList()
+                    f.Close()
+                Next
+            End Try
+        End Using
+    End Sub
 End Class
