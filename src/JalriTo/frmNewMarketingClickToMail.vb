@@ -316,10 +316,10 @@ Public Class frmNewMarketingClickToMail
 
                 WriteDiagnostics("Building Mailing List CSV...")
                 Dim sb As New System.Text.StringBuilder
-                sb.Append(CsvHeadings)
+                sb.AppendLine(CsvHeadings)
                 ' MakeCsvData writes campaign.csv itself. SaveCtmCsvFile then overwrites that same
                 ' file with the builder's contents, so both must keep using the same name.
-                sb.Append(MakeCsvData(templateFile))
+                sb.Append(System.IO.File.ReadAllText(MakeCsvData(templateFile)))
                 Dim CsvName As String = "campaign.csv"
                 Dim CsvPath As String = SaveCtmCsvFile(CsvName, sb.ToString)
 
@@ -378,9 +378,10 @@ Public Class frmNewMarketingClickToMail
                             Dim estimatedCost As Double = Ctm.GetPriceEstimate(optsFormatter.DocumentType, optsFormatter.IsMonoChrome, optsFormatter.IsDuplex, optsFormatter.DeliveryType, "C5", "", 1, CtmList.Count, CtmList.Count, 0, 0, 0, optsFormatter.DiscountCode)
 
                             ' A negative estimate is how a failed request is reported here. It is
-                            ' only logged, and the cost checks below still run on it.
+                            ' logged, and the mailing is then not submitted.
                             If estimatedCost < 0 Then
                                 WriteDiagnostics("Error getting estimate: " & Ctm.LastErrorMessage)
+                                mailListGuid = Nothing
                             End If
 
                             ' A MaxPrice of 0 disables the cap. For example, with a cap of 100.00
@@ -485,6 +486,7 @@ Public Class frmNewMarketingClickToMail
                     System.IO.File.Delete(CsvPath)
                 End If
                 optsFormatter.Trash()
+                optsFormatter = Nothing
             End If
             ' Returns the options string only when the dialog was shown in this call. On an
             ' exception it returns the exception text instead.
@@ -512,14 +514,15 @@ Public Class frmNewMarketingClickToMail
             Dim retdata() As String = RunMailShotData("", ListId, False, dmsuser.StaffNo, dmsuser.StaffName, TemplateName)
             Dim tmpFile As String = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory, "campaign.csv")
             ' The StreamWriter overwrites campaign.csv, so each call replaces the previous list.
-            Dim csvStream As New System.IO.StreamWriter(tmpFile)
-            ' If RunMailShotData returned Nothing, this throws and the exception text is returned
-            ' in place of a path.
-            For ptr As Integer = 0 To retdata.GetLength(0) - 1
-                csvStream.Write(retdata(ptr).ToString())
-                csvStream.WriteLine()
-            Next
-            csvStream.Close()
+            Using csvStream As New System.IO.StreamWriter(tmpFile)
+                ' If RunMailShotData returned Nothing, this throws and the exception text is returned
+                ' in place of a path.
+                For ptr As Integer = 0 To retdata.GetLength(0) - 1
+                    csvStream.Write(retdata(ptr).ToString())
+                    csvStream.WriteLine()
+                Next
+                csvStream.Close()
+            End Using
             ' Callers treat the return value as a file path. On failure it is the exception
             ' message instead.
             Return tmpFile
@@ -617,10 +620,11 @@ Public Class frmNewMarketingClickToMail
 
             Dim proofLoc As String = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory, "tmp.txt")
             ' FileMode.Create truncates any earlier proof before the new bytes are written.
-            Dim proofStream As New System.IO.FileStream(proofLoc, System.IO.FileMode.Create)
-            Dim proofBuffer As Byte() = _ctm.GetProofFile(lsGuid)
-            proofStream.Write(proofBuffer, 0, proofBuffer.Length)
-            proofStream.Close()
+            Using proofStream As New System.IO.FileStream(proofLoc, System.IO.FileMode.Create)
+                Dim proofBuffer As Byte() = _ctm.GetProofFile(lsGuid)
+                proofStream.Write(proofBuffer, 0, proofBuffer.Length)
+                proofStream.Close()
+            End Using
 
 
             ' Opens the file with whatever program the shell associates with its extension.
@@ -669,6 +673,10 @@ Public Class frmNewMarketingClickToMail
 
 
         Catch ex As Exception
+            Try
+                dms.PleaseWaitClear()
+            Catch
+            End Try
             DorleVo.clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly, _errorTitle)
             WriteDiagnostics("JalriTo.frmNewMarketingClickToMail.btnEstiamte_Click() - Error: " & ex.Message)
 
@@ -740,18 +748,19 @@ Public Class frmNewMarketingClickToMail
                 ' On Cancel, the Using block still disposes the dialog.
                 If ofd.ShowDialog() <> DialogResult.OK Then Exit Sub
                 Dim file_selected As New System.IO.FileInfo(ofd.FileName)
-                Dim file_data_strm As System.IO.FileStream = file_selected.OpenRead()
-                Dim numBytes As Long = file_data_strm.Length
-                ' Zero-byte files are not uploaded.
-                If numBytes > 0 Then
-                    ' A VB array bound is the upper index, so this allocates exactly numBytes
-                    ' bytes.
-                    Dim this_file_data As Byte() = New Byte(numBytes - 1) {}
-                    file_data_strm.Read(this_file_data, 0, (CType(numBytes, Integer)))
-                    ' The upload keeps the picked file's own name under the docmail folder.
-                    Dim dest_file As String = System.IO.Path.Combine(Navigator.Core.Common.Helpers.FolderHelper.ServerLettersDirectory, "docmail\" & ofd.SafeFileName)
-                    dms.WriteFile(dest_file, this_file_data)
-                End If
+                Using file_data_strm As System.IO.FileStream = file_selected.OpenRead()
+                    Dim numBytes As Long = file_data_strm.Length
+                    ' Zero-byte files are not uploaded.
+                    If numBytes > 0 Then
+                        ' A VB array bound is the upper index, so this allocates exactly numBytes
+                        ' bytes.
+                        Dim this_file_data As Byte() = New Byte(numBytes - 1) {}
+                        file_data_strm.Read(this_file_data, 0, (CType(numBytes, Integer)))
+                        ' The upload keeps the picked file's own name under the docmail folder.
+                        Dim dest_file As String = System.IO.Path.Combine(Navigator.Core.Common.Helpers.FolderHelper.ServerLettersDirectory, "docmail\" & ofd.SafeFileName)
+                        dms.WriteFile(dest_file, this_file_data)
+                    End If
+                End Using
             End Using
 
         Catch ex As Exception
