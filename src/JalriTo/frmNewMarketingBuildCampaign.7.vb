@@ -182,6 +182,7 @@ Partial Public Class frmNewMarketingBuildCampaign
             doGDPR()
             dms.WriteRecord("Mailshot")
 
+            Me.DialogResult = DialogResult.OK
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmMarketingBuildCampaign.btnSave_Click - Error: " & ex.Message, Nothing)
