@@ -687,4 +687,26 @@ Public Class JalriToTests
             End Try
         End Using
     End Sub
+
+    ' A new campaign closed without Save opens no campaign view; a saved one opens it.
+    <Fact>
+    Public Sub Job8_OnlyASavedNewCampaignOpens()
+        Dim shown As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 Dim name = f.GetType().Name
+                                 shown.Add(name)
+                                 If name = "frmNewMarketingCampaign" AndAlso n < 2 Then
+                                     CType(DmsPurchaseOrderTests.Member(f, "btnNew"), DevExpress.XtraBars.BarItem).PerformClick()
+                                 ElseIf name = "frmNewMarketingBuildCampaign" AndAlso shown.Where(Function(s) s = name).Count() = 2 Then
+                                     Press(f, "btnSave")
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function)
+            OpenFromMenu("Marketing Campaigns")
+        End Using
+        Assert.Equal({"frmNewMarketingCampaign", "frmNewMarketingBuildCampaign", "frmNewMarketingCampaign", "frmNewMarketingBuildCampaign", "frmNewMarketingViewCampaign", "frmNewMarketingCampaign"}, shown)
+    End Sub
 End Class
