@@ -126,10 +126,12 @@ Partial Public Class frmNewMarketingBuildCampaign
     End Sub
     ''' <summary>
     ''' This fires whenever a sub-form leaves the panel, including the Clear done before showing a
-    ''' new one, so the selection list reloads each time.
+    ''' new one, so the selection list reloads each time. A sub-form not already being disposed is
+    ''' disposed here, as nothing else holds it once it has left the panel.
     ''' </summary>
     Private Sub panelSelection_ControlRemoved(sender As Object, e As ControlEventArgs) Handles panelSelection.ControlRemoved
         Try
+            If Not e.Control.Disposing Then e.Control.Dispose()
 
             PopulateSelection()
             treeSelection.SelectedNode = Nothing
