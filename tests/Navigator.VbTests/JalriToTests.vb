@@ -709,4 +709,34 @@ Public Class JalriToTests
         End Using
         Assert.Equal({"frmNewMarketingCampaign", "frmNewMarketingBuildCampaign", "frmNewMarketingCampaign", "frmNewMarketingBuildCampaign", "frmNewMarketingViewCampaign", "frmNewMarketingCampaign"}, shown)
     End Sub
+
+    ' An entry of the contact blacklist edited from the aftersales screen is saved as edited.
+    <Fact>
+    Public Sub Job6_AnEditedBlacklistEntryIsSaved()
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                  {"WIN.MIMETO.GET.BASE.PARAMS", "Tþ1þ0þTelephone"},
+                  {"WIN.MIMETO.BLACKLIST", "C100ýann@example.comý07777123456ýYesýYesýNoý01/01/2020"}}),
+              driver = Drive(Function(f, n)
+                                 If f.Name = "frmAftersalesContactMangagement" AndAlso n = 0 Then
+                                     Child(Of DevExpress.XtraTab.XtraTabControl)(f, "tabCtlMain").SelectedTabPage = Child(Of DevExpress.XtraTab.XtraTabPage)(f, "tpgMethods")
+                                     Press(f, "btnBlackList")
+                                 ElseIf TypeOf f Is frmMimetoBlacklists AndAlso n = 0 Then
+                                     Dim table = Child(Of DmsTable)(f, "DmsTable1")
+                                     If table.RowCount = 0 Then Return False
+                                     Dim rows = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(table).OfType(Of ListView).First()
+                                     GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {EventArgs.Empty}) ' the first row
+                                 ElseIf TypeOf f Is frmMimetoBlackListEdit Then
+                                     Child(Of CheckBox)(f, "CheckBoxEmail").Checked = False
+                                     Press(f, "DmsButton2")
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function)
+            OpenFromMenu("Aftersales Contact Management")
+            Dim saved = answers.Calls.Last(Function(c) c.Key = "WIN.MIMETO.BLACKLIST").Value.Split("þ"c)
+            Assert.Equal("SET", saved(1))
+            Assert.Equal({"C100", "No"}, {saved(2).Split("ý"c)(0), saved(2).Split("ý"c)(3)}) ' its email no longer excluded
+        End Using
+    End Sub
 End Class
