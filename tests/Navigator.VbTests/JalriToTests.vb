@@ -739,4 +739,33 @@ Public Class JalriToTests
             Assert.Equal({"C100", "No"}, {saved(2).Split("ý"c)(0), saved(2).Split("ý"c)(3)}) ' its email no longer excluded
         End Using
     End Sub
+
+    ' A new letter chosen for a row of the contact configuration's letter table is offered under
+    ' that row's aftersales type, and saved for that row.
+    <Fact>
+    Public Sub Job6_ALetterChosenForALetterRowIsSavedUnderItsType()
+        LocalFolders.Prepare() ' the workstation folders, as the program's start leaves them
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.MIMETO.PARAMETERS.GET", "1þ1þOLD.docþSERVICEþþDeptþ0123"}}),
+              driver = Drive(Function(f, n)
+                                 If TypeOf f Is frmMimetoConfig AndAlso n = 0 Then
+                                     Dim table = Child(Of DmsTable)(f, "dmsTblLetters")
+                                     If table.RowCount = 0 Then Return False
+                                     Dim rows = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(table).OfType(Of ListView).First()
+                                     rows.Items(0).Selected = True
+                                     GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rows, {EventArgs.Empty}) ' the first letter row
+                                     Press(f, "DmsButton5") ' choose a new letter; the letter list is closed with nothing picked
+                                 ElseIf TypeOf f Is frmMimetoConfig Then
+                                     Press(f, "btnClose")
+                                     f.Close()
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function)
+            Using config As New frmMimetoConfig ' as the aftersales screen's Configuration button opens it
+                config.ShowDialog()
+            End Using
+            Assert.StartsWith("SERVICE", CallOf(answers, "WIN.MIMETO.PARAMETERS.SET").Split("þ"c)(2))
+        End Using
+    End Sub
 End Class
