@@ -280,7 +280,7 @@ Public Class frmEnquiryCreateDemoAppointment
                 Eventt.Subject = subject
                 Eventt.Description = ""
                 If tag <> "3" Then
-                    Eventt.Location = dms.data("calendar", index, 7, 0)
+                    Eventt.Location = dms.data("demoCal", index, 7, 0)
                 End If
                 Eventt.LabelKey = tag
                 ddateE = ddate.Split("/"c)
