@@ -96,7 +96,7 @@ Friend Class frmCustomerContact 'Adapted from 4.2 bralador.wdm.win.customer.cont
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
-            ' Nothing else re-enables the button except a No answer at the follow-up prompt.
+            ' Nothing else re-enables the button except a No answer at the follow-up prompt or a failed save.
             btnSave.Enabled = False 'Prevents user clicking again when slow server
 
             SaveContact()
@@ -134,6 +134,7 @@ Friend Class frmCustomerContact 'Adapted from 4.2 bralador.wdm.win.customer.cont
     End Function
 
     Private Sub SaveContact()
+        Dim contactSaved As Boolean = False
         Try
 
 
@@ -218,6 +219,7 @@ Friend Class frmCustomerContact 'Adapted from 4.2 bralador.wdm.win.customer.cont
 
             ' The reply replaces the whole fgaAct record.
             dms.set_record("fgaAct", dms.callprog("WIN.CUSTOMER.CONTACT", dms.get_record("Contact")))
+            contactSaved = True
 
             ' A "0" in field 1 of the reply stops here. No manufacturer sends happen and
             ' contactCreated is not raised.
@@ -316,8 +318,11 @@ Friend Class frmCustomerContact 'Adapted from 4.2 bralador.wdm.win.customer.cont
                 dms.get_record("nrca").StringVal = customerid & clsDmsData.AM & dms.get_record("fgaAct").StringVal
                 Dim Nrca As New DmsManufacturerInterfaces.NavigatorNrca(dmsuser.BranchNo, dmsuser.StaffNo)
                 dms.PleaseWait("Updating NRCA with customer contact details...")
-                Nrca.addActivity(dms.get_record("nrca"))
-                dms.PleaseWaitClear()
+                Try
+                    Nrca.addActivity(dms.get_record("nrca"))
+                Finally
+                    dms.PleaseWaitClear()
+                End Try
 
             End If
             If dms.hasLicence("SUZUKICA") Then
@@ -327,8 +332,11 @@ Friend Class frmCustomerContact 'Adapted from 4.2 bralador.wdm.win.customer.cont
                 dms.get_record("sgb").StringVal = customerid & clsDmsData.AM & dms.get_record("fgaAct").StringVal
                 Dim sgb As New DmsManufacturerInterfaces.NavigatorSGB(dmsuser.BranchNo, dmsuser.StaffNo)
                 dms.PleaseWait("Updating Suzuki with customer contact details...")
-                sgb.addActivity(dms.get_record("sgb"))
-                dms.PleaseWaitClear()
+                Try
+                    sgb.addActivity(dms.get_record("sgb"))
+                Finally
+                    dms.PleaseWaitClear()
+                End Try
             End If
 
             'call event to update customer overview form
@@ -342,6 +350,12 @@ Friend Class frmCustomerContact 'Adapted from 4.2 bralador.wdm.win.customer.cont
         Catch ex As Exception
 
             WriteDiagnostics("JalriTo.frmCustomerContact.SaveContact - Error: " & ex.Message, Nothing)
+            ' Only a contact the back-end has not yet stored is kept open for another try.
+            If Not contactSaved Then
+                _isClosing = False
+                btnSave.Enabled = True
+                clsDmsData.DmsMsgbox("The contact could not be saved: " & ex.Message, MsgBoxStyle.OkOnly, "Customer Contact")
+            End If
         End Try
     End Sub
 
@@ -448,6 +462,7 @@ Friend Class frmCustomerContact 'Adapted from 4.2 bralador.wdm.win.customer.cont
             If _isClosing = False Then
                 _isClosing = True
                 SaveContact()
+                If Not _isClosing Then e.Cancel = True
             End If
         Catch ex As Exception
 
