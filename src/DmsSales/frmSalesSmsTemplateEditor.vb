@@ -197,6 +197,7 @@ Public Class frmSalesSmsTemplateEditor
             TbDescription.Text = " "
         End If
         TbDescription.Text = TbDescription.Text.Insert(i, txt)
+        TbDescription.SelectionStart = i + txt.Length
 
     End Sub
 
