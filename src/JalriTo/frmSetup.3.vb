@@ -75,6 +75,7 @@ Partial Public Class frmSetup
                 Else
                     If fileContent.Length <> 0 Then
                         memoryStream.Write(fileContent, 0, fileContent.GetLongLength(0))
+                        memoryStream.Position = 0
                         Using loaded As New Bitmap(memoryStream)
                             PortalIMG.BackgroundImage = New Bitmap(loaded)
                         End Using
