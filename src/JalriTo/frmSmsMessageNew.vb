@@ -213,10 +213,11 @@ Public Class frmSmsMessageNew
         Return True
     End Function
     Private Sub DmsButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddLink.Click
+        Dim frmNew As frmCreateLink = Nothing
         Try
             'call the custom link form
             txt = "SMS"
-            Dim frmNew As New frmCreateLink(lnk, txt, dms.Record("Data"))
+            frmNew = New frmCreateLink(lnk, txt, dms.Record("Data"))
             frmNew.ShowDialog()
 
             If frmNew.CloseF = "C" Then
@@ -248,11 +249,6 @@ Public Class frmSmsMessageNew
                 lnk = ""
             End If
 
-            ' Dispose from memory here
-            ' -------------------------------------------------------
-            frmNew.Dispose()
-            frmNew = Nothing
-
 
         Catch ex As Exception
 
@@ -260,6 +256,10 @@ Public Class frmSmsMessageNew
             ' -------------------------------------------------------
             WriteDiagnostics("JalriTo.frmNewMarketingViewCampaign.AddSmslink - Error: " & ex.Message, Nothing)
 
+        Finally
+            ' Dispose from memory here, also when an error stopped the link
+            ' -------------------------------------------------------
+            If frmNew IsNot Nothing Then frmNew.Dispose()
         End Try
     End Sub
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
