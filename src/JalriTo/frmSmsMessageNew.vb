@@ -264,7 +264,7 @@ Public Class frmSmsMessageNew
     End Sub
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
 
-        ' ID comes only from clicking a row and is cleared after every save.
+        ' ID comes only from clicking a row and is cleared after every save and delete.
         If ID = "" Then
             clsDmsData.DmsMsgbox("Please select template which you want to delete.", MsgBoxStyle.Exclamation, "Delete tamplate")
             Exit Sub
@@ -283,6 +283,8 @@ Public Class frmSmsMessageNew
 
             'refresh the list
             PopulateTemplates()
+            ID = ""
+            newOrNot = 0
 
 
         End If
