@@ -768,4 +768,23 @@ Public Class JalriToTests
             Assert.StartsWith("SERVICE", CallOf(answers, "WIN.MIMETO.PARAMETERS.SET").Split("þ"c)(2))
         End Using
     End Sub
+
+    ' The phone setup's Add opens a number no extension has, also after a middle one was deleted.
+    <Fact>
+    Public Sub Job2_AddsAPhoneExtensionWithANewNumber()
+        Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("WIN.CTI.EXTENSIONSþ"), "Listþ1þExtensionýNameþ10ý10þ1ýDESKþ3ýSHOWROOM", Nothing)), ' extension 2 was deleted
+              driver = Drive(Function(f, n)
+                                 If TypeOf f Is frmPhoneSetup AndAlso n = 0 Then
+                                     If Child(Of DmsReport)(f, "DmsReport1").DataRowCount < 2 Then Return False
+                                     Child(Of DevExpress.XtraTab.XtraTabControl)(f, "tabControl").SelectedTabPage = Child(Of DevExpress.XtraTab.XtraTabPage)(f, "tabExtensions")
+                                     Press(f, "btnAddExtension")
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function)
+            Call New JalriTo.NavigatorPhone().Setup()
+            Assert.Equal("4", CallOf(answers, "WIN.CTI.EXTENSION.GET"))
+        End Using
+    End Sub
 End Class
