@@ -787,4 +787,20 @@ Public Class JalriToTests
             Assert.Equal("4", CallOf(answers, "WIN.CTI.EXTENSION.GET"))
         End Using
     End Sub
+
+    ' Cancelling a new follow-up on CRM Setup leaves the stored follow-ups as they were.
+    <Fact>
+    Public Sub Job12_CancellingANewFollowUpKeepsTheStoredOnes()
+        Dim id = "FOLLOWUP.MESSAGE." & Extensions.Global.DmsUser.BranchNo
+        TestItems.Put("PARAMETERS", id, "SERVICEýReminderý7ýYour service is dueýMAIN")
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = CloseAfter(answers, "WIN.FOLLOWUP.LIST", Sub(f)
+                                                                   Child(Of DevExpress.XtraTab.XtraTabControl)(f, "GDPR").SelectedTabPage = Child(Of DevExpress.XtraTab.XtraTabPage)(f, "XtraTabPage1") ' Follow Ups
+                                                                   Press(f, "add_New")
+                                                                   Press(f, "DmsButton1") ' the follow-up's cancel
+                                                               End Sub)
+            OpenFromMenu("CRM Setup")
+        End Using
+        Assert.Equal("SERVICEýReminderý7ýYour service is dueýMAIN", Stored("PARAMETERS", id))
+    End Sub
 End Class
