@@ -803,4 +803,26 @@ Public Class JalriToTests
         End Using
         Assert.Equal("SERVICEýReminderý7ýYour service is dueýMAIN", Stored("PARAMETERS", id))
     End Sub
+
+    ' An aftersales SMS template saved twice keeps its message.
+    <Fact>
+    Public Sub Job7_AnSmsTemplateSavedTwiceKeepsItsMessage()
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 If n = 0 Then
+                                     CType(DmsPurchaseOrderTests.Member(f, "SMSTemplate"), DevExpress.XtraBars.BarItem).PerformClick()
+                                 Else
+                                     Dim editor = f.MdiChildren.OfType(Of frmSMSTemplateEditor).FirstOrDefault()
+                                     If editor Is Nothing Then Return False
+                                     Child(Of TextBox)(editor, "TbDescription").Text = "Your MOT is due"
+                                     Press(editor, "BtnOk")
+                                     Press(editor, "BtnOk")
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function)
+            OpenFromMenu("Aftersales Contact Setup")
+        End Using
+        Assert.Equal("Your MOT is due", Stored("PARAMETERS", "MIMETO.MOT.SMS." & Extensions.Global.DmsUser.BranchNo).Split("þ"c)(1))
+    End Sub
 End Class
