@@ -139,4 +139,19 @@ Public Class QualaVelParametersTests
                                  End Function, Function(udf, n) Fill(udf, "Data", 0, {"Trade In", "S", "Part Ex"}, "btnOk"))
         Assert.Equal("Trade InþSþþ1þPart Ex", Stored("PARAMETERS", "WIN.ENQUIRY.MANAGER.USER.DEFINED"))
     End Sub
+
+    <Fact>
+    Public Sub Job5_SavingAModelKeepsItsField15AndDefaultsField17()
+        Write("VEHICLE.MODELS", "M1", "FordþFocusþZetecþ1600þPetrolþManualþHatchþ2020þþþþþþþQ")
+        Run("btnPriceList", Function(prices, n) As Boolean?
+                                Select Case n
+                                    Case 0 : Invoke(prices, "updateModel", "M1")
+                                    Case 1 : Invoke(prices.MdiParent.MdiChildren.OfType(Of frmModelCode).First(), "btnSave_Click", Nothing, EventArgs.Empty)
+                                    Case Else : Return Nothing
+                                End Select
+                                Return True
+                            End Function, Function(f, n) True)
+        Dim fields = Stored("VEHICLE.MODELS", "M1").Split("þ"c)
+        Assert.Equal({"Ford", "Q", "1"}, {fields(0), fields(14), fields(16)})
+    End Sub
 End Class
