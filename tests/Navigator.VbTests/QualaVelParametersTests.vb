@@ -154,4 +154,26 @@ Public Class QualaVelParametersTests
         Dim fields = Stored("VEHICLE.MODELS", "M1").Split("þ"c)
         Assert.Equal({"Ford", "Q", "1"}, {fields(0), fields(14), fields(16)})
     End Sub
+
+    <Fact>
+    Public Sub Job2_EditsTheCreditProtectionRowThatWasSelected()
+        Write("PARAMETERS", "SALES.FINANCE.COMPANIES.1", "Alpha FinýGamma FinþAB1ýGH3þC1ýC3")
+        Write("PARAMETERS", "FINANCE.C3", "6.9þþþþþþþþþCPI OneýCPI Twoþ5ý6")
+        Run("btnFinanceCo", Function(fc, n) As Boolean?
+                                If n > 0 Then Return Nothing
+                                Invoke(fc, "DmsTable1_RowClick", 2) : Click(fc, "btnRates")
+                                Return True
+                            End Function, Function(f, n)
+                                              If TypeOf f Is frmEditCPI Then
+                                                  CType(f, TalvoTia.frmDmsBase).dms.data("Finance", 11, DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtRate").Vmc) = "7.5"
+                                                  Click(f, "btnOk")
+                                              ElseIf n = 0 Then
+                                                  Invoke(f, "DmsReport1_RowSelected", 0)
+                                              Else
+                                                  Click(f, "btnUpdate")
+                                              End If
+                                              Return True
+                                          End Function)
+        Assert.Equal("6.9þþþþþþþþþCPI OneýCPI Twoþ7.5ý6", Stored("PARAMETERS", "FINANCE.C3"))
+    End Sub
 End Class
