@@ -825,4 +825,30 @@ Public Class JalriToTests
         End Using
         Assert.Equal("Your MOT is due", Stored("PARAMETERS", "MIMETO.MOT.SMS." & Extensions.Global.DmsUser.BranchNo).Split("þ"c)(1))
     End Sub
+
+    <Fact>
+    Public Sub Job7_SavingAnEmailTemplateTwiceKeepsItsText()
+        Dim dms As New clsDmsData
+        dms.createrecord("f", "DMS.TEXT", "MIMETO.FIELDS", clsDmsData.ReadAction.Insert)
+        dms.data("f", 1) = "Name"
+        dms.WriteRecord("f")
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 If TypeOf f IsNot frmNewACMmain Then f.Close() : Return True
+                                 Dim editor = f.MdiChildren.OfType(Of frmTemplateEditor).FirstOrDefault()
+                                 Select Case n
+                                     Case 0 : CType(DmsPurchaseOrderTests.Member(f, "EmailS"), DevExpress.XtraBars.BarItem).PerformClick()
+                                     Case 1
+                                         If editor Is Nothing Then Return False
+                                         CallByName(CallByName(DmsPurchaseOrderTests.Member(editor, "HtmlEditor"), "Content", CallType.Get), "SetDocumentHtml", CallType.Method, "<p>MOT due</p>")
+                                         Press(editor, "SaveButton")
+                                         Press(editor, "SaveButton")
+                                     Case Else : f.Close()
+                                 End Select
+                                 Return True
+                             End Function)
+            OpenFromMenu("Aftersales Contact Setup")
+        End Using
+        Assert.Equal("þ<p>MOT due</p>", Stored("PARAMETERS", "MIMETO.MOT.EMAIL." & Extensions.Global.DmsUser.BranchNo))
+    End Sub
 End Class
