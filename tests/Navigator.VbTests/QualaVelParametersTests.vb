@@ -176,4 +176,17 @@ Public Class QualaVelParametersTests
                                           End Function)
         Assert.Equal("6.9þþþþþþþþþCPI OneýCPI Twoþ7.5ý6", Stored("PARAMETERS", "FINANCE.C3"))
     End Sub
+
+    <Fact>
+    Public Sub Job1_NewRoadTaxRowGoesAfterTheLastRow()
+        Write("MODEL.DATA", "RFL.PRICES", "AýBýCýDýEýFýGþ10ý20ý30ý40ý50ý60ý70þ12ý12ý12ý12ý12ý12ý12")
+        Run("btnRfl", Function(rfl, n) As Boolean?
+                          Select Case n
+                              Case 0 : Click(rfl, "btnNew")
+                              Case 1 : Click(rfl, "btnClose")
+                          End Select
+                          Return True
+                      End Function, Function(f, n) True)
+        Assert.Equal("AýBýCýDýEýFýGý8þ10ý20ý30ý40ý50ý60ý70þ12ý12ý12ý12ý12ý12ý12", Stored("MODEL.DATA", "RFL.PRICES"))
+    End Sub
 End Class
