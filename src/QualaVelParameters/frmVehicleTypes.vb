@@ -177,6 +177,7 @@ Public Class frmVehicleTypes
 
                 PopulateTables()
             End If
+            f.Dispose()
 
         Catch ex As Exception
             WriteDiagnostics("QualaVelParameters.frmVehicleTypes.tblUserDefined_RowSelected - Error: " & ex.Message, Nothing)
