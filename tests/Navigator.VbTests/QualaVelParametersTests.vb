@@ -189,4 +189,19 @@ Public Class QualaVelParametersTests
                       End Function, Function(f, n) True)
         Assert.Equal("AýBýCýDýEýFýGý8þ10ý20ý30ý40ý50ý60ý70þ12ý12ý12ý12ý12ý12ý12", Stored("MODEL.DATA", "RFL.PRICES"))
     End Sub
+
+    <Fact>
+    Public Sub Job3_DeletingADealerOptionTakesItsVatInclusivePriceWithIt()
+        Write("MODEL.DATA", "DEALER.OPTION.TABLES", "StandardýAccessories")
+        Write("MODEL.DATA", "D.OPTS.TABLE.2", "MatsýTow barþþþ1ý1" & New String("þ"c, 13) & "60ý300")
+        Run("btnAccessories", Function(opts, n) As Boolean?
+                                  If n > 0 Then Return Nothing
+                                  Invoke(opts, "tablePage_RowClick", 2) : Invoke(opts, "tableOptions_RowSelected", 1)
+                                  Return True
+                              End Function, Function(opt, n)
+                                                Click(opt, "btnDelete")
+                                                Return True
+                                            End Function)
+        Assert.Equal("Tow barþþþ1" & New String("þ"c, 13) & "300", Stored("MODEL.DATA", "D.OPTS.TABLE.2"))
+    End Sub
 End Class
