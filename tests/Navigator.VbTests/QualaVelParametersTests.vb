@@ -204,4 +204,20 @@ Public Class QualaVelParametersTests
                                             End Function)
         Assert.Equal("Tow barþþþ1" & New String("þ"c, 13) & "300", Stored("MODEL.DATA", "D.OPTS.TABLE.2"))
     End Sub
+
+    <Fact>
+    Public Sub Job3_ARetailPriceReplacesTheVatInclusiveOne()
+        Write("MODEL.DATA", "DEALER.OPTION.TABLES", "StandardýAccessories")
+        Write("MODEL.DATA", "D.OPTS.TABLE.2", "Matsþþþ1" & New String("þ"c, 13) & "300")
+        Run("btnAccessories", Function(opts, n) As Boolean?
+                                  If n > 0 Then Return Nothing
+                                  Invoke(opts, "tablePage_RowClick", 2) : Invoke(opts, "tableOptions_RowSelected", 1)
+                                  Return True
+                              End Function, Function(opt, n)
+                                                DmsPurchaseOrderTests.Child(Of DmsTextBox)(opt, "DmsTextBox3").Text = "250"
+                                                Click(opt, "btnUpdate")
+                                                Return True
+                                            End Function)
+        Assert.Equal("Matsþ250þþ1" & New String("þ"c, 13), Stored("MODEL.DATA", "D.OPTS.TABLE.2"))
+    End Sub
 End Class
