@@ -188,8 +188,9 @@ Partial Public Class frmEnquiryNew
                         WriteDiagnostics("Error disposing frmAppraisal: " & ex.Message)
                     End Try
 
-                Catch
-                    appraisalForm.Dispose()
+                Catch ex As Exception
+                    WriteDiagnostics("Error opening frmAppraisal: " & ex.Message)
+                    If appraisalForm IsNot Nothing Then appraisalForm.Dispose()
                     appraisalForm = Nothing
                 End Try
             Else
