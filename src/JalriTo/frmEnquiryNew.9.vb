@@ -35,7 +35,7 @@ Partial Public Class frmEnquiryNew
             dms.record("checkCIS") = dms.CallProg("WIN.ENQUIRY.CHECK.CIS.FILLED", dms.record("checkCIS"))
             ' When the returned field 1 equals 1, answering No stops the quotation before any
             ' order is created.
-            If CDbl(dms.data("checkCIS", 1, 0, 0)) = 1 AndAlso clsDmsData.DmsMsgbox("The customer information sheet has been completed." & vbCrLf & "Continue anyway?", MsgBoxStyle.YesNo, "") = MsgBoxResult.No Then Exit Function
+            If CDbl(dms.data("checkCIS", 1, 0, 0)) = 1 AndAlso clsDmsData.DmsMsgbox("The customer information sheet has not been completed." & vbCrLf & "Continue anyway?", MsgBoxStyle.YesNo, "") = MsgBoxResult.No Then Exit Function
         End If
 
         Try
