@@ -254,6 +254,7 @@ Partial Public Class frmEnquiryNew
     End Sub
 
     Private Sub ChooseSalesman()
+        Dim originalEnquiry As String = dms.get_record("Enquiry").StringVal
         Try
             Using vsubform2 As New frmChooseSalesGroup()
                 vsubform2.ShowDialog()
@@ -316,7 +317,9 @@ Partial Public Class frmEnquiryNew
 
 
         Catch ex As Exception
-            WriteDiagnostics("Error disposing form: " & ex.Message)
+            dms.get_record("Enquiry").StringVal = originalEnquiry
+            WriteDiagnostics("Error changing staff: " & ex.Message)
+            clsDmsData.DmsMsgbox("The enquiry owner could not be changed." & vbNewLine & ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
@@ -326,6 +329,7 @@ Partial Public Class frmEnquiryNew
     ''' included, but not if an exception is thrown first.
     ''' </summary>
     Private Sub ChooseSalesmanAndClose()
+        Dim originalEnquiry As String = dms.get_record("Enquiry").StringVal
         Try
             Using vsubform2 As New frmChooseSalesGroup()
 
@@ -384,7 +388,9 @@ Partial Public Class frmEnquiryNew
             Me.Close()
 
         Catch ex As Exception
-            WriteDiagnostics("Error disposing form: " & ex.Message)
+            dms.get_record("Enquiry").StringVal = originalEnquiry
+            WriteDiagnostics("Error changing staff: " & ex.Message)
+            clsDmsData.DmsMsgbox("The enquiry owner could not be changed." & vbNewLine & ex.Message, MsgBoxStyle.Critical, "")
         End Try
 
     End Sub
