@@ -180,8 +180,9 @@ Public Class frmRecordCustomerContact
                 '-------------------------------------------------------------------------
                 If CStr(dms.get_data("fgaAct", 1, 0, 0)) = "0" Then
                     ' If field 1 of the returned record is "0", the save stops here. No
-                    ' manufacturer update runs, contactCreated is not raised and _isClosing is
-                    ' left unchanged.
+                    ' manufacturer update runs and contactCreated is not raised. When shown
+                    ' modally, _isClosing is set so the close that follows does not save again.
+                    If Modal Then _isClosing = True
                     Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
                     Return
                 End If
