@@ -150,15 +150,20 @@ Public Class frmRecordCustomerContact
                 Dim indexCnt As Integer = 0
                 ' Empty notes skip the loop, so field 1 is not rewritten and no chunk is written.
                 Do While defStart < def.Length
-                    Dim last As Integer = def.LastIndexOf(" ", [Math].Min(def.Length, defStart + 60))
-                    ' A chunk runs from defStart up to the last space at or before defStart + 60.
-                    ' If no space lies after defStart in that range, the whole remainder becomes
-                    ' one chunk, so a chunk can be longer than 60 characters. For 100 characters
-                    ' with spaces at 55 and 70, the chunks are 0-54, 56-69 and 71-99.
-                    Dim chunk As String = def.Substring(defStart, If((last - defStart) <= 0, def.Length, last) - defStart)
-                    ' The +1 skips the space the chunk ended on. After the final chunk, defStart
-                    ' passes def.Length and the loop stops.
-                    defStart += chunk.Length + 1
+                    ' A remainder of 60 characters or fewer is one chunk. Otherwise a chunk runs
+                    ' from defStart up to the last space at or before defStart + 60, and that
+                    ' space is skipped; if no space lies after defStart in that range, the chunk
+                    ' is cut at 60 characters. For 100 characters with spaces at 55 and 70, the
+                    ' chunks are 0-54 and 56-99.
+                    Dim last As Integer = If(def.Length - defStart <= 60, -1, def.LastIndexOf(" ", defStart + 60))
+                    Dim chunk As String
+                    If last > defStart Then
+                        chunk = def.Substring(defStart, last - defStart)
+                        defStart = last + 1
+                    Else
+                        chunk = def.Substring(defStart, [Math].Min(def.Length - defStart, 60))
+                        defStart += chunk.Length
+                    End If
                     indexCnt += 1
                     lines.Add(chunk)
                     ' Chunk n goes to value n of field 1, and the record is written after each
