@@ -527,7 +527,7 @@ Public Class frmRecordCustomerContact
 
             dms.PleaseWait("Loading Calendar")
 
-            Dim dayStr, weekStr As String
+            Dim weekStr As String
             Dim calAppStart, calAppEnd As String
             calAppStart = dmsuser.ShiftStartTime()
             calAppEnd = dmsuser.ShiftEndTime()
@@ -557,8 +557,7 @@ Public Class frmRecordCustomerContact
 
             'Get the current date from the calendar control
             _date = dms.Iconv(calAppointment.Start.ToString("dd/MM/yyyy"), "D")
-            dayStr = calAppointment.Start.ToString("dd/MM/yyyy")
-            Dim dayDate As Date = CDate(dms.DateOConv(_date))
+            Dim dayDate As Date = calAppointment.Start.Date
             weekStr = _date
 
             'Get the list of appointments
@@ -575,7 +574,7 @@ Public Class frmRecordCustomerContact
                 Return
             End If
 
-            calAppointment.GoToDate(CDate(dayStr))
+            calAppointment.GoToDate(calAppointment.Start.Date)
 
             'Delete all of our minor schedulers appointments and resources
             calAppStorage.Appointments.Clear()
@@ -589,7 +588,7 @@ Public Class frmRecordCustomerContact
             ' j is one appointment on that day.
             For i As Integer = 1 To 7
                 Dim loopCount As Integer = dms.get_Dcount("calendar", 1, i)
-                Dim currentDate As Date = DateTime.Parse(dayStr)
+                Dim currentDate As Date = calAppointment.Start.Date
                 currentDate.AddDays(i - 1)
                 ' The internal date is a day number, so day i is _date + i - 1.
                 weekStr = CStr(CDbl(_date) + i - 1)
@@ -661,7 +660,6 @@ Public Class frmRecordCustomerContact
 
             'Get the current date from the calendar control
             _testDriveDate = dms.Iconv(calTestDrive.Start.ToString("dd/MM/yyyy"), "D")
-            Dim dayStr As String = calTestDrive.Start.ToString("dd/MM/yyyy")
 
             'Get the list of orders
             dms.CreateRecordOnly("tmp")
@@ -671,7 +669,7 @@ Public Class frmRecordCustomerContact
             dms.set_data("tmp", 3, 0, 0, _staffno)
             dms.set_record("demoCal", dms.CallProg("WIN.DEMO.VEHICLE.DIARY", dms.get_record("tmp")))
 
-            calTestDrive.GoToDate(CDate(dayStr))
+            calTestDrive.GoToDate(calTestDrive.Start.Date)
 
             'Delete all of our minor schedulers appointments and resources
             calTestDriveStorage.Appointments.Clear()
