@@ -270,8 +270,11 @@ Public Class frmEnquiryCustomerContact
                 Dim nrcaapi As New DmsManufacturerInterfaces.NavigatorNrca(dmsuser.BranchNo, dmsuser.StaffNo)
 
                 dms.PleaseWait("Updating NRCA with customer contact details...")
-                nrcaapi.addActivity(dms.record("nrca"))
-                dms.PleaseWaitClear()
+                Try
+                    nrcaapi.addActivity(dms.record("nrca"))
+                Finally
+                    dms.PleaseWaitClear()
+                End Try
 
             End If
             If dms.hasLicence("SUZUKICA") Then
@@ -287,8 +290,11 @@ Public Class frmEnquiryCustomerContact
                 Dim sgbapi As New DmsManufacturerInterfaces.NavigatorSGB(dmsuser.BranchNo, dmsuser.StaffNo)
 
                 dms.PleaseWait("Updating Suzuki with customer contact details...")
-                sgbapi.addActivity(dms.record("sgb"))
-                dms.PleaseWaitClear()
+                Try
+                    sgbapi.addActivity(dms.record("sgb"))
+                Finally
+                    dms.PleaseWaitClear()
+                End Try
 
             End If
 
