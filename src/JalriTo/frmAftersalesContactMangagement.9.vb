@@ -198,12 +198,6 @@ Partial Public Class frmAftersalesContactMangagement
         End Try
     End Sub
 
-    Private Function CsvField(ByVal Value As String) As String
-        If Value Is Nothing Then Return String.Empty
-        If Value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return Value
-        Return """" & Value.Replace("""", """""") & """"
-    End Function
-
     Private Sub AgencyList()
 
         Try

@@ -426,14 +426,6 @@ Public Class frmMarketingServiceFollowUp
 
     End Sub
 
-    Private Function CsvField(ByVal Value As String) As String
-        If Value Is Nothing Then Return String.Empty
-        If Value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
-            Return """" & Value.Replace("""", """""") & """"
-        End If
-        Return Value
-    End Function
-
     ''' <summary>
     ''' Sends each row's value 9 and a type code to the server reset program. "service" gives 1,
     ''' "MOT" 2, "service &amp; MOT" 3, and anything else 0. For example, two MOT rows give

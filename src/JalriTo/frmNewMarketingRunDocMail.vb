@@ -713,16 +713,6 @@ Public Class frmNewMarketingRunDocMail
     End Function
 
 
-    ''' <summary>
-    ''' Quotes a CSV field that holds a comma, quote or line break, doubling any quotes inside it.
-    ''' </summary>
-    Private Function CsvField(ByVal value As String) As String
-        If value Is Nothing Then Return ""
-        If value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return value
-        Return """" & value.Replace("""", """""") & """"
-    End Function
-
-
     Private Sub ProcessMail()
         Try
 

@@ -25,4 +25,14 @@ Friend Module modJalriToGlobals
         End If
     End Sub
 
+    ''' <summary>
+    ''' Quotes a CSV field that holds a comma, quote or line break, doubling any quotes inside it.
+    ''' Nothing gives an empty field.
+    ''' </summary>
+    Public Function CsvField(ByVal value As String) As String
+        If value Is Nothing Then Return String.Empty
+        If value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return value
+        Return """" & value.Replace("""", """""") & """"
+    End Function
+
 End Module
