@@ -191,31 +191,17 @@ Friend Class frmCustomerContact 'Adapted from 4.2 bralador.wdm.win.customer.cont
 
             dms.CreateRecordOnly("fgaAct")
             Dim str As String = dms.get_data("Contact", 1, 0, 0)
-            Dim loc As Integer = 0
             Dim lst As New List(Of String)
             Dim i As Integer = 0
 
-            Do While loc < str.Length
-                ' A rest of 60 characters or fewer is one piece, so "aaa bbb" stays whole.
-                ' Otherwise each piece ends at the last space at or before loc + 60, and that
-                ' space is dropped; if no space lies after loc in that window, the piece is cut
-                ' at 60 characters.
-                Dim pos As Integer = If(str.Length - loc <= 60, -1, str.LastIndexOf(" ", loc + 60))
-                Dim part As String
-                If pos > loc Then
-                    part = str.Substring(loc, pos - loc)
-                    loc = pos + 1
-                Else
-                    part = str.Substring(loc, Math.Min(str.Length - loc, 60))
-                    loc += part.Length
-                End If
+            For Each part As String In NoteLines(str)
                 i += 1
                 lst.Add(part)
                 ' Pieces go to value positions 1, 2, 3… of field 1, and the record is rewritten
                 ' after each one. Empty notes write nothing.
                 dms.set_data("Contact", 1, i, 0, part)
                 dms.WriteRecord("Contact")
-            Loop
+            Next
 
             ' The reply replaces the whole fgaAct record.
             dms.set_record("fgaAct", dms.callprog("WIN.CUSTOMER.CONTACT", dms.get_record("Contact")))

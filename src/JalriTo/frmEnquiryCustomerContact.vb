@@ -124,27 +124,13 @@ Public Class frmEnquiryCustomerContact
 
             'check that the contact length of each line is not more than 60 characters
             Dim contactstr = dms.data("Contact", 1, 0, 0)
-            Dim offset As Integer = 0
             Dim newContactLines As New List(Of String)
 
             Dim linesCount = 0
-            ' Splits the notes into lines of at most 60 characters. A remainder of 60 characters
-            ' or fewer becomes one line. Otherwise each line ends before the last space at or
-            ' before offset + 60, and that space is dropped; when no such space follows the
-            ' offset, the line is cut at 60 characters. For example, 130
+            ' Splits the notes into lines of at most 60 characters (see NoteLines). For example, 130
             ' characters with spaces at 55 and 110 give lines of 55, 54 and 19 characters. Empty
             ' notes skip the loop.
-            While offset < contactstr.Length
-                Dim sliceLength As Integer = Math.Min(contactstr.Length - offset, 60)
-                Dim index As Integer = If(contactstr.Length - offset <= 60, -1, contactstr.LastIndexOf(" ", offset + 60))
-                Dim line As String
-                If index > offset Then
-                    line = contactstr.Substring(offset, index - offset)
-                    offset = index + 1
-                Else
-                    line = contactstr.Substring(offset, sliceLength)
-                    offset += line.Length
-                End If
+            For Each line As String In NoteLines(contactstr)
 
                 linesCount += 1
                 newContactLines.Add(line)
@@ -154,7 +140,7 @@ Public Class frmEnquiryCustomerContact
                 dms.data("Contact", 1, linesCount, 0) = line
                 dms.WriteRecord("Contact")
 
-            End While
+            Next
 
             ' The contact is sent to the server program, and its reply replaces fgaAct. A "0" in
             ' field 1 cancels the dialog before any manufacturer update or follow-up.

@@ -145,32 +145,19 @@ Public Class frmRecordCustomerContact
 
                 dms.CreateRecordOnly("fgaAct")
                 Dim def As String = dms.get_data("Contact", 1, 0, 0)
-                Dim defStart As Integer = 0
                 Dim lines As New List(Of String)
                 Dim indexCnt As Integer = 0
                 ' Empty notes skip the loop, so field 1 is not rewritten and no chunk is written.
-                Do While defStart < def.Length
-                    ' A remainder of 60 characters or fewer is one chunk. Otherwise a chunk runs
-                    ' from defStart up to the last space at or before defStart + 60, and that
-                    ' space is skipped; if no space lies after defStart in that range, the chunk
-                    ' is cut at 60 characters. For 100 characters with spaces at 55 and 70, the
-                    ' chunks are 0-54 and 56-99.
-                    Dim last As Integer = If(def.Length - defStart <= 60, -1, def.LastIndexOf(" ", defStart + 60))
-                    Dim chunk As String
-                    If last > defStart Then
-                        chunk = def.Substring(defStart, last - defStart)
-                        defStart = last + 1
-                    Else
-                        chunk = def.Substring(defStart, [Math].Min(def.Length - defStart, 60))
-                        defStart += chunk.Length
-                    End If
+                ' For 100 characters with spaces at 55 and 70, the chunks are 0-54 and 56-99
+                ' (see NoteLines).
+                For Each chunk As String In NoteLines(def)
                     indexCnt += 1
                     lines.Add(chunk)
                     ' Chunk n goes to value n of field 1, and the record is written after each
                     ' chunk.
                     dms.set_data("Contact", 1, indexCnt, 0, chunk)
                     dms.WriteRecord("Contact")
-                Loop
+                Next
 
                 ' The back-end program returns the activities to pass on, and its result replaces
                 ' the fgaAct record.

@@ -35,4 +35,26 @@ Friend Module modJalriToGlobals
         Return """" & value.Replace("""", """""") & """"
     End Function
 
+    ''' <summary>
+    ''' Splits contact notes into lines of at most 60 characters. A rest of 60 characters or fewer
+    ''' is one line, so "aaa bbb" stays whole. Otherwise a line ends at the last space at or
+    ''' before 60 characters on, and that space is dropped; where no space lies in reach, the line
+    ''' is cut at 60 characters. Empty notes give no lines.
+    ''' </summary>
+    Public Function NoteLines(ByVal notes As String) As List(Of String)
+        Dim lines As New List(Of String)
+        Dim start As Integer = 0
+        Do While start < notes.Length
+            Dim pos As Integer = If(notes.Length - start <= 60, -1, notes.LastIndexOf(" ", start + 60))
+            If pos > start Then
+                lines.Add(notes.Substring(start, pos - start))
+                start = pos + 1
+            Else
+                lines.Add(notes.Substring(start, Math.Min(notes.Length - start, 60)))
+                start += lines(lines.Count - 1).Length
+            End If
+        Loop
+        Return lines
+    End Function
+
 End Module
