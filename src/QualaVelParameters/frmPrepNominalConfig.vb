@@ -32,6 +32,7 @@ Public Class frmPrepNominalConfig
             dms.RefreshControls()
             refreshTable()
         End If
+        frmChangePrepNominal.Dispose()
     End Sub
 
     Private Sub refreshTable()
