@@ -64,6 +64,7 @@ Public Class frmVehicleTypes
                 ' this, and manual sorting is turned off in the designer.
                 For cnt = 1 To cols
                     Dim tp As String = dms.get_data("UserDefined", 2, cnt, 0)
+                    desc = ""
 
                     Select Case tp
 
