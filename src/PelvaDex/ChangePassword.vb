@@ -13,6 +13,8 @@ Public Class ChangePassword
 			dms.CreateRecordOnly("Passw")
 
 		Catch ex As Exception
+            DmsMsgbox("Unable to load password details: " & ex.Message, vbExclamation, "Password")
+            Me.Close()
         End Try
     End Sub
 
@@ -68,6 +70,8 @@ Public Class ChangePassword
 
         Catch ex As Exception
             Me.WriteDiagnostics("frmPassword_btnUpdate_Click - Error: " & ex.Message, Nothing)
+            DmsMsgbox("Password could not be updated: " & ex.Message, vbExclamation, "Password")
+            Exit Sub
         End Try
         Me.DialogResult = DialogResult.OK
         Me.Close()
