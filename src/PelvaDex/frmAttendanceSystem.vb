@@ -15,6 +15,7 @@ Public Class frmAttendanceSystem
 
 #Region "NON-EVENT PROCEDURES"
     Private Sub Authorise()
+        Static retried As Boolean
         Try
             ' A child form shown with Show is disposed when the user closes it, but this field
             ' still points to it. A disposed instance cannot be shown again, so a new one is built
@@ -36,10 +37,15 @@ Public Class frmAttendanceSystem
             ' Clearing the field makes the retry build a new instance instead of reusing the one
             ' that just failed.
             authoriseForm = Nothing
-            Authorise()
+            If Not retried Then
+                retried = True
+                Authorise()
+                retried = False
+            End If
         End Try
     End Sub
     Private Sub MyTimesheet()
+        Static retried As Boolean
         Try
             If IsNothing(myTimesheetForm) OrElse myTimesheetForm.IsDisposed Then
                 myTimesheetForm = New frmAttendanceMyTimesheet
@@ -52,10 +58,15 @@ Public Class frmAttendanceSystem
         Catch ex As Exception
             WriteDiagnostics("frmAttendanceSystem_MyTimesheet" & " - Error: " & ex.Message, Nothing)
             myTimesheetForm = Nothing
-            MyTimesheet()
+            If Not retried Then
+                retried = True
+                MyTimesheet()
+                retried = False
+            End If
         End Try
     End Sub
     Private Sub TimeSheets()
+        Static retried As Boolean
         Try
             If IsNothing(reportForm) OrElse reportForm.IsDisposed Then
                 reportForm = New frmAttendanceReport
@@ -68,10 +79,15 @@ Public Class frmAttendanceSystem
         Catch ex As Exception
             reportForm = Nothing
             WriteDiagnostics("frmAttendanceSystem_TimeSheets" & " - Error: " & ex.Message, Nothing)
-            TimeSheets()
+            If Not retried Then
+                retried = True
+                TimeSheets()
+                retried = False
+            End If
         End Try
     End Sub
     Private Sub ExportPayroll()
+        Static retried As Boolean
         Try
             If IsNothing(exportPayrollForm) OrElse exportPayrollForm.IsDisposed Then
                 exportPayrollForm = New frmAttendanceExportPayroll
@@ -83,10 +99,16 @@ Public Class frmAttendanceSystem
             exportPayrollForm.Show()
         Catch ex As Exception
             WriteDiagnostics("frmAttendanceSystem_ExportPayroll" & " - Error: " & ex.Message, Nothing)
-            ExportPayroll()
+            exportPayrollForm = Nothing
+            If Not retried Then
+                retried = True
+                ExportPayroll()
+                retried = False
+            End If
         End Try
     End Sub
     Private Sub SetupPayroll()
+        Static retried As Boolean
         Try
             If IsNothing(payrollSetupForm) OrElse payrollSetupForm.IsDisposed Then
                 payrollSetupForm = New frmAttendancePayrollSetup
@@ -99,10 +121,15 @@ Public Class frmAttendanceSystem
         Catch ex As Exception
             payrollSetupForm = Nothing
             WriteDiagnostics("frmAttendanceSystem_SetupPayroll" & " - Error: " & ex.Message, Nothing)
-            SetupPayroll()
+            If Not retried Then
+                retried = True
+                SetupPayroll()
+                retried = False
+            End If
         End Try
     End Sub
     Private Sub FrontPage()
+        Static retried As Boolean
         Try
             If IsNothing(frontPageForm) OrElse frontPageForm.IsDisposed Then
                 frontPageForm = New frmAttendanceFrontPage
@@ -114,8 +141,12 @@ Public Class frmAttendanceSystem
             frontPageForm.Show()
         Catch ex As Exception
             frontPageForm = Nothing
-            FrontPage()
             WriteDiagnostics("frmAttendanceSystem_FrontPage" & " - Error: " & ex.Message, Nothing)
+            If Not retried Then
+                retried = True
+                FrontPage()
+                retried = False
+            End If
         End Try
     End Sub
 #End Region
