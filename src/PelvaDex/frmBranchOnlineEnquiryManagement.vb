@@ -20,7 +20,7 @@ Public Class frmBranchOnlineEnquiryManagement
 
             Dim teamID = dms.Locate("teamName", dms.data("enqSettings", 6, _id), 1)
             dms.Data("manage", 6) = teamID
-            lblTeamName.Text = "(" & dms.data("teamName", 2, dms.data("enqSettings", 6, _id)) & ")"
+            lblTeamName.Text = "(" & dms.data("teamName", 2, teamID) & ")"
 
             ' The sub-source list is keyed by source, so with no source (0) it stays disabled and
             ' unbound. For example, source 3 selects ENQUIRY.SUB.SOURCE.3.
