@@ -300,7 +300,7 @@ Partial Public Class frmBranchSetup
 
     End Sub
 
-    Private Sub Save()
+    Private Function Save() As Boolean
 
         Try
             SaveHouseCharges()
@@ -333,12 +333,15 @@ Partial Public Class frmBranchSetup
             ' Default Skill
             dms.set_data("DefaultSkill", 1, 1, 0, CbxDefaultSkill.SelectedIndex + 1)
             dms.WriteRecord("DefaultSkill")
+            Return True
 
         Catch ex As Exception
             WriteDiagnostics("frmBranchSetup_Save - Error: " & ex.Message, Nothing)
+            DmsMsgbox("The branch could not be saved: " & ex.Message, vbExclamation, "Branch Setup")
+            Return False
         End Try
 
-    End Sub
+    End Function
 
     Private Sub DmsLookup2_DmsChanged() Handles DmsLookup2.DmsChanged
         'Change load newly selected branch's details
@@ -353,7 +356,7 @@ Partial Public Class frmBranchSetup
             DmsTextBox1.Focus()
             DmsTextBox2.Focus() 'Force final edit
 
-            Save()
+            If Not Save() Then Exit Sub
 
             ' Setting the name to empty first makes the reassignment a real change, so the lookup
             ' reloads and shows renamed or added branches.
@@ -370,7 +373,7 @@ Partial Public Class frmBranchSetup
 
     Private Sub DeliveryColour1_Click(sender As Object, e As EventArgs) Handles DeliveryColour1.Click, DeliveryColour2.Click, DeliveryColour3.Click, DeliveryColour4.Click, DeliveryColour5.Click, DeliveryColour6.Click
         Try
-            ColorDialog1.ShowDialog()
+            If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
             ' The swatch number is the last character of the control name, so DeliveryColour3 maps
             ' to value 3 of attribute 10. This only works for names ending in a single digit, 1 to
