@@ -149,6 +149,10 @@ Partial Public Class frmBranchSetup
 
     Private Sub btnDeleteEnquirySetting_Click(sender As Object, e As EventArgs) Handles btnDeleteEnquirySetting.Click
         Try
+            If _selectedRule = Nothing Then
+                Exit Sub
+            End If
+
             'Get Object 
             dms.createrecord("edit", "PARAMETERS", "WEB.SALES.ADVERT.INDEX")
 
@@ -162,6 +166,7 @@ Partial Public Class frmBranchSetup
 
             'Write Object
             dms.WriteRecord("edit")
+            _selectedRule = Nothing
 
             loadOnlineEnquiryManagement()
 
@@ -362,7 +367,9 @@ Partial Public Class frmBranchSetup
         ' its fields are copied.
         frmAddOperation.fromUpsell(dms.record("jobcard"))
 
-        frmAddOperation.ShowDialog()
+        If frmAddOperation.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
 
         dms.record("jobcard") = frmAddOperation.toUpsell
 
@@ -479,7 +486,7 @@ Partial Public Class frmBranchSetup
             dms.data("params", 2) = fileImageStr
             dms.data("params", 3) = fileName
 
-            DmsReport1.PopulateCallAsync("WIN.WORKS.PATCH.UPSELLING", dms.record("params"))
+            dms.CallProg("WIN.WORKS.PATCH.UPSELLING", dms.record("params"))
             getUpsellData()
 
         Catch ex As Exception
