@@ -233,6 +233,7 @@ Partial Public Class frmBranchSetup
     ''' This is an Async Sub, so the caller carries on before the awaited calls finish.
     ''' </summary>
     Private Async Sub PopulateCheckBox()
+        Try
         dms.CreateRecordOnly("haveMakes")
         dms.record("hasMakes") = Await dms.CallProgAsync("RETURN.HAVEMAKES", dms.record("hasMakes"))
         ' The returned flag goes through Int16 to Boolean, so any non-zero value checks the box.
@@ -263,8 +264,12 @@ Partial Public Class frmBranchSetup
             Next
         Next
 
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Error Loading Makes")
+        End Try
     End Sub
     Private Async Sub saveMakes()
+        Try
         dms.CreateRecordOnly("temp")
         dms.CreateRecordOnly("haveMakes")
         ' Convert.ToInt16 turns True into 1 and False into 0, and the result is sent as the text
@@ -279,6 +284,9 @@ Partial Public Class frmBranchSetup
             dms.data("selectedMakes", i + 1, 0, 0) = Makes_ListBox.CheckedItems(i).ToString.ToUpper
         Next
         Await dms.CallProgAsync("SAVE.CHOOSEN.MAKES", dms.record("selectedMakes"))
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Error Saving Makes")
+        End Try
     End Sub
 
     Private Async Sub PopulateVanDrivers()
