@@ -38,9 +38,12 @@ Public Class frmClearDown
 
     Private Sub ddlModelYear_Changed() Handles ddlModelYear.Changed
         Try
-            If (dms.get_data("tmp", 1, 0, 0) & dms.get_data("tmp", 2, 0, 0) & dms.get_data("tmp", 3, 0, 0)) <> "" Then
+            If dms.get_data("tmp", 1, 0, 0) <> "" AndAlso dms.get_data("tmp", 2, 0, 0) <> "" AndAlso dms.get_data("tmp", 3, 0, 0) <> "" Then
                 btnIsCurrent.Enabled = True
                 btnNotCurrent.Enabled = True
+            Else
+                btnIsCurrent.Enabled = False
+                btnNotCurrent.Enabled = False
             End If
         Catch ex As Exception
 
@@ -56,16 +59,24 @@ Public Class frmClearDown
     End Sub
 
     Private Sub btnNotCurrent_Click(sender As Object, e As EventArgs) Handles btnNotCurrent.Click
-        updateModel(False)
-        ' SelectedText is read before clear() runs, so the message names the choice that was sent.
-        clsDmsData.DmsMsgbox(String.Format("All {0} {1} {2} have been set as [Not Current]", ddlMake.SelectedText, ddlModel.SelectedText, ddlModelYear.SelectedText), MsgBoxStyle.Information, "Action Completed")
-        clear()
+        Try
+            updateModel(False)
+            ' SelectedText is read before clear() runs, so the message names the choice that was sent.
+            clsDmsData.DmsMsgbox(String.Format("All {0} {1} {2} have been set as [Not Current]", ddlMake.SelectedText, ddlModel.SelectedText, ddlModelYear.SelectedText), MsgBoxStyle.Information, "Action Completed")
+            clear()
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Action Failed")
+        End Try
     End Sub
 
     Private Sub btnIsCurrent_Click(sender As Object, e As EventArgs) Handles btnIsCurrent.Click
-        updateModel(True)
-        clsDmsData.DmsMsgbox(String.Format("All {0} {1} {2} have been set as [Current]", ddlMake.SelectedText, ddlModel.SelectedText, ddlModelYear.SelectedText), MsgBoxStyle.Information, "Action Completed")
-        clear()
+        Try
+            updateModel(True)
+            clsDmsData.DmsMsgbox(String.Format("All {0} {1} {2} have been set as [Current]", ddlMake.SelectedText, ddlModel.SelectedText, ddlModelYear.SelectedText), MsgBoxStyle.Information, "Action Completed")
+            clear()
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Action Failed")
+        End Try
     End Sub
 
     Private Sub updateModel(isCurrent As Boolean)
@@ -82,7 +93,7 @@ Public Class frmClearDown
             End If
             dms.CallProg("MODEL.CLEAR.DOWN", dms.get_record("Vehicle"))
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
