@@ -114,9 +114,12 @@ Public Class frmClockCard
             dms.set_record("Result", dms.CallProg("WIN.WORKS.CLOCK.CARD.UPDATE", dms.get_record("ClockCardDetails")))
         Catch ex As Exception
             WriteDiagnostics("frmClockCard_btnUpdate_Click - Error: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("The clock card could not be updated: " & ex.Message,
+             MsgBoxStyle.Exclamation, "Clock Card Update")
+            Exit Sub
         End Try
-        ' The form closes even when the update throws. The error goes only to the diagnostics log,
-        ' and the user is not told.
+        ' The form closes only when the update call succeeds. On an error the user is told and the
+        ' form stays open.
         Me.Close()
     End Sub
 
