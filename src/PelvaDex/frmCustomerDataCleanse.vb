@@ -39,8 +39,9 @@ Public Class frmCustomerDataCleanse
         Dim intI As Integer = 0
         Dim bEof As Boolean = False
         Dim strResults As String = ""
+        Dim dms As DorleVo.clsDmsData = Nothing
         Try
-            Dim dms As New DorleVo.clsDmsData
+            dms = New DorleVo.clsDmsData
             dms.PleaseWait("Reading Customer History, this maay take several minutes!")
 
             If Not IsNothing(DmsObjects.User.Diag) Then
@@ -67,6 +68,9 @@ Public Class frmCustomerDataCleanse
             dms.PleaseWaitClear()
             dms = Nothing
         Catch ex As Exception
+            If dms IsNot Nothing Then
+                dms.PleaseWaitClear()
+            End If
             ShowErrMsg(MsgStyle.errMsg, ex.Message, "Step 1 Error")
             MyBase.WriteDiagnostics("frmCustomerDataCleanse_GetCustomerList - Error: " & ex.Message, Nothing)
         End Try
