@@ -297,8 +297,9 @@ Public Class frmDeDuplication : Inherits TalvoTia.frmDmsBase
                 clsDmsData.DmsMsgbox("Similar customers have been merged and deleted. Any customers with active workshop jobs will still exist!", MsgBoxStyle.Information, "Merge Customers")
                 Reload()
             End If
-        Catch
-
+        Catch ex As Exception
+            WriteDiagnostics("frmDeDuplication.btnQuickMerg_Click - " & ex.Message)
+            clsDmsData.DmsMsgbox("Quick merge could not be completed: " & ex.Message, MsgBoxStyle.Critical, "Quick Merge")
         End Try
     End Sub
     Private Async Sub btnDeleteSimilars_Click(sender As Object, e As EventArgs) Handles btnDeleteSimilars.Click
