@@ -25,8 +25,9 @@ Public Class frmDmsBillAdditionalItems
         dms.CreateRecordOnly("Email")
         dms.data("Email", 1, 0, 0) = Me.DmsReport1.Item(rowNo, 4)
         dms.data("Email", 2, 0, 0) = Me.DmsReport1.Item(rowNo, 8)
-        Dim frm As New frmDmsBillAdditionalSelectAccount(dms.record("Email").StringVal)
-        frm.ShowDialog()
+        Using frm As New frmDmsBillAdditionalSelectAccount(dms.record("Email").StringVal)
+            frm.ShowDialog()
+        End Using
         ' ShowDialog blocks, so the reload runs only after the dialog closes.
         Await populate()
     End Sub
