@@ -34,8 +34,9 @@ Public Class frmDmsEmailTest
             ' loop checks before each email.
             If dmsBtnGo.Text = "Start" Then
                 dmsBtnGo.Text = "Stop"
-                RunTest()
                 SetLock(True)
+                RunTest()
+                If dmsBtnGo.Text = "Start" Then SetLock(False)
             Else
                 dmsBtnGo.Text = "Start"
                 dms.data("emailpars", 3) = String.Empty
@@ -94,7 +95,7 @@ Public Class frmDmsEmailTest
                 If Not dms.RecordExists("Details") Then dms.CreateRecordOnly("Details")
                 If Not dms.RecordExists("AccountList") Then dms.CreateRecordOnly("AccountList")
                 dms.record("AccountList") = dms.CallProg("WIN.TEST.SL.STATEMENTS", dms.record("Details"))
-                If Not dms.RecordExists("") Then dms.createrecord("StatementEmail", "PARAMETERS", "SL.STATEMENT.EMAIL." & frmDmsBase.dmsuser.CompanyNo, DorleVo.clsDmsData.ReadAction.Read)
+                If Not dms.RecordExists("StatementEmail") Then dms.createrecord("StatementEmail", "PARAMETERS", "SL.STATEMENT.EMAIL." & frmDmsBase.dmsuser.CompanyNo, DorleVo.clsDmsData.ReadAction.Read)
                 If Not dms.RecordExists("tmp") Then dms.CreateRecordOnly("tmp")
                 ' Every email uses the first account in AccountList, with the company number as
                 ' the second value of the key.
@@ -107,6 +108,7 @@ Public Class frmDmsEmailTest
                     For x = 1 To NumberOfEmails
                         ' Stopping exits here without resetting the button, because the Stop
                         ' branch has already done so.
+                        Application.DoEvents()
                         If Not Me._running Then Exit Sub
                         DmsEmail = New DmsObjects.Functions
                         dmsData = New DorleVo.clsDmsData
@@ -116,8 +118,8 @@ Public Class frmDmsEmailTest
                                                dms.record("StatementEmail").StringVal.Replace(DorleVo.clsDmsData.VM, vbCr), True)
                         dms.data("emailpars", 3) = Info.ToString
                         dms.RefreshControls()
-                        ' The loop runs on the UI thread, so forced repaints are the only way
-                        ' progress appears during the run.
+                        ' The loop runs on the UI thread, so repaints are forced here and pending
+                        ' messages are handled at the top of each pass.
                         dmsTxtInfo.Refresh()
                         Refresh()
 
