@@ -59,7 +59,7 @@ Public Class frmDmsImplemenatationLibraryEdit
 
 
                     Dim CurrentDir As String = Navigator.Core.Common.Helpers.FolderHelper.AppDataDirectory
-                    Dim localFilePath As String = $"{CurrentDir}{dms.Data("Data", 1)}.jpg"
+                    Dim localFilePath As String = $"{CurrentDir}\Implementation_Library_{dms.Data("Data", 1)}.jpg"
 
                     ' Download the thumbnail image
                     client.DownloadFile(thumbnailUrl, $"{localFilePath}")
@@ -70,14 +70,14 @@ Public Class frmDmsImplemenatationLibraryEdit
 
 
                     Dim FileData As Byte()
-                    FileData = dms.ReadFile(Navigator.Core.Common.Helpers.FolderHelper.AppDataDirectory + "\" + dms.Data("Data", 4))
+                    FileData = System.IO.File.ReadAllBytes(localFilePath)
                     Dim ms As New MemoryStream(FileData)
                     Dim img__1 As Image = Image.FromStream(ms)
 
                     PictureEdit1.Image = img__1
 
 
-                    dms.WriteFile(FolderHelper.AppDataDirectory + "\" + "Implementation_Library_" & dms.Data("Data", 1) & ".jpg", ms.ToArray())
+                    dms.WriteFile(FolderHelper.ServerImagesDirectory + "\" + "Implementation_Library_" & dms.Data("Data", 1) & ".jpg", ms.ToArray())
 
 
                 End Using
@@ -129,6 +129,7 @@ Public Class frmDmsImplemenatationLibraryEdit
 
         Dim ImportYoutube As New frmDmsImplementationLibraryImportYoutube
         ImportYoutube.ShowDialog()
+        If ImportYoutube.imageUrl = "" Then Exit Sub
 
         dms.Data("Data", 2) = ImportYoutube.Title
         dms.Data("Data", 3) = ImportYoutube.Description
@@ -153,7 +154,7 @@ Public Class frmDmsImplemenatationLibraryEdit
 
             PictureEdit1.Image = img__1
 
-            dms.WriteFile(FolderHelper.ServerWebsDirectory + "\Implementation_Library_" & dms.Data("Data", 1) & ".jpg", ms.ToArray())
+            dms.WriteFile(FolderHelper.ServerImagesDirectory + "\Implementation_Library_" & dms.Data("Data", 1) & ".jpg", ms.ToArray())
         End Using
     End Sub
 
@@ -252,7 +253,9 @@ Public Class frmDmsImplemenatationLibraryEdit
         ' Appends after the last existing job role; the save and reload make the grid show the
         ' stored list.
         Dim nextCounter As Integer = dms.Dcount("Data", 6) + 1
-        dms.Data("Data", 6, nextCounter) = dms.PopupTableSelector("Job Role", "DMS.JOB.ROLE", True, "")
+        Dim jobRole As String = dms.PopupTableSelector("Job Role", "DMS.JOB.ROLE", True, "")
+        If jobRole = "" Then Exit Sub
+        dms.Data("Data", 6, nextCounter) = jobRole
         Await Save()
         Await Populate()
 
@@ -277,6 +280,7 @@ Public Class frmDmsImplemenatationLibraryEdit
 
         milestone = New frmDmsImplementationSelectMilestone
         milestone.ShowDialog()
+        If milestone.Milestone = "" Then Exit Sub
 
 
         ' Milestone and offset share the same position in fields 8 and 10.
