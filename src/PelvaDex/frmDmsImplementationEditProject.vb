@@ -56,8 +56,8 @@ Public Class frmDmsImplementationEditProject
 
         ' Both lists depend only on the Id record, so they load at the same time.
         Await Threading.Tasks.Task.WhenAll(
-            Threading.Tasks.Task.Run(AddressOf PopulateMileStones),
-            Threading.Tasks.Task.Run(AddressOf PopulateUsersList)
+            DmsReport1.PopulateCallAsync("WIN.DMS.CUSTOMER.MILESTONES", dms.Record("Id"), False),
+            DmsReport2.PopulateCallAsync("WIN.DMS.CUSTOMER.USER.LIST", dms.Record("Id"), False)
         )
     End Function
 
