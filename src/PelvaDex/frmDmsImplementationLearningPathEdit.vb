@@ -33,8 +33,9 @@ Public Class frmDmsImplementationLearningPathEdit
     End Sub
 
     Private Async Sub DmsReport1_RowSelected2(rowNo As Integer) Handles DmsReport1.RowSelected2
-        Dim tmpProgress As New frmDmsImplementationLearningPathItem(rowNo + 1)
-        tmpProgress.ShowDialog()
+        Using tmpProgress As New frmDmsImplementationLearningPathItem(rowNo + 1)
+            tmpProgress.ShowDialog()
+        End Using
         ' Reloads after the modal item dialog closes so the list shows its edits.
         Await Populate()
     End Sub
