@@ -54,6 +54,7 @@ Public Class frmDmsImplementationLibrary
         dms.data("tmp", 1, 0, 0) = rptLibrary.Item(_SelectedRow, 0)
 
         dms.CallProg("WIN.DMS.LIBRARY.DELETE", dms.record("tmp"))
+        btnDeleteLine.Enabled = False
 
         Await RefreshLibrary()
 
