@@ -6,10 +6,14 @@ Imports DorleVo
 
 Public Class frmDmsImplementationLibraryImportYoutube
 
-    Private Sub frmDmsImplementationLibraryImportYoutube_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Async Sub frmDmsImplementationLibraryImportYoutube_Load(sender As Object, e As EventArgs) Handles Me.Load
         dms.CreateRecordOnly("tmp")
         dms.data("tmp", 1, 0, 0) = "1"
-        DmsReport1.PopulateCallAsync("WIN.DMS.YOUTUBE.CHANNEL.LIST", dms.record("tmp"), False)
+        Try
+            Await DmsReport1.PopulateCallAsync("WIN.DMS.YOUTUBE.CHANNEL.LIST", dms.record("tmp"), False)
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
+        End Try
 
     End Sub
     Private _Title As String
