@@ -11,12 +11,12 @@ Public Class frmDmsImplementationSystem
         ' Static keeps one library form across calls, so repeated clicks show the same instance
         ' instead of opening new ones.
         Static f As New frmDmsImplementationLibrary
-        If IsNothing(f) Then f = New frmDmsImplementationLibrary
+        If IsNothing(f) OrElse f.IsDisposed Then f = New frmDmsImplementationLibrary
         Try
             f.MakeContained(Me)
             f.Show()
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
     Private Sub DmsReport1_Load(sender As Object, e As EventArgs) Handles DmsReport1.Load
@@ -40,9 +40,10 @@ Public Class frmDmsImplementationSystem
 
     Private Async Sub DmsReport1_RowSelected2(rowNo As Integer) Handles DmsReport1.RowSelected2
         ' The editor receives the value in column 0 of the selected row.
-        Dim f As New frmDmsImplementationEditProject(DmsReport1(rowNo, 0))
+        Using f As New frmDmsImplementationEditProject(DmsReport1(rowNo, 0))
 
-        f.ShowDialog()
+            f.ShowDialog()
+        End Using
         ' ShowDialog blocks until the editor closes, so the list reloads only after edits are
         ' done.
         Await PopulateProjects()
