@@ -244,7 +244,7 @@ Public Class frmDmsOnlineParams
 
                 ' The separator goes only between items, so splitting the result on VM gives the
                 ' same list back. For example, jobs A, B and C give A VM B VM C.
-                If jobs.Length > 0 Then jobs.Append(DorleVo.clsDmsData.VM)
+                If item.Index > 0 Then jobs.Append(DorleVo.clsDmsData.VM)
 
                 jobs.Append(item.Text)
 
