@@ -677,7 +677,7 @@ Partial Public Class frmDmsOnly
         Me.dmsTxtValLimit.Size = New System.Drawing.Size(112, 32)
         Me.dmsTxtValLimit.Svmc = 0
         Me.dmsTxtValLimit.TabIndex = 13
-        Me.dmsTxtValLimit.Type = DorleVo.DmsTextBox.DataType.[Date]
+        Me.dmsTxtValLimit.Type = DorleVo.DmsTextBox.DataType.Text
         Me.dmsTxtValLimit.Vmc = 0
         Me.dmsTxtValLimit.WordWrap = False
         '
