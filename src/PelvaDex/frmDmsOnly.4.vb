@@ -376,7 +376,9 @@ Partial Public Class frmDmsOnly
         Try
             Dim HPI = New MinoZa.Hpi
             HPI.HpiTest()
-        Catch
+        Catch ex As Exception
+            WriteDiagnostics("frmDmsOnly_DmsButton2_Click - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "HPI Test")
         End Try
     End Sub
 
