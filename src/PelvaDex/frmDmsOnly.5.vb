@@ -111,7 +111,7 @@ Partial Public Class frmDmsOnly
         End If
 
 
-        If loc = 0 Then
+        If loc = 0 And DmsTextBox20.Text <> "" Then
 
             ' A new name is appended at count + 1 of attribute 31, the same slot the lookup
             ' handler gave the text box for its value.
@@ -297,9 +297,9 @@ Partial Public Class frmDmsOnly
         Dim userIdPos As Integer = dms.Locate("TMP", "UserId", 1)
         Dim countryCodePos As Integer = dms.Locate("TMP", "CountryCode", 1)
 
-        dms.data("API", 1, 0, 0) = dms.data("TMP", 2, postcodeApiPos, 0)
-        dms.data("API", 2, 0, 0) = dms.data("TMP", 2, userIdPos, 0)
-        dms.data("API", 3, 0, 0) = dms.data("TMP", 2, countryCodePos, 0)
+        dms.data("API", 1, 0, 0) = If(postcodeApiPos = 0, "", dms.data("TMP", 2, postcodeApiPos, 0))
+        dms.data("API", 2, 0, 0) = If(userIdPos = 0, "", dms.data("TMP", 2, userIdPos, 0))
+        dms.data("API", 3, 0, 0) = If(countryCodePos = 0, "", dms.data("TMP", 2, countryCodePos, 0))
 
     End Sub
 
@@ -346,6 +346,8 @@ Partial Public Class frmDmsOnly
                 XtraMessageBox.Show($"Got some problem creating an account on Motorvise.{vbNewLine}Details: {generateResult.Result}.", "Ooops!", MessageBoxButtons.OK)
             End If
         Catch ex As Exception
+            WriteDiagnostics($"frmDmsOnly_GenerateMotorviseAccount - Error: {ex.Message}")
+            XtraMessageBox.Show($"Got some problem creating an account on Motorvise.{vbNewLine}Details: {ex.Message}.", "Ooops!", MessageBoxButtons.OK)
         End Try
 
 
