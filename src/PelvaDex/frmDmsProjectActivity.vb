@@ -35,6 +35,7 @@ Public Class frmDmsProjectActivity
             dms.CallProg("WIN.DMS.PROJECTS.ACTIVITY.UPDATE", dms.record("Activity"))
             Me.Close()
         Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, Me.Text)
 
         End Try
     End Sub
