@@ -24,6 +24,7 @@ Public Class frmDmsTrainingLog
 
     Private Sub frmDmsTrainingLog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.dms.createrecord("Nominal", "PROFILE.TABLES", "DMS.TRAINING.NOMINAL", DorleVo.clsDmsData.ReadAction.One)
+        Me.populate()
     End Sub
 
     Private Sub CreateLog()
@@ -47,6 +48,8 @@ Public Class frmDmsTrainingLog
             dms.CreateRecordOnly("LogId")
             dms.data("LogId", 1, 0, 0) = LogNo
             dms.record("Log") = dms.CallProg("WIN.DMS.TRAINING.LOG.READ", dms.record("LogId"))
+            dms.CreateRecordOnly("LogBak")
+            dms.record("LogBak") = dms.record("Log")
             Me.populate()
             System.Threading.Thread.Sleep(1)
             dms.RefreshControls()
@@ -119,6 +122,7 @@ Public Class frmDmsTrainingLog
             ' and asks the back office to build the log, whose reply replaces the whole record.
             If dms.data("LogBak", 2, 0, 0) <> dms.data("Log", 2, 0, 0) Then
                 dms.record("Log") = dms.CallProg("WIN.DMS.CREATE.TRAINING.LOG", dms.record("Log"))
+                dms.record("LogBak") = dms.record("Log")
             End If
 
         Catch ex As Exception
@@ -142,6 +146,8 @@ Public Class frmDmsTrainingLog
             End If
         Catch ex As Exception
             WriteDiagnostics("frmDmsTrainingLog_btnAddCharge_Click - Error: " & ex.Message, Nothing)
+        Finally
+            dlg.Dispose()
         End Try
     End Sub
 
@@ -149,7 +155,7 @@ Public Class frmDmsTrainingLog
         Dim dlg As New frmDmsTrainingLogCharge
         dlg.Description = Me.tblAddlOptions.data(RowNo, 1, 1)
         dlg.Charge = Me.tblAddlOptions.data(RowNo, 2, 1)
-        dlg.Nominal = Me.tblAddlOptions.data(RowNo, 3, 1)
+        dlg.Nominal = dms.data("Log", 13, RowNo, 0)
         Try
             If dlg.ShowDialog = DialogResult.OK Then
                 ' Table rows match value positions one to one, because populate adds them in order
@@ -164,6 +170,8 @@ Public Class frmDmsTrainingLog
             End If
         Catch ex As Exception
             WriteDiagnostics("frmDmsTrainingLog_btnAddCharge_Click - Error: " & ex.Message, Nothing)
+        Finally
+            dlg.Dispose()
         End Try
     End Sub
 
@@ -186,6 +194,8 @@ Public Class frmDmsTrainingLog
             dms.Delete("Log", 12, _CurrentRow, 0)
             dms.Delete("Log", 13, _CurrentRow, 0)
             Me.populate()
+            _CurrentRow = 0
+            btnDelete.Enabled = False
         Catch ex As Exception
             WriteDiagnostics("frmDmsTrainingLog_btnDelete_Click - Error: " & ex.Message, Nothing)
         End Try
@@ -199,11 +209,12 @@ Public Class frmDmsTrainingLog
         Try
             ' The invoice program gets only the log number, so the log is written first for it to
             ' read.
-            Me.SAVE()
+            Me.dms.CallProg("WIN.DMS.WRITE.TRAINING.LOG", Me.dms.record("Log"))
             Me.dms.CreateRecordOnly("tmp")
             Me.dms.data("tmp", 1, 0, 0) = Me.dms.data("Log", 1, 0, 0)
             Me.dms.CreateRecordOnly("Result")
             Me.dms.CallProg("WIN.DMS.TRAINING.LOG.INVOICE", Me.dms.record("tmp"))
+            Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmDmsTrainingLog_btnInvoice_Click - Error: " & ex.Message, Nothing)
         End Try
@@ -214,7 +225,7 @@ Public Class frmDmsTrainingLog
             If DorleVo.clsDmsData.DmsMsgbox("Cancel this log?", MsgBoxStyle.YesNo, "Cancel Log") = MsgBoxResult.Yes Then
                 ' The cancellation date is stored as text in field 17 and written at once.
                 Me.dms.data("Log", 17, 0, 0) = CStr(DorleVo.clsDmsData.Date())
-                Me.SAVE()
+                Me.dms.CallProg("WIN.DMS.WRITE.TRAINING.LOG", Me.dms.record("Log"))
                 Me.Close()
             End If
 
