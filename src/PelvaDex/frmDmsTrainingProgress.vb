@@ -22,8 +22,9 @@ Public Class frmDmsTrainingProgress
     Private Sub DmsReport1_RowSelected(ByVal RowNo As Integer) Handles DmsReport1.RowSelected
         Try
             ' Column 0 of the chosen row goes to frmDmsTrainingLog. Errors are only logged.
-            Dim frm As New frmDmsTrainingLog(Me.DmsReport1.Item(RowNo, 0))
-            frm.ShowDialog()
+            Using frm As New frmDmsTrainingLog(Me.DmsReport1.Item(RowNo, 0))
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             Me.WriteDiagnostics("frmDmsTrainingProgress_DmsReport1_RowSelected - Error: " & ex.Message, Nothing)
         End Try
