@@ -16,8 +16,9 @@ Public Class frmGMAuthoriseOrders
     Private Sub rptOrders_RowSelected(ByVal RowNo As Integer) Handles rptOrders.RowSelected
         Try
             ' Column 7 of the chosen row opens that order modally.
-            Dim frmOrders As New DmsParts.frmRetailOrderView(rptOrders.item(RowNo, 7))
-            frmOrders.ShowDialog()
+            Using frmOrders As New DmsParts.frmRetailOrderView(rptOrders.item(RowNo, 7))
+                frmOrders.ShowDialog()
+            End Using
         Catch ex As Exception
             WriteDiagnostics("frmGMAuthoriseOrders_rptOrders_RowSelected - Error: " & ex.Message, Nothing)
         End Try
