@@ -5,7 +5,7 @@ Public Class frmGeneralSetup
         Try
             ' Each record name must match the RecordName set on this form's controls.
             dms.createrecord("Keywords", "PARAMETERS", "AUTHORITY.NUMBERS", clsDmsData.ReadAction.ExclusiveWrite)
-            dms.createrecord("CyroniaWriteOff", "PARAMETERS", "CYRONIA,WRITE.OFF", clsDmsData.ReadAction.ExclusiveWrite)
+            dms.createrecord("CyroniaWriteOff", "PARAMETERS", "CYRONIA.WRITE.OFF", clsDmsData.ReadAction.ExclusiveWrite)
             ' Per-branch record, so branch 3 reads "AUTHORITY.NUMBERS.3". The two Branch specific
             ' Hire fields use this record.
             dms.createrecord("Keywords2", "PARAMETERS", "AUTHORITY.NUMBERS." & dmsuser.BranchNo, clsDmsData.ReadAction.ExclusiveWrite)
