@@ -173,6 +173,7 @@ Public Class frmJalriToSetup
             dms.Delete("Customer", 7, _CurrentAddOn, 0)
             dms.Delete("Customer", 8, _CurrentAddOn, 0)
             populateAddOns()
+            btnDeleteAddOn.Enabled = False
         End If
     End Sub
 
@@ -206,6 +207,8 @@ Public Class frmJalriToSetup
             dms.callprog("WIN.DMS.CUSTOMER.WRITE", dms.record("Customer"))
             dms.CreateRecordOnly("Customer")
             dms.record("Customer") = dms.callprog("WIN.DMS.CUSTOMER.READ", dms.record("CustomerId"))
+            populateAddOns()
+            populateTransactions()
 
         Catch ex As Exception
             MyBase.WriteDiagnostics("frmJalriToSetup_btnRefresh_Click - Error: " & ex.Message, Nothing)
