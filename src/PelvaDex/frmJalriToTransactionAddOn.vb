@@ -17,9 +17,9 @@ Public Class frmJalriToTransactionAddOn
     End Property
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        ' New line goes one past the current count of Customer field 27. For example, 3 existing
+        ' New line goes one past the current count of Customer field 28. For example, 3 existing
         ' values put it at position 4.
-        Dim Pos As Integer = dms.Dcount("Customer", 27, 0) + 1
+        Dim Pos As Integer = dms.Dcount("Customer", 28, 0) + 1
         ' Update fields 1, 2 and 4–10 map in order to Customer fields 28–36. Update fields 3 and
         ' 11 are not copied.
         dms.data("Customer", 28, Pos, 0) = dms.data("Update", 1, 0, 0)
