@@ -55,7 +55,7 @@ Partial Public Class frmMassMot
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         hourSet -= 1
         Me.LabelControl1.Text = hourSet
-        If hourSet = 0 Then
+        If hourSet <= 0 Then
             Timer1.Enabled = False
             CheckMots()
         End If
@@ -65,7 +65,7 @@ Partial Public Class frmMassMot
         Dim row As Integer
         Dim val, MotRes As String
         row = Report1.DataRowCount
-        For I As Integer = 0 To row
+        For I As Integer = 0 To row - 1
             Application.DoEvents()
             System.Threading.Thread.Sleep(200)
             val = Report1.Item(I, 0)
