@@ -21,10 +21,10 @@ Public Class frmMimetoConfig
 
     Private Sub btnBranchChange_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBranchChange.Click
         Try
-            ' A "res" record that differs from the snapshot taken in Initialise counts as unsaved.
-            _saved = (_record = dms.get_record("res").StringVal.ToString())
+            ' Branch fields or check boxes that differ from the snapshot taken in Initialise count as unsaved.
+            _saved = (_record = CurrentState())
             If _saved = False Then
-                If DorleVo.clsDmsData.DmsMsgbox("Are you sure you want to cahnge branch without saving your changes", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Please Confirm") = MsgBoxResult.No Then
+                If DorleVo.clsDmsData.DmsMsgbox("Are you sure you want to cahnge branch without saving your changes", MsgBoxStyle.YesNo, "Please Confirm") = MsgBoxResult.No Then
                     Exit Sub
                 End If
             End If
@@ -93,8 +93,6 @@ Public Class frmMimetoConfig
             ' table.
             If _methodsGot = False Then LoadMethods()
 
-            ' Snapshot of the fresh INIT result, which the branch-change check compares against.
-            _record = dms.get_record("res").StringVal.ToString()
             Try
                 total = Integer.Parse(dms.get_data("res", 1))
                 _totBranches = total
@@ -115,10 +113,17 @@ Public Class frmMimetoConfig
             chkMot.Checked = (dms.get_data("res", (_currBr + 1), 6).ToString() = "1")
             chkVhc.Checked = (dms.get_data("res", (_currBr + 1), 7).ToString() = "1")
 
+            ' Snapshot of the loaded branch fields and check boxes, which the branch-change check compares against.
+            _record = CurrentState()
+
         Catch ex As Exception
             WriteDiagnostics("frmMimetoConfig_Initialise - Error: " & ex.Message)
         End Try
     End Sub
+
+    Private Function CurrentState() As String
+        Return dms.get_record("branch").StringVal.ToString() & "|" & rbOvernight.Checked.ToString() & chkService.Checked.ToString() & chkMot.Checked.ToString() & chkVhc.Checked.ToString()
+    End Function
 
     Private Sub ShowBranchChange()
         Try
