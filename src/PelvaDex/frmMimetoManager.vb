@@ -27,6 +27,7 @@ Public Class frmMimetoManager
             End If
         Catch ex As Exception
             WriteDiagnostics("frmMimetoManager_DmsButton1_Click - Error: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Error")
         End Try
     End Sub
 End Class
