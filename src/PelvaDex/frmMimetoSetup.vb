@@ -89,7 +89,7 @@ Public Class frmMimetoSetup
                 Try
                     ' The row text comes from field 4 and the third column from field 1. If field
                     ' 4 has fewer values than field 1, this line throws and the row is skipped.
-                    ' Because i is not advanced, every later row is skipped too.
+                    ' The error is logged and i still advances to the next position.
                     Dim method As String = Codes(i)
                     Dim code As String = Ords(i)
 
@@ -103,7 +103,8 @@ Public Class frmMimetoSetup
                     itemToAdd = Nothing
                     i += 1
                 Catch ex As Exception
-
+                    WriteDiagnostics("frmMimetoSetup_LoadData - Row " & i.ToString & " Error: " & ex.Message, Nothing)
+                    i += 1
                 End Try
             Next
 
@@ -157,6 +158,7 @@ Public Class frmMimetoSetup
                 ' closes.
                 lvwCodes.SelectedItems(0).SubItems(2).Text = frm.selecteditem.SubItems(2).Text
 
+                frm.Dispose()
                 frm = Nothing
                 GC.WaitForPendingFinalizers()
                 GC.Collect()
@@ -207,6 +209,7 @@ Public Class frmMimetoSetup
         Try
             Dim frm As frmMimetoSetupAddMethod = New frmMimetoSetupAddMethod
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             WriteDiagnostics("frmMimetoSetup_SolrifenButton1_Click - Error: " & ex.Message, Nothing)
         End Try
