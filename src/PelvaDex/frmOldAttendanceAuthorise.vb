@@ -29,7 +29,7 @@ Public Class frmOldAttendanceAuthorise
 
     Private Sub Populate()
 
-        ' Errors are only written to diagnostics, so a failure here shows the user no message.
+        ' Errors are written to diagnostics and shown to the user.
         Try
 
             dms.CreateRecordOnly("tmp")
@@ -42,6 +42,7 @@ Public Class frmOldAttendanceAuthorise
 
         Catch ex As Exception
             WriteDiagnostics("frmAttendanceAuthorise_Populate - Error: " & ex.Message)
+            DorleVo.clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
 
     End Sub
