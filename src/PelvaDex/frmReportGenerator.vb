@@ -34,6 +34,8 @@ Public Class frmReportGenerator
             ' The list is re-sorted on column 2 after every load, including the reloads after
             ' create and edit.
             Me.tbReportList.SortColumn(2, System.Windows.Forms.SortOrder.Ascending)
+            ' Rows may have moved, so a row must be clicked again before Edit.
+            Me.btnEdit.Enabled = False
 
         Catch ex As Exception
             ' Failures are only written to diagnostics and the user sees no message.
@@ -55,6 +57,7 @@ Public Class frmReportGenerator
             ' Column 1 of the row is the value both the run form and the edit form take.
             Dim Form As New frmReportGeneratorRunReport(Me.tbReportList.data(RowNo, 1, 1))
             Form.ShowDialog()
+            Form.Dispose()
 
         Catch ex As Exception
             WriteDiagnostics("frmReportGenerator_tbReportList_RowSelected - Error: " & ex.Message, Nothing)
