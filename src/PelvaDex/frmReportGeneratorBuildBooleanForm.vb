@@ -54,7 +54,7 @@ Public Class frmReportGeneratorBuildBooleanForm
     End Property
     Public ReadOnly Property SelectionType() As String
         Get
-            SelectionType = dms.data("tmp", 2, 0, 0)
+            SelectionType = dms.data("tmp", 3, 0, 0)
 
         End Get
 
