@@ -35,16 +35,20 @@ Public Class frmReportGeneratorCreate
     End Sub
 
     Private Sub btnClose_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnClose.ItemClick
-        ' The record is written on every close. A failed write is only logged, and the form still
-        ' closes.
-        Save()
-        Close()
+        ' The record is written on every close. A failed write is logged and shown, and the form stays open.
+        Try
+            Save()
+            Close()
+        Catch Ex As System.Exception
+            clsDmsData.DmsMsgbox(Ex.Message, MsgBoxStyle.Exclamation, "Report Generator")
+        End Try
     End Sub
     Private Sub Save()
         Try
             dms.WriteRecord("Report")
         Catch Ex As System.Exception
             WriteDiagnostics("frmReportGeneratorCreate_Save - Error: " & Ex.Message, Nothing)
+            Throw
         End Try
     End Sub
 
@@ -180,6 +184,9 @@ Public Class frmReportGeneratorCreate
             tblAvailable.AddRow(New String() {Row, Field})
             dms.Delete("Report", 4, ItemNo)
             tblSelected.DeleteRow(RowNo)
+            btnSpRemoveField.Enabled = False
+            btnSpMoveDown.Enabled = False
+            btnSpMoveUp.Enabled = False
             ' Deleting value ItemNo moves every later value in attribute 4 up by one, so the
             ' stored positions are lowered to match. Example: with positions 1, 2 and 3, removing
             ' 2 turns the row holding 3 into 2.
@@ -315,12 +322,12 @@ Public Class frmReportGeneratorCreate
     Private Sub tblReportSelection_RowSelected(ByVal RowNo As Integer) Handles tblReportSelection.RowSelected
         Try
             ' Attributes 5 to 8 are parallel lists, so all four are deleted at the same position
-            ' to keep them aligned. RowNo equals that position only while every stored selection
-            ' produces exactly one row in PopulateSelection.
-            dms.Delete("Report", 5, RowNo)
-            dms.Delete("Report", 6, RowNo)
-            dms.Delete("Report", 7, RowNo)
-            dms.Delete("Report", 8, RowNo)
+            ' to keep them aligned. The position is taken from column 1 of the row.
+            Dim Pos As Integer = CInt(tblReportSelection.data(RowNo, 1))
+            dms.Delete("Report", 5, Pos)
+            dms.Delete("Report", 6, Pos)
+            dms.Delete("Report", 7, Pos)
+            dms.Delete("Report", 8, Pos)
             PopulateSelection()
         Catch Ex As System.Exception
             WriteDiagnostics("frmReportGeneratorCreate_tblReportSelection_RowSelected - Error: " & Ex.Message, Nothing)
@@ -395,11 +402,17 @@ Public Class frmReportGeneratorCreate
             WriteDiagnostics("frmReportGeneratorCreate_PopulateSelection - Error: " & ex.Message, Nothing)
         End Try
     End Sub
+    Private Sub ClearSelectionBuilder()
+        For i As Integer = grpSelection.Controls.Count - 1 To 0 Step -1
+            grpSelection.Controls(i).Dispose()
+        Next
+        grpSelection.Controls.Clear()
+    End Sub
     Private Sub AddTextSelection(ByVal RowNo As Integer)
         Try
             ' Only one builder is shown at a time. Clearing the group box replaces any builder
             ' that is still open.
-            grpSelection.Controls.Clear()
+            ClearSelectionBuilder()
             Dim frm As New frmReportGeneratorBuildTextForm
             frm.Label_1 = dms.data("FieldList", 1, RowNo)
             frm.FieldNo = RowNo
@@ -424,7 +437,7 @@ Public Class frmReportGeneratorCreate
     End Sub
     Private Sub AddDateSelection(ByVal RowNo As Integer)
         Try
-            grpSelection.Controls.Clear()
+            ClearSelectionBuilder()
             Dim frm As New frmReportGeneratorBuildDateForm
             frm.Label = dms.data("FieldList", 1, RowNo)
             frm.FieldNo = RowNo
@@ -436,7 +449,7 @@ Public Class frmReportGeneratorCreate
     End Sub
     Private Sub AddBooleanSelection(ByVal RowNo As Integer)
         Try
-            grpSelection.Controls.Clear()
+            ClearSelectionBuilder()
             Dim frm As New frmReportGeneratorBuildBooleanForm
             frm.Label_1 = dms.data("FieldList", 1, RowNo)
             frm.FieldNo = RowNo
@@ -474,7 +487,7 @@ Public Class frmReportGeneratorCreate
     End Sub
     Private Sub AddLookupSelection(ByVal RowNo As Integer)
         Try
-            grpSelection.Controls.Clear()
+            ClearSelectionBuilder()
             Dim frm As New frmReportGeneratorBuildLookupForm
             frm.Label_1 = dms.data("FieldList", 1, RowNo)
             ' When attribute 4 is empty the builder keeps its own lookup file name.
