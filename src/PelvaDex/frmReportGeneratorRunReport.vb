@@ -42,7 +42,7 @@ Public Class frmReportGeneratorRunReport
         End Try
     End Sub
 
-    Private Sub RunReport()
+    Private Async Sub RunReport()
 
 
         Try
@@ -57,13 +57,13 @@ Public Class frmReportGeneratorRunReport
             dms.CreateRecordOnly("tmpReport")
             ' The run call receives the report name, the user's branch and the staff number in
             ' attributes 1 to 3.
-            dms.set_data("tmpReport", 1, 0, 0, _Report)
+            dms.set_data("tmpReport", 1, 0, 0, "tmp" & Environment.MachineName)
             dms.set_data("tmpReport", 2, 0, 0, dmsuser.BranchNo)
             dms.set_data("tmpReport", 3, 0, 0, dmsuser.StaffNo)
             TabControl1.SelectedTabPage = tabReport
 
             dms.PleaseWait("Generating Report...")
-            rptReport.PopulateCallAsync("WIN.REPGEN.REPORT.RUN", dms.get_record("tmpReport"), False)
+            Await rptReport.PopulateCallAsync("WIN.REPGEN.REPORT.RUN", dms.get_record("tmpReport"), False)
             dms.PleaseWaitClear()
             ' The heading is read from the copy before the copy is deleted.
             rptReport.Heading = dms.get_data("NewReport", 1, 0, 0)
@@ -72,7 +72,8 @@ Public Class frmReportGeneratorRunReport
             ' criteria.
             dms.DeleteRecord("NewReport")
         Catch ex As Exception
-            WriteDiagnostics("frmReportGeneratorRunReport_" & System.Reflection.MethodBase.GetCurrentMethod().Name() & " - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            WriteDiagnostics("frmReportGeneratorRunReport_RunReport - Error: " & ex.Message, Nothing)
         End Try
 
 
@@ -105,8 +106,8 @@ Public Class frmReportGeneratorRunReport
 
                     End If
 
-                    _SelectionCreated = True
                     CreateSelectionTab(i)
+                    _SelectionCreated = TabControl1.TabPages.Count > 0
 
                 End If
 

@@ -179,7 +179,7 @@ Public Class PelvaDexTests
                                  Return True
                              End Function, messages)
             OpenFromMenu("Report Generator")
-            Assert.Contains(answers.Calls, Function(c) c.Value = "WIN.REPGEN.REPORT.RUNþRG1þ1þ7")
+            Assert.Contains(answers.Calls, Function(c) c.Value = "WIN.REPGEN.REPORT.RUNþtmp" & Environment.MachineName & "þ1þ7")
         End Using
         Assert.Equal("Monthly sales", Stored("REPORTS", "RG1").data("r", 1))
         Assert.Equal("SMITH", shown)
