@@ -88,9 +88,10 @@ Partial Public Class frmStaffRecord
                 changed = 0
 
                 'get staff number
+                Dim staffNoValue As Double = CDbl(txtStaffNo.Text)
                 _StaffNo = txtStaffNo.Text
 
-                If CDbl(_StaffNo) = 1 And dmsuser.StaffNo <> "1" Then
+                If staffNoValue = 1 And dmsuser.StaffNo <> "1" Then
                     _StaffNo = ""
                     clsDmsData.DmsMsgbox("Cannot Access DMS Staff Record!", MsgBoxStyle.Exclamation, "Staff Record")
                     Exit Sub
