@@ -28,7 +28,7 @@ Partial Public Class frmStaffRecord
             ' record.
             If Not dms.RecordExists("Branches") Then dms.createrecord("Branches", "PARAMETERS", "BRANCHES.ALL", clsDmsData.ReadAction.STRICT)
 
-            BranchCount = dms.Dcount("Staff", 12)
+            BranchCount = dms.Dcount("Staff", 12, 1)
 
             With tableBranches
                 .ClearTable()
@@ -178,7 +178,7 @@ Partial Public Class frmStaffRecord
     End Sub
 
     Private Sub btnPassword_Click(sender As System.Object, e As System.EventArgs) Handles btnPassword.Click
-        Dim frm As frmPassword
+        Dim frm As frmPassword = Nothing
         Try
             frm = New frmPassword(_StaffNo)
             ' Nothing is written when the dialog is cancelled. On OK the password in field 9 and
@@ -191,6 +191,8 @@ Partial Public Class frmStaffRecord
             End If
         Catch ex As Exception
             WriteDiagnostics("frmStaffRecord_btnPassword_Click - Error: " & ex.Message())
+        Finally
+            If frm IsNot Nothing Then frm.Dispose()
         End Try
     End Sub
 
@@ -225,6 +227,7 @@ Partial Public Class frmStaffRecord
             ' Selector table 6 returns the chosen staff number, which is appended to the managed
             ' list.
             RecordNo = dms.PopupTableSelector("Sales Person", 6)
+            If RecordNo = "" Then Exit Sub
             dms.set_data("Staff", 5, 2, -1, RecordNo)
             PopulateStaffManaged()
         Catch ex As Exception
@@ -268,6 +271,7 @@ Partial Public Class frmStaffRecord
     Private Sub btnAddManagedBy_Click(sender As System.Object, e As System.EventArgs) Handles btnAddManagedBy.Click
         Try
             Dim RecordNo = dms.PopupTableSelector("Sales Person", 6)
+            If RecordNo = "" Then Exit Sub
             dms.set_data("Staff", 5, 4, -1, RecordNo)
             PopulateStaffManaged()
         Catch ex As Exception
@@ -277,6 +281,7 @@ Partial Public Class frmStaffRecord
 
     Private Sub btnRemoveManagedBy_Click(sender As System.Object, e As System.EventArgs) Handles btnRemoveManagedBy.Click
         Try
+            dms.set_data("Staff", 5, 6, -1, dms.data("Staff", 5, 4, _StaffManagedByCurrentRow))
             dms.Delete("Staff", 5, 4, _StaffManagedByCurrentRow)
             PopulateStaffManaged()
         Catch ex As Exception
@@ -375,6 +380,7 @@ Partial Public Class frmStaffRecord
             CheckPrivilege("13201", 64)
             CheckPrivilege("1790", 60)
             CheckPrivilege("6166", 61)
+            CheckPrivilege("1910", 62)
             CheckPrivilege("13202", 63)
             CheckPrivilege("13203", 65)
             CheckPrivilege("13204", 67)
@@ -485,15 +491,15 @@ Partial Public Class frmStaffRecord
             privs = dms.data("Staff", 54, 0, 0).Split("ý"c)
             Dim privFound As Integer = -1
             For i = 0 To privs.Length - 1
-                If privs(i + 1) = Priv Then
+                If privs(i) = Priv Then
                     privFound = i + 1
                     Exit For
                 End If
             Next
             If privFound >= 0 Then
-                dms.set_data("Privilege", privFound, 0, 0, "1")
+                dms.set_data("Privilege", Amc, 0, 0, "1")
             Else
-                dms.set_data("Privilege", privFound, 0, 0, "0")
+                dms.set_data("Privilege", Amc, 0, 0, "0")
             End If
         Catch ex As Exception
             WriteDiagnostics("frmStaffRecord_CheckPrivilegeCopy - Error: " & ex.Message())
