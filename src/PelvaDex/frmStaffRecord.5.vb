@@ -234,7 +234,9 @@ Partial Public Class frmStaffRecord
             btnDelete.Enabled = False
             dms.PleaseWaitClear()
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmStaffRecord.vb_save - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox("The technician could not be saved.", MsgBoxStyle.Exclamation, "Save Technician")
         End Try
     End Sub
 
@@ -439,6 +441,7 @@ Partial Public Class frmStaffRecord
             dms.Delete("Technician", 5, CInt(tableHolidays.data(_CurrentHolLine, 4, 1)))
             dms.Delete("Technician", 18, CInt(tableHolidays.data(_CurrentHolLine, 4, 1)))
             dms.Delete("Technician", 19, CInt(tableHolidays.data(_CurrentHolLine, 4, 1)))
+            btnDeleteAbsence.Enabled = False
             PopulateHolidays()
         Catch ex As Exception
             WriteDiagnostics("frmStaffRecord.vb_btnDeleteAbsence_Click - Error: " & ex.Message)
