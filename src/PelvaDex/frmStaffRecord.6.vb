@@ -43,8 +43,10 @@ Partial Public Class frmStaffRecord
         Try
             dms.CreateRecordOnly("addMember")
             dms.data("addMember", 1) = _teamNo
-            ' No confirmation is asked; whatever the selector returns is sent as the new member.
-            dms.data("addMember", 2) = dms.PopupTableSelector("Sales Person", CStr(6), False, "")
+            ' No confirmation is asked; a non-empty selector result is sent as the new member.
+            Dim selectedMember As String = dms.PopupTableSelector("Sales Person", CStr(6), False, "")
+            If selectedMember = "" Then Exit Sub
+            dms.data("addMember", 2) = selectedMember
             dms.data("addMember", 3) = "2"
             dms.CallProg("WIN.STAFF.MANAGE.TEAM", dms.record("addMember"))
             clearcache()
