@@ -28,7 +28,7 @@ Public Class frmVRMVehicles
                     Exit Sub
                 End If
                 Dim strVrm As String = dms.data("IdList", 1, 1, lngCntr)
-                ' A failure on one registration is swallowed and the loop moves to the next.
+                ' A failure on one registration is logged and the loop moves to the next.
                 Try
                     dms.Createrecord("Vehicle", "CUSTOMERS.VEHICLES", strVrm, DorleVo.clsDmsData.ReadAction.update)
                     clsHpi.DescriptiveCheck(dms.data("Vehicle", 2, 0, 0))
@@ -44,7 +44,7 @@ Public Class frmVRMVehicles
                     GC.Collect()
                     GC.WaitForPendingFinalizers()
                 Catch ex As Exception
-
+                    WriteDiagnostics("frmVRMVehicles_btnGo_Click - Error for " & strVrm & ": " & ex.Message, Nothing)
                 End Try
             Next
         Catch ex As Exception
