@@ -15,10 +15,10 @@ Public Class frmWebSvcApiNew
 
     Private _iApiRow As Integer = -1
 
-    Private Sub frmWebSvcApiGen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Async Sub frmWebSvcApiGen_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             LoadDefaults()
-            Init()
+            Await Init()
             ' Only staff number 1 may generate keys. Everyone else gets the form read-only.
             DmsButton1.Enabled = (dmsuser.StaffNo = 1) 'only builder permissible
             If (Not DmsButton1.Enabled) Then dms.DmsMsgbox("This utility is to be used by authorised Orbitline staff only!", vbExclamation, "Read Only!")
@@ -142,10 +142,16 @@ Public Class frmWebSvcApiNew
             dms.CreateRecordOnly("ApiKeyResult")
             dms.data("ApiKeyResult", 2) = apiKey
             DmsButton1.Text = "Update Key"
-            ' Each value in field 4 is used as a row position in the allowed list, not as an Id.
+            ' Each value in field 4 is an Id, matched against column 0 of the allowed list.
             ' It only works because that list was awaited and filled first.
             For ac As Integer = 1 To dms.Dcount("Data", 4)
-                ChooseRow(CInt(dms.data("Data", 4, ac)))
+                Dim funcId As String = CStr(dms.data("Data", 4, ac))
+                For r As Integer = 0 To rptFunctionsAllowed.DataView.Count - 1
+                    If rptFunctionsAllowed.DataView(r)(0).ToString() = funcId Then
+                        ChooseRow(r)
+                        Exit For
+                    End If
+                Next
             Next
         End If
     End Function
