@@ -83,8 +83,9 @@ Public Class frmWebSvcViewApiKeys
             For Each func As String In Str
                 Try
                     Dim funcnum As Integer = Integer.Parse(func)
+                    Dim funcname As String = _funclist(funcnum - 1)
                     If Rtrn.Length > 0 Then Rtrn &= ", "
-                    Rtrn &= _funclist(funcnum - 1)
+                    Rtrn &= funcname
                 Catch ex As Exception
 
                 End Try
