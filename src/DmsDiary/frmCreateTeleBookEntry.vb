@@ -56,7 +56,9 @@ Public Class frmCreateTeleBookEntry
             ' read.
             Select Case TelephoneType
                 Case Types.Private
-                    dms.createrecord("TelephoneEntry", "TELEPHONE.BOOK,PERSONAL." + dmsuser.StaffNo, TeleBookId, DorleVo.clsDmsData.ReadAction.Read)
+                    dms.createrecord("TelephoneEntry", "TELEPHONE.BOOK,PERSONAL" + dmsuser.StaffNo, TeleBookId, DorleVo.clsDmsData.ReadAction.Read)
+                Case Types.General
+                    dms.createrecord("TelephoneEntry", "TELEPHONE.BOOK", TeleBookId, DorleVo.clsDmsData.ReadAction.Read)
                 Case Types.PurchaseLedger
                     dms.createrecord("TelephoneEntry", "PURCHASE.LEDGER", TeleBookId, DorleVo.clsDmsData.ReadAction.Read)
                 Case Types.SalesLedger
