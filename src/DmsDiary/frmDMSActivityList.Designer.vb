@@ -21,7 +21,8 @@ Partial Class frmDMSActivityList
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmDMSActivityList))
-        Me.Timer1 = New System.Windows.Forms.Timer()
+        Me.components = New System.ComponentModel.Container()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.btnClose = New DorleVo.DmsButton()
         Me.ActivityList1 = New DmsDiary.ActivityList()
         Me.SuspendLayout()
