@@ -62,7 +62,7 @@ Friend Class frmDemoDiary
 
     Private Sub frmDemoDiary_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            dms.data("DiaryEntry", 3, 2, 0) = clsDmsData.Date() ''(!) Default Date
+            If dms.data("DiaryEntry", 3, 2, 0) = "" Then dms.data("DiaryEntry", 3, 2, 0) = clsDmsData.Date() ''(!) Default Date
             DemoDiary.Salesman = "Demo." & TalvoTia.frmDmsBase.dmsuser.BranchNo
             DemoDiary.DiaryDate = clsDmsData.Date()
             DemoDiary.Start()
@@ -110,8 +110,8 @@ Friend Class frmDemoDiary
                 ''Delete any previous confirmation message indexes
                 Dim i, l, m As Integer
                 m = dms.Dcount("History", 2, 0)
-                Do While m <= 1
-                    If dms.data("History", 1, m, 0) = DiaryEntryNo And dms.data("History", 2, m, 0) = "12" Then
+                Do While m >= 1
+                    If dms.data("History", 1, m, 0) = DiaryEntryNo And dms.data("History", 2, m, 0) = "6" Then
                         l = dms.Dcount("History", 0, 0)
                         i = 1
                         ' Delete position m from every attribute so the parallel columns stay
@@ -121,7 +121,7 @@ Friend Class frmDemoDiary
                             i = i + 1
                         Loop
                     End If
-                    m = m + 1
+                    m = m - 1
                 Loop
                 ' The confirmation goes after the last existing history line.
                 i = dms.Dcount("History", 2, 0) + 1
@@ -169,6 +169,9 @@ Friend Class frmDemoDiary
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("DmsDiary.frmDemoDiary.Button1_Click - Error: " & ex.Message, Nothing)
+            Cursor.Current = Cursors.Default
+            Button1.Enabled = True
+            clsDmsData.DmsMsgbox("Demonstration could not be saved: " & ex.Message, MsgBoxStyle.OkOnly, "Save Demonstration")
         End Try
     End Sub
 
