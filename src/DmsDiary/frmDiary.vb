@@ -182,10 +182,10 @@ Partial Friend Class frmDiary
     Private Sub txtHeading1_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles txtHeading1.DoubleClick, txtHeading2.DoubleClick, txtHeading3.DoubleClick, txtHeading4.DoubleClick, txtHeading5.DoubleClick, txtHeading6.DoubleClick, txtHeading7.DoubleClick
         Try
             Dim day As Integer
-            ' If the focused control's name has no digit at that position, the conversion throws
+            ' If the clicked heading's name has no digit at that position, the conversion throws
             ' and the first panel's day is used.
             Try
-                day = Me.ActiveControl.Name.Substring(8, 1)
+                day = CType(sender, Control).Name.Substring(10, 1)
             Catch
                 day = 1
             End Try
