@@ -193,6 +193,9 @@ Friend Class frmDiaryEntry
             Me.Close()
         Catch exc As Exception
             WriteDiagnostics("DmsDiary.frmDiaryEntry.btnSave_Click - Error: " & exc.Message, Nothing)
+            System.Windows.Forms.Cursor.Current = Cursors.Default
+            btnSave.Enabled = True
+            DorleVo.clsDmsData.DmsMsgbox("Diary entry could not be saved: " & exc.Message, MsgBoxStyle.OkOnly, "Save Diary Entry")
         End Try
     End Sub
 
