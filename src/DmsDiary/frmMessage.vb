@@ -290,6 +290,7 @@ Friend Class frmMessage
                 Next
                 dms.set_data("Message", 40, 0, 0, "")
             End If
+            ChooseStaff.Dispose()
             ChooseStaff = Nothing
         Catch ex As Exception
             WriteDiagnostics("DmsDiary.frmMessage.Button1_Click - Error: " & ex.Message)
