@@ -153,6 +153,7 @@ Public Class frmSalesMessage
             Return _subject
         End Get
         Set(value As String)
+            _subject = value
             txtSubject.Text = value
         End Set
     End Property
@@ -232,14 +233,16 @@ Public Class frmSalesMessage
                 ' Each chosen staff member is one value of field 1. The recipient text grows
                 ' across picks, each entry ending in "; ".
                 Dim enter = dms.Dcount("tmp", 1, 0)
+                Dim sent = dms.Dcount("send", 1, 0)
                 For i = 1 To enter
                     dms.createrecord("staffRec", "STAFF", dms.data("tmp", 1, i, 0), ReadAction.Read)
                     txtRecipient.Text = txtRecipient.Text & dms.data("staffRec", 1, 0, 0) & "<" & dms.data("staffRec", 4, 3, 0) & ">; "
-                    dms.data("send", 1, i, 0) = dms.data("staffRec", 1, 0, 0)
-                    dms.data("send", 2, i, 0) = dms.data("staffRec", 4, 3, 0)
+                    dms.data("send", 1, sent + i, 0) = dms.data("staffRec", 1, 0, 0)
+                    dms.data("send", 2, sent + i, 0) = dms.data("staffRec", 4, 3, 0)
                 Next
                 dms.data("tmp", 1, 0, 0) = ""
             End If
+            choose.Dispose()
             choose = Nothing
         Catch ex As Exception
             WriteDiagnostics("DmsDiary.frmMessage.Button1_Click - Error: " & ex.Message, Nothing)
@@ -340,15 +343,19 @@ Public Class frmSalesMessage
 
         ' Suggestions exist only for enquiry emails. The draft is put in front of the current
         ' body, not in place of it.
-        If _enqNo <> "" Then
-            dms.CreateRecordOnly("tmp")
-            dms.data("tmp", 1, 0, 0) = _enqNo
-            dms.CreateRecordOnly("result")
-            With dms
-                .record("result") = Await .CallProgAsync("WIN.ENQUIRY.AI.EMAIL", .record("tmp"))
-            End With
-            DmsHTMLEmail1.HTMBody = dms.data("result", 1, 0, 0) & DmsHTMLEmail1.HTMBody
+        Try
+            If _enqNo <> "" Then
+                dms.CreateRecordOnly("tmp")
+                dms.data("tmp", 1, 0, 0) = _enqNo
+                dms.CreateRecordOnly("result")
+                With dms
+                    .record("result") = Await .CallProgAsync("WIN.ENQUIRY.AI.EMAIL", .record("tmp"))
+                End With
+                DmsHTMLEmail1.HTMBody = dms.data("result", 1, 0, 0) & DmsHTMLEmail1.HTMBody
 
-        End If
+            End If
+        Catch ex As Exception
+            WriteDiagnostics("DmsDiary.frmMessage.btnSuggestMessage_Click - Error: " & ex.Message, Nothing)
+        End Try
     End Sub
 End Class
