@@ -53,16 +53,20 @@ Friend Class frmViewMessage
     ''' the record arrives.
     ''' </summary>
     Private Async Sub PopulateMessageAsync()
-        Me.dms.CreateRecordOnly("Message")
-        Me.dms.CreateRecordOnly("tmp")
-        Me.dms.data("tmp", 1, 0, 0) = _messageId
-        Me.dms.record("Message") = Await Me.dms.CallProgAsync("WIN.MESSAGE.GET", Me.dms.record("tmp"))
-        ' A non-empty field 7 means the message has a linked customer.
-        If Me.dms.data("Message", 7, 1, 0) <> "" Then
-            Me.btnViewCustomer.Visible = True
-        Else
-            Me.btnViewCustomer.Visible = False
-        End If
+        Try
+            Me.dms.CreateRecordOnly("Message")
+            Me.dms.CreateRecordOnly("tmp")
+            Me.dms.data("tmp", 1, 0, 0) = _messageId
+            Me.dms.record("Message") = Await Me.dms.CallProgAsync("WIN.MESSAGE.GET", Me.dms.record("tmp"))
+            ' A non-empty field 7 means the message has a linked customer.
+            If Me.dms.data("Message", 7, 1, 0) <> "" Then
+                Me.btnViewCustomer.Visible = True
+            Else
+                Me.btnViewCustomer.Visible = False
+            End If
+        Catch ex As Exception
+            WriteDiagnostics("frmViewMessage.vb_PopulateMessageAsync - Error: " & ex.Message, Nothing)
+        End Try
     End Sub
 
 End Class
