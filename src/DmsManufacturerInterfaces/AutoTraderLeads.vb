@@ -40,9 +40,9 @@ Public Class AutoTraderLeads : Implements IDisposable
         Dim ds As New DataSet
         Dim response As Object = Await _aTLeadAPI.GetSummaryAsync(optionalParameter, retailerId, status, fromDate, toDate, page, pageSize)
 
-        ' A response counts as success when either errorCode or code is empty; the error
-        ' branch runs only when both are set.
-        If response.errorCode = Nothing Or response.code = Nothing Then
+        ' A response counts as success only when both errorCode and code are empty; the error
+        ' branch runs when either is set.
+        If response.errorCode = Nothing AndAlso response.code = Nothing Then
             Dim dt = ds.Tables.Add("Data")
             With dt
                 .Columns.Add("Id", GetType(String))
@@ -117,7 +117,7 @@ Public Class AutoTraderLeads : Implements IDisposable
     ''' </summary>
     Public Async Function RetrieveLead(leadId As String) As Task(Of Object)
         Dim response As Object = Await _aTLeadAPI.GetLeadAsync(leadId)
-        If response.errorCode = Nothing Or response.code = Nothing Then
+        If response.errorCode = Nothing AndAlso response.code = Nothing Then
             Return {True, response}
         Else
             Dim code As String
@@ -159,7 +159,7 @@ Public Class AutoTraderLeads : Implements IDisposable
         Dim response As Object = Await _aTLeadAPI.PostLeadMessageAsync(leadId, messageRaw)
 
 
-        If response?.errorCode = Nothing Or response?.code = Nothing Then
+        If response?.errorCode = Nothing AndAlso response?.code = Nothing Then
             DmsMsgbox("Message created Successfully", MsgBoxStyle.OkOnly, "Operation completed")
         Else
             If response?.errorCode <> Nothing Then
@@ -205,7 +205,7 @@ Public Class AutoTraderLeads : Implements IDisposable
         ' Each item is checked on its own; the first item carrying an error ends the method,
         ' and rows already added are dropped.
         For Each item As Object In response
-            If item.errorCode = Nothing Or item.code = Nothing Then
+            If item.errorCode = Nothing AndAlso item.code = Nothing Then
 
                 Dim dr As DataRow = dt.NewRow
                 dr("Type") = item.payload.type
@@ -255,8 +255,7 @@ Public Class AutoTraderLeads : Implements IDisposable
         Dim responseMessage = String.Empty
 
         Dim response = Await _aTLeadAPI.PutLeadStatusAsync(leadID, status)
-        ' Unlike the other methods, success here needs both errorCode and code to equal an
-        ' empty string.
+        ' As in the other methods, success here needs both errorCode and code to be empty.
         Select Case response?.errorCode
             Case ""
                 'Good
