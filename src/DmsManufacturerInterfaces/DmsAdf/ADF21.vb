@@ -25,7 +25,7 @@ Public Class DispositionMessage
         Try
             Dim ms As New System.IO.MemoryStream
             Dim x As New System.Xml.Serialization.XmlSerializer(GetType(DispositionMessage))
-            Dim xmlTextWriter As New System.Xml.XmlTextWriter(ms, System.Text.Encoding.UTF8)
+            Dim xmlTextWriter As New System.Xml.XmlTextWriter(ms, New System.Text.UTF8Encoding(False))
             x.Serialize(xmlTextWriter, Me)
             ' Serialize flushes the writer, so the MemoryStream holds the whole document before
             ' ToArray is called.
