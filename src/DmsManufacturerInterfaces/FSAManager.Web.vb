@@ -200,11 +200,11 @@ Public Class FSA_Web
 
                     Loop
 
-                    _dms.PleaseWaitClear()
-
                 Catch ex As Exception
                     _lastError = ex.Message
                     RaiseEvent ErrorOccurrance(_lastError)
+                Finally
+                    _dms.PleaseWaitClear()
                 End Try
 
             End If
