@@ -204,16 +204,22 @@ Public Class FrmCapNvdCostsTableSettings
     End Sub
 
     Private Async Sub LueManufacturer_EditValueChanged(sender As Object, e As EventArgs) Handles LueManufacturer.EditValueChanged
-        _vehicleMakeCode = LueManufacturer.EditValue
-        ' The type in field 1 and the manufacturer name in field 2 must be set before the GET call
-        ' below reads the record.
-        dms.data("setting", 2, 0, 0) = LueManufacturer.Properties.GetDisplayText(LueManufacturer.EditValue)
-        ' GET replaces the whole setting record, so the report is rebuilt only after it returns.
-        ' Save, Add and Delete stay disabled until a manufacturer has been chosen.
-        Await GetVehicleCosts()
-        PopulateModelsPricingReport()
-        btnSave.Enabled = True
-        btnAdd.Enabled = True
-        BtnDelete.Enabled = True
+        Try
+            _vehicleMakeCode = LueManufacturer.EditValue
+            _modelSvm = 0
+            ' The type in field 1 and the manufacturer name in field 2 must be set before the GET call
+            ' below reads the record.
+            dms.data("setting", 2, 0, 0) = LueManufacturer.Properties.GetDisplayText(LueManufacturer.EditValue)
+            ' GET replaces the whole setting record, so the report is rebuilt only after it returns.
+            ' Save, Add and Delete stay disabled until a manufacturer has been chosen.
+            Await GetVehicleCosts()
+            PopulateModelsPricingReport()
+            btnSave.Enabled = True
+            btnAdd.Enabled = True
+            BtnDelete.Enabled = True
+        Catch ex As Exception
+            WriteDiagnostics($"FrmCapNvdCostsTableSettings.LueManufacturer_EditValueChanged - Error: {ex.Message}", Nothing)
+            XtraMessageBox.Show($"Error while getting cap vehicle costs settings!{vbNewLine}{ex.Message}", "Oh no!", MessageBoxButtons.OK)
+        End Try
     End Sub
 End Class
