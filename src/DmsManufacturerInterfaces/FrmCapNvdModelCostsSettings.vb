@@ -62,9 +62,13 @@ Public Class FrmCapNvdModelCostsSettings
         Dim normalModelString = Me.LueModel.Properties.GetDisplayText(LueModel.EditValue)
         ' Splitting at the first dash only keeps dashes inside the model name, so "2019 - Focus
         ' ST-Line" gives "Focus ST-Line". Text with no dash, such as an empty display text, has no
-        ' second part and throws.
+        ' second part and leaves the model empty.
         Dim dashArray = normalModelString.Split(New Char() {"-"c}, 2)
-        Me.VehicleModel = dashArray(1).TrimStart()
+        If dashArray.Length > 1 Then
+            Me.VehicleModel = dashArray(1).TrimStart()
+        Else
+            Me.VehicleModel = String.Empty
+        End If
     End Sub
 
     Private Sub BtnCancel_Click(sender As Object, e As EventArgs) Handles BtnCancel.Click
