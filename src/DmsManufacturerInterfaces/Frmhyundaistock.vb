@@ -19,15 +19,19 @@ Public Class frmHyundaiStock
         ' The wait message is cleared before the empty check, so it is gone before any error box
         ' appears.
         dms.PleaseWait("Extracting stock data...")
-        '--------------------------------------------------------------------------------------------------------------
-        dms.data("args", 1, 0, 0) = dmsuser.BranchNo
-        dms.CreateRecordOnly("csv")
-        ' The server returns the name of the file it produced, not the data; the bytes are then
-        ' read from that name.
-        dms.record("csv") = dms.callprog("WIN.HYUNDAI.PARTS.STOCK.FILE", dms.record("args"))
-        Dim sFilename As String = dms.data("csv", 1, 0, 0)
-        Dim bArray As Byte() = dms.ReadFile(sFilename)
-        dms.PleaseWaitClear()
+        Dim bArray As Byte()
+        Try
+            '--------------------------------------------------------------------------------------------------------------
+            dms.data("args", 1, 0, 0) = dmsuser.BranchNo
+            dms.CreateRecordOnly("csv")
+            ' The server returns the name of the file it produced, not the data; the bytes are then
+            ' read from that name.
+            dms.record("csv") = dms.callprog("WIN.HYUNDAI.PARTS.STOCK.FILE", dms.record("args"))
+            Dim sFilename As String = dms.data("csv", 1, 0, 0)
+            bArray = dms.ReadFile(sFilename)
+        Finally
+            dms.PleaseWaitClear()
+        End Try
         ' An empty result means nothing is written and the filename label keeps its previous text.
         If bArray.Length = 0 Then
             DmsMsgbox("There was a problem receiving the data from the server, please contact the Navigator helpdesk for assistance", vbCritical, "Data Error")
@@ -49,9 +53,11 @@ Public Class frmHyundaiStock
                 ofile.Write(bArray, 0, bArray.Length)
                 ofile.Close()
                 '--------------------------------------------------------------------------------------------------------
-            Catch
+            Catch ex As Exception
                 ' Clearing the label disables Open Folder again.
                 lblFilename.Text = String.Empty
+                WriteDiagnostics("frmHyundaiStock_GetFile - Error: " & ex.Message, Nothing)
+                DmsMsgbox("The stock file could not be written: " & ex.Message, vbCritical, "File Error")
             End Try
         End If
     End Sub
