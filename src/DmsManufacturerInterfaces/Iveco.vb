@@ -4,6 +4,7 @@ Public Class Iveco
     End Sub
 
     Private Sub WriteDiagnostics(ByVal ex As String)
+        System.Diagnostics.Trace.WriteLine(ex)
     End Sub
 
     ''' <summary>
