@@ -740,7 +740,12 @@ Public Class NavigatorFga
             Dim httpWebResponse As WebResponse = httpWebRequest.GetResponse
             ' The reply is decoded as code page 1252, while the request is sent as UTF-8.
             Dim encoding As System.Text.Encoding = System.Text.Encoding.GetEncoding(1252)
-            Dim result As String = (New StreamReader(httpWebResponse.GetResponseStream, encoding)).ReadToEnd()
+            Dim result As String
+            Using httpWebResponse
+                Using reader As New StreamReader(httpWebResponse.GetResponseStream, encoding)
+                    result = reader.ReadToEnd()
+                End Using
+            End Using
 
             Me._lastResponse = result
             Dim analyzed As New ResponseAnalysis(result)
