@@ -122,7 +122,7 @@ Public Class NavigatorSGB
             ' The reply to an activity call is shown in a message box and is not stored in result.
             DmsMsgbox(sc.AddActivity(dealershipId, password, xml.ToString), MsgBoxStyle.OkOnly, Nothing)
         Catch ex As Exception
-
+            WriteDiagnostics(" " & ex.Message)
 
         End Try
 
@@ -162,7 +162,7 @@ Public Class NavigatorSGB
             Dim resultData As String = xml.ToString
             DmsMsgbox(sc.AddActivity(dealershipId, password, xml.ToString), MsgBoxStyle.OkOnly, Nothing)
         Catch ex As Exception
-
+            WriteDiagnostics(" " & ex.Message)
 
         End Try
 
@@ -289,7 +289,7 @@ Public Class NavigatorSGB
                     dms.set_data("Title", 1, 0, 0, "11")
                     dms.set_data("Title", 2, 0, 0, "M")
 
-                Case "REVERAND"
+                Case "REVERAND", "REVEREND"
                     dms.set_data("Title", 1, 0, 0, "14")
                     dms.set_data("Title", 2, 0, 0, "M")
 
@@ -497,7 +497,9 @@ Public Class NavigatorSGB
         Dim enquiryArray() As String = dms.get_record("Enquiry").StringVal.Split(DorleVo.clsDmsData.AM)
         Dim salesType As String = getSalesType(dms.get_data("Enquiry", 3, 0, 0).ToString)
         Dim contacttMethod As String = getContactMethod(dms.get_data("Enquiry", 2, 3, 0).ToString)
-        Dim sourceCode As String = getMediaSource(dms.get_data("Enquiry", 2, 2, 0).ToString)
+        Dim sourcePos As Integer = 0
+        Integer.TryParse(dms.get_data("Enquiry", 2, 2, 0).ToString, sourcePos)
+        Dim sourceCode As String = getMediaSource(sourcePos)
         ' The mediasource element is always sent as "OTH".
         Dim mediaSource As String = "OTH"
         Dim custName As String
