@@ -46,7 +46,7 @@ Public Class Reef
     ''' </summary>
     Public Sub SendData(ByVal EnquiryNum As String)
         Dim service As New reefservices.SubmitLeadService
-        Dim requestXml As String = XmlHeader() & SecurityInfo()
+        Dim requestXml As String = XmlHeader()
 
         Try
             If Not IsNothing(_dms) AndAlso CBool(_dms.hasLicence("Reef")) AndAlso _branch <> String.Empty Then
@@ -55,7 +55,7 @@ Public Class Reef
                 End If
                 GetData(EnquiryNum)
                 If _xml.Length > 0 Then
-                    requestXml &= _xml
+                    requestXml &= SecurityInfo() & _xml
                     ' Parses the request back into Data before submitting it, so Request shows
                     ' what was sent. A malformed document throws here and the service is not
                     ' called.
@@ -113,8 +113,7 @@ Public Class Reef
     End Sub
 
     ''' <summary>
-    ''' Parse failures are ignored. Response then keeps its previous value, which is Nothing on the
-    ''' first call.
+    ''' Parse failures are ignored. Response is then Nothing.
     ''' </summary>
     Private Sub DeserializeResponseXml(ByVal Response As String)
         Try
@@ -122,6 +121,7 @@ Public Class Reef
             Dim serializer As New XmlSerializer(GetType(LeadSubmissionResponse))
             _msgClass = CType(serializer.Deserialize(reader), LeadSubmissionResponse)
         Catch ex As Exception
+            _msgClass = Nothing
         End Try
     End Sub
 
