@@ -46,7 +46,7 @@ Public Class Renault
             If dms2.data("RenaultParam", 1) = "" Then
                 dms2.data("RenaultParam", 1) = "dcs.renault.com"
             End If
-            Dim client As New System.Net.Sockets.TcpClient
+            Using client As New System.Net.Sockets.TcpClient
             Dim brRead As String = ""
             client.Connect(dms2.data("RenaultParam", 2), dms2.datanumeric("RenaultParam", 3))
             Dim networkStream As System.Net.Sockets.NetworkStream = client.GetStream
@@ -70,12 +70,13 @@ Public Class Renault
                 ' bytes.
                 Dim tabline() As Byte = New Byte(client.ReceiveBufferSize) {}
                 Dim q As Integer
-                ' Reading stops as soon as no further data is already waiting.
+                Dim n As Integer
+                ' Reading stops once the closing tag has arrived or the connection is closed.
                 Do
-                    networkStream.Read(tabline, 0, CInt(client.ReceiveBufferSize))
-                    q = q + client.ReceiveBufferSize
-                    brRead = brRead & System.Text.Encoding.ASCII.GetString(tabline).TrimEnd(vbNullChar)
-                Loop While networkStream.DataAvailable
+                    n = networkStream.Read(tabline, 0, CInt(client.ReceiveBufferSize))
+                    q = q + n
+                    brRead = brRead & System.Text.Encoding.ASCII.GetString(tabline, 0, n).TrimEnd(vbNullChar)
+                Loop While n > 0 AndAlso brRead.IndexOf("</A2") < 0
                 ' This drops everything before the XML declaration. If "<?" is absent, Remove
                 ' throws and the Catch skips all the fields.
                 brRead = brRead.Remove(0, brRead.IndexOf("<?"))
@@ -149,6 +150,7 @@ Public Class Renault
                     End If
                 End If
             End If
+            End Using
         Catch ex As Exception
             ' Every failure ends here, and fields stored before it stay set.
             WriteDiagnostics("Renault_BvmCheck - Error: " & ex.Message)
