@@ -224,7 +224,12 @@ Public Class ServiceAlerts
                     ' Catch.
                     webresp = request.GetResponse()
 
-                    Dim json = New StreamReader(webresp.GetResponseStream()).ReadToEnd()
+                    Dim json As String = ""
+                    Using webresp
+                        Using reader As New StreamReader(webresp.GetResponseStream())
+                            json = reader.ReadToEnd()
+                        End Using
+                    End Using
 
                     ' The body must be a JSON object. Its children are then JProperty items, which
                     ' the loop below relies on.
@@ -302,6 +307,7 @@ Public Class ServiceAlerts
 
                     _dms.PleaseWaitClear()
                 Catch ex As Exception
+                    _dms.PleaseWaitClear()
                     _lastError = ex.Message
                     RaiseEvent ErrorOccurrance(_lastError)
                 End Try
