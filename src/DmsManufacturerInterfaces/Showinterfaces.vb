@@ -29,13 +29,14 @@ Public Class ShowInterfaces
         End Using
     End Sub
     Sub ShowAutoTraderFeedSettings()
-        ' From here on, an exception while creating or showing the dialog stops at the Catch, and
-        ' nothing tells the caller.
+        ' From here on, the Catch rethrows, so an exception while creating or showing the dialog
+        ' reaches the caller.
         Try
             Using frmtmp As New frmAutoTraderFeedSetup
                 frmtmp.ShowDialog()
             End Using
         Catch
+            Throw
         End Try
     End Sub
     Sub ShowBumpertSettings()
@@ -44,6 +45,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch
+            Throw
         End Try
     End Sub
     Sub ShowAutoTraderLeedsManagementSettings()
@@ -52,6 +54,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch
+            Throw
         End Try
     End Sub
     Sub showAdyenSetup()
@@ -60,7 +63,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch
-
+            Throw
         End Try
     End Sub
     Sub ShowAutoTraderStockManagementSettings()
@@ -69,6 +72,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch
+            Throw
         End Try
     End Sub
     Sub ShowCapHpiNvdCostsSettings()
@@ -77,6 +81,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch
+            Throw
         End Try
     End Sub
     Sub ShowMgLeadSettings()
@@ -85,7 +90,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Sub ShowForce24()
@@ -94,7 +99,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Sub ShowShopify()
@@ -103,7 +108,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Sub ShowCarpata()
@@ -112,7 +117,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Sub ShowSageManualResend()
@@ -121,7 +126,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Sub ShowJato()
@@ -130,7 +135,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Sub ShowSMSConfig()
@@ -139,7 +144,7 @@ Public Class ShowInterfaces
                 frmtmp.ShowDialog()
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 End Class
