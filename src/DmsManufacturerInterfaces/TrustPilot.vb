@@ -1,9 +1,10 @@
 Public Class TrustPilot
 
     Sub TrustPilotSetup()
-        Dim frm As New frmTrustPilotSetup
-        ' Modal, so this returns only after staff close the setup dialog.
-        frm.ShowDialog()
+        Using frm As New frmTrustPilotSetup
+            ' Modal, so this returns only after staff close the setup dialog.
+            frm.ShowDialog()
+        End Using
     End Sub
 
 
