@@ -112,6 +112,7 @@ Public Class Volkswagen
     Public Sub ImportDailyFile()
         Dim d As New DorleVo.clsDmsData
 
+        Try
         d.PleaseWait("Importing Files...")
 
         ' The record must exist and hold its field before CallProg passes it to the import
@@ -119,10 +120,12 @@ Public Class Volkswagen
         d.CreateRecordOnly("tmp")
         d.set_data("tmp", 1, 0, 0, "hello")
         d.CallProg("WIN.VW.RERUN.IMPORT", d.get_record("tmp"))
+        Finally
 
         ' Runs only after CallProg returns, so the wait message stays up for the whole import.
         d.PleaseWaitClear()
         d.Dispose()
+        End Try
     End Sub
 
     Public Sub VwDeleteWarrantyClaim()
