@@ -6,7 +6,7 @@ Public Class eDynamix
             frmExport.ShowDialog()
             frmExport.Dispose()
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 End Class
