@@ -47,6 +47,7 @@ Public Class frmAddService
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         If isAdd = True Then
             AddNewService()
+            If dms.get_data("tmp", 1, 0, 0) = Nothing And dms.get_data("tmp", 2, 0, 0) = Nothing Then Exit Sub
         Else
             UpdateExistingService()
         End If
