@@ -574,7 +574,7 @@ Partial Class frmAdyenSetup
         Me.grpKlarna.Controls.Add(Me.txtKlarnaMin)
         Me.grpKlarna.Controls.Add(Me.lblKlarnaMin)
         Me.grpKlarna.Controls.Add(Me.chkKlarnaVhc)
-        Me.grpKlarna.Location = New System.Drawing.Point(666, 152)
+        Me.grpKlarna.Location = New System.Drawing.Point(666, 195)
         Me.grpKlarna.Name = "grpKlarna"
         Me.grpKlarna.Size = New System.Drawing.Size(220, 180)
         Me.grpKlarna.TabIndex = 5
@@ -646,7 +646,7 @@ Partial Class frmAdyenSetup
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.grpKlarna)
-        Me.ClientSize = New System.Drawing.Size(800, 493)
+        Me.ClientSize = New System.Drawing.Size(900, 493)
         Me.Controls.Add(Me.GroupControl1)
         Me.Controls.Add(Me.DmsButton1)
         Me.Controls.Add(Me.PanelControl1)
