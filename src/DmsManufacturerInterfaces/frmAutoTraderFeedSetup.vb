@@ -4,6 +4,8 @@ Imports TalvoTia
 Public Class frmAutoTraderFeedSetup
     Inherits TalvoTia.frmDmsBase
 
+    Private settingsLoaded As Boolean = False
+
 
     Private Sub frmAutoTraderFeedSetup_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         Try
@@ -12,6 +14,7 @@ Public Class frmAutoTraderFeedSetup
             ' The GET call sends the record holding the branch number set just above, and its
             ' reply then replaces the whole record.
             dms.set_record("atFeedSettings", dms.CallProg("WIN.AUTOTRADER.STOCK.EXPORT.SETTINGS.GET", dms.get_record("atFeedSettings")))
+            settingsLoaded = True
 
         Catch exception As Exception
             WriteDiagnostics("frmAutoTraderFeedSetup_Load - Error: " & exception.Message, Nothing)
@@ -20,7 +23,9 @@ Public Class frmAutoTraderFeedSetup
     End Sub
     Private Sub btnClose_Click(sender As System.Object, e As System.EventArgs) Handles btnClose.Click
         Try
-            dms.CallProg("WIN.AUTOTRADER.STOCK.EXPORT.SETTINGS.SET", dms.get_record("atFeedSettings"))
+            If settingsLoaded Then
+                dms.CallProg("WIN.AUTOTRADER.STOCK.EXPORT.SETTINGS.SET", dms.get_record("atFeedSettings"))
+            End If
             ' The form closes only after the save returns; if it throws, the form stays open and
             ' the error is only logged.
             Me.Close()
