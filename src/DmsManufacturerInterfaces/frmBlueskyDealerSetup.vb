@@ -44,6 +44,7 @@ Public Class frmBlueskyDealerSetup
             dms.set_record("id", dms.CallProg("WIN.BLUE.SKY.PARAMS", dms.get_record("in")))
         Catch ex As Exception
             WriteDiagnostics("frmBlueskyDealerSetup_frmBlueskyDealerSetup_Load - Error: " + ex.Message, Nothing)
+            btnSave.Enabled = False
         End Try
     End Sub
 
