@@ -31,7 +31,7 @@ Public Class frmEdynamixExport
 #Region "Class Methods"
 
 
-        Protected Overridable Overloads Sub Dispose(ByVal disposing As Boolean)
+        Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
             Try
                 ' Repeat calls return at once. A fetch still running is aborted, so no
                 ' DataReceived event follows.
@@ -47,6 +47,7 @@ Public Class frmEdynamixExport
                 End If
                 ' Handle any unmanaged objects here.
                 _disposed = True
+                MyBase.Dispose(disposing)
             Catch ex As Exception
                 WriteDiagnostics("frmEdynamixExport_Dispose - Error: " & ex.Message)
             End Try
@@ -72,14 +73,19 @@ Public Class frmEdynamixExport
         ''' </summary>
         Private Sub RunReport()
             Dim dms As New clsDmsData
-            dms.CreateRecordOnly("args")
-            dms.CreateRecordOnly("info")
-            ' The branch number goes in the first field of the args record; the call returns the
-            ' file list into "info".
-            dms.data("args", 1, 0, 0) = _brNo
-            dms.record("info") = dms.CallProg("WIN.EDYN.DATA", dms.record("args"))
-            RaiseEvent DataReceived(dms.record("info").StringVal)
-            dms.Dispose()
+            Try
+                dms.CreateRecordOnly("args")
+                dms.CreateRecordOnly("info")
+                ' The branch number goes in the first field of the args record; the call returns the
+                ' file list into "info".
+                dms.data("args", 1, 0, 0) = _brNo
+                dms.record("info") = dms.CallProg("WIN.EDYN.DATA", dms.record("args"))
+                RaiseEvent DataReceived(dms.record("info").StringVal)
+            Catch ex As Exception
+                WriteDiagnostics("frmEdynamixExport_RunReport - Error: " & ex.Message)
+            Finally
+                dms.Dispose()
+            End Try
         End Sub
 
 #End Region
@@ -153,6 +159,10 @@ Public Class frmEdynamixExport
 
     Private Sub _data_DataReceived(ByVal DataString As String) Handles _data.DataReceived
         Try
+            If Me.InvokeRequired Then
+                Me.BeginInvoke(New Action(Of String)(AddressOf _data_DataReceived), DataString)
+                Return
+            End If
             Me.Cursor = Cursors.Default
             lblAsAt.Text = DateTime.Now.ToShortTimeString & " - " & DateTime.Now.ToShortDateString
             ' Each file is one value position x across the fields: 1 type, 2 record count, 3 file
@@ -222,14 +232,23 @@ Public Class frmEdynamixExport
     End Sub
 
     Private Sub SaveFile(ByVal FilePath As String, ByVal Bytes() As Byte)
+        Dim opened As Boolean = False
         Try
             ' FileMode.Create overwrites any existing file. Two types with the same name leave
             ' only the last one.
-            Dim fs As New System.IO.FileStream(FilePath, IO.FileMode.Create)
-            fs.Write(Bytes, 0, Bytes.Length)
-            fs.Close()
+            Using fs As New System.IO.FileStream(FilePath, IO.FileMode.Create)
+                opened = True
+                fs.Write(Bytes, 0, Bytes.Length)
+            End Using
         Catch ex As Exception
             WriteDiagnostics("frmEdynamixExport_SaveFile - Error: " & ex.Message)
+            If opened Then
+                Try
+                    If System.IO.File.Exists(FilePath) Then System.IO.File.Delete(FilePath)
+                Catch exDel As Exception
+                    WriteDiagnostics("frmEdynamixExport_SaveFile - Error: " & exDel.Message)
+                End Try
+            End If
         End Try
     End Sub
 
@@ -258,12 +277,13 @@ Public Class frmEdynamixExport
         Try
             txtXml.Text = String.Empty
             dms.PleaseWait("Reading data file...")
-            Dim StreamReader As New System.IO.StreamReader(FilePath)
-            txtXml.Text = StreamReader.ReadToEnd()
-            StreamReader.Close()
-            dms.PleaseWaitClear()
+            Using StreamReader As New System.IO.StreamReader(FilePath)
+                txtXml.Text = StreamReader.ReadToEnd()
+            End Using
         Catch ex As Exception
             WriteDiagnostics("frmEdynamixExport_ReadText - Error: " & ex.Message)
+        Finally
+            dms.PleaseWaitClear()
         End Try
     End Sub
 
