@@ -169,6 +169,8 @@ Friend Class frmExportStockOrder
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmExportStockOrder_exportSkoda - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock order export failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -196,6 +198,8 @@ Friend Class frmExportStockOrder
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmExportStockOrder_exportPSA - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock order export failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -214,6 +218,8 @@ Friend Class frmExportStockOrder
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmExportStockOrder_exportVolkswagen - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock order export failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -240,6 +246,8 @@ Friend Class frmExportStockOrder
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmExportStockOrder_exportKia - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock order export failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -256,6 +264,8 @@ Friend Class frmExportStockOrder
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmExportStockOrder_exportFiat - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock order export failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -281,6 +291,8 @@ Friend Class frmExportStockOrder
             End If
         Catch ex As Exception
             WriteDiagnostics("frmExportStockOrder_exportMan - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock order export failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -297,6 +309,8 @@ Friend Class frmExportStockOrder
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmExportStockOrder_exportMitsubishi - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock order export failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -316,6 +330,8 @@ Friend Class frmExportStockOrder
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmExportStockOrder_exportRenault - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock order export failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -339,6 +355,8 @@ Friend Class frmExportStockOrder
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmExportStockOrder_exportFord - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock order export failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -370,6 +388,8 @@ Friend Class frmExportStockOrder
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmExportStockOrder_exportNissan - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox("Stock order export failed: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
@@ -378,8 +398,8 @@ Friend Class frmExportStockOrder
     End Sub
 
     ''' <summary>
-    ''' Writes DataFile to a folder the user picks. It clears the wait indicator and confirms only
-    ''' when a folder is chosen.
+    ''' Writes DataFile to a folder the user picks. It always clears the wait indicator, and
+    ''' confirms only when a folder is chosen.
     ''' </summary>
     Private Sub SaveAndSelectFilepath(brand As String)
         Dim filepath As String, filename As String
@@ -414,6 +434,8 @@ Friend Class frmExportStockOrder
 
             dms.PleaseWaitClear()
             clsDmsData.DmsMsgbox($"{brand} Stock Order exported as " & filepath, MsgBoxStyle.OkOnly, Nothing)
+        Else
+            dms.PleaseWaitClear()
         End If
     End Sub
 End Class
