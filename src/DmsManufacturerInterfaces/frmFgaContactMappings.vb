@@ -268,12 +268,13 @@ Public Class frmFgaContactMappings
 
     Private Sub DmsButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton8.Click
         Try
-            ' SaveData logs its own errors and does not rethrow, so the form closes even when the
+            ' SaveData logs its own errors and rethrows them, so the form stays open when the
             ' save failed.
             SaveData()
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmFgaContactMappings_DmsButton8_Click - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox("The mappings could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, "Save")
         End Try
     End Sub
 
@@ -301,6 +302,7 @@ Public Class frmFgaContactMappings
             dms.record("data") = dms.CallProg("WIN.FGA.CONTACT.MAPPINGS.SET", dms.record("savedata"))
         Catch ex As Exception
             WriteDiagnostics("frmFgaContactMappings_SaveData - Error: " & ex.Message)
+            Throw
         End Try
     End Sub
 
