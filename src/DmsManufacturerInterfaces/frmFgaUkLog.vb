@@ -184,11 +184,11 @@ Public Class frmFgaUkLog
     End Sub
 #End Region
 
-    Private Sub DmsButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton3.Click
+    Private Async Sub DmsButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton3.Click
         Try
             dms.CreateRecordOnly("tmp")
             dms.data("tmp", 1) = "dummy"
-            dmsrepLeadsIn.PopulateCallAsync("WIN.FGA.LEADSIN.REPORT", dms.record("tmp"), False)
+            Await dmsrepLeadsIn.PopulateCallAsync("WIN.FGA.LEADSIN.REPORT", dms.record("tmp"), False)
 
         Catch ex As Exception
             Me.WriteDiagnostics("frmFgaUkLog_DmsButton3_Click - Error: " & ex.Message)
@@ -196,22 +196,22 @@ Public Class frmFgaUkLog
 
     End Sub
 
-    Private Sub DmsButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton4.Click
+    Private Async Sub DmsButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton4.Click
         Try
             dms.CreateRecordOnly("tmp")
             dms.data("tmp", 1) = "dummy"
-            dmsRepDisp.PopulateCallAsync("WIN.FGA.DISPOSITION.REPORT", dms.record("tmp"), False)
+            Await dmsRepDisp.PopulateCallAsync("WIN.FGA.DISPOSITION.REPORT", dms.record("tmp"), False)
 
         Catch ex As Exception
             Me.WriteDiagnostics("frmFgaUkLog_DmsButton4_Click - Error: " & ex.Message)
         End Try
     End Sub
 
-    Private Sub DmsButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton5.Click
+    Private Async Sub DmsButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton5.Click
         Try
             dms.CreateRecordOnly("tmp")
             dms.data("tmp", 1) = "dummy"
-            dmsrepUpdates.PopulateCallAsync("WIN.FGA.TELUPD.REPORT", dms.record("tmp"), False)
+            Await dmsrepUpdates.PopulateCallAsync("WIN.FGA.TELUPD.REPORT", dms.record("tmp"), False)
 
         Catch ex As Exception
             Me.WriteDiagnostics("frmFgaUkLog_DmsButton5_Click - Error: " & ex.Message)
