@@ -51,6 +51,7 @@ Public Class frmFiatPartsExport
                     xBoolean = False
                 End If
             Catch ex As Exception
+                If fsFile IsNot Nothing Then fsFile.Close()
                 WriteDiagnostics("Error writing file to local directory: " & ex.Message, Nothing)
                 xBoolean = False
             End Try
