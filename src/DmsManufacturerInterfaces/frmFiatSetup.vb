@@ -237,6 +237,8 @@ Public Class frmFiatSetup
             Dim sr_response As New System.IO.StreamReader(myHttpWebResponse.GetResponseStream, ascii)
             'get reply from server
             Dim response As String = sr_response.ReadToEnd()
+            sr_response.Close()
+            myHttpWebResponse.Close()
         Catch ex As Exception
             DmsMsgbox("Unable to access FGAUK web service endpoint with this url:" & Environment.NewLine & Environment.NewLine & ex.Message, MsgBoxStyle.Exclamation, "Web Request Issue")
         End Try
