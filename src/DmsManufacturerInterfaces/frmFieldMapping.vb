@@ -64,10 +64,11 @@ Public Class frmFieldMapping
         ' If we are adding this is the process
         If isAdd Then
             AddNewMapping()
+            If dms.Data("tmp", 1) = Nothing Or dms.Data("tmp", 2) = Nothing Then Return
         Else
             UpdateExistingMapping()
         End If
-        ' Runs after either path, even after the empty-field message, so the dialog always writes
+        ' Runs after either path, except after the empty-field message, so the dialog writes
         ' Fields and closes.
         SaveMapping()
     End Sub
