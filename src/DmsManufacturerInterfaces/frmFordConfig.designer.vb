@@ -142,7 +142,7 @@ Partial Class frmFordConfig
         '
         'txtNegMsg
         '
-        Me.txtNegMsg.Amc = 4
+        Me.txtNegMsg.Amc = 5
         Me.txtNegMsg.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(221, Byte), Integer), CType(CType(238, Byte), Integer))
         Me.txtNegMsg.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtNegMsg.IsSage = False
