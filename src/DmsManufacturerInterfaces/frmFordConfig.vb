@@ -104,8 +104,8 @@ Public Class frmFordConfig
                 End If
                 Exit Sub
             End If
-            Dim x509Size As Int64 = _newKeyFile.Length
-            Dim keyFileSize As Int64 = _newX509.Length
+            Dim x509Size As Int64 = If(_newX509 Is Nothing, 0, _newX509.Length)
+            Dim keyFileSize As Int64 = If(_newKeyFile Is Nothing, 0, _newKeyFile.Length)
 
         Catch ex As Exception
             WriteDiagnostics("frmFordConfig.SaveFsa - Error: " + ex.Message, Nothing)
