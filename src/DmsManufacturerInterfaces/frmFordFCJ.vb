@@ -119,6 +119,8 @@ Partial Public Class frmFordFCJ
             dms.set_record("FcjData", dms.CallProg("WIN.FORD.FCJ.GET", dms.get_record("Request")))
             ' A "0" in attribute 1 means failure, and attribute 2 then holds the message.
             If dms.get_data("FcjData", 1, 0, 0) = "0" Then
+                btnAddJob.Enabled = False
+                Me.AcceptButton = Nothing
                 clsDmsData.DmsMsgbox("Error: " & dms.get_data("FcjData", 2, 0, 0), vbExclamation, "Ford Fixed Content Job")
             Else
                 btnAddJob.Enabled = True
