@@ -28,10 +28,13 @@ Public Class frmFordFCJDisplay
             ' A "0" in field 1 marks a failed lookup, and field 2 then carries the message.
             If dms.get_data("FcjData", 1, 0, 0) = "0" Then
                 clsDmsData.DmsMsgbox("Error: " & dms.get_data("FcjData", 2, 0, 0), MsgBoxStyle.Exclamation, "Ford Fixed Content Job")
+                _fCode = ""
             End If
 
         Catch ex As Exception
             WriteDiagnostics("frmFordFCJDisplay_populateData - Error: " & ex.Message, Nothing)
+            _fCode = ""
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Ford Fixed Content Job")
         End Try
     End Sub
 
@@ -48,8 +51,10 @@ Public Class frmFordFCJDisplay
 
         Catch ex As Exception
             WriteDiagnostics("frmFordFCJDisplay_DmsButton2_Click - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Ford Fixed Content Job")
+            Return
         End Try
-        ' Close sits outside the Try, so the form closes even when the write fails.
+        ' Close sits outside the Try; when the write fails the Catch returns first, so the form stays open.
         Close()
     End Sub
 End Class
