@@ -56,10 +56,12 @@ Public Class frmFordFSAUtilities
 						End While
 					Catch ex As Exception
 						Dim err As String = ex.Message
+						WriteDiagnostics("Error utilising Interfaces.FordFsa: " & err, Nothing)
+						sAlertList &= "Unable to retrieve alerts for this VIN: " & err & vbNewLine
 					End Try
 
-					' Also reached when the call fails before any row is read, since that
-					' exception is caught above.
+					' A failed call adds its own message above, so this is only reached
+					' when no rows were returned.
 					If sAlertList = "" Then
 						sAlertList = "There are no alerts for this VIN."
 					End If
