@@ -175,13 +175,17 @@ Public Class frmFordGWEUtilities
             If userLoaded Then
                 dms.CreateRecordOnly("Response")
                 dms.set_data("UserRec", 6, 0, 0, "DEL")
-                ' The response is not checked, so a failed delete shows no message.
+                ' A failed delete shows the returned message and leaves the user loaded.
                 dms.set_record("Response", dms.CallProg("WIN.FORD.GWE.SET.USER", dms.get_record("UserRec")))
-                dms.resetrecord("UserRec")
-                userLoaded = False
-                DisableButtons()
-                UserLookup.LookupAmc = 2
-                dms.RefreshControls()
+                If dms.get_data("Response", 1, 0, 0) = 0 Then
+                    DorleVo.clsDmsData.DmsMsgbox(dms.get_data("Response", 2, 0, 0), MsgBoxStyle.Exclamation, "Error message")
+                Else
+                    dms.resetrecord("UserRec")
+                    userLoaded = False
+                    DisableButtons()
+                    UserLookup.LookupAmc = 2
+                    dms.RefreshControls()
+                End If
             End If
         Catch ex As Exception
             WriteDiagnostics("frmFordGWEUtilities_DeleteUserButton_Click - Error: " & ex.Message, Nothing)
