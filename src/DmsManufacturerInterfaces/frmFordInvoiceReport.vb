@@ -128,7 +128,7 @@ Public Class frmFordInvoiceReport
 
     Private Sub btnPostAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPostAll.Click
         Dim RowCount As Integer = DmsReport5.DataRowCount
-        For i = 0 To RowCount
+        For i = 0 To RowCount - 1
             DmsReport5_RowSelected_AutoPost(i)
         Next i
     End Sub
