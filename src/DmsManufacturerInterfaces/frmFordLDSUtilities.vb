@@ -12,11 +12,11 @@ Public Class frmFordLDSUtilities
         ReadDefaults()
     End Sub
 
-    Private Sub UpdateErrorsReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateErrorsReport.Load
+    Private Async Sub UpdateErrorsReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateErrorsReport.Load
         Try
             dms.CreateRecordOnly("tmp")
             dms.set_data("tmp", 1, 0, 0, "")
-            UpdateErrorsReport.PopulateCallAsync("WIN.FORD.LDS.UPDATE.REJECTS.REPORT", dms.get_record("tmp"), False)
+            Await UpdateErrorsReport.PopulateCallAsync("WIN.FORD.LDS.UPDATE.REJECTS.REPORT", dms.get_record("tmp"), False)
         Catch exception1 As Exception
             WriteDiagnostics("frmFordLDSUtilities_UpdateErrorsReport_Load - Error: " & exception1.Message, Nothing)
         End Try
