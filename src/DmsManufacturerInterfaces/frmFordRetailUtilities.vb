@@ -2,11 +2,11 @@ Imports System.IO
 Imports DorleVo
 Imports DmsObjects
 Public Class frmFordRetailUtilities
-    Private Sub ActiveBonusReport_Load(sender As Object, e As EventArgs) Handles ActiveBonusReport.Load
+    Private Async Sub ActiveBonusReport_Load(sender As Object, e As EventArgs) Handles ActiveBonusReport.Load
         Try
             dms.CreateRecordOnly("tmp")
             dms.Data("tmp", 1, 0, 0) = ""
-            Me.ActiveBonusReport.PopulateCallAsync("WIN.FORD.RETAIL.BONUS.REPORT", dms.Record("tmp"))
+            Await Me.ActiveBonusReport.PopulateCallAsync("WIN.FORD.RETAIL.BONUS.REPORT", dms.Record("tmp"))
 
         Catch ex As Exception
             WriteDiagnostics("frmFordGWEUtilities_DmsReport2_Load - Error: " & ex.Message)
@@ -88,6 +88,8 @@ Public Class frmFordRetailUtilities
             End If
         Catch ex As Exception
             WriteDiagnostics("formFordRetailUtilities_import - Error: " & ex.Message)
+            dms.PleaseWaitClear()
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Import")
         End Try
 
     End Sub
