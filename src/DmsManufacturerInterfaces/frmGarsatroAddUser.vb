@@ -63,7 +63,7 @@ Public Class frmGarsatroAddUser
             ' A "1" in field 3 selects the garsaTro server service; any other value selects the hub
             ' service. Both take login fields 1 and 2, the staff number, the name and the numeric
             ' level from field 2.
-            If dms.data("garsaTro", 3, 0, 0) = "1" Then
+            If dms.data("GarsatroLogin", 3, 0, 0) = "1" Then
                 Dim garsaTroWebService As New com.bribetor.webservice.egmdataxchangev3Service
 
                 Result = garsaTroWebService.inputstaff(dms.data("GarsatroLogin", 1, 0, 0), dms.data("GarsatroLogin", 2, 0, 0), _staffno, dms.data("garsaTro", 1, 0, 0), dms.datanumeric("garsaTro", 2, 0, 0))
@@ -75,6 +75,7 @@ Public Class frmGarsatroAddUser
                     Result = garsaTroWebService.inputstaff(dms.data("GarsatroLogin", 1, 0, 0), dms.data("GarsatroLogin", 2, 0, 0), _staffno, dms.data("garsaTro", 1, 0, 0), dms.datanumeric("garsaTro", 2, 0, 0))
 
                 Catch
+                    Throw
                 End Try
             End If
 
