@@ -159,7 +159,7 @@ Partial Class frmGforcesSetup
         '
         'DmsTextBox4
         '
-        Me.DmsTextBox4.Amc = 2
+        Me.DmsTextBox4.Amc = 4
         Me.DmsTextBox4.Appearance.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DmsTextBox4.Appearance.Options.UseFont = True
         Me.DmsTextBox4.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
