@@ -23,6 +23,7 @@ Public Class frmIdsSetup
             DmsLookup1.LookupItemName = "IDS.MAKES"
 
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmIdsSetup_frmIdsSetup_Load - Error: " & ex.Message, Nothing)
         End Try
     End Sub
