@@ -98,13 +98,15 @@ Public Class frmIvecoNextSettings
             dms.set_data("Request", 1, 0, 0, dms.get_data("TypeRec", 1, 0, 0))
             dms.set_data("Request", 2, 0, 0, dms.get_data("TypeRec", 2, 0, 0))
             dms.set_data("Request", 6, 0, 0, "SET")
+            Dim reply = dms.CallProg("WIN.IVECO.CUSTOMER.TYPES",
+            dms.get_record("Request"))
             dms.resetrecord("TypeRec")
-            dms.set_record("TypeRec", dms.CallProg("WIN.IVECO.CUSTOMER.TYPES",
-            dms.get_record("Request")))
+            dms.set_record("TypeRec", reply)
 
             dms.RefreshControls()
         Catch ex As Exception
             WriteDiagnostics("frmFordGWEUtilities_UserLookup_DmsChanged - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Critical, Nothing)
         End Try
     End Sub
 
