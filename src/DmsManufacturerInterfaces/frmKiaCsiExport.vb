@@ -63,6 +63,8 @@ Public Class frmKiaCsiExport
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmKiaCsiExport_btnRun_Click - Error: " & ex.Message)
+            dms.pleaseWaitClear()
+            clsDmsData.DmsMsgbox("The export could not be created: " & ex.Message, MsgBoxStyle.Exclamation, "Kia CSI Export")
         End Try
     End Sub
 
