@@ -48,11 +48,19 @@ Public Class frmLmsLogs
     End Function
 
     Private Async Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
-        Await PopulateAsync
+        Try
+            Await PopulateAsync
+        Catch ex As Exception
+            WriteDiagnostics("Error loading lms logs: " & ex.Message, Nothing)
+        End Try
     End Sub
 
     Private Async Sub btnReplay_Click(sender As Object, e As EventArgs) Handles btnReplayFailed.Click
-        Await ReplayLeadsAsync(dmsReportFailed, QueueType.Failed)
+        Try
+            Await ReplayLeadsAsync(dmsReportFailed, QueueType.Failed)
+        Catch ex As Exception
+            WriteDiagnostics("Error replaying lms leads: " & ex.Message, Nothing)
+        End Try
     End Sub
 
     Private Async Function ReplayLeadsAsync(report As DorleVo.DmsReport, queueType As QueueType) As Task
@@ -73,11 +81,19 @@ Public Class frmLmsLogs
     End Function
 
     Private Async Sub btnReplayCleared_Click(sender As Object, e As EventArgs) Handles btnReplayCleared.Click
-        Await ReplayLeadsAsync(dmsReportCleared, QueueType.Cleared)
+        Try
+            Await ReplayLeadsAsync(dmsReportCleared, QueueType.Cleared)
+        Catch ex As Exception
+            WriteDiagnostics("Error replaying lms leads: " & ex.Message, Nothing)
+        End Try
     End Sub
 
     Private Async Sub btnReplayQueued_Click(sender As Object, e As EventArgs) Handles btnReplayQueued.Click
-        Await ReplayLeadsAsync(dmsReportQueued, QueueType.Queued)
+        Try
+            Await ReplayLeadsAsync(dmsReportQueued, QueueType.Queued)
+        Catch ex As Exception
+            WriteDiagnostics("Error replaying lms leads: " & ex.Message, Nothing)
+        End Try
     End Sub
 #End Region
 
