@@ -123,16 +123,20 @@ Public Class frmLmsSetup
     Private Async Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' All six saves run concurrently with no ordering between them. If any of them throws,
         ' Close is never reached and the form stays open.
-        Await Task.WhenAll(New List(Of Task) From {
-            _mappingService.SetDealerSettings(dms.Record(LmsRecordName.LmsDealerSettings)),
-            _mappingService.SaveEntryChannelMappingsAsync(dmsReportEntryChannels),
-            _mappingService.SaveLostSaleMappingsAsync(dmsReportLostSale),
-            _mappingService.SaveLeadOriginMappingsAsync(dmsReportLeadOrigins),
-            _mappingService.SaveCustomerContactMappingsAsync(dmsReportCustomerContacts),
-            _mappingService.SaveLeadTypeMappingsAsync(dmsReportLeadTypes)
-        })
+        Try
+            Await Task.WhenAll(New List(Of Task) From {
+                _mappingService.SetDealerSettings(dms.Record(LmsRecordName.LmsDealerSettings)),
+                _mappingService.SaveEntryChannelMappingsAsync(dmsReportEntryChannels),
+                _mappingService.SaveLostSaleMappingsAsync(dmsReportLostSale),
+                _mappingService.SaveLeadOriginMappingsAsync(dmsReportLeadOrigins),
+                _mappingService.SaveCustomerContactMappingsAsync(dmsReportCustomerContacts),
+                _mappingService.SaveLeadTypeMappingsAsync(dmsReportLeadTypes)
+            })
 
-        Me.Close()
+            Me.Close()
+        Catch ex As Exception
+            WriteDiagnostics("Error saving Setup form: " & ex.Message)
+        End Try
     End Sub
 
     Private Async Function PopulateAsync() As Task
