@@ -28,31 +28,33 @@ Public Class frmMcsTest
             dms.PleaseWait("Sending Data....")
             txtIn.Text = ""
 
-            Dim client As New TcpClient
-            client.Connect(dms.data("RenaultParam", 2, 0, 0), dms.datanumeric("RenaultParam", 3, 0, 0))
+            Using client As New TcpClient
+                client.Connect(dms.data("RenaultParam", 2, 0, 0), dms.datanumeric("RenaultParam", 3, 0, 0))
 
-            Dim stream As NetworkStream
-            stream = client.GetStream()
+                Dim stream As NetworkStream
+                stream = client.GetStream()
 
-            If stream.CanWrite And stream.CanRead Then
-                ' Do a simple write.
-                Dim senddata As String = txtOut.Text
-                ' ASCII encoding turns any character outside 7-bit ASCII into "?".
-                Dim sendBytes As [Byte]() = System.Text.Encoding.ASCII.GetBytes(senddata)
-                stream.Write(sendBytes, 0, sendBytes.Length)
+                If stream.CanWrite And stream.CanRead Then
+                    ' Do a simple write.
+                    Dim senddata As String = txtOut.Text
+                    ' ASCII encoding turns any character outside 7-bit ASCII into "?".
+                    Dim sendBytes As [Byte]() = System.Text.Encoding.ASCII.GetBytes(senddata)
+                    stream.Write(sendBytes, 0, sendBytes.Length)
 
-                ' Read the NetworkStream into a byte buffer.
-                Dim bytes(client.ReceiveBufferSize) As Byte
-                ' Shows whatever arrived from this single read, up to the receive buffer size.
-                stream.Read(bytes, 0, CInt(client.ReceiveBufferSize))
+                    ' Read the NetworkStream into a byte buffer.
+                    Dim bytes(client.ReceiveBufferSize) As Byte
+                    ' Shows whatever arrived from this single read, up to the receive buffer size.
+                    stream.Read(bytes, 0, CInt(client.ReceiveBufferSize))
 
-                ' Show the data received from the host.
-                Dim returndata As String = System.Text.Encoding.ASCII.GetString(bytes)
-                txtIn.Text = returndata
-            End If
+                    ' Show the data received from the host.
+                    Dim returndata As String = System.Text.Encoding.ASCII.GetString(bytes)
+                    txtIn.Text = returndata
+                End If
+            End Using
             dms.PleaseWaitClear()
 
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmMcsTest_DmsButton1_Click - Error: " & ex.Message, Nothing)
         End Try
     End Sub
