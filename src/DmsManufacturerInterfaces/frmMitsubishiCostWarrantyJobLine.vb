@@ -19,8 +19,8 @@ Public Class frmMitsubishiCostWarrantyJobLine
             ' request and sub-line rather than the designer's 1/1.
             txtLabourRate.Vmc = _RequestNo
             txtLabourRate.Svmc = _SubLine
-            ' Checking Service fires CheckedChanged, which reloads the branch rate over the stored
-            ' value.
+            ' Checking Service fires CheckedChanged, which keeps a stored rate and loads the
+            ' branch rate only when none is stored.
             If dms.get_data("Jobcard", 132, _RequestNo, _SubLine) <> "" Then
                 radService.Checked = True
             Else
@@ -35,11 +35,14 @@ Public Class frmMitsubishiCostWarrantyJobLine
 
             If radService.Checked Then
                 ' Field 1 of the branch's warranty parameters becomes attribute 132 of this job
-                ' line. Choosing Standard only hides the box.
-                dms.createrecord("LabourRate", "PARAMETERS", "MITSUBISHI.WARRANTY.PARAMS." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.LoadBlock)
-                dms.set_data("Jobcard", 132, _RequestNo, _SubLine, dms.get_data("LabourRate", 1, 0, 0))
+                ' line when it holds no rate yet. Choosing Standard clears it and hides the box.
+                If dms.get_data("Jobcard", 132, _RequestNo, _SubLine) = "" Then
+                    dms.createrecord("LabourRate", "PARAMETERS", "MITSUBISHI.WARRANTY.PARAMS." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.LoadBlock)
+                    dms.set_data("Jobcard", 132, _RequestNo, _SubLine, dms.get_data("LabourRate", 1, 0, 0))
+                End If
                 txtLabourRate.Visible = True
             Else
+                dms.set_data("Jobcard", 132, _RequestNo, _SubLine, "")
                 txtLabourRate.Visible = False
             End If
 
