@@ -73,8 +73,9 @@ Public Class frmMitsubishiMenuPricing
             dms.resetrecord("JobDetails")
             dms.record("JobDetails") = dms.CallProg("WIN.WORKS.MITSUBISHI.SMP.SERVICE.CODES", dms.record("data"))
             ' A "0" in attribute 1 means failure, with the text in attribute 2; the Add Job button
-            ' keeps its previous state.
+            ' is then disabled.
             If dms.data("JobDetails", 1, 0, 0) = "0" Then
+                btnAddJob.Enabled = False
                 clsDmsData.DmsMsgbox("Error: " & dms.data("JobDetails", 2, 0, 0), MsgBoxStyle.Exclamation, "Mitsubishi Service Menu Pricing")
                 Exit Sub
             End If
