@@ -57,7 +57,8 @@ Public Class frmPaymentSenseReport
 
             End If
         Catch ex As Exception
-
+            WriteDiagnostics("frmPaymentSenseReport.populateReport - Error: " & ex.Message, Nothing)
+            DmsMsgbox("Unable to retrieve the report: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
 
     End Sub
