@@ -45,6 +45,7 @@ Public Class frmPeugeotShowroomExtract
         End Try
     End Sub
     Private Sub DmsButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DmsButton1.Click
+        Dim writer As XmlWriter = Nothing
         Try
             Dim dataFrom As String = DmsTextBox1.Text
             Dim dataTo As String = DmsTextBox2.Text
@@ -53,7 +54,7 @@ Public Class frmPeugeotShowroomExtract
             ' overwrites the first.
             Dim fileName As String = "PEU_SHOWROOM_" & Date.Now.Day.ToString("00") & Date.Now.Month.ToString("00") & Date.Now.Year.ToString("0000") & ".xml"
             Dim fileDir As String = Navigator.Core.Common.Helpers.FolderHelper.CombinedPath(Navigator.Core.Common.Helpers.FolderHelper.TempDocsDirectory, fileName)
-            Dim writer As XmlWriter = New XmlTextWriter(fileDir, Nothing)
+            writer = New XmlTextWriter(fileDir, Nothing)
             ' Passing True marks the document standalone.
             writer.WriteStartDocument(True)
             ' TECHNICAL_HEADER is the root element. It stays open so that DEALER and every
@@ -201,6 +202,8 @@ Public Class frmPeugeotShowroomExtract
             End If
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            If writer IsNot Nothing Then writer.Close()
             Exit Sub
         End Try
     End Sub
