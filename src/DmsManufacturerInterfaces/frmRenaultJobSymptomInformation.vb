@@ -86,7 +86,7 @@ Public Class frmRenaultJobSymptomInformation
             ' portal before the socket query runs.
             dms.DmsMsgbox("Click Ok to retrieve MCS Symptom codes", MsgBoxStyle.OkOnly, "MCS Retrieval")
 
-            Dim client As New System.Net.Sockets.TcpClient
+            Using client As New System.Net.Sockets.TcpClient
             client.Connect(Me.dms.Data("RenaultParam", 2, 0, 0), Me.dms.DataNumeric("RenaultParam", 3, 0, 0)) ' DCS:18007
             Dim streamW As System.Net.Sockets.NetworkStream = client.GetStream
             Dim msg As String
@@ -109,17 +109,25 @@ Public Class frmRenaultJobSymptomInformation
                 Dim outbytes As Byte() = System.Text.Encoding.ASCII.GetBytes(msg)
                 streamW.Write(outbytes, 0, outbytes.Length)
                 Dim data(client.ReceiveBufferSize) As Byte
-                ' One Read returns only what has arrived, up to ReceiveBufferSize bytes. A reply
-                ' cut short fails in LoadXml and is only logged.
+                ' One Read returns only what has arrived, up to ReceiveBufferSize bytes, so reads
+                ' continue until the closing A2A tag arrives or the server closes the connection.
                 Dim bytesRead As Integer = streamW.Read(data, 0, client.ReceiveBufferSize)
                 Dim strdata As String = System.Text.Encoding.ASCII.GetString(data, 0, bytesRead)
+                Do While bytesRead > 0 AndAlso Not strdata.Contains("</A2A>")
+                    bytesRead = streamW.Read(data, 0, client.ReceiveBufferSize)
+                    strdata &= System.Text.Encoding.ASCII.GetString(data, 0, bytesRead)
+                Loop
                 Dim xmlxml As New Xml.XmlDocument
                 ' With no resolver, LoadXml does not fetch any DTD or external entity named in the
                 ' reply.
                 xmlxml.XmlResolver = Nothing
                 xmlxml.LoadXml(strdata)
-                ' Item(0) is Nothing when a node is absent, and InnerText then throws. Fields set
-                ' before that point keep their new values, and later ones keep their old values.
+                ' Item(0) is Nothing when a node is absent, and InnerText then throws. All fields
+                ' then get back the values they held before the fetch.
+                Dim oldValues(9) As String
+                For i As Integer = 0 To 9
+                    oldValues(i) = CStr(Me.dms.Data("JobCard", 138, _RequestNo, 25 + i))
+                Next
                 Try
                     Me.dms.Data("JobCard", 138, _RequestNo, 25) = xmlxml.SelectNodes("A2A/getSymptomDetailsResponse/getSymptomDetailsReturn/adminSymptomInfoArray/symptomCode").Item(0).InnerText
                     Me.dms.Data("JobCard", 138, _RequestNo, 26) = xmlxml.SelectNodes("A2A/getSymptomDetailsResponse/getSymptomDetailsReturn/adminSymptomInfoArray/symptomLongLabel").Item(0).InnerText
@@ -138,9 +146,14 @@ Public Class frmRenaultJobSymptomInformation
                     Me.dms.Data("JobCard", 138, _RequestNo, 34) = xmlxml.SelectNodes("A2A/getSymptomDetailsResponse/getSymptomDetailsReturn/adminSymptomInfoArray/functionLimits").Item(0).InnerText
                     Me.dms.Data("JobCard", 138, _RequestNo, 27) = xmlxml.SelectNodes("A2A/getSymptomDetailsResponse/getSymptomDetailsReturn/adminSymptomInfoArray/symptomContexts").Item(0).InnerText
                     Me.dms.Data("JobCard", 138, _RequestNo, 33) = xmlxml.SelectNodes("A2A/getSymptomDetailsResponse/getSymptomDetailsReturn/adminSymptomInfoArray/comments").Item(0).InnerText
-                Catch
+                Catch ex As Exception
+                    For i As Integer = 0 To 9
+                        Me.dms.Data("JobCard", 138, _RequestNo, 25 + i) = oldValues(i)
+                    Next
+                    WriteDiagnostics("frmRenaultJobSymptomInformation_McsCheck - Error: " & ex.Message, Nothing)
                 End Try
             End If
+            End Using
 
         Catch ex As Exception
             WriteDiagnostics("frmRenaultJobSymptomInformation_McsCheck - Error: " & ex.Message, Nothing)
