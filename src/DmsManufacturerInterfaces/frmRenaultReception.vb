@@ -110,7 +110,7 @@ Public Class frmRenaultReception
     Private Sub btnRetrieve_Click(sender As Object, e As EventArgs) Handles btnRetrieve.Click
 
         Dim Site, Resultat As String
-        Dim client As System.Net.Sockets.TcpClient
+        Dim client As System.Net.Sockets.TcpClient = Nothing
 
         Try
             ' Connection settings are read per branch from the PARAMETERS file.
@@ -159,11 +159,12 @@ Public Class frmRenaultReception
                 '-- CANREAD property of the socket 
                 '-- TotalBytesRead ... Used for Tracking Purpose 
                 Do 'READ LOOP 
-                    ' The loop stops as soon as no bytes are waiting, not at an end marker.
+                    ' The loop stops at the reply's closing envelope tag or when the server closes the connection.
                     Dim bytesRead As Integer = ns.Read(bytes, 0, client.ReceiveBufferSize) 'Reading from the Client Socket 
                     totalbytesread = totalbytesread + client.ReceiveBufferSize 
                     Resultat += System.Text.ASCIIEncoding.ASCII.GetString(bytes, 0, bytesRead).TrimEnd(ControlChars.NullChar) 'Adding Characters into the byte-array to a string 
-                Loop Until ns.DataAvailable = False 
+                    If bytesRead = 0 Then Exit Do
+                Loop Until Resultat.Contains("</A2")
 
                 ' Drops everything before the XML declaration. If "<?" is missing, IndexOf gives
                 ' -1, Remove throws, and the catch logs it with no fields changed.
@@ -176,9 +177,8 @@ Public Class frmRenaultReception
 
                 ' After the trim above, position 0 holds "<?", so a match is always above 0.
                 If idx > 0 Then
-                    ' Substring needs 9999 characters from the tag onward. If fewer remain, it
-                    ' throws and the remaining fields are left as they were.
-                    TmpStr = Resultat.Substring(idx, 9999)
+                    ' Takes the rest of the reply from the tag onward.
+                    TmpStr = Resultat.Substring(idx)
 
                     ' Takes the text between the tag's '>' and the next '<'. For example, "<TAPV>
                     ' XB1 </TAPV>" gives "XB1" after Trim.
@@ -192,7 +192,7 @@ Public Class frmRenaultReception
                 idx = Resultat.IndexOf("<NumeroDeFabrication>")
 
                 If idx > 0 Then
-                    TmpStr = Resultat.Substring(idx, 9999)
+                    TmpStr = Resultat.Substring(idx)
 
                     idx = TmpStr.IndexOf(">")
                     TmpStr = TmpStr.Remove(0, idx + 1)
@@ -204,7 +204,7 @@ Public Class frmRenaultReception
                 idx = Resultat.IndexOf("<NumeroDeMoteur>")
 
                 If idx > 0 Then
-                    TmpStr = Resultat.Substring(idx, 9999)
+                    TmpStr = Resultat.Substring(idx)
 
                     idx = TmpStr.IndexOf(">")
                     TmpStr = TmpStr.Remove(0, idx + 1)
@@ -217,7 +217,7 @@ Public Class frmRenaultReception
                 idx = Resultat.IndexOf("<NumeroDeBoite>")
 
                 If idx > 0 Then
-                    TmpStr = Resultat.Substring(idx, 9999)
+                    TmpStr = Resultat.Substring(idx)
 
                     idx = TmpStr.IndexOf(">")
                     TmpStr = TmpStr.Remove(0, idx + 1)
@@ -229,7 +229,7 @@ Public Class frmRenaultReception
 
                 idx = Resultat.IndexOf("<DateImmatriculation>")
                 If idx > 0 Then
-                    TmpStr = Resultat.Substring(idx, 9999)
+                    TmpStr = Resultat.Substring(idx)
 
                     idx = TmpStr.IndexOf(">")
                     TmpStr = TmpStr.Remove(0, idx + 1)
@@ -245,7 +245,7 @@ Public Class frmRenaultReception
 
                 idx = Resultat.IndexOf("<DateDeLivraison>")
                 If idx > 0 Then
-                    TmpStr = Resultat.Substring(idx, 9999)
+                    TmpStr = Resultat.Substring(idx)
 
                     idx = TmpStr.IndexOf(">")
                     TmpStr = TmpStr.Remove(0, idx + 1)
@@ -258,10 +258,16 @@ Public Class frmRenaultReception
                     End If
                 End If
 
+                RaiseEvent UpdateJobCard(137, dms.data("JobCard", 137))
+                RaiseEvent UpdateJobCard(142, dms.data("JobCard", 142))
+                dms.RefreshControls()
+
             End If
 
         Catch ex As Exception
             WriteDiagnostics("frmRenaultReception_btnRetrieve_Click - Error: " & ex.Message)
+        Finally
+            If client IsNot Nothing Then client.Close()
         End Try
 
     End Sub
