@@ -171,6 +171,9 @@ Public Class frmRenaultWarrantyCostJobLine
             Values(Values.Length - 1) = dms.data("JobCard", 138, _RequestNo, 4)
             Description(Description.Length - 1) = dms.data("JobCard", 138, _RequestNo, 4)
 
+            txtCausalPart.Value = Values
+            txtCausalPart.Description = Description
+
             dms.data("JobCard", 138, _RequestNo, 6) = ""
 
 
