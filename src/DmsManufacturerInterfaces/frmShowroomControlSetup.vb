@@ -161,6 +161,8 @@ Public Class frmShowroomControlSetup
         If Not dms.RecordExists("tmp") Then
             dms.CreateRecordOnly("tmp")
         End If
+        dms.data("tmp", 1, 0, 0) = ""
+        dms.data("tmp", 2, 0, 0) = ""
         Try
             With tbl_EnqType
                 For f As Integer = 1 To .RowCount
