@@ -70,7 +70,7 @@ Public Class frmVWCommsSetup
                 .ColWidth(2) = 50
                 .resizeTable()
                 For I = 1 To dms.Dcount("VehicleDiscount", 1, dms.datanumeric("Make", 1, 0, 0))
-                    .AddRow(New String() {dms.data("VehicleDiscount", 1, dms.datanumeric("Make", 1, 0, 0), I), dms.data("VehicleDiscount", 2, CInt(dms.datamr2("Make", 1, 0, 0)), I)}, False, False)
+                    .AddRow(New String() {dms.data("VehicleDiscount", 1, dms.datanumeric("Make", 1, 0, 0), I), dms.data("VehicleDiscount", 2, dms.datanumeric("Make", 1, 0, 0), I)}, False, False)
                 Next I
             End With
         Catch ex As Exception
