@@ -13,9 +13,9 @@ Public Class frmVWVehiclePriceImport
 
     End Sub
     Private Sub DmsButton1_Click(sender As System.Object, e As System.EventArgs) Handles DmsButton1.Click
+        Dim sFileOpen As IO.TextReader = Nothing
         Try
             Dim sDataBuffer As String
-            Dim sFileOpen As IO.TextReader
             Dim oError As Boolean
             Dim lCount As Integer
             Dim lCounter As Integer
@@ -33,6 +33,7 @@ Public Class frmVWVehiclePriceImport
                     sDataBuffer = sFileOpen.ReadLine
                 Catch ex As Exception
                     oError = True
+                    Throw
                 End Try
                 ' ReadLine returns Nothing at end of file.
                 If sDataBuffer Is Nothing Then Exit Do
@@ -70,6 +71,7 @@ Public Class frmVWVehiclePriceImport
             If sRecord <> "" Then
                 dms.record("Data").StringVal = sRecord
                 dms.record("Result") = dms.CallProg("WIN.IMPORT.VW.PRICE", dms.record("Data"))
+                lCounter = lCounter + lCount + 1
             End If
 
             Try
@@ -80,6 +82,10 @@ Public Class frmVWVehiclePriceImport
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("frmVWVehiclePriceImport_DmsButton1_Click - Error: " & ex.Message, Nothing)
+            Try
+                If sFileOpen IsNot Nothing Then sFileOpen.Close()
+            Catch
+            End Try
         End Try
 
 
