@@ -55,10 +55,12 @@ Public Class frmVWVehiclePriceList
             dms.Record("Result") = dms.CallProg("WIN.IMPORT.NEW.VW.VEHICLE.PRICE", dms.Record("tmp"))
             dms.PleaseWaitClear()
             ' The form closes only when the server call returns without an exception; on error it
-            ' stays open and the message goes to diagnostics.
+            ' stays open, the message goes to diagnostics and is shown to the user.
             Me.Close()
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmVWVehiclePriceList_Import - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Importing Price List failed: " & ex.Message, MsgBoxStyle.Exclamation, "Import Price List")
         End Try
 
     End Sub
