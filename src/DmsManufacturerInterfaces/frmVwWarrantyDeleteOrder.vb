@@ -13,7 +13,9 @@ Public Class frmVwWarrantyDeleteOrder
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
             ' The job number is sent as job.branch, so job 1234 at branch 5 goes out as 1234.5.
-            dms.data("Claim", 1, 0, 0) = dms.data("Claim", 1, 0, 0) & "." & dmsuser.BranchNo
+            If Not CStr(dms.data("Claim", 1, 0, 0)).EndsWith("." & dmsuser.BranchNo) Then
+                dms.data("Claim", 1, 0, 0) = dms.data("Claim", 1, 0, 0) & "." & dmsuser.BranchNo
+            End If
             dms.CreateRecordOnly("Result")
             dms.record("Result") = dms.CallProg("VW.FISH.CLAIMPROCESSING.DELETEORDER", dms.record("Claim"))
             If dms.data("Result", 1, 0, 0) = "1" Then   ' 1=successful, any other return code = error
@@ -23,8 +25,9 @@ Public Class frmVwWarrantyDeleteOrder
                 clsDmsData.DmsMsgbox("Error: " & dms.data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Delete Saga-2 Claim")
             End If
         Catch ex As Exception
-            ' Exceptions are only logged, and the user sees no message.
+            ' Exceptions are logged, and the user is told the delete did not go through.
             WriteDiagnostics("frmVwWarrantyDeleteOrder_btnDelete_Click - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Delete Saga-2 Claim")
         End Try
     End Sub
 
