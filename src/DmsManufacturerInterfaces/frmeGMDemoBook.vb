@@ -74,6 +74,7 @@ Partial Public Class frmeGMDemoBook
                 Next
             End With
         Catch Ex As Exception
+            DmsTable2.ClearTable()
             WriteDiagnostics("frmeGMDemoBook_populateDiary - Error: " & Ex.Message)
         End Try
     End Sub
@@ -85,9 +86,10 @@ Partial Public Class frmeGMDemoBook
             dms.CreateRecordOnly("XmlString")
             dms.record("XmlString").StringVal = ws.getdemovehicles(dms.data("GarsatroLogin", 1, 0, 0), dms.data("GarsatroLogin", 2, 0, 0))
             DmsTable1.PopulateCall("WIN.GARSATRO.DISPLAY.DEMOS", dms.record("XmlString"))
-            dms.pleasewaitclear()
         Catch Ex As Exception
             WriteDiagnostics("frmeGMDemoBook_LoadVehicles - Error: " & Ex.Message)
+        Finally
+            dms.pleasewaitclear()
         End Try
     End Sub
 
@@ -119,9 +121,12 @@ Partial Public Class frmeGMDemoBook
             ' Enquiry attribute 1 links the booking to the enquiry passed into the constructor.
             dms.record("XmlString").StringVal = ws.adddemobooking(dms.data("GarsatroLogin", 1, 0, 0), dms.data("GarsatroLogin", 2, 0, 0), _VehicleId, StartDate, EndDate, dms.data("Enquiry", 1, 0, 0))
 
-            dms.pleasewaitclear()
+            Call populateDiary()
         Catch ex As Exception
             WriteDiagnostics("frmeGMDemoBook_DmsTable2_RowSelected - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox("Unable to create demo booking: " & ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            dms.pleasewaitclear()
         End Try
     End Sub
 
