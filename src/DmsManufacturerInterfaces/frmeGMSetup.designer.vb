@@ -136,7 +136,7 @@ Partial Class frmeGMSetup
         Me.DmsTextBox2.MultiLine = False
         Me.DmsTextBox2.MultiLineSeperator = "ü"
         Me.DmsTextBox2.Name = "DmsTextBox2"
-        Me.DmsTextBox2.Password = False
+        Me.DmsTextBox2.Password = True
         Me.DmsTextBox2.RecordName = "garsaTro"
         Me.DmsTextBox2.SelectionStart = CType(0, Object)
         Me.DmsTextBox2.Size = New System.Drawing.Size(112, 24)
