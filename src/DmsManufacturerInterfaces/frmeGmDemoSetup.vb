@@ -63,6 +63,7 @@ Public Class frmeGMDemoSetup
             dms.PleaseWaitClear()
 
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmeGMDemoSetup_LoadMakeModelList - Error: " & ex.Message, Nothing)
         End Try
     End Sub
@@ -79,6 +80,7 @@ Public Class frmeGMDemoSetup
 
             dms.PleaseWaitClear()
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmeGMDemoSetup_LoadColours - Error: " & ex.Message, Nothing)
         End Try
     End Sub
@@ -97,6 +99,7 @@ Public Class frmeGMDemoSetup
 
             dms.PleaseWaitClear()
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmeGMDemoSetup_LoadVehicles - Error: " & ex.Message, Nothing)
         End Try
 
@@ -130,8 +133,10 @@ Public Class frmeGMDemoSetup
 
             ' Reloaded from the service to reflect the removal.
             LoadVehicles()
+            Me.btnDelete.Enabled = False
 
         Catch ex As Exception
+            dms.PleaseWaitClear()
             WriteDiagnostics("frmeGMDemoSetup_btnDelete_Click - Error: " & ex.Message, Nothing)
         End Try
     End Sub
@@ -145,6 +150,7 @@ Public Class frmeGMDemoSetup
 
             ' Reloaded whatever the dialog result, since the edit form's outcome is not checked.
             LoadVehicles()
+            Me.btnDelete.Enabled = False
 
         Catch ex As Exception
             WriteDiagnostics("frmeGMDemoSetup_btnAdd_Click - Error: " & ex.Message, Nothing)
