@@ -29,9 +29,9 @@ Public Class PlInvoice
                 _Date = Value
             Else
                 OADate = New DateTime(Value.Split("/")(2), Value.Split("/")(1), Value.Split("/")(0))
-                ' Stored as text holding the DateDiff day count from the parsed date to this fixed
-                ' literal.
-                _Date = DateDiff(DateInterval.Day, OADate, #12/31/0067#)
+                ' Stored as text holding the DateDiff day count from this fixed literal to the
+                ' parsed date.
+                _Date = DateDiff(DateInterval.Day, #12/31/1967#, OADate)
             End If
         End Set
     End Property
