@@ -42,6 +42,7 @@ Public Class SalesLedgerCustomer
         Dim form As New frmSalesLedgerAccount(Me)
 
         form.ShowDialog()
+        form.Dispose()
 
     End Sub
     Public Function CreateAccount()
@@ -51,6 +52,7 @@ Public Class SalesLedgerCustomer
                     Call Update()
                 End If
             End If
+            DmsObject.record("SlAccountBak").StringVal = DmsObject.record("SlAccount").StringVal
         End If
         ' The next number is formatted to four digits, e.g. 57 gives 0057; the AccountNo setter
         ' adds the company prefix and loads the record.
@@ -169,6 +171,7 @@ do1:
         If m_AccountNo = "" Then Exit Sub
         If Not (dms.record("SlAccountBak").StringVal <> dms.record("SlAccount").StringVal) Then Exit Sub
         dms.NoEvents = True
+        Dim savedAccount As String = dms.record("SlAccount").StringVal
         ' Reverses the load split: type 4 becomes +value in 9,3,0, other non-zero types become
         ' type.value, e.g. 2 and 15 give 2.15. Field 9,3,2 is then deleted before writing.
         If dms.data("SlAccount", 9, 3, 2) <> "0" Then
@@ -185,6 +188,8 @@ do1:
         dms.data("tmp", 1, 0, 0) = m_AccountNo
         dms.data("tmp", 2, 0, 0) = dms.record("SlAccount").StringVal
         dms.CallProg("WIN.SL.WRITE.ACCOUNT", dms.record("tmp"))
+        dms.record("SlAccount").StringVal = savedAccount
+        dms.record("SlAccountBak").StringVal = savedAccount
         dms.CreateRecordOnly("tmp")
         dms.data("tmp", 1, 0, 0) = m_AccountNo
         dms.data("tmp", 2, 0, 0) = dmsuser.StaffNo
