@@ -69,7 +69,7 @@ Public Class SalesLedgerInvoiceBatch
         nominaldateform.ShowDialog()
         ' Cancelling keeps the earlier BatchDate, which on a new batch is 0 and blocks both
         ' posting forms.
-        If nominaldateform.DialogResult = DialogResult.Cancel Then Exit Sub
+        If nominaldateform.DialogResult = DialogResult.Cancel Then nominaldateform.Dispose() : Exit Sub
         BatchDate = nominaldateform.NominalDate
         BatchRef = nominaldateform.BatchRef
         nominaldateform.Dispose()
@@ -82,6 +82,7 @@ Public Class SalesLedgerInvoiceBatch
         BatchType = typeofbatch.Invoice
         Dim invoicebatchform As New frmSalesLedgerInvoice(Me)
         invoicebatchform.ShowDialog()
+        invoicebatchform.Dispose()
         ' The batch is posted however the dialog was closed.
         PostBatch()
     End Sub
@@ -90,6 +91,7 @@ Public Class SalesLedgerInvoiceBatch
         BatchType = typeofbatch.Cash
         Dim cashbatchform As New frmSalesLedgerCash(Me)
         cashbatchform.ShowDialog()
+        cashbatchform.Dispose()
         PostBatch()
     End Sub
     Public Sub PostBatch()
@@ -111,7 +113,7 @@ Public Class SalesLedgerInvoiceBatch
         ' 10001.
         If BatchType <> 1 AndAlso BatchType <> 3 Then Err.Raise(10001, "Sales Ledger Batch", "Not an invoice batch")
 
-        If IsNothing(Invoices) Then Exit Sub
+        If IsNothing(Invoices) Then solrifen.PleaseWaitClear() : Exit Sub
         Dim i, j As Integer
         solrifen.data("Batch", 1) = Me.PostingDate
         solrifen.data("Batch", 2) = Me.ref
@@ -252,12 +254,12 @@ Public Class SalesLedgerInvoiceBatch
     End Sub
     Public Function PaymentExists(ByVal AccountNo As String, ByVal lineno As Integer) As Boolean
         Try
-            ' With no cash postings, or an allocation ref that cannot convert to a number, the
-            ' exception is caught and False is returned. The first bad ref ends the whole search.
+            ' With no cash postings the exception is caught and False is returned. Postings with
+            ' no allocations and refs that are not numbers are skipped.
             For Each Cash As Cash In CashPostings
-                If Cash.AccountNo = AccountNo Then
+                If Cash.AccountNo = AccountNo AndAlso Not IsNothing(Cash.CashAllocationAnalysis) Then
                     For Each Allocation As Cash.CashAllocation In Cash.CashAllocationAnalysis
-                        If CDbl(Allocation.Ref) = lineno Then
+                        If IsNumeric(Allocation.Ref) AndAlso CDbl(Allocation.Ref) = lineno Then
                             Return True
                         End If
                     Next
