@@ -4,5 +4,6 @@ Public Class dmstest
         oTestReport = New frmTestReport
         ' ShowDialog blocks the caller until the test report window closes.
         oTestReport.ShowDialog()
+        oTestReport.Dispose()
     End Sub
 End Class
