@@ -34,8 +34,9 @@ Public Class frmAddNewBank
         Catch ex As Exception
             DorleVo.clsDmsData.DmsMsgbox("Error saving bank: " & ex.Message, MsgBoxStyle.Exclamation)
             btnSave.Enabled = True
+            Return
         End Try
-        ' Reached after both success and a reported error, so the caller always gets OK.
+        ' Reached only after success, so the caller gets OK when the bank was saved.
         DialogResult = DialogResult.OK
         Close()
     End Sub
@@ -46,11 +47,12 @@ Public Class frmAddNewBank
             dms.CreateRecordOnly("BankRes")
             dms.data("BankRes", 1) = dmsuser.CompanyNo
             dms.data("BankRes", 2) = BankName
-            dms.record("BankRes") = Await dms.CallProgAsync("WIN.NOMINAL.REMOVE.BANK", dms.record("NewBank"))
+            dms.record("BankRes") = Await dms.CallProgAsync("WIN.NOMINAL.REMOVE.BANK", dms.record("BankRes"))
             btnDelete.Enabled = True
         Catch ex As Exception
             DorleVo.clsDmsData.DmsMsgbox("Error deleting bank: " & ex.Message, MsgBoxStyle.Exclamation)
             btnDelete.Enabled = True
+            Return
         End Try
         DialogResult = DialogResult.OK
         Close()
