@@ -47,8 +47,9 @@ Public Class frmAlisonExport
                 End If
             End If
         Catch ex As Exception
-            ' On failure the form stays open and the user sees no message.
+            ' On failure the form stays open and the user is told the export was not created.
             WriteDiagnostics("GalnoTra.frmAlisonExport.DmsButton1_Click() - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("ProQuest Alison Export Files could not be created: " & ex.Message)
         End Try
 
     End Sub
