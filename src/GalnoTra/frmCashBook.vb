@@ -10,6 +10,7 @@ Public Class frmCashBook
 
     Dim frmCashBookReconciliation As frmCashBookReconciliation
     Dim frmCashBookNewReconciliation As frmCashBookNewReconciliation
+    Private reconcileRetrying As Boolean
     Private Sub Reconcile()
         ' The parameter key combines the bank account and company number, so the import setting is
         ' held separately for each account in each company. If the record is missing, the read
@@ -45,10 +46,14 @@ Public Class frmCashBook
             End With
         Catch
             ' Any failure, such as the cached child being in a bad state, drops the cached form
-            ' and calls Reconcile again. The retry builds a fresh instance and also re-reads the
+            ' and calls Reconcile once more. The retry builds a fresh instance and also re-reads the
             ' import parameter.
             frmCashBookReconciliation = Nothing
-            Reconcile()
+            If Not reconcileRetrying Then
+                reconcileRetrying = True
+                Reconcile()
+                reconcileRetrying = False
+            End If
         End Try
     End Sub
     Private Sub ReconcileNew()
@@ -71,9 +76,13 @@ Public Class frmCashBook
             End With
         Catch
             ' This works the same way as the classic path. The child is discarded and ReconcileNew
-            ' retries with a new instance.
+            ' retries once with a new instance.
             frmCashBookNewReconciliation = Nothing
-            ReconcileNew()
+            If Not reconcileRetrying Then
+                reconcileRetrying = True
+                ReconcileNew()
+                reconcileRetrying = False
+            End If
         End Try
     End Sub
 
@@ -103,7 +112,11 @@ Public Class frmCashBook
             End With
         Catch
             cl = Nothing
-            Print()
+            If Not reconcileRetrying Then
+                reconcileRetrying = True
+                Print()
+                reconcileRetrying = False
+            End If
         End Try
     End Sub
 
@@ -191,16 +204,16 @@ Public Class frmCashBook
 
     Private Sub BarButtonItem8_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem8.ItemClick
         Static cl As New frmCashBookPayment
-        cl.BankAccount = BankAccount
-        If IsNothing(Me.frmCashBookReconciliation) = True Then
-            ' StartDate is a whole-day count from 31 Dec 1967. For example, 1 Jan 1968 gives 1.
-            cl.StartDate = Now.Subtract(New DateTime(1967, 12, 31)).Days
-        Else
-            cl.StartDate = Me.frmCashBookReconciliation.StartDate
-        End If
         Try
             If IsNothing(cl) OrElse cl.IsDisposed Then
                 cl = New frmCashBookPayment
+            End If
+            cl.BankAccount = BankAccount
+            If IsNothing(Me.frmCashBookReconciliation) = True Then
+                ' StartDate is a whole-day count from 31 Dec 1967. For example, 1 Jan 1968 gives 1.
+                cl.StartDate = Now.Subtract(New DateTime(1967, 12, 31)).Days
+            Else
+                cl.StartDate = Me.frmCashBookReconciliation.StartDate
             End If
             With cl
                 .SuspendLayout()
@@ -227,6 +240,7 @@ Public Class frmCashBook
         Dim f As New frmCashBookConnectFena(BankAccount)
         ' This dialog is modal, so the hub waits until the connection setup is closed.
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub frmCashBook_Load(sender As Object, e As EventArgs) Handles Me.Load
