@@ -52,6 +52,7 @@ Public Class frmCashBookConnectFena
             dms.Data("tmp", 3, 0, 0) = dms.Data("Fena", 3, 0, 0)
             dms.CallProg("WIN.CASH.BOOK.OPEN.BANKING.SAVE.FENA.BANK.ID", dms.Record("tmp"))
         End If
+        BankAccount.Dispose()
     End Sub
 
     Private Sub btnSelectIntegration_Click(sender As Object, e As EventArgs)
@@ -66,6 +67,7 @@ Public Class frmCashBookConnectFena
             dms.Data("tmp", 4, 0, 0) = IntegrationAccount.Url
             dms.CallProg("WIN.CASH.BOOK.OPEN.BANKING.SAVE.FENA.INTEGRATION.ID", dms.Record("tmp"))
         End If
+        IntegrationAccount.Dispose()
     End Sub
 
     Private Sub btnCreateConsent_Click(sender As Object, e As EventArgs)
@@ -90,6 +92,7 @@ Public Class frmCashBookConnectFena
 
         Dim CreateCompany As New frmCashBookFenaCreateCompany(_BankAccountId)
         CreateCompany.ShowDialog()
+        CreateCompany.Dispose()
         Me.Close()
 
     End Sub
