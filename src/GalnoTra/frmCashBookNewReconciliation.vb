@@ -49,7 +49,7 @@ Public Class frmCashBookNewReconciliation : Inherits TalvoTia.frmDmsBase
                     Dim bnId As String = ""
                     ' Once a bank line has been clicked, its link (column 0) and cleared date
                     ' (column 1) are used without asking, and field 21 is set to "1". BankRow is
-                    ' -1 only until the first click.
+                    ' -1 until a line is clicked, and again after each reload.
                     If BankRow >= 0 Then
                         sLink = rptBankTransactions(BankRow, 0)
                         sCleared = rptBankTransactions(BankRow, 1)
@@ -484,6 +484,7 @@ Public Class frmCashBookNewReconciliation : Inherits TalvoTia.frmDmsBase
 
     Private Async Sub ReLoadCashbook(Optional ByVal isTread As Boolean = False)
         Try
+            BankRow = -1
             ' LoadData must finish first: PopulateTableAsync reuses the "tmp" record it creates
             ' and reads the dates it loads into CashBookHeader.
             Await LoadData()
@@ -617,6 +618,10 @@ Public Class frmCashBookNewReconciliation : Inherits TalvoTia.frmDmsBase
 
         dms.CreateRecordOnly("Result")
         dms.set_record("Result", Await dms.CallProgAsync("WIN.CASH.BOOK.RECONCILE.TRANSACTION", dms.get_record("tmpTransaction")))
+        If dms.data("Result", 1) = "0" Then
+            DmsMsgbox("Error: " & dms.data("Result", 2), MsgBoxStyle.Information, "Cash Book")
+            Return
+        End If
         ' Deletes by BankRow, so the clicked line must not have moved since it was selected.
         Me.rptBankTransactions.GridView1.DeleteRow(Me.BankRow)
         Me.rptUnreconciled.ClearFilterView()
@@ -649,6 +654,7 @@ Public Class frmCashBookNewReconciliation : Inherits TalvoTia.frmDmsBase
             Await ReconcileTransaction(frm.BankId)
         End If
         frm.Dispose()
+        ReLoadCashbook()
 
     End Sub
 End Class
