@@ -77,8 +77,10 @@ Public Class frmCashBookPayment
             Me.BankTranId = dms.get_data("Result", 2, 0, 0)
         Catch Ex As Exception
             Me.WriteDiagnostics("Error in GalnoTra.frmCashBookPayment.btnPost_Click: " & Ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("The payment could not be posted: " & Ex.Message, MsgBoxStyle.Exclamation, "Cash Book Journal")
+            Exit Sub
         End Try
-        ' Runs even after an exception, which only goes to diagnostics.
+        ' Runs only when no exception was raised above.
         Me.Close()
     End Sub
 
