@@ -36,6 +36,7 @@ Public Class frmCashBookPrintReconciliation
             OpenForm.ViewForm(dms.CallProg("WIN.CASH.BOOK.RETRIEVE.STATEMENT", dms.record("tmp")))
         Catch ex As Exception
             WriteDiagnostics("Error in GalnoTra.frmCashBookPrintReconciliation.rptList_RowSelected: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("There was an error opening the Cash Book Reconciliation statement: " & ex.Message, MsgBoxStyle.Exclamation, "Cash Book Reconciliation")
         End Try
 
     End Sub
