@@ -412,7 +412,7 @@ Partial Class frmCashBookReconciliation
         rptUnreconciled.AllowUpdateOnBlur = False
         rptUnreconciled.AlternatingRows = True
         rptUnreconciled.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
-        rptUnreconciled.Appearance.Font = New Font("Microsoft Sans Serif", 48F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        rptUnreconciled.Appearance.Font = New Font("Microsoft Sans Serif", 11.25F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
         rptUnreconciled.Appearance.Options.UseFont = True
         rptUnreconciled.AutoFilter = True
         rptUnreconciled.CacheResults = False
