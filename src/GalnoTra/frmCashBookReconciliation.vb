@@ -258,8 +258,9 @@ Public Class frmCashBookReconciliation
             End If
 
             Me.Close()
-        Catch
-
+        Catch ex As Exception
+            Me.WriteDiagnostics("frmCashBookReconciliation.btnClose_Click()  - Error: " & ex.Message)
+            clsDmsData.DmsMsgbox("Error:" & ex.Message, MsgBoxStyle.Critical, "Error!")
         End Try
 
     End Sub
