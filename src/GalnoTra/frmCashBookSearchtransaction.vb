@@ -48,6 +48,7 @@ Public Class frmCashBookSearchtransaction
                     End If
                 Catch ex As Exception
                     WriteDiagnostics("GalnoTra.frmCashBookSearchtransaction.DmsButton1_Click() Error <246>: " & ex.Message, Nothing)
+                    dr(8) = ""
                 End Try
                 'Date To
                 Try
@@ -56,6 +57,7 @@ Public Class frmCashBookSearchtransaction
                         If dms.get_datanumeric("tmp", 1, 0, 0) > lsStartDateTo Then dr(8) = ""
                     End If
                 Catch
+                    dr(8) = ""
                 End Try
                 'Reference
                 Try
@@ -63,6 +65,7 @@ Public Class frmCashBookSearchtransaction
                         If CType(dr(3), String).IndexOf(lsDesc) < 0 Then dr(8) = ""
                     End If
                 Catch
+                    dr(8) = ""
                 End Try
                 'Payment made
                 Try
