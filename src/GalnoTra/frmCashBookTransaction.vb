@@ -62,10 +62,11 @@ Public Class frmCashBookTransaction
 
     Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click
         Try
-            ' Exit Sub still runs the Finally block, so the form closes anyway; with no date the
-            ' result stays Cancel, as the designer sets on this button.
+            ' Exit Sub still runs the Finally block; with no date the result is cleared to None,
+            ' so the form stays open for the date to be entered.
             If dms.get_data("Transaction", 7, 0, 0) = "" Then
                 clsDmsData.DmsMsgbox("Must enter date that appears on the bank statement", MsgBoxStyle.Exclamation, "Cash Book Reconcile Transaction")
+                DialogResult = Windows.Forms.DialogResult.None
                 Exit Sub
             End If
             'end the form
@@ -73,7 +74,9 @@ Public Class frmCashBookTransaction
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmCashBookTransaction.btnAccept_Click() - Error: " + ex.Message)
         Finally
-            Close()
+            If DialogResult <> Windows.Forms.DialogResult.None Then
+                Close()
+            End If
         End Try
     End Sub
 
@@ -91,11 +94,16 @@ Public Class frmCashBookTransaction
 
     Private Sub btnLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLink.Click
         Try
-            Dim frm As New frmLinkTransaction(Me._Dv)
-            frm.ShowDialog()
-            'show up the selected record on screen
-            Me._Link = frm.Link
-            dms.set_data("Transaction", 7, 0, 0, frm.Date)
+            Using frm As New frmLinkTransaction(Me._Dv)
+                frm.ShowDialog()
+                If String.IsNullOrEmpty(frm.Link) Then
+                    Me.DialogResult = System.Windows.Forms.DialogResult.None
+                    Exit Sub
+                End If
+                'show up the selected record on screen
+                Me._Link = frm.Link
+                dms.set_data("Transaction", 7, 0, 0, frm.Date)
+            End Using
             ' Setting DialogResult to OK closes a modal dialog, so linking accepts at once and
             ' skips the empty-date check in Accept.
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
