@@ -24,6 +24,7 @@ Public Class frmCashReconciliation
 
         ' Static keeps one Bank Cash view across clicks, so repeated clicks reuse and re-show it.
         Static cx As frmBankCash = New frmBankCash
+        Static retrying As Boolean
         Try
 
             If IsNothing(cx) Then cx = New frmBankCash
@@ -38,9 +39,15 @@ Public Class frmCashReconciliation
             End With
         Catch ex As Exception
             ' Showing the kept view can throw, for example once it has been closed and disposed. A
-            ' new view is then built by repeating the call.
+            ' new view is then built by repeating the call once.
             cx = Nothing
-            BankCash()
+            If retrying Then DorleVo.clsDmsData.DmsMsgbox("There was an error opening Bank Cash: " & ex.Message, MsgBoxStyle.Exclamation, "Bank Cash") : Return
+            retrying = True
+            Try
+                BankCash()
+            Finally
+                retrying = False
+            End Try
         End Try
 
     End Sub
