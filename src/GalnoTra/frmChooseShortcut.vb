@@ -52,9 +52,9 @@ Public Class frmChooseShortcut
     Private Sub DmsButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton1.Click
         ' Row number 0 counts as no shortcut chosen.
         If _SelectedShortCut <> 0 OrElse dms.data("Code", 1, 0, 0) <> "" Then
-            ' Remove drops the first three characters of the typed code and throws if it is
-            ' shorter than three.
-            _Code = dms.data("Code", 1, 0, 0).Remove(0, 3)
+            ' Remove drops the first three characters of the typed code, and a code
+            ' shorter than three gives an empty code.
+            _Code = If(Len(dms.data("Code", 1, 0, 0)) >= 3, dms.data("Code", 1, 0, 0).Remove(0, 3), "")
             _Description = dms.data("Code", 2, 0, 0)
             If _Code <> "" And _Description = "" Then
                 ' With no description typed, the full untrimmed code is used.
