@@ -46,6 +46,7 @@ Public Class frmCutolExport
             sender.Enabled = True
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmCutolExport.DmsButton1_Click() - Error: " & ex.Message)
+            sender.Enabled = True
         End Try
     End Sub
 End Class
