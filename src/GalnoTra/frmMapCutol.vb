@@ -83,15 +83,19 @@ Friend Class frmMapCutol
             dms.set_data("JobType", 1, 4, 0, "Sales Department")
             dms.set_data("JobType", 1, 5, 0, "Insurance Company")
 
-            Me.lstDepartment.Enabled = False
-            Me.btnLoad.Enabled = False
-            Me.TabControl1.Enabled = True
-            dms.NoEvents = False
-            dms.RefreshControls()
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf EnableTabs))
 
         Catch ex As Exception
             Me.WriteDiagnostics("DmsAccouns.frmMapCutol.loaddata() - Error: " & ex.Message, Nothing)
         End Try
+    End Sub
+
+    Private Sub EnableTabs()
+        Me.lstDepartment.Enabled = False
+        Me.btnLoad.Enabled = False
+        Me.TabControl1.Enabled = True
+        dms.NoEvents = False
+        dms.RefreshControls()
     End Sub
 
     Private Sub DmsButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton1.Click
@@ -578,6 +582,12 @@ Friend Class frmMapCutol
             ' with makes 2 and 5 stored at positions 1 and 2, removing make 2 leaves make 5 at
             ' position 1, and its models move to value 1.
             dms.Delete("Summary", 4, keyItem, 0)
+            If keyItem = Me.CurrentMake Then
+                Me.CurrentMake = 0
+                Me.tblModel.ClearTable()
+            ElseIf keyItem < Me.CurrentMake Then
+                Me.CurrentMake -= 1
+            End If
         End If
 
     End Sub
@@ -705,6 +715,10 @@ Friend Class frmMapCutol
         ' A make can be clicked without toggling its tick. This sets the model context to that
         ' make's position before listing its models.
         Me.CurrentMake = dms.locate("Summary", CStr(RowNo), 3, 0)
+        If Me.CurrentMake = 0 Then
+            Me.tblModel.ClearTable()
+            Exit Sub
+        End If
         Me.PopulateModel(RowNo)
     End Sub
 
