@@ -47,12 +47,11 @@ Public Class frmNominalLedgeCodeupdate
         Try
 
             dms.CallProg("WIN.NOMINAL.CODE.SAVE", dms.Record("Nominal"))
+            ' Closes only after the save succeeds, so the edits stay on the form when it throws.
+            Me.Close()
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalLedgeCodeupdate.btnUpdate_Click() - Error: " & ex.Message, Nothing)
-        Finally
-            ' Runs even when the save throws, so the form closes and the failure appears only in
-            ' diagnostics.
-            Me.Close()
+            DorleVo.clsDmsData.DmsMsgbox("Error saving nominal code: " & ex.Message, MsgBoxStyle.Exclamation, "Nominal Code")
         End Try
     End Sub
 
@@ -61,14 +60,21 @@ Public Class frmNominalLedgeCodeupdate
             If DorleVo.clsDmsData.DmsMsgbox("Delete Nominal Code?", MsgBoxStyle.YesNo, "Nominal Code") = MsgBoxResult.Yes Then
                 ' Deletion is requested by prefixing field 2 with "*" and saving through the same
                 ' save program; no separate delete call is made.
-                dms.Data("Nominal", 2, 0, 0) = "*" & dms.Data("Nominal", 2, 0, 0)
-                dms.CallProg("WIN.NOMINAL.CODE.SAVE", dms.Record("Nominal"))
+                Dim oldValue As String = dms.Data("Nominal", 2, 0, 0)
+                dms.Data("Nominal", 2, 0, 0) = "*" & oldValue
+                Try
+                    dms.CallProg("WIN.NOMINAL.CODE.SAVE", dms.Record("Nominal"))
+                Catch
+                    dms.Data("Nominal", 2, 0, 0) = oldValue
+                    Throw
+                End Try
 
                 Me.Close()
             End If
 
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalLedgeCodeupdate.btnDelete_Click() - Error: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("Error deleting nominal code: " & ex.Message, MsgBoxStyle.Exclamation, "Nominal Code")
 
         End Try
     End Sub
