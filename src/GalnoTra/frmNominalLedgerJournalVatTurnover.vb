@@ -8,6 +8,7 @@ Public Class frmNominalLedgerJournalVatTurnover
         ' check and VatTurnover.
         If dms.data("Vat", 1, 0, 0) = "" Then
             clsDmsData.DmsMsgbox("Must enter a turnover amount for VAT return!", MsgBoxStyle.Exclamation, "Add to VAT Return")
+            Me.DialogResult = DialogResult.None
         Else
             Me.Close()
         End If
