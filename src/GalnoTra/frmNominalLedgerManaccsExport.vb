@@ -56,7 +56,7 @@ Partial Public Class frmNominalLedgerManaccsExport
                 For wFieldCount = 1 To FieldCount
                     ' Each value is quoted so commas inside it stay in one column.
                     Text.Append("""")
-                    Text.append(dms.data("rep", wRowCount, wFieldCount, 0))
+                    Text.append(CStr(dms.data("rep", wRowCount, wFieldCount, 0)).Replace("""", """"""))
                     Text.Append("""")
                     If wFieldCount <> FieldCount Then
                         Text.Append(",")
@@ -79,6 +79,8 @@ Partial Public Class frmNominalLedgerManaccsExport
             DmsMsgbox("Management Accounts export created", vbInformation, "Management Accounts")
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedgerManaccsExport.DmsReport1_PopulateComplete() - Error: " & ex.Message, Nothing)
+            dms.PleaseWaitClear()
+            DmsMsgbox("Management Accounts export failed: " & ex.Message, vbCritical, "Management Accounts")
         Finally
             ' The form closes whether the export succeeded or failed.
             Me.Close()
