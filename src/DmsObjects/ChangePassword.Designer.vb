@@ -50,7 +50,7 @@ Partial Class ChangePassword
 		Me.DmsTextBox2.MultiLine = False
 		Me.DmsTextBox2.MultiLineSeperator = "ü"
 		Me.DmsTextBox2.Name = "DmsTextBox2"
-		Me.DmsTextBox2.Password = False
+		Me.DmsTextBox2.Password = True
 		Me.DmsTextBox2.RecordName = "Passw"
 		Me.DmsTextBox2.SelectionStart = 0
 		Me.DmsTextBox2.Size = New System.Drawing.Size(160, 24)
@@ -72,7 +72,7 @@ Partial Class ChangePassword
 		Me.DmsTextBox1.MultiLine = False
 		Me.DmsTextBox1.MultiLineSeperator = "ü"
 		Me.DmsTextBox1.Name = "DmsTextBox1"
-		Me.DmsTextBox1.Password = False
+		Me.DmsTextBox1.Password = True
 		Me.DmsTextBox1.RecordName = "Passw"
 		Me.DmsTextBox1.SelectionStart = 0
 		Me.DmsTextBox1.Size = New System.Drawing.Size(160, 24)
@@ -129,7 +129,7 @@ Partial Class ChangePassword
 		Me.DmsTextBox3.MultiLine = False
 		Me.DmsTextBox3.MultiLineSeperator = "ü"
 		Me.DmsTextBox3.Name = "DmsTextBox3"
-		Me.DmsTextBox3.Password = False
+		Me.DmsTextBox3.Password = True
 		Me.DmsTextBox3.RecordName = "Passw"
 		Me.DmsTextBox3.SelectionStart = 0
 		Me.DmsTextBox3.Size = New System.Drawing.Size(160, 24)
