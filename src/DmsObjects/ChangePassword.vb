@@ -28,6 +28,8 @@ Public Class ChangePassword
             dms.CreateRecordOnly("Passw")
 
         Catch ex As Exception
+            DmsMsgbox("Unable to load password details: " & ex.Message, vbExclamation, "Password")
+            Me.Close()
         End Try
     End Sub
 
@@ -83,6 +85,8 @@ Public Class ChangePassword
 
         Catch ex As Exception
             LogError("ChangePassword_btnUpdate_Click - Error: " & ex.Message)
+            DmsMsgbox("Password could not be updated: " & ex.Message, vbExclamation, "Password")
+            Exit Sub
         End Try
         Me.DialogResult = DialogResult.OK
         Me.Close()
