@@ -286,4 +286,24 @@ Public Class PelvaDexTests
         End Using
         Assert.Equal({"North Motors", "Go live"}, shown)
     End Sub
+
+    <Fact>
+    Public Sub Job2_KeepsTheEnquiryRulesWhenDeleteIsPressedBeforeARuleIsClicked()
+        LogIn()
+        Dim rules = Stored("PARAMETERS", "WEB.SALES.ADVERT.INDEX")
+        rules.data("r", 1) = "sales@dealer.example"
+        rules.WriteRecord("r")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.WORKS.GET.JOBTYPES", "Service"}}),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 CType(DmsPurchaseOrderTests.Member(f, "tabMAC"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = CType(DmsPurchaseOrderTests.Member(f, "tabSales"), DevExpress.XtraTab.XtraTabPage)
+                                 CType(DmsPurchaseOrderTests.Member(f, "tabSalesSettings"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = CType(DmsPurchaseOrderTests.Member(f, "tbPageCollector"), DevExpress.XtraTab.XtraTabPage)
+                                 Click(f, "btnDeleteEnquirySetting")
+                                 f.Close()
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Branch Setup")
+        End Using
+        Assert.Equal("sales@dealer.example", Stored("PARAMETERS", "WEB.SALES.ADVERT.INDEX").data("r", 1))
+    End Sub
 End Class
