@@ -306,4 +306,38 @@ Public Class PelvaDexTests
         End Using
         Assert.Equal("sales@dealer.example", Stored("PARAMETERS", "WEB.SALES.ADVERT.INDEX").data("r", 1))
     End Sub
+
+    <Fact>
+    Public Sub Job2_ShowsTheTeamOfAnEnquiryRuleOpenedForEditing()
+        LogIn()
+        Dim teams = Stored("PARAMETERS", "STAFF.TEAMS"), rules = Stored("PARAMETERS", "WEB.SALES.ADVERT.INDEX")
+        teams.data("r", 1) = "5ý9"
+        teams.data("r", 2) = "SalesýService"
+        teams.WriteRecord("r")
+        rules.data("r", 1) = "sales@dealer.example"
+        rules.data("r", 6) = "9"
+        rules.WriteRecord("r")
+        Dim shown As String = Nothing, messages As New List(Of String)
+        Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {{"WIN.WORKS.GET.JOBTYPES", "Service"},
+                {"WIN.BRANCH.INTERNET.ENQUIRY.MANAGEMENT", DmsPurchaseOrderTests.Report("IdýAccount", "1ýsales@dealer.example")}})),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 If TypeOf f Is frmBranchOnlineEnquiryManagement Then
+                                     shown = CType(DmsPurchaseOrderTests.Member(f, "lblTeamName"), Control).Text
+                                     f.Close()
+                                 ElseIf n = 0 Then
+                                     CType(DmsPurchaseOrderTests.Member(f, "tabMAC"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = CType(DmsPurchaseOrderTests.Member(f, "tabSales"), DevExpress.XtraTab.XtraTabPage)
+                                     CType(DmsPurchaseOrderTests.Member(f, "tabSalesSettings"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = CType(DmsPurchaseOrderTests.Member(f, "tbPageCollector"), DevExpress.XtraTab.XtraTabPage)
+                                 ElseIf Grid(f, "rptEnquiryManagement").DataRowCount = 0 Then
+                                     Return False
+                                 ElseIf shown Is Nothing Then
+                                     DmsPurchaseOrderTests.DoubleClickRow(Grid(f, "rptEnquiryManagement"), 0)
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Branch Setup")
+        End Using
+        Assert.Equal("(Service)", shown)
+    End Sub
 End Class
