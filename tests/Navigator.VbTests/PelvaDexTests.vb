@@ -340,4 +340,32 @@ Public Class PelvaDexTests
         End Using
         Assert.Equal("(Service)", shown)
     End Sub
+
+    <Fact>
+    Public Sub Job2_AddsNoUpsellingEntryWhenTheOperationDialogIsCancelled()
+        Dim saved = Extensions.Global.DmsUser.Licence, cancelled As String = Nothing, messages As New List(Of String)
+        Extensions.Global.DmsUser.Licence = "MYAUTOCOMPANION.UPSELLING"
+        Try
+            LogIn()
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.WORKS.GET.JOBTYPES", "Service"}}),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                     If TypeOf f IsNot frmBranchSetup Then
+                                         cancelled = f.GetType().Name
+                                         f.Close()
+                                     ElseIf n = 0 Then
+                                         CType(DmsPurchaseOrderTests.Member(f, "tabMAC"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = CType(DmsPurchaseOrderTests.Member(f, "tabWorkshop"), DevExpress.XtraTab.XtraTabPage)
+                                         Click(f, "DmsButton1")
+                                     Else
+                                         f.Close()
+                                     End If
+                                     Return True
+                                 End Function, messages)
+                OpenFromMenu("Branch Setup")
+                Assert.DoesNotContain(answers.Calls, Function(c) c.Key = "WIN.WORKS.CREATE.UPSELLING")
+            End Using
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+        End Try
+        Assert.Equal("frmAddOperation", cancelled)
+    End Sub
 End Class
