@@ -368,4 +368,32 @@ Public Class PelvaDexTests
         End Try
         Assert.Equal("frmAddOperation", cancelled)
     End Sub
+
+    <Fact>
+    Public Sub Job9_AddsTwoTransactionLinesToABilledCustomer()
+        LogIn()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
+                {"WIN.DMS.CUSTOMER.LIST", DmsPurchaseOrderTests.Report("IdýCustomer", "D1ýNorth Motors")}, {"WIN.DMS.CUSTOMER.READ", "D1"},
+                {"WIN.DMS.BILLING.TRANSACTION.SETUP.LOAD", "Listþ1þCodeýDescýLicýPýQ1ýP1ýQ2ýP2ýQ3ýP3ýX" & "þ10ý10ý10ý10ý10ý10ý10ý10ý10ý10ý10þT1ýSupportý0ý10ý1ý9ý5ý8ý10ý7ý"}})),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 Select Case f.GetType().Name & n
+                                     Case "frmDmsBillingSystem0"
+                                         If Grid(f, "rptCustomers").DataRowCount = 0 Then Return False
+                                         DmsPurchaseOrderTests.DoubleClickRow(Grid(f, "rptCustomers"), 0)
+                                     Case "frmJalriToSetup0", "frmJalriToSetup1" : Click(f, "DmsButton2")
+                                     Case "frmJalriToSetup2" : Click(f, "btnClose")
+                                     Case "frmJalriToTransactionAddOn0"
+                                         If Grid(f, "DmsReport1").DataRowCount = 0 Then Return False
+                                         f.GetType().GetMethod("DmsReport1_RowSelected2", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {0})
+                                         Click(f, "btnSave")
+                                     Case Else : f.Close()
+                                 End Select
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("DMS Billing")
+            ' Both lines are kept: the second goes after the first in field 28, not over it.
+            Assert.Equal("T1ýT1", answers.Calls.Single(Function(c) c.Key = "WIN.DMS.CUSTOMER.WRITE").Value.Split("þ"c)(27))
+        End Using
+    End Sub
 End Class
