@@ -396,4 +396,31 @@ Public Class PelvaDexTests
             Assert.Equal("T1ýT1", answers.Calls.Single(Function(c) c.Key = "WIN.DMS.CUSTOMER.WRITE").Value.Split("þ"c)(27))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Job9_DeletesOnlyTheChosenAddOnOfABilledCustomer()
+        LogIn()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
+                {"WIN.DMS.CUSTOMER.LIST", DmsPurchaseOrderTests.Report("IdýCustomer", "D1ýNorth Motors")}, {"WIN.DMS.CUSTOMER.READ", "D1þþþþþAýBýCþ100ý200ý300þ0ý0ý0"}})),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 Select Case f.GetType().Name & n
+                                     Case "frmDmsBillingSystem0"
+                                         If Grid(f, "rptCustomers").DataRowCount = 0 Then Return False
+                                         DmsPurchaseOrderTests.DoubleClickRow(Grid(f, "rptCustomers"), 0)
+                                     Case "frmJalriToSetup0"
+                                         f.GetType().GetMethod("tblAddOns_RowClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {2})
+                                         Click(f, "btnDeleteAddOn")
+                                     Case "frmJalriToSetup1"
+                                         ' Delete pressed again without choosing another row.
+                                         Click(f, "btnDeleteAddOn")
+                                         Click(f, "btnClose")
+                                     Case Else : f.Close()
+                                 End Select
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("DMS Billing")
+            Assert.Equal("AýC", answers.Calls.Single(Function(c) c.Key = "WIN.DMS.CUSTOMER.WRITE").Value.Split("þ"c)(5))
+        End Using
+    End Sub
 End Class
