@@ -423,4 +423,33 @@ Public Class PelvaDexTests
             Assert.Equal("AýC", answers.Calls.Single(Function(c) c.Key = "WIN.DMS.CUSTOMER.WRITE").Value.Split("þ"c)(5))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Job9_KeepsTheChargesOfAnOpenedTrainingLog()
+        LogIn()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
+                {"WIN.DMS.CUSTOMER.LIST", DmsPurchaseOrderTests.Report("IdýCustomer", "D1ýNorth Motors")},
+                {"WIN.DMS.TRAINING.LOG.PROGRESS", DmsPurchaseOrderTests.Report("LogýCustomer", "L5ýD1")}, {"WIN.DMS.TRAINING.LOG.READ", "L5þD1þþþþþþþþþCourseþ5000þ1"}})),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 Select Case f.GetType().Name & n
+                                     Case "frmDmsBillingSystem0"
+                                         If Grid(f, "rptCustomers").DataRowCount = 0 Then Return False
+                                         Click(f, "btnActiveTrainingLogs")
+                                     Case "frmDmsTrainingProgress0"
+                                         If Grid(f, "DmsReport1").DataRowCount = 0 Then Return False
+                                         DmsPurchaseOrderTests.DoubleClickRow(Grid(f, "DmsReport1"), 0)
+                                     Case "frmDmsTrainingLog0"
+                                         ' The user leaves the customer box of the log unchanged, then saves.
+                                         GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(DmsPurchaseOrderTests.Member(f, "DmsItemList1"), {EventArgs.Empty})
+                                         Click(f, "btnSave")
+                                     Case Else : f.Close()
+                                 End Select
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("DMS Billing")
+            Assert.DoesNotContain(answers.Calls, Function(c) c.Key = "WIN.DMS.CREATE.TRAINING.LOG")
+            Assert.Equal("Course", answers.Calls.Single(Function(c) c.Key = "WIN.DMS.WRITE.TRAINING.LOG").Value.Split("þ"c)(10))
+        End Using
+    End Sub
 End Class
