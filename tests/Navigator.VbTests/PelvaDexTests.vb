@@ -452,4 +452,37 @@ Public Class PelvaDexTests
             Assert.Equal("Course", answers.Calls.Single(Function(c) c.Key = "WIN.DMS.WRITE.TRAINING.LOG").Value.Split("þ"c)(10))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Job4_RunsAReportWhoseOnlyBlankCriterionIsNumeric()
+        LogIn()
+        Dim report = Stored("REPORTS", "RG2")
+        report.data("r", 1) = "Big spenders"
+        report.data("r", 3) = "SPENDERS"
+        report.data("r", 5) = "1"
+        report.WriteRecord("r")
+        Dim fields = Stored("TEXT", "REPORT.FILE.SPENDERS")
+        fields.data("r", 1) = "WIN.REPGEN.SPENDERS.FIELDS"
+        fields.WriteRecord("r")
+        Dim shown As String = Nothing, messages As New List(Of String)
+        Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
+                {"WIN.REPGEN.REPORT.LIST", "NameýTitleþ10ý10þRG2ýBig spenders"}, {"WIN.REPGEN.SPENDERS.FIELDS", "TotalþN"},
+                {"WIN.REPGEN.REPORT.RUN", DmsPurchaseOrderTests.Report("CustomerýTotal", "SMITHý120")}})),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 Select Case f.GetType().Name & n
+                                     Case "frmReportGenerator0"
+                                         Dim list = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(DmsPurchaseOrderTests.Member(f, "tbReportList")).OfType(Of ListView).First()
+                                         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+                                     Case "frmReportGeneratorRunReport0"
+                                         If Grid(f, "rptReport").DataRowCount = 0 Then Return False
+                                         shown = Grid(f, "rptReport")(0, 0)
+                                         Click(f, "btnClose")
+                                     Case Else : f.Close()
+                                 End Select
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Report Generator")
+        End Using
+        Assert.Equal("SMITH", shown)
+    End Sub
 End Class
