@@ -485,4 +485,25 @@ Public Class PelvaDexTests
         End Using
         Assert.Equal("SMITH", shown)
     End Sub
+
+    <Fact>
+    Public Sub Job1_KeepsPrivilege1910OfAStaffMemberOnSave()
+        LogIn()
+        Dim staff = Stored("STAFF", "8")
+        staff.data("r", 1) = "BEN SMITH"
+        staff.data("r", 9) = "secret"
+        staff.data("r", 54) = "10002ý1910"
+        staff.WriteRecord("r")
+        Dim messages As New List(Of String)
+        Using driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 CType(DmsPurchaseOrderTests.Member(f, "txtStaffNo"), DmsTextBox).Text = "8"
+                                 Click(f, "btnLoadSave")
+                                 Click(f, "btnLoadSave")
+                                 f.Close()
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Staff Records")
+        End Using
+        Assert.Equal("10002ý1910", Stored("STAFF", "8").data("r", 54))
+    End Sub
 End Class
