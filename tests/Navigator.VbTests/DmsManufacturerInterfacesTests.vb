@@ -345,4 +345,52 @@ Public Class DmsManufacturerInterfacesTests
             Assert.True(enabled("Polk Setup"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AutoTraderLeads_ReportsAMessageTheServiceRefused()
+        Licensed("AUTOTRADER")
+        Const lead = "{""id"":""L1"",""status"":""New"",""createdDate"":""2024-05-01T09:30:00Z"",""updatedDate"":""2024-05-01T09:30:00Z"",""contact"":{""surname"":""Smith""}}"
+        Dim replies As New Dictionary(Of String, String) From {
+            {"GET /service/leads-v1/leads/summary", "{""results"":[" & lead & "]}"},
+            {"GET /service/leads-v1/leads/L1", lead},
+            {"GET /service/leads-v1/leads/L1/messages", "[{""payload"":{""type"":""text"",""content"":""Still for sale?""},""sender"":""consumer"",""createdDate"":""2024-05-01T09:30:00Z""}]"},
+            {"POST /service/leads-v1/leads/L1/messages", "{""errorCode"":""LEAD_CLOSED"",""errorMessage"":""The lead is closed""}"}}
+        Dim url = $"http://127.0.0.1:{DmsServerFixture.FreePort()}/", listener As New Net.HttpListener
+        listener.Prefixes.Add(url)
+        listener.Start()
+        Task.Run(Sub()
+                     While listener.IsListening
+                         Try
+                             Dim ctx = listener.GetContext()
+                             Dim bytes = Text.Encoding.UTF8.GetBytes(replies(ctx.Request.HttpMethod & " " & ctx.Request.Url.AbsolutePath))
+                             ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                             ctx.Response.Close()
+                         Catch
+                             Return
+                         End Try
+                     End While
+                 End Sub)
+        TestSettings.Of("DmsManufacturerInterfaces")("AutoTraderLeadsApiUrl") = url
+        Dim messages As New List(Of String)
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.GET.JWT.TOKEN", "tok7þ2030-01-01T00:00:00Z"}}),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                           If n = 0 Then
+                                                               If CType(DmsPurchaseOrderTests.Member(f, "gvMessages"), DevExpress.XtraGrid.Views.Base.ColumnView).RowCount = 0 Then Return False
+                                                               DmsPurchaseOrderTests.Child(Of Control)(f, "txtMessage").Text = "Yes"
+                                                               Click(f, "btnSend")
+                                                           Else
+                                                               If messages.Count < 1 Then Return False
+                                                               f.Close()
+                                                           End If
+                                                           Return True
+                                                       End Function, messages)
+                Assert.True(OpenFromMenu("AutoTrader Leads API"))
+            End Using
+        Finally
+            TestSettings.Of("DmsManufacturerInterfaces")("AutoTraderLeadsApiUrl") = "https://api-sandbox.autotrader.co.uk/"
+            listener.Close()
+        End Try
+        Assert.Equal({"The lead is closed"}, messages)
+    End Sub
 End Class
