@@ -393,4 +393,25 @@ Public Class DmsManufacturerInterfacesTests
         End Try
         Assert.Equal({"The lead is closed"}, messages)
     End Sub
+
+    <Fact>
+    Public Sub Force24Setup_KeepsTheNewGapDialogOpenWhenItsBoxesAreEmpty()
+        Licensed("FORCE24")
+        Dim gap As Form = Nothing, messages As New List(Of String)
+        Using driver = Drive(Function(f, n)
+                                 If TypeOf f Is frmAddGap Then
+                                     gap = f
+                                     If n = 0 Then Click(f, "btnSave") Else f.Close()
+                                 ElseIf n = 0 Then
+                                     f.GetType().GetMethod("btnAddGap_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+                                 Else
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("Force24 Setup"))
+        End Using
+        Assert.Equal({"Cannot save empty fields"}, messages)
+        Assert.Equal(DialogResult.Cancel, gap.DialogResult)
+    End Sub
 End Class
