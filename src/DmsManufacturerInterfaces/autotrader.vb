@@ -12,12 +12,13 @@ Public Class autotrader
                 frmATSettings.ShowDialog()
                 Return
             End Using
-        Catch
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Same pattern as above; any error opening this dialog is swallowed.
+    ''' Same pattern as above; any error opening this dialog is shown to the user.
     ''' </summary>
     Public Sub ShowAutoTraderLeedsAPI()
         Try
@@ -25,7 +26,8 @@ Public Class autotrader
                 frmATAPI.ShowDialog()
                 Return
             End Using
-        Catch
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
