@@ -20,6 +20,7 @@ Public Class Impel
         Catch ex As Exception
             ' Dispose failures never reach here.
             WriteDiagnostics("Impel.vb frmImpelSalesAi.vb - Error: " + ex.Message)
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
