@@ -414,4 +414,38 @@ Public Class DmsManufacturerInterfacesTests
         Assert.Equal({"Cannot save empty fields"}, messages)
         Assert.Equal(DialogResult.Cancel, gap.DialogResult)
     End Sub
+
+    <Fact>
+    Public Sub CapNvdCosts_DeletesNoModelOfAManufacturerChosenAfterARowWasClicked()
+        Licensed("CAP_HPI_NVD")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CAP.NVD.COSTS.SETTINGS.GET", "CARþSRVþþþþþþFOCUSüFIESTA"}, {"WIN.CAP.NVD.COSTS.SETTINGS.SET", "1"}}),
+              driver = Drive(Function(f, n)
+                                 If Not TypeOf f Is FrmCapNvdCostsTableSettings Then
+                                     f.Close()
+                                     Return True
+                                 End If
+                                 Dim lue = CType(DmsPurchaseOrderTests.Member(f, "LueManufacturer"), DevExpress.XtraEditors.LookUpEdit)
+                                 Dim loaded = CType(f, TalvoTia.frmDmsBase).dms.data("setting", 2) = "SRV"
+                                 Select Case n
+                                     Case 0
+                                         lue.Properties.DataSource = New Dictionary(Of String, String) From {{"10", "FORD"}, {"20", "KIA"}}
+                                         lue.EditValue = "10"
+                                     Case 1
+                                         If Not loaded Then Return False
+                                         f.GetType().GetMethod("RptModels_RowClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {1})
+                                         lue.EditValue = "20"
+                                     Case 2
+                                         If Not loaded Then Return False
+                                         Click(f, "BtnDelete")
+                                         Click(f, "btnSave")
+                                     Case Else
+                                         f.Close()
+                                 End Select
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("CAP NVD Costs Settings"))
+            Assert.Contains("FOCUSüFIESTA", answers.Calls.Single(Function(c) c.Key = "WIN.CAP.NVD.COSTS.SETTINGS.SET").Value)
+        End Using
+    End Sub
 End Class
