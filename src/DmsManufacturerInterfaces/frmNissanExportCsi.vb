@@ -25,9 +25,9 @@ Public Class frmNissanExportCsi
         End Try
     End Sub
     Private Sub btnExtract_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExtract.Click
+        Dim outfile As System.IO.FileStream = Nothing
         Try
             Dim c As Integer = 0
-            Dim outfile As System.IO.FileStream = Nothing
             ' The dates are saved before field 2 is set, so they become next run's proposal.
             dms.WriteRecord("Report")
             dms.data("Report", 2, 0, 0) = frmDmsBase.dmsuser.BranchNo
@@ -61,6 +61,7 @@ Public Class frmNissanExportCsi
                 'just stay quiet ... some error with running this file
             End Try
         Catch ex As Exception
+            If outfile IsNot Nothing Then outfile.Close()
             WriteDiagnostics("frmNissanExportCsi_btnExtract_Click - Error: " & ex.Message, Nothing)
         End Try
     End Sub
