@@ -35,8 +35,10 @@ Public Class frmFordLabourCodes
             response = dms.data("Response", 1)
 
             ' A status of "0" means the lookup failed. Field 2 then holds the error text, and the
-            ' add buttons are left as they were.
+            ' add buttons are disabled.
             If response = "0" Then
+                btnAddJob.Enabled = False
+                btnAddJob2.Enabled = False
                 clsDmsData.DmsMsgbox("Error: " & dms.data("Response", 2), MsgBoxStyle.Exclamation, "Ford Labour codes")
                 Exit Sub
             End If
