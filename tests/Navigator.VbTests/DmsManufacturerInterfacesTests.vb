@@ -448,4 +448,24 @@ Public Class DmsManufacturerInterfacesTests
             Assert.Contains("FOCUSüFIESTA", answers.Calls.Single(Function(c) c.Key = "WIN.CAP.NVD.COSTS.SETTINGS.SET").Value)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub FordFixedContentJob_AddsNoJobAfterACodeTheServerRejects()
+        Licensed("Ford")
+        Dim added As New List(Of String), messages As New List(Of String)
+        Dim replies As New Dictionary(Of String, String) From {{"WIN.FORD.FCJ.GET", "FCJ1þBRAKES"}}
+        Using answers = _server.Answering(replies), driver = Drive(Function(f, n) True, messages)
+            Dim man As New Interfaces
+            AddHandler man.AddJobs, Sub(lines) added.Add(lines.StringVal)
+            Dim fcj = man.ServiceJobPageTabs(New PrideRel.DynamicArray With {.StringVal = "C100"})(0).Controls.OfType(Of frmFordFCJ).Single()
+            fcj.dms.data("FcjData", 1) = "FCJ1"
+            Click(fcj, "DmsButton1")
+            replies("WIN.FORD.FCJ.GET") = "0þUnknown code"
+            fcj.dms.data("FcjData", 1) = "FCJ9"
+            Click(fcj, "DmsButton1")
+            Click(fcj, "btnAddJob")
+        End Using
+        Assert.Equal({"Error: Unknown code"}, messages)
+        Assert.Empty(added)
+    End Sub
 End Class
