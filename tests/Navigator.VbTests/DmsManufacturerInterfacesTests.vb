@@ -468,4 +468,22 @@ Public Class DmsManufacturerInterfacesTests
         Assert.Equal({"Error: Unknown code"}, messages)
         Assert.Empty(added)
     End Sub
+
+    <Fact>
+    Public Sub MitsubishiWarrantyLine_KeepsTheServiceLabourRateItHolds()
+        Licensed("Mitsubishi")
+        TestItems.Put("MODEL.DATA", "MAKES", "MITSUBISHI")
+        TestItems.Put("PARAMETERS", "MITSUBISHI.WARRANTY.PARAMS.1", "6000")
+        Dim card = Enumerable.Repeat("", 132).ToArray()
+        card(41) = "1.0"
+        card(131) = "4500"
+        Dim line As PrideRel.DynamicArray
+        Using driver = Drive(Function(f, n)
+                                 Click(f, "btnOk")
+                                 Return True
+                             End Function, New List(Of String))
+            line = New Interfaces().ServiceWarrantyCostJobLine(New PrideRel.DynamicArray With {.StringVal = String.Join("þ", card)}, 1, 1)
+        End Using
+        Assert.Equal("4500", line.Extract(132, 1, 1))
+    End Sub
 End Class
