@@ -486,4 +486,19 @@ Public Class DmsManufacturerInterfacesTests
         End Using
         Assert.Equal("4500", line.Extract(132, 1, 1))
     End Sub
+
+    <Fact>
+    Public Sub GForcesSetup_SavesTheFilenameApartFromTheLogin()
+        Licensed()
+        TestItems.Put("PARAMETERS", "GFORCE.IMPORT.PARAMS.1", "ftp.example.comþdealer1þsecretþstock.csv")
+        Using driver = Drive(Function(f, n)
+                                 CType(DmsPurchaseOrderTests.Member(f, "DmsTextBox4"), DmsTextBox).Text = "stock2.csv"
+                                 Click(f, "btnSave")
+                                 f.Close()
+                                 Return True
+                             End Function, New List(Of String))
+            Assert.True(OpenFromMenu("GForces Setup"))
+        End Using
+        Assert.Equal("ftp.example.comþdealer1þsecretþstock2.csv", Stored("PARAMETERS", "GFORCE.IMPORT.PARAMS.1"))
+    End Sub
 End Class
