@@ -207,7 +207,7 @@ Public Class NavigatorNrca
                 Case "MR & MRS"
                     clsDms.set_data("Title", 1, 0, 0, "11")
                     clsDms.set_data("Title", 2, 0, 0, "M")
-                Case "REVERAND"
+                Case "REVERAND", "REVEREND"
                     clsDms.set_data("Title", 1, 0, 0, "14")
                     clsDms.set_data("Title", 2, 0, 0, "M")
                 Case "GENERAL"
@@ -419,7 +419,9 @@ Public Class NavigatorNrca
         ' The customer reference in attribute 3 keys the sales profile lookup.
         Dim salesType As String = getSalesType(clsDms.get_data("Enquiry", 3, 0, 0).ToString)
         Dim cmSource As String = getContactMethod(clsDms.get_data("Enquiry", 2, 3, 0).ToString)
-        Dim eSource As String = getMediaSource(clsDms.get_data("Enquiry", 2, 2, 0).ToString)
+        Dim sourcePos As Integer = 0
+        Integer.TryParse(clsDms.get_data("Enquiry", 2, 2, 0).ToString, sourcePos)
+        Dim eSource As String = getMediaSource(sourcePos)
         Dim appointment As String = clsDms.get_data("Enquiry", 11, 0, 0).ToString
         ' This keeps the text before the first space, or the whole value when there is no space.
         Dim sdate As String = If(appointment.IndexOf(" ") >= 0, appointment.Substring(0, appointment.IndexOf(" ")), appointment)
