@@ -501,4 +501,26 @@ Public Class DmsManufacturerInterfacesTests
         End Using
         Assert.Equal("ftp.example.comþdealer1þsecretþstock2.csv", Stored("PARAMETERS", "GFORCE.IMPORT.PARAMS.1"))
     End Sub
+
+    <Fact>
+    Public Sub RenaultJobsTabComesFromABuildRecordThatArrivesInTwoParts()
+        Licensed("Renault")
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        TestItems.Put("PARAMETERS", "RENAULT.MCS.1", "þ127.0.0.1þ" & CType(listener.LocalEndpoint, Net.IPEndPoint).Port)
+        Dim served = Task.Run(Sub()
+                                  Using client = listener.AcceptTcpClient(), stream = client.GetStream()
+                                      Dim request(4095) As Byte
+                                      stream.Read(request, 0, request.Length)
+                                      For Each part In {"<A2A><?xml version=""1.0""?><Reply>", "<TAPV>XB1</TAPV></Reply></A2>"}
+                                          stream.Write(Text.Encoding.ASCII.GetBytes(part), 0, part.Length)
+                                          Threading.Thread.Sleep(500)
+                                      Next
+                                  End Using
+                              End Sub)
+        Dim tabs = New Interfaces().ServiceJobPageTabs(New PrideRel.DynamicArray With {.StringVal = New String("þ"c, 45) & "RENAULT"})
+        served.Wait(5000)
+        listener.Stop()
+        Assert.Equal({"Renault Jobs"}, tabs.Select(Function(t) t.Text))
+    End Sub
 End Class
