@@ -523,4 +523,26 @@ Public Class DmsManufacturerInterfacesTests
         listener.Stop()
         Assert.Equal({"Renault Jobs"}, tabs.Select(Function(t) t.Text))
     End Sub
+
+    <Fact>
+    Public Sub RenaultWarrantyLineOffersTheCausalPartTheUserTyped()
+        Licensed("Renault")
+        TestItems.Put("MODEL.DATA", "MAKES", "RENAULT")
+        Dim offered As String() = Nothing, messages As New List(Of String)
+        Using driver = Drive(Function(f, n)
+                                 If TypeOf f Is frmDmsPopup Then
+                                     DmsPurchaseOrderTests.Child(Of Control)(f, "TextBox1").Text = "7701206343"
+                                     Click(f, "btnOk")
+                                 ElseIf n = 0 Then
+                                     Click(f, "btnOtherPart")
+                                 Else
+                                     offered = DmsPurchaseOrderTests.Child(Of DmsLookup)(f, "txtCausalPart").Value
+                                     f.Close()
+                                 End If
+                                 Return True
+                             End Function, messages)
+            Call New Interfaces().ServiceWarrantyCostJobLine(New PrideRel.DynamicArray With {.StringVal = New String("þ"c, 41) & "1.1"}, 1, 1)
+        End Using
+        Assert.Equal({"7701206343"}, offered)
+    End Sub
 End Class
