@@ -545,4 +545,20 @@ Public Class DmsManufacturerInterfacesTests
         End Using
         Assert.Equal({"7701206343"}, offered)
     End Sub
+
+    <Fact>
+    Public Sub VolkswagenClaimDeleteSendsTheSameJobAgainAfterAnErrorReply()
+        Licensed("Volkswagen")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"VW.FISH.CLAIMPROCESSING.DELETEORDER", "0þClaim in use"}}),
+              driver = Drive(Function(f, n)
+                                 If n = 0 Then CType(f, TalvoTia.frmDmsBase).dms.data("Claim", 1) = "1234"
+                                 If n < 2 Then Click(f, "btnDelete") Else f.Close()
+                                 Return True
+                             End Function, messages)
+            Assert.True(OpenFromMenu("Volkswagen Delete Warranty Claim"))
+            Assert.Equal({"1234.1", "1234.1"}, answers.Calls.Where(Function(c) c.Key = "VW.FISH.CLAIMPROCESSING.DELETEORDER").Select(Function(c) c.Value.Split("þ"c)(0)))
+        End Using
+        Assert.Equal({"Error: Claim in use", "Error: Claim in use"}, messages)
+    End Sub
 End Class
