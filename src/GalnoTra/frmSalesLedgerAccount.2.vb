@@ -93,6 +93,7 @@ Partial Class frmSalesLedgerAccount
             tblClearedTransactions.DataSource = Nothing
             dms.resetrecord("SlClear")
             dms.resetrecord("SlAccount")
+            dms.record("SlAccountBak").StringVal = dms.record("SlAccount").StringVal
         End If
 
         _salesLedgerCustomer.CreateAccount()
