@@ -418,4 +418,28 @@ Public Class GalnoTraTests
             Assert.Equal("INT1þ50012þ7þ1", Called(answers, "WIN.SL.INTERNAL.INVOICE.CLEAR"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Job1_WritesAnEditedAccountOnceWithItsTermsWhenANewOneIsStartedAfterAnUpdate()
+        Privileged()
+        Dim messages As New List(Of String), writes As List(Of String) = Nothing
+        ' Account C100 on terms type 2 of 15 days (stored as 2.15), saved once, then edited before a new account.
+        Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.SL.READ.ACCOUNT", "ACME LTDþþþþþþþþýý2.15", Nothing)),
+              driver = Drive(Function(f, n)
+                                 If n > 0 Then Return False
+                                 Run(f, "AccountEnquiry")
+                                 Dim account = Mdi(f, "frmSalesLedgerAccount"), from = 0
+                                 For Each save In {"BtnUpdate_Click", "BtnNew_Click"}
+                                     Dms(account).data("SalesLedgerId", 1) = "C100"
+                                     Run(account, "PopulateAccount")
+                                     If save = "BtnNew_Click" Then Dms(account).data("SlAccount", 1) = "ACME LIMITED" : from = answers.Calls.Count
+                                     Run(account, save, Nothing, EventArgs.Empty)
+                                 Next
+                                 writes = answers.Calls.Skip(from).Where(Function(c) c.Key = "WIN.SL.WRITE.ACCOUNT").Select(Function(c) c.Value).ToList()
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Sales Ledger")
+        End Using
+        Assert.Contains("ý2.15ý", Assert.Single(writes))
+    End Sub
 End Class
