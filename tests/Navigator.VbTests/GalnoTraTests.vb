@@ -442,4 +442,28 @@ Public Class GalnoTraTests
         End Using
         Assert.Contains("ý2.15ý", Assert.Single(writes))
     End Sub
+
+    <Fact>
+    Public Sub Job5_RemovesTheBankOpenedAfterItsNameIsEdited()
+        Privileged()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("WIN.NOMINAL.GET.BANKS"), DmsPurchaseOrderTests.Report("BankýNext Cheque", "BANK1ý60"), Nothing)),
+              driver = Drive(Function(f, n)
+                                 Select Case f.GetType().Name
+                                     Case "frmNominalLedger"
+                                         If n = 0 Then Run(f, "Setup") : Return True
+                                         If Called(answers, "WIN.NOMINAL.REMOVE.BANK") IsNot Nothing Then Return False
+                                         Dim setup = Mdi(f, "frmNominalLedgerSetup"), banks = DmsPurchaseOrderTests.Member(setup, "rptBanks")
+                                         If banks.DataSource Is Nothing OrElse banks.DataSource.Count = 0 Then Return True
+                                         Run(setup, "rptBanks_RowSelected2", 0)
+                                     Case "frmAddNewBank"
+                                         Dms(f).data("NewBank", 2) = "BANK2"
+                                         DmsPurchaseOrderTests.Child(Of Button)(f, "btnDelete").PerformClick()
+                                 End Select
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Nominal Ledger")
+            Assert.Equal("01þBANK1", Called(answers, "WIN.NOMINAL.REMOVE.BANK"))
+        End Using
+    End Sub
 End Class
