@@ -1,6 +1,7 @@
 Imports DorleVo.clsDmsData
 
 Public Class frmSalesLedger
+    Private retrying As Boolean
 
     Private Sub frmSalesLedger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -55,7 +56,7 @@ Public Class frmSalesLedger
             ' On any exception the instance is dropped and the method calls itself to start again
             ' with a fresh form.
             frm = Nothing
-            AccountEnquiry()
+            If Not retrying Then retrying = True : AccountEnquiry() : retrying = False
         End Try
     End Sub
 
@@ -77,7 +78,7 @@ Public Class frmSalesLedger
 
 
             frm = Nothing
-            InvoicePosting()
+            If Not retrying Then retrying = True : InvoicePosting() : retrying = False
         End Try
     End Sub
 
@@ -101,7 +102,7 @@ Public Class frmSalesLedger
 
 
             frm = Nothing
-            ReceiptPosting()
+            If Not retrying Then retrying = True : ReceiptPosting() : retrying = False
         End Try
     End Sub
 
@@ -133,7 +134,7 @@ Public Class frmSalesLedger
 
 
             frm = Nothing
-            DebtorsList()
+            If Not retrying Then retrying = True : DebtorsList() : retrying = False
         End Try
     End Sub
 
@@ -158,7 +159,7 @@ Public Class frmSalesLedger
 
 
             frm = Nothing
-            BatchReport()
+            If Not retrying Then retrying = True : BatchReport() : retrying = False
         End Try
     End Sub
 
@@ -180,7 +181,7 @@ Public Class frmSalesLedger
 
 
             frm = Nothing
-            Statements()
+            If Not retrying Then retrying = True : Statements() : retrying = False
         End Try
     End Sub
 
@@ -204,7 +205,7 @@ Public Class frmSalesLedger
 
 
             frm = Nothing
-            CustomerList()
+            If Not retrying Then retrying = True : CustomerList() : retrying = False
         End Try
     End Sub
 
@@ -225,7 +226,7 @@ Public Class frmSalesLedger
         Catch
 
             frm = Nothing
-            Setup()
+            If Not retrying Then retrying = True : Setup() : retrying = False
         End Try
     End Sub
 
@@ -246,7 +247,7 @@ Public Class frmSalesLedger
         Catch
 
             frm = Nothing
-            Journal()
+            If Not retrying Then retrying = True : Journal() : retrying = False
         End Try
     End Sub
 
@@ -268,7 +269,7 @@ Public Class frmSalesLedger
 
 
             frm = Nothing
-            TurnoverReport()
+            If Not retrying Then retrying = True : TurnoverReport() : retrying = False
         End Try
 
     End Sub
@@ -290,7 +291,7 @@ Public Class frmSalesLedger
 
 
             frm = Nothing
-            DetailedDebtors()
+            If Not retrying Then retrying = True : DetailedDebtors() : retrying = False
         End Try
 
     End Sub
@@ -406,7 +407,7 @@ Public Class frmSalesLedger
 
 
             frm = Nothing
-            ConsolidatedInvoices()
+            If Not retrying Then retrying = True : ConsolidatedInvoices() : retrying = False
         End Try
     End Sub
 
@@ -460,7 +461,7 @@ Public Class frmSalesLedger
 
 
             frm = Nothing
-            ImportInvoices()
+            If Not retrying Then retrying = True : ImportInvoices() : retrying = False
         End Try
     End Sub
 
