@@ -8,6 +8,7 @@ Imports DorleVo.clsDmsData
 ''' </summary>
 Public Class frmPurchaseLedger
     Inherits TalvoTia.frmDmsBase
+    Private retrying As Boolean
 
     Private m_pwrfrmPurchaseLedgerAccounts As frmPurchaseLedgerAccount
     Private m_pwrfrmPurchaseInvoicePost As frmPurchaseLedgerInvoicePost
@@ -79,7 +80,7 @@ Public Class frmPurchaseLedger
             m_pwrfrmPurchaseLedgerAccounts = Nothing
 
             'try again
-            AccountEnquiry()
+            If Not retrying Then retrying = True : AccountEnquiry() : retrying = False
         End Try
     End Sub
 
@@ -102,7 +103,7 @@ Public Class frmPurchaseLedger
             m_pwrfrmPurchaseInvoicePost = Nothing
 
             'try again
-            PostInvoice()
+            If Not retrying Then retrying = True : PostInvoice() : retrying = False
         End Try
     End Sub
 
@@ -122,7 +123,7 @@ Public Class frmPurchaseLedger
             m_pwrfrmPurchaseLedgerPoPost = Nothing
 
             'try again
-            PostPoInvoice()
+            If Not retrying Then retrying = True : PostPoInvoice() : retrying = False
         End Try
     End Sub
 
@@ -142,7 +143,7 @@ Public Class frmPurchaseLedger
             m_pwrfrmPurchaseLedgerPayments = Nothing
 
             'try again
-            Payments()
+            If Not retrying Then retrying = True : Payments() : retrying = False
         End Try
     End Sub
 
@@ -162,7 +163,7 @@ Public Class frmPurchaseLedger
             m_pwrfrmPurchaseLedgerCreditors = Nothing
 
             'try again
-            Creditors()
+            If Not retrying Then retrying = True : Creditors() : retrying = False
         End Try
     End Sub
 
@@ -184,7 +185,7 @@ Public Class frmPurchaseLedger
             ls_CyroniaReport = Nothing
 
             'try again
-            Cyronia()
+            If Not retrying Then retrying = True : Cyronia() : retrying = False
         End Try
     End Sub
 
@@ -202,7 +203,7 @@ Public Class frmPurchaseLedger
         Catch
             ls_SupplierlstFrm = Nothing
             'try again
-            SupplierList()
+            If Not retrying Then retrying = True : SupplierList() : retrying = False
         End Try
     End Sub
 
@@ -231,7 +232,7 @@ Public Class frmPurchaseLedger
             m_pwrfrmPurchaseLedgerDetailedCreditors = Nothing
 
             'try again
-            DetailedCreditors()
+            If Not retrying Then retrying = True : DetailedCreditors() : retrying = False
         End Try
     End Sub
     Private m_pwrfrmPurchaseLedgerHeldInv As frmPurchaseLedgerHeldInv
@@ -251,7 +252,7 @@ Public Class frmPurchaseLedger
             m_pwrfrmPurchaseLedgerHeldInv = Nothing
 
             'try again
-            HeldInvoiceRpt()
+            If Not retrying Then retrying = True : HeldInvoiceRpt() : retrying = False
         End Try
     End Sub
     Private m_pwrfrmPurchaseLedgerTurnoverReport As frmPurchaseLedgerTurnoverReport
@@ -271,7 +272,7 @@ Public Class frmPurchaseLedger
             m_pwrfrmPurchaseLedgerTurnoverReport = Nothing
 
             'try again
-            TurnoverReport()
+            If Not retrying Then retrying = True : TurnoverReport() : retrying = False
         End Try
     End Sub
 
@@ -292,7 +293,7 @@ Public Class frmPurchaseLedger
             m_pwrfrmSuggestedPayments = Nothing
 
             'try again
-            SuggestedPayments()
+            If Not retrying Then retrying = True : SuggestedPayments() : retrying = False
         End Try
     End Sub
 
@@ -313,7 +314,7 @@ Public Class frmPurchaseLedger
             m_pwrfrmPurchaseLedgerSetup = Nothing
 
             'try again
-            Setup()
+            If Not retrying Then retrying = True : Setup() : retrying = False
         End Try
     End Sub
 
