@@ -8,6 +8,7 @@ Imports DorleVo
 ''' </summary>
 Public Class frmNominalLedger
     Inherits TalvoTia.frmDmsBase
+    Private retrying As Boolean
 
     ''' <summary>
     ''' On load, the Journals page is selected and the Transaction Report is opened as the first
@@ -51,7 +52,7 @@ Public Class frmNominalLedger
             ' On failure the kept form is dropped and the method runs again, so the next attempt
             ' builds a new instance.
             NomJournal = Nothing
-            Call Me.NominalJournal()
+            If Not retrying Then retrying = True : Call Me.NominalJournal() : retrying = False
         End Try
 
 
@@ -72,7 +73,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.TrialBalance() - Error: " & ex.Message, Nothing)
             Trial = Nothing
-            Call Me.TrialBalance()
+            If Not retrying Then retrying = True : Call Me.TrialBalance() : retrying = False
         End Try
 
     End Sub
@@ -93,7 +94,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.TransactionReport() - Error: " & ex.Message, Nothing)
             NomLedger = Nothing
-            Call Me.TransactionReport()
+            If Not retrying Then retrying = True : Call Me.TransactionReport() : retrying = False
         End Try
     End Sub
     Private Sub BatchReport()
@@ -112,7 +113,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.BatchReport() - Error: " & ex.Message, Nothing)
             CopyBatch = Nothing
-            Call Me.BatchReport()
+            If Not retrying Then retrying = True : Call Me.BatchReport() : retrying = False
         End Try
 
     End Sub
@@ -132,7 +133,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.Setup() - Error: " & ex.Message, Nothing)
             NominalSet = Nothing
-            Call Me.Setup()
+            If Not retrying Then retrying = True : Call Me.Setup() : retrying = False
         End Try
     End Sub
     Private Sub DayBooks()
@@ -190,7 +191,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.ViewAccount() - Error: " & ex.Message, Nothing)
             ViewAcc = Nothing
-            Call Me.ViewAccount()
+            If Not retrying Then retrying = True : Call Me.ViewAccount() : retrying = False
         End Try
     End Sub
 
@@ -210,7 +211,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.ReconcileNominal() - Error: " & ex.Message, Nothing)
             ReconcileAcc = Nothing
-            Call Me.ReconcileNominal()
+            If Not retrying Then retrying = True : Call Me.ReconcileNominal() : retrying = False
         End Try
     End Sub
 
@@ -342,7 +343,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.SalesJournal() - Error: " & ex.Message, Nothing)
             salesJrnl = Nothing
-            Call Me.SalesJournal()
+            If Not retrying Then retrying = True : Call Me.SalesJournal() : retrying = False
         End Try
     End Sub
     Private Sub PurchaseJournal()
@@ -361,7 +362,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.PurchaseJournal() - Error: " & ex.Message, Nothing)
             purchaseJrnl = Nothing
-            Call Me.PurchaseJournal()
+            If Not retrying Then retrying = True : Call Me.PurchaseJournal() : retrying = False
         End Try
     End Sub
     ''' <summary>
@@ -383,7 +384,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.SalePurchaseJournal() - Error: " & ex.Message, Nothing)
             SlPlJrnl = Nothing
-            Call Me.SaleSPurchaseJournal()
+            If Not retrying Then retrying = True : Call Me.SaleSPurchaseJournal() : retrying = False
         End Try
     End Sub
     ''' <summary>
@@ -405,7 +406,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.CreateRecurringJournal() - Error: " & ex.Message, Nothing)
             CreateRecurringNtl = Nothing
-            Call Me.CreateRecurringJournal()
+            If Not retrying Then retrying = True : Call Me.CreateRecurringJournal() : retrying = False
         End Try
     End Sub
     Private Sub ListRecurringJournals()
@@ -424,7 +425,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.ListRecurringJournals() - Error: " & ex.Message, Nothing)
             RecurringList = Nothing
-            Call Me.ListRecurringJournals()
+            If Not retrying Then retrying = True : Call Me.ListRecurringJournals() : retrying = False
         End Try
     End Sub
     ''' <summary>
@@ -446,7 +447,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.postRecurringJournal() - Error: " & ex.Message, Nothing)
             RecurringPost = Nothing
-            Call Me.PostRecurringJournals()
+            If Not retrying Then retrying = True : Call Me.PostRecurringJournals() : retrying = False
         End Try
     End Sub
     ''' <summary>
@@ -468,7 +469,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.ExportComposite() - Error:" & ex.Message, Nothing)
             Composite = Nothing
-            Call Me.ExportComposite()
+            If Not retrying Then retrying = True : Call Me.ExportComposite() : retrying = False
         End Try
     End Sub
     ''' <summary>
@@ -490,7 +491,7 @@ Public Class frmNominalLedger
         Catch ex As Exception
             Me.WriteDiagnostics("GalnoTra.frmNominalLedger.ExportManaccs() - Error: " & ex.Message, Nothing)
             ManAccs = Nothing
-            Call Me.ExportManaccs()
+            If Not retrying Then retrying = True : Call Me.ExportManaccs() : retrying = False
         End Try
     End Sub
 
