@@ -3,6 +3,7 @@
 ''' reused; the report screens opened by the Public subs are built new on every call.
 ''' </summary>
 Public Class frmHireSystemMain
+    Private retrying As Boolean
 
     ''' <summary>
     ''' Any exception here is ignored so the main window still loads; if the privilege check throws,
@@ -48,11 +49,10 @@ Public Class frmHireSystemMain
 
             End With
         Catch ex As Exception
-            ' On any failure the instance is dropped and the method calls itself to start again
-            ' with a new form; nothing counts the attempts, so it only returns once a show
-            ' succeeds.
+            ' On any failure the instance is dropped and the method calls itself once to start
+            ' again with a new form.
             hirelicenceupdate = Nothing
-            LicenceUpdate()
+            If Not retrying Then retrying = True : LicenceUpdate() : retrying = False
         End Try
     End Sub
 
@@ -77,7 +77,7 @@ Public Class frmHireSystemMain
             End With
         Catch ex As Exception
             hireinsuranceupdate = Nothing
-            InsuranceUpdate()
+            If Not retrying Then retrying = True : InsuranceUpdate() : retrying = False
         End Try
     End Sub
 
@@ -101,7 +101,7 @@ Public Class frmHireSystemMain
             End With
         Catch ex As Exception
             agreementFind = Nothing
-            searchAgreement()
+            If Not retrying Then retrying = True : searchAgreement() : retrying = False
         End Try
     End Sub
 
@@ -122,7 +122,7 @@ Public Class frmHireSystemMain
             End With
         Catch ex As Exception
             hireRateMaintenance = Nothing
-            maintainHireRates()
+            If Not retrying Then retrying = True : maintainHireRates() : retrying = False
         End Try
     End Sub
 
@@ -146,7 +146,7 @@ Public Class frmHireSystemMain
             End With
         Catch ex As Exception
             hireDiary = Nothing
-            viewDiary()
+            If Not retrying Then retrying = True : viewDiary() : retrying = False
         End Try
     End Sub
 
@@ -167,7 +167,7 @@ Public Class frmHireSystemMain
             End With
         Catch ex As Exception
             hireLoan = Nothing
-            LoanVehicle()
+            If Not retrying Then retrying = True : LoanVehicle() : retrying = False
         End Try
     End Sub
 
@@ -190,7 +190,7 @@ Public Class frmHireSystemMain
             End With
         Catch ex As Exception
             loanVehicleReportForm = Nothing
-            LoanVehicleReport()
+            If Not retrying Then retrying = True : LoanVehicleReport() : retrying = False
         End Try
     End Sub
 
@@ -211,7 +211,7 @@ Public Class frmHireSystemMain
             End With
         Catch ex As Exception
             hireTillRec = Nothing
-            TillRec()
+            If Not retrying Then retrying = True : TillRec() : retrying = False
         End Try
     End Sub
 
@@ -298,7 +298,7 @@ Public Class frmHireSystemMain
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frm = Nothing
-            AssetLocation()
+            If Not retrying Then retrying = True : AssetLocation() : retrying = False
         End Try
     End Sub ' AssetLocation
 
@@ -322,7 +322,7 @@ Public Class frmHireSystemMain
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frm = Nothing
-            UtilisationReport()
+            If Not retrying Then retrying = True : UtilisationReport() : retrying = False
         End Try
     End Sub ' UtilisationReport
 
@@ -343,7 +343,7 @@ Public Class frmHireSystemMain
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frm = Nothing
-            InvoiceReport()
+            If Not retrying Then retrying = True : InvoiceReport() : retrying = False
         End Try
     End Sub ' InvoiceReport
 
@@ -365,7 +365,7 @@ Public Class frmHireSystemMain
         Catch ex As Exception
             WriteDiagnostics("Error: " & ex.Message, Nothing)
             frm = Nothing
-            SalesReport()
+            If Not retrying Then retrying = True : SalesReport() : retrying = False
         End Try
     End Sub ' SalesReport
 
