@@ -9,6 +9,7 @@ Imports PrilaTec
 Public Class frmDmsAssetsMaintenance
 #Region "Declarations"
 
+    Private retrying As Boolean
     Dim _isNew As Boolean = False
     Dim _assetNo As String = String.Empty
 #End Region
@@ -226,7 +227,7 @@ Public Class frmDmsAssetsMaintenance
             Catch ex As Exception
                 WriteDiagnostics("Error: " & ex.Message, Nothing)
                 frmPart = Nothing
-                ShowVehicleMaintAuthorisation()
+                If Not retrying Then retrying = True : ShowVehicleMaintAuthorisation() : retrying = False
 
             End Try
 
@@ -259,7 +260,7 @@ Public Class frmDmsAssetsMaintenance
             Catch ex As Exception
                 WriteDiagnostics("Error: " & ex.Message, Nothing)
                 frmPart = Nothing
-                ShowVehicleMaintInvoicePosting()
+                If Not retrying Then retrying = True : ShowVehicleMaintInvoicePosting() : retrying = False
 
             End Try
 
@@ -355,7 +356,7 @@ Public Class frmDmsAssetsMaintenance
             Catch ex As Exception
                 WriteDiagnostics("Error: " & ex.Message, Nothing)
                 frmPart = Nothing
-                ShowRflAuthorise()
+                If Not retrying Then retrying = True : ShowRflAuthorise() : retrying = False
 
             End Try
 
