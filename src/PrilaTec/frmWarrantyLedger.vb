@@ -1,4 +1,5 @@
 Public Class frmWarrantyLedger
+    Private retrying As Boolean
 
     Private Sub viewWarranty()
         ' Static keeps a single instance across calls, so repeated clicks bring back the same
@@ -21,7 +22,7 @@ Public Class frmWarrantyLedger
             ' Once the user closes the child it is disposed, and reusing it throws; clearing it
             ' and calling again builds a fresh window.
             wct = Nothing
-            viewWarranty()
+            If Not retrying Then retrying = True : viewWarranty() : retrying = False
         End Try
     End Sub
 
@@ -45,7 +46,7 @@ Public Class frmWarrantyLedger
             End With
         Catch
             ppu = Nothing
-            PostPayment()
+            If Not retrying Then retrying = True : PostPayment() : retrying = False
         End Try
     End Sub
 
@@ -69,7 +70,7 @@ Public Class frmWarrantyLedger
             End With
         Catch
             ppr = Nothing
-            PaymentsReport()
+            If Not retrying Then retrying = True : PaymentsReport() : retrying = False
         End Try
     End Sub
 
