@@ -466,4 +466,28 @@ Public Class GalnoTraTests
             Assert.Equal("01þBANK1", Called(answers, "WIN.NOMINAL.REMOVE.BANK"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Job6_AsksForTheBankLineOfTheNextCashBookLineAfterAMatch()
+        Dim messages As New List(Of String)
+        Dim answers = Reconciling("frmCashBookNewReconciliation", "OpenBanking",
+                                  Function(prog, data)
+                                      If prog = "WIN.CASH.BOOK.GET.CURRENT.BALANCE" Then Return "þ20000þ1000.00þ20030þ1400.00"
+                                      If data.StartsWith("WIN.CASH.BOOK.GET.BANK.TRANSACTIONS") Then Return DmsPurchaseOrderTests.Report("LinkýClearedýRefýPayeeýAmount", "BT9ý20031ýFPýACMEý-125.50")
+                                      If data.StartsWith("WIN.CASH.BOOK.GET.TRANSACTIONS") Then Return DmsPurchaseOrderTests.Report("IdýNom. DateýRefýDetailsýPaid OutýPaid InýBranchýNominalýKeyýDate ClearedýLink", "CB7ý20030ýCHQ1ýACME LTDý125.50þCB8ý20030ýCHQ2ýACME LTDý125.50")
+                                      Return Nothing
+                                  End Function,
+                                  Function(rec)
+                                      Dim cashBook = DmsPurchaseOrderTests.Member(rec, "rptUnreconciled").DataSource
+                                      If cashBook Is Nothing OrElse cashBook.Count < 2 Then Return True
+                                      Run(rec, "rptBankTransactions_RowClicked", 0)
+                                      Run(rec, "rptUnreconciled_RowSelected", 0)
+                                      ' The second line's own dialog, if asked, is cancelled.
+                                      rec.BeginInvoke(Sub() Application.OpenForms.OfType(Of frmCashBookTransaction)().FirstOrDefault()?.Close())
+                                      Run(rec, "rptUnreconciled_RowSelected", 1)
+                                      Return False
+                                  End Function, messages)
+        ' Bank line BT9 is matched to CB7 only, not to CB8 as well without asking.
+        Assert.Single(answers.Calls, Function(c) c.Key = "WIN.CASH.BOOK.RECONCILE.TRANSACTION")
+    End Sub
 End Class
