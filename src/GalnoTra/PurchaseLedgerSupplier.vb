@@ -38,6 +38,7 @@ Public Class PurchaseLedgerSupplier
                     Update()
                 End If
             End If
+            dms.record("PlAccountBak").StringVal = dms.record("PlAccount").StringVal
         End If
         ' Assigning through AccountNo applies the company prefix and loads that record.
         AccountNo = Format(CInt(dms.GetNextNumber("PL.ACCOUNT.NUMBER")), "0000")
