@@ -135,8 +135,7 @@ Partial Public Class frmMaintEnqManager
                 .ColWidth(4) = 50
                 .ColJustification(4) = HorizontalAlignment.Right
                 For i As Integer = 1 To num
-                    ' The type text is not reset per row. An unrecognised code shows the previous
-                    ' row's type, or nothing on the first row.
+                    data = ""
                     Select Case dms.Data("UserDefined",2,i)
                         Case "S"
                             data = "Text"
