@@ -34,6 +34,7 @@ Public Class frmMaintUserDefined
                 ' When no fields exist, Dcount is 0, so no rows are added and only the headers
                 ' show.
                 For intCount = 1 To intDcount
+                    strDataType = ""
                     Select Case dms.data("UserDefined", 2, intCount, 0)
                         Case "S" : strDataType = "Text"
                         Case "N" : strDataType = "Numeric"
