@@ -69,6 +69,7 @@ Public Class frmSetupUserDefined
                 ' When the count is 0 the loop does not run and the table is left with headers
                 ' only.
                 For UserDefinedLoop = 1 To UserDefinedCount
+                    UserDefinedString = ""
                     Select Case dms.get_data("UserDefined", 2, UserDefinedLoop)
                         Case "S"
                             UserDefinedString = "Text"
