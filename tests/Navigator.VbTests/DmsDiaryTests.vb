@@ -141,4 +141,28 @@ Public Class DmsDiaryTests
         End Using
     End Sub
 
+    ' A demo booked for day 11501 and already confirmed once, opened again and saved.
+    <Fact>
+    Public Sub Job6_SavingADemoAgainKeepsItsDateAndOneConfirmation()
+        Dim msg = Diary()
+        Dim seed As New clsDmsData
+        seed.createrecord("d", "MESSAGES", "9006", clsDmsData.ReadAction.ReadRecord)
+        seed.record("d").StringVal = "3þþý11501þý36000" & New String("þ"c, 27) & "9006"
+        seed.WriteRecord("d")
+        seed.createrecord("h", "CUSTOMERS.INVOICES", "9006", clsDmsData.ReadAction.ReadRecord)
+        seed.record("h").StringVal = "9006þ6"
+        seed.WriteRecord("h")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 Click(f, "Button1")
+                                 Return True
+                             End Function, messages)
+            msg.ViewDemoDiaryEntry("9006")
+        End Using
+        Assert.Empty(messages)
+        Assert.Equal("11501", Stored("MESSAGES", "9006").Split("þ"c)(2).Split("ý"c)(1))
+        Assert.Equal("6", Stored("CUSTOMERS.INVOICES", "9006").Split("þ"c)(1))
+    End Sub
+
 End Class
