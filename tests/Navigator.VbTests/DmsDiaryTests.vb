@@ -165,4 +165,29 @@ Public Class DmsDiaryTests
         Assert.Equal("6", Stored("CUSTOMERS.INVOICES", "9006").Split("þ"c)(1))
     End Sub
 
+    ' The diary of this week; the heading of its third day is double-clicked.
+    <Fact>
+    Public Sub Job7_DoubleClickingADayHeadingOpensAnEntryForThatDay()
+        NavigatorMainWindowTests.LogInStaff7()
+        Dim day = Function(data As String) New Date(1967, 12, 31).AddDays(CInt(data.Split("þ"c)(1)))
+        Dim wednesday = Today.AddDays(2 - (Today.DayOfWeek + 6) Mod 7)
+        Dim opened As String = Nothing
+        Using answers = _server.Answering(Function(prog, data) If(prog <> "WIN.OCONV", Nothing, If(data.StartsWith("DWþ"), CStr((day(data).DayOfWeek + 6) Mod 7 + 1), day(data).ToString(If(data.StartsWith("D2þ"), "dd/MM/yy", "dddd"))))),
+              menu = New DmsObjects.MainMenuBuilder(New DmsObjects.User()).Build(),
+              dialogs = ModalDialogs.Handle(Sub(d)
+                                                If TypeOf d Is TalvoTia.frmDmsBase Then opened = CType(d, TalvoTia.frmDmsBase).dms.data("DiaryEntry", 3, 2, 0)
+                                                d.Close()
+                                            End Sub)
+            TalvoTiaMenuTests.Click(menu, "Diary")
+            Dim diary = Application.OpenForms.Cast(Of Form).Single(Function(f) f.GetType().Name = "frmDiary")
+            Try
+                Dim heading = DmsPurchaseOrderTests.Child(Of Control)(diary, "txtHeading3")
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(heading, {EventArgs.Empty})
+                Assert.Equal(CStr((wednesday - New Date(1967, 12, 31)).Days), opened)
+            Finally
+                diary.Close()
+            End Try
+        End Using
+    End Sub
+
 End Class
