@@ -190,4 +190,35 @@ Public Class DmsDiaryTests
         End Using
     End Sub
 
+    ' A personal entry of the telephone book, found by a search and opened from its row.
+    <Fact>
+    Public Sub Job8_EditsAPersonalTelephoneEntryOpenedFromTheBook()
+        Dim msg = Diary()
+        Dim book = "TELEPHONE.BOOK,PERSONAL" & Extensions.Global.DmsUser.StaffNo
+        Dim seed As New clsDmsData
+        seed.createrecord("t", book, "8", clsDmsData.ReadAction.ReadRecord)
+        seed.record("t").StringVal = "Jones Garage"
+        seed.WriteRecord("t")
+        Dim messages As New List(Of String), opened = False
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.TELEPHONE.BOOK", "IdýNameþ0ý100þ8ýJones Garage"}}),
+              driver = Drive(Function(f, n)
+                                 If f.Name = "frmCreateTeleBookEntry" Then
+                                     CType(f, TalvoTia.frmDmsBase).dms.data("TelephoneEntry", 2) = "Mr Jones"
+                                     Click(f, "Button1")
+                                 ElseIf n = 0 Then
+                                     Click(f, "btnSearch")
+                                 ElseIf opened Then
+                                     f.Close()
+                                 ElseIf DmsPurchaseOrderTests.Child(Of DmsTable)(f, "DmsTable1").RowCount > 0 Then
+                                     opened = True
+                                     f.GetType().GetMethod("DmsTable1_RowSelected", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {1})
+                                 End If
+                                 Return True
+                             End Function, messages)
+            msg.ViewTelephoneBook()
+        End Using
+        Assert.Empty(messages)
+        Assert.Equal("Jones GarageþMr Jones", Stored(book, "8"))
+    End Sub
+
 End Class
