@@ -1270,7 +1270,15 @@ Lockcheck:
         Set(ByVal value As String)
             ' Indexes _records directly, so unlike data this throws for a name that has not been
             ' created.
-            _records(RecordName).Insert(value, amc, vmc, svmc)
+            ' As in data, the deepest positive position decides the level, so (6, 2, 0) inserts
+            ' value 2 of attribute 6.
+            If svmc > 0 Then
+                _records(RecordName).Insert(amc, vmc, svmc, value)
+            ElseIf vmc > 0 Then
+                _records(RecordName).Insert(amc, vmc, value)
+            Else
+                _records(RecordName).Insert(amc, value)
+            End If
         End Set
     End Property
 
