@@ -163,6 +163,9 @@ Public Class DmsDiaryTests
         Assert.Empty(messages)
         Assert.Equal("11501", Stored("MESSAGES", "9006").Split("þ"c)(2).Split("ý"c)(1))
         Assert.Equal("6", Stored("CUSTOMERS.INVOICES", "9006").Split("þ"c)(1))
+        ' Staff 7's index files the entry number with its sort key (11501 - 11500) * 3600 + 36000 / 60.
+        Dim index = Stored("MESSAGES,INDEX", "7").Split("þ"c)
+        Assert.Equal("4200", index(1).Split("ý"c)(Array.IndexOf(index(0).Split("ý"c), "9006")))
     End Sub
 
     ' The diary of this week; the heading of its third day is double-clicked.
