@@ -38,25 +38,25 @@ Public Class frmKiaCsiExport
             Try : File.Delete(fname) : Catch : End Try
             Dim enc As New System.Text.ASCIIEncoding
             ' CreateNew throws if the file still exists, hence the delete above.
-            Dim mFile As FileStream = File.Open(fname, FileMode.CreateNew)
-            Dim vec As Integer = dms.get_Dcount("tmp")
-            Dim x As Integer
-            Dim s, st As String
-            ' encode the String into a byte array
-            Dim bytes() As Byte
-            st = ""
-            For x = 1 To vec
-                s = dms.get_data("tmp", x)
-                ' Each returned field becomes one line, and every line, the last included, ends in
-                ' CRLF.
-                st = st & s & vbCrLf
-            Next
-            bytes = enc.GetBytes(st)
-            'write the byte array into the stream
-            mFile.Write(bytes, 0, bytes.Length)
-            'close the stream
-            mFile.Close()
-            mFile = Nothing
+            Using mFile As FileStream = File.Open(fname, FileMode.CreateNew)
+                Dim vec As Integer = dms.get_Dcount("tmp")
+                Dim x As Integer
+                Dim s, st As String
+                ' encode the String into a byte array
+                Dim bytes() As Byte
+                st = ""
+                For x = 1 To vec
+                    s = dms.get_data("tmp", x)
+                    ' Each returned field becomes one line, and every line, the last included, ends in
+                    ' CRLF.
+                    st = st & s & vbCrLf
+                Next
+                bytes = enc.GetBytes(st)
+                'write the byte array into the stream
+                mFile.Write(bytes, 0, bytes.Length)
+                'close the stream
+                mFile.Close()
+            End Using
             ' Open the file.
             Try : System.Diagnostics.Process.Start(fname) : Catch : End Try
             dms.pleaseWaitClear()
