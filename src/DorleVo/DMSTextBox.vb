@@ -784,10 +784,17 @@ Partial Public Class DmsTextBox
         End Set
     End Property
 
+    ''' <summary>
+    ''' Hides the typed text. The inner box is multi-line, and a multi-line box shows its text
+    ''' whatever its password character, so a password box is made single-line.
+    ''' </summary>
     Public Property Password() As Boolean
         Get
+            Return MemoEdit1.Properties.UseSystemPasswordChar
         End Get
         Set(ByVal value As Boolean)
+            MemoEdit1.MaskBox.Multiline = Not value
+            MemoEdit1.Properties.UseSystemPasswordChar = value
         End Set
     End Property
 
