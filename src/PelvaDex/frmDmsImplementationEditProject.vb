@@ -7,12 +7,12 @@ Public Class frmDmsImplementationEditProject
         _id = Id
     End Sub
 
-    Private Sub PopulateMileStones()
-        DmsReport1.PopulateCallAsync("WIN.DMS.CUSTOMER.MILESTONES", dms.Record("Id"), False)
-    End Sub
-    Private Sub PopulateUsersList()
-        DmsReport2.PopulateCallAsync("WIN.DMS.CUSTOMER.USER.LIST", dms.Record("Id"), False)
-    End Sub
+    Private Function PopulateMileStones() As Threading.Tasks.Task
+        Return DmsReport1.PopulateCallAsync("WIN.DMS.CUSTOMER.MILESTONES", dms.Record("Id"), False)
+    End Function
+    Private Function PopulateUsersList() As Threading.Tasks.Task
+        Return DmsReport2.PopulateCallAsync("WIN.DMS.CUSTOMER.USER.LIST", dms.Record("Id"), False)
+    End Function
 
     Private Sub DmsReport1_RowSelected2(rowNo As Integer) Handles DmsReport1.RowSelected2
         Dim f As New frmDmsImplementationMilestoneEdit(DmsReport1.Item(rowNo, 1), dms.Data("Data", 38, rowNo + 1))
@@ -55,10 +55,7 @@ Public Class frmDmsImplementationEditProject
 
 
         ' Both lists depend only on the Id record, so they load at the same time.
-        Await Threading.Tasks.Task.WhenAll(
-            DmsReport1.PopulateCallAsync("WIN.DMS.CUSTOMER.MILESTONES", dms.Record("Id"), False),
-            DmsReport2.PopulateCallAsync("WIN.DMS.CUSTOMER.USER.LIST", dms.Record("Id"), False)
-        )
+        Await Threading.Tasks.Task.WhenAll(PopulateMileStones(), PopulateUsersList())
     End Function
 
     Private Async Function SaveData() As Threading.Tasks.Task
