@@ -50,9 +50,8 @@ Public Class frmNominalLedgerRecurringJournalPost
             End If
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalLedgerRecurringJournalPost.btnPost_Click() - Error: " & ex.Message, Nothing)
-        Finally
-            Me.Close()
         End Try
+        Me.Close()
     End Sub
 
     Private Sub BtnDelete_Click(sender As Object, e As EventArgs) Handles BtnDelete.Click
@@ -74,7 +73,8 @@ Public Class frmNominalLedgerRecurringJournalPost
             dms.RefreshControls()
 
         Catch ex As Exception
-
+            WriteDiagnostics("GalnoTra.frmNominalLedgerRecurringJournalPost.BtnDelete_Click() - Error: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Unable to delete the recurring journal.", MsgBoxStyle.Exclamation, "Post Recurring Journals")
         End Try
     End Sub
 End Class
