@@ -281,6 +281,7 @@ Partial Public Class frmNominalLedgerSetup
             If frm.DialogResult = DialogResult.OK Then
                 PopulateBanks()
             End If
+            frm.Dispose()
         Catch ex As Exception
             DorleVo.clsDmsData.DmsMsgbox("Error adding new bank: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
@@ -297,6 +298,7 @@ Partial Public Class frmNominalLedgerSetup
             If frm.DialogResult = DialogResult.OK Then
                 PopulateBanks()
             End If
+            frm.Dispose()
         Catch ex As Exception
             DorleVo.clsDmsData.DmsMsgbox("Error selecting bank: " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
