@@ -80,12 +80,13 @@ Public Class frmNominalLedgerUnlinkedMatching
             ' message shown to the user.
             If dms.get_Data("Result", 1) = "0" Then
                 clsDmsData.DmsMsgbox("Error: " & dms.get_Data("Result", 2), MsgBoxStyle.Exclamation, "Linking Error")
+            Else
+                Me.Close()
             End If
         Catch ex As Exception
             WriteDiagnostics("GalnoTra(NominalLedger/Linking Routines)frmNominalLedgerUnlinkedMatching.btnPost_Click() - " &
                         "Error: " & ex.Message)
-        Finally
-            Me.Close()
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Linking Error")
         End Try
     End Sub
 
