@@ -19,12 +19,11 @@ Public Class frmNominalTransactionView
                 dms.Data("Transaction", 33, 0, 0) = dmsuser.StaffNo
                 dms.CallProg("WIN.NOMINAL.LEDGER.SAVE.TRANSACTION", dms.Record("Transaction"))
             End If
+            ' Closes only once the save has gone through, so a failed save keeps the form open.
+            Me.Close()
         Catch Ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalTransactionView.btnClose_Click() - Error: " & Ex.Message, Nothing)
-        Finally
-            ' Runs even when the save throws, so the form always closes and a failed save is only
-            ' logged.
-            Me.Close()
+            clsDmsData.DmsMsgbox("The transaction could not be saved: " & Ex.Message, MsgBoxStyle.Exclamation, "Nominal Transaction")
         End Try
     End Sub
 
