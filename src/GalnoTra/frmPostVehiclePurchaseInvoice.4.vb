@@ -131,6 +131,7 @@ Partial Public Class frmPostVehiclePurchaseInvoice
                     ' Checks the row again after the branch change, so the prompt comes back while
                     ' the branches still differ.
                     DisplayRowNew(rowNo)
+                    Exit Sub
                 Case vbNo
                     Exit Sub
             End Select
