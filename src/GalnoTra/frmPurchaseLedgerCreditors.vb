@@ -94,7 +94,9 @@ Public Class frmPurchaseLedgerCreditors
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Try
             Me.DmsReport.Print("")
-        Catch
+        Catch ex As Exception
+            WriteDiagnostics("Error printing report: " & ex.Message, Nothing)
+            clsDmsData.DmsMsgbox("Exception : " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
