@@ -207,6 +207,7 @@ Public Class frmPurchaseLedgerCyroniaAllocateParts
                 rptProductList(i, "Line Inv Total") = CInt(rptProductList(i, "Qty Outstanding").ToString) * CDec(rptProductList(i, "Price Invoiced").ToString)
                 rptProductList(i, "Accept Line?") = "True"
             Next
+            rptProductList.CalcTots()
 
         Catch ex As System.Exception
             WriteDiagnostics("GalnoTra.frmPurchaseLedgerCyroniaAllocateParts.btnSelectAll_Click() - Error: " & ex.Message, Nothing)
