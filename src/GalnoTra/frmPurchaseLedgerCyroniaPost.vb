@@ -15,6 +15,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
 
     Private _WriteOffBranch As String
     Private _RemovalOffset As Integer = 0
+    Private _ExclusionFilter As String = ""
 
 #End Region
 
@@ -95,6 +96,11 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
             dms.Delete("Invoice", 14, VM, 0)
             dms.Delete("Invoice", 17, VM, 0)
             dms.Delete("Invoice", 15, VM, 0)
+            dms.Delete("Invoice", 16, VM, 0)
+            dms.Delete("Invoice", 21, VM, 0)
+            dms.Delete("Invoice", 22, VM, 0)
+            dms.Delete("Invoice", 23, VM, 0)
+            dms.Delete("Invoice", 24, VM, 0)
 
             UpdateTotal()
 
@@ -137,6 +143,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
                         ' Exit Sub still runs the Finally block, so the dialog closes without any
                         ' write-off lines being built.
                         If dms.data("Keywords", 22) <> dms.InputBox("Authority No.", "Cyronia Authority Number", True, "", False) Then
+                            dms.record("Invoice") = dms.record("OriginalInvoice")
                             Exit Sub
                         End If
                     End If
@@ -147,6 +154,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
             ' write-off line.
             If dms.sumdata("Invoice", 17, 0, 0) = "0" Then
                 If clsDmsData.DmsMsgbox("Write off the full invoice amount?", MsgBoxStyle.YesNo, "Cyronia") = MsgBoxResult.No Then
+                    dms.record("Invoice") = dms.record("OriginalInvoice")
                     Me.Close()
                     Exit Sub
                 End If
@@ -213,11 +221,13 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
 
         ' A value of -1 means there is no row to check.
         If RowNoClick <> -1 Then
-            CurrentRow = RowNoClick
+            CurrentRow = CType(rptCyronia.DataSource, DataView).Table.Rows.IndexOf(CType(rptCyronia.DataSource, DataView)(RowNoClick).Row)
             ' Any earlier allocation for this row is removed first, so re-entering an amount
             ' replaces it rather than adding a second line.
             VM = dms.locate("Invoice", CurrentRow, 21, 0)
             If VM <> 0 Then
+                dms.Delete("Invoice", 11, VM, 0)
+                dms.Delete("Invoice", 12, VM, 0)
                 dms.Delete("Invoice", 15, VM, 0)
                 dms.Delete("Invoice", 16, VM, 0)
                 dms.Delete("Invoice", 17, VM, 0)
@@ -257,7 +267,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
                     dms.data("Invoice", 16, lcount, 1) = CStr(rowView.Table.Rows(CurrentRow)(3)) 'ParentGL
                     dms.data("Invoice", 16, lcount, 2) = CStr(rowView.Table.Rows(CurrentRow)(4)) 'Element
                     dms.datamr2("Invoice", 17, lcount, 0) = CStr(rowView.Table.Rows(CurrentRow)(13))
-                    ' This stores the grid row so the allocation can be found again by row.
+                    ' This stores the table row so the allocation can be found again by row.
                     dms.data("Invoice", 21, lcount, 0) = CStr(CurrentRow)
                     rowView.Table.Rows(CurrentRow)(13) = dms.datamr2("Invoice", 17, lcount, 0)
 
@@ -297,7 +307,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
             If Not dms.data("Search", 1, 0, 0) = "" Then
                 ' Doubling single quotes stops a typed apostrophe from ending the string literal
                 ' in the RowFilter expression.
-                rowView.RowFilter = "[GI No] LIKE '%" & dms.data("Search", 1, 0, 0).Replace("'", "''") & "%'"
+                rowView.RowFilter = CombineWithExclusion("[GI No] LIKE '%" & dms.data("Search", 1, 0, 0).Replace("'", "''") & "%'")
                 dms.data("Search", 2, 0, 0) = ""
             End If
         Catch ex As Exception
@@ -313,7 +323,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
             If Not dms.data("Search", 2, 0, 0) = "" Then
                 ' With no trailing wildcard, this matches only order numbers that end with the
                 ' typed text.
-                rowView.RowFilter = "[Order No] LIKE '%" & dms.data("Search", 2, 0, 0).Replace("'", "''") & "'"
+                rowView.RowFilter = CombineWithExclusion("[Order No] LIKE '%" & dms.data("Search", 2, 0, 0).Replace("'", "''") & "'")
                 dms.data("Search", 1, 0, 0) = ""
             End If
         Catch ex As Exception
@@ -327,7 +337,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
             ClearSearch()
 
             If Not dms.data("Search", 3, 0, 0) = "" Then
-                rowView.RowFilter = "[Delivery Note Ref] LIKE '%" & dms.data("Search", 3, 0, 0).Replace("'", "''") & "%'"
+                rowView.RowFilter = CombineWithExclusion("[Delivery Note Ref] LIKE '%" & dms.data("Search", 3, 0, 0).Replace("'", "''") & "%'")
                 ' The filter stays applied after its box is cleared. Once all four boxes are
                 ' empty, ClearSearch can reset it.
                 dms.data("Search", 3, 0, 0) = ""
@@ -336,6 +346,11 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
             WriteDiagnostics("GalnoTra.frmPurchaseLedgerCyroniaPost.DmsTextBox3_DmsUpdate() - Error: " & ex.Message, Nothing)
         End Try
     End Sub
+
+    Private Function CombineWithExclusion(ByVal searchFilter As String) As String
+        If _ExclusionFilter = "" Then Return searchFilter
+        Return "(" & _ExclusionFilter & ") AND (" & searchFilter & ")"
+    End Function
 
     Private Sub ClearSearch()
 
@@ -347,7 +362,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
             If dms.data("Search", 4, 0, 0) <> "" Then Exit Sub
 
             Dim rowView As DataView = CType(rptCyronia.DataSource, DataView)
-            rowView.RowFilter = ""
+            rowView.RowFilter = _ExclusionFilter
 
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmPurchaseLedgerCyroniaPost.ClearSearch() - Error: " & ex.Message, Nothing)
@@ -362,7 +377,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
             ClearSearch()
 
             If Not dms.data("Search", 4, 0, 0) = "" Then
-                rowView.RowFilter = "[Invoice No] LIKE '%" & dms.data("Search", 4, 0, 0).Replace("'", "''") & "%'"
+                rowView.RowFilter = CombineWithExclusion("[Invoice No] LIKE '%" & dms.data("Search", 4, 0, 0).Replace("'", "''") & "%'")
                 dms.data("Search", 4, 0, 0) = ""
             End If
         Catch ex As Exception
@@ -422,8 +437,8 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
                     Dim lcount As Integer = dms.Dcount("Invoice", 17, 0) + 1
                     Dim _nextRowAmt As Decimal
 
-                    If IsNumeric(rowView.Table.Rows(rowNo)(13)) Then
-                        _nextRowAmt = CType(rowView.Table.Rows(rowNo)(13), Decimal)
+                    If IsNumeric(rowView(rowNo)(13)) Then
+                        _nextRowAmt = CType(rowView(rowNo)(13), Decimal)
                     Else
                         _nextRowAmt = 0.0
                     End If
@@ -472,7 +487,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
                     Else
                         ' Every parallel field at this position, including the parts lists in
                         ' 22–24, is removed along with the grid value.
-                        lcount = dms.locate("Invoice", rowNo, 21, 0)
+                        lcount = dms.locate("Invoice", rowView.Table.Rows.IndexOf(rowView(rowNo).Row), 21, 0)
                         If lcount <> 0 Then
                             dms.Delete("Invoice", 15, lcount, 0)
                             dms.Delete("Invoice", 16, lcount, 0)
@@ -482,7 +497,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
                             dms.Delete("Invoice", 23, lcount, 0)
                             dms.Delete("Invoice", 24, lcount, 0)
 
-                            rowView.Table.Rows(rowNo)(13) = DBNull.Value
+                            rowView(rowNo)(13) = DBNull.Value
                             rptCyronia.columns("Allocated", rowNo).Text = ""
                         End If
                     End If
@@ -540,7 +555,8 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
 
             If filterConditions.Count > 0 Then
                 ' Apply the filter to the DataView
-                rowView.RowFilter = String.Join(" AND ", filterConditions)
+                _ExclusionFilter = String.Join(" AND ", filterConditions)
+                rowView.RowFilter = _ExclusionFilter
             Else
                 ' An empty list would otherwise produce an invalid filter, so the filter is
                 ' cleared instead.
