@@ -99,7 +99,7 @@ Public Class frmPurchaseLedgerDocumentPost
                 Exit Sub
             End If
             Try
-                rptInvoiceList.SetRowBackColour(rowno, Color.White)
+                rptInvoiceList.SetRowBackColour(CurrentRow, Color.White)
             Catch
             End Try
             CurrentRow = rowno
@@ -269,8 +269,12 @@ Public Class frmPurchaseLedgerDocumentPost
         SelectDocument(rowno:=rowNo)
     End Sub
 
-    Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
-        populate()
+    Private Async Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
+        Try
+            Await populate()
+        Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.OkOnly, "Refresh")
+        End Try
     End Sub
 
     ''' <summary>
@@ -363,7 +367,15 @@ Public Class frmPurchaseLedgerDocumentPost
 
     Private Sub ImageSlider1_ImageChanged(sender As Object, e As DevExpress.XtraEditors.Controls.ImageChangedEventArgs) Handles ImageSlider1.ImageChanged
 
+        Dim oldImage As Image = picInvoice.Image
         picInvoice.Image = e.Image
+        If oldImage IsNot Nothing AndAlso oldImage IsNot e.Image Then
+            Dim ownedBySlider As Boolean = False
+            For Each sliderImage As Image In ImageSlider1.Images
+                If sliderImage Is oldImage Then ownedBySlider = True
+            Next
+            If Not ownedBySlider Then oldImage.Dispose()
+        End If
     End Sub
 
     Private Sub frmPurchaseLedgerDocumentPost_Resize(sender As Object, e As EventArgs) Handles Me.Resize
@@ -463,7 +475,10 @@ Public Class frmPurchaseLedgerDocumentPost
                 btnImport.Enabled = False
                 Await Task.WhenAll(tasks)
                 Await CheckPopulate()
+            Catch ex As Exception
+                clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.OkOnly, "Import")
             Finally
+                btnImport.Enabled = True
                 btnImport.AllowDrop = True
             End Try
 
