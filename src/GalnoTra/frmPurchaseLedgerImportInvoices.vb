@@ -20,17 +20,25 @@ Public Class frmPurchaseLedgerImportInvoices
             Exit Sub
         End If
 
-        ' Both buttons are turned back on only on a returned error; success closes the form.
+        ' Both buttons are turned back on only on a returned error or a failed file read; success
+        ' closes the form.
         btnCancel.Enabled = False
         btnImport.Enabled = False
 
         dms.data("Data", 3) = CStr(dmsuser.BranchNo)
         dms.data("Data", 4) = dmsuser.StaffNo
 
-        Dim Myfs As FileStream = File.OpenRead(dms.data("Data", 6))
-        Dim imageData(CInt(Myfs.Length - 1)) As Byte
-        Myfs.Read(imageData, 0, CInt(Myfs.Length))
-        Myfs.Close()
+        Dim imageData() As Byte
+        Try
+            Dim Myfs As FileStream = File.OpenRead(dms.data("Data", 6))
+            ReDim imageData(CInt(Myfs.Length - 1))
+            Myfs.Read(imageData, 0, CInt(Myfs.Length))
+            Myfs.Close()
+        Catch
+            btnCancel.Enabled = True
+            btnImport.Enabled = True
+            Throw
+        End Try
 
         ' The server copy is named after this machine, e.g. host "PC12" gives "PC12.csv", so each
         ' import from the same machine overwrites the previous copy.
