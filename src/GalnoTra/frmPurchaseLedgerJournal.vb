@@ -94,7 +94,7 @@ Public Class frmPurchaseLedgerJournal
             If DmsMsgbox("Complete Batch?", vbYesNo, "Purchase Ledger Invoice") = MsgBoxResult.Yes Then
                 ' Batch field 1 comes from the Print Batch Report tick box; any nonzero value
                 ' previews the report.
-                If dms.datanumeric("Batch", 1) Then
+                If dms.datanumeric("Batch", 1) AndAlso _BatchNo <> "" Then
                     Dim f2 As New DmsObjects.Functions()
 
                     f2.Printer = DmsObjects.Functions.PrintType.Preview
@@ -166,7 +166,7 @@ Public Class frmPurchaseLedgerJournal
             .Cols = 3 : .set_ColHeaderDesc(1, "Nominal Code") : .set_ColWidth(1, 100) : .set_ColHeaderDesc(2, "Amount") : .set_ColWidth(2, 80) : .set_ColJustification(2, HorizontalAlignment.Right) : .set_ColHeaderDesc(3, "Reference") : .set_ColWidth(3, 100)
             Dim a As Integer
             For a = 1 To dms.Dcount("Invoice", 11)
-                tableNominal.AddRow(New String() {dms.data("Invoice", 11, a), dms.datamr2("Invoice", 12, a), dms.data("Invoice", 13, a)}, False, False)
+                tableNominal.AddRow(New String() {dms.data("Invoice", 11, a), dms.datamr2("Invoice", 12, a), dms.data("Invoice", 14, a)}, False, False)
             Next
         End With
 
@@ -208,6 +208,7 @@ Public Class frmPurchaseLedgerJournal
             dms.Delete("Invoice", 11, RowNo, 0)
             dms.Delete("Invoice", 12, RowNo, 0)
             dms.Delete("Invoice", 13, RowNo, 0)
+            dms.Delete("Invoice", 14, RowNo, 0)
             tableNominal.DeleteRow(RowNo)
             UpdateNomAmount()
         End If
