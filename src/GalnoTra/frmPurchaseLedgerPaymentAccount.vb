@@ -14,8 +14,8 @@ Public Class frmPurchaseLedgerPaymentAccount
         ' Add any initialization after the InitializeComponent() call.
         _AccountNo = Ref.Split("."c)(0)
         _PaymentRef = Ref.Split("."c)(1)
-        ' Throws when the account part is shorter than four characters.
-        Me.Text = "Suggested payments for account " & _AccountNo.Substring(0, 4)
+        ' Shows the whole account part in the title.
+        Me.Text = "Suggested payments for account " & _AccountNo
 
     End Sub
 
