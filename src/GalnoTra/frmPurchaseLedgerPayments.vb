@@ -13,6 +13,7 @@ Public Class frmPurchaseLedgerPayments
     Private _postingdate, _ref As String, _bankaccount As String
     Private _amount As String
     Private unallocated As Integer
+    Private _discount As Decimal = 0
 
     Public Sub New()
         InitializeComponent()
@@ -72,13 +73,13 @@ Public Class frmPurchaseLedgerPayments
                 AndAlso drv.Table.Rows(RowNo)(9) <> "0" Then
                 dms.set_datanumeric("Account", 3, 0, 0,
                     dms.get_datanumeric("Account", 3, 0, 0) -
-                    (CDec(drv(RowNo)(9)) * 100))
+                    (CDec(drv.Table.Rows(RowNo)(9)) * 100))
                 drv.Table.Rows(RowNo)(9) = 0
             Else
                 drv.Table.Rows(RowNo)(9) = drv.Table.Rows(RowNo)(6)
                 dms.set_datanumeric("Account", 3, 0, 0,
                     dms.get_datanumeric("Account", 3, 0, 0) +
-                    (CDec(drv(RowNo)(6)) * 100))
+                    (CDec(drv.Table.Rows(RowNo)(6)) * 100))
             End If
         Catch
         End Try
@@ -132,6 +133,7 @@ Public Class frmPurchaseLedgerPayments
         ' the reference used for advices and the BACS list.
         If dms.get_data("Result", 1, 0, 0) = "0" Then
             dms.DmsMsgbox("Error: " & dms.get_data("Result", 2, 0, 0))
+            dms.PleaseWaitClear()
             btnPostorFinish.Enabled = True
             Exit Sub
         End If
@@ -239,6 +241,7 @@ Public Class frmPurchaseLedgerPayments
         ' discount all begin empty.
         dms.set_record("Account", Nothing)
         dms.CreateRecordOnly("Account")
+        _discount = 0
     End Sub
 
     Private Sub btnUnallocated_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUnallocated.Click
@@ -298,8 +301,10 @@ Public Class frmPurchaseLedgerPayments
                 Exit Sub
             End If
         End If
+        Dim old As Decimal = 0
+        If IsNumeric(drv.Table.Rows(rowno)(9)) Then old = CDec(drv.Table.Rows(rowno)(9))
         drv.Table.Rows(rowno)(9) = ans
-        Dim d As Decimal = CDec(ans)
+        Dim d As Decimal = CDec(ans) - old
         dms.set_datanumeric("Account", 3, 0, 0,
             dms.get_datanumeric("Account", 3, 0, 0) + (d * 100))
         drv.Table.AcceptChanges()
@@ -310,17 +315,21 @@ Public Class frmPurchaseLedgerPayments
         Dim drv As DataView = rptTransactions.DataSource
         For i = 0 To drv.Table.Rows.Count - 1
             Try
+                If drv.Table.Rows(i)(8) = "HELD" AndAlso dms.DmsMsgbox("This Invoice is HELD, Pay anyway?",
+                                MsgBoxStyle.YesNo, "Held Invoice") = MsgBoxResult.No Then
+                    Continue For
+                End If
                 If IsNumeric(drv.Table.Rows(i)(9)) _
-                  AndAlso drv.Table.Rows(i)(9) <> "0" AndAlso drv.Table.Rows(i)(8) <> "HELD" Then
+                  AndAlso drv.Table.Rows(i)(9) <> "0" Then
                     dms.set_datanumeric("Account", 3, 0, 0,
                         dms.get_datanumeric("Account", 3, 0, 0) -
-                        (CDec(drv(i)(9)) * 100))
+                        (CDec(drv.Table.Rows(i)(9)) * 100))
                     drv.Table.Rows(i)(9) = 0
                 Else
                     drv.Table.Rows(i)(9) = drv.Table.Rows(i)(6)
                     dms.set_datanumeric("Account", 3, 0, 0,
                         dms.get_datanumeric("Account", 3, 0, 0) +
-                        (CDec(drv(i)(6)) * 100))
+                        (CDec(drv.Table.Rows(i)(6)) * 100))
                 End If
             Catch
             End Try
@@ -341,15 +350,19 @@ Public Class frmPurchaseLedgerPayments
         For x = 1 To rptTransactions.SelectedRowsCount
             rowno = rptTransactions.RowBookmark(rptTransactions.SelectedRows(x - 1))
             Try
+                If drv.Table.Rows(rowno)(8) = "HELD" AndAlso dms.DmsMsgbox("This Invoice is HELD, Pay anyway?",
+                                MsgBoxStyle.YesNo, "Held Invoice") = MsgBoxResult.No Then
+                    Continue For
+                End If
                 If IsNumeric(drv.Table.Rows(rowno)(9)) _
-                  AndAlso drv.Table.Rows(rowno)(9) <> "0" AndAlso drv.Table.Rows(rowno)(8) <> "HELD" Then
-                    dms.set_datanumeric("Account", 3, 0, 0, dms.get_datanumeric("Account", 3, 0, 0) - (CDec(drv(rowno)(9)) * 100))
+                  AndAlso drv.Table.Rows(rowno)(9) <> "0" Then
+                    dms.set_datanumeric("Account", 3, 0, 0, dms.get_datanumeric("Account", 3, 0, 0) - (CDec(drv.Table.Rows(rowno)(9)) * 100))
                     drv.Table.Rows(rowno)(9) = 0
                 Else
                     drv.Table.Rows(rowno)(9) = drv.Table.Rows(rowno)(6)
                     dms.set_datanumeric("Account", 3, 0, 0,
                         dms.get_datanumeric("Account", 3, 0, 0) +
-                        (CDec(drv(rowno)(6)) * 100))
+                        (CDec(drv.Table.Rows(rowno)(6)) * 100))
                 End If
             Catch
             End Try
@@ -364,9 +377,11 @@ Public Class frmPurchaseLedgerPayments
     ''' This box is Account field 6, and the total in field 3 is kept net of it.
     ''' </summary>
     Private Sub DmsTextBox5_DmsUpdated() Handles DmsTextBox5.DmsUpdated
+        Dim disc As Decimal = CDec(dms.get_datanumeric("Account", 6, 0, 0))
         dms.set_datanumeric("Account", 3, 0, 0,
-                  dms.get_datanumeric("Account", 3, 0, 0) -
-                  dms.get_datanumeric("Account", 6, 0, 0))
+                  dms.get_datanumeric("Account", 3, 0, 0) + _discount -
+                  disc)
+        _discount = disc
     End Sub
 
     Private Sub DmsAccountList1_AutoSizeChanged(ByVal sender As Object, ByVal e As EventArgs) _
