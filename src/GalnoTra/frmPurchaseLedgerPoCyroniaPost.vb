@@ -79,10 +79,10 @@ Public Class frmPurchaseLedgerPoCyroniaPost
                 .ColJustification(6) = HorizontalAlignment.Right
                 .ColHeaderDesc(7) = "Invoiced Qty"
                 .ColWidth(7) = 50
-                .ColJustification(7) = CType(50, HorizontalAlignment)
+                .ColJustification(7) = HorizontalAlignment.Right
                 .ColHeaderDesc(8) = "Invoiced Cost"
                 .ColWidth(8) = 50
-                .ColJustification(8) = CType(50, HorizontalAlignment)
+                .ColJustification(8) = HorizontalAlignment.Right
 
                 ' Fields 10 to 15 are read as parallel lists at the same index, and field 10's
                 ' count sets the row count. A count of zero leaves the table empty.
