@@ -15,7 +15,7 @@ Private Sub DmsTextBox4_DmsUpdated() Handles txtInvoiceValue.DmsUpdated
         If dms.data("PlInvoice", 4) = "" Then
             ' When this supplier account field holds a value, the standard rate is skipped.
             If dms.data("Account", 9, 12) <> "" Then
-                dms.datanumeric("Invoice", 9) = 0
+                dms.datanumeric("PlInvoice", 4) = 0
             Else
                 Dim vatrate As Decimal = CDec(dmsuser.Parameter("StandardVatRate"))
                 ' VAT is taken out of the VAT-inclusive value as value × rate / (1 + rate), and
