@@ -16,7 +16,7 @@ Public Class frmPurchaseLedgerRebuildBacs
         End Try
     End Sub
 
-    Private Sub btnRebuildBacs_Click(sender As Object, e As EventArgs) Handles btnRebuildBacs.Click
+    Private Async Sub btnRebuildBacs_Click(sender As Object, e As EventArgs) Handles btnRebuildBacs.Click
         Try
             ' Field 1 of the BACS record holds txtBatch's value; an empty batch returns before any
             ' server call.
@@ -26,7 +26,7 @@ Public Class frmPurchaseLedgerRebuildBacs
             End If
 
             ' Export must follow the populate call, since it writes the hidden grid's rows.
-            DmsReport1.PopulateCallAsync("WIN.REGENERATE.PL.BACS.FILE", dms.record("BACS"), False)
+            Await DmsReport1.PopulateCallAsync("WIN.REGENERATE.PL.BACS.FILE", dms.record("BACS"), False)
             DmsReport1.ExportCsv()
 
         Catch ex As Exception
