@@ -49,5 +49,6 @@ Public Class frmPurchaseLedgerViewClearedCyroniaTransaction
     Private Sub DmsButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnalyse.Click
         Dim PL As New GalnoTra.frmPurchaseLedgerCyroniaAllocateParts(dms.data("Item", 1, 0, 0), True)
         PL.ShowDialog()
+        PL.Dispose()
     End Sub
 End Class
