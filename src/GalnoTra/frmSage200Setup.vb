@@ -199,14 +199,18 @@ Public Class frmSage200Setup
     Private Sub tblSalesCategory_RowSelected(rowno As Integer) Handles tblSalesCategory.RowSelected
         ' The row number is used directly as the value index. This holds only because Populate
         ' adds rows in record order.
-        dms.datanumeric("SageVehicleSalesTypes", 1, rowno, 0) = CLng(dms.InputBox("Offset", "Sage Nominal Offset for Category", dms.data("SageVehicleSalesTypes", 1, rowno, 0)))
+        Dim s As String = dms.InputBox("Offset", "Sage Nominal Offset for Category", dms.data("SageVehicleSalesTypes", 1, rowno, 0))
+        If String.IsNullOrEmpty(s) Then Return
+        dms.datanumeric("SageVehicleSalesTypes", 1, rowno, 0) = CLng(s)
         Populate()
 
     End Sub
 
     Private Sub tblWorksCategories_RowSelected(rowno As Integer) Handles tblWorksCategories.RowSelected
 
-        dms.datanumeric("SageWorksSalesTypes", 1, rowno, 0) = CLng(dms.InputBox("Offset", "Sage Nominal Offset for Category", dms.data("SageWorksSalesTypes", 1, rowno, 0)))
+        Dim s As String = dms.InputBox("Offset", "Sage Nominal Offset for Category", dms.data("SageWorksSalesTypes", 1, rowno, 0))
+        If String.IsNullOrEmpty(s) Then Return
+        dms.datanumeric("SageWorksSalesTypes", 1, rowno, 0) = CLng(s)
         Populate()
     End Sub
 
@@ -215,7 +219,9 @@ Public Class frmSage200Setup
     End Sub
 
     Private Sub tblPartsCategories_RowSelected(rowno As Integer) Handles tblPartsCategories.RowSelected
-        dms.datanumeric("SagePartsSalesTypes", 1, rowno, 0) = CLng(dms.InputBox("Offset", "Sage Nominal Offset for Category", dms.data("SagePartsSalesTypes", 1, rowno, 0)))
+        Dim s As String = dms.InputBox("Offset", "Sage Nominal Offset for Category", dms.data("SagePartsSalesTypes", 1, rowno, 0))
+        If String.IsNullOrEmpty(s) Then Return
+        dms.datanumeric("SagePartsSalesTypes", 1, rowno, 0) = CLng(s)
         Populate()
 
 
@@ -264,7 +270,9 @@ Public Class frmSage200Setup
             ' program receives.
             dms.CallProg("WIN.REBUILD.SAGE", dms.record("ReCreate"))
             dms.PleaseWaitClear()
-        Catch
+        Catch ex As Exception
+            dms.PleaseWaitClear()
+            dms.DmsMsgbox(ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 End Class
