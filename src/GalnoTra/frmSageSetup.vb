@@ -24,6 +24,7 @@ Public Class frmSageSetup
 
     Private Sub btnNomIgnore_Click(sender As Object, e As EventArgs) Handles btnNomIgnore.Click
         Dim sCode As String = dms.InputBox("Code", "Nominal Code", "")
+        If String.IsNullOrEmpty(sCode) Then Exit Sub
 
         dms.Data("SageCodesToIgnore", 1, -1, 0) = sCode
         tblCodestoIgnore.AddRow({sCode}, False, False)
