@@ -11,6 +11,7 @@ Partial Class frmSalesLedgerAccount
     Inherits TalvoTia.frmDmsBase
 
     Private _notesPopulated As Boolean = False
+    Private _transactionRow As Integer
 
     Public Sub New()
         MyBase.New()
@@ -88,10 +89,11 @@ Partial Class frmSalesLedgerAccount
         ' Before a new account is created, any loaded account is saved first and its cleared list
         ' is emptied.
         If _salesLedgerCustomer.isAccountLoaded Then
+            DmsAddress1.SaveAddress()
             _salesLedgerCustomer.DmsObject.record("SlAccount") = dms.record("SlAccount")
             _salesLedgerCustomer.Update()
             tblClearedTransactions.DataSource = Nothing
-            dms.resetrecord("SlClear")
+            dms.resetrecord("SlCleared")
             dms.resetrecord("SlAccount")
             dms.record("SlAccountBak").StringVal = dms.record("SlAccount").StringVal
         End If
@@ -348,6 +350,7 @@ Partial Class frmSalesLedgerAccount
     End Sub
     Private Sub btnAddNote_Click(sender As Object, e As System.EventArgs) Handles btnAddNote.Click
         Dim note As String = dms.InputBox("Note", "Account Note", "")
+        If String.IsNullOrEmpty(note) Then Exit Sub
         dms.CreateRecordOnly("tmp")
         dms.Data("tmp") = _salesLedgerCustomer.AccountNo
         dms.Data("tmp", 2) = dmsuser.StaffNo
@@ -431,13 +434,15 @@ Partial Class frmSalesLedgerAccount
 
     Private Sub TableTransactions_RowClicked(rowno As Integer) Handles tableTransactions.RowClicked
         ' _currentRow is shared by both transaction grids. It holds the row last clicked in either
-        ' grid, and the nominal and invoice-note buttons read it.
+        ' grid, and the nominal buttons read it. The invoice-note button reads _transactionRow,
+        ' which only this grid sets.
         _currentRow = rowno
+        _transactionRow = rowno
         btnInvoiceNotes.Visible = True
         btnViewNominal.Visible = True
     End Sub
     Private Sub BtnInvoiceNotes_Click(sender As Object, e As EventArgs) Handles btnInvoiceNotes.Click
-        Dim f As New frmSalesLedgerLedgerInvoiceNote(Me.AccountNo, tableTransactions.Item(_currentRow, 0))
+        Dim f As New frmSalesLedgerLedgerInvoiceNote(Me.AccountNo, tableTransactions.Item(_transactionRow, 0))
         f.ShowDialog()
     End Sub
 
