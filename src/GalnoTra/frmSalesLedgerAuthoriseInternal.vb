@@ -100,7 +100,7 @@ Public Class frmSalesLedgerAuthoriseInternal
             Me.DmsReport1.EditColumn(5, True)
 
         Catch ex As Exception
-
+            WriteDiagnostics($"frmSalesLedgerAuthoriseInternal_Populate - Error: {ex.Message}")
         End Try
 
 
@@ -124,10 +124,12 @@ Public Class frmSalesLedgerAuthoriseInternal
                 clsDmsData.DmsMsgbox("Error: " & dms.data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Error Clearing Invoice")
             End If
 
+            Me.btnAuthorise.Enabled = False
             Await Populate()
 
         Catch ex As Exception
-            'do nothing
+            WriteDiagnostics($"frmSalesLedgerAuthoriseInternal_btnAuthorise_Click - Error: {ex.Message}")
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.Exclamation, "Error Clearing Invoice")
         End Try
 
     End Sub
