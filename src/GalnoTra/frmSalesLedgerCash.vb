@@ -107,7 +107,7 @@ Friend Class frmSalesLedgerCash
     Private Sub populateUnallocated()
         txtCash.Text = Format(SlCash.CashAmount / 100, "#,##0.00;-#,##0.00")
         txtUnAllocated.Text = Format(SlCash.UnAllocatedAmount / 100, "#,##0.00;-#,##0.00")
-        txtAllocated.Text = Format(SlCash.AllocatedAmount / 100, "#,##0.00;-#,##0.000")
+        txtAllocated.Text = Format(SlCash.AllocatedAmount / 100, "#,##0.00;-#,##0.00")
         ' Sum in pence: cash plus unallocated, less allocated, plus discount. Cash 10000,
         ' unallocated 0, allocated 9500 and discount 0 shows 50.00. Post stays enabled while this
         ' is zero or more.
@@ -143,9 +143,6 @@ Friend Class frmSalesLedgerCash
 
     Private Sub btnPost_Click(sender As Object, e As EventArgs) Handles btnPost.Click
         ProcessTransaction()
-        If _autopayment = True Then
-            btnCompleteBatch.PerformClick()
-        End If
     End Sub
 
 
@@ -278,7 +275,12 @@ Friend Class frmSalesLedgerCash
             btnCancel.Enabled = True
             btnPost.Enabled = True
             WriteDiagnostics("frmSalesLedgerCash.vb_ProcessTransaction - Error: " & ex.Message, Nothing)
+            DorleVo.clsDmsData.DmsMsgbox("Cash entry was not added: " & ex.Message, MsgBoxStyle.Exclamation, "Sales Ledger Cash Payment")
+            Exit Sub
         End Try
+        If _autopayment = True Then
+            btnCompleteBatch.PerformClick()
+        End If
     End Sub
 
 End Class
