@@ -16,6 +16,8 @@ Public Class frmSalesLedgerDetailedDebtors
         Try
             Me.rptDetailedDebtorListReport.ExportCsv()
         Catch ex As Exception
+            WriteDiagnostics($"frmSalesLedgerDetailedDebtors.vb_btnExport_Click - Error: {ex.Message}", Nothing)
+            clsDmsData.DmsMsgbox($"Export failed: {ex.Message}", MsgBoxStyle.Exclamation, "Detailed Debtors")
         End Try
     End Sub
 
@@ -23,6 +25,8 @@ Public Class frmSalesLedgerDetailedDebtors
         Try
             Me.rptDetailedDebtorListReport.Print("")
         Catch ex As Exception
+            WriteDiagnostics($"frmSalesLedgerDetailedDebtors.vb_btnPrint_Click - Error: {ex.Message}", Nothing)
+            clsDmsData.DmsMsgbox($"Print failed: {ex.Message}", MsgBoxStyle.Exclamation, "Detailed Debtors")
         End Try
     End Sub
 
