@@ -50,7 +50,7 @@ Public Class frmSalesLedgerImportInvoices
         Try
 
             'Open a stream to the local file & load
-            Dim fs As FileStream = File.OpenRead(dms.data("Data", 6, 0, 0))
+            Using fs As FileStream = File.OpenRead(dms.data("Data", 6, 0, 0))
             ' VB arrays are sized by upper bound, so a 100-byte file gives b(0 To 99); an empty
             ' file gives b(-1), a zero-length array.
             Dim b(fs.Length - 1) As Byte
@@ -62,6 +62,7 @@ Public Class frmSalesLedgerImportInvoices
             ' The server program reads the uploaded copy from field 5, not from the local path in
             ' field 6.
             dms.data("Data", 5, 0, 0) = serverPath
+            End Using
 
         Catch ex As Exception
             clsDmsData.DmsMsgbox("Error: The File You Have Selected Is Currently In Use!", MsgBoxStyle.Exclamation, "Import Invoices")
@@ -161,7 +162,7 @@ Public Class frmSalesLedgerImportInvoices
 
         Try
             'Open a stream to the local file & load
-            Dim fs As FileStream = File.OpenRead(dms.data("Recipt", 3, 0, 0))
+            Using fs As FileStream = File.OpenRead(dms.data("Recipt", 3, 0, 0))
             Dim b(fs.Length - 1) As Byte
             fs.Read(b, 0, fs.Length)
 
@@ -169,6 +170,7 @@ Public Class frmSalesLedgerImportInvoices
             Dim serverPath As String = FolderHelper.CombinedPath(FolderHelper.ServerImagesDirectory, $"{Dns.GetHostName}.csv")
             dms.WriteFile(serverPath, b)
             dms.data("Recipt", 4, 0, 0) = serverPath
+            End Using
 
         Catch ex As Exception
             clsDmsData.DmsMsgbox("Error: The File You Have Selected Is Currently In Use!", MsgBoxStyle.Exclamation, "Import Direct Debit Recipts")
@@ -223,7 +225,7 @@ Public Class frmSalesLedgerImportInvoices
 
         Try
             'Open a stream to the local file & load
-            Dim fs As FileStream = File.OpenRead(dms.data("Settlement", 3, 0, 0))
+            Using fs As FileStream = File.OpenRead(dms.data("Settlement", 3, 0, 0))
             Dim b(fs.Length - 1) As Byte
             fs.Read(b, 0, fs.Length)
 
@@ -231,6 +233,7 @@ Public Class frmSalesLedgerImportInvoices
             Dim serverPath As String = FolderHelper.CombinedPath(FolderHelper.ServerImagesDirectory, $"{Dns.GetHostName}.csv")
             dms.WriteFile(serverPath, b)
             dms.data("Settlement", 4, 0, 0) = serverPath
+            End Using
 
         Catch ex As Exception
             clsDmsData.DmsMsgbox("Error: The File You Have Selected Is Currently In Use!", MsgBoxStyle.Exclamation, "Import Direct Debit Settlement")
