@@ -136,7 +136,7 @@ Friend Class frmSalesLedgerInvoice
         Next
         _batch.addInvoicetoBatch(invoice)
         With dms
-            .set_datanumeric("BatchTot", 1, 0, 0, .get_datanumeric("BatchTot", 1, 0, 0) + CInt(invoice.InvoiceValue) * 100)
+            .set_datanumeric("BatchTot", 1, 0, 0, .get_datanumeric("BatchTot", 1, 0, 0) + CInt(invoice.InvoiceValue * 100))
         End With
         ' The invoice record is rebuilt and the alternative details cleared, so nothing from this
         ' entry carries into the next.
