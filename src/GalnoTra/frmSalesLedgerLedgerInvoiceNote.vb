@@ -26,8 +26,8 @@ Public Class frmSalesLedgerLedgerInvoiceNote
     End Sub
 
 
-    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        System.Threading.Tasks.Task.Run(Sub()
+    Private Async Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        Await System.Threading.Tasks.Task.Run(Sub()
                                             dms.CallProg("WIN.SALES.LEDGER.NOTE.WRITE", dms.record("Note"))
                                         End Sub
                                             )
