@@ -111,7 +111,7 @@ Partial Class frmSalesLedgerMatchCredit
         'btnCancel
         '
         Me.btnCancel.DefaultButton = False
-        Me.btnCancel.Enabled = False
+        Me.btnCancel.Enabled = True
         Me.btnCancel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnCancel.Location = New System.Drawing.Point(798, 386)
         Me.btnCancel.Name = "btnCancel"
