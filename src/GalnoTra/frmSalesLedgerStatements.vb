@@ -127,6 +127,8 @@ Public Class frmSalesLedgerStatements
 		For iListCtr = 1 To dms.Dcount("slcats", 1, 0)
 			If DmsTable1.RowChecked(iListCtr) Then
 				dms.data("slcats", 2, iListCtr, 0) = "1"
+			Else
+				dms.data("slcats", 2, iListCtr, 0) = "0"
 			End If
 		Next
 
@@ -229,7 +231,11 @@ Public Class frmSalesLedgerStatements
 
 		WriteDiagnostics("Finished Printing/Emailing", Nothing)
 		' The form closes once every account has been handled.
-		Me.Close()
+		If Me.InvokeRequired Then
+			Me.Invoke(New MethodInvoker(Sub() Me.Close()))
+		Else
+			Me.Close()
+		End If
 
 
 	End Sub
@@ -283,7 +289,10 @@ Public Class frmSalesLedgerStatements
 			' SendStatements runs off the UI thread so the form stays responsive. UpdateLabel is
 			' what lets it write to lblStatus safely from there.
 			Await Task.Run(Sub() SendStatements())
-		Catch
+		Catch ex As Exception
+			LogException(New DmsNavigatorException("Error in Send Statements", ex))
+			UpdateLabel(lblStatus, "Error generating statements")
+			clsDmsData.DmsMsgbox("Fatal Error generating statements: " & ex.Message, MsgBoxStyle.Critical, "Statements")
 		Finally
 			btnPrint.Enabled = True
 		End Try
