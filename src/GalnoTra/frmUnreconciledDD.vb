@@ -24,8 +24,9 @@ Public Class frmUnreconciledDD
             Await rptUnreconciled.PopulateCallAsync("WIN.SL.REPORT.UNRECONCILED.DD", dms.record("UnreconciledDD"), False)
 
         Catch ex As Exception
-            ' Failures are only logged here, so the form still opens with whatever the grid holds.
+            ' Failures are logged and the user is told, since the grid may be empty or out of date.
             WriteDiagnostics(String.Concat("frmUnreconciledDD.PopulateReport - Error: ", ex.Message), Nothing)
+            clsDmsData.DmsMsgbox("The unreconciled direct debit report could not be loaded.", MsgBoxStyle.Exclamation, Me.Text)
         End Try
 
     End Sub
