@@ -490,4 +490,62 @@ Public Class GalnoTraTests
         ' Bank line BT9 is matched to CB7 only, not to CB8 as well without asking.
         Assert.Single(answers.Calls, Function(c) c.Key = "WIN.CASH.BOOK.RECONCILE.TRANSACTION")
     End Sub
+
+    ''' <summary>
+    ''' Supplier S200's invoice of 120.00 with 20.00 VAT and these fields, whose Cyronia button opens the allocation of
+    ''' goods-in lines GI1 (100.00) and GI2 (50.00); act(form) runs on that dialog once it has loaded and on each prompt
+    ''' it opens (False: not ready). Returns the fields of the invoice handed back to the post.
+    ''' </summary>
+    Private Function Cyronia(fields As String(), act As Func(Of Form, Boolean)) As String()
+        Privileged()
+        Dim invoice As String = Nothing, messages As New List(Of String)
+        Dim lines = DmsPurchaseOrderTests.Report("LineýGI NoýOrder NoýParent GLýElementýDelivery Note RefýInvoice NoýBranchýDepartmentýDateýGoodsýInvoicedýBalanceýAllocatedýNoteýCost",
+                                                 "1ýGI1ýýP1ýE1ýDN1ýý1ý20ý20030ý100.00ý0ý100.00ýýýþ2ýGI2ýýP1ýE1ýDN2ýý1ý20ý20030ý50.00ý0ý50.00ýýý")
+        Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("WIN.PL.CYRONIA.GET"), lines, Nothing)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       Select Case f.GetType().Name
+                                                           Case "frmPurchaseLedgerCyroniaPost"
+                                                               If Dms(f).data("Invoice", 20) = "" Then Return False
+                                                               Return act(f)
+                                                           Case "frmDmsPopup" : Return act(f)
+                                                       End Select
+                                                       If n > 0 Then Return True
+                                                       Run(f, "PostInvoice")
+                                                       Dim post = Mdi(f, "frmPurchaseLedgerInvoicePost")
+                                                       For Each v In {"4=S200", "5=INV9", "6=F1", "7=" & Dms(post).data("Invoice", 2), "8=12000", "9=2000"}.Concat(fields)
+                                                           Dms(post).data("Invoice", CInt(v.Split("="c)(0))) = v.Split("="c)(1)
+                                                       Next
+                                                       Run(post, "btnCyronia_Click", Nothing, EventArgs.Empty)
+                                                       invoice = Dms(post).record("Invoice").StringVal
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, messages)
+            OpenFromMenu("Purchase Ledger")
+        End Using
+        Return invoice.Split("þ"c)
+    End Function
+
+    <Fact>
+    Public Sub Job3_KeepsTheInvoiceLinesWhenAWrongCyroniaAuthorityNumberIsTyped()
+        Privileged()
+        TestItems.Put("PARAMETERS", "CYRONIA.WRITE.OFF", "10")
+        TestItems.Put("PARAMETERS", "AUTHORITY.NUMBERS", New String("þ"c, 21) & "4321")
+        Try
+            ' The invoice has a nominal line of 60.00; writing off all the rest needs the authority number, and 1111 is not it.
+            Dim invoice = Cyronia({"11=5000", "12=6000", "13=1"}, Function(f)
+                                                                    If TypeOf f Is DorleVo.frmDmsPopup Then
+                                                                        DmsPurchaseOrderTests.Child(Of Control)(f, "TextBox1").Text = "1111"
+                                                                        DmsPurchaseOrderTests.Child(Of DorleVo.DmsButton)(f, "btnOk").PerformClick()
+                                                                    Else
+                                                                        Run(f, "btnClose_Click", Nothing, EventArgs.Empty)
+                                                                    End If
+                                                                    Return True
+                                                                End Function)
+            Assert.Equal("12000", invoice(7))
+            Assert.Equal({"5000", "6000", "1"}, invoice.Skip(10).Take(3))
+        Finally
+            TestItems.Put("PARAMETERS", "CYRONIA.WRITE.OFF", "")
+            TestItems.Put("PARAMETERS", "AUTHORITY.NUMBERS", "")
+        End Try
+    End Sub
 End Class
