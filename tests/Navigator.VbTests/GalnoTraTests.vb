@@ -548,4 +548,18 @@ Public Class GalnoTraTests
             TestItems.Put("PARAMETERS", "AUTHORITY.NUMBERS", "")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Job3_LeavesTheGoodsInLineTheInvoiceAllocatesOutOfTheCyroniaSearch()
+        ' The invoice already allocates 50.00 of GI1, so a search for "GI" lists GI2 alone.
+        Dim shown As New List(Of String)
+        Cyronia({"11=5000", "12=5000", "13=1", "15=GI1", "17=5000"}, Function(f)
+                                                                          Dms(f).data("Search", 1) = "GI"
+                                                                          Run(f, "txtGiNo_DmsUpdated")
+                                                                          shown.AddRange(CType(DmsPurchaseOrderTests.Member(f, "rptCyronia"), DorleVo.DmsReport).DataSource.Cast(Of DataRowView).Select(Function(r) CStr(r("GI No"))))
+                                                                          f.Close()
+                                                                          Return True
+                                                                      End Function)
+        Assert.Equal({"GI2"}, shown)
+    End Sub
 End Class
