@@ -562,4 +562,27 @@ Public Class GalnoTraTests
                                                                       End Function)
         Assert.Equal({"GI2"}, shown)
     End Sub
+
+    <Fact>
+    Public Sub Job4_AsksEachTimePayAllMeetsAHeldInvoice()
+        Privileged()
+        Dim messages As New List(Of String), total As String = Nothing
+        ' Supplier S200's only open item, invoice INV1 of 50.00, is HELD.
+        Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("WIN.PL.PAYMENT.LIST"), DmsPurchaseOrderTests.Report("IdýRefýDateýDueýTypeýValueýOutstandingýAgeýStatusýPaidýTrans", "T1ýINV1ý20030ý20060ýINVý50.00ý50.00ý0ýHELDýýINV"), Nothing)),
+              driver = Drive(Function(f, n)
+                                 If n = 0 Then Run(f, "Payments")
+                                 Dim payments = Mdi(f, "frmPurchaseLedgerPayments"), list = DmsPurchaseOrderTests.Member(payments, "rptTransactions")
+                                 If n = 0 Then Dms(payments).data("Account", 1) = "S200" : Run(payments, "populateAccount") : Return True
+                                 If list.DataSource Is Nothing OrElse list.DataSource.Count = 0 Then Return True
+                                 ' Pay All, then Pay All again to undo it; each HELD prompt is answered Yes.
+                                 DmsPurchaseOrderTests.Member(payments, "btnPayAll").PerformClick()
+                                 DmsPurchaseOrderTests.Member(payments, "btnPayAll").PerformClick()
+                                 total = Dms(payments).data("Account", 3)
+                                 Return False
+                             End Function, messages)
+            OpenFromMenu("Purchase Ledger")
+        End Using
+        Assert.Equal({"This Invoice is HELD, Pay anyway?", "This Invoice is HELD, Pay anyway?"}, messages)
+        Assert.Equal("0", total)
+    End Sub
 End Class
