@@ -585,4 +585,24 @@ Public Class GalnoTraTests
         Assert.Equal({"This Invoice is HELD, Pay anyway?", "This Invoice is HELD, Pay anyway?"}, messages)
         Assert.Equal("0", total)
     End Sub
+
+    <Fact>
+    Public Sub Job4_TakesOnlyTheLastDiscountEnteredOffTheTotal()
+        Privileged()
+        Dim messages As New List(Of String), total As String = Nothing
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 Run(f, "Payments")
+                                 Dim payments = Mdi(f, "frmPurchaseLedgerPayments")
+                                 ' A discount of 5.00 typed, then corrected to 3.00.
+                                 For Each discount In {"5.00", "3.00"}
+                                     CType(DmsPurchaseOrderTests.Member(payments, "DmsTextBox5"), DorleVo.DmsTextBox).Text = discount
+                                 Next
+                                 total = Dms(payments).data("Account", 3)
+                                 Return False
+                             End Function, messages)
+            OpenFromMenu("Purchase Ledger")
+        End Using
+        Assert.Equal("-300", total)
+    End Sub
 End Class
