@@ -605,4 +605,23 @@ Public Class GalnoTraTests
         End Using
         Assert.Equal("-300", total)
     End Sub
+
+    <Fact>
+    Public Sub Job3_PutsNoVatOnAnOrderInvoiceFromASupplierThatPaysNone()
+        Privileged()
+        Dim messages As New List(Of String), vat As String = Nothing
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 Run(f, "PostPoInvoice")
+                                 Dim post = Mdi(f, "frmPurchaseLedgerPoPost")
+                                 ' The supplier's account field 9 value 12 is set (an EC import), and an invoice of 120.00 is entered.
+                                 Dms(post).data("Account", 9, 12) = "1"
+                                 CType(DmsPurchaseOrderTests.Member(post, "txtInvoiceValue"), DorleVo.DmsTextBox).Text = "120.00"
+                                 vat = Dms(post).data("PlInvoice", 4)
+                                 Return False
+                             End Function, messages)
+            OpenFromMenu("Purchase Ledger")
+        End Using
+        Assert.Equal("0", vat)
+    End Sub
 End Class
