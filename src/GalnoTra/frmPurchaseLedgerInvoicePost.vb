@@ -199,7 +199,7 @@ Public Class frmPurchaseLedgerInvoicePost
                 If DmsMsgbox("Complete Batch?", MsgBoxStyle.YesNo, "Purchase Ledger Invoice") = MsgBoxResult.Yes Then
                     ' Batch field 1 is the Print Batch Report check box. _BatchNo is set only by a
                     ' successful post in this form.
-                    If dms.get_datanumeric("Batch", 1, 0, 0) Then
+                    If dms.get_datanumeric("Batch", 1, 0, 0) AndAlso _BatchNo <> "" Then
                         ' print batch
                         Dim fnc As New DmsObjects.Functions
                         With fnc
