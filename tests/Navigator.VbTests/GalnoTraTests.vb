@@ -624,4 +624,27 @@ Public Class GalnoTraTests
         End Using
         Assert.Equal("0", vat)
     End Sub
+
+    <Fact>
+    Public Sub Job5_PostsAPurchaseJournalWithEachReferenceOnItsOwnNominalLineAfterALineIsRemoved()
+        Privileged()
+        Dim data = CallsOf("Nominal Ledger", "WIN.PL.POST.INVOICE",
+                           Sub(f)
+                               Run(f, "PurchaseJournal")
+                               Dim journal = Mdi(f, "frmPurchaseLedgerJournal")
+                               For Each v In {"4=S200", "5=INV9", "7=" & Dms(journal).data("Invoice", 2), "8=12000", "9=2000"}
+                                   Dms(journal).data("Invoice", CInt(v.Split("="c)(0))) = v.Split("="c)(1)
+                               Next
+                               ' Lines 5000 (REFA) and 5100 (REFB); the first is removed and 7000 (REFC) makes up the net.
+                               For Each line In {"5000=4000=REFA", "5100=6000=REFB", "", "7000=4000=REFC"}
+                                   If line = "" Then Run(journal, "tableNominal_RowSelected", 1) : Continue For
+                                   For i = 1 To 3
+                                       Dms(journal).data("Nominal", i) = line.Split("="c)(i - 1)
+                                   Next
+                                   Run(journal, "btnAdd_Click", Nothing, EventArgs.Empty)
+                               Next
+                               Run(journal, "btnPost_Click", Nothing, EventArgs.Empty)
+                           End Sub)
+        Assert.Equal({"5100ý7000", "6000ý4000", "1ý1", "REFBýREFC"}, data.Split("þ"c).Skip(10).Take(4))
+    End Sub
 End Class
