@@ -647,4 +647,26 @@ Public Class GalnoTraTests
                            End Sub)
         Assert.Equal({"5100ý7000", "6000ý4000", "1ý1", "REFBýREFC"}, data.Split("þ"c).Skip(10).Take(4))
     End Sub
+
+    <Fact>
+    Public Sub Job3_LetsTheUserRetryOrCancelAnInvoiceImportWhoseFileIsGone()
+        Privileged()
+        Dim buttons As Boolean() = Nothing, messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 Run(f, "BarButtonItem2_ItemClick_1", Nothing, Nothing)
+                                 Dim import = Mdi(f, "frmPurchaseLedgerImportInvoices")
+                                 Dms(import).data("Data", 1) = DorleVo.clsDmsData.Date()
+                                 Dms(import).data("Data", 6) = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".csv")
+                                 Try
+                                     Run(import, "btnImport_Click", Nothing, EventArgs.Empty)
+                                 Catch ex As TargetInvocationException ' the failed read is still reported as before
+                                 End Try
+                                 buttons = {CType(DmsPurchaseOrderTests.Member(import, "btnImport"), Control).Enabled, CType(DmsPurchaseOrderTests.Member(import, "btnCancel"), Control).Enabled}
+                                 Return False
+                             End Function, messages)
+            OpenFromMenu("Purchase Ledger")
+        End Using
+        Assert.Equal({True, True}, buttons)
+    End Sub
 End Class
