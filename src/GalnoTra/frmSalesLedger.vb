@@ -36,11 +36,12 @@ Public Class frmSalesLedger
         Static frm As frmSalesLedgerAccount = New frmSalesLedgerAccount
         ' Every screen opened this way routes its Closed event to FormClosed, so closing it brings
         ' the account enquiry back to the front.
-        AddHandler frm.Closed, AddressOf FormClosed
         Try
             ' A closed MDI child is disposed, so IsDisposed marks a window that must be rebuilt
             ' before it can be shown again.
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerAccount
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 ' MdiParent is set before Show so the screen opens inside this window, not as a
@@ -51,21 +52,22 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
             ' On any exception the instance is dropped and the method calls itself to start again
             ' with a fresh form.
             frm = Nothing
-            If Not retrying Then retrying = True : AccountEnquiry() : retrying = False
+            If Not retrying Then retrying = True : AccountEnquiry() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Account Enquiry")
         End Try
     End Sub
 
     Private Sub InvoicePosting()
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmSalesLedgerInvoice = New frmSalesLedgerInvoice
-        AddHandler frm.Closed, AddressOf FormClosed
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerInvoice
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -74,11 +76,11 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
 
             frm = Nothing
-            If Not retrying Then retrying = True : InvoicePosting() : retrying = False
+            If Not retrying Then retrying = True : InvoicePosting() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Invoice Posting")
         End Try
     End Sub
 
@@ -86,10 +88,10 @@ Public Class frmSalesLedger
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmSalesLedgerCash = New frmSalesLedgerCash
 
-        AddHandler frm.Closed, AddressOf FormClosed
-
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerCash
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -98,11 +100,11 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
 
             frm = Nothing
-            If Not retrying Then retrying = True : ReceiptPosting() : retrying = False
+            If Not retrying Then retrying = True : ReceiptPosting() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Receipt Posting")
         End Try
     End Sub
 
