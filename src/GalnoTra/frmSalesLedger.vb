@@ -120,10 +120,10 @@ Public Class frmSalesLedger
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmSalesLedgerDebtors = New frmSalesLedgerDebtors
 
-        AddHandler frm.Closed, AddressOf FormClosed
-
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerDebtors
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -132,11 +132,11 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
 
             frm = Nothing
-            If Not retrying Then retrying = True : DebtorsList() : retrying = False
+            If Not retrying Then retrying = True : DebtorsList() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Debtors List")
         End Try
     End Sub
 
@@ -146,9 +146,10 @@ Public Class frmSalesLedger
     Private Sub BatchReport()
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmNominalLedgerBatchReport = New frmNominalLedgerBatchReport
-        AddHandler frm.Closed, AddressOf FormClosed
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmNominalLedgerBatchReport
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -157,20 +158,21 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
 
             frm = Nothing
-            If Not retrying Then retrying = True : BatchReport() : retrying = False
+            If Not retrying Then retrying = True : BatchReport() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Batch Report")
         End Try
     End Sub
 
     Private Sub Statements()
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmSalesLedgerStatements = New frmSalesLedgerStatements
-        AddHandler frm.Closed, AddressOf FormClosed
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerStatements
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -179,11 +181,11 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
 
             frm = Nothing
-            If Not retrying Then retrying = True : Statements() : retrying = False
+            If Not retrying Then retrying = True : Statements() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Statements")
         End Try
     End Sub
 
@@ -191,10 +193,10 @@ Public Class frmSalesLedger
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmSalesLedgerCustomerList = New frmSalesLedgerCustomerList
 
-        AddHandler frm.Closed, AddressOf FormClosed
-
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerCustomerList
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -203,20 +205,21 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
 
             frm = Nothing
-            If Not retrying Then retrying = True : CustomerList() : retrying = False
+            If Not retrying Then retrying = True : CustomerList() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Customer List")
         End Try
     End Sub
 
     Private Sub Setup()
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmSalesLedgerSetup = New frmSalesLedgerSetup
-        AddHandler frm.Closed, AddressOf FormClosed
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerSetup
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -225,19 +228,20 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
             frm = Nothing
-            If Not retrying Then retrying = True : Setup() : retrying = False
+            If Not retrying Then retrying = True : Setup() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Setup")
         End Try
     End Sub
 
     Private Sub Journal()
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmSalesLedgerJournal = New frmSalesLedgerJournal
-        AddHandler frm.Closed, AddressOf FormClosed
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerJournal
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -246,19 +250,20 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
             frm = Nothing
-            If Not retrying Then retrying = True : Journal() : retrying = False
+            If Not retrying Then retrying = True : Journal() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Journal")
         End Try
     End Sub
 
     Private Sub TurnoverReport()
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmSalesLedgerTurnoverReport = New frmSalesLedgerTurnoverReport
-        AddHandler frm.Closed, AddressOf FormClosed
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerTurnoverReport
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -267,20 +272,21 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
 
             frm = Nothing
-            If Not retrying Then retrying = True : TurnoverReport() : retrying = False
+            If Not retrying Then retrying = True : TurnoverReport() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Turnover Report")
         End Try
 
     End Sub
     Private Sub DetailedDebtors()
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmSalesLedgerDetailedDebtors = New frmSalesLedgerDetailedDebtors
-        AddHandler frm.Closed, AddressOf FormClosed
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerDetailedDebtors
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -289,11 +295,11 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
 
             frm = Nothing
-            If Not retrying Then retrying = True : DetailedDebtors() : retrying = False
+            If Not retrying Then retrying = True : DetailedDebtors() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Detailed Debtors")
         End Try
 
     End Sub
@@ -394,9 +400,10 @@ Public Class frmSalesLedger
     Private Sub ConsolidatedInvoices()
         'If this is the First time in or the form no longer exists, create it
         Static frm As frmSalesLedgerConsolidatedInvoices = New frmSalesLedgerConsolidatedInvoices
-        AddHandler frm.Closed, AddressOf FormClosed
         Try
             If IsNothing(frm) OrElse frm.IsDisposed Then frm = New frmSalesLedgerConsolidatedInvoices
+            RemoveHandler frm.Closed, AddressOf FormClosed
+            AddHandler frm.Closed, AddressOf FormClosed
             With frm
                 .SuspendLayout()
                 .MdiParent = Me
@@ -405,11 +412,11 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
 
             frm = Nothing
-            If Not retrying Then retrying = True : ConsolidatedInvoices() : retrying = False
+            If Not retrying Then retrying = True : ConsolidatedInvoices() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Consolidated Invoices")
         End Try
     End Sub
 
@@ -459,11 +466,11 @@ Public Class frmSalesLedger
                 .Show()
                 .ResumeLayout()
             End With
-        Catch
+        Catch ex As Exception
 
 
             frm = Nothing
-            If Not retrying Then retrying = True : ImportInvoices() : retrying = False
+            If Not retrying Then retrying = True : ImportInvoices() : retrying = False Else DmsMsgbox(ex.Message, MsgBoxStyle.Critical, "Import Invoices")
         End Try
     End Sub
 
