@@ -433,10 +433,8 @@ Partial Class frmSalesLedgerAccount
     End Sub
 
     Private Sub TableTransactions_RowClicked(rowno As Integer) Handles tableTransactions.RowClicked
-        ' _currentRow is shared by both transaction grids. It holds the row last clicked in either
-        ' grid, and the nominal buttons read it. The invoice-note button reads _transactionRow,
-        ' which only this grid sets.
-        _currentRow = rowno
+        ' _transactionRow holds the row last clicked in this grid, and the invoice-note and nominal
+        ' buttons read it; _currentRow holds the cleared grid's, for that grid's nominal button.
         _transactionRow = rowno
         btnInvoiceNotes.Visible = True
         btnViewNominal.Visible = True
@@ -480,7 +478,7 @@ Partial Class frmSalesLedgerAccount
         ' Any error while reading the row or opening the nominal view is ignored.
         Try
             Dim invoiceNo As String
-            invoiceNo = tableTransactions.Item(_currentRow, 11)
+            invoiceNo = tableTransactions.Item(_transactionRow, 11)
 
             Dim f As New frmViewNominal(invoiceNo)
             f.ShowDialog()
