@@ -669,4 +669,32 @@ Public Class GalnoTraTests
         End Using
         Assert.Equal({True, True}, buttons)
     End Sub
+    <Fact>
+    Public Sub Job10_ClearsNoOtherInvoiceWhenAuthoriseIsPressedAgainAfterAClear()
+        Privileged()
+        Dim messages As New List(Of String), cleared = False, pressed = 0
+        ' INT1 and INT2 are listed; once INT1 is cleared the list holds INT2 alone, in INT1's row.
+        Using answers = _server.Answering(Function(prog, data)
+                                              If prog = "WIN.SL.INTERNAL.INVOICE.CLEAR" Then cleared = True
+                                              If Not data.StartsWith("WIN.SL.INTERNAL.INVOICES.REPORT") Then Return Nothing
+                                              Return DmsPurchaseOrderTests.Report("A/C NoýInvoice NoýDateýValueýDetailsýNote", If(cleared, "", "INT1ý50012ý20030ý120.00ýVALETýþ") & "INT2ý50013ý20030ý80.00ýVALETý")
+                                          End Function),
+              driver = Drive(Function(f, n)
+                                 If n = 0 Then Run(f, "AuthoriseInternal") : Return True
+                                 Dim internal = Mdi(f, "frmSalesLedgerAuthoriseInternal"), list = DmsPurchaseOrderTests.Member(internal, "DmsReport1")
+                                 If list.DataSource Is Nothing OrElse list.DataSource.Count = 0 Then Return True
+                                 If pressed = 0 Then
+                                     Run(internal, "DmsReport1_RowClicked", 0)
+                                 ElseIf list.DataSource.Count <> 1 Then
+                                     Return True
+                                 End If
+                                 ' Pressed again, without a row clicked, once the list was reloaded.
+                                 DmsPurchaseOrderTests.Member(internal, "btnAuthorise").PerformClick()
+                                 pressed += 1
+                                 Return pressed < 2
+                             End Function, messages)
+            OpenFromMenu("Managers Toolkit", "Workshop")
+            Assert.Equal({"INT1þ50012þ7þ1"}, answers.Calls.Where(Function(c) c.Key = "WIN.SL.INTERNAL.INVOICE.CLEAR").Select(Function(c) c.Value))
+        End Using
+    End Sub
 End Class
