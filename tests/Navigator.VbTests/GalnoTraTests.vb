@@ -697,4 +697,25 @@ Public Class GalnoTraTests
             Assert.Equal({"INT1þ50012þ7þ1"}, answers.Calls.Where(Function(c) c.Key = "WIN.SL.INTERNAL.INVOICE.CLEAR").Select(Function(c) c.Value))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Job1_BringsTheAccountEnquiryBackWhenAReopenedReceiptPostingIsClosed()
+        Privileged()
+        Dim messages As New List(Of String), enquiry As Form = Nothing
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 If n > 0 Then Return False
+                                 ' Receipt posting closed brings the enquiry back; the enquiry is closed, and the receipt posting opened and closed again.
+                                 Run(f, "ReceiptPosting")
+                                 Mdi(f, "frmSalesLedgerCash").Close()
+                                 Mdi(f, "frmSalesLedgerAccount").Close()
+                                 Run(f, "ReceiptPosting")
+                                 Mdi(f, "frmSalesLedgerCash").Close()
+                                 enquiry = f.MdiChildren.FirstOrDefault(Function(c) c.GetType().Name = "frmSalesLedgerAccount" AndAlso Not c.IsDisposed)
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Sales Ledger")
+        End Using
+        Assert.NotNull(enquiry)
+    End Sub
 End Class
