@@ -718,4 +718,30 @@ Public Class GalnoTraTests
         End Using
         Assert.NotNull(enquiry)
     End Sub
+
+    <Fact>
+    Public Sub Job1_WritesTheEditedAddressOfTheLoadedAccountWhenANewOneIsStarted()
+        Privileged()
+        Dim messages As New List(Of String), writes As List(Of String) = Nothing
+        ' Account C100 with no address yet, and its transactions, of which the last row holds the totals.
+        Using answers = _server.Answering(Function(prog, data)
+                                              If prog = "WIN.SL.READ.ACCOUNT" Then Return "ACME LTD"
+                                              Return If(data.StartsWith("WIN.SL.TRANSACTION.LIST"), DmsPurchaseOrderTests.Report("DateýRefýDetailsýDebitýCreditýBalance", "20030ýINV1ýVALETý120.00ýý120.00þýýTOTALý120.00ý0.00ý120.00"), Nothing)
+                                          End Function),
+              driver = Drive(Function(f, n)
+                                 If n = 0 Then Run(f, "AccountEnquiry")
+                                 Dim account = Mdi(f, "frmSalesLedgerAccount")
+                                 If n = 0 Then Dms(account).data("SalesLedgerId", 1) = "C100" : Run(account, "PopulateAccount") : Return True
+                                 ' Once the account's address is linked, the address is edited and New is clicked.
+                                 If writes IsNot Nothing Then Return False
+                                 If Dms(account).data("SlAccount", 2, 1) = "" Then Return True
+                                 Dms(account).data("ADDRESS*", 1) = "1 HIGH STREET"
+                                 Run(account, "BtnNew_Click", Nothing, EventArgs.Empty)
+                                 writes = answers.Calls.Where(Function(c) c.Key = "WIN.WRITE.ITEM" AndAlso c.Value.StartsWith("ADDRESSESþ")).Select(Function(c) c.Value).ToList()
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Sales Ledger")
+        End Using
+        Assert.Contains(writes, Function(w) w.Contains("1 HIGH STREET"))
+    End Sub
 End Class
