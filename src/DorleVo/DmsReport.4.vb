@@ -121,7 +121,7 @@ Partial Public Class DmsReport
             ' Opens the Preview window.
             PreviewPrintableComponent(Me.GridControl1, Me.GridControl1.LookAndFeel)
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 

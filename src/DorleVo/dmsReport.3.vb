@@ -472,6 +472,7 @@ Partial Public Class DmsReport
                 Call ExportCsv(SaveFileDialog1.FileName, False)
             End If
         Catch ex As Exception
+            clsDmsData.DmsMsgbox("Error: " & ex.Message, MsgBoxStyle.OkOnly, Nothing)
         End Try
     End Sub
 
