@@ -744,4 +744,28 @@ Public Class GalnoTraTests
         End Using
         Assert.Contains(writes, Function(w) w.Contains("1 HIGH STREET"))
     End Sub
+
+    <Fact>
+    Public Sub Job1_AddsTheInvoiceValueWithItsPenceToTheBatchTotal()
+        Privileged()
+        Dim total As String = Nothing, messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 If n > 0 Then Return False
+                                 Run(f, "InvoicePosting")
+                                 Dim invoice = Mdi(f, "frmSalesLedgerInvoice")
+                                 ' Account C100's invoice of 120.45, dated on the nominal date, all on nominal 4000.
+                                 For Each v In {"1=C100", "2=" & Dms(invoice).data("Batch", 1), "3=12045", "10=4000", "11=12045"}
+                                     Dms(invoice).data("Invoice", CInt(v.Split("="c)(0))) = v.Split("="c)(1)
+                                 Next
+                                 Run(invoice, "BtnPost_Click", Nothing, EventArgs.Empty)
+                                 total = Dms(invoice).data("BatchTot", 1)
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Sales Ledger")
+        End Using
+        Assert.Empty(messages)
+        Assert.Equal("12045", total)
+    End Sub
+
 End Class
