@@ -768,4 +768,22 @@ Public Class GalnoTraTests
         Assert.Equal("12045", total)
     End Sub
 
+    <Fact>
+    Public Sub Job1_TellsTheUserACashEntryPostedBeforeItsAllocationWasNotAdded()
+        Privileged()
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 If n > 0 Then Return False
+                                 Run(f, "ReceiptPosting")
+                                 Dim cash = Mdi(f, "frmSalesLedgerCash")
+                                 Dms(cash).data("SlCash", 1) = "C100"
+                                 Dms(cash).data("SlCash", 2) = "5000"
+                                 Run(cash, "btnPost_Click", Nothing, EventArgs.Empty)
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("Sales Ledger")
+        End Using
+        Assert.StartsWith("Cash entry was not added", Assert.Single(messages))
+    End Sub
 End Class
