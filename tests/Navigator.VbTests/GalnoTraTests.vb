@@ -786,4 +786,28 @@ Public Class GalnoTraTests
         End Using
         Assert.StartsWith("Cash entry was not added", Assert.Single(messages))
     End Sub
+
+    <Fact>
+    Public Sub Job1_TellsTheUserWhenTheUnreconciledDirectDebitReportFails()
+        Dim saved = Extensions.Global.DmsUser.Licence, messages As New List(Of String)
+        Try
+            Extensions.Global.DmsUser.Licence = "RIVERVALE"
+            Privileged()
+            ' The stand-in answers the report program with nothing, as a failed report does.
+            Using answers = _server.Answering(New Dictionary(Of String, String)),
+                  driver = Drive(Function(f, n)
+                                     If f.GetType().Name = "frmUnreconciledDD" Then Return messages.Count = 0 AndAlso n < 50
+                                     Run(f, "ImportInvoices")
+                                     Run(Mdi(f, "frmSalesLedgerImportInvoices"), "btnUnreconciled_Click", Nothing, EventArgs.Empty)
+                                     Return False
+                                 End Function, messages)
+                OpenFromMenu("Sales Ledger")
+                Assert.NotNull(Called(answers, "WIN.SL.REPORT.UNRECONCILED.DD"))
+            End Using
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+            Privileged()
+        End Try
+        Assert.Contains("The unreconciled direct debit report could not be loaded.", messages)
+    End Sub
 End Class
