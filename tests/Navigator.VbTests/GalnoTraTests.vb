@@ -810,4 +810,30 @@ Public Class GalnoTraTests
         End Try
         Assert.Contains("The unreconciled direct debit report could not be loaded.", messages)
     End Sub
+
+    <Fact>
+    Public Sub Job9_KeepsTheSage200OffsetWhenItsPromptIsCancelled()
+        Dim saved = Extensions.Global.DmsUser.Licence, messages As New List(Of String), failed As Exception = Nothing
+        Try
+            Extensions.Global.DmsUser.Licence = "Sage200"
+            Privileged()
+            Using answers = _server.Answering(New Dictionary(Of String, String)),
+                  driver = Drive(Function(f, n)
+                                     If f.GetType().Name = "frmDmsPopup" Then DmsPurchaseOrderTests.Child(Of DorleVo.DmsButton)(f, "btnCancel").PerformClick() : Return True
+                                     ' The Customer job type has no offset yet, so its prompt starts empty.
+                                     Try
+                                         Run(f, "tblWorksCategories_RowSelected", 1)
+                                     Catch ex As Exception
+                                         failed = If(ex.InnerException, ex)
+                                     End Try
+                                     Return False
+                                 End Function, messages)
+                OpenFromMenu("Sage 200 Setup")
+            End Using
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+            Privileged()
+        End Try
+        Assert.Null(failed)
+    End Sub
 End Class
