@@ -836,4 +836,33 @@ Public Class GalnoTraTests
         End Try
         Assert.Null(failed)
     End Sub
+
+    <Fact>
+    Public Sub Job9_SavesNoEmptySageCodeToIgnoreWhenItsPromptIsCancelled()
+        Privileged()
+        Dim saved = Extensions.Global.DmsUser.Licence, messages As New List(Of String)
+        ' Code 4000 is already ignored.
+        Dim codes As New DorleVo.clsDmsData
+        codes.createrecord("Ignore", "PARAMETERS", "SAGE.NOMINAL.CODES.TO.IGNORE", DorleVo.clsDmsData.ReadAction.ReadRecord)
+        codes.data("Ignore", 1) = "4000"
+        codes.WriteRecord("Ignore")
+        Try
+            Extensions.Global.DmsUser.Licence = "Sage"
+            Privileged()
+            Using answers = _server.Answering(New Dictionary(Of String, String)),
+                  driver = Drive(Function(f, n)
+                                     If f.GetType().Name = "frmDmsPopup" Then DmsPurchaseOrderTests.Child(Of DorleVo.DmsButton)(f, "btnCancel").PerformClick() : Return True
+                                     DmsPurchaseOrderTests.Child(Of DorleVo.DmsButton)(f, "btnNomIgnore").PerformClick()
+                                     DmsPurchaseOrderTests.Child(Of DorleVo.DmsButton)(f, "btnSave").PerformClick()
+                                     Return True
+                                 End Function, messages)
+                OpenFromMenu("Sage Setup")
+            End Using
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+            Privileged()
+        End Try
+        codes.createrecord("Ignore", "PARAMETERS", "SAGE.NOMINAL.CODES.TO.IGNORE", DorleVo.clsDmsData.ReadAction.ReadRecord)
+        Assert.Equal("4000", codes.record("Ignore").StringVal)
+    End Sub
 End Class
