@@ -865,4 +865,24 @@ Public Class GalnoTraTests
         codes.createrecord("Ignore", "PARAMETERS", "SAGE.NOMINAL.CODES.TO.IGNORE", DorleVo.clsDmsData.ReadAction.ReadRecord)
         Assert.Equal("4000", codes.record("Ignore").StringVal)
     End Sub
+
+    <Fact>
+    Public Sub Job5_KeepsTheRecurringJournalPostOpenWhenNoPostingDateIsEntered()
+        Privileged()
+        Dim messages As New List(Of String), closed As Boolean? = Nothing
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 If f.GetType().Name <> "frmNominalLedger" OrElse n > 0 Then Return False
+                                 Run(f, "PostRecurringJournals")
+                                 Dim post = Mdi(f, "frmNominalLedgerRecurringJournalPost")
+                                 Run(post, "btnPost_Click", Nothing, EventArgs.Empty)
+                                 closed = post.IsDisposed
+                                 Return False
+                             End Function, messages)
+            OpenFromMenu("Nominal Ledger")
+        End Using
+        Assert.Contains("Please enter a posting date.", messages)
+        Assert.False(closed)
+    End Sub
+
 End Class
