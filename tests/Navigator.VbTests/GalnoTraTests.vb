@@ -885,4 +885,27 @@ Public Class GalnoTraTests
         Assert.False(closed)
     End Sub
 
+    <Fact>
+    Public Sub Job5_KeepsTheMatchingOpenWhenTheServerRefusesTheLink()
+        Privileged()
+        Dim messages As New List(Of String), closed As Boolean? = Nothing
+        Using answers = _server.Answering(Function(prog, data)
+                                              If data.StartsWith("WIN.NOMINAL.TRANSACTIONS.") Then Return DmsPurchaseOrderTests.Report("#ýAmount", If(data.StartsWith("WIN.NOMINAL.TRANSACTIONS.LINKED"), "T1ý100.00þT2ý-100.00", "T3ý25.00"))
+                                              Return If(prog = "WIN.NOMINAL.LINK.TRANSACTIONS", "0þPeriod closed", Nothing)
+                                          End Function),
+              driver = Drive(Function(f, n)
+                                 If f.GetType().Name <> "frmNominalLedger" OrElse closed IsNot Nothing Then Return False
+                                 If n = 0 Then Run(f, "btnLinkNominal_ItemClick", Nothing, Nothing)
+                                 Dim matching = Mdi(f, "frmNominalLedgerUnlinkedMatching"), linked = DmsPurchaseOrderTests.Member(matching, "tblLinked")
+                                 If n = 0 Then Run(matching, "btnRetrieve_Click", Nothing, EventArgs.Empty)
+                                 If linked.DataSource Is Nothing OrElse linked.DataSource.Count = 0 Then Return True
+                                 Run(matching, "btnPost_Click", Nothing, EventArgs.Empty)
+                                 closed = matching.IsDisposed
+                                 Return False
+                             End Function, messages)
+            OpenFromMenu("Nominal Ledger")
+        End Using
+        Assert.Contains("Error: Period closed", messages)
+        Assert.False(closed)
+    End Sub
 End Class
