@@ -13,8 +13,6 @@ Public Class frmSalesPurchaseJournal
     Private Sub btnPost_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPost.Click
         Try
 
-            ' The Finally still runs after each Return, so a missing-field message is followed by
-            ' the form closing.
             If dms.data("Journal", 1) = "" Then
                 DmsMsgbox("No Date Entered!", MsgBoxStyle.Exclamation, "SL > PL Journal")
                 Return
@@ -47,9 +45,8 @@ Public Class frmSalesPurchaseJournal
         Catch ex As Exception
             ' Errors only go to diagnostics, and the user sees no message before the form closes.
             Me.WriteDiagnostics("GalnoTra.frmSalesPurchaseJournal.btnPost_Click() - Error: " & ex.Message, Nothing)
-        Finally
-            Me.Close()
         End Try
+        Me.Close()
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
