@@ -45,14 +45,13 @@ Public Class frmNominalLedgerTrialBalanceDetail
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Try
-            ' Writes back whatever the text box left in the record; the form closes even if this
-            ' call fails.
+            ' Writes back whatever the text box left in the record; the form closes only once this
+            ' call has gone through.
             dms.CallProg("WIN.NOMINAL.COMPOSITE.CODE.SET", dms.record("CompositeCode"))
-
+            Me.Close()
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalLedgerTrialBalanceDetail.btnClose_Click() - Error: " & ex.Message)
-        Finally
-            Me.Close()
+            DorleVo.clsDmsData.DmsMsgbox("The composite code could not be saved: " & ex.Message, MsgBoxStyle.Exclamation, "Trial Balance Detail")
         End Try
     End Sub
 
