@@ -669,6 +669,7 @@ Public Class GalnoTraTests
         End Using
         Assert.Equal({True, True}, buttons)
     End Sub
+
     <Fact>
     Public Sub Job10_ClearsNoOtherInvoiceWhenAuthoriseIsPressedAgainAfterAClear()
         Privileged()
