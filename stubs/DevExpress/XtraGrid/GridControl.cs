@@ -77,7 +77,7 @@ namespace DevExpress.XtraGrid
 		public void EndUpdate() { if (updateCount > 0) updateCount--; Rebind(); }
 		internal bool Updating => initCount > 0 || updateCount > 0;
 
-		public void RefreshDataSource() { Binding.ResetBindings(false); ApplyView(); }
+		public void RefreshDataSource() { if (mainView is ColumnView v) v.RefreshRows(); else Binding.ResetBindings(false); }
 		public void ForceInitialize() { Rebind(); }
 		public BaseView GetViewAt(Point pt) => mainView;
 

@@ -100,7 +100,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		public GridColumn FocusedColumn
 		{
 			get { var c = grid?.Grid.CurrentCell; return c == null ? null : grid.Grid.Columns[c.ColumnIndex].Tag as GridColumn; }
-			set { var g = grid?.Grid; if (g == null || value == null || g.CurrentRow == null) return; foreach (DataGridViewColumn dc in g.Columns) if (dc.Tag == value && dc.Visible) g.CurrentCell = g.CurrentRow.Cells[dc.Index]; }
+			set { var g = grid?.Grid; var dc = g?.Columns.Cast<DataGridViewColumn>().FirstOrDefault(c => c.Tag == value && c.Visible); if (value != null && dc != null && g.CurrentRow != null) g.CurrentCell = g.CurrentRow.Cells[dc.Index]; }
 		}
 
 		GridControl grid => GridControl;
@@ -228,6 +228,16 @@ namespace DevExpress.XtraGrid.Views.Base
 
 		// ---- showing in the DataGridView ----
 		int prevRow = GridControl.InvalidRowHandle, lastCount;
+		bool refreshing;
+		/// <summary>Reads the rows again as the real grid does: the focused row and column stay, and focus moves are told once, only where it really moved.</summary>
+		internal void RefreshRows()
+		{
+			int row = FocusedRowHandle; var column = FocusedColumn; bool outer = !refreshing;
+			refreshing = true;
+			try { GridControl.Binding.ResetBindings(false); GridControl.ApplyView(); FocusedRowHandle = row; FocusedColumn = column; }
+			finally { refreshing = !outer; }
+			if (outer) { OnPositionChanged(this, EventArgs.Empty); OnCurrentCellChanged(this, EventArgs.Empty); }
+		}
 		internal override void Attach()
 		{
 			base.Attach();
@@ -254,7 +264,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		void OnPositionChanged(object s, EventArgs e)
 		{
 			int now = FocusedRowHandle;
-			if (now == prevRow) return;
+			if (now == prevRow || refreshing) return;
 			var a = new FocusedRowChangedEventArgs(prevRow, now);
 			prevRow = now;
 			FocusedRowChanged?.Invoke(this, a);
@@ -279,7 +289,7 @@ namespace DevExpress.XtraGrid.Views.Base
 		void OnCurrentCellChanged(object s, EventArgs e)
 		{
 			var c = FocusedColumn;
-			if (c == lastFocusedColumn) return;
+			if (c == lastFocusedColumn || refreshing) return;
 			var a = new FocusedColumnChangedEventArgs(lastFocusedColumn, c);
 			lastFocusedColumn = c;
 			FocusedColumnChanged?.Invoke(this, a);
