@@ -909,4 +909,28 @@ Public Class GalnoTraTests
         Assert.Contains("Error: Period closed", messages)
         Assert.False(closed)
     End Sub
+
+    <Fact>
+    Public Sub Job3_AllocatesEachAmountTypedInTheCyroniaGridToItsOwnGoodsInLine()
+        ' 30.00 is typed into GI1's Allocated cell and the user moves down to GI2; then a search for "GI2" shows GI2
+        ' alone, as the grid's first row though it is the second line, and 20.00 typed into its Allocated cell, the
+        ' focus moving on to the Note cell, allocates it to GI2 (line index 1) beside GI1's (line index 0).
+        Dim allocation As String() = Nothing
+        Cyronia(New String() {}, Function(f)
+                                     Dim view = CType(DmsPurchaseOrderTests.Member(f, "rptCyronia"), DorleVo.DmsReport).GridView1
+                                     view.FocusedRowHandle = 0
+                                     view.FocusedColumn = view.Columns("Allocated")
+                                     view.SetRowCellValue(0, "Allocated", "30")
+                                     view.FocusedRowHandle = 1
+                                     Dms(f).data("Search", 1) = "GI2"
+                                     Run(f, "txtGiNo_DmsUpdated")
+                                     view.FocusedColumn = view.Columns("Allocated")
+                                     view.SetRowCellValue(0, "Allocated", "20")
+                                     view.FocusedColumn = view.Columns("Note")
+                                     allocation = {Dms(f).data("Invoice", 15), Dms(f).data("Invoice", 17), Dms(f).data("Invoice", 21)}
+                                     f.Close()
+                                     Return True
+                                 End Function)
+        Assert.Equal({"GI1ýGI2", "3000ý2000", "0ý1"}, allocation)
+    End Sub
 End Class
