@@ -981,22 +981,12 @@ Public Class User
                 i += 1
             Next
 
-            Dim svMajor As Long = 0
-            If Not Long.TryParse(stV, svMajor) Then
-                svMajor = 0
-            End If
-            Dim svMinor As Long = 0
-            If Not Long.TryParse(sV, svMinor) Then
-                svMinor = 0
-            End If
-            Dim csMajor As Long = 0
-            If Not Long.TryParse(csV, csMajor) Then
-                csMajor = 0
-            End If
-            Dim csMinor As Long = 0
-            If Not Long.TryParse(cvV, csMinor) Then
-                csMinor = 0
-            End If
+            ' Long.TryParse leaves 0 where a part is not a number.
+            Dim svMajor, svMinor, csMajor, csMinor As Long
+            Long.TryParse(stV, svMajor)
+            Long.TryParse(sV, svMinor)
+            Long.TryParse(csV, csMajor)
+            Long.TryParse(cvV, csMinor)
             Dim cvInt As Long = 0
             If Not Long.TryParse(cV, cvInt) Then
                 cvInt = 0
