@@ -148,20 +148,8 @@ Public Class frmFordGWEUtilities
         Try
             ' Field 5 is the user code box, and an add needs it.
             If dms.get_data("UserRec", 5, 0, 0) <> "" Then
-                dms.CreateRecordOnly("Response")
-                dms.set_data("UserRec", 6, 0, 0, "ADD")
-                dms.set_record("Response", dms.CallProg("WIN.FORD.GWE.SET.USER", dms.get_record("UserRec")))
-                If dms.get_data("Response", 1, 0, 0) = 0 Then
-                    DorleVo.clsDmsData.DmsMsgbox(dms.get_data("Response", 2, 0, 0), MsgBoxStyle.Exclamation, "Error message")
-                Else
-                    ' The entry is cleared only on success, so a failed add leaves the typed
-                    ' values in place for correction.
-                    dms.resetrecord("UserRec")
-                    userLoaded = False
-                    DisableButtons()
-                    UserLookup.LookupAmc = 2
-                    dms.RefreshControls()
-                End If
+                ' A failed add leaves the typed values in place for correction.
+                SendUser("ADD")
             Else
                 DorleVo.clsDmsData.DmsMsgbox("You must enter a user code", MsgBoxStyle.Exclamation, "Missing information")
             End If
@@ -173,23 +161,31 @@ Public Class frmFordGWEUtilities
     Private Sub DeleteUserButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteUserButton.Click
         Try
             If userLoaded Then
-                dms.CreateRecordOnly("Response")
-                dms.set_data("UserRec", 6, 0, 0, "DEL")
-                ' A failed delete shows the returned message and leaves the user loaded.
-                dms.set_record("Response", dms.CallProg("WIN.FORD.GWE.SET.USER", dms.get_record("UserRec")))
-                If dms.get_data("Response", 1, 0, 0) = 0 Then
-                    DorleVo.clsDmsData.DmsMsgbox(dms.get_data("Response", 2, 0, 0), MsgBoxStyle.Exclamation, "Error message")
-                Else
-                    dms.resetrecord("UserRec")
-                    userLoaded = False
-                    DisableButtons()
-                    UserLookup.LookupAmc = 2
-                    dms.RefreshControls()
-                End If
+                ' A failed delete leaves the user loaded.
+                SendUser("DEL")
             End If
         Catch ex As Exception
             WriteDiagnostics("frmFordGWEUtilities_DeleteUserButton_Click - Error: " & ex.Message, Nothing)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sends UserRec with this action verb. A failure shows the returned message and keeps the
+    ''' entry; only a success clears it.
+    ''' </summary>
+    Private Sub SendUser(action As String)
+        dms.CreateRecordOnly("Response")
+        dms.set_data("UserRec", 6, 0, 0, action)
+        dms.set_record("Response", dms.CallProg("WIN.FORD.GWE.SET.USER", dms.get_record("UserRec")))
+        If dms.get_data("Response", 1, 0, 0) = 0 Then
+            DorleVo.clsDmsData.DmsMsgbox(dms.get_data("Response", 2, 0, 0), MsgBoxStyle.Exclamation, "Error message")
+        Else
+            dms.resetrecord("UserRec")
+            userLoaded = False
+            DisableButtons()
+            UserLookup.LookupAmc = 2
+            dms.RefreshControls()
+        End If
     End Sub
 
     Private Sub ClearUserButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClearUserButton.Click
