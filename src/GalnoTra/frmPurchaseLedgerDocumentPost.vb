@@ -369,12 +369,8 @@ Public Class frmPurchaseLedgerDocumentPost
 
         Dim oldImage As Image = picInvoice.Image
         picInvoice.Image = e.Image
-        If oldImage IsNot Nothing AndAlso oldImage IsNot e.Image Then
-            Dim ownedBySlider As Boolean = False
-            For Each sliderImage As Image In ImageSlider1.Images
-                If sliderImage Is oldImage Then ownedBySlider = True
-            Next
-            If Not ownedBySlider Then oldImage.Dispose()
+        If oldImage IsNot Nothing AndAlso oldImage IsNot e.Image AndAlso Not ImageSlider1.Images.Contains(oldImage) Then
+            oldImage.Dispose()
         End If
     End Sub
 

@@ -196,22 +196,24 @@ Public Class frmSage200Setup
     End Sub
 
 
+    ''' <summary>Asks for the offset of this category row; a cancelled or empty answer keeps the offset.</summary>
+    Private Sub AskOffset(record As String, rowno As Integer)
+        Dim s As String = dms.InputBox("Offset", "Sage Nominal Offset for Category", dms.data(record, 1, rowno, 0))
+        If String.IsNullOrEmpty(s) Then Return
+        dms.datanumeric(record, 1, rowno, 0) = CLng(s)
+        Populate()
+    End Sub
+
     Private Sub tblSalesCategory_RowSelected(rowno As Integer) Handles tblSalesCategory.RowSelected
         ' The row number is used directly as the value index. This holds only because Populate
         ' adds rows in record order.
-        Dim s As String = dms.InputBox("Offset", "Sage Nominal Offset for Category", dms.data("SageVehicleSalesTypes", 1, rowno, 0))
-        If String.IsNullOrEmpty(s) Then Return
-        dms.datanumeric("SageVehicleSalesTypes", 1, rowno, 0) = CLng(s)
-        Populate()
+        AskOffset("SageVehicleSalesTypes", rowno)
 
     End Sub
 
     Private Sub tblWorksCategories_RowSelected(rowno As Integer) Handles tblWorksCategories.RowSelected
 
-        Dim s As String = dms.InputBox("Offset", "Sage Nominal Offset for Category", dms.data("SageWorksSalesTypes", 1, rowno, 0))
-        If String.IsNullOrEmpty(s) Then Return
-        dms.datanumeric("SageWorksSalesTypes", 1, rowno, 0) = CLng(s)
-        Populate()
+        AskOffset("SageWorksSalesTypes", rowno)
     End Sub
 
     Private Sub tabParts_Click(sender As Object, e As EventArgs) Handles tabParts.Click
@@ -219,10 +221,7 @@ Public Class frmSage200Setup
     End Sub
 
     Private Sub tblPartsCategories_RowSelected(rowno As Integer) Handles tblPartsCategories.RowSelected
-        Dim s As String = dms.InputBox("Offset", "Sage Nominal Offset for Category", dms.data("SagePartsSalesTypes", 1, rowno, 0))
-        If String.IsNullOrEmpty(s) Then Return
-        dms.datanumeric("SagePartsSalesTypes", 1, rowno, 0) = CLng(s)
-        Populate()
+        AskOffset("SagePartsSalesTypes", rowno)
 
 
     End Sub
