@@ -79,7 +79,7 @@ Public Class DmsAssetsTests
     End Function
 
     <Fact>
-    Public Sub Job1_RechargesANewAssetOfTheRegister()
+    Public Sub RechargesANewAssetOfTheRegister()
         Dim data = CallOf("Asset Maintenance", "WIN.ASSETS.RECHARGE.INVOICE",
                           New Dictionary(Of String, String) From {{"WIN.ASSETS.GET", "A100"}, {"WIN.ASSETS.RECHARGE.INVOICE", "1"}},
                           Sub(f) Click(f, "barBtnNew"),
@@ -97,7 +97,7 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job2_PostsTheMaintenanceInvoiceOfAPurchaseOrder()
+    Public Sub PostsTheMaintenanceInvoiceOfAPurchaseOrder()
         Dim data = CallOf("Asset Maintenance", "WIN.ASSETS.POST.MAINTENANCE.INVOICE",
                           New Dictionary(Of String, String) From {{"WIN.ASSETS.RETRIEVE.PURCHASE.ORDER", "PO5þS10þþ20800þ120þþþþþþþþþþþþþ20"}, {"WIN.ASSETS.POST.MAINTENANCE.INVOICE", "1"}},
                           Sub(f) Click(f, "btnPostMaintenanceInvoice"),
@@ -112,7 +112,7 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job3_PostsTheMonthlyAssetAccruals()
+    Public Sub PostsTheMonthlyAssetAccruals()
         Dim data = CallOf("Asset Maintenance", "WIN.ASSETS.MONTHLY.ACCRUAL", New Dictionary(Of String, String),
                           Sub(f) Click(f, "barbtnPost"),
                           Sub(f)
@@ -124,7 +124,7 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ShowsTheOrderOfAnAssetHistoryRow()
+    Public Sub ShowsTheOrderOfAnAssetHistoryRow()
         Dim messages As New List(Of String), scheduled = False
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.ASSETS.GET", "A100"}, {"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("DateýOrderýSupplierýType", "20800ýPO5ýS10ýGARAGE")}, {"WIN.ASSETS.RETRIEVE.PURCHASE.ORDER", "PO5þS10þþ20800þ120þþþ1"}})
             RunRow("Asset Maintenance", Function(f, n)
@@ -148,7 +148,7 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job4_SearchesHireAgreementsOfTheBranch()
+    Public Sub SearchesHireAgreementsOfTheBranch()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("AgreementýCustomer", "H12ýSMITH")}})
             Dim searched = Function()
@@ -172,7 +172,7 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job5_LendsAVehicleToAnotherBranch()
+    Public Sub LendsAVehicleToAnotherBranch()
         Dim data = CallOf("Hire System", "WIN.HIRE.LOAN.CREATE", New Dictionary(Of String, String) From {{"WIN.HIRE.LOAN.CREATE", "1"}},
                           Sub(f) Click(f, "btnLoanVehicle"),
                           Sub(f)
@@ -187,7 +187,7 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job5_SearchesLoanVehiclesUpToTheLoanEndDate()
+    Public Sub SearchesLoanVehiclesUpToTheLoanEndDate()
         Dim data = CallOf("Hire System", "WIN.ASSET.SEARCH", New Dictionary(Of String, String),
                           Sub(f) Click(f, "btnLoanVehicle"),
                           Sub(f) Press(Mdi(f, "frmHireLoanVehicle"), "btnSelect")).Split("þ"c)
@@ -196,7 +196,7 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job6_ReadsTheHireHistoryOfADriverLicence()
+    Public Sub ReadsTheHireHistoryOfADriverLicence()
         Dim data = CallOf("Hire System", "WIN.HIRE.LICENCE.HISTORY", New Dictionary(Of String, String),
                           Sub(f) Click(f, "btnLicenceUpdate"),
                           Sub(f) DmsPurchaseOrderTests.Child(Of DmsTextBox)(Mdi(f, "frmHireLicenceUpdate"), "DmsTextBox1").Text = "SMITH705127AB9CD")
@@ -204,7 +204,7 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job7_InvoicesTheContractsOfTheBranch()
+    Public Sub InvoicesTheContractsOfTheBranch()
         ' The dates are typed, and the server's WIN.OCONV writes them, as in the UK.
         Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
@@ -226,7 +226,7 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job7_WritesANewContractOnceOnClose()
+    Public Sub WritesANewContractOnceOnClose()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CONTRACTS.WRITE", "1þC42"}})
             RunRow("Contracts", Function(f, n)
@@ -243,7 +243,7 @@ Public Class DmsAssetsTests
     End Sub
 
     <Fact>
-    Public Sub Job3_RenewsTheRoadFundLicenceOfAnAsset()
+    Public Sub RenewsTheRoadFundLicenceOfAnAsset()
         Dim day = Function(d As Date) CStr((d - New Date(1967, 12, 31)).TotalDays)
         Dim data = CallOf("Asset Maintenance", "WIN.ASSETS.POST.RFL",
                           New Dictionary(Of String, String) From {{"WIN.ASSETS.GET", "A100" & New String("þ"c, 13) & day(#3/31/2025#) & "þ12" & New String("þ"c, 113) & "165"}, {"WIN.ASSETS.POST.RFL", "1"}},

@@ -36,7 +36,7 @@ Public Class DmsDiaryTests
     End Function
 
     <Fact>
-    Public Sub Job1_ListsTheInboxAndSendsAnSmsWithTheUkPrefix()
+    Public Sub ListsTheInboxAndSendsAnSmsWithTheUkPrefix()
         Dim msg = Diary()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.MESSAGE.LIST.V2", "M1ýANNA SMITHýBOBý12:00ýHelloý1"}}),
@@ -53,7 +53,7 @@ Public Class DmsDiaryTests
     End Sub
 
     <Fact>
-    Public Sub Job2_SavesAToDoItemThatTheActivityListShows()
+    Public Sub SavesAToDoItemThatTheActivityListShows()
         Dim msg = Diary()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -74,7 +74,7 @@ Public Class DmsDiaryTests
     End Sub
 
     <Fact>
-    Public Sub Job3_SearchesTheTelephoneBookAndAddsAPersonalEntry()
+    Public Sub SearchesTheTelephoneBookAndAddsAPersonalEntry()
         Dim msg = Diary()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -102,7 +102,7 @@ Public Class DmsDiaryTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ShowsTheSalesmanAndDepartmentStatistics()
+    Public Sub ShowsTheSalesmanAndDepartmentStatistics()
         NavigatorMainWindowTests.LogInStaff7()
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Dim f = CType(DmsObjects.Functions.LoadMeByName("DMSDiary.dll", "DMSDiary.frmCrmStats", Nothing), Form)
@@ -120,7 +120,7 @@ Public Class DmsDiaryTests
     ' The Diary row: the diary opens on this week from its weekday 1, each day's panel
     ' asking for the user's entries of that day.
     <Fact>
-    Public Sub Job5_TheDiaryRowShowsThisWeek()
+    Public Sub TheDiaryRowShowsThisWeek()
         NavigatorMainWindowTests.LogInStaff7()
         Dim day = Function(data As String) New Date(1967, 12, 31).AddDays(CInt(data.Split("þ"c)(1)))
         Dim week = Enumerable.Range(0, 7).Select(Function(i) Today.AddDays(i - (Today.DayOfWeek + 6) Mod 7)).ToList()
@@ -143,7 +143,7 @@ Public Class DmsDiaryTests
 
     ' A demo booked for day 11501 and already confirmed once, opened again and saved.
     <Fact>
-    Public Sub Job6_SavingADemoAgainKeepsItsDateAndOneConfirmation()
+    Public Sub SavingADemoAgainKeepsItsDateAndOneConfirmation()
         Dim msg = Diary()
         Dim seed As New clsDmsData
         seed.createrecord("d", "MESSAGES", "9006", clsDmsData.ReadAction.ReadRecord)
@@ -170,7 +170,7 @@ Public Class DmsDiaryTests
 
     ' The diary of this week; the heading of its third day is double-clicked.
     <Fact>
-    Public Sub Job7_DoubleClickingADayHeadingOpensAnEntryForThatDay()
+    Public Sub DoubleClickingADayHeadingOpensAnEntryForThatDay()
         NavigatorMainWindowTests.LogInStaff7()
         Dim day = Function(data As String) New Date(1967, 12, 31).AddDays(CInt(data.Split("þ"c)(1)))
         Dim wednesday = Today.AddDays(2 - (Today.DayOfWeek + 6) Mod 7)
@@ -195,7 +195,7 @@ Public Class DmsDiaryTests
 
     ' A personal entry of the telephone book, found by a search and opened from its row.
     <Fact>
-    Public Sub Job8_EditsAPersonalTelephoneEntryOpenedFromTheBook()
+    Public Sub EditsAPersonalTelephoneEntryOpenedFromTheBook()
         Dim msg = Diary()
         Dim book = "TELEPHONE.BOOK,PERSONAL" & Extensions.Global.DmsUser.StaffNo
         Dim seed As New clsDmsData

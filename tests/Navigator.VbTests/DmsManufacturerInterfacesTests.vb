@@ -67,7 +67,7 @@ Public Class DmsManufacturerInterfacesTests
     End Function
 
     <Fact>
-    Public Sub Job1_SavesTheBumperSettingsOfTheBranch()
+    Public Sub SavesTheBumperSettingsOfTheBranch()
         Licensed()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"BUMPER.SETTINGS", "1þGETþACC1ýINT1ý10ýKEYýSECRET"}}),
@@ -81,7 +81,7 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
-    Public Sub Job1_RefusesAPercentageThatIsNotAWholeNumber()
+    Public Sub RefusesAPercentageThatIsNotAWholeNumber()
         Licensed()
         Dim seen As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"BUMPER.SETTINGS", "1þGETþACC1ýINT1ý12.5ýKEYýSECRET"}}),
@@ -101,7 +101,7 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
-    Public Sub Job2_ChecksFordFieldServiceAlertsForAVin()
+    Public Sub ChecksFordFieldServiceAlertsForAVin()
         Licensed("Ford", "FORDFSA")
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.FORD.FSA.CALL", "R1ýBonnet lockþERRORýService busy"}}),
@@ -121,7 +121,7 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
-    Public Sub Job2_AskNoAlertsWithoutTheFordFsaLicence()
+    Public Sub AskNoAlertsWithoutTheFordFsaLicence()
         Licensed("Ford")
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -140,7 +140,7 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
-    Public Sub Job3_SendsTheVolkswagenItmasFile()
+    Public Sub SendsTheVolkswagenItmasFile()
         Licensed("Volkswagen")
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.VW.NEW.ITMAS.PHANTOM", "ITMAS file sent"}}),
@@ -155,7 +155,7 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ExportsTheFiatDealerPartsFile()
+    Public Sub ExportsTheFiatDealerPartsFile()
         Licensed("Fiat")
         Dim file = FolderHelper.CombinedPath(FolderHelper.TempDocsDirectory, "DealerParts.txt")
         IO.File.Delete(file)
@@ -179,7 +179,7 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
-    Public Sub Job4_SavesTheTickedPeugeotBrands()
+    Public Sub SavesTheTickedPeugeotBrands()
         Licensed("PSA")
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.PSA.SETUP.LOAD", "DLR9þþPEUGEOT"}}),
@@ -194,7 +194,7 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
-    Public Sub Job5_AddsAFordLabourCodeToTheJobCard()
+    Public Sub AddsAFordLabourCodeToTheJobCard()
         Licensed("Ford")
         Dim added As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.FORD.LABOUR.GET", "1þFRONT BRAKE PADSþ12A34þ80"}})
@@ -214,7 +214,7 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
-    Public Sub Job6_ExportsAKiaStockOrderOfTheLicensedFranchise()
+    Public Sub ExportsAKiaStockOrderOfTheLicensedFranchise()
         Licensed("Kia")
         Dim rows As New List(Of String), messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.PARTS.STOCK.ORDER.EXPORT.KIA", "P1,2"}}),
@@ -236,7 +236,7 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
-    Public Sub Job7_WritesTheKiaCsiFileAndProposesTheNextWeek()
+    Public Sub WritesTheKiaCsiFileAndProposesTheNextWeek()
         Licensed("Kia")
         TestItems.Put("PARAMETERS", "KIA.CSI.EXPORT.1", "D123þþ100þ106")
         Dim file = FolderHelper.CombinedPath(FolderHelper.TempDocsDirectory, String.Format("CSIAFTERSALES_D123{0:yyyyMMdd}.csv", Now))
@@ -254,7 +254,7 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
-    Public Sub Job8_SavesThePolkExportOfTheBranch()
+    Public Sub SavesThePolkExportOfTheBranch()
         Licensed()
         Dim messages As New List(Of String)
         Using driver = Drive(Function(f, n)

@@ -99,7 +99,7 @@ Public Class DmsPartsTests
     End Function
 
     <Fact>
-    Public Sub Job1_SellsTwoOfAPartOverTheCounterForCash()
+    Public Sub SellsTwoOfAPartOverTheCounterForCash()
         Dim messages As New List(Of String), rows = -1
         Dim calls = Run("Parts Sales", Function(p, d)
                                            Select Case p
@@ -131,7 +131,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job1_ReportsARefusedTransferRequestWithoutPrintingIt()
+    Public Sub ReportsARefusedTransferRequestWithoutPrintingIt()
         Dim messages As New List(Of String)
         Dim calls = Run("Parts Sales", Function(p, d) If(p = "WIN.PARTS.TRANSFER.REQUEST", "0þBranch 2 is closed", Nothing),
                         Function(f, n)
@@ -150,7 +150,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job1_RecallsThePickListOfTheRowChosen()
+    Public Sub RecallsThePickListOfTheRowChosen()
         Dim messages As New List(Of String)
         Dim calls = Run("Parts Sales", Function(p, d) If(p = "WIN.POS.GET.PICKLIST", "1þPL5ýJ9ýA SmithýTodayý1999ýREF1", Nothing),
                         Function(f, n)
@@ -165,7 +165,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job1_SendsNoPrePickWhenTheJobIsCancelled()
+    Public Sub SendsNoPrePickWhenTheJobIsCancelled()
         Dim messages As New List(Of String)
         Dim calls = Run("Parts Sales", Function(p, d) Nothing,
                         Function(f, n)
@@ -183,7 +183,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job1_RefusesALowerPriceToStaffWithAFullMargin()
+    Public Sub RefusesALowerPriceToStaffWithAFullMargin()
         TestItems.Put("STAFF", "7", "ANNA SMITH" & StrDup(19, "þ"c) & "MGR" & StrDup(38, "þ"c) & "10000")
         Try
             Dim messages As New List(Of String), rows = -1
@@ -206,7 +206,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job2_BooksInTheLinesOfAnOrderChosenFromTheList()
+    Public Sub BooksInTheLinesOfAnOrderChosenFromTheList()
         Dim messages As New List(Of String), rows = -1
         Dim calls = Run("Parts Goods In", Function(p, d)
                                               Select Case p
@@ -236,7 +236,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job3_RaisesAStockOrderAndShowsIt()
+    Public Sub RaisesAStockOrderAndShowsIt()
         Dim messages As New List(Of String), tabs As New List(Of String)
         Dim calls = Run("Stock Orders", Function(p, d) If(p = "WIN.PARTS.CREATE.STOCK.ORDER", "Order SO9 raisedþþSO9", Nothing),
                         Function(f, n)
@@ -259,7 +259,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job5_LoadsAPartRecordAndSavesItsNewRetailPrice()
+    Public Sub LoadsAPartRecordAndSavesItsNewRetailPrice()
         Dim messages As New List(Of String)
         Dim calls = Run("Part Records", Function(p, d)
                                             Select Case p
@@ -284,7 +284,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job6_PostsACountedPartInTheStockCheck()
+    Public Sub PostsACountedPartInTheStockCheck()
         Dim messages As New List(Of String), rows = -1
         Dim calls = Run("Stock Check", Function(p, d)
                                            Select Case p
@@ -310,7 +310,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job7_ReturnsAnOldUnitToTheSupplier()
+    Public Sub ReturnsAnOldUnitToTheSupplier()
         Dim messages As New List(Of String), rows = -1
         Dim calls = Run("Return Old Units", Function(p, d)
                                                 Select Case p
@@ -344,7 +344,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job10_RaisesAShopOrderAndOpensItsView()
+    Public Sub RaisesAShopOrderAndOpensItsView()
         Dim messages As New List(Of String), seen As New List(Of String)
         Dim calls = Run("Shop Managers Toolkit", Function(p, d) If(p = "WIN.PARTS.CREATE.STOCK.ORDER", "1þþSO123", Nothing),
                         Function(f, n)
@@ -365,7 +365,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job4_OrdersAPartSpeciallyFromTheCounterSale()
+    Public Sub OrdersAPartSpeciallyFromTheCounterSale()
         Dim messages As New List(Of String)
         Dim calls = Run("Parts Sales", Function(p, d) If(p = "WIN.PARTS.CREATE.SPECIAL.ORDER", "1þSO55þ", Nothing),
                         Function(f, n)
@@ -386,7 +386,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job9_AuthorisesATransferRequestFromAnotherBranch()
+    Public Sub AuthorisesATransferRequestFromAnotherBranch()
         Dim messages As New List(Of String)
         Dim calls = Run("Parts Managers Toolkit", Function(p, d)
                                                       Select Case p
@@ -413,7 +413,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job11_NotesAMailOrderFromTheShopToolkit()
+    Public Sub NotesAMailOrderFromTheShopToolkit()
         Dim stored As New clsDmsData
         stored.createrecord("MailOrder", "MAIL.ORDERS", "MO5", clsDmsData.ReadAction.ReadRecord)
         stored.data("MailOrder", 1) = "ONLINE"
@@ -438,7 +438,7 @@ Public Class DmsPartsTests
         Assert.Empty(messages)
     End Sub
     <Fact>
-    Public Sub Job8_ImportsASupplierPriceFileFromTheManagersToolkit()
+    Public Sub ImportsASupplierPriceFileFromTheManagersToolkit()
         Dim csv = IO.Path.GetTempFileName(), content = "PartNo,Description,Price,CostPrice" & vbLf & "P100,Mirror,1999,1200" & vbLf
         IO.File.WriteAllText(csv, content)
         Dim messages As New List(Of String)
@@ -463,7 +463,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job8_RenamesBinLocationsOnlyAfterASearchWithTheSameCriteria()
+    Public Sub RenamesBinLocationsOnlyAfterASearchWithTheSameCriteria()
         Dim messages As New List(Of String), refused = ""
         Dim calls = Run("Parts Managers Toolkit", Function(p, d) If(p = "WIN.SEARCH.BIN.LOCATIONS", "þ3", Nothing),
                         Function(f, n)
@@ -490,7 +490,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job1_TakesTheWholePercentEnteredOffThePartsPrice()
+    Public Sub TakesTheWholePercentEnteredOffThePartsPrice()
         Dim messages As New List(Of String), price = ""
         Run("Parts Sales", Function(p, d) If(p = "WIN.PARTS.DETAILS", "1þP100þMirrorþ1999þ1999þ20þA1þþþþ5þþþþ1200", Nothing),
             Function(f, n)
@@ -512,7 +512,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job2_PostsAGoodsInAgainWithTheOrdersCostLevelAfterAFailedPosting()
+    Public Sub PostsAGoodsInAgainWithTheOrdersCostLevelAfterAFailedPosting()
         Dim messages As New List(Of String), failed = False
         Dim calls = Run("Parts Goods In", Function(p, d)
                                               Select Case p
@@ -544,7 +544,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job2_ClearsAPartEnteredAgainInsteadOfShowingTheLastOneLookedUp()
+    Public Sub ClearsAPartEnteredAgainInsteadOfShowingTheLastOneLookedUp()
         Dim messages As New List(Of String), entered = "?"
         Run("Parts Goods In", Function(p, d)
                                   Select Case p
@@ -572,7 +572,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job1_KeepsTheSaleOnScreenWhenTheServerRefusesTheInvoice()
+    Public Sub KeepsTheSaleOnScreenWhenTheServerRefusesTheInvoice()
         Dim messages As New List(Of String), rows = -1
         Dim calls = Run("Parts Sales", Function(p, d)
                                            Select Case p
@@ -603,7 +603,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job2_PostsNoManufacturerPartNoOfAnOrderAsItsLinesEstimatedCost()
+    Public Sub PostsNoManufacturerPartNoOfAnOrderAsItsLinesEstimatedCost()
         Dim messages As New List(Of String)
         Dim calls = Run("Parts Goods In", Function(p, d)
                                               Select Case p
@@ -629,7 +629,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job2_ShowsAnOrdersRetailPriceInPoundsAndPostsNoManufacturerPartNoAsEstimatedCostOnTheRetailGoodsIn()
+    Public Sub ShowsAnOrdersRetailPriceInPoundsAndPostsNoManufacturerPartNoAsEstimatedCostOnTheRetailGoodsIn()
         Dim messages As New List(Of String), retailIncVat As Object = Nothing
         Dim calls = Run("Retail Goods In", Function(p, d)
                                                Select Case p
@@ -658,7 +658,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job11_ClosesAClearedMailOrderWithoutSendingItToTheLiveOrders()
+    Public Sub ClosesAClearedMailOrderWithoutSendingItToTheLiveOrders()
         TestItems.Put("MAIL.ORDERS,CLEARED", "MO6", "ONLINE")
         Dim messages As New List(Of String)
         Dim calls = Run("Shop Managers Toolkit", Function(p, d) If(d.StartsWith("WIN.RETAIL.MAILORDER.LIST"), DmsPurchaseOrderTests.Report("OrderýName", "MO6ýJ Bloggs"), Nothing),
@@ -684,7 +684,7 @@ Public Class DmsPartsTests
     End Function
 
     <Fact>
-    Public Sub Job5_ListsTheLinksStoredWithTheLoadedPart()
+    Public Sub ListsTheLinksStoredWithTheLoadedPart()
         Dim messages As New List(Of String), links As New List(Of String)
         Run("Part Records", Function(p, d) If(p = "WIN.PARTS.GET.DETAIL", PartWithLink("fitting.pdf", "Fitting guide"), Nothing),
             Function(f, n)
@@ -703,7 +703,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job5_UploadsAPartFileBesideAnEarlierFileOfTheSameName()
+    Public Sub UploadsAPartFileBesideAnEarlierFileOfTheSameName()
         Dim server = IO.Path.Combine(Navigator.Core.Common.Helpers.FolderHelper.ServerRootFolder(), "files\")
         Call New clsDmsData().WriteFile(server & "wiring.txt", Text.Encoding.UTF8.GetBytes("earlier"))
         Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
@@ -736,7 +736,7 @@ Public Class DmsPartsTests
     End Sub
 
     <Fact>
-    Public Sub Job3_EditsTheStockOrderParameterRowPickedAfterDeletingAnEditedOne()
+    Public Sub EditsTheStockOrderParameterRowPickedAfterDeletingAnEditedOne()
         Dim messages As New List(Of String)
         Dim rows = {"Slowý1ý2ý3ý4ý5ý6ý7ý8ý9", "Mediumý1ý2ý3ý4ý5ý6ý7ý8ý9", "Fastý1ý2ý3ý4ý5ý6ý7ý8ý9"}
         Dim calls = Run("Stock Orders", Function(p, d)

@@ -100,7 +100,7 @@ Public Class DmsSalesOrderTests
     End Function
 
     <Fact>
-    Public Sub Job1_BuildsAndRaisesAVehicleSalesOrder()
+    Public Sub BuildsAndRaisesAVehicleSalesOrder()
         Dim stepOf = Function(f As Form, n As Integer) As Boolean
                          Select Case f.GetType().Name & n
                              Case "frmCustomerSearch0"
@@ -136,7 +136,7 @@ Public Class DmsSalesOrderTests
     End Sub
 
     <Fact>
-    Public Sub Job2_RaisesASupplementaryInvoiceOnASoldVehicle()
+    Public Sub RaisesASupplementaryInvoiceOnASoldVehicle()
         LogIn()
         Dim vehicle As New PrideRel.DynamicArray
         vehicle.Replace(25, "18500")
@@ -191,7 +191,7 @@ Public Class DmsSalesOrderTests
     End Function
 
     <Fact>
-    Public Sub Job2_InvoicesADiscountedWarrantyWithItsMilesAndTerm()
+    Public Sub InvoicesADiscountedWarrantyWithItsMilesAndTerm()
         Dim seed As New clsDmsData
         seed.createrecord("W", "MODEL.DATA", "GENERAL.WARRANTIES", clsDmsData.ReadAction.ReadRecord)
         seed.record("W").StringVal = "60þ3þ30000þ20000þ6000" ' 60k miles, 3 years, sale, cost, VAT
@@ -213,7 +213,7 @@ Public Class DmsSalesOrderTests
     End Sub
 
     <Fact>
-    Public Sub Job2_InvoicesToThePrivateAccountPicked()
+    Public Sub InvoicesToThePrivateAccountPicked()
         Dim inv = SupplementaryInvoice(Function(f, n)
                                            If f.GetType().Name & n <> "frmVehicleSupplementaryInvoice0" Then Return False
                                            ' "Private (Account)" picked in the invoice-to box.
@@ -225,7 +225,7 @@ Public Class DmsSalesOrderTests
     End Sub
 
     <Fact>
-    Public Sub Job2_InvoicesTheDeliveryNameAsEdited()
+    Public Sub InvoicesTheDeliveryNameAsEdited()
         Dim inv = SupplementaryInvoice(Function(f, n)
                                            Select Case f.GetType().Name & n
                                                Case "frmVehicleSupplementaryInvoice0"
@@ -265,7 +265,7 @@ Public Class DmsSalesOrderTests
     End Function
 
     <Fact>
-    Public Sub Job3_RecallsAQuoteAwaitingApprovalAndUpdatesItsDeposit()
+    Public Sub RecallsAQuoteAwaitingApprovalAndUpdatesItsDeposit()
         Using answers = RecallDeal("btnViewOnly", Function(f, n)
                                                       Select Case f.GetType().Name & n
                                                           Case "frmSalesOrder0" : Press(f, "btnUpdateDeposit")
@@ -282,7 +282,7 @@ Public Class DmsSalesOrderTests
     End Sub
 
     <Fact>
-    Public Sub Job4_PricesGapInsuranceOntoTheDeal()
+    Public Sub PricesGapInsuranceOntoTheDeal()
         Using answers = RecallDeal(Nothing, Function(f, n)
                                                 Select Case f.GetType().Name & n
                                                     Case "frmSalesOrder0" : Press(f, "btnGapInsurance")
@@ -302,7 +302,7 @@ Public Class DmsSalesOrderTests
     End Sub
 
     <Fact>
-    Public Sub Job4_PutsABandedRoadFundLicenceOnTheDeal()
+    Public Sub PutsABandedRoadFundLicenceOnTheDeal()
         Dim seed As New clsDmsData
         seed.createrecord("P", "MODEL.DATA", "RFL.PRICES", clsDmsData.ReadAction.ReadRecord)
         seed.record("P").StringVal = "þ14000þ12þþ1" ' band 1 for 12 months at 140.00
@@ -327,7 +327,7 @@ Public Class DmsSalesOrderTests
     End Sub
 
     <Fact>
-    Public Sub Job3_MakesTheRecalledDealCommissionOnly()
+    Public Sub MakesTheRecalledDealCommissionOnly()
         Using answers = RecallDeal(Nothing, Function(f, n)
                                                 Select Case f.GetType().Name & n
                                                     Case "frmSalesOrder0" : Press(f, "btnCommissionOnly")

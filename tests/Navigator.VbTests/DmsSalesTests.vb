@@ -30,7 +30,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ShowsTheSalesKpisOfTheBranch()
+    Public Sub ShowsTheSalesKpisOfTheBranch()
         Dim saved = Extensions.Global.DmsUser.Licence
         Try
             NavigatorMainWindowTests.LogInStaff7()
@@ -54,7 +54,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job6_ListsTheShowroomLogOfTheUser()
+    Public Sub ListsTheShowroomLogOfTheUser()
         Dim saved = Extensions.Global.DmsUser.Licence
         Try
             NavigatorMainWindowTests.LogInStaff7()
@@ -82,7 +82,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job4_SavesANewSmsTemplateToTheServer()
+    Public Sub SavesANewSmsTemplateToTheServer()
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Dim f = CType(OpenFromMenu("Sales SMS Templates"), frmSalesSmsTemplateEditor)
             Try
@@ -96,7 +96,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job4_AsksForANameBeforeSavingANewEmailTemplate()
+    Public Sub AsksForANameBeforeSavingANewEmailTemplate()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Dim f = CType(OpenFromMenu("Sales E-mail Templates"), frmSalesEmailTemplateEditor)
@@ -114,7 +114,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job5_AsksTheServerForTheDocSettingsOfTheBranch()
+    Public Sub AsksTheServerForTheDocSettingsOfTheBranch()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.APIKEY.SETTINGS.GEN", "0þNo key"}})
             Dim f = CType(OpenFromMenu("Vehicle Admin Toolkit"), Form)
@@ -131,7 +131,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job1_ShowsTheDaysAppointmentsOnTheSalesDesk()
+    Public Sub ShowsTheDaysAppointmentsOnTheSalesDesk()
         Dim saved = Extensions.Global.DmsUser.Licence
         Try
             NavigatorMainWindowTests.LogInStaff7()
@@ -157,7 +157,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job2_AsksForTheTestDriveBookingsOfThePeriod()
+    Public Sub AsksForTheTestDriveBookingsOfThePeriod()
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Dim f = CType(OpenFromMenu("Test Drive Log"), frmSalesTestDriveLog)
             Try
@@ -173,7 +173,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ASecondTriggerCarriesNoneOfTheFirstOnesValues()
+    Public Sub ASecondTriggerCarriesNoneOfTheFirstOnesValues()
         Dim saved = Extensions.Global.DmsUser.Licence
         Try
             NavigatorMainWindowTests.LogInStaff7()
@@ -218,7 +218,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ASmsTemplateWithoutALinkIsSavedWithoutTheLinkOfTheOnePickedBefore()
+    Public Sub ASmsTemplateWithoutALinkIsSavedWithoutTheLinkOfTheOnePickedBefore()
         TestItems.Put("EMAIL.TEMPLATES", "SMS.T46A", "OfferþþþHTTP://DEALER.EXAMPLE/OFFERþLINK1þþSee /LINK/")
         TestItems.Put("EMAIL.TEMPLATES", "SMS.T46B", "ThanksþþþþþþThank you for your visit")
         Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.REPORT.POPULATE" AndAlso data.StartsWith("WIN.EMAIL.TEMPLATE.MANAGE"), DmsPurchaseOrderTests.Report("IdýName", "SMS.T46AýOfferþSMS.T46BýThanks"), Nothing))
@@ -238,7 +238,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job4_DeletingATriggerAndPressingDeleteAgainDeletesNoOtherTrigger()
+    Public Sub DeletingATriggerAndPressingDeleteAgainDeletesNoOtherTrigger()
         Dim saved = Extensions.Global.DmsUser.Licence
         Try
             NavigatorMainWindowTests.LogInStaff7()
@@ -273,7 +273,7 @@ Public Class DmsSalesTests
     End Sub
 
     <Fact>
-    Public Sub Job1_TheNewSalesDeskBoardHasAColumnForEachStageOfTheDefaultPipeline()
+    Public Sub TheNewSalesDeskBoardHasAColumnForEachStageOfTheDefaultPipeline()
         Dim saved = Extensions.Global.DmsUser.Licence
         Try
             NavigatorMainWindowTests.LogInStaff7()

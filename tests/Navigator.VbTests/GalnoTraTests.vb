@@ -84,7 +84,7 @@ Public Class GalnoTraTests
     End Function
 
     <Fact>
-    Public Sub Job1_ListsTheTransactionsOfASalesLedgerAccount()
+    Public Sub ListsTheTransactionsOfASalesLedgerAccount()
         Privileged()
         Dim data = CallsOf("Sales Ledger", "WIN.SL.TRANSACTION.LIST", Sub(f)
                                                                            Run(f, "AccountEnquiry")
@@ -96,7 +96,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job2_SendsCustomerStatementsForTheAccountRange()
+    Public Sub SendsCustomerStatementsForTheAccountRange()
         Privileged()
         Dim data = CallsOf("Sales Ledger", "WIN.SL.STATEMENTS", Sub(f)
                                                                      Run(f, "Statements")
@@ -109,7 +109,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job3_PostsASupplierInvoiceWhoseNominalLinesMakeItsNet()
+    Public Sub PostsASupplierInvoiceWhoseNominalLinesMakeItsNet()
         Privileged()
         Dim data As String = Nothing
         British(Sub() data = CallsOf("Purchase Ledger", "WIN.PL.POST.INVOICE",
@@ -132,7 +132,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job3_StillShowsTheInvoiceAfterACancelledNominalPick()
+    Public Sub StillShowsTheInvoiceAfterACancelledNominalPick()
         Privileged()
         Dim shown As String = Nothing, messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -155,7 +155,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job3_PicksTheSupplierOfTheInvoiceByName()
+    Public Sub PicksTheSupplierOfTheInvoiceByName()
         Privileged()
         Dim picked As String = Nothing, messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.SEARCH.ACCOUNT", "AccountýNameþ10ý30þS300ýTYRE WORLD"}}),
@@ -181,7 +181,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job4_PostsSupplierPayments()
+    Public Sub PostsSupplierPayments()
         Privileged()
         Dim data = CallsOf("Purchase Ledger", "WIN.PL.PAYMENTS", Sub(f)
                                                                       Run(f, "Payments")
@@ -191,7 +191,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job5_ReversesAJournalBatchAndPostsTheReversal()
+    Public Sub ReversesAJournalBatchAndPostsTheReversal()
         Privileged()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.NL.REVERSE.BATCH", "20030þþ7000ý7100þ-100.00ý100.00þ1ý1þB55ýB55"}}),
@@ -245,7 +245,7 @@ Public Class GalnoTraTests
     End Function
 
     <Fact>
-    Public Sub Job6_CompletesTheBankReconciliationOnceNothingIsOutstanding()
+    Public Sub CompletesTheBankReconciliationOnceNothingIsOutstanding()
         Dim messages As New List(Of String)
         ' Opening 1000.00 on day 20000, closing 1400.00 on day 20030, 250.00 and 150.00 cleared: nothing outstanding.
         Dim answers = Reconciling("frmCashBookReconciliation", "", Function(prog, data) If(prog = "WIN.CASH.BOOK.GET.CURRENT.BALANCE", "þ20000þ1000.00þ20030þ1400.00þþ250.00ý150.00", If(prog = "WIN.CASH.BOOK.COMPLETE.RECONCILIATION", "1", Nothing)),
@@ -259,7 +259,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job6_MatchesAnOpenBankingLineToTheCashBook()
+    Public Sub MatchesAnOpenBankingLineToTheCashBook()
         Dim messages As New List(Of String)
         Dim answers = Reconciling("frmCashBookNewReconciliation", "OpenBanking",
                                   Function(prog, data)
@@ -283,7 +283,7 @@ Public Class GalnoTraTests
     ' The Cash Book row opens the hub on the account chosen, whose statement-import flag
     ' then opens the new reconciliation.
     <Fact>
-    Public Sub Job6_OpensTheNewReconciliationForTheChosenAccountThatImportsStatements()
+    Public Sub OpensTheNewReconciliationForTheChosenAccountThatImportsStatements()
         TestItems.Put("PARAMETERS", "BANK.STATEMENT.IMPORT.2.01", "1")
         Try
             Dim account = ""
@@ -299,7 +299,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job7_PrintsTheTillReconciliation()
+    Public Sub PrintsTheTillReconciliation()
         Privileged("290")
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -314,7 +314,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job8_ReadsTheCompanysVatQuarterForItsBoxes()
+    Public Sub ReadsTheCompanysVatQuarterForItsBoxes()
         Privileged()
         Dim quarter As String = Nothing
         Dim data = CallsOf("VAT Status", "WIN.VAT.SUMMARY.SCREEN", Sub(f) quarter = Dms(f).record("Vat").StringVal,
@@ -324,7 +324,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job8_SubmitsTheVatReturnToHmrcAndClosesThePeriod()
+    Public Sub SubmitsTheVatReturnToHmrcAndClosesThePeriod()
         Privileged()
         Const vrn = "123456789"
         ' The client's own app-data folder (its read cache, HMRC's grant) is a fresh one for this test.
@@ -390,7 +390,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job9_CreatesTheAlisonExport()
+    Public Sub CreatesTheAlisonExport()
         Privileged()
         Dim data = CallsOf("Alison Export", "WIN.CREATE.ALISON.EXPORT", Sub(f)
                                                                              Dms(f).data("Alison", 1) = "3"
@@ -402,7 +402,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job10_AuthorisesAnInternalInvoiceFromTheManagersToolkit()
+    Public Sub AuthorisesAnInternalInvoiceFromTheManagersToolkit()
         Privileged()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("WIN.SL.INTERNAL.INVOICES.REPORT"), DmsPurchaseOrderTests.Report("A/C NoýInvoice NoýDateýValueýDetailsýNote", "INT1ý50012ý20030ý120.00ýVALETý"), Nothing)),
@@ -420,7 +420,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job1_WritesAnEditedAccountOnceWithItsTermsWhenANewOneIsStartedAfterAnUpdate()
+    Public Sub WritesAnEditedAccountOnceWithItsTermsWhenANewOneIsStartedAfterAnUpdate()
         Privileged()
         Dim messages As New List(Of String), writes As List(Of String) = Nothing
         ' Account C100 on terms type 2 of 15 days (stored as 2.15), saved once, then edited before a new account.
@@ -444,7 +444,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job5_RemovesTheBankOpenedAfterItsNameIsEdited()
+    Public Sub RemovesTheBankOpenedAfterItsNameIsEdited()
         Privileged()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("WIN.NOMINAL.GET.BANKS"), DmsPurchaseOrderTests.Report("BankýNext Cheque", "BANK1ý60"), Nothing)),
@@ -468,7 +468,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job6_AsksForTheBankLineOfTheNextCashBookLineAfterAMatch()
+    Public Sub AsksForTheBankLineOfTheNextCashBookLineAfterAMatch()
         Dim messages As New List(Of String)
         Dim answers = Reconciling("frmCashBookNewReconciliation", "OpenBanking",
                                   Function(prog, data)
@@ -526,7 +526,7 @@ Public Class GalnoTraTests
     End Function
 
     <Fact>
-    Public Sub Job3_KeepsTheInvoiceLinesWhenAWrongCyroniaAuthorityNumberIsTyped()
+    Public Sub KeepsTheInvoiceLinesWhenAWrongCyroniaAuthorityNumberIsTyped()
         Privileged()
         TestItems.Put("PARAMETERS", "CYRONIA.WRITE.OFF", "10")
         TestItems.Put("PARAMETERS", "AUTHORITY.NUMBERS", New String("þ"c, 21) & "4321")
@@ -550,7 +550,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job3_LeavesTheGoodsInLineTheInvoiceAllocatesOutOfTheCyroniaSearch()
+    Public Sub LeavesTheGoodsInLineTheInvoiceAllocatesOutOfTheCyroniaSearch()
         ' The invoice already allocates 50.00 of GI1, so a search for "GI" lists GI2 alone.
         Dim shown As New List(Of String)
         Cyronia({"11=5000", "12=5000", "13=1", "15=GI1", "17=5000"}, Function(f)
@@ -564,7 +564,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job4_AsksEachTimePayAllMeetsAHeldInvoice()
+    Public Sub AsksEachTimePayAllMeetsAHeldInvoice()
         Privileged()
         Dim messages As New List(Of String), total As String = Nothing
         ' Supplier S200's only open item, invoice INV1 of 50.00, is HELD.
@@ -587,7 +587,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job4_TakesOnlyTheLastDiscountEnteredOffTheTotal()
+    Public Sub TakesOnlyTheLastDiscountEnteredOffTheTotal()
         Privileged()
         Dim messages As New List(Of String), total As String = Nothing
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -607,7 +607,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job3_PutsNoVatOnAnOrderInvoiceFromASupplierThatPaysNone()
+    Public Sub PutsNoVatOnAnOrderInvoiceFromASupplierThatPaysNone()
         Privileged()
         Dim messages As New List(Of String), vat As String = Nothing
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -626,7 +626,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job5_PostsAPurchaseJournalWithEachReferenceOnItsOwnNominalLineAfterALineIsRemoved()
+    Public Sub PostsAPurchaseJournalWithEachReferenceOnItsOwnNominalLineAfterALineIsRemoved()
         Privileged()
         Dim data = CallsOf("Nominal Ledger", "WIN.PL.POST.INVOICE",
                            Sub(f)
@@ -649,7 +649,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job3_LetsTheUserRetryOrCancelAnInvoiceImportWhoseFileIsGone()
+    Public Sub LetsTheUserRetryOrCancelAnInvoiceImportWhoseFileIsGone()
         Privileged()
         Dim buttons As Boolean() = Nothing, messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -671,7 +671,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job10_ClearsNoOtherInvoiceWhenAuthoriseIsPressedAgainAfterAClear()
+    Public Sub ClearsNoOtherInvoiceWhenAuthoriseIsPressedAgainAfterAClear()
         Privileged()
         Dim messages As New List(Of String), cleared = False, pressed = 0
         ' INT1 and INT2 are listed; once INT1 is cleared the list holds INT2 alone, in INT1's row.
@@ -700,7 +700,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job1_BringsTheAccountEnquiryBackWhenAReopenedReceiptPostingIsClosed()
+    Public Sub BringsTheAccountEnquiryBackWhenAReopenedReceiptPostingIsClosed()
         Privileged()
         Dim messages As New List(Of String), enquiry As Form = Nothing
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -721,7 +721,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job1_WritesTheEditedAddressOfTheLoadedAccountWhenANewOneIsStarted()
+    Public Sub WritesTheEditedAddressOfTheLoadedAccountWhenANewOneIsStarted()
         Privileged()
         Dim messages As New List(Of String), writes As List(Of String) = Nothing
         ' Account C100 with no address yet, and its transactions, of which the last row holds the totals.
@@ -747,7 +747,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job1_AddsTheInvoiceValueWithItsPenceToTheBatchTotal()
+    Public Sub AddsTheInvoiceValueWithItsPenceToTheBatchTotal()
         Privileged()
         Dim total As String = Nothing, messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -770,7 +770,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job1_TellsTheUserACashEntryPostedBeforeItsAllocationWasNotAdded()
+    Public Sub TellsTheUserACashEntryPostedBeforeItsAllocationWasNotAdded()
         Privileged()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -789,7 +789,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job1_TellsTheUserWhenTheUnreconciledDirectDebitReportFails()
+    Public Sub TellsTheUserWhenTheUnreconciledDirectDebitReportFails()
         Dim saved = Extensions.Global.DmsUser.Licence, messages As New List(Of String)
         Try
             Extensions.Global.DmsUser.Licence = "RIVERVALE"
@@ -813,7 +813,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job9_KeepsTheSage200OffsetWhenItsPromptIsCancelled()
+    Public Sub KeepsTheSage200OffsetWhenItsPromptIsCancelled()
         Dim saved = Extensions.Global.DmsUser.Licence, messages As New List(Of String), failed As Exception = Nothing
         Try
             Extensions.Global.DmsUser.Licence = "Sage200"
@@ -839,7 +839,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job9_SavesNoEmptySageCodeToIgnoreWhenItsPromptIsCancelled()
+    Public Sub SavesNoEmptySageCodeToIgnoreWhenItsPromptIsCancelled()
         Privileged()
         Dim saved = Extensions.Global.DmsUser.Licence, messages As New List(Of String)
         ' Code 4000 is already ignored.
@@ -868,7 +868,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job5_KeepsTheRecurringJournalPostOpenWhenNoPostingDateIsEntered()
+    Public Sub KeepsTheRecurringJournalPostOpenWhenNoPostingDateIsEntered()
         Privileged()
         Dim messages As New List(Of String), closed As Boolean? = Nothing
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -887,7 +887,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job5_KeepsTheMatchingOpenWhenTheServerRefusesTheLink()
+    Public Sub KeepsTheMatchingOpenWhenTheServerRefusesTheLink()
         Privileged()
         Dim messages As New List(Of String), closed As Boolean? = Nothing
         Using answers = _server.Answering(Function(prog, data)
@@ -911,7 +911,7 @@ Public Class GalnoTraTests
     End Sub
 
     <Fact>
-    Public Sub Job3_AllocatesEachAmountTypedInTheCyroniaGridToItsOwnGoodsInLine()
+    Public Sub AllocatesEachAmountTypedInTheCyroniaGridToItsOwnGoodsInLine()
         ' 30.00 is typed into GI1's Allocated cell and the user moves down to GI2; then a search for "GI2" shows GI2
         ' alone, as the grid's first row though it is the second line, and 20.00 typed into its Allocated cell, the
         ' focus moving on to the Note cell, allocates it to GI2 (line index 1) beside GI1's (line index 0).

@@ -94,7 +94,7 @@ Public Class JalriToTests
     End Function
 
     <Fact>
-    Public Sub Job1_SearchesCustomersBySurname()
+    Public Sub SearchesCustomersBySurname()
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = CloseAfter(answers, "POPULATE.CUSTOMER.TABLE", Sub(f)
                                                                          CType(f, TalvoTia.frmDmsBase).dms.data("Xref", 1) = "SMITH"
@@ -106,7 +106,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job2_AddsAVehicleToTheCustomer()
+    Public Sub AddsAVehicleToTheCustomer()
         Dim shown As New List(Of String)
         Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.CUSTOMER.ADD.REPLACE.VEHICLE", "1þAB12CDE", If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing))),
               driver = Drive(Function(f, n)
@@ -132,7 +132,7 @@ Public Class JalriToTests
 
     ' Closing the customer chosen from the Customers row tells eGM of it and the branch.
     <Fact>
-    Public Sub Job2_ClosingTheCustomerSendsItToEgm()
+    Public Sub ClosingTheCustomerSendsItToEgm()
         Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing)),
               driver = Drive(Function(f, n)
                                  If f.GetType().Name = "frmCustomerSearch" AndAlso Not Called(answers, "WIN.GARSATRO.NEW.CUSTOMER") Then Return ChooseCustomer(f, n)
@@ -146,7 +146,7 @@ Public Class JalriToTests
 
     ' The customer's Vehicle page shows the customer's stored vehicle, and closing keeps it.
     <Fact>
-    Public Sub Job2_TheVehiclePageShowsTheStoredVehicleAndKeepsIt()
+    Public Sub TheVehiclePageShowsTheStoredVehicleAndKeepsIt()
         TestItems.Put("CUSTOMERS.VEHICLES", "C100", "MITSUBISHIýOUTLANDERþYK19ABC")
         Dim shown As String = Nothing
         Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing)),
@@ -171,7 +171,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job3_OpensAnEnquiryFromTheBranchLog()
+    Public Sub OpensAnEnquiryFromTheBranchLog()
         Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.READ.ENQUIRY.RECORD", "C100þþþþ7", If(data.StartsWith("WIN.CUSTOMER.ENQUIRY.LOGþ"), DmsPurchaseOrderTests.Report("EnquiryýCustomer", "42ýSMITH"), Nothing))),
               driver = Drive(Function(f, n)
                                  If TypeOf f IsNot frmEnquiryLog Then
@@ -202,7 +202,7 @@ Public Class JalriToTests
 
     ' The New Enquiry row's enquiry goes out with the customer chosen in the search.
     <Fact>
-    Public Sub Job3_TheNewEnquiryRowKeepsTheChosenCustomer()
+    Public Sub TheNewEnquiryRowKeepsTheChosenCustomer()
         Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing)),
               driver = Drive(Function(f, n)
                                  If f.GetType().Name = "frmCustomerSearch" Then Return ChooseCustomer(f, n)
@@ -224,7 +224,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ReadsTheAppraisalHeader()
+    Public Sub ReadsTheAppraisalHeader()
         Using answers = _server.Answering(New Dictionary(Of String, String)), driver = CloseAfter(answers, "WIN.APPRAISALS.HEADER")
             OpenFromMenu("New Appraisal")
             Assert.True(Called(answers, "WIN.APPRAISALS.HEADER"))
@@ -232,7 +232,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job5_RecordsAContactWithTheCustomer()
+    Public Sub RecordsAContactWithTheCustomer()
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}}),
               driver = Drive(Function(f, n)
                                  Dim page = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of TalvoTia.frmDmsBase).FirstOrDefault(Function(p) p.GetType().Name = "frmCustomerContact")
@@ -253,7 +253,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job6_RecordsACompletedReminderCall()
+    Public Sub RecordsACompletedReminderCall()
         Dim item = "V1ýSERVICE" & New String("ý"c, 9) & "C100" & New String("ý"c, 10) & "01234 567890" ' a service reminder to call C100 on V1
         Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.MIMETO.GET.BASE.PARAMS", "Tþ1þ0þTelephone", If(prog = "WIN.GET.MIMETO.ITEMS", "þþþ1þ" & item, If(prog = "WIN.MIMETO.UPDATE", "1", Nothing)))),
               driver = Drive(Function(f, n)
@@ -281,7 +281,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job7_SavesTheAftersalesContactSettingsOfABranch()
+    Public Sub SavesTheAftersalesContactSettingsOfABranch()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.NEWACM.BRANCHES.ALL", "21þMAIN"}}),
               driver = Drive(Function(f, n)
@@ -307,7 +307,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job8_ListsTheMarketingCampaigns()
+    Public Sub ListsTheMarketingCampaigns()
         Using answers = _server.Answering(New Dictionary(Of String, String)), driver = CloseAfter(answers, "WIN.MAILSHOT.LISTS")
             OpenFromMenu("Marketing Campaigns")
             Assert.True(Called(answers, "WIN.MAILSHOT.LISTS"))
@@ -315,7 +315,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job9_ReportsTheAftersalesContactResults()
+    Public Sub ReportsTheAftersalesContactResults()
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = CloseAfter(answers, "WIN.MIMETO.REPORTS.SUMMARY", Sub(f) Press(f, "DmsButton1"))
             OpenFromMenu("Aftersales Contact Reports")
@@ -324,7 +324,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job9_ReportsFollowUpsAndProcessedItemsFromTheContactScreen()
+    Public Sub ReportsFollowUpsAndProcessedItemsFromTheContactScreen()
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.MIMETO.GET.BASE.PARAMS", "Tþ1þ0þTelephone"}}),
               driver = Drive(Function(f, n)
                                  Dim prog = If(f.Name = "frmFollowUpOverview", "WIN.CUSTOMER.FOLLOW.UP.REPORT", "WIN.MIMETO.PROCESS.REPORT")
@@ -348,7 +348,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job10_QueuesACustomerDataCleanse()
+    Public Sub QueuesACustomerDataCleanse()
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = Drive(Function(f, n)
                                  Select Case n
@@ -368,7 +368,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job11_PopsTheCallersCustomer()
+    Public Sub PopsTheCallersCustomer()
         Dim popUp As Func(Of FrmIncomingCall) = Function() Application.OpenForms.OfType(Of FrmIncomingCall).FirstOrDefault(Function(f) f.Visible)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"POPULATE.CUSTOMER.TABLE", "þþC100ýMRýJOHNýSMITH"}})
             Dim customer As New Customer
@@ -386,7 +386,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job12_SavesTheGdprOptions()
+    Public Sub SavesTheGdprOptions()
         Dim dms As New clsDmsData, culture = Threading.Thread.CurrentThread.CurrentCulture
         dms.createrecord("g", "PARAMETERS", "GDPR.SETTINGS", clsDmsData.ReadAction.Insert)
         dms.data("g", 1) = "1"
@@ -407,7 +407,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job5_TellsWhenTheCompletedTaskStaysOnTheList()
+    Public Sub TellsWhenTheCompletedTaskStaysOnTheList()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}, {"WIN.REMOVE.CUSTOMER.CONTACT", "0"}}),
               driver = Drive(Function(f, n)
@@ -429,7 +429,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job7_FindsTheLetterTemplateInAFolderStoredWithoutABackslash()
+    Public Sub FindsTheLetterTemplateInAFolderStoredWithoutABackslash()
         Dim dms As New clsDmsData
         dms.createrecord("p", "PARAMETERS", "DOCMAIL.PARAMS", clsDmsData.ReadAction.Insert)
         dms.data("p", 5) = "D:\dms\docmail" ' the letters folder, as a user may type it
@@ -445,7 +445,7 @@ Public Class JalriToTests
     ' A call from the customer screen goes out from the extension set up for this user, which
     ' need not be the first row of the phone setup.
     <Fact>
-    Public Sub Job2_CallsTheCustomerFromTheUsersExtension()
+    Public Sub CallsTheCustomerFromTheUsersExtension()
         Dim port = DmsServerFixture.FreePort()
         TestItems.Put("PARAMETERS", "CTI.SETUP", "101ý102þOTHERPCýOTHERPCþ99ý7þ201ý202þKEYþhttp://127.0.0.1:" & port & "/call?ext={{extension}}&from={{fromNumber}}&to={{toNumber}}þGET")
         Using listener As New System.Net.HttpListener
@@ -464,7 +464,7 @@ Public Class JalriToTests
     ' A reminder's plain-text email gives the customer's web portal link as the address itself,
     ' not as HTML markup.
     <Fact>
-    Public Sub Job6_ThePlainTextReminderEmailGivesThePortalLinkAsText()
+    Public Sub ThePlainTextReminderEmailGivesThePortalLinkAsText()
         Using answers = _server.Answering(New Dictionary(Of String, String) From {
                   {"WIN.JANGOMAIL.GET.TEMPLATE", "ServiceþþþþþþþView your vehicle at &&WebPortal&&"},
                   {"WIN.CUSTOMER.WEB.PORTAL.LINK", "C100þhttps://portal.example/C100"}})
@@ -477,7 +477,7 @@ Public Class JalriToTests
     ' A close the server refuses leaves the enquiry open: the dialog shows the reason and does not
     ' answer OK, so the enquiry screen does not take the enquiry as closed.
     <Fact>
-    Public Sub Job3_AnEnquiryCloseTheServerRefusesIsNotTakenAsDone()
+    Public Sub AnEnquiryCloseTheServerRefusesIsNotTakenAsDone()
         Dim messages As New List(Of String), result As DialogResult
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.ENQUIRY.CLOSE", "0þEnquiry has an open order"}}),
               driver = Drive(Function(f, n)
@@ -500,7 +500,7 @@ Public Class JalriToTests
     ' The sales group chosen while editing a listed campaign link goes to that link; the next
     ' link keeps its own group.
     <Fact>
-    Public Sub Job8_TheGroupChosenForAnEditedLinkGoesToThatLink()
+    Public Sub TheGroupChosenForAnEditedLinkGoesToThatLink()
         Dim data As New PrideRel.DynamicArray With {.StringVal = "þþþhttp://a.exampleü5üCall AýHTTP://b.exampleü3üCall BþG1ýG2"}
         Dim groups As String() = Nothing
         Using answers = _server.Answering(Function(prog, d) If(d.StartsWith("WIN.SALES.CHOOSE.GROUPþ"), DmsPurchaseOrderTests.Report("IdýCodeýName", "G9ýT9ýTEAM NINE"), Nothing)),
@@ -523,7 +523,7 @@ Public Class JalriToTests
     ' Leaving the model box of the customer's wanted vehicle without changing the model keeps
     ' the rest of the requirement.
     <Fact>
-    Public Sub Job2_TheWantedVehicleKeepsItsDetailsWhenTheModelIsLeftUnchanged()
+    Public Sub TheWantedVehicleKeepsItsDetailsWhenTheModelIsLeftUnchanged()
         TestItems.Put("VEHICLES.WANTED", "C100", "FORDýFOCUSýZETECýBLUE")
         Dim left As Boolean
         Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing)),
@@ -551,7 +551,7 @@ Public Class JalriToTests
     ' A vehicle added to the customer found in the search and saved goes on with that customer,
     ' not with the new registration.
     <Fact>
-    Public Sub Job2_SavingTheAddedVehicleGoesOnWithTheCustomer()
+    Public Sub SavingTheAddedVehicleGoesOnWithTheCustomer()
         Dim chosen As String = Nothing
         Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.CUSTOMER.ADD.REPLACE.VEHICLE", "1þAB12CDE", If(data.StartsWith("POPULATE.CUSTOMER.TABLEþ"), DmsPurchaseOrderTests.Report("IdýName", "C100ýSMITH"), Nothing))),
               driver = Drive(Function(f, n)
@@ -579,7 +579,7 @@ Public Class JalriToTests
     End Sub
     ' A short note recorded on the enquiry's contact screen goes to the server as one line.
     <Fact>
-    Public Sub Job5_TheEnquiryContactSendsAShortNoteAsOneLine()
+    Public Sub TheEnquiryContactSendsAShortNoteAsOneLine()
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}}),
               driver = Drive(Function(f, n)
                                  If n = 0 AndAlso TypeOf f Is frmEnquiryCustomerContact Then
@@ -599,7 +599,7 @@ Public Class JalriToTests
     ' The enquiry's finance page shows the fixed interest rate (field 118, value 12) in its own box,
     ' apart from the total interest payable (value 11).
     <Fact>
-    Public Sub Job3_TheEnquiryShowsItsFixedInterestRateApartFromTheTotalInterest()
+    Public Sub TheEnquiryShowsItsFixedInterestRateApartFromTheTotalInterest()
         Dim record = "C100þþþþ7" & New String("þ"c, 113) & "1000" & New String("ý"c, 10) & "450ý5"
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.READ.ENQUIRY.RECORD", record}}),
               driver = Drive(Function(f, n)
@@ -621,7 +621,7 @@ Public Class JalriToTests
 
     ' The aftersales contact settings open for a branch that has no job flag stored yet.
     <Fact>
-    Public Sub Job7_TheContactSettingsOpenForABranchWithNoJobFlagStored()
+    Public Sub TheContactSettingsOpenForABranchWithNoJobFlagStored()
         TestItems.Put("PARAMETERS", "MIMETO.JOBS", "SERVICE")
         TestItems.Put("PARAMETERS", "NEW.MIMETO", "1")
         Dim collecting As String = Nothing
@@ -643,7 +643,7 @@ Public Class JalriToTests
 
     ' Handing an enquiry held by one sales group to another group reports the group it leaves.
     <Fact>
-    Public Sub Job3_HandingAnEnquiryToAnotherGroupReportsThePreviousGroup()
+    Public Sub HandingAnEnquiryToAnotherGroupReportsThePreviousGroup()
         Dim enquiry(114) As String
         enquiry(0) = "C100"
         enquiry(113) = "G1" ' held by group G1, no staff member
@@ -690,7 +690,7 @@ Public Class JalriToTests
 
     ' A new campaign closed without Save opens no campaign view; a saved one opens it.
     <Fact>
-    Public Sub Job8_OnlyASavedNewCampaignOpens()
+    Public Sub OnlyASavedNewCampaignOpens()
         Dim shown As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = Drive(Function(f, n)
@@ -712,7 +712,7 @@ Public Class JalriToTests
 
     ' An entry of the contact blacklist edited from the aftersales screen is saved as edited.
     <Fact>
-    Public Sub Job6_AnEditedBlacklistEntryIsSaved()
+    Public Sub AnEditedBlacklistEntryIsSaved()
         Using answers = _server.Answering(New Dictionary(Of String, String) From {
                   {"WIN.MIMETO.GET.BASE.PARAMS", "Tþ1þ0þTelephone"},
                   {"WIN.MIMETO.BLACKLIST", "C100ýann@example.comý07777123456ýYesýYesýNoý01/01/2020"}}),
@@ -743,7 +743,7 @@ Public Class JalriToTests
     ' A new letter chosen for a row of the contact configuration's letter table is offered under
     ' that row's aftersales type, and saved for that row.
     <Fact>
-    Public Sub Job6_ALetterChosenForALetterRowIsSavedUnderItsType()
+    Public Sub ALetterChosenForALetterRowIsSavedUnderItsType()
         LocalFolders.Prepare() ' the workstation folders, as the program's start leaves them
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.MIMETO.PARAMETERS.GET", "1þ1þOLD.docþSERVICEþþDeptþ0123"}}),
               driver = Drive(Function(f, n)
@@ -771,7 +771,7 @@ Public Class JalriToTests
 
     ' The phone setup's Add opens a number no extension has, also after a middle one was deleted.
     <Fact>
-    Public Sub Job2_AddsAPhoneExtensionWithANewNumber()
+    Public Sub AddsAPhoneExtensionWithANewNumber()
         Using answers = _server.Answering(Function(prog, data) If(data.StartsWith("WIN.CTI.EXTENSIONSþ"), "Listþ1þExtensionýNameþ10ý10þ1ýDESKþ3ýSHOWROOM", Nothing)), ' extension 2 was deleted
               driver = Drive(Function(f, n)
                                  If TypeOf f Is frmPhoneSetup AndAlso n = 0 Then
@@ -790,7 +790,7 @@ Public Class JalriToTests
 
     ' Cancelling a new follow-up on CRM Setup leaves the stored follow-ups as they were.
     <Fact>
-    Public Sub Job12_CancellingANewFollowUpKeepsTheStoredOnes()
+    Public Sub CancellingANewFollowUpKeepsTheStoredOnes()
         Dim id = "FOLLOWUP.MESSAGE." & Extensions.Global.DmsUser.BranchNo
         TestItems.Put("PARAMETERS", id, "SERVICEýReminderý7ýYour service is dueýMAIN")
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -806,7 +806,7 @@ Public Class JalriToTests
 
     ' An aftersales SMS template saved twice keeps its message.
     <Fact>
-    Public Sub Job7_AnSmsTemplateSavedTwiceKeepsItsMessage()
+    Public Sub AnSmsTemplateSavedTwiceKeepsItsMessage()
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = Drive(Function(f, n)
                                  If n = 0 Then
@@ -827,7 +827,7 @@ Public Class JalriToTests
     End Sub
 
     <Fact>
-    Public Sub Job7_SavingAnEmailTemplateTwiceKeepsItsText()
+    Public Sub SavingAnEmailTemplateTwiceKeepsItsText()
         Dim dms As New clsDmsData
         dms.createrecord("f", "DMS.TEXT", "MIMETO.FIELDS", clsDmsData.ReadAction.Insert)
         dms.data("f", 1) = "Name"

@@ -59,7 +59,7 @@ Public Class PelvaDexTests
     End Function
 
     <Fact>
-    Public Sub Job1_SavesAStaffRecordAndAuditsTheChange()
+    Public Sub SavesAStaffRecordAndAuditsTheChange()
         LogIn()
         Dim staff = Stored("STAFF", "7")
         staff.data("r", 9) = "secret"
@@ -82,7 +82,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job2_LoadsTheBranchOfTheUserIntoBranchSetup()
+    Public Sub LoadsTheBranchOfTheUserIntoBranchSetup()
         LogIn()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.BRANCH.SETUP.GET", "MAIN STREET BRANCH"}, {"WIN.WORKS.GET.JOBTYPES", "Service"}}),
@@ -96,7 +96,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ExportsThePayrollOfTheChosenWeekAndBranch()
+    Public Sub ExportsThePayrollOfTheChosenWeekAndBranch()
         LogIn()
         Dim shown As String = Nothing, messages As New List(Of String)
         Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
@@ -124,7 +124,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job3_KeepsTheTickedBranchesAndGroupOfTheAttendanceReport()
+    Public Sub KeepsTheTickedBranchesAndGroupOfTheAttendanceReport()
         LogIn()
         Dim chosen As String = Nothing, ticked As New List(Of Integer), messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.STAFF.BRANCHLIST", "1ý2ý3þHarrogateýLeedsýYorkþ2,3þNorth Yorkshire"}}),
@@ -154,7 +154,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job4_BuildsAReportAndRunsIt()
+    Public Sub BuildsAReportAndRunsIt()
         LogIn()
         Dim shown As String = Nothing, messages As New List(Of String)
         Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
@@ -186,7 +186,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job5_QuickMergesTheSimilarsOfTheListedCustomer()
+    Public Sub QuickMergesTheSimilarsOfTheListedCustomer()
         LogIn()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
@@ -209,7 +209,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job6_SavesTheWorkstationSettingsAndItsScanLicence()
+    Public Sub SavesTheWorkstationSettingsAndItsScanLicence()
         LogIn()
         Dim before As New PersistentSettings, shown As String = Nothing, messages As New List(Of String)
         Try
@@ -233,7 +233,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job7_ListsTheWebServiceKeysFromTheServer()
+    Public Sub ListsTheWebServiceKeysFromTheServer()
         LogIn()
         Dim rows As New List(Of String), messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {
@@ -252,7 +252,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job8_VendorToolsStayBehindTheSupportStaffCheck()
+    Public Sub VendorToolsStayBehindTheSupportStaffCheck()
         LogIn()
         Dim opened As New List(Of String), messages As New List(Of String)
         Using driver = DmsPurchaseOrderTests.Drive(Function(f, n)
@@ -268,7 +268,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job9_ListsBilledCustomersAndImplementationProjects()
+    Public Sub ListsBilledCustomersAndImplementationProjects()
         LogIn()
         Dim shown As New List(Of String), messages As New List(Of String)
         Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
@@ -288,7 +288,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job2_KeepsTheEnquiryRulesWhenDeleteIsPressedBeforeARuleIsClicked()
+    Public Sub KeepsTheEnquiryRulesWhenDeleteIsPressedBeforeARuleIsClicked()
         LogIn()
         Dim rules = Stored("PARAMETERS", "WEB.SALES.ADVERT.INDEX")
         rules.data("r", 1) = "sales@dealer.example"
@@ -308,7 +308,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job2_ShowsTheTeamOfAnEnquiryRuleOpenedForEditing()
+    Public Sub ShowsTheTeamOfAnEnquiryRuleOpenedForEditing()
         LogIn()
         Dim teams = Stored("PARAMETERS", "STAFF.TEAMS"), rules = Stored("PARAMETERS", "WEB.SALES.ADVERT.INDEX")
         teams.data("r", 1) = "5ý9"
@@ -342,7 +342,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job2_AddsNoUpsellingEntryWhenTheOperationDialogIsCancelled()
+    Public Sub AddsNoUpsellingEntryWhenTheOperationDialogIsCancelled()
         Dim saved = Extensions.Global.DmsUser.Licence, cancelled As String = Nothing, messages As New List(Of String)
         Extensions.Global.DmsUser.Licence = "MYAUTOCOMPANION.UPSELLING"
         Try
@@ -370,7 +370,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job9_AddsTwoTransactionLinesToABilledCustomer()
+    Public Sub AddsTwoTransactionLinesToABilledCustomer()
         LogIn()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
@@ -398,7 +398,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job9_DeletesOnlyTheChosenAddOnOfABilledCustomer()
+    Public Sub DeletesOnlyTheChosenAddOnOfABilledCustomer()
         LogIn()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
@@ -425,7 +425,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job9_KeepsTheChargesOfAnOpenedTrainingLog()
+    Public Sub KeepsTheChargesOfAnOpenedTrainingLog()
         LogIn()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
@@ -454,7 +454,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job4_RunsAReportWhoseOnlyBlankCriterionIsNumeric()
+    Public Sub RunsAReportWhoseOnlyBlankCriterionIsNumeric()
         LogIn()
         Dim report = Stored("REPORTS", "RG2")
         report.data("r", 1) = "Big spenders"
@@ -487,7 +487,7 @@ Public Class PelvaDexTests
     End Sub
 
     <Fact>
-    Public Sub Job1_KeepsPrivilege1910OfAStaffMemberOnSave()
+    Public Sub KeepsPrivilege1910OfAStaffMemberOnSave()
         LogIn()
         Dim staff = Stored("STAFF", "8")
         staff.data("r", 1) = "BEN SMITH"

@@ -74,7 +74,7 @@ Public Class PrilaTecTests
     End Property
 
     <Fact>
-    Public Sub Job1_ReceptionListsTheBranchJobs()
+    Public Sub ReceptionListsTheBranchJobs()
         Dim shown As String = Nothing
         Using answers = _server.Answering(ReportOf("WIN.WORKS.RECEPTION.SCREEN", "KeyýJob NoýName", "1ý1234ýSMITH")),
               driver = Until(Function(f) Report(f, "rptReception").DataRowCount > 0, Sub(f) shown = Report(f, "rptReception").Item(0, 1))
@@ -86,7 +86,7 @@ Public Class PrilaTecTests
 
     ' The touch screen, closed by the user, opens again from its button.
     <Fact>
-    Public Sub Job7_AClosedTouchScreenOpensAgainFromItsButton()
+    Public Sub AClosedTouchScreenOpensAgainFromItsButton()
         Dim reopened = False
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = DmsPurchaseOrderTests.Drive(Function(f, n)
@@ -109,7 +109,7 @@ Public Class PrilaTecTests
     ' Switching jobs: the job line chooser closed without a choice clocks nothing; "Just clock on" then
     ' clocks the technician off the job and on again.
     <Fact>
-    Public Sub Job7_SwitchingJobsClocksNothingUntilTheChooserIsAnswered()
+    Public Sub SwitchingJobsClocksNothingUntilTheChooserIsAnswered()
         Dim card = String.Join("þ", Enumerable.Range(1, 97).Select(Function(i) If(i = 47, "1234", If(i = 87, "W", If(i = 97, "5", "")))))
         Dim choosers = 0, clockedAfterClose = -1
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.WORKS.SCREEN.DATA", card}}),
@@ -133,7 +133,7 @@ Public Class PrilaTecTests
 
     ' Delete Clocking on the clocking of the second day deletes that clocking (job 2222).
     <Fact>
-    Public Sub Job7_ManualClockDeletesTheClockingOfItsRow()
+    Public Sub ManualClockDeletesTheClockingOfItsRow()
         Dim clockCard = String.Join("þ", Enumerable.Range(1, 12).Select(Function(i) If(i = 1, "7", If(i = 3, "20000ý20001", If(i = 10, "1111ý2222", If(i = 11, "36000ý36000", If(i = 12, "39600ý39600", "")))))))
         Privileged("991")
         Try
@@ -164,7 +164,7 @@ Public Class PrilaTecTests
 
     ' After deleting a technician the manager can enter the next one.
     <Fact>
-    Public Sub Job11_AfterDeletingATechnicianTheNextCanBeEntered()
+    Public Sub AfterDeletingATechnicianTheNextCanBeEntered()
         Dim enabled = False
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = DmsPurchaseOrderTests.Drive(Function(f, n)
@@ -189,7 +189,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ReceptionFindsTheJobAndOpensItsCard()
+    Public Sub ReceptionFindsTheJobAndOpensItsCard()
         Dim loanCar As String = Nothing
         Dim card = String.Join("þ", Enumerable.Range(1, 51).Select(Function(i) If(i = 14, "LC1", If(i = 51, "Appointmentý5", ""))))
         Using answers = _server.Answering(Function(p, d) If(p = "WIN.WORKS.SCREEN.DATA", card, ReportOf("WIN.WORKS.RECEPTION.SCREEN", "KeyýJob No", "1ý1234")(p, d))),
@@ -219,7 +219,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job3_WithoutPrivilege980TheCardLocksItsJobListAndFillsTheRest()
+    Public Sub WithoutPrivilege980TheCardLocksItsJobListAndFillsTheRest()
         Dim jobList = True, cardType As String = Nothing
         Privileged()
         Dim card = String.Join("þ", Enumerable.Range(1, 158).Select(Function(i) If(i = 51, "Jobý3", If(i = 158, "1", ""))))
@@ -251,7 +251,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job3_AnAcceptTheBookingRefusesLeavesTheAcceptDialogOpen()
+    Public Sub AnAcceptTheBookingRefusesLeavesTheAcceptDialogOpen()
         Dim refused = False, staysOpen = False
         ShowJobCard("2", Function(f, n)
                              If TypeOf f Is frmAcceptJob Then
@@ -310,7 +310,7 @@ Public Class PrilaTecTests
     End Function
 
     <Fact>
-    Public Sub Job4_InvoicesTheCompletedJobToTheCustomer()
+    Public Sub InvoicesTheCompletedJobToTheCustomer()
         Dim costed As String = Nothing, invoice As String = Nothing
         ShowJobCard("6", Function(f, n)
                              If TypeOf f Is frmCreateInvoice AndAlso n = 0 Then Return Click(f, "btnInvoice")
@@ -334,7 +334,7 @@ Public Class PrilaTecTests
 
     ' "Invoice All Joblines To" Warranty on a Mitsubishi job (make 7 of MODEL.DATA MAKES, field 42) opens its warranty cost screen.
     <Fact>
-    Public Sub Job4_WarrantyForAllLinesOfAMitsubishiJobOpensItsWarrantyCostScreen()
+    Public Sub WarrantyForAllLinesOfAMitsubishiJobOpensItsWarrantyCostScreen()
         TestItems.Put("MODEL.DATA", "MAKES", "ýýýýýýMITSUBISHI")
         Dim shown As New List(Of Type), previous = Extensions.Global.DmsUser.Licence
         Extensions.Global.DmsUser.Licence = "Mitsubishi"
@@ -359,7 +359,7 @@ Public Class PrilaTecTests
 
     ' "Invoice All Joblines To" Insurance opens the insurance costing; picking a betterment row removes it from the list.
     <Fact>
-    Public Sub Job4_ARemovedBettermentLeavesTheInsuranceList()
+    Public Sub ARemovedBettermentLeavesTheInsuranceList()
         Dim rows = -1
         ShowJobCard("3", Function(f, n)
                              If TypeOf f Is frmWorkshopJobProcessing AndAlso n = 0 Then
@@ -388,7 +388,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job8_ACarWithBookingsIsReassignedBeforeItIsDeleted()
+    Public Sub ACarWithBookingsIsReassignedBeforeItIsDeleted()
         Dim shown As String = Nothing
         Dim cars = ReportOf("WIN.LOAN.CAR.LIST", "IdýRegýMake", "LC1ýAB12CDEýFORD")
         Using answers = _server.Answering(Function(p, d) If(p = "WIN.LOANCARS.GETBOOKINGS", "1þ2þ3", cars(p, d))),
@@ -410,7 +410,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job11_ManagerSavesAStaffMemberAsTechnician()
+    Public Sub ManagerSavesAStaffMemberAsTechnician()
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = DmsPurchaseOrderTests.Drive(Function(f, n)
                                                        Select Case n
@@ -433,7 +433,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job5_VhcLabourIsPricedAtTheCustomersRate()
+    Public Sub VhcLabourIsPricedAtTheCustomersRate()
         Dim rate As String = Nothing
         Dim vhc As New DorleVo.clsDmsData
         vhc.createrecord("Vhc", "VEHICLE.HEALTH.CHECK", "1234." & Branch, DorleVo.clsDmsData.ReadAction.ReadRecord)
@@ -471,7 +471,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job9_AListedClaimOpensInItsOwnTab()
+    Public Sub AListedClaimOpensInItsOwnTab()
         Dim tabs As New List(Of String)
         Dim view As frmWarrantyView = Nothing
         Using answers = _server.Answering(ReportOf("WIN.WORKS.WARRANTY.CLAIM.LIST", String.Join("ý", Enumerable.Range(0, 14)), "C77" & New String("ý"c, 13))),
@@ -499,7 +499,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job6_TabletTapOnAnIncomingJobOpensItsCheckIn()
+    Public Sub TabletTapOnAnIncomingJobOpensItsCheckIn()
         Dim opened As New List(Of Type)
         Using answers = _server.Answering(Function(p, d) If(p = "WIN.REPORT.POPULATE" AndAlso d.StartsWith("WIN.WORKS.JOBS.RECEPTION.TABLETþ"), "Listþ1þJobýRegýNameýModelýTimeýBranchþ1ý1ý1ý1ý1ý1þ1234ýAB12CDEýSMITHýFOCUSý09:00ý" & Branch, Nothing)),
               driver = DmsPurchaseOrderTests.Drive(Function(f, n)
@@ -523,7 +523,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job10_ABodyshopRequestOpensTheEstimate()
+    Public Sub ABodyshopRequestOpensTheEstimate()
         Dim shown As New List(Of Type)
         ShowJobCard("3", Function(f, n)
                              shown.Add(f.GetType())
@@ -543,7 +543,7 @@ Public Class PrilaTecTests
 
     ' Request 1 holds an instruction but no requirement; a new request takes number 2, not 1 again.
     <Fact>
-    Public Sub Job10_ANewRequestFollowsAnInstructionWithoutRequirement()
+    Public Sub ANewRequestFollowsAnInstructionWithoutRequirement()
         Dim title As String = Nothing
         ShowJobCard("3", Function(f, n)
                              If TypeOf f Is frmCustomerRequest Then
@@ -560,7 +560,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job2_NewAppointmentStartsByFindingTheCustomer()
+    Public Sub NewAppointmentStartsByFindingTheCustomer()
         Dim opened As New List(Of Type)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = CloseAll(Sub(f) opened.Add(f.GetType()))
@@ -571,7 +571,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job7_TechniciansClockOpensOnTheTouchScreen()
+    Public Sub TechniciansClockOpensOnTheTouchScreen()
         Dim children As New List(Of Type)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = CloseAll(Sub(f) children.AddRange(f.MdiChildren.Select(Function(c) c.GetType())))
@@ -581,7 +581,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job12_VhcTemplatesAreSetUpOnlyWithTheNavigatorVhcLicence()
+    Public Sub VhcTemplatesAreSetUpOnlyWithTheNavigatorVhcLicence()
         Dim enabled As New List(Of Boolean)
         Dim previous = Extensions.Global.DmsUser.Licence
         Try
@@ -602,7 +602,7 @@ Public Class PrilaTecTests
 
     ' Status B was ticked for the controllers; the list now starts with a new status A.
     <Fact>
-    Public Sub Job12_AControllerStatusKeepsItsTickWhenTheStatusListChanges()
+    Public Sub AControllerStatusKeepsItsTickWhenTheStatusListChanges()
         TestItems.Put("PARAMETERS", "WORKS.CONTROL.STATUSES", "Bþ5.1þ1")
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.LIST.JOB.STATUS", "AýBþ5.0ý5.1"}}),
               driver = DmsPurchaseOrderTests.Drive(Function(f, n)
@@ -619,7 +619,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job13_PickingAStandardNoteOnTheEmailSetupEditsItsText()
+    Public Sub PickingAStandardNoteOnTheEmailSetupEditsItsText()
         Dim vmc = 0
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.GET.LOOKUP", "Booked inýReady to collect"}}),
               driver = DmsPurchaseOrderTests.Drive(Function(f, n)
@@ -640,7 +640,7 @@ Public Class PrilaTecTests
 
     ' Deleting the first of two non-productive codes takes its whole line, so the code left keeps its own settings.
     <Fact>
-    Public Sub Job12_DeletingANonProductiveCodeLeavesTheNextWithItsOwnSettings()
+    Public Sub DeletingANonProductiveCodeLeavesTheNextWithItsOwnSettings()
         TestItems.Put("PROFILE.TABLES", "NON.PRODUCTIVE.CODES", "LUNCHýTRAININGþ0ý1þBýAþXýYþ0ý1")
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = DmsPurchaseOrderTests.Drive(Function(f, n)
@@ -664,7 +664,7 @@ Public Class PrilaTecTests
 
     ' Saving the next service date with years and months left empty switches the custom date off.
     <Fact>
-    Public Sub Job12_SavingAnEmptyNextServiceDateSwitchesItOff()
+    Public Sub SavingAnEmptyNextServiceDateSwitchesItOff()
         TestItems.Put("PARAMETERS", "CUSTOM.SERVICE.DATE." & Branch, "1")
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
@@ -685,7 +685,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job3_SpreadingHoursWithTheHoursMissingKeepsTheFormOpen()
+    Public Sub SpreadingHoursWithTheHoursMissingKeepsTheFormOpen()
         Dim messages As New List(Of String), stillOpen = False, result As DialogResult
         ' Line 1 of the job: 20000, shift AM, skill SERVICE with 2 hours.
         Dim card = String.Join("þ", Enumerable.Range(1, 120).Select(Function(i) If(i = 118, "20000", If(i = 119, "AMüSERVICE", If(i = 120, "200", "")))))
@@ -710,7 +710,7 @@ Public Class PrilaTecTests
     End Sub
 
     <Fact>
-    Public Sub Job2_TheDiaryOfAnotherBranchPrintsThatBranchsJobCards()
+    Public Sub TheDiaryOfAnotherBranchPrintsThatBranchsJobCards()
         Dim other = CStr(CInt(Branch) + 1)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = DmsPurchaseOrderTests.Drive(Function(f, n)
@@ -730,7 +730,7 @@ Public Class PrilaTecTests
 
     ' A follow-up raised on the job card goes to the staff member picked in its Assign To field.
     <Fact>
-    Public Sub Job3_AFollowUpGoesToTheStaffMemberItIsAssignedTo()
+    Public Sub AFollowUpGoesToTheStaffMemberItIsAssignedTo()
         Dim sent As String = Nothing
         ShowJobCard("3", Function(f, n)
                              If TypeOf f Is frmWorkshopCreateFollowUp AndAlso n = 0 Then
@@ -751,7 +751,7 @@ Public Class PrilaTecTests
 
     ' Quote Q1 sells 100.00 of labour hours at VAT code 1 (20%) and 2.5 litres of oil at 10.00.
     <Fact>
-    Public Sub Job2_AQuoteTakesVatOnItsLabourAndCostsItsPartsByTheirQuantity()
+    Public Sub AQuoteTakesVatOnItsLabourAndCostsItsPartsByTheirQuantity()
         For Each id In {"VAT.RATES", "VAT.RATES." & Extensions.Global.DmsUser.CompanyNo}
             TestItems.Put("PARAMETERS", id, "1þ0.2")
         Next
@@ -780,7 +780,7 @@ Public Class PrilaTecTests
 
     ' Job 1234 has a technician clocked on (negative hours); the job is saved from its card.
     <Fact>
-    Public Sub Job3_SavingAJobWithATechnicianClockedOnKeepsTheClocking()
+    Public Sub SavingAJobWithATechnicianClockedOnKeepsTheClocking()
         Dim card = String.Join("þ", Enumerable.Range(1, 72).Select(Function(i) If(i = 51, "Jobý3", If(i = 65, "T1", If(i = 72, "-150", "")))))
         Dim saved As String = Nothing
         Privileged("980")

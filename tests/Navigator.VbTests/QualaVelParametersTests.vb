@@ -84,7 +84,7 @@ Public Class QualaVelParametersTests
     End Function
 
     <Fact>
-    Public Sub Job1_MaintainsTheRoadTaxTable()
+    Public Sub MaintainsTheRoadTaxTable()
         Write("MODEL.DATA", "RFL.PRICES", "BAND AýBAND Bþ1000ý2000þ12ý12")
         Run("btnRfl", Function(rfl, n) As Boolean?
                           Select Case n
@@ -97,7 +97,7 @@ Public Class QualaVelParametersTests
     End Sub
 
     <Fact>
-    Public Sub Job2_MaintainsFinanceCompaniesAndRates()
+    Public Sub MaintainsFinanceCompaniesAndRates()
         Write("PARAMETERS", "SALES.FINANCE.COMPANIES.1", "Alpha FinýBeta FinþAB1ýCD2þC1ýC2")
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Run("btnFinanceCo", Function(fc, n) As Boolean?
@@ -114,7 +114,7 @@ Public Class QualaVelParametersTests
     End Sub
 
     <Fact>
-    Public Sub Job3_AddsADealerFittedOption()
+    Public Sub AddsADealerFittedOption()
         Write("MODEL.DATA", "DEALER.OPTION.TABLES", "StandardýAccessories")
         Write("MODEL.DATA", "D.OPTS.TABLE.2", "Mats")
         Run("btnAccessories", Function(opts, n) As Boolean?
@@ -126,7 +126,7 @@ Public Class QualaVelParametersTests
     End Sub
 
     <Fact>
-    Public Sub Job4_AddsAnEnquiryUserDefinedField()
+    Public Sub AddsAnEnquiryUserDefinedField()
         Run("btnEnquiryManager", Function(enq, n) As Boolean?
                                      Select Case n
                                          Case 0
@@ -141,7 +141,7 @@ Public Class QualaVelParametersTests
     End Sub
 
     <Fact>
-    Public Sub Job5_SavingAModelKeepsItsField15AndDefaultsField17()
+    Public Sub SavingAModelKeepsItsField15AndDefaultsField17()
         Write("VEHICLE.MODELS", "M1", "FordþFocusþZetecþ1600þPetrolþManualþHatchþ2020þþþþþþþQ")
         Run("btnPriceList", Function(prices, n) As Boolean?
                                 Select Case n
@@ -156,7 +156,7 @@ Public Class QualaVelParametersTests
     End Sub
 
     <Fact>
-    Public Sub Job2_EditsTheCreditProtectionRowThatWasSelected()
+    Public Sub EditsTheCreditProtectionRowThatWasSelected()
         Write("PARAMETERS", "SALES.FINANCE.COMPANIES.1", "Alpha FinýGamma FinþAB1ýGH3þC1ýC3")
         Write("PARAMETERS", "FINANCE.C3", "6.9þþþþþþþþþCPI OneýCPI Twoþ5ý6")
         Run("btnFinanceCo", Function(fc, n) As Boolean?
@@ -178,7 +178,7 @@ Public Class QualaVelParametersTests
     End Sub
 
     <Fact>
-    Public Sub Job1_NewRoadTaxRowGoesAfterTheLastRow()
+    Public Sub NewRoadTaxRowGoesAfterTheLastRow()
         Write("MODEL.DATA", "RFL.PRICES", "AýBýCýDýEýFýGþ10ý20ý30ý40ý50ý60ý70þ12ý12ý12ý12ý12ý12ý12")
         Run("btnRfl", Function(rfl, n) As Boolean?
                           Select Case n
@@ -191,7 +191,7 @@ Public Class QualaVelParametersTests
     End Sub
 
     <Fact>
-    Public Sub Job3_DeletingADealerOptionTakesItsVatInclusivePriceWithIt()
+    Public Sub DeletingADealerOptionTakesItsVatInclusivePriceWithIt()
         Write("MODEL.DATA", "DEALER.OPTION.TABLES", "StandardýAccessories")
         Write("MODEL.DATA", "D.OPTS.TABLE.2", "MatsýTow barþþþ1ý1" & New String("þ"c, 13) & "60ý300")
         Run("btnAccessories", Function(opts, n) As Boolean?
@@ -206,7 +206,7 @@ Public Class QualaVelParametersTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ARetailPriceReplacesTheVatInclusiveOne()
+    Public Sub ARetailPriceReplacesTheVatInclusiveOne()
         Write("MODEL.DATA", "DEALER.OPTION.TABLES", "StandardýAccessories")
         Write("MODEL.DATA", "D.OPTS.TABLE.2", "Matsþþþ1" & New String("þ"c, 13) & "300")
         Run("btnAccessories", Function(opts, n) As Boolean?

@@ -91,7 +91,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job1_ChangesAStockVehicleFromTheStockAnalysis()
+    Public Sub ChangesAStockVehicleFromTheStockAnalysis()
         Using answers = AnsweringStock(New Dictionary(Of String, String))
             WorkStockVehicle(Sub(view) DmsPurchaseOrderTests.Child(Of DmsTextBox)(view, "DmsTextBox2").Text = "Valeted, ready for sale")
             Assert.Equal("1234.1", CallOf(answers, "WIN.VEHICLE.DETAILS"))
@@ -101,7 +101,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job3_PostsABonusOnAStockVehicle()
+    Public Sub PostsABonusOnAStockVehicle()
         Dim messages As New List(Of String)
         Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.BONUS.POSTING", "1"}})
             WorkStockVehicle(Sub(view) Click(view, "rmnuPostBonus"),
@@ -116,7 +116,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job4_ClosesTheDealOnASoldVehicle()
+    Public Sub ClosesTheDealOnASoldVehicle()
         Dim today = CStr(clsDmsData.Date())
         Dim messages As New List(Of String)
         Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.TEST.CLOSE.DEAL", "1þþþ" & today & "þ0"}, {"WIN.VEHICLES.CLOSE.DEAL", "1"}}, sold:=True)
@@ -128,7 +128,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job2_AddsANewVehicleToStock()
+    Public Sub AddsANewVehicleToStock()
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.GET.NEXT.NUMBER", "501"}})
             Run("Add New Vehicle", Function(f, n)
@@ -149,7 +149,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job5_SearchesTheAppraisalsOfAVehicleAndViewsOne()
+    Public Sub SearchesTheAppraisalsOfAVehicleAndViewsOne()
         Dim shown As String = Nothing, appraisal As String = Nothing
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.APPRAISAL.SEARCH", "1234.1þFORD FIESTAþ1þA77ý01/12/2026ýSMITH"}})
             Run("Appraisal Search", Function(f, n)
@@ -170,7 +170,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job6_FillsTheStockList()
+    Public Sub FillsTheStockList()
         Dim stock As String = Nothing
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("STOCKýMAKE", "1234.1ýFORD")}})
             Run("Stock List", Function(f, n)
@@ -185,7 +185,7 @@ Public Class QualaVelTests
         Assert.Equal("1234.1", stock)
     End Sub
     <Fact>
-    Public Sub Job7_MovesAVehicleToTheNextPrepStageOnTheDashboard()
+    Public Sub MovesAVehicleToTheNextPrepStageOnTheDashboard()
         Dim stages As String = Nothing
         Using answers = _server.Answering(New Dictionary(Of String, String) From {
                 {"WIN.VEHICLES.STOCK.DASHBOARD.SETTINGS", "PREPýVALETýREADYþþþ30ý60ý90"},
@@ -210,7 +210,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job8_ListsTheAutoTraderAdvertsAndSchedulesASync()
+    Public Sub ListsTheAutoTraderAdvertsAndSchedulesASync()
         Dim messages As New List(Of String), advert As String = Nothing
         ' The dealer's AutoTrader settings: advertiser, API and sign-in addresses (a local port nothing listens on).
         Dim dms As New clsDmsData, local = $"http://127.0.0.1:{DmsServerFixture.FreePort()}/"
@@ -240,7 +240,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job9_CreatesAnAuctionAndListsIt()
+    Public Sub CreatesAnAuctionAndListsIt()
         Dim day = CStr(clsDmsData.Date() + 7)
         Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.AUCTION.CREATE", "1"}})
             Run("Auction System", Function(f, n)
@@ -264,7 +264,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job10_SendsAStockVehicleToTheWorkshopForItsPdi()
+    Public Sub SendsAStockVehicleToTheWorkshopForItsPdi()
         Dim rows As New List(Of String)
         Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.WORKS.PDI.JOBS", "NEW CAR PDIþUSED CAR PDI"}, {"WIN.GET.NEXT.NUMBER", "88"}})
             WorkStockVehicle(Sub(view) Click(view, "btnCreateWorkshopJob"),
@@ -284,7 +284,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job1_AllocatesARegToAStockVehicle()
+    Public Sub AllocatesARegToAStockVehicle()
         Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.ALLOCATE.REG", "1"}})
             WorkStockVehicle(Sub(view) Click(view, "rMnuAllocateReg"),
                              Sub(f)
@@ -297,7 +297,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job11_EmailsTheImagesOfAStockVehicle()
+    Public Sub EmailsTheImagesOfAStockVehicle()
         Call New clsDmsData().WriteFile("d:\dms\images\front.jpg", New Byte() {1, 2, 3})
         Dim listed As New List(Of String)
         Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLE.IMAGES.INIT", "d:\dms\images\"}}, images:="front.jpg")
@@ -311,7 +311,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job12_CreatesTheWorkshopJobChosenOnAcceptingAVehicle()
+    Public Sub CreatesTheWorkshopJobChosenOnAcceptingAVehicle()
         Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.ACCEPT", "1"}, {"WIN.WORKS.PDI.JOBS", "NEW CAR PDIþUSED CAR PDI"}, {"WIN.GET.NEXT.NUMBER", "89"}})
             WorkStockVehicle(Sub(view) Click(view, "rMnuAccept"),
                              Sub(f)
@@ -331,7 +331,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job1_KeepsTheSatNavTickApartFromItsLocation()
+    Public Sub KeepsTheSatNavTickApartFromItsLocation()
         Using answers = AnsweringStock(New Dictionary(Of String, String))
             WorkStockVehicle(Sub(view)
                                  DmsPurchaseOrderTests.Child(Of DmsTextBox)(view, "DmsTextBox82").Text = "Glovebox"
@@ -343,7 +343,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job1_ClearsTheSpareKeyNotesWhenTheSpareKeyIsUnticked()
+    Public Sub ClearsTheSpareKeyNotesWhenTheSpareKeyIsUnticked()
         Dim vehicle = Enumerable.Repeat("", 211).ToArray()
         vehicle(99) = "1234.1"
         vehicle(210) = "1ýIn the key safe"
@@ -356,7 +356,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job13_CancellingAddUsedVehicleRecordsNoStock()
+    Public Sub CancellingAddUsedVehicleRecordsNoStock()
         Using answers = _server.Answering(New Dictionary(Of String, String))
             Run("Add Used Vehicle", Function(f, n)
                                         f.Close()
@@ -367,7 +367,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job1_AllocatesARegAgainAfterTheServerRefusedIt()
+    Public Sub AllocatesARegAgainAfterTheServerRefusedIt()
         Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLES.ALLOCATE.REG", "Reg in use"}})
             WorkStockVehicle(Sub(view) Click(view, "rMnuAllocateReg"),
                              Sub(f)
@@ -384,7 +384,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job5_ShowsOnlyTheAppraisalsOfTheVehicleSearchedLast()
+    Public Sub ShowsOnlyTheAppraisalsOfTheVehicleSearchedLast()
         Dim appraisals As String = Nothing
         Using answers = _server.Answering(Function(prog, data) If(prog <> "WIN.APPRAISAL.SEARCH", Nothing,
                                               If(data.StartsWith("AB12CDE"), "1234.1þFORD FIESTAþ1þA77ý01/12/2026ýSMITH", "5678.1þVW GOLFþ1þB88ý02/12/2026ýJONES")))
@@ -402,7 +402,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job10_SendsAStockVehicleToTheWorkshopTypedInForItsPdi()
+    Public Sub SendsAStockVehicleToTheWorkshopTypedInForItsPdi()
         ' The dealer has two workshops.
         Dim dms As New clsDmsData
         dms.createrecord("BranchesAll", "PARAMETERS", "BRANCHES.ALL", clsDmsData.ReadAction.ReadRecord)
@@ -566,7 +566,7 @@ Public Class QualaVelTests
     End Function
 
     <Fact>
-    Public Sub Job12_ShowsTheVatOfEachOfThreeSplits()
+    Public Sub ShowsTheVatOfEachOfThreeSplits()
         Dim vat2 As String = Nothing
         Using answers = AnsweringThreeSplits(New Dictionary(Of String, String))
             WorkStockVehicle(Sub(view) Click(view, "rmnnuConfigureSplit"),
@@ -579,7 +579,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job12_HidesTheSecondSplitOfAnInvoiceLine()
+    Public Sub HidesTheSecondSplitOfAnInvoiceLine()
         Dim lineShown = False
         Using answers = AnsweringThreeSplits(New Dictionary(Of String, String) From {{"WIN.VEHICLE.SPLIT.INVOICE.SET", "1"}})
             WorkStockVehicle(Sub(view) Click(view, "rmnnuConfigureSplit"),
@@ -602,7 +602,7 @@ Public Class QualaVelTests
     End Sub
 
     <Fact>
-    Public Sub Job13_LaysOutThreeColumnsOfUserDefinedFieldsApart()
+    Public Sub LaysOutThreeColumnsOfUserDefinedFieldsApart()
         Dim overlaps As New List(Of String), fields = Enumerable.Range(1, 60)
         Dim layout = "Extrasþ" & String.Join(clsDmsData.SVM, fields.Select(Function(i) "F" & i)) & "þ" & String.Join(clsDmsData.SVM, fields.Select(Function(i) "S")) & "þþþþ" & String.Join(clsDmsData.SVM, fields)
         Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLE.LOAD.USER.DEFINED.FIELDS", layout}})
