@@ -49,9 +49,9 @@ Public Class CallItem
     Private _vehCode As String = String.Empty
     Private _mimetoID As String = String.Empty
     Private _emailAdd As String = String.Empty
-    Private _vehicleId As String = String.Empty  '**************************************INDROD FOR DEFECT 3693
-    Private _noAnswer As Boolean = False  '********************************************INTRDD FOR DEFECT 4834
-    Private _wrongNumber As Boolean = False '******************************************INTRDD FOR DEFECT 4834
+    Private _vehicleId As String = String.Empty
+    Private _noAnswer As Boolean = False
+    Private _wrongNumber As Boolean = False
 #End Region
     
 #Region "Diagnostics"   '****************************************************************************************************************
@@ -90,7 +90,7 @@ Public Class CallItem
 #End Region
 
 #Region "Properties"    '*******************************************************************************************************************
-    Public Property WrongNumber() As Boolean                              '*** INTRDD FOR DEFECT 4834
+    Public Property WrongNumber() As Boolean
         Get
             Return _wrongNumber
         End Get
@@ -99,7 +99,7 @@ Public Class CallItem
         End Set
     End Property
 
-    Public Property NoAnswer() As Boolean                            '*** INTRDD FOR DEFECT 4834
+    Public Property NoAnswer() As Boolean
         Get
             Return _noAnswer
         End Get

@@ -421,7 +421,7 @@ Partial Public Class FrmEnquiryRecommendationForm
         ' Band 1 is the included cover and costs nothing. The Integer is compared to "1" by
         ' numeric conversion.
         If vehBrkCover = "1" Then
-            ' EW-13816 - changed Included to £0.00
+            ' changed Included to £0.00
             dms.data("Recommendation", brkPriceAmc, 8) = "0.00"
         Else
             Dim recVehBrkCost As Decimal

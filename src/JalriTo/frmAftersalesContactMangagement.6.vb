@@ -123,7 +123,7 @@ Partial Public Class frmAftersalesContactMangagement
                             'sendDetail
                             If Not IsNothing(jmTransEmailOptions) Then
                                 If FollowUpTransGroup.IsOnline Then
-                                    ' 20230421 [TS-90]
+                                    ' 20230421
                                     ' There must be a Group set up for this branch associated with the follow up type:
                                     jmTransEmailOptions.groupId = FollowUpTransGroup.ID
                                 Else
@@ -142,7 +142,7 @@ Partial Public Class frmAftersalesContactMangagement
                             Try
                                 Dim PleaseWaitText As String = "Sending " & ReminderDetail.FollowUpType & " email reminder to " & ReminderDetail.CustomerFullName & " " & ReminderDetail.VehicleRegistrationMark & " via " & ReminderDetail.CustomerEmailAddress
                                 dms.PleaseWait(PleaseWaitText)
-                                '20230420 [TS-90]
+                                '20230420
                                 ' we now pick up the transactiona group ID by Follow up type from the Action List record for this branche's JangoMailTransactionGroups
                                 jmTransEmailResult = _jmail.SendTransactionalEmail(objRecipient, ReminderDetail.JobCode, objSender, "", jmHtmlTemplate, ReminderDetail)
                                 dms.PleaseWaitClear()

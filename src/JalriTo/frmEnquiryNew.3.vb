@@ -31,7 +31,7 @@ Partial Public Class frmEnquiryNew
         'create enquiry and enqbkp records
         dms.CreateRecordOnly("Enquiry")
         dms.CreateRecordOnly("EnqBkp")
-        'JIRA DMS-433 point 4. New Enquiry is now read-only and in mode for direct entry.
+        'New Enquiry is now read-only and in mode for direct entry.
         SetCustomerReadOnly()
     End Sub
     Public Sub New(ByVal manager As Boolean, ByVal CreateQuotation As Boolean)
@@ -41,7 +41,7 @@ Partial Public Class frmEnquiryNew
         'create enquiry and enqbkp records
         dms.CreateRecordOnly("Enquiry")
         dms.CreateRecordOnly("EnqBkp")
-        'JIRA DMS-433 point 4. New Enquiry is now read-only and in mode for direct entry.
+        'New Enquiry is now read-only and in mode for direct entry.
         SetCustomerReadOnly()
         _CreateInstantQuote = CreateQuotation
         ' An instant-quote enquiry starts hidden.
@@ -87,7 +87,7 @@ Partial Public Class frmEnquiryNew
                 btnCloseLog2.Enabled = False
             End If
             BtnQuote.Enabled = value
-            'JIRA DMS-461 Added controls to be readonly based on Quotation Privilege
+            'Added controls to be readonly based on Quotation Privilege
             txtCustomerPrice.Enabled = value
             txtSiv.Enabled = value
             txtUnderWritten.Enabled = value
@@ -138,7 +138,7 @@ Partial Public Class frmEnquiryNew
         End Try
     End Sub
 
-    ' JIRA DMS-324 Changed Finance Type lookup
+    ' Changed Finance Type lookup
     Private Sub Populate()
         Try
             ReadEnquiryRecord()
@@ -164,7 +164,7 @@ Partial Public Class frmEnquiryNew
             End If
 
 
-            'JIRA DMS-324 Changed Finance Type lookup
+            'Changed Finance Type lookup
             If dms.get_data("Enquiry", 10) = "6" Then
                 lblBoatName.Visible = True
                 dmsTxtBoatName.Visible = True
@@ -174,7 +174,7 @@ Partial Public Class frmEnquiryNew
             End If
             SetFcaButtons()
             setStatusTicks()
-            SetCustomerReadOnly() 'JIRA DMS-433 point 4. New Enquiry is direct entry without calling FIND.
+            SetCustomerReadOnly() 'New Enquiry is direct entry without calling FIND.
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmEnquiry.Populate - Error: " & ex.Message)
         End Try

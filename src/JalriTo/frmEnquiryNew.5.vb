@@ -17,7 +17,7 @@ Partial Public Class frmEnquiryNew
     Inherits TalvoTia.frmDmsBase
     Implements iEnquiry
 
-    'WB3-1604 new vars
+    'new vars
 
     ''' <summary>
     ''' For brand new prospects, if there is a default vehicle type set in the parameters, set that
@@ -303,7 +303,7 @@ Partial Public Class frmEnquiryNew
     '**********************************************************************
     '   Procedure:  GetImage
     '   Description:    Gets an image from server directory
-    '   Date:       3/12/2014   WB3-1390
+    '   Date:       3/12/2014
     '**********************************************************************
     Private Function GetImage(ByVal StockNo As String, ByVal ImageNo As String) As Byte()
 
@@ -327,7 +327,7 @@ Partial Public Class frmEnquiryNew
 
     '**********************************************************************
     '   Procedure:  PopulateImagesAsync
-    '   Date:       3/12/2014   WB3-1390
+    '   Date:       3/12/2014
     '**********************************************************************
     Private Sub PopulateImagesAsync()
 
@@ -336,29 +336,29 @@ Partial Public Class frmEnquiryNew
             StockNo = dms.data("Enquiry", 13)
             If StockNo = "" Then Exit Sub
 
-            _StopImageProcessing = False 'WB3-1762
+            _StopImageProcessing = False
 
             ' Sixteen reads, for images 0 to 15, run at the same time on pool threads. They can
             ' finish in any order, so slider order need not match image numbers.
             For ImageNo As Integer = 0 To 15
                 Dim iImage As New iGetImage(AddressOf GetImage)
-                iImage.BeginInvoke(StockNo, CStr(ImageNo), AddressOf AddImageToSlider, Nothing) 'WB3-1390
+                iImage.BeginInvoke(StockNo, CStr(ImageNo), AddressOf AddImageToSlider, Nothing)
             Next
         Catch
-            'WB3-1762 ignore all errors here
+            'ignore all errors here
         End Try
 
     End Sub
 
     '**********************************************************************
     '   Procedure:  AddImageToSlider
-    '   Date:       3/12/2014   WB3-1390
+    '   Date:       3/12/2014
     '**********************************************************************
     Private Sub AddImageToSlider(ByVal imgResult As System.IAsyncResult)
 
 
         ' This runs on the pool thread that did the read. EndInvoke returns GetImage's byte array.
-        Dim byteImage = CType(CType(imgResult, Runtime.Remoting.Messaging.AsyncResult).AsyncDelegate, iGetImage).EndInvoke(imgResult) ' WB3-1390
+        Dim byteImage = CType(CType(imgResult, Runtime.Remoting.Messaging.AsyncResult).AsyncDelegate, iGetImage).EndInvoke(imgResult)
 
         If byteImage IsNot Nothing Then
             Dim ms As New MemoryStream()
@@ -477,7 +477,6 @@ Partial Public Class frmEnquiryNew
         ' Copies only field 118 from the finance form's copy of the enquiry, so that value
         ' survives the save below. Nothing else is taken from the finance form.
         updateenquiryRecordFromfinance()
-        'WB3-4088
         Me.Hide()
         txtEnquiryNo.Focus()
         ' The warning appears only when another staff name holds the marker. An empty marker or
