@@ -55,32 +55,32 @@ Public Class frmCustomerMerge
             ' _data(3) holds two numbers split on Chr(253): how many entries belong to the
             ' original record, then how many to the new one. Both must parse as integers, or Load
             ' stops here and logs the error.
-            Dim mStart As Integer = Integer.Parse(_data(3).Split(Chr(253))(0)) 'Beginning V-pos of group
-            Dim mCount As Integer = Integer.Parse(_data(3).Split(Chr(253))(1)) 'Number of lines in the address
+            Dim mStart As Integer = Integer.Parse(_data(3).Split(DorleVo.clsDmsData.VM)(0)) 'Beginning V-pos of group
+            Dim mCount As Integer = Integer.Parse(_data(3).Split(DorleVo.clsDmsData.VM)(1)) 'Number of lines in the address
             Dim pos As Integer = 0
             Diagnostics("Merge data passed from Customer Record:" & String.Join(DorleVo.clsDmsData.AM, _data))
             ' Takes mStart entries from index 4 onward, e.g. mStart 2 gives indexes 4 and 5. They
             ' are joined on Chr(254) and passed as the third constructor argument, which
             ' CustomerRecord keeps as its vehicle list and splits on Chr(254).
             For pos = 4 To (mStart + 3)
-                If sAdr.Length > 0 Then sAdr &= Chr(254)
+                If sAdr.Length > 0 Then sAdr &= DorleVo.clsDmsData.AM
                 sAdr &= _data(pos)
             Next
 
             ' The keys in _data(0) are split on Chr(253): the first is the original record, the
             ' second the new one.
-            Dim fromCust As New CustomerRecord(_data(0).Split(Chr(253))(0), _data(1), sAdr) 'Original record as CustomerRecord object
+            Dim fromCust As New CustomerRecord(_data(0).Split(DorleVo.clsDmsData.VM)(0), _data(1), sAdr) 'Original record as CustomerRecord object
 
             sAdr = String.Empty 'Reset address string
             Dim mNext As Integer = mStart + 4
             ' The new record's mCount entries follow straight after, e.g. mStart 2 and mCount 3
             ' give indexes 6 to 8. A shorter array throws, and the rest of Load is skipped.
             For pos = mNext To (mCount + (mNext - 1))
-                If sAdr.Length > 0 Then sAdr &= Chr(254)
+                If sAdr.Length > 0 Then sAdr &= DorleVo.clsDmsData.AM
                 sAdr &= _data(pos)
             Next
 
-            Dim toCust As New CustomerRecord(_data(0).Split(Chr(253))(1), _data(2), sAdr) 'Newee record as above
+            Dim toCust As New CustomerRecord(_data(0).Split(DorleVo.clsDmsData.VM)(1), _data(2), sAdr) 'Newee record as above
 
             Dim mCust As CustomerRecord = toCust 'Master record set to the newee
             _fCust = fromCust
@@ -167,7 +167,7 @@ Public Class frmCustomerMerge
                 .data("mergeargs", 1, 2, 0) = _fCust.CustomerKey
                 .record("mergedets") = .CallProg("WIN.CUSTOMER.MERGE.DETAILS", .record("mergeargs"))
             End With
-            Dim svals() As String = dms.record("mergedets").StringVal.Split(Chr(254))
+            Dim svals() As String = dms.record("mergedets").StringVal.Split(DorleVo.clsDmsData.AM)
             _mDat = New Merge(svals) 'Unpacks customer stuff into a Merge object
             lblName.Text = _mDat.CustomerName(MergeRec.original)
             'Contact details
@@ -300,7 +300,7 @@ Public Class frmCustomerMerge
             Try
                 ' The MergeRec value is the index into the Chr(253) split, so original must stay 0
                 ' and newrec 1.
-                Return _baseData(0).Split(Chr(253))(Customer)
+                Return _baseData(0).Split(DorleVo.clsDmsData.VM)(Customer)
             Catch ex As Exception
                 WriteDiagnostics("JalriTo.frmCustomerMerge.CustomerKey - Error: " & ex.Message, Nothing)
                 Return Nothing
@@ -318,9 +318,9 @@ Public Class frmCustomerMerge
 
                 Select Case Customer
                     Case MergeRec.original
-                        Return _baseData(3).Replace(Chr(253), " ")
+                        Return _baseData(3).Replace(DorleVo.clsDmsData.VM, " ")
                     Case Else
-                        Return _baseData(asTo + 1).Replace(Chr(253), " ")
+                        Return _baseData(asTo + 1).Replace(DorleVo.clsDmsData.VM, " ")
                 End Select
             Catch ex As Exception
                 WriteDiagnostics("JalriTo.frmCustomerMerge.CustomerName - Error: " & ex.Message, Nothing)
@@ -335,18 +335,18 @@ Public Class frmCustomerMerge
         Dim _vehicles As String = String.Empty 'Vehicles delimited by Chr(254)
         Public Sub Merge(ByVal FromCust As CustomerRecord)
             Try
-                Dim vs() As String = _vehicles.Split(Chr(254))
+                Dim vs() As String = _vehicles.Split(DorleVo.clsDmsData.AM)
                 For pos As Integer = 0 To FromCust.VehicleCount - 1
                     Dim avehicle As String = FromCust.VehicleInfo(pos)
                     If avehicle.Length > 0 Then
-                        Dim avehiclebase = avehicle.Split(Chr(253))(0)
+                        Dim avehiclebase = avehicle.Split(DorleVo.clsDmsData.VM)(0)
                         If avehiclebase.Length > 0 Then
                             Dim known As Boolean = False
                             For Each vnfo As String In vs
-                                If avehiclebase.ToUpper.Equals(vnfo.Split(Chr(253))(0).ToUpper) Then known = True
+                                If avehiclebase.ToUpper.Equals(vnfo.Split(DorleVo.clsDmsData.VM)(0).ToUpper) Then known = True
                             Next
                             If Not known Then
-                                If _vehicles.Length > 0 Then _vehicles &= Chr(254)
+                                If _vehicles.Length > 0 Then _vehicles &= DorleVo.clsDmsData.AM
                                 _vehicles &= avehicle
                             End If
                         End If
@@ -356,7 +356,7 @@ Public Class frmCustomerMerge
                 For pos As Integer = 0 To FromCust.AddressLineCount - 1
                     Dim line As String = FromCust.AddressLine(pos)
                     If line.Length > 0 Then
-                        If _address.Length > 0 Then _address &= Chr(253)
+                        If _address.Length > 0 Then _address &= DorleVo.clsDmsData.VM
                         _address &= line
                     End If
                 Next
@@ -385,12 +385,12 @@ Public Class frmCustomerMerge
             Get
                 ' Split always returns at least one element, so an empty address counts as one
                 ' empty line.
-                Return _address.Split(Chr(253)).Length
+                Return _address.Split(DorleVo.clsDmsData.VM).Length
             End Get
         End Property
         Public Function AddressLine(ByVal IndexNumber As Integer) As String
             Try
-                Dim addlines() As String = _address.Split(Chr(253))
+                Dim addlines() As String = _address.Split(DorleVo.clsDmsData.VM)
                 ' An out-of-range index is logged and returns Nothing.
                 Return addlines(IndexNumber)
             Catch ex As Exception
@@ -401,12 +401,12 @@ Public Class frmCustomerMerge
         Public ReadOnly Property VehicleCount() As Integer
             Get
                 ' As with addresses, an empty vehicle list still counts as 1.
-                Return _vehicles.Split(Chr(254)).Length
+                Return _vehicles.Split(DorleVo.clsDmsData.AM).Length
             End Get
         End Property
         Public Function VehicleInfo(ByVal IndexNumber As Integer) As String
             Try
-                Dim vehiclerecord() As String = _vehicles.Split(Chr(254))
+                Dim vehiclerecord() As String = _vehicles.Split(DorleVo.clsDmsData.AM)
                 Return vehiclerecord(IndexNumber)
             Catch ex As Exception
                 WriteDiagnostics("JalriTo.frmCustomerMerge.VehicleInfo - Error: " & ex.Message, Nothing)
