@@ -72,7 +72,7 @@ Public Class CallItem
             _customerName = StrmItem.customerFirstName & " " & StrmItem.customerSurname
             _customerTel = StrmItem.customerHomeTelephoneNumber
             _customerMob = StrmItem.customerMobileNumber
-            _customerAddr = StrmItem.customerAddressLine(1) & CStr(Chr(253)) & StrmItem.customerAddressLine(2) & CStr(Chr(253)) & StrmItem.customerAddressLine(3) & CStr(Chr(253)) & StrmItem.customerAddressLine(4)
+            _customerAddr = StrmItem.customerAddressLine(1) & Chr(253) & StrmItem.customerAddressLine(2) & Chr(253) & StrmItem.customerAddressLine(3) & Chr(253) & StrmItem.customerAddressLine(4)
             _vehicleModel = StrmItem.vehicleMake & " " & StrmItem.vehicleModel
             _vrm = StrmItem.vehicleRegistrationMark
             ' Mileage is kept as text from here on.
