@@ -65,7 +65,7 @@ Public Class MimetoMethodCodes
                         ' Matching ignores case, but _codes keeps each code exactly as passed.
                         ' Unrecognised codes still count as steps and are described as
                         ' Unknown.
-                        Select Case code.ToUpper.ToString
+                        Select Case code.ToUpper
                             Case "E"
                                 _descs(ndx) = "Email"
                             Case "L"

@@ -30,7 +30,7 @@ Public Class MimetoCodes
                      _codes(idx) = stepCode
                      ' Codes match regardless of case. Any letter other than E, L, S, T or A is
                      ' described as "Unknown".
-                     Select Case stepCode.ToUpper.ToString
+                     Select Case stepCode.ToUpper
                         Case "E" : _descs(idx) = "Email"
                         Case "L" : _descs(idx) = "Letter"
                         Case "S" : _descs(idx) = "Text Messages"

@@ -205,7 +205,7 @@ Public Class frmNewManageExperian
                 If lvwExtracts.Items(Indx).Selected() Then
                     ' Sub-item 1 is the ID column, which holds the file name. Its uppercased text
                     ' names the record and is written as the export key.
-                    fType = lvwExtracts.Items(Indx).SubItems(1).Text.ToString.ToUpper
+                    fType = lvwExtracts.Items(Indx).SubItems(1).Text.ToUpper
                     rCount = Integer.Parse(lvwExtracts.Items(Indx).Tag)
                     pgb.Maximum = rCount
 
