@@ -23,7 +23,7 @@ Public Class frmNewMarketingFilterMailshot
 
 
             ' List number goes in position 1 of Data, the record the filter controls are bound to.
-            dms.data("Data", 1) = CStr(_listno)
+            dms.data("Data", 1) = _listno
             dms.CreateRecordOnly("Result")
 
             ' Sends all of Data to the filter routine; its reply becomes Result, read by Qty.
