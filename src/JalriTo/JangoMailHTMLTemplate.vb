@@ -238,8 +238,7 @@ Public Class JangoMailHTMLTemplate
             Dim strMsg As String = _headerText.Replace(clsDmsData.VM, System.Environment.NewLine) + System.Environment.NewLine + System.Environment.NewLine
             strMsg = strMsg + _bodyText.Replace(clsDmsData.VM, System.Environment.NewLine) + System.Environment.NewLine + System.Environment.NewLine
             strMsg = strMsg + _footerText.Replace(clsDmsData.VM, System.Environment.NewLine)
-            Dim strString As String = Substitute(strMsg, Item, True)
-            Return strString
+            Return Substitute(strMsg, Item, True)
         Catch ex As Exception
             WriteDiagnostics("JalriTo.mimeto.InsertFieldsPlainText - Error: " & ex.Message)
             Return Nothing

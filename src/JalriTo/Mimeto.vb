@@ -263,8 +263,7 @@ Public Class MimetoDataItem
     Public ReadOnly Property CustomerNumber() As String
         Get
             Try
-                Dim s As String = _dmsCls.data("data", 1, 11)
-                Return s
+                Return _dmsCls.data("data", 1, 11)
             Catch ex As Exception
                 WriteDiagnostics("JalriTo.mimeto.CustomerNumber - Error: " & ex.Message)
                 Return Nothing
@@ -274,8 +273,7 @@ Public Class MimetoDataItem
     Public ReadOnly Property CustomerTitle() As String
         Get
             Try
-                Dim s As String = _dmsCls.data("data", 1, 12)
-                Return s
+                Return _dmsCls.data("data", 1, 12)
             Catch ex As Exception
                 WriteDiagnostics("JalriTo.mimeto.CustomerTitle - Error: " & ex.Message)
                 Return Nothing
@@ -503,8 +501,7 @@ Public Class MimetoDataItem
             If _dmsCls.data("data", 1, 30).Length <> 0 Then
                 Try
                     If IsNumeric(_dmsCls.data("data", 1, 30)) Then
-                        Dim VehMileage As Long = Long.Parse(_dmsCls.data("data", 1, 30))
-                        Return VehMileage
+                        Return Long.Parse(_dmsCls.data("data", 1, 30))
                     Else
                         Return 0
                     End If

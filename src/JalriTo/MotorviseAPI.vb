@@ -42,8 +42,7 @@ Public Class MotorviseAPI
 
             ' Always overwritten with the branch's dealer name, whatever the caller set.
             customerRequest.Parameters.DealerName = _dms.data("settings", _branchNo, 2, 0)
-            Dim result As GenericResult = Await _motorviseService.PostCustomerAsync(customerRequest)
-            Return result
+            Return Await _motorviseService.PostCustomerAsync(customerRequest)
 
         Catch ex As Exception
             ' Failures come back as status 400 results, never as exceptions, so callers must check

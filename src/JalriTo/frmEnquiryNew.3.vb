@@ -63,8 +63,7 @@ Partial Public Class frmEnquiryNew
 
     Public Property Customer() As String Implements iEnquiry.Customer
         Get
-            Dim customerNo As String = dms.get_data("Enquiry", 1)
-            Return customerNo
+            Return dms.get_data("Enquiry", 1)
         End Get
         Set(ByVal value As String)
             ' The getter reads field 1 directly, not _customerId.
