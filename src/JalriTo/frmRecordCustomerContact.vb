@@ -591,14 +591,14 @@ Public Class frmRecordCustomerContact
                     ' Times arrive as seconds from midnight. For example, 37800 gives 10 hours and
                     ' (37800 Mod 3600) / 60 = 30 minutes.
                     Dim startHrs As String = CStr(Int(CDbl(dms.get_datanumeric("calendar", 2, i, j)) / 3600))
-                    Dim startmngetMinutes As String = CStr(Int((CDbl(dms.get_datanumeric("calendar", 2, i, j)) Mod 3600) / 60))
-                    If startmngetMinutes = "0" Then startmngetMinutes = "00"
+                    Dim startMng As String = CStr(Int((CDbl(dms.get_datanumeric("calendar", 2, i, j)) Mod 3600) / 60))
+                    If startMng = "0" Then startMng = "00"
 
                     Dim EndHrs As String = CStr(Int(CDbl(dms.get_datanumeric("calendar", 3, i, j)) / 3600))
                     Dim EndMng As String = CStr(Int((CDbl(dms.get_datanumeric("calendar", 3, i, j)) Mod 3600) / 60))
                     If EndMng = "0" Then EndMng = "00"
 
-                    Dim ApptTime As String = startHrs & ":" & startmngetMinutes & " - " & EndHrs & ":" & EndMng
+                    Dim ApptTime As String = startHrs & ":" & startMng & " - " & EndHrs & ":" & EndMng
 
                     apptSubject = dms.get_data("calendar", 4, i, j)
                     apptDescription = dms.get_data("calendar", 5, i, j)
@@ -624,7 +624,7 @@ Public Class frmRecordCustomerContact
                     resStr = dms.DateOConv(weekStr).Split("/")
                     ' DateOConv gives dd/mm/yy and "20" is prefixed to the year, so "14/08/17"
                     ' becomes 14 August 2017.
-                    appt.Start = New Date(CInt("20" & resStr(2)), CInt(resStr(1)), CInt(resStr(0)), CInt(Int(startHrs)), CInt(startmngetMinutes), CInt("0"))
+                    appt.Start = New Date(CInt("20" & resStr(2)), CInt(resStr(1)), CInt(resStr(0)), CInt(Int(startHrs)), CInt(startMng), CInt("0"))
                     appt.End = New Date(CInt("20" & resStr(2)), CInt(resStr(1)), CInt(resStr(0)), CInt(Int(EndHrs)), CInt(EndMng), CInt("0"))
 
                     'Add this appointment to the calendar storage 
@@ -687,14 +687,14 @@ Public Class frmRecordCustomerContact
                 Dim apptLabelKey As String = ""
 
                 Dim startHrs As String = CStr(Int(CDbl(dms.get_datanumeric("demoCal", iLoop, 2, 0)) / 3600))
-                Dim startmngetMinutes As String = CStr(Int((CDbl(dms.get_datanumeric("demoCal", iLoop, 2, 0)) Mod 3600) / 60))
-                If startmngetMinutes = "0" Then startmngetMinutes = "00"
+                Dim startMng As String = CStr(Int((CDbl(dms.get_datanumeric("demoCal", iLoop, 2, 0)) Mod 3600) / 60))
+                If startMng = "0" Then startMng = "00"
 
                 Dim EndHrs As String = CStr(Int(CDbl(dms.get_datanumeric("demoCal", iLoop, 3, 0)) / 3600))
                 Dim EndMng As String = CStr(Int((CDbl(dms.get_datanumeric("demoCal", iLoop, 3, 0)) Mod 3600) / 60))
                 If EndMng = "0" Then EndMng = "00"
 
-                Dim ApptTime As String = startHrs & ":" & startmngetMinutes & " - " & EndHrs & ":" & EndMng
+                Dim ApptTime As String = startHrs & ":" & startMng & " - " & EndHrs & ":" & EndMng
 
                 apptSubject = dms.get_data("demoCal", iLoop, 4, 0)
                 apptLabelKey = dms.get_data("demoCal", iLoop, 5, 0)
@@ -710,10 +710,10 @@ Public Class frmRecordCustomerContact
 
                 resStr = weekStr.Split("/")
 
-                If Not resStr(1) = "" Or Not resStr(2) = "" Or Not resStr(0) = "" Or Not startHrs = "" Or Not startmngetMinutes = "" Or Not EndHrs = "" Or Not EndMng = "" Then
+                If Not resStr(1) = "" Or Not resStr(2) = "" Or Not resStr(0) = "" Or Not startHrs = "" Or Not startMng = "" Or Not EndHrs = "" Or Not EndMng = "" Then
 
 
-                    appt.Start = New Date(CInt("20" & resStr(2)), CInt(resStr(1)), CInt(resStr(0)), CInt(Int(startHrs)), CInt(startmngetMinutes), CInt("0"))
+                    appt.Start = New Date(CInt("20" & resStr(2)), CInt(resStr(1)), CInt(resStr(0)), CInt(Int(startHrs)), CInt(startMng), CInt("0"))
                     ' Without an end date, the booking ends on its start day.
                     If Not resolvedAs = "" Then
                         appt.End = New Date(CInt("20" & resStrEnd(2)), CInt(resStrEnd(1)), CInt(resStrEnd(0)), CInt(Int(EndHrs)), CInt(EndMng), CInt("0"))
