@@ -171,7 +171,7 @@ Partial Public Class frmDmsTelephoneCalls
                     Dim strcityname As String = dms.data("addres", 1, 0, 0)
                     ' Value marks become line breaks and the city goes on its own last line. For
                     ' example, "1 High St" VM "Flat 2" with city "Leeds" shows as three lines.
-                    lblAddress.Text = dms.data(_DATREC, 6, 0, 0).Replace(VM, Chr(13) & Chr(10)) & (Chr(13) & Chr(10)) & strcityname
+                    lblAddress.Text = dms.data(_DATREC, 6, 0, 0).Replace(VM, vbCrLf) & vbCrLf & strcityname
                     ' Called after the call record is updated so that bound controls show the same
                     ' values as the labels set above.
                     dms.RefreshControls()
