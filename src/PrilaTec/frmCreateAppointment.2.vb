@@ -490,18 +490,18 @@ Partial Public Class frmCreateAppointment
 
     Private Sub AddFieldServiceAlerts(ByVal Ht As List(Of FieldServiceAlerts))
 
-        Dim phrl4 As New frmManageFsaServiceAlerts
+        Dim frmFsaAlerts As New frmManageFsaServiceAlerts
 
-        phrl4.SuggestedList = Ht
+        frmFsaAlerts.SuggestedList = Ht
 
-        phrl4.ShowDialog()
+        frmFsaAlerts.ShowDialog()
 
         ' An empty AlertList means nothing was chosen, so no job rows, notes or messages are
         ' added.
-        If phrl4.AlertList <> "" Then
+        If frmFsaAlerts.AlertList <> "" Then
             'FSA added to service alerts.
             dms.CreateRecordOnly("fsarequests")
-            dms.record("fsarequests").StringVal = phrl4.AlertList
+            dms.record("fsarequests").StringVal = frmFsaAlerts.AlertList
 
             ' The existing row count is read once, before any rows are added, so each new
             ' alert gets its own row.
@@ -565,7 +565,7 @@ Partial Public Class frmCreateAppointment
 
         End If
 
-        phrl4.Dispose()
+        frmFsaAlerts.Dispose()
 
     End Sub
 

@@ -269,13 +269,13 @@ Public Class frmLoanCarsAllocTablet
             ' The label holds the short date string set in Load, so that text is what the
             ' temporary vehicle form receives.
             Dim s As String = lblRequired.Text
-            Dim ficcfl As New frmTempCarsAllocTablet(s, ApptTime)
-            ficcfl.ShowDialog()
-            SelectedVehicle = ficcfl.VehicleSelected
+            Dim frmTempAlloc As New frmTempCarsAllocTablet(s, ApptTime)
+            frmTempAlloc.ShowDialog()
+            SelectedVehicle = frmTempAlloc.VehicleSelected
             ' Disposal has its own Try, so a failure there still reaches the result check.
             Try
-                ficcfl.Dispose()
-                ficcfl = Nothing
+                frmTempAlloc.Dispose()
+                frmTempAlloc = Nothing
             Catch
             End Try
             ' Only a non-empty result closes this form with OK. Otherwise this form stays open
