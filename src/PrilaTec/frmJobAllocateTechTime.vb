@@ -28,15 +28,15 @@ Public Class frmJobAllocateTechTime
             Dim count As Integer = dms.Dcount("JobCard", 5, 0)
             ' Arrays are sized from the request count; with zero requests both arrays are empty
             ' and the lookup offers nothing.
-            Dim player(count - 1) As String
+            Dim pdescription(count - 1) As String
             Dim pvalue(count - 1) As String
             For x = 1 To count
-                player(x - 1) = dms.data("JobCard", 5, x, 0)
+                pdescription(x - 1) = dms.data("JobCard", 5, x, 0)
                 ' The value is the 1-based request position as text, not the array index: with 3
                 ' requests the values are "1", "2", "3".
                 pvalue(x - 1) = x
             Next
-            Me.lstRequest.Description = player
+            Me.lstRequest.Description = pdescription
             Me.lstRequest.Value = pvalue
         Catch ex As Exception
             WriteDiagnostics("frmJobAllocateTechTime.vb_frmJobAllocateTechTime_Load - Error: " & ex.Message, Nothing)

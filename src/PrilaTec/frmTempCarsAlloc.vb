@@ -240,8 +240,8 @@ Public Class frmTempCarsAlloc
 
                 ElseIf .get_data("checkres", 1, 0, 0) = "2" Then
 
-                    Dim null_no As String = .get_data("checkres", 5, 0, 0).Replace(VM, ", ")
-                    Call DmsMsgbox("This vehicle, " & .get_data("checkres", 2, 0, 0) & ", is listed as a loan car for branch(es) " & null_no & " and cannot be used as a temporary loan.", MsgBoxStyle.Exclamation, "Already Listed")
+                    Dim branchList As String = .get_data("checkres", 5, 0, 0).Replace(VM, ", ")
+                    Call DmsMsgbox("This vehicle, " & .get_data("checkres", 2, 0, 0) & ", is listed as a loan car for branch(es) " & branchList & " and cannot be used as a temporary loan.", MsgBoxStyle.Exclamation, "Already Listed")
                     ' Blanking the VRM stops the refused car from being confirmed.
                     .set_data("tempcar", 1, 0, 0, String.Empty)
                     .RefreshControls()

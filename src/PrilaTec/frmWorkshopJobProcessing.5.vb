@@ -456,9 +456,9 @@ TidyUpAndExit:
             ' the job number. For example, an eight-element selection puts the job number in field
             ' 9. Field 9 is then set to the job number anyway, so it holds it whatever the array
             ' length.
-            Dim road As String = String.Join(clsDmsData.AM, _locanCar) & clsDmsData.AM & _jobNo
+            Dim loanCarRecord As String = String.Join(clsDmsData.AM, _locanCar) & clsDmsData.AM & _jobNo
 
-            dms.Record("loancar").StringVal = road
+            dms.Record("loancar").StringVal = loanCarRecord
             ' A "TEMP" selection is not written to 14.1 here. After a successful update, the value
             ' returned in loancarRes field 2 is stored there instead.
             If _locanCar(0) <> "TEMP" Then dms.Data("JobCard", 14, 1, 0) = _locanCar(0)
