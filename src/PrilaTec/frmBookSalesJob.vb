@@ -85,7 +85,7 @@ Public Class frmBookSalesJob
                 End If
                 Me.Close()
             Else
-                Call DmsMsgbox("Error Booking Sales Job" & vbCrLf & CStr(dms.data("Result", 2)), vbExclamation, "Book in Sales Job")
+                Call DmsMsgbox("Error Booking Sales Job" & vbCrLf & dms.data("Result", 2), vbExclamation, "Book in Sales Job")
             End If
         Catch ex As Exception
             WriteDiagnostics("btnConfirm_Click - Error: " & ex.Message)

@@ -63,7 +63,7 @@ Public Class frmFilterByReceptionist
                 Next
 
                 ' Now build a list of Desks
-                .createrecord("DeskList", "PROFILE.TABLES", CStr("WORKSHOP.DESKS." & dmsuser.BranchNo), DorleVo.clsDmsData.ReadAction.COPYBINARY)
+                .createrecord("DeskList", "PROFILE.TABLES", "WORKSHOP.DESKS." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.COPYBINARY)
 
                 With Me.tblDesks
                     .ClearTable()

@@ -256,7 +256,7 @@ Public Class frmMotDiary
             stot = (sh * 60 * 60) + (sm * 60)
 
 
-            dms.data("tmp", 1) = CType(schMot.SelectedAppointments.Item(0).Subject, String)
+            dms.data("tmp", 1) = schMot.SelectedAppointments.Item(0).Subject
             dms.data("tmp", 2) = _Date
             dms.data("tmp", 3) = stot
             dms.data("tmp", 4) = dragbay

@@ -159,11 +159,11 @@ Partial Public Class frmWorkshopJobProcessing
             ' CloseJob compares against it to decide whether to write.
             dms.set_record("JobcardBak", dms.get_record("Jobcard"))
             oldWanted = dms.get_data("jobcard", 18, 0, 0)
-            If CStr(dms.get_data("Jobcard", 224, 0, 0)) <> "" Then btnPrintTabletJobCard.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
-            If CStr(dms.get_data("Jobcard", 51, 1, 0)) <> "Appointment" Then btnChangeCustomer.Visible = False
+            If dms.get_data("Jobcard", 224, 0, 0) <> "" Then btnPrintTabletJobCard.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+            If dms.get_data("Jobcard", 51, 1, 0) <> "Appointment" Then btnChangeCustomer.Visible = False
             ' Changing the vehicle is allowed only while field 51,2 is below 10 and field 3 is
             ' empty.
-            btnChangeVehicle.Visible = CDbl(dms.get_data("Jobcard", 51, 2, 0)) < 10 AndAlso CStr(dms.get_data("Jobcard", 3, 0, 0)) = ""
+            btnChangeVehicle.Visible = CDbl(dms.get_data("Jobcard", 51, 2, 0)) < 10 AndAlso dms.get_data("Jobcard", 3, 0, 0) = ""
 
             dms.set_data("Temp", 3, 0, 0, dms.get_data("Jobcard", 14, 2, 0) & " " & dms.get_data("Jobcard", 14, 3, 0) & " " & dms.get_data("Jobcard", 14, 4, 0))
             Text = "Job Processing - Job : " & Int(_jobNo)
