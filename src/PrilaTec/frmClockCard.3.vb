@@ -42,7 +42,7 @@ Partial Public Class frmClockCard
             dms.data("tmp", 4, 0, 0) = dms.data("ClockCard", 2, 0, 0)
             dms.record("Bonus") = dms.callprog("WIN.CLOCK.CARD.BONUS.SUMMARY", dms.record("tmp"))
 
-            ' M8326 - Modifying column widths
+            ' Modifying column widths
             tabClockCardDayTables(0) = tblDay1
             tabClockCardDayTables(1) = tblDay2
             tabClockCardDayTables(2) = tblDay3

@@ -9,7 +9,7 @@ Public Class frmParcAnalysis
         ' Change Log:
         '
         ' Date       Reason
-        ' 07/01/2021 DMS1645 - Creation of Parc Analysis Form
+        ' 07/01/2021 Creation of Parc Analysis Form
         ' ========================================================================
 
         Try
@@ -53,7 +53,7 @@ Public Class frmParcAnalysis
         ' Change Log:
         '
         ' Date       Reason
-        ' 07/01/2021 DMS1645 - Creation of Parc Analysis Form
+        ' 07/01/2021 Creation of Parc Analysis Form
         ' ========================================================================
 
         Try
@@ -77,7 +77,7 @@ Public Class frmParcAnalysis
         ' Change Log:
         '
         ' Date       Reason
-        ' 07/01/2021 DMS1645 - Creation of Parc Analysis Form
+        ' 07/01/2021 Creation of Parc Analysis Form
         ' ========================================================================
 
         Try
@@ -104,7 +104,7 @@ Public Class frmParcAnalysis
         ' Change Log:
         '
         ' Date       Reason
-        ' 07/01/2021 DMS1645 - Creation of Parc Analysis Form
+        ' 07/01/2021 Creation of Parc Analysis Form
         ' ========================================================================
         Try
 
@@ -125,7 +125,7 @@ Public Class frmParcAnalysis
         ' Change Log:
         '
         ' Date       Reason
-        ' 07/01/2021 DMS1645 - Creation of Parc Analysis Form
+        ' 07/01/2021 Creation of Parc Analysis Form
         ' ========================================================================
         Try
 
@@ -146,7 +146,7 @@ Public Class frmParcAnalysis
         ' Change Log:
         '
         ' Date       Reason
-        ' 07/01/2021 DMS1645 - Creation of Parc Analysis Form
+        ' 07/01/2021 Creation of Parc Analysis Form
         ' ========================================================================
 
         Dim i As Integer
