@@ -181,11 +181,11 @@ Public Class frmDiaryDisplay
         End Get
     End Property
     Private Sub rptDiary_FetchRowStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles rptDiary.FetchRowStyle
-        Dim isFocusedRow As Integer = e.RowHandle
+        Dim rowHandle As Integer = e.RowHandle
 
-        If isFocusedRow >= 0 Then
-            Dim TimeBooked As Decimal = CType(rptDiary.Item(isFocusedRow, 4), Decimal)
-            Dim TotalTime As Decimal = CType(rptDiary.Item(isFocusedRow, 6), Decimal)
+        If rowHandle >= 0 Then
+            Dim TimeBooked As Decimal = CType(rptDiary.Item(rowHandle, 4), Decimal)
+            Dim TotalTime As Decimal = CType(rptDiary.Item(rowHandle, 6), Decimal)
             Dim Percentage As Decimal
             If TotalTime = "0" Then
                 Percentage = 100
