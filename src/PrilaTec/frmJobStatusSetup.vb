@@ -15,9 +15,9 @@ Public Class frmJobStatusSetup
             ' Attributes 1 and 2 are refreshed from WIN.LIST.JOB.STATUS and written back on every
             ' load, so the controller list follows the current job statuses. Attribute 3, the
             ' selected flags, is carried over to each status by its description.
-            Dim oldStatus As String() = Convert.ToString(dms.data("WorkshopControlStatus", 1, 0, 0)).Split(New String() {"ý"}, StringSplitOptions.None)
-            Dim oldFlag As String() = Convert.ToString(dms.data("WorkshopControlStatus", 3, 0, 0)).Split(New String() {"ý"}, StringSplitOptions.None)
-            Dim newStatus As String() = Convert.ToString(dms.data("tmp", 1, 0, 0)).Split(New String() {"ý"}, StringSplitOptions.None)
+            Dim oldStatus As String() = dms.data("WorkshopControlStatus", 1, 0, 0).Split(New String() {"ý"}, StringSplitOptions.None)
+            Dim oldFlag As String() = dms.data("WorkshopControlStatus", 3, 0, 0).Split(New String() {"ý"}, StringSplitOptions.None)
+            Dim newStatus As String() = dms.data("tmp", 1, 0, 0).Split(New String() {"ý"}, StringSplitOptions.None)
             Dim newFlag(newStatus.Length - 1) As String
             For i As Integer = 0 To newStatus.Length - 1
                 Dim j As Integer = Array.IndexOf(oldStatus, newStatus(i))
@@ -109,7 +109,7 @@ Public Class frmJobStatusSetup
             statusDT.Columns.Add("Selected", GetType(Boolean))
 
             ' Split the WorkshopControlStatus data using the "ý" delimiter
-            Dim workshopControlData As String = If(dms.data("WorkshopControlStatus", 1, 0, 0) Is Nothing, String.Empty, Convert.ToString(dms.data("WorkshopControlStatus", 1, 0, 0)))
+            Dim workshopControlData As String = If(dms.data("WorkshopControlStatus", 1, 0, 0) Is Nothing, String.Empty, dms.data("WorkshopControlStatus", 1, 0, 0))
             ' A missing or empty attribute 1 gives an empty array, and the grid shows no rows.
             Dim statusArray As String() = If(String.IsNullOrEmpty(workshopControlData), New String() {}, workshopControlData.Split(New String() {"ý"}, StringSplitOptions.None))
 
@@ -283,14 +283,14 @@ Public Class frmJobStatusSetup
                     ' new value, and any other value is inverted.
                     If currentValue Is Nothing OrElse IsDBNull(currentValue) Then
                         ' Handle the case where currentValue is Nothing or DBNull.Value
-                        selectedValue = Convert.ToString(dms.data("WorkshopControlStatus", 3, flagNo, 0)) = "1"
+                        selectedValue = dms.data("WorkshopControlStatus", 3, flagNo, 0) = "1"
                     Else
                         ' Convert currentValue to a Boolean
                         Try
                             selectedValue = Not Convert.ToBoolean(currentValue)
                         Catch
                             ' Handle the case where the conversion fails
-                            selectedValue = Convert.ToString(dms.data("WorkshopControlStatus", 3, flagNo, 0)) = "1"
+                            selectedValue = dms.data("WorkshopControlStatus", 3, flagNo, 0) = "1"
                         End Try
                     End If
                     ' Set the new value of the cell
@@ -304,7 +304,7 @@ Public Class frmJobStatusSetup
 
     Private Function ControlStatusPosition(rowIndex As Integer) As Integer
         Dim status As String = Convert.ToString(rptControllerStatus.GridView1.GetRowCellValue(rowIndex, "Status"))
-        Dim statusArray As String() = Convert.ToString(dms.data("WorkshopControlStatus", 1, 0, 0)).Split(New String() {"ý"}, StringSplitOptions.None)
+        Dim statusArray As String() = dms.data("WorkshopControlStatus", 1, 0, 0).Split(New String() {"ý"}, StringSplitOptions.None)
         Return Array.IndexOf(statusArray, status) + 1
     End Function
 
