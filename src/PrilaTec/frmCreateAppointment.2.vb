@@ -380,7 +380,7 @@ Partial Public Class frmCreateAppointment
 
             ' A zero in this value shows the MOT label and hides the extra field. Any other
             ' value switches to PMI.
-            If Val(dms.data("CustomerDetails", 7, 5)) = 0 Then  '137 - PMI Restructure
+            If Val(dms.data("CustomerDetails", 7, 5)) = 0 Then  'PMI Restructure
                 Label9.Text = "Next MOT"
                 DmsLabel1.Visible = False
                 DmsTextBox30.Visible = False
