@@ -468,22 +468,22 @@ Partial Public Class frmCreateAppointment
 
 
     Private Sub BtnRemoveRequest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRemoveRequest.Click
-        Dim ibfrow As Integer = tblRequests.CurrentSelectedRow
+        Dim rowIndex As Integer = tblRequests.CurrentSelectedRow
         ' 0 means that nothing is currently selected so there is no point on doing anying lets not cause a problem
         If tblRequests.CurrentSelectedRow <> 0 Then
             If clsDmsData.DmsMsgbox("Are you sure you want to remove this request?", MsgBoxStyle.YesNo, "Remove Request?") = MsgBoxResult.Yes Then
                 ' now delete from dms array
 
-                dms.Delete("JobCard", 7, ibfrow + 1, 0)
-                dms.Delete("JobCard", 5, ibfrow + 1, 0)
-                dms.Delete("JobCard", 8, ibfrow + 1, 0)
-                dms.Delete("JobCard", 9, ibfrow + 1, 0)
-                dms.Delete("JobCard", 27, ibfrow + 1, 0)
-                dms.Delete("JobCard", 55, ibfrow + 1, 0)
-                dms.Delete("JobCard", 101, ibfrow + 1, 0)
-                dms.Delete("JobCard", 134, ibfrow + 1, 0)
-                dms.Delete("JobCard", 188, ibfrow + 1, 0)
-                dms.Delete("JobCard", 214, ibfrow + 1, 0)
+                dms.Delete("JobCard", 7, rowIndex + 1, 0)
+                dms.Delete("JobCard", 5, rowIndex + 1, 0)
+                dms.Delete("JobCard", 8, rowIndex + 1, 0)
+                dms.Delete("JobCard", 9, rowIndex + 1, 0)
+                dms.Delete("JobCard", 27, rowIndex + 1, 0)
+                dms.Delete("JobCard", 55, rowIndex + 1, 0)
+                dms.Delete("JobCard", 101, rowIndex + 1, 0)
+                dms.Delete("JobCard", 134, rowIndex + 1, 0)
+                dms.Delete("JobCard", 188, rowIndex + 1, 0)
+                dms.Delete("JobCard", 214, rowIndex + 1, 0)
                 ' and repopulate the table
 
                 Call PopulateData()
