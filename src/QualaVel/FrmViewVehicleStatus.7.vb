@@ -498,8 +498,8 @@ Partial Public Class FrmViewVehicleStatus
     Private Sub PrintSalesOrderForm()
         ' Field 224 equal to "1" prints the order form; any other value prints the quote form.
         Dim reportCode As String = IIf(dms.data("Vehicle", 224, 0, 0) = "1", "SALESORDER", "SALESQUOTE")
-        Dim farmer As New Functions
-        farmer.GetDocument(reportCode, dms.data("Vehicle", 16, 0, 0), True,
+        Dim docFunctions As New Functions
+        docFunctions.GetDocument(reportCode, dms.data("Vehicle", 16, 0, 0), True,
                            dmsuser.BranchNo, False, 5, 1, True)
 
     End Sub
@@ -616,8 +616,8 @@ Partial Public Class FrmViewVehicleStatus
                 ' goes to the copy/view dialog.
                 If dms.Dcount("Vehicle", 24, 0) = 1 Then
                     'Only one invoice, load immediately
-                    Dim farmer As New Functions
-                    farmer.GetDocument("INVOICE", dms.data("Vehicle", 24, 0, 0),
+                    Dim docFunctions As New Functions
+                    docFunctions.GetDocument("INVOICE", dms.data("Vehicle", 24, 0, 0),
                                        True, dmsuser.BranchNo, True, 5, 1, True)
                 Else
                     'Copy or view

@@ -40,15 +40,15 @@ Public Class frmVehicleStock
                     For j As Integer = 1 To dms.get_Dcount("stock", iMake + 1, 0)
                         Dim tvModel As New TreeNode(dms.get_data("stock", iMake + 1, j, 0))
                         For k As Integer = 1 To dms.get_Dcount("stock", iMake + 2, j)
-                            Dim tvTeryv As New TreeNode(dms.get_data("stock", iMake + 2, j, k))
+                            Dim tvVariant As New TreeNode(dms.get_data("stock", iMake + 2, j, k))
                             ' Registrations for one variant are pipe-separated; tildes stand for
                             ' spaces.
                             Dim sReg() As String = dms.get_data("stock", iMake + 3, j, k).Split("|"c)
                             For l As Integer = 0 To sReg.Length - 1
                                 Dim tv As New TreeNode(sReg(l).Replace("~", " "))
-                                tvTeryv.Nodes.Add(tv)
+                                tvVariant.Nodes.Add(tv)
                             Next
-                            tvModel.Nodes.Add(tvTeryv)
+                            tvModel.Nodes.Add(tvVariant)
                         Next
 
                         tvMake.Nodes.Add(tvModel)

@@ -42,8 +42,8 @@ Public Class frmVehiclesStockingFinanceReport
             End If
         End Try
 
-        Dim formule As New FrmViewVehicleStatus(vehicleno)
-        formule.Show()
+        Dim statusForm As New FrmViewVehicleStatus(vehicleno)
+        statusForm.Show()
     End Sub
 
 End Class
