@@ -194,7 +194,7 @@ Partial Public Class frmPostPurchaseInvoice
             '===================================
             ' CREATE PARAMETER RECORD
             '===================================
-            dms.CreateRecord("Data2", "PARAMETERS", "JUNK", CType(5, clsDmsData.ReadAction))
+            dms.CreateRecord("Data2", "PARAMETERS", "JUNK", clsDmsData.ReadAction.CreateRecordOnly)
             ' Data2 is a flattened copy with subvalue marks turned into value marks for the
             ' back-end call. Data keeps its own structure, so it can be rebuilt on a later post.
             dms.record("Data2").StringVal = dms.record("Data").StringVal.Replace(clsDmsData.SVM, clsDmsData.VM)
@@ -205,7 +205,7 @@ Partial Public Class frmPostPurchaseInvoice
             '===================================
             ' CALL PROGRAM
             '===================================
-            dms.CreateRecord("Result", "PARAMETERS", "JUNK", CType(5, clsDmsData.ReadAction))
+            dms.CreateRecord("Result", "PARAMETERS", "JUNK", clsDmsData.ReadAction.CreateRecordOnly)
             ' A result of "2" is a warning. Answering Yes sets field 16 and calls the program
             ' again. The loop ends on any other result or when the user answers No, and only a "0"
             ' result keeps the form open.
@@ -384,7 +384,7 @@ Partial Public Class frmPostPurchaseInvoice
             dms.CreateRecordOnly("BackPostingLog")
             dms.data("BackPostingLog", 3) = dmsuser.StaffNo
             dms.data("BackPostingLog", 5) = "Posting An Invoice"
-            dms.CreateRecord("AccountDates", "PARAMETERS", "ACCOUNTING.PERIOD.DATES." & dmsuser.CompanyNo, CType(6, clsDmsData.ReadAction))
+            dms.CreateRecord("AccountDates", "PARAMETERS", "ACCOUNTING.PERIOD.DATES." & dmsuser.CompanyNo, clsDmsData.ReadAction.ReadandCache)
             previousYearDate = dms.data("AccountDates", 1, 20)
             ' With no period boundary on file, the comparison falls back to 1, so only a date
             ' below 1 is treated as before the previous year.
@@ -469,7 +469,7 @@ Partial Public Class frmPostPurchaseInvoice
             '===================================
             ' GET PAYMENT TERMS
             '===================================
-            dms.CreateRecord("Pl", "PURCHASE.LEDGER", dmsuser.CompanyNo & dms.data("Data", 2), CType(1, clsDmsData.ReadAction))
+            dms.CreateRecord("Pl", "PURCHASE.LEDGER", dmsuser.CompanyNo & dms.data("Data", 2), clsDmsData.ReadAction.ReadRecord)
             If dms.datanumeric("Pl", 9, 18) = 1 Then
                 lblPaymentDueDate.Visible = True
                 txtPaymentDueDate.Visible = True

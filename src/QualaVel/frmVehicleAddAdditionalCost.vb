@@ -26,7 +26,7 @@ Public Class frmVehicleAddAdditionalCost
             ' DialogResult is not set to 1 here, and Vehicle keeps the record passed in.
             dms.record("Vehicle") = dms.CallProg("WIN.VEHICLE.ADD.ADDITIONAL.COST", dms.record("Data"))
 
-            DialogResult = 1
+            DialogResult = DialogResult.OK
             Me.Close()
 
         Catch Ex As Exception

@@ -46,7 +46,7 @@ Public Class frmVehicleChooseCustomerVehicle
     Private Sub DmsTable1_RowSelected(RowNo As Integer) Handles DmsTable1.RowSelected
         Try
             ' Selecting a row closes the form at once with OK, without pressing Select.
-            DialogResult = 1
+            DialogResult = DialogResult.OK
             _RowSelected = RowNo
             Close()
         Catch ex As Exception
@@ -67,7 +67,7 @@ Public Class frmVehicleChooseCustomerVehicle
 
     Private Sub btnSelect_Click(sender As Object, e As EventArgs) Handles btnSelect.Click
         Try
-            DialogResult = 1
+            DialogResult = DialogResult.OK
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmVehicleChooseCustomerVehicle.btnSelect_Click - Error: " & ex.Message, Nothing)
@@ -77,7 +77,7 @@ Public Class frmVehicleChooseCustomerVehicle
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         Try
             ' A result of 2 (Cancel) tells the caller that no vehicle was chosen.
-            DialogResult = 2
+            DialogResult = DialogResult.Cancel
             Me.Close()
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmVehicleChooseCustomerVehicle.btnCancel_Click - Error: " & ex.Message, Nothing)
