@@ -238,7 +238,7 @@ Partial Public Class FrmViewVehicleStatus
             ' Field 38 value 1 must contain a colon, and the text after it must contain a space,
             ' or Split/Substring throws.
             Dim test As String() = dms.data("Vehicle", 38, 1).Split(":"c)
-            hostDealForm.StockNo = test(1).Substring(0, test(1).IndexOf(" ")).Trim.ToString
+            hostDealForm.StockNo = test(1).Substring(0, test(1).IndexOf(" ")).Trim
             hostDealForm.ShowDialog()
 
         End Using

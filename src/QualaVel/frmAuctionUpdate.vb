@@ -122,9 +122,9 @@ Public Class frmAuctionUpdate
             For i = 1 To rows
                 vehRef = CStr(DmsReport1.Item(i - 1, 0)) & "." & dmsUser.BranchNo
                 If vehRef.Trim <> "" Then
-                    dms.PleaseWait("Printing Form for Stock No " & CStr(vehRef))
+                    dms.PleaseWait("Printing Form for Stock No " & vehRef)
                     Dim fn As New DMSObjects.Functions
-                    fn.GetDocument("AUCTION", CStr(vehRef), False, dmsUser.BranchNo, False, 5, 1, True)
+                    fn.GetDocument("AUCTION", vehRef, False, dmsUser.BranchNo, False, 5, 1, True)
                     dms.PleaseWaitClear()
 
                 End If
