@@ -74,7 +74,7 @@ Public Class FrmMaintDealerOptions
                     ' than two dot-separated parts throws here, and the catch leaves an empty Page
                     ' record.
                     Dim IdParts As String() = dms.Id("Model").Split(CChar("."))
-                    dms.createrecord("Page", "MODEL.DATA", CStr(IdParts(0)) & "." & CStr(IdParts(1)) & ".D.OPTS")
+                    dms.createrecord("Page", "MODEL.DATA", IdParts(0) & "." & IdParts(1) & ".D.OPTS")
                 Catch
                     dms.CreateRecordOnly("Page")
                 End Try
