@@ -1226,16 +1226,14 @@ Public Class AutoTraderAPI
 
     Public Async Function CreateAdvert() As Task(Of ResponseWrapper(Of VehicleAdvert))
         Dim taskResponse = _atStockManagement.PostAdvertAsync(BuildVehicleAdvert())
-        Dim response As ResponseWrapper(Of VehicleAdvert) = Await taskResponse
-        Return response
+        Return Await taskResponse
     End Function
 
     Public Async Function UpdateAdvert() As Task(Of ResponseWrapper(Of VehicleAdvert))
         ' Patches the advert named by attribute 121 with the update payload, which has no
         ' advertiser and only the lifecycle in its metadata.
         Dim taskResponse = _atStockManagement.PatchAdvertAsync(_dms.data("AutoTraderData", 121), BuildVehicleAdvert(True))
-        Dim response As ResponseWrapper(Of VehicleAdvert) = Await taskResponse
-        Return response
+        Return Await taskResponse
     End Function
 
     Public Async Function SearchSimilarVehicles() As Task(Of AutoTraderGenericResponse)
@@ -1273,8 +1271,7 @@ Public Class AutoTraderAPI
     End Function
     Public Async Function GetMyAdvertFromAutoTrader(autoTraderSearchId As String) As Task(Of ResponseWrapper(Of VehicleAdvertSearchResult))
         Dim taskResponse = _atStockManagement.GetAdvertAsync(BuildAdvertSearchParameters(1, autoTraderSearchId))
-        Dim response As ResponseWrapper(Of VehicleAdvertSearchResult) = Await taskResponse
-        Return response
+        Return Await taskResponse
     End Function
 
     Public Async Function SyncAutoTraderData(stockId As String, autoTraderSearchId As String, registrationNo As String, autoTraderStockId As String, userNo As String, branchNo As String) As Task(Of AutoTraderGenericResponse)
@@ -1398,8 +1395,7 @@ Public Class AutoTraderAPI
         ' Used after local stock is created, so the advert points at the new stock number.
         Dim mod_Advert As New VehicleAdvert With {.Metadata = New Metadata With {.ExternalStockId = Me.StockId}}
         Dim taskResponse = _atStockManagement.PatchAdvertAsync(autoTraderStockId, mod_Advert)
-        Dim response As ResponseWrapper(Of VehicleAdvert) = Await taskResponse
-        Return response
+        Return Await taskResponse
     End Function
 
 End Class

@@ -640,8 +640,7 @@ Partial Public Class frmAddUsedVehicle
         ' The whole file is held in memory. Base64 adds a third to its size, e.g. 3 MB of bytes
         ' becomes a 4 MB string.
         Dim pdfBytes As Byte() = File.ReadAllBytes(filePath)
-        Dim base64String As String = Convert.ToBase64String(pdfBytes)
-        Return base64String
+        Return Convert.ToBase64String(pdfBytes)
     End Function
 
     Private Async Sub btnHpi_Click(sender As Object, e As EventArgs) Handles btnHpi.Click
