@@ -35,7 +35,7 @@ Partial Public Class frmViewReadOnlyAppraisal
     Public VehicleType As String = "Car"
     Public vtype As String = "0"
     Public IsReadOnly As Boolean = False
-    'HALO-3702 - Attachment Checklist Completion
+    'Attachment Checklist Completion
     Dim _attachmentsLoaded As Boolean = False
 
     Public StraightRead As Boolean = False

@@ -193,7 +193,6 @@ Partial Public Class FrmViewVehicleStatus
             Await ReleaseReserved()
 
         Else
-            'TC-100978
             Dim selectedCustomer As New Customer()
             selectedCustomer.SearchCustomer("")
 
@@ -236,7 +235,7 @@ Partial Public Class FrmViewVehicleStatus
             ' Field 26 of 0 opens the delivery dialog. Otherwise un-delivery is offered only while
             ' field 29 is empty. In all other cases nothing happens.
             If dms.get_datanumeric("Vehicle", 26) = 0 Then
-                'TC-214569 (VEHICLE : MISBEHAVES WHEN DELIVERING A VEHICLE): This Sales Form is not fully loaded therefore, we need to update it
+                'This Sales Form is not fully loaded therefore, we need to update it
                 UpdateData()
                 Dim c_stockno As String = dms.get_data("Vehicle", 20)
                 Using formDeliver As New QualaVel.frmDeliverVehicle(_stockNo, c_stockno)
@@ -245,7 +244,7 @@ Partial Public Class FrmViewVehicleStatus
                 PopulateData()
             ElseIf dms.get_data("Vehicle", 29) = "" Then
                 If clsDmsData.DmsMsgbox("Un-Deliver Vehicle?", MsgBoxStyle.YesNo, "Un-Deliver Vehicle") = MsgBoxResult.Yes Then
-                    'TC-214569 (VEHICLE : MISBEHAVES WHEN DELIVERING A VEHICLE): This Sales Form is not fully loaded therefore, we need to update it
+                    'This Sales Form is not fully loaded therefore, we need to update it
                     UpdateData()
                     dms.CreateRecordOnly("tmp")
                     dms.set_data("tmp", 1, 0, 0, _stockNo)
