@@ -978,35 +978,35 @@ Public Class Vehicle
 
     Public Function ChooseVehicle(Optional AllowFromPriceList As Boolean = False) As String
 
-        Using showPerTest As New StockList()
+        Using stockListForm As New StockList()
 
-            showPerTest.ListType = _user
-            showPerTest.ReturnStockNoOnly = True
-            showPerTest.AllowModelSelection = AllowFromPriceList
+            stockListForm.ListType = _user
+            stockListForm.ReturnStockNoOnly = True
+            stockListForm.AllowModelSelection = AllowFromPriceList
 
-            showPerTest.ShowDialog()
+            stockListForm.ShowDialog()
             ' A cancelled dialog returns Nothing, not the current stock number.
-            If showPerTest.DialogResult <> DialogResult.OK Then
+            If stockListForm.DialogResult <> DialogResult.OK Then
                 Return Nothing
             End If
 
 
 
-            If showPerTest.StockNo <> String.Empty Then
+            If stockListForm.StockNo <> String.Empty Then
                 ' A choice with no branch part gets the form's branch added after a dot.
-                If showPerTest.StockNo.IndexOf(".") >= 0 Then
-                    StockNo = showPerTest.StockNo
+                If stockListForm.StockNo.IndexOf(".") >= 0 Then
+                    StockNo = stockListForm.StockNo
                 Else
-                    StockNo = showPerTest.StockNo & "." & showPerTest.BranchNo
+                    StockNo = stockListForm.StockNo & "." & stockListForm.BranchNo
                 End If
 
             End If
 
             ' A model is only taken when no stock number was chosen and none is loaded, which
             ' triggers the ModelCode scratch record.
-            If showPerTest.ModelCode <> String.Empty And _
-                    showPerTest.StockNo = String.Empty And StockNo = String.Empty Then
-                Me.ModelCode = showPerTest.ModelCode
+            If stockListForm.ModelCode <> String.Empty And _
+                    stockListForm.StockNo = String.Empty And StockNo = String.Empty Then
+                Me.ModelCode = stockListForm.ModelCode
             End If
         End Using
 
