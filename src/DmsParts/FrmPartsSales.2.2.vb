@@ -3,7 +3,7 @@ Imports DorleVo
 
 Partial Public Class FrmPartsSales
 
-    '20/04/2016 - 44526
+    '20/04/2016
 #Region "Retrieve Quotation from Quote file"
 
     ''' <summary>
@@ -109,7 +109,7 @@ Partial Public Class FrmPartsSales
 
             dms.data("PartsInvoice", 30, 0, 0) = dms.data("Quote", 30, 0, 0) ' service table enum
 
-            _QuoteRef = dms.data("Quote", 28, 0, 0) 'Job Card No  32490
+            _QuoteRef = dms.data("Quote", 28, 0, 0) 'Job Card No
 
             If dms.data("Quote", 15, 0, 0) <> "" Then dms.data("PartsInvoice", 49, -1, 0) = dms.data("Quote", 15, 0, 0) 'invoice ref for a sinfled part
 

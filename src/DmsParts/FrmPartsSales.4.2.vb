@@ -15,7 +15,7 @@ Partial Public Class FrmPartsSales
     ''' and the part reloaded so that changes made in the dialog appear.
     ''' </summary>
     Private Sub DmsButton2_Click(sender As Object, e As System.EventArgs) Handles DmsButton2.Click
-        '06/10/2016 - 45683
+        '06/10/2016
         If dmsuser.HasPrivilege(720) Then
             Using p As New frmViewPart(dms.data("Part", 1, 0, 0))
                 p.ShowDialog()
