@@ -314,7 +314,7 @@ Partial Public Class SalesOrder
 
                 End If
 
-                'Sales note removed #5218 
+                'Sales note removed
                 fnc.AddLog(_dmsUser.StaffNo, activity, "", _dms.Id("SalesOrder").Split(".")(0), _dms.data("SalesOrder", 1), "")
 
                 _logged = True
