@@ -16,7 +16,7 @@ Partial Public Class FrmPartsSales
     ''' </summary>
     Private Sub DmsButton2_Click(sender As Object, e As System.EventArgs) Handles DmsButton2.Click
         '06/10/2016
-        If dmsuser.HasPrivilege(720) Then
+        If dmsuser.HasPrivilege(IPrivilegeType.PartLocations) Then
             Using p As New frmViewPart(dms.data("Part", 1, 0, 0))
                 p.ShowDialog()
             End Using

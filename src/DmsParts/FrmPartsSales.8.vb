@@ -471,7 +471,7 @@ Partial Public Class FrmPartsSales
 
     Private Sub CancelInvoice()
         ' Holders of privilege 720 have DmsButton2 hidden whether or not they go on to cancel.
-        If dmsuser.HasPrivilege(720) Then
+        If dmsuser.HasPrivilege(IPrivilegeType.PartLocations) Then
             DmsButton2.Visible = False
         End If
         If clsDmsData.DmsMsgbox("Cancel Sale?", MsgBoxStyle.YesNo, "Cancel Sale") = MsgBoxResult.Yes Then
