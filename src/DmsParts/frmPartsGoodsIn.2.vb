@@ -158,7 +158,7 @@ Partial Public Class frmPartsGoodsIn
     Private Sub GroupBox1_Enter(sender As Object, e As EventArgs) Handles GroupBox1.Enter
 
     End Sub
- Private aw As Boolean
+ Private _rewritingPartNo As Boolean
     ''' <summary>
     ''' When tabbing away from the part number field, validate it and enter this into the part number array
     ''' </summary>
@@ -167,10 +167,10 @@ Partial Public Class frmPartsGoodsIn
 
 
             ' Guard against re-entry. Writing to Part field 1 below can raise DmsUpdated again.
-            If aw = True Then Exit Sub
+            If _rewritingPartNo = True Then Exit Sub
             If dms.data("Part", 1) = "" Then Exit Sub
             dms.data("Part", 1) = dms.data("Part", 1).ToUpper
-            aw = True
+            _rewritingPartNo = True
 
             Dim noCheck As Boolean = False
             ' When Print field 2 is "1", the duplicate part check in addPart is skipped.
@@ -181,7 +181,7 @@ Partial Public Class frmPartsGoodsIn
             dms.data("Part", 1) = dms.data("PartsDetail", 2)
 
 
-            aw = False
+            _rewritingPartNo = False
         Catch ex As Exception
             WriteDiagnostics("frmPartsGoodsIn_txtPartNo_DmsUpdated - Error:   " & ex.Message)
         End Try

@@ -92,23 +92,23 @@ Public Class frmRetailGoodsIn
     '   Name:       SubProcedure
     '   Purpose:    Populate part details on part no update
     '-------------------------------------------------------------------------------------------
-    Dim az As Boolean
+    Dim _rewritingPartNo As Boolean
     ''' <summary>
-    ''' az stops this handler re-entering while it rewrites the part number itself.
+    ''' _rewritingPartNo stops this handler re-entering while it rewrites the part number itself.
     ''' </summary>
     Private Sub TxtPartNo_DmsUpdated() Handles txtPartNo.DmsUpdated
         Try
-            If az Then Exit Sub
+            If _rewritingPartNo Then Exit Sub
             If dms.get_data("Part", 1, 0, 0) = "" Then Exit Sub
             ' The part number is upper-cased so the comparisons with grid PartNo values in AddPart
             ' match.
             dms.set_data("Part", 1, 0, 0, dms.get_data("Part", 1, 0, 0).ToUpper())
 
-            az = True
+            _rewritingPartNo = True
             AddPart()
             ' The entered text is replaced by the part number from the detail record.
             dms.set_data("Part", 1, 0, 0, dms.get_data("PartsDetail", 2, 0, 0))
-            az = False
+            _rewritingPartNo = False
         Catch ex As Exception
             WriteDiagnostics("frmRetailGoodsIn_txtPartNo_DmsUpdated - Error: " & ex.Message, Nothing)
         End Try
