@@ -47,9 +47,9 @@ Public Class frmKpiReport
                     .ColHeaderDesc(6) = "Profit"
                     .ColJustification(6) = HorizontalAlignment.Right
                     .ColWidth(6) = 120
-                    Dim aa As Integer = dms.Dcount("Data", 1, 0)
+                    Dim branchCount As Integer = dms.Dcount("Data", 1, 0)
                     Dim Row(5) As String
-                    For I As Integer = 1 To aa
+                    For I As Integer = 1 To branchCount
                         Row(0) = dms.data("Data", 2, I, 0) 'Branch Name
                         Row(1) = dms.datanumeric("Data", 3, I, 0) 'No of Invoices
                         Row(2) = dms.datamr2("Data", 4, I, 0) 'Turnover
@@ -60,7 +60,7 @@ Public Class frmKpiReport
                     Next
                     ' The totals row is only added for more than one branch, since with one it
                     ' would repeat that row.
-                    If aa > 1 Then
+                    If branchCount > 1 Then
                         Row(0) = "Totals"
                         Row(1) = .SumColumn(2)
                         Row(2) = .SumColumn(3)
