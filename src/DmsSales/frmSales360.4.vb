@@ -77,7 +77,7 @@ Partial Public Class frmSales360
 
         ' The date is wrapped in # so the criteria strings below read it as a date literal. It is
         ' formatted as month-day-year.
-        Dim ex1 As String = date1.ToString("#MM-dd-yyyy#")
+        Dim nDate As String = date1.ToString("#MM-dd-yyyy#")
 
         ' Enquiry rows are coloured by the first letter of Type. A Type starting with any other
         ' letter keeps the default colours.
@@ -88,8 +88,8 @@ Partial Public Class frmSales360
         ' Next Contact is only highlighted on the all-enquiries screen. Dates before today show
         ' red and today shows green.
         If _allEnqScreen Then
-            rptOutstandingEnquiries.SetConditionalFormatting("Next Contact", "[Next Contact] !=? And [Next Contact] <" + ex1 + "", Color.White, Color.OrangeRed, True)
-            rptOutstandingEnquiries.SetConditionalFormatting("Next Contact", "[Next Contact] ==" + ex1 + "", Color.White, Color.ForestGreen, True)
+            rptOutstandingEnquiries.SetConditionalFormatting("Next Contact", "[Next Contact] !=? And [Next Contact] <" + nDate + "", Color.White, Color.OrangeRed, True)
+            rptOutstandingEnquiries.SetConditionalFormatting("Next Contact", "[Next Contact] ==" + nDate + "", Color.White, Color.ForestGreen, True)
         End If
 
 

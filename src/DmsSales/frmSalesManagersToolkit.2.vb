@@ -13,14 +13,14 @@ Partial Public Class frmSalesManagersToolkit
     ''' the full log gets the Next Contact rules.
     ''' </summary>
     Private Sub ApplyFormatting(reportIndex As Integer)
-        Dim stringJan As String
+        Dim nDate As String
         Dim NowDate As Date
         If reportIndex = 1 Then
             NowDate = DateAndTime.Now
             ' The hashes are copied literally, so the result is a month-day-year date wrapped in
             ' #...#, as a date constant in the filter text. It is taken once per call, so the
             ' highlighting stays on this day until the formatting is applied again.
-            stringJan = NowDate.ToString("#MM-dd-yyyy#")
+            nDate = NowDate.ToString("#MM-dd-yyyy#")
             'Foreground And background
             rptEnquiryLog.SetConditionalFormatting("Type", "StartsWith([Type], 'E')", Color.White, Color.SteelBlue, True)
             rptEnquiryLog.SetConditionalFormatting("Type", "StartsWith([Type], 'T')", Color.Black, Color.LightSteelBlue, True)
@@ -28,8 +28,8 @@ Partial Public Class frmSalesManagersToolkit
             rptEnquiryLog.SetConditionalFormatting("Type", "StartsWith([Type], 'F')", Color.Black, Color.LightGreen, True)
             ' Contact dates before today show red and today's show green. Later dates keep the
             ' Type colouring.
-            rptEnquiryLog.SetConditionalFormatting("Next Contact", "[Next Contact] !=? And [Next Contact] <" & stringJan & "", Color.White, Color.OrangeRed, True)
-            rptEnquiryLog.SetConditionalFormatting("Next Contact", "[Next Contact] ==" & stringJan & "", Color.White, Color.ForestGreen, True)
+            rptEnquiryLog.SetConditionalFormatting("Next Contact", "[Next Contact] !=? And [Next Contact] <" & nDate & "", Color.White, Color.OrangeRed, True)
+            rptEnquiryLog.SetConditionalFormatting("Next Contact", "[Next Contact] ==" & nDate & "", Color.White, Color.ForestGreen, True)
         Else
             rptTodaysEnquiries.SetConditionalFormatting("Type", "StartsWith([Type], 'E')", Color.White, Color.SteelBlue, True)
             ' Today's list also gives 'B' the same colours as 'E'. The full log has no 'B' rule.
