@@ -80,8 +80,7 @@ Friend Class frmDiscount
     End Property
     Public ReadOnly Property SalePrice() As String
         Get
-            Dim retValue As String = _salePrice
-            Return retValue
+            Return _salePrice
         End Get
     End Property
     Public ReadOnly Property TotalPrice() As String

@@ -772,9 +772,7 @@ Friend Class frmPartExchange
         Dim valService As Plugins.Master.Experian.Cap.ExperianCapService
         valService = New Plugins.Master.Experian.Cap.ExperianCapService(dms.data("HpiParam", 2, 1, 0), dms.data("HpiParam", 2, 2, 0))
 
-        Dim result = Await valService.GetCapValuationAsync(regNo, mileage)
-
-        Return result
+        Return Await valService.GetCapValuationAsync(regNo, mileage)
     End Function
 
     Public Async Function GetCapValuation() As Task
