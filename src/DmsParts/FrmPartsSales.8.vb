@@ -384,7 +384,7 @@ Partial Public Class FrmPartsSales
                 dms.createrecord("PartsProfile", "PROFILE.TABLES", "P1")
                 ' The value in the customer's profile field is used as the position within the P1
                 ' table. CInt throws if that value is not numeric.
-                Me.Text &= " [" & CStr(dms.data("PartsProfile", 1, CInt(dms.data("PartsSalesProfile", 1, 0, 0)), 0)) & "]"
+                Me.Text &= " [" & dms.data("PartsProfile", 1, CInt(dms.data("PartsSalesProfile", 1, 0, 0)), 0) & "]"
             End If
             dms.ReleaseRecord("PartsSalesProfile")
             Exit Sub
@@ -413,7 +413,7 @@ Partial Public Class FrmPartsSales
         dms.createrecord("PartsSalesProfile", "CUSTOMERS.PROFILE.PARTS", screen.CustomerMainId)
         If dms.data("PartsSalesProfile", 1, 0, 0) <> "" Then
             dms.createrecord("PartsProfile", "PROFILE.TABLES", "P1")
-            Me.Text &= " [" & CStr(dms.data("PartsProfile", 1, CInt(dms.data("PartsSalesProfile", 1, 0, 0)), 0)) & "]"
+            Me.Text &= " [" & dms.data("PartsProfile", 1, CInt(dms.data("PartsSalesProfile", 1, 0, 0)), 0) & "]"
         End If
         dms.ReleaseRecord("PartsSalesProfile")
         If dms.data("CustomerCreditCheck", 3, 0, 0) <> "" Then

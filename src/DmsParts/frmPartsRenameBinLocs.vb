@@ -4,7 +4,7 @@ Public Class frmPartsRenameBinLocs
     Private mLastSearch As String = Nothing
 
     Private Function SearchCriteria() As String
-        Return CStr(dms.data("data", 2, 0, 0)) & vbTab & CStr(IIf(chkSW.Checked, "1", "0"))
+        Return dms.data("data", 2, 0, 0) & vbTab & CStr(IIf(chkSW.Checked, "1", "0"))
     End Function
 
     ' Procedure : RecordError
