@@ -452,7 +452,7 @@ Public Class frmRetailGoodsIn
     Private Sub BtnFinished_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFinished.Click
         Dim posted As Boolean = False
         Try
-            Dim fLg As Boolean = False
+            Dim blnBarCode As Boolean = False
             If dms.get_data("GoodsNote", 1, 0, 0) = "" Then
                 DmsMsgbox("No Supplier Entered!", MsgBoxStyle.Exclamation, "Goods In")
                 Exit Sub
@@ -502,11 +502,11 @@ Public Class frmRetailGoodsIn
                 Catch ex As Exception
                 End Try
                 Try
-                    ' CStr of a DBNull barcode throws, and the empty catch skips that row, so fLg
+                    ' CStr of a DBNull barcode throws, and the empty catch skips that row, so blnBarCode
                     ' is not set by it.
                     If Not IsNothing(trow("BarCode")) Then
                         dms.set_data("GoodsNote", 17, i, 0, CStr(trow("BarCode")))
-                        If CStr(trow("BarCode")) <> "" Then fLg = True
+                        If CStr(trow("BarCode")) <> "" Then blnBarCode = True
                     End If
                 Catch
 
@@ -546,7 +546,7 @@ Public Class frmRetailGoodsIn
 
 
             End If
-            If fLg Then
+            If blnBarCode Then
                 If DmsMsgbox("Print BarCode Labels for relevant Parts?", MsgBoxStyle.YesNo, "Bar Code Labels") = MsgBoxResult.Yes Then
                     For Each trow As DataRow In _dsDelivered.Tables(0).Rows
                         Try
