@@ -76,7 +76,7 @@ Public Class frmSalesManagerViewSalesmanCalendar
                 .Views.FullWeekView.VisibleTime.End = New TimeSpan(0, shiftEndHr, shiftEndMin, 0)
 
                 Dim d As Date = .Start.Date
-                Dim _ddmmyyy As String = _date
+                Dim DateCal As String = _date
 
                 dms.CreateRecordOnly("tmp")
                 dms.CreateRecordOnly("calendar")
@@ -100,18 +100,18 @@ Public Class frmSalesManagerViewSalesmanCalendar
                 Dim ap As DevExpress.XtraScheduler.Appointment = Nothing
                 Dim dt As String() = Nothing
 
-                ' One pass per day of the shown week, Monday first. "month" is the value position
+                ' One pass per day of the shown week, Monday first. i is the value position
                 ' for that day in the calendar record.
-                For month As Integer = 1 To 7
+                For i As Integer = 1 To 7
 
-                    Dim c As Integer = dms.Dcount("calendar", 1, month)
+                    Dim c As Integer = dms.Dcount("calendar", 1, i)
 
                     d = .Start.Date
-                    d = d.AddDays(month - 1)
+                    d = d.AddDays(i - 1)
 
-                    ' _date is an internal day number, so adding month - 1 steps through the
+                    ' _date is an internal day number, so adding i - 1 steps through the
                     ' week's days.
-                    _ddmmyyy = _date + month - 1
+                    DateCal = _date + i - 1
 
                     For c2 = 1 To c
 
@@ -125,25 +125,25 @@ Public Class frmSalesManagerViewSalesmanCalendar
 
                         ' Entry times are seconds since midnight. For example, 34200 gives "9" and
                         ' "30". A whole hour gives minute "0", which is padded to "00".
-                        Dim sHr As String = Int(dms.Datanumeric("calendar", 2, month, c2) / 3600)
-                        Dim sMin As String = Int(((dms.Datanumeric("calendar", 2, month, c2) Mod 3600) / 60))
+                        Dim sHr As String = Int(dms.Datanumeric("calendar", 2, i, c2) / 3600)
+                        Dim sMin As String = Int(((dms.Datanumeric("calendar", 2, i, c2) Mod 3600) / 60))
 
                         If sMin = "0" Then
                             sMin = "00"
                         End If
 
-                        Dim eHr As String = Int(dms.Datanumeric("calendar", 3, month, c2) / 3600)
-                        Dim eMin As String = Int(((dms.Datanumeric("calendar", 3, month, c2) Mod 3600) / 60))
+                        Dim eHr As String = Int(dms.Datanumeric("calendar", 3, i, c2) / 3600)
+                        Dim eMin As String = Int(((dms.Datanumeric("calendar", 3, i, c2) Mod 3600) / 60))
 
                         If eMin = "0" Then
                             eMin = "00"
                         End If
 
                         timeRange = sHr & ":" & sMin & " - " & eHr & ":" & eMin
-                        subject = dms.Data("calendar", 4, month, c2)
-                        desc = dms.Data("calendar", 5, month, c2)
-                        location = dms.Data("calendar", 6, month, c2)
-                        type = dms.Data("calendar", 8, month, c2)
+                        subject = dms.Data("calendar", 4, i, c2)
+                        desc = dms.Data("calendar", 5, i, c2)
+                        location = dms.Data("calendar", 6, i, c2)
+                        type = dms.Data("calendar", 8, i, c2)
 
                         ' Type "3" is a task (CreateTask passes "3", CreateAppointment "1"). A
                         ' task shows the description as its subject and the location as its
@@ -151,7 +151,7 @@ Public Class frmSalesManagerViewSalesmanCalendar
                         If type <> "3" Then
                             ap.Subject = subject
                             ap.Description = desc & vbCrLf & location
-                            ap.Location = dms.Data("calendar", 7, month, c2)
+                            ap.Location = dms.Data("calendar", 7, i, c2)
                         Else
                             ap.Subject = desc
                             ap.Description = location
@@ -160,9 +160,9 @@ Public Class frmSalesManagerViewSalesmanCalendar
                         ap.LabelKey = type
                         ' Packs two values into StatusKey so the edit handler can split them back
                         ' on "-".
-                        ap.StatusKey = dms.Data("calendar", 1, month, c2) & "-" & dms.Data("calendar", 10, month, c2)
+                        ap.StatusKey = dms.Data("calendar", 1, i, c2) & "-" & dms.Data("calendar", 10, i, c2)
 
-                        dt = dms.DateOConv(_ddmmyyy).Split("/")
+                        dt = dms.DateOConv(DateCal).Split("/")
 
                         ' The date comes back split as day/month/two-digit year. The "20" prefix
                         ' turns the year into four digits.
