@@ -14,7 +14,7 @@ Public Class Hyundai
     End Sub
 #End Region
 
-    ' Ticket 71883 - Hyundai stock prices on financial system to be provided from file
+    ' Hyundai stock prices on financial system to be provided from file
     Public Sub PartsStockFile()
         Try
             ' The form is shown modally and disposed afterwards, because ShowDialog does not

@@ -87,7 +87,7 @@ Public Class frmRenaultJobSymptomInformation
             dms.DmsMsgbox("Click Ok to retrieve MCS Symptom codes", MsgBoxStyle.OkOnly, "MCS Retrieval")
 
             Using client As New System.Net.Sockets.TcpClient
-            client.Connect(Me.dms.Data("RenaultParam", 2, 0, 0), Me.dms.DataNumeric("RenaultParam", 3, 0, 0)) ' DCS:18007
+            client.Connect(Me.dms.Data("RenaultParam", 2, 0, 0), Me.dms.DataNumeric("RenaultParam", 3, 0, 0))
             Dim streamW As System.Net.Sockets.NetworkStream = client.GetStream
             Dim msg As String
             If streamW.CanWrite And streamW.CanRead Then
