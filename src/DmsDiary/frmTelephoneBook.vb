@@ -27,7 +27,7 @@ Friend Class frmTelephoneBook
 
 #End Region
 
-    ' 3.7 65462 new screen for telephone book
+    ' New screen for telephone book
     Private Sub btnSearch_Click(sender As Object, e As System.EventArgs) Handles btnSearch.Click
 
         Try
