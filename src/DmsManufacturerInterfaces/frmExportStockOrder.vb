@@ -379,7 +379,7 @@ Friend Class frmExportStockOrder
             Dim tempContent As String = dms.Record("DataFile").StringVal
             tempContent = tempContent.Replace(clsDmsData.AM, vbNewLine)
             ' Character 253 becomes a tab, so each line in the file is tab-separated.
-            tempContent = tempContent.Replace(Chr(253), ControlChars.Tab)
+            tempContent = tempContent.Replace(clsDmsData.VM, ControlChars.Tab)
             objWriter.Write(tempContent)
 
             objWriter.Close()
