@@ -690,9 +690,9 @@ Public Class NavigatorFga
         With db
             .CreateRecordOnly("args")
             .CreateRecordOnly("res")
-            .set_data("args", 1, 0, 0, CStr(Me._branch))
-            .set_data("args", 3, 0, 0, CStr(Me._lastRequest))
-            .set_data("args", 4, 0, 0, CStr(Me._lastResponse))
+            .set_data("args", 1, 0, 0, Me._branch)
+            .set_data("args", 3, 0, 0, Me._lastRequest)
+            .set_data("args", 4, 0, 0, Me._lastResponse)
             If Not IsNothing(Msg.Leads) Then
                 .set_data("args", 2, 0, 0, "1")
                 .set_record("res", .CallProg("WIN.FGAUK.LOG", .get_record("args")))

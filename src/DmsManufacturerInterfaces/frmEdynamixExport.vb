@@ -39,8 +39,8 @@ Public Class frmEdynamixExport
                 If disposing Then
                     ' Handle any other managed objects here.
                     If Not IsNothing(_mainThread) Then
-                        If CType(_mainThread, System.Threading.Thread).IsAlive Then
-                            CType(_mainThread, System.Threading.Thread).Abort()
+                        If _mainThread.IsAlive Then
+                            _mainThread.Abort()
                         End If
                         _mainThread = Nothing
                     End If

@@ -33,7 +33,7 @@ Public Class frmFiatMapsAdd
 
             ' The row count comes from field 5 only, and field 6 is read at the same index, so
             ' descriptions must line up with codes.
-            Dim rowCount As Integer = CInt(CStr(dms.Dcount("data", 5, 0)))
+            Dim rowCount As Integer = dms.Dcount("data", 5, 0)
 
             For i As Integer = 1 To rowCount
                 tblMapTo.AddRow(New String() {dms.data("data", 5, i, 0), dms.data("data", 6, i, 0)}, False, False)

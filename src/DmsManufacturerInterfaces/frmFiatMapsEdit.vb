@@ -38,7 +38,7 @@ Public Class frmFiatMapsEdit
                 .ColWidth(2) = 300
 
                 ' Load data from data,5 (FGA codes) starting at index 1 to the table
-                Dim FG As Integer = CInt(CStr(dms.Dcount("data", 5, 0)))
+                Dim FG As Integer = dms.Dcount("data", 5, 0)
                 For i As Integer = 1 To FG
                     tblMapTo.AddRow(New String() {dms.Data("data", 5, i, 0), dms.Data("data", 6, i, 0)}, False, False)
                     If dms.Data("data", 5, i, 0).Equals(FgaValue) Then

@@ -126,7 +126,7 @@ Public Class frmRenaultJobSymptomInformation
                 ' then get back the values they held before the fetch.
                 Dim oldValues(9) As String
                 For i As Integer = 0 To 9
-                    oldValues(i) = CStr(Me.dms.Data("JobCard", 138, _RequestNo, 25 + i))
+                    oldValues(i) = Me.dms.Data("JobCard", 138, _RequestNo, 25 + i)
                 Next
                 Try
                     Me.dms.Data("JobCard", 138, _RequestNo, 25) = xmlxml.SelectNodes("A2A/getSymptomDetailsResponse/getSymptomDetailsReturn/adminSymptomInfoArray/symptomCode").Item(0).InnerText

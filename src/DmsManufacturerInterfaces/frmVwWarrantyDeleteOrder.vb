@@ -13,7 +13,7 @@ Public Class frmVwWarrantyDeleteOrder
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Try
             ' The job number is sent as job.branch, so job 1234 at branch 5 goes out as 1234.5.
-            If Not CStr(dms.data("Claim", 1, 0, 0)).EndsWith("." & dmsuser.BranchNo) Then
+            If Not dms.data("Claim", 1, 0, 0).EndsWith("." & dmsuser.BranchNo) Then
                 dms.data("Claim", 1, 0, 0) = dms.data("Claim", 1, 0, 0) & "." & dmsuser.BranchNo
             End If
             dms.CreateRecordOnly("Result")
