@@ -58,7 +58,7 @@ Public Class frmAssetLocation
     End Sub
 
     Private Sub populateHistory()
-        Dim reportDate As String = CStr(dms.get_data("tmp", 2, 0, 0))
+        Dim reportDate As String = dms.get_data("tmp", 2, 0, 0)
         dms.CreateRecordOnly("tmp")
         dms.set_data("tmp", 1, 0, 0, dms.get_data("asset", 1, 0, 0))
         rptHistory.PopulateCallAsync("WIN.ASSET.HISTORY", dms.get_record("tmp"), False)

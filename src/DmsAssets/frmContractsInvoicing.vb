@@ -32,7 +32,7 @@ Public Class frmContractsInvoicing
 
     Private Sub DmsTextBox1_DmsUpdated() Handles DmsTextBox1.DmsUpdated
         btnSelectDate.Enabled = True
-        If CStr(Dms.Data("tmp", 2)) = "" Then Exit Sub
+        If Dms.Data("tmp", 2) = "" Then Exit Sub
         Dim dtDate As Date = CDate(Dms.Oconv(Dms.Data("tmp", 2), "D4/"))
         ' Invoice date defaults to the 28th of the month before the cut-off, e.g. 15/03 gives
         ' 28/02; DateSerial rolls month 0 back to December of the prior year.
