@@ -18,7 +18,7 @@ Partial Public Class frmPolkSetup
         Try
             ' Each branch keeps its own record. A failure is only logged, and the form still
             ' opens.
-            Dms.createrecord("Polk", "PARAMETERS", "EXPORT.POLK." & dmsUser.BranchNo, CType(1, DorleVo.clsDmsData.ReadAction))
+            Dms.createrecord("Polk", "PARAMETERS", "EXPORT.POLK." & dmsUser.BranchNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
         Catch ex As Exception
             WriteDiagnostics("frmPolkSetup_frmPolkSetup_Load - Error: " & ex.Message, Nothing)
         End Try
