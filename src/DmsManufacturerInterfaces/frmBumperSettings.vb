@@ -84,15 +84,15 @@ Public Class frmBumperSettings
             Case 0
                 ' Keys are per branch; branch 2 gives "BUMPER.EMAIL.TEMPLATE.2". The e-mail is set
                 ' as a whole document, while the pages are inserted into the cleared editor.
-                dms.createrecord("htmleditor", "PARAMETERS", "BUMPER.EMAIL.TEMPLATE." & dmsuser.BranchNo, 1)
+                dms.createrecord("htmleditor", "PARAMETERS", "BUMPER.EMAIL.TEMPLATE." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
                 HtmlEditor.Content.ClearContent()
                 HtmlEditor.Content.SetDocumentHtml(dms.data("htmleditor", 1, 0, 0))
             Case 1
-                dms.createrecord("htmleditor", "PARAMETERS", "BUMPER.SUCCESS.TEMPLATE." & dmsuser.BranchNo, 1)
+                dms.createrecord("htmleditor", "PARAMETERS", "BUMPER.SUCCESS.TEMPLATE." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
                 HtmlEditor.Content.ClearContent()
                 HtmlEditor.Content.InsertHtml(dms.data("htmleditor", 1, 0, 0), False)
             Case 2
-                dms.createrecord("htmleditor", "PARAMETERS", "BUMPER.FAILURE.TEMPLATE." & dmsuser.BranchNo, 1)
+                dms.createrecord("htmleditor", "PARAMETERS", "BUMPER.FAILURE.TEMPLATE." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
                 HtmlEditor.Content.ClearContent()
                 HtmlEditor.Content.InsertHtml(dms.data("htmleditor", 1, 0, 0), False)
         End Select

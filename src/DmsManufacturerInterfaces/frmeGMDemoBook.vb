@@ -23,7 +23,7 @@ Partial Public Class frmeGMDemoBook
         Try
             ' The branch login record must exist before any service call. Its attributes 1 and 2
             ' are the two credentials sent to the service.
-            dms.createrecord("GarsatroLogin", "PARAMETERS", "GARSATRO.LOGIN." & frmDmsBase.dmsuser.BranchNo, 1)
+            dms.createrecord("GarsatroLogin", "PARAMETERS", "GARSATRO.LOGIN." & frmDmsBase.dmsuser.BranchNo, clsDmsData.ReadAction.ReadRecord)
 
             dms.dataDate("Date", 1, 0, 0) = clsDmsData.Date
             LoadVehicles()
