@@ -59,8 +59,7 @@ Public Class NavigatorNrca
 
     End Function
     Public Function getActivityCode(ByVal act As String)
-        Dim myAct As String = ""
-        Return myAct
+        Return ""
     End Function
     Public Sub addActivity(ByVal record As DynamicArray)
         Dim clsDms As New clsDmsData

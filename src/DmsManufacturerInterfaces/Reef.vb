@@ -134,10 +134,8 @@ Public Class Reef
     End Function
 
     Private Function SecurityInfo() As String
-        Dim info As String = String.Empty
         ' The checksum depends on today's local date, so it changes at midnight.
-        info = "<Identity><VendorID>" & XmlText(_vendorid) & "</VendorID>" & "<DealerID>" & XmlText(_dealerid) & "</DealerID>" & "<Checksum>" & GetMD5Hash(_checksumkey) & "</Checksum></Identity>"
-        Return info
+        Return "<Identity><VendorID>" & XmlText(_vendorid) & "</VendorID>" & "<DealerID>" & XmlText(_dealerid) & "</DealerID>" & "<Checksum>" & GetMD5Hash(_checksumkey) & "</Checksum></Identity>"
     End Function
 
     ''' <summary>

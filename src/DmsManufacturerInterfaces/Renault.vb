@@ -24,9 +24,7 @@ Public Class Renault
 
     Public Property Jobcard() As DynamicArray
         Get
-            Dim Ret As DynamicArray
-            Ret = dms2.record("JobCard")
-            Return Ret
+            Return dms2.record("JobCard")
         End Get
         Set(ByVal value As DynamicArray)
             dms2.CreateRecordOnly("JobCard")
