@@ -71,7 +71,7 @@ Public Class Renault
                 Dim n As Integer
                 ' Reading stops once the closing tag has arrived or the connection is closed.
                 Do
-                    n = networkStream.Read(tabline, 0, CInt(client.ReceiveBufferSize))
+                    n = networkStream.Read(tabline, 0, client.ReceiveBufferSize)
                     q = q + n
                     brRead = brRead & System.Text.Encoding.ASCII.GetString(tabline, 0, n).TrimEnd(vbNullChar)
                 Loop While n > 0 AndAlso brRead.IndexOf("</A2") < 0

@@ -14,7 +14,7 @@ Public Class frmBumperSettings
         dms.data("tmpA", 1, 0, 0) = "5"
         Me.DmsFields.PopulateCall("WIN.GET.EMAIL.FIELDS", dms.record("tmpA"))
         ' Setting the index fires SelectedIndexChanged, which loads the e-mail template.
-        TemplateComboBox.SelectedIndex = CInt(0)
+        TemplateComboBox.SelectedIndex = 0
     End Sub
 
 

@@ -44,7 +44,7 @@ Public Class frmMcsTest
                     ' Read the NetworkStream into a byte buffer.
                     Dim bytes(client.ReceiveBufferSize) As Byte
                     ' Shows whatever arrived from this single read, up to the receive buffer size.
-                    stream.Read(bytes, 0, CInt(client.ReceiveBufferSize))
+                    stream.Read(bytes, 0, client.ReceiveBufferSize)
 
                     ' Show the data received from the host.
                     Dim returndata As String = System.Text.Encoding.ASCII.GetString(bytes)
