@@ -23,7 +23,7 @@ Public Class frmFiatPartsExport
             End If
             ' ASCII encoding turns any non-ASCII character in the parts list into '?'.
             Dim ByteEncoder As New System.Text.ASCIIEncoding
-            Dim xBoolean As Boolean = False
+            Dim fileCreated As Boolean = False
             ' Create file to save data to
             Dim fsFile As System.IO.FileStream = System.IO.File.Open(File, System.IO.FileMode.CreateNew)
             Try
@@ -42,21 +42,21 @@ Public Class frmFiatPartsExport
                 fsFile = Nothing
                 ' Determine if we actually created something
                 If byteContent.Length > 0 Then
-                    xBoolean = System.IO.File.Exists(File)
+                    fileCreated = System.IO.File.Exists(File)
                 Else
                     ' Delete it, since we no longer need it
                     If System.IO.File.Exists(File) Then
                         System.IO.File.Delete(File)
                     End If
-                    xBoolean = False
+                    fileCreated = False
                 End If
             Catch ex As Exception
                 If fsFile IsNot Nothing Then fsFile.Close()
                 WriteDiagnostics("Error writing file to local directory: " & ex.Message, Nothing)
-                xBoolean = False
+                fileCreated = False
             End Try
             ' If success then send out file to others
-            If xBoolean Then
+            If fileCreated Then
                 Dim Email As New EvlaTo.frmEmail
                 Try
                     ' Add fields to email from dms.data
