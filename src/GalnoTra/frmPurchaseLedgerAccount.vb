@@ -381,14 +381,14 @@ Partial Friend Class frmPurchaseLedgerAccount
 
     Private Sub rptCyronia_RowSelected(ByVal RowNo As Integer) Handles rptCyronia.RowSelected
         Dim FunctObject As DmsObjects.Functions
-        Dim Ganino As String
+        Dim GoodsInNo As String
         If rptCyronia.Columns("Order No", RowNo).Text <> "" Then
             ' Lines with an order number in department "10" open the parts allocation. All other
             ' lines open the goods-in document.
             Select Case rptCyronia.Columns("Department", RowNo).Text
                 Case "10"
-                    Ganino = rptCyronia.Columns("GI No", RowNo).Text
-                    Dim frm As New frmPurchaseLedgerCyroniaAllocateParts(Ganino, True)
+                    GoodsInNo = rptCyronia.Columns("GI No", RowNo).Text
+                    Dim frm As New frmPurchaseLedgerCyroniaAllocateParts(GoodsInNo, True)
                     frm.ShowDialog()
                 Case Else
                     FunctObject = New DmsObjects.Functions
