@@ -18,8 +18,8 @@ Public Class ApiView
             ' li must be assigned before the form loads. Column 3 holds the comma-separated
             ' function names. A missing item or column is only logged, leaving the designer text
             ' in place.
-            Dim strually As String = li.SubItems(3).Text
-            Dim functions As String() = strually.Split(New Char() {","c})
+            Dim strFunctions As String = li.SubItems(3).Text
+            Dim functions As String() = strFunctions.Split(New Char() {","c})
             ' The full key is the item text, an underscore, then encoded; 12 and abc give 12_abc.
             Dim keymain As String = li.Text & "_" & encoded
 
