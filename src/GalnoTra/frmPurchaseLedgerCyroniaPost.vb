@@ -474,9 +474,9 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
                             CyroniaValue = CType(rptCyronia.columns("Balance", rowNo).Text, Decimal)
                         End If
 
-                        dms.data("Invoice", 15, lcount, 0) = CStr(rptCyronia.Columns(1, rowNo).Text) 'GI No
-                        dms.data("Invoice", 16, lcount, 1) = CStr(rptCyronia.Columns(3, rowNo).Text) 'ParentGL
-                        dms.data("Invoice", 16, lcount, 2) = CStr(rptCyronia.Columns(4, rowNo).Text) 'Element
+                        dms.data("Invoice", 15, lcount, 0) = rptCyronia.Columns(1, rowNo).Text 'GI No
+                        dms.data("Invoice", 16, lcount, 1) = rptCyronia.Columns(3, rowNo).Text 'ParentGL
+                        dms.data("Invoice", 16, lcount, 2) = rptCyronia.Columns(4, rowNo).Text 'Element
                         dms.datamr2("Invoice", 17, lcount, 0) = CStr(CyroniaValue)
                         ' This stores one less than column 0; for example, 5 is stored as 4. That
                         ' value is what locate searches for by row number at 186 and 413.

@@ -21,7 +21,7 @@ Partial Friend Class frmSalesLedgerAccount
         End If
 
         ' set record variables
-        dms.data("deleteGuardCheck", 1, 0, 0) = CStr(dmsuser.CompanyNo & dms.data("SalesLedgerId", 1, 0, 0))
+        dms.data("deleteGuardCheck", 1, 0, 0) = dmsuser.CompanyNo & dms.data("SalesLedgerId", 1, 0, 0)
 
         ' run server-side check
         dms.record("deleteGuardCheck") = dms.CallProg("WIN.CHECK.SALES.LEDGER.ACCOUNT.DELETABLE", dms.record("deleteGuardCheck"))
