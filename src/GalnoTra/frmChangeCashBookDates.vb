@@ -16,7 +16,7 @@ Public Class frmChangeCashBookDates
 
         ' Equal dates pass; only an opening date strictly after the closing date is refused.
         If dms.data("Dates", 1, 0, 0) > dms.data("Dates", 2, 0, 0) Then
-            MsgBox("Opening date cannot be after closing date", 48)
+            MsgBox("Opening date cannot be after closing date", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
