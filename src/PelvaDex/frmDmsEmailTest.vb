@@ -140,7 +140,7 @@ Public Class frmDmsEmailTest
                                 Info.Append(Environment.NewLine & Date.Now.ToShortTimeString & ": Copy Invoices  " & i & " of " & lc)
                                 If FromEmail <> "" Then DmsEmail.EmailDocument("INVOICE", dmsData.data("InvoiceList", 2, i), frmDmsBase.dmsuser.BranchNo,
                                                    FromEmail, "Invoice No: " & dmsData.data("InvoiceList", 2, i),
-                                                   dms.record("StatementEmail").StringVal.Replace(DorleVo.clsDmsData.VM, Chr(13)), True)
+                                                   dms.record("StatementEmail").StringVal.Replace(DorleVo.clsDmsData.VM, vbCr), True)
                             Next
                             dms.data("emailpars", 3) = Info.ToString
                             dms.RefreshControls()
