@@ -313,18 +313,18 @@ Public Class frmDmsImplemenatationLibraryEdit
     Private Async Sub DmsButton1_Click_1(sender As Object, e As EventArgs) Handles DmsButton1.Click
 
         Dim jpegData As System.IO.MemoryStream = Nothing
-        Dim frmT As String = ""
+        Dim fileExtension As String = ""
 
-        Using ockr As New OpenFileDialog()
+        Using openFileDialog As New OpenFileDialog()
 
-            ockr.Title = "Select a file"
-            ockr.Filter = "All Files (*.*)|*.*"
-            ockr.Multiselect = False
+            openFileDialog.Title = "Select a file"
+            openFileDialog.Filter = "All Files (*.*)|*.*"
+            openFileDialog.Multiselect = False
 
-            If ockr.ShowDialog() = DialogResult.OK Then
-                Dim filePath As String = ockr.FileName
+            If openFileDialog.ShowDialog() = DialogResult.OK Then
+                Dim filePath As String = openFileDialog.FileName
 
-                frmT = IO.Path.GetExtension(filePath)
+                fileExtension = IO.Path.GetExtension(filePath)
 
                 Dim fileData As Byte() = System.IO.File.ReadAllBytes(filePath)
                 jpegData = New IO.MemoryStream(fileData)
@@ -336,8 +336,8 @@ Public Class frmDmsImplemenatationLibraryEdit
         ' Cancelling the dialog leaves field 12 unchanged.
         If IsNothing(jpegData) Then Exit Sub
 
-        Await dms.WriteFileAsync(Navigator.Core.Common.Helpers.FolderHelper.ServerImagesDirectory & "\" & "Implementation_LibrarySecondary_" & dms.Data("Data", 1) & frmT, jpegData.ToArray())
-        dms.Data("Data", 12) = "Implementation_LibrarySecondary_" & dms.Data("Data", 1) & frmT
+        Await dms.WriteFileAsync(Navigator.Core.Common.Helpers.FolderHelper.ServerImagesDirectory & "\" & "Implementation_LibrarySecondary_" & dms.Data("Data", 1) & fileExtension, jpegData.ToArray())
+        dms.Data("Data", 12) = "Implementation_LibrarySecondary_" & dms.Data("Data", 1) & fileExtension
 
     End Sub
 
