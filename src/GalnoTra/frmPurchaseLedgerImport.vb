@@ -56,15 +56,15 @@ Public Class frmPurchaseLedgerImport
         dms.set_data("tmp", 1, 0, 0, DmsUser.CompanyNo)
         dms.set_record("Result", dms.CallProg("WIN.AUTOENTRY.EXPORT.SHORTCUTS", dms.get_record("tmp")))
         Dim s As String = dms.get_record("Result").StringVal
-        ' Each Chr(254)-separated part becomes one CSV line.
-        s = s.Replace(Chr(254), vbLf).Replace(Chr(253), "")
+        ' Each AM-separated part becomes one CSV line.
+        s = s.Replace(clsDmsData.AM, vbLf).Replace(clsDmsData.VM, "")
         If File.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\AutoEntry_NominalCodes.csv") Then
             File.Delete(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\AutoEntry_NominalCodes.csv")
         End If
         File.WriteAllText(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\AutoEntry_NominalCodes.csv", s)
         dms.set_record("Result", dms.CallProg("WIN.AUTOENTRY.EXPORT.SUPPLIERS", dms.get_record("tmp")))
         s = dms.get_record("Result").StringVal
-        s = s.Replace(Chr(254), vbLf).Replace(Chr(253), "")
+        s = s.Replace(clsDmsData.AM, vbLf).Replace(clsDmsData.VM, "")
         If File.Exists(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\AutoEntry_Suppliers.csv") Then
             File.Delete(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\AutoEntry_Suppliers.csv")
         End If
