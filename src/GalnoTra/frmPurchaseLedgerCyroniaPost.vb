@@ -479,7 +479,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
                         dms.data("Invoice", 16, lcount, 2) = rptCyronia.Columns(4, rowNo).Text 'Element
                         dms.datamr2("Invoice", 17, lcount, 0) = CStr(CyroniaValue)
                         ' This stores one less than column 0; for example, 5 is stored as 4. That
-                        ' value is what locate searches for by row number at 186 and 413.
+                        ' value is what CheckValue's locate calls search for by row number.
                         dms.data("Invoice", 21, lcount, 0) = CStr(CDbl(rptCyronia.Columns(0, rowNo).Text) - 1) 'Array line no
                         rptCyronia.columns("Allocated", rowHandle).Text = CStr(CyroniaValue)
                         _WriteOffDept = rptCyronia.Columns("Department", rowNo).Text
