@@ -36,7 +36,7 @@ namespace Navigator.Core.Common
                     {
                         // With no value position, the whole attribute is joined back together with
                         // the value mark.
-                        returnString = string.Join(ValueMark, (string[])data[am]);
+                        returnString = string.Join(ValueMark, data[am]);
                     }
                     catch
                     {
@@ -113,7 +113,7 @@ namespace Navigator.Core.Common
                 {
                     try
                     {
-                        returnResult = ((string[])data[am]).Count();
+                        returnResult = data[am].Count();
                     }
                     catch
                     {
