@@ -32,7 +32,7 @@ namespace Navigator.Core.Data.Client.Sockets
         }
         public Task<byte[]> GetFileAsync(string serverFilePath) => Task.FromResult<byte[]>(_socketServer.ReadFile(serverFilePath));
 
-        public Task<byte[]> GetFileAsync(string serverFilePath, int offset, int length) => Task.FromResult<byte[]>(_socketServer.ReadFile(serverFilePath, (Int32)offset, (Int32)length));
+        public Task<byte[]> GetFileAsync(string serverFilePath, int offset, int length) => Task.FromResult<byte[]>(_socketServer.ReadFile(serverFilePath, offset, length));
 
         public Task<long> GetFileSizeAsync(string serverFilePath) => Task.FromResult<long>((long)_socketServer.GetFileSize(serverFilePath));
 
