@@ -60,7 +60,7 @@ namespace Core.Services.DataService
             string query = null;
             if (requestParams != null)
             {
-                string[] strArray = ((IEnumerable<KeyValuePair<string, string>>)requestParams)
+                string[] strArray = requestParams
                     .Select(requestParam => requestParam.Key + "=" + requestParam.Value).ToArray();
                 query = String.Join("&", strArray);
             }
@@ -125,7 +125,7 @@ namespace Core.Services.DataService
             string query = null;
             if (requestParams != null)
             {
-                string[] strArray = ((IEnumerable<KeyValuePair<string, string>>)requestParams)
+                string[] strArray = requestParams
                     .Select(requestParam => requestParam.Key + "=" + requestParam.Value).ToArray();
                 query = String.Join("&", strArray);
             }
