@@ -51,7 +51,7 @@ namespace ClientApi.Transport.Http
 			// the path are kept.
 			var dataToSend = _connectionsSetting.ApiKey + "~" + "~" + "~" + serverFilePath + "~";
 
-			_byteData = Encoding.UTF8.GetBytes(dataToSend.ToString());
+			_byteData = Encoding.UTF8.GetBytes(dataToSend);
 			// The buffer is one byte longer than header plus data, so the body always ends with a
 			// single zero byte after the file contents.
 			byte[] finalBuffer = new byte[data.Length + _byteData.Length + 1];
@@ -107,7 +107,7 @@ namespace ClientApi.Transport.Http
 								progName + "~" +
 								progParams.Replace(Strings.Chr(254), '\r').Replace(Strings.Chr(253), '\n').Replace(Strings.Chr(252), '\t').Replace("~", "\a");
 
-			_byteData = Encoding.UTF8.GetBytes(stringData.ToString());
+			_byteData = Encoding.UTF8.GetBytes(stringData);
 			_request.ContentLength = _byteData.Length;
 
 			try
@@ -158,7 +158,7 @@ namespace ClientApi.Transport.Http
 
 		var stringData = _connectionsSetting.ApiKey + "~" + "~" + "~" + serverFilePath + "~";
 
-		_byteData = Encoding.UTF8.GetBytes(stringData.ToString());
+		_byteData = Encoding.UTF8.GetBytes(stringData);
 		_request.ContentLength = _byteData.Length;
 
 		try
@@ -212,7 +212,7 @@ namespace ClientApi.Transport.Http
 		// Offset and length follow the path as decimal text, e.g. "key~~~a.txt~100~50".
 		var stringData = _connectionsSetting.ApiKey + "~" + "~" + "~" + serverFilePath + "~" + offset + "~" + length;
 
-		_byteData = Encoding.UTF8.GetBytes(stringData.ToString());
+		_byteData = Encoding.UTF8.GetBytes(stringData);
 		_request.ContentLength = _byteData.Length;
 
 		try
@@ -264,7 +264,7 @@ namespace ClientApi.Transport.Http
 
 		var stringData = _connectionsSetting.ApiKey + "~" + "~" + "~" + serverFilePath + "~";
 
-		_byteData = Encoding.UTF8.GetBytes(stringData.ToString());
+		_byteData = Encoding.UTF8.GetBytes(stringData);
 		_request.ContentLength = _byteData.Length;
 
 		try
