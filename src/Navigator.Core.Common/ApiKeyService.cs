@@ -12,10 +12,9 @@ namespace Navigator.Core.Common
         public string GetApiKey(string serverAddress)
         {
             string text = "";
-            string text2 = serverAddress;
-            for (int i = 0; i < text2.Length; i++)
+            for (int i = 0; i < serverAddress.Length; i++)
             {
-                int value = Convert.ToInt32(text2[i]);
+                int value = Convert.ToInt32(serverAddress[i]);
                 text = text + $"{value:X}";
             }
 

@@ -83,10 +83,9 @@ namespace System
         public static string ToApiKey(this string serverAddress)
         {
             string text = "";
-            string text2 = serverAddress;
-            for (int i = 0; i < text2.Length; i++)
+            for (int i = 0; i < serverAddress.Length; i++)
             {
-                int value = Convert.ToInt32(text2[i]);
+                int value = Convert.ToInt32(serverAddress[i]);
                 text = text + $"{value:X}";
             }
 
