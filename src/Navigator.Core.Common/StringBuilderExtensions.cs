@@ -21,12 +21,12 @@ namespace Navigator.Core.Common
         /// </summary>
         public static System.IO.Stream GenerateStreamFromString(this System.Text.StringBuilder stringStream)
         {
-            MemoryStream stream1 = new MemoryStream();
-            StreamWriter writer = new StreamWriter(stream1);
+            MemoryStream stream = new MemoryStream();
+            StreamWriter writer = new StreamWriter(stream);
             writer.Write(stringStream);
             writer.Flush();
-            stream1.Position = 0;
-            return stream1;
+            stream.Position = 0;
+            return stream;
         }
     }
 }
