@@ -149,11 +149,11 @@ namespace DmsFormPrinter
 						DoFormEmail(DocType, DocRef, Branch, EmailAdd, EmailSubj, EmailBody, Bground, PrintType);
 					}
 				}
-				catch (Exception exception1)
+				catch (Exception ex)
 				{
 					// Any failure in one argument, including in the print or email call, is
 					// discarded and the loop moves on to the next argument.
-					ProjectData.SetProjectError(exception1);
+					ProjectData.SetProjectError(ex);
 					ProjectData.ClearProjectError();
 				}
 			}
@@ -177,10 +177,9 @@ namespace DmsFormPrinter
 					SName = streamReader.ReadLine();
 				}
 			}
-			catch (Exception exception1)
+			catch (Exception e)
 			{
-				ProjectData.SetProjectError(exception1);
-				Exception e = exception1;
+				ProjectData.SetProjectError(e);
 				SName = string.Empty;
 				ProjectData.ClearProjectError();
 			}
