@@ -21,8 +21,7 @@ public class DmsServiceAllActivitiesService : DmsServiceBase, IDmsServiceAllActi
 
         _dms.set_data("SEARCH_PARAMS", 4, 0, 0, phoneNumber);
 
-        var _tmp = await _dms.CallProgAsync("POPULATE.CUSTOMER.TABLE", _dms.get_record("SEARCH_PARAMS"));
-        _dms.set_record("CUSTOMERS", _tmp);
+        _dms.set_record("CUSTOMERS", await _dms.CallProgAsync("POPULATE.CUSTOMER.TABLE", _dms.get_record("SEARCH_PARAMS")));
 
         List<CustomerSummary> customers = new List<CustomerSummary>();
         var i = _dms.get_Dcount("CUSTOMERS", 0, 0);
@@ -69,9 +68,7 @@ public class DmsServiceAllActivitiesService : DmsServiceBase, IDmsServiceAllActi
         }
 
 
-        var _tmp = await _dms.CallProgAsync("WIN.GET.CUSTOMER.WORKSHOPJOBS", _dms.get_record("SEARCH_PARAMS"));
-
-        _dms.set_record("ACTIVITIES", _tmp);
+        _dms.set_record("ACTIVITIES", await _dms.CallProgAsync("WIN.GET.CUSTOMER.WORKSHOPJOBS", _dms.get_record("SEARCH_PARAMS")));
         int p = _dms.get_Dcount("ACTIVITIES", 0, 0);
 
         // An empty first attribute means no activities, so the empty lists are returned.

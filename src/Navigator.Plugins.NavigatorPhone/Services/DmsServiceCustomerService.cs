@@ -20,8 +20,7 @@ public class DmsServiceCustomerService : DmsServiceBase, IDmsServiceCustomerServ
 
         _dms.set_data("SEARCH_PARAMS", 4, 0, 0, HelperPhone.convertNumber(phoneNumber));
 
-        var _tmp = await _dms.CallProgAsync("POPULATE.CUSTOMER.TABLE", _dms.get_record("SEARCH_PARAMS"));
-        _dms.set_record("CUSTOMERS", _tmp);
+        _dms.set_record("CUSTOMERS", await _dms.CallProgAsync("POPULATE.CUSTOMER.TABLE", _dms.get_record("SEARCH_PARAMS")));
 
         List<CustomerSummary> customers = new List<CustomerSummary>();
         var i = _dms.get_Dcount("CUSTOMERS", 0, 0);

@@ -19,8 +19,7 @@ public class DmsServiceEnquiryService : DmsServiceBase, IDmsServiceEnquiryServic
         // Attribute 2 is always sent as "1" for this lookup.
         _dms.set_data("SEARCH_PARAMS", 2, 0, 0, "1");
 
-        var _tmp = await _dms.CallProgAsync("WIN.CHECK.ENQUIRY.OPEN", _dms.get_record("SEARCH_PARAMS"));
-        _dms.set_record("ENQUIRIES", _tmp);
+        _dms.set_record("ENQUIRIES", await _dms.CallProgAsync("WIN.CHECK.ENQUIRY.OPEN", _dms.get_record("SEARCH_PARAMS")));
         int enquiries = _dms.get_Dcount("ENQUIRIES", 0, 0);
 
         List<EnquirySummary> summary = new List<EnquirySummary>();

@@ -20,8 +20,7 @@ public class DmsServiceJobService : DmsServiceBase, IDmsServiceJobService
         _dms.set_data("SEARCH_PARAMS", 5, 0, 0, customerSurname);
         _dms.set_data("SEARCH_PARAMS", 7, 0, 0, "0");
 
-        var _tmp = await _dms.CallProgAsync("WIN.WORKS.RECEPTION.SCREEN", _dms.get_record("SEARCH_PARAMS"));
-        _dms.set_record("JOBS", _tmp);
+        _dms.set_record("JOBS", await _dms.CallProgAsync("WIN.WORKS.RECEPTION.SCREEN", _dms.get_record("SEARCH_PARAMS")));
         int jobs = _dms.get_Dcount("JOBS", 0, 0);
 
         List<Navigator.Plugins.NavigatorPhone.Models.JobSummary> summary = new List<Navigator.Plugins.NavigatorPhone.Models.JobSummary>();

@@ -25,8 +25,7 @@ public class DmsServicePhoneConfigService : DmsServiceBase, IDmsServicePhoneConf
 
         // Attribute 1 is set to an empty value so the record is not empty when passed.
         _dms.set_data("INPUTPARAMS", 1, 0, 0, "");
-        var _tmp = await _dms.CallProgAsync(Programs.GetPhoneSettings(), _dms.get_record("INPUTPARAMS"));
-        _dms.set_record("PROVIDERS", _tmp);
+        _dms.set_record("PROVIDERS", await _dms.CallProgAsync(Programs.GetPhoneSettings(), _dms.get_record("INPUTPARAMS")));
 
 
 
