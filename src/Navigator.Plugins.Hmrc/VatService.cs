@@ -65,11 +65,9 @@ namespace Navigator.Plugins.Hmrc
             // context.
             var authPolicy = _authenticationService.EnsureAuthorisationPolicy(vrn);
 
-            var getVatPaymentsPolicy = authPolicy;
-
             // The context is fetched before the lambda runs; on retry the lambda reads the
             // refreshed "access_token" from the same context.
-            var response = await getVatPaymentsPolicy.ExecuteAsync(async context =>
+            var response = await authPolicy.ExecuteAsync(async context =>
             {
                 NameValueCollection query = HttpUtility.ParseQueryString(string.Empty);
                 query["from"] = dateFrom;
@@ -123,9 +121,7 @@ namespace Navigator.Plugins.Hmrc
         {
             var authPolicy = _authenticationService.EnsureAuthorisationPolicy(vrn);
 
-            var getVatLiabilityPolicy = authPolicy;
-
-            var response = await getVatLiabilityPolicy.ExecuteAsync(async context =>
+            var response = await authPolicy.ExecuteAsync(async context =>
             {
                 NameValueCollection query = HttpUtility.ParseQueryString(string.Empty);
                 query["from"] = dateFrom;
@@ -163,9 +159,7 @@ namespace Navigator.Plugins.Hmrc
         {
             var authPolicy = _authenticationService.EnsureAuthorisationPolicy(vrn);
 
-            var submitVatReturnPolicy = authPolicy;
-
-            var response = await submitVatReturnPolicy.ExecuteAsync(async context =>
+            var response = await authPolicy.ExecuteAsync(async context =>
             {
                 _client.Client.DefaultRequestHeaders.Authorization
                     = new AuthenticationHeaderValue("Bearer", context["access_token"].ToString());
@@ -199,9 +193,7 @@ namespace Navigator.Plugins.Hmrc
         {
             var authPolicy = _authenticationService.EnsureAuthorisationPolicy(vrn);
 
-            var viewVatReturnPolicy = authPolicy;
-
-            var response = await viewVatReturnPolicy.ExecuteAsync(async context =>
+            var response = await authPolicy.ExecuteAsync(async context =>
             {
                 _client.Client.DefaultRequestHeaders.Authorization
                     = new AuthenticationHeaderValue("Bearer", context["access_token"].ToString());
@@ -238,9 +230,7 @@ namespace Navigator.Plugins.Hmrc
         {
             var authPolicy = _authenticationService.EnsureAuthorisationPolicy(vrn);
 
-            var getVatObligationamePolicy = authPolicy;
-
-            var response = await getVatObligationamePolicy.ExecuteAsync(async context =>
+            var response = await authPolicy.ExecuteAsync(async context =>
             {
                 // Null dates make the indexer assignments store nothing, so those keys are omitted
                 // from the query string.
@@ -281,9 +271,7 @@ namespace Navigator.Plugins.Hmrc
         {
             var authPolicy = _authenticationService.EnsureAuthorisationPolicy(vrn);
 
-            var getVatObligationamePolicy = authPolicy;
-
-            var response = await getVatObligationamePolicy.ExecuteAsync(async context =>
+            var response = await authPolicy.ExecuteAsync(async context =>
             {
                 NameValueCollection query = HttpUtility.ParseQueryString(string.Empty);
                 query["from"] = dateFrom;
@@ -322,9 +310,7 @@ namespace Navigator.Plugins.Hmrc
             const string openStatus = "O";
             var authPolicy = _authenticationService.EnsureAuthorisationPolicy(vrn);
 
-            var getVatObligationamePolicy = authPolicy;
-
-            var response = await getVatObligationamePolicy.ExecuteAsync(async context =>
+            var response = await authPolicy.ExecuteAsync(async context =>
             {
                 NameValueCollection query = HttpUtility.ParseQueryString(string.Empty);
                 query["status"] = openStatus;
