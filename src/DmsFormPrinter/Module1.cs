@@ -208,7 +208,7 @@ namespace DmsFormPrinter
 			Params.Replace(5, Branch);
 			Params = DMSM.CallProg("WIN.GETDOC", Params);
 			data = Params.StringVal;
-			// Check for page breaks at the end of the file NB. Tracker C3327
+			// Check for page breaks at the end of the file
 			if (StringType.StrCmp(data.Substring(Strings.Len(data) - 1, 1), "\f", false) == 0)
 			{
 				data = data.Remove(Strings.Len(data) - 1, 1);
@@ -273,7 +273,7 @@ namespace DmsFormPrinter
 			Params.Replace(5, Branch);
 			Params = DMSM.CallProg("WIN.GETDOC", Params, true);
 			data = Params.StringVal;
-			// Check for page breaks at the end of the file NB. Tracker C3327
+			// Check for page breaks at the end of the file
 			if (StringType.StrCmp(data.Substring(Strings.Len(data) - 1, 1), "\f", false) == 0)
 			{
 				data = data.Remove(Strings.Len(data) - 1, 1);
