@@ -118,8 +118,7 @@ namespace DevExpress.Utils.Menu
 		/// <summary>The item as a WinForms menu item.</summary>
 		public virtual ToolStripItem ToToolStripItem()
 		{
-			var t = new ToolStripMenuItem(Caption, Image, (s, e) => PerformClick()) { Enabled = Enabled, Visible = Visible, Tag = Tag };
-			return t;
+			return new ToolStripMenuItem(Caption, Image, (s, e) => PerformClick()) { Enabled = Enabled, Visible = Visible, Tag = Tag };
 		}
 	}
 	public class DXMenuCheckItem : DXMenuItem
