@@ -20,7 +20,7 @@ namespace Core.Services.DataService
 
         protected readonly Action<string> logFunction;
         protected readonly Random random = new Random();
-        protected readonly int maxRequestRetries = 5;
+        protected readonly int maxRequestRetries = defaultMaxRequestRetries;
 
         protected abstract HttpClient CreateHttpClient();
         protected abstract string SelectBaseUrl();
