@@ -123,7 +123,7 @@ Partial Public Class frmPurchaseLedgerCyroniaPost : Inherits TalvoTia.frmDmsBase
         Try
             Dim lcount2 As Integer
 
-            'DMS-443 - Cyronia Write off authority
+            'Cyronia Write off authority
             dms.createrecord("CyroniaWriteOff", "PARAMETERS", "CYRONIA.WRITE.OFF")
 
             ' An empty CYRONIA.WRITE.OFF parameter turns off the authority check entirely.

@@ -282,7 +282,7 @@ Public Class frmPurchaseLedgerDocumentPost
     ''' being unchecked and once for the one being checked.
     ''' </summary>
     Private Sub radPlPurchaseInvoice_CheckedChanged(sender As Object, e As EventArgs) Handles radVehicleInvoice.CheckedChanged, radPlPurchaseInvoice.CheckedChanged
-        'DMS-842 New form for vehicle purchase invoices
+        'New form for vehicle purchase invoices
 
         If radPlPurchaseInvoice.Checked Then
             showPlPurchaseInvoice()

@@ -3,7 +3,7 @@ Imports TalvoTia.frmDmsBase
 
 Public Class frmPurchaseLedgerInvoicePost
 
-    'AP-714 Set DocArchive visible 
+    'Set DocArchive visible 
     Public Event InvoicePosted()
     Dim _BatchNo As String
     Dim documentImport As Boolean = False
@@ -398,7 +398,7 @@ Public Class frmPurchaseLedgerInvoicePost
                 ' no invoice number then load next filing number
                 dms.set_data("Invoice", 6, 0, 0, dms.get_GetNextNumber("PURCHASE.LEDGER.OUR.NUMBER"))
             End If
-            'AP-714 Refresh list as new account selected
+            'Refresh list as new account selected
             DmsNewFileLibrary1.refershList(dms.get_data("Invoice", 6, 0, 0))
             DmsNewFileLibrary1.DefaultDescription = "Invoice"
             LoadAccount()
