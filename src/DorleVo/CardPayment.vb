@@ -59,8 +59,7 @@ Public Class CardPayment
             Next
             flattenArray.Add(r)
         Next
-        Dim dt As DataTable = JsonConvert.DeserializeObject(Of DataTable)(flattenArray.ToString())
-        Return dt
+        Return JsonConvert.DeserializeObject(Of DataTable)(flattenArray.ToString())
     End Function
 
 

@@ -127,8 +127,7 @@ Partial Public Class DmsReport
     Public ReadOnly Property SelectedRowIndex As Integer
         Get
             Try
-                Dim rowhandle As Integer = GridView1.GetFocusedDataSourceRowIndex
-                Return rowhandle
+                Return GridView1.GetFocusedDataSourceRowIndex
             Catch ex As Exception
                 clsDmsData.LogError("DmsReport_SelectedRowIndex - Error: " & ex.Message)
                 Return 0

@@ -1481,8 +1481,7 @@ Public Class DmsReportTablet
             Get
                 Try
                     Dim hndll As Integer = _gridView.GetRowHandle(RowNo)
-                    Dim Txt As String = _gridView.GetListSourceRowCellValue(hndll, _col)
-                    Return Txt
+                    Return _gridView.GetListSourceRowCellValue(hndll, _col)
                 Catch ex As Exception
                     clsDmsData.LogError("DmsReport_CellText - Error: " & ex.Message)
                     Return Nothing

@@ -121,8 +121,7 @@ Public Class DmsTableTabletTablet
 
     Property TableStyle() As Style
         Get
-            Dim st As Style = m_Style
-            Return st
+            Return m_Style
         End Get
         Set(ByVal value As Style)
             m_Style = value
@@ -140,8 +139,7 @@ Public Class DmsTableTabletTablet
 
     Property AllowManualSort() As Boolean
         Get
-            Dim am As Boolean = m_AllowManualSort
-            Return am
+            Return m_AllowManualSort
         End Get
         Set(ByVal value As Boolean)
             m_AllowManualSort = value
@@ -157,8 +155,7 @@ Public Class DmsTableTabletTablet
 
     Property Backcolor() As Color
         Get
-            Dim bk As Color = m_Background
-            Return bk
+            Return m_Background
         End Get
         Set(ByVal value As Color)
             m_Background = value
@@ -168,8 +165,7 @@ Public Class DmsTableTabletTablet
 
     Property BorderStyle() As BorderStyle
         Get
-            Dim bs As BorderStyle = m_BorderStyle
-            Return bs
+            Return m_BorderStyle
         End Get
         Set(ByVal value As BorderStyle)
             m_BorderStyle = value

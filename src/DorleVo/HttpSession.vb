@@ -44,8 +44,7 @@ Public Module HttpSession
                 Try
                     ' Error status codes don't throw, so their body is returned as well.
                     Using response As HttpResponseMessage = Await _client.PostAsync(url, content, cts.Token).ConfigureAwait(False)
-                        Dim responseText = Await response.Content.ReadAsStringAsync().ConfigureAwait(False)
-                        Return responseText
+                        Return Await response.Content.ReadAsStringAsync().ConfigureAwait(False)
                     End Using
                 Catch ex As OperationCanceledException
                     ' On timeout or any failure, the sent text comes back instead of an exception.

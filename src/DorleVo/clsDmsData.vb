@@ -2644,8 +2644,7 @@ Lockcheck:
         CreateRecordOnly("easterres")
         data("easterargs", 1) = year.ToString
         record("easterres") = CallProg("EASTER.DAY", record("easterargs"))
-        Dim result As EasterInfo = New EasterInfo(record("easterres").StringVal)
-        Return result
+        Return New EasterInfo(record("easterres").StringVal)
 
     End Function
 
