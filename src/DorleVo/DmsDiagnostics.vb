@@ -152,7 +152,7 @@ Public Class DmsDiagnostics
             sw.Write(txtDiag.Text)
             sw.Close()
 
-            Me.ShowMsg("Log saved to: " & Me.saveDlg.FileName.ToString)
+            Me.ShowMsg("Log saved to: " & Me.saveDlg.FileName)
 
         Catch ex As Exception
             LogError("DmsDiagnostics_saveDlg_FileOk - Error: " & ex.Message)

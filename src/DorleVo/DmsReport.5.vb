@@ -163,25 +163,25 @@ Partial Public Class DmsReport
     Private Sub TcardView_ItemCustomize(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemCustomizeEventArgs) Handles TcardView.ItemCustomize
         Dim _view As DevExpress.XtraGrid.Views.Tile.TileView = TryCast(sender, DevExpress.XtraGrid.Views.Tile.TileView)
         Try
-            Dim collectionStatus = _view.GetRowCellValue(CInt(e.RowHandle), "StatusCode")
+            Dim collectionStatus = _view.GetRowCellValue(e.RowHandle, "StatusCode")
             ' Grey marks statuses up to 2, but later steps may still replace it.
             If collectionStatus <= 2 Then
                 e.Item.AppearanceItem.Normal.BackColor = Color.LightGray
             End If
 
-            Dim colEta = _view.GetRowCellValue(CInt(e.RowHandle), "Date").ToString
-            If _view.GetRowCellValue(CInt(e.RowHandle), "Job No").ToString = "11670" Then
-                _view.GetRowCellValue(CInt(e.RowHandle), "Job No").ToString()
+            Dim colEta = _view.GetRowCellValue(e.RowHandle, "Date").ToString
+            If _view.GetRowCellValue(e.RowHandle, "Job No").ToString = "11670" Then
+                _view.GetRowCellValue(e.RowHandle, "Job No").ToString()
             End If
-            If _view.GetRowCellValue(CInt(e.RowHandle), "Colour") = "" Then
+            If _view.GetRowCellValue(e.RowHandle, "Colour") = "" Then
                 If TimeAwareColouring Then
                     ''parse collection date and time
-                    Dim dateOut = _view.GetRowCellValue(CInt(e.RowHandle), "Date Out").ToString
-                    Dim timeOut = _view.GetRowCellValue(CInt(e.RowHandle), "Time Out").ToString
+                    Dim dateOut = _view.GetRowCellValue(e.RowHandle, "Date Out").ToString
+                    Dim timeOut = _view.GetRowCellValue(e.RowHandle, "Time Out").ToString
                     Dim collectionTime = ParseCollectionTime(dateOut, timeOut)
                     ''allocated time in minutes
                     If collectionTime > Nothing Then
-                        Dim totalTime = _view.GetRowCellValue(CInt(e.RowHandle), "Total Time").ToString
+                        Dim totalTime = _view.GetRowCellValue(e.RowHandle, "Total Time").ToString
                         Dim totalTimeMinutes = ParseTotalTimeToMinutes(totalTime)
                         e.Item.AppearanceItem.Normal.BackColor = GetTimeAwareColour(collectionTime, totalTimeMinutes)
                     Else
@@ -204,16 +204,16 @@ Partial Public Class DmsReport
             Else
                 ' FromHtml throws on text it cannot read. The Catch then ends customisation, so
                 ' the flag icons on this tile are left as they are.
-                Dim Backcolour As Color = ColorTranslator.FromHtml(_view.GetRowCellValue(CInt(e.RowHandle), "Colour"))
+                Dim Backcolour As Color = ColorTranslator.FromHtml(_view.GetRowCellValue(e.RowHandle, "Colour"))
                 e.Item.AppearanceItem.Normal.BackColor = Backcolour
 
                 ''Override the status colour when job has arrived
                 If TimeAwareColouring AndAlso collectionStatus > 2 Then
-                    Dim dateOut = _view.GetRowCellValue(CInt(e.RowHandle), "Date Out").ToString
-                    Dim timeOut = _view.GetRowCellValue(CInt(e.RowHandle), "Time Out").ToString
+                    Dim dateOut = _view.GetRowCellValue(e.RowHandle, "Date Out").ToString
+                    Dim timeOut = _view.GetRowCellValue(e.RowHandle, "Time Out").ToString
                     Dim collectionTime = ParseCollectionTime(dateOut, timeOut)
                     If collectionTime > Nothing Then
-                        Dim totalTime = _view.GetRowCellValue(CInt(e.RowHandle), "Total Time").ToString
+                        Dim totalTime = _view.GetRowCellValue(e.RowHandle, "Total Time").ToString
                         Dim totalTimeMinutes = ParseTotalTimeToMinutes(totalTime)
                         ' When the row supplies its own Colour, the whole tile keeps that colour
                         ' and only element 11 carries the collection-time cue. The time-aware cue
@@ -237,24 +237,24 @@ Partial Public Class DmsReport
             End If
             ' Element indices follow the tile template: 3 loan, 4 warranty, 5 waiting, 7 VHC, 8 to
             ' 10 bumper stages, 11 status. A flag icon stays only when its column is exactly "1".
-            If _view.GetRowCellValue(CInt(e.RowHandle), "Warranty") <> "1" Then
+            If _view.GetRowCellValue(e.RowHandle, "Warranty") <> "1" Then
 
                 e.Item.Elements(4).Image = Nothing
 
             End If
 
-            If _view.GetRowCellValue(CInt(e.RowHandle), "Waiting?") <> "1" Then
+            If _view.GetRowCellValue(e.RowHandle, "Waiting?") <> "1" Then
 
                 e.Item.Elements(5).Image = Nothing
 
             End If
-            If _view.GetRowCellValue(CInt(e.RowHandle), "Loan") <> "1" Then
+            If _view.GetRowCellValue(e.RowHandle, "Loan") <> "1" Then
 
                 e.Item.Elements(3).Image = Nothing
 
             End If
 
-            Dim BumperStatus = CStr(_view.GetRowCellValue(CInt(e.RowHandle), "BumperStatus"))
+            Dim BumperStatus = CStr(_view.GetRowCellValue(e.RowHandle, "BumperStatus"))
             ' A blank bumper status is treated as pending.
             If BumperStatus = "" Then
                 BumperStatus = 0
@@ -263,7 +263,7 @@ Partial Public Class DmsReport
             CheckBumperStatus(BumperStatus, e)
 
             ''===VhcStatus
-            Select Case _view.GetRowCellValue(CInt(e.RowHandle), "VhcStatus")
+            Select Case _view.GetRowCellValue(e.RowHandle, "VhcStatus")
                 Case "1"
                     e.Item.Elements(7).Appearance.Normal.BackColor = Color.Orange
                 Case "2"
@@ -361,21 +361,21 @@ Partial Public Class DmsReport
         Dim technicianIn As Boolean = False
         Dim pageEntry As String = String.Empty
         Dim pageEntry2 As String = String.Empty
-        If _view.GetRowCellValue(CInt(e.RowHandle), False) Or _view.GetRowCellValue(CInt(e.RowHandle), "Time in") = "NOT IN" Then
+        If _view.GetRowCellValue(e.RowHandle, False) Or _view.GetRowCellValue(e.RowHandle, "Time in") = "NOT IN" Then
             ' A technician whose Time in is "NOT IN" is drawn grey with no job text.
             technicianIn = True
         Else
             technicianIn = False
-            If IsNumeric(_view.GetRowCellValue(CInt(e.RowHandle), "Current job")) Then
-                jobNo = _view.GetRowCellValue(CInt(e.RowHandle), "Current job")
-                timeIn = _view.GetRowCellValue(CInt(e.RowHandle), "Time on")
-                pageEntry = "Time : " & _view.GetRowCellValue(CInt(e.RowHandle), "Time Taken") & "/" & _view.GetRowCellValue(CInt(e.RowHandle), "Time Allocated")
+            If IsNumeric(_view.GetRowCellValue(e.RowHandle, "Current job")) Then
+                jobNo = _view.GetRowCellValue(e.RowHandle, "Current job")
+                timeIn = _view.GetRowCellValue(e.RowHandle, "Time on")
+                pageEntry = "Time : " & _view.GetRowCellValue(e.RowHandle, "Time Taken") & "/" & _view.GetRowCellValue(e.RowHandle, "Time Allocated")
             Else
-                pageEntry2 = _view.GetRowCellValue(CInt(e.RowHandle), "Current job")
+                pageEntry2 = _view.GetRowCellValue(e.RowHandle, "Current job")
             End If
         End If
-        Dim sub_stat As String = _view.GetRowCellValue(CInt(e.RowHandle), "Sub Status")
-        Dim techIn As String = _view.GetRowCellValue(CInt(e.RowHandle), "IsTechIn")
+        Dim sub_stat As String = _view.GetRowCellValue(e.RowHandle, "Sub Status")
+        Dim techIn As String = _view.GetRowCellValue(e.RowHandle, "IsTechIn")
         If jobNo <> "" Then
             e.Item.Elements(1).Text = "Job :" & jobNo & ", Started : " & timeIn
             e.Item.Elements(2).Text = pageEntry

@@ -2081,11 +2081,11 @@ Lockcheck:
                         End If
                     ElseIf tempTable.Columns(v - 1).DataType Is GetType(Boolean) Then
                         If data.Extract(i, v) = "1" Then
-                            ' values is a String array, so CBool(True) is stored as "True" and
+                            ' values is a String array, so True is stored as "True" and
                             ' converted back by the Boolean column.
-                            values(v - 1) = CBool(True)
+                            values(v - 1) = True
                         Else
-                            values(v - 1) = CBool(False)
+                            values(v - 1) = False
                         End If
                     Else
                         values(v - 1) = data.Extract(i, v)
