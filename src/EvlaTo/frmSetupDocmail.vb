@@ -100,7 +100,7 @@ Public Class frmSetupDocmail
 			If dms.RecordExists("delres") = False Then dms.CreateRecordOnly("delres")
 			' The server is told the name shown in lblTemplate while the table row removed is
 			' _currRow, so both must refer to the same template.
-			dms.data("delete", 1, 0, 0) = lblTemplate.Text.ToString
+			dms.data("delete", 1, 0, 0) = lblTemplate.Text
 			' A first field of "1" in the reply means the delete succeeded; anything else leaves
 			' the row in place.
 			dms.record("delres") = dms.CallProg("WIN.DOCMAIL.DELETE", dms.record("delete"))
@@ -518,7 +518,7 @@ Public Class frmSetupDocmail
 
 	Private Sub openFileDialog_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles openFileDialog.FileOk
 		Dim FileUpload As IO.FileStream = Nothing
-		Dim strFilePath As String = openFileDialog.FileName.ToString()
+		Dim strFilePath As String = openFileDialog.FileName
 		Dim strServerFileName As String = ""
 		Try
 			Dim newOptions As New SavedDocumentOptions(System.IO.Path.GetFileName(strFilePath))
