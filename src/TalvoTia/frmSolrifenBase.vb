@@ -459,7 +459,7 @@ Public Class frmDmsBase
                         ' Under .NET Framework the string argument becomes the single Char vbCr,
                         ' so every piece after the first starts with vbLf.
                         Dim stks As String() = navEx.InnerException.StackTrace.Split(Environment.NewLine)
-                        For index = 0 To CInt(stks.Length) - 1
+                        For index = 0 To stks.Length - 1
                             .WriteLogEntry("........ " & stks(index))
                             WriteDiagnostics("........ " & stks(index))
                         Next
