@@ -58,16 +58,16 @@ Public Class DmsColRetAddress
         If _AddressType = Type.Collection Then
             txtAddress.Items.Clear()
             ' Fields 48 and 49 are the choices in both modes, with each Chr(253) shown as a comma.
-            If dms.Data(JobCard, 48) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 48).Replace(Chr(253), ","))
-            If dms.Data(JobCard, 49) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 49).Replace(Chr(253), ","))
+            If dms.Data(JobCard, 48) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 48).Replace(clsDmsData.VM, ","))
+            If dms.Data(JobCard, 49) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 49).Replace(clsDmsData.VM, ","))
             ' The stored address goes in as free text, so it need not match either listed choice.
             txtAddress.Text = dms.Data(JobCard, 20)
             txtInstructions3.Amc = 21
             GroupBox1.Text = "Collection Details"
         Else
             txtAddress.Items.Clear()
-            If dms.Data(JobCard, 48) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 48).Replace(Chr(253), ","))
-            If dms.Data(JobCard, 49) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 49).Replace(Chr(253), ","))
+            If dms.Data(JobCard, 48) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 48).Replace(clsDmsData.VM, ","))
+            If dms.Data(JobCard, 49) <> "" Then txtAddress.Items.Add(dms.Data(JobCard, 49).Replace(clsDmsData.VM, ","))
             txtAddress.Text = dms.Data(JobCard, 63)
             txtInstructions3.Amc = 64
             GroupBox1.Text = "Return Details"

@@ -176,7 +176,7 @@ Public Class DmsModel
                 Try
                     ' Multi-valued codes are stored with Chr(253) between parts, but the model
                     ' lookup and the display use dots.
-                    If Me.m_MultiValued = True Then string1 = string1.Replace(Chr(253), ".")
+                    If Me.m_MultiValued = True Then string1 = string1.Replace(clsDmsData.VM, ".")
                 Catch
 
                 End Try
@@ -224,7 +224,7 @@ Public Class DmsModel
             End Try
             If Me.m_MultiValued = True Then
                 Try
-                    string1 = string1.Replace(Chr(253), ".")
+                    string1 = string1.Replace(clsDmsData.VM, ".")
                 Catch
                 End Try
             End If
@@ -304,7 +304,7 @@ Public Class DmsModel
                 If m_MultiValued = True Then
                     Try
                         ' Turns the dots back into the Chr(253) separators the record stores.
-                        ModelCode = ModelCode.Replace(".", Chr(253))
+                        ModelCode = ModelCode.Replace(".", clsDmsData.VM)
                     Catch
                     End Try
                 End If
@@ -316,7 +316,7 @@ Public Class DmsModel
                 Dim ModelCode As String = m_DmsControl.Data(m_DmsRecordName, m_Amc, m_Vmc, m_Svmc)
                 If m_MultiValued = True Then
                     Try
-                        ModelCode = ModelCode.Replace(Chr(253), ".")
+                        ModelCode = ModelCode.Replace(clsDmsData.VM, ".")
                     Catch
                     End Try
                 End If
@@ -325,7 +325,7 @@ Public Class DmsModel
                 ' Record, description and event change only when the user confirms with OK.
                 If VehicleList.ShowDialog = Windows.Forms.DialogResult.OK Then
                     ModelCode = VehicleList.modelcode
-                    If m_MultiValued = True Then ModelCode = ModelCode.Replace(".", Chr(253))
+                    If m_MultiValued = True Then ModelCode = ModelCode.Replace(".", clsDmsData.VM)
                     m_DmsControl.Data(m_DmsRecordName, m_Amc, m_Vmc, m_Svmc) = ModelCode
                     textbox1.Text = VehicleList.modelDescription
                     RaiseEvent Changed()

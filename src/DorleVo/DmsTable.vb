@@ -1405,7 +1405,7 @@ Public Class DmsTable
             If CacheResults Then
                 ' The key is the program name plus the parameter string, with characters 254, 253
                 ' and 252 replaced by "-". Each distinct call therefore maps to its own file name.
-                cachekey = PopulateProgname & "-" & PopulateParams.StringVal.Replace(Chr(254), "-").Replace(Chr(253), "-").Replace(Chr(252), "-")
+                cachekey = PopulateProgname & "-" & PopulateParams.StringVal.Replace(clsDmsData.AM, "-").Replace(clsDmsData.VM, "-").Replace(clsDmsData.SVM, "-")
                 fullfilename = System.Environment.GetFolderPath(System.Environment.SpecialFolder.LocalApplicationData) & "\DmsNavigator\cache\" & cachekey & ".table"
             End If
             If CacheResults AndAlso IO.File.Exists(fullfilename) Then

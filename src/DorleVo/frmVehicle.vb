@@ -26,7 +26,7 @@ Friend Class frmVehicle
       ' Each dot-separated part becomes one value of field 1, so every lookup (Vmc 1 to 8) binds
       ' to one part. For example, "FORD.FOCUS" gives make FORD and model FOCUS. A Nothing code
       ' throws here and leaves the record blank.
-      Me.dms.record("tmpModel2").StringVal = ModelCode.Replace(".", Chr(253))
+      Me.dms.record("tmpModel2").StringVal = ModelCode.Replace(".", clsDmsData.VM)
     Catch
     End Try
   End Sub
