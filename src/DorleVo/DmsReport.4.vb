@@ -579,7 +579,6 @@ Partial Public Class DmsReport
                     ' The menu is placed 200 px left of and 100 px above the cursor, in screen
                     ' coordinates.
                     Dim test As New System.Drawing.Point(MousePosition.X - 200, Control.MousePosition.Y - 100)
-                    Dim _GridControl1 = GridControl1
                     RadialMenu1.ShowPopup(test)
                     RadialMenu1.Expand()
                 End If
