@@ -76,6 +76,5 @@ Public Class frmV2Test
         ' empty positions.
         d.StringVal = dms.record("args").StringVal
         Await NavReport1.PopulateCallAsync("WIN.VEHICLE.REPORT.STOCK.ANALYSIS", d, False)
-        Dim x = NavReport1
     End Sub
 End Class
