@@ -578,8 +578,8 @@ Partial Public Class DmsReport
                 If e.Button = MouseButtons.Right And Not hitInfo.HitTest = DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest.RowCell And Not _DisableDefaultRightClick Then
                     ' The menu is placed 200 px left of and 100 px above the cursor, in screen
                     ' coordinates.
-                    Dim test As New System.Drawing.Point(MousePosition.X - 200, Control.MousePosition.Y - 100)
-                    RadialMenu1.ShowPopup(test)
+                    Dim menuPosition As New System.Drawing.Point(MousePosition.X - 200, Control.MousePosition.Y - 100)
+                    RadialMenu1.ShowPopup(menuPosition)
                     RadialMenu1.Expand()
                 End If
             Catch ex2 As Exception
