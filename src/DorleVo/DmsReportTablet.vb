@@ -284,7 +284,7 @@ Public Class DmsReportTablet
         Set(ByVal value As DataView)
             Try
                 DmsDataView = value
-                GridControl1.DataSource = CType(value, Object)
+                GridControl1.DataSource = value
                 If (Not IsNothing(value)) AndAlso Not GridControl1.Visible Then GridControl1.Visible = True
             Catch ex As Exception
                 clsDmsData.LogError("DmsReport_DataSource - Error: " & ex.Message)
