@@ -2329,9 +2329,9 @@ Lockcheck:
                         End If
                     ElseIf tempTable.Columns(i - 1).DataType Is GetType(Boolean) Then
                         If tempdata.Extract(r, i) = "1" Then
-                            values(i - 1) = CType(True, String)
+                            values(i - 1) = True
                         Else
-                            values(i - 1) = CType(False, String)
+                            values(i - 1) = False
                         End If
                     Else
                         values(i - 1) = tempdata.Extract(r, i)
