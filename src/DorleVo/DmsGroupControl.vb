@@ -38,7 +38,7 @@ Public Class DmsGroupControl
         Dim g As Graphics = e.Graphics
         g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
 
-        Dim path = GetRoundedRectangle(area, 5)
+        Dim path = GetRoundedRectangle(area, DmsStyleConfig.DMSGROUPCONTROL_CORNERRADIUS)
 
         Using bgBrush As New SolidBrush(DmsStyleConfig.DMSGROUPCONTROL_LEGACY_BACKCOLOR)
             g.FillPath(bgBrush, path)
@@ -49,15 +49,15 @@ Public Class DmsGroupControl
         End Using
 
         If MyBase.Text <> "" Then
-            Dim titleRect As New Rectangle(area.X, area.Y, area.Width, 20)
+            Dim titleRect As New Rectangle(area.X, area.Y, area.Width, DmsStyleConfig.DMSGROUPCONTROL_LEGACY_TITLEHEIGHT)
             Using titleBrush As New SolidBrush(DmsStyleConfig.DMSGROUPCONTROL_LEGACY_TITLECOLOR)
-                g.FillPath(titleBrush, GetRoundedRectangle(titleRect, 5, True))
+                g.FillPath(titleBrush, GetRoundedRectangle(titleRect, DmsStyleConfig.DMSGROUPCONTROL_CORNERRADIUS, True))
             End Using
 
             Using textBrush As New SolidBrush(DmsStyleConfig.DMSGROUPCONTROL_LEGACY_TITLETEXTCOLOR)
                 Using font As New Font("Tahoma", 8.25!, FontStyle.Bold)
                     Dim size As SizeF = g.MeasureString(MyBase.Text, font)
-                    g.DrawString(MyBase.Text, font, textBrush, New PointF(area.X + 10, area.Y + (20 - size.Height) / 2))
+                    g.DrawString(MyBase.Text, font, textBrush, New PointF(area.X + 10, area.Y + (DmsStyleConfig.DMSGROUPCONTROL_LEGACY_TITLEHEIGHT - size.Height) / 2))
                 End Using
             End Using
         End If
@@ -69,7 +69,7 @@ Public Class DmsGroupControl
         Dim g As Graphics = e.Graphics
         g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
 
-        Dim path = GetRoundedRectangle(area, 12)
+        Dim path = GetRoundedRectangle(area, DmsStyleConfig.DMSGROUPCONTROL_NEW_CORNERRADIUS)
 
         Using bgBrush As New SolidBrush(DmsStyleConfig.DMSGROUPCONTROL_NEW_BACKCOLOR)
             g.FillPath(bgBrush, path)
@@ -83,12 +83,12 @@ Public Class DmsGroupControl
         ' An empty Text draws no title band, divider, dot or text.
         If Me.Text <> "" Then
             ' Draw title background
-            Dim titleHeight As Integer = 26
+            Dim titleHeight As Integer = DmsStyleConfig.DMSGROUPCONTROL_NEW_TITLEHEIGHT
             Dim titleRect As New Rectangle(area.X, area.Y, area.Width, titleHeight)
             Using titleBrush As New SolidBrush(DmsStyleConfig.DMSGROUPCONTROL_NEW_TITLEBACKCOLOR)
                 ' Only the top corners are rounded, so the band's bottom meets the divider
                 ' squarely.
-                Using titlePath = GetRoundedRectangle(titleRect, 12, True)
+                Using titlePath = GetRoundedRectangle(titleRect, DmsStyleConfig.DMSGROUPCONTROL_NEW_CORNERRADIUS, True)
                     g.FillPath(titleBrush, titlePath)
                 End Using
             End Using
