@@ -1238,8 +1238,7 @@ Public Class DmsReportTablet
                 Try
                     Dim _rows As New List(Of Object)
                     For i As Integer = 0 To _view.RowCount - 1
-                        Dim hndl As Integer = i
-                        Dim Hndll As Integer = _view.GetVisibleRowHandle(hndl)
+                        Dim Hndll As Integer = _view.GetVisibleRowHandle(i)
                         _rows.Add(_view.GetRow(Hndll))
                     Next
 
