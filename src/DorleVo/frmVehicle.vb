@@ -52,9 +52,9 @@ Friend Class frmVehicle
       m_Caravan = value
       ' Caravan maps to vehicle type "2", and not caravan maps to "1".
       If value Then
-        VehicleType = CStr(2)
+        VehicleType = CStr(VehicleTypes.Caravan)
       Else
-        VehicleType = CStr(1)
+        VehicleType = CStr(VehicleTypes.Car)
       End If
     End Set
   End Property
