@@ -24,10 +24,10 @@ Public Class frmEmail
     ' SMTP settings are kept per branch; branch 01 reads the key "SMTP.SERVER.01". Field 1 is the
     ' host, 2 and 3 the credentials, 4 the SSL setting.
     Dim SmtpKey As String = "SMTP.SERVER." & [Global].DmsUser.BranchNo
-    dms.createrecord("SmtpServer", "PARAMETERS", SmtpKey, 1)
+    dms.createrecord("SmtpServer", "PARAMETERS", SmtpKey, clsDmsData.ReadAction.ReadRecord)
 
     _StaffNo = [Global].DmsUser.StaffNo
-    dms.createrecord("Staff", "STAFF", [Global].DmsUser.StaffNo, 1)
+    dms.createrecord("Staff", "STAFF", [Global].DmsUser.StaffNo, clsDmsData.ReadAction.ReadRecord)
 
     'Set up mailman
     MailMan.SetCidentials(dms.data("SmtpServer", 2, 0, 0), dms.data("SmtpServer", 3, 0, 0))
