@@ -103,7 +103,7 @@ Public Class DmsNetTest
 
             ' Joined with the attribute mark and split again, so versions A and B with 250 ms give
             ' {A, B, 250}; only the first character of AM separates.
-            _dbInfo = (DmsVersion & clsDmsData.AM & JBVerion & clsDmsData.AM & CStr(ReplyTime)).ToString.Split(CChar(clsDmsData.AM))
+            _dbInfo = (DmsVersion & clsDmsData.AM & JBVerion & clsDmsData.AM & CStr(ReplyTime)).Split(CChar(clsDmsData.AM))
 
             ' Split never returns an empty array, so success here means both calls completed
             ' without throwing.
