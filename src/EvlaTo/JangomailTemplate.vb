@@ -67,11 +67,11 @@ Public Class JangomailTemplate
     ''' </summary>
     Public ReadOnly Property plainText As String
         Get
-            Dim bt As String = _headerText & Chr(13) & Chr(10) & Chr(13) & Chr(10) 'header text
+            Dim bt As String = _headerText & vbCrLf & vbCrLf 'header text
             Try
                 'end line
 
-                bt = bt & _bodyText & Chr(13) & Chr(10) & Chr(13) & Chr(10)
+                bt = bt & _bodyText & vbCrLf & vbCrLf
                 'end line
 
                 bt = bt & Me.footerText
@@ -332,14 +332,14 @@ Public Class JangomailTemplate
             'Return fields with attribute marks between values and line ends as value marks
 
             Components(0) = _subject
-            Components(1) = headerText.Replace(Chr(13) & Chr(10), Vm)
+            Components(1) = headerText.Replace(vbCrLf, Vm)
             ' Example: font Arial, size 1.5, colour #000080, bold on and rule off give "Arial" VM
             ' "1.5" VM "#000080" VM "1" VM "0".
             Components(2) = _headerFont & Vm & _headerFontSize & Vm & _headerColour & Vm & IIf(_hdrBold, "1", "0")
             Components(2) &= Vm & IIf(_hr, "1", "0")
-            Components(3) = _bodyText.Replace(Chr(13) & Chr(10), Vm)
+            Components(3) = _bodyText.Replace(vbCrLf, Vm)
             Components(4) = bodyFont & Vm & _bodyFontSize & Vm & _bodyColour & Vm & IIf(_bodyBold, "1", "0")
-            Components(5) = _footerText.Replace(Chr(13) & Chr(10), Vm)
+            Components(5) = _footerText.Replace(vbCrLf, Vm)
             Components(6) = _footerFont & Vm & _footerFontSize & Vm & _footerColour & Vm & IIf(_footBold, "1", "0")
             Components(7) = _logo & Vm & _logoAlign
             Result = String.Join(Am, Components)
