@@ -353,9 +353,9 @@ Public Class frmDmsBaseWithMenu
                 .WriteLogHorizontalLine()
                 .WriteLogEntry("Start of Navigator Exception")
                 WriteDiagnostics("Start of Navigator Exception")
-                .WriteLogEntry(".... In " & CType(navEx, System.Exception).InnerException.TargetSite.ToString)
-                WriteDiagnostics(".... In " & CType(navEx, System.Exception).InnerException.TargetSite.ToString)
-                Dim SArray() As String = CType(navEx, System.Exception).InnerException.StackTrace.Split(Environment.NewLine)
+                .WriteLogEntry(".... In " & navEx.InnerException.TargetSite.ToString)
+                WriteDiagnostics(".... In " & navEx.InnerException.TargetSite.ToString)
+                Dim SArray() As String = navEx.InnerException.StackTrace.Split(Environment.NewLine)
                 For i As Integer = 0 To SArray.Length - 1
                     .WriteLogEntry("........ " & SArray(i))
                     WriteDiagnostics("........ " & SArray(i))
@@ -363,8 +363,8 @@ Public Class frmDmsBaseWithMenu
                 s = "User=" & navEx.navigatorUser & " Version=" & navEx.navigatorVersion & " Module=" & navEx.navigatorModule & " Source=" & navEx.navigatorSource
                 .WriteLogEntry(".... " & s)
                 WriteDiagnostics(".... " & s)
-                .WriteLogEntry(".... Message: " & CType(navEx, System.Exception).Message)
-                WriteDiagnostics(".... Message: " & CType(navEx, System.Exception).Message)
+                .WriteLogEntry(".... Message: " & navEx.Message)
+                WriteDiagnostics(".... Message: " & navEx.Message)
                 .WriteLogEntry("End of Navigator Exception")
                 WriteDiagnostics("End of Navigator Exception")
             End With
