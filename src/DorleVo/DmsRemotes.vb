@@ -407,7 +407,7 @@ Public Class DmsRemotes
     End Sub
     Private Sub PleaseWaitClear()
         If Not IsNothing(_frmError) Then
-            CType(_frmError, Form).Close()
+            _frmError.Close()
             _frmError = Nothing
         End If
     End Sub
