@@ -1090,7 +1090,7 @@ Public Class frmDmsBase
         Dim block As Boolean = False
 
         If m.Msg = WM_SYSCOMMAND Then
-            Dim lp As Integer = CInt(m.WParam.ToInt32)
+            Dim lp As Integer = m.WParam.ToInt32
             ' Windows uses the low four bits of a system command, so they are masked off: &HF063
             ' And &HFFF0 is &HF060.
             Dim command As Integer = lp And &HFFF0 ' mask command
