@@ -342,7 +342,7 @@ Partial Public Class frmDmsBaseMaster
     End Sub
 
     Private Sub Log(ByVal Msg As String, ByVal w As TextWriter)
-        w.Write(Chr(13) & Chr(10) & DateTime.Now.ToShortDateString() & " - " & DateTime.Now.ToLongTimeString() & " : " & Msg)
+        w.Write(vbCrLf & DateTime.Now.ToShortDateString() & " - " & DateTime.Now.ToLongTimeString() & " : " & Msg)
     End Sub
 
 #End Region

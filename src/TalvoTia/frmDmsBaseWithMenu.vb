@@ -391,7 +391,7 @@ Public Class frmDmsBaseWithMenu
     End Sub
 
     Private Sub Log(ByVal Msg As String, ByVal w As TextWriter)
-        w.Write(Chr(13) & Chr(10) + Date.Now.ToShortDateString & " - " & Date.Now.ToLongTimeString & " : " & Msg)
+        w.Write(vbCrLf + Date.Now.ToShortDateString & " - " & Date.Now.ToLongTimeString & " : " & Msg)
     End Sub
 
 
