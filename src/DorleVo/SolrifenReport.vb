@@ -197,14 +197,14 @@ Partial Public Class SolrifenReport
 
 
     Private _toolTipController As DevExpress.Utils.ToolTipController
-    Private _numericSortColumns As HashSet(Of Integer)  'P2024-365 Used by custom sort to treat columns as numeric.
+    Private _numericSortColumns As HashSet(Of Integer)  'Used by custom sort to treat columns as numeric.
 
-    'P2024-1072 When re-building multiple tcards in same thread mode (so columns don't have to be re-built on each tcard) 
+    'When re-building multiple tcards in same thread mode (so columns don't have to be re-built on each tcard) 
     'set _BuildingTable True so RowSelected event doesn't get triggered when grid switches to each new TCard row at grid initialisation during a rebuild.
     Private _BuildingTable As Boolean
-    Private _LookupDataSource As List(Of Navigator.Core.Common.LookupItem) 'P2024-1545
-    Private _ComboBoxSource As List(Of String) 'P2024-06080 To indicate cell is an editable combobox
-    'P2025-0138 To indicate that export is in progress.
+    Private _LookupDataSource As List(Of Navigator.Core.Common.LookupItem)
+    Private _ComboBoxSource As List(Of String) 'To indicate cell is an editable combobox
+    'To indicate that export is in progress.
     Private _ExportInProgress As Boolean
     Private prevIn As Integer
 
