@@ -6,13 +6,13 @@ namespace Navigator.Plugins.Core
     {
         public static IPlugin GetPlugin(string pluginName)
         {
-            Type deepQType = Type.GetType(pluginName);
+            Type pluginType = Type.GetType(pluginName);
             // Needs a public parameterless constructor on the resolved type.
-            object deepObj = Activator.CreateInstance(deepQType);
+            object plugin = Activator.CreateInstance(pluginType);
 
             // The as cast yields null rather than throwing when the created object does not
             // implement IPlugin.
-            return deepObj as IPlugin;
+            return plugin as IPlugin;
         }
     }
 }
