@@ -129,9 +129,9 @@ Public Class frmChangeInvoiceTypeAllJobs
                     Case "7"
                         ' The card returned by the combination dialog is taken however that dialog
                         ' is closed. No type code is written here.
-                        Using Awhc As New frmCostCombination(dms.record(JobCard), i)
-                            Awhc.ShowDialog()
-                            dms.record(JobCard) = Awhc.JobCard
+                        Using frm As New frmCostCombination(dms.record(JobCard), i)
+                            frm.ShowDialog()
+                            dms.record(JobCard) = frm.JobCard
                         End Using
                     Case "8"
                         ' Cases 8 and 9 write only the first entry of the type field.
@@ -208,9 +208,9 @@ Public Class frmChangeInvoiceTypeAllJobs
                         If dms.data(JobCard, 35) <> "1" Then clsDmsData.DmsMsgbox("Not Sales Department Vehicle!", vbExclamation, "Sales Department Costing")
                         dms.data(JobCard, 101, i) = "4"
                     Case "7"
-                        Using Awhc As New frmCostCombination(dms.record(JobCard), i)
-                            Awhc.ShowDialog()
-                            dms.record(JobCard) = Awhc.JobCard
+                        Using frm As New frmCostCombination(dms.record(JobCard), i)
+                            frm.ShowDialog()
+                            dms.record(JobCard) = frm.JobCard
                         End Using
                     Case "8"
                         dms.data("JobCard", 101, i, 1) = "14"
