@@ -191,18 +191,18 @@ Public Class frmTechniciansManualClock
     End Sub
 
     Private Sub btnDeleteLine_Click(sender As Object, e As EventArgs) Handles btnDeleteLine.Click
-        Dim overhead As Integer
+        Dim dayNo As Integer
         Dim clockRow As Integer
         Dim JobNpCode, Date1, Code, TimeOn, TimeOnOff As String
         Try
             ' Get the values from the table for the selected line
-            overhead = tblClock.data(_CurrentClockLine, 8, 1)
+            dayNo = tblClock.data(_CurrentClockLine, 8, 1)
             clockRow = tblClock.data(_CurrentClockLine, 9, 1)
             JobNpCode = tblClock.data(_CurrentClockLine, 1, 1)
-            Date1 = dms.data("ClockCardDetails", 3, overhead, 0)
-            Code = dms.data("ClockCardDetails", 11, overhead, clockRow)
-            TimeOn = dms.data("ClockCardDetails", 12, overhead, clockRow)
-            TimeOnOff = dms.data("ClockCardDetails", 37, overhead, clockRow)
+            Date1 = dms.data("ClockCardDetails", 3, dayNo, 0)
+            Code = dms.data("ClockCardDetails", 11, dayNo, clockRow)
+            TimeOn = dms.data("ClockCardDetails", 12, dayNo, clockRow)
+            TimeOnOff = dms.data("ClockCardDetails", 37, dayNo, clockRow)
 
             ' Codes starting with a non-digit are non-productive and are replaced by their lookup
             ' in NON.PRODUCTIVE.CODES. An empty code, as on a total or spacer row, makes Substring
@@ -247,22 +247,22 @@ Public Class frmTechniciansManualClock
         Dim JobNpCode, Date1, TimeOn, TimeOff, TimeOnOff As String
         Dim IsNonProdCode As Boolean
         Dim firstDigit As Double
-        Dim overhead As Integer
+        Dim dayNo As Integer
         Dim clockLine As Integer
         Try
             ' Column 9 holds the clocking index and column 8 the day index, as written by
             ' populate.
             clockLine = tblClock.data(RowNo, 9, 1)
-            overhead = tblClock.data(RowNo, 8, 1)
+            dayNo = tblClock.data(RowNo, 8, 1)
             Select Case MenuNo
                 Case 0 ' Update Clocking
 
                     JobNpCode = tblClock.data(RowNo, 1, 1)
                     ' Converts the displayed date back to internal form before it is passed on.
                     Date1 = dms.Iconv(tblClock.data(RowNo, 2, 1), "D")
-                    TimeOn = dms.data("ClockCardDetails", 11, overhead, clockLine)
-                    TimeOff = dms.data("ClockCardDetails", 12, overhead, clockLine)
-                    TimeOnOff = dms.data("ClockCardDetails", 37, overhead, clockLine)
+                    TimeOn = dms.data("ClockCardDetails", 11, dayNo, clockLine)
+                    TimeOff = dms.data("ClockCardDetails", 12, dayNo, clockLine)
+                    TimeOnOff = dms.data("ClockCardDetails", 37, dayNo, clockLine)
 
                     ' Total and spacer rows have an empty column 1. Leaving here avoids Substring
                     ' throwing on them.
@@ -292,9 +292,9 @@ Public Class frmTechniciansManualClock
                     JobNpCode = tblClock.data(RowNo, 1, 1)
 
                     Date1 = dms.Iconv(tblClock.data(RowNo, 2, 1), "D")
-                    TimeOn = dms.data("ClockCardDetails", 11, overhead, clockLine)
-                    TimeOff = dms.data("ClockCardDetails", 12, overhead, clockLine)
-                    TimeOnOff = dms.data("ClockCardDetails", 37, overhead, clockLine)
+                    TimeOn = dms.data("ClockCardDetails", 11, dayNo, clockLine)
+                    TimeOff = dms.data("ClockCardDetails", 12, dayNo, clockLine)
+                    TimeOnOff = dms.data("ClockCardDetails", 37, dayNo, clockLine)
 
                     ' Same non-productive lookup as in btnDeleteLine_Click. An empty code throws
                     ' here and is logged.
