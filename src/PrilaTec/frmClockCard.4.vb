@@ -13,7 +13,7 @@ Partial Public Class frmClockCard
       ' read at the selected clock line.
       Dim _dClockDate As String = dms.data("ClockCardDetails", 3, _CurrentDay, 0)
       Dim _nTime As String = dms.data("ClockCardDetails", 11, _CurrentDay, _CurrentClockLine)
-      Dim _nRow2 As String = dms.data("ClockCardDetails", 12, _CurrentDay, _CurrentClockLine)
+      Dim _nTimeOff As String = dms.data("ClockCardDetails", 12, _CurrentDay, _CurrentClockLine)
       Dim _nTme2 As String = dms.data("ClockCardDetails", 37, _CurrentDay, _CurrentClockLine)
 
       ' An empty type makes Substring throw, so the error is only logged and nothing is sent to
@@ -29,9 +29,9 @@ Partial Public Class frmClockCard
       dms.data("ClockUpdate", 1, 0, 0) = _nType
       dms.data("ClockUpdate", 2, 0, 0) = _dClockDate
       dms.data("ClockUpdate", 3, 0, 0) = _nTime
-      dms.data("ClockUpdate", 4, 0, 0) = _nRow2
-      dms.data("ClockUpdate", 5, 0, 0) = _nRow2
-      dms.data("ClockUpdate", 6, 0, 0) = _nRow2
+      dms.data("ClockUpdate", 4, 0, 0) = _nTimeOff
+      dms.data("ClockUpdate", 5, 0, 0) = _nTimeOff
+      dms.data("ClockUpdate", 6, 0, 0) = _nTimeOff
       dms.data("ClockUpdate", 7, 0, 0) = dms.data("ClockCardDetails", 1, 0, 0)
       dms.data("ClockUpdate", 9, 0, 0) = _nTme2
       dms.data("ClockUpdate", 10, 0, 0) = CStr(1)
