@@ -24,16 +24,16 @@ Public Class frmTechniciansChooseJobLine
 
     Private Sub Populate()
         Dim LineCount As Integer = 0
-        Dim DompCount As Integer = 0
+        Dim RequestCount As Integer = 0
         Try
-            DompCount = dms.Dcount("JobCard", 5, 0)
+            RequestCount = dms.Dcount("JobCard", 5, 0)
             With tblJobList
                 .ClearTable()
                 .Cols = 1
                 .ColHeaderDesc(1) = "Customer Request"
                 .ColWidth(1) = 100
                 .resizeTable()
-                For LineCount = 1 To DompCount
+                For LineCount = 1 To RequestCount
                     ' Lines whose field 55 is "0" are not listed, so a row number counts only the
                     ' listed lines.
                     If dms.data("JobCard", 55, LineCount) <> "0" Then
