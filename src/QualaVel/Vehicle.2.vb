@@ -585,7 +585,7 @@ Public Class Vehicle
     Public ReadOnly Property SalesmansSIV As String
         Get
             ' prices from vehicle file
-            Dim ofast As Integer
+            Dim ofset As Integer
             ' Integer totals in pence throw OverflowException above 2,147,483,647 (21,474,836.47).
             ' The same limit applies to TrueSiv, TotalExpectedVehicleCost and TotalExpectedCost.
             Dim TotalPrice As Integer
@@ -597,10 +597,10 @@ Public Class Vehicle
                 TotalPrice = _dms.sumdata("VehicleCosts", 35)
                 preoffset = 36 'TAKE OPTIONS COSTS
 
-                For ofast = 1 To _dms.Dcount("VehicleCosts", preoffset)
+                For ofset = 1 To _dms.Dcount("VehicleCosts", preoffset)
                     ' Summing each value of 36 in turn gives the same result as summing the whole
                     ' field.
-                    TotalPrice = TotalPrice + _dms.sumdata("VehicleCosts", preoffset, ofast)
+                    TotalPrice = TotalPrice + _dms.sumdata("VehicleCosts", preoffset, ofset)
                 Next
 
                 TotalPrice = TotalPrice + _dms.sumdata("VehicleCosts", 38)
@@ -617,8 +617,8 @@ Public Class Vehicle
             End If
             '3rd price    costs
             preoffset = 37
-            For ofast = 1 To _dms.Dcount("VehicleCosts", preoffset)
-                TotalPrice = TotalPrice + _dms.sumdata("VehicleCosts", preoffset, ofast)
+            For ofset = 1 To _dms.Dcount("VehicleCosts", preoffset)
+                TotalPrice = TotalPrice + _dms.sumdata("VehicleCosts", preoffset, ofset)
             Next
 
             TotalPrice = TotalPrice + _dms.sumdata("VehicleCosts", 40)
