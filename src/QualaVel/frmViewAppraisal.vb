@@ -361,14 +361,14 @@ Public Class frmViewAppraisal
             oDLG.FileContext = DorleVo.DmsNewFileLibrary.NavigatorFile.APPRAISAL
             oDLG.refershList(_appraisalNumber)
 
-            Dim openDictionary As New DevExpress.XtraEditors.XtraDialogArgs(Nothing, _
+            Dim args As New DevExpress.XtraEditors.XtraDialogArgs(Nothing, _
                                                                             oDLG, _
                                                                             "Archive Documents", _
                                                                             New System.Windows.Forms.DialogResult() {DialogResult.OK}, 0)
             ' The handler must be attached before Show, because Showing is raised while the dialog
             ' is being shown.
-            AddHandler openDictionary.Showing, AddressOf OnShowing
-            DevExpress.XtraEditors.XtraDialog.Show(openDictionary)
+            AddHandler args.Showing, AddressOf OnShowing
+            DevExpress.XtraEditors.XtraDialog.Show(args)
 
         Catch ex As Exception
             WriteDiagnostics("QualaVel.frmViewAppraisal.DmsButton3_Click - Error: " & ex.Message, Nothing)
