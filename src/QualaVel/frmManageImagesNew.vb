@@ -53,14 +53,14 @@ Public Class frmManageImagesNew
     ''' </summary>
     Private Sub GalleryControl1_Gallery_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.Ribbon.GalleryItemClickEventArgs) Handles GalleryControl1.Gallery.ItemDoubleClick
         Dim item As GalleryItem = e.Item
-        Dim intQty As String
+        Dim fileName As String
         draggedItem = Nothing
         originalIndex = -1
-        intQty = item.Tag
-        If intQty = "" Then
+        fileName = item.Tag
+        If fileName = "" Then
             Exit Sub
         End If
-        Dim Viewer As New frmFileLibraryDocumentViewer(intQty)
+        Dim Viewer As New frmFileLibraryDocumentViewer(fileName)
         Viewer.Editable = True
         Viewer.ShowDialog()
         item.ImageOptions.Image = Viewer.image
