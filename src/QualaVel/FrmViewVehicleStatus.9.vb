@@ -97,7 +97,7 @@ Partial Public Class FrmViewVehicleStatus
     Private Sub ViewAppraisal()
         Using CustomerAtSales As New JalriTo.Customer
 
-            Dim key As String = String.Empty
+            Dim MyEvent As String = String.Empty
             Me.WriteDiagnostics("ViewVehicleStatus -> View Appraisal...")
 
             Using hpiLookup As Hpi = New Hpi
@@ -112,9 +112,9 @@ Partial Public Class FrmViewVehicleStatus
                 vehicleInfo = hpiLookup?.QualaVelData
                 Dim appraisalNo As String = dms.data("Enquiry", 65)
 
-                key &= AM & "Enquiry Number: " & _enquiryNo
+                MyEvent &= AM & "Enquiry Number: " & _enquiryNo
                 CustomerAtSales.CustomerId = dms.data("Vehicle", 20)
-                key &= AM & "Customer Identity: " & CustomerAtSales.CustomerId
+                MyEvent &= AM & "Customer Identity: " & CustomerAtSales.CustomerId
 
                 Me.PopulateCustomer(CustomerAtSales)
 
@@ -147,16 +147,16 @@ Partial Public Class FrmViewVehicleStatus
                 appraisalForm.SalesmanagerFlag = dmsuser.HasPrivilege("12001")
                 appraisalForm.IsReadOnly = True
 
-                key &= AM & "HPI Record: " & dms.record("HpiVehicle").ToString
+                MyEvent &= AM & "HPI Record: " & dms.record("HpiVehicle").ToString
 
-                key &= AM & "Instantiating JalriTo.frmAppraisal..."
+                MyEvent &= AM & "Instantiating JalriTo.frmAppraisal..."
 
                 appraisalForm.ShowDialog()
 
                 ' The appraisal is captured after the dialog closes but before Dispose below.
                 dms.CreateRecordOnly("Appraisal") : dms.record("Appraisal") = appraisalForm.Appraisal
 
-                key &= AM & "Appraisal Record: " & dms.record("Appraisal").ToString
+                MyEvent &= AM & "Appraisal Record: " & dms.record("Appraisal").ToString
 
                 appraisalForm.Dispose()
             End Using
@@ -237,8 +237,8 @@ Partial Public Class FrmViewVehicleStatus
         Using hostDealForm As New frmViewHostDeal
             ' Field 38 value 1 must contain a colon, and the text after it must contain a space,
             ' or Split/Substring throws.
-            Dim test As String() = dms.data("Vehicle", 38, 1).Split(":"c)
-            hostDealForm.StockNo = test(1).Substring(0, test(1).IndexOf(" ")).Trim
+            Dim parts As String() = dms.data("Vehicle", 38, 1).Split(":"c)
+            hostDealForm.StockNo = parts(1).Substring(0, parts(1).IndexOf(" ")).Trim
             hostDealForm.ShowDialog()
 
         End Using
