@@ -166,8 +166,8 @@ Partial Public Class SalesOrder
         newprint.Print()
     End Sub
     Public Sub OnScreenPresentation()
-        Dim now As New DmsObjects.Functions()
-        now.GetDocument2("SALESORDERDISPLAY", _dms.Id("SalesOrder"), True, _dmsUser.BranchNo, False, 5, 1)
+        Dim fn As New DmsObjects.Functions()
+        fn.GetDocument2("SALESORDERDISPLAY", _dms.Id("SalesOrder"), True, _dmsUser.BranchNo, False, 5, 1)
     End Sub
     Public Sub PrintQuoteOnly(ByVal Preview As Boolean)
         Dim newprint As New bakPrintQuote
@@ -277,8 +277,8 @@ Partial Public Class SalesOrder
             ' If no number of copies is set, 2 is used; zero suppresses printing.
             If _dms.data("OrderDetails", 6) = "" Then _dms.set_data("OrderDetails", 6, 0, 0, 2)
             If _dms.datanumeric("OrderDetails", 6) > 0 Then
-                Dim now As New DmsObjects.Functions()
-                now.GetDocument("SALESORDER", _dms.Id("SalesOrder"), False, _dmsUser.BranchNo, False, 5, _dms.datanumeric("OrderDetails", 6), True)
+                Dim fn As New DmsObjects.Functions()
+                fn.GetDocument("SALESORDER", _dms.Id("SalesOrder"), False, _dmsUser.BranchNo, False, 5, _dms.datanumeric("OrderDetails", 6), True)
                 If _dmsUser.HasLicence("DocImageSalesOrder") Then
 
                     Dim newform As New DmsForm
