@@ -156,11 +156,11 @@ Partial Public Class frmSales360New
                 startdate = startdate.AddDays(-(strDayofWeek - 1))
             End If
 
-            Dim sample As String() = e.Appointment.Description.Split({Environment.NewLine}, StringSplitOptions.None)
-            Dim clientName As String = sample(0)
+            Dim appointmentDetails As String() = e.Appointment.Description.Split({Environment.NewLine}, StringSplitOptions.None)
+            Dim clientName As String = appointmentDetails(0)
             Dim clientNo As String = ""
             If e.Appointment.LabelKey <> "3" Then
-                clientNo = sample(1)
+                clientNo = appointmentDetails(1)
             End If
             ' StatusKey splits at the first hyphen, so "A-B-C" gives action "A" and reason "B-C".
             ' With no hyphen, Substring throws.
