@@ -99,7 +99,7 @@ Public Class frmPartsUserDefined
 
         ' create the labels
         ReDim Preserve Labels(AmcCount - 1)
-        Dim Buffer As Integer = CInt(tab.Tag)
+        Dim TabNo As Integer = CInt(tab.Tag)
         Labels(AmcCount - 1) = New DorleVo.DmsLabel
         With Labels(AmcCount - 1)
             .Location = New Point(16, 30 * Fieldno)
@@ -142,8 +142,8 @@ Public Class frmPartsUserDefined
     End Sub
     Private Sub CreateBoolean(ByVal LabelText As String, ByVal Amc As Integer, ByVal FieldNo As Integer, ByVal Group As String)
         Try
-            Dim xy As Windows.Forms.Control = GetTab(Group)
-            Dim TabNo As Integer = CInt(xy.Tag)
+            Dim tab As Windows.Forms.Control = GetTab(Group)
+            Dim TabNo As Integer = CInt(tab.Tag)
             ' A checkbox carries its own text instead of a separate label, with the box on the far
             ' side.
             ReDim Preserve CheckBox(Amc - 1)
@@ -162,7 +162,7 @@ Public Class frmPartsUserDefined
                 .Vmc = Amc
                 .DmsDataControl = dms
             End With
-            xy.Controls.Add(CheckBox(Amc - 1))
+            tab.Controls.Add(CheckBox(Amc - 1))
         Catch ex As Exception
             WriteDiagnostics("frmPartsUserDefined_CreateBoolean - Error: " & ex.Message, Nothing)
         End Try
