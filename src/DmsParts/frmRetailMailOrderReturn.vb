@@ -61,8 +61,8 @@ Public Class frmRetailMailOrderReturn
 
             End Select
 
-            Dim _Object As New Functions
-            _Object.GetDocument("INVOICE", dms.Data("Invoice", 2, 0, 0), False, dmsuser.BranchNo, False, 5, 1, True)
+            Dim Func As New Functions
+            Func.GetDocument("INVOICE", dms.Data("Invoice", 2, 0, 0), False, dmsuser.BranchNo, False, 5, 1, True)
 
             ' The pending return is deleted last; if any earlier step throws, the catch skips this
             ' and the form stays open.
