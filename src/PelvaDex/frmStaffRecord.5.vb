@@ -258,7 +258,7 @@ Partial Public Class frmStaffRecord
         Try
             Dim TotalLines As Integer
             Dim Cnt As Integer
-            Dim days As Decimal
+            Dim hours As Decimal
             Dim Payable As String
             TotalLines = dms.Dcount("Technician", 5)
             With tableHolidays
@@ -287,9 +287,9 @@ Partial Public Class frmStaffRecord
                             ' Values 1 and 2 of attribute 19 are start and end times in seconds,
                             ' so dividing the difference by 3600 gives hours. For example, 28800
                             ' to 43200 gives 4. With no start time, the hours show as 0.
-                            days = (dms.datanumeric("Technician", 19, Cnt, 2) - dms.datanumeric("Technician", 19, Cnt, 1)) / 3600
+                            hours = (dms.datanumeric("Technician", 19, Cnt, 2) - dms.datanumeric("Technician", 19, Cnt, 1)) / 3600
                         Else
-                            days = 0
+                            hours = 0
                         End If
                         If dms.data("Technician", 19, Cnt, 3) = "1" Then
                             Payable = "yes"
@@ -300,7 +300,7 @@ Partial Public Class frmStaffRecord
                         ' technician record. Rows older than 360 days are skipped, so a table row
                         ' number need not match that position; anything acting on an absence must
                         ' read column 4.
-                        .AddRow({dms.dataDate("Technician", 5, Cnt), days, dms.data("Technician", 18, Cnt), Cnt, Payable, dms.data("Technician", 19, Cnt, 4)})
+                        .AddRow({dms.dataDate("Technician", 5, Cnt), hours, dms.data("Technician", 18, Cnt), Cnt, Payable, dms.data("Technician", 19, Cnt, 4)})
                     End If
                 Next
             End With
