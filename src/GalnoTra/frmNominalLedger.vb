@@ -503,20 +503,20 @@ Public Class frmNominalLedger
     ''' unsaved changes are lost, as the prompt warns.
     ''' </summary>
     Private Sub btnChangeBranch_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnChangeBranch.ItemClick
-        Dim cursor As String
+        Dim previousCompanyNo As String
         Dim form As Form
 
         Try
             If clsDmsData.DmsMsgbox("Changing Branch will close all Nominal Ledger Screens without saving any changes, continue?", MsgBoxStyle.YesNo, "Change Branch") = MsgBoxResult.Yes Then
-                ' The company number before the change is kept in cursor so that screens are
+                ' The company number before the change is kept in previousCompanyNo so that screens are
                 ' closed only when the branch actually changed. If the user backs out of
                 ' ChangeBranch or picks the same branch, the open screens stay as they were.
-                cursor = dmsuser.CompanyNo
+                previousCompanyNo = dmsuser.CompanyNo
                 dmsuser.ChangeBranch()
                 ' The status bar is refreshed whether or not the branch changed, so it always
                 ' shows the current company.
                 PopulateStatusBar()
-                If (dmsuser.CompanyNo <> cursor) Then
+                If (dmsuser.CompanyNo <> previousCompanyNo) Then
                     ' MdiChildren returns an array copy, so closing forms inside this loop does
                     ' not disturb the iteration.
                     For Each form In Me.MdiChildren
