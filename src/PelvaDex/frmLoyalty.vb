@@ -45,8 +45,8 @@ Public Class frmLoyalty
             ' Clearing runs only after every row is printed; any failure, including an unfilled
             ' grid, is logged and skips it.
             For Each row As DataRow In tbl.Table.Rows
-                Dim my As String = CStr(row.Item(0))
-                df.GetDocument("LOYALTY", my, True, CStr(dmsuser.BranchNo), False, 5, 1, True)
+                Dim documentRef As String = CStr(row.Item(0))
+                df.GetDocument("LOYALTY", documentRef, True, CStr(dmsuser.BranchNo), False, 5, 1, True)
             Next row
 
             dms.CreateRecordOnly("clear")
