@@ -106,11 +106,11 @@ Partial Public Class frmStaffRecord
     Private Sub DmsButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton2.Click
         If clsDmsData.DmsMsgbox("This will copy over privileges from another staff member onto this record!", MsgBoxStyle.YesNo, "Copy Privileges") = MsgBoxResult.Yes Then
             'Show the report screen here
-            Dim custom As New frmStaffReport(True, True)
-            custom.ShowDialog()
+            Dim listFrm As New frmStaffReport(True, True)
+            listFrm.ShowDialog()
             ' The copy runs only when a staff member was picked and this record has a number.
-            If custom._SelectedStaffID <> "" And _StaffNo <> "" Then
-                dms.createrecord("CopyStaff", "STAFF", custom._SelectedStaffID, clsDmsData.ReadAction.DMS_LOCK)
+            If listFrm._SelectedStaffID <> "" And _StaffNo <> "" Then
+                dms.createrecord("CopyStaff", "STAFF", listFrm._SelectedStaffID, clsDmsData.ReadAction.DMS_LOCK)
                 ' Only field 54 is copied from the picked staff record; the rest of this record is
                 ' kept.
                 dms.data("Staff", 54) = dms.data("CopyStaff", 54)
@@ -118,7 +118,7 @@ Partial Public Class frmStaffRecord
                 dms.RefreshControls()
             End If
             ' The picker is disposed whether or not a staff member was picked.
-            custom.Dispose()
+            listFrm.Dispose()
         End If
     End Sub
 
