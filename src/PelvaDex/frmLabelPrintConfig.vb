@@ -64,10 +64,10 @@ Public Class frmLabelPrintConfig
 
 
             dms.get_datanumeric("barcode", 9, 0, 0)
-            Dim box As New DmsRawPrint
-            box.SelectBarCodePrinter()
+            Dim barcodePrinter As New DmsRawPrint
+            barcodePrinter.SelectBarCodePrinter()
 
-            box.SendStringToPrinter(sBarcode)
+            barcodePrinter.SendStringToPrinter(sBarcode)
 
         Catch ex As Exception
             ' Failures are only written to diagnostics, so the user sees no message.
