@@ -238,12 +238,12 @@ Public Class frmWorkstationSetup
 
                 Dim fileName As String = "http://addins.example/setup.exe"
 
-                Dim ScanConfig As New System.Net.WebClient
+                Dim client As New System.Net.WebClient
                 Dim installFilePath As String = System.Environment.GetEnvironmentVariable("SystemDrive") & "\solrifen\" & System.Environment.UserName & "\setup.exe"
                 Try
                     Dim Download As New Uri(fileName)
                     solrifenBtnAddinUpd.Text = "Check for Updates"
-                    ScanConfig.DownloadFile(Download.ToString, installFilePath)
+                    client.DownloadFile(Download.ToString, installFilePath)
                     Process.Start(installFilePath)
                 Catch ex As System.Net.WebException
                     clsDmsData.DmsMsgbox("Error downloading installation files: " & ex.Message, MsgBoxStyle.Critical, "Download Error!")
