@@ -185,8 +185,8 @@ Public Class frmSalesMessage
             dms.data("tmp", 2, 0, 0) = Id
             dms.record("tmp") = dms.CallProg("WIN.SALES.RETRIVE.EMAIL.TEMPLATE", dms.record("tmp"))
             dms.data("Data", 7, 0, 0) = dms.data("tmp", 1, 0, 0)
-            Dim rter As Integer = dms.Dcount("Data", 0, 0)
-            For r = 7 To rter
+            Dim cnt As Integer = dms.Dcount("Data", 0, 0)
+            For r = 7 To cnt
                 Dim line As String = dms.data("Data", r, 0, 0)
                 Dim p As String = line.Replace("ý", "")
                 templateText = templateText & p
