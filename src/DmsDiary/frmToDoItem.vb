@@ -59,10 +59,10 @@ Friend Class frmToDoItem
 
             dms.createrecord("MessageIndex", "MESSAGES,INDEX", dms.get_datanumeric("ToDo", 6, 2, 0), DorleVo.clsDmsData.ReadAction.Edit)
             ' Any existing entry for this task is dropped first so it is filed only once.
-            Dim Caller As Integer = dms.locate("MessageIndex", ToDoNo, 1, 0)
-            If Caller Then
-                dms.Delete("MessageIndex", 1, Caller, 0)
-                dms.Delete("MessageIndex", 2, Caller, 0)
+            Dim I1 As Integer = dms.locate("MessageIndex", ToDoNo, 1, 0)
+            If I1 Then
+                dms.Delete("MessageIndex", 1, I1, 0)
+                dms.Delete("MessageIndex", 2, I1, 0)
             End If
 
             ' Due value from value 2 of fields 3 and 4, e.g. date 11502 and time 7200 give 2 *
@@ -71,15 +71,15 @@ Friend Class frmToDoItem
             DUE = DUE + dms.get_datanumeric("ToDo", 4, 2, 0) / 60
 
             Dim EntryCount As Integer = dms.get_Dcount("MessageIndex", 2, 0)
-            ' Caller stops at the first entry later than DUE, or EntryCount + 1 when none is, and
+            ' I1 stops at the first entry later than DUE, or EntryCount + 1 when none is, and
             ' the new entry is written at that position.
-            For Caller = 1 To EntryCount
-                If dms.get_datanumeric("MessageIndex", 2, Caller, 0) > DUE Then
+            For I1 = 1 To EntryCount
+                If dms.get_datanumeric("MessageIndex", 2, I1, 0) > DUE Then
                     Exit For
                 End If
-            Next Caller
-            dms.set_data("MessageIndex", 1, Caller, 0, ToDoNo)
-            dms.set_data("MessageIndex", 2, Caller, 0, DUE)
+            Next I1
+            dms.set_data("MessageIndex", 1, I1, 0, ToDoNo)
+            dms.set_data("MessageIndex", 2, I1, 0, DUE)
 
             dms.WriteRecord("MessageIndex")
 
