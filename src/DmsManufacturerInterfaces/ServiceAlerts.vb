@@ -271,7 +271,7 @@ Public Class ServiceAlerts
 
                                 For Each data In array.Values()
                                     Dim oProp As JProperty = DirectCast(data, JProperty)
-                                    Dim measure As JTokenReader = oProp.CreateReader()
+                                    Dim propReader As JTokenReader = oProp.CreateReader()
 
                                     If oProp.Name = "operation_code" Then
                                         operation_code = oProp.Value
