@@ -311,7 +311,7 @@ Public Class MinoZaV2
         CType(r, XmlTextReader).XmlResolver = Nothing
         _dms.createrecord("XmlAttributes", "VEHICLES.SALESMEN.DEALS,CDC.SEND.DATA", "HPI_" &
                     _currentHPINumber & "_ATTRIBUTES", clsDmsData.ReadAction.ReadVariable)
-        Dim top As Integer
+        Dim DocType As Integer
         Dim PD As Integer
         Dim Com As Integer
         Dim Elem As Integer
@@ -325,7 +325,7 @@ Public Class MinoZaV2
                     PD += 1
                 Case XmlNodeType.DocumentType
                     Format(r, "DocumentType")
-                    top += 1
+                    DocType += 1
                 Case XmlNodeType.Comment
                     Format(r, "Comment")
                     Com += 1
