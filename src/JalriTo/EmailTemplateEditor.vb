@@ -124,9 +124,9 @@ Public Class EmailTemplateEditor
 
   Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs)
 
-    Dim beUsefull As New EmailImages()
+    Dim imagesX As New EmailImages()
 
-    Dim htmlEd As String = beUsefull.AddImage(True)
+    Dim htmlEd As String = imagesX.AddImage(True)
 
     HtmlEditor.Content.InsertHtml(htmlEd, False)
 
