@@ -262,14 +262,14 @@ Partial Public Class frmNewMimetoSetup
                 Dim oldDesc As String = (curselection.SubItems(1).Text)
                 ' Column 3 holds the active flag as text, column 2 the lead days and column 1 the
                 ' description. Column 0 is saved but never edited here.
-                Dim bmw As Boolean = curselection.SubItems(3).Text.ToUpper() = "TRUE"
+                Dim oldActive As Boolean = curselection.SubItems(3).Text.ToUpper() = "TRUE"
                 Dim oldLd As String = (curselection.SubItems(2).Text)
 
-                Dim frm As New frmNewMimetoEditMethod(oldLd, bmw, "Service, MOT and VHC", oldDesc)
+                Dim frm As New frmNewMimetoEditMethod(oldLd, oldActive, "Service, MOT and VHC", oldDesc)
                 frm.ShowDialog()
                 ' Only columns whose values changed are written back. The active flag is stored as
                 ' "True" or "False", which SaveSettings turns into "1" or "0".
-                If frm.ActiveFlag <> bmw Then
+                If frm.ActiveFlag <> oldActive Then
                     lvwMethodsServiceMot.SelectedItems(0).SubItems(3).Text = IIf(frm.ActiveFlag, "True", "False")
                 End If
                 If frm.LeadDays <> oldLd Then
@@ -329,12 +329,12 @@ Partial Public Class frmNewMimetoSetup
             If Not IsNothing(curselection) Then
 
                 Dim oldDesc As String = (curselection.SubItems(1).Text)
-                Dim bmw As Boolean = curselection.SubItems(3).Text.ToUpper() = "TRUE"
+                Dim oldActive As Boolean = curselection.SubItems(3).Text.ToUpper() = "TRUE"
                 Dim oldLd As String = (curselection.SubItems(2).Text)
 
-                Dim frm As New frmNewMimetoEditMethod(oldLd, bmw, "PMI", oldDesc)
+                Dim frm As New frmNewMimetoEditMethod(oldLd, oldActive, "PMI", oldDesc)
                 frm.ShowDialog()
-                If frm.ActiveFlag <> bmw Then
+                If frm.ActiveFlag <> oldActive Then
                     lvwMethodsPmi.SelectedItems(0).SubItems(3).Text = IIf(frm.ActiveFlag, "True", "False")
                 End If
                 If frm.LeadDays <> oldLd Then
@@ -359,12 +359,12 @@ Partial Public Class frmNewMimetoSetup
             If Not IsNothing(curselection) Then
 
                 Dim oldDesc As String = (curselection.SubItems(1).Text)
-                Dim bmw As Boolean = curselection.SubItems(3).Text.ToUpper() = "TRUE"
+                Dim oldActive As Boolean = curselection.SubItems(3).Text.ToUpper() = "TRUE"
                 Dim oldLd As String = (curselection.SubItems(2).Text)
 
-                Dim frm As New frmNewMimetoEditMethod(oldLd, bmw, "VOSA", oldDesc)
+                Dim frm As New frmNewMimetoEditMethod(oldLd, oldActive, "VOSA", oldDesc)
                 frm.ShowDialog()
-                If frm.ActiveFlag <> bmw Then
+                If frm.ActiveFlag <> oldActive Then
                     lvwMethodsVosa.SelectedItems(0).SubItems(3).Text = IIf(frm.ActiveFlag, "True", "False")
                 End If
                 If frm.LeadDays <> oldLd Then
@@ -390,12 +390,12 @@ Partial Public Class frmNewMimetoSetup
             If Not IsNothing(curselection) Then
 
                 Dim oldDesc As String = (curselection.SubItems(1).Text)
-                Dim bmw As Boolean = curselection.SubItems(3).Text.ToUpper() = "TRUE"
+                Dim oldActive As Boolean = curselection.SubItems(3).Text.ToUpper() = "TRUE"
                 Dim oldLd As String = (curselection.SubItems(2).Text)
 
-                Dim frm As New frmNewMimetoEditMethod(oldLd, bmw, "Tachometer", oldDesc)
+                Dim frm As New frmNewMimetoEditMethod(oldLd, oldActive, "Tachometer", oldDesc)
                 frm.ShowDialog()
-                If frm.ActiveFlag <> bmw Then
+                If frm.ActiveFlag <> oldActive Then
                     lvwTacho.SelectedItems(0).SubItems(3).Text = IIf(frm.ActiveFlag, "True", "False")
                 End If
                 If frm.LeadDays <> oldLd Then
