@@ -137,14 +137,14 @@ Partial Public Class frmAftersalesContactMangagement : Inherits TalvoTia.frmDmsB
         'Helper for CTM Job
         Dim Values As String = String.Empty
         If Not IsNothing(Ctm) And CtmList.Count > 0 Then
-            Dim BLA As Double = Ctm.GetAccountBalance()
+            Dim balance As Double = Ctm.GetAccountBalance()
             Dim TemplateName As String = _actionList.GetCtmTemplateName(JobType)
 
             'Get document options before uploading
             Dim OptionsForm As New frmDocMailProperties
             OptionsForm.WindowText = "Click-2-Mail Document Options for " & JobType & " Reminders"
             OptionsForm.Values = PreviousOptions
-            OptionsForm.StartingBalance = BLA.ToString("0.00")
+            OptionsForm.StartingBalance = balance.ToString("0.00")
             OptionsForm.ShowDialog()
             ' The selector is built and Values is read before the form is disposed. The selector's
             ' options drive every later upload step.
