@@ -149,14 +149,14 @@ Public Class frmEnquiryCreateDemoAppointment
 
                 Dim description As String() = e.Appointment.Description.Split({Environment.NewLine}, StringSplitOptions.None)
                 Dim OriginalAppointment As String = description(0)
-                Dim DelayNetworkChanges As String = ""
-                ' Reminders carry no second description line, so DelayNetworkChanges stays empty
+                Dim remark As String = ""
+                ' Reminders carry no second description line, so remark stays empty
                 ' for them.
                 If e.Appointment.LabelKey <> "3" Then
-                    DelayNetworkChanges = description(1)
+                    remark = description(1)
                 End If
 
-                Using frmNew As New frmCustomerAppointment(e.Appointment.Subject, e.Appointment.StatusKey, OriginalAppointment, DelayNetworkChanges, e.Appointment.Location, e.Appointment.Start.ToShortDateString(), e.Appointment.Start.ToShortTimeString(), e.Appointment.End.ToShortTimeString(), e.Appointment.LabelKey, _enquiryNo, _staffno)
+                Using frmNew As New frmCustomerAppointment(e.Appointment.Subject, e.Appointment.StatusKey, OriginalAppointment, remark, e.Appointment.Location, e.Appointment.Start.ToShortDateString(), e.Appointment.Start.ToShortTimeString(), e.Appointment.End.ToShortTimeString(), e.Appointment.LabelKey, _enquiryNo, _staffno)
                     frmNew.ShowDialog()
                 End Using
                 ' Handled stops the scheduler from opening its own appointment form after ours.
