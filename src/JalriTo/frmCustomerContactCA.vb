@@ -307,9 +307,9 @@ Public Class frmCustomerContactCA
                 ' The full customer id, including any suffix after a dot, comes first, followed by
                 ' the back-office reply.
                 dms.record("CA").StringVal = customerid & clsDmsData.AM & dms.record("fgaAct").StringVal
-                Dim Ina As New NavigatorNrca(dmsuser.BranchNo, dmsuser.StaffNo)
+                Dim Nrca As New NavigatorNrca(dmsuser.BranchNo, dmsuser.StaffNo)
                 dms.PleaseWait("Updating contact advantage with customer contact details...")
-                Ina.addActivity(dms.record("CA"))
+                Nrca.addActivity(dms.record("CA"))
                 dms.PleaseWaitClear()
             End If
 
