@@ -50,8 +50,8 @@ Public Class EnquiryHistoryDataSource
 
         ' Entries start at attribute 3, so a count below 3 gives an empty list.
         For i As Integer = 3 To Count
-            Dim dvbc As New EnquiryHistory
-            With dvbc
+            Dim entry As New EnquiryHistory
+            With entry
                 .id = dms.get_data("EnquiryHistory", i, 1, 0)
                 ' Both date fields have every '#' removed before display.
                 .activitydate = dms.get_data("EnquiryHistory", i, 3, 0).Replace("#", "")
@@ -76,7 +76,7 @@ Public Class EnquiryHistoryDataSource
                 .lost = dms.get_data("EnquiryHistory", i, 16, 0) = "1"
                 .sort = dms.get_data("EnquiryHistory", i, 18, 0)
             End With
-            ENList.Add(dvbc)
+            ENList.Add(entry)
         Next
         Return ENList
     End Function
