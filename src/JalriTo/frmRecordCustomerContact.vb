@@ -995,11 +995,11 @@ Public Class frmRecordCustomerContact
             If dayWeek = 0 Then
                 dayWeek = 7
             End If
-            Dim month As Date = CDate(calAppointment.Start.ToShortDateString)
+            Dim dayStart As Date = CDate(calAppointment.Start.ToShortDateString)
             If calAppointment.ActiveViewType = SchedulerViewType.Day Then
                 ' In Day view the calendar start is the day itself, so subtracting dayWeek - 1
                 ' gives that week's Monday. For example, Wednesday (3) goes back 2 days.
-                month = month.AddDays(-dayWeek + 1)
+                dayStart = dayStart.AddDays(-dayWeek + 1)
             End If
 
             Dim descr() As String = e.EditedAppointment.Description.Split(New String() {Environment.NewLine}, StringSplitOptions.None)
@@ -1016,7 +1016,7 @@ Public Class frmRecordCustomerContact
 
             dms.set_data("eApp", 2, 0, 0, e.EditedAppointment.Location)
             dms.set_data("eApp", 3, 1, 0, dms.Iconv(e.EditedAppointment.Start.ToShortDateString, "D"))
-            dms.set_data("eApp", 3, 2, 0, dms.Iconv(CStr(month), "D"))
+            dms.set_data("eApp", 3, 2, 0, dms.Iconv(CStr(dayStart), "D"))
             dms.set_data("eApp", 3, 3, 0, dayWeek)
             dms.set_data("eApp", 4, 0, 0, dms.Iconv(e.EditedAppointment.Start.ToShortTimeString, "MT"))
             dms.set_data("eApp", 5, 0, 0, dms.Iconv(e.EditedAppointment.End.ToShortDateString, "D"))
@@ -1058,9 +1058,9 @@ Public Class frmRecordCustomerContact
                 dayWeek = 7
             End If
 
-            Dim month As Date = CDate(calTestDrive.Start.ToShortDateString)
+            Dim dayStart As Date = CDate(calTestDrive.Start.ToShortDateString)
             If calTestDrive.ActiveViewType = SchedulerViewType.Day Then
-                month = month.AddDays(-dayWeek + 1)
+                dayStart = dayStart.AddDays(-dayWeek + 1)
             End If
             Dim descr() As String = e.EditedAppointment.Description.Split(New String() {Environment.NewLine}, StringSplitOptions.None)
             Dim apptStandard As String = e.EditedAppointment.StatusKey.ToString.Substring(0, e.EditedAppointment.StatusKey.ToString.IndexOf("-"))
@@ -1074,7 +1074,7 @@ Public Class frmRecordCustomerContact
 
             dms.set_data("eApp", 2, 0, 0, e.EditedAppointment.Location)
             dms.set_data("eApp", 3, 1, 0, dms.Iconv(e.EditedAppointment.Start.ToShortDateString, "D"))
-            dms.set_data("eApp", 3, 2, 0, dms.Iconv(CStr(month), "D"))
+            dms.set_data("eApp", 3, 2, 0, dms.Iconv(CStr(dayStart), "D"))
             dms.set_data("eApp", 3, 3, 0, dayWeek)
             dms.set_data("eApp", 4, 0, 0, dms.Iconv(e.EditedAppointment.Start.ToShortTimeString, "MT"))
             dms.set_data("eApp", 5, 0, 0, dms.Iconv(e.EditedAppointment.End.ToShortDateString, "D"))
