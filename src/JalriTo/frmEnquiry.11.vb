@@ -89,8 +89,8 @@ Partial Friend Class frmEnquiry
             QuickSave()
             ' Drops the prefix, e.g. "Q1234" gives order "1234".
             Dim OrderNo As String = itemId.Remove(0, 1)
-            Dim order As New Functions
-            Dim salesOrderWindow = order.LoadMeByName("DmsSalesOrder.dll", "DmsSalesOrder.SalesOrder", Nothing)
+            Dim funct As New Functions
+            Dim salesOrderWindow = funct.LoadMeByName("DmsSalesOrder.dll", "DmsSalesOrder.SalesOrder", Nothing)
             salesOrderWindow.customerid = _customerId
             salesOrderWindow.enquiryno = _enquiryNo
 
