@@ -86,14 +86,14 @@ Friend Class frmCustomerHistory
                 Case "99"
                     Dim frmEnq As New Enquiry
                     Dim enqstring As String = grdHistory.Item(RowNo, 3)
-                    Dim patchcontent As String = ""
+                    Dim enqNo As String = ""
                     ' Keeps only the digits of the column 3 text, e.g. "ENQ 12-34" gives "1234".
                     For Each ch As Char In enqstring
                         If IsNumeric(ch) = True Then
-                            patchcontent += ch
+                            enqNo += ch
                         End If
                     Next
-                    frmEnq.RetrieveEnquiry(patchcontent)
+                    frmEnq.RetrieveEnquiry(enqNo)
                 Case "51" ' Vehicle health check case
                     ' The part after the first dot of the document number goes in the branch
                     ' argument, e.g. "123.4" gives "4". A number with no dot throws, and the outer
