@@ -46,15 +46,15 @@ Public Class Enquiry
 
             customer.isFromEnquiry = True
             Dim registration As String
-            Dim wcs As String
+            Dim customerMainId As String
             registration = customer.SearchCustomer(phoneNumber)
             ' An empty search result means no customer was chosen, so nothing opens and no message
             ' is shown.
             If registration <> "" Then
                 ' A registration can come back without a main id; this also returns silently.
                 If customer.CustomerMainId = "" Then Exit Sub
-                wcs = customer.CustomerMainId
-                Dim openEnquiries As New JalriTo.frmOpenEnquiries(customer.CustomerName, wcs, customer.PxRegNo)
+                customerMainId = customer.CustomerMainId
+                Dim openEnquiries As New JalriTo.frmOpenEnquiries(customer.CustomerName, customerMainId, customer.PxRegNo)
                 ' When open enquiries exist, the list is shown modelessly instead and no new
                 ' enquiry form is created.
                 If openEnquiries.CheckOpenEnquiries() Then
@@ -64,7 +64,7 @@ Public Class Enquiry
                     _frmEnquiry = ReturnEnquiry(False)
                     AddHandler _frmEnquiry.EnquirySaved, AddressOf EnquirySaved
                     _frmEnquiry.CreateEnquiry()
-                    _frmEnquiry.Customer = wcs
+                    _frmEnquiry.Customer = customerMainId
                     If Not customer.PxRegNo = "" Then
                         _frmEnquiry.PopulatePxDetails(customer.PxRegNo)
                     End If
@@ -83,10 +83,10 @@ Public Class Enquiry
 
             Dim customer As New Customer
             Dim registration As String
-            Dim wcs As String
+            Dim customerMainId As String
             registration = customer.SearchCustomer()
             If registration <> "" Then
-                wcs = customer.CustomerMainId
+                customerMainId = customer.CustomerMainId
                 ' Only existing customers are shown the customer dialog before the enquiry opens.
                 If customer.isNewCustomer = False Then
                     customer.DisplayCustomerDialog()
@@ -97,7 +97,7 @@ Public Class Enquiry
                 _frmEnquiry.CreateEnquiry()
                 _frmEnquiry.Manager = True
 
-                _frmEnquiry.Customer = wcs
+                _frmEnquiry.Customer = customerMainId
                 ' ShowDialog blocks until the form closes, so it can be disposed and the field
                 ' cleared afterwards; errors from that cleanup are ignored.
                 _frmEnquiry.ShowDialog()
