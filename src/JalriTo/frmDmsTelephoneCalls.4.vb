@@ -132,8 +132,8 @@ Partial Public Class frmDmsTelephoneCalls
 
     Private Sub RefreshCust()
         Try
-            Dim TypeOfCustomerData As New Customer
-            With TypeOfCustomerData
+            Dim CU As New Customer
+            With CU
                 ' The customer is looked up by the id shown in the profile label, so that label
                 ' must already hold the id.
                 .CustomerId = lblProfile.Text()
@@ -154,7 +154,7 @@ Partial Public Class frmDmsTelephoneCalls
                     dms.CreateRecordOnly("addres")
                 End If
 
-                With TypeOfCustomerData
+                With CU
                     dms.data(_DATREC, 3, 0, 0) = .CustomerName
                     lblCustomerName.Text = .CustomerName
                     dms.data(_DATREC, 4, 0, 0) = .CustomerTelephoneNo
