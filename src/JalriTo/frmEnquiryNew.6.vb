@@ -268,18 +268,18 @@ Partial Public Class frmEnquiryNew
         ' branches are the same.
         If get_data("Enquiry", 2, 0, 0) = "2" Then
 
-            Using _trader As New frmCustomerMain("")
-                _trader.Text = $"Customer [{get_data("Customer", 1, 0, 0)}]"
-                _trader.CustomerId = _customerId
-                _trader.BusinessDetails = True
-                _trader.ShowDialog()
+            Using frm As New frmCustomerMain("")
+                frm.Text = $"Customer [{get_data("Customer", 1, 0, 0)}]"
+                frm.CustomerId = _customerId
+                frm.BusinessDetails = True
+                frm.ShowDialog()
             End Using
 
         Else
-            Using _trader As New frmCustomerMain("")
-                _trader.Text = $"Customer [{get_data("Customer", 1, 0, 0)}]"
-                _trader.CustomerId = _customerId
-                _trader.ShowDialog()
+            Using frm As New frmCustomerMain("")
+                frm.Text = $"Customer [{get_data("Customer", 1, 0, 0)}]"
+                frm.CustomerId = _customerId
+                frm.ShowDialog()
             End Using
 
         End If
