@@ -334,13 +334,13 @@ Public Class frmRecordCustomerContact
     Private Function CheckForFollowUpDate() As Boolean
         Try
             Dim nextContactDate As String = dms.get_data("Contact", 3, 0, 0)
-            Dim bool As Boolean = chkLostSale.Checked
+            Dim isLostSale As Boolean = chkLostSale.Checked
             Dim res As Boolean = dms.get_data("Contact", 8, 1, 0) <> "7"
 
             ' This returns False only when all three hold: field 3 has no next contact date, Lost
             ' Sale is unchecked, and the contact type in field 8 value 1 is not "7" (the Note
             ' button).
-            If nextContactDate.Equals(String.Empty) And bool = False And res = True Then Return False
+            If nextContactDate.Equals(String.Empty) And isLostSale = False And res = True Then Return False
 
             Return True
         Catch ex As Exception
