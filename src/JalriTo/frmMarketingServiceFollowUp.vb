@@ -141,7 +141,7 @@ Public Class frmMarketingServiceFollowUp
                 dms.set_record("Letters", LettersRecord)
             End If
 
-            Dim Employees() As String = dms.get_record("Letters").StringVal.Split(clsDmsData.AM)
+            Dim Letters() As String = dms.get_record("Letters").StringVal.Split(clsDmsData.AM)
 
             WordMergeLetters = New WordMerge
             If DmsObjects.User.Diag IsNot Nothing Then
