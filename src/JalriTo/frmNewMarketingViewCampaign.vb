@@ -161,11 +161,11 @@ Public Class frmNewMarketingViewCampaign
     Private Sub SendEmail()
         Try
 
-            Dim startdisk2 As New Thread(AddressOf FormStart2)
+            Dim startemail2 As New Thread(AddressOf FormStart2)
             ' Windows Forms dialogs need a single-threaded apartment, so the thread is set to STA
             ' before it starts. The editor then runs without blocking this form.
-            startdisk2.SetApartmentState(ApartmentState.STA)
-            startdisk2.Start()
+            startemail2.SetApartmentState(ApartmentState.STA)
+            startemail2.Start()
 
 
         Catch ex As Exception
