@@ -30,7 +30,6 @@ Partial Friend Class frmEnquiry
                 End If
             End If
 
-            'DevTrac: 1276
             If Not dms.data("Enquiry", 57).IsNullOrEmpty Then
                 If IsNumeric(dms.data("Enquiry", 57)) Then
                 End If
@@ -39,7 +38,6 @@ Partial Friend Class frmEnquiry
             ' Slot 1 is filled only when the enquiry has a part-exchange value or model code.
             If Not dms.data("Enquiry", 59).IsNullOrEmpty OrElse Not dms.data("Enquiry", 51).IsNullOrEmpty Then
 
-                'DevTrac: 1985
                 objCreateSO.PxVehicleType(1) = dms.data("Enquiry", 50)
                 ' Value marks in the model code are turned into dots before it is passed on.
                 objCreateSO.PxModelCode(1) = dms.data("Enquiry", 51).Replace(VM, ".")
@@ -52,7 +50,6 @@ Partial Friend Class frmEnquiry
                 objCreateSO.PxVatStatus(1) = dms.data("Enquiry", 56)
                 objCreateSO.boatname(1) = dms.data("Enquiry", 100)
 
-                'DevTrac: 1276
                 If Not dms.data("Enquiry", 57).IsNullOrEmpty Then
                     If IsNumeric(dms.data("Enquiry", 57)) Then
                         ' The stored value is in hundredths, so "12550" becomes 125.5. Empty or
@@ -77,7 +74,7 @@ Partial Friend Class frmEnquiry
                 objCreateSO.populatePxCustomerRecord(1)
 
             End If
-            'DevTrac 4474: Should run based on whether there are multipxs so that we can accomodate dealers creating quotes via the wizard
+            'Should run based on whether there are multipxs so that we can accomodate dealers creating quotes via the wizard
             If Not IsNothing(_multiPXs) Then
                 ' One scratch record is reused, and its contents are overwritten for every
                 ' vehicle.
@@ -140,7 +137,6 @@ Partial Friend Class frmEnquiry
 
     End Function
 
-    'DevTrac 4326
     Private Async Function ChooseSalesmanAsync() As Task
 
         Dim originalEnquiry As String = dms.record("Enquiry").StringVal
@@ -152,7 +148,6 @@ Partial Friend Class frmEnquiry
                     dms.CreateRecordOnly("updateStaff")
                     dms.data("updateStaff", 1) = _enquiryNo    ' Statement1
                     ' Statement1 left in updateStaff to not break currently running programs
-                    ' DevTrac 3571
                     If Not dms.data("Enquiry", 5).IsNullOrEmpty Then ' If not empty then the user wants to change from salesman
                         ' Change type 1 is salesperson to salesperson and 3 is sales group to
                         ' salesperson. Field 3 holds the previous owner.
@@ -179,7 +174,6 @@ Partial Friend Class frmEnquiry
                     dms.data("updateStaff", 1) = _enquiryNo    ' Statement1
                     dms.data("updateStaff", 3) = dms.data("Enquiry", 5) 'Ethis_salesman
                     ' Statement1 left in updateStaff to not break currently running programs
-                    ' DevTrac 3571
                     If Not dms.data("Enquiry", 5).IsNullOrEmpty Then ' If not empty then the user wants to change from salesman
                         ' Change type 2 is salesperson to group and 4 is no salesperson to group.
                         dms.data("updateStaff", 2) = "2"
