@@ -13,7 +13,7 @@ Public Class frmPostSubContractInv
         'This call is required by the Windows Form Designer.
         InitializeComponent()
         dms.CreateRecordOnly("GoodsIn")
-        dms.createrecord("Order", "ORDERS", orderNo, 1)
+        dms.createrecord("Order", "ORDERS", orderNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
         ' Field 1 is the supplier, taken from the order.
         dms.set_data("GoodsIn", 1, 0, 0, dms.get_data("Order", 2, 0, 0))
         dms.set_data("GoodsIn", 2, 0, 0, "")
@@ -33,7 +33,7 @@ Public Class frmPostSubContractInv
 
     Private Sub FrmPostSubContractInv_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            dms.createrecord("Staff", "STAFF", dmsuser.StaffNo, 1)
+            dms.createrecord("Staff", "STAFF", dmsuser.StaffNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
             If dms.get_datanumeric("Staff", 17, 2, 0) <> "1" Then
                 txtPostToPl.Visible = False
             End If
