@@ -245,7 +245,7 @@ Public Class frmSalesManagerViewSalesmanCalendar
         Try
 
             ' The STAFF record's field 64 holds shift start (value 1) and shift end (value 2).
-            dms.createrecord("salesman", "STAFF", dms.Data("StaffNo", 1, 0, 0), 1)
+            dms.createrecord("salesman", "STAFF", dms.Data("StaffNo", 1, 0, 0), DorleVo.clsDmsData.ReadAction.ReadRecord)
 
             _shiftStartTime = dms.Datanumeric("salesman", 64, 1, 0)
             _shiftEndTime = dms.Datanumeric("salesman", 64, 2, 0)
