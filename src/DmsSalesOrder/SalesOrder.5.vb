@@ -221,7 +221,7 @@ Partial Public Class SalesOrder
             Else
                 ' For an existing order, a placeholder details record is created instead of
                 ' showing the dialog.
-                _dms.createrecord("OrderDetails", "PARAMETERS", "JUNK", 5)
+                _dms.createrecord("OrderDetails", "PARAMETERS", "JUNK", clsDmsData.ReadAction.CreateRecordOnly)
             End If
         End Using
 
@@ -255,7 +255,7 @@ Partial Public Class SalesOrder
                 ' Quote numbers are taken until one gives a record whose field 1 is empty, so an
                 ' existing quote is never overwritten.
                 Do
-                    _dms.createrecord("SalesOrder", "VEHICLES.QUOTES", _dms.GetNextNumber("SALES.QUOTES") & "." & _dmsUser.BranchNo, 1)
+                    _dms.createrecord("SalesOrder", "VEHICLES.QUOTES", _dms.GetNextNumber("SALES.QUOTES") & "." & _dmsUser.BranchNo, clsDmsData.ReadAction.ReadRecord)
                     Dim sp As String() = _dms.record("SalesOrder").StringVal.Split(clsDmsData.AM)
                 Loop While _dms.data("SalesOrder", 1, 0, 0) <> ""
                 ' The copied order goes into the freshly created record, so it keeps the new quote
@@ -411,7 +411,7 @@ Partial Public Class SalesOrder
 
         vararray = _dms.callprog("WIN.VEHICLES.QUOTE.CUSTOMER", vararray)
         ' The order is read again because the server call may have changed it.
-        _dms.createrecord("SalesOrder", "VEHICLES.QUOTES", _dms.Id("SalesOrder"), 1)
+        _dms.createrecord("SalesOrder", "VEHICLES.QUOTES", _dms.Id("SalesOrder"), clsDmsData.ReadAction.ReadRecord)
 
         ' A reply that does not start with a digit is treated as an error text.
         If vararray.Extract(1) = "" OrElse Not IsNumeric(vararray.Extract(1).Substring(0, 1)) Then

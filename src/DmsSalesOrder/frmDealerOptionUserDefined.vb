@@ -28,7 +28,7 @@ Friend Class frmDealerOptionUserDefined
 
     Private Sub frmDealerOptionUserDefined_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            dms.createrecord("AnalysisCodes", "PROFILE.TABLES", "DEALER.OPTION.NOMINAL.TABLE", 1)
+            dms.createrecord("AnalysisCodes", "PROFILE.TABLES", "DEALER.OPTION.NOMINAL.TABLE", DorleVo.clsDmsData.ReadAction.ReadRecord)
 
             Dim intcount As Integer
             Dim intdcount As Integer = dms.Dcount("AnalysisCodes", 1, 0)
@@ -138,8 +138,8 @@ Friend Class frmDealerOptionUserDefined
             ' Loaded once per dms. The company record is tried first, and the shared VAT.RATES
             ' record is used when its field 1 is empty.
             If Not dms.RecordExists("Vat") Then
-                dms.createrecord("Vat", "PARAMETERS", "VAT.RATES." & dmsuser.CompanyNo, 1)
-                If dms.data("Vat", 1, 0, 0) = "" Then dms.createrecord("Vat", "PARAMETERS", "VAT.RATES", 1)
+                dms.createrecord("Vat", "PARAMETERS", "VAT.RATES." & dmsuser.CompanyNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
+                If dms.data("Vat", 1, 0, 0) = "" Then dms.createrecord("Vat", "PARAMETERS", "VAT.RATES", DorleVo.clsDmsData.ReadAction.ReadRecord)
             End If
             ' A zero or non-numeric code gives a zero rate without a lookup.
             If Rate = "0" Or Not IsNumeric(Rate) Then
