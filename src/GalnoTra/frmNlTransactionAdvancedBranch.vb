@@ -23,7 +23,7 @@ Public Class frmNlTransactionAdvancedBranch
 
         Dim c1, Count As Integer
         Try
-            dms.createrecord("Branches", "PARAMETERS", "BRANCHLIST", 1)
+            dms.createrecord("Branches", "PARAMETERS", "BRANCHLIST", DorleVo.clsDmsData.ReadAction.ReadRecord)
             Count = dms.Dcount("Branches")
 
             With DmsTable1

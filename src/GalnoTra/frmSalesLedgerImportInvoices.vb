@@ -92,7 +92,7 @@ Public Class frmSalesLedgerImportInvoices
         If dms.data("Result", 3, 0, 0) <> "" Then
             Dim fn As New Functions
             'Read the email file definition
-            dms.createrecord("StatementEmail", "PARAMETERS", "SL.STATEMENT.EMAIL." & dmsuser.CompanyNo, 1)
+            dms.createrecord("StatementEmail", "PARAMETERS", "SL.STATEMENT.EMAIL." & dmsuser.CompanyNo, clsDmsData.ReadAction.ReadRecord)
 
             ' Fields 3 and 4 are paired by position as invoice number and email address; a pair
             ' missing either value is skipped.

@@ -12,7 +12,7 @@ Friend Class frmSlBatchDetails
 
         'Add any initialization after the InitializeComponent() call.
         '--------------------------------------------------------------
-        dms.createrecord("Batch", "PARAMETERS", "JUNK", 5)
+        dms.createrecord("Batch", "PARAMETERS", "JUNK", clsDmsData.ReadAction.CreateRecordOnly)
 
     End Sub
 
