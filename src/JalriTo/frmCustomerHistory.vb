@@ -136,7 +136,7 @@ Friend Class frmCustomerHistory
     End Property
     Private Async Sub frmCustomerHistory_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
-            dms.createrecord("tmpServiceHist", "PARAMETERS", "JUNK", 5)
+            dms.createrecord("tmpServiceHist", "PARAMETERS", "JUNK", clsDmsData.ReadAction.CreateRecordOnly)
             dms.data("tmpServiceHist", 1) = MainCustomerId
             ' The width and sort below run only after the rows have arrived. Any failure after the
             ' await is still caught and logged here.

@@ -51,7 +51,7 @@ Public Class frmRecordCustomerContact
         ' Add any initialization after the InitializeComponent() call.
         _customerid = custid
 
-        dms.createrecord("Contact", "PARAMETERS", "TEMP", CType(5, DorleVo.clsDmsData.ReadAction))
+        dms.createrecord("Contact", "PARAMETERS", "TEMP", DorleVo.clsDmsData.ReadAction.CreateRecordOnly)
 
         _followUp = followUp ' True = Followup, False = New task
 
@@ -367,7 +367,7 @@ Public Class frmRecordCustomerContact
             If _followUp = True Then
                 chkFollowUp.Checked = True
             Else
-                dms.createrecord("newOrUsed", "PARAMETERS", "DEFAULT.ENQUIRY.VEHICLE.TYPE", CType(1, DorleVo.clsDmsData.ReadAction))
+                dms.createrecord("newOrUsed", "PARAMETERS", "DEFAULT.ENQUIRY.VEHICLE.TYPE", DorleVo.clsDmsData.ReadAction.ReadRecord)
                 If dms.get_data("newOrUsed", 1, 0, 0) = "1" Then
                     chkUsedEnquiry.Checked = True
                 Else

@@ -26,8 +26,8 @@ Public Class frmTemplateEditor
         dms.set_data("tmpA", 1, 0, 0, "3")
         DmsFields.PopulateCall("WIN.GET.EMAIL.FIELDS", dms.get_record("tmpA"))
 
-        dms.createrecord("Fields", "DMS.TEXT", "MIMETO.FIELDS", 1)
-        dms.createrecord("jobs", "PARAMETERS", "MIMETO.JOBS", 1)
+        dms.createrecord("Fields", "DMS.TEXT", "MIMETO.FIELDS", DorleVo.clsDmsData.ReadAction.ReadRecord)
+        dms.createrecord("jobs", "PARAMETERS", "MIMETO.JOBS", DorleVo.clsDmsData.ReadAction.ReadRecord)
         Dim jcount As Integer = dms.get_Dcount("jobs", 1, 0)
         Dim BranchNo As Integer = dmsuser.BranchNo
         template.Items.Add("MOT")
@@ -75,7 +75,7 @@ Public Class frmTemplateEditor
         End If
         ' The key must match the one in template_SelectedIndexChanged, e.g. "MIMETO.MOT.EMAIL.3" for
         ' branch 3. Field 1 holds the subject and field 2 holds the HTML with CR and LF removed.
-        dms.createrecord("save", "PARAMETERS", "MIMETO." + name & Type & "." & dmsuser.BranchNo, 1)
+        dms.createrecord("save", "PARAMETERS", "MIMETO." + name & Type & "." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
         dms.set_data("save", 1, 0, 0, subject.Text)
         dms.set_data("save", 2, 0, 0, HtmlEditor.Content.GetDocumentHtml().Replace(vbCr, "").Replace(vbLf, ""))
         dms.WriteRecord("save")
@@ -90,7 +90,7 @@ Public Class frmTemplateEditor
             Type = ".LETTER"
         End If
         Dim name1 As String = template.Items(template.SelectedIndex)
-        dms.createrecord("save", "PARAMETERS", "MIMETO." + name1 & Type & "." & dmsuser.BranchNo, 1)
+        dms.createrecord("save", "PARAMETERS", "MIMETO." + name1 & Type & "." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
         HtmlEditor.Content.SetDocumentHtml(dms.get_data("save", 2, 0, 0))
         subject.Text = dms.get_data("save", 1, 0, 0)
     End Sub
