@@ -40,7 +40,7 @@ Partial Friend Class frmHpiDisplay
         Me.InitializeComponent()
         ' CreateRecord runs before the assignment below, so a record named "HpiRecord" exists when
         ' the passed record is stored under the same name.
-        dms.CreateRecord("HpiRecord", "PARAMETERS", "JUNK", 5)
+        dms.CreateRecord("HpiRecord", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.CreateRecordOnly)
         ' The name must match the one given to CreateRecord just above; a different name would
         ' store the record somewhere else.
         dms.record("HpiRecord") = HpiRecord
