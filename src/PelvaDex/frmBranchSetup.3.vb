@@ -97,7 +97,7 @@ Partial Public Class frmBranchSetup
             CbxDefaultSkill.Items.Add(dms.get_data("result", 1, k, 0))
         Next k
 
-        dms.createrecord("DefaultSkill", "PARAMETERS", "DEFAULT.SKILL", 1)
+        dms.createrecord("DefaultSkill", "PARAMETERS", "DEFAULT.SKILL", DorleVo.clsDmsData.ReadAction.ReadRecord)
         If dms.get_data("DefaultSkill", 1, 1, 0) <> "" Then
             ' DEFAULT.SKILL holds a 1-based position in the job type list, not a name. For
             ' example, a stored "3" selects the third item (index 2). Save writes SelectedIndex +
@@ -471,7 +471,7 @@ Partial Public Class frmBranchSetup
         'Purpose: This will create a new branch with the click of the button "Create"
 
         Try
-            dms.createrecord("BranchList", "PARAMETERS", "BRANCHES.ALL", 1)
+            dms.createrecord("BranchList", "PARAMETERS", "BRANCHES.ALL", DorleVo.clsDmsData.ReadAction.ReadRecord)
             ' Attribute 1 of BRANCHES.ALL is the branch count, and the incremented count becomes
             ' the new branch number. Names sit one attribute further on, so a count of 4 becomes 5
             ' and the name goes into attribute 6.
@@ -484,7 +484,7 @@ Partial Public Class frmBranchSetup
             dms.WriteRecord("BranchList")
 
             dms.set_data("BranchNo", 1, 0, 0, dms.get_datanumeric("BranchList", 1, 0, 0))
-            dms.createrecord("BranchList2", "PARAMETERS", "BRANCH.LIST", 1)
+            dms.createrecord("BranchList2", "PARAMETERS", "BRANCH.LIST", DorleVo.clsDmsData.ReadAction.ReadRecord)
             ' BRANCH.LIST keeps branch names as values of attribute 1, indexed by branch number,
             ' so value 5 holds branch 5.
             If dms.get_data("BranchList2", 1, dms.get_datanumeric("BranchList", 1, 0, 0), 0) = "" Then

@@ -6,7 +6,7 @@ Public Class frmClearDown
         ' The three lookups bind to the "tmp" record (fields 1, 2 and 3 by their Amc), so it must
         ' exist before any of them raises Changed.
         dms.CreateRecordOnly("tmp")
-        dms.createrecord("Vehicle", "PARAMETERS", "JUNK", CType(5, clsDmsData.ReadAction))
+        dms.createrecord("Vehicle", "PARAMETERS", "JUNK", clsDmsData.ReadAction.CreateRecordOnly)
         clear()
     End Sub
     Private Sub ddlMake_Changed() Handles ddlMake.Changed
