@@ -225,7 +225,7 @@ Partial Public Class frmCreateAppointment
 
             ''--Creating appointment--''
             dms.data("Jobcard", 4) = _BranchNo
-            dms.createrecord("Result", "PARAMETERS", "JUNK", 5)
+            dms.createrecord("Result", "PARAMETERS", "JUNK", clsDmsData.ReadAction.CreateRecordOnly)
             Dim s = dms.record("Jobcard").StringVal.Split(clsDmsData.AM)
             dms.record("Result") = dms.CallProg("WIN.WORKS.CREATE.APPOINTMENT", dms.record("Jobcard"))
             s = dms.record("Result").StringVal.Split(clsDmsData.AM)
@@ -474,7 +474,7 @@ Partial Public Class frmCreateAppointment
             ' The email is only sent when JobCard 28,2 is "1". The template comes from the
             ' per-branch parameter WORKS.APPOINTMENT.EMAIL.<branch>.
             If dms.data("JobCard", 28, 2) = "1" Then
-                dms.createrecord("EmailText", "PARAMETERS", "WORKS.APPOINTMENT.EMAIL." & _BranchNo, 1)
+                dms.createrecord("EmailText", "PARAMETERS", "WORKS.APPOINTMENT.EMAIL." & _BranchNo, clsDmsData.ReadAction.ReadRecord)
                 Dim strMessage = dms.data("EmailText", 1, 0)
                 strMessage = TextReplace(strMessage, "{Reg}", dms.data("JobCard", 2))
                 strMessage = TextReplace(strMessage, "{Make}", dms.data("CustomerDetails", 6, 1))

@@ -9,8 +9,8 @@ Public Class frmDmsOnlineParams
         ' The branch number is part of the record key, so each branch keeps its own job list and
         ' settings, while the paramsGlob record below is shared by all branches. The names must
         ' match the RecordName set on the bound fields.
-        dms.createrecord("params", "PARAMETERS", "WEBSVC.BOOKINGS.PARAMS." & dmsuser.BranchNo, 1)
-        dms.createrecord("paramsGlob", "PARAMETERS", "WEBSVC.BOOKINGS.PARAMS.GLOBAL", 1)
+        dms.createrecord("params", "PARAMETERS", "WEBSVC.BOOKINGS.PARAMS." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
+        dms.createrecord("paramsGlob", "PARAMETERS", "WEBSVC.BOOKINGS.PARAMS.GLOBAL", DorleVo.clsDmsData.ReadAction.ReadRecord)
         populate()
 
     End Sub

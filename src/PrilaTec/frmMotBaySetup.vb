@@ -42,7 +42,7 @@ Public Class frmMotBaySetup
 RefreshData:
             ' Save the previous skill's edits before CurrentSkill is reloaded for the new one.
             dms.WriteRecord("CurrentSkill")
-            dms.createrecord("CurrentSkill", "PARAMETERS", "WHILE.YOU.WAIT.BAYS." & dmsuser.BranchNo & "." & SkillIndex, CType(1, DorleVo.clsDmsData.ReadAction))
+            dms.createrecord("CurrentSkill", "PARAMETERS", "WHILE.YOU.WAIT.BAYS." & dmsuser.BranchNo & "." & SkillIndex, DorleVo.clsDmsData.ReadAction.ReadRecord)
             dms.RefreshControls()
             ' A single empty field means no saved parameters, so clear the boxes rather than show
             ' the previous skill's values.
@@ -60,9 +60,9 @@ RefreshData:
         SkillIndexs = New List(Of String)
         dms.WriteRecord("JobTypes")
         dms.WriteRecord("CurrentSkill")
-        dms.createrecord("JobTypes", "PROFILE.TABLES", "JOB.TYPES", CType(1, DorleVo.clsDmsData.ReadAction))
+        dms.createrecord("JobTypes", "PROFILE.TABLES", "JOB.TYPES", DorleVo.clsDmsData.ReadAction.ReadRecord)
         ' Parameters are kept per branch and per skill, keyed by that JOB.TYPES position.
-        dms.createrecord("CurrentSkill", "PARAMETERS", "WHILE.YOU.WAIT.BAYS." & dmsuser.BranchNo & "." & SkillIndex, CType(1, DorleVo.clsDmsData.ReadAction))
+        dms.createrecord("CurrentSkill", "PARAMETERS", "WHILE.YOU.WAIT.BAYS." & dmsuser.BranchNo & "." & SkillIndex, DorleVo.clsDmsData.ReadAction.ReadRecord)
         dms.CreateRecordOnly("SkillList")
         For i = 1 To dms.Dcount("JobTypes", 1, 0)
             If dms.data("JobTypes", 2, i, 0) = "1" Then

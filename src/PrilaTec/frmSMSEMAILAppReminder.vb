@@ -16,7 +16,7 @@ Public Class frmSMSEMAILAppReminder
         ' form uses this shifted row.
         _numRec = numrec + 1
 
-        dms.createrecord("SmsReminder", "PARAMETERS", "WORKS.APPOINTMENT.SMS.REMINDERS." & dmsuser.BranchNo, 1)
+        dms.createrecord("SmsReminder", "PARAMETERS", "WORKS.APPOINTMENT.SMS.REMINDERS." & dmsuser.BranchNo, DorleVo.clsDmsData.ReadAction.ReadRecord)
 
     End Sub
 

@@ -495,8 +495,8 @@ Partial Public Class frmWorkshopJobProcessing
 
             UpdateJob()
 
-            dms.CreateRecord("Result", "PARAMETERS", "JUNK", 5)
-            dms.CreateRecord("TmpCancel", "PARAMETERS", "JUNK", 5)
+            dms.CreateRecord("Result", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.CreateRecordOnly)
+            dms.CreateRecord("TmpCancel", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.CreateRecordOnly)
 
             dms.data("TmpCancel", 1, 0, 0) = _jobNo
             dms.data("TmpCancel", 2, 0, 0) = dmsuser.StaffNo
@@ -721,7 +721,7 @@ Partial Public Class frmWorkshopJobProcessing
             ' AUTHORITY.NUMBERS is set. A wrong entry stops silently, and an unset keyword lets
             ' invoicing go ahead.
             If dms.data("Jobcard", 66, 0, 0) = "" Then
-                dms.createrecord("Keywords", "PARAMETERS", "AUTHORITY.NUMBERS", 1)
+                dms.createrecord("Keywords", "PARAMETERS", "AUTHORITY.NUMBERS", DorleVo.clsDmsData.ReadAction.ReadRecord)
                 If dms.data("Keywords", 27, 0, 0) <> "" Then
                     If DmsMsgbox("No technicians clocking on the job. Please provide keyword to continue invoicing.", MsgBoxStyle.OkCancel, "") = MsgBoxResult.Cancel Then
                         Exit Sub
