@@ -559,7 +559,7 @@ Partial Public Class FrmViewVehicleStatus
             Exit Sub
         End If
         'EOL=5
-        dms.createrecord("VehicleUpdate", "PARAMETERS", "JUNK", 5)
+        dms.createrecord("VehicleUpdate", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.CreateRecordOnly)
         dms.data("VehicleUpdate", 1, 0, 0) = _stockNo
         ' The staff number goes in slot 210. It is set before the loop, and the loop writes
         ' Vehicle field i into slot i + 1.
@@ -652,7 +652,7 @@ Partial Public Class FrmViewVehicleStatus
 
         salesorder = dms.data("Vehicle", 16, 0, 0)
         ' This replaces the "SalesOrder" record with the quote for the current order number.
-        dms.createrecord("SalesOrder", "VEHICLES.QUOTES", salesorder, 1)
+        dms.createrecord("SalesOrder", "VEHICLES.QUOTES", salesorder, DorleVo.clsDmsData.ReadAction.ReadRecord)
         ' Only field 115 equal to "1" counts as approved.
         If dms.data("SalesOrder", 115, 0, 0) = "1" Then
             Return True
