@@ -12,7 +12,7 @@ Public Class frmMainFinanceRates
         Call dms.set_data("Name", 1, 0, 0, CompanyName)
         ' The controls bound to "Finance" read and write this record, loaded from PARAMETERS under
         ' "FINANCE." plus FinRef.
-        Call dms.createrecord("Finance", "PARAMETERS", "FINANCE." & FinRef, 1)
+        Call dms.createrecord("Finance", "PARAMETERS", "FINANCE." & FinRef, DorleVo.clsDmsData.ReadAction.ReadRecord)
 
     End Sub
     Private Sub frmMainFinanceRates_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
