@@ -65,7 +65,7 @@ Public Class frmDepreciationImport
         Dim dateIndex As Integer = Array.IndexOf(columns, "Date")
 
         If dateIndex = -1 Then
-            DmsMsgbox("No 'Date' column in file!", 16, "Invalid File!")
+            DmsMsgbox("No 'Date' column in file!", MsgBoxStyle.Critical, "Invalid File!")
             DmsButton2.Enabled = True
             DmsButton3.Enabled = True
             Exit Sub
@@ -94,13 +94,13 @@ Public Class frmDepreciationImport
                     If dms.InputBox("Keyword", "Enter Keyword to authorise Date - prior to last closed Nominal Ledger Period") = dms.data("NominalBackPostCode", 12) Then
                         Continue For
                     Else
-                        DmsMsgbox("Invalid code entered!", 16, "Invalid Code!")
+                        DmsMsgbox("Invalid code entered!", MsgBoxStyle.Critical, "Invalid Code!")
                         DmsButton2.Enabled = True
                         DmsButton3.Enabled = True
                         Exit Sub
                     End If
                 Else
-                    DmsMsgbox("Invalid Date in file!", 16, "Invalid Date!")
+                    DmsMsgbox("Invalid Date in file!", MsgBoxStyle.Critical, "Invalid Date!")
                     DmsButton2.Enabled = True
                     DmsButton3.Enabled = True
                     Exit Sub
