@@ -354,12 +354,12 @@ Partial Public Class frmDmsAssetsMaintainAsset
     Private Sub UpdateData()
 
         Dim i As Integer = 0
-        Dim int_ubound As Integer = 141
+        Dim int_ubound As Integer = dms.Dcount("asset", 0, 0)
 
         If Not dms.RecordExists("updaterec") Then dms.CreateRecordOnly("updaterec")
 
         ' Unchanged fields go out empty, so a field cleared to empty is sent the same way as a
-        ' field left alone. Only fields 2 to 141 are compared and sent. Backup is not
+        ' field left alone. Fields 2 to the asset record's last are compared and sent. Backup is not
         ' refreshed after the call, so a second call sends the same changes again.
         If dms.record("Backup").StringVal = dms.record("asset").StringVal Then Exit Sub
 

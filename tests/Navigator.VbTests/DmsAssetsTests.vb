@@ -256,4 +256,17 @@ Public Class DmsAssetsTests
         ' The new licence starts the day after the old expiry and ends a year on, at the end of the month before.
         Assert.Equal({"A100", "12", day(#4/1/2025#), day(#3/31/2026#), "165", "7"}, data.Take(6))
     End Sub
+
+    <Fact>
+    Public Sub SendsTheAnnualMaintenanceOfAnAsset()
+        Dim data = CallOf("Asset Maintenance", "WIN.ASSETS.SET", New Dictionary(Of String, String) From {{"WIN.ASSETS.GET", "A100"}},
+                          Sub(f) Click(f, "barBtnNew"),
+                          Sub(f)
+                              Dim asset = Mdi(f, "frmDmsAssetsMaintainAsset")
+                              asset.dms.data("asset", 142) = "1200"
+                              asset.Close()
+                          End Sub).Split("þ"c)
+        Assert.Equal("1200", data.ElementAtOrDefault(141))
+    End Sub
+
 End Class
