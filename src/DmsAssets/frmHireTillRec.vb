@@ -16,9 +16,9 @@ Public Class frmHireTillRec
     Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
 
     End Sub
-    Private Sub btnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReport.Click
+    Private Async Sub btnReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReport.Click
 
-        Populate()
+        Await Populate()
 
         'Enable close button
         btnClose.Enabled = True
@@ -37,9 +37,9 @@ Public Class frmHireTillRec
 
 
     End Sub
-    Private Sub Populate()
-        DmsReport.PopulateCallAsync("WIN.HIRE.TILL.REC", dms.record("Report"), False)
-    End Sub
+    Private Function Populate() As Task
+        Return DmsReport.PopulateCallAsync("WIN.HIRE.TILL.REC", dms.record("Report"), False)
+    End Function
     Private Sub DmsReport_RowSelected(ByVal RowNo As Integer) Handles DmsReport.RowSelected
 
         ' A leading "#" in the first column marks the till as closed, so no update form opens.

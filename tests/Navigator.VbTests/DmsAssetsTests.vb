@@ -269,4 +269,24 @@ Public Class DmsAssetsTests
         Assert.Equal("1200", data.ElementAtOrDefault(141))
     End Sub
 
+    <Fact>
+    Public Sub KeepsCloseTillOffForAClosedTill()
+        Dim messages As New List(Of String), closeOn = True
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("TillýAmount", "#1ý100")}})
+            RunRow("Hire System", Function(f, n)
+                                      Dim till = f.MdiChildren.OfType(Of frmHireTillRec).FirstOrDefault()
+                                      Select Case n
+                                          Case 0 : Click(f, "btnTillRec")
+                                          Case 1 : If till Is Nothing Then Return False
+                                              Press(till, "btnReport")
+                                          Case 2 : Return DmsPurchaseOrderTests.Child(Of DmsReport)(till, "DmsReport").DataRowCount > 0
+                                          Case Else
+                                              closeOn = DmsPurchaseOrderTests.Child(Of DmsButton)(till, "btnClose").Enabled
+                                              f.Close()
+                                      End Select
+                                      Return True
+                                  End Function, messages)
+        End Using
+        Assert.False(closeOn)
+    End Sub
 End Class
