@@ -170,6 +170,27 @@ namespace Navigator.Tests
 			portal.Dispose();
 		}
 
+		// The declaration is closed without choosing Yes: nothing is sent to HMRC and the portal stays open.
+		[Fact]
+		public void DoesNotSubmitWhenTheDeclarationIsClosed()
+		{
+			var portal = OpenPortal();
+			var view = portal.CurrentVatReturnView;
+			var submit = view.Controls.Find("BtnSubmitVatReturn", true).Single();
+			Pump(() => view.Controls.Find("tbHmrcDueDate", true).Single().Text != "");
+			using (var dialogs = new System.Windows.Forms.Timer { Interval = 50 })
+			{
+				dialogs.Tick += (s, e) => Application.OpenForms.Cast<Form>().Where(f => f.Text == "Declaration" || f is FrmCloseVatPeriodDialog).ToList().ForEach(f => f.Close());
+				dialogs.Start();
+				((Button)submit).PerformClick();
+				Run(Task.Delay(1000));
+			}
+
+			Assert.DoesNotContain(_hmrc.Requests, r => r.Method == "POST");
+			Assert.True(portal.Visible);
+			portal.Dispose();
+		}
+
 		[Fact]
 		public void ShowsObligationsLiabilitiesPaymentsAndAPastReturnWithItsReceipt()
 		{

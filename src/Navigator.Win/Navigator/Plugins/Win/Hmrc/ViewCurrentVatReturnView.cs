@@ -117,8 +117,8 @@ namespace Navigator.Plugins.Win.Hmrc
 
             var res = DevExpress.XtraEditors.XtraMessageBox.Show(args);
 
-            // Any result other than an explicit No goes ahead with submission, not only Yes.
-            if (res != DialogResult.No)
+            // Only an explicit Yes goes ahead with submission; closing the dialog does not.
+            if (res == DialogResult.Yes)
             {
                 if (await SubmitVatReturnAsync())
                 {
