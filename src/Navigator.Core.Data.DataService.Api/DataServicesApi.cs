@@ -191,9 +191,9 @@ namespace Navigator.Core.Data.DataService.Api
         //  [0x0D][carriagereturn] becomes [Utf32fe]
         //  [0x0A][newline] becomes [Utf32fd]
         //  [0x09] becomes [Utf32fc]
-        //  /r -> [Utf32fe]
-        //  /n -> [Utf32fd]
-        //  /t -> [Utf32fc]
+        //  \r -> [Utf32fe]
+        //  \n -> [Utf32fd]
+        //  \t -> [Utf32fc]
         //
         public async Task<string> CallProgAsync(string progName, string progParams)
         {
@@ -219,8 +219,8 @@ namespace Navigator.Core.Data.DataService.Api
                 string vCallProgResults = await response.Content.ReadAsStringAsync();   
                 // now, replace the control characters w/ the unicode chars
                 var vConvertedReplaced = vCallProgResults.Replace(Char.ConvertFromUtf32(0x0D), Char.ConvertFromUtf32(0xFE)).Replace(Char.ConvertFromUtf32(0x0A), Char.ConvertFromUtf32(0xFD)).Replace(Char.ConvertFromUtf32(0x09), Char.ConvertFromUtf32(0xFC));
-                // also must escape /r and /n and /t
-                vConvertedReplaced = vConvertedReplaced.Replace("/r", Char.ConvertFromUtf32(0xFE)).Replace("/n", Char.ConvertFromUtf32(0xFD)).Replace("/t", Char.ConvertFromUtf32(0xFC));
+                // also must escape \r and \n and \t
+                vConvertedReplaced = vConvertedReplaced.Replace("\\r", Char.ConvertFromUtf32(0xFE)).Replace("\\n", Char.ConvertFromUtf32(0xFD)).Replace("\\t", Char.ConvertFromUtf32(0xFC));
                 return vConvertedReplaced;
             }
             catch (Exception)

@@ -76,6 +76,17 @@ namespace Navigator.Tests
 			}
 		}
 
+		// A reply holding a path with a forward slash before r, n or t comes back unchanged over REST.
+		[Fact]
+		public async Task KeepsForwardSlashesInARestReply()
+		{
+			using (var server = new LocalDmsServer("RestV2"))
+			{
+				var service = ClientApi.Transport.Rest.RestTransportDataService.Create(new ConnectionSettings { BaseUrl = server.BaseUrl });
+				Assert.Equal("WIN.GETDOCþ/reports/new/tax.pdf", await service.CallProgAsync("WIN.GETDOC", "/reports/new/tax.pdf"));
+			}
+		}
+
 		// Every clsDmsData makes its own socket transport: a second one calls the server like the first.
 		[Fact]
 		public async Task SecondSocketTransportCallsTheServer()
