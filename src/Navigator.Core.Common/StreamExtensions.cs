@@ -37,11 +37,11 @@ namespace Navigator.Core.Common
         /// <param name="objectToWrite">object to convert to json</param>
         public static void SerializeToJsonAndWrite<T>(this Stream stream, T objectToWrite)
         {
-            // The check is on CanRead even though this method writes.
+            // Rejects null or read-only streams before any writer is created.
             if (stream == null)
                 throw new ArgumentNullException("stream");
-            if (!stream.CanRead)
-                throw new NotSupportedException("Can't read from this stream.");
+            if (!stream.CanWrite)
+                throw new NotSupportedException("Can't write to this stream.");
             // leaveOpen is true, so the caller's stream stays usable after the writer is disposed.
             using (var sreader = new StreamWriter(stream, new UTF8Encoding(), 1024, true))
             using (var writer = new JsonTextWriter(sreader))

@@ -59,6 +59,17 @@ namespace Navigator.Tests
 			}
 		}
 
+		// An object is written as JSON to a stream that can only be written, such as an upload body.
+		[Fact]
+		public void WritesJsonToAWriteOnlyStream()
+		{
+			var file = Path.GetTempFileName();
+			using (var stream = new FileStream(file, FileMode.Create, FileAccess.Write))
+				stream.SerializeToJsonAndWrite(new[] { 1, 2 });
+			Assert.Equal("[1,2]", File.ReadAllText(file));
+			File.Delete(file);
+		}
+
 		[Fact]
 		public void RefusesMissingSettingsFileAndReadsAStagingLineOf1()
 		{
