@@ -57,7 +57,7 @@ Public Class ApiView
 
     Private Sub DmsButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmsButton2.Click
         Try
-            Dim strWSiteUrl As String = "http://api.example/DmsNavigator.NavigatorWebService.svc/"
+            Dim strWSiteUrl As String = "https://api.example/DmsNavigator.NavigatorWebService.svc/"
             Dim strMethod As String = "GetApiAliveXml/"
             BranchNumber = CStr(dmsuser.BranchNo)
             ' Uses the text box contents, so an edited key is what gets tested; the branch number
