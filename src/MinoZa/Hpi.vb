@@ -650,8 +650,8 @@ Public Class Hpi : Implements IDisposable
 
         Try
             Dim service As New QualaVelWebService.QualaVelService
-            Dim iReg As DateTime = New DateTime(RegDate)
-            Dim idate As DateTime = New DateTime(DateFrom)
+            Dim iReg As DateTime = MakeDateFromString(RegDate)
+            Dim idate As DateTime = MakeDateFromString(DateFrom)
 
             Dim imile As Integer = 0
             Dim Results As String = String.Empty

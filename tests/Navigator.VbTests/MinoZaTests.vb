@@ -193,4 +193,19 @@ Public Class MinoZaTests
             Assert.Null(mot.Result)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub GivesAnLcvValuationForADayMonthYearDate()
+        NavigatorMainWindowTests.LogInStaff7()
+        WriteItem("PARAMETERS", "EXPERIAN.CDC", "solvatixýACC9")
+        Using service As New WebService(Function(r) WebService.Soap("<CapNetworkValuationResponse xmlns=""http://vehicle-lookup.example/""><CapNetworkValuationResult>9000þ8000</CapNetworkValuationResult></CapNetworkValuationResponse>"))
+            Settings()("MinoZa_vrm2_QualaVelWebService_QualaVelService") = service.Url & "QualaVelService.asmx"
+            Try
+                Assert.Equal({"9000", "8000"}, New Hpi().LcvValuation("CAP1", "01/02/2020", "17/12/2026", "12000", vrm2.QualaVelWebService.SolvaTixVersions.CapNetwork))
+                Assert.Contains("2020-02-01T00:00:00", service.Requests.Single())
+            Finally
+                Settings()("MinoZa_vrm2_QualaVelWebService_QualaVelService") = "http://vehicle-lookup.example/QualaVelService.asmx"
+            End Try
+        End Using
+    End Sub
 End Class
