@@ -110,7 +110,7 @@ Public Class DmsEmail
 
             For Each _add In Bcc
                 If _builder.Length > 0 Then _builder.Append(Environment.NewLine)
-                _builder.Append("To: """ + _add.DisplayName + """ <" + _add.Address + ">")
+                _builder.Append("Bcc: """ + _add.DisplayName + """ <" + _add.Address + ">")
             Next
 
             If _builder.Length > 0 Then _builder.Append(Environment.NewLine)

@@ -267,6 +267,18 @@ Public Class EvlaToTests
             Assert.Equal("12", jangoMail.GroupId("MOT"))
         End Using
     End Sub
+
+    ' A saved e-mail lists its blind-copy recipients under Bcc, apart from those it is sent to.
+    <Fact>
+    Public Sub SavesBlindCopyRecipientsUnderBcc()
+        Dim path = IO.Path.Combine(FolderHelper.TempDocsDirectory, "saved.eml")
+        Using email As New DmsEmail
+            email.AddTo("Mr Smith", "smith@example.com")
+            email.AddBCC("Ann Office", "ann@dealer.example")
+            email.SaveToFile(path)
+        End Using
+        Assert.Equal({"To: ""Mr Smith"" <smith@example.com>", "Bcc: ""Ann Office"" <ann@dealer.example>"}, File.ReadAllLines(path).Take(2))
+    End Sub
 End Class
 
 ''' <summary>The workstation folders of the program (as its start leaves them) and server forms.</summary>
