@@ -108,8 +108,9 @@ Public Class frmAllocateJobs
     Private Sub tvJobList_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvJobList.AfterSelect
         Try
             If _NoJobListAfterSelect Then Exit Sub
-            If CStr(e.Node.Tag).StartsWith("P") Then
-                SelectedPart = CStr(e.Node.Tag).Remove(0, 1)
+            If CStr(e.Node.Tag).StartsWith("L") Then
+                SelectedRequest = CStr(e.Node.Tag).Remove(0, 1).Split(":"c)(0)
+                SelectedPart = CStr(e.Node.Tag).Split(":"c)(1)
                 btnUnallocate.Enabled = True
                 btnAllocate.Enabled = False
             Else
@@ -215,6 +216,13 @@ Public Class frmAllocateJobs
             dms.data("Jobcard", 27, _RequestNo, TempLine) = dms.data("Jobcard", 27, SelectedRequest, PartLine)
             dms.data("Jobcard", 19, _RequestNo, TempLine) = dms.data("Jobcard", 19, SelectedRequest, PartLine)
             dms.data("Jobcard", 10, _RequestNo, TempLine) = dms.data("Jobcard", 10, SelectedRequest, PartLine)
+            dms.Delete("Jobcard", 7, SelectedRequest, PartLine)
+            dms.Delete("Jobcard", 8, SelectedRequest, PartLine)
+            dms.Delete("Jobcard", 9, SelectedRequest, PartLine)
+            dms.Delete("Jobcard", 10, SelectedRequest, PartLine)
+            dms.Delete("Jobcard", 11, SelectedRequest, PartLine)
+            dms.Delete("Jobcard", 19, SelectedRequest, PartLine)
+            dms.Delete("Jobcard", 27, SelectedRequest, PartLine)
 
             PopulateData()
         Catch ex As Exception

@@ -811,4 +811,20 @@ Public Class PrilaTecTests
         End Try
         Assert.Equal("-150", saved.Split("þ"c)(71))
     End Sub
+
+    ' Line 1 of request 1, picked in the tree and unallocated, goes back to the unallocated request (2) alone.
+    <Fact>
+    Public Sub AJobLinePickedInTheTreeIsUnallocated()
+        Dim card = String.Join("þ", Enumerable.Range(1, 152).Select(Function(i) If(i = 5, "ServiceýSpare", If(i = 7, "L", If(i = 8, "Oil change", If(i = 152, "2", ""))))))
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = CloseAll(Sub(f)
+                                    Dim tree = DmsPurchaseOrderTests.Child(Of TreeView)(f, "tvJobList")
+                                    tree.SelectedNode = tree.Nodes(0).Nodes(0)
+                                    Press(f, "btnUnallocate")
+                                End Sub),
+              form As New frmAllocateJobs(New PrideRel.DynamicArray With {.StringVal = card})
+            form.ShowDialog()
+            Assert.Equal({"ýL", "ýOil change"}, form.JobCard.StringVal.Split("þ"c).Skip(6).Take(2))
+        End Using
+    End Sub
 End Class
