@@ -92,6 +92,7 @@ Partial Public Class frmCreateAppointment
         ' Source field 47 lands in target field 45. The indexes differ on purpose between the two
         ' records.
         dms.set_data("Jobcard", 45, 0, 0, dms.get_data("ExistingJobCard", 47, 0, 0))
+        SetCustomerId(customerRecord)
         ' This checks only RequestNo, so a nonzero request with JobLine 0 still counts as a rebook
         ' even though no request fields were copied.
         If RequestNo <> 0 Then

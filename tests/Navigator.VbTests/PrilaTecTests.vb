@@ -827,4 +827,15 @@ Public Class PrilaTecTests
             Assert.Equal({"ýL", "ýOil change"}, form.JobCard.StringVal.Split("þ"c).Skip(6).Take(2))
         End Using
     End Sub
+
+    ' Rebooking a line of a job opens the appointment on that job's customer (C1).
+    <Fact>
+    Public Sub RebookingAJobLineOpensOnTheJobsCustomer()
+        Dim card = String.Join("þ", Enumerable.Range(1, 8).Select(Function(i) If(i = 1, "C1", If(i = 5, "Service", If(i = 8, "Oil change", "")))))
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.WORKS.APPOINTMENT.CHECKS", "þþþþþMRýSMITH"}}),
+              driver = CloseAll(),
+              form As New frmCreateAppointment(New PrideRel.DynamicArray With {.StringVal = card}, 1, 1)
+            Assert.Equal(("C1", "MR SMITH"), (CStr(form.dms.data("Jobcard", 1)), CStr(form.dms.data("Jobcard", 46))))
+        End Using
+    End Sub
 End Class
