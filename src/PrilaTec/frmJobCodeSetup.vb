@@ -49,17 +49,19 @@ Public Class frmJobCodeSetup
             ' key as a constructor argument.
             newjob = dms.GetNextNumber("JOB.TEXT")
             Dim job As New frmJobSetup(dms.Data("JobPage", 1), newjob)
-            job.ShowDialog()
+            Dim saved As Boolean = job.ShowDialog() = DialogResult.OK
             ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
             Try
                 job.Dispose() : job = Nothing
             Catch
             End Try
-            ' The page's list record is created and the new job number written into field 1, so it
-            ' shows in the jobs list after Populate.
-            dms.CreateRecord("JobPageList", "JOB.GROUPS", dms.Data("JobPage", 1))
-            dms.Data("JobPageList", 1, -1) = newjob
-            dms.WriteRecord("JobPageList")
+            ' Once the job is saved, the page's list record is created and the new job number written
+            ' into field 1, so it shows in the jobs list after Populate.
+            If saved Then
+                dms.CreateRecord("JobPageList", "JOB.GROUPS", dms.Data("JobPage", 1))
+                dms.Data("JobPageList", 1, -1) = newjob
+                dms.WriteRecord("JobPageList")
+            End If
             Populate()
         Catch ex As Exception
             WriteDiagnostics("frmJobCodeSetup.vb_btnCreate_Click - Error: " & ex.Message)

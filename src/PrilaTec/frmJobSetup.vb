@@ -44,6 +44,7 @@ Public Class frmJobSetup
             dms.set_data("Job", 5, 0, 0, CStr(_JobPage))
             dms.WriteRecord("Job")
             ' The form closes only if the write did not throw.
+            Me.DialogResult = DialogResult.OK
             Me.Close()
 
         Catch ex As Exception

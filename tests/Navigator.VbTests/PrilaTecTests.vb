@@ -838,4 +838,26 @@ Public Class PrilaTecTests
             Assert.Equal(("C1", "MR SMITH"), (CStr(form.dms.data("Jobcard", 1)), CStr(form.dms.data("Jobcard", 46))))
         End Using
     End Sub
+
+    ' A standard job created on page 9 and closed without saving stays off the page's list.
+    <Fact>
+    Public Sub AJobClosedWithoutSavingStaysOffThePageList()
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.GET.NEXT.NUMBER", "77"}}),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If TypeOf f Is frmJobSetup Then f.Close() : Return True
+                                                       If n = 0 Then Return Click(f, "btnStdJobCodes")
+                                                       Dim codes = f.MdiChildren.OfType(Of frmJobCodeSetup).FirstOrDefault()
+                                                       If codes Is Nothing Then Return False
+                                                       codes.dms.data("JobPage", 1) = "9"
+                                                       Press(codes, "btnCreate")
+                                                       f.Close()
+                                                       Return True
+                                                   End Function, New List(Of String))
+            OpenFromMenu("Workshop Setup")
+            Assert.Equal("JOB.TEXT", CallOf(answers, "WIN.GET.NEXT.NUMBER").TrimEnd("þ"c))
+        End Using
+        Dim dms As New DorleVo.clsDmsData
+        dms.createrecord("List", "JOB.GROUPS", "9", DorleVo.clsDmsData.ReadAction.ReadRecord)
+        Assert.Equal("", dms.record("List").StringVal)
+    End Sub
 End Class
