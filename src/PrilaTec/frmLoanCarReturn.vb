@@ -109,7 +109,7 @@ Public Class frmLoanCarReturn
         ' Any failure opening the notes form is logged, not raised to the caller.
         Try
             Dim frmNotes As New frmLoanCarsNotes()
-            frmNotes.CarId = _data(0)
+            frmNotes.CarId = LoanCarRec
             frmNotes.ShowDialog()
             Try
                 frmNotes.Dispose()

@@ -387,6 +387,7 @@ Partial Public Class frmWorkshopJobProcessing
             If dms.data("JobCard", 14, 1) = "" Then Exit Sub
             Dim frm As New frmLoanCarReturn
             frm.Description = dms.data("JobCard", 14, 2) & " " & dms.data("JobCard", 14, 25)
+            frm.LoanCarRec = dms.data("JobCard", 14, 1)
             frm.ShowDialog()
 
             ' Only an OK close records the return. Any other close just disposes the dialog.

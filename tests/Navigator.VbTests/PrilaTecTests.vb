@@ -860,4 +860,32 @@ Public Class PrilaTecTests
         dms.createrecord("List", "JOB.GROUPS", "9", DorleVo.clsDmsData.ReadAction.ReadRecord)
         Assert.Equal("", dms.record("List").StringVal)
     End Sub
+
+    ' The Notes button on returning the job's loan car (LC1) lists that car's notes.
+    <Fact>
+    Public Sub TheLoanCarReturnShowsTheNotesOfTheJobsCar()
+        Dim card = String.Join("þ", Enumerable.Range(1, 51).Select(Function(i) If(i = 14, "LC1ýFORD", If(i = 51, "Jobý3", ""))))
+        Privileged("980")
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.WORKS.SCREEN.DATA", card}}),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                           If TypeOf f Is frmLoanCarReturn AndAlso n = 0 Then f.BeginInvoke(Sub() Press(f, "DmsButton3")) : Return True
+                                                           If TypeOf f Is frmWorkshopJobProcessing AndAlso n = 0 Then
+                                                               ' The user opens the Scheduling tab, then clicks Return Car.
+                                                               If CType(f, frmWorkshopJobProcessing).dms.data("Jobcard", 51, 2) <> "3" Then Return False
+                                                               CType(DmsPurchaseOrderTests.Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = CType(DmsPurchaseOrderTests.Member(f, "tabScheduling"), DevExpress.XtraTab.XtraTabPage)
+                                                               Return True
+                                                           End If
+                                                           If TypeOf f Is frmWorkshopJobProcessing AndAlso n = 1 Then Return Click(f, "btnReturnCar")
+                                                           f.Close()
+                                                           Return True
+                                                       End Function, New List(Of String)),
+                  form As New frmWorkshopJobProcessing("1234." & Branch)
+                form.ShowDialog()
+                Assert.Equal("LC1", CallOf(answers, "WIN.LOANCARS.GETNOTES"))
+            End Using
+        Finally
+            Privileged()
+        End Try
+    End Sub
 End Class
