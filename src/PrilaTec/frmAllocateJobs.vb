@@ -253,14 +253,17 @@ Public Class frmAllocateJobs
                 ' While _NoPopulate is set, the PopulateData call inside allocateLabourLine
                 ' returns at once.
                 _NoPopulate = True
+                ' Each line moved shifts the later unallocated lines up by one.
+                Dim moved As Integer = 0
 
                 For Each tRowNo In tblParts.RowsSelected
                     ' A row that fails is skipped so the remaining selected rows are still
                     ' processed.
                     Try
-                        SelectedPart = tblParts.data(tRowNo, 1, 1)
-                        SelectedQty = tblParts.data(tRowNo, 4, 1)
+                        SelectedPart = tblParts.data(tRowNo, 1, 1) - moved
+                        SelectedQty = Val(tblParts.data(tRowNo, 4, 1))
                         allocateLabourLine(SelectedPart)
+                        moved += 1
                     Catch
                     End Try
                 Next

@@ -888,4 +888,23 @@ Public Class PrilaTecTests
             Privileged()
         End Try
     End Sub
+
+    ' Unallocated lines A and B (of A, B, C) are picked together and allocated to request 1.
+    <Fact>
+    Public Sub PickedUnallocatedLinesAreAllocatedTogether()
+        Dim card = String.Join("þ", Enumerable.Range(1, 152).Select(Function(i) If(i = 5, "ServiceýSpare", If(i = 7, "ýLüLüL", If(i = 8, "ýAüBüC", If(i = 152, "2", ""))))))
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = CloseAll(Sub(f)
+                                    Dim tree = DmsPurchaseOrderTests.Child(Of TreeView)(f, "tvJobList")
+                                    tree.SelectedNode = tree.Nodes(0)
+                                    Dim grid = CType(DmsPurchaseOrderTests.Member(DmsPurchaseOrderTests.Member(f, "tblParts"), "myDataGrid"), ListView)
+                                    grid.Items(0).Selected = True
+                                    grid.Items(1).Selected = True
+                                    Press(f, "btnAllocate")
+                                End Sub),
+              form As New frmAllocateJobs(New PrideRel.DynamicArray With {.StringVal = card})
+            form.ShowDialog()
+            Assert.Equal({"LüLýL", "AüBýC"}, form.JobCard.StringVal.Split("þ"c).Skip(6).Take(2))
+        End Using
+    End Sub
 End Class
