@@ -10,7 +10,7 @@ Public Class frmTechniciansClockOnJob
         _ValetersScreen = ValetersScreen
     End Sub
     Private _preload As Boolean = False
-    Private Sub frmTechniciansClockOnJob_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Async Sub frmTechniciansClockOnJob_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
             dms.CreateRecordOnly("Technician")
@@ -25,7 +25,7 @@ Public Class frmTechniciansClockOnJob
             Else
                 dms.data("tmp", 4) = 0
             End If
-            rptSchedule.PopulateCallAsync("WIN.WORKS.SCHEDULED.JOBS", dms.record("tmp"))
+            Await rptSchedule.PopulateCallAsync("WIN.WORKS.SCHEDULED.JOBS", dms.record("tmp"))
             ' Preloads the first scheduled row's job number so Clock In works without a click; an
             ' empty grid leaves it blank and _preload False.
             dms.data("Job", 1) = rptSchedule.Item(0, 0)
@@ -146,10 +146,11 @@ Public Class frmTechniciansClockOnJob
     End Sub
 
     ''' <summary>
-    ''' Clears any job number taken from the schedule grid or the preload, so after focusing this
-    ''' box a row must be clicked again to use it.
+    ''' Clears any job number taken from the schedule grid, so after focusing this box a row must
+    ''' be clicked again to use it; the focus that the load gives it keeps the preloaded job.
     ''' </summary>
     Private Sub DmsTextBox2_Enter(sender As Object, e As EventArgs) Handles DmsTextBox2.Enter
+        If _preload Then _preload = False : Exit Sub
         dms.data("Job", 1) = ""
     End Sub
 

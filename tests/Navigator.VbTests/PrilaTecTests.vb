@@ -907,4 +907,16 @@ Public Class PrilaTecTests
             Assert.Equal({"LüLýL", "AüBýC"}, form.JobCard.StringVal.Split("þ"c).Skip(6).Take(2))
         End Using
     End Sub
+
+    ' Technician 7's clock-on screen, with job 1234 first on his schedule, has that job ready to clock on.
+    <Fact>
+    Public Sub ClockingOnStartsOnTheFirstScheduledJob()
+        Dim job As String = Nothing
+        Using answers = _server.Answering(ReportOf("WIN.WORKS.SCHEDULED.JOBS", "Job NoýReg", "1234ýAB12CDE")),
+              driver = Until(Function(f) Report(f, "rptSchedule").DataRowCount > 0, Sub(f) job = CType(f, frmTechniciansClockOnJob).dms.data("Job", 1)),
+              form As New frmTechniciansClockOnJob("7")
+            form.ShowDialog()
+        End Using
+        Assert.Equal("1234", job)
+    End Sub
 End Class
