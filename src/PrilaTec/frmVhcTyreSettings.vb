@@ -165,9 +165,7 @@ Public Class frmVhcTyreSettings
             Else
                 NewStatus = "3"
             End If
-            ' The band is decided on the value as entered; only the stored depth is divided by
-            ' 100. Example: 35 is stored as "0.4" because "0.0" formatting rounds 0.35 up.
-            NewVal /= 100
+            ' The depth is stored as entered, to one decimal, as the rules table shows it.
             dms.data("TyreSettings", 5, Count, 0) = NewVal.ToString("0.0")
             dms.data("TyreSettings", 6, Count, 0) = NewStatus
         Next

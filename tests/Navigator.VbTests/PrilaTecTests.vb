@@ -919,4 +919,21 @@ Public Class PrilaTecTests
         End Using
         Assert.Equal("1234", job)
     End Sub
+
+    ' Depth rules from 1.6 to 8 mm in steps of 0.5 keep their depths: 1.6, 2.1, ... 7.6.
+    <Fact>
+    Public Sub GeneratedTyreDepthRulesKeepTheDepthsEntered()
+        Dim depths As String() = Nothing
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = CloseAll(Sub(f)
+                                    Dim dms = CType(f, frmVhcTyreSettings).dms
+                                    dms.record("Depth").StringVal = "1.6þ8þ0.5þ3þ2"
+                                    Press(f, "btnGenRules")
+                                    depths = Enumerable.Range(1, dms.Dcount("TyreSettings", 5)).Select(Function(i) dms.data("TyreSettings", 5, i)).ToArray()
+                                End Sub),
+              form As New frmVhcTyreSettings
+            form.ShowDialog()
+        End Using
+        Assert.Equal(Enumerable.Range(0, 13).Select(Function(i) (1.6D + 0.5D * i).ToString("0.0")), depths)
+    End Sub
 End Class
