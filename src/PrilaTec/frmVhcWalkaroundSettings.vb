@@ -134,7 +134,8 @@ Public Class frmVhcWalkaroundSettings
     End Sub
 
     Private Sub tblChapters_RowClick(RowNo As Integer) Handles tblChapters.RowClick
-        SelectChapter(RowNo)
+        ' The Order column holds the chapter index, as rows with a blank ID are not listed.
+        SelectChapter(CInt(tblChapters.data(RowNo, 1)))
     End Sub
 
 #End Region

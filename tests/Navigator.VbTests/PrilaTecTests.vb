@@ -936,4 +936,23 @@ Public Class PrilaTecTests
         End Using
         Assert.Equal(Enumerable.Range(0, 13).Select(Function(i) (1.6D + 0.5D * i).ToString("0.0")), depths)
     End Sub
+
+    ' With the first chapter's ID cleared, the list starts at chapter 2, and clicking its row shows chapter 2.
+    <Fact>
+    Public Sub AChapterRowShowsItsChapterAfterAnIdIsCleared()
+        Dim title As String = Nothing
+        Dim template = String.Join("þ", Enumerable.Range(1, 26).Select(Function(i) If(i = 25, "CH_1ýCH_2ýCH_3", If(i = 26, "DoorsýWheelsýLights", ""))))
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = CloseAll(Sub(f)
+                                    DmsPurchaseOrderTests.Child(Of DorleVo.DmsTextBox)(f, "txtChapterId").Text = ""
+                                    Dim grid = CType(DmsPurchaseOrderTests.Member(DmsPurchaseOrderTests.Member(f, "tblChapters"), "myDataGrid"), ListView)
+                                    grid.Items(0).Selected = True
+                                    GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+                                    title = DmsPurchaseOrderTests.Child(Of DorleVo.DmsTextBox)(f, "txtTitle").Text
+                                End Sub),
+              form As New frmVhcWalkaroundSettings(template)
+            form.ShowDialog()
+        End Using
+        Assert.Equal("Wheels", title)
+    End Sub
 End Class
