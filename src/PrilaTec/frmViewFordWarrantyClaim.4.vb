@@ -426,8 +426,8 @@ Partial Public Class frmViewFordWarrantyClaim
 
             Try
 
-                ' The sundry count is taken from field 35.
-                n = dms.get_Dcount("FordWarrData", 35, 0)
+                ' The sundry count is taken from field 38, the cost every line has.
+                n = dms.get_Dcount("FordWarrData", 38, 0)
 
             Catch
 

@@ -373,10 +373,10 @@ Partial Public Class frmViewFordWarrantyClaim
         If ValidMiscEntries() Then
 
             ' If the count call throws, the count stays 0 and the new line is numbered 1. The
-            ' count is taken over misc types in field 35.
+            ' count is taken over the costs without VAT in field 38, which every line has.
             Dim count As Integer = 0
             Try
-                count = dms.get_Dcount("FordWarrData", 35, 0)
+                count = dms.get_Dcount("FordWarrData", 38, 0)
             Catch
             End Try
             mNo = count + 1

@@ -354,7 +354,7 @@ Partial Public Class frmViewFordWarrantyClaim
                 End If
 
             Else
-                If dms.Dcount("FordWarrData", 11, 0) = 0 And dms.Dcount("FordWarrData", 17, 0) = 0 And dms.Dcount("FordWarrData", 35, 0) = 0 Then
+                If dms.Dcount("FordWarrData", 11, 0) = 0 And dms.Dcount("FordWarrData", 17, 0) = 0 And dms.Dcount("FordWarrData", 38, 0) = 0 Then
                     WarningMsg &= "Must at least one Part/Labour/Misc line. "
                     CanSubmit = False
                 End If
