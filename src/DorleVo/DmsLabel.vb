@@ -14,6 +14,7 @@ Imports DevExpress.Utils.Drawing
 ''' </summary>
 Public Class DmsLabel
     Inherits DevExpress.XtraEditors.LabelControl
+    Implements System.ComponentModel.ISupportInitialize
 
 #Region "User Defined Properties"
 
@@ -35,5 +36,11 @@ Public Class DmsLabel
     End Sub
 
 #End Region
+
+    Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+    End Sub
+
+    Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+    End Sub
 
 End Class
