@@ -955,4 +955,44 @@ Public Class PrilaTecTests
         End Using
         Assert.Equal("Wheels", title)
     End Sub
+
+    ' Ford claim C77's one misc line has a cost (field 38) but no type (field 35); a line of 5.00 added to it is line 2.
+    <Fact>
+    Public Sub AMiscLineAddedToAFordClaimFollowsALineWithoutType()
+        Dim costs As String() = Nothing, view As frmWarrantyView = Nothing, claim As frmViewFordWarrantyClaim = Nothing, previous = Extensions.Global.DmsUser.Licence
+        Extensions.Global.DmsUser.Licence = "FORDOWS"
+        Try
+            Using answers = _server.Answering(Function(p, d)
+                                                  If p = "WIN.WORKS.WARRANTY.CLAIM.GET.FORD" Then Return String.Join("þ", Enumerable.Range(1, 38).Select(Function(i) If(i = 36, "Oil", If(i = 38, "1000", ""))))
+                                                  Return ReportOf("WIN.WORKS.WARRANTY.CLAIM.LIST", String.Join("ý", Enumerable.Range(0, 14)), "C77" & New String("ý"c, 13) & "Ford")(p, d)
+                                              End Function),
+                  driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                           Select Case n
+                                                               Case 0 : Return Click(f, "btnWarrantyClaims")
+                                                               Case 1
+                                                                   view = f.MdiChildren.OfType(Of frmWarrantyView).Single()
+                                                                   Press(view, "btnSearch")
+                                                               Case 2
+                                                                   If Report(view, "DmsReport1").DataRowCount = 0 Then Return False
+                                                                   DmsPurchaseOrderTests.DoubleClickRow(Report(view, "DmsReport1"), 0)
+                                                               Case 3
+                                                                   claim = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(view).OfType(Of frmViewFordWarrantyClaim).FirstOrDefault()
+                                                                   If claim Is Nothing OrElse CallOf(answers, "WIN.WORKS.WARRANTY.CLAIM.GET.FORD") Is Nothing Then Return False
+                                                                   DmsPurchaseOrderTests.Child(Of DevExpress.XtraTab.XtraTabControl)(claim, "Comments").SelectedTabPage = CType(DmsPurchaseOrderTests.Member(claim, "TabMisc"), DevExpress.XtraTab.XtraTabPage)
+                                                               Case 4
+                                                                   claim.dms.data("Misc", 4) = "5"
+                                                                   Press(claim, "AddMiscLineButton")
+                                                                   costs = {claim.dms.data("FordWarrData", 38, 1), claim.dms.data("FordWarrData", 38, 2)}
+                                                               Case Else
+                                                                   f.Close()
+                                                           End Select
+                                                           Return True
+                                                       End Function, New List(Of String))
+                OpenFromMenu("Warranty Claims")
+            End Using
+        Finally
+            Extensions.Global.DmsUser.Licence = previous
+        End Try
+        Assert.Equal({"1000", "500"}, costs)
+    End Sub
 End Class
