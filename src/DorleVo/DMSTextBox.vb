@@ -5,7 +5,7 @@ Imports System.Drawing
 <System.ComponentModel.DefaultEvent("DmsUpdated")>
 Partial Public Class DmsTextBox
     Inherits DevExpress.XtraEditors.XtraUserControl
-    Implements DorleVo.IDmsControl, System.ComponentModel.ISupportInitialize
+    Implements DorleVo.IDmsControl
 
     Private _dmsDataType As DataType
 
@@ -714,12 +714,6 @@ Partial Public Class DmsTextBox
             MemoEdit1.Properties.WordWrap = True
         End Set
     End Property
-
-    Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-    End Sub
-
-    Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-    End Sub
 
     Public Sub SetMaxLenght(lenght As Integer)
         MemoEdit1.Properties.MaxLength = lenght

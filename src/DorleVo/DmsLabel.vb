@@ -14,7 +14,6 @@ Imports DevExpress.Utils.Drawing
 ''' </summary>
 Public Class DmsLabel
     Inherits DevExpress.XtraEditors.LabelControl
-    Implements System.ComponentModel.ISupportInitialize
 
 #Region "User Defined Properties"
 
@@ -36,11 +35,5 @@ Public Class DmsLabel
     End Sub
 
 #End Region
-
-    Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
-    End Sub
-
-    Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-    End Sub
 
 End Class

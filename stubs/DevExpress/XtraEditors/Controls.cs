@@ -24,10 +24,12 @@ namespace DevExpress.XtraEditors
 	public class LabelControlImageOptions : ImageOptions { public ContentAlignment Alignment { get; set; } }
 
 	/// <summary>Caption control, on a WinForms Label.</summary>
-	public class LabelControl : Label
+	public class LabelControl : Label, ISupportInitialize
 	{
 		LabelAutoSizeMode autoSizeMode = LabelAutoSizeMode.Default;
 		public LabelControl() { AutoSize = true; }
+		public void BeginInit() { }
+		public void EndInit() { }
 		public LabelControlAppearanceObject Appearance { get; } = new LabelControlAppearanceObject();
 		public AppearanceObject AppearanceHovered { get; } = new AppearanceObject();
 		public AppearanceObject AppearanceDisabled { get; } = new AppearanceObject();

@@ -45,9 +45,11 @@ namespace DevExpress.XtraEditors
 		protected virtual Skins.XtraForm.FormPainter CreateFormBorderPainter() => null;
 	}
 
-	public class XtraUserControl : UserControl
+	public class XtraUserControl : UserControl, ISupportInitialize
 	{
 		public XtraUserControl() { }
+		public void BeginInit() { }
+		public void EndInit() { }
 		public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
 		public AppearanceObject Appearance { get; } = new AppearanceObject();
 	}
