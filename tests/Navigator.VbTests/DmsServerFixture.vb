@@ -27,10 +27,13 @@ Public Class DmsServerFixture
     Public Sub New()
         ' The client blocks pool threads on its own async calls, and the logger of each data object
         ' keeps one for good; a pool that Mono grows slowly would hold their replies back for many
-        ' seconds, so the test host starts with enough threads (up to the pool's maximum).
+        ' seconds, so the test host starts with enough threads. Mono's pool allows 100 threads a
+        ' core, which those loggers fill on a one-core machine and every reply then waits for good,
+        ' so the maximum is raised too.
         Dim workers, ports As Integer
         Threading.ThreadPool.GetMaxThreads(workers, ports)
-        Threading.ThreadPool.SetMinThreads(Math.Min(256, workers), Math.Min(256, ports))
+        Threading.ThreadPool.SetMaxThreads(Math.Max(1000, workers), Math.Max(1000, ports))
+        Threading.ThreadPool.SetMinThreads(256, 256)
         ' Mono's list view can leave the window of its item area behind when it is disposed, and X
         ' then hands that window mouse and cursor messages, whose handler throws ObjectDisposedException.
         ' A test host (not interactive) answers an exception in the message loop with Application.Exit,
