@@ -28,8 +28,8 @@ Public Class DmsServerFixture
         ' The client blocks pool threads on its own async calls, and the logger of each data object
         ' keeps one for good; a pool that Mono grows slowly would hold their replies back for many
         ' seconds, so the test host starts with enough threads. Mono's pool allows 100 threads a
-        ' core, which those loggers fill on a one-core machine and every reply then waits for good,
-        ' so the maximum is raised too.
+        ' core, which those loggers fill on a machine of one or two cores and every reply then waits
+        ' for good, so the maximum is raised too.
         Dim workers, ports As Integer
         Threading.ThreadPool.GetMaxThreads(workers, ports)
         Threading.ThreadPool.SetMaxThreads(Math.Max(1000, workers), Math.Max(1000, ports))
