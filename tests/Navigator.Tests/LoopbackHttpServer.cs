@@ -19,6 +19,17 @@ namespace Navigator.Tests
 		private readonly HttpListener _http = new HttpListener();
 		private readonly Func<string, string, string, (int Status, string Body)> _answer;
 
+		// The client blocks pool threads on its own async calls, and the logger of each data object keeps
+		// one for good. On two cores Mono's pool starts with two threads and grows slowly, so a reply could
+		// pass the client's 5 s timeout and the call was sent twice; the test host starts with enough
+		// threads, as the VB test host does.
+		static LoopbackHttpServer()
+		{
+			ThreadPool.GetMaxThreads(out var workers, out var ports);
+			ThreadPool.SetMaxThreads(Math.Max(1000, workers), Math.Max(1000, ports));
+			ThreadPool.SetMinThreads(256, 256);
+		}
+
 		public LoopbackHttpServer(Func<string, string, string, (int Status, string Body)> answer)
 		{
 			_answer = answer;
