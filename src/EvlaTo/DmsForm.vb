@@ -992,6 +992,7 @@ Public Class DmsForm
             IO.File.WriteAllBytes(localPath, fileData)
 
             Dim pdfViewer As New DevExpress.XtraPdfViewer.PdfViewer
+            pdfViewer.LoadDocument(localPath)
 
             Dim pageCount As Integer = pdfViewer.PageCount
 
@@ -1001,7 +1002,6 @@ Public Class DmsForm
                 pageNumbers(i) = i + 1
             Next
 
-            pdfViewer.LoadDocument(localPath)
             Dim settings As New PersistentSettings
             Dim printerSettings As New System.Drawing.Printing.PrinterSettings()
             printerSettings.PrinterName = settings.Settings.InvoicePrinter
