@@ -89,6 +89,26 @@ namespace Navigator.Tests
 		}
 
 		[Fact]
+		public async Task ListsEveryCapDerivativeOfALongDataSetReply()
+		{
+			var rows = string.Concat(Enumerable.Range(0, 300).Select(i => "<Table diffgr:id=\"Table" + (i + 1) + "\" msdata:rowOrder=\"" + i + "\"><CDer_ID>" + (1000 + i) + "</CDer_ID><CDer_Name>Derivative " + i + "</CDer_Name></Table>"));
+			var reply = Soap12("<GetCapDerResponse xmlns=\"https://soap.cap.co.uk/vehicles\"><GetCapDerResult><Success>true</Success><Returned_DataSet>"
+				+ "<xs:schema id=\"NewDataSet\" xmlns:xs=\"http://www.w3.org/2001/XMLSchema\" /><diffgr:diffgram xmlns:diffgr=\"urn:schemas-microsoft-com:xml-diffgram-v1\" xmlns:msdata=\"urn:schemas-microsoft-com:xml-msdata\">"
+				+ "<NewDataSet xmlns=\"\">" + rows + "</NewDataSet></diffgr:diffgram></Returned_DataSet></GetCapDerResult></GetCapDerResponse>");
+			using (var server = new LoopbackHttpServer((m, p, b) => (200, reply)))
+			{
+				PluginSettings.CapHpiIdentificationAddress = server.Url + "Vehicles/CapVehicles.asmx";
+
+				var result = await new CapHpiVehicleIdentificationService(server.Url, "dealer").GetVehicleDerivativesAsync(7, "pw", "CAR", 12, false);
+
+				var xml = "<Returned_DataSet>" + string.Concat(result.Returned_DataSet.Nodes) + "</Returned_DataSet>";
+				var derivatives = (VehicleDerivativesTable)new XmlSerializer(typeof(VehicleDerivativesTable)).Deserialize(new StringReader(xml));
+				Assert.Equal(300, derivatives.Diffgram.NewDataSet.Length);
+				Assert.Equal("1299 Derivative 299", derivatives.Diffgram.NewDataSet[299].DerivativeId + " " + derivatives.Diffgram.NewDataSet[299].Name);
+			}
+		}
+
+		[Fact]
 		public async Task ValuesThroughExperianCapSendingAnUnreadableMileageAsZero()
 		{
 			var reply = "<soap:Envelope xmlns:soap=\"http://schemas.xmlsoap.org/soap/envelope/\"><soap:Body><GetVehicleDataResponse xmlns=\"http://www.automotivemxin.com/\"><GetVehicleDataResult>"

@@ -44,9 +44,9 @@ namespace Plugins.Master.CAP_HPI.Vehicle_Identification.Models
         public string Id { get; set; }
 
         /// <summary>
-        /// This is a byte, so a row order above 255 fails to deserialize.
+        /// The row's place in the DataSet, counted from 0.
         /// </summary>
         [System.Xml.Serialization.XmlAttributeAttribute("rowOrder", Form = System.Xml.Schema.XmlSchemaForm.Qualified, Namespace = "urn:schemas-microsoft-com:xml-msdata")]
-        public byte RowOrder { get; set; }
+        public int RowOrder { get; set; }
     }
 }
