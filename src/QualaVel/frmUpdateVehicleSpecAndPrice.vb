@@ -197,10 +197,10 @@ Public Class frmUpdateVehicleSpecAndPrice
         Case "1"
           'call the add option process
           Call AddFactOpt()
-        ' UpdateData also closes the form, and closing runs UpdateData again through the Closing
-        ' handler.
+        ' Closing runs UpdateData again through the Closing handler.
         Case "99"
           Call UpdateData()
+          Me.Close()
 
       End Select
 
@@ -264,8 +264,6 @@ Public Class frmUpdateVehicleSpecAndPrice
       dms.createrecord("Result", "PARAMETERS", "JUNK", ReadAction.mxAccept)
 
       dms.record("Result") = dms.CallProg("WIN.VEHICLE.UPDATE.PRICES", dms.record("Data"))
-
-      Me.Close()
 
     Catch ex As Exception
       WriteDiagnostics("QualaVel.frmUpdateVehicleSpecAndPrice.UpdateData() - Error: " & ex.Message)
