@@ -508,7 +508,12 @@ Public Class frmManageImagesNew
     Private Async Sub btnClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnClose.Click
         ' Hidden first so the gallery cannot change while pending uploads finish.
         Me.Hide()
-        Await Task.WhenAll(taskList)
+        ' Copied under the lock, as the uploads' continuations remove themselves from the list.
+        Dim pending As Task()
+        SyncLock taskList
+            pending = taskList.ToArray()
+        End SyncLock
+        Await Task.WhenAll(pending)
         If _updated = True Then
             Dim counter = 1
             Me.dms.CreateRecordOnly("tmp")
