@@ -33,11 +33,12 @@ Partial Public Class frmVehicleSplitInvoiceLine
         DmsTextBox10.Vmc = _Vmc
 
         '4240 make blank fields zero fields on the split form
-        For I As Integer = 8 To 17
+        For I As Integer = 8 To 9 + dms.Dcount("Split", 1, 0) * 2
             ' Attributes 8 to 17 hold the line total, its VAT, and the amount and VAT of each of
-            ' the four splits. "-0" and "NO" both mark a hidden value and stay as the text "NO".
-            ' Every other value goes through datamr2, which SplitRecord undoes by dividing by 100,
-            ' so the two must change together.
+            ' the four splits; those of the splits shown are read here. "-0" and "NO" both mark a
+            ' hidden value and stay as the text "NO".
+            ' Every other value goes through datamr2, which SplitRecord undoes by dividing by 100
+            ' over the same attributes, so the two must change together.
             For J As Integer = 1 To dms.Dcount("Split", I, 0)
                 If dms.data("Split", I, J, 0) = "-0" Or dms.data("Split", I, J, 0) = "NO" Then
                     dms.data("Split", I, J, 0) = "NO"
