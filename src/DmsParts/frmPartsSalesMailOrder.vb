@@ -65,7 +65,7 @@ Partial Public Class frmPartsSalesMailOrder : Inherits TalvoTia.frmDmsBase
                 setPaymentType()
             End If
 
-            dms.createrecord("Customer", "CUSTOMERS", oCustomer.CustomerId, ReadAction.Read)
+            dms.createrecord("Customer", "CUSTOMERS", dms.data("MailOrder", 4, 0, 0), ReadAction.Read)
 
             dms.data("MailOrder", 5, 1, 0) = dms.data("Customer", 1, 1, 0)
             dms.data("MailOrder", 5, 2, 0) = dms.data("Customer", 1, 2, 0)

@@ -769,4 +769,28 @@ Public Class DmsPartsTests
         Assert.Equal("MediumýFastest", Sent(calls, "WIN.PARTS.STOCK.ORDER.PARAMS.SET")(0))
         Assert.Empty(messages)
     End Sub
+
+    <Fact>
+    Public Sub AddressesAMailOrderToTheCustomerAlreadyOnTheSale()
+        TestItems.Put("CUSTOMERS", "C41", "MrýJoeýBloggsþ12 High Street")
+        Dim messages As New List(Of String), name = "", address = ""
+        Run("Parts Sales", Function(p, d) Nothing,
+            Function(f, n)
+                Select Case f.GetType().Name & n
+                    Case "FrmPartsSales0"
+                        Dms(f).data("PartsInvoice", 25, 1) = "C41"
+                        ' Shift+F12, as the mail order button shows only with its licence.
+                        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.F12 Or Keys.Shift)})
+                        f.Close()
+                    Case "frmPartsSalesMailOrder0"
+                        name = Dms(f).data("MailOrder", 5)
+                        address = Dms(f).data("MailOrder", 6)
+                        f.Close()
+                    Case Else : f.Close()
+                End Select
+                Return True
+            End Function, messages)
+        Assert.Equal("MrýJoeýBloggs", name)
+        Assert.Equal("12 High Street", address)
+    End Sub
 End Class
