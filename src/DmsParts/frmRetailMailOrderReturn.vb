@@ -62,7 +62,7 @@ Public Class frmRetailMailOrderReturn
             End Select
 
             Dim Func As New Functions
-            Func.GetDocument("INVOICE", dms.Data("Invoice", 2, 0, 0), False, dmsuser.BranchNo, False, 5, 1, True)
+            Func.GetDocument("INVOICE", dms.Data("Result", 2, 0, 0), False, dmsuser.BranchNo, False, 5, 1, True)
 
             ' The pending return is deleted last; if any earlier step throws, the catch skips this
             ' and the form stays open.

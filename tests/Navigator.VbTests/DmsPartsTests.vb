@@ -793,4 +793,26 @@ Public Class DmsPartsTests
         Assert.Equal("MrýJoeýBloggs", name)
         Assert.Equal("12 High Street", address)
     End Sub
+
+    <Fact>
+    Public Sub PrintsTheDocumentOfAnAcceptedMailOrderReturn()
+        Dim messages As New List(Of String)
+        Dim calls = Run("Shop Managers Toolkit", Function(p, d)
+                                                     If p = "WIN.REPORT.POPULATE" AndAlso d.StartsWith("WIN.RETAIL.MAILORDER.RETURNS.REPORTþ") Then Return DmsPurchaseOrderTests.Report("Returns NoýOrder", "RT3ýMO6")
+                                                     Return If(p = "WIN.RETAIL.MAILORDER.RETURNS.PROCESS", "1þCR77", Nothing)
+                                                 End Function,
+                        Function(f, n)
+                            Select Case f.GetType().Name & n
+                                Case "frmRetailShopManagersToolkit0" : Press(f, "btnMailOrderProcessing")
+                                Case "frmRetailMailOrderProcessing0" : Press(f, "btnRefunds")
+                                Case "frmRetailMailOrderReturnsList0" : Return PickFirst(f, "DmsReport")
+                                Case "frmRetailMailOrderReturn0" : Press(f, "btnAccept")
+                                Case Else : f.Close()
+                            End Select
+                            Return True
+                        End Function, messages)
+        Assert.Equal("RT3", Sent(calls, "WIN.RETAIL.MAILORDER.RETURNS.PROCESS")(0))
+        Assert.Equal("CR77", Sent(calls, "WIN.GETDOC")(2))
+        Assert.Equal({"RT3", "1"}, Sent(calls, "WIN.RETAIL.MAILORDER.RETURN.DELETE"))
+    End Sub
 End Class
