@@ -134,7 +134,8 @@ Public Class frmPartsStockCheck
             dms.CreateRecordOnly("Result")
             dms.record("Result") = dms.CallProg("WIN.PARTS.STOCK.ADJ", dms.record("StockCheck"))
             ' Batch and reference come back from the posting and are sent with the next count. All
-            ' counts until Complete share one reference, and the first count sends empty values.
+            ' counts until Complete share one reference. The first count sends an empty reference,
+            ' and as batch the daily or sheet marker, if one was started, or nothing.
             _BatchNo = dms.data("Result", 3)
             _StockCheckRef = dms.data("Result", 2)
             dms.resetrecord("Part")
@@ -191,7 +192,7 @@ Public Class frmPartsStockCheck
             For cnt As Integer = 1 To dms.Dcount("List", TalvoTia.frmDmsBase.dmsuser.BranchNo)
                 dms.data("PartsList", 1, cnt, 0) = dms.data("List", TalvoTia.frmDmsBase.dmsuser.BranchNo, cnt)
             Next
-            dms.data("StockCheck", 5) = "DAILY"
+            _BatchNo = "DAILY"
             getNextPart()
         Catch ex As Exception
             WriteDiagnostics("frmPartsStockCheck_DailyStockCheck - Error: " + ex.Message)
@@ -213,7 +214,7 @@ Public Class frmPartsStockCheck
             For cnt As Integer = 1 To dms.Dcount("List")
                 dms.data("PartsList", 1, cnt, 0) = dms.data("List", cnt, 1)
             Next
-            dms.data("StockCheck", 5) = StockCheckSheet
+            _BatchNo = StockCheckSheet
             getNextPart()
         Catch ex As Exception
             WriteDiagnostics("frmPartsStockCheck_EnterStockCheckSheet - Error: " + ex.Message)

@@ -815,4 +815,28 @@ Public Class DmsPartsTests
         Assert.Equal("CR77", Sent(calls, "WIN.GETDOC")(2))
         Assert.Equal({"RT3", "1"}, Sent(calls, "WIN.RETAIL.MAILORDER.RETURN.DELETE"))
     End Sub
+
+    <Fact>
+    Public Sub PostsTheCountsOfTheDailyStockCheckAsTheDailyCheck()
+        TestItems.Put("PARAMETERS", "TODAYS.DAILY.STOCK.TAKE", "P100")
+        Dim messages As New List(Of String)
+        Dim calls = Run("Stock Check", Function(p, d)
+                                           Select Case p
+                                               Case "WIN.PARTS.GET.DETAIL" : Return "1þP100þMirror"
+                                               Case "WIN.PARTS.STOCK.ADJ" : Return "1þSC4þDAILY"
+                                           End Select
+                                           Return Nothing
+                                       End Function,
+                        Function(f, n)
+                            If n = 0 Then
+                                Press(f, "btnDailyCheck")
+                                DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "txtQty").Text = "3"
+                                Press(f, "btnCheck")
+                            End If
+                            f.Close()
+                            Return True
+                        End Function, messages)
+        Assert.Equal({"1", "7", "P100", "3", "DAILY", "", "1"}, Sent(calls, "WIN.PARTS.STOCK.ADJ"))
+        Assert.Empty(messages)
+    End Sub
 End Class
