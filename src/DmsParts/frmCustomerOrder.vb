@@ -150,9 +150,9 @@ Public Class frmCustomerOrder
     End Property
     Public ReadOnly Property OrderDate() As String
         Get
-            ' This reads the OrderDetails record, which the Already on Order checkbox is bound to.
+            ' This reads the OrderDetail record, which the Already on Order checkbox is bound to.
             ' When the box is ticked, the text "On Order" replaces the date.
-            If dms.Data("OrderDetails", 9) = "1" Then
+            If dms.Data("OrderDetail", 9) = "1" Then
                 Return "On Order"
             Else
                 Return dms.Data("OrderDetail", 6)

@@ -839,4 +839,28 @@ Public Class DmsPartsTests
         Assert.Equal({"1", "7", "P100", "3", "DAILY", "", "1"}, Sent(calls, "WIN.PARTS.STOCK.ADJ"))
         Assert.Empty(messages)
     End Sub
+
+    <Fact>
+    Public Sub NotesAPartOrderedForTheCustomerAsAlreadyOnOrderWhenTicked()
+        Dim messages As New List(Of String), orderDate = ""
+        Dim detail = "1þP100þMirrorþ1999þ1999þ20þA1þþþþ0þþþþ1200þþþþþþþ0"
+        Run("Parts Sales", Function(p, d) If(p = "WIN.PARTS.DETAILS", detail, Nothing),
+            Function(f, n)
+                Select Case f.GetType().Name & n
+                    Case "FrmPartsSales0"
+                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "TxtPartNo").Text = "p100"
+                        Dms(f).data("Part", 3) = "2"
+                        Press(f, "BtnAddPart")
+                        orderDate = Dms(f).data("PartsInvoice", 40, 1)
+                        f.Close()
+                    Case "frmCustomerOrder0"
+                        DmsPurchaseOrderTests.Child(Of DmsCheckBox)(f, "txtAlreadyOnOrder").Checked = True
+                        Press(f, "btnConfirm")
+                    Case Else : f.Close()
+                End Select
+                Return True
+            End Function, messages)
+        Assert.Contains("Insufficient Stock! Order Parts for Customer?", messages)
+        Assert.Equal("On Order", orderDate)
+    End Sub
 End Class
