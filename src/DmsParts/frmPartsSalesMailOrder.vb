@@ -26,7 +26,7 @@ Partial Public Class frmPartsSalesMailOrder : Inherits TalvoTia.frmDmsBase
             dms.CreateRecordOnly("Customer2")
             dms.data("Customer2", 1, 0, 0) = dms.data("MailOrder", 4, 0, 0)
             dms.data("Customer2", 2, 0, 0) = dmsuser.BranchNo
-            dms.data("Customer2", 3, 0, 0) = dms.datanumeric("PartsInvoice", 44, 0, 0)
+            dms.data("Customer2", 3, 0, 0) = dms.datanumeric("Invoice", 44, 0, 0)
 
             dms.record("Customer2") = dms.CallProg("WIN.PARTS.CUSTOMER", dms.record("Customer2"))
 

@@ -774,10 +774,13 @@ Public Class DmsPartsTests
     Public Sub AddressesAMailOrderToTheCustomerAlreadyOnTheSale()
         TestItems.Put("CUSTOMERS", "C41", "MrýJoeýBloggsþ12 High Street")
         Dim messages As New List(Of String), name = "", address = ""
-        Run("Parts Sales", Function(p, d) Nothing,
+        Dim calls = Run("Parts Sales", Function(p, d) If(p = "WIN.PARTS.DETAILS", "1þP100þMirrorþ1999þ1999þ20þA1þþþþ5þþþþ1200", Nothing),
             Function(f, n)
                 Select Case f.GetType().Name & n
                     Case "FrmPartsSales0"
+                        DmsPurchaseOrderTests.Child(Of DmsTextBox)(f, "TxtPartNo").Text = "p100"
+                        Dms(f).data("Part", 3) = "2"
+                        Press(f, "BtnAddPart")
                         Dms(f).data("PartsInvoice", 25, 1) = "C41"
                         ' Shift+F12, as the mail order button shows only with its licence.
                         GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.F12 Or Keys.Shift)})
@@ -792,6 +795,8 @@ Public Class DmsPartsTests
             End Function, messages)
         Assert.Equal("MrýJoeýBloggs", name)
         Assert.Equal("12 High Street", address)
+        ' The account check is sent the sale's total.
+        Assert.Equal({"C41", "1", "4798"}, Sent(calls, "WIN.PARTS.CUSTOMER"))
     End Sub
 
     <Fact>
