@@ -439,8 +439,8 @@ Partial Public Class FrmViewVehicleStatus
             btnChangeSupplier.Visible = True
             lblDealClosed.Text = "Target Close"
 
-            ' Shown whenever field 29 is empty, whatever the consignment block decided.
-            btnAdopt2.Visibility = BarItemVisibility.Always
+            ' Shown while field 29 is empty for a consigned vehicle, as the consignment block decided.
+            btnAdopt2.Visibility = If(dms.data("Vehicle", 41, 0, 0) = "1", BarItemVisibility.Always, BarItemVisibility.Never)
             txtCloseDate.Amc = 151
             txtCloseDate.Enabled = True
             rmnuCloseDeal.Caption = "Close Deal"

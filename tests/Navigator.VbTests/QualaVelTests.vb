@@ -619,4 +619,27 @@ Public Class QualaVelTests
         Assert.Empty(overlaps)
     End Sub
 
+    <Fact>
+    Public Sub HidesAdoptOnAVehicleNotConsigned()
+        ' A user with full vehicle access (privilege 1570), whom the privilege check leaves the button to.
+        Dim user = GetType(TalvoTia.frmDmsBase).GetProperty("dmsuser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Extensions.Global.DmsUser.PrivilegeRecord = "Managerþ1570"
+        user.SetValue(Nothing, Nothing)
+        Dim vehicle = Enumerable.Repeat("", 186).ToArray()
+        vehicle(99) = "1234.1"
+        vehicle(185) = "12000"
+        Dim adopt As DevExpress.XtraBars.BarItemVisibility
+        Try
+            Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                    {"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("StockýMake", "1234ýFORD")},
+                    {"WIN.VEHICLE.DETAILS", String.Join("þ", vehicle)}})
+                WorkStockVehicle(Sub(view) adopt = CType(DmsPurchaseOrderTests.Member(view, "btnAdopt2"), DevExpress.XtraBars.BarItem).Visibility)
+            End Using
+        Finally
+            NavigatorMainWindowTests.LogInStaff7()
+            user.SetValue(Nothing, Nothing)
+        End Try
+        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, adopt)
+    End Sub
+
 End Class
