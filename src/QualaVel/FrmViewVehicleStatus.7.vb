@@ -561,9 +561,6 @@ Partial Public Class FrmViewVehicleStatus
         'EOL=5
         dms.createrecord("VehicleUpdate", "PARAMETERS", "JUNK", DorleVo.clsDmsData.ReadAction.CreateRecordOnly)
         dms.data("VehicleUpdate", 1, 0, 0) = _stockNo
-        ' The staff number goes in slot 210. It is set before the loop, and the loop writes
-        ' Vehicle field i into slot i + 1.
-        dms.data("VehicleUpdate", 210, 0, 0) = dmsuser.StaffNo
         For i = 1 To dms.Dcount("Vehicle", 0, 0)
 
 
@@ -576,6 +573,9 @@ Partial Public Class FrmViewVehicleStatus
             End If
 
         Next
+        ' The staff number goes in slot 210. It is set after the loop, which writes Vehicle field i
+        ' into slot i + 1, so a changed field 209 does not take its place.
+        dms.data("VehicleUpdate", 210, 0, 0) = dmsuser.StaffNo
         'handle advertising fields changing
         CheckAdvertisingFieldsChanges()
 

@@ -642,4 +642,25 @@ Public Class QualaVelTests
         Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, adopt)
     End Sub
 
+    <Fact>
+    Public Sub SendsTheStaffNoWhenField209HasChanged()
+        ' Removing the reg, the server changes field 209 of the vehicle; the screen keeps the record it loaded first.
+        Dim vehicle = Enumerable.Repeat("", 211).ToArray(), removed = False
+        vehicle(99) = "1234.1"
+        Using answers = _server.Answering(Function(prog, data)
+                                              Select Case prog
+                                                  Case "WIN.REPORT.POPULATE" : Return DmsPurchaseOrderTests.Report("StockýMake", "1234ýFORD")
+                                                  Case "WIN.VEHICLES.REMOVE.REG" : removed = True : Return "1"
+                                                  Case "WIN.VEHICLE.DETAILS"
+                                                      vehicle(208) = If(removed, "X", "")
+                                                      Return String.Join("þ", vehicle)
+                                              End Select
+                                              Return Nothing
+                                          End Function)
+            WorkStockVehicle(Sub(view) Click(view, "btnRemoveReg2"))
+            Dim update = CallOf(answers, "WIN.VEHICLE.UPDATE").Split("þ"c)
+            Assert.Equal({"1234.1", "7"}, {update(0), update(209)})
+        End Using
+    End Sub
+
 End Class
