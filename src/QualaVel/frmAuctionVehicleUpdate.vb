@@ -56,7 +56,7 @@ Public Class frmAuctionVehicleUpdate
         End Try
     End Sub
 
-    Private Sub frmAuctionVehicleUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Async Sub frmAuctionVehicleUpdate_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         dms.NoEvents = False
         ' The stock number and auction ref go in fields 1 and 2 of tmp. The returned record
         ' replaces Vehicle, which the bound controls read.
@@ -90,7 +90,7 @@ Public Class frmAuctionVehicleUpdate
         ' The auction list loads only once an auction house (field 14) is set.
         ' DmsLookup3_DmsChanged reloads it.
         If Not dms.data("Vehicle", 14) = "" Then
-            rptAuctionList.PopulateCallAsync("WIN.AUCTION.LIST.POPULATE", dms.record("Vehicle"), False)
+            Await rptAuctionList.PopulateCallAsync("WIN.AUCTION.LIST.POPULATE", dms.record("Vehicle"), False)
 
         End If
         If Not dms.data("Vehicle", 12) = "" Then

@@ -663,4 +663,37 @@ Public Class QualaVelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ShowsTheAuctionOfAVehicleInAnAuction()
+        ' The vehicle, not sold (field 13), is in auction A9 (field 12) of auction house BCA (field 14).
+        Dim vehicle = Enumerable.Repeat("", 14).ToArray(), auction As String = Nothing
+        vehicle(11) = "A9"
+        vehicle(12) = "0"
+        vehicle(13) = "BCA"
+        Using answers = _server.Answering(Function(prog, data)
+                                              If prog = "WIN.AUCTION.VEHICLE.DETAILS" Then Return String.Join("þ", vehicle)
+                                              If prog <> "WIN.REPORT.POPULATE" Then Return Nothing
+                                              If data.StartsWith("WIN.VEHICLE.AUCTIONS.LIST") Then Return DmsPurchaseOrderTests.Report("DateýHouseýVehiclesýRef", "12/01/2027ýBCAý1ýAUC1")
+                                              If data.StartsWith("WIN.VEHICLE.AUCTION.VEHICLES") Then Return DmsPurchaseOrderTests.Report("StockýMake", "1234ýFORD")
+                                              Return DmsPurchaseOrderTests.Report("RefýAuction", "A9ýBCA 12/01/2027")
+                                          End Function)
+            Run("Auction System", Function(f, n)
+                                      Dim list = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of DmsReport).FirstOrDefault()
+                                      Select Case f.GetType().Name & n
+                                          Case "frmAuctionSystem0" : Click(f, "btnListAuctions")
+                                          Case "frmAuctionSystem1", "frmAuctionUpdate0"
+                                              If list Is Nothing OrElse list.DataRowCount = 0 Then Return False
+                                              DmsPurchaseOrderTests.DoubleClickRow(list, 0)
+                                          Case "frmAuctionVehicleUpdate0"
+                                              auction = CType(DmsPurchaseOrderTests.Member(f, "dms"), clsDmsData).data("Auction", 1)
+                                              If auction = "" Then Return False
+                                              f.Close()
+                                          Case Else : f.Close()
+                                      End Select
+                                      Return True
+                                  End Function)
+        End Using
+        Assert.Equal("BCA 12/01/2027", auction)
+    End Sub
+
 End Class
