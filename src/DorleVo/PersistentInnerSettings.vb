@@ -102,13 +102,13 @@ Public Class PersistentInnerSettings
 
     Public Property ReceiptPrinter As String
         Get
-            ' The invoice fallback below is reached only when the registry read throws. A missing
-            ' registry value returns Nothing from inside the Try, not the invoice printer.
+            ' A receipt printer found neither here nor in the registry falls back to the invoice
+            ' printer below.
             If _ReceiptPrinter = "" Then
                 Try
                     Using sw As RegistryKey = Registry.CurrentUser.OpenSubKey("Software", True), dm As RegistryKey = sw.CreateSubKey("Dms"), rg As RegistryKey = dm.CreateSubKey("Setup")
                         _ReceiptPrinter = rg.GetValue("ReceiptPrinter")
-                        Return rg.GetValue("ReceiptPrinter")
+                        If _ReceiptPrinter <> "" Then Return _ReceiptPrinter
                     End Using
                 Catch ex As Exception
                     clsDmsData.LogError("PersistentSettings_ReceiptPrinter - Error: " & ex.Message)

@@ -85,6 +85,23 @@ Public Class DorleVoRulesTests
         Assert.Equal(clsDmsData.FirstOfMonth, clsDmsData.DateFromPick(clsDmsData.FirstOfMonthInternal))
         Assert.Equal(clsDmsData.LastOfMonth, clsDmsData.DateFromPick(clsDmsData.LastOfMonthInternal))
     End Sub
+    ' A workstation whose setup saved an invoice printer and no receipt printer prints receipts on
+    ' the invoice printer.
+    <Fact>
+    Public Sub PrintsReceiptsOnTheInvoicePrinterWhenNoReceiptPrinterIsSet()
+        Dim before As New PersistentSettings
+        Try
+            Dim setup As New PersistentSettings
+            setup.Settings.InvoicePrinter = "Counter Invoice"
+            setup.Settings.ReceiptPrinter = ""
+            setup.saveSettings()
+            Dim print As New EvlaTo.DmsRawPrint
+            print.SelectReceiptPrinter()
+            Assert.Equal("Counter Invoice", GetType(EvlaTo.DmsRawPrint).GetField("szPrinterName", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(print))
+        Finally
+            before.saveSettings()
+        End Try
+    End Sub
     ' A message box opened system-modal offers OK, and OK answers it.
     <Fact>
     Public Sub AnswersASystemModalMessageWithOk()
