@@ -445,15 +445,24 @@ Public Class DmsTextBoxMultilineTablet
                         value = m_SolrifenControl.Iconv(value, "MT")
                     Case DataType.NominalCode, DataType.NominalCodeAllowCrossCompany
                         m_SolrifenControl.NoEvents = True
-                        If ValidateNomCode(value) = False Then Exit Property
+                        If ValidateNomCode(value) = False Then
+                            m_SolrifenControl.NoEvents = False
+                            Exit Property
+                        End If
                         m_SolrifenControl.NoEvents = False
                     Case DataType.NominalCodeViewOnly
                         m_SolrifenControl.NoEvents = True
-                        If ValidateNomCode(value) = False Then Exit Property
+                        If ValidateNomCode(value) = False Then
+                            m_SolrifenControl.NoEvents = False
+                            Exit Property
+                        End If
                         m_SolrifenControl.NoEvents = False
                     Case DataType.NominalCodeComplete, DataType.NominalCodeCompleteAllowCrossCompany
                         m_SolrifenControl.NoEvents = True
-                        If ValidateNomCode(value) = False Then Exit Property
+                        If ValidateNomCode(value) = False Then
+                            m_SolrifenControl.NoEvents = False
+                            Exit Property
+                        End If
                         m_SolrifenControl.NoEvents = False
                     Case DataType.Numeric
                         ' Anything non-numeric is written as 0.

@@ -59,6 +59,26 @@ Public Class DorleVoLookupTests
             Assert.Equal("", dms.data("Vehicle", 1))
         End Using
     End Sub
+    ' A nominal code refused on a tablet memo box leaves the record's other boxes showing later
+    ' changes.
+    <Fact>
+    Public Sub KeepsShowingChangesAfterANominalCodeIsRefused()
+        Dim dms As New clsDmsData
+        dms.CreateRecordOnly("Posting")
+        Using form As New Form,
+              nominal As New DmsTextBoxMultilineTablet With {.Name = "txtNominal", .RecordName = "Posting", .Amc = 1, .Type = DmsTextBoxMultilineTablet.DataType.NominalCode},
+              reference As New DmsXtraTextEdit With {.Name = "txtReference", .RecordName = "Posting", .Amc = 2, .Top = 60},
+              dialogs = ModalDialogs.Handle(Sub(f) f.Close())
+            form.Controls.AddRange({nominal, reference})
+            form.Show()
+            nominal.DmsDataControl = dms
+            reference.DmsDataControl = dms
+            nominal.Text = "1.0"
+            Assert.Single(dialogs.Seen)
+            dms.data("Posting", 2) = "INV1"
+            Assert.Equal("INV1", reference.Text)
+        End Using
+    End Sub
     ' An account number typed short is padded ("12" -> "0012"), stored in the bound field and shown
     ' with the name from the ledger record (SALES.LEDGER, keyed company & account).
     <Fact>
