@@ -54,6 +54,8 @@ Partial Public Class DmsReport
                 dms.NoEvents = False
             End If
         Catch ex As Exception
+        Finally
+            If Not (_RecordName = "" Or IsNothing(dms)) Then dms.NoEvents = False
         End Try
     End Sub
 
