@@ -211,9 +211,9 @@ Public Class CardPayment
     End Function
 
     ''' <summary>
-    ''' Polls about once a second until the report is COMPLETED or TIMED_OUT. Any other status keeps
-    ''' the loop going with no limit. The report is saved to a file, and the returned DataTable is
-    ''' always empty.
+    ''' Polls about once a second while the service gives no result yet, and stops on COMPLETED,
+    ''' TIMED_OUT or any other result, such as a failure. The report is saved to a file, and the
+    ''' returned DataTable is always empty.
     ''' </summary>
     Public Async Function retrievePACReport(reportType As String) As Task(Of Object)
         Try
@@ -257,6 +257,10 @@ Public Class CardPayment
                         Case "TIMED_OUT"
                             booIsfinished = True
                             clsDmsData.DmsMsgbox("Report request has timed out!", MsgBoxStyle.OkOnly, Nothing)
+                            usingCsv = False
+                        Case Is <> ""
+                            booIsfinished = True
+                            clsDmsData.DmsMsgbox("Report request failed: " & progress.reportResult, MsgBoxStyle.OkOnly, Nothing)
                             usingCsv = False
                     End Select
                     Await Task.Delay(999)

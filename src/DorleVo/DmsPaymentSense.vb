@@ -204,8 +204,8 @@ Public Class DmsPaymentSense
                 End If
 
                 _requestId = requestLocationResponse.requestId
-                ' Polling stops only on COMPLETED or TIMED_OUT. Any other result keeps polling
-                ' with no limit.
+                ' Polling goes on while the service gives no result yet, and stops on COMPLETED,
+                ' TIMED_OUT or any other result, such as a failure.
                 Do
                     Dim reportResponse1 As reportResponsePAC = Await connect.GetReportAsync(_tpiId, _requestId)
 
@@ -248,9 +248,14 @@ Public Class DmsPaymentSense
                             clsDmsData.DmsMsgbox("Report request has timed out!", MsgBoxStyle.OkOnly, Nothing)
                             _moreResultsExpected = False
 
+                        Case Is <> ""
+                            _reportReady = True
+                            clsDmsData.DmsMsgbox("Report request failed: " & reportResponse1.reportResult, MsgBoxStyle.OkOnly, Nothing)
+                            _moreResultsExpected = False
+
                     End Select
 
-                    ' The wait also runs once after COMPLETED or TIMED_OUT, before the loop ends.
+                    ' The wait also runs once after the final result, before the loop ends.
                     Await Task.Delay(999)
 
                 Loop Until _reportReady = True

@@ -79,6 +79,65 @@ Public Class DorleVoPaymentTests
             listener.Close()
         End Try
     End Sub
+    ' A terminal report that the PaymentSense service answers with a failure ends the request
+    ' with nothing written, as a timed-out one does, for the report screen's class and for
+    ' CardPayment's copy of the same polling.
+    <Theory>
+    <InlineData(GetType(DmsPaymentSense))>
+    <InlineData(GetType(CardPayment))>
+    Public Sub EndsATerminalReportThatTheServiceFails(paymentType As Type)
+        Dim url = $"http://127.0.0.1:{DmsServerFixture.FreePort()}/"
+        Dim listener As New HttpListener
+        listener.Prefixes.Add(url)
+        listener.Start()
+        Task.Run(Sub()
+                     While listener.IsListening
+                         Dim ctx As HttpListenerContext
+                         Try
+                             ctx = listener.GetContext()
+                         Catch
+                             Return
+                         End Try
+                         Dim reply = "{""reportResult"":""FAILED""}"
+                         If ctx.Request.HttpMethod = "POST" Then
+                             reply = "{""requestId"":""R1""}"
+                             ctx.Response.StatusCode = 201
+                         End If
+                         Dim bytes = Encoding.UTF8.GetBytes(reply)
+                         ctx.Response.ContentType = "application/json"
+                         ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                         ctx.Response.Close()
+                     End While
+                 End Sub)
+        Dim dms As New clsDmsData
+        dms.createrecord("ps", "PARAMETERS", "PAYMENTSENSE.SETTINGS", clsDmsData.ReadAction.ReadRecord)
+        dms.data("ps", 1, 1) = url
+        dms.data("ps", 2, 1) = "key"
+        dms.data("ps", 3, 1) = "user"
+        dms.WriteRecord("ps")
+        Dim setup = Registry.CurrentUser.CreateSubKey("Software\Dms\Setup")
+        setup.SetValue("PaymentSenseTpi", "T1")
+        ' The report screen asks from its button click: the request goes on on the window's thread.
+        Dim context = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Try
+            Using dialogs = ModalDialogs.Handle(Sub(f) f.Close())
+                Dim payment As Object = Activator.CreateInstance(paymentType, 1)
+                Dim report As Task(Of Object) = payment.retrievePACReport("END_OF_DAY")
+                Dim giveUp = Date.Now.AddSeconds(30)
+                While Not report.IsCompleted AndAlso Date.Now < giveUp
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(20)
+                End While
+                Assert.True(report.IsCompleted, "the report request was still polling after 30 s")
+                Assert.Equal(False, report.Result(0))
+            End Using
+        Finally
+            Threading.SynchronizationContext.SetSynchronizationContext(context)
+            setup.DeleteValue("PaymentSenseTpi", False)
+            listener.Close()
+        End Try
+    End Sub
     ' Pay-link refund: the report lists the audit rows (PAYLINK.REFUND.REPORT); a double-click
     ' looks the card up at the pay-link service (address in DMS.TEXT EMAIL.LINK.SETTINGS, answered
     ' here) and the Refund button posts the refund with the service's cross reference.
