@@ -8,13 +8,14 @@ cd "$(dirname "$0")"
 export MONO_IOMAP=all LANG=en_GB.UTF-8
 dotnet build Navigator.slnx -nologo -v q || exit 1
 status=0
-# run <trx name> <dotnet test arguments>: a test host that dies before its first test or finds no X
-# display (one taken at the same moment) is started once more, after a pause that lets the X servers
-# already stopped end (on one core, a class's retry right after the first try found no display too).
+# run <trx name> <dotnet test arguments>: a test host that dies before its first test, finds no X
+# display (one taken at the same moment) or writes no results (Mono once hung in its exit after the
+# class's tests) is started once more, after a pause that lets the X servers already stopped end (on
+# one core, a class's retry right after the first try found no display too).
 run() {
   local trx=$1; shift
   timeout 600 xvfb-run -a dotnet test "$@" --no-build -nologo --logger "trx;LogFileName=$trx" --results-directory TestResults && return 0
-  grep -q '<Counters total="0"\|Could not open display' "TestResults/$trx" 2>/dev/null || return 1
+  [ ! -f "TestResults/$trx" ] || grep -q '<Counters total="0"\|Could not open display' "TestResults/$trx" || return 1
   sleep 5
   timeout 600 xvfb-run -a dotnet test "$@" --no-build -nologo --logger "trx;LogFileName=$trx" --results-directory TestResults
 }
