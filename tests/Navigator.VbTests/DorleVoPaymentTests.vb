@@ -17,13 +17,16 @@ Public Class DorleVoPaymentTests
         _server = server
     End Sub
 
-    <Fact>
-    Public Sub TakesACardPaymentOnATerminalAndRefundsIt()
+    ''' <summary>
+    ''' A PaymentSense service on a free local port, named in PAYMENTSENSE.SETTINGS with terminal T1 set
+    ''' for the workstation: answer(request, body, address) gives the JSON reply, and a POST is answered
+    ''' 201 Created. Close the listener and call EndTerminalService when done.
+    ''' </summary>
+    Private Shared Function TerminalService(answer As Func(Of HttpListenerRequest, String, String, String)) As HttpListener
         Dim url = $"http://127.0.0.1:{DmsServerFixture.FreePort()}/"
         Dim listener As New HttpListener
         listener.Prefixes.Add(url)
         listener.Start()
-        Dim requests As New List(Of String)
         Task.Run(Sub()
                      While listener.IsListening
                          Dim ctx As HttpListenerContext
@@ -33,15 +36,8 @@ Public Class DorleVoPaymentTests
                              Return
                          End Try
                          Dim body = New StreamReader(ctx.Request.InputStream).ReadToEnd()
-                         Dim path = ctx.Request.Url.AbsolutePath
-                         Dim reply = "{""notifications"":[""TRANSACTION_FINISHED""],""transactionResult"":""SUCCESSFUL""}"
-                         If ctx.Request.HttpMethod = "POST" Then
-                             SyncLock requests
-                                 requests.Add($"{ctx.Request.Headers("Authorization")} {path} {body}")
-                                 reply = $"{{""requestId"":""R{requests.Count}"",""location"":""{url}{path.TrimStart("/"c)}/R{requests.Count}""}}"
-                             End SyncLock
-                             ctx.Response.StatusCode = 201
-                         End If
+                         Dim reply = answer(ctx.Request, body, url)
+                         If ctx.Request.HttpMethod = "POST" Then ctx.Response.StatusCode = 201
                          Dim bytes = Encoding.UTF8.GetBytes(reply)
                          ctx.Response.ContentType = "application/json"
                          ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
@@ -54,8 +50,26 @@ Public Class DorleVoPaymentTests
         dms.data("ps", 2, 1) = "key"
         dms.data("ps", 3, 1) = "user"
         dms.WriteRecord("ps")
-        Dim setup = Registry.CurrentUser.CreateSubKey("Software\Dms\Setup")
-        setup.SetValue("PaymentSenseTpi", "T1")
+        Registry.CurrentUser.CreateSubKey("Software\Dms\Setup").SetValue("PaymentSenseTpi", "T1")
+        Return listener
+    End Function
+
+    Private Shared Sub EndTerminalService(listener As HttpListener)
+        Registry.CurrentUser.CreateSubKey("Software\Dms\Setup").DeleteValue("PaymentSenseTpi", False)
+        listener.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TakesACardPaymentOnATerminalAndRefundsIt()
+        Dim requests As New List(Of String)
+        Dim listener = TerminalService(Function(request, body, url)
+                                           Dim path = request.Url.AbsolutePath
+                                           If request.HttpMethod <> "POST" Then Return "{""notifications"":[""TRANSACTION_FINISHED""],""transactionResult"":""SUCCESSFUL""}"
+                                           SyncLock requests
+                                               requests.Add($"{request.Headers("Authorization")} {path} {body}")
+                                               Return $"{{""requestId"":""R{requests.Count}"",""location"":""{url}{path.TrimStart("/"c)}/R{requests.Count}""}}"
+                                           End SyncLock
+                                       End Function)
         ' The transaction dialog is modal: close it once it shows its outcome.
         Dim closer As New Timer With {.Interval = 100}
         AddHandler closer.Tick, Sub()
@@ -75,8 +89,7 @@ Public Class DorleVoPaymentTests
             Assert.Equal($"{auth} /pac/terminals/T1/transactions {{""transactionType"":""REFUND"",""amount"":1250,""currency"":""GBP""}}", requests(1))
         Finally
             closer.Dispose()
-            setup.DeleteValue("PaymentSenseTpi", False)
-            listener.Close()
+            EndTerminalService(listener)
         End Try
     End Sub
     ' A terminal report that the PaymentSense service answers with a failure ends the request
@@ -86,37 +99,7 @@ Public Class DorleVoPaymentTests
     <InlineData(GetType(DmsPaymentSense))>
     <InlineData(GetType(CardPayment))>
     Public Sub EndsATerminalReportThatTheServiceFails(paymentType As Type)
-        Dim url = $"http://127.0.0.1:{DmsServerFixture.FreePort()}/"
-        Dim listener As New HttpListener
-        listener.Prefixes.Add(url)
-        listener.Start()
-        Task.Run(Sub()
-                     While listener.IsListening
-                         Dim ctx As HttpListenerContext
-                         Try
-                             ctx = listener.GetContext()
-                         Catch
-                             Return
-                         End Try
-                         Dim reply = "{""reportResult"":""FAILED""}"
-                         If ctx.Request.HttpMethod = "POST" Then
-                             reply = "{""requestId"":""R1""}"
-                             ctx.Response.StatusCode = 201
-                         End If
-                         Dim bytes = Encoding.UTF8.GetBytes(reply)
-                         ctx.Response.ContentType = "application/json"
-                         ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
-                         ctx.Response.Close()
-                     End While
-                 End Sub)
-        Dim dms As New clsDmsData
-        dms.createrecord("ps", "PARAMETERS", "PAYMENTSENSE.SETTINGS", clsDmsData.ReadAction.ReadRecord)
-        dms.data("ps", 1, 1) = url
-        dms.data("ps", 2, 1) = "key"
-        dms.data("ps", 3, 1) = "user"
-        dms.WriteRecord("ps")
-        Dim setup = Registry.CurrentUser.CreateSubKey("Software\Dms\Setup")
-        setup.SetValue("PaymentSenseTpi", "T1")
+        Dim listener = TerminalService(Function(request, body, url) If(request.HttpMethod = "POST", "{""requestId"":""R1""}", "{""reportResult"":""FAILED""}"))
         ' The report screen asks from its button click: the request goes on on the window's thread.
         Dim context = Threading.SynchronizationContext.Current
         Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
@@ -134,8 +117,7 @@ Public Class DorleVoPaymentTests
             End Using
         Finally
             Threading.SynchronizationContext.SetSynchronizationContext(context)
-            setup.DeleteValue("PaymentSenseTpi", False)
-            listener.Close()
+            EndTerminalService(listener)
         End Try
     End Sub
     ' Pay-link refund: the report lists the audit rows (PAYLINK.REFUND.REPORT); a double-click
