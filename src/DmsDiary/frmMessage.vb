@@ -220,7 +220,7 @@ Friend Class frmMessage
                 dms.set_data("tmp", 2, 0, 0, dms.get_data("Message", 20, 0, 0))
                 dms.set_data("tmp", 3, 0, 0, dms.get_data("Message", 9, 0, 0))
                 dms.set_data("tmp", 4, 0, 0, dms.get_data("Message", 10, 0, 0))
-                dms.set_data("tmp", 5, 0, 0, chkAnswerReqd.Text)
+                dms.set_data("tmp", 5, 0, 0, If(chkAnswerReqd.Checked, "1", "0"))
 
                 Dim searchrec() As String = dms.get_record("tmp").StringVal.Split(AM)
 

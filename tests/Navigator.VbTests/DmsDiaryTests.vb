@@ -224,4 +224,25 @@ Public Class DmsDiaryTests
         Assert.Equal("Jones GarageþMr Jones", Stored(book, "8"))
     End Sub
 
+    ' An internal message sent with the answerback box ticked, then one with it clear.
+    <Fact>
+    Public Sub AnInternalMessageCarriesTheAnswerbackChoice()
+        Dim msg = Diary()
+        Dim messages As New List(Of String), ticked = True
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 CType(f, TalvoTia.frmDmsBase).dms.data("Message", 10) = "Ring me"
+                                 CType(f, TalvoTia.frmDmsBase).dms.data("Message", 20) = "Int:12 BOB;"
+                                 DmsPurchaseOrderTests.Child(Of CheckBox)(f, "chkAnswerReqd").Checked = ticked
+                                 Click(f, "btnSend")
+                                 Return True
+                             End Function, messages)
+            msg.SendMessage()
+            ticked = False
+            msg.SendMessage()
+            Assert.Equal({"1", "0"}, answers.Calls.Where(Function(c) c.Key = "WIN.SEND.INTERNAL.MESSAGE").Select(Function(c) c.Value.Split("þ"c)(4)))
+        End Using
+        Assert.Empty(messages)
+    End Sub
+
 End Class
