@@ -50,11 +50,6 @@ Friend Class frmToDoItem
 
             dms.WriteRecord("ToDo")
 
-            ' Existing tasks are rewritten but not re-filed in the index or logged.
-            If Not NewItem Then
-                Me.Close()
-                Exit Sub
-            End If
             'create a message index record to be filed by date and time
 
             dms.createrecord("MessageIndex", "MESSAGES,INDEX", dms.get_datanumeric("ToDo", 6, 2, 0), DorleVo.clsDmsData.ReadAction.Edit)
@@ -82,6 +77,12 @@ Friend Class frmToDoItem
             dms.set_data("MessageIndex", 2, I1, 0, DUE)
 
             dms.WriteRecord("MessageIndex")
+
+            ' Existing tasks are re-filed in the index above but not logged again.
+            If Not NewItem Then
+                Me.Close()
+                Exit Sub
+            End If
 
             Dim OldDiaryRedord As String = dms.get_data("DiaryEntry", 31, 0, 0)
             dmsuser.AddActivity("11", "", ToDoNo, dms.get_data("DiaryEntry", 31, 0, 0))

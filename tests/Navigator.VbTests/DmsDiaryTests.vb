@@ -245,4 +245,30 @@ Public Class DmsDiaryTests
         Assert.Empty(messages)
     End Sub
 
+    ' Task 9101, filed for day 11502, moved to day 11505.
+    <Fact>
+    Public Sub ATaskGivenANewDueDateIsFiledAgainUnderIt()
+        Dim msg = Diary()
+        Dim seed As New clsDmsData
+        seed.createrecord("t", "MESSAGES", "9101", clsDmsData.ReadAction.ReadRecord)
+        seed.record("t").StringVal = "11þþý11502þþþ7ý7þþþRing Mr Jones"
+        seed.WriteRecord("t")
+        seed.createrecord("i", "MESSAGES,INDEX", "7", clsDmsData.ReadAction.ReadRecord)
+        seed.record("i").StringVal = "9101þ7200"
+        seed.WriteRecord("i")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 CType(f, TalvoTia.frmDmsBase).dms.data("ToDo", 3, 2) = "11505"
+                                 Click(f, "btnSave")
+                                 Return True
+                             End Function, messages)
+            msg.ViewTask("9101")
+        End Using
+        Assert.Empty(messages)
+        Assert.Equal("11505", Stored("MESSAGES", "9101").Split("þ"c)(2).Split("ý"c)(1))
+        ' (11505 - 11500) * 3600
+        Assert.Equal("9101þ18000", Stored("MESSAGES,INDEX", "7"))
+    End Sub
+
 End Class
