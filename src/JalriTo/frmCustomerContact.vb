@@ -146,21 +146,12 @@ Friend Class frmCustomerContact 'Adapted from 4.2 bralador.wdm.win.customer.cont
                 'has not closed dialog popup
                 If _isClosing Then Exit Sub
 
-                ' On Yes, the event is raised and the form closes without calling
-                ' WIN.CUSTOMER.CONTACT. Only No turns the Save button back on.
+                ' On Yes, the contact is saved below with no review date. Only No turns the Save
+                ' button back on.
                 If (XtraMessageBox.Show("All non lost sale contacts must have a future review date. The previous reminder will be removed." & vbCrLf & "Continue?", "Customer Contact", Windows.Forms.MessageBoxButtons.YesNo) = DialogResult.No) Then
                     btnSave.Enabled = True
                     Exit Sub
                 End If
-
-                'notify customer contact change
-                RaiseEvent contactCreated()
-
-                ' Set before Close so the Closing handler does not run SaveContact a second time.
-                _isClosing = True
-                Me.Close()
-
-                Exit Sub
             End If
 
             'Contact"/10 is the contact's salesman. Also ensure letters reflect the change

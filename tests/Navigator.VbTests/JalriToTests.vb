@@ -851,4 +851,25 @@ Public Class JalriToTests
         End Using
         Assert.Equal("þ<p>MOT due</p>", Stored("PARAMETERS", "MIMETO.MOT.EMAIL." & Extensions.Global.DmsUser.BranchNo))
     End Sub
+
+    ' A contact saved with no review date, answered Yes to go on, is sent to the back office.
+    <Fact>
+    Public Sub AContactWithNoReviewDateIsSentOnceConfirmed()
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.CUSTOMER.CONTACT", "1"}}),
+              driver = Drive(Function(f, n)
+                                 If f.Text = "Customer Contact" Then f.DialogResult = DialogResult.Yes : Return True
+                                 Dim page = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of TalvoTia.frmDmsBase).FirstOrDefault(Function(p) p.GetType().Name = "frmCustomerContact")
+                                 If page Is Nothing OrElse n > 0 Then
+                                     If n = 0 OrElse Not Called(answers, "WIN.CUSTOMER.CONTACT") Then Return False
+                                     f.Close()
+                                 Else
+                                     page.dms.data("Contact", 1) = "Rang"
+                                     Press(page, "btnSave")
+                                 End If
+                                 Return True
+                             End Function)
+            Call New Customer().CreateContact("C100")
+            Assert.Equal("Rang", CallOf(answers, "WIN.CUSTOMER.CONTACT").Split("þ"c)(0))
+        End Using
+    End Sub
 End Class
