@@ -88,7 +88,7 @@ Partial Public Class frmAppraisal
     Private Sub dmsBtnStartOver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dmsBtnStartOver.Click
         Try
             Dim sFile As String = ""
-            If dms.data("Appriasal", 10) <> 0 Then sFile = "vanBlueprint.png"
+            If Val(dms.data("Appraisal", 10)) <> 0 Then sFile = "vanBlueprint.png"
             If _ctlClass IsNot Nothing Then
                 _ctlClass.Reset(sFile)
                 lvwAnnotation.Items.Clear()
