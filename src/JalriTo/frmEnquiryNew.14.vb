@@ -116,15 +116,15 @@ Partial Public Class frmEnquiryNew
         End Try
     End Sub
     Private Async Sub CardView1_DoubleClick(sender As Object, e As System.EventArgs) Handles gridEnquiryHistory.DoubleClick
-        Dim me2 As DevExpress.Utils.DXMouseEventArgs = TryCast(e, DevExpress.Utils.DXMouseEventArgs)
-        ' Row values come from the focused row of the view under the mouse.
-        Dim cMouse As DevExpress.XtraGrid.Views.Layout.LayoutView = gridEnquiryHistory.GetViewAt(me2.Location)
-        Dim iId As String = cMouse.GetFocusedRowCellValue("id").ToString
-        Dim iDetails As String = cMouse.GetFocusedRowCellValue("details").ToString
-        Dim iType As String = cMouse.GetFocusedRowCellValue("type").ToString
         ' This is an Async Sub, so an unhandled exception would escape to the UI thread; failures
-        ' opening the item are logged instead.
+        ' reading the focused row (none, in an empty history) or opening the item are logged instead.
         Try
+            Dim me2 As DevExpress.Utils.DXMouseEventArgs = TryCast(e, DevExpress.Utils.DXMouseEventArgs)
+            ' Row values come from the focused row of the view under the mouse.
+            Dim cMouse As DevExpress.XtraGrid.Views.Layout.LayoutView = gridEnquiryHistory.GetViewAt(me2.Location)
+            Dim iId As String = cMouse.GetFocusedRowCellValue("id").ToString
+            Dim iDetails As String = cMouse.GetFocusedRowCellValue("details").ToString
+            Dim iType As String = cMouse.GetFocusedRowCellValue("type").ToString
             Await ViewHistoryItem(iId, iDetails, iType)
         Catch h As Exception
             WriteDiagnostics("Error frmEnquiry.vb_RptCallHistory_RowSelected: " & h.Message, Nothing)
