@@ -84,7 +84,7 @@ Public Class EmailImages
                 ' The same test.jpg in the startup folder is overwritten on every pass.
                 thumbnailBitmap.Save(fileNewName, ImageFormat.Jpeg)
                 size = Math.Round(FileLen(fileNewName) / 1024, 0)
-                ' The image is read through a closed stream so test.jpg stays unlocked for the
+                ' The image is read from a copy in memory so test.jpg stays unlocked for the
                 ' next Save.
                 orig = SafeImageFromFile(fileNewName)
 
@@ -102,9 +102,7 @@ Public Class EmailImages
     End Function
     Private Shared Function SafeImageFromFile(ByVal path As String) As Image
         Dim safeImage As Image
-        Using filestream As FileStream = New FileStream(path, FileMode.Open, FileAccess.Read)
-            safeImage = Global.System.Drawing.Image.FromStream(filestream)
-        End Using
+        safeImage = Global.System.Drawing.Image.FromStream(New MemoryStream(File.ReadAllBytes(path)))
         Return safeImage
     End Function
     Private Function GetImageFile() As String

@@ -84,9 +84,7 @@ Public Class UploadFile
     End Function
 
     Private Shared Function SafeImageFromFile(ByVal path As String) As Image
-        Using fs As New FileStream(path, FileMode.Open, FileAccess.Read)
-            Return Image.FromStream(fs)
-        End Using
+        Return Image.FromStream(New MemoryStream(File.ReadAllBytes(path)))
     End Function
 
     Private Function GetImageFile() As String

@@ -121,13 +121,11 @@ Public Class EmailImages
     End Function
 
     ''' <summary>
-    ''' Image.FromFile keeps its file locked. This closes the file on return, so the next pass can
-    ''' overwrite the temp file.
+    ''' Image.FromFile keeps its file locked. This reads the file into memory, so the next pass can
+    ''' overwrite the temp file; the memory stream stays open with the image, as GDI+ needs.
     ''' </summary>
     Private Shared Function SafeImageFromFile(path As String) As Image
-        Using fs As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
-            Return Image.FromStream(fs)
-        End Using
+        Return Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(path)))
     End Function
 
     Private Function GetImageFile() As String

@@ -435,14 +435,12 @@ Partial Public Class frmSetup
 
     ''' <summary>
     ''' Reads the whole file into memory first, so the file is not held open by the image
-    ''' afterwards.
+    ''' afterwards; the memory stream stays open with the image, as GDI+ needs.
     ''' </summary>
     Public Shared Function SafeImageFromFile(path As String) As Image
 
         Dim bytes = File.ReadAllBytes(path)
-        Using ms = New MemoryStream(bytes)
-            Return Image.FromStream(ms)
-        End Using
+        Return Image.FromStream(New MemoryStream(bytes))
     End Function
     Private Sub DmsButton3_Click(sender As Object, e As EventArgs) Handles DmsButton3.Click
         Close()
