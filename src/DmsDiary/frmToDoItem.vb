@@ -67,14 +67,14 @@ Friend Class frmToDoItem
 
             Dim EntryCount As Integer = dms.get_Dcount("MessageIndex", 2, 0)
             ' I1 stops at the first entry later than DUE, or EntryCount + 1 when none is, and
-            ' the new entry is written at that position.
+            ' the new entry is inserted at that position.
             For I1 = 1 To EntryCount
                 If dms.get_datanumeric("MessageIndex", 2, I1, 0) > DUE Then
                     Exit For
                 End If
             Next I1
-            dms.set_data("MessageIndex", 1, I1, 0, ToDoNo)
-            dms.set_data("MessageIndex", 2, I1, 0, DUE)
+            dms.set_InsertData("MessageIndex", 1, I1, 0, ToDoNo)
+            dms.set_InsertData("MessageIndex", 2, I1, 0, DUE)
 
             dms.WriteRecord("MessageIndex")
 

@@ -271,4 +271,27 @@ Public Class DmsDiaryTests
         Assert.Equal("9101þ18000", Stored("MESSAGES,INDEX", "7"))
     End Sub
 
+    ' Staff 7's index holds entry 9102, due later than task 9103, which is saved with its due day 11502.
+    <Fact>
+    Public Sub ASavedTaskIsFiledBesideTheEntriesAlreadyInTheIndex()
+        Dim msg = Diary()
+        Dim seed As New clsDmsData
+        seed.createrecord("t", "MESSAGES", "9103", clsDmsData.ReadAction.ReadRecord)
+        seed.record("t").StringVal = "11þþý11502þþþ7ý7þþþRing Mrs Smith"
+        seed.WriteRecord("t")
+        seed.createrecord("i", "MESSAGES,INDEX", "7", clsDmsData.ReadAction.ReadRecord)
+        seed.record("i").StringVal = "9102þ999999"
+        seed.WriteRecord("i")
+        Dim messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = Drive(Function(f, n)
+                                 Click(f, "btnSave")
+                                 Return True
+                             End Function, messages)
+            msg.ViewTask("9103")
+        End Using
+        Assert.Empty(messages)
+        Assert.Equal("9103ý9102þ7200ý999999", Stored("MESSAGES,INDEX", "7"))
+    End Sub
+
 End Class
