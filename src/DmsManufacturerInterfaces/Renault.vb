@@ -132,7 +132,7 @@ Public Class Renault
                     b = b.Substring(0, q)
                     ' An empty date is skipped so the date already on the card is kept.
                     If b <> "" Then
-                        dms2.dataDate("JobCard", 137, 7) = b
+                        dms2.dataDate("JobCard", 137, 5) = b
                     End If
                 End If
                 q = brRead.IndexOf("<DateDeLivraison>")

@@ -525,6 +525,28 @@ Public Class DmsManufacturerInterfacesTests
     End Sub
 
     <Fact>
+    Public Sub RenaultBuildRecordKeepsTheGearboxNumberBesideTheRegistrationDate()
+        Licensed("Renault")
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        TestItems.Put("PARAMETERS", "RENAULT.MCS.1", "þ127.0.0.1þ" & CType(listener.LocalEndpoint, Net.IPEndPoint).Port)
+        Dim served = Task.Run(Sub()
+                                  Using client = listener.AcceptTcpClient(), stream = client.GetStream()
+                                      Dim request(4095) As Byte
+                                      stream.Read(request, 0, request.Length)
+                                      Dim reply = "<A2A><?xml version=""1.0""?><Reply><TAPV>XB1</TAPV><NumeroDeBoite>JR5123</NumeroDeBoite><DateImmatriculation>2019-03-15</DateImmatriculation></Reply></A2>"
+                                      stream.Write(Text.Encoding.ASCII.GetBytes(reply), 0, reply.Length)
+                                  End Using
+                              End Sub)
+        Dim renault As New Renault With {.Jobcard = New PrideRel.DynamicArray With {.StringVal = New String("þ"c, 132) & "VF1AB000123456789"}}
+        renault.BvmCheck()
+        served.Wait(5000)
+        listener.Stop()
+        Assert.Equal("JR5123", renault.Jobcard.Extract(137, 7))
+        Assert.Equal(DateDiff(DateInterval.Day, New Date(1967, 12, 31), New Date(2019, 3, 15)).ToString, renault.Jobcard.Extract(137, 5))
+    End Sub
+
+    <Fact>
     Public Sub RenaultWarrantyLineOffersTheCausalPartTheUserTyped()
         Licensed("Renault")
         TestItems.Put("MODEL.DATA", "MAKES", "RENAULT")
