@@ -47,6 +47,7 @@ Public Class frmMimetoConfig
             _contacts = Integer.Parse(dms.get_data("res", total + 2))
 
             With tblContactMethods
+                .ClearTable()
                 .ColHeaderDesc(1) = "Description"
                 .ColHeaderDesc(2) = "Code"
                 .ColHeaderDesc(3) = "Lead Time"

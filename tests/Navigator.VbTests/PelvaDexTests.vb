@@ -506,4 +506,21 @@ Public Class PelvaDexTests
         End Using
         Assert.Equal("10002ý1910", Stored("STAFF", "8").data("r", 54))
     End Sub
+
+    <Fact>
+    Public Sub ResetShowsEachContactMethodOnce()
+        LogIn()
+        Dim rows = 0, messages As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.UTILS.ACMCFG.INIT", "1þMAINý1ý2ý0ý1ý1ý1þ2þEmailýEMý1ý1ý1þSMSýSMý1ý2ý1"}}),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 Click(f, "btnReset")
+                                 rows = CType(DmsPurchaseOrderTests.Member(f, "tblContactMethods"), DmsTable).RowCount
+                                 f.Close()
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("ACM Configuration")
+        End Using
+        Assert.Equal(2, rows)
+    End Sub
 End Class
