@@ -539,7 +539,7 @@ Partial Class frmDmsImplemenatationLibraryEdit
         'DmsLookup1
         '
         Me.DmsLookup1.AllowCreate = True
-        Me.DmsLookup1.Amc = 11
+        Me.DmsLookup1.Amc = 13
         Me.DmsLookup1.Appearance.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DmsLookup1.Appearance.Options.UseFont = True
         Me.DmsLookup1.CacheResults = False

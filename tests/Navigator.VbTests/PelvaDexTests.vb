@@ -523,4 +523,35 @@ Public Class PelvaDexTests
         End Using
         Assert.Equal(2, rows)
     End Sub
+
+    <Fact>
+    Public Sub KeepsTheOrderOverrideOfALibraryRecordWhenASecondaryTypeIsPicked()
+        LogIn()
+        Dim saved As String() = Nothing, messages As New List(Of String)
+        Using answers = _server.Answering(Answer(New Dictionary(Of String, String) From {
+                {"WIN.DMS.LIBRARY.REPORT", DmsPurchaseOrderTests.Report("IdýTitle", "L1ýGuide")}, {"WIN.GET.LOOKUP", "DocumentýVideo"},
+                {"WIN.DMS.LIBRARY.LOAD", "L1þGuide" & New String("þ"c, 9) & "5"}})),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                 Select Case f.GetType().Name & n
+                                     Case "frmDmsBillingSystem0" : Click(f, "BarButtonItem1")
+                                     Case "frmDmsImplementationSystem0" : Click(f, "btnLibrary")
+                                     Case "frmDmsImplementationSystem1"
+                                         Dim library = TalvoTia.frmDmsBaseWithMenu.GetAllChildren(f).OfType(Of frmDmsImplementationLibrary).FirstOrDefault()
+                                         If library Is Nothing OrElse Grid(library, "rptLibrary").DataRowCount = 0 Then Return False
+                                         library.GetType().GetMethod("rptLibrary_RowSelected2", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(library, {0})
+                                     Case "frmDmsImplemenatationLibraryEdit0"
+                                         Dim type = CType(DmsPurchaseOrderTests.Member(f, "DmsLookup1"), DmsLookup)
+                                         If Dms(f).data("Data", 11) <> "5" OrElse Not type.IsLoaded Then Return False
+                                         CType(DmsPurchaseOrderTests.Member(type, "txtLookup"), DevExpress.XtraEditors.LookUpEdit).ItemIndex = 1
+                                         ' The record the form saves: the order override stays beside the picked type.
+                                         saved = {Dms(f).data("Data", 11), Dms(f).data("Data", 13)}
+                                         f.Close()
+                                     Case Else : f.Close()
+                                 End Select
+                                 Return True
+                             End Function, messages)
+            OpenFromMenu("DMS Billing")
+        End Using
+        Assert.Equal({"5", "2"}, saved)
+    End Sub
 End Class
