@@ -363,6 +363,8 @@ Partial Public Class frmEnquiryNew
         If byteImage IsNot Nothing Then
             Dim ms As New MemoryStream()
             ms.Write(byteImage, 0, byteImage.GetLongLength(0))
+            ' The write leaves the position at the end; the bitmap reads from the start.
+            ms.Position = 0
 
             ' A Bitmap built from a stream needs that stream for the bitmap's whole life, so the
             ' stream is not disposed here.
