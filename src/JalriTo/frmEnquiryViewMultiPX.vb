@@ -71,23 +71,56 @@ Public Class frmEnquiryViewMultiPX
     Private Sub LoadData()
         Try
 
-            ' Only the main part exchange from the enquiry is added here, as one row. _rowCount is
-            ' raised first, so the first row written is row 1.
+            ' The main part exchange from the enquiry is the first row, and each additional one
+            ' follows as a row of its own. _rowCount is raised first, so the first row written is
+            ' row 1. Data fills only a row that AddRow has made.
             If Not IsNothing(_SinglePX) Then
 
                 _rowCount += 1
+                dmsTblPX.AddRow(New PrideRel.DynamicArray With {.StringVal = " "})
 
                 ' Columns 1 to 7 must follow the header order set in PxTableSetup. The table is
-                ' built with Cols = 7.
+                ' built with Cols = 7. The recon cost is held in hundredths, as the other amounts.
                 dmsTblPX.Data(_rowCount, 1, 1) = _SinglePX.vrmNumber
                 dmsTblPX.Data(_rowCount, 2, 1) = _SinglePX.modelCode
                 dmsTblPX.Data(_rowCount, 3, 1) = _SinglePX.registrationODate
                 dmsTblPX.Data(_rowCount, 4, 1) = _SinglePX.standInValueMr2
                 dmsTblPX.Data(_rowCount, 5, 1) = _SinglePX.customerPriceMr2
-                dmsTblPX.Data(_rowCount, 6, 1) = _SinglePX.refurbCost
+                dmsTblPX.Data(_rowCount, 6, 1) = dms.Oconv(_SinglePX.refurbCost, "MR2")
                 dmsTblPX.Data(_rowCount, 7, 1) = _SinglePX.settlementValueMr2
 
             End If
+
+            ' An additional part exchange's fields are read by position from a scratch record.
+            If Not IsNothing(_MultiPX) Then
+                dms.CreateRecordOnly("additionalPX")
+                For pxCount As Integer = 1 To _MultiPX.vehicleCount
+                    dms.record("additionalPX").StringVal = _MultiPX.PxVehicle(pxCount).pxRecordString.Replace(DorleVo.clsDmsData.SVM, DorleVo.clsDmsData.AM)
+
+                    _rowCount += 1
+                    dmsTblPX.AddRow(New PrideRel.DynamicArray With {.StringVal = " "})
+
+                    dmsTblPX.Data(_rowCount, 1, 1) = dms.data("additionalPX", 14)
+                    dmsTblPX.Data(_rowCount, 2, 1) = dms.data("additionalPX", 2)
+                    dmsTblPX.Data(_rowCount, 3, 1) = dms.dataDate("additionalPX", 3)
+                    dmsTblPX.Data(_rowCount, 4, 1) = dms.datamr2("additionalPX", 9)
+                    dmsTblPX.Data(_rowCount, 5, 1) = dms.datamr2("additionalPX", 10)
+                    dmsTblPX.Data(_rowCount, 6, 1) = dms.datamr2("additionalPX", 8)
+                    dmsTblPX.Data(_rowCount, 7, 1) = dms.datamr2("additionalPX", 12)
+                Next
+            End If
+
+            ' The totals add up columns 4 to 7 of every row shown.
+            Dim totals(3) As Decimal
+            For row As Integer = 1 To _rowCount
+                For col As Integer = 4 To 7
+                    totals(col - 4) += CDec(dmsTblPX.Data(row, col, 1))
+                Next
+            Next
+            lblTotSIV.Text = totals(0).ToString("0.00")
+            lblTotCustPrice.Text = totals(1).ToString("0.00")
+            lblTotRecon.Text = totals(2).ToString("0.00")
+            lblTotSettlement.Text = totals(3).ToString("0.00")
 
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmEnquiryViewMultiPX.LoadData - Error: " & ex.Message, Nothing)

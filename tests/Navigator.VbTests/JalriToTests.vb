@@ -872,4 +872,29 @@ Public Class JalriToTests
             Assert.Equal("Rang", CallOf(answers, "WIN.CUSTOMER.CONTACT").Split("þ"c)(0))
         End Using
     End Sub
+
+    ' The enquiry's multi part exchange view lists the main part exchange and each additional one,
+    ' in pounds, and totals them.
+    <Fact>
+    Public Sub TheMultiPartExchangeViewListsEachPartExchangeAndTheirTotals()
+        Dim enquiry(63) As String
+        enquiry(62) = "AB12CDE" ' the main part exchange: registration (63), recon (57), SIV (58), price (59), settlement (61)
+        enquiry(56) = "10000"
+        enquiry(57) = "300000"
+        enquiry(58) = "350000"
+        enquiry(60) = "50000"
+        Dim additional = String.Join("ü", {"CAR", "FORD.FOCUS", "18000", "", "", "", "", "5000", "200000", "250000", "", "", "", "XY34ZZZ"})
+        Dim rows As New List(Of String), totals As String()
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              f As New frmEnquiryViewMultiPX(New JalriToAdditionalPxCollection(additional), String.Join("þ", enquiry)) ' as the enquiry's View button opens it
+            f.Show()
+            Dim table = Child(Of DmsTable)(f, "dmsTblPX")
+            For row = 1 To table.RowCount
+                rows.Add(String.Join(" ", Enumerable.Range(1, 7).Select(Function(c) table.Data(row, c))))
+            Next
+            totals = {"lblTotSIV", "lblTotCustPrice", "lblTotRecon", "lblTotSettlement"}.Select(Function(l) Child(Of Control)(f, l).Text).ToArray()
+        End Using
+        Assert.Equal({"AB12CDE   3000.00 3500.00 100.00 500.00", "XY34ZZZ FORD.FOCUS 12/04/17 2000.00 2500.00 50.00 0.00"}, rows)
+        Assert.Equal({"5000.00", "6000.00", "150.00", "500.00"}, totals)
+    End Sub
 End Class
