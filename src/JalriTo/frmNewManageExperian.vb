@@ -191,7 +191,7 @@ Public Class frmNewManageExperian
 
     End Sub
 
-    Private Sub ExportSelectedItems()
+    Private Async Sub ExportSelectedItems()
         Dim Rowcount As Integer = lvwExtracts.Items.Count, Indx As Integer
         Dim fType As String
         Dim rCount As Integer
@@ -215,8 +215,8 @@ Public Class frmNewManageExperian
                     ' Start Watcher
                     _watcher.Enabled = True
                     ' Rows arrive asynchronously; PopulateComplete then writes the CSV. The SET
-                    ' call and date update that follow do not wait for that to finish.
-                    reportHidden.PopulateCallAsync(_extractGetRPC, dms.record("export"), False)
+                    ' call, the date update and the next extract wait for that to finish.
+                    Await reportHidden.PopulateCallAsync(_extractGetRPC, dms.record("export"), False)
                     dms.record("result") = dms.CallProg(_extractSetRPC, dms.record("export"))
                     UpdateExportDate(lvwExtracts.Items(Indx))
                 End If
@@ -415,7 +415,7 @@ Public Class frmNewManageExperian
     ''' </summary>
     Private Sub reportHidden_PopulateComplete(ByVal Sender As DmsReport) Handles reportHidden.PopulateComplete
         Try
-            reportHidden.ExportCsv()
+            reportHidden.AsyExportCsv()
             dms.PleaseWaitClear()
         Catch ex As Exception
             WriteDiagnostics("JalriTo.frmManageExperian.reportHidden_PopulateComplete - Error: " & ex.Message)

@@ -897,4 +897,42 @@ Public Class JalriToTests
         Assert.Equal({"AB12CDE   3000.00 3500.00 100.00 500.00", "XY34ZZZ FORD.FOCUS 12/04/17 2000.00 2500.00 50.00 0.00"}, rows)
         Assert.Equal({"5000.00", "6000.00", "150.00", "500.00"}, totals)
     End Sub
+
+    ' An exported extract's rows go to its file before the server is told the extract was sent.
+    <Fact>
+    Public Sub ExportsAnExtractBeforeMarkingItSent()
+        Dim seen As New List(Of String), manager As Form = Nothing
+        Extensions.Global.DmsUser.StaffNo = "1" ' the helpdesk user the screen asks for
+        Try
+            Using answers = _server.Answering(Function(prog, data) If(prog = "WIN.EXPERIAN.BUILD.REQUEST", "1þ0þCUSTOMER.1ý01/01/24ýý02/01/24ýýý1",
+                                                                      If(data.StartsWith("WIN.EXPERIAN.RETURN.REQUESTþCUSTOMER.1"), DmsPurchaseOrderTests.Report("Name", "SMITH"), Nothing))),
+                  driver = Drive(Function(f, n)
+                                     If TypeOf f Is frmNewManageExperian Then
+                                         manager = f
+                                         If n = 0 Then
+                                             If Child(Of ListView)(f, "lvwExtracts").Items.Count = 0 Then Return False
+                                             Child(Of DevExpress.XtraTab.XtraTabControl)(f, "TabControl1").SelectedTabPage = Child(Of DevExpress.XtraTab.XtraTabPage)(f, "tabExport")
+                                             Child(Of DmsCheckBox)(f, "chkSelectAll").Checked = True
+                                             Press(f, "btnExport")
+                                         ElseIf Not Called(answers, "WIN.EXPERIAN.SET.REQUEST") Then
+                                             Return False
+                                         Else
+                                             f.Close()
+                                         End If
+                                     Else ' the save dialog of the extract's file
+                                         seen.Add(CType(DmsPurchaseOrderTests.Member(manager, "reportHidden"), DmsReport).Item(0, 0) & ", sent: " & Called(answers, "WIN.EXPERIAN.SET.REQUEST"))
+                                         f.Close()
+                                     End If
+                                     Return True
+                                 End Function)
+                Using f As New frmNewManageExperian ' as the campaigns screen's Experian button opens it
+                    f.ShowDialog()
+                End Using
+                Assert.Equal("CUSTOMER.1", CallOf(answers, "WIN.EXPERIAN.SET.REQUEST"))
+            End Using
+        Finally
+            Extensions.Global.DmsUser.StaffNo = "7"
+        End Try
+        Assert.Equal({"SMITH, sent: False"}, seen)
+    End Sub
 End Class
