@@ -29,4 +29,9 @@ Public Class frmViewDeletedCustomer
     Private Sub Cancel_Click(sender As Object, e As EventArgs) Handles Cancel.Click
         Me.Close()
     End Sub
+
+    Private Sub frmViewDeletedCustomer_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' However the form closes, the lock taken when it opened is given back.
+        dms.ReleaseRecord("Customer")
+    End Sub
 End Class

@@ -935,4 +935,26 @@ Public Class JalriToTests
         End Try
         Assert.Equal({"SMITH, sent: False"}, seen)
     End Sub
+
+    ' A deleted customer's view closed with Cancel, or with OK and Undelete left unticked, leaves
+    ' the customer free for another user to edit.
+    <Fact>
+    Public Sub ADeletedCustomerClosedUntouchedIsReleased()
+        TestItems.Put("CUSTOMERS", "C100", "MRýJOHNýSMITH")
+        Dim other As New List(Of String), lockedByOther = New PrideRel.DynamicArray With {.StringVal = "CUSTOMERSþC100þ1þOTHER-PC"}
+        For Each button In {"Cancel", "OK"}
+            Using answers = _server.Answering(New Dictionary(Of String, String)),
+                  driver = Drive(Function(f, n)
+                                     Press(f, button)
+                                     Return True
+                                 End Function)
+                Using f As New frmViewDeletedCustomer("C100") ' as a deleted row of the new customer list opens it
+                    f.ShowDialog()
+                End Using
+            End Using
+            other.Add(New clsDmsData().CallProg("WIN.READ.ITEM", lockedByOther).StringVal) ' another user opens the customer for editing
+            Call New clsDmsData().CallProg("WIN.RELEASE.RECORD", New PrideRel.DynamicArray With {.StringVal = "CUSTOMERSþC100þOTHER-PC"})
+        Next
+        Assert.Equal({"MRýJOHNýSMITH", "MRýJOHNýSMITH"}, other)
+    End Sub
 End Class
