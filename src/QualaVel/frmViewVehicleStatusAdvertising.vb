@@ -54,6 +54,8 @@ Partial Public Class frmViewVehicleStatusAdvertising
                 ' An empty file is skipped, but the loop goes on to the next number.
                 If (readFileBuffer.Length = 0) Then Continue For
                 memoryStream.Write(readFileBuffer, 0, readFileBuffer.GetLongLength(0))
+                ' The write leaves the position at the end; the bitmap reads from the start.
+                memoryStream.Position = 0
                 Dim bmp As Bitmap
                 Using loadedBmp As New Bitmap(memoryStream)
                     bmp = New Bitmap(loadedBmp)
