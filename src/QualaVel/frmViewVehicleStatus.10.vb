@@ -47,6 +47,8 @@ Partial Public Class FrmViewVehicleStatus
                         clsDmsData.DmsMsgbox("Invalid Stock Record!", MsgBoxStyle.Exclamation, "Stock Record")
                         .resetrecord("Vehicle")
                         .resetrecord("VehicleBak")
+                        .NoEvents = False
+                        _isPopulating = False
                         Exit Function
                     End If
 

@@ -733,4 +733,32 @@ Public Class QualaVelTests
         Assert.Equal({"spec", "option", "spec again"}, steps)
     End Sub
 
+    <Fact>
+    Public Sub ClosesTheStatusScreenOfAStockNoWithNoVehicle()
+        ' The details call answers no vehicle (field 100 empty) for the row's stock number.
+        Dim messages As New List(Of String), closed = False
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.REPORT.POPULATE", DmsPurchaseOrderTests.Report("StockýMake", "1234ýFORD")}})
+            Run("Stock Analysis", Function(f, n)
+                                      Dim view = Application.OpenForms.OfType(Of FrmViewVehicleStatus).LastOrDefault()
+                                      If TypeOf f IsNot frmStockAnalysis Then
+                                          f.Close()
+                                      ElseIf n = 0 Then
+                                          If Report(f, "DmsReport1").DataRowCount = 0 Then Return False
+                                          DmsPurchaseOrderTests.DoubleClickRow(Report(f, "DmsReport1"), 0)
+                                      ElseIf n = 1 Then
+                                          ' The message is answered first; the screen is closed a step later, once its load has ended.
+                                          Return view IsNot Nothing AndAlso messages.Contains("Invalid Stock Record!")
+                                      ElseIf n = 2 Then
+                                          view.Close()
+                                          closed = view.IsDisposed
+                                      Else
+                                          f.Close()
+                                      End If
+                                      Return True
+                                  End Function, messages)
+        End Using
+        Assert.Equal({"Invalid Stock Record!"}, messages)
+        Assert.True(closed)
+    End Sub
+
 End Class
