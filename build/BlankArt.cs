@@ -11,9 +11,9 @@ using System.Runtime.Serialization.Formatters.Binary;
 
 class BlankArt
 {
-	// The keys the designer files read (grep 'GetObject("*.ImageStream")'); the most images any
-	// list names is 27.
-	static readonly string[] Keys = { "imgIcons", "ImageList1", "ImageList2", "imgIcons2", "ilMenu", "imgListViewIcons", "ilNav", "ilDets", "XrDesignBarManager1" };
+	// The keys the designer files read as an ImageListStreamer (grep 'GetObject("*.ImageStream")');
+	// the most images any list names is 27.
+	static readonly string[] Keys = { "imgIcons", "ImageList1", "ImageList2", "imgIcons2", "ilMenu", "imgListViewIcons", "ilNav", "ilDets" };
 	const int Images = 32, Size = 16, Columns = 4;
 
 	[Serializable]

@@ -957,4 +957,19 @@ Public Class JalriToTests
         Next
         Assert.Equal({"MRýJOHNýSMITH", "MRýJOHNýSMITH"}, other)
     End Sub
+
+    ' With the NewEnquiry licence an enquiry is made on the new enquiry screen.
+    <Fact>
+    Public Sub MakesTheNewEnquiryScreenWhenLicensed()
+        NavigatorMainWindowTests.LogInStaff7()
+        Dim licence = Extensions.Global.DmsUser.Licence
+        Extensions.Global.DmsUser.Licence = "NewEnquiry"
+        Try
+            Using screen = CType(New Enquiry().ReturnEnquiry(False), Form)
+                Assert.IsType(Of frmEnquiryNew)(screen)
+            End Using
+        Finally
+            Extensions.Global.DmsUser.Licence = licence
+        End Try
+    End Sub
 End Class
