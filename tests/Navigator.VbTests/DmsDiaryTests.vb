@@ -249,13 +249,8 @@ Public Class DmsDiaryTests
     <Fact>
     Public Sub ATaskGivenANewDueDateIsFiledAgainUnderIt()
         Dim msg = Diary()
-        Dim seed As New clsDmsData
-        seed.createrecord("t", "MESSAGES", "9101", clsDmsData.ReadAction.ReadRecord)
-        seed.record("t").StringVal = "11þþý11502þþþ7ý7þþþRing Mr Jones"
-        seed.WriteRecord("t")
-        seed.createrecord("i", "MESSAGES,INDEX", "7", clsDmsData.ReadAction.ReadRecord)
-        seed.record("i").StringVal = "9101þ7200"
-        seed.WriteRecord("i")
+        TestItems.Put("MESSAGES", "9101", "11þþý11502þþþ7ý7þþþRing Mr Jones")
+        TestItems.Put("MESSAGES,INDEX", "7", "9101þ7200")
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = Drive(Function(f, n)
@@ -275,13 +270,8 @@ Public Class DmsDiaryTests
     <Fact>
     Public Sub ASavedTaskIsFiledBesideTheEntriesAlreadyInTheIndex()
         Dim msg = Diary()
-        Dim seed As New clsDmsData
-        seed.createrecord("t", "MESSAGES", "9103", clsDmsData.ReadAction.ReadRecord)
-        seed.record("t").StringVal = "11þþý11502þþþ7ý7þþþRing Mrs Smith"
-        seed.WriteRecord("t")
-        seed.createrecord("i", "MESSAGES,INDEX", "7", clsDmsData.ReadAction.ReadRecord)
-        seed.record("i").StringVal = "9102þ999999"
-        seed.WriteRecord("i")
+        TestItems.Put("MESSAGES", "9103", "11þþý11502þþþ7ý7þþþRing Mrs Smith")
+        TestItems.Put("MESSAGES,INDEX", "7", "9102þ999999")
         Dim messages As New List(Of String)
         Using answers = _server.Answering(New Dictionary(Of String, String)),
               driver = Drive(Function(f, n)
