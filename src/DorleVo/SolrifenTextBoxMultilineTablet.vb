@@ -488,12 +488,17 @@ Public Class DmsTextBoxMultilineTablet
                                     m_SolrifenControl.set_record("tmpMobileCheck", m_SolrifenControl.CallProg("WIN.MOBILE.VALIDATE", m_SolrifenControl.get_record("tmpMobileCheck")))
                                     If m_SolrifenControl.get_data("tmpMobileCheck", 2, 0, 0) = "1" Then
                                         MobileValidationProgress = True
-                                        Dim mobileValidate As New uk.co.data8.webservices.mobilevalidation.MobileValidation
-                                        ' Result blocks the UI thread until the service answers.
-                                        ' Only an Invalid status warns, and the number is saved
-                                        ' either way.
-                                        Dim returnedValue As uk.co.data8.webservices.mobilevalidation.MobileValidationOutput = mobileValidate.IsValid("user@company.example", "YOUR_DATA8_PASSWORD", value, Nothing)
-                                        If returnedValue.Result = uk.co.data8.webservices.mobilevalidation.MobileValidationStatus.Invalid Then MsgBox("Mobile No " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Mobile No Invalid")
+                                        Try
+                                            Dim mobileValidate As New uk.co.data8.webservices.mobilevalidation.MobileValidation
+                                            ' Result blocks the UI thread until the service answers.
+                                            ' Only an Invalid status warns, and the number is saved
+                                            ' either way.
+                                            Dim returnedValue As uk.co.data8.webservices.mobilevalidation.MobileValidationOutput = mobileValidate.IsValid("user@company.example", "YOUR_DATA8_PASSWORD", value, Nothing)
+                                            If returnedValue.Result = uk.co.data8.webservices.mobilevalidation.MobileValidationStatus.Invalid Then MsgBox("Mobile No " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Mobile No Invalid")
+                                        Catch
+                                            ' A service that can't be reached leaves the number
+                                            ' unchecked, and it is still saved below.
+                                        End Try
                                         MobileValidationProgress = False
                                         Cursor.Current = Cursors.Default
                                     End If

@@ -265,14 +265,19 @@ Public Class DmsTextBoxTablet
                                     If m_SolrifenControl.data("tmpMobileCheck", 2) = "1" Then
                                         MobileValidationProgress = True
 
-                                        Dim service As New uk.co.data8.webservices.mobilevalidation.MobileValidation()
-                                        Dim nt As uk.co.data8.webservices.mobilevalidation.MobileValidationOutput = service.IsValid("YOUR_DATA8_USERNAME", "YOUR_DATA8_PASSWORD", value, Nothing)
-                                        ' Result blocks the UI thread until the service answers.
-                                        ' An invalid result only warns, and the number is still
-                                        ' saved below.
-                                        If nt.Result = uk.co.data8.webservices.mobilevalidation.MobileValidationStatus.Invalid Then
-                                            clsDmsData.DmsMsgbox("Mobile No " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Mobile No Invalid")
-                                        End If
+                                        Try
+                                            Dim service As New uk.co.data8.webservices.mobilevalidation.MobileValidation()
+                                            Dim nt As uk.co.data8.webservices.mobilevalidation.MobileValidationOutput = service.IsValid("YOUR_DATA8_USERNAME", "YOUR_DATA8_PASSWORD", value, Nothing)
+                                            ' Result blocks the UI thread until the service answers.
+                                            ' An invalid result only warns, and the number is still
+                                            ' saved below.
+                                            If nt.Result = uk.co.data8.webservices.mobilevalidation.MobileValidationStatus.Invalid Then
+                                                clsDmsData.DmsMsgbox("Mobile No " & value & " is possibly invalid", MsgBoxStyle.Exclamation, "Mobile No Invalid")
+                                            End If
+                                        Catch
+                                            ' A service that can't be reached leaves the number
+                                            ' unchecked, and it is still saved below.
+                                        End Try
                                         MobileValidationProgress = False
                                         Cursor.Current = Cursors.Default
                                     End If

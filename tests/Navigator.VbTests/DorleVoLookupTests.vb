@@ -143,4 +143,31 @@ Public Class DorleVoLookupTests
             TestItems.Put("PROFILE.TABLES", "CLOSE.TYPES", "")
         End Try
     End Sub
+    ' A mobile number typed into a tablet box is saved though the number check service can't be
+    ' reached (WIN.MOBILE.VALIDATE lets the check run; the service's address has nothing behind it).
+    <Fact>
+    Public Sub SavesAMobileNumberWhenItsCheckCannotBeMade()
+        Dim saved = Extensions.Global.DmsUser.Licence
+        Dim settingName = "DorleVo_uk_co_data8_webservices_mobilevalidation_MobileValidation"
+        Dim url = TestSettings.Of("DorleVo")(settingName)
+        NavigatorMainWindowTests.LogInStaff7()
+        Extensions.Global.DmsUser.Licence = "MobileValidation"
+        TestSettings.Of("DorleVo")(settingName) = $"http://127.0.0.1:{DmsServerFixture.FreePort()}/mobilevalidation.asmx"
+        Dim dms As New clsDmsData
+        dms.CreateRecordOnly("Customer")
+        Try
+            Using form As New Form,
+                  mobile As New DmsTextBoxTablet With {.Name = "txtMobile", .RecordName = "Customer", .Amc = 1, .Type = DmsTextBoxTablet.DataType.MobileNumber},
+                  answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.MOBILE.VALIDATE", "0þ1"}})
+                form.Controls.Add(mobile)
+                form.Show()
+                mobile.DmsDataControl = dms
+                mobile.Text = "07700 900123"
+                Assert.Equal("07700900123", dms.data("Customer", 1))
+            End Using
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+            TestSettings.Of("DorleVo")(settingName) = url
+        End Try
+    End Sub
 End Class
