@@ -1369,7 +1369,7 @@ Partial Public Class DmsTextBox
         ' The company prefix starts as the user's own company; CheckBranch can replace it.
         NominalCode = localDmsUser.CompanyNo
 
-        If SplitNominal.Length < 3 Then
+        If SplitNominal.Length < 4 Then
             NominalCode = String.Empty
             MemoEdit1.Text = String.Empty
             Me.Text = String.Empty

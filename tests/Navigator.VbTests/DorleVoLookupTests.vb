@@ -170,4 +170,24 @@ Public Class DorleVoLookupTests
             TestSettings.Of("DorleVo")(settingName) = url
         End Try
     End Sub
+    ' A nominal code of three parts (branch.department.type, no code) is refused with a message,
+    ' and the record's other boxes go on showing later changes.
+    <Fact>
+    Public Sub RefusesANominalCodeWithoutItsCodePart()
+        Dim dms As New clsDmsData
+        dms.CreateRecordOnly("Posting")
+        Using form As New Form,
+              nominal As New DmsTextBox With {.Name = "txtNominal", .RecordName = "Posting", .Amc = 1, .Type = DmsTextBox.DataType.NominalCode},
+              reference As New DmsXtraTextEdit With {.Name = "txtReference", .RecordName = "Posting", .Amc = 2, .Top = 60},
+              dialogs = ModalDialogs.Handle(Sub(f) f.Close())
+            form.Controls.AddRange({nominal, reference})
+            form.Show()
+            nominal.DmsDataControl = dms
+            reference.DmsDataControl = dms
+            nominal.Text = "0.0.200"
+            Assert.Single(dialogs.Seen)
+            dms.data("Posting", 2) = "INV1"
+            Assert.Equal("INV1", reference.Text)
+        End Using
+    End Sub
 End Class
