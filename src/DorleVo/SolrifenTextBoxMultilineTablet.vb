@@ -570,8 +570,8 @@ Public Class DmsTextBoxMultilineTablet
         ' return after this point leaves it so, and the setter then exits without writing.
         NominalCode = localSolrifenUser.CompanyNo
 
-        ' At least branch, department and type must be given.
-        If lNominalCodeParts.Length < 3 Then
+        ' Branch, department, type and code must all be given.
+        If lNominalCodeParts.Length < 4 Then
             MsgBox("Error : Nominal code must be in the format branch.department.type.code", MsgBoxStyle.Exclamation)
             Me.Refresh()
             Return False
@@ -664,8 +664,7 @@ Public Class DmsTextBoxMultilineTablet
                 End If
             End If
         Catch
-            'Nominal Code has Probably been entered as a branch only.
-            'Must be extended in Navigator
+            'The code part is not a number.
         End Try
 
         NominalCode = NominalCode & "." & lNominalCodeParts(0) & "." & lNominalCodeParts(1) & "." & lNominalCodeParts(2) & "." & lNominalCodeParts(3)

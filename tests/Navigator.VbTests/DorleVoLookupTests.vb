@@ -190,4 +190,23 @@ Public Class DorleVoLookupTests
             Assert.Equal("INV1", reference.Text)
         End Using
     End Sub
+    ' The same on a tablet memo box.
+    <Fact>
+    Public Sub RefusesANominalCodeWithoutItsCodePartOnATablet()
+        Dim dms As New clsDmsData
+        dms.CreateRecordOnly("Posting")
+        Using form As New Form,
+              nominal As New DmsTextBoxMultilineTablet With {.Name = "txtNominal", .RecordName = "Posting", .Amc = 1, .Type = DmsTextBoxMultilineTablet.DataType.NominalCode},
+              reference As New DmsXtraTextEdit With {.Name = "txtReference", .RecordName = "Posting", .Amc = 2, .Top = 60},
+              dialogs = ModalDialogs.Handle(Sub(f) f.Close())
+            form.Controls.AddRange({nominal, reference})
+            form.Show()
+            nominal.DmsDataControl = dms
+            reference.DmsDataControl = dms
+            nominal.Text = "0.0.200"
+            Assert.Single(dialogs.Seen)
+            dms.data("Posting", 2) = "INV1"
+            Assert.Equal("INV1", reference.Text)
+        End Using
+    End Sub
 End Class
