@@ -16,8 +16,13 @@ Public Class frmAssetMonthlyAccrual
         ' Branch and staff fill fields 2 and 3 because the whole record is passed.
         dms.Data("RunDate", 2, 0, 0) = TalvoTia.frmDmsBase.dmsuser.BranchNo
         dms.Data("RunDate", 3, 0, 0) = TalvoTia.frmDmsBase.dmsuser.StaffNo
-        dms.CallProg("WIN.ASSETS.MONTHLY.ACCRUAL", dms.Record("RunDate"))
+        dms.Record("Result") = dms.CallProg("WIN.ASSETS.MONTHLY.ACCRUAL", dms.Record("RunDate"))
         dms.PleaseWaitClear()
+        ' "0" in field 1 of the result means the run failed, with the reason in field 2.
+        If dms.Data("Result", 1, 0, 0) = "0" Then
+            DorleVo.clsDmsData.DmsMsgbox("Error: " & dms.Data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Monthly Accrual")
+            Exit Sub
+        End If
         Me.Close()
 
     End Sub

@@ -22,9 +22,14 @@ Public Class frmContractsAccounting
         dms.set_data("RunDate", 2, 0, 0, CStr(dmsuser.BranchNo))
         dms.set_data("RunDate", 3, 0, 0, dmsuser.StaffNo)
 
-        dms.CallProg("WIN.CONTRACTS.MONTHLY.ACCRUAL", dms.get_record("RunDate"))
+        dms.set_record("Result", dms.CallProg("WIN.CONTRACTS.MONTHLY.ACCRUAL", dms.get_record("RunDate")))
 
         dms.PleaseWaitClear()
+        ' "0" in field 1 of the result means the run failed, with the reason in field 2.
+        If dms.get_data("Result", 1, 0, 0) = "0" Then
+            DorleVo.clsDmsData.DmsMsgbox("Error: " & dms.get_data("Result", 2, 0, 0), MsgBoxStyle.Exclamation, "Monthly Accrual")
+            Exit Sub
+        End If
         Me.Close()
     End Sub
 End Class

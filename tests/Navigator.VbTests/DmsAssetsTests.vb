@@ -289,4 +289,25 @@ Public Class DmsAssetsTests
         End Using
         Assert.False(closeOn)
     End Sub
+
+    <Fact>
+    Public Sub KeepsTheMonthlyAccrualOpenOnAFailedRun()
+        Dim messages As New List(Of String), open = False
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.ASSETS.MONTHLY.ACCRUAL", "0þPeriod closed"}})
+            RunRow("Asset Maintenance", Function(f, n)
+                                            Select Case n
+                                                Case 0 : Click(f, "barbtnPost")
+                                                Case 1
+                                                    Dim accrual = Mdi(f, "frmAssetMonthlyAccrual")
+                                                    accrual.dms.data("RunDate", 1) = "20800"
+                                                    Press(accrual, "btnPrrocess")
+                                                    open = Not accrual.IsDisposed
+                                                Case Else : f.Close()
+                                            End Select
+                                            Return True
+                                        End Function, messages)
+        End Using
+        Assert.True(open)
+        Assert.Contains("Error: Period closed", messages)
+    End Sub
 End Class
