@@ -482,7 +482,7 @@ Partial Public Class frmDmsAssetsMaintainAsset
     Private Sub dmsBtnCloseForm_Click(ByVal sender As Object, ByVal e As EventArgs) Handles dmsBtnCloseForm.Click
         ' checking for purchase/sale date mismatch'
 
-        If dms.data("asset", 43, 0, 0) > dms.data("asset", 44, 0, 0) Then
+        If dms.data("asset", 44, 0, 0) <> "" AndAlso dms.datanumeric("asset", 43, 0, 0) > dms.datanumeric("asset", 44, 0, 0) Then
             ' if purchase date is newer than sale date this is a mistake'
             clsDmsData.DmsMsgbox("The start date is greater than end date.", _
                                  MsgBoxStyle.Exclamation, _

@@ -310,4 +310,25 @@ Public Class DmsAssetsTests
         Assert.True(open)
         Assert.Contains("Error: Period closed", messages)
     End Sub
+
+    <Fact>
+    Public Sub ClosesAnAssetWithNoProposedSaleDateYet()
+        Dim messages As New List(Of String), closed = False
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.ASSETS.GET", "A100"}})
+            RunRow("Asset Maintenance", Function(f, n)
+                                            Select Case n
+                                                Case 0 : Click(f, "barBtnNew")
+                                                Case 1
+                                                    Dim asset = Mdi(f, "frmDmsAssetsMaintainAsset")
+                                                    asset.dms.data("asset", 2) = "FORD FIESTA" : asset.dms.data("asset", 3) = "AB12CDE" : asset.dms.data("asset", 11) = "1"
+                                                    asset.dms.data("asset", 43) = "20800"
+                                                    Press(asset, "dmsBtnCloseForm")
+                                                    closed = asset.IsDisposed
+                                                Case Else : f.Close()
+                                            End Select
+                                            Return True
+                                        End Function, messages)
+        End Using
+        Assert.True(closed, String.Join(" | ", messages))
+    End Sub
 End Class
