@@ -87,8 +87,8 @@ Partial Public Class VehicleExtendedInformationControl
     End Sub
 
     Private Sub WriteExtendedInformation()
-        ' Failures are logged and swallowed, and the returned result is not checked, so the caller
-        ' carries on as if the write succeeded.
+        ' A save the server refuses (result status "0") is shown with its reason; a call that throws
+        ' is logged and shown.
         Try
 
             _dms.CreateRecordOnly("result")
@@ -96,8 +96,10 @@ Partial Public Class VehicleExtendedInformationControl
             ' whole extended record.
             _dms.record("ExtendedInfoPars").StringVal = "S" & clsDmsData.VM & VehicleId & clsDmsData.AM & _dms.record("ExtendedInfo").StringVal
             _dms.record("result") = _dms.CallProg("WIN.VEHICLE.POPULATE.EXTENDED.INFO", _dms.record("ExtendedInfoPars"))
+            If _dms.data("result", 1) = "0" Then clsDmsData.DmsMsgbox("Error: " & _dms.data("result", 2), MsgBoxStyle.Exclamation, "Extended Information")
         Catch ex As Exception
             _logger.LogEntry($"Error writing extended information - {ex.Message}", ApplicationLogLevel.Error)
+            clsDmsData.DmsMsgbox("Error writing extended information - " & ex.Message, MsgBoxStyle.Exclamation, "Extended Information")
         End Try
     End Sub
 

@@ -761,4 +761,30 @@ Public Class QualaVelTests
         Assert.True(closed)
     End Sub
 
+    <Fact>
+    Public Sub TellsWhenTheCapCodeBuiltOnTheExtendedInformationIsNotSaved()
+        ' A user licensed for CAP; the server refuses the extended record's save (status 0 and its reason).
+        Dim saved = Extensions.Global.DmsUser.Licence, messages As New List(Of String), built = False
+        Extensions.Global.DmsUser.Licence = "CAP_HPI_ID"
+        Try
+            Using answers = AnsweringStock(New Dictionary(Of String, String) From {{"WIN.VEHICLE.POPULATE.EXTENDED.INFO", "0þRecord locked"}})
+                WorkStockVehicle(Sub(view) Click(view, "btnViewExtended"),
+                                 Sub(f)
+                                     If TypeOf f Is FrmBuildVehicleForCap Then
+                                         built = True
+                                         DmsPurchaseOrderTests.Child(Of DevExpress.XtraEditors.SimpleButton)(f, "BtnClose").PerformClick()
+                                     ElseIf built Then
+                                         f.Close()
+                                     ElseIf DmsPurchaseOrderTests.Child(Of DevExpress.XtraEditors.SimpleButton)(f, "BtnBuildCapCode").Enabled Then
+                                         DmsPurchaseOrderTests.Child(Of DevExpress.XtraEditors.SimpleButton)(f, "BtnBuildCapCode").PerformClick()
+                                     End If
+                                 End Sub, messages)
+                Assert.StartsWith("S", CallOf(answers, "WIN.VEHICLE.POPULATE.EXTENDED.INFO"))
+            End Using
+        Finally
+            Extensions.Global.DmsUser.Licence = saved
+        End Try
+        Assert.Equal({"Error: Record locked"}, messages)
+    End Sub
+
 End Class
