@@ -317,12 +317,13 @@ Public Class frmManageImagesNew
     ''' <summary>
     ''' Each pass shrinks both sides to 90% of the previous pass and re-encodes as JPEG at quality
     ''' 90. At most 10 passes run, reaching about 35% of the original sides. Returns "" if the file
-    ''' is still 4.5 MB or larger. Every call writes the same temp path, so a result is only valid
-    ''' until the next call.
+    ''' is still 4.5 MB or larger. Every call writes a temp file of its own, so a result stays valid
+    ''' while later calls run.
     ''' </summary>
     Private Function ResizeImage(fileName As String) As String
         Try
             Dim imgToResize As Bitmap = New Bitmap(fileName)
+            Dim tmpImg As String = FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, Guid.NewGuid().ToString("N") & ".jpg")
             Dim newWidth As Integer = imgToResize.Width
             Dim newHeight As Integer = imgToResize.Height
             Dim count As Integer = 1
@@ -339,15 +340,15 @@ Public Class frmManageImagesNew
                 Dim CodecParams As Imaging.EncoderParameters = New Imaging.EncoderParameters(1)
                 CodecParams.Param(0) = New Imaging.EncoderParameter(System.Drawing.Imaging.Encoder.Quality, 90L)
                 Dim Codec As Imaging.ImageCodecInfo = GetEncoderInfo("image/jpeg")
-                NewBit.Save(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"), Codec, CodecParams)
+                NewBit.Save(tmpImg, Codec, CodecParams)
                 Graph.Dispose()
                 NewBit.Dispose()
-                Dim sizes2 As New FileInfo(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))
+                Dim sizes2 As New FileInfo(tmpImg)
                 If sizes2.Length < 4.5 * 1024 * 1024 Then
                     imgToResize.Dispose()
-                    Return FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg")
+                    Return tmpImg
                 Else
-                    File.Delete(FolderHelper.CombinedPath(FolderHelper.TempImageDirectory, "tmpImg.jpg"))
+                    File.Delete(tmpImg)
                 End If
                 count += 1
             Loop While count < 11
