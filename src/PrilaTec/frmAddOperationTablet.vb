@@ -200,6 +200,9 @@ Public Class frmAddOperationTablet
         txtSubContractCost.Vmc = _RequestNo
         txtSubContractCost.Svmc = JobLine
 
+        txtVatCode.Vmc = _RequestNo
+        txtVatCode.Svmc = JobLine
+
         txtMenuPrice.Vmc = _RequestNo
         txtMenuPrice.Svmc = JobLine
 

@@ -995,4 +995,16 @@ Public Class PrilaTecTests
         End Try
         Assert.Equal({"1000", "500"}, costs)
     End Sub
+
+    ' Editing subcontract line 1 of request 2 (supplier 0042, VAT code 2) leaves the VAT codes of the job as they were.
+    <Fact>
+    Public Sub EditingALineOnTheTabletKeepsTheVatCodesOfTheJob()
+        Dim card = String.Join("þ", Enumerable.Range(1, 134).Select(Function(i) If(i = 5, "ServiceýTyres", If(i = 7, "LýS", If(i = 8, "Oil changeýTyres", If(i = 43, "ý0042", If(i = 134, "ý2", "")))))))
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = CloseAll(),
+              form As New frmAddOperationTablet(New PrideRel.DynamicArray With {.StringVal = card}, 2, 1)
+            form.ShowDialog()
+            Assert.Equal("ý2", form.Jobcard.StringVal.Split("þ"c)(133))
+        End Using
+    End Sub
 End Class
