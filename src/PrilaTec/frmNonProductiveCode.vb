@@ -18,6 +18,7 @@ Public Class frmNonProductiveCode
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
 
+        Me.DialogResult = DialogResult.OK
         Me.Close()
 
     End Sub

@@ -76,7 +76,8 @@ Public Class frmNonProductiveSetup
                 Exit Sub
             End If
             Dim Pm As New frmNonProductiveCode
-            Pm.ShowDialog()
+            ' A dialog closed without OK adds nothing.
+            If Pm.ShowDialog() <> DialogResult.OK Then Pm.Dispose() : Exit Sub
             Dim I As Integer
             ' New codes are appended after the last one, so the first code stays first. That
             ' matters because the on-screen note treats the first line as the default idle code.

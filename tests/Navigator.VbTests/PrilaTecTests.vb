@@ -1007,4 +1007,27 @@ Public Class PrilaTecTests
             Assert.Equal("ý2", form.Jobcard.StringVal.Split("þ"c)(133))
         End Using
     End Sub
+
+    ' A non-productive code added with OK is listed; the Add dialog then closed without OK adds nothing.
+    <Fact>
+    Public Sub ANonProductiveCodeDialogClosedWithoutOkAddsNothing()
+        TestItems.Put("PROFILE.TABLES", "NON.PRODUCTIVE.CODES", "")
+        Dim codes = 0
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = DmsPurchaseOrderTests.Drive(Function(f, n)
+                                                       If TypeOf f Is frmNonProductiveCode Then
+                                                           codes += 1
+                                                           If codes = 1 Then CType(f, frmNonProductiveCode).Description = "IDLE" : Press(f, "btnOk") Else f.Close()
+                                                       Else
+                                                           f.BeginInvoke(Sub() Press(f, If(n < 2, "btnAdd", "btnClose")))
+                                                       End If
+                                                       Return True
+                                                   End Function, New List(Of String)),
+              form As New frmNonProductiveSetup
+            form.ShowDialog()
+        End Using
+        Dim dms As New DorleVo.clsDmsData
+        dms.createrecord("Np", "PROFILE.TABLES", "NON.PRODUCTIVE.CODES", DorleVo.clsDmsData.ReadAction.ReadRecord)
+        Assert.Equal("IDLE", dms.record("Np").StringVal.Split("þ"c)(0))
+    End Sub
 End Class
