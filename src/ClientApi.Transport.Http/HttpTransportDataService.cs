@@ -35,6 +35,7 @@ namespace ClientApi.Transport.Http
 			_postStream = null;
 
 			_connectionsSetting = settings;
+			_serverName = settings.DmsServerName;
 		}
 
 		public Task PostFileAsync(string serverFilePath, byte[] data)

@@ -98,6 +98,18 @@ namespace Navigator.Tests
 				Assert.Equal("WIN.VERSIONþA", await new SocketTransportDataService(settings).CallProgAsync("WIN.VERSION", "A"));
 			}
 		}
+
+		// A web service call carries the key made from the DMS server's name.
+		[Fact]
+		public async Task SendsTheKeyOfTheServerNameOverHttp()
+		{
+			using (var server = new LocalDmsServer("WebService V1"))
+			{
+				var service = new HttpTransportDataService(new ConnectionSettings { DmsServerName = "AB", BaseUrl = server.BaseUrl });
+				await service.CallProgAsync("WIN.VERSION", "A");
+				Assert.Equal("API_KEY_PREFIX_4142", server.LastKey);
+			}
+		}
 	}
 
 	// Speaks the server side of each transport on 127.0.0.1: discovery, the web service (CallProg,
@@ -106,6 +118,7 @@ namespace Navigator.Tests
 	{
 		public readonly Dictionary<string, byte[]> Files = new Dictionary<string, byte[]>();
 		public readonly string BaseUrl;
+		public string LastKey;
 		private readonly string _transport;
 		private readonly HttpListener _http = new HttpListener();
 		private TcpServerChannel _channel;
@@ -155,6 +168,7 @@ namespace Navigator.Tests
 				int cut = -1;
 				for (int n = 0; n < 4; n++) cut = Array.IndexOf(body, (byte)'~', cut + 1);
 				var path = utf8.GetString(body, 0, cut).Split('~')[3];
+				LastKey = utf8.GetString(body, 0, cut).Split('~')[0];
 				var rest = body.Skip(cut + 1).ToArray();
 				switch (url.Substring(url.LastIndexOf('/') + 1))
 				{
