@@ -214,5 +214,16 @@ namespace Navigator.Tests
 			Assert.Contains(_hmrc.Requests, r => r.Path.StartsWith("/organisations/vat/" + Vrn + "/obligations?from=" + DateTime.Today.AddYears(-1).ToString("yyyy-MM-dd")));
 			portal.Dispose();
 		}
+
+		// The client's settings file is there but no installed program file to read a version from: HMRC still gets the other fraud-prevention headers.
+		[Fact]
+		public void SendsTheFraudPreventionHeadersWithoutTheProgramFile()
+		{
+			File.WriteAllText(Path.Combine(Navigator.Core.Common.Helpers.FolderHelper.AppDataDirectory, "ServerLocation.ini"), "127.0.0.1");
+			var portal = OpenPortal();
+			Run(portal.RetrieveObligationsAsync());
+			Assert.Equal("DESKTOP_APP_DIRECT", _hmrc.Requests.Last().Headers["Gov-Client-Connection-Method"]);
+			portal.Dispose();
+		}
 	}
 }

@@ -151,10 +151,17 @@ public class MtdPortalFactory
         var appData = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData);
         var navigatorExePath = Path.Combine(appData, "Navigator", "navigator.exe");
         
-        // Throws FileNotFoundException when navigator.exe is absent, which in turn empties the
-        // whole header set.
-        var vi = FileVersionInfo.GetVersionInfo(navigatorExePath);
-        return vi.ProductVersion?.Trim();
+        // A missing navigator.exe gives null, like a missing product version, so the other
+        // headers are still sent.
+        try
+        {
+            var vi = FileVersionInfo.GetVersionInfo(navigatorExePath);
+            return vi.ProductVersion?.Trim();
+        }
+        catch (Exception e)
+        {
+            return null;
+        }
     }
     
     private static string ReadSubscriptionId()
