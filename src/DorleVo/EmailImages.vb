@@ -17,7 +17,8 @@ Public Class EmailImages
     Dim ser As String = _solrifen.GetDmsServerName.Replace(".", "")
     ''' <summary>
     ''' With link True this returns an img tag, wrapped in an anchor when a URL is entered. With
-    ''' link False it returns the bare image URL. It returns "" when no file is chosen.
+    ''' link False it returns the bare image URL. It returns "" when no file is chosen or the upload
+    ''' fails.
     ''' </summary>
     Public Function AddImage(ByVal link As Boolean) As String
         Dim strHTML As String
@@ -143,17 +144,17 @@ Public Class EmailImages
         dt = dt.Replace(" ", "")
         Dim strImageName As String = ser & dt & Ext
 
-        SendImageFile(fnam, strImageName)
+        If Not SendImageFile(fnam, strImageName) Then strImageName = ""
         If newF Then
             File.Delete(fnam)
         End If
         Return strImageName
     End Function
     ''' <summary>
-    ''' Every exception is caught here, so UploadImage still returns the name whether or not the
-    ''' transfer succeeded.
+    ''' Every exception is caught and shown here; False tells UploadImage the transfer failed, so
+    ''' it returns "" and no link is built.
     ''' </summary>
-    Sub SendImageFile(ByVal FileName As String, ByVal TargetName As String)
+    Function SendImageFile(ByVal FileName As String, ByVal TargetName As String) As Boolean
         Try
             Dim request As FtpWebRequest = CType(WebRequest.Create("ftp://upload.example/software/EmailImages/" & TargetName), FtpWebRequest)
             request.Method = WebRequestMethods.Ftp.UploadFile
@@ -172,10 +173,12 @@ Public Class EmailImages
             Dim gr As String = response.StatusDescription
 
             response.Close()
+            Return True
         Catch ex As Exception
-
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Add image error")
+            Return False
         End Try
 
-    End Sub
+    End Function
 
 End Class

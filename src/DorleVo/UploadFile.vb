@@ -131,7 +131,7 @@ Public Class UploadFile
         nfn = nfn.Replace("/", "")
         nfn = nfn.Replace(" ", "")
         Dim nf As String = ser & nfn & fn
-        SendFile(fnam, nf)
+        If Not SendFile(fnam, nf) Then nf = ""
         ' newF is true only for the temporary shrunken copy, so the user's own file is never
         ' deleted.
         If newF Then File.Delete(fnam)
@@ -139,10 +139,10 @@ Public Class UploadFile
     End Function
 
     ''' <summary>
-    ''' Exceptions stop here and are not passed on, so df returns the target name whether or not the
-    ''' upload succeeded.
+    ''' Exceptions stop here and are shown, not passed on; False tells df the upload failed, so it
+    ''' returns "" and no link is built.
     ''' </summary>
-    Public Sub SendFile(ByVal FileName As String, ByVal TargetName As String)
+    Public Function SendFile(ByVal FileName As String, ByVal TargetName As String) As Boolean
         Try
             Dim Request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://upload.example/software/EmailImages/" + TargetName)
             Request.Method = System.Net.WebRequestMethods.Ftp.UploadFile
@@ -159,8 +159,11 @@ Public Class UploadFile
             Dim response As System.Net.FtpWebResponse = Request.GetResponse()
             Dim Message As String = response.StatusDescription
             response.Close()
+            Return True
         Catch ex As Exception
+            clsDmsData.DmsMsgbox(ex.Message, MsgBoxStyle.Exclamation, "Add image error")
+            Return False
         End Try
-    End Sub
+    End Function
 
 End Class

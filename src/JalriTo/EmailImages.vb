@@ -16,7 +16,7 @@ Public Class EmailImages
 
     ''' <summary>
     ''' link=False returns the bare image URL. link=True returns an img tag, wrapped in an anchor if
-    ''' a URL is entered. Cancelling the dialog returns "".
+    ''' a URL is entered. Cancelling the dialog, or a failed upload, returns "".
     ''' </summary>
     Public Function AddImage(link As Boolean) As String
 
@@ -170,7 +170,7 @@ Public Class EmailImages
         name = ser & name & ext
 
         ' The target name keeps the extension of the file the user picked.
-        SendImageFile(If(newF, tempLoc, fnam), name)
+        If Not SendImageFile(If(newF, tempLoc, fnam), name) Then name = ""
 
         If newF Then
             ' SendImageFile catches its own errors, so this delete runs even after a failed
@@ -182,7 +182,7 @@ Public Class EmailImages
 
     End Function
 
-    Public Sub SendImageFile(ByVal FileName As String, ByVal TargetName As String)
+    Public Function SendImageFile(ByVal FileName As String, ByVal TargetName As String) As Boolean
         Dim MS As System.IO.MemoryStream
         Dim Buffer() As Byte
         Dim webfile As String
@@ -214,12 +214,13 @@ Public Class EmailImages
             _dms.set_data("savefile", 1, 0, 0, Navigator.Core.Common.Helpers.FolderHelper.ServerIncomingDirectory)
             _dms.set_data("savefile", 2, 0, 0, TargetName)
             _dms.set_record("respond", _dms.CallProg("WIN.UPLOAD.EMAIL.IMAGE", _dms.get_record("savefile")))
-
+            Return True
         Catch uex As Exception
-            ' Failures are only shown, never rethrown, so the caller still returns the generated
-            ' name.
+            ' Failures are shown, never rethrown; False makes UploadImage return "", so no link
+            ' is built.
             clsDmsData.DmsMsgbox(uex.Message, MsgBoxStyle.Exclamation, "Add image error")
+            Return False
         End Try
-    End Sub
+    End Function
 
 End Class

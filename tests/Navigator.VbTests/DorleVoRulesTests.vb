@@ -112,4 +112,24 @@ Public Class DorleVoRulesTests
             Assert.Equal(MsgBoxResult.Ok, clsDmsData.DmsMsgbox("Stock updated", MsgBoxStyle.SystemModal, "Stock"))
         End Using
     End Sub
+
+    ' A picture whose upload fails (no upload server is reached here) gives the user the error and
+    ' no link to a picture that isn't there, from the email image picker and the HTML email
+    ' editor's.
+    <Fact>
+    Public Sub GivesNoLinkToAPictureWhoseUploadFails()
+        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png"), errors = 0
+        Using b As New Drawing.Bitmap(4, 4) : b.Save(png, Drawing.Imaging.ImageFormat.Png) : End Using
+        Using dialogs = ModalDialogs.Handle(Sub(f)
+                                                If TypeOf f Is frmDmsMessageBox Then errors += 1
+                                                If f.Text <> "Open" Then f.Close() : Return
+                                                f.Controls.OfType(Of Windows.Forms.ComboBox)().First(Function(c) c.DropDownStyle = Windows.Forms.ComboBoxStyle.DropDown).Text = png
+                                                f.Controls.OfType(Of Windows.Forms.Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                            End Sub)
+            Assert.Equal("", New EmailImages().AddImage(True))
+            Assert.Equal("", New UploadFile().AddImage(True))
+            Assert.Equal(2, errors)
+        End Using
+        IO.File.Delete(png)
+    End Sub
 End Class
