@@ -86,6 +86,7 @@ Friend Class frmDealerOptionUserDefined
                 End If
 
                 ' Reached only when every write succeeded. After an error the dialog stays open.
+                Me.DialogResult = System.Windows.Forms.DialogResult.OK
                 Me.Close()
             Catch ex As Exception
                 WriteDiagnostics("frmDealerOptionUserDefined_btnAdd_Click - Error: " & ex.Message, Nothing)

@@ -287,7 +287,7 @@ Friend Class frmDealerOptions
     Private Sub BtnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Try
             Using fdou = New frmDealerOptionUserDefined(dms)
-                fdou.ShowDialog()
+                If fdou.ShowDialog() <> DialogResult.OK Then Exit Sub
                 RaiseEvent optionChanged()
                 RaiseEvent AddOption(fdou.Description, fdou.SalePrice, fdou.Vat, fdou.Cost, fdou.VatCode, fdou.OtherData, fdou.Retail, fdou.SalePriceIncVat)
                 RaiseEvent OptionAddedFromRecommendation(fdou.Description, fdou.SalePrice & DorleVo.clsDmsData.SVM & fdou.VatCode, 0, 0)

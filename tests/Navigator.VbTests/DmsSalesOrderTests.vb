@@ -344,4 +344,32 @@ Public Class DmsSalesOrderTests
             Assert.Equal({"5.1", "0", "A200"}, {order(0), order(4), order(17).Split("ý"c)(18)})
         End Using
     End Sub
+
+    <Fact>
+    Public Sub InvoicesNoSecondOptionWhenTheUserDefinedOptionDialogIsCancelled()
+        LogIn()
+        Dim vehicle As New PrideRel.DynamicArray
+        vehicle.Replace(25, "18500")
+        vehicle.Replace(100, "77.1")
+        Dim added = False
+        Dim stepOf = Function(f As Form, n As Integer) As Boolean
+                         Select Case f.GetType().Name & n
+                             Case "frmVehicleSupplementaryInvoice0", "frmVehicleSupplementaryInvoice1"
+                                 CType(Member(f, "TabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = CType(Member(f, "tabAccessory"), DevExpress.XtraTab.XtraTabPage)
+                                 Press(CType(Member(f, "frmAccessory"), Form), "btnAdd")
+                             Case "frmDealerOptionUserDefined0"
+                                 If added Then Press(f, "btnCancel") Else AddTowBar(f)
+                                 added = True
+                             Case "frmVehicleSupplementaryInvoice2" : Press(f, "btnInvoice")
+                             Case Else : f.Close()
+                         End Select
+                         Return True
+                     End Function
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {
+                {"WIN.GET.STANDARD.PARAMETERS", "NominalBackPostDateþ18000"}, {"WIN.VEHICLES.SUPPLEMENTARY.INVOICE", "1þINV9"}}),
+              driver = DmsPurchaseOrderTests.Drive(stepOf, New List(Of String))
+            DmsObjects.Functions.LoadMeByName("DmsSalesOrder.dll", "DmsSalesOrder.SalesOrder", Nothing).SupplementaryInvoice(vehicle)
+            Assert.Equal("Tow bar", CallOf(answers, "WIN.VEHICLES.SUPPLEMENTARY.INVOICE").Split("þ"c)(3))
+        End Using
+    End Sub
 End Class
