@@ -29,12 +29,11 @@ Public Class frmNominalLedgerShorcutUpdate
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
         Try
             dms.CallProg("WIN.NOM.SHORTCUT.SAVE", dms.Record("ShortCut"))
+            ' Closes only after the save succeeds, so the edits stay on the form when it throws.
+            Me.Close()
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalLedgerShorcutUpdate.btnUpdate_Click() - Error: " & ex.Message, Nothing)
-        Finally
-            ' The form closes even when the save throws, so a failed save shows only in the
-            ' diagnostics log.
-            Me.Close()
+            DorleVo.clsDmsData.DmsMsgbox("Error saving shortcut: " & ex.Message, MsgBoxStyle.Exclamation, "Nominal Shortcut")
         End Try
     End Sub
 
@@ -42,8 +41,11 @@ Public Class frmNominalLedgerShorcutUpdate
         Try
             ' Prefixing "*" to field 2 marks the shortcut as deleted; nothing is removed until the
             ' save below writes the record back.
-            dms.data("ShortCut", 2) = "*" + dms.data("ShortCut", 2)
+            Dim oldValue As String = dms.data("ShortCut", 2)
+            dms.data("ShortCut", 2) = "*" + oldValue
             btnUpdate.PerformClick()
+            ' The mark comes off again, so a delete whose save failed leaves the shortcut as it was.
+            dms.data("ShortCut", 2) = oldValue
         Catch ex As Exception
             WriteDiagnostics("GalnoTra.frmNominalLedgerShorcutUpdate.btnDelete_Click() - Error: " & ex.Message, Nothing)
         End Try
