@@ -182,7 +182,7 @@ Partial Public Class DmsAccountListTablet
 
       ' The account record is re-read only when the stored number differs from SelectedAccount, so
       ' repeated refreshes reuse the last lookup. NoEvents is True only during the read. A
-      ' RefreshData raised here would call Refresh, which reads Description again.
+      ' RefreshData raised here calls Refresh, which returns at once while a Refresh runs.
       If Not m_DmsControl.data(m_DmsRecordName, m_Amc, m_Vmc, m_Svmc) = SelectedAccount Then
         m_DmsControl.NoEvents = True
         ' The key is the user's company number followed by the account number. The record name
@@ -219,8 +219,15 @@ Partial Public Class DmsAccountListTablet
     End Get
   End Property
 
+  Private _refreshing As Boolean = False
   Public Function Refresh() As Object
-    Me.TextBox1.Text = Me.Description
+    If _refreshing Then Return Nothing
+    _refreshing = True
+    Try
+      Me.TextBox1.Text = Me.Description
+    Finally
+      _refreshing = False
+    End Try
     MyBase.Refresh()
     Return Nothing
   End Function

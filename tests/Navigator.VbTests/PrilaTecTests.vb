@@ -1030,4 +1030,17 @@ Public Class PrilaTecTests
         dms.createrecord("Np", "PROFILE.TABLES", "NON.PRODUCTIVE.CODES", DorleVo.clsDmsData.ReadAction.ReadRecord)
         Assert.Equal("IDLE", dms.record("Np").StringVal.Split("þ"c)(0))
     End Sub
+
+    ' A new line opens on the tablet, its subcontract supplier box empty.
+    <Fact>
+    Public Sub OpensANewLineOnTheTablet()
+        Dim card = String.Join("þ", Enumerable.Range(1, 134).Select(Function(i) If(i = 5, "Service", If(i = 7, "L", If(i = 8, "Oil change", "")))))
+        Dim supplier As String = Nothing
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              driver = CloseAll(Sub(f) supplier = CType(DmsPurchaseOrderTests.Member(f, "txtSubContractSupplier"), DorleVo.DmsAccountListTablet).Description),
+              form As New frmAddOperationTablet(New PrideRel.DynamicArray With {.StringVal = card}, 1)
+            form.ShowDialog()
+        End Using
+        Assert.Equal("", supplier)
+    End Sub
 End Class
