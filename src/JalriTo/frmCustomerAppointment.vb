@@ -159,10 +159,8 @@ Public Class frmCustomerAppointment
                     clsDmsData.DmsMsgbox(dms.get_data("delete", 1, 0, 0), MsgBoxStyle.OkOnly, "Error")
                     Exit Sub
                 End If
+                Close()
             End If
-            ' This is reached both after a successful delete and when the user answers No, so No
-            ' also closes the form.
-            Close()
         Catch ex As Exception
             WriteDiagnostics("DmsSales.frmSalesAppointment.btnDelete_ItemClick - Error: " & ex.Message)
         End Try

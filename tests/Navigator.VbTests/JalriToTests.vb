@@ -972,4 +972,23 @@ Public Class JalriToTests
             Extensions.Global.DmsUser.Licence = licence
         End Try
     End Sub
+
+    ' An appointment's Delete answered No leaves the appointment open, its edits kept.
+    <Fact>
+    Public Sub AnAppointmentStaysOpenWhenItsDeleteIsDeclined()
+        Dim asked As New List(Of String)
+        Using answers = _server.Answering(New Dictionary(Of String, String)),
+              dialogs = ModalDialogs.Handle(Sub(d)
+                                                asked.Add(Child(Of Control)(d, "lblText").Text)
+                                                Child(Of DmsButton)(d, If(Child(Of DmsButton)(d, "DmsButton2").Visible, "DmsButton2", "DmsButton1")).PerformClick() ' No, or OK
+                                            End Sub)
+            Using f As New frmCustomerAppointment("Mr Smith", "T1", "Call back", "", "", "01/06/2030", "10:00", "11:00", "1", "E1", "7") ' as the contact screen opens a booked one
+                f.Show()
+                CType(DmsPurchaseOrderTests.Member(f, "btnDelete"), DevExpress.XtraBars.BarItem).PerformClick()
+                Assert.Contains("Do you want to delete the appointment?", asked)
+                Assert.True(f.Visible)
+            End Using
+            Assert.False(Called(answers, "WIN.SALES.DELETE.APPOINTMENT"))
+        End Using
+    End Sub
 End Class
