@@ -79,7 +79,10 @@ Partial Public Class frmDisplayProvenance
                     If fileExt.ToUpper = "PDF" Then
                         URL = URL.Replace("/", "\")
                         AxWebBrowser2.Visible = False
+                        PdfViewer1.LoadDocument(URL)
+                        PdfViewer1.Visible = True
                     Else
+                        PdfViewer1.Visible = False
                         AxWebBrowser2.Visible = True
                         AxWebBrowser2.Navigate(URL)
                     End If

@@ -208,4 +208,20 @@ Public Class MinoZaTests
             End Try
         End Using
     End Sub
+
+    ' A stored Experian report that is a PDF is shown in the report window's PDF viewer.
+    <Fact>
+    Public Sub ShowsAStoredPdfReport()
+        NavigatorMainWindowTests.LogInStaff7()
+        LocalFolders.Prepare() ' the workstation folders, as the program's start leaves them
+        Dim pdf = Convert.ToBase64String(Encoding.ASCII.GetBytes("%PDF-1.4" & vbLf & "1 0 obj << /Type /Page >> endobj" & vbLf & "%%EOF"))
+        Using answers = _server.Answering(New Dictionary(Of String, String) From {{"WIN.EXPERIAN.RETRIEVE.CHECK", "1þPDFþ" & pdf & "þpdf"}}),
+              display As New frmDisplayExperian("AB12CDE") ' as DisplayHpi opens it
+            display.Show()
+            Application.DoEvents()
+            Dim viewer = DmsPurchaseOrderTests.Child(Of DevExpress.XtraPdfViewer.PdfViewer)(display, "PdfViewer1")
+            Assert.True(viewer.Visible)
+            Assert.Equal(1, viewer.PageCount)
+        End Using
+    End Sub
 End Class
