@@ -70,7 +70,7 @@ Public Class EmailManager
             _email.Body = _reader.body
 
             If Not IsNothing(_reader.cc) Then
-                For Each _add In _reader.cc.Split(CChar(","))
+                For Each _add In System.Text.RegularExpressions.Regex.Split(_reader.cc, ",(?=(?:[^""]*""[^""]*"")*[^""]*$)")
                     Dim _name As String = String.Empty
                     Dim _address As String = String.Empty
 
@@ -87,14 +87,15 @@ Public Class EmailManager
 
                     Next
 
-                    ' An entry without a "<...>" part leaves the address empty, so AddCC skips it.
+                    ' An entry without a "<...>" part is a bare address.
+                    If _address = String.Empty Then _address = _add.Trim()
                     _email.AddCC(_name, _address)
 
                 Next
             End If
 
             If Not IsNothing(_reader.to) Then
-                For Each _add In _reader.to.Split(CChar(","))
+                For Each _add In System.Text.RegularExpressions.Regex.Split(_reader.to, ",(?=(?:[^""]*""[^""]*"")*[^""]*$)")
                     Dim _name As String = String.Empty
                     Dim _address As String = String.Empty
 
@@ -111,6 +112,7 @@ Public Class EmailManager
 
                     Next
 
+                    If _address = String.Empty Then _address = _add.Trim()
                     _email.AddTo(_name, _address)
 
                 Next
@@ -118,7 +120,7 @@ Public Class EmailManager
 
             If Not IsNothing(_reader.from) Then
                 ' Each entry replaces the previous sender, so the last one wins.
-                For Each _add In _reader.from.Split(CChar(","))
+                For Each _add In System.Text.RegularExpressions.Regex.Split(_reader.from, ",(?=(?:[^""]*""[^""]*"")*[^""]*$)")
                     Dim _name As String = String.Empty
                     Dim _address As String = String.Empty
 
@@ -135,6 +137,7 @@ Public Class EmailManager
 
                     Next
 
+                    If _address = String.Empty Then _address = _add.Trim()
                     _email.AddFrom(_name, _address)
 
                 Next

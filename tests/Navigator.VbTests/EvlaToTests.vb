@@ -279,6 +279,17 @@ Public Class EvlaToTests
         End Using
         Assert.Equal({"To: ""Mr Smith"" <smith@example.com>", "Bcc: ""Ann Office"" <ann@dealer.example>"}, File.ReadAllLines(path).Take(2))
     End Sub
+
+    ' A saved e-mail (a mail merge's template) read back keeps the recipients its header names: a
+    ' bare address, and a quoted name that holds a comma.
+    <Fact>
+    Public Sub ReadsTheRecipientsOfASavedEmail()
+        Dim path = IO.Path.Combine(FolderHelper.TempDocsDirectory, "reminder.eml")
+        File.WriteAllText(path, "To: office@dealer.example, ""Sales, Main"" <sales@dealer.example>" & vbCrLf & "Subject: Service due" & vbCrLf & vbCrLf & "Your car is due.")
+        Using email = New EmailManager().LoadEml(path)
+            Assert.Equal({"|office@dealer.example", "Sales, Main|sales@dealer.example"}, email.To.Select(Function(a) a.DisplayName.Trim() & "|" & a.Address))
+        End Using
+    End Sub
 End Class
 
 ''' <summary>The workstation folders of the program (as its start leaves them) and server forms.</summary>
