@@ -70,6 +70,7 @@ Partial Public Class frmDmsBaseMaster
         If LicenseManager.UsageMode = LicenseUsageMode.Runtime Then
             Me.InitializeTooltip()
             InitializeSessionTooltip()
+            If ApplicationLogging.LoggerFactory IsNot Nothing Then _logger = New ApplicationLogger(ApplicationLogging.CreateLogger(Of frmDmsBaseMaster)())
             ' This is a shared setting, so it turns off the cross-thread checks for every control
             ' in the process, not just this form.
             Control.CheckForIllegalCrossThreadCalls = False

@@ -69,6 +69,7 @@ Public Class frmDmsBasePopUpMenu
             InitializeTooltip()
             InitializeSessionTooltip()
             dms = New DorleVo.clsDmsData()
+            If ApplicationLogging.LoggerFactory IsNot Nothing Then _logger = New ApplicationLogger(ApplicationLogging.CreateLogger(Of frmDmsBasePopUpMenu)())
             Control.CheckForIllegalCrossThreadCalls = False
         End If
         ' These calls run in the designer as well, and they run again each time a form is

@@ -97,6 +97,7 @@ Public Class frmDmsBaseWithMenu
             InitializeTooltip()
             InitializeSessionTooltip()
             dms = New DorleVo.clsDmsData()
+            If ApplicationLogging.LoggerFactory IsNot Nothing Then _logger = New ApplicationLogger(ApplicationLogging.CreateLogger(Of frmDmsBaseWithMenu)())
             ' This turns off the check that throws when a control is touched from a thread other
             ' than the one that created it.
             CheckForIllegalCrossThreadCalls = False

@@ -95,6 +95,7 @@ Public Class frmDmsBase
         If System.ComponentModel.LicenseManager.UsageMode = System.ComponentModel.LicenseUsageMode.Runtime Then
             Me.InitializeTooltip()
             dms = New DorleVo.clsDmsData
+            If ApplicationLogging.LoggerFactory IsNot Nothing Then _logger = New ApplicationLogger(ApplicationLogging.CreateLogger(Of frmDmsBase)())
             ' Events stay off until SetSolrifenDataControl switches them on after load.
             dms.NoEvents = True
             ' This is Shared on Control, so it turns off cross-thread checks for every control in

@@ -1,6 +1,7 @@
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports Navigator.Core.Common.Helpers
+Imports Navigator.Core.Common.Logging
 Imports Xunit
 
 ' TalvoTia (019): open modules from the navigator menu (here frmV2Test of 020, its
@@ -74,5 +75,25 @@ Public Class TalvoTiaMenuTests
             Assert.False(popUp.IsDisposed)
             popUp.Dispose()
         End Using
+    End Sub
+
+    ' A diagnostic the main window writes (as its error handlers do) reaches the program's log.
+    <Fact>
+    Public Sub TheMainWindowsDiagnosticsReachTheLog()
+        NavigatorMainWindowTests.LogInStaff7()
+        Dim log As New NLog.Targets.MemoryTarget With {.Layout = "${message}"}, config As New NLog.Config.LoggingConfiguration, previous = NLog.LogManager.Configuration
+        config.AddRuleForAllLevels(log)
+        NLog.LogManager.Configuration = config
+        Dim factory = ApplicationLogging.LoggerFactory
+        ApplicationLogging.CreateLoggerFactory() ' as Sub Main creates it
+        Try
+            Using main As New Global.Navigator.frmSolrifen
+                main.WriteDiagnostics("Menu failed")
+            End Using
+        Finally
+            ApplicationLogging.LoggerFactory = factory
+            NLog.LogManager.Configuration = previous
+        End Try
+        Assert.Contains("Menu failed", log.Logs)
     End Sub
 End Class
