@@ -126,7 +126,7 @@ Partial Public Class frmDisplayProvenance
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         Try
-            AxWebBrowser2.Print()
+            If PdfViewer1.Visible Then PdfViewer1.Print() Else AxWebBrowser2.Print()
         Catch ex As Exception
             WriteDiagnostics("MinoZa.frmDisplayProvenance.btnPrint_Click - Error: " & ex.Message)
         End Try
