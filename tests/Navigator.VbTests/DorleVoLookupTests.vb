@@ -170,6 +170,7 @@ Public Class DorleVoLookupTests
             TestSettings.Of("DorleVo")(settingName) = url
         End Try
     End Sub
+
     ' A nominal code of three parts (branch.department.type, no code) is refused with a message,
     ' and the record's other boxes go on showing later changes.
     <Fact>
@@ -190,6 +191,7 @@ Public Class DorleVoLookupTests
             Assert.Equal("INV1", reference.Text)
         End Using
     End Sub
+
     ' The same on a tablet memo box.
     <Fact>
     Public Sub RefusesANominalCodeWithoutItsCodePartOnATablet()
