@@ -9,6 +9,9 @@ Public Class EmailManager
 
     Private _err As String = String.Empty
 
+    ' Splits a header's recipients at the commas outside quotes, so a quoted name may hold one.
+    Private Shared ReadOnly RecipientSeparator As New System.Text.RegularExpressions.Regex(",(?=(?:[^""]*""[^""]*"")*[^""]*$)")
+
     Public Function SendEmail(Email As DmsEmail) As Boolean
         ' Cleared first so that LastErrorText describes only this call.
         _err = String.Empty
@@ -70,7 +73,7 @@ Public Class EmailManager
             _email.Body = _reader.body
 
             If Not IsNothing(_reader.cc) Then
-                For Each _add In System.Text.RegularExpressions.Regex.Split(_reader.cc, ",(?=(?:[^""]*""[^""]*"")*[^""]*$)")
+                For Each _add In RecipientSeparator.Split(_reader.cc)
                     Dim _name As String = String.Empty
                     Dim _address As String = String.Empty
 
@@ -95,7 +98,7 @@ Public Class EmailManager
             End If
 
             If Not IsNothing(_reader.to) Then
-                For Each _add In System.Text.RegularExpressions.Regex.Split(_reader.to, ",(?=(?:[^""]*""[^""]*"")*[^""]*$)")
+                For Each _add In RecipientSeparator.Split(_reader.to)
                     Dim _name As String = String.Empty
                     Dim _address As String = String.Empty
 
@@ -120,7 +123,7 @@ Public Class EmailManager
 
             If Not IsNothing(_reader.from) Then
                 ' Each entry replaces the previous sender, so the last one wins.
-                For Each _add In System.Text.RegularExpressions.Regex.Split(_reader.from, ",(?=(?:[^""]*""[^""]*"")*[^""]*$)")
+                For Each _add In RecipientSeparator.Split(_reader.from)
                     Dim _name As String = String.Empty
                     Dim _address As String = String.Empty
 
